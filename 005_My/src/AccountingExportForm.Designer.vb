@@ -325,10 +325,10 @@ Partial Class AccountingExportForm
         Me.CalculatorControl.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.CalculatorControl.ColorTexto = System.Drawing.Color.Empty
         Me.CalculatorControl.EnabledTeclas = True
-        Me.CalculatorControl.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Teclas3D_Basic
-        Me.CalculatorControl.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Vista3D
+        Me.CalculatorControl.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.CalculatorControl.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.CalculatorControl.ForeColorPantalla = System.Drawing.Color.White
-        Me.CalculatorControl.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redondeadas
+        Me.CalculatorControl.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.CalculatorControl.LabCal = ""
         Me.CalculatorControl.Location = New System.Drawing.Point(559, 8)
         Me.CalculatorControl.MargenDer = 3
@@ -509,7 +509,7 @@ Partial Class AccountingExportForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NONE
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(445, 17)
         Me.CancelButton.Name = "Historico"
@@ -518,7 +518,7 @@ Partial Class AccountingExportForm
         Me.CancelButton.TabIndex = 98
         Me.CancelButton.Text = "Histórico"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Gris
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SearchButton
         '
@@ -536,7 +536,7 @@ Partial Class AccountingExportForm
         Me.SearchButton.TabIndex = 97
         Me.SearchButton.Text = "Ayuda"
         Me.SearchButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AmarilloClaro
+        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'ClearButton
         '
@@ -554,7 +554,7 @@ Partial Class AccountingExportForm
         Me.ClearButton.TabIndex = 95
         Me.ClearButton.Text = "Salir"
         Me.ClearButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Rojo
+        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'PrintButton
         '
@@ -563,7 +563,7 @@ Partial Class AccountingExportForm
         Me.PrintButton.ConHover = True
         Me.PrintButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.PrintButton.Image = Nothing
         Me.PrintButton.Location = New System.Drawing.Point(638, 17)
         Me.PrintButton.Name = "Traspasar"
@@ -572,7 +572,7 @@ Partial Class AccountingExportForm
         Me.PrintButton.TabIndex = 96
         Me.PrintButton.Text = "Traspasar"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Verde
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'FlagCheckJ
         '

@@ -296,7 +296,7 @@ Partial Public Class AndroidConfigForm
 
         ' Lookup used by the FormaDePago column of GridFP. It lists Codigo and Descripcion from
         ' FormasDePago.
-        Dim restric As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.Camo_BusquedaGrid)
+        Dim restric As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         restric.ColumnaBotonBusqueda = True
         restric.SQL_Tabla = "FormasDePago"
         restric.SQL_Columnas = "Codigo,Descripcion"
@@ -312,118 +312,118 @@ Partial Public Class AndroidConfigForm
         Dim restricSugerencia As New CapaUtil.zClsRestriccion()
         restricSugerencia.ColumnaEditable = False
 
-        x.Add(Terminal, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Escucha, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
+        x.Add(Terminal, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Escucha, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         ' The numeric values here use the D suffix, so they are Decimal literals. The option
         ' fields further down pass plain Integer 0 instead.
-        x.Add(Puerto_Escucha, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 50000D, Nothing)
-        x.Add(MaxGuestCount, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 55000D, Nothing)
-        x.Add(Activar_Modo_Demo, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy1, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio1, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio1, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy2, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio2, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio2, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy3, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio3, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio3, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy4, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio4, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio4, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy5, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio5, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio5, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy6, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio6, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio6, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy7, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio7, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio7, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy8, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio8, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio8, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(IP_Handy9, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
-        x.Add(Grupo_Obligatorio9, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Nothing)
-        x.Add(Camarero_Obligatorio9, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
+        x.Add(Puerto_Escucha, CapaUtil.zModTipos.TipoRes.Ninguna, 50000D, Nothing)
+        x.Add(MaxGuestCount, CapaUtil.zModTipos.TipoRes.Ninguna, 55000D, Nothing)
+        x.Add(Activar_Modo_Demo, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy1, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio1, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio1, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy2, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio2, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio2, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy3, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio3, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio3, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy4, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio4, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio4, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy5, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio5, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio5, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy6, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio6, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio6, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy7, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio7, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio7, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy8, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio8, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio8, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(IP_Handy9, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.Add(Grupo_Obligatorio9, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Nothing)
+        x.Add(Camarero_Obligatorio9, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
         ' Both printer fields share this restriction, so a change here applies to TableCountLimit
         ' and to Grupo_Impresora_Comprobante_TicBarra alike.
-        Dim restricImpresoras As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.Camo_ImpresoraGrupo)
+        Dim restricImpresoras As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         restricImpresoras.MostrarMoneda = False
 
         ' Shared by the five room fields and by SeatCountLimit. Editing it changes all six.
-        Dim Grupo_SalonR As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.Camo_GrupoSalon)
+        Dim Grupo_SalonR As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         Grupo_SalonR.MostrarMoneda = False
 
         ' Rows in ProductGrid can be edited or deleted but not added, unlike the other two grids,
         ' which allow new rows.
-        Dim resGrupos As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.Camo_TablaGrid)
+        Dim resGrupos As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.GridEditable)
         resGrupos.GridPermitirBorrarLineas = True
         resGrupos.GridPermitirModificarLineas = True
         resGrupos.GridPermitirNuevasLineas = False
 
-        x.AddGrid(ProductGrid, CapaUtil.zModTipos.TipoRes.Camo_TablaGrid, resGrupos)
+        x.AddGrid(ProductGrid, CapaUtil.zModTipos.TipoRes.GridEditable, resGrupos)
         ' Terminal is registered here even though InitializeControls hides it in this grid's
         ' layout.
-        x.AddGridR(ProductGrid, "Terminal", CapaUtil.zModTipos.TipoRes.Camo_TextoMixto, Nothing, Nothing)
+        x.AddGridR(ProductGrid, "Terminal", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         ' CodGrupoTrabajo is Camo_Decimal in this grid but Camo_TextoMixto in GridFP and
         ' PaymentGrid2.
-        x.AddGridR(ProductGrid, "CodGrupoTrabajo", CapaUtil.zModTipos.TipoRes.Camo_Decimal, Nothing, Nothing)
-        x.AddGridR(ProductGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.Camo_Ninguno, "", Nothing)
-        x.AddGridR(ProductGrid, "Grupo_Activo", CapaUtil.zModTipos.TipoRes.Camo_Ninguno, True, Nothing)
+        x.AddGridR(ProductGrid, "CodGrupoTrabajo", CapaUtil.zModTipos.TipoRes.Unidades, Nothing, Nothing)
+        x.AddGridR(ProductGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.Ninguna, "", Nothing)
+        x.AddGridR(ProductGrid, "Grupo_Activo", CapaUtil.zModTipos.TipoRes.Ninguna, True, Nothing)
 
-        x.Add(RoomCountLimit, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Grupo_SalonR)
+        x.Add(RoomCountLimit, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Grupo_SalonR)
 
-        x.Add(Grupo_Salon2, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Grupo_SalonR)
-        x.Add(Grupo_Salon3, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Grupo_SalonR)
+        x.Add(Grupo_Salon2, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Grupo_SalonR)
+        x.Add(Grupo_Salon3, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Grupo_SalonR)
 
-        x.Add(Grupo_Salon4, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Grupo_SalonR)
-        x.Add(Grupo_Salon5, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Grupo_SalonR)
+        x.Add(Grupo_Salon4, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Grupo_SalonR)
+        x.Add(Grupo_Salon5, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Grupo_SalonR)
 
-        x.Add(SeatCountLimit, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 1D, Grupo_SalonR)
-        x.Add(PrinterOption, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 0, Nothing)
-        x.Add(AllowEmployeeChangeCheck, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 0, Nothing)
-        x.Add(TableCountLimit, CapaUtil.zModTipos.TipoRes.Camo_Impresora, 0, restricImpresoras)
-        x.Add(Grupo_Impresora_Comprobante_TicBarra, CapaUtil.zModTipos.TipoRes.Camo_Impresora, 0, restricImpresoras)
-        x.Add(ReceiptModeOption, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, 0, Nothing)
+        x.Add(SeatCountLimit, CapaUtil.zModTipos.TipoRes.Ninguna, 1D, Grupo_SalonR)
+        x.Add(PrinterOption, CapaUtil.zModTipos.TipoRes.Ninguna, 0, Nothing)
+        x.Add(AllowEmployeeChangeCheck, CapaUtil.zModTipos.TipoRes.Ninguna, 0, Nothing)
+        x.Add(TableCountLimit, CapaUtil.zModTipos.TipoRes.Ninguna, 0, restricImpresoras)
+        x.Add(Grupo_Impresora_Comprobante_TicBarra, CapaUtil.zModTipos.TipoRes.Ninguna, 0, restricImpresoras)
+        x.Add(ReceiptModeOption, CapaUtil.zModTipos.TipoRes.Ninguna, 0, Nothing)
 
         ' The check boxes from here on are registered with the Boolean False.
-        x.Add(Grupo_Peticion_Comensales, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, False, Nothing)
-        x.Add(Grupo_Obligatorio_EntrarComensales, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, False, Nothing)
-        x.Add(Grupo_Aplicar_Hora_Feliz, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, False, Nothing)
+        x.Add(Grupo_Peticion_Comensales, CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
+        x.Add(Grupo_Obligatorio_EntrarComensales, CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
+        x.Add(Grupo_Aplicar_Hora_Feliz, CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
 
-        x.Add(AutoFastFoodEnabled, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, False, Nothing)
-        x.Add(Grupo_Edicion_Aut_FastFood, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, False, Nothing)
+        x.Add(AutoFastFoodEnabled, CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
+        x.Add(Grupo_Edicion_Aut_FastFood, CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
 
-        x.Add(Grupo_No_Permitir_Cambio_Empleado_Por_OperacionCheckBox, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, False, Nothing)
+        x.Add(Grupo_No_Permitir_Cambio_Empleado_Por_OperacionCheckBox, CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
 
-        x.Add(AllowSplitBillCheckBox, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, False, Nothing)
-        x.Add(Grupo_Peticion_Cambio, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, False, Nothing)
+        x.Add(AllowSplitBillCheckBox, CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
+        x.Add(Grupo_Peticion_Cambio, CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
 
 
         ' Unlike the other check boxes, this one passes Nothing instead of False.
-        x.Add(Utilizar_FormasDePago_DelTpv, CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, Nothing)
+        x.Add(Utilizar_FormasDePago_DelTpv, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
 
-        Dim resFormasPago As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.Camo_TablaGrid)
+        Dim resFormasPago As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.GridEditable)
         resFormasPago.GridPermitirBorrarLineas = True
         resFormasPago.GridPermitirModificarLineas = True
         resFormasPago.GridPermitirNuevasLineas = True
 
 
-        x.AddGrid(GridFP, CapaUtil.zModTipos.TipoRes.Camo_TablaGrid, resFormasPago)
+        x.AddGrid(GridFP, CapaUtil.zModTipos.TipoRes.GridEditable, resFormasPago)
         ' Terminal, CodGrupoTrabajo and Linea are registered even though the layout hides them.
         ' Only FormaDePago and Descripcion are visible.
-        x.AddGridR(GridFP, "Terminal", CapaUtil.zModTipos.TipoRes.Camo_TextoMixto, Nothing, Nothing)
-        x.AddGridR(GridFP, "CodGrupoTrabajo", CapaUtil.zModTipos.TipoRes.Camo_TextoMixto, Nothing, Nothing)
-        x.AddGridR(GridFP, "Linea", CapaUtil.zModTipos.TipoRes.Camo_TextoMixto, Nothing, Nothing)
-        x.AddGridR(GridFP, "FormaDePago", CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, restric)
-        x.AddGridR(GridFP, "Descripcion", CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, restricSugerencia)
+        x.AddGridR(GridFP, "Terminal", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(GridFP, "CodGrupoTrabajo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(GridFP, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(GridFP, "FormaDePago", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, restric)
+        x.AddGridR(GridFP, "Descripcion", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, restricSugerencia)
 
         ' Same lookup setup as restric, but over Sugerencias, and it fills the row's Descripcion
         ' column for the suggestion profile grid.
-        Dim restric2 As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.Camo_BusquedaGrid)
+        Dim restric2 As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         restric2.ColumnaBotonBusqueda = True
         restric2.SQL_Tabla = "Sugerencias"
         restric2.SQL_Columnas = "Codigo,Descripcion"
@@ -432,19 +432,19 @@ Partial Public Class AndroidConfigForm
         restric2.GridInfo_Mostrar = "Descripcion"
         restric2.GridInfo_ColumnaDestino = "Descripcion"
 
-        Dim resPerfilesSugerencias As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.Camo_TablaGrid)
+        Dim resPerfilesSugerencias As New CapaUtil.zClsRestriccion(zModTipos.TipoRes.GridEditable)
         resPerfilesSugerencias.GridPermitirBorrarLineas = True
         resPerfilesSugerencias.GridPermitirModificarLineas = True
         resPerfilesSugerencias.GridPermitirNuevasLineas = True
 
-        x.AddGrid(PaymentGrid2, CapaUtil.zModTipos.TipoRes.Camo_TablaGrid, resPerfilesSugerencias)
+        x.AddGrid(PaymentGrid2, CapaUtil.zModTipos.TipoRes.GridEditable, resPerfilesSugerencias)
         ' As in GridFP, the key columns are registered but hidden. Only CodPerfilSugerencias and
         ' Descripcion are visible.
-        x.AddGridR(PaymentGrid2, "Terminal", CapaUtil.zModTipos.TipoRes.Camo_TextoMixto, Nothing, Nothing)
-        x.AddGridR(PaymentGrid2, "CodGrupoTrabajo", CapaUtil.zModTipos.TipoRes.Camo_TextoMixto, Nothing, Nothing)
-        x.AddGridR(PaymentGrid2, "Linea", CapaUtil.zModTipos.TipoRes.Camo_TextoMixto, Nothing, Nothing)
-        x.AddGridR(PaymentGrid2, "CodPerfilSugerencias", CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, restric2)
-        x.AddGridR(PaymentGrid2, "Descripcion", CapaUtil.zModTipos.TipoRes.Camo_Ninguno, Nothing, restricSugerencia)
+        x.AddGridR(PaymentGrid2, "Terminal", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(PaymentGrid2, "CodGrupoTrabajo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(PaymentGrid2, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(PaymentGrid2, "CodPerfilSugerencias", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, restric2)
+        x.AddGridR(PaymentGrid2, "Descripcion", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, restricSugerencia)
 
     End Sub
 

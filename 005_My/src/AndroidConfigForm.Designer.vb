@@ -1264,7 +1264,7 @@ Partial Class AndroidConfigForm
         Me.ActionButton.BackColor = System.Drawing.Color.Transparent
         Me.ActionButton.ConHover = True
         Me.ActionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ActionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Alternativo
+        Me.ActionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.ActionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ActionButton.Image = Nothing

@@ -103,7 +103,7 @@ Partial Class AppConversionForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.CancelarZ
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'btn_convertir
         '
@@ -121,7 +121,7 @@ Partial Class AppConversionForm
         Me.ConvertButton.TabIndex = 6
         Me.ConvertButton.Text = "CONVERTIR"
         Me.ConvertButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ConvertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AceptarV
+        Me.ConvertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'btn_ayuda
         '
@@ -139,7 +139,7 @@ Partial Class AppConversionForm
         Me.HelpButton.TabIndex = 4
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cerrar
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'gp_hosteleria
         '

@@ -63,7 +63,7 @@ Partial Class ArticleDraftForm
         Me.DeleteLineButton.ConHover = True
         Me.DeleteLineButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeleteLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.DeleteLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.DeleteLineButton.Image = Nothing
         Me.DeleteLineButton.Location = New System.Drawing.Point(724, 15)
         Me.DeleteLineButton.Name = "btnBorrarLinea"
@@ -72,7 +72,7 @@ Partial Class ArticleDraftForm
         Me.DeleteLineButton.TabIndex = 69
         Me.DeleteLineButton.Text = "BORRAR LÍNEA "
         Me.DeleteLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSolo
+        Me.DeleteLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -90,7 +90,7 @@ Partial Class ArticleDraftForm
         Me.CancelButton.TabIndex = 68
         Me.CancelButton.Text = "CANCELAR"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCancelar
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'DeleteButton
         '
@@ -99,7 +99,7 @@ Partial Class ArticleDraftForm
         Me.DeleteButton.ConHover = True
         Me.DeleteButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeleteButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.DeleteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.DeleteButton.Image = Nothing
         Me.DeleteButton.Location = New System.Drawing.Point(270, 15)
         Me.DeleteButton.Name = "btnBorrar"
@@ -108,7 +108,7 @@ Partial Class ArticleDraftForm
         Me.DeleteButton.TabIndex = 67
         Me.DeleteButton.Text = "BORRAR"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSolo
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label8
         '
@@ -143,7 +143,7 @@ Partial Class ArticleDraftForm
         Me.SearchDepartmentButton.ConHover = True
         Me.SearchDepartmentButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SearchDepartmentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SearchDepartmentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.SearchDepartmentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SearchDepartmentButton.Image = Nothing
         Me.SearchDepartmentButton.Location = New System.Drawing.Point(474, 15)
         Me.SearchDepartmentButton.Name = "btnBuscarDepar"
@@ -152,7 +152,7 @@ Partial Class ArticleDraftForm
         Me.SearchDepartmentButton.TabIndex = 70
         Me.SearchDepartmentButton.Text = "BUSCAR DEPARTAMENTO"
         Me.SearchDepartmentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchDepartmentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSolo
+        Me.SearchDepartmentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DepartmentGrid
         '

@@ -12,18 +12,18 @@ Public Class ArticleExportForm
     Private Sub Exportar_Click(sender As Object, e As EventArgs) Handles ExportButton.Click
 
         If Me.ValidarOts() = False Then
-            zInterCU.MessageBoxOk(Traduc(4124), MessageBoxStyles.EstiloBasico.Aviso, 0, False)
+            zInterCU.MessageBoxOk(Traduc(4124), CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Return
         End If
 
 
         If Not SharedContexts.VbFileSystem.FileSystem.DirectoryExists(Me.ExportPathValue.Text) Then
-            zInterCU.MessageBoxOk(Traduc(5667), MessageBoxStyles.EstiloBasico.Aviso, 0, False)
+            zInterCU.MessageBoxOk(Traduc(5667), CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Return
         End If
 
         Dim dial As DialogResult
-        Call zInterCU.MessageBoxQuestion(Traduc(15988), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, dial, MessageBoxStyles.EstiloBasico.Aviso, 0, False)
+        Call zInterCU.MessageBoxQuestion(Traduc(15988), MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, dial, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
         If dial = DialogResult.No Then Exit Sub
 
         Dim NomFichero As String = Me.ExportPathValue.Text.Trim & "\" & "ARTCON.Dat"
@@ -216,7 +216,7 @@ Public Class ArticleExportForm
         ' The whole file is written once, after every article is built, using code page 1252.
         Call CapaUtil.zClsAplicacion.FileSystemVB6.WriteAllTextVB6(NomFichero, Cadena_Exp, False, 1252)
 
-        zInterCU.MessageBoxOk(Traduc(3288), MessageBoxIcon.Asterisk, MessageBoxStyles.EstiloBasico.Aviso, 0, False)
+        zInterCU.MessageBoxOk(Traduc(3288), MessageBoxIcon.Asterisk, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
 
         Me.StatusLabel.Visible = False
         Me.HelpButton.Visible = True

@@ -572,7 +572,7 @@ Partial Class AutoFacturaConfigForm
         Me.TellaNoToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BorrarSalir})
         Me.TellaNoToolStrip1.Location = New System.Drawing.Point(0, 675)
         Me.TellaNoToolStrip1.Name = "TellaNoToolStrip1"
-        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Estandar
+        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.TellaNoToolStrip1.Size = New System.Drawing.Size(814, 25)
         Me.TellaNoToolStrip1.TabIndex = 39
         Me.TellaNoToolStrip1.Text = "TellaNoToolStrip1"

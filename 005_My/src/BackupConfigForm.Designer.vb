@@ -59,7 +59,7 @@ Partial Class BackupConfigForm
         Me.ExitButton.TabIndex = 15
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnBasicoNaranja
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'btn_configurar
         '
@@ -77,7 +77,7 @@ Partial Class BackupConfigForm
         Me.AcceptButton.TabIndex = 16
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnNormal_NaranjaColor
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'PanelBody
         '

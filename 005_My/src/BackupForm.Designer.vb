@@ -272,7 +272,7 @@ Partial Class BackupForm
         Me.SelectAllButton.BackColor = System.Drawing.Color.Transparent
         Me.SelectAllButton.ConHover = True
         Me.SelectAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SelectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Simple
+        Me.SelectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.SelectAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SelectAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SelectAllButton.Image = Nothing
@@ -291,7 +291,7 @@ Partial Class BackupForm
         Me.ClearSelectionButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearSelectionButton.ConHover = True
         Me.ClearSelectionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearSelectionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Simple
+        Me.ClearSelectionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ClearSelectionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearSelectionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ClearSelectionButton.Image = Nothing

@@ -78,7 +78,7 @@ Partial Class BalanceScreenForm
         Me.LargeButton.BackColor = System.Drawing.Color.Transparent
         Me.LargeButton.ConHover = True
         Me.LargeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LargeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.LargeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.LargeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LargeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LargeButton.Image = Nothing
@@ -89,7 +89,7 @@ Partial Class BalanceScreenForm
         Me.LargeButton.TabIndex = 121
         Me.LargeButton.Text = "+ GRANDE"
         Me.LargeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LargeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.LargeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SmallButton
         '
@@ -97,7 +97,7 @@ Partial Class BalanceScreenForm
         Me.SmallButton.BackColor = System.Drawing.Color.Transparent
         Me.SmallButton.ConHover = True
         Me.SmallButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SmallButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.SmallButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.SmallButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SmallButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SmallButton.Image = Nothing
@@ -108,7 +108,7 @@ Partial Class BalanceScreenForm
         Me.SmallButton.TabIndex = 120
         Me.SmallButton.Text = "+ PEQUEÑO"
         Me.SmallButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SmallButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.SmallButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -116,7 +116,7 @@ Partial Class BalanceScreenForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ExitButton.Image = Nothing
@@ -127,7 +127,7 @@ Partial Class BalanceScreenForm
         Me.ExitButton.TabIndex = 118
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel1
         '
@@ -177,7 +177,7 @@ Partial Class BalanceScreenForm
         Me.TopMarginButton.BackColor = System.Drawing.Color.White
         Me.TopMarginButton.ConHover = True
         Me.TopMarginButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TopMarginButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.TopMarginButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.TopMarginButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TopMarginButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.TopMarginButton.Image = Nothing
@@ -188,7 +188,7 @@ Partial Class BalanceScreenForm
         Me.TopMarginButton.TabIndex = 126
         Me.TopMarginButton.Text = "MARGEN SUPERIOR"
         Me.TopMarginButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TopMarginButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.TopMarginButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CenterButton
         '
@@ -196,7 +196,7 @@ Partial Class BalanceScreenForm
         Me.CenterButton.BackColor = System.Drawing.Color.White
         Me.CenterButton.ConHover = True
         Me.CenterButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CenterButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.CenterButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.CenterButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CenterButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CenterButton.Image = Nothing
@@ -207,7 +207,7 @@ Partial Class BalanceScreenForm
         Me.CenterButton.TabIndex = 125
         Me.CenterButton.Text = "AL CENTRO"
         Me.CenterButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CenterButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.CenterButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'NoIdButton
         '
@@ -215,7 +215,7 @@ Partial Class BalanceScreenForm
         Me.NoIdButton.BackColor = System.Drawing.Color.White
         Me.NoIdButton.ConHover = True
         Me.NoIdButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NoIdButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.NoIdButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.NoIdButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NoIdButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.NoIdButton.Image = Nothing
@@ -226,7 +226,7 @@ Partial Class BalanceScreenForm
         Me.NoIdButton.TabIndex = 124
         Me.NoIdButton.Text = "SIN NÚMERO"
         Me.NoIdButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoIdButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.NoIdButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '
@@ -234,7 +234,7 @@ Partial Class BalanceScreenForm
         Me.HelpButton.BackColor = System.Drawing.Color.Transparent
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.HelpButton.Image = Nothing
@@ -245,7 +245,7 @@ Partial Class BalanceScreenForm
         Me.HelpButton.TabIndex = 126
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AcceptButton
         '
@@ -253,7 +253,7 @@ Partial Class BalanceScreenForm
         Me.AcceptButton.BackColor = System.Drawing.Color.Transparent
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AcceptButton.Image = Nothing
@@ -264,7 +264,7 @@ Partial Class BalanceScreenForm
         Me.AcceptButton.TabIndex = 125
         Me.AcceptButton.Text = "ACEPTAR Y SALIR"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ViewerButton
         '
@@ -272,7 +272,7 @@ Partial Class BalanceScreenForm
         Me.ViewerButton.BackColor = System.Drawing.Color.Transparent
         Me.ViewerButton.ConHover = True
         Me.ViewerButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ViewerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.ViewerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ViewerButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ViewerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ViewerButton.Image = Nothing
@@ -283,7 +283,7 @@ Partial Class BalanceScreenForm
         Me.ViewerButton.TabIndex = 123
         Me.ViewerButton.Text = "CON VISOR"
         Me.ViewerButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ViewerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.ViewerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HideButton
         '
@@ -291,7 +291,7 @@ Partial Class BalanceScreenForm
         Me.HideButton.BackColor = System.Drawing.Color.Transparent
         Me.HideButton.ConHover = True
         Me.HideButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HideButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.HideButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.HideButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HideButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.HideButton.Image = Nothing
@@ -302,7 +302,7 @@ Partial Class BalanceScreenForm
         Me.HideButton.TabIndex = 122
         Me.HideButton.Text = "OCULTAR"
         Me.HideButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HideButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.HideButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'OptionsButton
         '
@@ -311,7 +311,7 @@ Partial Class BalanceScreenForm
         Me.OptionsButton.BackColor = System.Drawing.Color.Transparent
         Me.OptionsButton.ConHover = True
         Me.OptionsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OptionsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Hover_Simple_Gradiente
+        Me.OptionsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.OptionsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OptionsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.OptionsButton.Image = Nothing
@@ -322,7 +322,7 @@ Partial Class BalanceScreenForm
         Me.OptionsButton.TabIndex = 123
         Me.OptionsButton.Text = "OPC"
         Me.OptionsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.OptionsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.OptionsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BalanceScreenForm
         '

@@ -1055,7 +1055,7 @@ Partial Class BalanzasAutoventaConfigForm
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewLineButton, Me.InsertLineButton, Me.DeleteLineButton, Me.MoveUpButton, Me.MoveDownButton, Me.HistoryButton, Me.RenumberButton, Me.CopyArticlesButton, Me.ConfigureScreenButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Empresa
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.MainToolStrip.TabIndex = 44
         Me.MainToolStrip.Text = "ToolStrip1"

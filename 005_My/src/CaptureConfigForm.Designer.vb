@@ -223,7 +223,7 @@ Partial Class CaptureConfigForm
   Me.TellaNoToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeleteButton})
   Me.TellaNoToolStrip1.Location = New System.Drawing.Point(0, 209)
   Me.TellaNoToolStrip1.Name = "TellaNoToolStrip1"
-  Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office
+  Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
   Me.TellaNoToolStrip1.Size = New System.Drawing.Size(664, 25)
   Me.TellaNoToolStrip1.TabIndex = 30
   Me.TellaNoToolStrip1.Text = "TellaNoToolStrip1"

@@ -145,7 +145,7 @@ Partial Class CardRecordingForm2
         Me.HelpButton.BackColor = System.Drawing.Color.Transparent
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rayas
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.HelpButton.Image = Nothing
@@ -156,7 +156,7 @@ Partial Class CardRecordingForm2
         Me.HelpButton.TabIndex = 111
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAyuda
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'InitializeCardButton
         '
@@ -164,7 +164,7 @@ Partial Class CardRecordingForm2
         Me.InitializeCardButton.BackColor = System.Drawing.Color.Transparent
         Me.InitializeCardButton.ConHover = True
         Me.InitializeCardButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.InitializeCardButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rayas
+        Me.InitializeCardButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.InitializeCardButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InitializeCardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.InitializeCardButton.Image = Nothing
@@ -175,7 +175,7 @@ Partial Class CardRecordingForm2
         Me.InitializeCardButton.TabIndex = 110
         Me.InitializeCardButton.Text = "Inicializar Tarjeta"
         Me.InitializeCardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InitializeCardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAyuda
+        Me.InitializeCardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'ExitButton
         '
@@ -183,7 +183,7 @@ Partial Class CardRecordingForm2
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rayas
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.ExitButton.Image = Nothing
@@ -194,7 +194,7 @@ Partial Class CardRecordingForm2
         Me.ExitButton.TabIndex = 109
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAyuda
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'ResetRecorderButton
         '
@@ -202,7 +202,7 @@ Partial Class CardRecordingForm2
         Me.ResetRecorderButton.BackColor = System.Drawing.Color.Transparent
         Me.ResetRecorderButton.ConHover = True
         Me.ResetRecorderButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResetRecorderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rayas
+        Me.ResetRecorderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ResetRecorderButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResetRecorderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.ResetRecorderButton.Image = Nothing
@@ -213,7 +213,7 @@ Partial Class CardRecordingForm2
         Me.ResetRecorderButton.TabIndex = 108
         Me.ResetRecorderButton.Text = "Reset Grabadora"
         Me.ResetRecorderButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ResetRecorderButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAyuda
+        Me.ResetRecorderButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'SaveButton
         '
@@ -221,7 +221,7 @@ Partial Class CardRecordingForm2
         Me.SaveButton.BackColor = System.Drawing.Color.Transparent
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SaveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rayas
+        Me.SaveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.SaveButton.Image = Nothing
@@ -232,7 +232,7 @@ Partial Class CardRecordingForm2
         Me.SaveButton.TabIndex = 107
         Me.SaveButton.Text = "Grabar"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAyuda
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'TableEditor
         '
@@ -312,8 +312,8 @@ Partial Class CardRecordingForm2
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = True
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Plana
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Visual2007
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
         Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""

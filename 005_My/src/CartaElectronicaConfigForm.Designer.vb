@@ -854,7 +854,7 @@ Partial Class CartaElectronicaConfigForm
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SendDataButton, Me.ReceiveDataButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 569)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office2010
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(831, 25)
         Me.ActionToolStrip.TabIndex = 34
         Me.ActionToolStrip.Text = "ToolStrip1"

@@ -1909,7 +1909,7 @@ Partial Class CashDrawerConfigForm
         Me.TellaNoToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UtilitiesButton})
         Me.TellaNoToolStrip1.Location = New System.Drawing.Point(0, 677)
         Me.TellaNoToolStrip1.Name = "TellaNoToolStrip1"
-        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Defecto
+        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.TellaNoToolStrip1.Size = New System.Drawing.Size(789, 25)
         Me.TellaNoToolStrip1.TabIndex = 32
         Me.TellaNoToolStrip1.Text = "TellaNoToolStrip1"

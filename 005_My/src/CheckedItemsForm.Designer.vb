@@ -722,7 +722,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton5.ConHover = True
         Me.NoFocusButton5.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NoFocusButton5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoFocusButton5.Icono = CapaRecursos.BotonNaranja.IconoBoton.x4
+        Me.NoFocusButton5.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoFocusButton5.Image = Nothing
         Me.NoFocusButton5.Location = New System.Drawing.Point(195, 16)
         Me.NoFocusButton5.Name = "Ayuda"
@@ -731,7 +731,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton5.TabIndex = 6
         Me.NoFocusButton5.Text = "Ayuda"
         Me.NoFocusButton5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoFocusButton5.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Help
+        Me.NoFocusButton5.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'NoFocusButton4
         '
@@ -740,7 +740,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton4.ConHover = True
         Me.NoFocusButton4.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NoFocusButton4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoFocusButton4.Icono = CapaRecursos.BotonNaranja.IconoBoton.x3
+        Me.NoFocusButton4.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoFocusButton4.Image = Nothing
         Me.NoFocusButton4.Location = New System.Drawing.Point(42, 16)
         Me.NoFocusButton4.Name = "Salir"
@@ -758,7 +758,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton1.ConHover = True
         Me.NoFocusButton1.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NoFocusButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoFocusButton1.Icono = CapaRecursos.BotonNaranja.IconoBoton.x0
+        Me.NoFocusButton1.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoFocusButton1.Image = Nothing
         Me.NoFocusButton1.Location = New System.Drawing.Point(502, 16)
         Me.NoFocusButton1.Name = "OpcEspeciales"
@@ -767,7 +767,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton1.TabIndex = 4
         Me.NoFocusButton1.Text = "PassWord Especial"
         Me.NoFocusButton1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoFocusButton1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Icono
+        Me.NoFocusButton1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'NoFocusButton2
         '
@@ -776,7 +776,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton2.ConHover = True
         Me.NoFocusButton2.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NoFocusButton2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoFocusButton2.Icono = CapaRecursos.BotonNaranja.IconoBoton.x1
+        Me.NoFocusButton2.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoFocusButton2.Image = Nothing
         Me.NoFocusButton2.Location = New System.Drawing.Point(656, 16)
         Me.NoFocusButton2.Name = "Grabar"
@@ -785,7 +785,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton2.TabIndex = 3
         Me.NoFocusButton2.Text = "Grabar"
         Me.NoFocusButton2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoFocusButton2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Otro_con_Icono_Configurable
+        Me.NoFocusButton2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'NoFocusButton3
         '
@@ -794,7 +794,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton3.ConHover = True
         Me.NoFocusButton3.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NoFocusButton3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoFocusButton3.Icono = CapaRecursos.BotonNaranja.IconoBoton.x0
+        Me.NoFocusButton3.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoFocusButton3.Image = Nothing
         Me.NoFocusButton3.Location = New System.Drawing.Point(348, 16)
         Me.NoFocusButton3.Name = "Huella"
@@ -803,7 +803,7 @@ Partial Class CheckedItemsForm
         Me.NoFocusButton3.TabIndex = 2
         Me.NoFocusButton3.Text = "Huella"
         Me.NoFocusButton3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoFocusButton3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Icono
+        Me.NoFocusButton3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CheckedItemsForm
         '

@@ -164,9 +164,9 @@ Partial Class CheckedListboxGridControl
         Me.SelectAllButton.ConHover = True
         Me.SelectAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SelectAllButton.Dock = System.Windows.Forms.DockStyle.Right
-        Me.SelectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonPlanoRedondeadoAltoColor
+        Me.SelectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.SelectAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SelectAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Filtrar
+        Me.SelectAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SelectAllButton.Image = Nothing
         Me.SelectAllButton.Location = New System.Drawing.Point(262, 0)
         Me.SelectAllButton.Name = "BotonNaranjaSeleccionarTodo"
@@ -180,9 +180,9 @@ Partial Class CheckedListboxGridControl
         Me.DeselectAllButton.ConHover = True
         Me.DeselectAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeselectAllButton.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DeselectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonPlanoRedondeadoAltoColor
+        Me.DeselectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.DeselectAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeselectAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BorrarFiltro
+        Me.DeselectAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.DeselectAllButton.Image = Nothing
         Me.DeselectAllButton.Location = New System.Drawing.Point(0, 0)
         Me.DeselectAllButton.Name = "BotonNaranjaDesmarcarTodo"

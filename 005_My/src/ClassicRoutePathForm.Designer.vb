@@ -141,7 +141,7 @@ Partial Public Class ClassicRoutePathForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Help
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(271, 12)
         Me.HelpButton.Name = "Ayuda"

@@ -165,7 +165,7 @@ Partial Class ClearPointsForm
         Me.HelpButton.TabIndex = 15
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonRound_Naranja
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'btn_puntos
         '
@@ -174,7 +174,7 @@ Partial Class ClearPointsForm
         Me.PointsButton.ConHover = True
         Me.PointsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PointsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PointsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ok_Verde
+        Me.PointsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.PointsButton.Image = Nothing
         Me.PointsButton.Location = New System.Drawing.Point(410, 15)
         Me.PointsButton.Name = "btn_puntos"
@@ -183,7 +183,7 @@ Partial Class ClearPointsForm
         Me.PointsButton.TabIndex = 13
         Me.PointsButton.Text = "Borrar Puntos"
         Me.PointsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PointsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonRound_Naranja_Claro
+        Me.PointsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'btn_historico
         '
@@ -192,7 +192,7 @@ Partial Class ClearPointsForm
         Me.HistoryButton.ConHover = True
         Me.HistoryButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HistoryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HistoryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ok_Verde
+        Me.HistoryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.HistoryButton.Image = Nothing
         Me.HistoryButton.Location = New System.Drawing.Point(281, 15)
         Me.HistoryButton.Name = "btn_historico"
@@ -201,7 +201,7 @@ Partial Class ClearPointsForm
         Me.HistoryButton.TabIndex = 14
         Me.HistoryButton.Text = "Borrar Histórico"
         Me.HistoryButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HistoryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonRound_Naranja_Claro
+        Me.HistoryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'btn_salir
         '
@@ -219,7 +219,7 @@ Partial Class ClearPointsForm
         Me.ExitButton.TabIndex = 12
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonRound_Verde
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'lbl_conexiones
         '

@@ -87,7 +87,7 @@ Partial Class ClearPointsForm2
         Me.DeletePointsButton.ConHover = True
         Me.DeletePointsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeletePointsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeletePointsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar_todo_cualquier_icono
+        Me.DeletePointsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.DeletePointsButton.Image = Nothing
         Me.DeletePointsButton.Location = New System.Drawing.Point(556, 15)
         Me.DeletePointsButton.Name = "btn_puntos"
@@ -96,7 +96,7 @@ Partial Class ClearPointsForm2
         Me.DeletePointsButton.TabIndex = 13
         Me.DeletePointsButton.Text = "Borrar Puntos"
         Me.DeletePointsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeletePointsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        Me.DeletePointsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DeleteHistoryButton
         '
@@ -105,7 +105,7 @@ Partial Class ClearPointsForm2
         Me.DeleteHistoryButton.ConHover = True
         Me.DeleteHistoryButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeleteHistoryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteHistoryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar_todo_cualquier_icono
+        Me.DeleteHistoryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.DeleteHistoryButton.Image = Nothing
         Me.DeleteHistoryButton.Location = New System.Drawing.Point(398, 15)
         Me.DeleteHistoryButton.Name = "btn_historico"
@@ -114,7 +114,7 @@ Partial Class ClearPointsForm2
         Me.DeleteHistoryButton.TabIndex = 14
         Me.DeleteHistoryButton.Text = "Borrar Histórico"
         Me.DeleteHistoryButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteHistoryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        Me.DeleteHistoryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

@@ -111,7 +111,7 @@ Partial Class ClientNumberingForm
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.SaveButton.Image = Nothing
         Me.SaveButton.Location = New System.Drawing.Point(438, 16)
         Me.SaveButton.Name = "btn_grabar"
@@ -120,7 +120,7 @@ Partial Class ClientNumberingForm
         Me.SaveButton.TabIndex = 6
         Me.SaveButton.Text = "GRABAR"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'HelpButton
         '

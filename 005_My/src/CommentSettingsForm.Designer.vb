@@ -390,7 +390,7 @@ Partial Public Class CommentSettingsForm
 		Me.TellaNoToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BorrarSalir})
 		Me.TellaNoToolStrip1.Location = New System.Drawing.Point(0, 505)
 		Me.TellaNoToolStrip1.Name = "TellaNoToolStrip1"
-		Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office
+		Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
 		Me.TellaNoToolStrip1.Size = New System.Drawing.Size(830, 25)
 		Me.TellaNoToolStrip1.TabIndex = 38
 		Me.TellaNoToolStrip1.Text = "TellaNoToolStrip1"

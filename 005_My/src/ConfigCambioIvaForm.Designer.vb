@@ -1151,7 +1151,7 @@ Partial Public Class ConfigCambioIvaForm
         Me.BorrarButton.BackColor = System.Drawing.Color.Transparent
         Me.BorrarButton.ConHover = True
         Me.BorrarButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BorrarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BordesRedondeados
+        Me.BorrarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.BorrarButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BorrarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BorrarButton.Image = Nothing
@@ -1184,7 +1184,7 @@ Partial Public Class ConfigCambioIvaForm
         Me.AyudaButton.BackColor = System.Drawing.Color.Transparent
         Me.AyudaButton.ConHover = True
         Me.AyudaButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AyudaButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BordesRedondeados
+        Me.AyudaButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.AyudaButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AyudaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AyudaButton.Image = Nothing

@@ -661,7 +661,7 @@ Partial Class ConfigPgcForm
         Me.MainToolStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 669)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Normal
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.MainToolStrip.TabIndex = 91
         Me.MainToolStrip.Text = "ToolStrip1"

@@ -474,7 +474,7 @@ Partial Class ConfigPgcGestionForm
         Me.BottomToolStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 610)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.AzulSinTexto
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(845, 25)
         Me.BottomToolStrip.TabIndex = 93
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -884,7 +884,7 @@ Partial Class ConfigSiiForm
         Me.TellaNoToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TellaNoToolStrip1.Location = New System.Drawing.Point(0, 666)
         Me.TellaNoToolStrip1.Name = "TellaNoToolStrip1"
-        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Normal
+        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.TellaNoToolStrip1.Size = New System.Drawing.Size(984, 25)
         Me.TellaNoToolStrip1.TabIndex = 32
         Me.TellaNoToolStrip1.Text = "TellaNoToolStrip1"

@@ -146,7 +146,7 @@ Partial Class ConfigTransferForm
         Me.BackupButton.TabIndex = 14
         Me.BackupButton.Text = "Realizar Copia"
         Me.BackupButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BackupButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.BackupButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'utxt_ruta
         '

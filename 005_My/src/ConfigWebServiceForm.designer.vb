@@ -1063,7 +1063,7 @@ Partial Class ConfigWebServiceForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WordpressConfigButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 625)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.OriginalColor
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(888, 25)
         Me.BottomToolStrip.TabIndex = 388
         Me.BottomToolStrip.Text = "ToolStrip1"

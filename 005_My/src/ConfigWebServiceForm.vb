@@ -418,7 +418,7 @@ Partial Public Class ConfigWebServiceForm
 
         ' Rules for the kitchen alerts grid: users cannot add rows, but they can delete existing
         ' ones.
-        Dim clr2 As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.SoloLectura)
+        Dim clr2 As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
         clr2.GridPermitirNuevasLineas = False
         clr2.GridPermitirBorrarLineas = True
 
@@ -427,7 +427,7 @@ Partial Public Class ConfigWebServiceForm
         clr3.GridPermitirBorrarLineas = False
 
         ' The terminal must be a whole number, and Decimal.One is passed with that restriction.
-        x.Add(Me.Terminal, TipoRes.NumeroEntero, Decimal.One, Nothing)
+        x.Add(Me.Terminal, TipoRes.Unidades, Decimal.One, Nothing)
         x.Add(Me.Activo)
         x.Add(Me.IP_ServidorMensajes)
 
@@ -435,10 +435,10 @@ Partial Public Class ConfigWebServiceForm
         ' Terminal, LineaServidor and TipoServicio are read-only. Terminal and LineaServidor are
         ' the columns that band 1 shares with its parent server rows, and TipoServicio is what the
         ' tab filter matches. Editing them would move a row off its tab or away from its users.
-        x.AddGridR(Me.BackOfficeGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(Me.BackOfficeGrid, "LineaServidor", TipoRes.SoloLectura)
+        x.AddGridR(Me.BackOfficeGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(Me.BackOfficeGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.BackOfficeGrid, "Activo")
-        x.AddGridR(Me.BackOfficeGrid, "TipoServicio", TipoRes.SoloLectura)
+        x.AddGridR(Me.BackOfficeGrid, "TipoServicio", TipoRes.ColumnaNoEditable)
         ' "Any" and 8586 are passed as the listening address and port values for this service
         ' type. Other grids pass 5555 or 8686.
         x.AddGridR(Me.BackOfficeGrid, "ListeningIP", TipoRes.Texto, "Any")
@@ -446,54 +446,54 @@ Partial Public Class ConfigWebServiceForm
         ' In the child bands, every column inherited from the parent, plus the child's own line
         ' number, is read-only. Only Login, Password, ConControlEmpleado and Comando stay
         ' editable.
-        x.AddGridR(1, Me.BackOfficeGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.BackOfficeGrid, "LineaServidor", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.BackOfficeGrid, "LineaUsuario", TipoRes.SoloLectura)
+        x.AddGridR(1, Me.BackOfficeGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.BackOfficeGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.BackOfficeGrid, "LineaUsuario", TipoRes.ColumnaNoEditable)
         x.AddGridR(1, Me.BackOfficeGrid, "Login", TipoRes.Texto)
         x.AddGridR(1, Me.BackOfficeGrid, "Password", TipoRes.Texto)
         x.AddGridR(1, Me.BackOfficeGrid, "ConControlEmpleado", TipoRes.Texto)
-        x.AddGridR(2, Me.BackOfficeGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(2, Me.BackOfficeGrid, "LineaServidor", TipoRes.SoloLectura)
-        x.AddGridR(2, Me.BackOfficeGrid, "LineaUsuario", TipoRes.SoloLectura)
-        x.AddGridR(2, Me.BackOfficeGrid, "LineaComando", TipoRes.SoloLectura)
+        x.AddGridR(2, Me.BackOfficeGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(2, Me.BackOfficeGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
+        x.AddGridR(2, Me.BackOfficeGrid, "LineaUsuario", TipoRes.ColumnaNoEditable)
+        x.AddGridR(2, Me.BackOfficeGrid, "LineaComando", TipoRes.ColumnaNoEditable)
         x.AddGridR(2, Me.BackOfficeGrid, "Comando", TipoRes.Texto, "")
 
         ' Sinqro registers no band 2 rules, matching its hidden commands band.
         x.AddGrid(Me.SinqroGrid, TipoRes.Texto, clr1)
-        x.AddGridR(Me.SinqroGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(Me.SinqroGrid, "LineaServidor", TipoRes.SoloLectura)
+        x.AddGridR(Me.SinqroGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(Me.SinqroGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.SinqroGrid, "Activo")
-        x.AddGridR(Me.SinqroGrid, "TipoServicio", TipoRes.SoloLectura)
+        x.AddGridR(Me.SinqroGrid, "TipoServicio", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.SinqroGrid, "ListeningIP", TipoRes.Texto, "Any")
         x.AddGridR(Me.SinqroGrid, "ListeningPort", TipoRes.Entero, 8586)
-        x.AddGridR(1, Me.SinqroGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.SinqroGrid, "LineaServidor", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.SinqroGrid, "LineaUsuario", TipoRes.SoloLectura)
+        x.AddGridR(1, Me.SinqroGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.SinqroGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.SinqroGrid, "LineaUsuario", TipoRes.ColumnaNoEditable)
         x.AddGridR(1, Me.SinqroGrid, "Login", TipoRes.Texto)
         x.AddGridR(1, Me.SinqroGrid, "Password", TipoRes.Texto)
 
         x.AddGrid(Me.WordpressGrid, TipoRes.Texto, clr1)
-        x.AddGridR(Me.WordpressGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(Me.WordpressGrid, "LineaServidor", TipoRes.SoloLectura)
+        x.AddGridR(Me.WordpressGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(Me.WordpressGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.WordpressGrid, "Activo")
-        x.AddGridR(Me.WordpressGrid, "TipoServicio", TipoRes.SoloLectura)
+        x.AddGridR(Me.WordpressGrid, "TipoServicio", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.WordpressGrid, "ListeningIP", TipoRes.Texto, "Any")
         x.AddGridR(Me.WordpressGrid, "ListeningPort", TipoRes.Entero, 5555)
         x.AddGridR(Me.WordpressGrid, "UsarPassword", TipoRes.Texto)
         x.AddGridR(Me.WordpressGrid, "ClaveEncriptación", TipoRes.Texto)
         x.AddGridR(Me.WordpressGrid, "Audiencia", TipoRes.Texto)
         x.AddGridR(Me.WordpressGrid, "MensajeComandaAceptada", TipoRes.Texto)
-        x.AddGridR(1, Me.WordpressGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.WordpressGrid, "LineaServidor", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.WordpressGrid, "LineaUsuario", TipoRes.SoloLectura)
+        x.AddGridR(1, Me.WordpressGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.WordpressGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.WordpressGrid, "LineaUsuario", TipoRes.ColumnaNoEditable)
         x.AddGridR(1, Me.WordpressGrid, "Login", TipoRes.Texto)
         x.AddGridR(1, Me.WordpressGrid, "Password", TipoRes.Texto)
 
         x.AddGrid(Me.RestApiGrid, TipoRes.Texto, clr1)
-        x.AddGridR(Me.RestApiGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(Me.RestApiGrid, "LineaServidor", TipoRes.SoloLectura)
+        x.AddGridR(Me.RestApiGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(Me.RestApiGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.RestApiGrid, "Activo")
-        x.AddGridR(Me.RestApiGrid, "TipoServicio", TipoRes.SoloLectura)
+        x.AddGridR(Me.RestApiGrid, "TipoServicio", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.RestApiGrid, "ListeningIP", TipoRes.Texto, "Any")
         x.AddGridR(Me.RestApiGrid, "ListeningPort", TipoRes.Entero, 5555)
         x.AddGridR(Me.RestApiGrid, "UsarPassword", TipoRes.Texto)
@@ -503,41 +503,41 @@ Partial Public Class ConfigWebServiceForm
         ' Only the REST API grid exposes ConexionSegura, so only it registers a rule for that
         ' column.
         x.AddGridR(Me.RestApiGrid, "ConexionSegura", TipoRes.Texto)
-        x.AddGridR(1, Me.RestApiGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.RestApiGrid, "LineaServidor", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.RestApiGrid, "LineaUsuario", TipoRes.SoloLectura)
+        x.AddGridR(1, Me.RestApiGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.RestApiGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.RestApiGrid, "LineaUsuario", TipoRes.ColumnaNoEditable)
         x.AddGridR(1, Me.RestApiGrid, "Login", TipoRes.Texto)
         x.AddGridR(1, Me.RestApiGrid, "Password", TipoRes.Texto)
-        x.AddGridR(2, Me.RestApiGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(2, Me.RestApiGrid, "LineaServidor", TipoRes.SoloLectura)
-        x.AddGridR(2, Me.RestApiGrid, "LineaUsuario", TipoRes.SoloLectura)
-        x.AddGridR(2, Me.RestApiGrid, "LineaComando", TipoRes.SoloLectura)
+        x.AddGridR(2, Me.RestApiGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(2, Me.RestApiGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
+        x.AddGridR(2, Me.RestApiGrid, "LineaUsuario", TipoRes.ColumnaNoEditable)
+        x.AddGridR(2, Me.RestApiGrid, "LineaComando", TipoRes.ColumnaNoEditable)
         x.AddGridR(2, Me.RestApiGrid, "Comando", TipoRes.Texto, "")
 
         x.AddGrid(Me.SyleNexGrid, TipoRes.Texto, clr1)
-        x.AddGridR(Me.SyleNexGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(Me.SyleNexGrid, "LineaServidor", TipoRes.SoloLectura)
+        x.AddGridR(Me.SyleNexGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(Me.SyleNexGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.SyleNexGrid, "Activo")
-        x.AddGridR(Me.SyleNexGrid, "TipoServicio", TipoRes.SoloLectura)
+        x.AddGridR(Me.SyleNexGrid, "TipoServicio", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.SyleNexGrid, "ListeningIP", TipoRes.Texto, "Any")
         x.AddGridR(Me.SyleNexGrid, "ListeningPort", TipoRes.Entero, 8686)
         x.AddGridR(Me.SyleNexGrid, "UsarPassword", TipoRes.Texto)
         x.AddGridR(Me.SyleNexGrid, "ClaveEncriptación", TipoRes.Texto)
         x.AddGridR(Me.SyleNexGrid, "Audiencia", TipoRes.Texto)
         x.AddGridR(Me.SyleNexGrid, "MensajeComandaAceptada", TipoRes.Texto)
-        x.AddGridR(1, Me.SyleNexGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.SyleNexGrid, "LineaServidor", TipoRes.SoloLectura)
-        x.AddGridR(1, Me.SyleNexGrid, "LineaUsuario", TipoRes.SoloLectura)
+        x.AddGridR(1, Me.SyleNexGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.SyleNexGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, Me.SyleNexGrid, "LineaUsuario", TipoRes.ColumnaNoEditable)
         x.AddGridR(1, Me.SyleNexGrid, "Login", TipoRes.Texto)
         x.AddGridR(1, Me.SyleNexGrid, "Password", TipoRes.Texto)
 
         ' clr2 rather than clr1, so kitchen alert server rows can be removed but not created from
         ' this tab.
         x.AddGrid(Me.KitchenAlertsGrid, TipoRes.Texto, clr2)
-        x.AddGridR(Me.KitchenAlertsGrid, "Terminal", TipoRes.SoloLectura)
-        x.AddGridR(Me.KitchenAlertsGrid, "LineaServidor", TipoRes.SoloLectura)
+        x.AddGridR(Me.KitchenAlertsGrid, "Terminal", TipoRes.ColumnaNoEditable)
+        x.AddGridR(Me.KitchenAlertsGrid, "LineaServidor", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.KitchenAlertsGrid, "Activo")
-        x.AddGridR(Me.KitchenAlertsGrid, "TipoServicio", TipoRes.SoloLectura)
+        x.AddGridR(Me.KitchenAlertsGrid, "TipoServicio", TipoRes.ColumnaNoEditable)
         x.AddGridR(Me.KitchenAlertsGrid, "ListeningIP", TipoRes.Texto, "Any")
         x.AddGridR(Me.KitchenAlertsGrid, "ListeningPort", TipoRes.Entero, 8586)
         x.AddGridR(Me.KitchenAlertsGrid, "UsarPassword", TipoRes.Texto)

@@ -18,10 +18,10 @@ Partial Class ConfigurationForm
         ' The column keys are plain strings, so renaming a column in the grid layout is not caught
         ' at compile time and must be changed here as well.
         x.AddGrid(HistoryGrid, zModTipos.TipoRes.Grid, Nothing)
-        x.AddGridR(HistoryGrid, "Codigo", zModTipos.TipoRes.GridColumna, Nothing, Nothing)
-        x.AddGridR(HistoryGrid, "Nlinea", zModTipos.TipoRes.GridColumna, Nothing, Nothing)
-        x.AddGridR(HistoryGrid, "Es_envio", zModTipos.TipoRes.GridColumna, Nothing, Nothing)
-        x.AddGridR(HistoryGrid, "Pendiente", zModTipos.TipoRes.GridColumna, Nothing, Nothing)
+        x.AddGridR(HistoryGrid, "Codigo", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(HistoryGrid, "Nlinea", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(HistoryGrid, "Es_envio", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(HistoryGrid, "Pendiente", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         ' With RowSelect, a click on any cell selects the whole row instead of putting that cell
         ' into edit mode. The setting goes on the layout-wide Override, so every band without its
         ' own override gets it. It is applied each time this method runs.
@@ -70,14 +70,14 @@ Partial Class ConfigurationForm
         ' StartDateEditor, hora_final, MarkedDayDateEditor and DateEditor are the only single
         ' controls registered with TipoRes.Hora; every other x.Add call passes Ninguna. If any of
         ' these four is replaced by a different kind of control, check that Hora still fits it.
-        x.Add(StartDateEditor, zModTipos.TipoRes.Hora, Nothing, Nothing)
-        x.Add(hora_final, zModTipos.TipoRes.Hora, Nothing, Nothing)
+        x.Add(StartDateEditor, zModTipos.TipoRes.HoraMin, Nothing, Nothing)
+        x.Add(hora_final, zModTipos.TipoRes.HoraMin, Nothing, Nothing)
         x.Add(Intervalo, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
-        x.Add(MarkedDayDateEditor, zModTipos.TipoRes.Hora, Nothing, Nothing)
+        x.Add(MarkedDayDateEditor, zModTipos.TipoRes.HoraMin, Nothing, Nothing)
         x.Add(ReceiveDayCheck, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         x.Add(PreviousDaysEditor, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         x.Add(SupplementEditorCheck, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
-        x.Add(DateEditor, zModTipos.TipoRes.Hora, Nothing, Nothing)
+        x.Add(DateEditor, zModTipos.TipoRes.HoraMin, Nothing, Nothing)
         x.Add(chk_envio_unico, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         x.Add(opt_diasenvio, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         x.Add(DayCheckEditor1, zModTipos.TipoRes.Ninguna, Nothing, Nothing)

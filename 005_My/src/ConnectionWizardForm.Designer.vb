@@ -90,7 +90,7 @@ Partial Class ConnectionWizardForm
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NextButton.Dock = System.Windows.Forms.DockStyle.Fill
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SigLibre
+        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.NextButton.Image = Nothing
         Me.NextButton.Location = New System.Drawing.Point(491, -1)
         Me.NextButton.Name = "btnSiguiente"
@@ -106,7 +106,7 @@ Partial Class ConnectionWizardForm
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PreviousButton.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AntLibre
+        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.PreviousButton.Image = Nothing
         Me.PreviousButton.Location = New System.Drawing.Point(247, -1)
         Me.PreviousButton.Name = "btnAnterior"

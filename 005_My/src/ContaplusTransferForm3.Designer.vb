@@ -263,7 +263,7 @@ Partial Class ContaplusTransferForm3
         Me.Traspasar.ConHover = True
         Me.Traspasar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Traspasar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Traspasar.Icono = CapaRecursos.BotonNaranja.IconoBoton.GENERAR
+        Me.Traspasar.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.Traspasar.Image = Nothing
         Me.Traspasar.Location = New System.Drawing.Point(654, 17)
         Me.Traspasar.Name = "Traspasar"
@@ -272,7 +272,7 @@ Partial Class ContaplusTransferForm3
         Me.Traspasar.TabIndex = 96
         Me.Traspasar.Text = "Traspasar"
         Me.Traspasar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Traspasar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.GrabarCrear
+        Me.Traspasar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'ContaplusTransferForm3
         '

@@ -144,9 +144,9 @@ Partial Class ConversionDatosForm
         Me.CheckButton.BackColor = System.Drawing.Color.Transparent
         Me.CheckButton.ConHover = True
         Me.CheckButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CheckButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2010
+        Me.CheckButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.CheckButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.sn_ninguno
+        Me.CheckButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CheckButton.Image = Nothing
         Me.CheckButton.Location = New System.Drawing.Point(14, 22)
         Me.CheckButton.Name = "btn_Comprobar"
@@ -155,7 +155,7 @@ Partial Class ConversionDatosForm
         Me.CheckButton.TabIndex = 70
         Me.CheckButton.Text = "COMPROBAR"
         Me.CheckButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CheckButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Normal
+        Me.CheckButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'StatusLabel
         '
@@ -421,9 +421,9 @@ Partial Class ConversionDatosForm
         Me.ConvertButton.BackColor = System.Drawing.Color.Transparent
         Me.ConvertButton.ConHover = True
         Me.ConvertButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ConvertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2010
+        Me.ConvertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.ConvertButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ConvertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.sn_ninguno
+        Me.ConvertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ConvertButton.Image = Nothing
         Me.ConvertButton.Location = New System.Drawing.Point(8, 5)
         Me.ConvertButton.Name = "btn_conversionC"
@@ -432,7 +432,7 @@ Partial Class ConversionDatosForm
         Me.ConvertButton.TabIndex = 95
         Me.ConvertButton.Text = "CONVERTIR"
         Me.ConvertButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ConvertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Normal
+        Me.ConvertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ChangeReportButton
         '
@@ -440,9 +440,9 @@ Partial Class ConversionDatosForm
         Me.ChangeReportButton.BackColor = System.Drawing.Color.Transparent
         Me.ChangeReportButton.ConHover = True
         Me.ChangeReportButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ChangeReportButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2010
+        Me.ChangeReportButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.ChangeReportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ChangeReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.sn_ninguno
+        Me.ChangeReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ChangeReportButton.Image = Nothing
         Me.ChangeReportButton.Location = New System.Drawing.Point(156, 5)
         Me.ChangeReportButton.Name = "btn_listadosC"
@@ -451,7 +451,7 @@ Partial Class ConversionDatosForm
         Me.ChangeReportButton.TabIndex = 94
         Me.ChangeReportButton.Text = "LISTADOS CAMBIOS"
         Me.ChangeReportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ChangeReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Normal
+        Me.ChangeReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TestDataButton
         '
@@ -459,9 +459,9 @@ Partial Class ConversionDatosForm
         Me.TestDataButton.BackColor = System.Drawing.Color.Transparent
         Me.TestDataButton.ConHover = True
         Me.TestDataButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TestDataButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2010
+        Me.TestDataButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.TestDataButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TestDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.sn_ninguno
+        Me.TestDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.TestDataButton.Image = Nothing
         Me.TestDataButton.Location = New System.Drawing.Point(5, 110)
         Me.TestDataButton.Name = "btn_datprueba"
@@ -470,7 +470,7 @@ Partial Class ConversionDatosForm
         Me.TestDataButton.TabIndex = 94
         Me.TestDataButton.Text = "Generar datos de prueba Tpv-Net  (¡¡usar SQL 2019!!)"
         Me.TestDataButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TestDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Normal
+        Me.TestDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AdvancedOptionsCheckBox
         '
@@ -780,9 +780,9 @@ Partial Class ConversionDatosForm
         Me.KitchenStructureButton.BackColor = System.Drawing.Color.Transparent
         Me.KitchenStructureButton.ConHover = True
         Me.KitchenStructureButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.KitchenStructureButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2010
+        Me.KitchenStructureButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.KitchenStructureButton.Font = New System.Drawing.Font("Arial", 8.0!)
-        Me.KitchenStructureButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.sn_ninguno
+        Me.KitchenStructureButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.KitchenStructureButton.Image = Nothing
         Me.KitchenStructureButton.Location = New System.Drawing.Point(350, 18)
         Me.KitchenStructureButton.Name = "btn_estructura_cocina"
@@ -791,7 +791,7 @@ Partial Class ConversionDatosForm
         Me.KitchenStructureButton.TabIndex = 102
         Me.KitchenStructureButton.Text = "CREAR ESTRUCTURA COCINA"
         Me.KitchenStructureButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.KitchenStructureButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Normal
+        Me.KitchenStructureButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label12
         '
@@ -833,9 +833,9 @@ Partial Class ConversionDatosForm
         Me.StructureButton.BackColor = System.Drawing.Color.Transparent
         Me.StructureButton.ConHover = True
         Me.StructureButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.StructureButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2010
+        Me.StructureButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.StructureButton.Font = New System.Drawing.Font("Arial", 8.0!)
-        Me.StructureButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.sn_ninguno
+        Me.StructureButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.StructureButton.Image = Nothing
         Me.StructureButton.Location = New System.Drawing.Point(186, 18)
         Me.StructureButton.Name = "btn_estructura"
@@ -844,7 +844,7 @@ Partial Class ConversionDatosForm
         Me.StructureButton.TabIndex = 97
         Me.StructureButton.Text = "CREAR ESTRUCTURA TPV-NET"
         Me.StructureButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.StructureButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Normal
+        Me.StructureButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LogListBox
         '

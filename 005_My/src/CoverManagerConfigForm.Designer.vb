@@ -387,7 +387,7 @@ Partial Class CoverManagerConfigForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeleteLineButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 334)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Orange
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(736, 25)
         Me.BottomToolStrip.TabIndex = 36
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -113,7 +113,7 @@ Partial Class DataUpdateForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Regresar
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(17, 16)
         Me.ExitButton.Name = "btn_salir"
@@ -122,7 +122,7 @@ Partial Class DataUpdateForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinImagen
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'btn_leer_datos
         '
@@ -131,7 +131,7 @@ Partial Class DataUpdateForm
         Me.UpdateButton.ConHover = True
         Me.UpdateButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UpdateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpdateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Configuracion
+        Me.UpdateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.UpdateButton.Image = Nothing
         Me.UpdateButton.Location = New System.Drawing.Point(398, 16)
         Me.UpdateButton.Name = "btn_leer_datos"
@@ -140,7 +140,7 @@ Partial Class DataUpdateForm
         Me.UpdateButton.TabIndex = 6
         Me.UpdateButton.Text = "ACTUALIZAR DATOS"
         Me.UpdateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imagen_lateral
+        Me.UpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btn_ayuda
         '
@@ -158,7 +158,7 @@ Partial Class DataUpdateForm
         Me.HelpButton.TabIndex = 4
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imagen_alta
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'Panel1
         '

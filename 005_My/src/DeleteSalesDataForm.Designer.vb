@@ -64,7 +64,7 @@ Me.DeleteButton.Size = New System.Drawing.Size(146, 40)
 Me.DeleteButton.TabIndex = 70
 Me.DeleteButton.Text = "BORRAR"
 Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
 '
 'ExitButton
 '
@@ -216,7 +216,7 @@ Me.TellaNoBotonSinFoco1.Size = New System.Drawing.Size(252, 40)
 Me.TellaNoBotonSinFoco1.TabIndex = 71
 Me.TellaNoBotonSinFoco1.Text = "BORRAR TODO 301/307"
 Me.TellaNoBotonSinFoco1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-Me.TellaNoBotonSinFoco1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+Me.TellaNoBotonSinFoco1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
 '
 'DeleteSalesDataForm
 '

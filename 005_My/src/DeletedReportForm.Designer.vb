@@ -311,7 +311,7 @@ Partial Class DeletedReportForm
 		Me.LoadButton.ConHover = True
 		Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refresh
+		Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
 		Me.LoadButton.Image = Nothing
 		Me.LoadButton.Location = New System.Drawing.Point(605, 15)
 		Me.LoadButton.Name = "btn_cargar"
@@ -338,7 +338,7 @@ Partial Class DeletedReportForm
 		Me.ExitButton.TabIndex = 11
 		Me.ExitButton.Text = "SALIR"
 		Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Sale
+		Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
 		'
 		'UltraTabSharedControlsPage1
 		'

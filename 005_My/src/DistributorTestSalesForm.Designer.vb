@@ -139,7 +139,7 @@ Partial Class DistributorTestSalesForm
         Me.DeleteButton.TabIndex = 14
         Me.DeleteButton.Text = "BORRAR"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btn_salir
         '

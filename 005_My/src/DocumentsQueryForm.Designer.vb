@@ -1840,7 +1840,7 @@ Partial Class DocumentsQueryForm
         Me.NoFocusButton1.TabIndex = 7
         Me.NoFocusButton1.Text = "SALIR"
         Me.NoFocusButton1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoFocusButton1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me.NoFocusButton1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'NoFocusButton2
         '
@@ -1849,7 +1849,7 @@ Partial Class DocumentsQueryForm
         Me.NoFocusButton2.ConHover = True
         Me.NoFocusButton2.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NoFocusButton2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoFocusButton2.Icono = CapaRecursos.BotonNaranja.IconoBoton.btEnviar
+        Me.NoFocusButton2.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoFocusButton2.Image = Nothing
         Me.NoFocusButton2.Location = New System.Drawing.Point(827, 13)
         Me.NoFocusButton2.Name = "btn_enviar"
@@ -1858,7 +1858,7 @@ Partial Class DocumentsQueryForm
         Me.NoFocusButton2.TabIndex = 6
         Me.NoFocusButton2.Text = "REENVIAR"
         Me.NoFocusButton2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoFocusButton2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResultOK
+        Me.NoFocusButton2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'NoFocusButton3
         '
@@ -1867,7 +1867,7 @@ Partial Class DocumentsQueryForm
         Me.NoFocusButton3.ConHover = True
         Me.NoFocusButton3.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NoFocusButton3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoFocusButton3.Icono = CapaRecursos.BotonNaranja.IconoBoton.btInterrogacion
+        Me.NoFocusButton3.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.NoFocusButton3.Image = Nothing
         Me.NoFocusButton3.Location = New System.Drawing.Point(423, 13)
         Me.NoFocusButton3.Name = "btn_ayuda"
@@ -1876,7 +1876,7 @@ Partial Class DocumentsQueryForm
         Me.NoFocusButton3.TabIndex = 4
         Me.NoFocusButton3.Text = "AYUDA"
         Me.NoFocusButton3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoFocusButton3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranjaModal
+        Me.NoFocusButton3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'Label1
         '

@@ -73,7 +73,7 @@ Partial Class DoubleVatArticlesForm
         Me.ArrowDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ArrowDownButton.ConHover = True
         Me.ArrowDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ArrowDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.StandardColorVerde001
+        Me.ArrowDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ArrowDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ArrowDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaNaranjaAbajo
         Me.ArrowDownButton.Image = Nothing
@@ -85,7 +85,7 @@ Partial Class DoubleVatArticlesForm
         Me.ArrowDownButton.TabIndex = 66
         Me.ArrowDownButton.Text = Nothing
         Me.ArrowDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ArrowDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonBajar
+        Me.ArrowDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'FlechaArt1
         '
@@ -93,7 +93,7 @@ Partial Class DoubleVatArticlesForm
         Me.ArrowUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ArrowUpButton.ConHover = True
         Me.ArrowUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ArrowUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.StandardColorVerde001
+        Me.ArrowUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ArrowUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ArrowUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaNaranjaArriba
         Me.ArrowUpButton.Image = Nothing
@@ -105,7 +105,7 @@ Partial Class DoubleVatArticlesForm
         Me.ArrowUpButton.TabIndex = 65
         Me.ArrowUpButton.Text = Nothing
         Me.ArrowUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ArrowUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSubir
+        Me.ArrowUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'AceptarButton
         '
@@ -124,7 +124,7 @@ Partial Class DoubleVatArticlesForm
         Me.AcceptButton.TabIndex = 73
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAceptar
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelarButton
         '
@@ -133,7 +133,7 @@ Partial Class DoubleVatArticlesForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminado
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(12, 8)
         Me.CancelButton.Margin = New System.Windows.Forms.Padding(4)
@@ -143,7 +143,7 @@ Partial Class DoubleVatArticlesForm
         Me.CancelButton.TabIndex = 72
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCancelar
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'GridArticulos
         '

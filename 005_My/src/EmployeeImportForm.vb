@@ -271,7 +271,7 @@ Partial Public Class EmployeeImportForm
 
                 ' One message is shown for each record whose save fails, so a run with many
                 ' failures needs one acknowledgement per failed record.
-                zInterCU.MessageBoxOk(employees.CadenaExcepcion, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.E_aceptar, 0, False)
+                zInterCU.MessageBoxOk(employees.CadenaExcepcion, MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             End If
 
             ' This read must happen on every pass, including after a failed save. Without it the

@@ -21,7 +21,7 @@ Partial Public Class SpecialStatisticsForm
         ' When the check fails, the warning is shown and nothing is queried or added to the
         ' tables.
         If Not Me.bce() Then
-            zInterCU.MessageBoxOk(Traduc(4124), MessageBoxIcon.Warning, MessageBoxStyles.EstiloBasico.BotonOK, 0, False)
+            zInterCU.MessageBoxOk(Traduc(4124), MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 
@@ -134,7 +134,7 @@ Partial Public Class SpecialStatisticsForm
 
         ' No rounding is applied, so the cost sums keep full precision until the grid or export
         ' formats them.
-        Dim zClsDin As New CapaUtil.zClsDinero(zDecimales.TipoRedondeo.No_Redondear)
+        Dim zClsDin As New CapaUtil.zClsDinero(zDecimales.TipoRedondeo.CalculoPreciso)
 
         'Calculamos que hay de temporada y de fuera de temporada para todos los articulos
         For wi As Integer = 0 To wundices

@@ -99,7 +99,7 @@ Partial Class ExportArtBalForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cerrar
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'ExportButton
         '

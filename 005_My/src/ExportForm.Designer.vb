@@ -93,7 +93,7 @@ Partial Class ExportForm
         Me.ExportButton.ConHover = True
         Me.ExportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.EXPORTAR
+        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExportButton.Image = Nothing
         Me.ExportButton.Location = New System.Drawing.Point(443, 15)
         Me.ExportButton.Name = "btn_enviar"
@@ -102,7 +102,7 @@ Partial Class ExportForm
         Me.ExportButton.TabIndex = 6
         Me.ExportButton.Text = "EXPORTAR"
         Me.ExportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Exportar
+        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label5
         '

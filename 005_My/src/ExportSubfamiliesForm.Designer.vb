@@ -65,7 +65,7 @@ Partial Class ExportSubfamiliesForm
         Me.ExportButton.ConHover = True
         Me.ExportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Excel
+        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExportButton.Image = Nothing
         Me.ExportButton.Location = New System.Drawing.Point(502, 14)
         Me.ExportButton.Name = "btnExportar"
@@ -74,7 +74,7 @@ Partial Class ExportSubfamiliesForm
         Me.ExportButton.TabIndex = 70
         Me.ExportButton.Text = "EXPORTAR"
         Me.ExportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Excel
+        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

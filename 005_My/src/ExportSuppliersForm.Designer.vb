@@ -65,7 +65,7 @@ Partial Class ExportSuppliersForm
         Me.ExportButton.ConHover = True
         Me.ExportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Exportar
+        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExportButton.Image = Nothing
         Me.ExportButton.Location = New System.Drawing.Point(501, 13)
         Me.ExportButton.Name = "btnExportar"
@@ -74,7 +74,7 @@ Partial Class ExportSuppliersForm
         Me.ExportButton.TabIndex = 70
         Me.ExportButton.Text = "EXPORTAR"
         Me.ExportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Excel
+        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -110,7 +110,7 @@ Partial Class ExportSuppliersForm
         Me.HelpButton.TabIndex = 68
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Consulta
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'ExportingLabel
         '

@@ -174,7 +174,7 @@ Partial Class ExternalListingsConfigForm
         Me.TellaNoToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BorrarSalir})
         Me.TellaNoToolStrip1.Location = New System.Drawing.Point(0, 539)
         Me.TellaNoToolStrip1.Name = "TellaNoToolStrip1"
-        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office2003_ColoresClasicos
+        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.TellaNoToolStrip1.Size = New System.Drawing.Size(778, 25)
         Me.TellaNoToolStrip1.TabIndex = 34
         Me.TellaNoToolStrip1.Text = "TellaNoToolStrip1"

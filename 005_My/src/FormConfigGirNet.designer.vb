@@ -573,7 +573,7 @@ Partial Class FormConfigGir
         Me.BottomToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 675)
         Me.BottomToolStrip.Name = "tsInferior"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Sistema
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(926, 29)
         Me.BottomToolStrip.TabIndex = 388
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -364,7 +364,7 @@ Partial Class FormConfigSubscripcionesExtendidas
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeleteLineButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 557)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Valor_0
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(842, 25)
         Me.BottomToolStrip.TabIndex = 40
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -313,7 +313,7 @@ Partial Class FormConfigZerosix
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeleteLineButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 283)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Office2007
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(700, 25)
         Me.MainToolStrip.TabIndex = 39
         Me.MainToolStrip.Text = "ToolStrip1"

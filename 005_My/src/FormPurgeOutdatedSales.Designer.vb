@@ -88,7 +88,7 @@ Partial Class FormPurgeOutdatedSales
         Me.DeleteButton.TabIndex = 14
         Me.DeleteButton.Text = "BORRAR"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrabar
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'ExitButton
         '
@@ -97,7 +97,7 @@ Partial Class FormPurgeOutdatedSales
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salida
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(17, 18)
         Me.ExitButton.Name = "btn_salir"
@@ -106,7 +106,7 @@ Partial Class FormPurgeOutdatedSales
         Me.ExitButton.TabIndex = 12
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Panel1
         '

@@ -269,7 +269,7 @@ Partial Class GalvoniaTemplateForm
         Me.DepartamentosContainer.TamanyoBordePLUs = 1
         Me.DepartamentosContainer.Text = "ZContenedorPLUs1"
         Me.DepartamentosContainer.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.Rectangulo
-        Me.DepartamentosContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Desactivado
+        Me.DepartamentosContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'PlusContainer
         '
@@ -298,7 +298,7 @@ Partial Class GalvoniaTemplateForm
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
         Me.PlusContainer.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.Rectangulo
-        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Desactivado
+        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'PanelPlantilla
         '
@@ -339,7 +339,7 @@ Partial Class GalvoniaTemplateForm
         Me.ZContenedorPlantilla.TamanyoBordePLUs = 1
         Me.ZContenedorPlantilla.Text = "ZContenedorPLUs1"
         Me.ZContenedorPlantilla.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.Rectangulo
-        Me.ZContenedorPlantilla.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Desactivado
+        Me.ZContenedorPlantilla.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'TellaNoPestanyaGeneral
         '

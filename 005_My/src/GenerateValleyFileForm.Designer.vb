@@ -306,7 +306,7 @@ Partial Class GenerateValleyFileForm
         Me.TransferButton.ConHover = True
         Me.TransferButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.TransferButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TransferButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Traspasar
+        Me.TransferButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Pasar
         Me.TransferButton.Image = Nothing
         Me.TransferButton.Location = New System.Drawing.Point(460, 17)
         Me.TransferButton.Name = "Traspasar"

@@ -72,7 +72,7 @@ Partial Class ImportCostsForm
         Me.ImportButton.TabIndex = 9
         Me.ImportButton.Text = "Importar"
         Me.ImportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TextoIcono
+        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'ExitButton
         '
@@ -90,7 +90,7 @@ Partial Class ImportCostsForm
         Me.ExitButton.TabIndex = 6
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconoTexto
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Panel1
         '
@@ -155,7 +155,7 @@ Partial Class ImportCostsForm
         Me.ZeroAmountsButton.TabIndex = 10
         Me.ZeroAmountsButton.Text = "Actualizar importes a Cero"
         Me.ZeroAmountsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZeroAmountsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TextoIcono
+        Me.ZeroAmountsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'ImportCostsForm
         '

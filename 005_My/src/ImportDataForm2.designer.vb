@@ -46,7 +46,7 @@ Partial Public Class ImportDataForm2
         Me.StructureButton.ConHover = True
         Me.StructureButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.StructureButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StructureButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AddNew
+        Me.StructureButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.StructureButton.Image = Nothing
         Me.StructureButton.Location = New System.Drawing.Point(452, 16)
         Me.StructureButton.Name = "btnEstructura"
@@ -55,7 +55,7 @@ Partial Public Class ImportDataForm2
         Me.StructureButton.TabIndex = 10
         Me.StructureButton.Text = "Ver Estructura"
         Me.StructureButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.StructureButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Alta
+        Me.StructureButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btnImportar
         '
@@ -64,7 +64,7 @@ Partial Public Class ImportDataForm2
         Me.ImportButton.ConHover = True
         Me.ImportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ImportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Modify
+        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ImportButton.Image = Nothing
         Me.ImportButton.Location = New System.Drawing.Point(599, 16)
         Me.ImportButton.Name = "btnImportar"
@@ -73,7 +73,7 @@ Partial Public Class ImportDataForm2
         Me.ImportButton.TabIndex = 9
         Me.ImportButton.Text = "Importar"
         Me.ImportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Modificar
+        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btnRapport
         '
@@ -82,7 +82,7 @@ Partial Public Class ImportDataForm2
         Me.ReportButton.ConHover = True
         Me.ReportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AddNew
+        Me.ReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.ReportButton.Image = Nothing
         Me.ReportButton.Location = New System.Drawing.Point(305, 16)
         Me.ReportButton.Name = "btnRapport"
@@ -91,7 +91,7 @@ Partial Public Class ImportDataForm2
         Me.ReportButton.TabIndex = 8
         Me.ReportButton.Text = "Ver Rapport"
         Me.ReportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Alta
+        Me.ReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btnAyuda
         '
@@ -100,7 +100,7 @@ Partial Public Class ImportDataForm2
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Word
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(158, 16)
         Me.HelpButton.Name = "btnAyuda"
@@ -109,7 +109,7 @@ Partial Public Class ImportDataForm2
         Me.HelpButton.TabIndex = 7
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Help
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'btnSalir
         '

@@ -124,7 +124,7 @@ Partial Class ImportDataForm3
         Me.ImportButton.TabIndex = 9
         Me.ImportButton.Text = "Importar"
         Me.ImportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonVer
+        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ReportButton
         '
@@ -142,7 +142,7 @@ Partial Class ImportDataForm3
         Me.ReportButton.TabIndex = 8
         Me.ReportButton.Text = "Ver Rapport"
         Me.ReportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonVolver
+        Me.ReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'ExitButton
         '
@@ -160,7 +160,7 @@ Partial Class ImportDataForm3
         Me.ExitButton.TabIndex = 6
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCancelar
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Panel1
         '

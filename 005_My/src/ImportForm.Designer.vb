@@ -118,7 +118,7 @@ Partial Class ImportForm
         Me.ImportButton.ConHover = True
         Me.ImportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ImportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Importado
+        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ImportButton.Image = Nothing
         Me.ImportButton.Location = New System.Drawing.Point(575, 16)
         Me.ImportButton.Name = "btnImportar"
@@ -127,7 +127,7 @@ Partial Class ImportForm
         Me.ImportButton.TabIndex = 9
         Me.ImportButton.Text = "Importar"
         Me.ImportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Azul
+        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btnRapport
         '
@@ -136,7 +136,7 @@ Partial Class ImportForm
         Me.ReportButton.ConHover = True
         Me.ReportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Rapport
+        Me.ReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ReportButton.Image = Nothing
         Me.ReportButton.Location = New System.Drawing.Point(331, 16)
         Me.ReportButton.Name = "btnRapport"
@@ -163,7 +163,7 @@ Partial Class ImportForm
         Me.ExitButton.TabIndex = 6
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Romper
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Panel1
         '

@@ -73,7 +73,7 @@ Partial Class ImportGalnetorForm
         Me.ImportButton.ConHover = True
         Me.ImportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ImportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.PulgarArriba
+        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.ImportButton.Image = Nothing
         Me.ImportButton.Location = New System.Drawing.Point(622, 16)
         Me.ImportButton.Name = "btnImportar"
@@ -91,7 +91,7 @@ Partial Class ImportGalnetorForm
         Me.ReportButton.ConHover = True
         Me.ReportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Detalle
+        Me.ReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ReportButton.Image = Nothing
         Me.ReportButton.Location = New System.Drawing.Point(330, 16)
         Me.ReportButton.Name = "btnRapport"
@@ -100,7 +100,7 @@ Partial Class ImportGalnetorForm
         Me.ReportButton.TabIndex = 8
         Me.ReportButton.Text = "Ver Rapport"
         Me.ReportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Detalle
+        Me.ReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -109,7 +109,7 @@ Partial Class ImportGalnetorForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Puerta
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(21, 16)
         Me.ExitButton.Name = "btnSalir"

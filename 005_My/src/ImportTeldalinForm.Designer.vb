@@ -70,7 +70,7 @@ Partial Class ImportTeldalinForm
         Me.ImportButton.ConHover = True
         Me.ImportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ImportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar
+        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.ImportButton.Image = Nothing
         Me.ImportButton.Location = New System.Drawing.Point(632, 15)
         Me.ImportButton.Name = "btnImportar"
@@ -79,7 +79,7 @@ Partial Class ImportTeldalinForm
         Me.ImportButton.TabIndex = 9
         Me.ImportButton.Text = "Importar"
         Me.ImportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NaranjaPequeño
+        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ReportButton
         '
@@ -88,7 +88,7 @@ Partial Class ImportTeldalinForm
         Me.ReportButton.ConHover = True
         Me.ReportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.VerRacport
+        Me.ReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ReportButton.Image = Nothing
         Me.ReportButton.Location = New System.Drawing.Point(327, 15)
         Me.ReportButton.Name = "btnRapport"
@@ -97,7 +97,7 @@ Partial Class ImportTeldalinForm
         Me.ReportButton.TabIndex = 8
         Me.ReportButton.Text = "Ver Rapport"
         Me.ReportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NaranjaNormal
+        Me.ReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -115,7 +115,7 @@ Partial Class ImportTeldalinForm
         Me.ExitButton.TabIndex = 6
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinImagen
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'FamiliesCheck
         '

@@ -1732,7 +1732,7 @@ Partial Class InactivarArticulosForm
     Me.ProcessButton.ConHover = True
     Me.ProcessButton.DialogResult = System.Windows.Forms.DialogResult.None
     Me.ProcessButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.ProcessButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Replegar
+    Me.ProcessButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ocultar
     Me.ProcessButton.Image = Nothing
     Me.ProcessButton.Location = New System.Drawing.Point(730, 13)
     Me.ProcessButton.Name = "btnProcesar"
@@ -1741,7 +1741,7 @@ Partial Class InactivarArticulosForm
     Me.ProcessButton.TabIndex = 70
     Me.ProcessButton.Text = "PROCESAR"
     Me.ProcessButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-    Me.ProcessButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Llamativo
+    Me.ProcessButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
     '
     'ExitButton
     '
@@ -1795,7 +1795,7 @@ Partial Class InactivarArticulosForm
     Me.ClearButton.TabIndex = 71
     Me.ClearButton.Text = "BORRAR"
     Me.ClearButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-    Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+    Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
     '
     'FormInactivarArticulos
     '

@@ -126,7 +126,7 @@ Partial Class InstantSalesReceptionForm
         Me.ReceiveButton.ConHover = True
         Me.ReceiveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReceiveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReceiveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Recibir
+        Me.ReceiveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ReceiveButton.Image = Nothing
         Me.ReceiveButton.Location = New System.Drawing.Point(632, 18)
         Me.ReceiveButton.Name = "btn_recibir"
@@ -136,7 +136,7 @@ Partial Class InstantSalesReceptionForm
         Me.ReceiveButton.Tag = "2"
         Me.ReceiveButton.Text = "RECIBIR"
         Me.ReceiveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReceiveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Recibir
+        Me.ReceiveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

@@ -21,8 +21,8 @@ Partial Public Class IssuedInvoicesForm
 
         ' Both dates are required. The grid is registered with no restriction because it is only
         ' browsed.
-        ObjFoco.Add(FechaInicial, CapaUtil.zModTipos.TipoRes.Obligatorio)
-        ObjFoco.Add(EndDateEditor, CapaUtil.zModTipos.TipoRes.Obligatorio)
+        ObjFoco.Add(FechaInicial, CapaUtil.zModTipos.TipoRes.SiempreValidar)
+        ObjFoco.Add(EndDateEditor, CapaUtil.zModTipos.TipoRes.SiempreValidar)
         ObjFoco.AddGrid(InvoiceGrid, CapaUtil.zModTipos.TipoRes.Ninguna)
 
         With InvoiceGrid

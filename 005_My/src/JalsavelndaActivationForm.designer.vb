@@ -69,7 +69,7 @@ Partial Class JalsavelndaActivationForm
         Me.ShutdownServerButton.ConHover = True
         Me.ShutdownServerButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ShutdownServerButton.Enabled = False
-        Me.ShutdownServerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office
+        Me.ShutdownServerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.ShutdownServerButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ShutdownServerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ShutdownServerButton.Image = Nothing
@@ -133,7 +133,7 @@ Partial Class JalsavelndaActivationForm
         Me.HelpButton.BackColor = System.Drawing.Color.Transparent
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.HelpButton.Image = Nothing
@@ -152,7 +152,7 @@ Partial Class JalsavelndaActivationForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ExitButton.Image = Nothing
@@ -172,7 +172,7 @@ Partial Class JalsavelndaActivationForm
         Me.StartServerButton.ConHover = True
         Me.StartServerButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.StartServerButton.Enabled = False
-        Me.StartServerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office
+        Me.StartServerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.StartServerButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StartServerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.StartServerButton.Image = Nothing
@@ -199,10 +199,10 @@ Partial Class JalsavelndaActivationForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = True
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Espejo
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Bureau
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadradas
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(606, 19)
         Me.Calculator.MargenDer = 3

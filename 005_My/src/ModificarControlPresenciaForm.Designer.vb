@@ -105,7 +105,7 @@ Partial Class ModificarControlPresenciaForm
         Me.ClearScreenButton.TabIndex = 28
         Me.ClearScreenButton.Text = "LIMPIAR PANTALLA"
         Me.ClearScreenButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar_pantalla
+        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -132,7 +132,7 @@ Partial Class ModificarControlPresenciaForm
         Me.RefreshButton.ConHover = True
         Me.RefreshButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.RefreshButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RefreshButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Seleccionar
+        Me.RefreshButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RefreshButton.Image = Nothing
         Me.RefreshButton.Location = New System.Drawing.Point(842, 18)
         Me.RefreshButton.Name = "btn_actualizar"
@@ -141,7 +141,7 @@ Partial Class ModificarControlPresenciaForm
         Me.RefreshButton.TabIndex = 26
         Me.RefreshButton.Text = "ACTUALIZAR"
         Me.RefreshButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RefreshButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Actualizar
+        Me.RefreshButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '
@@ -150,7 +150,7 @@ Partial Class ModificarControlPresenciaForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Documento
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(216, 18)
         Me.HelpButton.Name = "btn_ayuda"
@@ -159,7 +159,7 @@ Partial Class ModificarControlPresenciaForm
         Me.HelpButton.TabIndex = 25
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Documento
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LoadButton
         '
@@ -177,7 +177,7 @@ Partial Class ModificarControlPresenciaForm
         Me.LoadButton.TabIndex = 27
         Me.LoadButton.Text = "CARGAR"
         Me.LoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar_pantalla
+        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PresenceGrid
         '

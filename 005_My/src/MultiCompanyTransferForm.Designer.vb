@@ -131,7 +131,7 @@ Public Partial Class MultiCompanyTransferForm
         Me.TransferButton.ConHover = True
         Me.TransferButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.TransferButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TransferButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.TransferButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.TransferButton.Image = Nothing
         Me.TransferButton.Location = New System.Drawing.Point(488, 14)
         Me.TransferButton.Name = "btn_traspaso"

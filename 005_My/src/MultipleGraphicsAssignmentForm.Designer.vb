@@ -125,7 +125,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.ReplaceButton.ConHover = True
         Me.ReplaceButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReplaceButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReplaceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.nuevo
+        Me.ReplaceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.ReplaceButton.Image = Nothing
         Me.ReplaceButton.Location = New System.Drawing.Point(265, 17)
         Me.ReplaceButton.Name = "btnSustituir"
@@ -134,7 +134,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.ReplaceButton.TabIndex = 70
         Me.ReplaceButton.Text = "SUSTITUIR"
         Me.ReplaceButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReplaceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Sustituir
+        Me.ReplaceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'UpdateAndExitButton
         '
@@ -143,7 +143,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.UpdateAndExitButton.ConHover = True
         Me.UpdateAndExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UpdateAndExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpdateAndExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.actualizar
+        Me.UpdateAndExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.UpdateAndExitButton.Image = Nothing
         Me.UpdateAndExitButton.Location = New System.Drawing.Point(769, 17)
         Me.UpdateAndExitButton.Name = "btnActualizarYSalir"
@@ -152,7 +152,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.UpdateAndExitButton.TabIndex = 69
         Me.UpdateAndExitButton.Text = "ACTUALIZAR Y SALIR"
         Me.UpdateAndExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpdateAndExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Validar
+        Me.UpdateAndExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'HelpButton
         '
@@ -629,7 +629,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.LoadDataButton.ConHover = True
         Me.LoadDataButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.LoadDataButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LoadDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.buscar
+        Me.LoadDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.LoadDataButton.Image = Nothing
         Me.LoadDataButton.Location = New System.Drawing.Point(11, 17)
         Me.LoadDataButton.Name = "btnCargarDatos"
@@ -638,7 +638,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.LoadDataButton.TabIndex = 72
         Me.LoadDataButton.Text = "CARGAR DATOS"
         Me.LoadDataButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Buscar
+        Me.LoadDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DeleteTableButton
         '
@@ -656,7 +656,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.DeleteTableButton.TabIndex = 73
         Me.DeleteTableButton.Text = "BORRAR TABLA"
         Me.DeleteTableButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteTableButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.DeleteTableButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'UncheckAllButton
         '
@@ -674,7 +674,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.UncheckAllButton.TabIndex = 74
         Me.UncheckAllButton.Text = "DESMARCAR"
         Me.UncheckAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UncheckAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.UncheckAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'MultipleGraphicsAssignmentForm
         '

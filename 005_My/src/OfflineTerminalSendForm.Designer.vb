@@ -1444,7 +1444,7 @@ Partial Class OfflineTerminalSendForm
         Me.ClearLogButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearLogButton.ConHover = True
         Me.ClearLogButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearLogButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.ClearLogButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.ClearLogButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearLogButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.ClearLogButton.Image = Nothing
@@ -1460,9 +1460,9 @@ Partial Class OfflineTerminalSendForm
         Me.ShowLogItemButton.BackColor = System.Drawing.Color.Transparent
         Me.ShowLogItemButton.ConHover = True
         Me.ShowLogItemButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ShowLogItemButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.ShowLogItemButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.ShowLogItemButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShowLogItemButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Modificar
+        Me.ShowLogItemButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ShowLogItemButton.Image = My.Resources.Resources.Image19
         Me.ShowLogItemButton.Location = New System.Drawing.Point(434, 147)
         Me.ShowLogItemButton.Name = "LogMostrarItemBotonNaranja"

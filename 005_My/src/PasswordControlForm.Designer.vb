@@ -442,7 +442,7 @@ Partial Class PasswordControlForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FaceOK
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(152, 8)
         Me.HelpButton.Name = "Ayuda"
@@ -451,7 +451,7 @@ Partial Class PasswordControlForm
         Me.HelpButton.TabIndex = 6
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AZUL
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ExitButton
         '
@@ -469,7 +469,7 @@ Partial Class PasswordControlForm
         Me.ExitButton.TabIndex = 5
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ROJO
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'SpecialOptionsButton
         '
@@ -478,7 +478,7 @@ Partial Class PasswordControlForm
         Me.SpecialOptionsButton.ConHover = True
         Me.SpecialOptionsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SpecialOptionsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SpecialOptionsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Configurar
+        Me.SpecialOptionsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SpecialOptionsButton.Image = Nothing
         Me.SpecialOptionsButton.Location = New System.Drawing.Point(291, 8)
         Me.SpecialOptionsButton.Name = "OpcEspeciales"
@@ -487,7 +487,7 @@ Partial Class PasswordControlForm
         Me.SpecialOptionsButton.TabIndex = 4
         Me.SpecialOptionsButton.Text = "PassWord Especial"
         Me.SpecialOptionsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SpecialOptionsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NARANJA
+        Me.SpecialOptionsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SaveButton
         '
@@ -496,7 +496,7 @@ Partial Class PasswordControlForm
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.SaveButton.Image = Nothing
         Me.SaveButton.Location = New System.Drawing.Point(443, 8)
         Me.SaveButton.Name = "Grabar"
@@ -505,7 +505,7 @@ Partial Class PasswordControlForm
         Me.SaveButton.TabIndex = 3
         Me.SaveButton.Text = "Grabar"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.VERDE
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'PasswordControlForm
         '

@@ -1010,7 +1010,7 @@ Partial Class PerfilEmpaquetadoForm
         Me.ToolStripPrincipal.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HistoricoButton})
         Me.ToolStripPrincipal.Location = New System.Drawing.Point(0, 678)
         Me.ToolStripPrincipal.Name = "ToolStrip1"
-        Me.ToolStripPrincipal.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.AzulSeparadores
+        Me.ToolStripPrincipal.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ToolStripPrincipal.Size = New System.Drawing.Size(773, 25)
         Me.ToolStripPrincipal.TabIndex = 35
         Me.ToolStripPrincipal.Text = "ToolStrip1"

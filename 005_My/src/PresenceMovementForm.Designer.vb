@@ -543,7 +543,7 @@ Partial Class PresenceMovementForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ImgNaranjaCANCEL
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(33, 11)
         Me.ExitButton.Name = "btnSalir"
@@ -561,7 +561,7 @@ Partial Class PresenceMovementForm
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ImgNaranjaOK
+        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.SaveButton.Image = Nothing
         Me.SaveButton.Location = New System.Drawing.Point(622, 11)
         Me.SaveButton.Name = "btnActualizar"
@@ -570,7 +570,7 @@ Partial Class PresenceMovementForm
         Me.SaveButton.TabIndex = 2
         Me.SaveButton.Text = "Grabar"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'MainGrid
         '
@@ -870,7 +870,7 @@ Partial Class PresenceMovementForm
         Me.ClearScreenButton.ConHover = True
         Me.ClearScreenButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ClearScreenButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearScreenButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ImgNaranjaDELETE
+        Me.ClearScreenButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminar
         Me.ClearScreenButton.Image = Nothing
         Me.ClearScreenButton.Location = New System.Drawing.Point(323, 11)
         Me.ClearScreenButton.Name = "BtnBorrar"
@@ -879,7 +879,7 @@ Partial Class PresenceMovementForm
         Me.ClearScreenButton.TabIndex = 5
         Me.ClearScreenButton.Text = "Borrar Pantalla"
         Me.ClearScreenButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupBox2
         '

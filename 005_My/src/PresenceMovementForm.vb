@@ -1,7 +1,7 @@
 Imports CapaUtil
 Imports CapaDatos
 Imports Traducs.Traducs
-Imports CapaUtil.MessageBoxStyles
+Imports CapaUtil.zMsgBox
 
 ''' <summary>
 ''' Screen that generates daily presence rows for the selected employees.

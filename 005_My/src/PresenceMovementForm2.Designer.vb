@@ -326,7 +326,7 @@ Partial Class PresenceMovementForm2
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar
+        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.SaveButton.Image = Nothing
         Me.SaveButton.Location = New System.Drawing.Point(622, 11)
         Me.SaveButton.Name = "btnActualizar"
@@ -335,7 +335,7 @@ Partial Class PresenceMovementForm2
         Me.SaveButton.TabIndex = 2
         Me.SaveButton.Text = "Grabar"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Editar
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'MainGrid
         '
@@ -467,7 +467,7 @@ Partial Class PresenceMovementForm2
         Me.ClearButton.TabIndex = 5
         Me.ClearButton.Text = "Borrar Pantalla"
         Me.ClearButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PresenceMovementForm2
         '

@@ -79,7 +79,7 @@ Partial Class PublishSyleNexForm
         Me.PublishButton.ConHover = True
         Me.PublishButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PublishButton.Enabled = False
-        Me.PublishButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.TransparenteConHover
+        Me.PublishButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.PublishButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PublishButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PublishButton.Image = Nothing
@@ -134,7 +134,7 @@ Partial Class PublishSyleNexForm
         Me.HelpButton.BackColor = System.Drawing.Color.Transparent
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.TransparenteConHover
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.HelpButton.Image = Nothing
@@ -153,7 +153,7 @@ Partial Class PublishSyleNexForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.TransparenteConHover
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ExitButton.Image = Nothing
@@ -182,10 +182,10 @@ Partial Class PublishSyleNexForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.RectAngulosConGradiente
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.tevActionStep
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadradas
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(606, 19)
         Me.Calculator.MargenDer = 3

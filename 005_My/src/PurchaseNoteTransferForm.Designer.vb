@@ -1109,7 +1109,7 @@ Partial Class PurchaseNoteTransferForm
         Me.TransferButton.TabIndex = 70
         Me.TransferButton.Text = "TRASP. ALBARANES"
         Me.TransferButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TransferButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.TransferButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'ExitButton
         '
@@ -1136,7 +1136,7 @@ Partial Class PurchaseNoteTransferForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Interrogante
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(402, 13)
         Me.HelpButton.Name = "btnAyuda"

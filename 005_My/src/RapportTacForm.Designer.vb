@@ -100,7 +100,7 @@ Partial Class RapportTacForm
         Me.BtnCargar.ConHover = True
         Me.BtnCargar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BtnCargar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnCargar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cargar
+        Me.BtnCargar.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.BtnCargar.Image = Nothing
         Me.BtnCargar.Location = New System.Drawing.Point(689, 14)
         Me.BtnCargar.Name = "btn_cargar"
@@ -109,7 +109,7 @@ Partial Class RapportTacForm
         Me.BtnCargar.TabIndex = 14
         Me.BtnCargar.Text = "CARGAR"
         Me.BtnCargar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnCargar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cargar
+        Me.BtnCargar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btn_borrar
         '
@@ -127,7 +127,7 @@ Partial Class RapportTacForm
         Me.BtnBorrar.TabIndex = 13
         Me.BtnBorrar.Text = "BORRAR"
         Me.BtnBorrar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnBorrar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.BtnBorrar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btn_ayuda
         '

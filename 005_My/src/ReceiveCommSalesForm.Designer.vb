@@ -183,7 +183,7 @@ Partial Class ReceiveCommSalesForm
         Me.ReadDataButton.ConHover = True
         Me.ReadDataButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReadDataButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReadDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.ReadDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ReadDataButton.Image = Nothing
         Me.ReadDataButton.Location = New System.Drawing.Point(474, 16)
         Me.ReadDataButton.Name = "btn_leer_datos"
@@ -192,7 +192,7 @@ Partial Class ReceiveCommSalesForm
         Me.ReadDataButton.TabIndex = 6
         Me.ReadDataButton.Text = "LEER DATOS"
         Me.ReadDataButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReadDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Confirmar
+        Me.ReadDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'HelpButton
         '
@@ -201,7 +201,7 @@ Partial Class ReceiveCommSalesForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Info
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(319, 16)
         Me.HelpButton.Name = "btn_ayuda"
@@ -210,7 +210,7 @@ Partial Class ReceiveCommSalesForm
         Me.HelpButton.TabIndex = 4
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Info
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'Panel1
         '
@@ -257,7 +257,7 @@ Partial Class ReceiveCommSalesForm
         Me.MinimizeButton.ConHover = True
         Me.MinimizeButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.MinimizeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MinimizeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Escape
+        Me.MinimizeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.MinimizeButton.Image = Nothing
         Me.MinimizeButton.Location = New System.Drawing.Point(164, 16)
         Me.MinimizeButton.Name = "btn_minimizar"
@@ -266,7 +266,7 @@ Partial Class ReceiveCommSalesForm
         Me.MinimizeButton.TabIndex = 8
         Me.MinimizeButton.Text = "MINIMIZAR"
         Me.MinimizeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MinimizeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Minimizar
+        Me.MinimizeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'Panel3
         '

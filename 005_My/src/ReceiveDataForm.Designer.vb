@@ -148,7 +148,7 @@ Partial Class ReceiveDataForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto_Iconos_Grande
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'btn_leer_datos
         '
@@ -157,7 +157,7 @@ Partial Class ReceiveDataForm
         Me.ReadDataButton.ConHover = True
         Me.ReadDataButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReadDataButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReadDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AceptarDoc
+        Me.ReadDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.ReadDataButton.Image = Nothing
         Me.ReadDataButton.Location = New System.Drawing.Point(448, 16)
         Me.ReadDataButton.Name = "btn_leer_datos"
@@ -166,7 +166,7 @@ Partial Class ReceiveDataForm
         Me.ReadDataButton.TabIndex = 6
         Me.ReadDataButton.Text = "LEER DATOS"
         Me.ReadDataButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReadDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto_Iconos
+        Me.ReadDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'btn_ayuda
         '
@@ -175,7 +175,7 @@ Partial Class ReceiveDataForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Documento
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(238, 16)
         Me.HelpButton.Name = "btn_ayuda"
@@ -184,7 +184,7 @@ Partial Class ReceiveDataForm
         Me.HelpButton.TabIndex = 4
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Iconos_Grande
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel1
         '

@@ -129,7 +129,7 @@ Partial Class ReceiveDistributorDataForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Rojo
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'btn_leer_datos
         '
@@ -147,7 +147,7 @@ Partial Class ReceiveDistributorDataForm
         Me.ReadDataButton.TabIndex = 6
         Me.ReadDataButton.Text = "Leer datos"
         Me.ReadDataButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReadDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Verde
+        Me.ReadDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'btn_ayuda
         '
@@ -156,7 +156,7 @@ Partial Class ReceiveDistributorDataForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Interrogante
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(241, 16)
         Me.HelpButton.Name = "btn_ayuda"
@@ -165,7 +165,7 @@ Partial Class ReceiveDistributorDataForm
         Me.HelpButton.TabIndex = 4
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Azul
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'Panel1
         '

@@ -166,7 +166,7 @@ Partial Class RemoteViewerForm
         Me.NextButton.TabIndex = 33
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'LastButton
         '
@@ -176,7 +176,7 @@ Partial Class RemoteViewerForm
         Me.LastButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LastButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajoFinal
+        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.LastButton.Image = Nothing
         Me.LastButton.Location = New System.Drawing.Point(684, 497)
         Me.LastButton.Name = "ZBotonUltimo"
@@ -204,7 +204,7 @@ Partial Class RemoteViewerForm
         Me.PreviousButton.TabIndex = 31
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'FirstButton
         '
@@ -214,7 +214,7 @@ Partial Class RemoteViewerForm
         Me.FirstButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.FirstButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArribaInicio
+        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.FirstButton.Image = Nothing
         Me.FirstButton.Location = New System.Drawing.Point(684, 17)
         Me.FirstButton.Name = "ZBotonPrimero"
@@ -237,7 +237,7 @@ Partial Class RemoteViewerForm
         Me.OptionsToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow
         Me.OptionsToolStrip.Location = New System.Drawing.Point(745, 0)
         Me.OptionsToolStrip.Name = "ToolStripOpciones"
-        Me.OptionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.RENVEREL
+        Me.OptionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.OptionsToolStrip.Size = New System.Drawing.Size(168, 565)
         Me.OptionsToolStrip.TabIndex = 22
         Me.OptionsToolStrip.Text = "Salir"

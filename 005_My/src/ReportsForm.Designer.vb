@@ -78,7 +78,7 @@ Partial Class ReportsForm
         Me.CopyButton.ConHover = True
         Me.CopyButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CopyButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CopyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.COPY
+        Me.CopyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CopyButton.Image = Nothing
         Me.CopyButton.Location = New System.Drawing.Point(281, 15)
         Me.CopyButton.Name = "btn_copiarpp"
@@ -87,7 +87,7 @@ Partial Class ReportsForm
         Me.CopyButton.TabIndex = 1
         Me.CopyButton.Text = "COPIAR AL PORTAPAPELES"
         Me.CopyButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CopyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Transparente
+        Me.CopyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

@@ -85,7 +85,7 @@ Partial Class RestoreBackupForm2
         Me.HelpButton.TabIndex = 60
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Azul_Ayuda
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'RestoreButton
         '
@@ -104,7 +104,7 @@ Partial Class RestoreBackupForm2
         Me.RestoreButton.TabIndex = 14
         Me.RestoreButton.Text = "Restaurar Copia"
         Me.RestoreButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RestoreButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Verde_Aceptar
+        Me.RestoreButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ExitButton
         '
@@ -123,7 +123,7 @@ Partial Class RestoreBackupForm2
         Me.ExitButton.TabIndex = 12
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Rojo_Salir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'ProcessLabel
         '

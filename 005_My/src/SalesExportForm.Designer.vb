@@ -135,7 +135,7 @@ Partial Class SalesExportForm
         Me.ExportButton.ConHover = True
         Me.ExportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Impresora
+        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Imprimir
         Me.ExportButton.Image = Nothing
         Me.ExportButton.Location = New System.Drawing.Point(452, 15)
         Me.ExportButton.Name = "btn_exportar"
@@ -153,7 +153,7 @@ Partial Class SalesExportForm
         Me.CheckButton.ConHover = True
         Me.CheckButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CheckButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.A
+        Me.CheckButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CheckButton.Image = Nothing
         Me.CheckButton.Location = New System.Drawing.Point(306, 15)
         Me.CheckButton.Name = "btn_comprobar"
@@ -162,7 +162,7 @@ Partial Class SalesExportForm
         Me.CheckButton.TabIndex = 5
         Me.CheckButton.Text = "COMPROBAR"
         Me.CheckButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CheckButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Comprobar
+        Me.CheckButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'HelpButton
         '
@@ -171,7 +171,7 @@ Partial Class SalesExportForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AyudaInterroga
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(165, 15)
         Me.HelpButton.Name = "btn_ayuda"

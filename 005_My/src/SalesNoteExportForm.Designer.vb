@@ -92,7 +92,7 @@ Partial Class SalesNoteExportForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton._04_Salir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'btn_exportar
         '
@@ -101,7 +101,7 @@ Partial Class SalesNoteExportForm
         Me.ExportButton.ConHover = True
         Me.ExportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Evento
+        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExportButton.Image = Nothing
         Me.ExportButton.Location = New System.Drawing.Point(546, 15)
         Me.ExportButton.Name = "btn_exportar"
@@ -110,7 +110,7 @@ Partial Class SalesNoteExportForm
         Me.ExportButton.TabIndex = 6
         Me.ExportButton.Text = "EXPORTAR"
         Me.ExportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton._01_Evento
+        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btn_ayuda
         '
@@ -128,7 +128,7 @@ Partial Class SalesNoteExportForm
         Me.HelpButton.TabIndex = 4
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton._05_Ayuda
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'lbl_envio
         '

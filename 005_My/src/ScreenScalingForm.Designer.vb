@@ -61,7 +61,7 @@ Partial Class ScreenScalingForm
         Me.HelpButton.TabIndex = 74
         CType(Me.HelpButton, CapaRecursos.BotonNaranja).Text = "Ayuda"
         CType(Me.HelpButton, CapaRecursos.BotonNaranja).TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.OpcionEspecial
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel2
         '
@@ -141,7 +141,7 @@ Partial Class ScreenScalingForm
         CType(Me.SaveAndExitButton, CapaRecursos.BotonNaranja).ConHover = True
         CType(Me.SaveAndExitButton, CapaRecursos.BotonNaranja).DialogResult = System.Windows.Forms.DialogResult.None
         Me.SaveAndExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        CType(Me.SaveAndExitButton, CapaRecursos.BotonNaranja).Icono = CapaRecursos.BotonNaranja.IconoBoton.GuardarYSalir
+        CType(Me.SaveAndExitButton, CapaRecursos.BotonNaranja).Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         CType(Me.SaveAndExitButton, CapaRecursos.BotonNaranja).Image = Nothing
         Me.SaveAndExitButton.Location = New System.Drawing.Point(328, 13)
         Me.SaveAndExitButton.Margin = New System.Windows.Forms.Padding(4)
@@ -151,7 +151,7 @@ Partial Class ScreenScalingForm
         Me.SaveAndExitButton.TabIndex = 69
         CType(Me.SaveAndExitButton, CapaRecursos.BotonNaranja).Text = "Guardar y Salir"
         CType(Me.SaveAndExitButton, CapaRecursos.BotonNaranja).TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveAndExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar_salir
+        Me.SaveAndExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'CancelButton
         '

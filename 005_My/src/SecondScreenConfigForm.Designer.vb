@@ -812,7 +812,7 @@ Partial Class SecondScreenConfigForm
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StartToolStripLabel, Me.ToolStripSeparator1, Me.PararToolStripLabel})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office2007Black
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(988, 25)
         Me.MainToolStrip.TabIndex = 414
         Me.MainToolStrip.Text = "ToolStrip1"

@@ -759,7 +759,7 @@ Partial Class SendTerminalSalesForm
         Me.KeyboardButton.ConHover = True
         Me.KeyboardButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.KeyboardButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Teclado
+        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.KeyboardButton.Image = Nothing
         Me.KeyboardButton.Location = New System.Drawing.Point(368, 13)
         Me.KeyboardButton.Name = "btn_teclado"
@@ -768,7 +768,7 @@ Partial Class SendTerminalSalesForm
         Me.KeyboardButton.TabIndex = 66
         Me.KeyboardButton.Text = "TECLADO"
         Me.KeyboardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TBN
+        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -795,7 +795,7 @@ Partial Class SendTerminalSalesForm
         Me.SendButton.ConHover = True
         Me.SendButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SendButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SendButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.SendButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SendButton.Image = Nothing
         Me.SendButton.Location = New System.Drawing.Point(697, 13)
         Me.SendButton.Name = "btn_enviar"
@@ -804,7 +804,7 @@ Partial Class SendTerminalSalesForm
         Me.SendButton.TabIndex = 6
         Me.SendButton.Text = "ENVIAR"
         Me.SendButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SendButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Buscar
+        Me.SendButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '

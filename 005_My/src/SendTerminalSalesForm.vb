@@ -83,7 +83,7 @@ Partial Public Class SendTerminalSalesForm
 
             ' Nothing to send, so stop before the progress display opens.
             If tc.Count = 0 Then
-                zInterCU.MessageBoxOk(Traduc(5382), MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                zInterCU.MessageBoxOk(Traduc(5382), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             End If
 
@@ -97,16 +97,16 @@ Partial Public Class SendTerminalSalesForm
 
                     ' A non-empty return is an error text. Empty means success.
                     If midir.Length > 0 Then
-                        zInterCU.MessageBoxOk(midir.ToUpper, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                        zInterCU.MessageBoxOk(midir.ToUpper, MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Else
                         ' Warnings are shown only after a successful send.
                         If WarningsText.Length > 0 Then
-                            zInterCU.MessageBoxOk(WarningsText.ToString, MessageBoxIcon.Exclamation, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                            zInterCU.MessageBoxOk(WarningsText.ToString, MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                         End If
-                        zInterCU.MessageBoxOk(Traduc(5463), MessageBoxIcon.Information, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                        zInterCU.MessageBoxOk(Traduc(5463), MessageBoxIcon.Information, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     End If
                 Catch ex As Exception
-                    zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                    zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 End Try
 
             Else 'Envio LOCAL
@@ -114,7 +114,7 @@ Partial Public Class SendTerminalSalesForm
                                            New IO.DirectoryInfo(zClsAplicacion.Rutas.TempEnvioTAC), lc, MessageEditor.Text)
 
                 If midir Is Nothing Then
-                    zInterCU.MessageBoxOk($"{Traduc(5383)} {Mensaje}", MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                    zInterCU.MessageBoxOk($"{Traduc(5383)} {Mensaje}", MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     ' The progress display opened above must be closed before leaving.
                     Cerrar_pProceso()
                     Exit Sub
@@ -131,11 +131,11 @@ Partial Public Class SendTerminalSalesForm
                                                                                         EndDateLabel.Value)
 
                         If WarningsText.Length > 0 Then
-                            zInterCU.MessageBoxOk(WarningsText.ToString, MessageBoxIcon.Exclamation, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                            zInterCU.MessageBoxOk(WarningsText.ToString, MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                         End If
-                        zInterCU.MessageBoxOk(Traduc(3288), MessageBoxIcon.Information, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                        zInterCU.MessageBoxOk(Traduc(3288), MessageBoxIcon.Information, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Else
-                        zInterCU.MessageBoxOk($"{Traduc(5384)} {emt}", MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                        zInterCU.MessageBoxOk($"{Traduc(5384)} {emt}", MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     End If
 
                 Else
@@ -176,13 +176,13 @@ Partial Public Class SendTerminalSalesForm
                                 Lst.Add(xp.Terminal.ToString("0"))
                             Next
                         Next
-                        zInterCU.MessageBoxOk($"{Traduc(5385)}{String.Join("-", Lst.ToArray)}", MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                        zInterCU.MessageBoxOk($"{Traduc(5385)}{String.Join("-", Lst.ToArray)}", CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
 
                     Else
                         If WarningsText.Length > 0 Then
-                            zInterCU.MessageBoxOk(WarningsText.ToString, MessageBoxIcon.Exclamation, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                            zInterCU.MessageBoxOk(WarningsText.ToString, MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                         End If
-                        zInterCU.MessageBoxOk(Traduc(3288), MessageBoxIcon.Information, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                        zInterCU.MessageBoxOk(Traduc(3288), MessageBoxIcon.Information, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     End If
                 End If
                 ' The temporary folder is removed after every local send. A failure here is only
@@ -190,7 +190,7 @@ Partial Public Class SendTerminalSalesForm
                 Try
                     My.Computer.FileSystem.DeleteDirectory(zClsAplicacion.Rutas.TempEnvioTAC, FileIO.DeleteDirectoryOption.DeleteAllContents)
                 Catch ex As Exception
-                    zInterCU.MessageBoxOk($"{Traduc(5386)}{zClsAplicacion.Rutas.TempEnvioTAC}", MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.EsOk, 0, False)
+                    zInterCU.MessageBoxOk($"{Traduc(5386)}{zClsAplicacion.Rutas.TempEnvioTAC}", MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 End Try
             End If
             Cerrar_pProceso()

@@ -185,7 +185,7 @@ Partial Public Class SpecialListingsConfigForm
         Me.TellaNoToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BorrarSalir})
         Me.TellaNoToolStrip1.Location = New System.Drawing.Point(0, 531)
         Me.TellaNoToolStrip1.Name = "TellaNoToolStrip1"
-        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.BlancoOscuro
+        Me.TellaNoToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.TellaNoToolStrip1.Size = New System.Drawing.Size(782, 25)
         Me.TellaNoToolStrip1.TabIndex = 34
         Me.TellaNoToolStrip1.Text = "TellaNoToolStrip1"

@@ -16,7 +16,7 @@ Partial Public Class SpecialStatisticsForm
         'Rellenando las Tablas
         If Not RellenaTablas() Then
             ' If the tables cannot be filled, a warning is shown and nothing is processed.
-            CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4124), MessageBoxIcon.Warning, CapaUtil.MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+            CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4124), MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 
@@ -143,7 +143,7 @@ Partial Public Class SpecialStatisticsForm
         ReDim ImpVentaSF(999)
         ReDim UPCSF(999)
         ReDim PMCSF(999)
-        Dinero = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.ConDecimales)
+        Dinero = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
 
         'Rellenar las SubLineas de Articulos
         For I = 0 To NumProducto

@@ -386,7 +386,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat2.TabIndex = 81
         Me.LabelFormat2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat2.Value = Nothing
-        Me.LabelFormat2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat2.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label9
@@ -412,7 +412,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat3.TabIndex = 79
         Me.LabelFormat3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat3.Value = Nothing
-        Me.LabelFormat3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat3.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label8
@@ -438,7 +438,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat4.TabIndex = 77
         Me.LabelFormat4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat4.Value = Nothing
-        Me.LabelFormat4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat4.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label5
@@ -464,7 +464,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat5.TabIndex = 75
         Me.LabelFormat5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat5.Value = Nothing
-        Me.LabelFormat5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat5.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label4
@@ -490,7 +490,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat6.TabIndex = 73
         Me.LabelFormat6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat6.Value = Nothing
-        Me.LabelFormat6.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat6.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat6.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label3
@@ -516,7 +516,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat7.TabIndex = 71
         Me.LabelFormat7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat7.Value = Nothing
-        Me.LabelFormat7.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat7.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat7.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label1
@@ -542,7 +542,7 @@ Partial Class SpecialStatisticsForm
         Me.Importe.TabIndex = 69
         Me.Importe.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Importe.Value = Nothing
-        Me.Importe.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.Importe.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.Importe.VerFechaLimite = New Date(CType(0, Long))
         '
         'Caption3
@@ -568,7 +568,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat1.TabIndex = 67
         Me.LabelFormat1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat1.Value = Nothing
-        Me.LabelFormat1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat1.VerFechaLimite = New Date(CType(0, Long))
         '
         'Grid1
@@ -908,7 +908,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat8.TabIndex = 85
         Me.LabelFormat8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat8.Value = Nothing
-        Me.LabelFormat8.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat8.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat8.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label21
@@ -934,7 +934,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat9.TabIndex = 83
         Me.LabelFormat9.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat9.Value = Nothing
-        Me.LabelFormat9.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat9.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat9.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label13
@@ -960,7 +960,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat10.TabIndex = 81
         Me.LabelFormat10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat10.Value = Nothing
-        Me.LabelFormat10.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat10.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat10.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label16
@@ -986,7 +986,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat11.TabIndex = 79
         Me.LabelFormat11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat11.Value = Nothing
-        Me.LabelFormat11.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat11.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat11.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label18
@@ -1012,7 +1012,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat12.TabIndex = 77
         Me.LabelFormat12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat12.Value = Nothing
-        Me.LabelFormat12.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat12.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat12.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label19
@@ -1038,7 +1038,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat13.TabIndex = 75
         Me.LabelFormat13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat13.Value = Nothing
-        Me.LabelFormat13.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat13.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat13.VerFechaLimite = New Date(CType(0, Long))
         '
         'Panel1
@@ -1376,7 +1376,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat14.TabIndex = 99
         Me.LabelFormat14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat14.Value = Nothing
-        Me.LabelFormat14.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat14.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat14.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label23
@@ -1402,7 +1402,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat15.TabIndex = 97
         Me.LabelFormat15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat15.Value = Nothing
-        Me.LabelFormat15.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat15.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat15.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label24
@@ -1428,7 +1428,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat16.TabIndex = 95
         Me.LabelFormat16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat16.Value = Nothing
-        Me.LabelFormat16.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat16.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat16.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label25
@@ -1454,7 +1454,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat17.TabIndex = 93
         Me.LabelFormat17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat17.Value = Nothing
-        Me.LabelFormat17.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat17.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat17.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label26
@@ -1480,7 +1480,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat18.TabIndex = 91
         Me.LabelFormat18.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat18.Value = Nothing
-        Me.LabelFormat18.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat18.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat18.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label27
@@ -1506,7 +1506,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat19.TabIndex = 89
         Me.LabelFormat19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat19.Value = Nothing
-        Me.LabelFormat19.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat19.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat19.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label28
@@ -1532,7 +1532,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat20.TabIndex = 87
         Me.LabelFormat20.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat20.Value = Nothing
-        Me.LabelFormat20.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat20.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat20.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label29
@@ -1558,7 +1558,7 @@ Partial Class SpecialStatisticsForm
         Me.LabelFormat21.TabIndex = 85
         Me.LabelFormat21.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormat21.Value = Nothing
-        Me.LabelFormat21.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.LabelFormat21.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormat21.VerFechaLimite = New Date(CType(0, Long))
         '
         'Grid3
@@ -1894,7 +1894,7 @@ Partial Class SpecialStatisticsForm
         Me.ExtraCaptionFormat.TabIndex = 88
         Me.ExtraCaptionFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ExtraCaptionFormat.Value = Nothing
-        Me.ExtraCaptionFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.ExtraCaptionFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.ExtraCaptionFormat.VerFechaLimite = New Date(CType(0, Long))
         '
         'SeasonTotalLabel
@@ -1919,7 +1919,7 @@ Partial Class SpecialStatisticsForm
         Me.SeasonTotalFormat.TabIndex = 90
         Me.SeasonTotalFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SeasonTotalFormat.Value = Nothing
-        Me.SeasonTotalFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.SeasonTotalFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.SeasonTotalFormat.VerFechaLimite = New Date(CType(0, Long))
         '
         'SubFamilyTotalLabel
@@ -1944,7 +1944,7 @@ Partial Class SpecialStatisticsForm
         Me.SubFamilyTotalFormat.TabIndex = 94
         Me.SubFamilyTotalFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SubFamilyTotalFormat.Value = Nothing
-        Me.SubFamilyTotalFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.SubFamilyTotalFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.SubFamilyTotalFormat.VerFechaLimite = New Date(CType(0, Long))
         '
         'ArticleTotalLabel
@@ -1969,7 +1969,7 @@ Partial Class SpecialStatisticsForm
         Me.ArticleTotalFormat.TabIndex = 92
         Me.ArticleTotalFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ArticleTotalFormat.Value = Nothing
-        Me.ArticleTotalFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.ArticleTotalFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.ArticleTotalFormat.VerFechaLimite = New Date(CType(0, Long))
         '
         'BrandTotalLabel
@@ -1994,7 +1994,7 @@ Partial Class SpecialStatisticsForm
         Me.BrandTotalFormat.TabIndex = 96
         Me.BrandTotalFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.BrandTotalFormat.Value = Nothing
-        Me.BrandTotalFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec6
+        Me.BrandTotalFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.BrandTotalFormat.VerFechaLimite = New Date(CType(0, Long))
         '
         'SpecialStatisticsForm

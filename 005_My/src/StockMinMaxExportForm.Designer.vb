@@ -574,7 +574,7 @@ Partial Class StockMinMaxExportForm
         Me.ExportButton.ConHover = True
         Me.ExportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salvar
+        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.ExportButton.Image = Nothing
         Me.ExportButton.Location = New System.Drawing.Point(762, 13)
         Me.ExportButton.Name = "btnExportar"
@@ -583,7 +583,7 @@ Partial Class StockMinMaxExportForm
         Me.ExportButton.TabIndex = 70
         Me.ExportButton.Text = "EXPORTAR"
         Me.ExportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Accion
+        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'btnSalir
         '

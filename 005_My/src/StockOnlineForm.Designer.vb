@@ -195,7 +195,7 @@ Partial Class StockOnlineForm
       Me.ExitButton.ConHover = True
       Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
       Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bin
+      Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminar
       Me.ExitButton.Image = Nothing
       Me.ExitButton.Location = New System.Drawing.Point(12, 16)
       Me.ExitButton.Name = "btn_salir"
@@ -213,7 +213,7 @@ Partial Class StockOnlineForm
       Me.HelpButton.ConHover = True
       Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
       Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Help
+      Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
       Me.HelpButton.Image = Nothing
       Me.HelpButton.Location = New System.Drawing.Point(151, 16)
       Me.HelpButton.Name = "btn_ayuda"
@@ -222,7 +222,7 @@ Partial Class StockOnlineForm
       Me.HelpButton.TabIndex = 25
       Me.HelpButton.Text = "AYUDA"
       Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-      Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Otro2
+      Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
       '
       'Panel1
       '

@@ -145,9 +145,9 @@ Partial Class SyncConsoleForm
         Me.UnprocessedPackagesButton.BackColor = System.Drawing.Color.Transparent
         Me.UnprocessedPackagesButton.ConHover = True
         Me.UnprocessedPackagesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UnprocessedPackagesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.UnprocessedPackagesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.UnprocessedPackagesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UnprocessedPackagesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.User
+        Me.UnprocessedPackagesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.UnprocessedPackagesButton.Image = Nothing
         Me.UnprocessedPackagesButton.Location = New System.Drawing.Point(32, 237)
         Me.UnprocessedPackagesButton.Name = "BotonNaranjaNoProcesados"
@@ -171,7 +171,7 @@ Partial Class SyncConsoleForm
         Me.CloseMessagesButton.BackColor = System.Drawing.Color.Transparent
         Me.CloseMessagesButton.ConHover = True
         Me.CloseMessagesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CloseMessagesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.CloseMessagesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.CloseMessagesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CloseMessagesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CloseMessagesButton.Image = Nothing
@@ -187,9 +187,9 @@ Partial Class SyncConsoleForm
         Me.ClearLogButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearLogButton.ConHover = True
         Me.ClearLogButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearLogButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.ClearLogButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ClearLogButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearLogButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.User
+        Me.ClearLogButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ClearLogButton.Image = Nothing
         Me.ClearLogButton.Location = New System.Drawing.Point(276, 237)
         Me.ClearLogButton.Name = "BtnBorrarLog"
@@ -223,7 +223,7 @@ Partial Class SyncConsoleForm
         Me.HelpButton.BackColor = System.Drawing.Color.Transparent
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
@@ -261,9 +261,9 @@ Partial Class SyncConsoleForm
         Me.DeletePostButton.BackColor = System.Drawing.Color.Transparent
         Me.DeletePostButton.ConHover = True
         Me.DeletePostButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeletePostButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.DeletePostButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.DeletePostButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeletePostButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.User
+        Me.DeletePostButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.DeletePostButton.Image = Nothing
         Me.DeletePostButton.Location = New System.Drawing.Point(134, 237)
         Me.DeletePostButton.Name = "EliminarPubBotonNaranja"
@@ -314,7 +314,7 @@ Partial Class SyncConsoleForm
         Me.CloseShipmentsButton.BackColor = System.Drawing.Color.Transparent
         Me.CloseShipmentsButton.ConHover = True
         Me.CloseShipmentsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CloseShipmentsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.CloseShipmentsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.CloseShipmentsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CloseShipmentsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CloseShipmentsButton.Image = Nothing
@@ -391,7 +391,7 @@ Partial Class SyncConsoleForm
         Me.CloseReceiptsButton.BackColor = System.Drawing.Color.Transparent
         Me.CloseReceiptsButton.ConHover = True
         Me.CloseReceiptsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CloseReceiptsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.CloseReceiptsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.CloseReceiptsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CloseReceiptsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CloseReceiptsButton.Image = Nothing
@@ -439,9 +439,9 @@ Partial Class SyncConsoleForm
         Me.ReceiveAllButton.BackColor = System.Drawing.Color.Transparent
         Me.ReceiveAllButton.ConHover = True
         Me.ReceiveAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ReceiveAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.ReceiveAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ReceiveAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReceiveAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.User
+        Me.ReceiveAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ReceiveAllButton.Image = Global.My.Resources.Resources.Image14
         Me.ReceiveAllButton.Location = New System.Drawing.Point(134, 233)
         Me.ReceiveAllButton.Name = "RecibirTodoBotonNaranja"
@@ -475,7 +475,7 @@ Partial Class SyncConsoleForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
@@ -615,7 +615,7 @@ Partial Class SyncConsoleForm
         Me.CloseNewPostButton.BackColor = System.Drawing.Color.Transparent
         Me.CloseNewPostButton.ConHover = True
         Me.CloseNewPostButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CloseNewPostButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.CloseNewPostButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.CloseNewPostButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CloseNewPostButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CloseNewPostButton.Image = Nothing
@@ -631,9 +631,9 @@ Partial Class SyncConsoleForm
         Me.PublishButton.BackColor = System.Drawing.Color.Transparent
         Me.PublishButton.ConHover = True
         Me.PublishButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PublishButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.FlatLook
+        Me.PublishButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.PublishButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PublishButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.User
+        Me.PublishButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PublishButton.Image = Global.My.Resources.Resources.Image21
         Me.PublishButton.Location = New System.Drawing.Point(134, 233)
         Me.PublishButton.Name = "btnPublicar"

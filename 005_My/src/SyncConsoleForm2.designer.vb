@@ -163,7 +163,7 @@ Partial Class SyncConsoleForm2
         Me.BtnEnvioEntreFechasCerrar.BackColor = System.Drawing.Color.Transparent
         Me.BtnEnvioEntreFechasCerrar.ConHover = True
         Me.BtnEnvioEntreFechasCerrar.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnEnvioEntreFechasCerrar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular
+        Me.BtnEnvioEntreFechasCerrar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.BtnEnvioEntreFechasCerrar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnEnvioEntreFechasCerrar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.BtnEnvioEntreFechasCerrar.Image = Nothing
@@ -189,9 +189,9 @@ Partial Class SyncConsoleForm2
         Me._btnEnvioGenerar.BackColor = System.Drawing.Color.Transparent
         Me._btnEnvioGenerar.ConHover = True
         Me._btnEnvioGenerar.DialogResult = System.Windows.Forms.DialogResult.None
-        Me._btnEnvioGenerar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular
+        Me._btnEnvioGenerar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me._btnEnvioGenerar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._btnEnvioGenerar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar_Defecto
+        Me._btnEnvioGenerar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me._btnEnvioGenerar.Image = Global.My.Resources.Resources.Image21
         Me._btnEnvioGenerar.Location = New System.Drawing.Point(154, 189)
         Me._btnEnvioGenerar.Name = "btnEnvioGenerar"
@@ -268,9 +268,9 @@ Partial Class SyncConsoleForm2
         Me.BotonNaranjaBorrarLog.BackColor = System.Drawing.Color.Transparent
         Me.BotonNaranjaBorrarLog.ConHover = True
         Me.BotonNaranjaBorrarLog.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BotonNaranjaBorrarLog.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular
+        Me.BotonNaranjaBorrarLog.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.BotonNaranjaBorrarLog.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonNaranjaBorrarLog.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar_Defecto
+        Me.BotonNaranjaBorrarLog.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.BotonNaranjaBorrarLog.Image = Nothing
         Me.BotonNaranjaBorrarLog.Location = New System.Drawing.Point(415, 218)
         Me.BotonNaranjaBorrarLog.Margin = New System.Windows.Forms.Padding(4)
@@ -299,7 +299,7 @@ Partial Class SyncConsoleForm2
         Me.BtnBorrarLog.BackColor = System.Drawing.Color.Transparent
         Me.BtnBorrarLog.ConHover = True
         Me.BtnBorrarLog.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnBorrarLog.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular
+        Me.BtnBorrarLog.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.BtnBorrarLog.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnBorrarLog.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.BtnBorrarLog.Image = Nothing
@@ -342,9 +342,9 @@ Partial Class SyncConsoleForm2
         Me.SincronizarBotonNaranja.BackColor = System.Drawing.Color.Transparent
         Me.SincronizarBotonNaranja.ConHover = True
         Me.SincronizarBotonNaranja.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SincronizarBotonNaranja.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular
+        Me.SincronizarBotonNaranja.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.SincronizarBotonNaranja.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SincronizarBotonNaranja.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar_Defecto
+        Me.SincronizarBotonNaranja.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.SincronizarBotonNaranja.Image = Global.My.Resources.Resources.Image11
         Me.SincronizarBotonNaranja.Location = New System.Drawing.Point(149, 189)
         Me.SincronizarBotonNaranja.Margin = New System.Windows.Forms.Padding(4)
@@ -360,7 +360,7 @@ Partial Class SyncConsoleForm2
         Me.BtnColaEnviosCerrar.BackColor = System.Drawing.Color.Transparent
         Me.BtnColaEnviosCerrar.ConHover = True
         Me.BtnColaEnviosCerrar.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnColaEnviosCerrar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular
+        Me.BtnColaEnviosCerrar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.BtnColaEnviosCerrar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnColaEnviosCerrar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.BtnColaEnviosCerrar.Image = Nothing
@@ -480,9 +480,9 @@ Partial Class SyncConsoleForm2
         Me.BtnAyuda.BackColor = System.Drawing.Color.Transparent
         Me.BtnAyuda.ConHover = True
         Me.BtnAyuda.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnAyuda.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular
+        Me.BtnAyuda.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.BtnAyuda.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnAyuda.Icono = CapaRecursos.BotonNaranja.IconoBoton.Informacion
+        Me.BtnAyuda.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.BtnAyuda.Image = Nothing
         Me.BtnAyuda.Location = New System.Drawing.Point(220, 617)
         Me.BtnAyuda.Margin = New System.Windows.Forms.Padding(4)
@@ -497,9 +497,9 @@ Partial Class SyncConsoleForm2
         Me.BtnSalir.BackColor = System.Drawing.Color.Transparent
         Me.BtnSalir.ConHover = True
         Me.BtnSalir.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnSalir.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular
+        Me.BtnSalir.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.BtnSalir.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnSalir.Icono = CapaRecursos.BotonNaranja.IconoBoton.Restablecer
+        Me.BtnSalir.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.BtnSalir.Image = Nothing
         Me.BtnSalir.Location = New System.Drawing.Point(528, 617)
         Me.BtnSalir.Margin = New System.Windows.Forms.Padding(4)

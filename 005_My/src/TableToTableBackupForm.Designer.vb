@@ -51,7 +51,7 @@ Partial Class TableToTableBackupForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(206, 16)
         Me.HelpButton.Name = "TellaNoBotonAyuda"

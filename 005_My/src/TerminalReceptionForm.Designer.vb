@@ -581,7 +581,7 @@ Partial Class TerminalReceptionForm
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Reporting
+        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.LoadButton.Image = Nothing
         Me.LoadButton.Location = New System.Drawing.Point(687, 15)
         Me.LoadButton.Name = "btn_cargar"
@@ -590,7 +590,7 @@ Partial Class TerminalReceptionForm
         Me.LoadButton.TabIndex = 14
         Me.LoadButton.Text = "CARGAR"
         Me.LoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cargar
+        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DeleteButton
         '
@@ -608,7 +608,7 @@ Partial Class TerminalReceptionForm
         Me.DeleteButton.TabIndex = 13
         Me.DeleteButton.Text = "BORRAR"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '
@@ -635,7 +635,7 @@ Partial Class TerminalReceptionForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salida
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(27, 15)
         Me.ExitButton.Name = "btn_salir"

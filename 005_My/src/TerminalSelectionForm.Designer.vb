@@ -111,9 +111,9 @@ Partial Class TerminalSelectionForm
         Me.LoadButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.LoadButton.Image = Nothing
         Me.LoadButton.Location = New System.Drawing.Point(6, 461)
         Me.LoadButton.Name = "btn_cargar"
@@ -123,7 +123,7 @@ Partial Class TerminalSelectionForm
         Me.LoadButton.Tag = "2"
         Me.LoadButton.Text = ">>> CARGAR >>>"
         Me.LoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'NoneLocalesButton
         '
@@ -131,9 +131,9 @@ Partial Class TerminalSelectionForm
         Me.NoneLocalesButton.BackColor = System.Drawing.Color.Transparent
         Me.NoneLocalesButton.ConHover = True
         Me.NoneLocalesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NoneLocalesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.NoneLocalesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.NoneLocalesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoneLocalesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me.NoneLocalesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoneLocalesButton.Image = Nothing
         Me.NoneLocalesButton.Location = New System.Drawing.Point(153, 499)
         Me.NoneLocalesButton.Name = "btn_ninguno_locales"
@@ -143,7 +143,7 @@ Partial Class TerminalSelectionForm
         Me.NoneLocalesButton.Tag = "2"
         Me.NoneLocalesButton.Text = "NINGUNO"
         Me.NoneLocalesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoneLocalesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.NoneLocalesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AllLocalesButton
         '
@@ -151,9 +151,9 @@ Partial Class TerminalSelectionForm
         Me.AllLocalesButton.BackColor = System.Drawing.Color.Transparent
         Me.AllLocalesButton.ConHover = True
         Me.AllLocalesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AllLocalesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.AllLocalesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.AllLocalesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllLocalesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me.AllLocalesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AllLocalesButton.Image = Nothing
         Me.AllLocalesButton.Location = New System.Drawing.Point(6, 499)
         Me.AllLocalesButton.Name = "btn_todos_locales"
@@ -163,7 +163,7 @@ Partial Class TerminalSelectionForm
         Me.AllLocalesButton.Tag = "2"
         Me.AllLocalesButton.Text = "TODOS"
         Me.AllLocalesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AllLocalesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.AllLocalesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LocalesGrid
         '
@@ -319,9 +319,9 @@ Partial Class TerminalSelectionForm
         Me.NoneTerminalsButton.BackColor = System.Drawing.Color.Transparent
         Me.NoneTerminalsButton.ConHover = True
         Me.NoneTerminalsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NoneTerminalsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.NoneTerminalsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.NoneTerminalsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoneTerminalsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me.NoneTerminalsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoneTerminalsButton.Image = Nothing
         Me.NoneTerminalsButton.Location = New System.Drawing.Point(388, 505)
         Me.NoneTerminalsButton.Name = "btn_ninguno_terminales"
@@ -331,7 +331,7 @@ Partial Class TerminalSelectionForm
         Me.NoneTerminalsButton.Tag = "2"
         Me.NoneTerminalsButton.Text = "NINGUNO"
         Me.NoneTerminalsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoneTerminalsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.NoneTerminalsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AllTerminalsButton
         '
@@ -339,9 +339,9 @@ Partial Class TerminalSelectionForm
         Me.AllTerminalsButton.BackColor = System.Drawing.Color.Transparent
         Me.AllTerminalsButton.ConHover = True
         Me.AllTerminalsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AllTerminalsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.AllTerminalsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.AllTerminalsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllTerminalsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me.AllTerminalsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AllTerminalsButton.Image = Nothing
         Me.AllTerminalsButton.Location = New System.Drawing.Point(6, 505)
         Me.AllTerminalsButton.Name = "btn_todos_terminales"
@@ -351,7 +351,7 @@ Partial Class TerminalSelectionForm
         Me.AllTerminalsButton.Tag = "2"
         Me.AllTerminalsButton.Text = "TODOS"
         Me.AllTerminalsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AllTerminalsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.AllTerminalsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -359,9 +359,9 @@ Partial Class TerminalSelectionForm
         Me.CancelButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(666, 592)
         Me.CancelButton.Name = "btn_cancelar"
@@ -371,7 +371,7 @@ Partial Class TerminalSelectionForm
         Me.CancelButton.Tag = "2"
         Me.CancelButton.Text = "CANCELAR"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AcceptButton
         '
@@ -379,9 +379,9 @@ Partial Class TerminalSelectionForm
         Me.AcceptButton.BackColor = System.Drawing.Color.Transparent
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(545, 592)
         Me.AcceptButton.Name = "btn_aceptar"
@@ -391,7 +391,7 @@ Partial Class TerminalSelectionForm
         Me.AcceptButton.Tag = "2"
         Me.AcceptButton.Text = "ACEPTAR"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '
@@ -399,9 +399,9 @@ Partial Class TerminalSelectionForm
         Me.HelpButton.BackColor = System.Drawing.Color.Transparent
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(20, 592)
         Me.HelpButton.Name = "btn_ayuda"
@@ -411,7 +411,7 @@ Partial Class TerminalSelectionForm
         Me.HelpButton.Tag = "2"
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormLineCSeleccionTerm
         '

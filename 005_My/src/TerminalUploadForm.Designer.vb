@@ -90,7 +90,7 @@ Partial Class TerminalUploadForm
 		Me.SendButton.TabIndex = 6
 		Me.SendButton.Text = "ENVIAR"
 		Me.SendButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.SendButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aplicar
+		Me.SendButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
 		'
 		'HelpButton
 		'

@@ -281,7 +281,7 @@ Partial Class TicketIssueForm
         Me.GenerateButton.ConHover = True
         Me.GenerateButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.GenerateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GenerateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sustituir
+        Me.GenerateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.GenerateButton.Image = Nothing
         Me.GenerateButton.Location = New System.Drawing.Point(669, 18)
         Me.GenerateButton.Margin = New System.Windows.Forms.Padding(4)
@@ -292,7 +292,7 @@ Partial Class TicketIssueForm
         Me.GenerateButton.TabStop = False
         Me.GenerateButton.Text = "Generar"
         Me.GenerateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GenerateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonBase
+        Me.GenerateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

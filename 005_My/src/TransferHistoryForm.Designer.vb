@@ -142,7 +142,7 @@ Partial Class TransferHistoryForm
         Me.SearchButton.ConHover = True
         Me.SearchButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SearchButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Lupa
+        Me.SearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SearchButton.Image = Nothing
         Me.SearchButton.Location = New System.Drawing.Point(674, 19)
         Me.SearchButton.Name = "btnBuscar"
@@ -151,7 +151,7 @@ Partial Class TransferHistoryForm
         Me.SearchButton.TabIndex = 69
         Me.SearchButton.Text = "BUSCAR"
         Me.SearchButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Buscar
+        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FinalTerminalEditor
         '

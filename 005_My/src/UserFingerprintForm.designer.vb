@@ -157,7 +157,7 @@ Partial Class UserFingerprintForm
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveFingerprintButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 325)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Azul
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Azul
         Me.ActionToolStrip.Size = New System.Drawing.Size(733, 25)
         Me.ActionToolStrip.TabIndex = 31
         Me.ActionToolStrip.Text = "ToolStrip1"

@@ -169,7 +169,7 @@ Partial Class VendingLiteralsForm
         Me.CopyButton.ConHover = True
         Me.CopyButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CopyButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CopyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NotDefine
+        Me.CopyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CopyButton.Image = Nothing
         Me.CopyButton.Location = New System.Drawing.Point(552, 16)
         Me.CopyButton.Name = "btnCopiar"
@@ -178,7 +178,7 @@ Partial Class VendingLiteralsForm
         Me.CopyButton.TabIndex = 7
         Me.CopyButton.Text = "Copiar Literales"
         Me.CopyButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CopyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinBorde
+        Me.CopyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SaveButton
         '
@@ -196,7 +196,7 @@ Partial Class VendingLiteralsForm
         Me.SaveButton.TabIndex = 6
         Me.SaveButton.Text = "Grabar"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ConFondoRojo
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'HelpButton
         '
@@ -214,7 +214,7 @@ Partial Class VendingLiteralsForm
         Me.HelpButton.TabIndex = 5
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ConFondoAzul
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'ExitButton
         '
@@ -232,7 +232,7 @@ Partial Class VendingLiteralsForm
         Me.ExitButton.TabIndex = 4
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinFondo
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'ClearScreenButton
         '
@@ -241,7 +241,7 @@ Partial Class VendingLiteralsForm
         Me.ClearScreenButton.ConHover = True
         Me.ClearScreenButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ClearScreenButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearScreenButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NotDefine
+        Me.ClearScreenButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ClearScreenButton.Image = Nothing
         Me.ClearScreenButton.Location = New System.Drawing.Point(681, 16)
         Me.ClearScreenButton.Name = "btnBorrarPantalla"
@@ -250,7 +250,7 @@ Partial Class VendingLiteralsForm
         Me.ClearScreenButton.TabIndex = 3
         Me.ClearScreenButton.Text = "Borrar"
         Me.ClearScreenButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinBorde
+        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel1
         '
@@ -271,7 +271,7 @@ Partial Class VendingLiteralsForm
         Me.ImportButton.ConHover = True
         Me.ImportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ImportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NotDefine
+        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ImportButton.Image = Nothing
         Me.ImportButton.Location = New System.Drawing.Point(311, 16)
         Me.ImportButton.Name = "Btn_Importar"
@@ -280,7 +280,7 @@ Partial Class VendingLiteralsForm
         Me.ImportButton.TabIndex = 8
         Me.ImportButton.Text = "Importar"
         Me.ImportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinBorde
+        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExportButton
         '
@@ -289,7 +289,7 @@ Partial Class VendingLiteralsForm
         Me.ExportButton.ConHover = True
         Me.ExportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NotDefine
+        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExportButton.Image = Nothing
         Me.ExportButton.Location = New System.Drawing.Point(418, 16)
         Me.ExportButton.Name = "Btn_Exportar"
@@ -298,7 +298,7 @@ Partial Class VendingLiteralsForm
         Me.ExportButton.TabIndex = 9
         Me.ExportButton.Text = "Exportar"
         Me.ExportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinBorde
+        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VendingLiteralsForm
         '

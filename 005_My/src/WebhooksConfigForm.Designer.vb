@@ -486,7 +486,7 @@ Partial Class WebhooksConfigForm
         Me.ActionsToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportDemoButton, Me.ExportPointButton, Me.ImportPointButton})
         Me.ActionsToolStrip.Location = New System.Drawing.Point(0, 633)
         Me.ActionsToolStrip.Name = "ToolStrip1"
-        Me.ActionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.MARCO_NARANJA
+        Me.ActionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionsToolStrip.Size = New System.Drawing.Size(980, 25)
         Me.ActionsToolStrip.TabIndex = 389
         Me.ActionsToolStrip.Text = "ToolStrip1"

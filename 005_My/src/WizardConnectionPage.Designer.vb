@@ -167,7 +167,7 @@ Partial Class WizardConnectionPage
         Me.HelpButton.BackColor = System.Drawing.Color.Transparent
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing

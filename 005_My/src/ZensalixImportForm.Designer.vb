@@ -119,7 +119,7 @@ Partial Class ZensalixImportForm
         Me.ImportButton.ConHover = True
         Me.ImportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ImportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cargar
+        Me.ImportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ImportButton.Image = Nothing
         Me.ImportButton.Location = New System.Drawing.Point(575, 16)
         Me.ImportButton.Name = "btnImportar"
@@ -128,7 +128,7 @@ Partial Class ZensalixImportForm
         Me.ImportButton.TabIndex = 9
         Me.ImportButton.Text = "Importar"
         Me.ImportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cargar
+        Me.ImportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ViewReportButton
         '
@@ -137,7 +137,7 @@ Partial Class ZensalixImportForm
         Me.ViewReportButton.ConHover = True
         Me.ViewReportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ViewReportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ViewReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ver
+        Me.ViewReportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ViewReportButton.Image = Nothing
         Me.ViewReportButton.Location = New System.Drawing.Point(331, 16)
         Me.ViewReportButton.Name = "btnRapport"
@@ -146,7 +146,7 @@ Partial Class ZensalixImportForm
         Me.ViewReportButton.TabIndex = 8
         Me.ViewReportButton.Text = "Ver Rapport"
         Me.ViewReportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ViewReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ver
+        Me.ViewReportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

@@ -87,7 +87,7 @@ Partial Class AllergenQueryForm
 		Me.DepartmentsContainer.TamanyoBordePLUs = 1
 		Me.DepartmentsContainer.Text = "ZContenedorPLUs1"
 		Me.DepartmentsContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.ConSubTitulo
-		Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Individual
+		Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
 		'
 		'PluContainer
 		'
@@ -118,7 +118,7 @@ Partial Class AllergenQueryForm
 		Me.PluContainer.TamanyoBordePLUs = 1
 		Me.PluContainer.Text = "ZContenedorPLUs1"
 		Me.PluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.ConSubTitulo
-		Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Individual
+		Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
 		'
 		'CodeValueLabel
 		'
@@ -286,10 +286,10 @@ Partial Class AllergenQueryForm
 		Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
 		Me.Calculator.ColorTexto = System.Drawing.Color.Empty
 		Me.Calculator.EnabledTeclas = True
-		Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.BlackStyle
-		Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.E2010
+		Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+		Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
 		Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-		Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Circular
+		Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
 		Me.Calculator.LabCal = ""
 		Me.Calculator.Location = New System.Drawing.Point(717, 7)
 		Me.Calculator.MargenDer = 3
@@ -316,7 +316,7 @@ Partial Class AllergenQueryForm
 		Me.ExitButton.BackColor = System.Drawing.Color.Transparent
 		Me.ExitButton.ConHover = True
 		Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PorDefecto
+		Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.ExitButton.Image = Nothing
@@ -327,7 +327,7 @@ Partial Class AllergenQueryForm
 		Me.ExitButton.TabIndex = 15
 		Me.ExitButton.Text = "Salir"
 		Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salida
+		Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
 		'
 		'SearchButton
 		'
@@ -335,7 +335,7 @@ Partial Class AllergenQueryForm
 		Me.SearchButton.BackColor = System.Drawing.Color.Transparent
 		Me.SearchButton.ConHover = True
 		Me.SearchButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.SearchButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PorDefecto
+		Me.SearchButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.SearchButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.SearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.SearchButton.Image = Nothing
@@ -346,7 +346,7 @@ Partial Class AllergenQueryForm
 		Me.SearchButton.TabIndex = 24
 		Me.SearchButton.Text = "Buscar Artículo"
 		Me.SearchButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salida
+		Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
 		'
 		'FormTpvMostrarAlergiasGeneral
 		'

@@ -163,7 +163,7 @@ Partial Class AllergyDisplayForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Login
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.DownButton.Image = Nothing
@@ -183,9 +183,9 @@ Partial Class AllergyDisplayForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Login
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.UltimoRegistro
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(591, 407)
         Me.EndButton.Name = "BtnFin"
@@ -194,7 +194,7 @@ Partial Class AllergyDisplayForm
         Me.EndButton.TabIndex = 82
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.UltimoRegistro
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'UpButton
         '
@@ -203,7 +203,7 @@ Partial Class AllergyDisplayForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Login
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.UpButton.Image = Nothing
@@ -223,9 +223,9 @@ Partial Class AllergyDisplayForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Login
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.PrimerRegistro
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(591, 5)
         Me.HomeButton.Name = "BtnInicio"
@@ -234,7 +234,7 @@ Partial Class AllergyDisplayForm
         Me.HomeButton.TabIndex = 79
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.PrimerRegistro
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'ExitButton
         '
@@ -243,7 +243,7 @@ Partial Class AllergyDisplayForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salida
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(532, 19)
         Me.ExitButton.Name = "BtnSalir"

@@ -333,7 +333,7 @@ Partial Class AppointmentsQueryForm
         Me.PrintButton.TabIndex = 13
         Me.PrintButton.Text = "Imprimir"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ScrollTopButton
         '
@@ -341,7 +341,7 @@ Partial Class AppointmentsQueryForm
         Me.ScrollTopButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollTopButton.ConHover = True
         Me.ScrollTopButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollTopButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.ScrollTopButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.ScrollTopButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollTopButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.ScrollTopButton.Image = Nothing
@@ -352,7 +352,7 @@ Partial Class AppointmentsQueryForm
         Me.ScrollTopButton.TabIndex = 15
         Me.ScrollTopButton.Text = Nothing
         Me.ScrollTopButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollTopButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSoloIcono
+        Me.ScrollTopButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'ScrollBottomButton
         '
@@ -360,7 +360,7 @@ Partial Class AppointmentsQueryForm
         Me.ScrollBottomButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollBottomButton.ConHover = True
         Me.ScrollBottomButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollBottomButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.ScrollBottomButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.ScrollBottomButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollBottomButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.ScrollBottomButton.Image = Nothing
@@ -371,7 +371,7 @@ Partial Class AppointmentsQueryForm
         Me.ScrollBottomButton.TabIndex = 16
         Me.ScrollBottomButton.Text = Nothing
         Me.ScrollBottomButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollBottomButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSoloIcono
+        Me.ScrollBottomButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ScrollDownButton
         '
@@ -379,9 +379,9 @@ Partial Class AppointmentsQueryForm
         Me.ScrollDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollDownButton.ConHover = True
         Me.ScrollDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.ScrollDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.nabla
+        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ScrollDownButton.Image = Nothing
         Me.ScrollDownButton.Location = New System.Drawing.Point(953, 233)
         Me.ScrollDownButton.Name = "TellaNoBotonScrollBajar"
@@ -390,7 +390,7 @@ Partial Class AppointmentsQueryForm
         Me.ScrollDownButton.TabIndex = 17
         Me.ScrollDownButton.Text = Nothing
         Me.ScrollDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSoloIcono
+        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ScrollUpButton
         '
@@ -398,7 +398,7 @@ Partial Class AppointmentsQueryForm
         Me.ScrollUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollUpButton.ConHover = True
         Me.ScrollUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.ScrollUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.flecha
         Me.ScrollUpButton.Image = Nothing
@@ -409,7 +409,7 @@ Partial Class AppointmentsQueryForm
         Me.ScrollUpButton.TabIndex = 18
         Me.ScrollUpButton.Text = Nothing
         Me.ScrollUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSoloIcono
+        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -427,7 +427,7 @@ Partial Class AppointmentsQueryForm
         Me.ExitButton.TabIndex = 19
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonConIconoConTexto
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'FilterDescriptionButton
         '
@@ -435,7 +435,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterDescriptionButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterDescriptionButton.ConHover = True
         Me.FilterDescriptionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterDescriptionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterDescriptionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterDescriptionButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterDescriptionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterDescriptionButton.Image = Nothing
@@ -446,7 +446,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterDescriptionButton.TabIndex = 6
         Me.FilterDescriptionButton.Text = "Descripción"
         Me.FilterDescriptionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterDescriptionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterDescriptionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterServiceButton
         '
@@ -454,7 +454,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterServiceButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterServiceButton.ConHover = True
         Me.FilterServiceButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterServiceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterServiceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterServiceButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterServiceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterServiceButton.Image = Nothing
@@ -465,7 +465,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterServiceButton.TabIndex = 5
         Me.FilterServiceButton.Text = "Servicio" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Empleado"
         Me.FilterServiceButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterServiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterServiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterEndButton
         '
@@ -473,7 +473,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterEndButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterEndButton.ConHover = True
         Me.FilterEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterEndButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterEndButton.Image = Nothing
@@ -484,7 +484,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterEndButton.TabIndex = 4
         Me.FilterEndButton.Text = "Final"
         Me.FilterEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterStartButton
         '
@@ -492,7 +492,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterStartButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterStartButton.ConHover = True
         Me.FilterStartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterStartButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterStartButton.Image = Nothing
@@ -503,7 +503,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterStartButton.TabIndex = 3
         Me.FilterStartButton.Text = "Inicio"
         Me.FilterStartButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterClientButton
         '
@@ -511,7 +511,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterClientButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterClientButton.ConHover = True
         Me.FilterClientButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterClientButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterClientButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterClientButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterClientButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterClientButton.Image = Nothing
@@ -522,7 +522,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterClientButton.TabIndex = 2
         Me.FilterClientButton.Text = "Cliente"
         Me.FilterClientButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterDateButton
         '
@@ -530,7 +530,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterDateButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterDateButton.ConHover = True
         Me.FilterDateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterDateButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterDateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterDateButton.Image = Nothing
@@ -541,7 +541,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterDateButton.TabIndex = 1
         Me.FilterDateButton.Text = "Fecha"
         Me.FilterDateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterPlanningButton
         '
@@ -549,7 +549,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterPlanningButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterPlanningButton.ConHover = True
         Me.FilterPlanningButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterPlanningButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterPlanningButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterPlanningButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterPlanningButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterPlanningButton.Image = Nothing
@@ -560,7 +560,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterPlanningButton.TabIndex = 0
         Me.FilterPlanningButton.Text = "Planning"
         Me.FilterPlanningButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterPlanningButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterPlanningButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterFlowPanel
         '
@@ -587,7 +587,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterPhone1Button.BackColor = System.Drawing.Color.Transparent
         Me.FilterPhone1Button.ConHover = True
         Me.FilterPhone1Button.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterPhone1Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterPhone1Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterPhone1Button.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterPhone1Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterPhone1Button.Image = Nothing
@@ -598,7 +598,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterPhone1Button.TabIndex = 11
         Me.FilterPhone1Button.Text = "Tel. 1"
         Me.FilterPhone1Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterPhone1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterPhone1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterMobileButton
         '
@@ -606,7 +606,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterMobileButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterMobileButton.ConHover = True
         Me.FilterMobileButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterMobileButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.FilterMobileButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.FilterMobileButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.FilterMobileButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterMobileButton.Image = Nothing
@@ -617,7 +617,7 @@ Partial Class AppointmentsQueryForm
         Me.FilterMobileButton.TabIndex = 12
         Me.FilterMobileButton.Text = "Tel." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Móvil"
         Me.FilterMobileButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterMobileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.FilterMobileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisibleServiceButton
         '
@@ -625,7 +625,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleServiceButton.BackColor = System.Drawing.Color.Transparent
         Me.VisibleServiceButton.ConHover = True
         Me.VisibleServiceButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisibleServiceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisibleServiceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisibleServiceButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisibleServiceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisibleServiceButton.Image = Nothing
@@ -636,7 +636,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleServiceButton.TabIndex = 5
         Me.VisibleServiceButton.Text = "Servicio" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Empleado"
         Me.VisibleServiceButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisibleServiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisibleServiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisibleEndButton
         '
@@ -644,7 +644,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleEndButton.BackColor = System.Drawing.Color.Transparent
         Me.VisibleEndButton.ConHover = True
         Me.VisibleEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisibleEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisibleEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisibleEndButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisibleEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisibleEndButton.Image = Nothing
@@ -655,7 +655,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleEndButton.TabIndex = 4
         Me.VisibleEndButton.Text = "Final"
         Me.VisibleEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisibleEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisibleEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisibleStartButton
         '
@@ -663,7 +663,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleStartButton.BackColor = System.Drawing.Color.Transparent
         Me.VisibleStartButton.ConHover = True
         Me.VisibleStartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisibleStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisibleStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisibleStartButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisibleStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisibleStartButton.Image = Nothing
@@ -674,7 +674,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleStartButton.TabIndex = 3
         Me.VisibleStartButton.Text = "Inicio"
         Me.VisibleStartButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisibleStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisibleStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisibleDateButton
         '
@@ -682,7 +682,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleDateButton.BackColor = System.Drawing.Color.Transparent
         Me.VisibleDateButton.ConHover = True
         Me.VisibleDateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisibleDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisibleDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisibleDateButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisibleDateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisibleDateButton.Image = Nothing
@@ -693,7 +693,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleDateButton.TabIndex = 1
         Me.VisibleDateButton.Text = "Fecha"
         Me.VisibleDateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisibleDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisibleDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisiblePlanningButton
         '
@@ -701,7 +701,7 @@ Partial Class AppointmentsQueryForm
         Me.VisiblePlanningButton.BackColor = System.Drawing.Color.Transparent
         Me.VisiblePlanningButton.ConHover = True
         Me.VisiblePlanningButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisiblePlanningButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisiblePlanningButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisiblePlanningButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisiblePlanningButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisiblePlanningButton.Image = Nothing
@@ -712,7 +712,7 @@ Partial Class AppointmentsQueryForm
         Me.VisiblePlanningButton.TabIndex = 0
         Me.VisiblePlanningButton.Text = "Planning"
         Me.VisiblePlanningButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisiblePlanningButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisiblePlanningButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisibleFlowPanel
         '
@@ -739,7 +739,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleClientButton.BackColor = System.Drawing.Color.Transparent
         Me.VisibleClientButton.ConHover = True
         Me.VisibleClientButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisibleClientButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisibleClientButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisibleClientButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisibleClientButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisibleClientButton.Image = Nothing
@@ -750,7 +750,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleClientButton.TabIndex = 7
         Me.VisibleClientButton.Text = "Cliente"
         Me.VisibleClientButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisibleClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisibleClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisibleDescriptionButton
         '
@@ -758,7 +758,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleDescriptionButton.BackColor = System.Drawing.Color.Transparent
         Me.VisibleDescriptionButton.ConHover = True
         Me.VisibleDescriptionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisibleDescriptionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisibleDescriptionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisibleDescriptionButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisibleDescriptionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisibleDescriptionButton.Image = Nothing
@@ -769,7 +769,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleDescriptionButton.TabIndex = 8
         Me.VisibleDescriptionButton.Text = "Descripción"
         Me.VisibleDescriptionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisibleDescriptionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisibleDescriptionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisiblePhone1Button
         '
@@ -777,7 +777,7 @@ Partial Class AppointmentsQueryForm
         Me.VisiblePhone1Button.BackColor = System.Drawing.Color.Transparent
         Me.VisiblePhone1Button.ConHover = True
         Me.VisiblePhone1Button.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisiblePhone1Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisiblePhone1Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisiblePhone1Button.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisiblePhone1Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisiblePhone1Button.Image = Nothing
@@ -788,7 +788,7 @@ Partial Class AppointmentsQueryForm
         Me.VisiblePhone1Button.TabIndex = 9
         Me.VisiblePhone1Button.Text = "Tel. 1"
         Me.VisiblePhone1Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisiblePhone1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisiblePhone1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisibleMobileButton
         '
@@ -796,7 +796,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleMobileButton.BackColor = System.Drawing.Color.Transparent
         Me.VisibleMobileButton.ConHover = True
         Me.VisibleMobileButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VisibleMobileButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.VisibleMobileButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.VisibleMobileButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.VisibleMobileButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VisibleMobileButton.Image = Nothing
@@ -807,7 +807,7 @@ Partial Class AppointmentsQueryForm
         Me.VisibleMobileButton.TabIndex = 10
         Me.VisibleMobileButton.Text = "Tel." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Móvil"
         Me.VisibleMobileButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VisibleMobileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.VisibleMobileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VisibilityLabel
         '
@@ -837,7 +837,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupDescriptionButton.BackColor = System.Drawing.Color.Transparent
         Me.GroupDescriptionButton.ConHover = True
         Me.GroupDescriptionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupDescriptionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupDescriptionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupDescriptionButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupDescriptionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupDescriptionButton.Image = Nothing
@@ -848,7 +848,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupDescriptionButton.TabIndex = 6
         Me.GroupDescriptionButton.Text = "Descripción"
         Me.GroupDescriptionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupDescriptionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupDescriptionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupServiceButton
         '
@@ -856,7 +856,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupServiceButton.BackColor = System.Drawing.Color.Transparent
         Me.GroupServiceButton.ConHover = True
         Me.GroupServiceButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupServiceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupServiceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupServiceButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupServiceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupServiceButton.Image = Nothing
@@ -867,7 +867,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupServiceButton.TabIndex = 5
         Me.GroupServiceButton.Text = "Servicio" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Empleado"
         Me.GroupServiceButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupServiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupServiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupEndButton
         '
@@ -875,7 +875,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupEndButton.BackColor = System.Drawing.Color.Transparent
         Me.GroupEndButton.ConHover = True
         Me.GroupEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupEndButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupEndButton.Image = Nothing
@@ -886,7 +886,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupEndButton.TabIndex = 4
         Me.GroupEndButton.Text = "Final"
         Me.GroupEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupStartButton
         '
@@ -894,7 +894,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupStartButton.BackColor = System.Drawing.Color.Transparent
         Me.GroupStartButton.ConHover = True
         Me.GroupStartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupStartButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupStartButton.Image = Nothing
@@ -905,7 +905,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupStartButton.TabIndex = 3
         Me.GroupStartButton.Text = "Inicio"
         Me.GroupStartButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupClientButton
         '
@@ -913,7 +913,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupClientButton.BackColor = System.Drawing.Color.Transparent
         Me.GroupClientButton.ConHover = True
         Me.GroupClientButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupClientButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupClientButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupClientButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupClientButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupClientButton.Image = Nothing
@@ -924,7 +924,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupClientButton.TabIndex = 2
         Me.GroupClientButton.Text = "Cliente"
         Me.GroupClientButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupDateButton
         '
@@ -932,7 +932,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupDateButton.BackColor = System.Drawing.Color.Transparent
         Me.GroupDateButton.ConHover = True
         Me.GroupDateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupDateButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupDateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupDateButton.Image = Nothing
@@ -943,7 +943,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupDateButton.TabIndex = 1
         Me.GroupDateButton.Text = "Fecha"
         Me.GroupDateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupPlanningButton
         '
@@ -951,7 +951,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupPlanningButton.BackColor = System.Drawing.Color.Transparent
         Me.GroupPlanningButton.ConHover = True
         Me.GroupPlanningButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupPlanningButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupPlanningButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupPlanningButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupPlanningButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupPlanningButton.Image = Nothing
@@ -962,7 +962,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupPlanningButton.TabIndex = 0
         Me.GroupPlanningButton.Text = "Planning"
         Me.GroupPlanningButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupPlanningButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupPlanningButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupFlowPanel
         '
@@ -989,7 +989,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupPhone1Button.BackColor = System.Drawing.Color.Transparent
         Me.GroupPhone1Button.ConHover = True
         Me.GroupPhone1Button.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupPhone1Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupPhone1Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupPhone1Button.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupPhone1Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupPhone1Button.Image = Nothing
@@ -1000,7 +1000,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupPhone1Button.TabIndex = 11
         Me.GroupPhone1Button.Text = "Tel. 1"
         Me.GroupPhone1Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupPhone1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupPhone1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupMobileButton
         '
@@ -1008,7 +1008,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupMobileButton.BackColor = System.Drawing.Color.Transparent
         Me.GroupMobileButton.ConHover = True
         Me.GroupMobileButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GroupMobileButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.GroupMobileButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.GroupMobileButton.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.GroupMobileButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.GroupMobileButton.Image = Nothing
@@ -1019,7 +1019,7 @@ Partial Class AppointmentsQueryForm
         Me.GroupMobileButton.TabIndex = 12
         Me.GroupMobileButton.Text = "Tel." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Móvil"
         Me.GroupMobileButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupMobileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.GroupMobileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label3
         '
@@ -1073,7 +1073,7 @@ Partial Class AppointmentsQueryForm
         Me.SearchStartDateButton.BackColor = System.Drawing.Color.Transparent
         Me.SearchStartDateButton.ConHover = True
         Me.SearchStartDateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SearchStartDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.SearchStartDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.SearchStartDateButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SearchStartDateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SearchStartDateButton.Image = Nothing
@@ -1084,7 +1084,7 @@ Partial Class AppointmentsQueryForm
         Me.SearchStartDateButton.TabIndex = 8
         Me.SearchStartDateButton.Text = "..."
         Me.SearchStartDateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchStartDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.SearchStartDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SearchEndDateButton
         '
@@ -1092,7 +1092,7 @@ Partial Class AppointmentsQueryForm
         Me.SearchEndDateButton.BackColor = System.Drawing.Color.Transparent
         Me.SearchEndDateButton.ConHover = True
         Me.SearchEndDateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SearchEndDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.SearchEndDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.SearchEndDateButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SearchEndDateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SearchEndDateButton.Image = Nothing
@@ -1103,7 +1103,7 @@ Partial Class AppointmentsQueryForm
         Me.SearchEndDateButton.TabIndex = 26
         Me.SearchEndDateButton.Text = "..."
         Me.SearchEndDateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchEndDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.SearchEndDateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'MainPanel
         '
@@ -1152,7 +1152,7 @@ Partial Class AppointmentsQueryForm
         Me.ResetFiltersButton.BackColor = System.Drawing.Color.Transparent
         Me.ResetFiltersButton.ConHover = True
         Me.ResetFiltersButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResetFiltersButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.ResetFiltersButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.ResetFiltersButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResetFiltersButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ResetFiltersButton.Image = Nothing
@@ -1163,7 +1163,7 @@ Partial Class AppointmentsQueryForm
         Me.ResetFiltersButton.TabIndex = 30
         Me.ResetFiltersButton.Text = "Inicializar"
         Me.ResetFiltersButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ResetFiltersButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.ResetFiltersButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SaveDefaultViewButton
         '
@@ -1171,7 +1171,7 @@ Partial Class AppointmentsQueryForm
         Me.SaveDefaultViewButton.BackColor = System.Drawing.Color.Transparent
         Me.SaveDefaultViewButton.ConHover = True
         Me.SaveDefaultViewButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SaveDefaultViewButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.SaveDefaultViewButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.SaveDefaultViewButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SaveDefaultViewButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SaveDefaultViewButton.Image = Nothing
@@ -1182,7 +1182,7 @@ Partial Class AppointmentsQueryForm
         Me.SaveDefaultViewButton.TabIndex = 29
         Me.SaveDefaultViewButton.Text = "Guardar Visualización por Defecto "
         Me.SaveDefaultViewButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveDefaultViewButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.SaveDefaultViewButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AdvancedOptionsButton
         '
@@ -1190,7 +1190,7 @@ Partial Class AppointmentsQueryForm
         Me.AdvancedOptionsButton.BackColor = System.Drawing.Color.Transparent
         Me.AdvancedOptionsButton.ConHover = True
         Me.AdvancedOptionsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AdvancedOptionsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sombra_Sin_BorderFocus
+        Me.AdvancedOptionsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.AdvancedOptionsButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AdvancedOptionsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AdvancedOptionsButton.Image = Nothing
@@ -1201,7 +1201,7 @@ Partial Class AppointmentsQueryForm
         Me.AdvancedOptionsButton.TabIndex = 28
         Me.AdvancedOptionsButton.Text = "Opciones Avanzadas"
         Me.AdvancedOptionsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AdvancedOptionsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.AdvancedOptionsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '
@@ -1210,7 +1210,7 @@ Partial Class AppointmentsQueryForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.PreguntaLetraRedonda
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(556, 10)
         Me.HelpButton.Name = "ButtonAyuda"
@@ -1219,7 +1219,7 @@ Partial Class AppointmentsQueryForm
         Me.HelpButton.TabIndex = 31
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonConIconoConTexto
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'SmsButton
         '
@@ -1237,7 +1237,7 @@ Partial Class AppointmentsQueryForm
         Me.SmsButton.TabIndex = 32
         Me.SmsButton.Text = "SMS"
         Me.SmsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SmsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloTexto
+        Me.SmsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ContentPanel
         '

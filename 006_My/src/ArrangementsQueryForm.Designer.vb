@@ -109,7 +109,7 @@ Partial Class ArrangementsQueryForm
         Me.SelectButton.TabIndex = 73
         Me.SelectButton.Text = "Seleccionar"
         Me.SelectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Rojo
+        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -247,9 +247,9 @@ Partial Class ArrangementsQueryForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Tipo2
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arrow3ADerecha
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(820, 316)
         Me.DownButton.Name = "BtnDown"
@@ -258,7 +258,7 @@ Partial Class ArrangementsQueryForm
         Me.DownButton.TabIndex = 67
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Arrow3ADerecha
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'LastButton
         '
@@ -267,9 +267,9 @@ Partial Class ArrangementsQueryForm
         Me.LastButton.BackColor = System.Drawing.Color.Transparent
         Me.LastButton.ConHover = True
         Me.LastButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Tipo2
+        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.LastButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arrow2ADerechaHaciaLaDerecha
+        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.LastButton.Image = Nothing
         Me.LastButton.Location = New System.Drawing.Point(820, 362)
         Me.LastButton.Name = "BtnFin"
@@ -278,7 +278,7 @@ Partial Class ArrangementsQueryForm
         Me.LastButton.TabIndex = 66
         Me.LastButton.Text = Nothing
         Me.LastButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LastButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Arrow2ADerechaHaciaLaDerecha
+        Me.LastButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'UpButton
         '
@@ -287,9 +287,9 @@ Partial Class ArrangementsQueryForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Tipo2
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arrow3AIzquierda
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(820, 59)
         Me.UpButton.Name = "BtnUp"
@@ -298,7 +298,7 @@ Partial Class ArrangementsQueryForm
         Me.UpButton.TabIndex = 64
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Arrow3AIzquierda
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'FirstButton
         '
@@ -307,9 +307,9 @@ Partial Class ArrangementsQueryForm
         Me.FirstButton.BackColor = System.Drawing.Color.Transparent
         Me.FirstButton.ConHover = True
         Me.FirstButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Tipo2
+        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.FirstButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arrow2AIzquierdaHaciaLaIzquierda
+        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.FirstButton.Image = Nothing
         Me.FirstButton.Location = New System.Drawing.Point(820, 13)
         Me.FirstButton.Name = "BtnInicio"
@@ -318,7 +318,7 @@ Partial Class ArrangementsQueryForm
         Me.FirstButton.TabIndex = 63
         Me.FirstButton.Text = Nothing
         Me.FirstButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Arrow2AIzquierdaHaciaLaIzquierda
+        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'FilterPanel
         '
@@ -361,7 +361,7 @@ Partial Class ArrangementsQueryForm
         Me.EndDateLabel.Text = "07/04/2011"
         Me.EndDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.EndDateLabel.Value = New Date(2011, 4, 7, 0, 0, 0, 0)
-        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.FechaCorta
+        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.EndDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label3
@@ -399,7 +399,7 @@ Partial Class ArrangementsQueryForm
         Me.StartDateLabel.Text = "07/03/2011"
         Me.StartDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StartDateLabel.Value = New Date(2011, 3, 7, 0, 0, 0, 0)
-        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.FechaCorta
+        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.StartDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'StartDateCaption
@@ -419,7 +419,7 @@ Partial Class ArrangementsQueryForm
         Me.LoadButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Tipo2
+        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadButton.Image = Nothing
@@ -430,7 +430,7 @@ Partial Class ArrangementsQueryForm
         Me.LoadButton.TabIndex = 68
         Me.LoadButton.Text = "Cargar"
         Me.LoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Rojo
+        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ArrangementsQueryForm
         '

@@ -239,7 +239,7 @@ Partial Public Class ArreglosForm
         Me.PasarComandaButton.ConHover = True
         Me.PasarComandaButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PasarComandaButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PasarComandaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.PasarComandaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.PasarComandaButton.Image = Nothing
         Me.PasarComandaButton.Location = New System.Drawing.Point(743, 13)
         Me.PasarComandaButton.Name = "BtnPasarComanda"
@@ -248,7 +248,7 @@ Partial Public Class ArreglosForm
         Me.PasarComandaButton.TabIndex = 61
         Me.PasarComandaButton.Text = "Pasar a Comanda"
         Me.PasarComandaButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PasarComandaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.PasarComandaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'PrintClienteButton
         '
@@ -258,7 +258,7 @@ Partial Public Class ArreglosForm
         Me.PrintClienteButton.ConHover = True
         Me.PrintClienteButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintClienteButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintClienteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.PrintClienteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.PrintClienteButton.Image = Nothing
         Me.PrintClienteButton.Location = New System.Drawing.Point(425, 13)
         Me.PrintClienteButton.Name = "BtnImprimirCliente"
@@ -267,7 +267,7 @@ Partial Public Class ArreglosForm
         Me.PrintClienteButton.TabIndex = 60
         Me.PrintClienteButton.Text = "Imprimir para Cliente"
         Me.PrintClienteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintClienteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.PrintClienteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'SearchButton
         '
@@ -277,7 +277,7 @@ Partial Public Class ArreglosForm
         Me.SearchButton.ConHover = True
         Me.SearchButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SearchButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.SearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.SearchButton.Image = Nothing
         Me.SearchButton.Location = New System.Drawing.Point(275, 13)
         Me.SearchButton.Name = "BtnConsultar"
@@ -286,7 +286,7 @@ Partial Public Class ArreglosForm
         Me.SearchButton.TabIndex = 59
         Me.SearchButton.Text = "Cargar Arreglo"
         Me.SearchButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'NewArrangementButton
         '
@@ -296,7 +296,7 @@ Partial Public Class ArreglosForm
         Me.NewArrangementButton.ConHover = True
         Me.NewArrangementButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NewArrangementButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NewArrangementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.NewArrangementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.NewArrangementButton.Image = Nothing
         Me.NewArrangementButton.Location = New System.Drawing.Point(13, 13)
         Me.NewArrangementButton.Name = "BtnNuevo"
@@ -305,7 +305,7 @@ Partial Public Class ArreglosForm
         Me.NewArrangementButton.TabIndex = 58
         Me.NewArrangementButton.Text = "Nuevo Arreglo"
         Me.NewArrangementButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NewArrangementButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.NewArrangementButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'PrintModistaButton
         '
@@ -315,7 +315,7 @@ Partial Public Class ArreglosForm
         Me.PrintModistaButton.ConHover = True
         Me.PrintModistaButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintModistaButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintModistaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.PrintModistaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.PrintModistaButton.Image = Nothing
         Me.PrintModistaButton.Location = New System.Drawing.Point(574, 13)
         Me.PrintModistaButton.Name = "BtnImprimirModista"
@@ -324,7 +324,7 @@ Partial Public Class ArreglosForm
         Me.PrintModistaButton.TabIndex = 57
         Me.PrintModistaButton.Text = "Imprimir para Modista"
         Me.PrintModistaButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintModistaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.PrintModistaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'SalirButton
         '
@@ -343,7 +343,7 @@ Partial Public Class ArreglosForm
         Me.SalirButton.TabIndex = 56
         Me.SalirButton.Text = "Salir"
         Me.SalirButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SalirButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SalirVentana
+        Me.SalirButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'GrabarButton
         '
@@ -353,7 +353,7 @@ Partial Public Class ArreglosForm
         Me.GrabarButton.ConHover = True
         Me.GrabarButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.GrabarButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GrabarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.GrabarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.GrabarButton.Image = Nothing
         Me.GrabarButton.Location = New System.Drawing.Point(143, 13)
         Me.GrabarButton.Name = "BtnGrabar"
@@ -362,7 +362,7 @@ Partial Public Class ArreglosForm
         Me.GrabarButton.TabIndex = 55
         Me.GrabarButton.Text = "Grabar"
         Me.GrabarButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GrabarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.GrabarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'OnScreenKeyboard
         '
@@ -659,9 +659,9 @@ Partial Public Class ArreglosForm
         Me.ScrollPlusDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollPlusDownButton.ConHover = True
         Me.ScrollPlusDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollPlusDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollPlusDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollPlusDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollPlusDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_ABAJO_SCROLL
+        Me.ScrollPlusDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ScrollPlusDownButton.Image = Nothing
         Me.ScrollPlusDownButton.Location = New System.Drawing.Point(253, 171)
         Me.ScrollPlusDownButton.Name = "ScrollPlusDown"
@@ -670,7 +670,7 @@ Partial Public Class ArreglosForm
         Me.ScrollPlusDownButton.TabIndex = 79
         Me.ScrollPlusDownButton.Text = Nothing
         Me.ScrollPlusDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollPlusDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaBajoScroll
+        Me.ScrollPlusDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ScrollPlusEndButton
         '
@@ -678,9 +678,9 @@ Partial Public Class ArreglosForm
         Me.ScrollPlusEndButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollPlusEndButton.ConHover = True
         Me.ScrollPlusEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollPlusEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollPlusEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollPlusEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollPlusEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_SCROLL_FIN
+        Me.ScrollPlusEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.ScrollPlusEndButton.Image = Nothing
         Me.ScrollPlusEndButton.Location = New System.Drawing.Point(253, 214)
         Me.ScrollPlusEndButton.Name = "ScrollPlusFin"
@@ -689,7 +689,7 @@ Partial Public Class ArreglosForm
         Me.ScrollPlusEndButton.TabIndex = 78
         Me.ScrollPlusEndButton.Text = Nothing
         Me.ScrollPlusEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollPlusEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaScrollFin
+        Me.ScrollPlusEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'ScrollPlusStartButton
         '
@@ -697,9 +697,9 @@ Partial Public Class ArreglosForm
         Me.ScrollPlusStartButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollPlusStartButton.ConHover = True
         Me.ScrollPlusStartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollPlusStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollPlusStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollPlusStartButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollPlusStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_SCROLL_INICIO
+        Me.ScrollPlusStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.ScrollPlusStartButton.Image = Nothing
         Me.ScrollPlusStartButton.Location = New System.Drawing.Point(253, 10)
         Me.ScrollPlusStartButton.Name = "ScrollPlusIni"
@@ -708,7 +708,7 @@ Partial Public Class ArreglosForm
         Me.ScrollPlusStartButton.TabIndex = 76
         Me.ScrollPlusStartButton.Text = Nothing
         Me.ScrollPlusStartButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollPlusStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaScrollInicio
+        Me.ScrollPlusStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'ScrollPlusUpButton
         '
@@ -716,9 +716,9 @@ Partial Public Class ArreglosForm
         Me.ScrollPlusUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollPlusUpButton.ConHover = True
         Me.ScrollPlusUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollPlusUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollPlusUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollPlusUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollPlusUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_ARRIBA_SCROLL
+        Me.ScrollPlusUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ScrollPlusUpButton.Image = Nothing
         Me.ScrollPlusUpButton.Location = New System.Drawing.Point(253, 53)
         Me.ScrollPlusUpButton.Name = "ScrollPlusUp"
@@ -727,7 +727,7 @@ Partial Public Class ArreglosForm
         Me.ScrollPlusUpButton.TabIndex = 77
         Me.ScrollPlusUpButton.Text = Nothing
         Me.ScrollPlusUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollPlusUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArribaScroll
+        Me.ScrollPlusUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'ArticlesGrid
         '
@@ -826,9 +826,9 @@ Partial Public Class ArreglosForm
         Me.ObservacionesButton.BackColor = System.Drawing.Color.Transparent
         Me.ObservacionesButton.ConHover = True
         Me.ObservacionesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ObservacionesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ObservacionesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ObservacionesButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ObservacionesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.ObservacionesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.ObservacionesButton.Image = Nothing
         Me.ObservacionesButton.Location = New System.Drawing.Point(405, 232)
         Me.ObservacionesButton.Name = "BtnObservaciones"
@@ -837,7 +837,7 @@ Partial Public Class ArreglosForm
         Me.ObservacionesButton.TabIndex = 96
         Me.ObservacionesButton.Text = "Cambiar Obs."
         Me.ObservacionesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ObservacionesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.ObservacionesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'PrecioButton
         '
@@ -846,9 +846,9 @@ Partial Public Class ArreglosForm
         Me.PrecioButton.BackColor = System.Drawing.Color.Transparent
         Me.PrecioButton.ConHover = True
         Me.PrecioButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrecioButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.PrecioButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.PrecioButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrecioButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.PrecioButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.PrecioButton.Image = Nothing
         Me.PrecioButton.Location = New System.Drawing.Point(300, 232)
         Me.PrecioButton.Name = "BtnPrecio"
@@ -857,7 +857,7 @@ Partial Public Class ArreglosForm
         Me.PrecioButton.TabIndex = 95
         Me.PrecioButton.Text = "Cambiar Precio"
         Me.PrecioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrecioButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.PrecioButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'DescripcionButton
         '
@@ -866,9 +866,9 @@ Partial Public Class ArreglosForm
         Me.DescripcionButton.BackColor = System.Drawing.Color.Transparent
         Me.DescripcionButton.ConHover = True
         Me.DescripcionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DescripcionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.DescripcionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.DescripcionButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DescripcionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.INGRESO
+        Me.DescripcionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.DescripcionButton.Image = Nothing
         Me.DescripcionButton.Location = New System.Drawing.Point(193, 232)
         Me.DescripcionButton.Name = "BtnDescripcion"
@@ -877,7 +877,7 @@ Partial Public Class ArreglosForm
         Me.DescripcionButton.TabIndex = 94
         Me.DescripcionButton.Text = "Cambiar Descrip."
         Me.DescripcionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DescripcionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.DescripcionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'AnularLineaButton
         '
@@ -899,9 +899,9 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesRightButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollLinesRightButton.ConHover = True
         Me.ScrollLinesRightButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollLinesRightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollLinesRightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollLinesRightButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollLinesRightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_SCROLL_HORI_DERECHA_ULTIMA_COLUMNA
+        Me.ScrollLinesRightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.ScrollLinesRightButton.Image = Nothing
         Me.ScrollLinesRightButton.Location = New System.Drawing.Point(512, 232)
         Me.ScrollLinesRightButton.Name = "ScrollLineasDer"
@@ -910,7 +910,7 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesRightButton.TabIndex = 81
         Me.ScrollLinesRightButton.Text = Nothing
         Me.ScrollLinesRightButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollLinesRightButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaScrollHoriDerechaUltimaCol
+        Me.ScrollLinesRightButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'ScrollLinesLeftButton
         '
@@ -918,9 +918,9 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesLeftButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollLinesLeftButton.ConHover = True
         Me.ScrollLinesLeftButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollLinesLeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollLinesLeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollLinesLeftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollLinesLeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_SCROLL_HORI_IZQUIERDA_PRIMERA_COLUMNA
+        Me.ScrollLinesLeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.ScrollLinesLeftButton.Image = Nothing
         Me.ScrollLinesLeftButton.Location = New System.Drawing.Point(7, 232)
         Me.ScrollLinesLeftButton.Name = "ScrollLineasIzq"
@@ -929,7 +929,7 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesLeftButton.TabIndex = 80
         Me.ScrollLinesLeftButton.Text = Nothing
         Me.ScrollLinesLeftButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollLinesLeftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaScrollIzquierdaPrimeraCol
+        Me.ScrollLinesLeftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'TotalPanel
         '
@@ -954,7 +954,7 @@ Partial Public Class ArreglosForm
         Me.TotalLabel.Text = "8888,88 €"
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dos
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalLabel.VerMoneda = True
         '
@@ -975,9 +975,9 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollLinesDownButton.ConHover = True
         Me.ScrollLinesDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollLinesDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollLinesDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollLinesDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollLinesDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_ABAJO_SCROLL
+        Me.ScrollLinesDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ScrollLinesDownButton.Image = Nothing
         Me.ScrollLinesDownButton.Location = New System.Drawing.Point(558, 146)
         Me.ScrollLinesDownButton.Name = "ScrollLineasDown"
@@ -986,7 +986,7 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesDownButton.TabIndex = 77
         Me.ScrollLinesDownButton.Text = Nothing
         Me.ScrollLinesDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollLinesDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaBajoScroll
+        Me.ScrollLinesDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ScrollLinesStartButton
         '
@@ -994,9 +994,9 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesStartButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollLinesStartButton.ConHover = True
         Me.ScrollLinesStartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollLinesStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollLinesStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollLinesStartButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollLinesStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_SCROLL_INICIO
+        Me.ScrollLinesStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.ScrollLinesStartButton.Image = Nothing
         Me.ScrollLinesStartButton.Location = New System.Drawing.Point(558, 6)
         Me.ScrollLinesStartButton.Name = "ScrollLineasIni"
@@ -1005,7 +1005,7 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesStartButton.TabIndex = 74
         Me.ScrollLinesStartButton.Text = Nothing
         Me.ScrollLinesStartButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollLinesStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaScrollInicio
+        Me.ScrollLinesStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'ScrollLinesEndButton
         '
@@ -1013,9 +1013,9 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesEndButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollLinesEndButton.ConHover = True
         Me.ScrollLinesEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollLinesEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollLinesEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollLinesEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollLinesEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_SCROLL_FIN
+        Me.ScrollLinesEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.ScrollLinesEndButton.Image = Nothing
         Me.ScrollLinesEndButton.Location = New System.Drawing.Point(558, 189)
         Me.ScrollLinesEndButton.Name = "ScrollLineasFin"
@@ -1024,7 +1024,7 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesEndButton.TabIndex = 76
         Me.ScrollLinesEndButton.Text = Nothing
         Me.ScrollLinesEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollLinesEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaScrollFin
+        Me.ScrollLinesEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'ScrollLinesUpButton
         '
@@ -1032,9 +1032,9 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollLinesUpButton.ConHover = True
         Me.ScrollLinesUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollLinesUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ScrollLinesUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ScrollLinesUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollLinesUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_ARRIBA_SCROLL
+        Me.ScrollLinesUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ScrollLinesUpButton.Image = Nothing
         Me.ScrollLinesUpButton.Location = New System.Drawing.Point(558, 49)
         Me.ScrollLinesUpButton.Name = "ScrollLineasUp"
@@ -1043,7 +1043,7 @@ Partial Public Class ArreglosForm
         Me.ScrollLinesUpButton.TabIndex = 75
         Me.ScrollLinesUpButton.Text = Nothing
         Me.ScrollLinesUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollLinesUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArribaScroll
+        Me.ScrollLinesUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'LinesGrid
         '

@@ -177,7 +177,7 @@ Partial Class ArticleAlternativeCodesForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.flecha_izquierda_sAros_2
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(40, 16)
         Me.HelpButton.Name = "btn_ayuda"
@@ -186,7 +186,7 @@ Partial Class ArticleAlternativeCodesForm
         Me.HelpButton.TabIndex = 52
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SalvarCambios
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'CancelButton
         '
@@ -204,7 +204,7 @@ Partial Class ArticleAlternativeCodesForm
         Me.CancelButton.TabIndex = 51
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Deshacer
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'AcceptButton
         '
@@ -213,7 +213,7 @@ Partial Class ArticleAlternativeCodesForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.flecha_derecha_sAros
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(570, 16)
         Me.AcceptButton.Name = "FuncionAceptar"

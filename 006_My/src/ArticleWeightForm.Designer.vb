@@ -75,7 +75,7 @@ Partial Class ArticleWeightForm
         Me.TotalValue.TabIndex = 145
         Me.TotalValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValue.Value = Nothing
-        Me.TotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.TotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValue.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalValue.VerMoneda = True
         '
@@ -102,7 +102,7 @@ Partial Class ArticleWeightForm
         Me.DiscountValue.TabIndex = 143
         Me.DiscountValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DiscountValue.Value = Nothing
-        Me.DiscountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.DiscountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DiscountValue.VerFechaLimite = New Date(CType(0, Long))
         Me.DiscountValue.VerMoneda = True
         '
@@ -128,7 +128,7 @@ Partial Class ArticleWeightForm
         Me.PriceValue.TabIndex = 141
         Me.PriceValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PriceValue.Value = Nothing
-        Me.PriceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.PriceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PriceValue.VerFechaLimite = New Date(CType(0, Long))
         Me.PriceValue.VerMoneda = True
         '
@@ -144,7 +144,7 @@ Partial Class ArticleWeightForm
         Me.WeightValue.TabIndex = 140
         Me.WeightValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.WeightValue.Value = Nothing
-        Me.WeightValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Tres
+        Me.WeightValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.WeightValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblArticulo

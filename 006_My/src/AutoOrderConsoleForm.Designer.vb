@@ -270,7 +270,7 @@ Partial Class AutoOrderConsoleForm
         Me.IntermediasEndButton.BackColor = System.Drawing.Color.Transparent
         Me.IntermediasEndButton.ConHover = True
         Me.IntermediasEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IntermediasEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.IntermediasEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.IntermediasEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IntermediasEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.IntermediasEndButton.Image = Nothing
@@ -290,7 +290,7 @@ Partial Class AutoOrderConsoleForm
         Me.IntermediasDownButton.BackColor = System.Drawing.Color.Transparent
         Me.IntermediasDownButton.ConHover = True
         Me.IntermediasDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IntermediasDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.IntermediasDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.IntermediasDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IntermediasDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.IntermediasDownButton.Image = Nothing
@@ -310,7 +310,7 @@ Partial Class AutoOrderConsoleForm
         Me.IntermediasUpButton.BackColor = System.Drawing.Color.Transparent
         Me.IntermediasUpButton.ConHover = True
         Me.IntermediasUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IntermediasUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.IntermediasUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.IntermediasUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IntermediasUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.IntermediasUpButton.Image = Nothing
@@ -330,7 +330,7 @@ Partial Class AutoOrderConsoleForm
         Me.IntermediasHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.IntermediasHomeButton.ConHover = True
         Me.IntermediasHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IntermediasHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.IntermediasHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.IntermediasHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IntermediasHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.IntermediasHomeButton.Image = Nothing
@@ -434,7 +434,7 @@ Partial Class AutoOrderConsoleForm
         Me.OpenInPosButton.BackColor = System.Drawing.Color.Transparent
         Me.OpenInPosButton.ConHover = True
         Me.OpenInPosButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OpenInPosButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.OpenInPosButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.OpenInPosButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpenInPosButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.OpenInPosButton.Image = Nothing
@@ -483,7 +483,7 @@ Partial Class AutoOrderConsoleForm
         Me.TransferredEndButton.BackColor = System.Drawing.Color.Transparent
         Me.TransferredEndButton.ConHover = True
         Me.TransferredEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TransferredEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.TransferredEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.TransferredEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TransferredEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.TransferredEndButton.Image = Nothing
@@ -503,7 +503,7 @@ Partial Class AutoOrderConsoleForm
         Me.TransferredDownButton.BackColor = System.Drawing.Color.Transparent
         Me.TransferredDownButton.ConHover = True
         Me.TransferredDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TransferredDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.TransferredDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.TransferredDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TransferredDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.TransferredDownButton.Image = Nothing
@@ -523,7 +523,7 @@ Partial Class AutoOrderConsoleForm
         Me.TransferredUpButton.BackColor = System.Drawing.Color.Transparent
         Me.TransferredUpButton.ConHover = True
         Me.TransferredUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TransferredUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.TransferredUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.TransferredUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TransferredUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.TransferredUpButton.Image = Nothing
@@ -543,7 +543,7 @@ Partial Class AutoOrderConsoleForm
         Me.TransferredHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.TransferredHomeButton.ConHover = True
         Me.TransferredHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TransferredHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.TransferredHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.TransferredHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TransferredHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.TransferredHomeButton.Image = Nothing
@@ -712,7 +712,7 @@ Partial Class AutoOrderConsoleForm
         Me.ReadMessageButton.BackColor = System.Drawing.Color.Transparent
         Me.ReadMessageButton.ConHover = True
         Me.ReadMessageButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ReadMessageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ReadMessageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ReadMessageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReadMessageButton.ForeColor = System.Drawing.Color.Black
         Me.ReadMessageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
@@ -733,7 +733,7 @@ Partial Class AutoOrderConsoleForm
         Me.MessagesEndButton.BackColor = System.Drawing.Color.Transparent
         Me.MessagesEndButton.ConHover = True
         Me.MessagesEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MessagesEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.MessagesEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.MessagesEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MessagesEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.MessagesEndButton.Image = Nothing
@@ -753,7 +753,7 @@ Partial Class AutoOrderConsoleForm
         Me.MessagesDownButton.BackColor = System.Drawing.Color.Transparent
         Me.MessagesDownButton.ConHover = True
         Me.MessagesDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MessagesDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.MessagesDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.MessagesDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MessagesDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.MessagesDownButton.Image = Nothing
@@ -773,7 +773,7 @@ Partial Class AutoOrderConsoleForm
         Me.MessagesUpButton.BackColor = System.Drawing.Color.Transparent
         Me.MessagesUpButton.ConHover = True
         Me.MessagesUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MessagesUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.MessagesUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.MessagesUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MessagesUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.MessagesUpButton.Image = Nothing
@@ -793,7 +793,7 @@ Partial Class AutoOrderConsoleForm
         Me.MessagesHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.MessagesHomeButton.ConHover = True
         Me.MessagesHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MessagesHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.MessagesHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.MessagesHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MessagesHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.MessagesHomeButton.Image = Nothing
@@ -991,7 +991,7 @@ Partial Class AutoOrderConsoleForm
         Me.InProcessHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.InProcessHomeButton.ConHover = True
         Me.InProcessHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.InProcessHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.InProcessHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.InProcessHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InProcessHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.InProcessHomeButton.Image = Nothing
@@ -1011,7 +1011,7 @@ Partial Class AutoOrderConsoleForm
         Me.InProcessUpButton.BackColor = System.Drawing.Color.Transparent
         Me.InProcessUpButton.ConHover = True
         Me.InProcessUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.InProcessUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.InProcessUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.InProcessUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InProcessUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.InProcessUpButton.Image = Nothing
@@ -1031,7 +1031,7 @@ Partial Class AutoOrderConsoleForm
         Me.InProcessDownButton.BackColor = System.Drawing.Color.Transparent
         Me.InProcessDownButton.ConHover = True
         Me.InProcessDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.InProcessDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.InProcessDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.InProcessDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InProcessDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.InProcessDownButton.Image = Nothing
@@ -1051,7 +1051,7 @@ Partial Class AutoOrderConsoleForm
         Me.InProcessEndButton.BackColor = System.Drawing.Color.Transparent
         Me.InProcessEndButton.ConHover = True
         Me.InProcessEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.InProcessEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.InProcessEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.InProcessEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InProcessEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.InProcessEndButton.Image = Nothing
@@ -1085,9 +1085,9 @@ Partial Class AutoOrderConsoleForm
         Me.UnlockButton.BackColor = System.Drawing.Color.Transparent
         Me.UnlockButton.ConHover = True
         Me.UnlockButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UnlockButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.UnlockButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.UnlockButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 36.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UnlockButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Candado
+        Me.UnlockButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.UnlockButton.Image = Nothing
         Me.UnlockButton.Location = New System.Drawing.Point(324, 114)
         Me.UnlockButton.Name = "BtnDesbloquear"
@@ -1096,7 +1096,7 @@ Partial Class AutoOrderConsoleForm
         Me.UnlockButton.TabIndex = 179
         Me.UnlockButton.Text = Nothing
         Me.UnlockButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UnlockButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Candado
+        Me.UnlockButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelComandasEnProceso
         '
@@ -1163,8 +1163,8 @@ Partial Class AutoOrderConsoleForm
         Me.DeliveryTimeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DeliveryTimeLabel.Value = New Date(2020, 5, 16, 21, 30, 0, 0)
         Me.DeliveryTimeLabel.VerCeros = False
-        Me.DeliveryTimeLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
-        Me.DeliveryTimeLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Hora
+        Me.DeliveryTimeLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
+        Me.DeliveryTimeLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.DeliveryTimeLabel.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         Me.DeliveryTimeLabel.VerMoneda = True
         '
@@ -1182,8 +1182,8 @@ Partial Class AutoOrderConsoleForm
         Me.PrepTimeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.PrepTimeLabel.Value = New Date(2020, 5, 16, 21, 0, 0, 0)
         Me.PrepTimeLabel.VerCeros = False
-        Me.PrepTimeLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
-        Me.PrepTimeLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Hora
+        Me.PrepTimeLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
+        Me.PrepTimeLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.PrepTimeLabel.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         Me.PrepTimeLabel.VerMoneda = True
         '
@@ -1507,7 +1507,7 @@ Partial Class AutoOrderConsoleForm
         Me.DetailTipLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DetailTipLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
         Me.DetailTipLabel.VerCeros = False
-        Me.DetailTipLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.DetailTipLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DetailTipLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.DetailTipLabel.VerMoneda = True
         '
@@ -1549,7 +1549,7 @@ Partial Class AutoOrderConsoleForm
         Me.DetailDiscountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DetailDiscountLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
         Me.DetailDiscountLabel.VerCeros = False
-        Me.DetailDiscountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.DetailDiscountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DetailDiscountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.DetailDiscountLabel.VerMoneda = True
         '
@@ -1578,7 +1578,7 @@ Partial Class AutoOrderConsoleForm
         Me.DetailTotalLabel.Text = "8888,88 €"
         Me.DetailTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DetailTotalLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.DetailTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.DetailTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DetailTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.DetailTotalLabel.VerMoneda = True
         '
@@ -1608,7 +1608,7 @@ Partial Class AutoOrderConsoleForm
         Me.DetailPaidLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DetailPaidLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
         Me.DetailPaidLabel.VerCeros = False
-        Me.DetailPaidLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.DetailPaidLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DetailPaidLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.DetailPaidLabel.VerMoneda = True
         '

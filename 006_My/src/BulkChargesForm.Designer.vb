@@ -250,7 +250,7 @@ Partial Class BulkChargesForm
         Me.MarkAllButton.ConHover = True
         Me.MarkAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.MarkAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.LlamarCliente
+        Me.MarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.MarkAllButton.Image = Nothing
         Me.MarkAllButton.Location = New System.Drawing.Point(223, 16)
         Me.MarkAllButton.Name = "MarcarTodo"
@@ -259,7 +259,7 @@ Partial Class BulkChargesForm
         Me.MarkAllButton.TabIndex = 69
         Me.MarkAllButton.Text = "Marcar Todo"
         Me.MarkAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Expansion
+        Me.MarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CollectSelectionButton
         '
@@ -268,7 +268,7 @@ Partial Class BulkChargesForm
         Me.CollectSelectionButton.ConHover = True
         Me.CollectSelectionButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CollectSelectionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CollectSelectionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Confirmar
+        Me.CollectSelectionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.CollectSelectionButton.Image = Nothing
         Me.CollectSelectionButton.Location = New System.Drawing.Point(633, 16)
         Me.CollectSelectionButton.Name = "CobrarSeleccion"
@@ -277,7 +277,7 @@ Partial Class BulkChargesForm
         Me.CollectSelectionButton.TabIndex = 70
         Me.CollectSelectionButton.Text = "Cobrar Selección"
         Me.CollectSelectionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CollectSelectionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Confirmar
+        Me.CollectSelectionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'UnmarkAllButton
         '
@@ -286,7 +286,7 @@ Partial Class BulkChargesForm
         Me.UnmarkAllButton.ConHover = True
         Me.UnmarkAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UnmarkAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UnmarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.LlamarCliente
+        Me.UnmarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.UnmarkAllButton.Image = Nothing
         Me.UnmarkAllButton.Location = New System.Drawing.Point(420, 16)
         Me.UnmarkAllButton.Name = "DesmarcarTodo"
@@ -295,7 +295,7 @@ Partial Class BulkChargesForm
         Me.UnmarkAllButton.TabIndex = 68
         Me.UnmarkAllButton.Text = "Desmarcar Todo"
         Me.UnmarkAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UnmarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Expansion
+        Me.UnmarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -536,7 +536,7 @@ Partial Class BulkChargesForm
         Me.SelectedTotalDisplay.TabIndex = 77
         Me.SelectedTotalDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SelectedTotalDisplay.Value = Nothing
-        Me.SelectedTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Euro
+        Me.SelectedTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.SelectedTotalDisplay.VerFechaLimite = New Date(0)
         Me.SelectedTotalDisplay.VerMoneda = True
         '
@@ -561,7 +561,7 @@ Partial Class BulkChargesForm
         Me.PendingTotalDisplay.TabIndex = 75
         Me.PendingTotalDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingTotalDisplay.Value = Nothing
-        Me.PendingTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Euro
+        Me.PendingTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingTotalDisplay.VerFechaLimite = New Date(0)
         Me.PendingTotalDisplay.VerMoneda = True
         '

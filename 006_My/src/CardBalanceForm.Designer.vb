@@ -61,7 +61,7 @@ Partial Class CardBalanceForm
         Me.SearchCustomerButton.TabIndex = 56
         Me.SearchCustomerButton.Text = "Buscar Cliente"
         Me.SearchCustomerButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchCustomerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinTipo
+        Me.SearchCustomerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnSalir
         '
@@ -98,7 +98,7 @@ Partial Class CardBalanceForm
         Me.PrintButton.TabIndex = 57
         Me.PrintButton.Text = "Imprimir"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinTipo
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel1
         '
@@ -155,7 +155,7 @@ Partial Class CardBalanceForm
         Me.CardBalanceLabel.TabIndex = 32
         Me.CardBalanceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.CardBalanceLabel.Value = Nothing
-        Me.CardBalanceLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.CardBalanceLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.CardBalanceLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.CardBalanceLabel.VerMoneda = True
         '
@@ -185,7 +185,7 @@ Partial Class CardBalanceForm
         Me.EquivalentAmountLabel.TabIndex = 30
         Me.EquivalentAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.EquivalentAmountLabel.Value = Nothing
-        Me.EquivalentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.EquivalentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.EquivalentAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.EquivalentAmountLabel.VerMoneda = True
         '
@@ -225,7 +225,7 @@ Partial Class CardBalanceForm
         Me.PointsValueLabel.TabIndex = 26
         Me.PointsValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PointsValueLabel.Value = Nothing
-        Me.PointsValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.PointsValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PointsValueLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label4

@@ -87,9 +87,9 @@ Partial Class CardMovementsForm
         Me.ButtonEnd.BackColor = System.Drawing.Color.Transparent
         Me.ButtonEnd.ConHover = true
         Me.ButtonEnd.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonEnd.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Outlook2013
+        Me.ButtonEnd.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.ButtonEnd.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.ButtonEnd.Icono = CapaRecursos.BotonNaranja.IconoBoton.Desplazar_fin
+        Me.ButtonEnd.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.ButtonEnd.Image = Nothing
         Me.ButtonEnd.Location = New System.Drawing.Point(851, 388)
         Me.ButtonEnd.Name = "BtnFin"
@@ -107,9 +107,9 @@ Partial Class CardMovementsForm
         Me.ButtonDown.BackColor = System.Drawing.Color.Transparent
         Me.ButtonDown.ConHover = true
         Me.ButtonDown.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonDown.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Outlook2013
+        Me.ButtonDown.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.ButtonDown.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.ButtonDown.Icono = CapaRecursos.BotonNaranja.IconoBoton.Preguntar
+        Me.ButtonDown.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.ButtonDown.Image = Nothing
         Me.ButtonDown.Location = New System.Drawing.Point(851, 316)
         Me.ButtonDown.Name = "BtnDown"
@@ -118,7 +118,7 @@ Partial Class CardMovementsForm
         Me.ButtonDown.TabIndex = 61
         Me.ButtonDown.Text = Nothing
         Me.ButtonDown.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonDown.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AbajoGrid
+        Me.ButtonDown.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'ButtonUp
         '
@@ -127,9 +127,9 @@ Partial Class CardMovementsForm
         Me.ButtonUp.BackColor = System.Drawing.Color.Transparent
         Me.ButtonUp.ConHover = true
         Me.ButtonUp.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonUp.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Outlook2013
+        Me.ButtonUp.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.ButtonUp.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.ButtonUp.Icono = CapaRecursos.BotonNaranja.IconoBoton.Editar
+        Me.ButtonUp.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonUp.Image = Nothing
         Me.ButtonUp.Location = New System.Drawing.Point(851, 86)
         Me.ButtonUp.Name = "BtnUp"
@@ -138,7 +138,7 @@ Partial Class CardMovementsForm
         Me.ButtonUp.TabIndex = 60
         Me.ButtonUp.Text = Nothing
         Me.ButtonUp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonUp.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ArribaGrid
+        Me.ButtonUp.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'ButtonHome
         '
@@ -147,9 +147,9 @@ Partial Class CardMovementsForm
         Me.ButtonHome.BackColor = System.Drawing.Color.Transparent
         Me.ButtonHome.ConHover = true
         Me.ButtonHome.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonHome.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Outlook2013
+        Me.ButtonHome.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.ButtonHome.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.ButtonHome.Icono = CapaRecursos.BotonNaranja.IconoBoton.Desplazar_inicio
+        Me.ButtonHome.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.ButtonHome.Image = Nothing
         Me.ButtonHome.Location = New System.Drawing.Point(851, 14)
         Me.ButtonHome.Name = "BtnInicio"
@@ -260,7 +260,7 @@ Partial Class CardMovementsForm
         Me.ButtonExit.TabIndex = 64
         Me.ButtonExit.Text = "Salir"
         Me.ButtonExit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SiNo
+        Me.ButtonExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'PanelTotals
         '
@@ -332,7 +332,7 @@ Partial Class CardMovementsForm
         Me.LabelBalance.TabIndex = 13
         Me.LabelBalance.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelBalance.Value = Nothing
-        Me.LabelBalance.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.LabelBalance.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelBalance.VerFechaLimite = New Date(0L)
         '
         'LabelSales
@@ -346,7 +346,7 @@ Partial Class CardMovementsForm
         Me.LabelSales.TabIndex = 12
         Me.LabelSales.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelSales.Value = Nothing
-        Me.LabelSales.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.LabelSales.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelSales.VerFechaLimite = New Date(0L)
         '
         'LabelLoads
@@ -360,7 +360,7 @@ Partial Class CardMovementsForm
         Me.LabelLoads.TabIndex = 11
         Me.LabelLoads.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelLoads.Value = Nothing
-        Me.LabelLoads.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.LabelLoads.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelLoads.VerFechaLimite = New Date(0L)
         '
         'LabelCurrentBalance

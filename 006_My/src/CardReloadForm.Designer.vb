@@ -124,7 +124,7 @@ Partial Class CardReloadForm
         Me.BtnDuplicateCard.BackColor = System.Drawing.Color.Transparent
         Me.BtnDuplicateCard.ConHover = True
         Me.BtnDuplicateCard.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnDuplicateCard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnDuplicateCard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnDuplicateCard.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnDuplicateCard.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnDuplicateCard.Image = Nothing
@@ -135,7 +135,7 @@ Partial Class CardReloadForm
         Me.BtnDuplicateCard.TabIndex = 63
         Me.BtnDuplicateCard.Text = "Duplicar Tarjeta"
         Me.BtnDuplicateCard.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnDuplicateCard.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnDuplicateCard.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnUpdateExpiry
         '
@@ -143,7 +143,7 @@ Partial Class CardReloadForm
         Me.BtnUpdateExpiry.BackColor = System.Drawing.Color.Transparent
         Me.BtnUpdateExpiry.ConHover = True
         Me.BtnUpdateExpiry.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnUpdateExpiry.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnUpdateExpiry.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnUpdateExpiry.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnUpdateExpiry.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnUpdateExpiry.Image = Nothing
@@ -154,7 +154,7 @@ Partial Class CardReloadForm
         Me.BtnUpdateExpiry.TabIndex = 62
         Me.BtnUpdateExpiry.Text = "Act. Fecha Caducidad"
         Me.BtnUpdateExpiry.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnUpdateExpiry.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnUpdateExpiry.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnRefundBalance
         '
@@ -162,7 +162,7 @@ Partial Class CardReloadForm
         Me.BtnRefundBalance.BackColor = System.Drawing.Color.Transparent
         Me.BtnRefundBalance.ConHover = True
         Me.BtnRefundBalance.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnRefundBalance.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnRefundBalance.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnRefundBalance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnRefundBalance.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnRefundBalance.Image = Nothing
@@ -173,7 +173,7 @@ Partial Class CardReloadForm
         Me.BtnRefundBalance.TabIndex = 61
         Me.BtnRefundBalance.Text = "Devolución" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Saldo"
         Me.BtnRefundBalance.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnRefundBalance.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnRefundBalance.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnBlockToggle
         '
@@ -181,7 +181,7 @@ Partial Class CardReloadForm
         Me.BtnBlockToggle.BackColor = System.Drawing.Color.Transparent
         Me.BtnBlockToggle.ConHover = True
         Me.BtnBlockToggle.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnBlockToggle.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnBlockToggle.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnBlockToggle.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnBlockToggle.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnBlockToggle.Image = Nothing
@@ -192,7 +192,7 @@ Partial Class CardReloadForm
         Me.BtnBlockToggle.TabIndex = 59
         Me.BtnBlockToggle.Text = "Bloquear" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tarjeta"
         Me.BtnBlockToggle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnBlockToggle.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnBlockToggle.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnCancelCard
         '
@@ -200,7 +200,7 @@ Partial Class CardReloadForm
         Me.BtnCancelCard.BackColor = System.Drawing.Color.Transparent
         Me.BtnCancelCard.ConHover = True
         Me.BtnCancelCard.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnCancelCard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnCancelCard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnCancelCard.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnCancelCard.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnCancelCard.Image = Nothing
@@ -211,7 +211,7 @@ Partial Class CardReloadForm
         Me.BtnCancelCard.TabIndex = 58
         Me.BtnCancelCard.Text = "Anular" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tarjeta"
         Me.BtnCancelCard.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnCancelCard.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnCancelCard.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnMovements
         '
@@ -219,7 +219,7 @@ Partial Class CardReloadForm
         Me.BtnMovements.BackColor = System.Drawing.Color.Transparent
         Me.BtnMovements.ConHover = True
         Me.BtnMovements.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnMovements.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnMovements.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnMovements.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnMovements.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnMovements.Image = Nothing
@@ -230,7 +230,7 @@ Partial Class CardReloadForm
         Me.BtnMovements.TabIndex = 57
         Me.BtnMovements.Text = "Consultar" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Movimientos"
         Me.BtnMovements.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnMovements.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnMovements.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnLoadBalance
         '
@@ -238,7 +238,7 @@ Partial Class CardReloadForm
         Me.BtnLoadBalance.BackColor = System.Drawing.Color.Transparent
         Me.BtnLoadBalance.ConHover = True
         Me.BtnLoadBalance.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnLoadBalance.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnLoadBalance.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnLoadBalance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnLoadBalance.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnLoadBalance.Image = Nothing
@@ -249,7 +249,7 @@ Partial Class CardReloadForm
         Me.BtnLoadBalance.TabIndex = 56
         Me.BtnLoadBalance.Text = "Recargar" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Saldo"
         Me.BtnLoadBalance.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnLoadBalance.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnLoadBalance.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnExit
         '
@@ -257,7 +257,7 @@ Partial Class CardReloadForm
         Me.BtnExit.BackColor = System.Drawing.Color.Transparent
         Me.BtnExit.ConHover = True
         Me.BtnExit.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnExit.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnExit.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnExit.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnExit.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnExit.Image = Nothing
@@ -268,7 +268,7 @@ Partial Class CardReloadForm
         Me.BtnExit.TabIndex = 55
         Me.BtnExit.Text = "Salir"
         Me.BtnExit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'OptCardType
         '
@@ -297,7 +297,7 @@ Partial Class CardReloadForm
         Me.BtnSearchCustomer.BackColor = System.Drawing.Color.Transparent
         Me.BtnSearchCustomer.ConHover = True
         Me.BtnSearchCustomer.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnSearchCustomer.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnSearchCustomer.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnSearchCustomer.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnSearchCustomer.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnSearchCustomer.Image = Nothing
@@ -308,7 +308,7 @@ Partial Class CardReloadForm
         Me.BtnSearchCustomer.TabIndex = 57
         Me.BtnSearchCustomer.Text = "Buscar Cliente"
         Me.BtnSearchCustomer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnSearchCustomer.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnSearchCustomer.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnNextAnonymous
         '
@@ -316,7 +316,7 @@ Partial Class CardReloadForm
         Me.BtnNextAnonymous.BackColor = System.Drawing.Color.Transparent
         Me.BtnNextAnonymous.ConHover = True
         Me.BtnNextAnonymous.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnNextAnonymous.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnNextAnonymous.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnNextAnonymous.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnNextAnonymous.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnNextAnonymous.Image = Nothing
@@ -327,7 +327,7 @@ Partial Class CardReloadForm
         Me.BtnNextAnonymous.TabIndex = 58
         Me.BtnNextAnonymous.Text = "Siguiente Tarjeta Anónima"
         Me.BtnNextAnonymous.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnNextAnonymous.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnNextAnonymous.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnLastAnonymous
         '
@@ -335,7 +335,7 @@ Partial Class CardReloadForm
         Me.BtnLastAnonymous.BackColor = System.Drawing.Color.Transparent
         Me.BtnLastAnonymous.ConHover = True
         Me.BtnLastAnonymous.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnLastAnonymous.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnLastAnonymous.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnLastAnonymous.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnLastAnonymous.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnLastAnonymous.Image = Nothing
@@ -346,7 +346,7 @@ Partial Class CardReloadForm
         Me.BtnLastAnonymous.TabIndex = 59
         Me.BtnLastAnonymous.Text = "Última Tarjeta Anónima"
         Me.BtnLastAnonymous.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnLastAnonymous.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnLastAnonymous.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelCardData
         '
@@ -375,7 +375,7 @@ Partial Class CardReloadForm
         Me.BtnMassAnonymous.BackColor = System.Drawing.Color.Transparent
         Me.BtnMassAnonymous.ConHover = True
         Me.BtnMassAnonymous.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnMassAnonymous.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnMassAnonymous.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnMassAnonymous.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnMassAnonymous.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnMassAnonymous.Image = Nothing
@@ -386,7 +386,7 @@ Partial Class CardReloadForm
         Me.BtnMassAnonymous.TabIndex = 134
         Me.BtnMassAnonymous.Text = "Tarjetas Anónimas Masivas"
         Me.BtnMassAnonymous.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnMassAnonymous.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnMassAnonymous.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LblBlockedWarning
         '
@@ -452,7 +452,7 @@ Partial Class CardReloadForm
         Me.LblBalance.Text = "88825,12 €"
         Me.LblBalance.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LblBalance.Value = New Decimal(New Integer() {8882512, 0, 0, 131072})
-        Me.LblBalance.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.NumDecimales6
+        Me.LblBalance.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LblBalance.VerFechaLimite = New Date(CType(0, Long))
         Me.LblBalance.VerMoneda = True
         '
@@ -493,8 +493,8 @@ Partial Class CardReloadForm
         Me.CalculatorPad.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CalculatorPad.CerosALaIzquierda = False
         Me.CalculatorPad.EnabledTeclas = True
-        Me.CalculatorPad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Redondeado
-        Me.CalculatorPad.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.EstiloWindows
+        Me.CalculatorPad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.CalculatorPad.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.CalculatorPad.ForeColorPantalla = System.Drawing.Color.White
         Me.CalculatorPad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.CalculatorPad.LabCal = ""
@@ -538,7 +538,7 @@ Partial Class CardReloadForm
         Me.LblPay.Text = "25,12 €"
         Me.LblPay.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LblPay.Value = New Decimal(New Integer() {251230, 0, 0, 262144})
-        Me.LblPay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.NumDecimales6
+        Me.LblPay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LblPay.VerFechaLimite = New Date(CType(0, Long))
         Me.LblPay.VerMoneda = True
         '
@@ -590,7 +590,7 @@ Partial Class CardReloadForm
         Me.LblIncrement.Text = "25,12 €"
         Me.LblIncrement.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LblIncrement.Value = New Decimal(New Integer() {251230, 0, 0, 262144})
-        Me.LblIncrement.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.NumDecimales6
+        Me.LblIncrement.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LblIncrement.VerFechaLimite = New Date(CType(0, Long))
         Me.LblIncrement.VerMoneda = True
         '
@@ -676,7 +676,7 @@ Partial Class CardReloadForm
         Me.LblDate.Text = "31/10/2008"
         Me.LblDate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LblDate.Value = New Date(2008, 10, 31, 0, 0, 0, 0)
-        Me.LblDate.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.FormatoCorto
+        Me.LblDate.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.LblDate.VerFechaLimite = New Date(CType(0, Long))
         '
         'LabelDateTitle
@@ -802,7 +802,7 @@ Partial Class CardReloadForm
         Me.BtnResetRecorder.BackColor = System.Drawing.Color.Transparent
         Me.BtnResetRecorder.ConHover = True
         Me.BtnResetRecorder.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnResetRecorder.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnResetRecorder.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnResetRecorder.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnResetRecorder.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnResetRecorder.Image = Nothing
@@ -813,7 +813,7 @@ Partial Class CardReloadForm
         Me.BtnResetRecorder.TabIndex = 59
         Me.BtnResetRecorder.Text = "Reset Grabadora"
         Me.BtnResetRecorder.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnResetRecorder.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnResetRecorder.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnInitializeCard
         '
@@ -821,7 +821,7 @@ Partial Class CardReloadForm
         Me.BtnInitializeCard.BackColor = System.Drawing.Color.Transparent
         Me.BtnInitializeCard.ConHover = True
         Me.BtnInitializeCard.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnInitializeCard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnInitializeCard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnInitializeCard.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnInitializeCard.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnInitializeCard.Image = Nothing
@@ -832,7 +832,7 @@ Partial Class CardReloadForm
         Me.BtnInitializeCard.TabIndex = 58
         Me.BtnInitializeCard.Text = "Inicializar Tarjeta"
         Me.BtnInitializeCard.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnInitializeCard.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnInitializeCard.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnRewriteCard
         '
@@ -840,7 +840,7 @@ Partial Class CardReloadForm
         Me.BtnRewriteCard.BackColor = System.Drawing.Color.Transparent
         Me.BtnRewriteCard.ConHover = True
         Me.BtnRewriteCard.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnRewriteCard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PuroTextoNegro
+        Me.BtnRewriteCard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnRewriteCard.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnRewriteCard.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BtnRewriteCard.Image = Nothing
@@ -851,7 +851,7 @@ Partial Class CardReloadForm
         Me.BtnRewriteCard.TabIndex = 57
         Me.BtnRewriteCard.Text = "Regrabar Tarjeta"
         Me.BtnRewriteCard.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnRewriteCard.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Action
+        Me.BtnRewriteCard.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelExit
         '

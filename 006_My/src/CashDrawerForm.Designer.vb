@@ -154,7 +154,7 @@ Partial Class CashDrawerForm
         Me.TotalCajaLabel.TabIndex = 7
         Me.TotalCajaLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalCajaLabel.Value = Nothing
-        Me.TotalCajaLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DecimalesArticulo
+        Me.TotalCajaLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.TotalCajaLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'TotalSalidaLabel
@@ -168,7 +168,7 @@ Partial Class CashDrawerForm
         Me.TotalSalidaLabel.TabIndex = 6
         Me.TotalSalidaLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalSalidaLabel.Value = Nothing
-        Me.TotalSalidaLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DecimalesArticulo
+        Me.TotalSalidaLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.TotalSalidaLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'TotalEntradaLabel
@@ -182,7 +182,7 @@ Partial Class CashDrawerForm
         Me.TotalEntradaLabel.TabIndex = 5
         Me.TotalEntradaLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalEntradaLabel.Value = Nothing
-        Me.TotalEntradaLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DecimalesArticulo
+        Me.TotalEntradaLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.TotalEntradaLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'CajaTotalLabel
@@ -346,7 +346,7 @@ Partial Class CashDrawerForm
         Me.ExpanderButton.TabIndex = 48
         Me.ExpanderButton.Text = ". . ."
         Me.ExpanderButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExpanderButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.ExpanderButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ScrollDownButton
         '
@@ -356,7 +356,7 @@ Partial Class CashDrawerForm
         Me.ScrollDownButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ScrollDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.X
+        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ScrollDownButton.Image = Nothing
         Me.ScrollDownButton.Location = New System.Drawing.Point(4, 319)
         Me.ScrollDownButton.Name = "Button2"
@@ -365,7 +365,7 @@ Partial Class CashDrawerForm
         Me.ScrollDownButton.TabIndex = 47
         Me.ScrollDownButton.Text = Nothing
         Me.ScrollDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anular
+        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'ScrollUpButton
         '
@@ -375,7 +375,7 @@ Partial Class CashDrawerForm
         Me.ScrollUpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ScrollUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.XEliminar
+        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminar
         Me.ScrollUpButton.Image = Nothing
         Me.ScrollUpButton.Location = New System.Drawing.Point(4, 4)
         Me.ScrollUpButton.Name = "Button1"
@@ -384,7 +384,7 @@ Partial Class CashDrawerForm
         Me.ScrollUpButton.TabIndex = 46
         Me.ScrollUpButton.Text = Nothing
         Me.ScrollUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AnularLinea
+        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LinesBindingSource
         '
@@ -417,7 +417,7 @@ Partial Class CashDrawerForm
         Me.ReprintReceiptButton.TabIndex = 7
         Me.ReprintReceiptButton.Text = "Reimp. Justificante"
         Me.ReprintReceiptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReprintReceiptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.ReprintReceiptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -471,7 +471,7 @@ Partial Class CashDrawerForm
         Me.DrawerButton.TabIndex = 4
         Me.DrawerButton.Text = "Cajón"
         Me.DrawerButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DrawerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.DrawerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ReportsButton
         '
@@ -489,7 +489,7 @@ Partial Class CashDrawerForm
         Me.ReportsButton.TabIndex = 3
         Me.ReportsButton.Text = "Informes"
         Me.ReportsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReportsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.ReportsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelEntryButton
         '
@@ -507,7 +507,7 @@ Partial Class CashDrawerForm
         Me.CancelEntryButton.TabIndex = 2
         Me.CancelEntryButton.Text = "Anular Apunte"
         Me.CancelEntryButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelEntryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.CancelEntryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'EntryButton
         '
@@ -525,7 +525,7 @@ Partial Class CashDrawerForm
         Me.EntryButton.TabIndex = 1
         Me.EntryButton.Text = "Entrada Apuntes"
         Me.EntryButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EntryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.EntryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ChargeButton
         '
@@ -543,7 +543,7 @@ Partial Class CashDrawerForm
         Me.ChargeButton.TabIndex = 0
         Me.ChargeButton.Text = "Cobrar Documentos"
         Me.ChargeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ChargeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.ChargeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Caja_Lineas
         '
@@ -626,7 +626,7 @@ Partial Class CashDrawerForm
         Me.ManagementInvoicesButton.TabIndex = 6
         Me.ManagementInvoicesButton.Text = "FACTURAS GESTIÓN"
         Me.ManagementInvoicesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ManagementInvoicesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.ManagementInvoicesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TicketsButton
         '
@@ -644,7 +644,7 @@ Partial Class CashDrawerForm
         Me.TicketsButton.TabIndex = 5
         Me.TicketsButton.Text = "TICKETS"
         Me.TicketsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TicketsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IniciarCaja
+        Me.TicketsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormTpvCaja
         '

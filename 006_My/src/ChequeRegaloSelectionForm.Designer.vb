@@ -81,10 +81,10 @@ Partial Class ChequeRegaloSelectionForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.EstiloMedio
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.EstiloCE
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadradas
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(539, 12)
         Me.Calculator.MargenDer = 8
@@ -208,7 +208,7 @@ Partial Class ChequeRegaloSelectionForm
         Me.AmountValue3.Text = "88,00 €"
         Me.AmountValue3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountValue3.Value = New Decimal(New Integer() {88, 0, 0, 0})
-        Me.AmountValue3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TresDesctos
+        Me.AmountValue3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.AmountValue3.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountValue3.VerMoneda = True
         '
@@ -284,7 +284,7 @@ Partial Class ChequeRegaloSelectionForm
         Me.AmountValue2.Text = "88,00 €"
         Me.AmountValue2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountValue2.Value = New Decimal(New Integer() {88, 0, 0, 0})
-        Me.AmountValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TresDesctos
+        Me.AmountValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.AmountValue2.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountValue2.VerMoneda = True
         '
@@ -360,7 +360,7 @@ Partial Class ChequeRegaloSelectionForm
         Me.DifferenceValue.Text = "88,00 €"
         Me.DifferenceValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DifferenceValue.Value = New Decimal(New Integer() {88, 0, 0, 0})
-        Me.DifferenceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TresDesctos
+        Me.DifferenceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.DifferenceValue.VerFechaLimite = New Date(CType(0, Long))
         Me.DifferenceValue.VerMoneda = True
         '
@@ -376,7 +376,7 @@ Partial Class ChequeRegaloSelectionForm
         Me.AmountValue1.Text = "88,00 €"
         Me.AmountValue1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountValue1.Value = New Decimal(New Integer() {88, 0, 0, 0})
-        Me.AmountValue1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TresDesctos
+        Me.AmountValue1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.AmountValue1.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountValue1.VerMoneda = True
         '
@@ -402,7 +402,7 @@ Partial Class ChequeRegaloSelectionForm
         Me.AmountValue.Text = "88,00 €"
         Me.AmountValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountValue.Value = New Decimal(New Integer() {88, 0, 0, 0})
-        Me.AmountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TresDesctos
+        Me.AmountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.AmountValue.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountValue.VerMoneda = True
         '
@@ -457,7 +457,7 @@ Partial Class ChequeRegaloSelectionForm
         Me.DeleteButton.TabIndex = 57
         Me.DeleteButton.Text = "Borrar"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Eliminar
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -476,7 +476,7 @@ Partial Class ChequeRegaloSelectionForm
         Me.CancelButton.TabIndex = 56
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cerrar
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'AcceptButton
         '

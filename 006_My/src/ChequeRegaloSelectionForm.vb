@@ -43,7 +43,7 @@ Partial Public Class ChequeRegaloSelectionForm
                 ' cheque 12.
                 nNroCh = CInt(Calculator.LabCal_Decimal)
             Else
-                MessageBoxOk(Traducs.Traducs.Traduc(NO_PUEDE_LA_CAP_DEC), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                MessageBoxOk(Traducs.Traducs.Traduc(NO_PUEDE_LA_CAP_DEC), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Calculator.PulsarC()
                 Exit Sub
             End If
@@ -104,7 +104,7 @@ Partial Public Class ChequeRegaloSelectionForm
                     End If
             End Select
             If nNumChequesYaPuestos > 0 Then
-                MessageBoxOk(String.Format(Traducs.Traducs.Traduc(ESTE_CHEQUE_REPETIDO) & " {0}.", nNumChequesYaPuestos), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                MessageBoxOk(String.Format(Traducs.Traducs.Traduc(ESTE_CHEQUE_REPETIDO) & " {0}.", nNumChequesYaPuestos), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             End If
         End If
@@ -115,7 +115,7 @@ Partial Public Class ChequeRegaloSelectionForm
         If oCh Is Nothing Then Exit Sub
         Dim sMsgResult As String = ""
         If Not oCh.ValidarCheque(sMsgResult) Then
-            MessageBoxOk(sMsgResult, MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.Normal, 0, False)
+            MessageBoxOk(sMsgResult, MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
         ' si llega vale. . . Y a actualizar . . .
@@ -165,7 +165,7 @@ Partial Public Class ChequeRegaloSelectionForm
                 Else
                     sMsgCheques = Traducs.Traducs.Traduc(4216)
                 End If
-                MessageBoxOk(sMsgCheques, MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                MessageBoxOk(sMsgCheques, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             End If
         End If
 
@@ -204,21 +204,21 @@ Partial Public Class ChequeRegaloSelectionForm
                 ' This check runs before the permission checks, so it rejects any excess even
                 ' where negation is permitted.
                 If NuncaNumerosNegativos Then
-                    MessageBoxOk(Traducs.Traducs.Traduc(4220) & vbNewLine & vbNewLine & Traducs.Traducs.Traduc(4218), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                    MessageBoxOk(Traducs.Traducs.Traduc(4220) & vbNewLine & vbNewLine & Traducs.Traducs.Traduc(4218), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 End If
                 ' An excess is kept only when negation is permitted, justification is requested
                 ' and the cashier confirms. Every other path rejects it with message 4218.
                 If Not PermitidoNegacion Then
-                    MessageBoxOk(Traducs.Traducs.Traduc(4217) & vbNewLine & vbNewLine & Traducs.Traducs.Traduc(4218), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                    MessageBoxOk(Traducs.Traducs.Traduc(4217) & vbNewLine & vbNewLine & Traducs.Traducs.Traduc(4218), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 Else
                     If Not PedirJustificacion Then
-                        MessageBoxOk(Traducs.Traducs.Traduc(4219) & vbNewLine & vbNewLine & Traducs.Traducs.Traduc(4218), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                        MessageBoxOk(Traducs.Traducs.Traduc(4219) & vbNewLine & vbNewLine & Traducs.Traducs.Traduc(4218), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                         Exit Sub
                     End If
-                    If MessageBoxQuestion(Traducs.Traducs.Traduc(4220) & vbNewLine & vbNewLine & Traducs.Traducs.Traduc(4221), MessageBoxDefaultButton.Button1, MessageBoxStyle.EstiloBasico.Normal, 0, False) <> DialogResult.Yes Then
-                        MessageBoxOk(Traducs.Traducs.Traduc(4218), MessageBoxIcon.Information, MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                    If MessageBoxQuestion(Traducs.Traducs.Traduc(4220) & vbNewLine & vbNewLine & Traducs.Traducs.Traduc(4221), MessageBoxDefaultButton.Button1, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) <> DialogResult.Yes Then
+                        MessageBoxOk(Traducs.Traducs.Traduc(4218), MessageBoxIcon.Information, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                         Exit Sub
                     End If
                     ' The excess is stored as a positive amount, only after confirmation.

@@ -104,7 +104,7 @@ Partial Class ClientNotesForm
         Me.PrintButton.TabIndex = 52
         Me.PrintButton.Text = "Imprimir"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranjaSinIcono
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -122,7 +122,7 @@ Partial Class ClientNotesForm
         Me.CancelButton.TabIndex = 51
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranjaConIconoDerecha
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'AcceptButton
         '
@@ -140,7 +140,7 @@ Partial Class ClientNotesForm
         Me.AcceptButton.TabIndex = 50
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranjaConIcono
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ClientNotesForm
         '

@@ -17,7 +17,7 @@ Partial Public Class ComandaForm
                    ByRef isSearching As Boolean, _
                    ByRef parteComanda As OrderPart, _
                    ByRef isLoading As Boolean, _
-                   Optional ByVal tipoDocumento As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.No_Hay, _
+                   Optional ByVal tipoDocumento As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.Indistinto, _
                    Optional ByVal productAmount As Decimal = 0, _
                    Optional ByVal totalAmount As Decimal = 0, _
                    Optional ByVal taxAmount As Decimal = 0)
@@ -118,18 +118,18 @@ Partial Public Class ComandaForm
         End If
 
         'En caso que el tipo de documento sea TiposDocumento.No_Hay No mostramos el detalle de los totales, y en el caso que si mostramos los datos que nos hemos pasado.
-        If tipoDocumento = ModTiposTpv.TiposDocumento.No_Hay Then
+        If tipoDocumento = ModTiposTpv.TiposDocumento.Indistinto Then
             HeaderPanel.Visible = False
             ' The form shrinks by the hidden panel's height so no empty band remains.
             Me.Height = Me.Height - HeaderPanel.Height
         Else
             HeaderPanel.Visible = True
             Select Case tipoDocumento
-                Case ModTiposTpv.TiposDocumento.Factura, ModTiposTpv.TiposDocumento.Factura_Ticket
+                Case ModTiposTpv.TiposDocumento.FacturaMesa, ModTiposTpv.TiposDocumento.FacturaSimplificada
                     HeaderSubtitleLabel.Text = Traducs.Traducs.Traduc(4891)
                 Case ModTiposTpv.TiposDocumento.Factura_En_Borrador, ModTiposTpv.TiposDocumento.Factura_Esperando_Cobro_Nule, ModTiposTpv.TiposDocumento.Factura_Proforma_Nule
                     HeaderSubtitleLabel.Text = Traducs.Traducs.Traduc(4892)
-                Case ModTiposTpv.TiposDocumento.Ticket
+                Case ModTiposTpv.TiposDocumento.TicketBarra
                     HeaderSubtitleLabel.Text = Traducs.Traducs.Traduc(4889)
                 Case Else
                     HeaderSubtitleLabel.Text = Traducs.Traducs.Traduc(4890)
@@ -144,7 +144,7 @@ Partial Public Class ComandaForm
         End If
 
         ' The second argument to TienePermiso is False here.
-        ConfirmButton.Enabled = _notifier.Permisos.TienePermiso(ModTiposTpv.FuncionesTpv.Agregar_Editar_Comentario_Pre_Cobro_Artículo, False)
+        ConfirmButton.Enabled = _notifier.Permisos.TienePermiso(ModTiposTpv.FuncionesTpv.TpvComentarios, False)
 
         RemoveButton.Visible = False
 

@@ -180,8 +180,8 @@ Partial Class ComandaForm
         End If
 
         ' Calculo del Total_Lineas y Total_Comanda.
-        Dim totalMoney As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.IvaIncluidoManual)
-        Dim lineMoney As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.IvaIncluidoManual)
+        Dim totalMoney As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
+        Dim lineMoney As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
         Dim linesSum, recargoBase As Decimal
 
         ' Sumamos el Recargo/Dto. (dinero o porcentaje) al Total.

@@ -153,7 +153,7 @@ Partial Class CommentHeaderForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anular
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(80, 16)
         Me.CancelButton.Name = "FuncionCancelar"
@@ -162,7 +162,7 @@ Partial Class CommentHeaderForm
         Me.CancelButton.TabIndex = 51
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anular
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AcceptButton
         '

@@ -133,7 +133,7 @@ Partial Class CommentsDialog
         Me.AcceptButton.TabIndex = 50
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ACEPTAR_INGLES
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'FormTpvAvisoComentarios
         '

@@ -1681,7 +1681,7 @@ Partial Public Class ConsumptionDocumentForm
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro_NoRedondeado
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.NextButton.Image = Nothing
@@ -1701,7 +1701,7 @@ Partial Public Class ConsumptionDocumentForm
         Me.LastButton.BackColor = System.Drawing.Color.Transparent
         Me.LastButton.ConHover = True
         Me.LastButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro_NoRedondeado
+        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.LastButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.LastButton.Image = Nothing
@@ -1721,7 +1721,7 @@ Partial Public Class ConsumptionDocumentForm
         Me.FirstButton.BackColor = System.Drawing.Color.Transparent
         Me.FirstButton.ConHover = True
         Me.FirstButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro_NoRedondeado
+        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.FirstButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.FirstButton.Image = Nothing
@@ -1741,7 +1741,7 @@ Partial Public Class ConsumptionDocumentForm
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro_NoRedondeado
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.PreviousButton.Image = Nothing
@@ -1949,7 +1949,7 @@ Partial Public Class ConsumptionDocumentForm
         Me.StatusLabelFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.StatusLabelFormat.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
         Me.StatusLabelFormat.VerCeros = False
-        Me.StatusLabelFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.VD_Moneda
+        Me.StatusLabelFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.StatusLabelFormat.VerFechaLimite = New Date(CType(0, Long))
         Me.StatusLabelFormat.VerMoneda = True
         '

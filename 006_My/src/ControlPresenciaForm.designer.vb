@@ -225,7 +225,7 @@ Partial Class ControlPresenciaForm
         Me.AceptarDosButton.TabIndex = 101
         Me.AceptarDosButton.Text = "Aceptar"
         Me.AceptarDosButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AceptarDosButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Sombra
+        Me.AceptarDosButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'Label8
         '
@@ -267,9 +267,9 @@ Partial Class ControlPresenciaForm
         Me.DownGridButton.BackColor = System.Drawing.Color.Transparent
         Me.DownGridButton.ConHover = True
         Me.DownGridButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownGridButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VisualStudio2003
+        Me.DownGridButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.DownGridButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownGridButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GrabAbajo
+        Me.DownGridButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownGridButton.Image = Nothing
         Me.DownGridButton.Location = New System.Drawing.Point(544, 246)
         Me.DownGridButton.Name = "BtnDownGrid"
@@ -278,7 +278,7 @@ Partial Class ControlPresenciaForm
         Me.DownGridButton.TabIndex = 121
         Me.DownGridButton.Text = Nothing
         Me.DownGridButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownGridButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.GrabAbajo
+        Me.DownGridButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         Me.DownGridButton.Visible = False
         '
         'UpGridButton
@@ -287,9 +287,9 @@ Partial Class ControlPresenciaForm
         Me.UpGridButton.BackColor = System.Drawing.Color.Transparent
         Me.UpGridButton.ConHover = True
         Me.UpGridButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpGridButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VisualStudio2003
+        Me.UpGridButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.UpGridButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpGridButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GrabArriba
+        Me.UpGridButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpGridButton.Image = Nothing
         Me.UpGridButton.Location = New System.Drawing.Point(544, 214)
         Me.UpGridButton.Name = "BtnUpGrid"
@@ -298,7 +298,7 @@ Partial Class ControlPresenciaForm
         Me.UpGridButton.TabIndex = 120
         Me.UpGridButton.Text = Nothing
         Me.UpGridButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpGridButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.GrabArriba
+        Me.UpGridButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         Me.UpGridButton.Visible = False
         '
         'EmpleadosPresentesGrid
@@ -421,10 +421,10 @@ Partial Class ControlPresenciaForm
         Me.Calculadora.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculadora.ColorTexto = System.Drawing.Color.Empty
         Me.Calculadora.EnabledTeclas = True
-        Me.Calculadora.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Resplandor
-        Me.Calculadora.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.visial_studio_2012
+        Me.Calculadora.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculadora.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculadora.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculadora.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculadora.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculadora.LabCal = ""
         Me.Calculadora.Location = New System.Drawing.Point(648, 50)
         Me.Calculadora.MargenDer = 3
@@ -517,7 +517,7 @@ Partial Class ControlPresenciaForm
         Me.HoraValue.Text = "0:00:00"
         Me.HoraValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.HoraValue.Value = New Date(2008, 12, 12, 0, 0, 0, 0)
-        Me.HoraValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.FechaHorAMPM
+        Me.HoraValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Larga
         Me.HoraValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'BuscarComentarioButton
@@ -618,7 +618,7 @@ Partial Class ControlPresenciaForm
         Me.AceptarButton.TabIndex = 102
         Me.AceptarButton.Text = "Aceptar"
         Me.AceptarButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AceptarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Sombra
+        Me.AceptarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'LimpiarPantallaButton
         '

@@ -313,7 +313,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.IconoDown
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(695, 201)
         Me.DownButton.Name = "BtnDown"
@@ -322,7 +322,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.DownButton.TabIndex = 83
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconoDown
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'EndButton
         '
@@ -333,7 +333,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.IconoFin
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(695, 252)
         Me.EndButton.Name = "BtnFin"
@@ -342,7 +342,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.EndButton.TabIndex = 82
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconoFin
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'UpButton
         '
@@ -353,7 +353,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.IconoUp
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(695, 56)
         Me.UpButton.Name = "BtnUp"
@@ -362,7 +362,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.UpButton.TabIndex = 80
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconoUp
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'HomeButton
         '
@@ -373,7 +373,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.IconoInicio
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(695, 5)
         Me.HomeButton.Name = "BtnInicio"
@@ -382,7 +382,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.HomeButton.TabIndex = 79
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconoInicio
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'Grid
         '
@@ -885,7 +885,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalLabel.Value = New Decimal(New Integer() {888888888, 0, 0, 131072})
         Me.TotalLabel.VerCeros = False
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalLabel.VerMoneda = True
         '
@@ -914,7 +914,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.SurchargeTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SurchargeTotalLabel.Value = New Decimal(New Integer() {888888888, 0, 0, 131072})
         Me.SurchargeTotalLabel.VerCeros = False
-        Me.SurchargeTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.SurchargeTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.SurchargeTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.SurchargeTotalLabel.VerMoneda = True
         '
@@ -943,7 +943,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.VatTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatTotalLabel.Value = New Decimal(New Integer() {888888888, 0, 0, 131072})
         Me.VatTotalLabel.VerCeros = False
-        Me.VatTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.VatTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.VatTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.VatTotalLabel.VerMoneda = True
         '
@@ -972,7 +972,7 @@ Partial Class DeliveryNoteSelectionForm
         Me.BaseTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.BaseTotalLabel.Value = New Decimal(New Integer() {888888888, 0, 0, 131072})
         Me.BaseTotalLabel.VerCeros = False
-        Me.BaseTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.BaseTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.BaseTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.BaseTotalLabel.VerMoneda = True
         '

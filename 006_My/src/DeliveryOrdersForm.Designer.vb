@@ -178,7 +178,7 @@ Partial Class DeliveryOrdersForm
         Me.ExitButton.TabIndex = 53
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Atras
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'OpenOrderButton
         '
@@ -241,9 +241,9 @@ Partial Class DeliveryOrdersForm
         Me.LeftButton.BackColor = System.Drawing.Color.Transparent
         Me.LeftButton.ConHover = True
         Me.LeftButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinRellenoNiBorde
+        Me.LeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.LeftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaLeft
+        Me.LeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.LeftButton.Image = Nothing
         Me.LeftButton.Location = New System.Drawing.Point(59, 428)
         Me.LeftButton.Name = "BtnLeft"
@@ -252,7 +252,7 @@ Partial Class DeliveryOrdersForm
         Me.LeftButton.TabIndex = 71
         Me.LeftButton.Text = Nothing
         Me.LeftButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LeftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaLeft
+        Me.LeftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'HorizontalHomeButton
         '
@@ -261,9 +261,9 @@ Partial Class DeliveryOrdersForm
         Me.HorizontalHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HorizontalHomeButton.ConHover = True
         Me.HorizontalHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HorizontalHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinRellenoNiBorde
+        Me.HorizontalHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.HorizontalHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HorizontalHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.InicioRadarLeft
+        Me.HorizontalHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.HorizontalHomeButton.Image = Nothing
         Me.HorizontalHomeButton.Location = New System.Drawing.Point(13, 428)
         Me.HorizontalHomeButton.Name = "BtnInicioH"
@@ -272,7 +272,7 @@ Partial Class DeliveryOrdersForm
         Me.HorizontalHomeButton.TabIndex = 70
         Me.HorizontalHomeButton.Text = Nothing
         Me.HorizontalHomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HorizontalHomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.InicioRadarLeft
+        Me.HorizontalHomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'RightButton
         '
@@ -281,9 +281,9 @@ Partial Class DeliveryOrdersForm
         Me.RightButton.BackColor = System.Drawing.Color.Transparent
         Me.RightButton.ConHover = True
         Me.RightButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinRellenoNiBorde
+        Me.RightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.RightButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaRigth
+        Me.RightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.RightButton.Image = Nothing
         Me.RightButton.Location = New System.Drawing.Point(728, 428)
         Me.RightButton.Name = "BtnRight"
@@ -292,7 +292,7 @@ Partial Class DeliveryOrdersForm
         Me.RightButton.TabIndex = 69
         Me.RightButton.Text = Nothing
         Me.RightButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RightButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaRigth
+        Me.RightButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'HorizontalEndButton
         '
@@ -301,9 +301,9 @@ Partial Class DeliveryOrdersForm
         Me.HorizontalEndButton.BackColor = System.Drawing.Color.Transparent
         Me.HorizontalEndButton.ConHover = True
         Me.HorizontalEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HorizontalEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinRellenoNiBorde
+        Me.HorizontalEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.HorizontalEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HorizontalEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FinRadarRigth
+        Me.HorizontalEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.HorizontalEndButton.Image = Nothing
         Me.HorizontalEndButton.Location = New System.Drawing.Point(774, 428)
         Me.HorizontalEndButton.Name = "BtnFinH"
@@ -312,7 +312,7 @@ Partial Class DeliveryOrdersForm
         Me.HorizontalEndButton.TabIndex = 68
         Me.HorizontalEndButton.Text = Nothing
         Me.HorizontalEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HorizontalEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FinRadarRigth
+        Me.HorizontalEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'OrdersGrid
         '
@@ -413,9 +413,9 @@ Partial Class DeliveryOrdersForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinRellenoNiBorde
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDown
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(820, 336)
         Me.DownButton.Name = "BtnDown"
@@ -424,7 +424,7 @@ Partial Class DeliveryOrdersForm
         Me.DownButton.TabIndex = 67
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDown
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'VerticalEndButton
         '
@@ -433,9 +433,9 @@ Partial Class DeliveryOrdersForm
         Me.VerticalEndButton.BackColor = System.Drawing.Color.Transparent
         Me.VerticalEndButton.ConHover = True
         Me.VerticalEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VerticalEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinRellenoNiBorde
+        Me.VerticalEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.VerticalEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VerticalEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FinRadarUp
+        Me.VerticalEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.VerticalEndButton.Image = Nothing
         Me.VerticalEndButton.Location = New System.Drawing.Point(820, 382)
         Me.VerticalEndButton.Name = "BtnFinV"
@@ -444,7 +444,7 @@ Partial Class DeliveryOrdersForm
         Me.VerticalEndButton.TabIndex = 66
         Me.VerticalEndButton.Text = Nothing
         Me.VerticalEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VerticalEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FinRadarUp
+        Me.VerticalEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'UpButton
         '
@@ -453,9 +453,9 @@ Partial Class DeliveryOrdersForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinRellenoNiBorde
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaUp
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(820, 59)
         Me.UpButton.Name = "BtnUp"
@@ -464,7 +464,7 @@ Partial Class DeliveryOrdersForm
         Me.UpButton.TabIndex = 64
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaUp
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'VerticalHomeButton
         '
@@ -473,9 +473,9 @@ Partial Class DeliveryOrdersForm
         Me.VerticalHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.VerticalHomeButton.ConHover = True
         Me.VerticalHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VerticalHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinRellenoNiBorde
+        Me.VerticalHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.VerticalHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VerticalHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.InicioRadarUP
+        Me.VerticalHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.VerticalHomeButton.Image = Nothing
         Me.VerticalHomeButton.Location = New System.Drawing.Point(820, 13)
         Me.VerticalHomeButton.Name = "BtnInicioV"
@@ -484,7 +484,7 @@ Partial Class DeliveryOrdersForm
         Me.VerticalHomeButton.TabIndex = 63
         Me.VerticalHomeButton.Text = Nothing
         Me.VerticalHomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VerticalHomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.InicioRadarUP
+        Me.VerticalHomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'DeliveryOrdersForm
         '

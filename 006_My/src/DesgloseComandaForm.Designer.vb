@@ -201,7 +201,7 @@ Partial Class DesgloseComandaForm
         Me.LblTotal.Text = "8888,88 €"
         Me.LblTotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LblTotal.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.LblTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.LblTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LblTotal.VerFechaLimite = New Date(CType(0, Long))
         Me.LblTotal.VerMoneda = True
         '
@@ -219,7 +219,7 @@ Partial Class DesgloseComandaForm
         Me.LblPropina.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LblPropina.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
         Me.LblPropina.VerCeros = False
-        Me.LblPropina.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.LblPropina.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LblPropina.VerFechaLimite = New Date(CType(0, Long))
         Me.LblPropina.VerMoneda = True
         '
@@ -237,7 +237,7 @@ Partial Class DesgloseComandaForm
         Me.LblDescuento.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LblDescuento.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
         Me.LblDescuento.VerCeros = False
-        Me.LblDescuento.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.LblDescuento.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LblDescuento.VerFechaLimite = New Date(CType(0, Long))
         Me.LblDescuento.VerMoneda = True
         '
@@ -255,7 +255,7 @@ Partial Class DesgloseComandaForm
         Me.LblRecargo.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LblRecargo.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
         Me.LblRecargo.VerCeros = False
-        Me.LblRecargo.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.LblRecargo.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LblRecargo.VerFechaLimite = New Date(CType(0, Long))
         Me.LblRecargo.VerMoneda = True
         '
@@ -314,7 +314,7 @@ Partial Class DesgloseComandaForm
         Me.BtnDown.BackColor = System.Drawing.Color.Transparent
         Me.BtnDown.ConHover = True
         Me.BtnDown.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnDown.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SoloIcono
+        Me.BtnDown.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnDown.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnDown.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.BtnDown.Image = Nothing
@@ -486,7 +486,7 @@ Partial Class DesgloseComandaForm
         Me.BtnFin.BackColor = System.Drawing.Color.Transparent
         Me.BtnFin.ConHover = True
         Me.BtnFin.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnFin.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SoloIcono
+        Me.BtnFin.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnFin.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnFin.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.BtnFin.Image = Nothing
@@ -506,7 +506,7 @@ Partial Class DesgloseComandaForm
         Me.BtnUp.BackColor = System.Drawing.Color.Transparent
         Me.BtnUp.ConHover = True
         Me.BtnUp.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnUp.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SoloIcono
+        Me.BtnUp.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnUp.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnUp.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.BtnUp.Image = Nothing
@@ -526,7 +526,7 @@ Partial Class DesgloseComandaForm
         Me.BtnInicio.BackColor = System.Drawing.Color.Transparent
         Me.BtnInicio.ConHover = True
         Me.BtnInicio.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BtnInicio.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SoloIcono
+        Me.BtnInicio.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.BtnInicio.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtnInicio.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.BtnInicio.Image = Nothing

@@ -59,10 +59,10 @@ Partial Class DevolucionForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.BlackBubble
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.BlackBubble
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redondas
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(442, 5)
         Me.Calculator.MargenDer = CType(8, Byte)
@@ -109,7 +109,7 @@ Partial Class DevolucionForm
         Me.PriceLabel.TabIndex = 141
         Me.PriceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PriceLabel.Value = Nothing
-        Me.PriceLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal2
+        Me.PriceLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PriceLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PriceLabel.VerMoneda = True
         '
@@ -124,7 +124,7 @@ Partial Class DevolucionForm
         Me.UnitsLabel.TabIndex = 140
         Me.UnitsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.UnitsLabel.Value = Nothing
-        Me.UnitsLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal4
+        Me.UnitsLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.UnitsLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblArticulo
@@ -194,7 +194,7 @@ Partial Class DevolucionForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoImage
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(69, 13)
         Me.CancelButton.Name = "BtnCancelar"

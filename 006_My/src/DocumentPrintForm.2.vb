@@ -22,9 +22,9 @@ Partial Public Class DocumentPrintForm
 
         ' The default button is No (Button2), so pressing Enter cancels before anything is sent to
         ' the printer.
-        If zInterCU.MessageBoxBDP(Traducs.Traducs.Traduc(4258), zClsTraducConfig.KdiAtencion,
+        If zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(4258), zClsTraducConfig.KdiAtencion,
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation,
-                                   MessageBoxDefaultButton.Button2, MessageBoxStyle.EstiloBasico, 0, False) = Windows.Forms.DialogResult.No Then
+                                   MessageBoxDefaultButton.Button2, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.No Then
             Exit Sub
         End If
 
@@ -46,8 +46,8 @@ Partial Public Class DocumentPrintForm
         Impresion.EscribirTexto(" ")
         ' The receipt number is padded to 40 columns (56 - 16).
         Impresion.EscribirTexto(Traducs.Traducs.Traduc(4261) & sString(LabelCount.Text.Trim, nAnchoDoc - 16, TipoAlineado.Izquierda))
-        Impresion.EscribirTexto(Traducs.Traducs.Traduc(4262) & sFecha(_documentDate, TipoFecha.FechaDMA, Nothing, 10, TipoAlineado.Izquierda))
-        Impresion.EscribirTexto(Traducs.Traducs.Traduc(4263) & sDecimal(Total_Compra, TipoDecimales.Sin_decimales, 2, True, False, 15, TipoAlineado.Izquierda))
+        Impresion.EscribirTexto(Traducs.Traducs.Traduc(4262) & sFecha(_documentDate, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda))
+        Impresion.EscribirTexto(Traducs.Traducs.Traduc(4263) & sDecimal(Total_Compra, TipoDecimales.Basico, 2, True, False, 15, TipoAlineado.Izquierda))
 
         Impresion.EscribirTexto(Traducs.Traducs.Traduc(4264))
         Impresion.EscribirTexto(sSeparador)
@@ -77,9 +77,9 @@ Partial Public Class DocumentPrintForm
         Impresion.EscribirTexto(sSeparador)
 
         texto_producto = sString(cod_proveedor, 18, TipoAlineado.Izquierda)
-        cantidad = sFecha(fecha_envio, TipoFecha.FechaDMA, Nothing, 10, TipoAlineado.Izquierda)
-        kilos_conveni = sDecimal(total_importe, TipoDecimales.Sin_decimales, 2, True, False, 7, TipoAlineado.Derecha)
-        Fecha_Conveni = sDecimal(Total_Nuevo_IVA, TipoDecimales.Sin_decimales, 2, True, False, 7, TipoAlineado.Derecha)
+        cantidad = sFecha(fecha_envio, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda)
+        kilos_conveni = sDecimal(total_importe, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
+        Fecha_Conveni = sDecimal(Total_Nuevo_IVA, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
 
         Impresion.EscribirTexto(texto_producto & " " & cantidad & " " & kilos_conveni & " " & Fecha_Conveni)
 
@@ -91,16 +91,16 @@ Partial Public Class DocumentPrintForm
         Impresion.EscribirTexto(sSeparador)
 
         texto_producto = sString(Traducs.Traducs.Traduc(4267), 19, TipoAlineado.Izquierda)
-        kilos_conveni = sDecimal(suma_importe, TipoDecimales.Sin_decimales, 2, True, False, 10, TipoAlineado.Derecha)
-        Fecha_Conveni = sDecimal(suma_iva, TipoDecimales.Sin_decimales, 2, True, False, 10, TipoAlineado.Derecha)
+        kilos_conveni = sDecimal(suma_importe, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+        Fecha_Conveni = sDecimal(suma_iva, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
         Impresion.EscribirTexto(texto_producto & kilos_conveni & " " & Fecha_Conveni)
         Impresion.EscribirTexto(sSeparador)
 
 
-        If zInterCU.MessageBoxBDP(Traducs.Traducs.Traduc(4268), zClsTraducConfig.KdiAtencion,
+        If zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(4268), zClsTraducConfig.KdiAtencion,
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation,
-                                   MessageBoxDefaultButton.Button2, MessageBoxStyle.EstiloBasico, 0, False) = Windows.Forms.DialogResult.Yes Then
+                                   MessageBoxDefaultButton.Button2, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.Yes Then
 
 
             ' This runs before the colour test and the DocumentData loop below.
@@ -136,9 +136,9 @@ Partial Public Class DocumentPrintForm
                 Impresion.EscribirTexto(Traducs.Traducs.Traduc(3800) &
                   sString(LabelCount.Text.Trim, nAnchoDoc - 10, TipoAlineado.Izquierda))
                 Impresion.EscribirTexto(Traducs.Traducs.Traduc(4272) &
-                    sFecha(ChartFormat.ValueDateTime(), TipoFecha.FechaDMA, Nothing, 10, TipoAlineado.Izquierda))
+                    sFecha(ChartFormat.ValueDateTime(), TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda))
                 Impresion.EscribirTexto(Traducs.Traducs.Traduc(4273) &
-                    sFecha(PercentFormat.ValueDateTime(), TipoFecha.FechaDMA, Nothing, 10, TipoAlineado.Izquierda))
+                    sFecha(PercentFormat.ValueDateTime(), TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda))
                 Impresion.EscribirTexto(Traducs.Traducs.Traduc(4270) & LabelTitle.Text.Trim)
 
 
@@ -233,8 +233,8 @@ Partial Public Class DocumentPrintForm
 
 
                 texto_importe = sString(oRow.Numero_Documento, 18, TipoAlineado.Izquierda)
-                Documento_Importe_Pago = sFecha(oRow.Fecha, TipoFecha.FechaDMA, Nothing, 10, TipoAlineado.Izquierda)
-                Total_Documento = sDecimal(oRow.Total_Con_Propina, TipoDecimales.Sin_decimales, 2, True, False, 7, TipoAlineado.Derecha)
+                Documento_Importe_Pago = sFecha(oRow.Fecha, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda)
+                Total_Documento = sDecimal(oRow.Total_Con_Propina, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
 
                 importe_pago = 0
 
@@ -276,7 +276,7 @@ Partial Public Class DocumentPrintForm
                 ' 120 with 50 paid gives 70 pending and status "P".
                 importe_pago = oRow.Total_Con_Propina - importe_pago
 
-                DOcumento_Importe_Pendiente = sDecimal(importe_pago, TipoDecimales.Sin_decimales, 2, True, False, 7, TipoAlineado.Derecha)
+                DOcumento_Importe_Pendiente = sDecimal(importe_pago, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
 
                 total += oRow.Total_Con_Propina
                 Total_Pendiente += importe_pago
@@ -299,8 +299,8 @@ Partial Public Class DocumentPrintForm
             If pendiente_si = True Then
 
                 texto_producto = sString(Traducs.Traducs.Traduc(3777), 19, TipoAlineado.Izquierda)
-                texto_importe = sDecimal(total, TipoDecimales.Sin_decimales, 2, True, False, 10, TipoAlineado.Derecha)
-                Documento_Importe_Pago = sDecimal(Total_Pendiente, TipoDecimales.Sin_decimales, 2, True, False, 11, TipoAlineado.Derecha)
+                texto_importe = sDecimal(total, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                Documento_Importe_Pago = sDecimal(Total_Pendiente, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
 
                 Impresion.EscribirTexto(texto_producto & texto_importe & Documento_Importe_Pago)
 
@@ -321,9 +321,9 @@ Partial Public Class DocumentPrintForm
                 ' is left out even if its tax amount is non-zero.
                 For ii = 0 To 99
                     If array_importe(ii) <> 0 Then
-                        texto_producto = sDecimal(array_importe(ii), TipoDecimales.Sin_decimales, 2, True, False, 11, TipoAlineado.Izquierda)
-                        texto_importe = sDecimal(array_iva(ii), TipoDecimales.Sin_decimales, 2, True, False, 6, TipoAlineado.Derecha)
-                        Total_Documento = sDecimal(array_impuesto(ii), TipoDecimales.Sin_decimales, 2, True, False, 11, TipoAlineado.Derecha)
+                        texto_producto = sDecimal(array_importe(ii), TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Izquierda)
+                        texto_importe = sDecimal(array_iva(ii), TipoDecimales.Basico, 2, True, False, 6, TipoAlineado.Derecha)
+                        Total_Documento = sDecimal(array_impuesto(ii), TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
 
                         Impresion.EscribirTexto(texto_producto & " " & texto_importe & "%          " & Total_Documento)
 
@@ -335,7 +335,7 @@ Partial Public Class DocumentPrintForm
 
 
                 texto_producto = sString(Traducs.Traducs.Traduc(3777), 22, TipoAlineado.Izquierda)
-                texto_importe = sDecimal(total, TipoDecimales.Sin_decimales, 2, True, False, 10, TipoAlineado.Derecha)
+                texto_importe = sDecimal(total, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
                 Impresion.EscribirTexto(texto_producto & texto_importe)
 
             End If

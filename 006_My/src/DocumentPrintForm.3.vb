@@ -14,7 +14,7 @@ Partial Public Class DocumentPrintForm
         'utilizado para imprimir el resumen del pedido
         If DocumentData.Documentos_Cabecera.Count = 0 Then Exit Sub
         ' Button2 makes No the default, so pressing Enter by accident prints nothing.
-        If zInterCU.MessageBoxBDP(Traducs.Traducs.Traduc(4137), zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2, MessageBoxStyle.EstiloBasico.Normal, 0, False) = Windows.Forms.DialogResult.No Then Exit Sub
+        If zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(4137), zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.No Then Exit Sub
 
         Dim oImp As New zClsImpresionGeneral(tlb.Grupo("Caja").Actual("Impresora"))
 
@@ -63,8 +63,8 @@ Partial Public Class DocumentPrintForm
         If Not __esTick Then
             oImp.EscribirTexto(Traducs.Traducs.Traduc(4271))
             oImp.EscribirTexto(Traducs.Traducs.Traduc(3800) & sString(LabelCount.Text.Trim, nItems - 10, TipoAlineado.Izquierda))
-            oImp.EscribirTexto(Traducs.Traducs.Traduc(4272) & sFecha(ChartFormat.ValueDateTime, TipoFecha.FechaCorta, Nothing, 10, TipoAlineado.Izquierda))
-            oImp.EscribirTexto(Traducs.Traducs.Traduc(4273) & sFecha(PercentFormat.ValueDateTime, TipoFecha.FechaCorta, Nothing, 10, TipoAlineado.Izquierda))
+            oImp.EscribirTexto(Traducs.Traducs.Traduc(4272) & sFecha(ChartFormat.ValueDateTime, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda))
+            oImp.EscribirTexto(Traducs.Traducs.Traduc(4273) & sFecha(PercentFormat.ValueDateTime, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda))
             oImp.EscribirTexto(Traducs.Traducs.Traduc(4270) & LabelTitle.Text.Trim)
         End If
         oImp.EscribirTexto(iLinea)
@@ -135,9 +135,9 @@ Partial Public Class DocumentPrintForm
 
             Num_Documento = sString(cFra.Numero_Documento, 18, TipoAlineado.Izquierda)
 
-            Fecha = sFecha(cFra.Fecha, TipoFecha.FechaCorta, Nothing, 10, TipoAlineado.Izquierda)
+            Fecha = sFecha(cFra.Fecha, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda)
 
-            TFactura = sDecimal(cFra.Total_Con_Propina, TipoDecimales.Enteros2Decimales2, 2, True, False, 7, TipoAlineado.Derecha)
+            TFactura = sDecimal(cFra.Total_Con_Propina, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
 
             ImporteP = 0
 
@@ -180,7 +180,7 @@ Partial Public Class DocumentPrintForm
             ' 30.00 paid leaves 20.00, and an overpayment gives a negative amount.
             ImporteP = cFra.Total_Con_Propina - ImporteP
 
-            PteC = sDecimal(ImporteP, TipoDecimales.Enteros2Decimales2, 2, True, False, 7, TipoAlineado.Derecha)
+            PteC = sDecimal(ImporteP, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
 
             TFacturaTot += cFra.Total_Con_Propina
 
@@ -199,9 +199,9 @@ Partial Public Class DocumentPrintForm
 
             Cadena = sString(Traducs.Traducs.Traduc(3777), 19, TipoAlineado.Izquierda)
 
-            ImporteV = sDecimal(TFacturaTot, TipoDecimales.Enteros2Decimales2, 2, True, False, 10, TipoAlineado.Derecha)
+            ImporteV = sDecimal(TFacturaTot, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
-            Estado = sDecimal(TfraPotC, TipoDecimales.Enteros2Decimales2, 2, True, False, 11, TipoAlineado.Derecha)
+            Estado = sDecimal(TfraPotC, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
 
             oImp.EscribirTexto(Cadena & ImporteV & Estado)
 
@@ -225,11 +225,11 @@ Partial Public Class DocumentPrintForm
 
                 If Bases(iFila) <> 0 Then
 
-                    Cadena = sDecimal(Bases(iFila), TipoDecimales.Enteros2Decimales2, 2, True, False, 11, TipoAlineado.Izquierda)
+                    Cadena = sDecimal(Bases(iFila), TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Izquierda)
 
-                    ImporteV = sDecimal(Condicion(iFila), TipoDecimales.Enteros2Decimales2, 2, True, False, 6, TipoAlineado.Derecha) & "%"
+                    ImporteV = sDecimal(Condicion(iFila), TipoDecimales.Basico, 2, True, False, 6, TipoAlineado.Derecha) & "%"
 
-                    Estado = sDecimal(Impor(iFila), TipoDecimales.Enteros2Decimales2, 2, True, False, 11, TipoAlineado.Derecha)
+                    Estado = sDecimal(Impor(iFila), TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
 
                     oImp.EscribirTexto(Cadena & " " & ImporteV & "          " & Estado)
 
@@ -243,7 +243,7 @@ Partial Public Class DocumentPrintForm
 
             Cadena = sString(Traducs.Traducs.Traduc(3777), 22, TipoAlineado.Izquierda)
 
-            ImporteV = sDecimal(TFacturaTot, TipoDecimales.Enteros2Decimales2, 2, True, False, 10, TipoAlineado.Derecha)
+            ImporteV = sDecimal(TFacturaTot, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
             oImp.EscribirTexto(Cadena & ImporteV)
 

@@ -19,7 +19,7 @@ Imports System.Drawing
 Imports CapaRecursos
 Imports CapaUtil
 Imports CapaUtil.zClsTraducConfig
-Imports CapaUtil.MessageBoxStyle
+Imports CapaUtil.zMsgBox
 Imports Traducs.Traducs
 
 Partial Public Class DocumentPrintForm
@@ -34,7 +34,7 @@ Partial Public Class DocumentPrintForm
         If p <> 0 Then
             ' The default button is No. Answering No returns before IniciarDocumento, so no
             ' document is started.
-            If MessageBoxBDP(Traduc(4258), KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, EstiloBasico.Normal, 0, False) _
+            If MessageBoxRENVEREL(Traduc(4258), KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, EstiloBasico.Normal, 0, False) _
         = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If
@@ -66,8 +66,8 @@ Partial Public Class DocumentPrintForm
             CrCabecera.EscribirTexto(" ")
 
             CrCabecera.EscribirTexto(Traduc(4261) & sString(LabelCount.Text.Trim, x - 16, TipoAlineado.Izquierda))
-            CrCabecera.EscribirTexto(Traduc(4262) & sFecha(_documentDate, TipoFecha.Fecha_Dia_Mes_Año, Nothing, 10, TipoAlineado.Izquierda))
-            CrCabecera.EscribirTexto(Traduc(4263) & sDecimal(r, TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 15, TipoAlineado.Izquierda))
+            CrCabecera.EscribirTexto(Traduc(4262) & sFecha(_documentDate, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda))
+            CrCabecera.EscribirTexto(Traduc(4263) & sDecimal(r, TipoDecimales.Basico, 2, True, False, 15, TipoAlineado.Izquierda))
 
 
             CrCabecera.EscribirTexto(Traduc(4264))
@@ -90,9 +90,9 @@ Partial Public Class DocumentPrintForm
             For i = 1 To p
 
                 part1 = sString(RowLabels(i), 18, TipoAlineado.Izquierda)
-                part2 = sFecha(RowDates(i), TipoFecha.Fecha_Dia_Mes_Año, Nothing, 10, TipoAlineado.Izquierda)
-                part3 = sDecimal(RowAmounts(i), TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 7, TipoAlineado.Derecha)
-                part4 = sDecimal(RowTaxes(i), TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 7, TipoAlineado.Derecha)
+                part2 = sFecha(RowDates(i), TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda)
+                part3 = sDecimal(RowAmounts(i), TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
+                part4 = sDecimal(RowTaxes(i), TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
                 CrCabecera.EscribirTexto(part1 & " " & part2 & " " & part3 & " " & part4)
 
                 ' fi and fi2 start at 0 and total only the rows printed above.
@@ -103,13 +103,13 @@ Partial Public Class DocumentPrintForm
 
             CrCabecera.EscribirTexto(rayitas)
             part1 = sString(Traduc(4267), 19, TipoAlineado.Izquierda)
-            part2 = sDecimal(fi, TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 10, TipoAlineado.Derecha)
-            part3 = sDecimal(fi2, TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 10, TipoAlineado.Derecha)
+            part2 = sDecimal(fi, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+            part3 = sDecimal(fi2, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
             CrCabecera.EscribirTexto(part1 & part2 & " " & part3)
             CrCabecera.EscribirTexto(rayitas)
 
             ' Declining skips the per-document section. The document is still finalized below.
-            If MessageBoxBDP(Traduc(4268), KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, EstiloBasico.Normal, 0, False) _
+            If MessageBoxRENVEREL(Traduc(4268), KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, EstiloBasico.Normal, 0, False) _
  = Windows.Forms.DialogResult.Yes Then
                 SelectDocumentType("P")
                 Dim EsPedido As Boolean
@@ -139,8 +139,8 @@ Partial Public Class DocumentPrintForm
                     CrCabecera.EscribirTexto(Traduc(4271))
                     CrCabecera.EscribirTexto(Traduc(3800) & sString(LabelCount.Text.Trim, x - 10, TipoAlineado.Izquierda))
 
-                    CrCabecera.EscribirTexto(Traduc(4272) & sFecha(ChartFormat.ValueDateTime(), TipoFecha.Fecha_Dia_Mes_Año, Nothing, 10, TipoAlineado.Izquierda))
-                    CrCabecera.EscribirTexto(Traduc(4273) & sFecha(PercentFormat.ValueDateTime(), TipoFecha.Fecha_Dia_Mes_Año, Nothing, 10, TipoAlineado.Izquierda))
+                    CrCabecera.EscribirTexto(Traduc(4272) & sFecha(ChartFormat.ValueDateTime(), TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda))
+                    CrCabecera.EscribirTexto(Traduc(4273) & sFecha(PercentFormat.ValueDateTime(), TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda))
 
                     CrCabecera.EscribirTexto(Traduc(4270) & LabelTitle.Text.Trim)
 
@@ -229,8 +229,8 @@ Partial Public Class DocumentPrintForm
                     End If
 
                     Part1A = sString(CabeceraDoc.Numero_Documento, 18, TipoAlineado.Izquierda)
-                    Part2A = sFecha(CabeceraDoc.Fecha, TipoFecha.Fecha_Dia_Mes_Año, Nothing, 10, TipoAlineado.Izquierda)
-                    Part4A = sDecimal(CabeceraDoc.Total_Con_Propina, TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 7, TipoAlineado.Derecha)
+                    Part2A = sFecha(CabeceraDoc.Fecha, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda)
+                    Part4A = sDecimal(CabeceraDoc.Total_Con_Propina, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
 
                     Pagado = 0
 
@@ -261,7 +261,7 @@ Partial Public Class DocumentPrintForm
                     ' Debemos 20, with status P. An overpayment makes Debemos negative.
                     Debemos = CabeceraDoc.Total_Con_Propina - Pagado
 
-                    Part3A = sDecimal(Debemos, TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 7, TipoAlineado.Derecha)
+                    Part3A = sDecimal(Debemos, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
 
                     Todos = Todos + CabeceraDoc.Total_Con_Propina
 
@@ -284,8 +284,8 @@ Partial Public Class DocumentPrintForm
 
                 If EsPedido Then
                     part1 = sString(Traduc(1384), 19, TipoAlineado.Izquierda)
-                    part2 = sDecimal(Todos, TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 10, TipoAlineado.Derecha)
-                    part3 = sDecimal(TotalPagos, TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 11, TipoAlineado.Derecha)
+                    part2 = sDecimal(Todos, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                    part3 = sDecimal(TotalPagos, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
                     CrCabecera.EscribirTexto(part1 & part2 & part3)
 
                 End If
@@ -305,9 +305,9 @@ Partial Public Class DocumentPrintForm
                         ' Slots are walked from rate 0 to 99, so the breakdown prints in ascending
                         ' rate order. A slot whose bases sum to zero across documents is left out.
                         If ImporteBase(i) <> 0 Then
-                            part1 = sDecimal(ImporteBase(i), TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 11, TipoAlineado.Izquierda)
-                            part2 = sDecimal(Porcentajes(i), TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 6, TipoAlineado.Derecha)
-                            part3 = sDecimal(ImporteImpuesto(i), TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 11, TipoAlineado.Derecha)
+                            part1 = sDecimal(ImporteBase(i), TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Izquierda)
+                            part2 = sDecimal(Porcentajes(i), TipoDecimales.Basico, 2, True, False, 6, TipoAlineado.Derecha)
+                            part3 = sDecimal(ImporteImpuesto(i), TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
                             CrCabecera.EscribirTexto(part1 & " " & part2 & "%          " & part3)
                         End If
                         i = i + 1
@@ -316,7 +316,7 @@ Partial Public Class DocumentPrintForm
                     CrCabecera.EscribirTexto(rayitas)
 
                     part1 = sString(Traduc(3777), 22, TipoAlineado.Izquierda)
-                    part2 = sDecimal(Todos, TipoDecimales.Cantidad_Con_Simbolo, 2, True, False, 10, TipoAlineado.Derecha)
+                    part2 = sDecimal(Todos, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
                     CrCabecera.EscribirTexto(part1 & part2)
                 End If
                 CrCabecera.EscribirTexto(rayitas)

@@ -202,7 +202,7 @@ Partial Class EmitirChequeRegaloForm
         Me.AmountLabel.TabIndex = 142
         Me.AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountLabel.Value = Nothing
-        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountLabel.VerMoneda = True
         '
@@ -245,10 +245,10 @@ Partial Class EmitirChequeRegaloForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Gradiente
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Estandar
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(599, 7)
         Me.Calculator.MargenDer = 8

@@ -296,7 +296,7 @@ Partial Class EncargosApuntarForm
         Me.EtiquetaEntregaCuenta.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.EtiquetaEntregaCuenta.Value = New Decimal(New Integer() {251230, 0, 0, 262144})
         Me.EtiquetaEntregaCuenta.VerCeros = False
-        Me.EtiquetaEntregaCuenta.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Impor
+        Me.EtiquetaEntregaCuenta.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.EtiquetaEntregaCuenta.VerFechaLimite = New Date(CType(0, Long))
         Me.EtiquetaEntregaCuenta.VerMoneda = True
         '
@@ -441,7 +441,7 @@ Partial Class EncargosApuntarForm
         Me.EtiquetaFecha.Text = "27/10/2009"
         Me.EtiquetaFecha.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.EtiquetaFecha.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.EtiquetaFecha.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Fecha
+        Me.EtiquetaFecha.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.EtiquetaFecha.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         '
         'BotonPedirCentral
@@ -665,7 +665,7 @@ Partial Class EncargosApuntarForm
         Me.BotonFin.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonFin.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.BotonFin.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonFin.Icono = CapaRecursos.BotonNaranja.IconoBoton.FinX3
+        Me.BotonFin.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.BotonFin.Image = Nothing
         Me.BotonFin.Location = New System.Drawing.Point(734, 269)
         Me.BotonFin.Name = "BtnFin"
@@ -674,7 +674,7 @@ Partial Class EncargosApuntarForm
         Me.BotonFin.TabIndex = 91
         Me.BotonFin.Text = Nothing
         Me.BotonFin.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonFin.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FinX3
+        Me.BotonFin.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BotonInicio
         '
@@ -685,7 +685,7 @@ Partial Class EncargosApuntarForm
         Me.BotonInicio.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonInicio.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.BotonInicio.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonInicio.Icono = CapaRecursos.BotonNaranja.IconoBoton.InicioX3
+        Me.BotonInicio.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.BotonInicio.Image = Nothing
         Me.BotonInicio.Location = New System.Drawing.Point(734, 15)
         Me.BotonInicio.Name = "BtnInicio"
@@ -694,7 +694,7 @@ Partial Class EncargosApuntarForm
         Me.BotonInicio.TabIndex = 88
         Me.BotonInicio.Text = Nothing
         Me.BotonInicio.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonInicio.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.InicioX3
+        Me.BotonInicio.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'BotonBajar
         '
@@ -705,7 +705,7 @@ Partial Class EncargosApuntarForm
         Me.BotonBajar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonBajar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.BotonBajar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonBajar.Icono = CapaRecursos.BotonNaranja.IconoBoton.DownX3
+        Me.BotonBajar.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.BotonBajar.Image = Nothing
         Me.BotonBajar.Location = New System.Drawing.Point(734, 215)
         Me.BotonBajar.Name = "BtnDown"
@@ -714,7 +714,7 @@ Partial Class EncargosApuntarForm
         Me.BotonBajar.TabIndex = 90
         Me.BotonBajar.Text = Nothing
         Me.BotonBajar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonBajar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DownX3
+        Me.BotonBajar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'BotonSubir
         '
@@ -725,7 +725,7 @@ Partial Class EncargosApuntarForm
         Me.BotonSubir.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonSubir.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.BotonSubir.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonSubir.Icono = CapaRecursos.BotonNaranja.IconoBoton.UpX3
+        Me.BotonSubir.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.BotonSubir.Image = Nothing
         Me.BotonSubir.Location = New System.Drawing.Point(734, 69)
         Me.BotonSubir.Name = "BtnUp"
@@ -734,7 +734,7 @@ Partial Class EncargosApuntarForm
         Me.BotonSubir.TabIndex = 89
         Me.BotonSubir.Text = Nothing
         Me.BotonSubir.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonSubir.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.UpX3
+        Me.BotonSubir.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'EtiquetaPendiente
         '
@@ -749,7 +749,7 @@ Partial Class EncargosApuntarForm
         Me.EtiquetaPendiente.Text = "8888,88 €"
         Me.EtiquetaPendiente.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.EtiquetaPendiente.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.EtiquetaPendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Impor
+        Me.EtiquetaPendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.EtiquetaPendiente.VerFechaLimite = New Date(CType(0, Long))
         Me.EtiquetaPendiente.VerMoneda = True
         '
@@ -778,7 +778,7 @@ Partial Class EncargosApuntarForm
         Me.EtiquetaACuenta.Text = "8888,88 €"
         Me.EtiquetaACuenta.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.EtiquetaACuenta.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.EtiquetaACuenta.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Impor
+        Me.EtiquetaACuenta.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.EtiquetaACuenta.VerFechaLimite = New Date(CType(0, Long))
         Me.EtiquetaACuenta.VerMoneda = True
         '
@@ -807,7 +807,7 @@ Partial Class EncargosApuntarForm
         Me.EtiquetaImporte.Text = "8888,88 €"
         Me.EtiquetaImporte.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.EtiquetaImporte.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.EtiquetaImporte.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Impor
+        Me.EtiquetaImporte.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.EtiquetaImporte.VerFechaLimite = New Date(CType(0, Long))
         Me.EtiquetaImporte.VerMoneda = True
         '

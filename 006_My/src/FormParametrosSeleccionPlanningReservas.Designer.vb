@@ -122,7 +122,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonMinutoMenos.BackColor = System.Drawing.Color.Transparent
         Me.ZBotonMinutoMenos.ConHover = True
         Me.ZBotonMinutoMenos.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZBotonMinutoMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.GroupBox
+        Me.ZBotonMinutoMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZBotonMinutoMenos.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZBotonMinutoMenos.Icono = CapaRecursos.BotonNaranja.IconoBoton.Menos
         Me.ZBotonMinutoMenos.Image = Nothing
@@ -134,7 +134,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonMinutoMenos.TabIndex = 63
         Me.ZBotonMinutoMenos.Text = Nothing
         Me.ZBotonMinutoMenos.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonMinutoMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Menos
+        Me.ZBotonMinutoMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonMinutoMas
         '
@@ -142,7 +142,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonMinutoMas.BackColor = System.Drawing.Color.Transparent
         Me.ZBotonMinutoMas.ConHover = True
         Me.ZBotonMinutoMas.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZBotonMinutoMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.GroupBox
+        Me.ZBotonMinutoMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZBotonMinutoMas.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZBotonMinutoMas.Icono = CapaRecursos.BotonNaranja.IconoBoton.Mas
         Me.ZBotonMinutoMas.Image = Nothing
@@ -154,7 +154,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonMinutoMas.TabIndex = 62
         Me.ZBotonMinutoMas.Text = Nothing
         Me.ZBotonMinutoMas.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonMinutoMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mas
+        Me.ZBotonMinutoMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonHoraMenos
         '
@@ -162,7 +162,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonHoraMenos.BackColor = System.Drawing.Color.Transparent
         Me.ZBotonHoraMenos.ConHover = True
         Me.ZBotonHoraMenos.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZBotonHoraMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.GroupBox
+        Me.ZBotonHoraMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZBotonHoraMenos.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZBotonHoraMenos.Icono = CapaRecursos.BotonNaranja.IconoBoton.Menos
         Me.ZBotonHoraMenos.Image = Nothing
@@ -174,7 +174,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonHoraMenos.TabIndex = 61
         Me.ZBotonHoraMenos.Text = Nothing
         Me.ZBotonHoraMenos.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonHoraMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Menos
+        Me.ZBotonHoraMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonHoraMas
         '
@@ -182,7 +182,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonHoraMas.BackColor = System.Drawing.Color.Transparent
         Me.ZBotonHoraMas.ConHover = True
         Me.ZBotonHoraMas.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZBotonHoraMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.GroupBox
+        Me.ZBotonHoraMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZBotonHoraMas.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZBotonHoraMas.Icono = CapaRecursos.BotonNaranja.IconoBoton.Mas
         Me.ZBotonHoraMas.Image = Nothing
@@ -194,7 +194,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonHoraMas.TabIndex = 60
         Me.ZBotonHoraMas.Text = Nothing
         Me.ZBotonHoraMas.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonHoraMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mas
+        Me.ZBotonHoraMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HoraInicialUltraDateTimeEditor
         '
@@ -234,7 +234,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonMinutoFinalMenos.BackColor = System.Drawing.Color.Transparent
         Me.ZBotonMinutoFinalMenos.ConHover = True
         Me.ZBotonMinutoFinalMenos.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZBotonMinutoFinalMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.GroupBox
+        Me.ZBotonMinutoFinalMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZBotonMinutoFinalMenos.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZBotonMinutoFinalMenos.Icono = CapaRecursos.BotonNaranja.IconoBoton.Menos
         Me.ZBotonMinutoFinalMenos.Image = Nothing
@@ -246,7 +246,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonMinutoFinalMenos.TabIndex = 63
         Me.ZBotonMinutoFinalMenos.Text = Nothing
         Me.ZBotonMinutoFinalMenos.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonMinutoFinalMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Menos
+        Me.ZBotonMinutoFinalMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonMinutoFinalMas
         '
@@ -254,7 +254,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonMinutoFinalMas.BackColor = System.Drawing.Color.Transparent
         Me.ZBotonMinutoFinalMas.ConHover = True
         Me.ZBotonMinutoFinalMas.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZBotonMinutoFinalMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.GroupBox
+        Me.ZBotonMinutoFinalMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZBotonMinutoFinalMas.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZBotonMinutoFinalMas.Icono = CapaRecursos.BotonNaranja.IconoBoton.Mas
         Me.ZBotonMinutoFinalMas.Image = Nothing
@@ -266,7 +266,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonMinutoFinalMas.TabIndex = 62
         Me.ZBotonMinutoFinalMas.Text = Nothing
         Me.ZBotonMinutoFinalMas.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonMinutoFinalMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mas
+        Me.ZBotonMinutoFinalMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonHoraFinalMenos
         '
@@ -274,7 +274,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonHoraFinalMenos.BackColor = System.Drawing.Color.Transparent
         Me.ZBotonHoraFinalMenos.ConHover = True
         Me.ZBotonHoraFinalMenos.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZBotonHoraFinalMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.GroupBox
+        Me.ZBotonHoraFinalMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZBotonHoraFinalMenos.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZBotonHoraFinalMenos.Icono = CapaRecursos.BotonNaranja.IconoBoton.Menos
         Me.ZBotonHoraFinalMenos.Image = Nothing
@@ -286,7 +286,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonHoraFinalMenos.TabIndex = 61
         Me.ZBotonHoraFinalMenos.Text = Nothing
         Me.ZBotonHoraFinalMenos.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonHoraFinalMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Menos
+        Me.ZBotonHoraFinalMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonHoraFinalMas
         '
@@ -294,7 +294,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonHoraFinalMas.BackColor = System.Drawing.Color.Transparent
         Me.ZBotonHoraFinalMas.ConHover = True
         Me.ZBotonHoraFinalMas.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZBotonHoraFinalMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.GroupBox
+        Me.ZBotonHoraFinalMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZBotonHoraFinalMas.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZBotonHoraFinalMas.Icono = CapaRecursos.BotonNaranja.IconoBoton.Mas
         Me.ZBotonHoraFinalMas.Image = Nothing
@@ -306,7 +306,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.ZBotonHoraFinalMas.TabIndex = 60
         Me.ZBotonHoraFinalMas.Text = Nothing
         Me.ZBotonHoraFinalMas.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonHoraFinalMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mas
+        Me.ZBotonHoraFinalMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HoraFinalUltraDateTimeEditor
         '
@@ -462,7 +462,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.TellaNoBotonAceptar.TabIndex = 2
         Me.TellaNoBotonAceptar.Text = "Aceptar"
         Me.TellaNoBotonAceptar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TellaNoBotonAceptar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ok
+        Me.TellaNoBotonAceptar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'TellaNoBotonSalir
         '
@@ -481,7 +481,7 @@ Partial Class FormParametrosSeleccionPlanningReservas
         Me.TellaNoBotonSalir.TabIndex = 3
         Me.TellaNoBotonSalir.Text = "Salir"
         Me.TellaNoBotonSalir.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TellaNoBotonSalir.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancel
+        Me.TellaNoBotonSalir.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Panel2
         '

@@ -147,7 +147,7 @@ Partial Class FormTpvPagosComanda
         Me.ExitButton.TabIndex = 65
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.CancelarGrande
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'CancelPaymentButton
         '
@@ -159,7 +159,7 @@ Partial Class FormTpvPagosComanda
         Me.CancelPaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelPaymentButton.ConHover = True
         Me.CancelPaymentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelPaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.CancelPaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.CancelPaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelPaymentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelPaymentButton.Image = Nothing
@@ -200,7 +200,7 @@ Partial Class FormTpvPagosComanda
         Me.ValidatePaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.ValidatePaymentButton.ConHover = True
         Me.ValidatePaymentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ValidatePaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.ValidatePaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ValidatePaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValidatePaymentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ValidatePaymentButton.Image = Nothing
@@ -388,7 +388,7 @@ Partial Class FormTpvPagosComanda
         Me.PendingDetailLabel.Text = "888,88 €"
         Me.PendingDetailLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingDetailLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
-        Me.PendingDetailLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.PendingDetailLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingDetailLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PendingDetailLabel.VerMoneda = True
         '
@@ -417,7 +417,7 @@ Partial Class FormTpvPagosComanda
         Me.TotalDetailLabel.Text = "8888,88 €"
         Me.TotalDetailLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalDetailLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.TotalDetailLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.TotalDetailLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalDetailLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalDetailLabel.VerMoneda = True
         '
@@ -447,7 +447,7 @@ Partial Class FormTpvPagosComanda
         Me.PaidDetailLabel.Text = "888,88 €"
         Me.PaidDetailLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaidDetailLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
-        Me.PaidDetailLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.PaidDetailLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaidDetailLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PaidDetailLabel.VerMoneda = True
         '
@@ -535,9 +535,9 @@ Partial Class FormTpvPagosComanda
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ChevronAbajo
+        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.NextButton.Image = Nothing
         Me.NextButton.Location = New System.Drawing.Point(306, 409)
         Me.NextButton.Name = "BtnSiguiente"
@@ -549,7 +549,7 @@ Partial Class FormTpvPagosComanda
         Me.NextButton.TabIndex = 56
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ChevronAbajo
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'PaymentMethod6Button
         '
@@ -575,9 +575,9 @@ Partial Class FormTpvPagosComanda
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Cancelar
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ChevronArriba
+        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.PreviousButton.Image = Nothing
         Me.PreviousButton.Location = New System.Drawing.Point(306, 18)
         Me.PreviousButton.Name = "BtnAnterior"
@@ -589,7 +589,7 @@ Partial Class FormTpvPagosComanda
         Me.PreviousButton.TabIndex = 55
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ChevronArriba
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'PaymentMethod5Button
         '
@@ -677,9 +677,9 @@ Partial Class FormTpvPagosComanda
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Cuadradas
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadradas
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(381, 14)
         Me.Calculator.MargenDer = 5

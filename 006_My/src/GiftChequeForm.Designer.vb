@@ -63,10 +63,10 @@ Partial Class GiftChequeForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Salientes
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.pCalculadora
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redondas
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(539, 12)
         Me.Calculator.MargenDer = 8
@@ -127,7 +127,7 @@ Partial Class GiftChequeForm
         Me.ChequeAmountLabel.Text = "88,00 €"
         Me.ChequeAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ChequeAmountLabel.Value = CType(88, Decimal)
-        Me.ChequeAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DecPrecioConIVA
+        Me.ChequeAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ChequeAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.ChequeAmountLabel.VerMoneda = True
         '
@@ -153,7 +153,7 @@ Partial Class GiftChequeForm
         Me.PaymentAmountLabel.Text = "88,00 €"
         Me.PaymentAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaymentAmountLabel.Value = CType(88, Decimal)
-        Me.PaymentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DecPrecioConIVA
+        Me.PaymentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaymentAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PaymentAmountLabel.VerMoneda = True
         '
@@ -208,7 +208,7 @@ Partial Class GiftChequeForm
         Me.DeleteButton.TabIndex = 57
         Me.DeleteButton.Text = "Borrar"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.LlevaParalelo
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -218,7 +218,7 @@ Partial Class GiftChequeForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BAnadir
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(51, 13)
         Me.CancelButton.Name = "BtnCancelar"

@@ -178,7 +178,7 @@ Partial Class GiftChequeHistoryForm
         Me.BlockedAmountLabel.Text = "8888,88 €"
         Me.BlockedAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.BlockedAmountLabel.Value = CType(8888.88R, Decimal)
-        Me.BlockedAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.BlockedAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.BlockedAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.BlockedAmountLabel.VerMoneda = True
         '
@@ -226,7 +226,7 @@ Partial Class GiftChequeHistoryForm
         Me.SpentAmountLabel.Text = "8888,88 €"
         Me.SpentAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SpentAmountLabel.Value = CType(8888.88R, Decimal)
-        Me.SpentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.SpentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.SpentAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.SpentAmountLabel.VerMoneda = True
         '
@@ -263,7 +263,7 @@ Partial Class GiftChequeHistoryForm
         Me.UnspentAmountLabel.Text = "8888,88 €"
         Me.UnspentAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.UnspentAmountLabel.Value = CType(8888.88R, Decimal)
-        Me.UnspentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.UnspentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.UnspentAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.UnspentAmountLabel.VerMoneda = True
         '
@@ -300,7 +300,7 @@ Partial Class GiftChequeHistoryForm
         Me.TotalChequesAmountLabel.Text = "8888,88 €"
         Me.TotalChequesAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalChequesAmountLabel.Value = CType(8888.88R, Decimal)
-        Me.TotalChequesAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.TotalChequesAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalChequesAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalChequesAmountLabel.VerMoneda = True
         '
@@ -641,7 +641,7 @@ Partial Class GiftChequeHistoryForm
         Me.DetailAmountLabel.Text = "8888,88 €"
         Me.DetailAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DetailAmountLabel.Value = CType(8888.88R, Decimal)
-        Me.DetailAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.DetailAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DetailAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.DetailAmountLabel.VerMoneda = True
         '
@@ -653,9 +653,9 @@ Partial Class GiftChequeHistoryForm
         Me.PrintChequeButton.ConHover = True
         Me.PrintChequeButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintChequeButton.Enabled = False
-        Me.PrintChequeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonGrid
+        Me.PrintChequeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.PrintChequeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintChequeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NimgunoSinImagen
+        Me.PrintChequeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PrintChequeButton.Image = Nothing
         Me.PrintChequeButton.Location = New System.Drawing.Point(62, 265)
         Me.PrintChequeButton.Name = "BtnImprimir"
@@ -664,7 +664,7 @@ Partial Class GiftChequeHistoryForm
         Me.PrintChequeButton.TabIndex = 67
         Me.PrintChequeButton.Text = "Imprimir Cheque"
         Me.PrintChequeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintChequeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NormalGigante
+        Me.PrintChequeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DetailReceivedDateLabel
         '
@@ -699,9 +699,9 @@ Partial Class GiftChequeHistoryForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonGrid
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.VerUltimo
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(649, 324)
         Me.EndButton.Name = "BtnFin"
@@ -710,7 +710,7 @@ Partial Class GiftChequeHistoryForm
         Me.EndButton.TabIndex = 62
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.VerUltimo
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'HomeButton
         '
@@ -719,9 +719,9 @@ Partial Class GiftChequeHistoryForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonGrid
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.VerPrimero
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(649, 16)
         Me.HomeButton.Name = "BtnInicio"
@@ -730,7 +730,7 @@ Partial Class GiftChequeHistoryForm
         Me.HomeButton.TabIndex = 59
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.VerPrimero
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'DownButton
         '
@@ -739,7 +739,7 @@ Partial Class GiftChequeHistoryForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonGrid
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.DownButton.Image = Nothing
@@ -759,7 +759,7 @@ Partial Class GiftChequeHistoryForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonGrid
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.UpButton.Image = Nothing
@@ -813,7 +813,7 @@ Partial Class GiftChequeHistoryForm
         Me.EndDateLabel.Text = "22/03/2011"
         Me.EndDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.EndDateLabel.Value = New Date(2011, 3, 22, 0, 0, 0, 0)
-        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UnDecimal
+        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.EndDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label3
@@ -851,7 +851,7 @@ Partial Class GiftChequeHistoryForm
         Me.StartDateLabel.Text = "15/03/2011"
         Me.StartDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StartDateLabel.Value = New Date(2011, 3, 15, 0, 0, 0, 0)
-        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UnDecimal
+        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.StartDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'StartDateCaptionLabel
@@ -871,9 +871,9 @@ Partial Class GiftChequeHistoryForm
         Me.LoadButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonGrid
+        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NimgunoSinImagen
+        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.LoadButton.Image = Nothing
         Me.LoadButton.Location = New System.Drawing.Point(788, 14)
         Me.LoadButton.Name = "BtnCargar"
@@ -882,7 +882,7 @@ Partial Class GiftChequeHistoryForm
         Me.LoadButton.TabIndex = 68
         Me.LoadButton.Text = "Cargar"
         Me.LoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NormalGigante
+        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PrintSetupDialog
         '
@@ -895,7 +895,7 @@ Partial Class GiftChequeHistoryForm
         Me.BlockButton.ConHover = True
         Me.BlockButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BlockButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BlockButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NimgunoSinImagen
+        Me.BlockButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.BlockButton.Image = Nothing
         Me.BlockButton.Location = New System.Drawing.Point(273, 7)
         Me.BlockButton.Name = "BtnBloquear"
@@ -904,7 +904,7 @@ Partial Class GiftChequeHistoryForm
         Me.BlockButton.TabIndex = 73
         Me.BlockButton.Text = "Bloquear Cheque"
         Me.BlockButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BlockButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NormalGigante
+        Me.BlockButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PrintGridButton
         '
@@ -913,7 +913,7 @@ Partial Class GiftChequeHistoryForm
         Me.PrintGridButton.ConHover = True
         Me.PrintGridButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintGridButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintGridButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NimgunoSinImagen
+        Me.PrintGridButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PrintGridButton.Image = Nothing
         Me.PrintGridButton.Location = New System.Drawing.Point(508, 7)
         Me.PrintGridButton.Name = "BtnImprimirGrid"
@@ -922,7 +922,7 @@ Partial Class GiftChequeHistoryForm
         Me.PrintGridButton.TabIndex = 72
         Me.PrintGridButton.Text = "Imprimir"
         Me.PrintGridButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintGridButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NormalGigante
+        Me.PrintGridButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SelectButton
         '
@@ -931,7 +931,7 @@ Partial Class GiftChequeHistoryForm
         Me.SelectButton.ConHover = True
         Me.SelectButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SelectButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SelectButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NimgunoSinImagen
+        Me.SelectButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SelectButton.Image = Nothing
         Me.SelectButton.Location = New System.Drawing.Point(606, 1)
         Me.SelectButton.Name = "BtnSeleccionar"
@@ -940,7 +940,7 @@ Partial Class GiftChequeHistoryForm
         Me.SelectButton.TabIndex = 71
         Me.SelectButton.Text = "Seleccionar"
         Me.SelectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NormalGigante
+        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         Me.SelectButton.Visible = False
         '
         'HideSpentButton
@@ -950,7 +950,7 @@ Partial Class GiftChequeHistoryForm
         Me.HideSpentButton.ConHover = True
         Me.HideSpentButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HideSpentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HideSpentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NimgunoSinImagen
+        Me.HideSpentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HideSpentButton.Image = Nothing
         Me.HideSpentButton.Location = New System.Drawing.Point(58, 20)
         Me.HideSpentButton.Name = "BtnOcultarGastados"
@@ -959,7 +959,7 @@ Partial Class GiftChequeHistoryForm
         Me.HideSpentButton.TabIndex = 69
         Me.HideSpentButton.Text = "Ocultar Cheques Gastados"
         Me.HideSpentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HideSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NormalGigante
+        Me.HideSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ShowSpentButton
         '
@@ -968,7 +968,7 @@ Partial Class GiftChequeHistoryForm
         Me.ShowSpentButton.ConHover = True
         Me.ShowSpentButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ShowSpentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShowSpentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NimgunoSinImagen
+        Me.ShowSpentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ShowSpentButton.Image = Nothing
         Me.ShowSpentButton.Location = New System.Drawing.Point(42, 7)
         Me.ShowSpentButton.Name = "BtnVerGastados"
@@ -977,7 +977,7 @@ Partial Class GiftChequeHistoryForm
         Me.ShowSpentButton.TabIndex = 68
         Me.ShowSpentButton.Text = "Mostrar Cheques Gastados"
         Me.ShowSpentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ShowSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NormalGigante
+        Me.ShowSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         Me.ShowSpentButton.Visible = False
         '
         'ExitButton
@@ -987,7 +987,7 @@ Partial Class GiftChequeHistoryForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SalirPuerta
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(735, 7)
         Me.ExitButton.Name = "BtnSalir"
@@ -996,7 +996,7 @@ Partial Class GiftChequeHistoryForm
         Me.ExitButton.TabIndex = 64
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AzulSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'GiftChequeHistoryForm
         '

@@ -84,9 +84,9 @@ Partial Class HomeDeliveryCollectionsForm
         Me.MoveDownButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveDownButton.ConHover = True
         Me.MoveDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.MoveDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaBajo
+        Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.MoveDownButton.Image = Nothing
         Me.MoveDownButton.Location = New System.Drawing.Point(3, 399)
         Me.MoveDownButton.Name = "Bajar"
@@ -95,7 +95,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.MoveDownButton.TabIndex = 85
         Me.MoveDownButton.Text = Nothing
         Me.MoveDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BajarAlfabeticamente
+        Me.MoveDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'MoveUpButton
         '
@@ -103,7 +103,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.MoveUpButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveUpButton.ConHover = True
         Me.MoveUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.MoveUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MoveUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.MoveUpButton.Image = Nothing
@@ -114,7 +114,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.MoveUpButton.TabIndex = 84
         Me.MoveUpButton.Text = Nothing
         Me.MoveUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SubirAlfabeticamente
+        Me.MoveUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'GridPanel
         '
@@ -167,10 +167,10 @@ Partial Class HomeDeliveryCollectionsForm
         Me.CalculatorControl.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.CalculatorControl.ColorTexto = System.Drawing.Color.Empty
         Me.CalculatorControl.EnabledTeclas = True
-        Me.CalculatorControl.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Clasico
-        Me.CalculatorControl.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Degradado
+        Me.CalculatorControl.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.CalculatorControl.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.CalculatorControl.ForeColorPantalla = System.Drawing.Color.White
-        Me.CalculatorControl.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangulo
+        Me.CalculatorControl.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.CalculatorControl.LabCal = ""
         Me.CalculatorControl.Location = New System.Drawing.Point(6, 13)
         Me.CalculatorControl.MargenDer = 3
@@ -240,7 +240,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.PendingButton.BackColor = System.Drawing.Color.Transparent
         Me.PendingButton.ConHover = True
         Me.PendingButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PendingButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.PendingButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.PendingButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PendingButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.PendingButton.Image = Nothing
@@ -251,7 +251,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.PendingButton.TabIndex = 116
         Me.PendingButton.Text = "Documentos Pendientes"
         Me.PendingButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PendingButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.PendingButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CollectedButton
         '
@@ -259,7 +259,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.CollectedButton.BackColor = System.Drawing.Color.Transparent
         Me.CollectedButton.ConHover = True
         Me.CollectedButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CollectedButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.CollectedButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.CollectedButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CollectedButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.CollectedButton.Image = Nothing
@@ -270,7 +270,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.CollectedButton.TabIndex = 115
         Me.CollectedButton.Text = "Documentos Cobrados"
         Me.CollectedButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CollectedButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.CollectedButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -278,7 +278,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.ExitButton.Image = Nothing
@@ -289,7 +289,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.ExitButton.TabIndex = 114
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DeliveriesOnAccountButton
         '
@@ -297,7 +297,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.DeliveriesOnAccountButton.BackColor = System.Drawing.Color.Transparent
         Me.DeliveriesOnAccountButton.ConHover = True
         Me.DeliveriesOnAccountButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeliveriesOnAccountButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.DeliveriesOnAccountButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DeliveriesOnAccountButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeliveriesOnAccountButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.DeliveriesOnAccountButton.Image = Nothing
@@ -308,7 +308,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.DeliveriesOnAccountButton.TabIndex = 113
         Me.DeliveriesOnAccountButton.Text = "Entregas a Cuenta y Liquidación"
         Me.DeliveriesOnAccountButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeliveriesOnAccountButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.DeliveriesOnAccountButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AssignDelivererButton
         '
@@ -316,7 +316,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.AssignDelivererButton.BackColor = System.Drawing.Color.Transparent
         Me.AssignDelivererButton.ConHover = True
         Me.AssignDelivererButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AssignDelivererButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.AssignDelivererButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.AssignDelivererButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AssignDelivererButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.AssignDelivererButton.Image = Nothing
@@ -327,7 +327,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.AssignDelivererButton.TabIndex = 112
         Me.AssignDelivererButton.Text = "Asignar Repartidor Selección"
         Me.AssignDelivererButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AssignDelivererButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.AssignDelivererButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CollectButton
         '
@@ -335,7 +335,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.CollectButton.BackColor = System.Drawing.Color.Transparent
         Me.CollectButton.ConHover = True
         Me.CollectButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CollectButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.CollectButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.CollectButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CollectButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.CollectButton.Image = Nothing
@@ -346,7 +346,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.CollectButton.TabIndex = 111
         Me.CollectButton.Text = "Cobrar Selección"
         Me.CollectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CollectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.CollectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelPaymentButton
         '
@@ -354,7 +354,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.CancelPaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelPaymentButton.ConHover = True
         Me.CancelPaymentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelPaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.CancelPaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.CancelPaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelPaymentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.CancelPaymentButton.Image = Nothing
@@ -365,7 +365,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.CancelPaymentButton.TabIndex = 110
         Me.CancelPaymentButton.Text = "Anular Pago Selección"
         Me.CancelPaymentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelPaymentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.CancelPaymentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DrawerButton
         '
@@ -373,7 +373,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.DrawerButton.BackColor = System.Drawing.Color.Transparent
         Me.DrawerButton.ConHover = True
         Me.DrawerButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DrawerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.DrawerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DrawerButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DrawerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.DrawerButton.Image = Nothing
@@ -384,7 +384,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.DrawerButton.TabIndex = 109
         Me.DrawerButton.Text = "Cajón"
         Me.DrawerButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DrawerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.DrawerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ArrivalGroupBox
         '
@@ -411,7 +411,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.AllShiftsButton.BackColor = System.Drawing.Color.Transparent
         Me.AllShiftsButton.ConHover = True
         Me.AllShiftsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AllShiftsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.AllShiftsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.AllShiftsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AllShiftsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.AllShiftsButton.Image = Nothing
@@ -422,7 +422,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.AllShiftsButton.TabIndex = 118
         Me.AllShiftsButton.Text = "Todos los Turnos"
         Me.AllShiftsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AllShiftsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.AllShiftsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ActiveShiftButton
         '
@@ -430,7 +430,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.ActiveShiftButton.BackColor = System.Drawing.Color.Transparent
         Me.ActiveShiftButton.ConHover = True
         Me.ActiveShiftButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ActiveShiftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.ActiveShiftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ActiveShiftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActiveShiftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.ActiveShiftButton.Image = Nothing
@@ -441,7 +441,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.ActiveShiftButton.TabIndex = 117
         Me.ActiveShiftButton.Text = "Turno Activo"
         Me.ActiveShiftButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ActiveShiftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.ActiveShiftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AssignTimeButton
         '
@@ -449,7 +449,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.AssignTimeButton.BackColor = System.Drawing.Color.Transparent
         Me.AssignTimeButton.ConHover = True
         Me.AssignTimeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AssignTimeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Menu
+        Me.AssignTimeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.AssignTimeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AssignTimeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.AssignTimeButton.Image = Nothing
@@ -460,7 +460,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.AssignTimeButton.TabIndex = 110
         Me.AssignTimeButton.Text = "Asignar Hora Selección"
         Me.AssignTimeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AssignTimeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal_Sin_Focus
+        Me.AssignTimeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label3
         '
@@ -523,7 +523,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.MinutesValue.TabIndex = 111
         Me.MinutesValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.MinutesValue.Value = Nothing
-        Me.MinutesValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.dd_MM_yy_HH_mm_ss
+        Me.MinutesValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Larga
         Me.MinutesValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'TimeValue
@@ -536,7 +536,7 @@ Partial Class HomeDeliveryCollectionsForm
         Me.TimeValue.TabIndex = 106
         Me.TimeValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TimeValue.Value = Nothing
-        Me.TimeValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.dd_MM_yy_HH_mm_ss
+        Me.TimeValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Larga
         Me.TimeValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'SearchTimeButton

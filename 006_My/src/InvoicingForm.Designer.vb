@@ -236,10 +236,10 @@ Partial Public Class InvoicingForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Degradado
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Restyling
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(552, 21)
         Me.Calculator.MargenDer = 3
@@ -551,7 +551,7 @@ Partial Public Class InvoicingForm
         Me.PrintButton.BackColor = System.Drawing.Color.Transparent
         Me.PrintButton.ConHover = True
         Me.PrintButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrintButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Restyling
+        Me.PrintButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.PrintButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PrintButton.Image = Nothing
@@ -583,7 +583,7 @@ Partial Public Class InvoicingForm
         Me.EscapeButton.BackColor = System.Drawing.Color.Transparent
         Me.EscapeButton.ConHover = True
         Me.EscapeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EscapeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Restyling
+        Me.EscapeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.EscapeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EscapeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.EscapeButton.Image = Nothing

@@ -83,10 +83,10 @@ Partial Class JoinTablesForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Degradada
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.TeclasRedondeadas
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.AutoAjuste
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(12, 21)
         Me.Calculator.MargenDer = 0
@@ -122,7 +122,7 @@ Partial Class JoinTablesForm
         Me.AcceptButton.TabIndex = 63
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ok
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelButton
         '
@@ -149,7 +149,7 @@ Partial Class JoinTablesForm
         Me.UngroupAllButton.ConHover = True
         Me.UngroupAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UngroupAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UngroupAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Noimagen
+        Me.UngroupAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.UngroupAllButton.Image = Nothing
         Me.UngroupAllButton.Location = New System.Drawing.Point(26, 15)
         Me.UngroupAllButton.Name = "BtnSepararTodo"
@@ -158,7 +158,7 @@ Partial Class JoinTablesForm
         Me.UngroupAllButton.TabIndex = 64
         Me.UngroupAllButton.Text = "Deshacer grupo"
         Me.UngroupAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UngroupAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.UngroupAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GridPanel
         '
@@ -262,9 +262,9 @@ Partial Class JoinTablesForm
         Me.SeparateButton.BackColor = System.Drawing.Color.Transparent
         Me.SeparateButton.ConHover = True
         Me.SeparateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SeparateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular3D
+        Me.SeparateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.SeparateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SeparateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Noimagen
+        Me.SeparateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SeparateButton.Image = Nothing
         Me.SeparateButton.Location = New System.Drawing.Point(183, 161)
         Me.SeparateButton.Name = "BtnSeparar"
@@ -273,7 +273,7 @@ Partial Class JoinTablesForm
         Me.SeparateButton.TabIndex = 71
         Me.SeparateButton.Text = "Separar"
         Me.SeparateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SeparateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.SeparateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TableGroupLabel
         '
@@ -294,7 +294,7 @@ Partial Class JoinTablesForm
         Me.MoveDownButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveDownButton.ConHover = True
         Me.MoveDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular3D
+        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.MoveDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.MoveDownButton.Image = Nothing
@@ -313,7 +313,7 @@ Partial Class JoinTablesForm
         Me.MoveUpButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveUpButton.ConHover = True
         Me.MoveUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular3D
+        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.MoveUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MoveUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.MoveUpButton.Image = Nothing
@@ -344,9 +344,9 @@ Partial Class JoinTablesForm
         Me.JoinButton.BackColor = System.Drawing.Color.Transparent
         Me.JoinButton.ConHover = True
         Me.JoinButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.JoinButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangular3D
+        Me.JoinButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.JoinButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.JoinButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Noimagen
+        Me.JoinButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.JoinButton.Image = Nothing
         Me.JoinButton.Location = New System.Drawing.Point(13, 285)
         Me.JoinButton.Name = "BtnJuntar"
@@ -355,7 +355,7 @@ Partial Class JoinTablesForm
         Me.JoinButton.TabIndex = 64
         Me.JoinButton.Text = "Juntar"
         Me.JoinButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.JoinButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.JoinButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'JoinTablesForm
         '

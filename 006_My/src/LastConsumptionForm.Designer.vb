@@ -228,9 +228,9 @@ Partial Class LastConsumptionForm
         Me.MoveUpButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveUpButton.ConHover = True
         Me.MoveUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.MoveUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.MoveUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.MoveUpButton.Image = Nothing
         Me.MoveUpButton.Location = New System.Drawing.Point(525, 3)
         Me.MoveUpButton.Name = "Subir"
@@ -239,7 +239,7 @@ Partial Class LastConsumptionForm
         Me.MoveUpButton.TabIndex = 92
         Me.MoveUpButton.Text = Nothing
         Me.MoveUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.MoveUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'MoveDownButton
         '
@@ -248,9 +248,9 @@ Partial Class LastConsumptionForm
         Me.MoveDownButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveDownButton.ConHover = True
         Me.MoveDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.MoveDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.MoveDownButton.Image = Nothing
         Me.MoveDownButton.Location = New System.Drawing.Point(525, 430)
         Me.MoveDownButton.Name = "Bajar"
@@ -259,7 +259,7 @@ Partial Class LastConsumptionForm
         Me.MoveDownButton.TabIndex = 93
         Me.MoveDownButton.Text = Nothing
         Me.MoveDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.MoveDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'HeaderPanel
         '
@@ -317,7 +317,7 @@ Partial Class LastConsumptionForm
         Me.StreetNumberField.TabIndex = 122
         Me.StreetNumberField.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.StreetNumberField.Value = Nothing
-        Me.StreetNumberField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.StreetNumberField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.StreetNumberField.VerFechaLimite = New Date(CType(0, Long))
         '
         'ZoneField
@@ -343,7 +343,7 @@ Partial Class LastConsumptionForm
         Me.ZoneDescriptionField.TabIndex = 120
         Me.ZoneDescriptionField.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ZoneDescriptionField.Value = Nothing
-        Me.ZoneDescriptionField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.ZoneDescriptionField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.ZoneDescriptionField.VerFechaLimite = New Date(CType(0, Long))
         '
         'ZoneLabel
@@ -366,7 +366,7 @@ Partial Class LastConsumptionForm
         Me.RepresentativeNameField.TabIndex = 118
         Me.RepresentativeNameField.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.RepresentativeNameField.Value = Nothing
-        Me.RepresentativeNameField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.RepresentativeNameField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.RepresentativeNameField.VerFechaLimite = New Date(CType(0, Long))
         '
         'RepresentativeLabel
@@ -389,7 +389,7 @@ Partial Class LastConsumptionForm
         Me.ArrivalTimeField.TabIndex = 116
         Me.ArrivalTimeField.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ArrivalTimeField.Value = Nothing
-        Me.ArrivalTimeField.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Hora
+        Me.ArrivalTimeField.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.ArrivalTimeField.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label8
@@ -412,7 +412,7 @@ Partial Class LastConsumptionForm
         Me.DepartureTimeField.TabIndex = 114
         Me.DepartureTimeField.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.DepartureTimeField.Value = Nothing
-        Me.DepartureTimeField.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Hora
+        Me.DepartureTimeField.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.DepartureTimeField.VerFechaLimite = New Date(CType(0, Long))
         '
         'DepartureLabel
@@ -435,7 +435,7 @@ Partial Class LastConsumptionForm
         Me.MobilePhoneField.TabIndex = 112
         Me.MobilePhoneField.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.MobilePhoneField.Value = Nothing
-        Me.MobilePhoneField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.MobilePhoneField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.MobilePhoneField.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label6
@@ -458,7 +458,7 @@ Partial Class LastConsumptionForm
         Me.LandlinePhoneField.TabIndex = 110
         Me.LandlinePhoneField.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.LandlinePhoneField.Value = Nothing
-        Me.LandlinePhoneField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.LandlinePhoneField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.LandlinePhoneField.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label3
@@ -481,7 +481,7 @@ Partial Class LastConsumptionForm
         Me.AddressField.TabIndex = 108
         Me.AddressField.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.AddressField.Value = Nothing
-        Me.AddressField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.AddressField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.AddressField.VerFechaLimite = New Date(CType(0, Long))
         '
         'AddressLabel
@@ -504,7 +504,7 @@ Partial Class LastConsumptionForm
         Me.CustomerNameField.TabIndex = 106
         Me.CustomerNameField.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CustomerNameField.Value = Nothing
-        Me.CustomerNameField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.CustomerNameField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.CustomerNameField.VerFechaLimite = New Date(CType(0, Long))
         '
         'NumberField
@@ -517,7 +517,7 @@ Partial Class LastConsumptionForm
         Me.NumberField.TabIndex = 105
         Me.NumberField.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.NumberField.Value = Nothing
-        Me.NumberField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.NumberField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.NumberField.VerFechaLimite = New Date(CType(0, Long))
         '
         'Fecha
@@ -530,7 +530,7 @@ Partial Class LastConsumptionForm
         Me.Fecha.TabIndex = 104
         Me.Fecha.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Fecha.Value = Nothing
-        Me.Fecha.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.Fecha.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.Fecha.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         '
         'ClientLabel
@@ -602,7 +602,7 @@ Partial Class LastConsumptionForm
         Me.AverageOrderAmountField.TabIndex = 128
         Me.AverageOrderAmountField.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.AverageOrderAmountField.Value = Nothing
-        Me.AverageOrderAmountField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.AverageOrderAmountField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AverageOrderAmountField.VerFechaLimite = New Date(CType(0, Long))
         Me.AverageOrderAmountField.VerMoneda = True
         '
@@ -709,7 +709,7 @@ Partial Class LastConsumptionForm
         Me.TotalSalesField.TabIndex = 128
         Me.TotalSalesField.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalSalesField.Value = Nothing
-        Me.TotalSalesField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.TotalSalesField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalSalesField.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalSalesField.VerMoneda = True
         '
@@ -733,7 +733,7 @@ Partial Class LastConsumptionForm
         Me.YearTotalField.TabIndex = 126
         Me.YearTotalField.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.YearTotalField.Value = Nothing
-        Me.YearTotalField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.YearTotalField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.YearTotalField.VerFechaLimite = New Date(CType(0, Long))
         Me.YearTotalField.VerMoneda = True
         '
@@ -757,7 +757,7 @@ Partial Class LastConsumptionForm
         Me.MonthTotalField.TabIndex = 124
         Me.MonthTotalField.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.MonthTotalField.Value = Nothing
-        Me.MonthTotalField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.MonthTotalField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.MonthTotalField.VerFechaLimite = New Date(CType(0, Long))
         Me.MonthTotalField.VerMoneda = True
         '
@@ -781,7 +781,7 @@ Partial Class LastConsumptionForm
         Me.LastConsumptionField.TabIndex = 122
         Me.LastConsumptionField.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LastConsumptionField.Value = Nothing
-        Me.LastConsumptionField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.LastConsumptionField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LastConsumptionField.VerFechaLimite = New Date(CType(0, Long))
         '
         'LastConsumptionLabel

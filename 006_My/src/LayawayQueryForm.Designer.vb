@@ -228,7 +228,7 @@ Partial Class LayawayQueryForm
         Me.LoadButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.LoadButton.Image = Nothing
@@ -406,7 +406,7 @@ Partial Class LayawayQueryForm
         Me.EndDateLabel.Text = "27/10/2009"
         Me.EndDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.EndDateLabel.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimales
+        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.EndDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label2
@@ -444,7 +444,7 @@ Partial Class LayawayQueryForm
         Me.StartDateLabel.Text = "27/10/2009"
         Me.StartDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StartDateLabel.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimales
+        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.StartDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'StartDateTitleLabel
@@ -510,7 +510,7 @@ Partial Class LayawayQueryForm
         Me.AmountLabel.Text = "88888,88 €"
         Me.AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountLabel.Value = New Decimal(New Integer() {8888888, 0, 0, 131072})
-        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimales6
+        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.AmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountLabel.VerMoneda = True
         '
@@ -536,7 +536,7 @@ Partial Class LayawayQueryForm
         Me.PaidAmountLabel.Text = "8888,88 €"
         Me.PaidAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaidAmountLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.PaidAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimales6
+        Me.PaidAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.PaidAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PaidAmountLabel.VerMoneda = True
         '
@@ -568,9 +568,9 @@ Partial Class LayawayQueryForm
         Me.LinesEndButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesEndButton.ConHover = True
         Me.LinesEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.LinesEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.LinesEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinesEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Navegador_Encargos_Fin
+        Me.LinesEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.LinesEndButton.Image = Nothing
         Me.LinesEndButton.Location = New System.Drawing.Point(741, 277)
         Me.LinesEndButton.Name = "BtnFinL"
@@ -579,7 +579,7 @@ Partial Class LayawayQueryForm
         Me.LinesEndButton.TabIndex = 101
         Me.LinesEndButton.Text = Nothing
         Me.LinesEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Navegador_Encargos_Fin
+        Me.LinesEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnInicioL
         '
@@ -588,9 +588,9 @@ Partial Class LayawayQueryForm
         Me.LinesTopButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesTopButton.ConHover = True
         Me.LinesTopButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesTopButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.LinesTopButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.LinesTopButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinesTopButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Navegador_Encargos_Inicio
+        Me.LinesTopButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.LinesTopButton.Image = Nothing
         Me.LinesTopButton.Location = New System.Drawing.Point(741, 8)
         Me.LinesTopButton.Name = "BtnInicioL"
@@ -599,7 +599,7 @@ Partial Class LayawayQueryForm
         Me.LinesTopButton.TabIndex = 98
         Me.LinesTopButton.Text = Nothing
         Me.LinesTopButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesTopButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Navegador_Encargos_Inicio
+        Me.LinesTopButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'BtnDownL
         '
@@ -608,9 +608,9 @@ Partial Class LayawayQueryForm
         Me.LinesDownButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesDownButton.ConHover = True
         Me.LinesDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.LinesDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.LinesDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinesDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Navegador_Encargos_Down
+        Me.LinesDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.LinesDownButton.Image = Nothing
         Me.LinesDownButton.Location = New System.Drawing.Point(741, 231)
         Me.LinesDownButton.Name = "BtnDownL"
@@ -619,7 +619,7 @@ Partial Class LayawayQueryForm
         Me.LinesDownButton.TabIndex = 100
         Me.LinesDownButton.Text = Nothing
         Me.LinesDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Navegador_Encargos_Down
+        Me.LinesDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'BtnUpL
         '
@@ -628,9 +628,9 @@ Partial Class LayawayQueryForm
         Me.LinesUpButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesUpButton.ConHover = True
         Me.LinesUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.LinesUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.LinesUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinesUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Navegador_Encargos_Up
+        Me.LinesUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.LinesUpButton.Image = Nothing
         Me.LinesUpButton.Location = New System.Drawing.Point(741, 54)
         Me.LinesUpButton.Name = "BtnUpL"
@@ -639,7 +639,7 @@ Partial Class LayawayQueryForm
         Me.LinesUpButton.TabIndex = 99
         Me.LinesUpButton.Text = Nothing
         Me.LinesUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Navegador_Encargos_Up
+        Me.LinesUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'BtnFinC
         '
@@ -648,9 +648,9 @@ Partial Class LayawayQueryForm
         Me.HeaderEndButton.BackColor = System.Drawing.Color.Transparent
         Me.HeaderEndButton.ConHover = True
         Me.HeaderEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HeaderEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.HeaderEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.HeaderEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HeaderEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Navegador_Encargos_Fin
+        Me.HeaderEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.HeaderEndButton.Image = Nothing
         Me.HeaderEndButton.Location = New System.Drawing.Point(343, 277)
         Me.HeaderEndButton.Name = "BtnFinC"
@@ -659,7 +659,7 @@ Partial Class LayawayQueryForm
         Me.HeaderEndButton.TabIndex = 97
         Me.HeaderEndButton.Text = Nothing
         Me.HeaderEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HeaderEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Navegador_Encargos_Fin
+        Me.HeaderEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnInicioC
         '
@@ -668,9 +668,9 @@ Partial Class LayawayQueryForm
         Me.HeaderTopButton.BackColor = System.Drawing.Color.Transparent
         Me.HeaderTopButton.ConHover = True
         Me.HeaderTopButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HeaderTopButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.HeaderTopButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.HeaderTopButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HeaderTopButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Navegador_Encargos_Inicio
+        Me.HeaderTopButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.HeaderTopButton.Image = Nothing
         Me.HeaderTopButton.Location = New System.Drawing.Point(343, 8)
         Me.HeaderTopButton.Name = "BtnInicioC"
@@ -679,7 +679,7 @@ Partial Class LayawayQueryForm
         Me.HeaderTopButton.TabIndex = 94
         Me.HeaderTopButton.Text = Nothing
         Me.HeaderTopButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HeaderTopButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Navegador_Encargos_Inicio
+        Me.HeaderTopButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'BtnDownC
         '
@@ -688,9 +688,9 @@ Partial Class LayawayQueryForm
         Me.HeaderDownButton.BackColor = System.Drawing.Color.Transparent
         Me.HeaderDownButton.ConHover = True
         Me.HeaderDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HeaderDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.HeaderDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.HeaderDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HeaderDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Navegador_Encargos_Down
+        Me.HeaderDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.HeaderDownButton.Image = Nothing
         Me.HeaderDownButton.Location = New System.Drawing.Point(343, 231)
         Me.HeaderDownButton.Name = "BtnDownC"
@@ -699,7 +699,7 @@ Partial Class LayawayQueryForm
         Me.HeaderDownButton.TabIndex = 96
         Me.HeaderDownButton.Text = Nothing
         Me.HeaderDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HeaderDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Navegador_Encargos_Down
+        Me.HeaderDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'BtnUpC
         '
@@ -708,9 +708,9 @@ Partial Class LayawayQueryForm
         Me.HeaderUpButton.BackColor = System.Drawing.Color.Transparent
         Me.HeaderUpButton.ConHover = True
         Me.HeaderUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HeaderUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.HeaderUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.HeaderUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HeaderUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Navegador_Encargos_Up
+        Me.HeaderUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.HeaderUpButton.Image = Nothing
         Me.HeaderUpButton.Location = New System.Drawing.Point(343, 54)
         Me.HeaderUpButton.Name = "BtnUpC"
@@ -719,7 +719,7 @@ Partial Class LayawayQueryForm
         Me.HeaderUpButton.TabIndex = 95
         Me.HeaderUpButton.Text = Nothing
         Me.HeaderUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HeaderUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Navegador_Encargos_Up
+        Me.HeaderUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'GridLineas
         '
@@ -984,7 +984,7 @@ Partial Class LayawayQueryForm
         Me.RequestFromCentralButton.BackColor = System.Drawing.Color.Transparent
         Me.RequestFromCentralButton.ConHover = True
         Me.RequestFromCentralButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RequestFromCentralButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RequestFromCentralButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RequestFromCentralButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RequestFromCentralButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.RequestFromCentralButton.Image = Nothing
@@ -1003,7 +1003,7 @@ Partial Class LayawayQueryForm
         Me.DeleteOrderButton.BackColor = System.Drawing.Color.Transparent
         Me.DeleteOrderButton.ConHover = True
         Me.DeleteOrderButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeleteOrderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.DeleteOrderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.DeleteOrderButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeleteOrderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.DeleteOrderButton.Image = Nothing
@@ -1023,7 +1023,7 @@ Partial Class LayawayQueryForm
         Me.SelectButton.BackColor = System.Drawing.Color.Transparent
         Me.SelectButton.ConHover = True
         Me.SelectButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SelectButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.SelectButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.SelectButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SelectButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.SelectButton.Image = Nothing
@@ -1042,7 +1042,7 @@ Partial Class LayawayQueryForm
         Me.PrintReceiptButton.BackColor = System.Drawing.Color.Transparent
         Me.PrintReceiptButton.ConHover = True
         Me.PrintReceiptButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrintReceiptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.PrintReceiptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.PrintReceiptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintReceiptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.PrintReceiptButton.Image = Nothing
@@ -1061,7 +1061,7 @@ Partial Class LayawayQueryForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.ExitButton.Image = Nothing
@@ -1094,7 +1094,7 @@ Partial Class LayawayQueryForm
         Me.PrintByProductButton.BackColor = System.Drawing.Color.Transparent
         Me.PrintByProductButton.ConHover = True
         Me.PrintByProductButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrintByProductButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.PrintByProductButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.PrintByProductButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintByProductButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.PrintByProductButton.Image = Nothing
@@ -1127,7 +1127,7 @@ Partial Class LayawayQueryForm
         Me.PrintByCustomerButton.BackColor = System.Drawing.Color.Transparent
         Me.PrintByCustomerButton.ConHover = True
         Me.PrintByCustomerButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrintByCustomerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.PrintByCustomerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.PrintByCustomerButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintByCustomerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.PrintByCustomerButton.Image = Nothing
@@ -1156,7 +1156,7 @@ Partial Class LayawayQueryForm
         Me.DeleteAllOrdersButton.BackColor = System.Drawing.Color.Transparent
         Me.DeleteAllOrdersButton.ConHover = True
         Me.DeleteAllOrdersButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeleteAllOrdersButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.DeleteAllOrdersButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.DeleteAllOrdersButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeleteAllOrdersButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.DeleteAllOrdersButton.Image = Nothing
@@ -1243,7 +1243,7 @@ Partial Class LayawayQueryForm
         Me.NewButton.BackColor = System.Drawing.Color.Transparent
         Me.NewButton.ConHover = True
         Me.NewButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NewButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.NewButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.NewButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NewButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.NewButton.Image = Nothing

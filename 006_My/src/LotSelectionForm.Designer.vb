@@ -81,7 +81,7 @@ Partial Class LotSelectionForm
         Me.FinButton.BackColor = System.Drawing.Color.Transparent
         Me.FinButton.ConHover = True
         Me.FinButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FinButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Winform
+        Me.FinButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.FinButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FinButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.FinButton.Image = Nothing
@@ -101,9 +101,9 @@ Partial Class LotSelectionForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Winform
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AbajoPaginacion
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(486, 413)
         Me.DownButton.Name = "BtnLotesDown"
@@ -112,7 +112,7 @@ Partial Class LotSelectionForm
         Me.DownButton.TabIndex = 61
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AbajoPaginacion
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnLotesUp
         '
@@ -121,9 +121,9 @@ Partial Class LotSelectionForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Winform
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ArribaPaginacion
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(486, 76)
         Me.UpButton.Name = "BtnLotesUp"
@@ -132,7 +132,7 @@ Partial Class LotSelectionForm
         Me.UpButton.TabIndex = 60
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ArribaPaginacion
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'BtnLotesInicio
         '
@@ -141,7 +141,7 @@ Partial Class LotSelectionForm
         Me.StartButton.BackColor = System.Drawing.Color.Transparent
         Me.StartButton.ConHover = True
         Me.StartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.StartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Winform
+        Me.StartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.StartButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.StartButton.Image = Nothing
@@ -245,7 +245,7 @@ Partial Class LotSelectionForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir_32
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(325, 11)
         Me.CancelButton.Name = "BtnCancelar"
@@ -275,7 +275,7 @@ Partial Class LotSelectionForm
         Me.ShowLotsButton.ConHover = True
         Me.ShowLotsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ShowLotsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShowLotsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ver_Todos
+        Me.ShowLotsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ShowLotsButton.Image = Nothing
         Me.ShowLotsButton.Location = New System.Drawing.Point(84, 11)
         Me.ShowLotsButton.Name = "BtnVerLotesGastados"
@@ -284,7 +284,7 @@ Partial Class LotSelectionForm
         Me.ShowLotsButton.TabIndex = 65
         Me.ShowLotsButton.Text = "Ver todos"
         Me.ShowLotsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ShowLotsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.VERTODOS
+        Me.ShowLotsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormTpvLotesSeleccion
         '

@@ -125,7 +125,7 @@ Partial Class MassPaymentForm
         Me.CollectSelectionButton.TabIndex = 70
         Me.CollectSelectionButton.Text = "Cobrar Selección"
         Me.CollectSelectionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CollectSelectionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Principal
+        Me.CollectSelectionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'DeselectAllButton
         '
@@ -221,7 +221,7 @@ Partial Class MassPaymentForm
         Me.NextPageButton.BackColor = System.Drawing.Color.Transparent
         Me.NextPageButton.ConHover = True
         Me.NextPageButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Animacion1
+        Me.NextPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.NextPageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NextPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.NextPageButton.Image = Nothing
@@ -232,7 +232,7 @@ Partial Class MassPaymentForm
         Me.NextPageButton.TabIndex = 85
         Me.NextPageButton.Text = Nothing
         Me.NextPageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Calculadora
+        Me.NextPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'PreviousPageButton
         '
@@ -242,7 +242,7 @@ Partial Class MassPaymentForm
         Me.PreviousPageButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousPageButton.ConHover = True
         Me.PreviousPageButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Animacion1
+        Me.PreviousPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.PreviousPageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PreviousPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.PreviousPageButton.Image = Nothing
@@ -253,7 +253,7 @@ Partial Class MassPaymentForm
         Me.PreviousPageButton.TabIndex = 84
         Me.PreviousPageButton.Text = Nothing
         Me.PreviousPageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Lista
+        Me.PreviousPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'PaymentButton6
         '
@@ -345,7 +345,7 @@ Partial Class MassPaymentForm
         Me.SelectedTotalDisplay.TabIndex = 77
         Me.SelectedTotalDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SelectedTotalDisplay.Value = Nothing
-        Me.SelectedTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.sinDecimales
+        Me.SelectedTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.SelectedTotalDisplay.VerFechaLimite = New Date(CType(0, Long))
         Me.SelectedTotalDisplay.VerMoneda = True
         '
@@ -370,7 +370,7 @@ Partial Class MassPaymentForm
         Me.PendingTotalDisplay.TabIndex = 75
         Me.PendingTotalDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingTotalDisplay.Value = Nothing
-        Me.PendingTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.sinDecimales
+        Me.PendingTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.PendingTotalDisplay.VerFechaLimite = New Date(CType(0, Long))
         Me.PendingTotalDisplay.VerMoneda = True
         '

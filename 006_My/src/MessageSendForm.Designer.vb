@@ -72,7 +72,7 @@ Partial Class MessageSendForm
         Me.SendButton.BackColor = System.Drawing.Color.Transparent
         Me.SendButton.ConHover = True
         Me.SendButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SendButton.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.SendButton.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.SendButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SendButton.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SendButton.Image = Nothing
@@ -83,7 +83,7 @@ Partial Class MessageSendForm
         Me.SendButton.TabIndex = 52
         Me.SendButton.Text = "Enviar a Destinatario"
         Me.SendButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SendButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.SendButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnCancelar
         '
@@ -91,7 +91,7 @@ Partial Class MessageSendForm
         Me.CancelButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelButton.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.CancelButton.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelButton.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CancelButton.Image = Nothing
@@ -102,7 +102,7 @@ Partial Class MessageSendForm
         Me.CancelButton.TabIndex = 51
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelTeclado
         '
@@ -175,7 +175,7 @@ Partial Class MessageSendForm
         Me.AllRecipientsButton.BackColor = System.Drawing.Color.Transparent
         Me.AllRecipientsButton.ConHover = True
         Me.AllRecipientsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AllRecipientsButton.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.AllRecipientsButton.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.AllRecipientsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AllRecipientsButton.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AllRecipientsButton.Image = Nothing
@@ -186,7 +186,7 @@ Partial Class MessageSendForm
         Me.AllRecipientsButton.TabIndex = 61
         Me.AllRecipientsButton.Text = "Todos"
         Me.AllRecipientsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AllRecipientsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.AllRecipientsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDestinatario9
         '
@@ -194,7 +194,7 @@ Partial Class MessageSendForm
         Me.RecipientButton9.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton9.ConHover = True
         Me.RecipientButton9.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton9.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton9.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton9.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton9.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton9.Image = Nothing
@@ -205,7 +205,7 @@ Partial Class MessageSendForm
         Me.RecipientButton9.TabIndex = 60
         Me.RecipientButton9.Text = "Destinatario 9"
         Me.RecipientButton9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton9.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton9.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDestinatario8
         '
@@ -213,7 +213,7 @@ Partial Class MessageSendForm
         Me.RecipientButton8.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton8.ConHover = True
         Me.RecipientButton8.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton8.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton8.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton8.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton8.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton8.Image = Nothing
@@ -224,7 +224,7 @@ Partial Class MessageSendForm
         Me.RecipientButton8.TabIndex = 59
         Me.RecipientButton8.Text = "Destinatario 8"
         Me.RecipientButton8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton8.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton8.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDestinatario7
         '
@@ -232,7 +232,7 @@ Partial Class MessageSendForm
         Me.RecipientButton7.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton7.ConHover = True
         Me.RecipientButton7.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton7.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton7.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton7.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton7.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton7.Image = Nothing
@@ -243,7 +243,7 @@ Partial Class MessageSendForm
         Me.RecipientButton7.TabIndex = 58
         Me.RecipientButton7.Text = "Destinatario 7"
         Me.RecipientButton7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton7.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton7.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDestinatario6
         '
@@ -251,7 +251,7 @@ Partial Class MessageSendForm
         Me.RecipientButton6.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton6.ConHover = True
         Me.RecipientButton6.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton6.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton6.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton6.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton6.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton6.Image = Nothing
@@ -262,7 +262,7 @@ Partial Class MessageSendForm
         Me.RecipientButton6.TabIndex = 57
         Me.RecipientButton6.Text = "Destinatario 6"
         Me.RecipientButton6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton6.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton6.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDestinatario5
         '
@@ -270,7 +270,7 @@ Partial Class MessageSendForm
         Me.RecipientButton5.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton5.ConHover = True
         Me.RecipientButton5.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton5.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton5.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton5.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton5.Image = Nothing
@@ -281,7 +281,7 @@ Partial Class MessageSendForm
         Me.RecipientButton5.TabIndex = 56
         Me.RecipientButton5.Text = "Destinatario 5"
         Me.RecipientButton5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton5.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton5.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDestinatario4
         '
@@ -289,7 +289,7 @@ Partial Class MessageSendForm
         Me.RecipientButton4.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton4.ConHover = True
         Me.RecipientButton4.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton4.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton4.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton4.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton4.Image = Nothing
@@ -300,7 +300,7 @@ Partial Class MessageSendForm
         Me.RecipientButton4.TabIndex = 55
         Me.RecipientButton4.Text = "Destinatario 4"
         Me.RecipientButton4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton4.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton4.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDestinatario3
         '
@@ -308,7 +308,7 @@ Partial Class MessageSendForm
         Me.RecipientButton3.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton3.ConHover = True
         Me.RecipientButton3.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton3.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton3.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton3.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton3.Image = Nothing
@@ -319,7 +319,7 @@ Partial Class MessageSendForm
         Me.RecipientButton3.TabIndex = 54
         Me.RecipientButton3.Text = "Destinatario 3"
         Me.RecipientButton3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDestinatario2
         '
@@ -327,7 +327,7 @@ Partial Class MessageSendForm
         Me.RecipientButton2.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton2.ConHover = True
         Me.RecipientButton2.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton2.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton2.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton2.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton2.Image = Nothing
@@ -338,7 +338,7 @@ Partial Class MessageSendForm
         Me.RecipientButton2.TabIndex = 53
         Me.RecipientButton2.Text = "Destinatario 2"
         Me.RecipientButton2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label2
         '
@@ -356,7 +356,7 @@ Partial Class MessageSendForm
         Me.RecipientButton1.BackColor = System.Drawing.Color.Transparent
         Me.RecipientButton1.ConHover = True
         Me.RecipientButton1.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecipientButton1.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco
+        Me.RecipientButton1.EstiloVisual = Global.CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RecipientButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RecipientButton1.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecipientButton1.Image = Nothing
@@ -367,7 +367,7 @@ Partial Class MessageSendForm
         Me.RecipientButton1.TabIndex = 51
         Me.RecipientButton1.Text = "Destinatario 1"
         Me.RecipientButton1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecipientButton1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton
+        Me.RecipientButton1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormTpvMensajesHandyEnvio
         '

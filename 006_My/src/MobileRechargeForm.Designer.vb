@@ -203,7 +203,7 @@ Partial Class MobileRechargeForm
         Me.AmountValueLabel.TabIndex = 151
         Me.AmountValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.AmountValueLabel.Value = Nothing
-        Me.AmountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.AmountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountValueLabel.VerMoneda = True
         '
@@ -339,10 +339,10 @@ Partial Class MobileRechargeForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.DegradadoClaro
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Normal
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(13, 16)
         Me.Calculator.MargenDer = 8
@@ -401,7 +401,7 @@ Partial Class MobileRechargeForm
         Me.RefundAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.RefundAmountLabel.Value = Nothing
         Me.RefundAmountLabel.VerCeros = False
-        Me.RefundAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.RefundAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.RefundAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.RefundAmountLabel.VerMoneda = True
         '

@@ -97,7 +97,7 @@ Partial Class ModifyDateTimeForm
         Me.MinutesDisplay.TabIndex = 103
         Me.MinutesDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.MinutesDisplay.Value = Nothing
-        Me.MinutesDisplay.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.HoraLarga
+        Me.MinutesDisplay.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMinSec
         Me.MinutesDisplay.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label2
@@ -135,7 +135,7 @@ Partial Class ModifyDateTimeForm
         Me.HourDisplay.TabIndex = 97
         Me.HourDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.HourDisplay.Value = Nothing
-        Me.HourDisplay.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.HoraLarga
+        Me.HourDisplay.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMinSec
         Me.HourDisplay.VerFechaLimite = New Date(CType(0, Long))
         '
         'DateCaption
@@ -189,10 +189,10 @@ Partial Class ModifyDateTimeForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Cilindro
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.GradienteVerticalCentr
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(8, 15)
         Me.Calculator.MargenDer = 3
@@ -228,7 +228,7 @@ Partial Class ModifyDateTimeForm
         Me.AcceptButton.TabIndex = 101
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonLectura
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ExitButton
         '
@@ -237,7 +237,7 @@ Partial Class ModifyDateTimeForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.Cancel
+        Me.ExitButton.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(379, 17)
         Me.ExitButton.Name = "Salir"
@@ -246,7 +246,7 @@ Partial Class ModifyDateTimeForm
         Me.ExitButton.TabIndex = 100
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'FormModifFechaHora
         '

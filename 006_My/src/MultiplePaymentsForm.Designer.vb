@@ -226,7 +226,7 @@ Partial Class MultiplePaymentsForm
         Me.NumericKeypad.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.NumericKeypad.ColorTexto = System.Drawing.Color.Empty
         Me.NumericKeypad.EnabledTeclas = True
-        Me.NumericKeypad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Restyling
+        Me.NumericKeypad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.NumericKeypad.ForeColorPantalla = System.Drawing.Color.White
         Me.NumericKeypad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.NumericKeypad.LabCal = ""
@@ -300,7 +300,7 @@ Partial Class MultiplePaymentsForm
         Me.CancelButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton_Office
+        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.CancelButton.Image = Nothing
@@ -319,7 +319,7 @@ Partial Class MultiplePaymentsForm
         Me.AcceptButton.BackColor = System.Drawing.Color.Transparent
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton_Office
+        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
@@ -364,7 +364,7 @@ Partial Class MultiplePaymentsForm
         Me.ChargeAmountLabel.TabIndex = 61
         Me.ChargeAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ChargeAmountLabel.Value = Nothing
-        Me.ChargeAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimalesEuro
+        Me.ChargeAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ChargeAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'PendingTotalLabel
@@ -378,7 +378,7 @@ Partial Class MultiplePaymentsForm
         Me.PendingTotalLabel.TabIndex = 60
         Me.PendingTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.PendingTotalLabel.Value = Nothing
-        Me.PendingTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimalesEuro
+        Me.PendingTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label2

@@ -272,7 +272,7 @@ Partial Class OnAccountDeliveryForm
         Me.DifferenceValue.TabIndex = 103
         Me.DifferenceValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.DifferenceValue.Value = Nothing
-        Me.DifferenceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.DifferenceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DifferenceValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'TicketAmountValue
@@ -286,7 +286,7 @@ Partial Class OnAccountDeliveryForm
         Me.TicketAmountValue.TabIndex = 102
         Me.TicketAmountValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TicketAmountValue.Value = Nothing
-        Me.TicketAmountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.TicketAmountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TicketAmountValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'TicketCountValue
@@ -353,7 +353,7 @@ Partial Class OnAccountDeliveryForm
         Me.AccountTotalLabel.TabIndex = 98
         Me.AccountTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.AccountTotalLabel.Value = Nothing
-        Me.AccountTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.AccountTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AccountTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label4
@@ -382,9 +382,9 @@ Partial Class OnAccountDeliveryForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Degradado
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(483, 31)
         Me.Calculator.MargenDer = 3
@@ -410,9 +410,9 @@ Partial Class OnAccountDeliveryForm
         Me.MoveUpButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveUpButton.ConHover = True
         Me.MoveUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.MoveUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.MoveUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.MoveUpButton.Image = Nothing
         Me.MoveUpButton.Location = New System.Drawing.Point(432, 31)
         Me.MoveUpButton.Name = "Subir"
@@ -421,7 +421,7 @@ Partial Class OnAccountDeliveryForm
         Me.MoveUpButton.TabIndex = 90
         Me.MoveUpButton.Text = Nothing
         Me.MoveUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.MoveUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'MoveDownButton
         '
@@ -429,9 +429,9 @@ Partial Class OnAccountDeliveryForm
         Me.MoveDownButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveDownButton.ConHover = True
         Me.MoveDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.MoveDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.MoveDownButton.Image = Nothing
         Me.MoveDownButton.Location = New System.Drawing.Point(432, 302)
         Me.MoveDownButton.Name = "Bajar"
@@ -440,7 +440,7 @@ Partial Class OnAccountDeliveryForm
         Me.MoveDownButton.TabIndex = 91
         Me.MoveDownButton.Text = Nothing
         Me.MoveDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.MoveDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'RepartidorLabel
         '

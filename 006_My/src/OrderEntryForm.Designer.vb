@@ -431,7 +431,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentySixth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwentySixth.ConHover = True
         Me.FocuslessButtonTwentySixth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwentySixth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwentySixth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwentySixth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FocuslessButtonTwentySixth.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FocuslessButtonTwentySixth.Image = Nothing
@@ -490,7 +490,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonThird.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonThird.ConHover = True
         Me.FocuslessButtonThird.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonThird.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonThird.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonThird.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FocuslessButtonThird.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FocuslessButtonThird.Image = Nothing
@@ -625,7 +625,7 @@ Partial Public Class OrderEntryForm
         Me.FormattedLabelFirst.Text = "27/10/2009"
         Me.FormattedLabelFirst.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.FormattedLabelFirst.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.FormattedLabelFirst.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Sin_Decimales
+        Me.FormattedLabelFirst.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.FormattedLabelFirst.VerFechaLimite = New Date(CType(0, Long))
         '
         'StatusLabel
@@ -690,7 +690,7 @@ Partial Public Class OrderEntryForm
         Me.FormattedLabelSecond.Text = "88888,88 €"
         Me.FormattedLabelSecond.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.FormattedLabelSecond.Value = 88888.88D
-        Me.FormattedLabelSecond.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cuatro_Decimales_Moneda
+        Me.FormattedLabelSecond.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.FormattedLabelSecond.VerFechaLimite = New Date(CType(0, Long))
         Me.FormattedLabelSecond.VerMoneda = True
         '
@@ -714,9 +714,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonSixth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonSixth.ConHover = True
         Me.FocuslessButtonSixth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonSixth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonSixth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonSixth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonSixth.Icono = CapaRecursos.BotonNaranja.IconoBoton.ReproducirUltimo
+        Me.FocuslessButtonSixth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.FocuslessButtonSixth.Image = Nothing
         Me.FocuslessButtonSixth.Location = New System.Drawing.Point(933, 258)
         Me.FocuslessButtonSixth.Name = "BtnFinL"
@@ -725,7 +725,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonSixth.TabIndex = 101
         Me.FocuslessButtonSixth.Text = Nothing
         Me.FocuslessButtonSixth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonSixth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ReproducirUltimo
+        Me.FocuslessButtonSixth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'FocuslessButtonSeventh
         '
@@ -735,9 +735,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonSeventh.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonSeventh.ConHover = True
         Me.FocuslessButtonSeventh.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonSeventh.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonSeventh.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonSeventh.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonSeventh.Icono = CapaRecursos.BotonNaranja.IconoBoton.AnteriorAlPrincipio
+        Me.FocuslessButtonSeventh.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.FocuslessButtonSeventh.Image = Nothing
         Me.FocuslessButtonSeventh.Location = New System.Drawing.Point(933, 8)
         Me.FocuslessButtonSeventh.Name = "BtnInicioL"
@@ -746,7 +746,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonSeventh.TabIndex = 98
         Me.FocuslessButtonSeventh.Text = Nothing
         Me.FocuslessButtonSeventh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonSeventh.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AnteriorAlPrincipio
+        Me.FocuslessButtonSeventh.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'FocuslessButtonEighth
         '
@@ -756,9 +756,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonEighth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonEighth.ConHover = True
         Me.FocuslessButtonEighth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonEighth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonEighth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonEighth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonEighth.Icono = CapaRecursos.BotonNaranja.IconoBoton.Phone_Down
+        Me.FocuslessButtonEighth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.FocuslessButtonEighth.Image = Nothing
         Me.FocuslessButtonEighth.Location = New System.Drawing.Point(933, 212)
         Me.FocuslessButtonEighth.Name = "BtnDownL"
@@ -767,7 +767,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonEighth.TabIndex = 100
         Me.FocuslessButtonEighth.Text = Nothing
         Me.FocuslessButtonEighth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonEighth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Phone_Down
+        Me.FocuslessButtonEighth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'FocuslessButtonNinth
         '
@@ -777,9 +777,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonNinth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonNinth.ConHover = True
         Me.FocuslessButtonNinth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonNinth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonNinth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonNinth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonNinth.Icono = CapaRecursos.BotonNaranja.IconoBoton.Phone_Up
+        Me.FocuslessButtonNinth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.FocuslessButtonNinth.Image = Nothing
         Me.FocuslessButtonNinth.Location = New System.Drawing.Point(933, 54)
         Me.FocuslessButtonNinth.Name = "BtnUpL"
@@ -788,7 +788,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonNinth.TabIndex = 99
         Me.FocuslessButtonNinth.Text = Nothing
         Me.FocuslessButtonNinth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonNinth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Phone_Up
+        Me.FocuslessButtonNinth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'GridLineas
         '
@@ -991,9 +991,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTenth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTenth.ConHover = True
         Me.FocuslessButtonTenth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTenth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonTenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.ReproducirUltimo
+        Me.FocuslessButtonTenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.FocuslessButtonTenth.Image = Nothing
         Me.FocuslessButtonTenth.Location = New System.Drawing.Point(502, 259)
         Me.FocuslessButtonTenth.Name = "BtnFinC"
@@ -1002,7 +1002,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTenth.TabIndex = 97
         Me.FocuslessButtonTenth.Text = Nothing
         Me.FocuslessButtonTenth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonTenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ReproducirUltimo
+        Me.FocuslessButtonTenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'FocuslessButtonEleventh
         '
@@ -1012,9 +1012,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonEleventh.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonEleventh.ConHover = True
         Me.FocuslessButtonEleventh.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonEleventh.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonEleventh.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonEleventh.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonEleventh.Icono = CapaRecursos.BotonNaranja.IconoBoton.AnteriorAlPrincipio
+        Me.FocuslessButtonEleventh.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.FocuslessButtonEleventh.Image = Nothing
         Me.FocuslessButtonEleventh.Location = New System.Drawing.Point(502, 8)
         Me.FocuslessButtonEleventh.Name = "BtnInicioC"
@@ -1023,7 +1023,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonEleventh.TabIndex = 94
         Me.FocuslessButtonEleventh.Text = Nothing
         Me.FocuslessButtonEleventh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonEleventh.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AnteriorAlPrincipio
+        Me.FocuslessButtonEleventh.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'FocuslessButtonTwelfth
         '
@@ -1033,9 +1033,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwelfth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwelfth.ConHover = True
         Me.FocuslessButtonTwelfth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwelfth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwelfth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwelfth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonTwelfth.Icono = CapaRecursos.BotonNaranja.IconoBoton.Phone_Down
+        Me.FocuslessButtonTwelfth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.FocuslessButtonTwelfth.Image = Nothing
         Me.FocuslessButtonTwelfth.Location = New System.Drawing.Point(502, 213)
         Me.FocuslessButtonTwelfth.Name = "BtnDownC"
@@ -1044,7 +1044,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwelfth.TabIndex = 96
         Me.FocuslessButtonTwelfth.Text = Nothing
         Me.FocuslessButtonTwelfth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonTwelfth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Phone_Down
+        Me.FocuslessButtonTwelfth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'FocuslessButtonThirteenth
         '
@@ -1054,9 +1054,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonThirteenth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonThirteenth.ConHover = True
         Me.FocuslessButtonThirteenth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonThirteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonThirteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonThirteenth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonThirteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.Phone_Up
+        Me.FocuslessButtonThirteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.FocuslessButtonThirteenth.Image = Nothing
         Me.FocuslessButtonThirteenth.Location = New System.Drawing.Point(502, 54)
         Me.FocuslessButtonThirteenth.Name = "BtnUpC"
@@ -1065,7 +1065,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonThirteenth.TabIndex = 95
         Me.FocuslessButtonThirteenth.Text = Nothing
         Me.FocuslessButtonThirteenth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonThirteenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Phone_Up
+        Me.FocuslessButtonThirteenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'DetailPanel
         '
@@ -1219,7 +1219,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentySeventh.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwentySeventh.ConHover = True
         Me.FocuslessButtonTwentySeventh.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwentySeventh.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwentySeventh.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwentySeventh.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FocuslessButtonTwentySeventh.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FocuslessButtonTwentySeventh.Image = Nothing
@@ -1239,7 +1239,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonFifteenth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonFifteenth.ConHover = True
         Me.FocuslessButtonFifteenth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonFifteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonFifteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonFifteenth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FocuslessButtonFifteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FocuslessButtonFifteenth.Image = Nothing
@@ -1325,9 +1325,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonSixteenth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonSixteenth.ConHover = True
         Me.FocuslessButtonSixteenth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonSixteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonSixteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonSixteenth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonSixteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.ReproducirUltimo
+        Me.FocuslessButtonSixteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.FocuslessButtonSixteenth.Image = Nothing
         Me.FocuslessButtonSixteenth.Location = New System.Drawing.Point(667, 428)
         Me.FocuslessButtonSixteenth.Name = "BtnFinCantidad"
@@ -1336,7 +1336,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonSixteenth.TabIndex = 191
         Me.FocuslessButtonSixteenth.Text = Nothing
         Me.FocuslessButtonSixteenth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonSixteenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ReproducirUltimo
+        Me.FocuslessButtonSixteenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'FocuslessButtonNineteenth
         '
@@ -1345,9 +1345,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonNineteenth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonNineteenth.ConHover = True
         Me.FocuslessButtonNineteenth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonNineteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonNineteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonNineteenth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonNineteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.Phone_Up
+        Me.FocuslessButtonNineteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.FocuslessButtonNineteenth.Image = Nothing
         Me.FocuslessButtonNineteenth.Location = New System.Drawing.Point(667, 68)
         Me.FocuslessButtonNineteenth.Name = "BtnUpCantidad"
@@ -1356,7 +1356,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonNineteenth.TabIndex = 189
         Me.FocuslessButtonNineteenth.Text = Nothing
         Me.FocuslessButtonNineteenth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonNineteenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Phone_Up
+        Me.FocuslessButtonNineteenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'FocuslessButtonEighteenth
         '
@@ -1365,9 +1365,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonEighteenth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonEighteenth.ConHover = True
         Me.FocuslessButtonEighteenth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonEighteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonEighteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonEighteenth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonEighteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.Phone_Down
+        Me.FocuslessButtonEighteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.FocuslessButtonEighteenth.Image = Nothing
         Me.FocuslessButtonEighteenth.Location = New System.Drawing.Point(667, 382)
         Me.FocuslessButtonEighteenth.Name = "BtnDownCantidad"
@@ -1376,7 +1376,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonEighteenth.TabIndex = 190
         Me.FocuslessButtonEighteenth.Text = Nothing
         Me.FocuslessButtonEighteenth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonEighteenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Phone_Down
+        Me.FocuslessButtonEighteenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'FocuslessButtonSeventeenth
         '
@@ -1385,9 +1385,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonSeventeenth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonSeventeenth.ConHover = True
         Me.FocuslessButtonSeventeenth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonSeventeenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonSeventeenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonSeventeenth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonSeventeenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.AnteriorAlPrincipio
+        Me.FocuslessButtonSeventeenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.FocuslessButtonSeventeenth.Image = Nothing
         Me.FocuslessButtonSeventeenth.Location = New System.Drawing.Point(667, 22)
         Me.FocuslessButtonSeventeenth.Name = "BtnInicioCantidad"
@@ -1396,7 +1396,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonSeventeenth.TabIndex = 188
         Me.FocuslessButtonSeventeenth.Text = Nothing
         Me.FocuslessButtonSeventeenth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonSeventeenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AnteriorAlPrincipio
+        Me.FocuslessButtonSeventeenth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'FilterPanel
         '
@@ -1468,7 +1468,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonFourteenth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonFourteenth.ConHover = True
         Me.FocuslessButtonFourteenth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonFourteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonFourteenth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonFourteenth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FocuslessButtonFourteenth.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FocuslessButtonFourteenth.Image = Nothing
@@ -1603,7 +1603,7 @@ Partial Public Class OrderEntryForm
         Me.FormattedLabelEleventh.Text = "27/10/2009"
         Me.FormattedLabelEleventh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.FormattedLabelEleventh.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.FormattedLabelEleventh.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Sin_Decimales
+        Me.FormattedLabelEleventh.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.FormattedLabelEleventh.VerFechaLimite = New Date(CType(0, Long))
         '
         'InfoLabelFive
@@ -1646,7 +1646,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentieth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwentieth.ConHover = True
         Me.FocuslessButtonTwentieth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwentieth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwentieth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwentieth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FocuslessButtonTwentieth.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FocuslessButtonTwentieth.Image = Nothing
@@ -1666,7 +1666,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentyFirst.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwentyFirst.ConHover = True
         Me.FocuslessButtonTwentyFirst.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwentyFirst.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwentyFirst.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwentyFirst.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FocuslessButtonTwentyFirst.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FocuslessButtonTwentyFirst.Image = Nothing
@@ -1756,9 +1756,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentySecond.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwentySecond.ConHover = True
         Me.FocuslessButtonTwentySecond.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwentySecond.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwentySecond.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwentySecond.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonTwentySecond.Icono = CapaRecursos.BotonNaranja.IconoBoton.ReproducirUltimo
+        Me.FocuslessButtonTwentySecond.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.FocuslessButtonTwentySecond.Image = Nothing
         Me.FocuslessButtonTwentySecond.Location = New System.Drawing.Point(889, 538)
         Me.FocuslessButtonTwentySecond.Name = "BtnFinControl"
@@ -1767,7 +1767,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentySecond.TabIndex = 191
         Me.FocuslessButtonTwentySecond.Text = Nothing
         Me.FocuslessButtonTwentySecond.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonTwentySecond.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ReproducirUltimo
+        Me.FocuslessButtonTwentySecond.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'FocuslessButtonTwentyThird
         '
@@ -1776,9 +1776,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentyThird.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwentyThird.ConHover = True
         Me.FocuslessButtonTwentyThird.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwentyThird.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwentyThird.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwentyThird.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonTwentyThird.Icono = CapaRecursos.BotonNaranja.IconoBoton.Phone_Up
+        Me.FocuslessButtonTwentyThird.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.FocuslessButtonTwentyThird.Image = Nothing
         Me.FocuslessButtonTwentyThird.Location = New System.Drawing.Point(889, 68)
         Me.FocuslessButtonTwentyThird.Name = "BtnUpControl"
@@ -1787,7 +1787,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentyThird.TabIndex = 189
         Me.FocuslessButtonTwentyThird.Text = Nothing
         Me.FocuslessButtonTwentyThird.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonTwentyThird.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Phone_Up
+        Me.FocuslessButtonTwentyThird.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'FocuslessButtonTwentyFourth
         '
@@ -1796,9 +1796,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentyFourth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwentyFourth.ConHover = True
         Me.FocuslessButtonTwentyFourth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwentyFourth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwentyFourth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwentyFourth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonTwentyFourth.Icono = CapaRecursos.BotonNaranja.IconoBoton.Phone_Down
+        Me.FocuslessButtonTwentyFourth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.FocuslessButtonTwentyFourth.Image = Nothing
         Me.FocuslessButtonTwentyFourth.Location = New System.Drawing.Point(889, 492)
         Me.FocuslessButtonTwentyFourth.Name = "BtnDownControl"
@@ -1807,7 +1807,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentyFourth.TabIndex = 190
         Me.FocuslessButtonTwentyFourth.Text = Nothing
         Me.FocuslessButtonTwentyFourth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonTwentyFourth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Phone_Down
+        Me.FocuslessButtonTwentyFourth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'FocuslessButtonTwentyFifth
         '
@@ -1816,9 +1816,9 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentyFifth.BackColor = System.Drawing.Color.Transparent
         Me.FocuslessButtonTwentyFifth.ConHover = True
         Me.FocuslessButtonTwentyFifth.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FocuslessButtonTwentyFifth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.FocuslessButtonTwentyFifth.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FocuslessButtonTwentyFifth.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FocuslessButtonTwentyFifth.Icono = CapaRecursos.BotonNaranja.IconoBoton.AnteriorAlPrincipio
+        Me.FocuslessButtonTwentyFifth.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.FocuslessButtonTwentyFifth.Image = Nothing
         Me.FocuslessButtonTwentyFifth.Location = New System.Drawing.Point(889, 22)
         Me.FocuslessButtonTwentyFifth.Name = "BtnInicioControl"
@@ -1827,7 +1827,7 @@ Partial Public Class OrderEntryForm
         Me.FocuslessButtonTwentyFifth.TabIndex = 188
         Me.FocuslessButtonTwentyFifth.Text = Nothing
         Me.FocuslessButtonTwentyFifth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FocuslessButtonTwentyFifth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AnteriorAlPrincipio
+        Me.FocuslessButtonTwentyFifth.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'TabStrip
         '

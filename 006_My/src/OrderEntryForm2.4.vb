@@ -84,8 +84,8 @@ Partial Public Class OrderEntryForm2
             ' header is not recomputed.
             lblTotal.Value = CapaUtil.zDecimales.FPrecioParaTotal(fila.Cabecera.Recargo_Total - fila.Cabecera.Dto_Total + fila.Cabecera.Propina)
         Else
-            Dim Dinero As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.Cientifico)
-            Dim dineroLinea As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.Cientifico)
+            Dim Dinero As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.CalculoPreciso)
+            Dim dineroLinea As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.CalculoPreciso)
 
             'CALCULO LA BASE DISPONIBLE PARA EL RECARGO Y EL DTO.
             Dim valorRecargo As Decimal

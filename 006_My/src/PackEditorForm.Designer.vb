@@ -224,7 +224,7 @@ Partial Class PackEditorForm
         Me.PackGroupButton4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PackGroupButton4.ConHover = True
         Me.PackGroupButton4.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PackGroupButton4.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.PackGroupButton4.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.PackGroupButton4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PackGroupButton4.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PackGroupButton4.Image = Nothing
@@ -255,7 +255,7 @@ Partial Class PackEditorForm
         Me.PackGroupButton5.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PackGroupButton5.ConHover = True
         Me.PackGroupButton5.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PackGroupButton5.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.PackGroupButton5.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.PackGroupButton5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PackGroupButton5.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PackGroupButton5.Image = Nothing
@@ -272,7 +272,7 @@ Partial Class PackEditorForm
         Me.PackGroupButton6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PackGroupButton6.ConHover = True
         Me.PackGroupButton6.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PackGroupButton6.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.PackGroupButton6.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.PackGroupButton6.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PackGroupButton6.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PackGroupButton6.Image = Nothing
@@ -289,7 +289,7 @@ Partial Class PackEditorForm
         Me.PackGroupButton1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PackGroupButton1.ConHover = True
         Me.PackGroupButton1.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PackGroupButton1.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.PackGroupButton1.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.PackGroupButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PackGroupButton1.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PackGroupButton1.Image = Nothing
@@ -306,7 +306,7 @@ Partial Class PackEditorForm
         Me.PackGroupButton2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PackGroupButton2.ConHover = True
         Me.PackGroupButton2.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PackGroupButton2.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.PackGroupButton2.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.PackGroupButton2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PackGroupButton2.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PackGroupButton2.Image = Nothing
@@ -323,7 +323,7 @@ Partial Class PackEditorForm
         Me.PackGroupButton3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PackGroupButton3.ConHover = True
         Me.PackGroupButton3.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PackGroupButton3.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.PackGroupButton3.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.PackGroupButton3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PackGroupButton3.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PackGroupButton3.Image = Nothing
@@ -625,9 +625,9 @@ Partial Class PackEditorForm
         Me.LineTopButton.BackColor = System.Drawing.Color.Transparent
         Me.LineTopButton.ConHover = True
         Me.LineTopButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LineTopButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.LineTopButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.LineTopButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LineTopButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaPrimeraLinea
+        Me.LineTopButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.LineTopButton.Image = Nothing
         Me.LineTopButton.Location = New System.Drawing.Point(595, 4)
         Me.LineTopButton.Name = "cmdLineaSuperior"
@@ -641,9 +641,9 @@ Partial Class PackEditorForm
         Me.LineBottomButton.BackColor = System.Drawing.Color.Transparent
         Me.LineBottomButton.ConHover = True
         Me.LineBottomButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LineBottomButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.LineBottomButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.LineBottomButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LineBottomButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaUltimaLinea
+        Me.LineBottomButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.LineBottomButton.Image = Nothing
         Me.LineBottomButton.Location = New System.Drawing.Point(595, 328)
         Me.LineBottomButton.Name = "cmdLineaInferior"
@@ -657,7 +657,7 @@ Partial Class PackEditorForm
         Me.LineDownButton.BackColor = System.Drawing.Color.Transparent
         Me.LineDownButton.ConHover = True
         Me.LineDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LineDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.LineDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.LineDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.LineDownButton.Image = Nothing
@@ -673,7 +673,7 @@ Partial Class PackEditorForm
         Me.LineUpButton.BackColor = System.Drawing.Color.Transparent
         Me.LineUpButton.ConHover = True
         Me.LineUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LineUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.LineUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.LineUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LineUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.LineUpButton.Image = Nothing
@@ -689,7 +689,7 @@ Partial Class PackEditorForm
         Me.ClearLineButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearLineButton.ConHover = True
         Me.ClearLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.ClearLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ClearLineButton.Image = Nothing
@@ -704,7 +704,7 @@ Partial Class PackEditorForm
         Me.DecrementButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.DecrementButton.ConHover = True
         Me.DecrementButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DecrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.DecrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.DecrementButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DecrementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.DecrementButton.Image = Nothing
@@ -720,7 +720,7 @@ Partial Class PackEditorForm
         Me.IncrementButton.BackColor = System.Drawing.Color.Transparent
         Me.IncrementButton.ConHover = True
         Me.IncrementButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IncrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Dos
+        Me.IncrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.IncrementButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IncrementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.IncrementButton.Image = Nothing
@@ -773,7 +773,7 @@ Partial Class PackEditorForm
         Me.PackTotalLabel.TabIndex = 468
         Me.PackTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PackTotalLabel.Value = Nothing
-        Me.PackTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TotalDecimales
+        Me.PackTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PackTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PackTotalLabel.VerMoneda = True
         '
@@ -817,11 +817,11 @@ Partial Class PackEditorForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Estilo2
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Dos
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Disco
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(50, 12)
         Me.Calculator.MargenDer = 5
@@ -854,7 +854,7 @@ Partial Class PackEditorForm
         Me.PackPriceLabel.TabIndex = 438
         Me.PackPriceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PackPriceLabel.Value = Nothing
-        Me.PackPriceLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TotalDecimales
+        Me.PackPriceLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PackPriceLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PackPriceLabel.VerMoneda = True
         '
@@ -978,7 +978,7 @@ Partial Class PackEditorForm
         Me.ItemsContainer.TamanyoBordePLUs = 1
         Me.ItemsContainer.Text = "ZContenedorPLUs1"
         Me.ItemsContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.PluFavorito
-        Me.ItemsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.PulsaciónSimple
+        Me.ItemsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ContenedorDepartamentos
         '
@@ -1010,7 +1010,7 @@ Partial Class PackEditorForm
         Me.DepartmentsContainer.TamanyoBordePLUs = 1
         Me.DepartmentsContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentsContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.PluFavorito
-        Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.PulsaciónSimple
+        Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'FormEditorPacks
         '

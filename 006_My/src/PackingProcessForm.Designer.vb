@@ -206,7 +206,7 @@ Partial Class PackingProcessForm
         Me.ButtonSearchItems.BackColor = System.Drawing.Color.Transparent
         Me.ButtonSearchItems.ConHover = True
         Me.ButtonSearchItems.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonSearchItems.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonSearchItems.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonSearchItems.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonSearchItems.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonSearchItems.Image = Nothing
@@ -326,7 +326,7 @@ Partial Class PackingProcessForm
         Me.ButtonItems.BackColor = System.Drawing.Color.Transparent
         Me.ButtonItems.ConHover = True
         Me.ButtonItems.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonItems.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonItems.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonItems.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonItems.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonItems.Image = Nothing
@@ -346,7 +346,7 @@ Partial Class PackingProcessForm
         Me.ButtonWeigh.BackColor = System.Drawing.Color.Transparent
         Me.ButtonWeigh.ConHover = True
         Me.ButtonWeigh.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonWeigh.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonWeigh.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonWeigh.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonWeigh.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonWeigh.Image = Nothing
@@ -366,7 +366,7 @@ Partial Class PackingProcessForm
         Me.ButtonKeyboard.BackColor = System.Drawing.Color.Transparent
         Me.ButtonKeyboard.ConHover = True
         Me.ButtonKeyboard.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonKeyboard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonKeyboard.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonKeyboard.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonKeyboard.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonKeyboard.Image = Nothing
@@ -410,7 +410,7 @@ Partial Class PackingProcessForm
         Me.ButtonExit.BackColor = System.Drawing.Color.Transparent
         Me.ButtonExit.ConHover = True
         Me.ButtonExit.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonExit.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonExit.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonExit.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonExit.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonExit.Image = Nothing
@@ -677,7 +677,7 @@ Partial Class PackingProcessForm
         Me.ButtonWeighAndPrintLabel.BackColor = System.Drawing.Color.Transparent
         Me.ButtonWeighAndPrintLabel.ConHover = True
         Me.ButtonWeighAndPrintLabel.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonWeighAndPrintLabel.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonWeighAndPrintLabel.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonWeighAndPrintLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonWeighAndPrintLabel.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonWeighAndPrintLabel.Image = Nothing
@@ -697,7 +697,7 @@ Partial Class PackingProcessForm
         Me.ButtonPrintLabelNoWeight.BackColor = System.Drawing.Color.Transparent
         Me.ButtonPrintLabelNoWeight.ConHover = True
         Me.ButtonPrintLabelNoWeight.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonPrintLabelNoWeight.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonPrintLabelNoWeight.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonPrintLabelNoWeight.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonPrintLabelNoWeight.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonPrintLabelNoWeight.Image = Nothing
@@ -717,7 +717,7 @@ Partial Class PackingProcessForm
         Me.ButtonTare.BackColor = System.Drawing.Color.Transparent
         Me.ButtonTare.ConHover = True
         Me.ButtonTare.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonTare.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonTare.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonTare.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonTare.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonTare.Image = Nothing
@@ -738,7 +738,7 @@ Partial Class PackingProcessForm
         Me.ButtonZeroWeight.BackColor = System.Drawing.Color.Transparent
         Me.ButtonZeroWeight.ConHover = True
         Me.ButtonZeroWeight.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonZeroWeight.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonZeroWeight.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonZeroWeight.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonZeroWeight.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonZeroWeight.Image = Nothing
@@ -759,7 +759,7 @@ Partial Class PackingProcessForm
         Me.ButtonClearTare.BackColor = System.Drawing.Color.Transparent
         Me.ButtonClearTare.ConHover = True
         Me.ButtonClearTare.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonClearTare.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonClearTare.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonClearTare.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonClearTare.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonClearTare.Image = Nothing
@@ -780,7 +780,7 @@ Partial Class PackingProcessForm
         Me.ButtonRequestWeight.BackColor = System.Drawing.Color.Transparent
         Me.ButtonRequestWeight.ConHover = True
         Me.ButtonRequestWeight.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonRequestWeight.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonRequestWeight.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonRequestWeight.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonRequestWeight.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonRequestWeight.Image = Nothing
@@ -800,7 +800,7 @@ Partial Class PackingProcessForm
         Me.ButtonPrintLabel.BackColor = System.Drawing.Color.Transparent
         Me.ButtonPrintLabel.ConHover = True
         Me.ButtonPrintLabel.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonPrintLabel.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ButtonPrintLabel.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonPrintLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonPrintLabel.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ButtonPrintLabel.Image = Nothing
@@ -842,7 +842,7 @@ Partial Class PackingProcessForm
         Me.ContainerDepartments.TamanyoBordePLUs = 1
         Me.ContainerDepartments.Text = "ZContenedorPLUs1"
         Me.ContainerDepartments.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Los2
-        Me.ContainerDepartments.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Simple
+        Me.ContainerDepartments.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ContainerPlus
         '
@@ -873,7 +873,7 @@ Partial Class PackingProcessForm
         Me.ContainerPlus.TamanyoBordePLUs = 1
         Me.ContainerPlus.Text = "ZContenedorPLUs2"
         Me.ContainerPlus.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Los2
-        Me.ContainerPlus.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Simple
+        Me.ContainerPlus.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'Label3
         '

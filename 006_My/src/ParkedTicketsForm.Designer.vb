@@ -76,9 +76,9 @@ Partial Class ParkedTicketsForm
         Me.FinishButton.BackColor = System.Drawing.Color.Transparent
         Me.FinishButton.ConHover = True
         Me.FinishButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FinishButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.FinishButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.FinishButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FinishButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Final
+        Me.FinishButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.FinishButton.Image = Nothing
         Me.FinishButton.Location = New System.Drawing.Point(854, 402)
         Me.FinishButton.Name = "BtnFin"
@@ -87,7 +87,7 @@ Partial Class ParkedTicketsForm
         Me.FinishButton.TabIndex = 62
         Me.FinishButton.Text = Nothing
         Me.FinishButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FinishButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Final
+        Me.FinishButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'ScrollDownButton
         '
@@ -96,9 +96,9 @@ Partial Class ParkedTicketsForm
         Me.ScrollDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollDownButton.ConHover = True
         Me.ScrollDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ScrollDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Down
+        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ScrollDownButton.Image = Nothing
         Me.ScrollDownButton.Location = New System.Drawing.Point(854, 330)
         Me.ScrollDownButton.Name = "BtnDown"
@@ -107,7 +107,7 @@ Partial Class ParkedTicketsForm
         Me.ScrollDownButton.TabIndex = 61
         Me.ScrollDownButton.Text = Nothing
         Me.ScrollDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Down
+        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ScrollUpButton
         '
@@ -116,9 +116,9 @@ Partial Class ParkedTicketsForm
         Me.ScrollUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollUpButton.ConHover = True
         Me.ScrollUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ScrollUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Up
+        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ScrollUpButton.Image = Nothing
         Me.ScrollUpButton.Location = New System.Drawing.Point(854, 82)
         Me.ScrollUpButton.Name = "BtnUp"
@@ -127,7 +127,7 @@ Partial Class ParkedTicketsForm
         Me.ScrollUpButton.TabIndex = 60
         Me.ScrollUpButton.Text = Nothing
         Me.ScrollUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Up
+        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'HomeButton
         '
@@ -136,7 +136,7 @@ Partial Class ParkedTicketsForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.HomeButton.Image = Nothing

@@ -272,7 +272,7 @@ Partial Class PaymentCollectionForm
         Me.AmountValueLabel.TabIndex = 59
         Me.AmountValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.AmountValueLabel.Value = Nothing
-        Me.AmountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.STD_SEIS_DECIMALES
+        Me.AmountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.AmountValueLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'PaymentMethodDescriptionLabel
@@ -548,7 +548,7 @@ Partial Class PaymentCollectionForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Des
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(846, 17)
         Me.ExitButton.Name = "Funcion6"
@@ -727,7 +727,7 @@ Partial Class PaymentCollectionForm
         Me.TotalPendingLabel.TabIndex = 48
         Me.TotalPendingLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalPendingLabel.Value = Nothing
-        Me.TotalPendingLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.STD_SEIS_DECIMALES
+        Me.TotalPendingLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.TotalPendingLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'TotalAmountLabel
@@ -741,7 +741,7 @@ Partial Class PaymentCollectionForm
         Me.TotalAmountLabel.TabIndex = 44
         Me.TotalAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalAmountLabel.Value = Nothing
-        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.STD_SEIS_DECIMALES
+        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.TotalAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'PaymentCollectionForm

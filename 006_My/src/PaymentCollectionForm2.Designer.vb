@@ -97,7 +97,7 @@ Partial Class PaymentCollectionForm2
         Me.PendingTotalDisplay.TabIndex = 42
         Me.PendingTotalDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingTotalDisplay.Value = Nothing
-        Me.PendingTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+        Me.PendingTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.PendingTotalDisplay.VerFechaLimite = New Date(CType(0, Long))
         '
         'PendingTotalCaption
@@ -122,7 +122,7 @@ Partial Class PaymentCollectionForm2
         Me.PaidTotalDisplay.TabIndex = 40
         Me.PaidTotalDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaidTotalDisplay.Value = Nothing
-        Me.PaidTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+        Me.PaidTotalDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.PaidTotalDisplay.VerFechaLimite = New Date(CType(0, Long))
         '
         'PaidTotalCaption
@@ -162,9 +162,9 @@ Partial Class PaymentCollectionForm2
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Lisas
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Botones
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(3, 2)
         Me.Calculator.MargenDer = 3
@@ -280,7 +280,7 @@ Partial Class PaymentCollectionForm2
         Me.AmountToCollectDisplay.Tag = "5"
         Me.AmountToCollectDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountToCollectDisplay.Value = Nothing
-        Me.AmountToCollectDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+        Me.AmountToCollectDisplay.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.AmountToCollectDisplay.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label3

@@ -208,7 +208,7 @@ Partial Class PaymentMethodsForm
         Me.SelectedPendingValue.Text = "12345678,90 €"
         Me.SelectedPendingValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SelectedPendingValue.Value = New Decimal(New Integer() {1234567890, 0, 0, 131072})
-        Me.SelectedPendingValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.ConDecimales
+        Me.SelectedPendingValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.SelectedPendingValue.VerFechaLimite = New Date(CType(0, Long))
         Me.SelectedPendingValue.VerMoneda = True
         Me.SelectedPendingValue.Visible = False
@@ -239,7 +239,7 @@ Partial Class PaymentMethodsForm
         Me.PendingTotalValue.Text = "12345678,90 €"
         Me.PendingTotalValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingTotalValue.Value = New Decimal(New Integer() {1234567890, 0, 0, 131072})
-        Me.PendingTotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.ConDecimales
+        Me.PendingTotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingTotalValue.VerFechaLimite = New Date(CType(0, Long))
         Me.PendingTotalValue.VerMoneda = True
         '
@@ -374,7 +374,7 @@ Partial Class PaymentMethodsForm
         Me.PaidTotalValue.Text = "12345678,90 €"
         Me.PaidTotalValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaidTotalValue.Value = New Decimal(New Integer() {1234567890, 0, 0, 131072})
-        Me.PaidTotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.ConDecimales
+        Me.PaidTotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaidTotalValue.VerFechaLimite = New Date(CType(0, Long))
         Me.PaidTotalValue.VerMoneda = True
         '
@@ -404,7 +404,7 @@ Partial Class PaymentMethodsForm
         Me.PaymentMethod1Amount.Text = "1236,00"
         Me.PaymentMethod1Amount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaymentMethod1Amount.Value = New Decimal(New Integer() {1236, 0, 0, 0})
-        Me.PaymentMethod1Amount.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.ConDecimales
+        Me.PaymentMethod1Amount.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaymentMethod1Amount.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblFP1Des
@@ -444,7 +444,7 @@ Partial Class PaymentMethodsForm
         Me.TotalValueLabel.Text = "98836,00 €"
         Me.TotalValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValueLabel.Value = New Decimal(New Integer() {9883600, 0, 0, 131072})
-        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.ConDecimales
+        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalValueLabel.VerMoneda = True
         '
@@ -468,7 +468,7 @@ Partial Class PaymentMethodsForm
         Me.PrinterSelectButton.BackColor = System.Drawing.Color.Transparent
         Me.PrinterSelectButton.ConHover = True
         Me.PrinterSelectButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrinterSelectButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton
+        Me.PrinterSelectButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.PrinterSelectButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrinterSelectButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PrinterSelectButton.Image = Nothing
@@ -479,7 +479,7 @@ Partial Class PaymentMethodsForm
         Me.PrinterSelectButton.TabIndex = 56
         Me.PrinterSelectButton.Text = "Selecc. Impresora"
         Me.PrinterSelectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrinterSelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.PrinterSelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FuncionTicketRegalo
         '
@@ -497,7 +497,7 @@ Partial Class PaymentMethodsForm
         Me.GiftTicketButton.TabIndex = 55
         Me.GiftTicketButton.Text = "Cerrar Ticket + Regalo"
         Me.GiftTicketButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GiftTicketButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.GiftTicketButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FuncionCancelar
         '
@@ -506,7 +506,7 @@ Partial Class PaymentMethodsForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Izquierda
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(29, 11)
         Me.CancelButton.Name = "FuncionCancelar"
@@ -533,7 +533,7 @@ Partial Class PaymentMethodsForm
         Me.CloseDocumentButton.TabIndex = 49
         Me.CloseDocumentButton.Text = "Cerrar Documento"
         Me.CloseDocumentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CloseDocumentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.CloseDocumentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FuncionBorrar
         '
@@ -551,7 +551,7 @@ Partial Class PaymentMethodsForm
         Me.DeleteButton.TabIndex = 54
         Me.DeleteButton.Text = "Borrar"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FuncionAlbaran
         '
@@ -569,7 +569,7 @@ Partial Class PaymentMethodsForm
         Me.DeliveryNoteButton.TabIndex = 50
         Me.DeliveryNoteButton.Text = "Albarán"
         Me.DeliveryNoteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeliveryNoteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.DeliveryNoteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FuncionCerrarSinImp
         '
@@ -587,7 +587,7 @@ Partial Class PaymentMethodsForm
         Me.CloseWithoutPrintButton.TabIndex = 53
         Me.CloseWithoutPrintButton.Text = "Cerrar Sin Imprimir"
         Me.CloseWithoutPrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CloseWithoutPrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.CloseWithoutPrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelFormasPago
         '
@@ -628,7 +628,7 @@ Partial Class PaymentMethodsForm
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Abajo
         Me.NextButton.Image = Nothing
@@ -662,7 +662,7 @@ Partial Class PaymentMethodsForm
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Arriba
         Me.PreviousButton.Image = Nothing
@@ -790,7 +790,7 @@ Partial Class PaymentMethodsForm
         Me.VatRefundButton.BackColor = System.Drawing.Color.Transparent
         Me.VatRefundButton.ConHover = True
         Me.VatRefundButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VatRefundButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton
+        Me.VatRefundButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.VatRefundButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VatRefundButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VatRefundButton.Image = Nothing
@@ -801,7 +801,7 @@ Partial Class PaymentMethodsForm
         Me.VatRefundButton.TabIndex = 56
         Me.VatRefundButton.Text = "DevoluIVA"
         Me.VatRefundButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VatRefundButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.VatRefundButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelTotal
         '
@@ -840,9 +840,9 @@ Partial Class PaymentMethodsForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Moderno
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadradas
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(403, 82)
         Me.Calculator.MargenDer = 5
@@ -907,7 +907,7 @@ Partial Class PaymentMethodsForm
         Me.NoMoreTicketsButton.BackColor = System.Drawing.Color.Transparent
         Me.NoMoreTicketsButton.ConHover = True
         Me.NoMoreTicketsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NoMoreTicketsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton
+        Me.NoMoreTicketsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.NoMoreTicketsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NoMoreTicketsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.NoMoreTicketsButton.Image = Nothing
@@ -918,7 +918,7 @@ Partial Class PaymentMethodsForm
         Me.NoMoreTicketsButton.TabIndex = 56
         Me.NoMoreTicketsButton.Text = "NoMasTickets"
         Me.NoMoreTicketsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoMoreTicketsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.NoMoreTicketsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelPuntos
         '
@@ -1007,7 +1007,7 @@ Partial Class PaymentMethodsForm
         Me.EasyGoBalanceButton.BackColor = System.Drawing.Color.Transparent
         Me.EasyGoBalanceButton.ConHover = True
         Me.EasyGoBalanceButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EasyGoBalanceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton
+        Me.EasyGoBalanceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EasyGoBalanceButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EasyGoBalanceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.EasyGoBalanceButton.Image = Nothing
@@ -1018,7 +1018,7 @@ Partial Class PaymentMethodsForm
         Me.EasyGoBalanceButton.TabIndex = 56
         Me.EasyGoBalanceButton.Text = "Consulta de Saldo"
         Me.EasyGoBalanceButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EasyGoBalanceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.EasyGoBalanceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LblEnviarEmail
         '
@@ -1051,7 +1051,7 @@ Partial Class PaymentMethodsForm
         Me.ReceiptButton.TabIndex = 58
         Me.ReceiptButton.Text = "Tic Recever    "
         Me.ReceiptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReceiptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.ReceiptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         Me.ReceiptButton.Visible = False
         '
         'BtnEnviarEmail
@@ -1070,7 +1070,7 @@ Partial Class PaymentMethodsForm
         Me.SendEmailButton.TabIndex = 56
         Me.SendEmailButton.Text = Nothing
         Me.SendEmailButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SendEmailButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.SendEmailButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         Me.SendEmailButton.Visible = False
         '
         'BtniRecever
@@ -1089,7 +1089,7 @@ Partial Class PaymentMethodsForm
         Me.IReceiverButton.TabIndex = 59
         Me.IReceiverButton.Text = "Fra iRecever   "
         Me.IReceiverButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.IReceiverButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.IReceiverButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         Me.IReceiverButton.Visible = False
         '
         'FuncionFacturaAlbaran
@@ -1108,7 +1108,7 @@ Partial Class PaymentMethodsForm
         Me.InvoiceDeliveryNoteButton.TabIndex = 60
         Me.InvoiceDeliveryNoteButton.Text = "Factura de Albarán"
         Me.InvoiceDeliveryNoteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InvoiceDeliveryNoteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.InvoiceDeliveryNoteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelLoyalty
         '
@@ -1155,7 +1155,7 @@ Partial Class PaymentMethodsForm
         Me.LoyaltyButton.BackColor = System.Drawing.Color.Transparent
         Me.LoyaltyButton.ConHover = True
         Me.LoyaltyButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoyaltyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Boton
+        Me.LoyaltyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LoyaltyButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoyaltyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoyaltyButton.Image = Nothing
@@ -1166,7 +1166,7 @@ Partial Class PaymentMethodsForm
         Me.LoyaltyButton.TabIndex = 56
         Me.LoyaltyButton.Text = "Zerosix"
         Me.LoyaltyButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoyaltyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Standar
+        Me.LoyaltyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PaymentMethodsForm
         '

@@ -182,7 +182,7 @@ Partial Class PaymentMethodsForm2
         Me.PaymentsTotalAmountLabel.Text = "12365836,00"
         Me.PaymentsTotalAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaymentsTotalAmountLabel.Value = New Decimal(New Integer() {12365836, 0, 0, 0})
-        Me.PaymentsTotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.IdSistema
+        Me.PaymentsTotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.PaymentsTotalAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblFPTotalDes
@@ -222,7 +222,7 @@ Partial Class PaymentMethodsForm2
         Me.TotalAmountLabel.Text = "98836,00 €"
         Me.TotalAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalAmountLabel.Value = New Decimal(New Integer() {9883600, 0, 0, 131072})
-        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.IdSistema
+        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.TotalAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalAmountLabel.VerMoneda = True
         '
@@ -284,7 +284,7 @@ Partial Class PaymentMethodsForm2
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SalirPuerta
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(29, 11)
         Me.ExitButton.Name = "FuncionSalir"
@@ -468,7 +468,7 @@ Partial Class PaymentMethodsForm2
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BuscarSiguiente
+        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.NextButton.Image = Nothing
         Me.NextButton.Location = New System.Drawing.Point(346, 371)
         Me.NextButton.Name = "BtnSiguiente"
@@ -477,7 +477,7 @@ Partial Class PaymentMethodsForm2
         Me.NextButton.TabIndex = 56
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'BtnFP6
         '
@@ -502,7 +502,7 @@ Partial Class PaymentMethodsForm2
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BuscarAnterior
+        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.PreviousButton.Image = Nothing
         Me.PreviousButton.Location = New System.Drawing.Point(346, 17)
         Me.PreviousButton.Name = "BtnAnterior"
@@ -511,7 +511,7 @@ Partial Class PaymentMethodsForm2
         Me.PreviousButton.TabIndex = 55
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'BtnFP5
         '
@@ -678,9 +678,9 @@ Partial Class PaymentMethodsForm2
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Cubicos
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangulares
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(417, 82)
         Me.Calculator.MargenDer = 5
@@ -962,7 +962,7 @@ Partial Class PaymentMethodsForm2
         Me.Fp1AmountLabel.Text = "1236,00"
         Me.Fp1AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Fp1AmountLabel.Value = New Decimal(New Integer() {1236, 0, 0, 0})
-        Me.Fp1AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.IdSistema
+        Me.Fp1AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.Fp1AmountLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblFP1Des

@@ -377,7 +377,7 @@ Partial Public Class PaymentMethodsForm2
         If Not ModeFlags.ZeroTotal.Enabled AndAlso amount = 0D Then
             Return True
         ElseIf amount < 0D AndAlso _documentTotal > 0D Then
-            CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(13771), MessageBoxIcon.Hand, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False)
+            CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(13771), MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Calculator.PulsarC()
             Return False
         End If
@@ -389,14 +389,14 @@ Partial Public Class PaymentMethodsForm2
             ' Type 6 can never be overpaid. Whenever the typed amount exceeded the remainder,
             ' excessAmount holds it and is always greater than the remainder.
             If excessAmount > _documentTotal - _amountPaid Then
-                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4608), MessageBoxIcon.Hand, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4608), MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Calculator.PulsarC()
                 Return False
             End If
             ' The balance has to cover everything put on type 6 during this dialog. _cardAmount is
             ' raised only after both checks pass.
             If SaleState.CardBalance < amount + _cardAmount Then
-                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4609), MessageBoxIcon.Hand, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4609), MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Calculator.PulsarC()
                 Return False
             End If
@@ -423,7 +423,7 @@ Partial Public Class PaymentMethodsForm2
                     Case Else
                         message = Traducs.Traducs.Traduc(4617)
                 End Select
-                CapaUtil.zInterCU.MessageBoxOk(message, MessageBoxIcon.Hand, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(message, MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Calculator.PulsarC()
                 Return False
             Next
@@ -432,7 +432,7 @@ Partial Public Class PaymentMethodsForm2
         ' be entered.
         If TextConverter.ToText(PosSettings.GetPaymentGroup(context._paymentRow.Codigo)) <> "" Then
             For Each existing As PaymentEntry In _payments.FindAll(AddressOf context.IsSameGroup)
-                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(22074), MessageBoxIcon.Hand, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(22074), MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Calculator.PulsarC()
                 Return False
             Next
@@ -461,13 +461,13 @@ Partial Public Class PaymentMethodsForm2
             ' With no gift cheque method configured, excessAmount is left as it is and the
             ' overpayment falls through to the change logic below.
             If _giftChequeMethod Is Nothing Then
-                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4619), MessageBoxIcon.Hand, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4619), MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Else
                 ' Example: 30 left and a 50 cheque gives an entry of 50 plus a gift cheque entry
                 ' of -20. Answering no records nothing extra, but the excess is still cleared, so
                 ' no cash change is shown.
                 Dim giftChange As Decimal = CapaUtil.zDecimales.FPrecioParaTotal(excessAmount - amount)
-                If CapaUtil.zInterCU.MessageBoxQuestion(String.Format(Traducs.Traducs.Traduc(4620) & " ({0:C}) " & Traducs.Traducs.Traduc(4621) & " ({1:C})." & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(4622) & " ({2:C})?", CapaUtil.zDecimales.FPrecioParaTotal(excessAmount), CapaUtil.zDecimales.FPrecioParaTotal(amount), giftChange), MessageBoxDefaultButton.Button1, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False) <> DialogResult.Yes Then
+                If CapaUtil.zInterCU.MessageBoxQuestion(String.Format(Traducs.Traducs.Traduc(4620) & " ({0:C}) " & Traducs.Traducs.Traduc(4621) & " ({1:C})." & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(4622) & " ({2:C})?", CapaUtil.zDecimales.FPrecioParaTotal(excessAmount), CapaUtil.zDecimales.FPrecioParaTotal(amount), giftChange), MessageBoxDefaultButton.Button1, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) <> DialogResult.Yes Then
                     SaleState.GiftChequeChange = False
                 Else
                     entry.Amount = excessAmount
@@ -480,13 +480,13 @@ Partial Public Class PaymentMethodsForm2
         End If
         If context._paymentRow.Tipo_FP = 9D AndAlso excessAmount <> 0D Then
             If _exchangeVoucherMethod Is Nothing Then
-                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4624), MessageBoxIcon.Hand, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4624), MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Else
                 ' Same rule as for gift cheques: on yes the voucher entry takes the whole amount
                 ' and a negative exchange voucher entry takes the surplus. Either answer clears
                 ' the excess.
                 Dim voucherChange As Decimal = CapaUtil.zDecimales.FPrecioParaTotal(excessAmount - amount)
-                If CapaUtil.zInterCU.MessageBoxQuestion(String.Format(Traducs.Traducs.Traduc(4625) & " ({0:C}) " & Traducs.Traducs.Traduc(4621) & " ({1:C})." & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(4626) & " ({2:C})?", CapaUtil.zDecimales.FPrecioParaTotal(excessAmount), CapaUtil.zDecimales.FPrecioParaTotal(amount), voucherChange), MessageBoxDefaultButton.Button1, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False) = DialogResult.Yes Then
+                If CapaUtil.zInterCU.MessageBoxQuestion(String.Format(Traducs.Traducs.Traduc(4625) & " ({0:C}) " & Traducs.Traducs.Traduc(4621) & " ({1:C})." & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(4626) & " ({2:C})?", CapaUtil.zDecimales.FPrecioParaTotal(excessAmount), CapaUtil.zDecimales.FPrecioParaTotal(amount), voucherChange), MessageBoxDefaultButton.Button1, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.Yes Then
                     entry.Amount = excessAmount
                     _payments.Add(New PaymentEntry() With {.PaymentMethod = _exchangeVoucherMethod, .Amount = -voucherChange})
                 End If
@@ -505,7 +505,7 @@ Partial Public Class PaymentMethodsForm2
             ' refunds, methods without change and pound payments.
             If context._paymentRow.Codigo = 1D OrElse context._paymentRow.FormaPago_Destino = 1D OrElse SaleState.IsRefund OrElse noChange OrElse context._paymentRow.Activar_Divisa_Gibraltar Then
                 showChange = True
-            ElseIf _creditCardMethod IsNot Nothing AndAlso CapaUtil.zInterCU.MessageBoxBDP(Traducs.Traducs.Traduc(4627), CapaUtil.zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, CapaUtil.MessageBoxStyle.EstiloBasico.Normal, 0, False) = DialogResult.Yes Then
+            ElseIf _creditCardMethod IsNot Nothing AndAlso CapaUtil.zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(4627), CapaUtil.zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.Yes Then
                 Dim paymentsSum As Decimal = _payments.Sum(New Func(Of PaymentEntry, Decimal)(AddressOf PredicateCache._sharedInstance.AmountOf))
                 entry.Amount += tenderedTotal - paymentsSum
                 Dim cardChange As Decimal = -(tenderedTotal - _documentTotal)

@@ -141,7 +141,7 @@ Partial Class PendingBalancesForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ZBASE_Aceptar
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(617, 11)
         Me.AcceptButton.Name = "ZBotonAceptar"
@@ -150,7 +150,7 @@ Partial Class PendingBalancesForm
         Me.AcceptButton.TabIndex = 30
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ZBASE_Aceptar
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'NextButton
         '
@@ -158,9 +158,9 @@ Partial Class PendingBalancesForm
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.NaranjaOscuroAzul
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Desplazar_Abajo
+        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.NextButton.Image = Nothing
         Me.NextButton.Location = New System.Drawing.Point(957, 498)
         Me.NextButton.Name = "ZBotonSiguiente"
@@ -169,7 +169,7 @@ Partial Class PendingBalancesForm
         Me.NextButton.TabIndex = 29
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Desplazar_Abajo
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'LastButton
         '
@@ -177,9 +177,9 @@ Partial Class PendingBalancesForm
         Me.LastButton.BackColor = System.Drawing.Color.Transparent
         Me.LastButton.ConHover = True
         Me.LastButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.NaranjaOscuroAzul
+        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
         Me.LastButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Desplazar_UltimoRegistro
+        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.LastButton.Image = Nothing
         Me.LastButton.Location = New System.Drawing.Point(957, 553)
         Me.LastButton.Name = "ZBotonUltimo"
@@ -188,7 +188,7 @@ Partial Class PendingBalancesForm
         Me.LastButton.TabIndex = 28
         Me.LastButton.Text = Nothing
         Me.LastButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LastButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Desplazar_UltimoRegistro
+        Me.LastButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'PreviousButton
         '
@@ -196,9 +196,9 @@ Partial Class PendingBalancesForm
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.NaranjaOscuroAzul
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Desplazar_Arriba
+        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.PreviousButton.Image = Nothing
         Me.PreviousButton.Location = New System.Drawing.Point(957, 61)
         Me.PreviousButton.Name = "ZBotonAnterior"
@@ -207,7 +207,7 @@ Partial Class PendingBalancesForm
         Me.PreviousButton.TabIndex = 27
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Desplazar_Arriba
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'FirstButton
         '
@@ -215,9 +215,9 @@ Partial Class PendingBalancesForm
         Me.FirstButton.BackColor = System.Drawing.Color.Transparent
         Me.FirstButton.ConHover = True
         Me.FirstButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.NaranjaOscuroAzul
+        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
         Me.FirstButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Desplazar_PrimerRegistro
+        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.FirstButton.Image = Nothing
         Me.FirstButton.Location = New System.Drawing.Point(957, 6)
         Me.FirstButton.Name = "ZBotonPrimero"
@@ -226,7 +226,7 @@ Partial Class PendingBalancesForm
         Me.FirstButton.TabIndex = 26
         Me.FirstButton.Text = Nothing
         Me.FirstButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Desplazar_PrimerRegistro
+        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'ExitButton
         '
@@ -235,7 +235,7 @@ Partial Class PendingBalancesForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ZBASE_Salir
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(807, 11)
         Me.ExitButton.Name = "ZBotonSinFocoSalir"
@@ -244,7 +244,7 @@ Partial Class PendingBalancesForm
         Me.ExitButton.TabIndex = 25
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ZBASE_Salir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Saldos_CabeceraUltraGrid
         '
@@ -495,7 +495,7 @@ Partial Class PendingBalancesForm
         Me.PrintButton.ConHover = True
         Me.PrintButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ZBASE_Explorar
+        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PrintButton.Image = Nothing
         Me.PrintButton.Location = New System.Drawing.Point(237, 11)
         Me.PrintButton.Name = "Imprimir"
@@ -504,7 +504,7 @@ Partial Class PendingBalancesForm
         Me.PrintButton.TabIndex = 31
         Me.PrintButton.Text = "Imprimir"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ZBASE_Explorar
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BalanceSummaryButton
         '
@@ -513,7 +513,7 @@ Partial Class PendingBalancesForm
         Me.BalanceSummaryButton.ConHover = True
         Me.BalanceSummaryButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BalanceSummaryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BalanceSummaryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ZBASE_Explorar
+        Me.BalanceSummaryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.BalanceSummaryButton.Image = Nothing
         Me.BalanceSummaryButton.Location = New System.Drawing.Point(47, 11)
         Me.BalanceSummaryButton.Name = "ResumenSaldos"
@@ -522,7 +522,7 @@ Partial Class PendingBalancesForm
         Me.BalanceSummaryButton.TabIndex = 32
         Me.BalanceSummaryButton.Text = "Resumen Saldos y Comensales"
         Me.BalanceSummaryButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BalanceSummaryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ZBASE_Explorar
+        Me.BalanceSummaryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Salones
         '
@@ -531,7 +531,7 @@ Partial Class PendingBalancesForm
         Me.Salones.ConHover = True
         Me.Salones.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Salones.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Salones.Icono = CapaRecursos.BotonNaranja.IconoBoton.ZBASE_Explorar
+        Me.Salones.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.Salones.Image = Nothing
         Me.Salones.Location = New System.Drawing.Point(427, 11)
         Me.Salones.Name = "Salones"
@@ -540,7 +540,7 @@ Partial Class PendingBalancesForm
         Me.Salones.TabIndex = 33
         Me.Salones.Text = "Todos los Salones"
         Me.Salones.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Salones.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ZBASE_Explorar
+        Me.Salones.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormTpvSaldos
         '

@@ -242,7 +242,7 @@ Partial Class PerchasConsultarForm
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FinFlecha
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(829, 358)
         Me.EndButton.Name = "BtnFin"
@@ -251,7 +251,7 @@ Partial Class PerchasConsultarForm
         Me.EndButton.TabIndex = 64
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FinFlecha
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnDown
         '

@@ -526,7 +526,7 @@ Partial Class PlanningAppointmentForm
 		Me.SmsButton.TabStop = false
 		Me.SmsButton.Text = "SMS"
 		Me.SmsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.SmsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Blue
+		Me.SmsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
 		'
 		'Mail
 		'
@@ -545,7 +545,7 @@ Partial Class PlanningAppointmentForm
 		Me.MailButton.TabStop = false
 		Me.MailButton.Text = "E-Mail"
 		Me.MailButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.MailButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Blue
+		Me.MailButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
 		'
 		'ButtonAceptar
 		'
@@ -554,7 +554,7 @@ Partial Class PlanningAppointmentForm
 		Me.AcceptButton.ConHover = true
 		Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Confirmar
+		Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
 		Me.AcceptButton.Image = Nothing
 		Me.AcceptButton.Location = New System.Drawing.Point(793, 11)
 		Me.AcceptButton.Name = "ButtonAceptar"
@@ -564,7 +564,7 @@ Partial Class PlanningAppointmentForm
 		Me.AcceptButton.TabStop = false
 		Me.AcceptButton.Text = "Aceptar"
 		Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Rojo
+		Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
 		'
 		'ButtonCancelar
 		'
@@ -583,7 +583,7 @@ Partial Class PlanningAppointmentForm
 		Me.CancelButton.TabStop = false
 		Me.CancelButton.Text = "Cancelar"
 		Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cafe
+		Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
 		'
 		'ButtonImprimir
 		'
@@ -602,7 +602,7 @@ Partial Class PlanningAppointmentForm
 		Me.PrintButton.TabStop = false
 		Me.PrintButton.Text = "Imprimir"
 		Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Blue
+		Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
 		'
 		'Departamentos
 		'
@@ -633,7 +633,7 @@ Partial Class PlanningAppointmentForm
 		Me.DepartmentsPluContainer.TamanyoBordePLUs = 1
 		Me.DepartmentsPluContainer.Text = "ZContenedorPLUs1"
 		Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Texto
-		Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.NORMAL
+		Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
 		'
 		'PLUs
 		'
@@ -664,7 +664,7 @@ Partial Class PlanningAppointmentForm
 		Me.PluContainer.TamanyoBordePLUs = 1
 		Me.PluContainer.Text = "ZContenedorPLUs1"
 		Me.PluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Texto
-		Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.NORMAL
+		Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
 		'
 		'ZTecladoTactil1
 		'
@@ -797,10 +797,10 @@ Partial Class PlanningAppointmentForm
 		Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
 		Me.Calculator.ColorTexto = System.Drawing.Color.Empty
 		Me.Calculator.EnabledTeclas = true
-		Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Tradicional_3D
-		Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Mediano
+		Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+		Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
 		Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-		Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+		Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
 		Me.Calculator.LabCal = ""
 		Me.Calculator.Location = New System.Drawing.Point(793, 44)
 		Me.Calculator.MargenDer = 3

@@ -39,7 +39,7 @@ Partial Class PlanningForm
         Me.IntervalIncrementLongButton = New CapaRecursos.BotonNaranja()
         Me.ColorDialogProperty = New System.Windows.Forms.ColorDialog()
         Me.PlanningControl = New CapaUtil.TableLayoutPlanning()
-        Me.ToolStrip = New CapaUtil.ToolStripBDP()
+        Me.ToolStrip = New CapaUtil.ToolStripRENVEREL()
         Me.PlanningLabel = New System.Windows.Forms.ToolStripLabel()
         Me.DescriptionButton = New System.Windows.Forms.ToolStripButton()
         Me.DateButton = New System.Windows.Forms.ToolStripButton()
@@ -180,7 +180,7 @@ Partial Class PlanningForm
         Me.MoveButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveButton.ConHover = True
         Me.MoveButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.MoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.MoveButton.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MoveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.MoveButton.Image = Nothing
@@ -277,9 +277,9 @@ Partial Class PlanningForm
         Me.ResourceDecrementButton.BackColor = System.Drawing.Color.Transparent
         Me.ResourceDecrementButton.ConHover = True
         Me.ResourceDecrementButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResourceDecrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.ResourceDecrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ResourceDecrementButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResourceDecrementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaIzquierda
+        Me.ResourceDecrementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.ResourceDecrementButton.Image = Nothing
         Me.ResourceDecrementButton.Location = New System.Drawing.Point(1, 1)
         Me.ResourceDecrementButton.Margin = New System.Windows.Forms.Padding(1)
@@ -294,9 +294,9 @@ Partial Class PlanningForm
         Me.ResourceIncrementButton.BackColor = System.Drawing.Color.Transparent
         Me.ResourceIncrementButton.ConHover = True
         Me.ResourceIncrementButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResourceIncrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.ResourceIncrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ResourceIncrementButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResourceIncrementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDerecha
+        Me.ResourceIncrementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.ResourceIncrementButton.Image = Nothing
         Me.ResourceIncrementButton.Location = New System.Drawing.Point(65, 1)
         Me.ResourceIncrementButton.Margin = New System.Windows.Forms.Padding(1)
@@ -311,9 +311,9 @@ Partial Class PlanningForm
         Me.ResourceDecrementLongButton.BackColor = System.Drawing.Color.Transparent
         Me.ResourceDecrementLongButton.ConHover = True
         Me.ResourceDecrementLongButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResourceDecrementLongButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.ResourceDecrementLongButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ResourceDecrementLongButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResourceDecrementLongButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDobleIzquierda
+        Me.ResourceDecrementLongButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.ResourceDecrementLongButton.Image = Nothing
         Me.ResourceDecrementLongButton.Location = New System.Drawing.Point(1, 37)
         Me.ResourceDecrementLongButton.Margin = New System.Windows.Forms.Padding(1)
@@ -328,9 +328,9 @@ Partial Class PlanningForm
         Me.ResourceIncrementLongButton.BackColor = System.Drawing.Color.Transparent
         Me.ResourceIncrementLongButton.ConHover = True
         Me.ResourceIncrementLongButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResourceIncrementLongButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.ResourceIncrementLongButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ResourceIncrementLongButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResourceIncrementLongButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDobleDerecha
+        Me.ResourceIncrementLongButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.ResourceIncrementLongButton.Image = Nothing
         Me.ResourceIncrementLongButton.Location = New System.Drawing.Point(65, 37)
         Me.ResourceIncrementLongButton.Margin = New System.Windows.Forms.Padding(1)
@@ -373,7 +373,7 @@ Partial Class PlanningForm
         Me.IntervalDecrementButton.BackColor = System.Drawing.Color.Transparent
         Me.IntervalDecrementButton.ConHover = True
         Me.IntervalDecrementButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IntervalDecrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.IntervalDecrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.IntervalDecrementButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IntervalDecrementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.IntervalDecrementButton.Image = Nothing
@@ -390,9 +390,9 @@ Partial Class PlanningForm
         Me.IntervalDecrementLongButton.BackColor = System.Drawing.Color.Transparent
         Me.IntervalDecrementLongButton.ConHover = True
         Me.IntervalDecrementLongButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IntervalDecrementLongButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.IntervalDecrementLongButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.IntervalDecrementLongButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.IntervalDecrementLongButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDobleArriba
+        Me.IntervalDecrementLongButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.IntervalDecrementLongButton.Image = Nothing
         Me.IntervalDecrementLongButton.Location = New System.Drawing.Point(65, 1)
         Me.IntervalDecrementLongButton.Margin = New System.Windows.Forms.Padding(1)
@@ -407,7 +407,7 @@ Partial Class PlanningForm
         Me.IntervalIncrementButton.BackColor = System.Drawing.Color.Transparent
         Me.IntervalIncrementButton.ConHover = True
         Me.IntervalIncrementButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IntervalIncrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.IntervalIncrementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.IntervalIncrementButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IntervalIncrementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.IntervalIncrementButton.Image = Nothing
@@ -424,9 +424,9 @@ Partial Class PlanningForm
         Me.IntervalIncrementLongButton.BackColor = System.Drawing.Color.Transparent
         Me.IntervalIncrementLongButton.ConHover = True
         Me.IntervalIncrementLongButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IntervalIncrementLongButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.COMPACT
+        Me.IntervalIncrementLongButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.IntervalIncrementLongButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.IntervalIncrementLongButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDobleAbajo
+        Me.IntervalIncrementLongButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.IntervalIncrementLongButton.Image = Nothing
         Me.IntervalIncrementLongButton.Location = New System.Drawing.Point(65, 37)
         Me.IntervalIncrementLongButton.Margin = New System.Windows.Forms.Padding(1)
@@ -479,7 +479,7 @@ Partial Class PlanningForm
         Me.ToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip.Margin = New System.Windows.Forms.Padding(0, 0, 0, 3)
         Me.ToolStrip.Name = "ToolStrip1"
-        Me.ToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.AzulRedmond
+        Me.ToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ToolStrip.Size = New System.Drawing.Size(1018, 39)
         Me.ToolStrip.TabIndex = 0
         '
@@ -552,7 +552,7 @@ Partial Class PlanningForm
     Friend WithEvents PlanningBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents HorarioBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ServicesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ToolStrip As CapaUtil.ToolStripBDP
+    Friend WithEvents ToolStrip As CapaUtil.ToolStripRENVEREL
     Friend WithEvents PlanningLabel As System.Windows.Forms.ToolStripLabel
     Friend WithEvents DescriptionButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DateButton As System.Windows.Forms.ToolStripButton

@@ -62,7 +62,7 @@ Partial Class PointsInquiryForm
         Me.ClienteButton.TabIndex = 56
         Me.ClienteButton.Text = "Buscar Cliente"
         Me.ClienteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClienteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Neutro
+        Me.ClienteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SalirButton
         '
@@ -98,7 +98,7 @@ Partial Class PointsInquiryForm
         Me.PrintButton.TabIndex = 57
         Me.PrintButton.Text = "Imprimir"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Neutro
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'InfoPanel
         '
@@ -131,7 +131,7 @@ Partial Class PointsInquiryForm
         Me.TotalOrderLabel.TabIndex = 38
         Me.TotalOrderLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalOrderLabel.Value = Nothing
-        Me.TotalOrderLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DECIMALES_Resumido
+        Me.TotalOrderLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.TotalOrderLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalOrderLabel.VerMoneda = True
         '
@@ -174,7 +174,7 @@ Partial Class PointsInquiryForm
         Me.PointsAmountLabel.TabIndex = 35
         Me.PointsAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PointsAmountLabel.Value = Nothing
-        Me.PointsAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DECIMALES_Resumido
+        Me.PointsAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.PointsAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PointsAmountLabel.VerMoneda = True
         '
@@ -201,7 +201,7 @@ Partial Class PointsInquiryForm
         Me.PointsLabel.TabIndex = 33
         Me.PointsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PointsLabel.Value = Nothing
-        Me.PointsLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DECIMALES_Resumido
+        Me.PointsLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.PointsLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label4

@@ -188,9 +188,9 @@ Partial Class PriceModificationForm
         Me.Keypad.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Keypad.ColorTexto = System.Drawing.Color.Empty
         Me.Keypad.EnabledTeclas = True
-        Me.Keypad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Moderno
+        Me.Keypad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Keypad.ForeColorPantalla = System.Drawing.Color.White
-        Me.Keypad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangulos
+        Me.Keypad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Keypad.LabCal = ""
         Me.Keypad.Location = New System.Drawing.Point(383, 303)
         Me.Keypad.MargenDer = 3

@@ -109,7 +109,7 @@ Partial Class PriceStockConsultForm
         Me.DepartmentsPanel.TamanyoBordePLUs = 1
         Me.DepartmentsPanel.Text = "ZContenedorPLUs1"
         Me.DepartmentsPanel.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Imagen_Arriba_Texto_Centrado_Abajo
-        Me.DepartmentsPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.sinBorde
+        Me.DepartmentsPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ProductsPanel
         '
@@ -140,7 +140,7 @@ Partial Class PriceStockConsultForm
         Me.ProductsPanel.TamanyoBordePLUs = 1
         Me.ProductsPanel.Text = "ZContenedorPLUs1"
         Me.ProductsPanel.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Imagen_Arriba_Texto_Centrado_Abajo
-        Me.ProductsPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.sinBorde
+        Me.ProductsPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'CodeLabel
         '
@@ -542,7 +542,7 @@ Partial Class PriceStockConsultForm
         Me.OtherSizesStockButton.BackColor = System.Drawing.Color.Transparent
         Me.OtherSizesStockButton.ConHover = True
         Me.OtherSizesStockButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OtherSizesStockButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Estandar_Radio8
+        Me.OtherSizesStockButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.OtherSizesStockButton.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OtherSizesStockButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.OtherSizesStockButton.Image = Nothing
@@ -561,7 +561,7 @@ Partial Class PriceStockConsultForm
         Me.OtherStoresStockButton.BackColor = System.Drawing.Color.Transparent
         Me.OtherStoresStockButton.ConHover = True
         Me.OtherStoresStockButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OtherStoresStockButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Estandar_Radio8
+        Me.OtherStoresStockButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.OtherStoresStockButton.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OtherStoresStockButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.OtherStoresStockButton.Image = Nothing
@@ -590,10 +590,10 @@ Partial Class PriceStockConsultForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Superior
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Negro_Naranja_Semicentrado
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Normal
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(717, 53)
         Me.Calculator.MargenDer = 3
@@ -620,7 +620,7 @@ Partial Class PriceStockConsultForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Estandar_Radio8
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExitButton.Image = Nothing
@@ -639,7 +639,7 @@ Partial Class PriceStockConsultForm
         Me.SearchPluButton.BackColor = System.Drawing.Color.Transparent
         Me.SearchPluButton.ConHover = True
         Me.SearchPluButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SearchPluButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Estandar_Radio8
+        Me.SearchPluButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.SearchPluButton.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SearchPluButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SearchPluButton.Image = Nothing
@@ -658,7 +658,7 @@ Partial Class PriceStockConsultForm
         Me.ModifyPriceButton.BackColor = System.Drawing.Color.Transparent
         Me.ModifyPriceButton.ConHover = True
         Me.ModifyPriceButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ModifyPriceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Estandar_Radio8
+        Me.ModifyPriceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.ModifyPriceButton.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ModifyPriceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ModifyPriceButton.Image = Nothing

@@ -43,23 +43,23 @@ Partial Public Class PriceStockConsultForm
                 ' An article tied to fast food, a menu, a pack, a treatment or proportions stops
                 ' here with a warning. The display below is never reached for these types.
                 If jArticuloPerfil.CodigoAsocFastFood > 0 Then
-                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4401), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4401), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 End If
                 If jArticuloPerfil.CodigoAsocMenu > 0 Then
-                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4402), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4402), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 End If
                 If jArticuloPerfil.CodigoAsocPack > 0 Then
-                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(15364), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(15364), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 End If
                 If jArticuloPerfil.CodigoAsocTratamiento > 0 Then
-                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4403), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4403), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 End If
                 If jArticuloPerfil.Activar_Proporcion_2 OrElse jArticuloPerfil.Activar_Proporcion_3 OrElse jArticuloPerfil.Activar_Proporcion_4 OrElse jArticuloPerfil.Activar_Proporcion_5 OrElse jArticuloPerfil.Activar_Proporcion_6 OrElse jArticuloPerfil.Activar_Proporcion_7 OrElse jArticuloPerfil.Activar_Proporcion_8 OrElse jArticuloPerfil.Activar_Proporcion_9 Then
-                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4404), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4404), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 End If
                 If gEs_Calculadora_PLUs_Perfiles Then
@@ -111,27 +111,27 @@ Partial Public Class PriceStockConsultForm
                     End If
                     If jArticulo IsNot Nothing Then
                         If jArticulo.CodigoAsocFastFood > 0 Then
-                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4401), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4401), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                             Exit Sub
                         End If
                         If jArticulo.CodigoAsocMenu > 0 Then
-                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4402), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4402), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                             Exit Sub
                         End If
                         If jArticulo.CodigoAsocPack > 0 Then
-                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(15364), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(15364), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                             Exit Sub
                         End If
                         If jArticulo.CodigoAsocTratamiento > 0 Then
-                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4403), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4403), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                             Exit Sub
                         End If
                         If jArticulo.CodigoAsocPack > 0 Then
-                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(15236), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(15236), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                             Exit Sub
                         End If
                         If jArticulo.Es_Activar_Proporcion_2 OrElse jArticulo.Es_Activar_Proporcion_3 OrElse jArticulo.Es_Activar_Proporcion_4 OrElse jArticulo.Es_Activar_Proporcion_5 OrElse jArticulo.Es_Activar_Proporcion_6 OrElse jArticulo.Es_Activar_Proporcion_7 OrElse jArticulo.Es_Activar_Proporcion_8 OrElse jArticulo.Es_Activar_Proporcion_9 Then
-                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4404), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                            CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4404), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                             Exit Sub
                         End If
                     End If
@@ -141,7 +141,7 @@ Partial Public Class PriceStockConsultForm
             ' Every path that did not resolve an article ends here with a warning and leaves the
             ' screen data unchanged.
             If jArticulo Is Nothing Then
-                CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4405), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4405), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             End If
 
@@ -203,7 +203,7 @@ Partial Public Class PriceStockConsultForm
                     Catch ex As Exception
                         ' Any failure while reading the variant lines aborts the lookup with a
                         ' warning.
-                        CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4406), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.MessageBoxStyle.EstiloBasico.Aviso, 0, False)
+                        CapaUtil.zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(4406), jCodigoLeido), MessageBoxIcon.Exclamation, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                         Exit Sub
                     End Try
                 End If

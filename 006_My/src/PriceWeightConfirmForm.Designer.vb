@@ -406,9 +406,9 @@ Partial Class PriceWeightConfirmForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.btnFin
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(383, 236)
         Me.EndButton.Name = "BtnFin"
@@ -417,7 +417,7 @@ Partial Class PriceWeightConfirmForm
         Me.EndButton.TabIndex = 80
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnFin
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnDown
         '
@@ -429,9 +429,9 @@ Partial Class PriceWeightConfirmForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.btnAbajo
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(383, 185)
         Me.DownButton.Name = "BtnDown"
@@ -440,7 +440,7 @@ Partial Class PriceWeightConfirmForm
         Me.DownButton.TabIndex = 79
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnAbajo
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'BtnUp
         '
@@ -452,9 +452,9 @@ Partial Class PriceWeightConfirmForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.btnArriba
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(383, 62)
         Me.UpButton.Name = "BtnUp"
@@ -463,7 +463,7 @@ Partial Class PriceWeightConfirmForm
         Me.UpButton.TabIndex = 78
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnArriba
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'BtnInicio
         '
@@ -475,9 +475,9 @@ Partial Class PriceWeightConfirmForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.btnInicio
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(383, 11)
         Me.HomeButton.Name = "BtnInicio"
@@ -486,7 +486,7 @@ Partial Class PriceWeightConfirmForm
         Me.HomeButton.TabIndex = 77
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnInicio
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'PanelLTotal
         '
@@ -524,7 +524,7 @@ Partial Class PriceWeightConfirmForm
         Me.TotalValueLabel.Text = "888888,88"
         Me.TotalValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValueLabel.Value = New Decimal(New Integer() {88888888, 0, 0, 131072})
-        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Precio
+        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValueLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'PanelLPropina
@@ -563,7 +563,7 @@ Partial Class PriceWeightConfirmForm
         Me.TipValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TipValueLabel.Value = New Decimal(New Integer() {88888888, 0, 0, 131072})
         Me.TipValueLabel.VerCeros = False
-        Me.TipValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Precio
+        Me.TipValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TipValueLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'PanelLDescuento
@@ -602,7 +602,7 @@ Partial Class PriceWeightConfirmForm
         Me.DiscountValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DiscountValueLabel.Value = New Decimal(New Integer() {88888888, 0, 0, 131072})
         Me.DiscountValueLabel.VerCeros = False
-        Me.DiscountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Precio
+        Me.DiscountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DiscountValueLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'PanelLRecargo
@@ -641,7 +641,7 @@ Partial Class PriceWeightConfirmForm
         Me.SurchargeValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SurchargeValueLabel.Value = New Decimal(New Integer() {88888888, 0, 0, 131072})
         Me.SurchargeValueLabel.VerCeros = False
-        Me.SurchargeValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Precio
+        Me.SurchargeValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.SurchargeValueLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Grid
@@ -1017,7 +1017,7 @@ Partial Class PriceWeightConfirmForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.btnAceptar
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(381, 14)
         Me.AcceptButton.Name = "BtnAceptar"
@@ -1026,7 +1026,7 @@ Partial Class PriceWeightConfirmForm
         Me.AcceptButton.TabIndex = 64
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnAceptar
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'BtnCancelar
         '
@@ -1039,7 +1039,7 @@ Partial Class PriceWeightConfirmForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.btnCancelar
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(125, 14)
         Me.CancelButton.Name = "BtnCancelar"
@@ -1048,7 +1048,7 @@ Partial Class PriceWeightConfirmForm
         Me.CancelButton.TabIndex = 62
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnCancelar
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'Calculadora
         '
@@ -1066,10 +1066,10 @@ Partial Class PriceWeightConfirmForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Degrade3D2
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.NormalColoresPropios
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.redondeada
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(7, 7)
         Me.Calculator.MargenDer = 0
@@ -1112,7 +1112,7 @@ Partial Class PriceWeightConfirmForm
         Me.PriceButton.BackColor = System.Drawing.Color.Transparent
         Me.PriceButton.ConHover = True
         Me.PriceButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PriceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.PriceButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.PriceButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PriceButton.Image = Nothing
@@ -1135,7 +1135,7 @@ Partial Class PriceWeightConfirmForm
         Me.UnitsButton.BackColor = System.Drawing.Color.Transparent
         Me.UnitsButton.ConHover = True
         Me.UnitsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UnitsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.UnitsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.UnitsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UnitsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.UnitsButton.Image = Nothing

@@ -201,7 +201,7 @@ Partial Class PrinterConsoleForm
         Me.TestButton.BackColor = System.Drawing.Color.Transparent
         Me.TestButton.ConHover = True
         Me.TestButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TestButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.TestButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.TestButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.TestButton.Image = Nothing
@@ -217,7 +217,7 @@ Partial Class PrinterConsoleForm
         Me.InitializeButton.BackColor = System.Drawing.Color.Transparent
         Me.InitializeButton.ConHover = True
         Me.InitializeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.InitializeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.InitializeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.InitializeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InitializeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.InitializeButton.Image = Nothing
@@ -273,7 +273,7 @@ Partial Class PrinterConsoleForm
         Me.ActivateReplacedButton.BackColor = System.Drawing.Color.Transparent
         Me.ActivateReplacedButton.ConHover = True
         Me.ActivateReplacedButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ActivateReplacedButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.ActivateReplacedButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ActivateReplacedButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ActivateReplacedButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ActivateReplacedButton.Image = Nothing
@@ -413,7 +413,7 @@ Partial Class PrinterConsoleForm
         Me.DeactivateButton.BackColor = System.Drawing.Color.Transparent
         Me.DeactivateButton.ConHover = True
         Me.DeactivateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeactivateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.DeactivateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.DeactivateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeactivateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.DeactivateButton.Image = Nothing
@@ -635,7 +635,7 @@ Partial Class PrinterConsoleForm
         Me.ScrollEndButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollEndButton.ConHover = True
         Me.ScrollEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.ScrollEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ScrollEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Derecha
         Me.ScrollEndButton.Image = Nothing
@@ -651,9 +651,9 @@ Partial Class PrinterConsoleForm
         Me.ScrollDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollDownButton.ConHover = True
         Me.ScrollDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ScrollDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ScrollDownButton.Image = Nothing
         Me.ScrollDownButton.Location = New System.Drawing.Point(881, 250)
         Me.ScrollDownButton.Name = "TellaNoBotonScrollBajar"
@@ -667,9 +667,9 @@ Partial Class PrinterConsoleForm
         Me.ScrollUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollUpButton.ConHover = True
         Me.ScrollUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ScrollUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ScrollUpButton.Image = Nothing
         Me.ScrollUpButton.Location = New System.Drawing.Point(881, 131)
         Me.ScrollUpButton.Name = "TellaNoBotonScrollSubir"
@@ -683,7 +683,7 @@ Partial Class PrinterConsoleForm
         Me.ScrollStartButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollStartButton.ConHover = True
         Me.ScrollStartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.ScrollStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ScrollStartButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Izquierda
         Me.ScrollStartButton.Image = Nothing
@@ -715,7 +715,7 @@ Partial Class PrinterConsoleForm
         Me.InitializeConfigButton.ConHover = True
         Me.InitializeConfigButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.InitializeConfigButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InitializeConfigButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar
+        Me.InitializeConfigButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.InitializeConfigButton.Image = Nothing
         Me.InitializeConfigButton.Location = New System.Drawing.Point(246, 9)
         Me.InitializeConfigButton.Name = "BotonNaranjaInicializarConfiguracion"

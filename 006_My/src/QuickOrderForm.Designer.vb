@@ -177,7 +177,7 @@ Partial Class QuickOrderForm
         Me.MinutesLabel.Text = "10:30"
         Me.MinutesLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.MinutesLabel.Value = New Date(1, 1, 1, 10, 30, 0, 0)
-        Me.MinutesLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Hora_Minuto
+        Me.MinutesLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.MinutesLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label4
@@ -215,7 +215,7 @@ Partial Class QuickOrderForm
         Me.HourLabel.Text = "10:30"
         Me.HourLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.HourLabel.Value = New Date(1, 1, 1, 10, 30, 0, 0)
-        Me.HourLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Hora_Minuto
+        Me.HourLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.HourLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'DateLabel
@@ -230,7 +230,7 @@ Partial Class QuickOrderForm
         Me.DateLabel.Text = "27/10/2009"
         Me.DateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.DateLabel.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.DateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SinDecimales
+        Me.DateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.DateLabel.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         '
         'ClientCaption
@@ -479,7 +479,7 @@ Partial Class QuickOrderForm
         Me.AmountLabel.Text = "8888,88 €"
         Me.AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.AmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountLabel.VerMoneda = True
         '
@@ -490,9 +490,9 @@ Partial Class QuickOrderForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Formularios
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.UpGR
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(548, 64)
         Me.UpButton.Name = "BtnUp"
@@ -501,7 +501,7 @@ Partial Class QuickOrderForm
         Me.UpButton.TabIndex = 101
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Scroll_Superior
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'Label3
         '
@@ -522,9 +522,9 @@ Partial Class QuickOrderForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Formularios
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ArriB
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(548, 14)
         Me.HomeButton.Name = "BtnInicio"
@@ -533,7 +533,7 @@ Partial Class QuickOrderForm
         Me.HomeButton.TabIndex = 100
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Scroll_Inicio
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'EndButton
         '
@@ -542,9 +542,9 @@ Partial Class QuickOrderForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Formularios
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.InferiorB
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(548, 239)
         Me.EndButton.Name = "BtnFin"
@@ -553,7 +553,7 @@ Partial Class QuickOrderForm
         Me.EndButton.TabIndex = 103
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Scroll_Fin
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'DownButton
         '
@@ -562,9 +562,9 @@ Partial Class QuickOrderForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Formularios
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.DownGR
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(548, 187)
         Me.DownButton.Name = "BtnDown"
@@ -573,7 +573,7 @@ Partial Class QuickOrderForm
         Me.DownButton.TabIndex = 102
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Scroll_Inferior
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'AcceptButton
         '
@@ -583,7 +583,7 @@ Partial Class QuickOrderForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GuardarGR
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(484, 14)
         Me.AcceptButton.Name = "BtnAceptar"
@@ -602,7 +602,7 @@ Partial Class QuickOrderForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CancelarGR
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(23, 14)
         Me.CancelButton.Name = "BtnCancelar"
@@ -621,7 +621,7 @@ Partial Class QuickOrderForm
         Me.PrintButton.ConHover = True
         Me.PrintButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ImpresoraGR
+        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Imprimir
         Me.PrintButton.Image = Nothing
         Me.PrintButton.Location = New System.Drawing.Point(253, 14)
         Me.PrintButton.Name = "BtnImprimir"

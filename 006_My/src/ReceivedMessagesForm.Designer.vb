@@ -72,7 +72,7 @@ Partial Class ReceivedMessagesForm
         Me.ExitButton.TabIndex = 53
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Naranja
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'SendButton
         '
@@ -81,7 +81,7 @@ Partial Class ReceivedMessagesForm
         Me.SendButton.ConHover = True
         Me.SendButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SendButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SendButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Estandar
+        Me.SendButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SendButton.Image = Nothing
         Me.SendButton.Location = New System.Drawing.Point(270, 17)
         Me.SendButton.Name = "BtnEnviar"
@@ -90,7 +90,7 @@ Partial Class ReceivedMessagesForm
         Me.SendButton.TabIndex = 52
         Me.SendButton.Text = "Enviar Mensajes"
         Me.SendButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SendButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.SendButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ReadButton
         '
@@ -99,7 +99,7 @@ Partial Class ReceivedMessagesForm
         Me.ReadButton.ConHover = True
         Me.ReadButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Estandar
+        Me.ReadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ReadButton.Image = Nothing
         Me.ReadButton.Location = New System.Drawing.Point(51, 17)
         Me.ReadButton.Name = "BtnLeer"
@@ -108,7 +108,7 @@ Partial Class ReceivedMessagesForm
         Me.ReadButton.TabIndex = 51
         Me.ReadButton.Text = "Leer Mensaje"
         Me.ReadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ReadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ContentPanel
         '
@@ -131,9 +131,9 @@ Partial Class ReceivedMessagesForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.CuadradoPlano
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Down
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(607, 194)
         Me.DownButton.Name = "BtnDown"
@@ -142,7 +142,7 @@ Partial Class ReceivedMessagesForm
         Me.DownButton.TabIndex = 63
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Down
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'EndButton
         '
@@ -150,7 +150,7 @@ Partial Class ReceivedMessagesForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.CuadradoPlano
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.EndButton.Image = Nothing
@@ -169,9 +169,9 @@ Partial Class ReceivedMessagesForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.CuadradoPlano
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Up
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(607, 56)
         Me.UpButton.Name = "BtnUp"
@@ -180,7 +180,7 @@ Partial Class ReceivedMessagesForm
         Me.UpButton.TabIndex = 60
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Up
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'HomeButton
         '
@@ -188,7 +188,7 @@ Partial Class ReceivedMessagesForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.CuadradoPlano
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.HomeButton.Image = Nothing

@@ -136,7 +136,7 @@ Partial Class RechargeHistoryForm
         Me.LoadButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Circular
+        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadButton.Image = Nothing
@@ -185,7 +185,7 @@ Partial Class RechargeHistoryForm
         Me.EndDateLabel.Text = "09/03/2010"
         Me.EndDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.EndDateLabel.Value = CType((New Date(2010, 3, 9, 0, 0, 0, 0)), Object)
-        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.T1Decimal
+        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.EndDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label2
@@ -223,7 +223,7 @@ Partial Class RechargeHistoryForm
         Me.StartDateLabel.Text = "09/03/2010"
         Me.StartDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StartDateLabel.Value = CType((New Date(2010, 3, 9, 0, 0, 0, 0)), Object)
-        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.T1Decimal
+        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.StartDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label14
@@ -324,7 +324,7 @@ Partial Class RechargeHistoryForm
         Me.ExitButton.TabIndex = 65
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.paginaAlPie
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'PanelTotales
         '
@@ -352,7 +352,7 @@ Partial Class RechargeHistoryForm
         Me.TotalLabel.TabIndex = 13
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalLabel.Value = Nothing
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.T6Decimales
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.TotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalLabel.VerMoneda = True
         '
@@ -367,7 +367,7 @@ Partial Class RechargeHistoryForm
         Me.RechargesLabel.TabIndex = 12
         Me.RechargesLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.RechargesLabel.Value = Nothing
-        Me.RechargesLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.T6Decimales
+        Me.RechargesLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.RechargesLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.RechargesLabel.VerMoneda = True
         '
@@ -382,7 +382,7 @@ Partial Class RechargeHistoryForm
         Me.CancellationsLabel.TabIndex = 11
         Me.CancellationsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.CancellationsLabel.Value = Nothing
-        Me.CancellationsLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.T6Decimales
+        Me.CancellationsLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.CancellationsLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.CancellationsLabel.VerMoneda = True
         '
@@ -570,9 +570,9 @@ Partial Class RechargeHistoryForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Circular
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.irFinPantalla
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(829, 288)
         Me.EndButton.Name = "BtnFin"
@@ -581,7 +581,7 @@ Partial Class RechargeHistoryForm
         Me.EndButton.TabIndex = 64
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.avanRapidoCircular
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnDown
         '
@@ -590,7 +590,7 @@ Partial Class RechargeHistoryForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Circular
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.abajo
         Me.DownButton.Image = Nothing
@@ -610,9 +610,9 @@ Partial Class RechargeHistoryForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Circular
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.irPrincipio
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(829, 14)
         Me.HomeButton.Name = "BtnInicio"
@@ -621,7 +621,7 @@ Partial Class RechargeHistoryForm
         Me.HomeButton.TabIndex = 61
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.irPrincipio
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'BtnUp
         '
@@ -630,7 +630,7 @@ Partial Class RechargeHistoryForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Circular
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.arriba
         Me.UpButton.Image = Nothing

@@ -188,7 +188,7 @@ Partial Class RectificativeInvoiceForm
         Me.TotalValue.TabIndex = 24
         Me.TotalValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValue.Value = Nothing
-        Me.TotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.TotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'InvoiceDateValue

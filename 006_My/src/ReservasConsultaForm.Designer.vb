@@ -733,7 +733,7 @@ Partial Class ReservasConsultaForm
         Me.BotonPaginaMas.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonPaginaMas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.BotonPaginaMas.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonPaginaMas.Icono = CapaRecursos.BotonNaranja.IconoBoton.PaginaAbajo
+        Me.BotonPaginaMas.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.BotonPaginaMas.Image = Nothing
         Me.BotonPaginaMas.Location = New System.Drawing.Point(955, 468)
         Me.BotonPaginaMas.Margin = New System.Windows.Forms.Padding(4)
@@ -743,7 +743,7 @@ Partial Class ReservasConsultaForm
         Me.BotonPaginaMas.TabIndex = 49
         Me.BotonPaginaMas.Text = Nothing
         Me.BotonPaginaMas.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonPaginaMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.PaginaAbajo
+        Me.BotonPaginaMas.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BotonLineaMas
         '
@@ -796,7 +796,7 @@ Partial Class ReservasConsultaForm
         Me.BotonPaginaMenos.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonPaginaMenos.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.BotonPaginaMenos.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonPaginaMenos.Icono = CapaRecursos.BotonNaranja.IconoBoton.PaginaArriba
+        Me.BotonPaginaMenos.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.BotonPaginaMenos.Image = Nothing
         Me.BotonPaginaMenos.Location = New System.Drawing.Point(955, 27)
         Me.BotonPaginaMenos.Margin = New System.Windows.Forms.Padding(4)
@@ -806,7 +806,7 @@ Partial Class ReservasConsultaForm
         Me.BotonPaginaMenos.TabIndex = 46
         Me.BotonPaginaMenos.Text = Nothing
         Me.BotonPaginaMenos.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonPaginaMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.PaginaArriba
+        Me.BotonPaginaMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'ReservasGrid
         '
@@ -940,7 +940,7 @@ Partial Class ReservasConsultaForm
         Me.OpcionesToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ListadoReservasButton, Me.ProductosReservadosButton, Me.SpacerLabel, Me.Separator, Me.BorrarReservasButton})
         Me.OpcionesToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.OpcionesToolStrip.Name = "ToolStripOpciones"
-        Me.OpcionesToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Predeterminada
+        Me.OpcionesToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.OpcionesToolStrip.Size = New System.Drawing.Size(1010, 27)
         Me.OpcionesToolStrip.TabIndex = 107
         Me.OpcionesToolStrip.Text = "ToolStrip1"

@@ -420,9 +420,9 @@ Partial Public Class ReservasRapidasForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloFlat
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FILA_ULTIMA
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(972, 357)
         Me.EndButton.Name = "BtnFinC"
@@ -431,7 +431,7 @@ Partial Public Class ReservasRapidasForm
         Me.EndButton.TabIndex = 97
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FILA_ULTIMA
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'StartButton
         '
@@ -440,9 +440,9 @@ Partial Public Class ReservasRapidasForm
         Me.StartButton.BackColor = System.Drawing.Color.Transparent
         Me.StartButton.ConHover = True
         Me.StartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.StartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloFlat
+        Me.StartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.StartButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FILA_PRIMERA
+        Me.StartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.StartButton.Image = Nothing
         Me.StartButton.Location = New System.Drawing.Point(972, 8)
         Me.StartButton.Name = "BtnInicioC"
@@ -451,7 +451,7 @@ Partial Public Class ReservasRapidasForm
         Me.StartButton.TabIndex = 94
         Me.StartButton.Text = Nothing
         Me.StartButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.StartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FILA_PRIMERA
+        Me.StartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'DownButton
         '
@@ -460,7 +460,7 @@ Partial Public Class ReservasRapidasForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloFlat
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.DownButton.Image = Nothing
@@ -480,7 +480,7 @@ Partial Public Class ReservasRapidasForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloFlat
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.UpButton.Image = Nothing

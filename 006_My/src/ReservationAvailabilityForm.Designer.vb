@@ -729,7 +729,7 @@ Partial Class ReservationAvailabilityForm
         Me.TimeValue.TabIndex = 166
         Me.TimeValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TimeValue.Value = Nothing
-        Me.TimeValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Hora
+        Me.TimeValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.TimeValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'TimeLabel
@@ -816,7 +816,7 @@ Partial Class ReservationAvailabilityForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VB6
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.EndButton.Image = Nothing
@@ -835,9 +835,9 @@ Partial Class ReservationAvailabilityForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VB6
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.MoverAbajo
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(146, 224)
         Me.DownButton.Name = "BtnDown"
@@ -846,7 +846,7 @@ Partial Class ReservationAvailabilityForm
         Me.DownButton.TabIndex = 513
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.MoverAbajo
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'UpButton
         '
@@ -854,9 +854,9 @@ Partial Class ReservationAvailabilityForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VB6
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.MoverArriba
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(147, 55)
         Me.UpButton.Name = "BtnUp"
@@ -865,7 +865,7 @@ Partial Class ReservationAvailabilityForm
         Me.UpButton.TabIndex = 512
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.MoverArriba
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'HomeButton
         '
@@ -873,7 +873,7 @@ Partial Class ReservationAvailabilityForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VB6
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.HomeButton.Image = Nothing

@@ -66,7 +66,7 @@ Partial Class ReservationDetailForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SalirExit
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(436, 16)
         Me.ExitButton.Name = "BtnSalir"
@@ -357,7 +357,7 @@ Partial Class ReservationDetailForm
         Me.TimeValue.TabIndex = 36
         Me.TimeValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TimeValue.Value = Nothing
-        Me.TimeValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.FechaSinFecha
+        Me.TimeValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.TimeValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label2
@@ -460,8 +460,8 @@ Partial Class ReservationDetailForm
         Me.DiscountValue.TabIndex = 57
         Me.DiscountValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DiscountValue.Value = Nothing
-        Me.DiscountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
-        Me.DiscountValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.FechaSinFecha
+        Me.DiscountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
+        Me.DiscountValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.DiscountValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label13

@@ -231,7 +231,7 @@ Partial Class ReservationDraftForm
         Me.AcceptButton.TabIndex = 7
         Me.AcceptButton.Text = "Borrar" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Reservas"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grande
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelButton
         '
@@ -249,7 +249,7 @@ Partial Class ReservationDraftForm
         Me.CancelButton.TabIndex = 6
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Click
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'ReservationDraftForm
         '

@@ -413,7 +413,7 @@ Partial Class ReservationForm
         Me.MinuteMinusButton.TabIndex = 63
         Me.MinuteMinusButton.Text = Nothing
         Me.MinuteMinusButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MinuteMinusButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Menos
+        Me.MinuteMinusButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HourPlusButton
         '
@@ -433,7 +433,7 @@ Partial Class ReservationForm
         Me.HourPlusButton.TabIndex = 60
         Me.HourPlusButton.Text = Nothing
         Me.HourPlusButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HourPlusButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mas
+        Me.HourPlusButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'MinutePlusButton
         '
@@ -453,7 +453,7 @@ Partial Class ReservationForm
         Me.MinutePlusButton.TabIndex = 62
         Me.MinutePlusButton.Text = Nothing
         Me.MinutePlusButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MinutePlusButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mas
+        Me.MinutePlusButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonHoraMenos
         '
@@ -473,7 +473,7 @@ Partial Class ReservationForm
         Me.ZBotonHoraMenos.TabIndex = 61
         Me.ZBotonHoraMenos.Text = Nothing
         Me.ZBotonHoraMenos.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ZBotonHoraMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Menos
+        Me.ZBotonHoraMenos.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label6
         '
@@ -602,7 +602,7 @@ Partial Class ReservationForm
         Me.PreviousTablePageButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PreviousTablePageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.PreviousTablePageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousTablePageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AbajoTab
+        Me.PreviousTablePageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.PreviousTablePageButton.Image = Nothing
         Me.PreviousTablePageButton.Location = New System.Drawing.Point(120, 15)
         Me.PreviousTablePageButton.Name = "ZBotonMesaPagAnterior"
@@ -611,7 +611,7 @@ Partial Class ReservationForm
         Me.PreviousTablePageButton.TabIndex = 66
         Me.PreviousTablePageButton.Text = Nothing
         Me.PreviousTablePageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousTablePageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AbajoTab
+        Me.PreviousTablePageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'NextTableButton
         '
@@ -630,7 +630,7 @@ Partial Class ReservationForm
         Me.NextTableButton.TabIndex = 69
         Me.NextTableButton.Text = Nothing
         Me.NextTableButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextTableButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Menos
+        Me.NextTableButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TablesGrid
         '
@@ -694,7 +694,7 @@ Partial Class ReservationForm
         Me.NextTablePageButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NextTablePageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.NextTablePageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextTablePageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AbajoFecha
+        Me.NextTablePageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.NextTablePageButton.Image = Nothing
         Me.NextTablePageButton.Location = New System.Drawing.Point(120, 183)
         Me.NextTablePageButton.Name = "ZBotonMesaPagSiguiente"
@@ -703,7 +703,7 @@ Partial Class ReservationForm
         Me.NextTablePageButton.TabIndex = 68
         Me.NextTablePageButton.Text = Nothing
         Me.NextTablePageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextTablePageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AbajoFecha
+        Me.NextTablePageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'TableEditor
         '
@@ -737,7 +737,7 @@ Partial Class ReservationForm
         Me.PreviousTableButton.TabIndex = 67
         Me.PreviousTableButton.Text = Nothing
         Me.PreviousTableButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousTableButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mas
+        Me.PreviousTableButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SingleTableGroup
         '
@@ -852,7 +852,7 @@ Partial Class ReservationForm
         Me.NextProductButton.TabIndex = 73
         Me.NextProductButton.Text = Nothing
         Me.NextProductButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Menos
+        Me.NextProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PreviousProductPageButton
         '
@@ -862,7 +862,7 @@ Partial Class ReservationForm
         Me.PreviousProductPageButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PreviousProductPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.PreviousProductPageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousProductPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AbajoTab
+        Me.PreviousProductPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.PreviousProductPageButton.Image = Nothing
         Me.PreviousProductPageButton.Location = New System.Drawing.Point(949, 11)
         Me.PreviousProductPageButton.Name = "ZBotonProductoPagAnterior"
@@ -871,7 +871,7 @@ Partial Class ReservationForm
         Me.PreviousProductPageButton.TabIndex = 70
         Me.PreviousProductPageButton.Text = Nothing
         Me.PreviousProductPageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousProductPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AbajoTab
+        Me.PreviousProductPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'NextProductPageButton
         '
@@ -881,7 +881,7 @@ Partial Class ReservationForm
         Me.NextProductPageButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NextProductPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.NextProductPageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextProductPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AbajoFecha
+        Me.NextProductPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.NextProductPageButton.Image = Nothing
         Me.NextProductPageButton.Location = New System.Drawing.Point(949, 209)
         Me.NextProductPageButton.Name = "ZBotonProductoPagSiguiente"
@@ -890,7 +890,7 @@ Partial Class ReservationForm
         Me.NextProductPageButton.TabIndex = 72
         Me.NextProductPageButton.Text = Nothing
         Me.NextProductPageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextProductPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AbajoFecha
+        Me.NextProductPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'PreviousProductButton
         '
@@ -909,7 +909,7 @@ Partial Class ReservationForm
         Me.PreviousProductButton.TabIndex = 71
         Me.PreviousProductButton.Text = Nothing
         Me.PreviousProductButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mas
+        Me.PreviousProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ChooseClientButton
         '

@@ -195,7 +195,7 @@ Partial Class ReservationPlanningForm
         Me.ExitButton.TabIndex = 2
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Mixto
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'ReservaXmesaUltraGrid
         '
@@ -424,7 +424,7 @@ Partial Class ReservationPlanningForm
         Me.CancelButton.TabIndex = 2
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flat
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'TellaNoBotonAceptar
         '
@@ -442,7 +442,7 @@ Partial Class ReservationPlanningForm
         Me.AcceptButton.TabIndex = 4
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.LookUp
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'FormTPVReservasPlanning
         '

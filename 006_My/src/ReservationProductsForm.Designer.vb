@@ -219,10 +219,10 @@ Partial Class ReservationProductsForm
         Me._keypadCalculator2.ColorBaseRestyling = System.Drawing.Color.Empty
         Me._keypadCalculator2.ColorTexto = System.Drawing.Color.Empty
         Me._keypadCalculator2.EnabledTeclas = True
-        Me._keypadCalculator2.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Vgradient
-        Me._keypadCalculator2.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Excel
+        Me._keypadCalculator2.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me._keypadCalculator2.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me._keypadCalculator2.ForeColorPantalla = System.Drawing.Color.White
-        Me._keypadCalculator2.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangulo
+        Me._keypadCalculator2.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me._keypadCalculator2.LabCal = ""
         Me._keypadCalculator2.Location = New System.Drawing.Point(740, 9)
         Me._keypadCalculator2.MargenDer = 3
@@ -305,7 +305,7 @@ Partial Class ReservationProductsForm
         Me._deleteProductButton.ConHover = True
         Me._deleteProductButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me._deleteProductButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._deleteProductButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me._deleteProductButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me._deleteProductButton.Image = Nothing
         Me._deleteProductButton.Location = New System.Drawing.Point(189, 16)
         Me._deleteProductButton.Name = "ZBotonBorrarProducto"
@@ -314,7 +314,7 @@ Partial Class ReservationProductsForm
         Me._deleteProductButton.TabIndex = 28
         Me._deleteProductButton.Text = "Borrar Producto"
         Me._deleteProductButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._deleteProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TextoSobrePanel
+        Me._deleteProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         '_gridPanel
         '
@@ -335,9 +335,9 @@ Partial Class ReservationProductsForm
         Me._previousProductPageButton.BackColor = System.Drawing.Color.Transparent
         Me._previousProductPageButton.ConHover = True
         Me._previousProductPageButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me._previousProductPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Colores_Windows7
+        Me._previousProductPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me._previousProductPageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._previousProductPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaPequeñaArribaDoble
+        Me._previousProductPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me._previousProductPageButton.Image = Nothing
         Me._previousProductPageButton.Location = New System.Drawing.Point(430, 3)
         Me._previousProductPageButton.Name = "ZBotonProductoPagAnterior"
@@ -346,7 +346,7 @@ Partial Class ReservationProductsForm
         Me._previousProductPageButton.TabIndex = 74
         Me._previousProductPageButton.Text = Nothing
         Me._previousProductPageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._previousProductPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaPequeñaArribaDoble
+        Me._previousProductPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         '_nextProductButton
         '
@@ -354,9 +354,9 @@ Partial Class ReservationProductsForm
         Me._nextProductButton.BackColor = System.Drawing.Color.Transparent
         Me._nextProductButton.ConHover = True
         Me._nextProductButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me._nextProductButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Colores_Windows7
+        Me._nextProductButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me._nextProductButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._nextProductButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaPequeñaAbajoSimple
+        Me._nextProductButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me._nextProductButton.Image = Nothing
         Me._nextProductButton.Location = New System.Drawing.Point(430, 132)
         Me._nextProductButton.Name = "ZBotonProductoSiguiente"
@@ -365,7 +365,7 @@ Partial Class ReservationProductsForm
         Me._nextProductButton.TabIndex = 77
         Me._nextProductButton.Text = Nothing
         Me._nextProductButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._nextProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaPequeñaAbajoSimple
+        Me._nextProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         '_nextProductPageButton
         '
@@ -373,9 +373,9 @@ Partial Class ReservationProductsForm
         Me._nextProductPageButton.BackColor = System.Drawing.Color.Transparent
         Me._nextProductPageButton.ConHover = True
         Me._nextProductPageButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me._nextProductPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Colores_Windows7
+        Me._nextProductPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me._nextProductPageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._nextProductPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaPequeñaAbajoDoble
+        Me._nextProductPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me._nextProductPageButton.Image = Nothing
         Me._nextProductPageButton.Location = New System.Drawing.Point(430, 194)
         Me._nextProductPageButton.Name = "ZBotonProductoPagSiguiente"
@@ -384,7 +384,7 @@ Partial Class ReservationProductsForm
         Me._nextProductPageButton.TabIndex = 76
         Me._nextProductPageButton.Text = Nothing
         Me._nextProductPageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._nextProductPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaPequeñaAbajoDoble
+        Me._nextProductPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         '_previousProductButton
         '
@@ -392,9 +392,9 @@ Partial Class ReservationProductsForm
         Me._previousProductButton.BackColor = System.Drawing.Color.Transparent
         Me._previousProductButton.ConHover = True
         Me._previousProductButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me._previousProductButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Colores_Windows7
+        Me._previousProductButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me._previousProductButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._previousProductButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaPequeñaArribaSimple
+        Me._previousProductButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me._previousProductButton.Image = Nothing
         Me._previousProductButton.Location = New System.Drawing.Point(430, 62)
         Me._previousProductButton.Name = "ZBotonProductoAnterior"
@@ -403,7 +403,7 @@ Partial Class ReservationProductsForm
         Me._previousProductButton.TabIndex = 75
         Me._previousProductButton.Text = Nothing
         Me._previousProductButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._previousProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaPequeñaArribaSimple
+        Me._previousProductButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         '_clearAllButton
         '
@@ -412,7 +412,7 @@ Partial Class ReservationProductsForm
         Me._clearAllButton.ConHover = True
         Me._clearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me._clearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._clearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me._clearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me._clearAllButton.Image = Nothing
         Me._clearAllButton.Location = New System.Drawing.Point(18, 16)
         Me._clearAllButton.Name = "ZBotonBorrarTodo"
@@ -421,7 +421,7 @@ Partial Class ReservationProductsForm
         Me._clearAllButton.TabIndex = 78
         Me._clearAllButton.Text = "Inicializar"
         Me._clearAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._clearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TextoSobrePanel
+        Me._clearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         '_departmentsPanel
         '
@@ -461,7 +461,7 @@ Partial Class ReservationProductsForm
         Me.DepartmentsPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentsPluContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Texto
-        Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.PromocionActivada
+        Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         '_plusPanel
         '
@@ -501,7 +501,7 @@ Partial Class ReservationProductsForm
         Me.PlusPluContainer.TamanyoBordePLUs = 1
         Me.PlusPluContainer.Text = "ZContenedorPLUs2"
         Me.PlusPluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Texto
-        Me.PlusPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.PromocionActivada
+        Me.PlusPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         '_lastConsumptionButton
         '
@@ -510,7 +510,7 @@ Partial Class ReservationProductsForm
         Me._lastConsumptionButton.ConHover = True
         Me._lastConsumptionButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me._lastConsumptionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._lastConsumptionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinImagen
+        Me._lastConsumptionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me._lastConsumptionButton.Image = Nothing
         Me._lastConsumptionButton.Location = New System.Drawing.Point(363, 16)
         Me._lastConsumptionButton.Name = "ZBotonUltimoConsumo"
@@ -519,7 +519,7 @@ Partial Class ReservationProductsForm
         Me._lastConsumptionButton.TabIndex = 79
         Me._lastConsumptionButton.Text = "Último Consumo"
         Me._lastConsumptionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._lastConsumptionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TextoSobrePanel
+        Me._lastConsumptionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ReservationProductsForm
         '

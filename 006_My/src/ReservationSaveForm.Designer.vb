@@ -165,7 +165,7 @@ Partial Class ReservationSaveForm
         Me.DownPaymentLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DownPaymentLabel.Value = New Decimal(New Integer() {251230, 0, 0, 262144})
         Me.DownPaymentLabel.VerCeros = False
-        Me.DownPaymentLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SiempreDosDecimales
+        Me.DownPaymentLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DownPaymentLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.DownPaymentLabel.VerMoneda = True
         '
@@ -466,7 +466,7 @@ Partial Class ReservationSaveForm
         Me.AccountBalanceLabel.Text = "8888,88 €"
         Me.AccountBalanceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AccountBalanceLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.AccountBalanceLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SiempreDosDecimales
+        Me.AccountBalanceLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AccountBalanceLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AccountBalanceLabel.VerMoneda = True
         '
@@ -495,7 +495,7 @@ Partial Class ReservationSaveForm
         Me.AmountLabel.Text = "8888,88 €"
         Me.AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SiempreDosDecimales
+        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountLabel.VerMoneda = True
         '
@@ -518,9 +518,9 @@ Partial Class ReservationSaveForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PequeñoFrontOffice
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FinGrid
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(544, 249)
         Me.EndButton.Name = "BtnFin"
@@ -529,7 +529,7 @@ Partial Class ReservationSaveForm
         Me.EndButton.TabIndex = 93
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FinGrid
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnDown
         '
@@ -538,9 +538,9 @@ Partial Class ReservationSaveForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PequeñoFrontOffice
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.DownGrid
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(544, 197)
         Me.DownButton.Name = "BtnDown"
@@ -549,7 +549,7 @@ Partial Class ReservationSaveForm
         Me.DownButton.TabIndex = 92
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DownGrid
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'BtnInicio
         '
@@ -558,9 +558,9 @@ Partial Class ReservationSaveForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PequeñoFrontOffice
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.InicioGrid
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(544, 13)
         Me.HomeButton.Name = "BtnInicio"
@@ -569,7 +569,7 @@ Partial Class ReservationSaveForm
         Me.HomeButton.TabIndex = 90
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.InicioGrid
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'BtnUp
         '
@@ -578,9 +578,9 @@ Partial Class ReservationSaveForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PequeñoFrontOffice
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.UpGrid
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(544, 63)
         Me.UpButton.Name = "BtnUp"
@@ -589,7 +589,7 @@ Partial Class ReservationSaveForm
         Me.UpButton.TabIndex = 91
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.UpGrid
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'FormTpvReservaArticulosGuardar
         '

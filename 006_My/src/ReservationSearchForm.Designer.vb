@@ -276,7 +276,7 @@ Partial Class ReservationSearchForm
         Me.FilterButton.BackColor = System.Drawing.Color.Transparent
         Me.FilterButton.ConHover = True
         Me.FilterButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FilterButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.FilterButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.FilterButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FilterButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FilterButton.Image = Nothing
@@ -287,7 +287,7 @@ Partial Class ReservationSearchForm
         Me.FilterButton.TabIndex = 174
         Me.FilterButton.Text = "Filtrar"
         Me.FilterButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FilterButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me.FilterButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'EndDateButton
         '
@@ -314,7 +314,7 @@ Partial Class ReservationSearchForm
         Me.EndDateLabel.Text = "22/03/2011"
         Me.EndDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.EndDateLabel.Value = New Date(2011, 3, 22, 0, 0, 0, 0)
-        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.EndDateLabel.VerFechaLimite = New Date(1, 1, 1, 0, 0, 0, 0)
         '
         'Label2
@@ -352,7 +352,7 @@ Partial Class ReservationSearchForm
         Me.StartDateLabel.Text = "15/03/2011"
         Me.StartDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StartDateLabel.Value = New Date(2011, 3, 15, 0, 0, 0, 0)
-        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ninguno
+        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.StartDateLabel.VerFechaLimite = New Date(1, 1, 1, 0, 0, 0, 0)
         '
         'StartDateCaption
@@ -386,7 +386,7 @@ Partial Class ReservationSearchForm
         Me.SelectButton.TabIndex = 70
         Me.SelectButton.Text = "Seleccionar"
         Me.SelectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -400,7 +400,7 @@ Partial Class ReservationSearchForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BotonSalir
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(67, 14)
         Me.ExitButton.Name = "BtnSalir"
@@ -409,7 +409,7 @@ Partial Class ReservationSearchForm
         Me.ExitButton.TabIndex = 68
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'PrintReceiptButton
         '
@@ -422,7 +422,7 @@ Partial Class ReservationSearchForm
         Me.PrintReceiptButton.BackColor = System.Drawing.Color.Transparent
         Me.PrintReceiptButton.ConHover = True
         Me.PrintReceiptButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrintReceiptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.PrintReceiptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.PrintReceiptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintReceiptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PrintReceiptButton.Image = Nothing
@@ -433,7 +433,7 @@ Partial Class ReservationSearchForm
         Me.PrintReceiptButton.TabIndex = 69
         Me.PrintReceiptButton.Text = "Imprimir Comprobante"
         Me.PrintReceiptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintReceiptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me.PrintReceiptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GridPanel
         '
@@ -487,7 +487,7 @@ Partial Class ReservationSearchForm
         Me.TotalValue.Text = "88888,88 €"
         Me.TotalValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValue.Value = New Decimal(New Integer() {8888888, 0, 0, 131072})
-        Me.TotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.TotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValue.VerFechaLimite = New Date(1, 1, 1, 0, 0, 0, 0)
         Me.TotalValue.VerMoneda = True
         '
@@ -513,7 +513,7 @@ Partial Class ReservationSearchForm
         Me.AdvanceValue.Text = "8888,88 €"
         Me.AdvanceValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AdvanceValue.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.AdvanceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.AdvanceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AdvanceValue.VerFechaLimite = New Date(1, 1, 1, 0, 0, 0, 0)
         Me.AdvanceValue.VerMoneda = True
         '
@@ -780,9 +780,9 @@ Partial Class ReservationSearchForm
         Me.LastLineButton.BackColor = System.Drawing.Color.Transparent
         Me.LastLineButton.ConHover = True
         Me.LastLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LastLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.LastLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.LastLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LastLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Final
+        Me.LastLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.LastLineButton.Image = Nothing
         Me.LastLineButton.Location = New System.Drawing.Point(741, 277)
         Me.LastLineButton.Name = "BtnFinL"
@@ -791,7 +791,7 @@ Partial Class ReservationSearchForm
         Me.LastLineButton.TabIndex = 105
         Me.LastLineButton.Text = Nothing
         Me.LastLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LastLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Final
+        Me.LastLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'FirstLineButton
         '
@@ -804,7 +804,7 @@ Partial Class ReservationSearchForm
         Me.FirstLineButton.BackColor = System.Drawing.Color.Transparent
         Me.FirstLineButton.ConHover = True
         Me.FirstLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FirstLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.FirstLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.FirstLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FirstLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.FirstLineButton.Image = Nothing
@@ -828,7 +828,7 @@ Partial Class ReservationSearchForm
         Me.DownLineButton.BackColor = System.Drawing.Color.Transparent
         Me.DownLineButton.ConHover = True
         Me.DownLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.DownLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.DownLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.DownLineButton.Image = Nothing
@@ -852,7 +852,7 @@ Partial Class ReservationSearchForm
         Me.UpLineButton.BackColor = System.Drawing.Color.Transparent
         Me.UpLineButton.ConHover = True
         Me.UpLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.UpLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.UpLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.UpLineButton.Image = Nothing
@@ -876,9 +876,9 @@ Partial Class ReservationSearchForm
         Me.LastHeaderButton.BackColor = System.Drawing.Color.Transparent
         Me.LastHeaderButton.ConHover = True
         Me.LastHeaderButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LastHeaderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.LastHeaderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.LastHeaderButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LastHeaderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Final
+        Me.LastHeaderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.LastHeaderButton.Image = Nothing
         Me.LastHeaderButton.Location = New System.Drawing.Point(324, 277)
         Me.LastHeaderButton.Name = "BtnFinC"
@@ -887,7 +887,7 @@ Partial Class ReservationSearchForm
         Me.LastHeaderButton.TabIndex = 101
         Me.LastHeaderButton.Text = Nothing
         Me.LastHeaderButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LastHeaderButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Final
+        Me.LastHeaderButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'FirstHeaderButton
         '
@@ -899,7 +899,7 @@ Partial Class ReservationSearchForm
         Me.FirstHeaderButton.BackColor = System.Drawing.Color.Transparent
         Me.FirstHeaderButton.ConHover = True
         Me.FirstHeaderButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FirstHeaderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.FirstHeaderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.FirstHeaderButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FirstHeaderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.FirstHeaderButton.Image = Nothing
@@ -923,7 +923,7 @@ Partial Class ReservationSearchForm
         Me.DownHeaderButton.BackColor = System.Drawing.Color.Transparent
         Me.DownHeaderButton.ConHover = True
         Me.DownHeaderButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownHeaderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.DownHeaderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.DownHeaderButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownHeaderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.DownHeaderButton.Image = Nothing
@@ -946,7 +946,7 @@ Partial Class ReservationSearchForm
         Me.UpHeaderButton.BackColor = System.Drawing.Color.Transparent
         Me.UpHeaderButton.ConHover = True
         Me.UpHeaderButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpHeaderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.UpHeaderButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.UpHeaderButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpHeaderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.UpHeaderButton.Image = Nothing
@@ -981,7 +981,7 @@ Partial Class ReservationSearchForm
         Me.DeleteReservationButton.BackColor = System.Drawing.Color.Transparent
         Me.DeleteReservationButton.ConHover = True
         Me.DeleteReservationButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeleteReservationButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.DeleteReservationButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.DeleteReservationButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeleteReservationButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.DeleteReservationButton.Image = Nothing
@@ -992,7 +992,7 @@ Partial Class ReservationSearchForm
         Me.DeleteReservationButton.TabIndex = 178
         Me.DeleteReservationButton.Text = "Borrar Reserva"
         Me.DeleteReservationButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteReservationButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me.DeleteReservationButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PrintSummaryButton
         '
@@ -1004,7 +1004,7 @@ Partial Class ReservationSearchForm
         Me.PrintSummaryButton.BackColor = System.Drawing.Color.Transparent
         Me.PrintSummaryButton.ConHover = True
         Me.PrintSummaryButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrintSummaryButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SinBorde
+        Me.PrintSummaryButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.PrintSummaryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintSummaryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PrintSummaryButton.Image = Nothing
@@ -1015,7 +1015,7 @@ Partial Class ReservationSearchForm
         Me.PrintSummaryButton.TabIndex = 175
         Me.PrintSummaryButton.Text = "Resumen de Reservas"
         Me.PrintSummaryButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintSummaryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me.PrintSummaryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ReservationSearchForm
         '

@@ -162,7 +162,7 @@ Partial Class ReservationsQueryForm
         Me._buttonPrint.TabIndex = 180
         Me._buttonPrint.Text = "Imprimir Pantalla"
         Me._buttonPrint.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonPrint.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me._buttonPrint.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         '_buttonAssignOrder
         '
@@ -180,7 +180,7 @@ Partial Class ReservationsQueryForm
         Me._buttonAssignOrder.TabIndex = 179
         Me._buttonAssignOrder.Text = "Asignar y Borrar"
         Me._buttonAssignOrder.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonAssignOrder.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me._buttonAssignOrder.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         '_buttonDeleteReservation
         '
@@ -198,7 +198,7 @@ Partial Class ReservationsQueryForm
         Me._buttonDeleteReservation.TabIndex = 70
         Me._buttonDeleteReservation.Text = "Borrar Reserva"
         Me._buttonDeleteReservation.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonDeleteReservation.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me._buttonDeleteReservation.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         '_buttonDeleteReservations
         '
@@ -216,7 +216,7 @@ Partial Class ReservationsQueryForm
         Me._buttonDeleteReservations.TabIndex = 178
         Me._buttonDeleteReservations.Text = "Borrar Reservas"
         Me._buttonDeleteReservations.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonDeleteReservations.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me._buttonDeleteReservations.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         '_buttonExit
         '
@@ -225,7 +225,7 @@ Partial Class ReservationsQueryForm
         Me._buttonExit.ConHover = True
         Me._buttonExit.DialogResult = System.Windows.Forms.DialogResult.None
         Me._buttonExit.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._buttonExit.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ficheros
+        Me._buttonExit.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me._buttonExit.Image = Nothing
         Me._buttonExit.Location = New System.Drawing.Point(15, 209)
         Me._buttonExit.Name = "BtnSalir"
@@ -234,7 +234,7 @@ Partial Class ReservationsQueryForm
         Me._buttonExit.TabIndex = 68
         Me._buttonExit.Text = "SALIR"
         Me._buttonExit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me._buttonExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         '_panelSearchParams
         '
@@ -274,7 +274,7 @@ Partial Class ReservationsQueryForm
         Me._buttonAvailability.TabIndex = 198
         Me._buttonAvailability.Text = "DISPONIBILIDAD"
         Me._buttonAvailability.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonAvailability.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me._buttonAvailability.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         '_optionSetMealTypeMain
         '
@@ -379,7 +379,7 @@ Partial Class ReservationsQueryForm
         Me._buttonLoad.TabIndex = 174
         Me._buttonLoad.Text = "CARGAR"
         Me._buttonLoad.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonLoad.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me._buttonLoad.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label4
         '
@@ -418,7 +418,7 @@ Partial Class ReservationsQueryForm
         Me._labelDateFrom.Text = "27/10/2009"
         Me._labelDateFrom.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me._labelDateFrom.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me._labelDateFrom.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Defecto
+        Me._labelDateFrom.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me._labelDateFrom.VerFechaLimite = New Date(CType(0, Long))
         '
         '_labelDateCaption
@@ -603,7 +603,7 @@ Partial Class ReservationsQueryForm
         Me._buttonFinal.DialogResult = System.Windows.Forms.DialogResult.None
         Me._buttonFinal.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me._buttonFinal.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._buttonFinal.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Abajo_Final
+        Me._buttonFinal.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me._buttonFinal.Image = Nothing
         Me._buttonFinal.Location = New System.Drawing.Point(931, 277)
         Me._buttonFinal.Name = "BtnFinC"
@@ -612,7 +612,7 @@ Partial Class ReservationsQueryForm
         Me._buttonFinal.TabIndex = 97
         Me._buttonFinal.Text = Nothing
         Me._buttonFinal.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonFinal.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Abajo_Final
+        Me._buttonFinal.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         '_buttonHome
         '
@@ -623,7 +623,7 @@ Partial Class ReservationsQueryForm
         Me._buttonHome.DialogResult = System.Windows.Forms.DialogResult.None
         Me._buttonHome.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me._buttonHome.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._buttonHome.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Arriba_Inicio
+        Me._buttonHome.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me._buttonHome.Image = Nothing
         Me._buttonHome.Location = New System.Drawing.Point(931, 8)
         Me._buttonHome.Name = "BtnInicioC"
@@ -632,7 +632,7 @@ Partial Class ReservationsQueryForm
         Me._buttonHome.TabIndex = 94
         Me._buttonHome.Text = Nothing
         Me._buttonHome.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me._buttonHome.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Arriba_Inicio
+        Me._buttonHome.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         '_buttonDown
         '

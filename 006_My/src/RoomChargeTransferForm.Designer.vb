@@ -355,7 +355,7 @@ Partial Class RoomChargeTransferForm
         Me.DocumentBaseLabel.TabIndex = 28
         Me.DocumentBaseLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DocumentBaseLabel.Value = Nothing
-        Me.DocumentBaseLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.DocumentBaseLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.DocumentBaseLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label6
@@ -380,7 +380,7 @@ Partial Class RoomChargeTransferForm
         Me.DocumentIvaLabel.TabIndex = 26
         Me.DocumentIvaLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DocumentIvaLabel.Value = Nothing
-        Me.DocumentIvaLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.DocumentIvaLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.DocumentIvaLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label5
@@ -407,7 +407,7 @@ Partial Class RoomChargeTransferForm
         Me.DocumentTotalLabel.TabIndex = 24
         Me.DocumentTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DocumentTotalLabel.Value = Nothing
-        Me.DocumentTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.DocumentTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.DocumentTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblDocFecha

@@ -184,7 +184,7 @@ Partial Class SimpleCollectionsForm
         Me.PendingTotalValue.TabIndex = 42
         Me.PendingTotalValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingTotalValue.Value = Nothing
-        Me.PendingTotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.PendingTotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingTotalValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'PendingTotalLabel
@@ -209,7 +209,7 @@ Partial Class SimpleCollectionsForm
         Me.PaidTotalValue.TabIndex = 40
         Me.PaidTotalValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaidTotalValue.Value = Nothing
-        Me.PaidTotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.PaidTotalValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaidTotalValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'PaidTotalLabel
@@ -329,9 +329,9 @@ Partial Class SimpleCollectionsForm
         Me.Keypad.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Keypad.ColorTexto = System.Drawing.Color.Empty
         Me.Keypad.EnabledTeclas = True
-        Me.Keypad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.TAbajoIzquierdaSuperior
+        Me.Keypad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Keypad.ForeColorPantalla = System.Drawing.Color.White
-        Me.Keypad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.ROR
+        Me.Keypad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Keypad.LabCal = ""
         Me.Keypad.Location = New System.Drawing.Point(3, 3)
         Me.Keypad.MargenDer = 3
@@ -400,7 +400,7 @@ Partial Class SimpleCollectionsForm
         Me.CreatePaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.CreatePaymentButton.ConHover = True
         Me.CreatePaymentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CreatePaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.OneNote2010
+        Me.CreatePaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.CreatePaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CreatePaymentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CreatePaymentButton.Image = Nothing
@@ -446,7 +446,7 @@ Partial Class SimpleCollectionsForm
         Me.AmountDueValue.Tag = "5"
         Me.AmountDueValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountDueValue.Value = Nothing
-        Me.AmountDueValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.AmountDueValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountDueValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label3
@@ -609,7 +609,7 @@ Partial Class SimpleCollectionsForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Minimizar
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ocultar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(290, 15)
         Me.CancelButton.Name = "BtnCancelar"
@@ -618,7 +618,7 @@ Partial Class SimpleCollectionsForm
         Me.CancelButton.TabIndex = 2
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ElSeguro
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AcceptButton
         '
@@ -627,7 +627,7 @@ Partial Class SimpleCollectionsForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Usuario
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(552, 15)
         Me.AcceptButton.Name = "BtnAceptar"
@@ -636,7 +636,7 @@ Partial Class SimpleCollectionsForm
         Me.AcceptButton.TabIndex = 1
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ok
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'VoidPaymentButton
         '

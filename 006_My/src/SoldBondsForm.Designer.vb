@@ -153,7 +153,7 @@ Partial Class SoldBondsForm
         Me.ShowSpentButton.ConHover = True
         Me.ShowSpentButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ShowSpentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShowSpentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Nuevo
+        Me.ShowSpentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.ShowSpentButton.Image = Nothing
         Me.ShowSpentButton.Location = New System.Drawing.Point(205, 10)
         Me.ShowSpentButton.Name = "BtnVerGastados"
@@ -162,7 +162,7 @@ Partial Class SoldBondsForm
         Me.ShowSpentButton.TabIndex = 70
         Me.ShowSpentButton.Text = "Mostrar Bonos Gastados"
         Me.ShowSpentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ShowSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Nuevo
+        Me.ShowSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PrintButton
         '
@@ -171,7 +171,7 @@ Partial Class SoldBondsForm
         Me.PrintButton.ConHover = True
         Me.PrintButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Nuevo
+        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.PrintButton.Image = Nothing
         Me.PrintButton.Location = New System.Drawing.Point(26, 12)
         Me.PrintButton.Name = "BtnImprimir"
@@ -180,7 +180,7 @@ Partial Class SoldBondsForm
         Me.PrintButton.TabIndex = 64
         Me.PrintButton.Text = "Imprimir Bono"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Nuevo
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -218,7 +218,7 @@ Partial Class SoldBondsForm
         Me.AcceptButton.TabIndex = 62
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ok
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'HideSpentButton
         '
@@ -228,7 +228,7 @@ Partial Class SoldBondsForm
         Me.HideSpentButton.ConHover = True
         Me.HideSpentButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HideSpentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HideSpentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Nuevo
+        Me.HideSpentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.HideSpentButton.Image = Nothing
         Me.HideSpentButton.Location = New System.Drawing.Point(205, 12)
         Me.HideSpentButton.Name = "BtnOcultarGastados"
@@ -237,7 +237,7 @@ Partial Class SoldBondsForm
         Me.HideSpentButton.TabIndex = 71
         Me.HideSpentButton.Text = "Ocultar Bonos Gastados"
         Me.HideSpentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HideSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Nuevo
+        Me.HideSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GridPanel
         '
@@ -288,9 +288,9 @@ Partial Class SoldBondsForm
         Me.HistoryButton.BackColor = System.Drawing.Color.Transparent
         Me.HistoryButton.ConHover = True
         Me.HistoryButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HistoryButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.HistoryButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.HistoryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HistoryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Nuevo
+        Me.HistoryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.HistoryButton.Image = Nothing
         Me.HistoryButton.Location = New System.Drawing.Point(240, 7)
         Me.HistoryButton.Name = "BtnHistorial"
@@ -299,7 +299,7 @@ Partial Class SoldBondsForm
         Me.HistoryButton.TabIndex = 187
         Me.HistoryButton.Text = "Historial"
         Me.HistoryButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HistoryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Nuevo
+        Me.HistoryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FileButton
         '
@@ -308,9 +308,9 @@ Partial Class SoldBondsForm
         Me.FileButton.BackColor = System.Drawing.Color.Transparent
         Me.FileButton.ConHover = True
         Me.FileButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FileButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.FileButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.FileButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FileButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Nuevo
+        Me.FileButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.FileButton.Image = Nothing
         Me.FileButton.Location = New System.Drawing.Point(143, 7)
         Me.FileButton.Name = "BtnFicha"
@@ -319,7 +319,7 @@ Partial Class SoldBondsForm
         Me.FileButton.TabIndex = 65
         Me.FileButton.Text = "Ficha"
         Me.FileButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Nuevo
+        Me.FileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PhotoBox
         '
@@ -478,7 +478,7 @@ Partial Class SoldBondsForm
         Me.ElementsDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ElementsDownButton.ConHover = True
         Me.ElementsDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ElementsDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.ElementsDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ElementsDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ElementsDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.ElementsDownButton.Image = Nothing
@@ -498,7 +498,7 @@ Partial Class SoldBondsForm
         Me.ElementsEndButton.BackColor = System.Drawing.Color.Transparent
         Me.ElementsEndButton.ConHover = True
         Me.ElementsEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ElementsEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.ElementsEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ElementsEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ElementsEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.ElementsEndButton.Image = Nothing
@@ -518,7 +518,7 @@ Partial Class SoldBondsForm
         Me.ElementsUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ElementsUpButton.ConHover = True
         Me.ElementsUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ElementsUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.ElementsUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ElementsUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ElementsUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.ElementsUpButton.Image = Nothing
@@ -538,7 +538,7 @@ Partial Class SoldBondsForm
         Me.ElementsHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.ElementsHomeButton.ConHover = True
         Me.ElementsHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ElementsHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.ElementsHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ElementsHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ElementsHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.ElementsHomeButton.Image = Nothing
@@ -795,7 +795,7 @@ Partial Class SoldBondsForm
         Me.BondsDownButton.BackColor = System.Drawing.Color.Transparent
         Me.BondsDownButton.ConHover = True
         Me.BondsDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BondsDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.BondsDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BondsDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BondsDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.BondsDownButton.Image = Nothing
@@ -815,7 +815,7 @@ Partial Class SoldBondsForm
         Me.BondsEndButton.BackColor = System.Drawing.Color.Transparent
         Me.BondsEndButton.ConHover = True
         Me.BondsEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BondsEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.BondsEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BondsEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BondsEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.BondsEndButton.Image = Nothing
@@ -834,7 +834,7 @@ Partial Class SoldBondsForm
         Me.BondsUpButton.BackColor = System.Drawing.Color.Transparent
         Me.BondsUpButton.ConHover = True
         Me.BondsUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BondsUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.BondsUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BondsUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BondsUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.BondsUpButton.Image = Nothing
@@ -853,7 +853,7 @@ Partial Class SoldBondsForm
         Me.BondsHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.BondsHomeButton.ConHover = True
         Me.BondsHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BondsHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloNaranjaPastel
+        Me.BondsHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BondsHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BondsHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.BondsHomeButton.Image = Nothing

@@ -193,9 +193,9 @@ Partial Class StockOtherStoresForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo2016
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArribaNuevo2016
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(6, 6)
         Me.HomeButton.Name = "BtnInicio1"
@@ -204,7 +204,7 @@ Partial Class StockOtherStoresForm
         Me.HomeButton.TabIndex = 84
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArribaNuevo2016
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'UpButton
         '
@@ -214,7 +214,7 @@ Partial Class StockOtherStoresForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo2016
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.UpButton.Image = Nothing
@@ -235,7 +235,7 @@ Partial Class StockOtherStoresForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo2016
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.DownButton.Image = Nothing
@@ -256,9 +256,9 @@ Partial Class StockOtherStoresForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo2016
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajoNuevo2016
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(6, 410)
         Me.EndButton.Name = "BtnFin1"
@@ -267,7 +267,7 @@ Partial Class StockOtherStoresForm
         Me.EndButton.TabIndex = 86
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajoNuevo2016
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'HelpButton
         '
@@ -276,7 +276,7 @@ Partial Class StockOtherStoresForm
         Me.HelpButton.BackColor = System.Drawing.Color.Transparent
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo2016
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.HelpButton.Image = Nothing
@@ -349,7 +349,7 @@ Partial Class StockOtherStoresForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo2016
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ExitButton.Image = Nothing
@@ -395,7 +395,7 @@ Partial Class StockOtherStoresForm
         Me.OtherModelsButton.BackColor = System.Drawing.Color.Transparent
         Me.OtherModelsButton.ConHover = True
         Me.OtherModelsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OtherModelsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo2016
+        Me.OtherModelsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.OtherModelsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OtherModelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.OtherModelsButton.Image = Nothing

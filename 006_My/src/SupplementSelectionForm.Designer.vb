@@ -116,7 +116,7 @@ Partial Class SupplementSelectionForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.DownButton.Image = Nothing
@@ -136,7 +136,7 @@ Partial Class SupplementSelectionForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.EndButton.Image = Nothing
@@ -156,7 +156,7 @@ Partial Class SupplementSelectionForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.UpButton.Image = Nothing
@@ -176,7 +176,7 @@ Partial Class SupplementSelectionForm
         Me.StartButton.BackColor = System.Drawing.Color.Transparent
         Me.StartButton.ConHover = True
         Me.StartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.StartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.StartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.StartButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.StartButton.Image = Nothing
@@ -253,7 +253,7 @@ Partial Class SupplementSelectionForm
         Me.AcceptButton.BackColor = System.Drawing.Color.Transparent
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AcceptButton.Image = Nothing
@@ -272,7 +272,7 @@ Partial Class SupplementSelectionForm
         Me.CancelButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelButton.Image = Nothing
@@ -301,10 +301,10 @@ Partial Class SupplementSelectionForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Degradado
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Oscuro
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(7, 382)
         Me.Calculator.MargenDer = 5
@@ -355,7 +355,7 @@ Partial Class SupplementSelectionForm
         Me.ResetButton.BackColor = System.Drawing.Color.Transparent
         Me.ResetButton.ConHover = True
         Me.ResetButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResetButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.ResetButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ResetButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResetButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ResetButton.Image = Nothing

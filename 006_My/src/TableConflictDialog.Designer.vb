@@ -159,7 +159,7 @@ Partial Class TableConflictDialog
         Me.YesButton.TabIndex = 2
         Me.YesButton.Text = "SI"
         Me.YesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.YesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.visual
+        Me.YesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonNO
         '
@@ -177,7 +177,7 @@ Partial Class TableConflictDialog
         Me.NoButton.TabIndex = 3
         Me.NoButton.Text = "NO"
         Me.NoButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.visual
+        Me.NoButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label1
         '

@@ -88,7 +88,7 @@ Partial Class TablePaymentsForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno_Importante
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(315, 15)
         Me.ExitButton.Name = "BtnSalir"
@@ -97,7 +97,7 @@ Partial Class TablePaymentsForm
         Me.ExitButton.TabIndex = 65
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Img_Png
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ContentPanel
         '
@@ -162,7 +162,7 @@ Partial Class TablePaymentsForm
         Me.PendingValueLabel.Text = "888,88 €"
         Me.PendingValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingValueLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
-        Me.PendingValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.PendingValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingValueLabel.VerFechaLimite = New Date(0)
         Me.PendingValueLabel.VerMoneda = True
         '
@@ -191,7 +191,7 @@ Partial Class TablePaymentsForm
         Me.TotalValueLabel.Text = "8888,88 €"
         Me.TotalValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValueLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValueLabel.VerFechaLimite = New Date(0)
         Me.TotalValueLabel.VerMoneda = True
         '
@@ -221,7 +221,7 @@ Partial Class TablePaymentsForm
         Me.PaidValueLabel.Text = "888,88 €"
         Me.PaidValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaidValueLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
-        Me.PaidValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.PaidValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaidValueLabel.VerFechaLimite = New Date(0)
         Me.PaidValueLabel.VerMoneda = True
         '

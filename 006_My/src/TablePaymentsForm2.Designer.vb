@@ -99,7 +99,7 @@ Partial Class TablePaymentsForm2
         Me.ExitButton.TabIndex = 65
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Redondo_FondoTransparente
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'CancelPaymentButton
         '
@@ -108,7 +108,7 @@ Partial Class TablePaymentsForm2
         Me.CancelPaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelPaymentButton.ConHover = True
         Me.CancelPaymentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelPaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondo
+        Me.CancelPaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.CancelPaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelPaymentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelPaymentButton.Image = Nothing
@@ -119,7 +119,7 @@ Partial Class TablePaymentsForm2
         Me.CancelPaymentButton.TabIndex = 424
         Me.CancelPaymentButton.Text = "Cancelar Pago"
         Me.CancelPaymentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelPaymentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Redondo
+        Me.CancelPaymentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ContentPanel
         '
@@ -145,7 +145,7 @@ Partial Class TablePaymentsForm2
         Me.ValidatePaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.ValidatePaymentButton.ConHover = True
         Me.ValidatePaymentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ValidatePaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondo
+        Me.ValidatePaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.ValidatePaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ValidatePaymentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ValidatePaymentButton.Image = Nothing
@@ -156,7 +156,7 @@ Partial Class TablePaymentsForm2
         Me.ValidatePaymentButton.TabIndex = 427
         Me.ValidatePaymentButton.Text = "Validar Pago"
         Me.ValidatePaymentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ValidatePaymentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Redondo
+        Me.ValidatePaymentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TotalsTableLayout
         '
@@ -206,7 +206,7 @@ Partial Class TablePaymentsForm2
         Me.PendingValueLabel.Text = "888,88 €"
         Me.PendingValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingValueLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
-        Me.PendingValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dinero
+        Me.PendingValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PendingValueLabel.VerMoneda = True
         '
@@ -235,7 +235,7 @@ Partial Class TablePaymentsForm2
         Me.TotalValueLabel.Text = "8888,88 €"
         Me.TotalValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValueLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dinero
+        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalValueLabel.VerMoneda = True
         '
@@ -265,7 +265,7 @@ Partial Class TablePaymentsForm2
         Me.PaidValueLabel.Text = "888,88 €"
         Me.PaidValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaidValueLabel.Value = New Decimal(New Integer() {88888, 0, 0, 131072})
-        Me.PaidValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dinero
+        Me.PaidValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaidValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PaidValueLabel.VerMoneda = True
         '

@@ -348,7 +348,7 @@ Partial Class TableReservationForm
         Me.NombreCliente.Text = "1234567890123456789012345678901234567890"
         Me.NombreCliente.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.NombreCliente.Value = "1234567890123456789012345678901234567890"
-        Me.NombreCliente.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.NombreCliente.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.NombreCliente.VerFechaLimite = New Date(0)
         '
         'CodigoCliente
@@ -364,7 +364,7 @@ Partial Class TableReservationForm
         Me.ClientCodeLabel.Text = "4"
         Me.ClientCodeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ClientCodeLabel.Value = New Decimal(New Integer() {4, 0, 0, 0})
-        Me.ClientCodeLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.ClientCodeLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.ClientCodeLabel.VerFechaLimite = New Date(0)
         '
         'BtnUp
@@ -374,9 +374,9 @@ Partial Class TableReservationForm
         Me.ScrollUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollUpButton.ConHover = True
         Me.ScrollUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_Imagen
+        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ScrollUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Edicion_Up
+        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ScrollUpButton.Image = Nothing
         Me.ScrollUpButton.Location = New System.Drawing.Point(936, 109)
         Me.ScrollUpButton.Name = "BtnUp"
@@ -385,7 +385,7 @@ Partial Class TableReservationForm
         Me.ScrollUpButton.TabIndex = 506
         Me.ScrollUpButton.Text = Nothing
         Me.ScrollUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Edicion_Up
+        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'BtnInicio
         '
@@ -394,9 +394,9 @@ Partial Class TableReservationForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_Imagen
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cabecera_Datos_Primera_Linea
+        Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.HomeButton.Image = Nothing
         Me.HomeButton.Location = New System.Drawing.Point(936, 59)
         Me.HomeButton.Name = "BtnInicio"
@@ -405,7 +405,7 @@ Partial Class TableReservationForm
         Me.HomeButton.TabIndex = 505
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cabecera_Datos_Primera_Linea
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'BtnFin
         '
@@ -414,9 +414,9 @@ Partial Class TableReservationForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_Imagen
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cabecera_Datos_Ultima_Linea
+        Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.EndButton.Image = Nothing
         Me.EndButton.Location = New System.Drawing.Point(936, 459)
         Me.EndButton.Name = "BtnFin"
@@ -425,7 +425,7 @@ Partial Class TableReservationForm
         Me.EndButton.TabIndex = 508
         Me.EndButton.Text = Nothing
         Me.EndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cabecera_Datos_Ultima_Linea
+        Me.EndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'BtnDown
         '
@@ -434,9 +434,9 @@ Partial Class TableReservationForm
         Me.ScrollDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollDownButton.ConHover = True
         Me.ScrollDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_Imagen
+        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ScrollDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Edicion_Down
+        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ScrollDownButton.Image = Nothing
         Me.ScrollDownButton.Location = New System.Drawing.Point(936, 407)
         Me.ScrollDownButton.Name = "BtnDown"
@@ -445,7 +445,7 @@ Partial Class TableReservationForm
         Me.ScrollDownButton.TabIndex = 507
         Me.ScrollDownButton.Text = Nothing
         Me.ScrollDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Edicion_Down
+        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'TituloLista
         '
@@ -484,7 +484,7 @@ Partial Class TableReservationForm
         Me.Tables10Label.Text = "4"
         Me.Tables10Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Tables10Label.Value = New Decimal(New Integer() {4, 0, 0, 0})
-        Me.Tables10Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.Tables10Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.Tables10Label.VerFechaLimite = New Date(0)
         '
         'Label10
@@ -523,7 +523,7 @@ Partial Class TableReservationForm
         Me.Tables8Label.Text = "4"
         Me.Tables8Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Tables8Label.Value = New Decimal(New Integer() {4, 0, 0, 0})
-        Me.Tables8Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.Tables8Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.Tables8Label.VerFechaLimite = New Date(0)
         '
         'Label11
@@ -562,7 +562,7 @@ Partial Class TableReservationForm
         Me.Tables6Label.Text = "4"
         Me.Tables6Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Tables6Label.Value = New Decimal(New Integer() {4, 0, 0, 0})
-        Me.Tables6Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.Tables6Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.Tables6Label.VerFechaLimite = New Date(0)
         '
         'Label12
@@ -601,7 +601,7 @@ Partial Class TableReservationForm
         Me.Tables5Label.Text = "4"
         Me.Tables5Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Tables5Label.Value = New Decimal(New Integer() {4, 0, 0, 0})
-        Me.Tables5Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.Tables5Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.Tables5Label.VerFechaLimite = New Date(0)
         '
         'Label9
@@ -640,7 +640,7 @@ Partial Class TableReservationForm
         Me.Tables4Label.Text = "4"
         Me.Tables4Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Tables4Label.Value = New Decimal(New Integer() {4, 0, 0, 0})
-        Me.Tables4Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.Tables4Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.Tables4Label.VerFechaLimite = New Date(0)
         '
         'Label7
@@ -679,7 +679,7 @@ Partial Class TableReservationForm
         Me.Tables2Label.Text = "4"
         Me.Tables2Label.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Tables2Label.Value = New Decimal(New Integer() {4, 0, 0, 0})
-        Me.Tables2Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.Tables2Label.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.Tables2Label.VerFechaLimite = New Date(0)
         '
         'Label6
@@ -741,7 +741,7 @@ Partial Class TableReservationForm
         Me.Comensales.Text = "4"
         Me.Comensales.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Comensales.Value = New Decimal(New Integer() {4, 0, 0, 0})
-        Me.Comensales.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.Comensales.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.Comensales.VerFechaLimite = New Date(0)
         '
         'Label2
@@ -815,7 +815,7 @@ Partial Class TableReservationForm
         Me.ReservationTimeLabel.Text = "10:30"
         Me.ReservationTimeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ReservationTimeLabel.Value = New Date(1, 1, 1, 10, 30, 0, 0)
-        Me.ReservationTimeLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Dia_Mes_Año
+        Me.ReservationTimeLabel.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.ReservationTimeLabel.VerFechaLimite = New Date(0)
         '
         'FechaHora_Reserva
@@ -831,7 +831,7 @@ Partial Class TableReservationForm
         Me.FechaHora_Reserva.Text = "27/10/2009"
         Me.FechaHora_Reserva.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.FechaHora_Reserva.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.FechaHora_Reserva.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dia_Mes_Año
+        Me.FechaHora_Reserva.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.FechaHora_Reserva.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         '
         'Label5
@@ -1004,7 +1004,7 @@ Partial Class TableReservationForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(774, 14)
         Me.AcceptButton.Name = "BtnAceptar"
@@ -1013,7 +1013,7 @@ Partial Class TableReservationForm
         Me.AcceptButton.TabIndex = 70
         Me.AcceptButton.Text = "Grabar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'BtnCancelar
         '
@@ -1064,7 +1064,7 @@ Partial Class TableReservationForm
         Me.SearchButton.ConHover = True
         Me.SearchButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SearchButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Consultar
+        Me.SearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SearchButton.Image = Nothing
         Me.SearchButton.Location = New System.Drawing.Point(433, 14)
         Me.SearchButton.Name = "Consultar"
@@ -1073,7 +1073,7 @@ Partial Class TableReservationForm
         Me.SearchButton.TabIndex = 71
         Me.SearchButton.Text = "Consultar"
         Me.SearchButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Consultar
+        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormTpvReservasHosteleria
         '

@@ -320,9 +320,9 @@
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Texto
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Desplazar_Final
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(437, 230)
         Me.DownButton.Name = "BtnDown"
@@ -331,7 +331,7 @@
         Me.DownButton.TabIndex = 81
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Desplazar_Final
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnFin
         '
@@ -340,7 +340,7 @@
         Me.FinishButton.BackColor = System.Drawing.Color.Transparent
         Me.FinishButton.ConHover = True
         Me.FinishButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FinishButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Texto
+        Me.FinishButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.FinishButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FinishButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Siguiente
         Me.FinishButton.Image = Nothing
@@ -351,7 +351,7 @@
         Me.FinishButton.TabIndex = 80
         Me.FinishButton.Text = Nothing
         Me.FinishButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FinishButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente
+        Me.FinishButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'BtnUp
         '
@@ -360,9 +360,9 @@
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Texto
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Desplazar_Inicio
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(437, 59)
         Me.UpButton.Name = "BtnUp"
@@ -371,7 +371,7 @@
         Me.UpButton.TabIndex = 78
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Desplazar_Inicio
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'BtnInicio
         '
@@ -380,7 +380,7 @@
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Texto
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anterior
         Me.HomeButton.Image = Nothing
@@ -391,7 +391,7 @@
         Me.HomeButton.TabIndex = 77
         Me.HomeButton.Text = Nothing
         Me.HomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.HomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'Grabar
         '

@@ -96,9 +96,9 @@ Partial Class TemporaryPriceQuestionForm
         Me.NoneButton.BackColor = System.Drawing.Color.Transparent
         Me.NoneButton.ConHover = True
         Me.NoneButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NoneButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.cLAYTPV
+        Me.NoneButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.NoneButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoneButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.cSinIcono
+        Me.NoneButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.NoneButton.Image = Nothing
         Me.NoneButton.Location = New System.Drawing.Point(288, 19)
         Me.NoneButton.Name = "BtnNinguno"
@@ -108,7 +108,7 @@ Partial Class TemporaryPriceQuestionForm
         Me.NoneButton.Tag = "2"
         Me.NoneButton.Text = "Ninguno"
         Me.NoneButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoneButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.cBoton_Normal
+        Me.NoneButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AllButton
         '
@@ -116,9 +116,9 @@ Partial Class TemporaryPriceQuestionForm
         Me.AllButton.BackColor = System.Drawing.Color.Transparent
         Me.AllButton.ConHover = True
         Me.AllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.cLAYTPV
+        Me.AllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.AllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.cSinIcono
+        Me.AllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AllButton.Image = Nothing
         Me.AllButton.Location = New System.Drawing.Point(100, 19)
         Me.AllButton.Name = "BtnTodos"
@@ -128,7 +128,7 @@ Partial Class TemporaryPriceQuestionForm
         Me.AllButton.Tag = "2"
         Me.AllButton.Text = "Todos"
         Me.AllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.cBoton_Normal
+        Me.AllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ManagementPricesGroup
         '
@@ -326,7 +326,7 @@ Partial Class TemporaryPriceQuestionForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.cCancelar
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(287, 13)
         Me.CancelButton.Name = "BtnCancelar"
@@ -335,7 +335,7 @@ Partial Class TemporaryPriceQuestionForm
         Me.CancelButton.TabIndex = 57
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.cSalir
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'ConsultButton
         '
@@ -345,7 +345,7 @@ Partial Class TemporaryPriceQuestionForm
         Me.ConsultButton.ConHover = True
         Me.ConsultButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ConsultButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ConsultButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.cSinIcono
+        Me.ConsultButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ConsultButton.Image = Nothing
         Me.ConsultButton.Location = New System.Drawing.Point(17, 13)
         Me.ConsultButton.Name = "BtnConsultar"
@@ -354,7 +354,7 @@ Partial Class TemporaryPriceQuestionForm
         Me.ConsultButton.TabIndex = 56
         Me.ConsultButton.Text = "Consultar"
         Me.ConsultButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ConsultButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.cBoton_Normal
+        Me.ConsultButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AcceptButton
         '
@@ -364,7 +364,7 @@ Partial Class TemporaryPriceQuestionForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.cAceptar
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(422, 13)
         Me.AcceptButton.Name = "BtnAceptar"
@@ -373,7 +373,7 @@ Partial Class TemporaryPriceQuestionForm
         Me.AcceptButton.TabIndex = 55
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.cLlamada
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'HeaderPanel
         '

@@ -214,7 +214,7 @@ Partial Class TpvBudgetSearchForm
         Me.LabelFechaFin.Text = "27/10/2009"
         Me.LabelFechaFin.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LabelFechaFin.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.LabelFechaFin.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Fecha
+        Me.LabelFechaFin.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.LabelFechaFin.VerFechaLimite = New Date(0L)
         '
         'Label2
@@ -252,7 +252,7 @@ Partial Class TpvBudgetSearchForm
         Me.LabelFechaIni.Text = "27/10/2009"
         Me.LabelFechaIni.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LabelFechaIni.Value = New Date(2009, 10, 27, 0, 0, 0, 0)
-        Me.LabelFechaIni.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Fecha
+        Me.LabelFechaIni.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.LabelFechaIni.VerFechaLimite = New Date(0L)
         '
         'EtiquetaFechaInicial
@@ -332,7 +332,7 @@ Partial Class TpvBudgetSearchForm
         Me.BotonBajarL.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonBajarL.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BotonBajarL.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonBajarL.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.BotonBajarL.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.BotonBajarL.Image = Nothing
         Me.BotonBajarL.Location = New System.Drawing.Point(928, 253)
         Me.BotonBajarL.Name = "BtnDownL"
@@ -341,7 +341,7 @@ Partial Class TpvBudgetSearchForm
         Me.BotonBajarL.TabIndex = 100
         Me.BotonBajarL.Text = Nothing
         Me.BotonBajarL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonBajarL.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.BotonBajarL.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'BotonSubirL
         '
@@ -352,7 +352,7 @@ Partial Class TpvBudgetSearchForm
         Me.BotonSubirL.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonSubirL.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BotonSubirL.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonSubirL.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.BotonSubirL.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.BotonSubirL.Image = Nothing
         Me.BotonSubirL.Location = New System.Drawing.Point(928, 54)
         Me.BotonSubirL.Name = "BtnUpL"
@@ -361,7 +361,7 @@ Partial Class TpvBudgetSearchForm
         Me.BotonSubirL.TabIndex = 99
         Me.BotonSubirL.Text = Nothing
         Me.BotonSubirL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonSubirL.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.BotonSubirL.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'BotonFinC
         '
@@ -410,7 +410,7 @@ Partial Class TpvBudgetSearchForm
         Me.BotonBajarC.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonBajarC.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BotonBajarC.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonBajarC.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.BotonBajarC.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.BotonBajarC.Image = Nothing
         Me.BotonBajarC.Location = New System.Drawing.Point(499, 254)
         Me.BotonBajarC.Name = "BtnDownC"
@@ -419,7 +419,7 @@ Partial Class TpvBudgetSearchForm
         Me.BotonBajarC.TabIndex = 96
         Me.BotonBajarC.Text = Nothing
         Me.BotonBajarC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonBajarC.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.BotonBajarC.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'BotonSubirC
         '
@@ -430,7 +430,7 @@ Partial Class TpvBudgetSearchForm
         Me.BotonSubirC.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BotonSubirC.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BotonSubirC.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BotonSubirC.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.BotonSubirC.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.BotonSubirC.Image = Nothing
         Me.BotonSubirC.Location = New System.Drawing.Point(499, 55)
         Me.BotonSubirC.Name = "BtnUpC"
@@ -439,7 +439,7 @@ Partial Class TpvBudgetSearchForm
         Me.BotonSubirC.TabIndex = 95
         Me.BotonSubirC.Text = Nothing
         Me.BotonSubirC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BotonSubirC.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.BotonSubirC.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'LineasBindingSource
         '

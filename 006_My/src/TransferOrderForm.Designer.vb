@@ -263,7 +263,7 @@ Partial Class TransferOrderForm
         Me.LblFecha.Text = "25/02/2010"
         Me.LblFecha.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LblFecha.Value = New Date(2010, 2, 25, 0, 0, 0, 0)
-        Me.LblFecha.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Fecha
+        Me.LblFecha.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.LblFecha.VerFechaLimite = New Date(CType(0, Long))
         Me.DateCaptionLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DateCaptionLabel.Location = New System.Drawing.Point(190, 61)

@@ -116,7 +116,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Siguiente
         Me.NextButton.Image = Nothing
@@ -127,7 +127,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.NextButton.TabIndex = 56
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'PaymentButton6
         '
@@ -150,7 +150,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anterior
         Me.PreviousButton.Image = Nothing
@@ -161,7 +161,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.PreviousButton.TabIndex = 55
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'PaymentButton5
         '
@@ -267,9 +267,9 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Degradado
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangulares
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(381, 83)
         Me.Calculator.MargenDer = 5
@@ -365,7 +365,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.TotalAmountLabel.Text = "98836,00 €"
         Me.TotalAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalAmountLabel.Value = CType(New Decimal(New Integer() {9883600, 0, 0, 131072}), Object)
-        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Unidades1
+        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.TotalAmountLabel.VerFechaLimite = New Date(0L)
         Me.TotalAmountLabel.VerMoneda = True
         '
@@ -446,7 +446,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.PendingAmountLabel.Text = "12345678,90 €"
         Me.PendingAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingAmountLabel.Value = CType(New Decimal(New Integer() {1234567890, 0, 0, 131072}), Object)
-        Me.PendingAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Unidades1
+        Me.PendingAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.PendingAmountLabel.VerFechaLimite = New Date(0L)
         Me.PendingAmountLabel.VerMoneda = True
         '
@@ -552,7 +552,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.PaidAmountLabel.Text = "12345678,90 €"
         Me.PaidAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PaidAmountLabel.Value = CType(New Decimal(New Integer() {1234567890, 0, 0, 131072}), Object)
-        Me.PaidAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Unidades1
+        Me.PaidAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.PaidAmountLabel.VerFechaLimite = New Date(0L)
         Me.PaidAmountLabel.VerMoneda = True
         '

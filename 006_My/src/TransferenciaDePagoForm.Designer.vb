@@ -99,7 +99,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonAceptar.BackColor = System.Drawing.Color.Transparent
         Me.ButtonAceptar.ConHover = True
         Me.ButtonAceptar.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonAceptar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BlancoAGris
+        Me.ButtonAceptar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonAceptar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonAceptar.Icono = CapaRecursos.BotonNaranja.IconoBoton.ninguno
         Me.ButtonAceptar.Image = Nothing
@@ -110,7 +110,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonAceptar.TabIndex = 55
         Me.ButtonAceptar.Text = "Aceptar"
         Me.ButtonAceptar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonAceptar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonNaranja
+        Me.ButtonAceptar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonSalir
         '
@@ -118,7 +118,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonSalir.BackColor = System.Drawing.Color.Transparent
         Me.ButtonSalir.ConHover = True
         Me.ButtonSalir.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonSalir.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BlancoAGris
+        Me.ButtonSalir.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonSalir.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonSalir.Icono = CapaRecursos.BotonNaranja.IconoBoton.ninguno
         Me.ButtonSalir.Image = Nothing
@@ -129,7 +129,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonSalir.TabIndex = 47
         Me.ButtonSalir.Text = "CANCELAR"
         Me.ButtonSalir.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonSalir.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonNaranja
+        Me.ButtonSalir.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonBorrar
         '
@@ -137,7 +137,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonBorrar.BackColor = System.Drawing.Color.Transparent
         Me.ButtonBorrar.ConHover = True
         Me.ButtonBorrar.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonBorrar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BlancoAGris
+        Me.ButtonBorrar.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonBorrar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonBorrar.Icono = CapaRecursos.BotonNaranja.IconoBoton.ninguno
         Me.ButtonBorrar.Image = Nothing
@@ -148,7 +148,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonBorrar.TabIndex = 54
         Me.ButtonBorrar.Text = "Borrar"
         Me.ButtonBorrar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonBorrar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonNaranja
+        Me.ButtonBorrar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonOpc7
         '
@@ -168,7 +168,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonSiguiente.BackColor = System.Drawing.Color.Transparent
         Me.ButtonSiguiente.ConHover = True
         Me.ButtonSiguiente.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonSiguiente.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BlancoAGris
+        Me.ButtonSiguiente.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonSiguiente.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonSiguiente.Icono = CapaRecursos.BotonNaranja.IconoBoton.siguiente
         Me.ButtonSiguiente.Image = Nothing
@@ -179,7 +179,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonSiguiente.TabIndex = 56
         Me.ButtonSiguiente.Text = Nothing
         Me.ButtonSiguiente.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonSiguiente.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.siguiente
+        Me.ButtonSiguiente.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'ButtonOpc6
         '
@@ -199,7 +199,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonAnterior.BackColor = System.Drawing.Color.Transparent
         Me.ButtonAnterior.ConHover = True
         Me.ButtonAnterior.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonAnterior.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BlancoAGris
+        Me.ButtonAnterior.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonAnterior.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonAnterior.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anterior
         Me.ButtonAnterior.Image = Nothing
@@ -210,7 +210,7 @@ Partial Class TransferenciaDePagoForm
         Me.ButtonAnterior.TabIndex = 55
         Me.ButtonAnterior.Text = Nothing
         Me.ButtonAnterior.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonAnterior.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.ButtonAnterior.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'ButtonOpc5
         '
@@ -330,9 +330,9 @@ Partial Class TransferenciaDePagoForm
         Me.Calculadora.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculadora.ColorTexto = System.Drawing.Color.Empty
         Me.Calculadora.EnabledTeclas = True
-        Me.Calculadora.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.RajadoHorizontal
+        Me.Calculadora.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculadora.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculadora.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Normal
+        Me.Calculadora.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculadora.LabCal = ""
         Me.Calculadora.Location = New System.Drawing.Point(381, 83)
         Me.Calculadora.MargenDer = 5
@@ -379,7 +379,7 @@ Partial Class TransferenciaDePagoForm
         Me.LabelFormaPagoTotalImporte.Text = "12365836,00"
         Me.LabelFormaPagoTotalImporte.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormaPagoTotalImporte.Value = New Decimal(New Integer() {12365836, 0, 0, 0})
-        Me.LabelFormaPagoTotalImporte.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.LabelFormaPagoTotalImporte.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelFormaPagoTotalImporte.VerFechaLimite = New Date(CType(0, Long))
         '
         'LabelTotalDescripcion
@@ -483,7 +483,7 @@ Partial Class TransferenciaDePagoForm
         Me.LabelTotalImporteGrande.Text = "98836,00 €"
         Me.LabelTotalImporteGrande.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelTotalImporteGrande.Value = New Decimal(New Integer() {9883600, 0, 0, 131072})
-        Me.LabelTotalImporteGrande.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.LabelTotalImporteGrande.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LabelTotalImporteGrande.VerFechaLimite = New Date(CType(0, Long))
         Me.LabelTotalImporteGrande.VerMoneda = True
         '

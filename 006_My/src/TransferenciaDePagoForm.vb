@@ -39,7 +39,7 @@ Partial Public Class TransferenciaDePagoForm
         If ImportePago = 0 Then Return True
         ' Negative amounts are refused only on documents with a positive total.
         If ImportePago < 0 AndAlso Documento.Total > 0 Then
-            CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(13771), MessageBoxIcon.Error, CapaUtil.MessageBoxStyle.EstiloBasico.Estandar, 0, False)
+            CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(13771), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Calculadora.PulsarC()
             Return False
         End If
@@ -49,12 +49,12 @@ Partial Public Class TransferenciaDePagoForm
                 ' This type cannot take more than is due, and the running SaldoUtilizado must fit
                 ' within the available balance.
                 If ImporteTecleado > Documento.Total - Me.TotalPagos Then
-                    CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4608), MessageBoxIcon.Error, CapaUtil.MessageBoxStyle.EstiloBasico.Estandar, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4608), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Calculadora.PulsarC()
                     Return False
                 End If
                 If Documento.SaldoDisponible < ImportePago + Me.SaldoUtilizado Then
-                    CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4609), MessageBoxIcon.Error, CapaUtil.MessageBoxStyle.EstiloBasico.Estandar, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4609), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Calculadora.PulsarC()
                     Return False
                 End If
@@ -82,7 +82,7 @@ Partial Public Class TransferenciaDePagoForm
                         Case Else
                             Mens = Traducs.Traducs.Traduc(4617)
                     End Select
-                    CapaUtil.zInterCU.MessageBoxOk(Mens, MessageBoxIcon.Error, CapaUtil.MessageBoxStyle.EstiloBasico.Estandar, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(Mens, MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Calculadora.PulsarC()
                     Return False
                 Next
@@ -91,7 +91,7 @@ Partial Public Class TransferenciaDePagoForm
         If GruposPago.ObtenerGrupo(Configuracion.BuscarFormaPago(FormaPago.Codigo)) <> String.Empty Then
             ' Only one payment per payment group.
             For Each Fila As PaymentEntry In Pagos.FindAll(Function(i As PaymentEntry) i.ExtendedModeFlags.Grupo_FP = GruposPago.ObtenerGrupo(Configuracion.BuscarFormaPago(FormaPago.Codigo)))
-                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(22074), MessageBoxIcon.Error, CapaUtil.MessageBoxStyle.EstiloBasico.Estandar, 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(22074), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Calculadora.PulsarC()
                 Return False
             Next
@@ -121,7 +121,7 @@ Partial Public Class TransferenciaDePagoForm
             End If
             If FormaPago.Codigo = 1 OrElse FormaPago.FormaPago_Destino = 1 OrElse ElFPSinCambio = True Then
                 Cambio = True
-            ElseIf Me.FormaPagoCambio IsNot Nothing AndAlso CapaUtil.zInterCU.MessageBoxBDP(Traducs.Traducs.Traduc(4627), CapaUtil.zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, CapaUtil.MessageBoxStyle.EstiloBasico.Estandar, 0, False) = Windows.Forms.DialogResult.Yes Then
+            ElseIf Me.FormaPagoCambio IsNot Nothing AndAlso CapaUtil.zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(4627), CapaUtil.zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.Yes Then
                 Dim SumaPagos As Decimal = 0
                 For Each FilaCalculo As PaymentEntry In Pagos
                     SumaPagos += FilaCalculo.Importe

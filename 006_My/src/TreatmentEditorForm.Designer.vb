@@ -165,7 +165,7 @@ Partial Class TreatmentEditorForm
         Me.InitializeButton.ConHover = True
         Me.InitializeButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.InitializeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InitializeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonNinguno
+        Me.InitializeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.InitializeButton.Image = Nothing
         Me.InitializeButton.Location = New System.Drawing.Point(24, 22)
         Me.InitializeButton.Name = "BtnInicializar"
@@ -174,7 +174,7 @@ Partial Class TreatmentEditorForm
         Me.InitializeButton.TabIndex = 58
         Me.InitializeButton.Text = "Inicializar"
         Me.InitializeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InitializeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonGeneral
+        Me.InitializeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnCancelar
         '
@@ -193,7 +193,7 @@ Partial Class TreatmentEditorForm
         Me.CancelButton.TabIndex = 60
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonCancelar
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'BtnAceptar
         '
@@ -203,7 +203,7 @@ Partial Class TreatmentEditorForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonAceptarTSEC
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(327, 22)
         Me.AcceptButton.Name = "BtnAceptar"
@@ -212,7 +212,7 @@ Partial Class TreatmentEditorForm
         Me.AcceptButton.TabIndex = 59
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonAceptarTSEC
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'PanelCliente
         '
@@ -428,9 +428,9 @@ Partial Class TreatmentEditorForm
         Me.DownDefinitionButton.BackColor = System.Drawing.Color.Transparent
         Me.DownDefinitionButton.ConHover = True
         Me.DownDefinitionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownDefinitionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.DownDefinitionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.DownDefinitionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownDefinitionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonAnterior
+        Me.DownDefinitionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.DownDefinitionButton.Image = Nothing
         Me.DownDefinitionButton.Location = New System.Drawing.Point(389, 372)
         Me.DownDefinitionButton.Name = "BtnDownDef"
@@ -439,7 +439,7 @@ Partial Class TreatmentEditorForm
         Me.DownDefinitionButton.TabIndex = 87
         Me.DownDefinitionButton.Text = Nothing
         Me.DownDefinitionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownDefinitionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonDown
+        Me.DownDefinitionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'BtnFinDef
         '
@@ -448,9 +448,9 @@ Partial Class TreatmentEditorForm
         Me.EndDefinitionButton.BackColor = System.Drawing.Color.Transparent
         Me.EndDefinitionButton.ConHover = True
         Me.EndDefinitionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndDefinitionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.EndDefinitionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.EndDefinitionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndDefinitionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonFinal
+        Me.EndDefinitionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.EndDefinitionButton.Image = Nothing
         Me.EndDefinitionButton.Location = New System.Drawing.Point(389, 423)
         Me.EndDefinitionButton.Name = "BtnFinDef"
@@ -459,7 +459,7 @@ Partial Class TreatmentEditorForm
         Me.EndDefinitionButton.TabIndex = 86
         Me.EndDefinitionButton.Text = Nothing
         Me.EndDefinitionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndDefinitionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonFinal
+        Me.EndDefinitionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnUpDef
         '
@@ -467,9 +467,9 @@ Partial Class TreatmentEditorForm
         Me.UpDefinitionButton.BackColor = System.Drawing.Color.Transparent
         Me.UpDefinitionButton.ConHover = True
         Me.UpDefinitionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpDefinitionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.UpDefinitionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.UpDefinitionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpDefinitionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonSiguiente
+        Me.UpDefinitionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.UpDefinitionButton.Image = Nothing
         Me.UpDefinitionButton.Location = New System.Drawing.Point(389, 93)
         Me.UpDefinitionButton.Name = "BtnUpDef"
@@ -478,7 +478,7 @@ Partial Class TreatmentEditorForm
         Me.UpDefinitionButton.TabIndex = 85
         Me.UpDefinitionButton.Text = Nothing
         Me.UpDefinitionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpDefinitionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonUp
+        Me.UpDefinitionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'BtnInicioDef
         '
@@ -486,9 +486,9 @@ Partial Class TreatmentEditorForm
         Me.StartDefinitionButton.BackColor = System.Drawing.Color.Transparent
         Me.StartDefinitionButton.ConHover = True
         Me.StartDefinitionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.StartDefinitionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.StartDefinitionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.StartDefinitionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StartDefinitionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonInicio
+        Me.StartDefinitionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.StartDefinitionButton.Image = Nothing
         Me.StartDefinitionButton.Location = New System.Drawing.Point(389, 42)
         Me.StartDefinitionButton.Name = "BtnInicioDef"
@@ -497,7 +497,7 @@ Partial Class TreatmentEditorForm
         Me.StartDefinitionButton.TabIndex = 84
         Me.StartDefinitionButton.Text = Nothing
         Me.StartDefinitionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.StartDefinitionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonInicio
+        Me.StartDefinitionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'PanelDesglose
         '
@@ -559,7 +559,7 @@ Partial Class TreatmentEditorForm
         Me.TotalValueLabel.TabIndex = 59
         Me.TotalValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValueLabel.Value = Nothing
-        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec2
+        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalValueLabel.VerMoneda = True
         '
@@ -611,7 +611,7 @@ Partial Class TreatmentEditorForm
         Me.ImporteValueLabel.TabIndex = 55
         Me.ImporteValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ImporteValueLabel.Value = Nothing
-        Me.ImporteValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dec2
+        Me.ImporteValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ImporteValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.ImporteValueLabel.VerMoneda = True
         '
@@ -636,9 +636,9 @@ Partial Class TreatmentEditorForm
         Me.CancelLineButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelLineButton.ConHover = True
         Me.CancelLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.CancelLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.CancelLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonNinguno
+        Me.CancelLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CancelLineButton.Image = Nothing
         Me.CancelLineButton.Location = New System.Drawing.Point(388, 185)
         Me.CancelLineButton.Name = "BtnAnularLinea"
@@ -647,7 +647,7 @@ Partial Class TreatmentEditorForm
         Me.CancelLineButton.TabIndex = 92
         Me.CancelLineButton.Text = "Anular Línea"
         Me.CancelLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonGeneral
+        Me.CancelLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BtnDownDesg
         '
@@ -656,9 +656,9 @@ Partial Class TreatmentEditorForm
         Me.DownBreakdownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownBreakdownButton.ConHover = True
         Me.DownBreakdownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownBreakdownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.DownBreakdownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.DownBreakdownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownBreakdownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonAnterior
+        Me.DownBreakdownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.DownBreakdownButton.Image = Nothing
         Me.DownBreakdownButton.Location = New System.Drawing.Point(388, 276)
         Me.DownBreakdownButton.Name = "BtnDownDesg"
@@ -667,7 +667,7 @@ Partial Class TreatmentEditorForm
         Me.DownBreakdownButton.TabIndex = 91
         Me.DownBreakdownButton.Text = Nothing
         Me.DownBreakdownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownBreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonDown
+        Me.DownBreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'BtnFinDesg
         '
@@ -676,9 +676,9 @@ Partial Class TreatmentEditorForm
         Me.EndBreakdownButton.BackColor = System.Drawing.Color.Transparent
         Me.EndBreakdownButton.ConHover = True
         Me.EndBreakdownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndBreakdownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.EndBreakdownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.EndBreakdownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndBreakdownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonFinal
+        Me.EndBreakdownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.EndBreakdownButton.Image = Nothing
         Me.EndBreakdownButton.Location = New System.Drawing.Point(388, 327)
         Me.EndBreakdownButton.Name = "BtnFinDesg"
@@ -687,7 +687,7 @@ Partial Class TreatmentEditorForm
         Me.EndBreakdownButton.TabIndex = 90
         Me.EndBreakdownButton.Text = Nothing
         Me.EndBreakdownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EndBreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonFinal
+        Me.EndBreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'BtnUpDesg
         '
@@ -696,9 +696,9 @@ Partial Class TreatmentEditorForm
         Me.UpBreakdownButton.BackColor = System.Drawing.Color.Transparent
         Me.UpBreakdownButton.ConHover = True
         Me.UpBreakdownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpBreakdownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.UpBreakdownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.UpBreakdownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpBreakdownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonSiguiente
+        Me.UpBreakdownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.UpBreakdownButton.Image = Nothing
         Me.UpBreakdownButton.Location = New System.Drawing.Point(388, 93)
         Me.UpBreakdownButton.Name = "BtnUpDesg"
@@ -707,7 +707,7 @@ Partial Class TreatmentEditorForm
         Me.UpBreakdownButton.TabIndex = 89
         Me.UpBreakdownButton.Text = Nothing
         Me.UpBreakdownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpBreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonUp
+        Me.UpBreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'BtnInicioDesg
         '
@@ -716,9 +716,9 @@ Partial Class TreatmentEditorForm
         Me.StartBreakdownButton.BackColor = System.Drawing.Color.Transparent
         Me.StartBreakdownButton.ConHover = True
         Me.StartBreakdownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.StartBreakdownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.botonNavegacionOpaco
+        Me.StartBreakdownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.StartBreakdownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StartBreakdownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botonInicio
+        Me.StartBreakdownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.StartBreakdownButton.Image = Nothing
         Me.StartBreakdownButton.Location = New System.Drawing.Point(388, 42)
         Me.StartBreakdownButton.Name = "BtnInicioDesg"
@@ -727,7 +727,7 @@ Partial Class TreatmentEditorForm
         Me.StartBreakdownButton.TabIndex = 88
         Me.StartBreakdownButton.Text = Nothing
         Me.StartBreakdownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.StartBreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonInicio
+        Me.StartBreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'GridDesglose
         '

@@ -60,7 +60,7 @@ Partial Class TurnSelectionForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Binario
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ExitButton.Image = Nothing
@@ -71,7 +71,7 @@ Partial Class TurnSelectionForm
         Me.ExitButton.TabIndex = 56
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPanel
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TurnNumberLabel
         '
@@ -92,7 +92,7 @@ Partial Class TurnSelectionForm
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Binario
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Siguiente
         Me.NextButton.Image = Nothing
@@ -103,7 +103,7 @@ Partial Class TurnSelectionForm
         Me.NextButton.TabIndex = 132
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonImagen
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'NextTurnLabel
         '
@@ -123,7 +123,7 @@ Partial Class TurnSelectionForm
         Me.AcceptAndUpdateButton.BackColor = System.Drawing.Color.Transparent
         Me.AcceptAndUpdateButton.ConHover = True
         Me.AcceptAndUpdateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AcceptAndUpdateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Binario
+        Me.AcceptAndUpdateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.AcceptAndUpdateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AcceptAndUpdateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AcceptAndUpdateButton.Image = Nothing
@@ -134,7 +134,7 @@ Partial Class TurnSelectionForm
         Me.AcceptAndUpdateButton.TabIndex = 139
         Me.AcceptAndUpdateButton.Text = "Usar turno y actualizar contador"
         Me.AcceptAndUpdateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptAndUpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPanel
+        Me.AcceptAndUpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AcceptWithoutUpdateButton
         '
@@ -144,7 +144,7 @@ Partial Class TurnSelectionForm
         Me.AcceptWithoutUpdateButton.BackColor = System.Drawing.Color.Transparent
         Me.AcceptWithoutUpdateButton.ConHover = True
         Me.AcceptWithoutUpdateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AcceptWithoutUpdateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Binario
+        Me.AcceptWithoutUpdateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.AcceptWithoutUpdateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AcceptWithoutUpdateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AcceptWithoutUpdateButton.Image = Nothing
@@ -155,7 +155,7 @@ Partial Class TurnSelectionForm
         Me.AcceptWithoutUpdateButton.TabIndex = 57
         Me.AcceptWithoutUpdateButton.Text = "Usar turno sin actualizar contador"
         Me.AcceptWithoutUpdateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptWithoutUpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPanel
+        Me.AcceptWithoutUpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CalculatorPanel
         '
@@ -201,8 +201,8 @@ Partial Class TurnSelectionForm
         Me.CalculatorInput.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.CalculatorInput.ColorTexto = System.Drawing.Color.Empty
         Me.CalculatorInput.EnabledTeclas = True
-        Me.CalculatorInput.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Restyling
-        Me.CalculatorInput.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.PantallaFuera
+        Me.CalculatorInput.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.CalculatorInput.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.CalculatorInput.ForeColor = System.Drawing.Color.LimeGreen
         Me.CalculatorInput.ForeColorPantalla = System.Drawing.Color.White
         Me.CalculatorInput.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada

@@ -501,7 +501,7 @@ Partial Class TyCSelectionForm
         Me.Up3Button.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Up3Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.Up3Button.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Up3Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.Up3Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.Up3Button.Image = Nothing
         Me.Up3Button.Location = New System.Drawing.Point(6, 52)
         Me.Up3Button.Name = "BtnUp3"
@@ -510,7 +510,7 @@ Partial Class TyCSelectionForm
         Me.Up3Button.TabIndex = 97
         Me.Up3Button.Text = Nothing
         Me.Up3Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Up3Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.Up3Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'Down3Button
         '
@@ -521,7 +521,7 @@ Partial Class TyCSelectionForm
         Me.Down3Button.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Down3Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.Down3Button.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Down3Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.Down3Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.Down3Button.Image = Nothing
         Me.Down3Button.Location = New System.Drawing.Point(6, 197)
         Me.Down3Button.Name = "BtnDown3"
@@ -530,7 +530,7 @@ Partial Class TyCSelectionForm
         Me.Down3Button.TabIndex = 100
         Me.Down3Button.Text = Nothing
         Me.Down3Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Down3Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.Down3Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'End3Button
         '
@@ -579,7 +579,7 @@ Partial Class TyCSelectionForm
         Me.Up1Button.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Up1Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.Up1Button.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Up1Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.Up1Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.Up1Button.Image = Nothing
         Me.Up1Button.Location = New System.Drawing.Point(6, 52)
         Me.Up1Button.Name = "BtnUp1"
@@ -588,7 +588,7 @@ Partial Class TyCSelectionForm
         Me.Up1Button.TabIndex = 85
         Me.Up1Button.Text = Nothing
         Me.Up1Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Up1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.Up1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'Down1Button
         '
@@ -599,7 +599,7 @@ Partial Class TyCSelectionForm
         Me.Down1Button.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Down1Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.Down1Button.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Down1Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.Down1Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.Down1Button.Image = Nothing
         Me.Down1Button.Location = New System.Drawing.Point(6, 197)
         Me.Down1Button.Name = "BtnDown1"
@@ -608,7 +608,7 @@ Partial Class TyCSelectionForm
         Me.Down1Button.TabIndex = 87
         Me.Down1Button.Text = Nothing
         Me.Down1Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Down1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.Down1Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'End1Button
         '
@@ -778,7 +778,7 @@ Partial Class TyCSelectionForm
         Me.Up2Button.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Up2Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.Up2Button.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Up2Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.Up2Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.Up2Button.Image = Nothing
         Me.Up2Button.Location = New System.Drawing.Point(6, 52)
         Me.Up2Button.Name = "BtnUp2"
@@ -787,7 +787,7 @@ Partial Class TyCSelectionForm
         Me.Up2Button.TabIndex = 91
         Me.Up2Button.Text = Nothing
         Me.Up2Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Up2Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.Up2Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'Down2Button
         '
@@ -798,7 +798,7 @@ Partial Class TyCSelectionForm
         Me.Down2Button.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Down2Button.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.Down2Button.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Down2Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.Down2Button.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.Down2Button.Image = Nothing
         Me.Down2Button.Location = New System.Drawing.Point(6, 197)
         Me.Down2Button.Name = "BtnDown2"
@@ -807,7 +807,7 @@ Partial Class TyCSelectionForm
         Me.Down2Button.TabIndex = 94
         Me.Down2Button.Text = Nothing
         Me.Down2Button.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Down2Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.Down2Button.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'End2Button
         '

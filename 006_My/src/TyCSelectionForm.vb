@@ -75,7 +75,7 @@ Public Class TyCSelectionForm
             Case Is <= 0
                 'Seguridad...signfica que no existe este articulo en la tabla DefinicionTyC_Id
                 'de los articulos TyC para la empresa seleccionada
-                zInterCU.MessageBoxOk(Traduc(3971), MessageBoxIcon.Hand, MessageBoxStyle.EstiloBasico.Aceptar, 0, False)
+                zInterCU.MessageBoxOk(Traduc(3971), MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 ' Form width and button positions stay as designed on this path.
                 Return False
             ' With ProporcionWidth 1 and the designed layout, Dif is 796 - 262 - 180 = 354. The

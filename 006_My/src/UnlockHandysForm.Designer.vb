@@ -195,7 +195,7 @@ Partial Class UnlockHandysForm
         Me.RefreshButton.TabIndex = 70
         Me.RefreshButton.Text = "Actualizar"
         Me.RefreshButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RefreshButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SimpleConHover
+        Me.RefreshButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DisconnectButton
         '
@@ -213,7 +213,7 @@ Partial Class UnlockHandysForm
         Me.DisconnectButton.TabIndex = 69
         Me.DisconnectButton.Text = "Desconectar Selección"
         Me.DisconnectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DisconnectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SimpleConHover
+        Me.DisconnectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -231,7 +231,7 @@ Partial Class UnlockHandysForm
         Me.ExitButton.TabIndex = 68
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Simple
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'UnlockHandysForm
         '

@@ -139,13 +139,13 @@ Partial Class UtilitiesForm
         'UtilityKey24
         '
         Me.UtilityKey24.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey24.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey24.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey24.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey24.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey24.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey24.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey24.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey24.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey24.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey24.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey24.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey24.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey24.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey24.Location = New System.Drawing.Point(482, 235)
         Me.UtilityKey24.Name = "Utilidad24"
@@ -157,13 +157,13 @@ Partial Class UtilitiesForm
         'UtilityKey23
         '
         Me.UtilityKey23.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey23.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey23.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey23.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey23.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey23.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey23.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey23.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey23.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey23.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey23.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey23.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey23.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey23.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey23.Location = New System.Drawing.Point(326, 235)
         Me.UtilityKey23.Name = "Utilidad23"
@@ -175,13 +175,13 @@ Partial Class UtilitiesForm
         'UtilityKey22
         '
         Me.UtilityKey22.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey22.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey22.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey22.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey22.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey22.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey22.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey22.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey22.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey22.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey22.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey22.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey22.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey22.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey22.Location = New System.Drawing.Point(170, 235)
         Me.UtilityKey22.Name = "Utilidad22"
@@ -193,13 +193,13 @@ Partial Class UtilitiesForm
         'UtilityKey21
         '
         Me.UtilityKey21.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey21.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey21.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey21.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey21.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey21.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey21.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey21.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey21.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey21.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey21.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey21.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey21.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey21.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey21.Location = New System.Drawing.Point(13, 235)
         Me.UtilityKey21.Name = "Utilidad21"
@@ -211,13 +211,13 @@ Partial Class UtilitiesForm
         'UtilityKey20
         '
         Me.UtilityKey20.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey20.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey20.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey20.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey20.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey20.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey20.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey20.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey20.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey20.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey20.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey20.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey20.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey20.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey20.Location = New System.Drawing.Point(638, 180)
         Me.UtilityKey20.Name = "Utilidad20"
@@ -229,13 +229,13 @@ Partial Class UtilitiesForm
         'UtilityKey19
         '
         Me.UtilityKey19.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey19.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey19.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey19.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey19.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey19.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey19.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey19.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey19.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey19.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey19.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey19.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey19.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey19.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey19.Location = New System.Drawing.Point(482, 180)
         Me.UtilityKey19.Name = "Utilidad19"
@@ -247,13 +247,13 @@ Partial Class UtilitiesForm
         'UtilityKey18
         '
         Me.UtilityKey18.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey18.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey18.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey18.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey18.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey18.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey18.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey18.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey18.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey18.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey18.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey18.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey18.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey18.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey18.Location = New System.Drawing.Point(326, 180)
         Me.UtilityKey18.Name = "Utilidad18"
@@ -265,13 +265,13 @@ Partial Class UtilitiesForm
         'UtilityKey17
         '
         Me.UtilityKey17.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey17.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey17.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey17.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey17.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey17.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey17.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey17.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey17.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey17.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey17.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey17.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey17.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey17.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey17.Location = New System.Drawing.Point(169, 180)
         Me.UtilityKey17.Name = "Utilidad17"
@@ -283,13 +283,13 @@ Partial Class UtilitiesForm
         'UtilityKey16
         '
         Me.UtilityKey16.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey16.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey16.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey16.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey16.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey16.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey16.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey16.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey16.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey16.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey16.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey16.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey16.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey16.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey16.Location = New System.Drawing.Point(13, 180)
         Me.UtilityKey16.Name = "Utilidad16"
@@ -301,13 +301,13 @@ Partial Class UtilitiesForm
         'UtilityKey15
         '
         Me.UtilityKey15.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey15.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey15.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey15.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey15.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey15.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey15.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey15.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey15.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey15.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey15.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey15.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey15.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey15.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey15.Location = New System.Drawing.Point(638, 125)
         Me.UtilityKey15.Name = "Utilidad15"
@@ -319,13 +319,13 @@ Partial Class UtilitiesForm
         'UtilityKey14
         '
         Me.UtilityKey14.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey14.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey14.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey14.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey14.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey14.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey14.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey14.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey14.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey14.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey14.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey14.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey14.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey14.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey14.Location = New System.Drawing.Point(482, 125)
         Me.UtilityKey14.Name = "Utilidad14"
@@ -337,13 +337,13 @@ Partial Class UtilitiesForm
         'UtilityKey13
         '
         Me.UtilityKey13.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey13.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey13.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey13.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey13.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey13.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey13.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey13.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey13.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey13.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey13.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey13.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey13.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey13.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey13.Location = New System.Drawing.Point(326, 125)
         Me.UtilityKey13.Name = "Utilidad13"
@@ -355,13 +355,13 @@ Partial Class UtilitiesForm
         'UtilityKey12
         '
         Me.UtilityKey12.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey12.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey12.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey12.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey12.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey12.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey12.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey12.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey12.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey12.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey12.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey12.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey12.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey12.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey12.Location = New System.Drawing.Point(169, 125)
         Me.UtilityKey12.Name = "Utilidad12"
@@ -373,13 +373,13 @@ Partial Class UtilitiesForm
         'UtilityKey11
         '
         Me.UtilityKey11.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey11.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey11.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey11.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey11.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey11.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey11.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey11.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey11.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey11.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey11.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey11.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey11.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey11.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey11.Location = New System.Drawing.Point(13, 125)
         Me.UtilityKey11.Name = "Utilidad11"
@@ -391,13 +391,13 @@ Partial Class UtilitiesForm
         'UtilityKey10
         '
         Me.UtilityKey10.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey10.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey10.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey10.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey10.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey10.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey10.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey10.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey10.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey10.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey10.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey10.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey10.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey10.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey10.Location = New System.Drawing.Point(638, 70)
         Me.UtilityKey10.Name = "Utilidad10"
@@ -409,13 +409,13 @@ Partial Class UtilitiesForm
         'UtilityKey9
         '
         Me.UtilityKey9.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey9.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey9.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey9.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey9.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey9.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey9.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey9.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey9.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey9.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey9.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey9.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey9.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey9.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey9.Location = New System.Drawing.Point(482, 70)
         Me.UtilityKey9.Name = "Utilidad9"
@@ -427,13 +427,13 @@ Partial Class UtilitiesForm
         'UtilityKey8
         '
         Me.UtilityKey8.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey8.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey8.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey8.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey8.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey8.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey8.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey8.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey8.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey8.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey8.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey8.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey8.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey8.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey8.Location = New System.Drawing.Point(325, 70)
         Me.UtilityKey8.Name = "Utilidad8"
@@ -445,13 +445,13 @@ Partial Class UtilitiesForm
         'UtilityKey7
         '
         Me.UtilityKey7.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey7.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey7.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey7.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey7.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey7.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey7.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey7.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey7.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey7.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey7.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey7.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey7.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey7.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey7.Location = New System.Drawing.Point(169, 70)
         Me.UtilityKey7.Name = "Utilidad7"
@@ -463,13 +463,13 @@ Partial Class UtilitiesForm
         'UtilityKey6
         '
         Me.UtilityKey6.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey6.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey6.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey6.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey6.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey6.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey6.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey6.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey6.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey6.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey6.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey6.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey6.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey6.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey6.Location = New System.Drawing.Point(13, 70)
         Me.UtilityKey6.Name = "Utilidad6"
@@ -481,13 +481,13 @@ Partial Class UtilitiesForm
         'UtilityKey5
         '
         Me.UtilityKey5.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey5.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey5.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey5.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey5.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey5.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey5.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey5.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey5.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey5.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey5.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey5.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey5.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey5.Location = New System.Drawing.Point(638, 15)
         Me.UtilityKey5.Name = "Utilidad5"
@@ -499,13 +499,13 @@ Partial Class UtilitiesForm
         'UtilityKey4
         '
         Me.UtilityKey4.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey4.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey4.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey4.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey4.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey4.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey4.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey4.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey4.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey4.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey4.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey4.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey4.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey4.Location = New System.Drawing.Point(482, 15)
         Me.UtilityKey4.Name = "Utilidad4"
@@ -517,13 +517,13 @@ Partial Class UtilitiesForm
         'UtilityKey3
         '
         Me.UtilityKey3.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey3.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey3.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey3.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey3.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey3.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey3.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey3.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey3.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey3.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey3.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey3.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey3.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey3.Location = New System.Drawing.Point(326, 15)
         Me.UtilityKey3.Name = "Utilidad3"
@@ -535,13 +535,13 @@ Partial Class UtilitiesForm
         'UtilityKey2
         '
         Me.UtilityKey2.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey2.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey2.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey2.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey2.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey2.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey2.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey2.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey2.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey2.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey2.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey2.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey2.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey2.Location = New System.Drawing.Point(170, 15)
         Me.UtilityKey2.Name = "Utilidad2"
@@ -553,13 +553,13 @@ Partial Class UtilitiesForm
         'UtilityKey1
         '
         Me.UtilityKey1.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey1.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey1.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey1.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey1.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey1.FontAlt = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey1.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey1.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey1.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey1.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey1.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey1.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey1.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey1.Location = New System.Drawing.Point(13, 15)
         Me.UtilityKey1.Name = "Utilidad1"
@@ -571,13 +571,13 @@ Partial Class UtilitiesForm
         'UtilityKey28
         '
         Me.UtilityKey28.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey28.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey28.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey28.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey28.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey28.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey28.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey28.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey28.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey28.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey28.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey28.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey28.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey28.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey28.Location = New System.Drawing.Point(325, 290)
         Me.UtilityKey28.Name = "Utilidad28"
@@ -589,13 +589,13 @@ Partial Class UtilitiesForm
         'UtilityKey27
         '
         Me.UtilityKey27.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey27.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey27.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey27.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey27.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey27.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey27.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey27.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey27.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey27.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey27.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey27.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey27.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey27.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey27.Location = New System.Drawing.Point(169, 290)
         Me.UtilityKey27.Name = "Utilidad27"
@@ -607,13 +607,13 @@ Partial Class UtilitiesForm
         'UtilityKey26
         '
         Me.UtilityKey26.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey26.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey26.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey26.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey26.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey26.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey26.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey26.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey26.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey26.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey26.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey26.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey26.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey26.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey26.Location = New System.Drawing.Point(13, 290)
         Me.UtilityKey26.Name = "Utilidad26"
@@ -625,13 +625,13 @@ Partial Class UtilitiesForm
         'UtilityKey25
         '
         Me.UtilityKey25.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey25.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey25.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey25.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey25.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey25.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey25.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey25.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey25.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey25.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey25.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey25.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey25.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey25.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey25.Location = New System.Drawing.Point(638, 235)
         Me.UtilityKey25.Name = "Utilidad25"
@@ -643,13 +643,13 @@ Partial Class UtilitiesForm
         'UtilityKey30
         '
         Me.UtilityKey30.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey30.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey30.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey30.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey30.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey30.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey30.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey30.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey30.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey30.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey30.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey30.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey30.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey30.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey30.Location = New System.Drawing.Point(638, 290)
         Me.UtilityKey30.Name = "Utilidad30"
@@ -661,13 +661,13 @@ Partial Class UtilitiesForm
         'UtilityKey29
         '
         Me.UtilityKey29.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey29.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey29.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey29.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey29.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey29.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey29.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey29.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey29.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey29.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey29.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey29.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey29.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey29.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey29.Location = New System.Drawing.Point(482, 290)
         Me.UtilityKey29.Name = "Utilidad29"
@@ -679,13 +679,13 @@ Partial Class UtilitiesForm
         'UtilityKey35
         '
         Me.UtilityKey35.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey35.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey35.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey35.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey35.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey35.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey35.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey35.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey35.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey35.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey35.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey35.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey35.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey35.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey35.Location = New System.Drawing.Point(638, 345)
         Me.UtilityKey35.Name = "Utilidad35"
@@ -697,13 +697,13 @@ Partial Class UtilitiesForm
         'UtilityKey34
         '
         Me.UtilityKey34.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey34.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey34.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey34.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey34.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey34.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey34.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey34.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey34.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey34.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey34.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey34.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey34.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey34.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey34.Location = New System.Drawing.Point(482, 345)
         Me.UtilityKey34.Name = "Utilidad34"
@@ -715,13 +715,13 @@ Partial Class UtilitiesForm
         'UtilityKey33
         '
         Me.UtilityKey33.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey33.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey33.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey33.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey33.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey33.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey33.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey33.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey33.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey33.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey33.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey33.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey33.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey33.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey33.Location = New System.Drawing.Point(325, 345)
         Me.UtilityKey33.Name = "Utilidad33"
@@ -733,13 +733,13 @@ Partial Class UtilitiesForm
         'UtilityKey32
         '
         Me.UtilityKey32.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey32.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey32.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey32.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey32.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey32.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey32.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey32.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey32.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey32.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey32.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey32.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey32.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey32.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey32.Location = New System.Drawing.Point(169, 345)
         Me.UtilityKey32.Name = "Utilidad32"
@@ -751,13 +751,13 @@ Partial Class UtilitiesForm
         'UtilityKey31
         '
         Me.UtilityKey31.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey31.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey31.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey31.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey31.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey31.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey31.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey31.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey31.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey31.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey31.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey31.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey31.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey31.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey31.Location = New System.Drawing.Point(13, 345)
         Me.UtilityKey31.Name = "Utilidad31"
@@ -769,13 +769,13 @@ Partial Class UtilitiesForm
         'UtilityKey40
         '
         Me.UtilityKey40.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey40.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey40.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey40.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey40.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey40.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey40.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey40.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey40.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey40.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey40.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey40.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey40.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey40.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey40.Location = New System.Drawing.Point(638, 400)
         Me.UtilityKey40.Name = "Utilidad40"
@@ -787,13 +787,13 @@ Partial Class UtilitiesForm
         'UtilityKey39
         '
         Me.UtilityKey39.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey39.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey39.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey39.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey39.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey39.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey39.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey39.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey39.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey39.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey39.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey39.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey39.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey39.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey39.Location = New System.Drawing.Point(482, 400)
         Me.UtilityKey39.Name = "Utilidad39"
@@ -805,13 +805,13 @@ Partial Class UtilitiesForm
         'UtilityKey38
         '
         Me.UtilityKey38.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey38.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey38.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey38.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey38.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey38.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey38.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey38.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey38.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey38.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey38.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey38.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey38.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey38.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey38.Location = New System.Drawing.Point(325, 400)
         Me.UtilityKey38.Name = "Utilidad38"
@@ -823,13 +823,13 @@ Partial Class UtilitiesForm
         'UtilityKey37
         '
         Me.UtilityKey37.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey37.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey37.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey37.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey37.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey37.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey37.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey37.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey37.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey37.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey37.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey37.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey37.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey37.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey37.Location = New System.Drawing.Point(169, 400)
         Me.UtilityKey37.Name = "Utilidad37"
@@ -841,13 +841,13 @@ Partial Class UtilitiesForm
         'UtilityKey36
         '
         Me.UtilityKey36.CodTeclaProgramada = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.UtilityKey36.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Sin_Pulsar
-        Me.UtilityKey36.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Normal
+        Me.UtilityKey36.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.UtilityKey36.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.UtilityKey36.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilityKey36.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UtilityKey36.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
-        Me.UtilityKey36.Funcion = ModTiposTpv.FuncionesTpv.Hueco_Vacio
-        Me.UtilityKey36.FuncionAlt = ModTiposTpv.FuncionesTpv.Hueco_Vacio
+        Me.UtilityKey36.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.UtilityKey36.Funcion = ModTiposTpv.FuncionesTpv.Vacia
+        Me.UtilityKey36.FuncionAlt = ModTiposTpv.FuncionesTpv.Vacia
         Me.UtilityKey36.FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.UtilityKey36.Location = New System.Drawing.Point(13, 400)
         Me.UtilityKey36.Name = "Utilidad36"

@@ -176,7 +176,7 @@ Partial Class ValesHistoryForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaRoja
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(733, 11)
         Me.ExitButton.Name = "BtnSalir"
@@ -226,7 +226,7 @@ Partial Class ValesHistoryForm
         Me.BlockedAmountLabel.Text = "8888,88 €"
         Me.BlockedAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.BlockedAmountLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.BlockedAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.xDecMoneda
+        Me.BlockedAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.BlockedAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.BlockedAmountLabel.VerMoneda = True
         '
@@ -274,7 +274,7 @@ Partial Class ValesHistoryForm
         Me.SpentAmountLabel.Text = "8888,88 €"
         Me.SpentAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SpentAmountLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.SpentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.xDecMoneda
+        Me.SpentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.SpentAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.SpentAmountLabel.VerMoneda = True
         '
@@ -311,7 +311,7 @@ Partial Class ValesHistoryForm
         Me.UnspentAmountLabel.Text = "8888,88 €"
         Me.UnspentAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.UnspentAmountLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.UnspentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.xDecMoneda
+        Me.UnspentAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.UnspentAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.UnspentAmountLabel.VerMoneda = True
         '
@@ -348,7 +348,7 @@ Partial Class ValesHistoryForm
         Me.TotalAmountLabel.Text = "8888,88 €"
         Me.TotalAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalAmountLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.xDecMoneda
+        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalAmountLabel.VerMoneda = True
         '
@@ -524,7 +524,7 @@ Partial Class ValesHistoryForm
         Me.DetailAmountLabel.Text = "8888,88 €"
         Me.DetailAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DetailAmountLabel.Value = New Decimal(New Integer() {888888, 0, 0, 131072})
-        Me.DetailAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.xDecMoneda
+        Me.DetailAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DetailAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.DetailAmountLabel.VerMoneda = True
         '
@@ -694,7 +694,7 @@ Partial Class ValesHistoryForm
         Me.PrintButton.ConHover = True
         Me.PrintButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintButton.Enabled = False
-        Me.PrintButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solsanor
+        Me.PrintButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.PrintButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PrintButton.Image = Nothing
@@ -705,7 +705,7 @@ Partial Class ValesHistoryForm
         Me.PrintButton.TabIndex = 67
         Me.PrintButton.Text = "Imprimir"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Grid
         '
@@ -861,9 +861,9 @@ Partial Class ValesHistoryForm
         Me.ScrollEndButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollEndButton.ConHover = True
         Me.ScrollEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solsanor
+        Me.ScrollEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ScrollEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDobleRoja
+        Me.ScrollEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha
         Me.ScrollEndButton.Image = Nothing
         Me.ScrollEndButton.Location = New System.Drawing.Point(678, 360)
         Me.ScrollEndButton.Name = "BtnFin"
@@ -872,7 +872,7 @@ Partial Class ValesHistoryForm
         Me.ScrollEndButton.TabIndex = 62
         Me.ScrollEndButton.Text = Nothing
         Me.ScrollEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.MasInferior
+        Me.ScrollEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha
         '
         'ScrollHomeButton
         '
@@ -881,9 +881,9 @@ Partial Class ValesHistoryForm
         Me.ScrollHomeButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollHomeButton.ConHover = True
         Me.ScrollHomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solsanor
+        Me.ScrollHomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ScrollHomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDobleArriba
+        Me.ScrollHomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.ScrollHomeButton.Image = Nothing
         Me.ScrollHomeButton.Location = New System.Drawing.Point(678, 12)
         Me.ScrollHomeButton.Name = "BtnInicio"
@@ -892,7 +892,7 @@ Partial Class ValesHistoryForm
         Me.ScrollHomeButton.TabIndex = 59
         Me.ScrollHomeButton.Text = Nothing
         Me.ScrollHomeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollHomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.MasSuperior
+        Me.ScrollHomeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'ScrollDownButton
         '
@@ -901,7 +901,7 @@ Partial Class ValesHistoryForm
         Me.ScrollDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollDownButton.ConHover = True
         Me.ScrollDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solsanor
+        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ScrollDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.ScrollDownButton.Image = Nothing
@@ -912,7 +912,7 @@ Partial Class ValesHistoryForm
         Me.ScrollDownButton.TabIndex = 61
         Me.ScrollDownButton.Text = Nothing
         Me.ScrollDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInferior
+        Me.ScrollDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ScrollUpButton
         '
@@ -921,7 +921,7 @@ Partial Class ValesHistoryForm
         Me.ScrollUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollUpButton.ConHover = True
         Me.ScrollUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solsanor
+        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ScrollUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.ScrollUpButton.Image = Nothing
@@ -932,7 +932,7 @@ Partial Class ValesHistoryForm
         Me.ScrollUpButton.TabIndex = 60
         Me.ScrollUpButton.Text = Nothing
         Me.ScrollUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaSuperior
+        Me.ScrollUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'ShowSpentButton
         '
@@ -950,7 +950,7 @@ Partial Class ValesHistoryForm
         Me.ShowSpentButton.TabIndex = 68
         Me.ShowSpentButton.Text = "Mostrar Vales Gastados"
         Me.ShowSpentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ShowSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        Me.ShowSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         Me.ShowSpentButton.Visible = False
         '
         'HideSpentButton
@@ -969,7 +969,7 @@ Partial Class ValesHistoryForm
         Me.HideSpentButton.TabIndex = 69
         Me.HideSpentButton.Text = "Ocultar Vales Gastados"
         Me.HideSpentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HideSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        Me.HideSpentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FilterPanel
         '
@@ -1169,7 +1169,7 @@ Partial Class ValesHistoryForm
         Me.SelectButton.TabIndex = 71
         Me.SelectButton.Text = "Seleccionar"
         Me.SelectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         Me.SelectButton.Visible = False
         '
         'BlockButton
@@ -1188,7 +1188,7 @@ Partial Class ValesHistoryForm
         Me.BlockButton.TabIndex = 74
         Me.BlockButton.Text = "Bloquear Vale"
         Me.BlockButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BlockButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        Me.BlockButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ValesHistoryForm
         '

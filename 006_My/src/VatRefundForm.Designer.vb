@@ -157,7 +157,7 @@ Partial Class VatRefundForm
         Me.SearchTicketButton.BackColor = System.Drawing.Color.Transparent
         Me.SearchTicketButton.ConHover = True
         Me.SearchTicketButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SearchTicketButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ComboClasic
+        Me.SearchTicketButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.SearchTicketButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SearchTicketButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ninguno
         Me.SearchTicketButton.Image = Nothing
@@ -168,7 +168,7 @@ Partial Class VatRefundForm
         Me.SearchTicketButton.TabIndex = 52
         Me.SearchTicketButton.Text = "Buscar Ticket"
         Me.SearchTicketButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchTicketButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Clasic
+        Me.SearchTicketButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TotalValueLabel
         '
@@ -180,7 +180,7 @@ Partial Class VatRefundForm
         Me.TotalValueLabel.TabIndex = 24
         Me.TotalValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalValueLabel.Value = Nothing
-        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Ocho
+        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.TotalValueLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'DateValueLabel
@@ -281,7 +281,7 @@ Partial Class VatRefundForm
         Me.ExitButton.TabIndex = 50
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borde
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'FormTpvDevoluIVA
         '

@@ -97,9 +97,9 @@ Partial Class VirtualStoreControlForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(58, 359)
         Me.ExitButton.Name = "Salir"
@@ -108,7 +108,7 @@ Partial Class VirtualStoreControlForm
         Me.ExitButton.TabIndex = 24
         Me.ExitButton.Text = "Cancelar"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'Calculator
         '
@@ -124,9 +124,9 @@ Partial Class VirtualStoreControlForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Gradiente
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redondeado
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(740, 474)
         Me.Calculator.MargenDer = 3
@@ -162,9 +162,9 @@ Partial Class VirtualStoreControlForm
         Me.SaveButton.BackColor = System.Drawing.Color.Transparent
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SaveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.SaveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SaveButton.Image = Nothing
         Me.SaveButton.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.SaveButton.Location = New System.Drawing.Point(58, 272)
@@ -174,7 +174,7 @@ Partial Class VirtualStoreControlForm
         Me.SaveButton.TabIndex = 28
         Me.SaveButton.Text = "Grabar y Salir"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'GridPanel
         '
@@ -234,9 +234,9 @@ Partial Class VirtualStoreControlForm
         Me.PreviousPageButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousPageButton.ConHover = True
         Me.PreviousPageButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.PreviousPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.PreviousPageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaPagDobleArriba
+        Me.PreviousPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.PreviousPageButton.Image = Nothing
         Me.PreviousPageButton.Location = New System.Drawing.Point(680, 3)
         Me.PreviousPageButton.Name = "PagAnterior"
@@ -245,7 +245,7 @@ Partial Class VirtualStoreControlForm
         Me.PreviousPageButton.TabIndex = 74
         Me.PreviousPageButton.Text = Nothing
         Me.PreviousPageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPagDobleArriba_Classic
+        Me.PreviousPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioVertical
         '
         'NextRecordButton
         '
@@ -254,9 +254,9 @@ Partial Class VirtualStoreControlForm
         Me.NextRecordButton.BackColor = System.Drawing.Color.Transparent
         Me.NextRecordButton.ConHover = True
         Me.NextRecordButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextRecordButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.NextRecordButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.NextRecordButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextRecordButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaGrandeAbajo
+        Me.NextRecordButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.NextRecordButton.Image = Nothing
         Me.NextRecordButton.Location = New System.Drawing.Point(680, 314)
         Me.NextRecordButton.Name = "Siguiente"
@@ -265,7 +265,7 @@ Partial Class VirtualStoreControlForm
         Me.NextRecordButton.TabIndex = 77
         Me.NextRecordButton.Text = Nothing
         Me.NextRecordButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextRecordButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonFlechaAbajo_Classic
+        Me.NextRecordButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'NextPageButton
         '
@@ -274,9 +274,9 @@ Partial Class VirtualStoreControlForm
         Me.NextPageButton.BackColor = System.Drawing.Color.Transparent
         Me.NextPageButton.ConHover = True
         Me.NextPageButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.NextPageButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.NextPageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaPagDobleAbajo
+        Me.NextPageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.NextPageButton.Image = Nothing
         Me.NextPageButton.Location = New System.Drawing.Point(680, 376)
         Me.NextPageButton.Name = "PagSiguiente"
@@ -285,7 +285,7 @@ Partial Class VirtualStoreControlForm
         Me.NextPageButton.TabIndex = 76
         Me.NextPageButton.Text = Nothing
         Me.NextPageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPagDobleAbajo_Classic
+        Me.NextPageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinVertical
         '
         'PreviousRecordButton
         '
@@ -293,9 +293,9 @@ Partial Class VirtualStoreControlForm
         Me.PreviousRecordButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousRecordButton.ConHover = True
         Me.PreviousRecordButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousRecordButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.PreviousRecordButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.PreviousRecordButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousRecordButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaGrandeArriba
+        Me.PreviousRecordButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.PreviousRecordButton.Image = Nothing
         Me.PreviousRecordButton.Location = New System.Drawing.Point(680, 62)
         Me.PreviousRecordButton.Name = "Anterior"
@@ -304,7 +304,7 @@ Partial Class VirtualStoreControlForm
         Me.PreviousRecordButton.TabIndex = 75
         Me.PreviousRecordButton.Text = Nothing
         Me.PreviousRecordButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousRecordButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonFlechaArriba_Classic
+        Me.PreviousRecordButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'InitializeButton
         '
@@ -312,9 +312,9 @@ Partial Class VirtualStoreControlForm
         Me.InitializeButton.BackColor = System.Drawing.Color.Transparent
         Me.InitializeButton.ConHover = True
         Me.InitializeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.InitializeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.InitializeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.InitializeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InitializeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.InitializeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.InitializeButton.Image = Nothing
         Me.InitializeButton.Location = New System.Drawing.Point(58, 226)
         Me.InitializeButton.Name = "Inicializar"
@@ -323,7 +323,7 @@ Partial Class VirtualStoreControlForm
         Me.InitializeButton.TabIndex = 78
         Me.InitializeButton.Text = "Borrar Configuraión"
         Me.InitializeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InitializeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.InitializeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'DepartmentsContainer
         '
@@ -352,7 +352,7 @@ Partial Class VirtualStoreControlForm
         Me.DepartmentsContainer.TamanyoBordePLUs = 1
         Me.DepartmentsContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentsContainer.TipoVisualizacion = PluItem.enumTipoVisualizacion.DesabilitaDeshabilita
-        Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.noseleccionable
+        Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'PlusContainer
         '
@@ -381,7 +381,7 @@ Partial Class VirtualStoreControlForm
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
         Me.PlusContainer.TipoVisualizacion = PluItem.enumTipoVisualizacion.DesabilitaDeshabilita
-        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.noseleccionable
+        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'Control_AlmacenVirtual
         '
@@ -425,9 +425,9 @@ Partial Class VirtualStoreControlForm
         Me.RecoverTemplateButton.BackColor = System.Drawing.Color.Transparent
         Me.RecoverTemplateButton.ConHover = True
         Me.RecoverTemplateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RecoverTemplateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.RecoverTemplateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.RecoverTemplateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RecoverTemplateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.RecoverTemplateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RecoverTemplateButton.Image = Nothing
         Me.RecoverTemplateButton.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.RecoverTemplateButton.Location = New System.Drawing.Point(58, 134)
@@ -437,7 +437,7 @@ Partial Class VirtualStoreControlForm
         Me.RecoverTemplateButton.TabIndex = 86
         Me.RecoverTemplateButton.Text = "Recuperar Plantilla"
         Me.RecoverTemplateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RecoverTemplateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.RecoverTemplateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'DeleteItemButton
         '
@@ -445,9 +445,9 @@ Partial Class VirtualStoreControlForm
         Me.DeleteItemButton.BackColor = System.Drawing.Color.Transparent
         Me.DeleteItemButton.ConHover = True
         Me.DeleteItemButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeleteItemButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.DeleteItemButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.DeleteItemButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteItemButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.DeleteItemButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.DeleteItemButton.Image = Nothing
         Me.DeleteItemButton.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.DeleteItemButton.Location = New System.Drawing.Point(58, 180)
@@ -457,7 +457,7 @@ Partial Class VirtualStoreControlForm
         Me.DeleteItemButton.TabIndex = 90
         Me.DeleteItemButton.Text = "Borrar Artículo"
         Me.DeleteItemButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteItemButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.DeleteItemButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'Label4
         '
@@ -531,9 +531,9 @@ Partial Class VirtualStoreControlForm
         Me.SumRestockButton.BackColor = System.Drawing.Color.Transparent
         Me.SumRestockButton.ConHover = True
         Me.SumRestockButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SumRestockButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.SumRestockButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.SumRestockButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SumRestockButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.SumRestockButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SumRestockButton.Image = Nothing
         Me.SumRestockButton.Location = New System.Drawing.Point(58, 88)
         Me.SumRestockButton.Name = "SumarReposicion"
@@ -542,7 +542,7 @@ Partial Class VirtualStoreControlForm
         Me.SumRestockButton.TabIndex = 398
         Me.SumRestockButton.Text = "Reposicion"
         Me.SumRestockButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SumRestockButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.SumRestockButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'AdjustPanel
         '
@@ -578,9 +578,9 @@ Partial Class VirtualStoreControlForm
         Me.UpdateSalesButton.BackColor = System.Drawing.Color.Transparent
         Me.UpdateSalesButton.ConHover = True
         Me.UpdateSalesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpdateSalesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.UpdateSalesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.UpdateSalesButton.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.UpdateSalesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.UpdateSalesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.UpdateSalesButton.Image = Nothing
         Me.UpdateSalesButton.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.UpdateSalesButton.Location = New System.Drawing.Point(58, 144)
@@ -590,7 +590,7 @@ Partial Class VirtualStoreControlForm
         Me.UpdateSalesButton.TabIndex = 34
         Me.UpdateSalesButton.Text = "Actualizar Salidas"
         Me.UpdateSalesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpdateSalesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.UpdateSalesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ConfigureButton
         '
@@ -598,9 +598,9 @@ Partial Class VirtualStoreControlForm
         Me.ConfigureButton.BackColor = System.Drawing.Color.Transparent
         Me.ConfigureButton.ConHover = True
         Me.ConfigureButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ConfigureButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.ConfigureButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ConfigureButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ConfigureButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.ConfigureButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ConfigureButton.Image = Nothing
         Me.ConfigureButton.Location = New System.Drawing.Point(58, 88)
         Me.ConfigureButton.Name = "Configuracion"
@@ -609,7 +609,7 @@ Partial Class VirtualStoreControlForm
         Me.ConfigureButton.TabIndex = 33
         Me.ConfigureButton.Text = "Configurar"
         Me.ConfigureButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ConfigureButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.ConfigureButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'SaveAdjustButton
         '
@@ -617,9 +617,9 @@ Partial Class VirtualStoreControlForm
         Me.SaveAdjustButton.BackColor = System.Drawing.Color.Transparent
         Me.SaveAdjustButton.ConHover = True
         Me.SaveAdjustButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SaveAdjustButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.SaveAdjustButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.SaveAdjustButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveAdjustButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.SaveAdjustButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SaveAdjustButton.Image = Nothing
         Me.SaveAdjustButton.Location = New System.Drawing.Point(58, 267)
         Me.SaveAdjustButton.Name = "GrabarReposicion"
@@ -628,7 +628,7 @@ Partial Class VirtualStoreControlForm
         Me.SaveAdjustButton.TabIndex = 29
         Me.SaveAdjustButton.Text = "Grabar y Salir"
         Me.SaveAdjustButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveAdjustButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.SaveAdjustButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelAdjustButton
         '
@@ -636,9 +636,9 @@ Partial Class VirtualStoreControlForm
         Me.CancelAdjustButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelAdjustButton.ConHover = True
         Me.CancelAdjustButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelAdjustButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Classic
+        Me.CancelAdjustButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.CancelAdjustButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelAdjustButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NoIcono
+        Me.CancelAdjustButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CancelAdjustButton.Image = Nothing
         Me.CancelAdjustButton.Location = New System.Drawing.Point(58, 323)
         Me.CancelAdjustButton.Name = "CancelarReposicion"
@@ -647,7 +647,7 @@ Partial Class VirtualStoreControlForm
         Me.CancelAdjustButton.TabIndex = 25
         Me.CancelAdjustButton.Text = "Cancelar"
         Me.CancelAdjustButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelAdjustButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonOK_Classic
+        Me.CancelAdjustButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'TitleLabel
         '

@@ -56,10 +56,10 @@ Partial Class VoucherSelectionForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Degradado
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Restyling
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(267, 7)
         Me.Calculator.MargenDer = 8
@@ -117,7 +117,7 @@ Partial Class VoucherSelectionForm
         Me.AmountValueLabel.Text = "88,00 €"
         Me.AmountValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountValueLabel.Value = New Decimal(New Integer() {88, 0, 0, 0})
-        Me.AmountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.AmountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountValueLabel.VerFechaLimite = New Date(0L)
         Me.AmountValueLabel.VerMoneda = True
         '
@@ -259,7 +259,7 @@ Partial Class VoucherSelectionForm
         Me.CancelButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Restyling
+        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelButton.Image = Nothing
@@ -279,7 +279,7 @@ Partial Class VoucherSelectionForm
         Me.AcceptButton.BackColor = System.Drawing.Color.Transparent
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Restyling
+        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AcceptButton.Image = Nothing

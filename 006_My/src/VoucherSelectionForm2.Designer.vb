@@ -82,10 +82,10 @@ Partial Class VoucherSelectionForm2
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.GradienteRadial
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.moNormal
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrado
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(665, 10)
         Me.Calculator.MargenDer = 8
@@ -497,7 +497,7 @@ Partial Class VoucherSelectionForm2
         Me.CancelButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.moIconsText
+        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
@@ -508,7 +508,7 @@ Partial Class VoucherSelectionForm2
         Me.CancelButton.TabIndex = 56
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnSinForo
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'AcceptButton
         '
@@ -517,7 +517,7 @@ Partial Class VoucherSelectionForm2
         Me.AcceptButton.BackColor = System.Drawing.Color.Transparent
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.moIconsText
+        Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.AcceptButton.Image = Nothing
@@ -528,7 +528,7 @@ Partial Class VoucherSelectionForm2
         Me.AcceptButton.TabIndex = 55
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnSinForo
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'SummaryPanel
         '
@@ -568,7 +568,7 @@ Partial Class VoucherSelectionForm2
         Me.DifferenceValue.Text = "88,00 €"
         Me.DifferenceValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DifferenceValue.Value = CType(88D, Decimal)
-        Me.DifferenceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dos
+        Me.DifferenceValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DifferenceValue.VerFechaLimite = New Date(0L)
         Me.DifferenceValue.VerMoneda = True
         '
@@ -594,7 +594,7 @@ Partial Class VoucherSelectionForm2
         Me.AmountValue.Text = "88,00 €"
         Me.AmountValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountValue.Value = CType(88D, Decimal)
-        Me.AmountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.dos
+        Me.AmountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountValue.VerFechaLimite = New Date(0L)
         Me.AmountValue.VerMoneda = True
         '

@@ -77,7 +77,7 @@ Partial Public Class VoucherSelectionForm2
 
                 End Select
                 If (vClienteCorrecto > 0) Then
-                    zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(5037), vClienteCorrecto), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.moOK, 0, False)
+                    zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(5037), vClienteCorrecto), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 End If
             End If 'If (vTProcesoLineas > 1) Then
@@ -99,14 +99,14 @@ Partial Public Class VoucherSelectionForm2
 
             'No hay Vale ansiado
             If (oVale.Leer(New Object() {Numero, Terminal}) = False) Then
-                zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(5038), Numero, Terminal), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.moOK, 0, False)
+                zInterCU.MessageBoxOk(String.Format(Traducs.Traducs.Traduc(5038), Numero, Terminal), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             End If
             'No hay Vale ansiado en el Terminal
             Dim vMsg As String
             vMsg = ""
             If (oVale.CargarDatosVale(vMsg) = False) Then
-                zInterCU.MessageBoxOk(vMsg, MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.moOK, 0, False)
+                zInterCU.MessageBoxOk(vMsg, MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             End If
 
@@ -139,7 +139,7 @@ Partial Public Class VoucherSelectionForm2
                 Else
                     vLi = Traducs.Traducs.Traduc(5040)
                 End If
-                zInterCU.MessageBoxOk(vLi, MessageBoxStyle.EstiloBasico.moOK, 0, False)
+                zInterCU.MessageBoxOk(vLi, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             End If
             vImporte = vImporte + oVale.Datos.Importe
 
@@ -197,17 +197,17 @@ Partial Public Class VoucherSelectionForm2
                 If (OImporteDiferencia > 0) Then
                     ' An excess is refused outright when vVale.UsoLimitadoParaFinal is set.
                     If (vVale.UsoLimitadoParaFinal) Then
-                        zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(5045) & ControlChars.NewLine & ControlChars.NewLine & Traducs.Traducs.Traduc(5043), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.moOK, 0, False)
+                        zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(5045) & ControlChars.NewLine & ControlChars.NewLine & Traducs.Traducs.Traduc(5043), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                         Exit Sub
                     Else
                         ' An excess is allowed only when both the URGENTE and REPARTO flags are
                         ' true, and then only after confirmation.
                         If (Not (vPedidoPendienteDeMarcarSiEsURGENTE = True)) Then
-                            zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(5042) & ControlChars.NewLine & ControlChars.NewLine & Traducs.Traducs.Traduc(5043), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.moOK, 0, False)
+                            zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(5042) & ControlChars.NewLine & ControlChars.NewLine & Traducs.Traducs.Traduc(5043), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                             Exit Sub
                         Else
                             If (vPedidoPendienteDeMarcarSiEsREPARTO = False) Then
-                                zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(5044) & ControlChars.NewLine & ControlChars.NewLine & Traducs.Traducs.Traduc(5043), MessageBoxIcon.Error, MessageBoxStyle.EstiloBasico.moOK, 0, False)
+                                zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(5044) & ControlChars.NewLine & ControlChars.NewLine & Traducs.Traducs.Traduc(5043), MessageBoxIcon.Error, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                                 Exit Sub
                             Else
                                 Dim vContinuar As Boolean
@@ -217,10 +217,10 @@ Partial Public Class VoucherSelectionForm2
                                 If (zTPV.RespuestaAutomatica) Then
                                     vContinuar = zTPV.AceptarPorTPV
                                 Else
-                                    vContinuar = (zInterCU.MessageBoxQuestion(Traducs.Traducs.Traduc(5045) & ControlChars.NewLine & ControlChars.NewLine & Traducs.Traducs.Traduc(5046), MessageBoxDefaultButton.Button1, MessageBoxStyle.EstiloBasico.moOK, 0, False) = DialogResult.Yes)
+                                    vContinuar = (zInterCU.MessageBoxQuestion(Traducs.Traducs.Traduc(5045) & ControlChars.NewLine & ControlChars.NewLine & Traducs.Traducs.Traduc(5046), MessageBoxDefaultButton.Button1, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.Yes)
                                 End If
                                 If (vContinuar = False) Then
-                                    zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(5043), MessageBoxIcon.Information, MessageBoxStyle.EstiloBasico.moOK, 0, False)
+                                    zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(5043), MessageBoxIcon.Information, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                                     Exit Sub
                                 End If
                                 'y continuar

@@ -169,7 +169,7 @@ Partial Class WardrobeForm
         Me.BtnQueryHangers.ConHover = True
         Me.BtnQueryHangers.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BtnQueryHangers.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnQueryHangers.Icono = CapaRecursos.BotonNaranja.IconoBoton.people
+        Me.BtnQueryHangers.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.BtnQueryHangers.Image = Nothing
         Me.BtnQueryHangers.Location = New System.Drawing.Point(25, 23)
         Me.BtnQueryHangers.Name = "BtnConsultarPerchas"
@@ -178,7 +178,7 @@ Partial Class WardrobeForm
         Me.BtnQueryHangers.TabIndex = 57
         Me.BtnQueryHangers.Text = "Consultar Perchas Ocupadas"
         Me.BtnQueryHangers.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnQueryHangers.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCancelar1
+        Me.BtnQueryHangers.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'BtnSalir
         '
@@ -188,7 +188,7 @@ Partial Class WardrobeForm
         Me.BtnExit.ConHover = True
         Me.BtnExit.DialogResult = System.Windows.Forms.DialogResult.None
         Me.BtnExit.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnExit.Icono = CapaRecursos.BotonNaranja.IconoBoton.quitar
+        Me.BtnExit.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminar
         Me.BtnExit.Image = Nothing
         Me.BtnExit.Location = New System.Drawing.Point(288, 23)
         Me.BtnExit.Name = "BtnSalir"
@@ -197,7 +197,7 @@ Partial Class WardrobeForm
         Me.BtnExit.TabIndex = 56
         Me.BtnExit.Text = "Salir"
         Me.BtnExit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BtnExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCancelar3
+        Me.BtnExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'PanelCalculadora
         '
@@ -230,10 +230,10 @@ Partial Class WardrobeForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.IndividualesRedondas
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Rectos
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Circular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(13, 16)
         Me.Calculator.MargenDer = 8

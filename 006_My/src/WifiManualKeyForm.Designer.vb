@@ -68,10 +68,10 @@ Partial Public Class WifiManualKeyForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Degradado
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Personalizado
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(376, 12)
         Me.Calculator.MargenDer = 8
@@ -121,7 +121,7 @@ Partial Public Class WifiManualKeyForm
         Me.AmountValueLabel.TabIndex = 146
         Me.AmountValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountValueLabel.Value = Nothing
-        Me.AmountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimal6
+        Me.AmountValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.AmountValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountValueLabel.VerMoneda = True
         '

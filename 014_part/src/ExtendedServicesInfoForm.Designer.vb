@@ -126,7 +126,7 @@ Partial Class ExtendedServicesInfoForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Accpet
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(669, 14)
         Me.AcceptButton.Name = "cmdAceptar"
@@ -478,7 +478,7 @@ Partial Class ExtendedServicesInfoForm
         Me.ValidateButton.ConHover = True
         Me.ValidateButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ValidateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValidateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.estado
+        Me.ValidateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ValidateButton.Image = Nothing
         Me.ValidateButton.Location = New System.Drawing.Point(470, 14)
         Me.ValidateButton.Name = "cmdValidar"

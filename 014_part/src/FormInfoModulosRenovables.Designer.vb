@@ -307,7 +307,7 @@ Partial Class FormInfoModulosRenovables
         Me.ValidateButton.ConHover = True
         Me.ValidateButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ValidateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ValidateButton.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.Otros
+        Me.ValidateButton.Icono = Global.CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ValidateButton.Image = Nothing
         Me.ValidateButton.Location = New System.Drawing.Point(487, 14)
         Me.ValidateButton.Name = "cmdValidar"

@@ -78,10 +78,10 @@ Partial Class PasswordEntryForm
         Me.KeypadControl.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.KeypadControl.ColorTexto = System.Drawing.Color.Empty
         Me.KeypadControl.EnabledTeclas = True
-        Me.KeypadControl.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.efBSConTransparenciaQuindio
-        Me.KeypadControl.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.ev2Oscuro
+        Me.KeypadControl.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.KeypadControl.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.KeypadControl.ForeColorPantalla = System.Drawing.Color.White
-        Me.KeypadControl.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.ftCuadrada
+        Me.KeypadControl.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.KeypadControl.LabCal = ""
         Me.KeypadControl.Location = New System.Drawing.Point(297, 207)
         Me.KeypadControl.MargenDer = 8
@@ -141,7 +141,7 @@ Partial Class PasswordEntryForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.sbicTecla
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(465, 13)
         Me.AcceptButton.MinimumSize = New System.Drawing.Size(122, 45)
@@ -151,7 +151,7 @@ Partial Class PasswordEntryForm
         Me.AcceptButton.TabIndex = 36
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.tbImagenOpcional
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BotonCancelar
         '
@@ -161,7 +161,7 @@ Partial Class PasswordEntryForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.sbicEsc
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(257, 13)
         Me.CancelButton.MinimumSize = New System.Drawing.Size(122, 45)
@@ -171,7 +171,7 @@ Partial Class PasswordEntryForm
         Me.CancelButton.TabIndex = 35
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.tbExitFocused
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'zFormEntradaUsuario
         '
