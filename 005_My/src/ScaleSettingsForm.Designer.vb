@@ -189,4 +189,5 @@ Partial Class ScaleSettingsForm
   Friend WithEvents Bt_Puerto2 As CapaUtil.TellaNoBotonClick
   Friend WithEvents Bt_Puerto1 As CapaUtil.TellaNoBotonClick
 
+    Friend WithEvents GroupBox_BalanzaPCIpesa As System.Windows.Forms.GroupBox
 End Class

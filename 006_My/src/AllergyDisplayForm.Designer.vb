@@ -287,4 +287,5 @@ Partial Class AllergyDisplayForm
     Friend WithEvents EndButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents ExitButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents FooterPanel As Windows.Forms.Panel
+    Friend WithEvents lpr As CapaUtil.TellaNoGrid
 End Class

@@ -469,4 +469,5 @@ Partial Class ArrangementsQueryForm
     Friend WithEvents ExitButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents GridBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DsArreglos As CapaDatos.DsArreglos
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class

@@ -1727,4 +1727,8 @@ Partial Class AutoOrderConsoleForm
     Friend WithEvents TotalsTableLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents DetailTipLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents InProcessGrid As CapaUtil.TellaNoGrid
+    Friend WithEvents IntermediasGrid As CapaUtil.TellaNoGrid
+    Friend WithEvents MessagesGrid As CapaUtil.TellaNoGrid
+    Friend WithEvents TransferredGrid As CapaUtil.TellaNoGrid
 End Class

@@ -702,4 +702,5 @@ Partial Class CashDrawerForm
     Friend WithEvents TicketsPanel As Panel
     Friend WithEvents ManagementInvoicesButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents TicketsButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents Caja_Lineas As CapaUtil.TellaNoGrid
 End Class

@@ -27,4 +27,5 @@ Partial Class ConsumptionDocumentForm
     Friend WithEvents Label6 As Label
     Friend WithEvents DateLabel As Label
     Friend WithEvents ButtonPanel As Panel
+    Friend WithEvents LinesGrid As CapaUtil.TellaNoGrid
 End Class

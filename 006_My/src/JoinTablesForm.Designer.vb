@@ -386,4 +386,5 @@ Partial Class JoinTablesForm
     Friend WithEvents MoveUpButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents TableGroupLabel As System.Windows.Forms.Label
     Friend WithEvents SeparateButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class

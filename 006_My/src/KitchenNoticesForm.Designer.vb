@@ -320,4 +320,5 @@ Partial Class KitchenNoticesForm
 
     End Sub
 
+    Friend WithEvents PrintersGrid As CapaUtil.TellaNoGrid
 End Class

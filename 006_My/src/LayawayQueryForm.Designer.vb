@@ -1344,4 +1344,6 @@ Partial Class LayawayQueryForm
     Friend WithEvents KeyboardPanel As System.Windows.Forms.Panel
     Friend WithEvents CommandPanel As System.Windows.Forms.Panel
     Friend WithEvents NewButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents HeaderGrid As CapaUtil.TellaNoGrid
+    Friend WithEvents LinesGrid As CapaUtil.TellaNoGrid
 End Class

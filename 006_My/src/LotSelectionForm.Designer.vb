@@ -312,4 +312,5 @@ Partial Class LotSelectionForm
     Friend WithEvents CancelButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents ArticleLabel As Label
     Friend WithEvents ShowLotsButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents GridLotes As CapaUtil.TellaNoGrid
 End Class

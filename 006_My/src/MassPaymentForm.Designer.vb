@@ -496,4 +496,5 @@ Partial Class MassPaymentForm
     Friend WithEvents PreviousPageButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents EmployeeLabel As System.Windows.Forms.Label
     Friend WithEvents OpenDrawerButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class

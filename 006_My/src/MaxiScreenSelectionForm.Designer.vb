@@ -937,4 +937,5 @@ Partial Class MaxiScreenSelectionForm
     Friend WithEvents NextButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents PreviousButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents ExitButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents Timer_Inactividad As System.Timers.Timer
 End Class

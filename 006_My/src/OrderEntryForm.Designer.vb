@@ -1940,4 +1940,8 @@ Partial Public Class OrderEntryForm
 
     End Sub
 
+    Friend WithEvents GridCabeceras As CapaUtil.TellaNoGrid
+    Friend WithEvents GridCantidad As CapaUtil.TellaNoGrid
+    Friend WithEvents GridControl As CapaUtil.TellaNoGrid
+    Friend WithEvents GridLineas As CapaUtil.TellaNoGrid
 End Class

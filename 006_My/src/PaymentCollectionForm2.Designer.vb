@@ -446,4 +446,5 @@ Partial Class PaymentCollectionForm2
     Friend WithEvents FindPaymentMethodButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents FindAmountButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents CreatePaymentButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents GridFP As CapaUtil.TellaNoGrid
 End Class

@@ -1053,4 +1053,5 @@ Partial Class PaymentMethodsForm2
     Friend WithEvents InvoiceDeliveryNoteButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents Fp1AmountLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents Fp1DescriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents PaymentsGrid As CapaUtil.TellaNoGrid
 End Class

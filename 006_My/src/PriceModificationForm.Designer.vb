@@ -690,4 +690,5 @@ Partial Class PriceModificationForm
     Friend WithEvents RecoverPrice3Button As TellaNoBotonClick
     Friend WithEvents RecoverPrice2Button As TellaNoBotonClick
     Friend WithEvents RecoverPrice1Button As TellaNoBotonClick
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class

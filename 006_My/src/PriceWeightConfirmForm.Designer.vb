@@ -1264,4 +1264,5 @@ Partial Class PriceWeightConfirmForm
     Friend WithEvents DiscountValueLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents SurchargeValueLabel As CapaUtil.TellaNoLabelFormat
 
+    Friend WithEvents LinesGrid As CapaUtil.TellaNoGrid
 End Class

@@ -773,4 +773,7 @@ Partial Class PrinterConsoleForm
     Friend WithEvents ClearOnExitOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents Label3 As Label
     Friend WithEvents InitializeConfigButton As CapaRecursos.BotonNaranja
+    Friend WithEvents ActivePrintersGrid As CapaUtil.TellaNoGrid
+    Friend WithEvents DeactivatedPrintersGrid As CapaUtil.TellaNoGrid
+    Friend WithEvents ReplacedPrintersGrid As CapaUtil.TellaNoGrid
 End Class

@@ -539,4 +539,5 @@ Partial Public Class ReservasRapidasForm
     Friend WithEvents Keyboard As CapaUtil.zTecladoTactil
     Friend WithEvents FilterNameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents ReservationsGrid As CapaUtil.TellaNoGrid
 End Class

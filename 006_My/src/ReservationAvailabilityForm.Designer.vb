@@ -954,4 +954,5 @@ Partial Class ReservationAvailabilityForm
     Friend WithEvents DateButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents RoomButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents MealOptionSet As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents SlotGrid As CapaUtil.TellaNoGrid
 End Class

@@ -848,4 +848,5 @@ Partial Class ReservationsQueryForm
     Friend WithEvents _buttonAssignOrder As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _buttonPrint As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _buttonAvailability As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents _gridReservations As CapaUtil.TellaNoGrid
 End Class

@@ -245,4 +245,5 @@ Partial Class TableConflictDialog
     Friend WithEvents ConflictLabel As System.Windows.Forms.Label
     Friend WithEvents ConflictPanel As System.Windows.Forms.Panel
     Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
+    Friend WithEvents ReservaXmesaUltraGrid As CapaUtil.TellaNoGrid
 End Class

@@ -423,4 +423,5 @@ Partial Class TablePaymentsForm
     Friend WithEvents PaidValueLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents PendingTitleLabel As System.Windows.Forms.Label
     Friend WithEvents PendingValueLabel As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents PaymentsGrid As CapaUtil.TellaNoGrid
 End Class

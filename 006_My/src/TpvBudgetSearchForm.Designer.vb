@@ -884,4 +884,6 @@ Partial Class TpvBudgetSearchForm
     Friend WithEvents CabecerasBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DatosPresupuestos As CapaDatos.DsPresupuestosTpv
     Friend WithEvents BotonComentarios As CapaUtil.TellaNoBotonClick
+    Friend WithEvents Grid_cabeceras As CapaUtil.TellaNoGrid
+    Friend WithEvents Grid_lineas As CapaUtil.TellaNoGrid
 End Class

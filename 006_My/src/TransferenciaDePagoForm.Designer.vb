@@ -691,4 +691,6 @@ Partial Class TransferenciaDePagoForm
     Friend WithEvents LabelTotalDocumento As Label
     Friend WithEvents TableLayoutPuntos As TableLayoutPanel
 #End Region
+    Friend WithEvents GridPagosNew As CapaUtil.TellaNoGrid
+    Friend WithEvents GridPagosOld As CapaUtil.TellaNoGrid
 End Class

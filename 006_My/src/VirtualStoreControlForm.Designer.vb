@@ -728,4 +728,5 @@ Partial Class VirtualStoreControlForm
     Friend WithEvents UpdateSalesButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents AdjustNoteLabel As System.Windows.Forms.Label
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class
