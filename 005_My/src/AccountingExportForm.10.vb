@@ -43,7 +43,7 @@ Partial Public Class AccountingExportForm
         ReDim ArrayFechasD(0)
         ' Slot 0 holds the minimum date, so the search below always has an element to compare.
         ' Real due dates are stored from index 1 on, and the totals loop skips slot 0.
-        ArrayFechasD(0) = SqlQueryBuilder.FechaMinima()
+        ArrayFechasD(0) = CapaUtil.zSQL.FechaMinima()
         NumFechasD = 0
         '
         If Not SuppressBoundaryNotes Then
@@ -62,7 +62,7 @@ Partial Public Class AccountingExportForm
         Dim rm As Config_RemesasHosRow
         Dim cliV As New CustomerLookup(False, False, False, False, False)
         '
-        filter = "Terminal = " & terminal & " AND " & SqlQueryBuilder.FechaEntre("Fecha_Vto", dateFrom, dateTo)
+        filter = "Terminal = " & terminal & " AND " & CapaUtil.zSQL.FechaEntre("Fecha_Vto", dateFrom, dateTo)
         ' Rows are ordered by Fecha_Vto, so distinct due dates enter the array in ascending order
         ' and the totals come out in date order.
         adapter.Fill(dt_Remesas_Lineas_SEPA, "*", "Remesas_Lineas_SEPA", filter, "Fecha_Vto", False, True, "")

@@ -51,7 +51,7 @@ Partial Public Class AccountingExportForm
 
         Else
             whereClause = "Documentos_Lineas.Tipo = " & documentType.ToString
-            whereClause += " AND Documentos_Lineas.Terminal = " & terminal.ToString & " AND " & CapaUtil.SqlQueryBuilder.FechaEntre("Documentos_Cabecera.Fecha_Sistema", documentDate, documentDate)
+            whereClause += " AND Documentos_Lineas.Terminal = " & terminal.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Documentos_Cabecera.Fecha_Sistema", documentDate, documentDate)
             whereClause += " AND Documentos_Lineas.Numero = " & documentNumber.ToString
             text = "dbo.Documentos_Lineas.Tipo, dbo.Documentos_Lineas.Numero, dbo.Documentos_Lineas.Terminal, dbo.Documentos_Cabecera.Fecha_Sistema as Fecha" & _
             ", dbo.Documentos_Lineas.Linea, dbo.Documentos_Lineas.PLU, dbo.Documentos_Lineas.Total_Con_Rec_Dto, dbo.Documentos_Lineas.IVA, dbo.Articulos.Cuenta_PGC_Ventas"
@@ -256,7 +256,7 @@ Partial Public Class AccountingExportForm
             whereClause = "Documentos_Lineas.Tipo = " & documentType.ToString
         End If
 
-        whereClause += " AND Documentos_Lineas.Terminal = " & terminal.ToString & " AND " & CapaUtil.SqlQueryBuilder.FechaEntre("Documentos_Cabecera.Fecha_Sistema", documentDate, documentDate)
+        whereClause += " AND Documentos_Lineas.Terminal = " & terminal.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Documentos_Cabecera.Fecha_Sistema", documentDate, documentDate)
         whereClause += " AND Documentos_Lineas.Numero = " & documentNumber.ToString
 
         text = "dbo.Documentos_Lineas.Tipo, dbo.Documentos_Lineas.Numero, dbo.Documentos_Lineas.Terminal, dbo.Documentos_Cabecera.Fecha_Sistema as Fecha" & _

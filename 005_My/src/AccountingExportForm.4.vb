@@ -301,8 +301,8 @@ Partial Public Class AccountingExportForm
 
         Dim Importpropina As Decimal = 0
 
-        Dim fechaCambioDeOrden As Date = SqlQueryBuilder.FechaMinima()
-        Dim faentesdeDescuadresCaja As Date = SqlQueryBuilder.FechaMinima()
+        Dim fechaCambioDeOrden As Date = CapaUtil.zSQL.FechaMinima()
+        Dim faentesdeDescuadresCaja As Date = CapaUtil.zSQL.FechaMinima()
 
         Dim Cabecera As New zTableAdapter
 
@@ -348,16 +348,16 @@ Partial Public Class AccountingExportForm
         End If
 
         Dim elfiltrodatosdoc As String
-        elfiltrodatosdoc = "Tipo = " & Tipo.ToString & " AND Serie = " & SqlQueryBuilder.Cadena(LaSerie.Serie)
-        elfiltrodatosdoc &= " AND Terminal = " & terminal.ToString & " AND " & SqlQueryBuilder.FechaEntre("Fecha_Sistema", fdesde, fhasta)
+        elfiltrodatosdoc = "Tipo = " & Tipo.ToString & " AND Serie = " & CapaUtil.zSQL.Cadena(LaSerie.Serie)
+        elfiltrodatosdoc &= " AND Terminal = " & terminal.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Fecha_Sistema", fdesde, fhasta)
 
         ' The sort here is by Fecha, but grouping is keyed on Fecha_Sistema, so the rows are
         ' sorted again below.
         Cabecera.Fill(tf, "*", "Documentos_Cabecera", elfiltrodatosdoc, "Fecha,Numero", False, True, "")
 
         ' Same conditions as the header filter, with columns qualified by Documentos_Cabecera.
-        elFiltro = "Documentos_Cabecera.Tipo = " & Tipo.ToString & " AND Documentos_Cabecera.Serie = " & SqlQueryBuilder.Cadena(LaSerie.Serie)
-        elFiltro &= " AND Documentos_Cabecera.Terminal = " & terminal.ToString & " AND " & SqlQueryBuilder.FechaEntre("Documentos_Cabecera.Fecha_Sistema", fdesde, fhasta)
+        elFiltro = "Documentos_Cabecera.Tipo = " & Tipo.ToString & " AND Documentos_Cabecera.Serie = " & CapaUtil.zSQL.Cadena(LaSerie.Serie)
+        elFiltro &= " AND Documentos_Cabecera.Terminal = " & terminal.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Documentos_Cabecera.Fecha_Sistema", fdesde, fhasta)
 
         tablaDesglosepago = EstablecerFopaPdif(elFiltro)
 
@@ -393,10 +393,10 @@ Partial Public Class AccountingExportForm
 
             ' The minimum date marks "no document seen yet for this date". It is reset per date so
             ' an empty date posts nothing.
-            fechaCambioDeOrden = SqlQueryBuilder.FechaMinima()
-            faentesdeDescuadresCaja = SqlQueryBuilder.FechaMinima()
+            fechaCambioDeOrden = CapaUtil.zSQL.FechaMinima()
+            faentesdeDescuadresCaja = CapaUtil.zSQL.FechaMinima()
             Importpropina = 0
-            Dim collecDatosform() As DataRow = tablaDesglosepago.Select("Fecha = " & SqlQueryBuilder.FechaMem(arrayFechas(r)) & filtro)
+            Dim collecDatosform() As DataRow = tablaDesglosepago.Select("Fecha = " & CapaUtil.zSQL.FechaMem(arrayFechas(r)) & filtro)
 
             For Each varDesglosepago In collecDatosform
                 ' Deferred payments are left out of the totals. _paymentTotals is indexed by the
@@ -407,7 +407,7 @@ Partial Public Class AccountingExportForm
             Next
 
 
-            For Each varcabecera In tf.Select("Fecha_Sistema = " & SqlQueryBuilder.FechaMem(arrayFechas(r)) & filtro)
+            For Each varcabecera In tf.Select("Fecha_Sistema = " & CapaUtil.zSQL.FechaMem(arrayFechas(r)) & filtro)
                 If _firstNumber.Trim = "" Then _firstNumber = varcabecera.Numero.ToString
 
                 Pagos1 = Pagos1 + varcabecera.Total_Con_Propina
@@ -494,7 +494,7 @@ Partial Public Class AccountingExportForm
 
             ' This is skipped when no document of this date passed the filter, for example when
             ' every document of the date has a customer.
-            If fechaCambioDeOrden <> SqlQueryBuilder.FechaMinima() Then
+            If fechaCambioDeOrden <> CapaUtil.zSQL.FechaMinima() Then
 
                 If grabarLinearmalfp Then GrabarPagoArreglarPagopdtepunteable()
 
@@ -532,13 +532,13 @@ Partial Public Class AccountingExportForm
 
                 ' Each customer document is posted as its own entry, with its payments selected by
                 ' series and number rather than by date.
-                For Each varcabecera In tf.Select("Fecha_Sistema = " & SqlQueryBuilder.FechaMem(arrayFechas(r)) & " AND Codigo_Cliente > 0")
+                For Each varcabecera In tf.Select("Fecha_Sistema = " & CapaUtil.zSQL.FechaMem(arrayFechas(r)) & " AND Codigo_Cliente > 0")
                     If _firstNumber.Trim = "" Then _firstNumber = varcabecera.Numero.ToString
 
                     fechaCambioDeOrden = varcabecera.Fecha
                     faentesdeDescuadresCaja = varcabecera.Fecha_Sistema
 
-                    Dim collecDatosformCliente() As DataRow = tablaDesglosepago.Select("Serie = " & SqlQueryBuilder.Cadena(varcabecera.Serie) & " AND Numero = " & varcabecera.Numero)
+                    Dim collecDatosformCliente() As DataRow = tablaDesglosepago.Select("Serie = " & CapaUtil.zSQL.Cadena(varcabecera.Serie) & " AND Numero = " & varcabecera.Numero)
                     For Each varDesglosepago In collecDatosformCliente
 
                         If (Tipo = 1) OrElse (Tipo = 6) Then

@@ -7,8 +7,8 @@ Partial Public Class AccountingExportForm
     Private Sub WriteSeriesJournal(ByVal rserie As DsSeriesTpv.SeriesTpvRow, ByVal IDTerminal As Decimal, ByVal fecha_desde As Date, ByVal fecha_hasta As Date, ByVal instrucciones_configuracion As structConfiguraciones)
         Dim Filtro As String
         Dim Dq_Documentos_Cabecera As New DsDocumentos.Documentos_CabeceraDataTable
-        Dim Mfecha_Realpago As Date = CapaUtil.SqlQueryBuilder.FechaMinima
-        Dim Mfecha_Realpago_Agrupada As Date = CapaUtil.SqlQueryBuilder.FechaMinima
+        Dim Mfecha_Realpago As Date = CapaUtil.zSQL.FechaMinima
+        Dim Mfecha_Realpago_Agrupada As Date = CapaUtil.zSQL.FechaMinima
         Dim row_documentos As DsDocumentos.Documentos_CabeceraRow
         Dim TAdapters As New CapaUtil.zTableAdapter
         Dim Mimporte_pagado As Decimal = 0
@@ -47,13 +47,13 @@ Partial Public Class AccountingExportForm
             SQLCliente = ""
         End If
 
-        Filtro = "(Tipo = 1 OR Tipo = 6) AND Serie = " & CapaUtil.SqlQueryBuilder.Cadena(rserie.Serie)
-        Filtro = Filtro & " AND Terminal = " & IDTerminal.ToString & " AND " & CapaUtil.SqlQueryBuilder.FechaEntre("Fecha_Sistema", fecha_desde, fecha_hasta)
+        Filtro = "(Tipo = 1 OR Tipo = 6) AND Serie = " & CapaUtil.zSQL.Cadena(rserie.Serie)
+        Filtro = Filtro & " AND Terminal = " & IDTerminal.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Fecha_Sistema", fecha_desde, fecha_hasta)
         TAdapters.Fill(Dq_Documentos_Cabecera, "*", "Documentos_Cabecera", Filtro, "Fecha,Numero", False, True, "")
 
         ' This is the same selection as above, with column names qualified by the table name.
-        Filtro = "(Documentos_Cabecera.Tipo = 1 OR Documentos_Cabecera.Tipo = 6) AND Documentos_Cabecera.Serie = " & CapaUtil.SqlQueryBuilder.Cadena(rserie.Serie)
-        Filtro = Filtro & " AND Documentos_Cabecera.Terminal = " & IDTerminal.ToString & " AND " & CapaUtil.SqlQueryBuilder.FechaEntre("Documentos_Cabecera.Fecha_Sistema", fecha_desde, fecha_hasta)
+        Filtro = "(Documentos_Cabecera.Tipo = 1 OR Documentos_Cabecera.Tipo = 6) AND Documentos_Cabecera.Serie = " & CapaUtil.zSQL.Cadena(rserie.Serie)
+        Filtro = Filtro & " AND Documentos_Cabecera.Terminal = " & IDTerminal.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Documentos_Cabecera.Fecha_Sistema", fecha_desde, fecha_hasta)
 
         dqpagosaplazados = LoadPaymentRecords(Filtro)
 
@@ -85,12 +85,12 @@ Partial Public Class AccountingExportForm
         ' With no tickets, index_fecha stays -1 and this loop does not run. Only the final write
         ' below happens.
         For index_fecha_general As Integer = 0 To index_fecha
-            Mfecha_Realpago = CapaUtil.SqlQueryBuilder.FechaMinima
-            Mfecha_Realpago_Agrupada = CapaUtil.SqlQueryBuilder.FechaMinima
+            Mfecha_Realpago = CapaUtil.zSQL.FechaMinima
+            Mfecha_Realpago_Agrupada = CapaUtil.zSQL.FechaMinima
             Mimporte_pagado = 0
 
             'pagos aplazados tickets
-            For Each rpagos As DsInformesPuente.DtFPContabilidadRow In dqpagosaplazados.Select("Fecha = " & CapaUtil.SqlQueryBuilder.FechaMem(array_de_fechas(index_fecha_general)) & SQLCliente)
+            For Each rpagos As DsInformesPuente.DtFPContabilidadRow In dqpagosaplazados.Select("Fecha = " & CapaUtil.zSQL.FechaMem(array_de_fechas(index_fecha_general)) & SQLCliente)
                 If rpagos.Pago_Aplazado = False Then
                     ' Only non-deferred payments are summed, indexed by payment method code. That
                     ' code must lie within the bounds of _paymentTotals.
@@ -98,7 +98,7 @@ Partial Public Class AccountingExportForm
                 End If
             Next
 
-            For Each row_documentos In Dq_Documentos_Cabecera.Select("Fecha_Sistema = " & CapaUtil.SqlQueryBuilder.FechaMem(array_de_fechas(index_fecha_general)) & SQLCliente)
+            For Each row_documentos In Dq_Documentos_Cabecera.Select("Fecha_Sistema = " & CapaUtil.zSQL.FechaMem(array_de_fechas(index_fecha_general)) & SQLCliente)
                 ' The first number is taken only while it is blank, so it carries across days and
                 ' calls. It must be a string, not Nothing, on entry.
                 If _firstNumber.Trim = "" Then
@@ -199,7 +199,7 @@ Partial Public Class AccountingExportForm
 
             ' A day batch is posted only if at least one ticket matched the day filter. On a day
             ' with only customer tickets, nothing is posted here.
-            If Mfecha_Realpago <> CapaUtil.SqlQueryBuilder.FechaMinima Then
+            If Mfecha_Realpago <> CapaUtil.zSQL.FechaMinima Then
 
                 If aplicar_cta_articulo = True Then
                     CloseArticleAccountEntries()
@@ -231,7 +231,7 @@ Partial Public Class AccountingExportForm
 
             If BRelacionado Then
 
-                For Each row_documentos In Dq_Documentos_Cabecera.Select("Fecha_Sistema = " & CapaUtil.SqlQueryBuilder.FechaMem(array_de_fechas(index_fecha_general)) & " AND Codigo_Cliente > 0")
+                For Each row_documentos In Dq_Documentos_Cabecera.Select("Fecha_Sistema = " & CapaUtil.zSQL.FechaMem(array_de_fechas(index_fecha_general)) & " AND Codigo_Cliente > 0")
                     If _firstNumber.Trim = "" Then
                         _firstNumber = row_documentos.Numero.ToString()
                     End If
@@ -241,7 +241,7 @@ Partial Public Class AccountingExportForm
 
                     ' Customer tickets take their payments by series and number rather than by
                     ' date.
-                    For Each rpagos As DsInformesPuente.DtFPContabilidadRow In dqpagosaplazados.Select("Serie = " & CapaUtil.SqlQueryBuilder.Cadena(row_documentos.Serie) & " AND Numero = " & row_documentos.Numero)
+                    For Each rpagos As DsInformesPuente.DtFPContabilidadRow In dqpagosaplazados.Select("Serie = " & CapaUtil.zSQL.Cadena(row_documentos.Serie) & " AND Numero = " & row_documentos.Numero)
                         If rpagos.Pago_Aplazado = False Then
                             _paymentTotals(Convert.ToInt32(rpagos.Forma_Pago)) += rpagos.Importe_Pago
                         End If

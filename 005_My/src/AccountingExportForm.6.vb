@@ -68,7 +68,7 @@ Partial Public Class AccountingExportForm
         ' Element 0 holds FechaMinima as a placeholder, so the duplicate scans below always have
         ' at least one element to compare against. The deletion loop starts at 1, so this
         ' placeholder never reaches Borrar_Apuntes_Caja.
-        Arr_Fechas(0) = SqlQueryBuilder.FechaMinima
+        Arr_Fechas(0) = CapaUtil.zSQL.FechaMinima
 
         Dim Contador_Alerta As Integer = 0
 
@@ -92,11 +92,11 @@ Partial Public Class AccountingExportForm
         ' This pass covers only concepts below 100. Tips are read separately below with
         ' Num_Concepto = 112 and do not use the cash-concept table.
         Condicion_Apuntes = "Num_Concepto < 100"
-        Condicion_Apuntes = Condicion_Apuntes & " AND Terminal = " & Terminal_Caja.ToString & " AND " & SqlQueryBuilder.FechaEntre("Fecha", FechaDesde, Fechahasta)
+        Condicion_Apuntes = Condicion_Apuntes & " AND Terminal = " & Terminal_Caja.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Fecha", FechaDesde, Fechahasta)
 
         zTa.Fill(DtLineas, "*", "Caja_Lineas", Condicion_Apuntes, "Fecha", False, True)
 
-        SqlQueryBuilder.FechaMinima()
+        CapaUtil.zSQL.FechaMinima()
 
         For Each Linea In DtLineas.Rows
 
@@ -458,12 +458,12 @@ Partial Public Class AccountingExportForm
         'Ahora, vamos a sacar todas las propinas. A su vez, estas propinas también serán contabilizadas como cobros o pagos, segun el caso.
 
         Condicion_Apuntes = "Num_Concepto = 112"
-        Condicion_Apuntes = Condicion_Apuntes & " AND Terminal = " & Terminal_Caja.ToString & " AND " & SqlQueryBuilder.FechaEntre("Fecha", FechaDesde, Fechahasta)
+        Condicion_Apuntes = Condicion_Apuntes & " AND Terminal = " & Terminal_Caja.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Fecha", FechaDesde, Fechahasta)
 
         zTa.Fill(DtLineas, "*", "Caja_Lineas", Condicion_Apuntes, "Fecha", False, True)
 
 
-        SqlQueryBuilder.FechaMinima()
+        CapaUtil.zSQL.FechaMinima()
 
         For Each Linea In DtLineas.Rows
             If Linea.Entrada_Salida = 2 Then
@@ -710,7 +710,7 @@ Partial Public Class AccountingExportForm
         'Ahora, vamos a sacar todas las facturas hechas a clientes y lo que cobramos (crédito) por la terminal seleccionada.
         Dim zCte As New CustomerLookup(False, False, False, False, False)
 
-        Condicion_Apuntes = "Terminal = " & Terminal_Caja.ToString & " AND " & SqlQueryBuilder.FechaEntre("Fecha", FechaDesde, Fechahasta)
+        Condicion_Apuntes = "Terminal = " & Terminal_Caja.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Fecha", FechaDesde, Fechahasta)
 
         zTa.Fill(DtSubLineas, "*", "Caja_SubLineas", Condicion_Apuntes, "Fecha", False, True)
 

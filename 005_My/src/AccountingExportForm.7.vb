@@ -59,14 +59,14 @@ Partial Public Class AccountingExportForm
         ' Single quotes in the series are doubled so the filter literal stays valid.
         sFiltro = "Tipo = " & iTipoDocu.ToString & " AND Serie = '" & x.Serie.Replace("'", "''") & "'"
         sFiltro = sFiltro & " AND Terminal = " & iTerminal.ToString & " AND " & _
-                         SqlQueryBuilder.FechaEntre("Fecha_Sistema", Fecha_Desde, Fecha_Hasta)
+                         CapaUtil.zSQL.FechaEntre("Fecha_Sistema", Fecha_Desde, Fecha_Hasta)
         ' Documents are processed in system-date then number order. The dates carried into each
         ' posting are those of the current document.
         oTabla.Fill(dtDocus, "*", "Documentos_Cabecera", sFiltro, "Fecha_Sistema,Numero", False, True, "")
         'Cargo todos los pagos
         sFiltroSerie = "Documentos_Cabecera.Tipo = " & iTipoDocu.ToString & " AND Documentos_Cabecera.Serie = '" & x.Serie.Replace("'", "''") & "'"
         sFiltroSerie = sFiltroSerie & " AND Documentos_Cabecera.Terminal = " & iTerminal.ToString & " AND " & _
-                         SqlQueryBuilder.FechaEntre("Documentos_Cabecera.Fecha_Sistema", Fecha_Desde, Fecha_Hasta)
+                         CapaUtil.zSQL.FechaEntre("Documentos_Cabecera.Fecha_Sistema", Fecha_Desde, Fecha_Hasta)
 
         ' All payments for the same type, series, terminal and date range are loaded in one query.
         ' They are then matched to each document in memory by series and number.
@@ -81,8 +81,8 @@ Partial Public Class AccountingExportForm
             End If
         End If
         'Recorro la cabecera de las Facturas
-        FechaApunte = SqlQueryBuilder.FechaMinima()
-        FechaFactura = SqlQueryBuilder.FechaMinima()
+        FechaApunte = CapaUtil.zSQL.FechaMinima()
+        FechaFactura = CapaUtil.zSQL.FechaMinima()
 
         For Each oDoc In dtDocus.Rows
             DocumentNumber = oDoc.Numero_Documento
@@ -119,7 +119,7 @@ Partial Public Class AccountingExportForm
                 VatAmounts(CType(oDoc.IVA5, Integer)) += oDoc.Importe_IVA5
             End If
             'Cargo los Formas de Pago
-            Dim rs() As DataRow = dtPagos.Select("Serie = " & SqlQueryBuilder.Cadena(oDoc.Serie) & " AND Numero = " & oDoc.Numero)
+            Dim rs() As DataRow = dtPagos.Select("Serie = " & CapaUtil.zSQL.Cadena(oDoc.Serie) & " AND Numero = " & oDoc.Numero)
             Dim oIteR As Integer
             ' A document with no payment rows adds nothing to the payment totals.
             For oIteR = 0 To rs.Length - 1
@@ -336,7 +336,7 @@ Partial Public Class AccountingExportForm
                 If UseRangeDates Then
                     oApunte.ValueDate = FechaApunte
                 Else
-                    oApunte.ValueDate = SqlQueryBuilder.FechaMinima()
+                    oApunte.ValueDate = CapaUtil.zSQL.FechaMinima()
                 End If
                 oApunte.InvoiceDate = FechaFactura
                 oApunte.Account = sCuentaCliente
@@ -394,7 +394,7 @@ Partial Public Class AccountingExportForm
                             If UseRangeDates Then
                                 oApunte.ValueDate = FechaApunte
                             Else
-                                oApunte.ValueDate = SqlQueryBuilder.FechaMinima()
+                                oApunte.ValueDate = CapaUtil.zSQL.FechaMinima()
                             End If
                             oApunte.InvoiceDate = FechaFactura
                             oApunte.Account = sCuentaVentas
@@ -445,7 +445,7 @@ Partial Public Class AccountingExportForm
                             If UseRangeDates Then
                                 oApunte.ValueDate = FechaApunte
                             Else
-                                oApunte.ValueDate = SqlQueryBuilder.FechaMinima()
+                                oApunte.ValueDate = CapaUtil.zSQL.FechaMinima()
                             End If
                             oApunte.InvoiceDate = FechaFactura
                             oApunte.Account = sCuentaVentas
@@ -563,7 +563,7 @@ Partial Public Class AccountingExportForm
                         If UseRangeDates Then
                             oApunte.ValueDate = FechaApunte
                         Else
-                            oApunte.ValueDate = SqlQueryBuilder.FechaMinima()
+                            oApunte.ValueDate = CapaUtil.zSQL.FechaMinima()
                         End If
                         oApunte.InvoiceDate = FechaFactura
                         oApunte.Account = sCuentaIva

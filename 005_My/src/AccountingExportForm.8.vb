@@ -114,7 +114,7 @@ Partial Public Class AccountingExportForm
 
                 ' With UseRangeDates set, both the operation date and the entry date take
                 ' dFechaAsiento. Otherwise the operation date is dFecha and the entry date is the
-                ' minimum date from SqlQueryBuilder.
+                ' minimum date from zSQL.
                 If Me.UseRangeDates Then
                     oX.FechaOperacion = dFechaAsiento
                 Else
@@ -124,7 +124,7 @@ Partial Public Class AccountingExportForm
                 If Me.UseRangeDates Then
                     oX.FechaAsiento = dFechaAsiento
                 Else
-                    oX.FechaAsiento = SqlQueryBuilder.FechaMinima()
+                    oX.FechaAsiento = CapaUtil.zSQL.FechaMinima()
                 End If
 
                 oX.Fecha = dFecha
@@ -191,7 +191,7 @@ Partial Public Class AccountingExportForm
                     If Me.UseRangeDates Then
                         oX.FechaAsiento = dFechaAsiento
                     Else
-                        oX.FechaAsiento = SqlQueryBuilder.FechaMinima()
+                        oX.FechaAsiento = CapaUtil.zSQL.FechaMinima()
                     End If
 
                     oX.Fecha = dFecha
@@ -262,7 +262,7 @@ Partial Public Class AccountingExportForm
                             If Me.UseRangeDates Then
                                 oX.FechaAsiento = dFechaAsiento
                             Else
-                                oX.FechaAsiento = SqlQueryBuilder.FechaMinima()
+                                oX.FechaAsiento = CapaUtil.zSQL.FechaMinima()
                             End If
 
                             oX.Fecha = dFecha
@@ -323,7 +323,7 @@ Partial Public Class AccountingExportForm
                             If Me.UseRangeDates Then
                                 oX.FechaAsiento = dFechaAsiento
                             Else
-                                oX.FechaAsiento = SqlQueryBuilder.FechaMinima()
+                                oX.FechaAsiento = CapaUtil.zSQL.FechaMinima()
                             End If
 
                             oX.Fecha = dFecha
@@ -434,7 +434,7 @@ Partial Public Class AccountingExportForm
                         If Me.UseRangeDates Then
                             oX.FechaAsiento = dFechaAsiento
                         Else
-                            oX.FechaAsiento = SqlQueryBuilder.FechaMinima()
+                            oX.FechaAsiento = CapaUtil.zSQL.FechaMinima()
                         End If
 
                         oX.Fecha = dFecha
@@ -504,7 +504,7 @@ Partial Public Class AccountingExportForm
                     If Me.UseRangeDates Then
                         oX.FechaAsiento = dFechaAsiento
                     Else
-                        oX.FechaAsiento = SqlQueryBuilder.FechaMinima()
+                        oX.FechaAsiento = CapaUtil.zSQL.FechaMinima()
                     End If
 
                     oX.Fecha = dFecha

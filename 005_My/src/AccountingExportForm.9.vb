@@ -145,7 +145,7 @@ Partial Public Class AccountingExportForm
                             If Me.UseRangeDates Then
                                 lineRow.Fecha_FraFac = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                             End If
                             lineRow.Fecha_Documento = documentDate
                             lineRow.Cod_Cta = salesAccount
@@ -207,7 +207,7 @@ Partial Public Class AccountingExportForm
                             If Me.UseRangeDates Then
                                 lineRow.Fecha_FraFac = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                             End If
                             lineRow.Fecha_Documento = documentDate
                             lineRow.Cod_Cta = salesAccount
@@ -338,7 +338,7 @@ Partial Public Class AccountingExportForm
                             If Me.UseRangeDates Then
                                 lineRow.Fecha_FraFac = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                             End If
                             lineRow.Fecha_Documento = documentDate
                             lineRow.Cod_Cta = vatAccount
@@ -376,7 +376,7 @@ Partial Public Class AccountingExportForm
                             If Me.UseRangeDates Then
                                 lineRow.Fecha_FraFac = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                             End If
                             lineRow.Fecha_Documento = documentDate
                             lineRow.Cod_Cta = vatAccount
@@ -439,7 +439,7 @@ Partial Public Class AccountingExportForm
                     If Me.UseRangeDates Then
                         lineRow.Fecha_FraFac = invoiceDate
                     Else
-                        lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                        lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                     End If
                     lineRow.Fecha_Documento = documentDate
                     lineRow.Cod_Cta = tipsAccount
@@ -475,7 +475,7 @@ Partial Public Class AccountingExportForm
                     If Me.UseRangeDates Then
                         lineRow.Fecha_FraFac = invoiceDate
                     Else
-                        lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                        lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                     End If
                     lineRow.Fecha_Documento = documentDate
                     lineRow.Cod_Cta = customerAccount
@@ -568,7 +568,7 @@ Partial Public Class AccountingExportForm
                 If Me.UseRangeDates Then
                     lineRow.Fecha_FraFac = invoiceDate
                 Else
-                    lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                    lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                 End If
                 lineRow.Fecha_Documento = documentDate
                 lineRow.Cod_Cta = customerAccount
@@ -601,7 +601,7 @@ Partial Public Class AccountingExportForm
                     If Me.UseRangeDates Then
                         lineRow2.Fecha_FraFac = invoiceDate
                     Else
-                        lineRow2.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                        lineRow2.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                     End If
                     lineRow2.Fecha_Documento = collectionDate
                     lineRow2.Cod_Cta = customerAccount
@@ -705,7 +705,7 @@ Partial Public Class AccountingExportForm
                         If Me.UseRangeDates Then
                             lineRow.Fecha_FraFac = invoiceDate
                         Else
-                            lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                            lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                         End If
                         lineRow.Fecha_Documento = collectionDate
                         lineRow.Cod_Cta = paymentAccount
@@ -755,7 +755,7 @@ Partial Public Class AccountingExportForm
                             If Me.UseRangeDates Then
                                 lineRow.Fecha_FraFac = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                             End If
                             lineRow.Fecha_Documento = collectionDate
                             lineRow.Cod_Cta = commissionAccount
@@ -776,7 +776,7 @@ Partial Public Class AccountingExportForm
                             If Me.UseRangeDates Then
                                 lineRow2.Fecha_FraFac = invoiceDate
                             Else
-                                lineRow2.Fecha_FraFac = SqlQueryBuilder.FechaMinima()
+                                lineRow2.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
                             End If
                             lineRow2.Fecha_Documento = collectionDate
                             lineRow2.Cod_Cta = paymentAccount

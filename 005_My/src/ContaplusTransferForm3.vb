@@ -390,7 +390,7 @@ Partial Public Class ContaplusTransferForm3
         ReDim TServidor(0)
         ReDim ImpFacturas(0)
         NumServidores = 0
-        TServidor(0) = CapaUtil.SqlQueryBuilder.FechaMinima
+        TServidor(0) = CapaUtil.zSQL.FechaMinima
         ImpFacturas(0) = -1
 
         ' Day and month are not zero padded, so the 5th of March prints as "5/3/" followed by the

@@ -30,14 +30,14 @@ Public Class PresenceMovementForm
         Dim anySelected As Boolean
         ' The fixed and random times are placed on the same base date, so comparing them compares
         ' only hour and minute.
-        Dim initialTime As Date = New Date(SqlQueryBuilder.FechaMinima.Year, SqlQueryBuilder.FechaMinima.Month, SqlQueryBuilder.FechaMinima.Day, InitialTimeEditor.DateTime.Hour, InitialTimeEditor.DateTime.Minute, 0)
-        Dim finalTime As Date = New Date(SqlQueryBuilder.FechaMinima.Year, SqlQueryBuilder.FechaMinima.Month, SqlQueryBuilder.FechaMinima.Day, FinalTimeEditor.DateTime.Hour, FinalTimeEditor.DateTime.Minute, 0)
+        Dim initialTime As Date = New Date(CapaUtil.zSQL.FechaMinima.Year, CapaUtil.zSQL.FechaMinima.Month, CapaUtil.zSQL.FechaMinima.Day, InitialTimeEditor.DateTime.Hour, InitialTimeEditor.DateTime.Minute, 0)
+        Dim finalTime As Date = New Date(CapaUtil.zSQL.FechaMinima.Year, CapaUtil.zSQL.FechaMinima.Month, CapaUtil.zSQL.FechaMinima.Day, FinalTimeEditor.DateTime.Hour, FinalTimeEditor.DateTime.Minute, 0)
         Dim markModified As Boolean
-        Dim randomInitialStart As Date = New Date(SqlQueryBuilder.FechaMinima.Year, SqlQueryBuilder.FechaMinima.Month, SqlQueryBuilder.FechaMinima.Day, RandomInitialTimeEditor.DateTime.Hour, RandomInitialTimeEditor.DateTime.Minute, 0)
-        Dim randomInitialEnd As Date = New Date(SqlQueryBuilder.FechaMinima.Year, SqlQueryBuilder.FechaMinima.Month, SqlQueryBuilder.FechaMinima.Day, RandomFinalTimeEditor.DateTime.Hour, RandomFinalTimeEditor.DateTime.Minute, 0)
+        Dim randomInitialStart As Date = New Date(CapaUtil.zSQL.FechaMinima.Year, CapaUtil.zSQL.FechaMinima.Month, CapaUtil.zSQL.FechaMinima.Day, RandomInitialTimeEditor.DateTime.Hour, RandomInitialTimeEditor.DateTime.Minute, 0)
+        Dim randomInitialEnd As Date = New Date(CapaUtil.zSQL.FechaMinima.Year, CapaUtil.zSQL.FechaMinima.Month, CapaUtil.zSQL.FechaMinima.Day, RandomFinalTimeEditor.DateTime.Hour, RandomFinalTimeEditor.DateTime.Minute, 0)
 
-        Dim randomFinalStart As Date = New Date(SqlQueryBuilder.FechaMinima.Year, SqlQueryBuilder.FechaMinima.Month, SqlQueryBuilder.FechaMinima.Day, RandomInitialTimeEditor2.DateTime.Hour, RandomInitialTimeEditor2.DateTime.Minute, 0)
-        Dim randomFinalEnd As Date = New Date(SqlQueryBuilder.FechaMinima.Year, SqlQueryBuilder.FechaMinima.Month, SqlQueryBuilder.FechaMinima.Day, RandomFinalTimeEditor2.DateTime.Hour, RandomFinalTimeEditor2.DateTime.Minute, 0)
+        Dim randomFinalStart As Date = New Date(CapaUtil.zSQL.FechaMinima.Year, CapaUtil.zSQL.FechaMinima.Month, CapaUtil.zSQL.FechaMinima.Day, RandomInitialTimeEditor2.DateTime.Hour, RandomInitialTimeEditor2.DateTime.Minute, 0)
+        Dim randomFinalEnd As Date = New Date(CapaUtil.zSQL.FechaMinima.Year, CapaUtil.zSQL.FechaMinima.Month, CapaUtil.zSQL.FechaMinima.Day, RandomFinalTimeEditor2.DateTime.Hour, RandomFinalTimeEditor2.DateTime.Minute, 0)
         Dim startHour, startMinute, endHour, endMinute As Integer
         Dim currentTime, limitTime As Date
         Dim initialTimes() As Date

@@ -74,7 +74,7 @@ Partial Public Class PurchaseTransferForm
         ' Quotes in the series are doubled before being placed in the SQL. Start and end dates are
         ' the same, so only that reception day matches.
         whereClause = "dbo.FacturasC_Cabecera.Serie = '" & Replace(series, "'", "''") & "' AND " &
-               SqlQueryBuilder.FechaEntre("dbo.FacturasC_Cabecera.Fecha_Recepcion", receptionDate, receptionDate) &
+               CapaUtil.zSQL.FechaEntre("dbo.FacturasC_Cabecera.Fecha_Recepcion", receptionDate, receptionDate) &
                " AND dbo.FacturasC_Cabecera.N_FRA = " & invoiceNumber
         adapter.Fill(linesTable, selectFields, fromClause, whereClause, "", False, True, "")
 

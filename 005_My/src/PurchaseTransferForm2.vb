@@ -61,7 +61,7 @@ Partial Public Class PurchaseTransferForm2
         Dim indiceControl As Integer = 0
 
         ReDim ArrayFechasControl(0)
-        ArrayFechasControl(0) = SqlQueryBuilder.FechaMinima
+        ArrayFechasControl(0) = CapaUtil.zSQL.FechaMinima
         indiceControl = 0
 
         ' Day and month are not zero-padded here; these strings only feed the report heading.
@@ -80,7 +80,7 @@ Partial Public Class PurchaseTransferForm2
         Dim mantParaLeerEmpresa As New SupplierMaintenance
         ' Only rows marked Pagado count. Ordering by Fecha_Pago keeps the dates collected below in
         ' ascending order.
-        filtro = "Serie = '" & SeriesEditor.Text.Trim.Replace("'", "''") & "' AND Pagado = 'True' AND " & SqlQueryBuilder.FechaEntre("Fecha_Pago", FI, FF)
+        filtro = "Serie = '" & SeriesEditor.Text.Trim.Replace("'", "''") & "' AND Pagado = 'True' AND " & CapaUtil.zSQL.FechaEntre("Fecha_Pago", FI, FF)
         DaFrasC.Fill(DatosFra, "*", "FacturasC_Vtos", filtro, "Fecha_Pago", False, True, "")
         For Each FilaFra In DatosFra.Rows
             N21 = N21 + 1
@@ -278,7 +278,7 @@ Partial Public Class PurchaseTransferForm2
         Dim rowPGC As CapaDatos.DsConfigPGCCompras.Config_PGC_Ivas_CompraRow
         Dim TARGS(5) As String
         Dim bufInforme As String
-        Dim FPM As Date = SqlQueryBuilder.FechaMinima
+        Dim FPM As Date = CapaUtil.zSQL.FechaMinima
         Dim NPROV As String = ""
         Dim Cuenta_Proveedor As String = ""
         Dim NombreParaProveedor As String = ""
@@ -291,7 +291,7 @@ Partial Public Class PurchaseTransferForm2
         Dim PARACOMPRAS As String = ""
 
         ReDim ArrayFechasControl(0)
-        ArrayFechasControl(0) = SqlQueryBuilder.FechaMinima
+        ArrayFechasControl(0) = CapaUtil.zSQL.FechaMinima
         indiceControl = 0
 
         Cdpto2 = rowCambios.Configuracion.Cod_Departametno.Trim
@@ -304,7 +304,7 @@ Partial Public Class PurchaseTransferForm2
         ' stay apart; the third invoice gets "40003".
         N21 = 40000
         'SACAMOS LAS FACTURAS EN COMPRAS
-        filtro = "Serie = '" & SeriesEditor.Text.Trim.Replace("'", "''") & "' AND " & SqlQueryBuilder.FechaEntre("Fecha_Recepcion", FI, FF)
+        filtro = "Serie = '" & SeriesEditor.Text.Trim.Replace("'", "''") & "' AND " & CapaUtil.zSQL.FechaEntre("Fecha_Recepcion", FI, FF)
         DatosCompras.Fill(DatosFra, "*", "FacturasC_Cabecera", filtro, "Fecha_Recepcion", False, True, "")
 
         For Each FilaFra In DatosFra.Rows
@@ -315,7 +315,7 @@ Partial Public Class PurchaseTransferForm2
                 ' FPM holds the date of the last report heading; a change of reception date closes
                 ' the old day and opens the new one. The first row always opens a day through the
                 ' check below.
-                If FPM = FilaFra.Fecha_Recepcion Or FPM = SqlQueryBuilder.FechaMinima Then
+                If FPM = FilaFra.Fecha_Recepcion Or FPM = CapaUtil.zSQL.FechaMinima Then
                 Else
                     bufInforme = Traducs.Traducs.Traduc(5693)
                     bufInforme = bufInforme & FPM.ToString("dd/MM/yyyy") & "**"
@@ -326,7 +326,7 @@ Partial Public Class PurchaseTransferForm2
                     FPM = FilaFra.Fecha_Recepcion
                 End If
 
-                If FPM = SqlQueryBuilder.FechaMinima Then
+                If FPM = CapaUtil.zSQL.FechaMinima Then
                     bufInforme = Traducs.Traducs.Traduc(5694)
                     bufInforme = bufInforme & FilaFra.Fecha_Recepcion.ToString("dd/MM/yyyy") & "**"
                     EscribirAxquivoInforme(bufInforme)
@@ -754,7 +754,7 @@ Partial Public Class PurchaseTransferForm2
         Next
 
         'FINAL FACTURAS COMPRA 
-        If NFAC = False AndAlso FPM <> SqlQueryBuilder.FechaMinima Then
+        If NFAC = False AndAlso FPM <> CapaUtil.zSQL.FechaMinima Then
             bufInforme = Traducs.Traducs.Traduc(5695)
             bufInforme = bufInforme & FPM.ToString("dd/MM/yyyy") & "**"
             EscribirAxquivoInforme(bufInforme)
@@ -1054,7 +1054,7 @@ Partial Public Class PurchaseTransferForm2
         cadTablas = "dbo.AlbaranesC_Lineas INNER JOIN dbo.FacturasC_Lineas INNER JOIN dbo.FacturasC_Cabecera ON dbo.FacturasC_Lineas.Serie = dbo.FacturasC_Cabecera.Serie AND dbo.FacturasC_Lineas.N_FRA = dbo.FacturasC_Cabecera.N_FRA ON dbo.AlbaranesC_Lineas.Serie_Albaran = dbo.FacturasC_Lineas.Serie AND dbo.AlbaranesC_Lineas.Codigo = dbo.FacturasC_Lineas.Cod_Albaran LEFT OUTER JOIN dbo.Articulos ON dbo.AlbaranesC_Lineas.Cod_Articulo = dbo.Articulos.Codigo"
         ' Limited to one invoice: same series and number, with the reception date as both ends of
         ' the range. Quotes in the series are doubled so they stay inside the SQL literal.
-        cadFiltro = "dbo.FacturasC_Cabecera.Serie = '" & xSerie.Replace("'", "''") & "' AND " & SqlQueryBuilder.FechaEntre("dbo.FacturasC_Cabecera.Fecha_Recepcion", xfecha, xfecha) & " AND dbo.FacturasC_Cabecera.N_FRA = " & xnfra
+        cadFiltro = "dbo.FacturasC_Cabecera.Serie = '" & xSerie.Replace("'", "''") & "' AND " & CapaUtil.zSQL.FechaEntre("dbo.FacturasC_Cabecera.Fecha_Recepcion", xfecha, xfecha) & " AND dbo.FacturasC_Cabecera.N_FRA = " & xnfra
 
         daSQL.Fill(dt, cadCampos, cadTablas, cadFiltro, "", False, True, "")
 

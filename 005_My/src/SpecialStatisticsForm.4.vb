@@ -31,7 +31,7 @@ Partial Public Class SpecialStatisticsForm
                         "dbo.Articulos.Codigo_Marca = dbo.Marcas.Codigo RIGHT OUTER JOIN dbo.Documentos_Lineas ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU"
         ' The brand range is inclusive at both ends. Lines with a null brand fail the comparison
         ' and are excluded.
-        Condiciones = "(dbo.Articulos.Codigo_Marca >= " & MarcaDesde & " AND dbo.Articulos.Codigo_Marca <= " & MarcaHasta & ") AND " & CapaUtil.SqlQueryBuilder.FechaEntre("Fecha", CDate(FechaInicial.Value), CDate(DateEditor1.Value))
+        Condiciones = "(dbo.Articulos.Codigo_Marca >= " & MarcaDesde & " AND dbo.Articulos.Codigo_Marca <= " & MarcaHasta & ") AND " & CapaUtil.zSQL.FechaEntre("Fecha", CDate(FechaInicial.Value), CDate(DateEditor1.Value))
         TaV.Fill(DtV, CamposV, Tablas, Condiciones, "", False, True, "")
 
         'Recorrer las Marcas

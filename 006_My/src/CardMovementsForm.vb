@@ -100,13 +100,13 @@ Public Class CardMovementsForm
             If CShort(mvarDatos.Cab.Tipo) = 2 Then    'Tarjeta anonima
                 ' FechaMinima is excluded because it is earlier than any DiaCaduca and would
                 ' otherwise mark the card as expired.
-                If (mvarDatos.Cab.Fecha_CaducidadTarjetaAnonima < DiaCaduca) AndAlso (mvarDatos.Cab.Fecha_CaducidadTarjetaAnonima <> CapaUtil.SqlBuilder.FechaMinima()) Then
+                If (mvarDatos.Cab.Fecha_CaducidadTarjetaAnonima < DiaCaduca) AndAlso (mvarDatos.Cab.Fecha_CaducidadTarjetaAnonima <> CapaUtil.zSQL.FechaMinima()) Then
                     tarjetaCaducada = True
                 End If
             Else
                 Dim mCliente As CapaDatos.DsClientes.ClientesRow = CardRepository.GetClient(mvarDatos.Cab.Numero)
                 ' If no client is found, the card is never treated as expired.
-                If Not mCliente Is Nothing AndAlso (mCliente.Fecha_CaducidadTarjeta < DiaCaduca) AndAlso (mCliente.Fecha_CaducidadTarjeta <> CapaUtil.SqlBuilder.FechaMinima()) Then
+                If Not mCliente Is Nothing AndAlso (mCliente.Fecha_CaducidadTarjeta < DiaCaduca) AndAlso (mCliente.Fecha_CaducidadTarjeta <> CapaUtil.zSQL.FechaMinima()) Then
                     tarjetaCaducada = True
                 End If
             End If

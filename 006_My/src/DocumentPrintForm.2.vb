@@ -238,10 +238,10 @@ Partial Public Class DocumentPrintForm
 
                 importe_pago = 0
 
-                ' Serie is quoted through SqlBuilder.Cadena and Numero is appended as a bare
+                ' Serie is quoted through CapaUtil.zSQL.Cadena and Numero is appended as a bare
                 ' number to build the DataTable filter.
                 Dim drPagos_Array As DataRow() =
-                                     DocumentData.Documentos_Pagos.Select("Serie = " & SqlBuilder.Cadena(oRow.Serie) & " AND Numero = " & oRow.Numero)
+                                     DocumentData.Documentos_Pagos.Select("Serie = " & CapaUtil.zSQL.Cadena(oRow.Serie) & " AND Numero = " & oRow.Numero)
 
 
                 ' With no matching payments, importe_pago stays 0. The document is then marked "N"

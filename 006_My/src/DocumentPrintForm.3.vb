@@ -141,9 +141,9 @@ Partial Public Class DocumentPrintForm
 
             ImporteP = 0
 
-            ' Serie is quoted through SqlBuilder and Numero is compared as a number, to match the
+            ' Serie is quoted through zSQL and Numero is compared as a number, to match the
             ' payments of this document only.
-            cDataRowsPagos = DocumentData.Documentos_Pagos.Select("Serie = " & SqlBuilder.Cadena(cFra.Serie) & " AND Numero = " & cFra.Numero)
+            cDataRowsPagos = DocumentData.Documentos_Pagos.Select("Serie = " & CapaUtil.zSQL.Cadena(cFra.Serie) & " AND Numero = " & cFra.Numero)
 
             For iFila = 0 To cDataRowsPagos.Count - 1
 

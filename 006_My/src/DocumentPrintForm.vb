@@ -238,7 +238,7 @@ Partial Public Class DocumentPrintForm
 
                     ' Payments are matched to the header by Serie and Numero. A header with no
                     ' payments keeps Pagado at 0.
-                    PagosDoc = DocumentData.Documentos_Pagos.Select("Serie = " & SqlBuilder.Cadena(CabeceraDoc.Serie) & " AND Numero = " & CabeceraDoc.Numero)
+                    PagosDoc = DocumentData.Documentos_Pagos.Select("Serie = " & CapaUtil.zSQL.Cadena(CabeceraDoc.Serie) & " AND Numero = " & CabeceraDoc.Numero)
 
                     For j = 0 To PagosDoc.Length - 1
 

@@ -155,8 +155,8 @@ Partial Public Class ReservationSearchForm
         Me.StartDateLabel.Value = _startDate
         Me.EndDateLabel.Value = _endDate
 
-        Me.StartDateLabel.VerFechaLimite = SqlBuilder.FechaMinima()
-        Me.EndDateLabel.VerFechaLimite = SqlBuilder.FechaMinima()
+        Me.StartDateLabel.VerFechaLimite = CapaUtil.zSQL.FechaMinima()
+        Me.EndDateLabel.VerFechaLimite = CapaUtil.zSQL.FechaMinima()
 
         Me.DeleteReservationButton.Enabled = False
         Me.PrintReceiptButton.Enabled = False

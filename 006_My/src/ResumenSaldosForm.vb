@@ -139,9 +139,9 @@ Partial Public Class ResumenSaldosForm
 
         ' Only the document queries are bounded to currentDate, from its start to its end.
         If nom.Length > 0 Then
-            nom = nom & " AND " & SqlBuilder.FechaEntre("Fecha", currentDate, currentDate)
+            nom = nom & " AND " & CapaUtil.zSQL.FechaEntre("Fecha", currentDate, currentDate)
         Else
-            nom = SqlBuilder.FechaEntre("Fecha", currentDate, currentDate)
+            nom = CapaUtil.zSQL.FechaEntre("Fecha", currentDate, currentDate)
         End If
         ' Document types 4 and 5 are kept out of the invoiced-tables figures.
         nom = nom & " AND Tipo <> 4 AND Tipo <> 5"
@@ -182,9 +182,9 @@ Partial Public Class ResumenSaldosForm
         End If
 
         If nom.Length > 0 Then
-            nom = nom & " AND " & SqlBuilder.FechaEntre("Fecha", currentDate, currentDate)
+            nom = nom & " AND " & CapaUtil.zSQL.FechaEntre("Fecha", currentDate, currentDate)
         Else
-            nom = SqlBuilder.FechaEntre("Fecha", currentDate, currentDate)
+            nom = CapaUtil.zSQL.FechaEntre("Fecha", currentDate, currentDate)
         End If
         ' Only documents with Pendiente false and Origen_Comanda 0 count here.
         nom = nom & " AND Pendiente = 'False' and Origen_Comanda = " & (0).ToString()
