@@ -13,24 +13,24 @@ Public Class DoubleVatArticlesForm
     ''' The down arrow answers No and the up arrow answers Yes. The caller reads back the
     ''' DialogResult set before Close.
     ''' </summary>
-    Private Sub ArrowDownButton_AlHacerClick() Handles ArrowDownButton.AlHacerClick
+    Private Sub ArrowDownButton_AlHacerClick() Handles ArrowDownButton.Click
         Me.DialogResult = Windows.Forms.DialogResult.No
         Me.Close()
     End Sub
 
-    Private Sub ArrowUpButton_AlHacerClick() Handles ArrowUpButton.AlHacerClick
+    Private Sub ArrowUpButton_AlHacerClick() Handles ArrowUpButton.Click
         Me.DialogResult = Windows.Forms.DialogResult.Yes
         Me.Close()
     End Sub
 
-    Private Sub CancelButton_AlHacerClick() Handles CancelButton.AlHacerClick
+    Private Sub CancelButton_AlHacerClick() Handles CancelButton.Click
         Me.Close()
     End Sub
 
     ''' <summary>
     ''' Leaves DialogResult unchanged, the same as Cancel.
     ''' </summary>
-    Private Sub AcceptButton_AlHacerClick() Handles AcceptButton.AlHacerClick
+    Private Sub AcceptButton_AlHacerClick() Handles AcceptButton.Click
         Me.Close()
     End Sub
 End Class

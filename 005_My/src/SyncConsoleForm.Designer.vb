@@ -102,7 +102,7 @@ Partial Class SyncConsoleForm
         '
         'ConnectionStatusLabel
         '
-        Me.ConnectionStatusLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.Forward_Diagonal, New System.Drawing.Color() {System.Drawing.Color.Green, System.Drawing.Color.Green, System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))})
+        Me.ConnectionStatusLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.ForwardDiagonal, New System.Drawing.Color() {System.Drawing.Color.Green, System.Drawing.Color.Green, System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))})
         Me.ConnectionStatusLabel.BeforeTouchSize = New System.Drawing.Size(479, 45)
         Me.ConnectionStatusLabel.BorderSides = CType(((((System.Windows.Forms.Border3DSide.Left Or System.Windows.Forms.Border3DSide.Top) _
                     Or System.Windows.Forms.Border3DSide.Right) _
@@ -200,7 +200,7 @@ Partial Class SyncConsoleForm
         '
         'MessagesCoverLabel
         '
-        Me.MessagesCoverLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.Forward_Diagonal, System.Drawing.Color.Empty, System.Drawing.Color.Peru)
+        Me.MessagesCoverLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.ForwardDiagonal, System.Drawing.Color.Empty, System.Drawing.Color.Peru)
         Me.MessagesCoverLabel.BeforeTouchSize = New System.Drawing.Size(481, 289)
         Me.MessagesCoverLabel.BorderSides = CType(((((System.Windows.Forms.Border3DSide.Left Or System.Windows.Forms.Border3DSide.Top) _
                     Or System.Windows.Forms.Border3DSide.Right) _
@@ -327,7 +327,7 @@ Partial Class SyncConsoleForm
         '
         'ShipmentsCoverLabel
         '
-        Me.ShipmentsCoverLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.Forward_Diagonal, System.Drawing.Color.White, System.Drawing.Color.DarkKhaki)
+        Me.ShipmentsCoverLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.ForwardDiagonal, System.Drawing.Color.White, System.Drawing.Color.DarkKhaki)
         Me.ShipmentsCoverLabel.BeforeTouchSize = New System.Drawing.Size(480, 289)
         Me.ShipmentsCoverLabel.BorderSides = CType(((((System.Windows.Forms.Border3DSide.Left Or System.Windows.Forms.Border3DSide.Top) _
                     Or System.Windows.Forms.Border3DSide.Right) _
@@ -452,7 +452,7 @@ Partial Class SyncConsoleForm
         '
         'ReceiptCoverLabel
         '
-        Me.ReceiptCoverLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.Forward_Diagonal, System.Drawing.Color.White, System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(160, Byte), Integer)))
+        Me.ReceiptCoverLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.ForwardDiagonal, System.Drawing.Color.White, System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(160, Byte), Integer)))
         Me.ReceiptCoverLabel.BeforeTouchSize = New System.Drawing.Size(480, 289)
         Me.ReceiptCoverLabel.BorderSides = CType(((((System.Windows.Forms.Border3DSide.Left Or System.Windows.Forms.Border3DSide.Top) _
                     Or System.Windows.Forms.Border3DSide.Right) _
@@ -644,7 +644,7 @@ Partial Class SyncConsoleForm
         '
         'NewPostCoverLabel
         '
-        Me.NewPostCoverLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.Forward_Diagonal, System.Drawing.Color.White, System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer)))
+        Me.NewPostCoverLabel.BackgroundColor = New Syncfusion.Drawing.BrushInfo(Syncfusion.Drawing.GradientStyle.ForwardDiagonal, System.Drawing.Color.White, System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer)))
         Me.NewPostCoverLabel.BeforeTouchSize = New System.Drawing.Size(480, 289)
         Me.NewPostCoverLabel.BorderSides = CType(((((System.Windows.Forms.Border3DSide.Left Or System.Windows.Forms.Border3DSide.Top) _
                     Or System.Windows.Forms.Border3DSide.Right) _

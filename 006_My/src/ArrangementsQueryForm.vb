@@ -115,7 +115,7 @@ Public Class ArrangementsQueryForm
 
 #End Region
 
-    Private Sub BtnCargar_TellaNoClick() Handles LoadButton.TellaNoClick
+    Private Sub BtnCargar_TellaNoClick() Handles LoadButton.Click
         MarcaBotonCargar(Me, LoadButton)
         ' Equal dates are accepted, so a single day can be queried. Only an inverted range is
         ' rejected, and then the grid keeps its previous contents.
@@ -183,25 +183,25 @@ Public Class ArrangementsQueryForm
     ''' Each navigation button has two handlers for the same event, so one press both activates a
     ''' row and moves through the grid.
     ''' </summary>
-    Private Sub BtnInicio_TellaNoClick() Handles FirstButton.TellaNoClick
+    Private Sub BtnInicio_TellaNoClick() Handles FirstButton.Click
         SeleccionarLineaActiva(Grid, True)
     End Sub
 
-    Private Sub BtnUp_TellaNoClick() Handles UpButton.TellaNoClick
+    Private Sub BtnUp_TellaNoClick() Handles UpButton.Click
         SeleccionarLineaActiva(Grid, True)
     End Sub
 
-    Private Sub BtnFin_TellaNoClick() Handles LastButton.TellaNoClick
+    Private Sub BtnFin_TellaNoClick() Handles LastButton.Click
         SeleccionarLineaActiva(Grid, False)
     End Sub
 
-    Private Sub BtnDown_TellaNoClick() Handles DownButton.TellaNoClick
+    Private Sub BtnDown_TellaNoClick() Handles DownButton.Click
         SeleccionarLineaActiva(Grid, False)
     End Sub
 
 #End Region
 
-    Private Sub BtnSalirCM_TellaNoClick() Handles ExitButton.TellaNoClick
+    Private Sub BtnSalirCM_TellaNoClick() Handles ExitButton.Click
         ' The form closes first, then the background form is brought back.
         Close()
         VolverFormFondo()
@@ -209,19 +209,19 @@ Public Class ArrangementsQueryForm
 
 #Region "Botones de Navegacion en el Grid"
 
-    Private Sub BtnInicio_TellaNoClick_1() Handles FirstButton.TellaNoClick
+    Private Sub BtnInicio_TellaNoClick_1() Handles FirstButton.Click
         LineaAnteriorGrid(Grid)
     End Sub
 
-    Private Sub BtnUp_TellaNoClick_1() Handles UpButton.TellaNoClick
+    Private Sub BtnUp_TellaNoClick_1() Handles UpButton.Click
         PageUpGrid(Grid)
     End Sub
 
-    Private Sub BtnFin_TellaNoClick_1() Handles LastButton.TellaNoClick
+    Private Sub BtnFin_TellaNoClick_1() Handles LastButton.Click
         LineaSiguienteGrid(Grid)
     End Sub
 
-    Private Sub BtnDown_TellaNoClick_1() Handles DownButton.TellaNoClick
+    Private Sub BtnDown_TellaNoClick_1() Handles DownButton.Click
         PageDownGrid(Grid)
     End Sub
 

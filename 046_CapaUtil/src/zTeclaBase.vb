@@ -1569,6 +1569,12 @@ Partial Public Class zTeclaBase
     Protected Overrides Sub OnPaintBackground(pevent As PaintEventArgs)
     End Sub
 
+    ''' <summary>
+    ''' A press released on the key with the left (ClickIzq) or the right (ClickDer) button.
+    ''' </summary>
+    Public Event ClickIzq(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event ClickDer(ByVal sender As Object, ByVal e As EventArgs)
+
     Private TeclaEnProcesoPulsacion As Boolean
     ''' <summary>
     ''' The press toggles rather than sets the state, so pressing a key already Pulsado (kept down
@@ -1605,6 +1611,11 @@ Partial Public Class zTeclaBase
                 Update()
             End If
             MyBase.OnMouseUp(e)
+            If e.Button = MouseButtons.Left Then
+                RaiseEvent ClickIzq(Me, EventArgs.Empty)
+            ElseIf e.Button = MouseButtons.Right Then
+                RaiseEvent ClickDer(Me, EventArgs.Empty)
+            End If
         End If
     End Sub
 
