@@ -6,6 +6,13 @@ using System.Windows.Forms;
 
 namespace AxWMPLib
 {
+    /// <summary>The player's new play state (1 stopped, 3 playing, ...).</summary>
+    public class _WMPOCXEvents_PlayStateChangeEvent
+    {
+        public int newState;
+        public _WMPOCXEvents_PlayStateChangeEvent(int newState) { this.newState = newState; }
+    }
+
     public class AxWindowsMediaPlayer : Control, ISupportInitialize
     {
         private readonly WMPLib.IWMPControls controls = new WMPLib.IWMPControls();

@@ -39,6 +39,7 @@ namespace Infragistics.Win
         public Color BackColorDisabled2 { get; set; }
         public Color ForeColorDisabled { get; set; }
         public Color BorderColor { get; set; }
+        public Color BorderColor2 { get; set; }
         public GradientStyle BackGradientStyle { get; set; } = GradientStyle.None;
         public GradientAlignment BackGradientAlignment { get; set; }
         public BackHatchStyle BackHatchStyle { get; set; }

@@ -42,7 +42,7 @@ namespace Infragistics.Win.UltraWinGrid
     public enum AllowColSwapping { NotAllowed }
     public enum AllowGroupMoving { NotAllowed }
     public enum AllowGroupSwapping { NotAllowed }
-    public enum AllowMultiCellOperation { None }
+    public enum AllowMultiCellOperation { None, Default }
     public enum AllowRowSummaries { BasedOnDataType, False }
     public enum AutoFitStyle { ExtendLastColumn, None, ResizeAllColumns }
     public enum ButtonDisplayStyle { Always, Never, OnMouseEnter }

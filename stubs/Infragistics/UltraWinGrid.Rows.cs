@@ -22,6 +22,8 @@ namespace Infragistics.Win.UltraWinGrid
         public UltraGridBand Band { get { return Column.Band; } }
         public object Tag { get; set; }
         public Activation Activation { get; set; }
+        /// <summary>The input mask of this cell alone (its column keeps its own).</summary>
+        public string MaskInput { get; set; }
         public AppearanceBase Appearance { get { return appearance ?? (appearance = new Appearance()); } set { appearance = value; Row.Grid?.InvalidateRow(Row); } }
         public AppearanceBase ButtonAppearance { get; set; } = new Appearance();
         public bool HasAppearance { get { return appearance != null; } }
@@ -165,6 +167,8 @@ namespace Infragistics.Win.UltraWinGrid
         public object ListObject { get; }
         public CellsCollection Cells { get { return cells ?? (cells = new CellsCollection(this)); } }
         public UltraGridRow ParentRow { get { return ParentCollection?.ParentRow; } }
+        /// <summary>A row holds nothing to release: its data stays in the grid's source.</summary>
+        public void Dispose() { }
         /// <summary>Expands every row above this one, so it can be seen.</summary>
         public void ExpandAncestors() { for (var p = ParentRow; p != null; p = p.ParentRow) p.Expanded = true; }
         public int Index { get { return ParentCollection == null ? -1 : ParentCollection.IndexOf(this); } }
