@@ -159,7 +159,7 @@ Partial Class TableConflictDialog
         Me.YesButton.TabIndex = 2
         Me.YesButton.Text = "SI"
         Me.YesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.YesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.visual
+        Me.YesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ZBotonNO
         '
@@ -177,7 +177,7 @@ Partial Class TableConflictDialog
         Me.NoButton.TabIndex = 3
         Me.NoButton.Text = "NO"
         Me.NoButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NoButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.visual
+        Me.NoButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label1
         '
@@ -245,4 +245,5 @@ Partial Class TableConflictDialog
     Friend WithEvents ConflictLabel As System.Windows.Forms.Label
     Friend WithEvents ConflictPanel As System.Windows.Forms.Panel
     Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
+    Friend WithEvents ReservaXmesaUltraGrid As CapaUtil.TellaNoGrid
 End Class
