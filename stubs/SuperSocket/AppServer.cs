@@ -4,13 +4,14 @@ using System;
 using System.Collections.Generic;
 using System.Net;
 using System.Net.Sockets;
+using System.Security.Cryptography.X509Certificates;
 using System.Threading;
 using SuperSocket.SocketBase.Config;
 using SuperSocket.SocketEngine;
 
 namespace SuperSocket.SocketBase
 {
-    public abstract class AppServerBase
+    public abstract class AppServerBase : IDisposable
     {
         private TcpListener _listener;
         private Thread _acceptThread;
@@ -20,6 +21,13 @@ namespace SuperSocket.SocketBase
         public ServerConfig Config { get; private set; }
         public RootConfig RootConfig { get; private set; }
         public ServerState State { get { return _state; } }
+        /// <summary>The certificate loaded at setup when Security is "tls"; null for plain connections.</summary>
+        protected X509Certificate2 Certificate { get; private set; }
+
+        public bool Setup(RootConfig rootConfig, ServerConfig config, SocketServerFactory socketServerFactory)
+        {
+            return Setup(rootConfig, config, socketServerFactory, null, null, null, null);
+        }
 
         public bool Setup(RootConfig rootConfig, ServerConfig config, SocketServerFactory socketServerFactory,
                           object receiveFilterFactory, object logFactory, object connectionFilters, object commandLoaders)
@@ -27,6 +35,14 @@ namespace SuperSocket.SocketBase
             if (config == null || config.Port <= 0 || config.Port > 65535 || config.Mode != SocketMode.Tcp)
                 return false;
             if (ListenAddress(config) == null)
+                return false;
+            Certificate = null;
+            if (string.Equals(config.Security, "tls", StringComparison.OrdinalIgnoreCase))
+            {
+                try { Certificate = config.Certificate.Load(); }
+                catch (Exception) { return false; }
+            }
+            else if (!string.IsNullOrEmpty(config.Security))
                 return false;
             RootConfig = rootConfig;
             Config = config;
@@ -78,6 +94,11 @@ namespace SuperSocket.SocketBase
                 OnServerStopping(s);
             _acceptThread.Join(5000);
             _state = ServerState.NotStarted;
+        }
+
+        public void Dispose()
+        {
+            Stop();
         }
 
         private void AcceptLoop()

@@ -1,7 +1,10 @@
 // Stand-in for SuperWebSocket's server: an RFC 6455 WebSocket server (handshake, text frames,
-// ping and close) on SuperSocket's TCP listener, raising the two events Back end handles.
+// ping and close, over TLS when the configuration asks for it) on SuperSocket's TCP listener,
+// raising the events Back end handles.
 using System;
+using System.Collections.Generic;
 using System.IO;
+using System.Net.Security;
 using System.Net.Sockets;
 using System.Security.Cryptography;
 using System.Text;
@@ -13,15 +16,38 @@ namespace SuperWebSocket
     {
         private const string HandshakeGuid = "258EAFA5-E914-47DA-95CA-C5AB0DC85B11";
 
+        private readonly Dictionary<string, WebSocketSession> _sessions = new Dictionary<string, WebSocketSession>();
+
+        public event SessionHandler<WebSocketSession> NewSessionConnected;
         public event SessionHandler<WebSocketSession, string> NewMessageReceived;
         public event SessionHandler<WebSocketSession, CloseReason> SessionClosed;
 
+        /// <summary>The open session with this id, or null.</summary>
+        public WebSocketSession GetSessionByID(string sessionID)
+        {
+            WebSocketSession session;
+            lock (_sessions)
+                return sessionID != null && _sessions.TryGetValue(sessionID, out session) ? session : null;
+        }
+
         protected override void HandleConnection(Socket client)
         {
-            var stream = new NetworkStream(client, false);
+            Stream stream = new NetworkStream(client, false);
+            if (Certificate != null)
+            {
+                var ssl = new SslStream(stream, false);
+                try { ssl.AuthenticateAsServer(Certificate); }
+                catch (Exception) { return; }
+                stream = ssl;
+            }
             if (!Handshake(stream))
                 return;
             var session = new WebSocketSession(this, client, stream);
+            lock (_sessions)
+                _sessions.Add(session.SessionID, session);
+            var connected = NewSessionConnected;
+            if (connected != null)
+                connected(session);
             var reason = CloseReason.Unknown;
             try
             {
@@ -29,14 +55,17 @@ namespace SuperWebSocket
             }
             catch (IOException) { reason = CloseReason.SocketError; }
             catch (SocketException) { reason = CloseReason.SocketError; }
+            catch (AggregateException) { reason = CloseReason.SocketError; } // Mono's SslStream wraps its transport errors
             catch (ObjectDisposedException) { reason = State == ServerState.Stopping ? CloseReason.ServerShutdown : CloseReason.SocketError; }
             session.MarkClosed();
+            lock (_sessions)
+                _sessions.Remove(session.SessionID);
             var closed = SessionClosed;
             if (closed != null)
                 closed(session, reason);
         }
 
-        private static bool Handshake(NetworkStream stream)
+        private static bool Handshake(Stream stream)
         {
             var request = new StringBuilder();
             var one = new byte[1];
@@ -67,7 +96,7 @@ namespace SuperWebSocket
             return true;
         }
 
-        private CloseReason ReadFrames(WebSocketSession session, NetworkStream stream)
+        private CloseReason ReadFrames(WebSocketSession session, Stream stream)
         {
             var message = new MemoryStream();
             while (true)
@@ -92,7 +121,8 @@ namespace SuperWebSocket
                     length = 0;
                     for (int i = 0; i < 8; i++) length = (length << 8) | ext[i];
                 }
-                if (length < 0 || length > int.MaxValue)
+                if (length < 0 || length > int.MaxValue
+                    || (Config.MaxRequestLength > 0 && message.Length + length > Config.MaxRequestLength))
                     return CloseReason.ProtocolError;
                 byte[] mask = masked ? ReadExactly(stream, 4) : null;
                 var payload = ReadExactly(stream, (int)length);
@@ -130,7 +160,7 @@ namespace SuperWebSocket
             }
         }
 
-        private static byte[] ReadExactly(NetworkStream stream, int count)
+        private static byte[] ReadExactly(Stream stream, int count)
         {
             var buffer = new byte[count];
             int done = 0;
