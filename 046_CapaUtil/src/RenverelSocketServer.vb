@@ -7,7 +7,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Wraps a SuperWebSocket server. Configuracion applies RenverelSocketConfigServer, sessions
-''' are tracked by SessionID, and text messages go through RenverelSocketTransactionProcessor.
+''' are tracked by SessionID, and text messages go through BdpSocketTransactionProcessor.
 ''' </summary>
 Public Class RenverelSocketServer
     Implements IDisposable
@@ -20,7 +20,7 @@ Public Class RenverelSocketServer
     Protected _WsServerConfig As New ServerConfig
     Protected _Config As RenverelSocketConfigServer
     Private ReadOnly _activarLog As Boolean
-    Protected _TransacProc As RenverelSocketTransactionProcessor
+    Protected _TransacProc As BdpSocketTransactionProcessor
     ''' <summary>
     ''' Keyed by the SuperWebSocket SessionID. The connect and close handlers lock this
     ''' dictionary while changing it.
@@ -30,14 +30,14 @@ Public Class RenverelSocketServer
     Public Sub New(ByVal Config As RenverelSocketConfigServer, ByVal Login As IBdpSocketCommandLogin, ByVal ActivarLog As Boolean)
         _Config = Config
         _activarLog = ActivarLog
-        _TransacProc = New RenverelSocketTransactionProcessor()
+        _TransacProc = New BdpSocketTransactionProcessor()
         _TransacProc.SetCommandLogin(Login)
     End Sub
 
     Public Sub New(ByVal Config As RenverelSocketConfigServer, ByVal Login As IBdpSocketCommandLogin, ByVal tokenValidator As IJWTValidator, ByVal statelessAuthConfig As IStatelessAuthConfig, ByVal ActivarLog As Boolean)
         _Config = Config
         _activarLog = ActivarLog
-        _TransacProc = New RenverelSocketTransactionProcessor(tokenValidator, statelessAuthConfig)
+        _TransacProc = New BdpSocketTransactionProcessor(tokenValidator, statelessAuthConfig)
         _TransacProc.SetCommandLogin(Login)
     End Sub
 
