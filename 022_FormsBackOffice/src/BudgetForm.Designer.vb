@@ -12,8 +12,6 @@ Partial Class BudgetForm
     Friend WithEvents _tabStripDetail As CapaUtil.TellaNoPestanya
     Friend WithEvents _sharedControlsPage2 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents _tabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _panel2 As System.Windows.Forms.Panel
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _tabPageControl4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPageNotes As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPageControl6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -26,7 +24,6 @@ Partial Class BudgetForm
     Friend WithEvents _maintenanceButton2 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton3 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _maintenanceButton3 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents _linkedLabel3 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _tabPageControl5 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _searchButton4 As CapaUtil.TellaNoBotonBuscador
@@ -62,7 +59,6 @@ Partial Class BudgetForm
     Friend WithEvents _branchAddress1Label As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _branchNameLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _branchEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _branchEmailLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _notesEditor5 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _notesEditor4 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _notesEditor3 As CapaUtil.TellaNoEditorTexto
@@ -98,7 +94,6 @@ Partial Class BudgetForm
     Friend WithEvents _formatLabel28 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _formatLabel29 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _formatLabel30 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _printDialog As System.Windows.Forms.PrintDialog
     Friend WithEvents _toolStripButton1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents _toolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents _toolStripButton3 As System.Windows.Forms.ToolStripButton
@@ -110,10 +105,7 @@ Partial Class BudgetForm
     Friend WithEvents _menuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _phone1Label As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _phone2Label As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _faxLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mobilePhoneLabel As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _emailLabel As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _branchFaxLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _branchMobilePhoneLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _branchPhone2Label As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _branchPhone1Label As CapaUtil.TellaNoLabelAsociado
@@ -123,14 +115,9 @@ Partial Class BudgetForm
     Friend WithEvents _deliveryDateLabel As System.Windows.Forms.Label
     Friend WithEvents _deliveryNumberLabel As System.Windows.Forms.Label
     Friend WithEvents _headerLabel1 As System.Windows.Forms.Label
-    Friend WithEvents _label4 As System.Windows.Forms.Label
-    Friend WithEvents _label3 As System.Windows.Forms.Label
-    Friend WithEvents _label2 As System.Windows.Forms.Label
-    Friend WithEvents _label1 As System.Windows.Forms.Label
     Friend WithEvents _referenceLabel As System.Windows.Forms.Label
     Friend WithEvents _headerLabel3 As System.Windows.Forms.Label
     Friend WithEvents _headerLabel4 As System.Windows.Forms.Label
-    Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _headerLabel5 As System.Windows.Forms.Label
     Friend WithEvents _headerLabel6 As System.Windows.Forms.Label
     Friend WithEvents _headerLabel7 As System.Windows.Forms.Label
@@ -139,21 +126,14 @@ Partial Class BudgetForm
     Friend WithEvents _headerLabel10 As System.Windows.Forms.Label
     Friend WithEvents _headerLabel11 As System.Windows.Forms.Label
     Friend WithEvents _headerLabel12 As System.Windows.Forms.Label
-    Friend WithEvents _label14 As System.Windows.Forms.Label
-    Friend WithEvents _label13 As System.Windows.Forms.Label
-    Friend WithEvents _label12 As System.Windows.Forms.Label
-    Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _branchLabel As System.Windows.Forms.Label
     Friend WithEvents _notesLabel1 As System.Windows.Forms.Label
     Friend WithEvents _headerLabel13 As System.Windows.Forms.Label
-    Friend WithEvents _label16 As System.Windows.Forms.Label
     Friend WithEvents _packageCountLabel As System.Windows.Forms.Label
     Friend WithEvents _shippingMethodLabel As System.Windows.Forms.Label
     Friend WithEvents _headerLabel14 As System.Windows.Forms.Label
-    Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _transferredDeliveryCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _transferredOrderCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents _headerLabel15 As System.Windows.Forms.Label
     Friend WithEvents _totalProfitPmcLabel As System.Windows.Forms.Label
     Friend WithEvents _totalProfitUpcLabel As System.Windows.Forms.Label

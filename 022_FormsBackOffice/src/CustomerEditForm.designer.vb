@@ -7,7 +7,6 @@ Partial Class CustomerEditForm
 
     Friend WithEvents _tabBar As CapaUtil.TellaNoPestanya
     Friend WithEvents _sharedControlsPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
-    Friend WithEvents _generalTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _secondTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _thirdTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _fourthTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -53,9 +52,6 @@ Partial Class CustomerEditForm
     Friend WithEvents _groupBoxDiscounts As System.Windows.Forms.GroupBox
     Friend WithEvents _discountEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _surchargeCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _discountMaintenanceButton As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _discountSearchButton As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _discountLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _onePerNoteCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _sixthTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _invoiceCopiesEditor As CapaUtil.TellaNoEditorNumerico
@@ -87,7 +83,6 @@ Partial Class CustomerEditForm
     Friend WithEvents _noNotesOnVacationCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _noOrdersOnVacationCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _groupBoseldaFen As System.Windows.Forms.GroupBox
-    Friend WithEvents _accountSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _ledgerAccountEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _paymentDay2Editor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _withholdingCheck As CapaUtil.TellaNoEditorCheck
@@ -285,7 +280,6 @@ Partial Class CustomerEditForm
     Friend WithEvents _associatedLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _hiddenLabel As System.Windows.Forms.Label
     Friend WithEvents _fourthToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _noteLabel As System.Windows.Forms.Label
     Friend WithEvents _noteWarningsEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _remarksEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _remarksAssociatedLabel As CapaUtil.TellaNoLabelAsociado

@@ -68,7 +68,6 @@ Partial Class CustomerEditForm2
     Friend WithEvents _tariffOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _unvaluedDeliveryNotesCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _priceTypeEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _blinkingLabel As CapaUtil.TellaNoLabelParpadeo
     Friend WithEvents _associatedLabelFive As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _lookupButtonSix As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _documentOptionsPos As CapaUtil.TellaNoEditorOption
@@ -93,10 +92,6 @@ Partial Class CustomerEditForm2
     Friend WithEvents _habitualCustomerCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _extraNumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _priceTypeLabel As System.Windows.Forms.Label
-    Friend WithEvents _label1 As System.Windows.Forms.Label
-    Friend WithEvents _webLabel As System.Windows.Forms.Label
-    Friend WithEvents _emailLabel As System.Windows.Forms.Label
-    Friend WithEvents _faxLabel As System.Windows.Forms.Label
     Friend WithEvents _phone2Label As System.Windows.Forms.Label
     Friend WithEvents _mobileLabel As System.Windows.Forms.Label
     Friend WithEvents _phoneLabel As System.Windows.Forms.Label
@@ -111,13 +106,10 @@ Partial Class CustomerEditForm2
     Friend WithEvents _registrationDateLabel As System.Windows.Forms.Label
     Friend WithEvents _countryLabel As System.Windows.Forms.Label
     Friend WithEvents _extraLabelOne As System.Windows.Forms.Label
-    Friend WithEvents _discountLabel As System.Windows.Forms.Label
     Friend WithEvents _extraLabelTwo As System.Windows.Forms.Label
     Friend WithEvents _extraLabelThree As System.Windows.Forms.Label
     Friend WithEvents _invoiceCopiesLabel As System.Windows.Forms.Label
     Friend WithEvents _extraLabelFour As System.Windows.Forms.Label
-    Friend WithEvents _commissionLabel As System.Windows.Forms.Label
-    Friend WithEvents _representativeLabel As System.Windows.Forms.Label
     Friend WithEvents _extraLabelFive As System.Windows.Forms.Label
     Friend WithEvents _commercialRetentionLabel As System.Windows.Forms.Label
     Friend WithEvents _extraLabelSix As System.Windows.Forms.Label
@@ -134,23 +126,12 @@ Partial Class CustomerEditForm2
     Friend WithEvents _extraLabelTwelve As System.Windows.Forms.Label
     Friend WithEvents _posSalesSeriesLabel As System.Windows.Forms.Label
     Friend WithEvents _surchargeCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _extraNumericEditorTwo As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _tabPageSecond As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _groupBoxTwo As System.Windows.Forms.GroupBox
-    Friend WithEvents _label14 As System.Windows.Forms.Label
-    Friend WithEvents _label13 As System.Windows.Forms.Label
-    Friend WithEvents _label12 As System.Windows.Forms.Label
-    Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _extraLabelThirteen As System.Windows.Forms.Label
-    Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _extraLabelFourteen As System.Windows.Forms.Label
-    Friend WithEvents _label16 As System.Windows.Forms.Label
     Friend WithEvents _extraLabelFifteen As System.Windows.Forms.Label
-    Friend WithEvents _label18 As System.Windows.Forms.Label
-    Friend WithEvents _label19 As System.Windows.Forms.Label
-    Friend WithEvents _label21 As System.Windows.Forms.Label
-    Friend WithEvents _label22 As System.Windows.Forms.Label
     Friend WithEvents _bankEmailEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _bankPhoneEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _bankTownEditor As CapaUtil.TellaNoEditorTexto
@@ -168,20 +149,17 @@ Partial Class CustomerEditForm2
     Friend WithEvents _sepaMandateDateEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _sepaMandateRefCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _sepaCountryCodeEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _label2 As System.Windows.Forms.Label
     Friend WithEvents _buttonOne As System.Windows.Forms.Button
     Friend WithEvents _buttonTwo As System.Windows.Forms.Button
     Friend WithEvents _associatedLabelNine As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _extraLabelSixteen As System.Windows.Forms.Label
     Friend WithEvents _toolStripButtonTwo As System.Windows.Forms.ToolStripButton
     Friend WithEvents _warningsInDeliveryNotesEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _associatedLabelTen As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _lookupButtonNine As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _extraLabelSeventeen As System.Windows.Forms.Label
     Friend WithEvents _associatedLabelEleven As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _lookupButtonTen As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _posSeries3Editor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _posSeries2Editor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _lookupButtonEleven As CapaUtil.TellaNoBotonBuscador
@@ -189,19 +167,14 @@ Partial Class CustomerEditForm2
     Friend WithEvents _extraLabelEighteen As System.Windows.Forms.Label
     Friend WithEvents _profileNumberEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _cardExpiryDateEditor As CapaUtil.TellaNoEditorFecha
-    Friend WithEvents _label26 As System.Windows.Forms.Label
     Friend WithEvents _inactiveReasonEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _extraLabelNineteen As System.Windows.Forms.Label
     Friend WithEvents _inactiveCustomerCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _prepaidCardIdEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _extraLabelTwenty As System.Windows.Forms.Label
-    Friend WithEvents _label23 As System.Windows.Forms.Label
     Friend WithEvents _customerDocTypeCombo As CapaUtil.TellaNoEditorCombo
-    Friend WithEvents _label29 As System.Windows.Forms.Label
     Friend WithEvents _customerAltCodeEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _label24 As System.Windows.Forms.Label
     Friend WithEvents _countryResidenceCombo As CapaUtil.TellaNoEditorCombo
-    Friend WithEvents _label25 As System.Windows.Forms.Label
     Friend WithEvents _birthDateEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _toolStripButtonThree As System.Windows.Forms.ToolStripButton
     Friend WithEvents _postalCodeEditor As CapaUtil.TellaNoEditorTexto
@@ -211,7 +184,6 @@ Partial Class CustomerEditForm2
     Friend WithEvents _customerTariffEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _paymentMethodEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _remittanceTypeEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _label31 As System.Windows.Forms.Label
     Friend WithEvents _longFiscalNameEditor As CapaUtil.TellaNoEditorTexto
 
 End Class

@@ -23,8 +23,6 @@ Partial Public Class DeliveryNoteForm
     Friend WithEvents _secondaryTabBar As CapaUtil.TellaNoPestanya
     Friend WithEvents _sharedControlsPage2 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents _tabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _panel2 As System.Windows.Forms.Panel
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _tabPageControl4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPageExtra As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPageControl6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -50,7 +48,6 @@ Partial Public Class DeliveryNoteForm
     Friend WithEvents _mtoButton3 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton4 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _mtoButton4 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents _associatedLabel4 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _tabPageControl7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _searchButton5 As CapaUtil.TellaNoBotonBuscador
@@ -128,7 +125,6 @@ Partial Public Class DeliveryNoteForm
     Friend WithEvents _toolStripButton4 As System.Windows.Forms.ToolStripButton
     Friend WithEvents _toolStripButton5 As System.Windows.Forms.ToolStripButton
 
-    Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents _totalBeneficioPmcLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _totalBeneficioUpcLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _toolStripButton6 As System.Windows.Forms.ToolStripButton
@@ -146,11 +142,9 @@ Partial Public Class DeliveryNoteForm
     Friend WithEvents _fraRectificadaConcepto1Editor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _clickButton1 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _fraRectificadaNumFacturaLabel As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _label7 As System.Windows.Forms.Label
     Friend WithEvents _label9 As System.Windows.Forms.Label
 
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _toolStripButton7 As System.Windows.Forms.ToolStripButton
     Friend WithEvents _toolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents _menuItem1 As System.Windows.Forms.ToolStripMenuItem
