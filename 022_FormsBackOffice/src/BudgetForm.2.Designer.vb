@@ -2595,4 +2595,5 @@ Partial Class BudgetForm
 
     End Sub
 
+    Friend WithEvents GridPresupuestosVenta_Lineas As CapaUtil.TellaNoGrid
 End Class

@@ -283,4 +283,5 @@ Partial Class CentralOrderTemplateForm
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents LinesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UG As CapaUtil.TellaNoGrid
 End Class

@@ -417,4 +417,5 @@ Partial Class CodigoBarrasCompuestoForm
 	Friend WithEvents CodigoLabel As System.Windows.Forms.Label
 	Friend WithEvents EncriptarCheck As CapaUtil.TellaNoEditorCheck
 	Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents CodigoBarrasCompuesto_LineasTellaNoGrid As CapaUtil.TellaNoGrid
 End Class

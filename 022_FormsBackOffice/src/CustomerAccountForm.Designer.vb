@@ -1099,4 +1099,5 @@ Partial Class CustomerAccountForm
     Friend WithEvents DetailedPrintButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents HelpButton As CapaUtil.TellaNoBotonSinFoco
 
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class

@@ -3224,4 +3224,6 @@ Partial Class CustomerEditForm2
 
     End Sub
 
+    Friend WithEvents GridPersonasContacto As CapaUtil.TellaNoGrid
+    Friend WithEvents GridClientes_PreciosPactadosArticulos As CapaUtil.TellaNoGrid
 End Class

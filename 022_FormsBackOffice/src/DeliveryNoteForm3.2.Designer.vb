@@ -2682,4 +2682,5 @@ Partial Class DeliveryNoteForm3
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents GridPedidosVenta_Lineas As CapaUtil.TellaNoGrid
 End Class

@@ -2,6 +2,9 @@
 Partial Class FabricationMaintenanceForm
     Inherits CapaUtil.zFormBase
 
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
@@ -607,4 +610,40 @@ Partial Class FabricationMaintenanceForm
 
     End Sub
 
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UG As CapaUtil.TellaNoGrid
+    Friend WithEvents FabricacionLineasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FabricacionCabeceraBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsFabricacion As CapaDatos_Stocks.DsFabricacion
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CAAlmacen2 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents MtoAlmacenes2 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents AlmaBuscar2 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Almacen_Destino As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Almacen_Origen As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Fecha_FabricacionzLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Estado_FabricacionUltraOptionSet As CapaUtil.TellaNoEditorOption
+    Friend WithEvents MtoAlmacenes As CapaUtil.TellaNoBotonMto
+    Friend WithEvents CodigoBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents CodigoLabel As System.Windows.Forms.Label
+    Friend WithEvents AlmaBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents CodigoUltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents CAAlmacen As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Fecha_ControlLabel As System.Windows.Forms.Label
+    Friend WithEvents Fecha_ControlDateTimePicker As CapaUtil.TellaNoEditorFecha
+    Friend WithEvents AlmacenLabel As System.Windows.Forms.Label
+    Friend WithEvents Estado_FabricacionLabel As System.Windows.Forms.Label
+    Friend WithEvents Fecha_FabricacionLabel As System.Windows.Forms.Label
+    Friend WithEvents ObservacionesLabel As System.Windows.Forms.Label
+    Friend WithEvents ObservacionesUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents UltraTabControl1 As CapaUtil.TellaNoPestanya
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents ToolStrip1 As CapaUtil.TellaNoToolStrip
+    Friend WithEvents btnListarMP As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnListarOrden As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnListarOR As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonImprimirEtiquetas As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnOrdenFabricacion As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnListarProducto As System.Windows.Forms.ToolStripButton
 End Class

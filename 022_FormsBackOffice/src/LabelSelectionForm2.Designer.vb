@@ -447,4 +447,7 @@ Partial Class LabelSelectionForm2
     Friend WithEvents PanelCup As System.Windows.Forms.Panel
     Friend WithEvents ArticleBindingSource As BindingSource
     Friend WithEvents ArticleDataSet As CapaDatos.DsArticulos
+    Friend WithEvents Grid3 As CapaUtil.TellaNoGrid
+    Friend WithEvents Grid2 As CapaUtil.TellaNoGrid
+    Friend WithEvents Grid1 As CapaUtil.TellaNoGrid
 End Class

@@ -330,4 +330,5 @@ Partial Class LotesAutomaticosForm
     Friend WithEvents DeactivateButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents CancelButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents Panel1 As Panel
+    Friend WithEvents UG As CapaUtil.TellaNoGrid
 End Class

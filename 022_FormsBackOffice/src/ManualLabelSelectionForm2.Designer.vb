@@ -521,4 +521,5 @@ Partial Class ManualLabelSelectionForm2
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Private WithEvents DTManualDataTable As Etiquetas.DsEti.DTManualDataTable
 
+    Friend WithEvents UG As CapaUtil.TellaNoGrid
 End Class

@@ -859,4 +859,5 @@ Partial Class ManualReceiptSelectionForm
     Friend WithEvents DsFacturasC As CapaDatos_Stocks.DsFacturasC
     Friend WithEvents TransferBindingSource As BindingSource
     Private WithEvents Focus As CapaUtil.zClsFoco
+    Friend WithEvents ReceiptGrid As CapaUtil.TellaNoGrid
 End Class

@@ -566,4 +566,5 @@ Partial Class PrePedidosForm
     Friend WithEvents ProveedorEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents FechaEditor As CapaUtil.TellaNoEditorFecha
 
+    Friend WithEvents UG As CapaUtil.TellaNoGrid
 End Class

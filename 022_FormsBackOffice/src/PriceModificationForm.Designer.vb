@@ -383,4 +383,5 @@ Partial Class PriceModificationForm
     Friend WithEvents StockDataSet As CapaDatos_Stocks.DsStock
     Friend WithEvents DataBindingSource As BindingSource
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class

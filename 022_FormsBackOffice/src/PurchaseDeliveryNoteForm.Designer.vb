@@ -1949,4 +1949,5 @@ Partial Public Class PurchaseDeliveryNoteForm
     Friend WithEvents SupplierNoteWarningLabel As CapaUtil.TellaNoLabelParpadeo
     Friend WithEvents DeleteNotesButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents PrintSpecialNoteButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AlbaranesC_LineasUltraGrid As CapaUtil.TellaNoGrid
 End Class

@@ -691,4 +691,5 @@ Partial Class PurchaseDeliveryNotesForm
 	Friend WithEvents SerieFin As System.Windows.Forms.Label
 	Friend WithEvents SerieIni As System.Windows.Forms.Label
 	Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class

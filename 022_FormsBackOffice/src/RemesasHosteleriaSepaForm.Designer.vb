@@ -853,4 +853,5 @@ Partial Class RemesasHosteleriaSepaForm
     Friend WithEvents Cabecera_Remesa_1 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents GridRemesas_Lineas As CapaUtil.TellaNoGrid
 End Class

@@ -239,4 +239,5 @@ Partial Class SerialNumberSearchForm
     Friend WithEvents ExitButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents SearchButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents HelpButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents Grid As CapaUtil.TellaNoGrid
 End Class

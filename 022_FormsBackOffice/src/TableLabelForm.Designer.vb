@@ -605,4 +605,5 @@ Partial Class TableLabelForm
     Friend WithEvents CodeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents RoomLabelLink As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents RoomSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents TablesGrid As CapaUtil.TellaNoGrid
 End Class

@@ -640,4 +640,5 @@ Partial Class WarehouseTransferForm2
     Friend WithEvents MotivoLabel As System.Windows.Forms.Label
     Friend WithEvents AlmacenLabel As System.Windows.Forms.Label
     Friend WithEvents VerStockButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TraspasoAlmacenes_LineasUltraGrid As CapaUtil.TellaNoGrid
 End Class
