@@ -345,7 +345,7 @@ Partial Class AlbaranDateLabelForm
         Me.EmitLabelsButton.ConHover = True
         Me.EmitLabelsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.EmitLabelsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EmitLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Info
+        Me.EmitLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.EmitLabelsButton.Image = Nothing
         Me.EmitLabelsButton.Location = New System.Drawing.Point(23, 18)
         Me.EmitLabelsButton.Name = "btnEmitirEtiqueta"
@@ -354,7 +354,7 @@ Partial Class AlbaranDateLabelForm
         Me.EmitLabelsButton.TabIndex = 3
         Me.EmitLabelsButton.Text = "EMITIR ETIQUETAS"
         Me.EmitLabelsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EmitLabelsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ok
+        Me.EmitLabelsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'LabelDataSet
         '

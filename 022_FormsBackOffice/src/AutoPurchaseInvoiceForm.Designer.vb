@@ -266,7 +266,7 @@ Partial Class AutoPurchaseInvoiceForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar_256
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(401, 14)
         Me.AcceptButton.Name = "btnAceptar"
@@ -275,7 +275,7 @@ Partial Class AutoPurchaseInvoiceForm
         Me.AcceptButton.TabIndex = 2
         Me.AcceptButton.Text = "ACEPTAR"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Aceptar
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelButton
         '
@@ -284,7 +284,7 @@ Partial Class AutoPurchaseInvoiceForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar_256
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(32, 14)
         Me.CancelButton.Name = "btnCancelar"
@@ -293,7 +293,7 @@ Partial Class AutoPurchaseInvoiceForm
         Me.CancelButton.TabIndex = 1
         Me.CancelButton.Text = "CANCELAR"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Cancelar
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'HelpButton
         '
@@ -302,7 +302,7 @@ Partial Class AutoPurchaseInvoiceForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ok_256
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(218, 14)
         Me.HelpButton.Name = "btnAyuda"
@@ -311,7 +311,7 @@ Partial Class AutoPurchaseInvoiceForm
         Me.HelpButton.TabIndex = 0
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btn_Ayuda
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'Panel1
         '

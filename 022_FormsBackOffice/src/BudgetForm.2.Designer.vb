@@ -1472,7 +1472,7 @@ Partial Class BudgetForm
         Me.DeliveryFormat.TabIndex = 531
         Me.DeliveryFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DeliveryFormat.Value = Nothing
-        Me.DeliveryFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.DeliveryFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DeliveryFormat.VerFechaLimite = New Date(CType(0, Long))
         Me.DeliveryFormat.VerMoneda = True
         '
@@ -1488,7 +1488,7 @@ Partial Class BudgetForm
         Me.DateFormat.TabIndex = 530
         Me.DateFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DateFormat.Value = Nothing
-        Me.DateFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.DateFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DateFormat.VerFechaLimite = New Date(CType(0, Long))
         Me.DateFormat.VerMoneda = True
         '
@@ -1504,7 +1504,7 @@ Partial Class BudgetForm
         Me.NumberFormat.TabIndex = 529
         Me.NumberFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.NumberFormat.Value = Nothing
-        Me.NumberFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.NumberFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.NumberFormat.VerFechaLimite = New Date(CType(0, Long))
         Me.NumberFormat.VerMoneda = True
         '
@@ -1520,7 +1520,7 @@ Partial Class BudgetForm
         Me.ReferenceFormat.TabIndex = 528
         Me.ReferenceFormat.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ReferenceFormat.Value = Nothing
-        Me.ReferenceFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.ReferenceFormat.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ReferenceFormat.VerFechaLimite = New Date(CType(0, Long))
         Me.ReferenceFormat.VerMoneda = True
         '
@@ -1537,7 +1537,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel25.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel25.Value = Nothing
         Me.LineTotalLabel25.VerCeros = False
-        Me.LineTotalLabel25.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel25.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel25.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel25.VerMoneda = True
         '
@@ -1584,7 +1584,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel23.Value = Nothing
         Me.LineTotalLabel23.VerCeros = False
-        Me.LineTotalLabel23.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel23.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel23.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel23.VerMoneda = True
         '
@@ -1601,7 +1601,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel22.Value = Nothing
         Me.LineTotalLabel22.VerCeros = False
-        Me.LineTotalLabel22.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel22.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel22.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel22.VerMoneda = True
         '
@@ -1618,7 +1618,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel18.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel18.Value = Nothing
         Me.LineTotalLabel18.VerCeros = False
-        Me.LineTotalLabel18.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel18.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel18.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel18.VerMoneda = True
         '
@@ -1635,7 +1635,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel19.Value = Nothing
         Me.LineTotalLabel19.VerCeros = False
-        Me.LineTotalLabel19.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel19.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel19.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel19.VerMoneda = True
         '
@@ -1697,7 +1697,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel14.Value = Nothing
         Me.LineTotalLabel14.VerCeros = False
-        Me.LineTotalLabel14.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel14.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel14.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel14.VerMoneda = True
         '
@@ -1714,7 +1714,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel15.Value = Nothing
         Me.LineTotalLabel15.VerCeros = False
-        Me.LineTotalLabel15.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel15.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel15.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel15.VerMoneda = True
         '
@@ -1731,7 +1731,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel16.Value = Nothing
         Me.LineTotalLabel16.VerCeros = False
-        Me.LineTotalLabel16.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel16.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel16.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel16.VerMoneda = True
         '
@@ -1748,7 +1748,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel17.Value = Nothing
         Me.LineTotalLabel17.VerCeros = False
-        Me.LineTotalLabel17.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel17.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel17.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel17.VerMoneda = True
         '
@@ -1765,7 +1765,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel12.Value = Nothing
         Me.LineTotalLabel12.VerCeros = False
-        Me.LineTotalLabel12.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel12.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel12.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel12.VerMoneda = True
         '
@@ -1857,7 +1857,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel1.Value = Nothing
         Me.LineTotalLabel1.VerCeros = False
-        Me.LineTotalLabel1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel1.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel1.VerMoneda = True
         '
@@ -1874,7 +1874,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel2.Value = Nothing
         Me.LineTotalLabel2.VerCeros = False
-        Me.LineTotalLabel2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel2.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel2.VerMoneda = True
         '
@@ -1891,7 +1891,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel3.Value = Nothing
         Me.LineTotalLabel3.VerCeros = False
-        Me.LineTotalLabel3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel3.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel3.VerMoneda = True
         '
@@ -1908,7 +1908,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel4.Value = Nothing
         Me.LineTotalLabel4.VerCeros = False
-        Me.LineTotalLabel4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel4.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel4.VerMoneda = True
         '
@@ -1925,7 +1925,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel5.Value = Nothing
         Me.LineTotalLabel5.VerCeros = False
-        Me.LineTotalLabel5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel5.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel5.VerMoneda = True
         '
@@ -1941,7 +1941,7 @@ Partial Class BudgetForm
         Me.LineTotalLabel6.TabIndex = 502
         Me.LineTotalLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LineTotalLabel6.Value = Nothing
-        Me.LineTotalLabel6.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.LineTotalLabel6.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LineTotalLabel6.VerFechaLimite = New Date(CType(0, Long))
         Me.LineTotalLabel6.VerMoneda = True
         '
@@ -2103,7 +2103,7 @@ Partial Class BudgetForm
         Me.Total_Rec.TabIndex = 450
         Me.Total_Rec.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Rec.Value = Nothing
-        Me.Total_Rec.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.Total_Rec.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Rec.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Rec.VerMoneda = True
         '
@@ -2118,7 +2118,7 @@ Partial Class BudgetForm
         Me.Total_Presupuesto.TabIndex = 450
         Me.Total_Presupuesto.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Presupuesto.Value = Nothing
-        Me.Total_Presupuesto.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Total_Presupuesto.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Presupuesto.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Presupuesto.VerMoneda = True
         '
@@ -2134,7 +2134,7 @@ Partial Class BudgetForm
         Me.Total_Ivas.TabIndex = 450
         Me.Total_Ivas.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Ivas.Value = Nothing
-        Me.Total_Ivas.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.Total_Ivas.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Ivas.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Ivas.VerMoneda = True
         '
@@ -2150,7 +2150,7 @@ Partial Class BudgetForm
         Me.Total_Bases.TabIndex = 450
         Me.Total_Bases.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Bases.Value = Nothing
-        Me.Total_Bases.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Uno
+        Me.Total_Bases.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Bases.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Bases.VerMoneda = True
         '

@@ -395,7 +395,7 @@ Partial Class BulkOrderTransferForm
         Me.CancelOrderButton.TabIndex = 1
         Me.CancelOrderButton.Text = "CANCELAR"
         Me.CancelOrderButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelOrderButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancel
+        Me.CancelOrderButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'AcceptOrderButton
         '
@@ -404,7 +404,7 @@ Partial Class BulkOrderTransferForm
         Me.AcceptOrderButton.ConHover = True
         Me.AcceptOrderButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptOrderButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptOrderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Tick
+        Me.AcceptOrderButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptOrderButton.Image = Nothing
         Me.AcceptOrderButton.Location = New System.Drawing.Point(518, 14)
         Me.AcceptOrderButton.Name = "btnAceptar"

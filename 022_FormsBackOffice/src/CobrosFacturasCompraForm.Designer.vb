@@ -284,7 +284,7 @@ Partial Class CobrosFacturasCompraForm
         Me.HelpButton.TabIndex = 71
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda_64
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'SelectAllButton
         '
@@ -302,7 +302,7 @@ Partial Class CobrosFacturasCompraForm
         Me.SelectAllButton.TabIndex = 69
         Me.SelectAllButton.Text = "Marcar Todo"
         Me.SelectAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente_64
+        Me.SelectAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Avanzar
         '
         'PaySelectionButton
         '
@@ -311,7 +311,7 @@ Partial Class CobrosFacturasCompraForm
         Me.PaySelectionButton.ConHover = True
         Me.PaySelectionButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PaySelectionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PaySelectionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.PaySelectionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.PaySelectionButton.Image = Nothing
         Me.PaySelectionButton.Location = New System.Drawing.Point(792, 16)
         Me.PaySelectionButton.Name = "CobrarSeleccion"
@@ -320,7 +320,7 @@ Partial Class CobrosFacturasCompraForm
         Me.PaySelectionButton.TabIndex = 70
         Me.PaySelectionButton.Text = "Pagar Selección"
         Me.PaySelectionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PaySelectionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar_64
+        Me.PaySelectionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'DeselectAllButton
         '
@@ -338,7 +338,7 @@ Partial Class CobrosFacturasCompraForm
         Me.DeselectAllButton.TabIndex = 68
         Me.DeselectAllButton.Text = "Desmarcar Todo"
         Me.DeselectAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeselectAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente_64
+        Me.DeselectAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Avanzar
         '
         'ExitButton
         '
@@ -356,7 +356,7 @@ Partial Class CobrosFacturasCompraForm
         Me.ExitButton.TabIndex = 67
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir_64
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Label3
         '
@@ -487,7 +487,7 @@ Partial Class CobrosFacturasCompraForm
         Me.SelectedTotalLabel.TabIndex = 77
         Me.SelectedTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SelectedTotalLabel.Value = Nothing
-        Me.SelectedTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.D0_Moneda
+        Me.SelectedTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.SelectedTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.SelectedTotalLabel.VerMoneda = True
         '
@@ -512,7 +512,7 @@ Partial Class CobrosFacturasCompraForm
         Me.PendingTotalLabel.TabIndex = 75
         Me.PendingTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingTotalLabel.Value = Nothing
-        Me.PendingTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.D0_Moneda
+        Me.PendingTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.PendingTotalLabel.VerMoneda = True
         '

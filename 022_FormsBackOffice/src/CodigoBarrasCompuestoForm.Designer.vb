@@ -88,7 +88,7 @@ Partial Class CodigoBarrasCompuestoForm
 		Me.BorrarLineaButton.TabIndex = 4
 		Me.BorrarLineaButton.Text = Nothing
 		Me.BorrarLineaButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.BorrarLineaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+		Me.BorrarLineaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
 		'
 		'PanelInsertar
 		'
@@ -157,7 +157,7 @@ Partial Class CodigoBarrasCompuestoForm
 		Me.AnyadirButton.TabIndex = 3
 		Me.AnyadirButton.Text = "Añadir "
 		Me.AnyadirButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.AnyadirButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anadir
+		Me.AnyadirButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
 		'
 		'TipoCampoOptionSet
 		'
@@ -185,7 +185,7 @@ Partial Class CodigoBarrasCompuestoForm
 		Me.BajarLineaButton.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.BajarLineaButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
 		Me.BajarLineaButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.BajarLineaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+		Me.BajarLineaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
 		Me.BajarLineaButton.Image = Nothing
 		Me.BajarLineaButton.Location = New System.Drawing.Point(671, 424)
 		Me.BajarLineaButton.Name = "TellaNoBotonBajarLinea"
@@ -194,7 +194,7 @@ Partial Class CodigoBarrasCompuestoForm
 		Me.BajarLineaButton.TabIndex = 3
 		Me.BajarLineaButton.Text = Nothing
 		Me.BajarLineaButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.BajarLineaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+		Me.BajarLineaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
 		'
 		'SubirLineaButton
 		'
@@ -204,7 +204,7 @@ Partial Class CodigoBarrasCompuestoForm
 		Me.SubirLineaButton.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.SubirLineaButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
 		Me.SubirLineaButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.SubirLineaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+		Me.SubirLineaButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
 		Me.SubirLineaButton.Image = Nothing
 		Me.SubirLineaButton.Location = New System.Drawing.Point(671, 290)
 		Me.SubirLineaButton.Name = "TellaNoBotonSubirLinea"
@@ -213,7 +213,7 @@ Partial Class CodigoBarrasCompuestoForm
 		Me.SubirLineaButton.TabIndex = 2
 		Me.SubirLineaButton.Text = Nothing
 		Me.SubirLineaButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.SubirLineaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+		Me.SubirLineaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
 		'
 		'CodigoBarrasCompuesto_LineasTellaNoGrid
 		'

@@ -287,7 +287,7 @@ Partial Class CollectionsManagementForm
         Me.HelpButton.TabIndex = 71
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TAyuda
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'MarkAllButton
         '
@@ -296,7 +296,7 @@ Partial Class CollectionsManagementForm
         Me.MarkAllButton.ConHover = True
         Me.MarkAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.MarkAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.MarcarTodo
+        Me.MarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.MarkAllButton.Image = Nothing
         Me.MarkAllButton.Location = New System.Drawing.Point(406, 16)
         Me.MarkAllButton.Name = "MarcarTodo"
@@ -305,7 +305,7 @@ Partial Class CollectionsManagementForm
         Me.MarkAllButton.TabIndex = 69
         Me.MarkAllButton.Text = "Marcar Todo"
         Me.MarkAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TMarcarTodo
+        Me.MarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CollectSelectionButton
         '
@@ -314,7 +314,7 @@ Partial Class CollectionsManagementForm
         Me.CollectSelectionButton.ConHover = True
         Me.CollectSelectionButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CollectSelectionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CollectSelectionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Allanar
+        Me.CollectSelectionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CollectSelectionButton.Image = Nothing
         Me.CollectSelectionButton.Location = New System.Drawing.Point(792, 16)
         Me.CollectSelectionButton.Name = "CobrarSeleccion"
@@ -323,7 +323,7 @@ Partial Class CollectionsManagementForm
         Me.CollectSelectionButton.TabIndex = 70
         Me.CollectSelectionButton.Text = "Cobrar Selección"
         Me.CollectSelectionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CollectSelectionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TAllanar
+        Me.CollectSelectionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'UnmarkAllButton
         '
@@ -332,7 +332,7 @@ Partial Class CollectionsManagementForm
         Me.UnmarkAllButton.ConHover = True
         Me.UnmarkAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UnmarkAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UnmarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.MarcarTodo
+        Me.UnmarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.UnmarkAllButton.Image = Nothing
         Me.UnmarkAllButton.Location = New System.Drawing.Point(599, 16)
         Me.UnmarkAllButton.Name = "DesmarcarTodo"
@@ -341,7 +341,7 @@ Partial Class CollectionsManagementForm
         Me.UnmarkAllButton.TabIndex = 68
         Me.UnmarkAllButton.Text = "Desmarcar Todo"
         Me.UnmarkAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UnmarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TMarcarTodo
+        Me.UnmarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -359,7 +359,7 @@ Partial Class CollectionsManagementForm
         Me.ExitButton.TabIndex = 67
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Label3
         '
@@ -490,7 +490,7 @@ Partial Class CollectionsManagementForm
         Me.TotalSelectionValueLabel.TabIndex = 77
         Me.TotalSelectionValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalSelectionValueLabel.Value = Nothing
-        Me.TotalSelectionValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TSubtotal
+        Me.TotalSelectionValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalSelectionValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalSelectionValueLabel.VerMoneda = True
         '
@@ -515,7 +515,7 @@ Partial Class CollectionsManagementForm
         Me.TotalPendingValueLabel.TabIndex = 75
         Me.TotalPendingValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalPendingValueLabel.Value = Nothing
-        Me.TotalPendingValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TSubtotal
+        Me.TotalPendingValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalPendingValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalPendingValueLabel.VerMoneda = True
         '

@@ -11,16 +11,16 @@ Partial Public Class CollectionsManagementForm
     ''' ObjetoFoco must already be assigned, since it is used here without a check.
     ''' </summary>
     Private Sub PonerRestricciones()
-        Dim Restriccion_Grid As New zClsRestriccion(zModTipos.TipoRes.TRGridLineas)
+        Dim Restriccion_Grid As New zClsRestriccion(zModTipos.TipoRes.GridEditable)
         Restriccion_Grid.GridPermitirModificarLineas = True
-        Dim Restriccion_Importe As New zClsRestriccion(zModTipos.TipoRes.TRDecimal)
+        Dim Restriccion_Importe As New zClsRestriccion(zModTipos.TipoRes.Precio)
         ' Importe cannot be edited in the grid.
         Restriccion_Importe.ColumnaEditable = False
-        Dim Restriccion_Fecha As New zClsRestriccion(zModTipos.TipoRes.TRFecha)
+        Dim Restriccion_Fecha As New zClsRestriccion(zModTipos.TipoRes.FechaCorta)
         ' This restriction is applied to Fecha_Pago, so that column defaults to
         ' zSQL.FechaMinima().
         Restriccion_Fecha.ValorPorDefecto = zSQL.FechaMinima()
-        Dim Rest_CodigoMedio As New zClsRestriccion(zModTipos.TipoRes.TRListaValoresSql)
+        Dim Rest_CodigoMedio As New zClsRestriccion(zModTipos.TipoRes.Ninguna)
         ' Medio_De_Cobro gets a search button that lists Codigo and Descripcion from
         ' MedioDeCobros.
         Rest_CodigoMedio.ColumnaBotonBusqueda = True
@@ -28,7 +28,7 @@ Partial Public Class CollectionsManagementForm
         Rest_CodigoMedio.SQL_Columnas = "Codigo,Descripcion"
         Rest_CodigoMedio.ColumnaBotonBusqueda = True
 
-        ObjetoFoco.AddGrid(Grid, zModTipos.TipoRes.TRGrid, Restriccion_Grid)
+        ObjetoFoco.AddGrid(Grid, zModTipos.TipoRes.GridEditable, Restriccion_Grid)
         With Grid.DisplayLayout.Bands(0)
             Dim i As Int32
 
@@ -54,18 +54,18 @@ Partial Public Class CollectionsManagementForm
             End If
         End With
 
-        ObjetoFoco.AddGridR(Grid, "Serie", zModTipos.TipoRes.TRTextoLargo, Nothing, Nothing)
-        ObjetoFoco.AddGridR(Grid, "Num_Factura", zModTipos.TipoRes.TRTextoLargo, Nothing, Nothing)
-        ObjetoFoco.AddGridR(Grid, "Fecha", zModTipos.TipoRes.TRTextoLargo, Nothing, Nothing)
-        ObjetoFoco.AddGridR(Grid, "Importe", zModTipos.TipoRes.TRNumerico, Nothing, Restriccion_Importe)
-        ObjetoFoco.AddGridR(Grid, "Medio_De_Cobro", zModTipos.TipoRes.TRNumerico, Nothing, Rest_CodigoMedio)
-        ObjetoFoco.AddGridR(Grid, "Desc_MedioCobro", zModTipos.TipoRes.TRTextoLargo, Nothing, Nothing)
-        ObjetoFoco.AddGridR(Grid, "Fecha_Pago", zModTipos.TipoRes.TRNumerico, Nothing, Restriccion_Fecha)
-        ObjetoFoco.AddGridR(Grid, "Seleccion", zModTipos.TipoRes.TRNumerico, False, Nothing)
-        ObjetoFoco.AddGridR(Grid, "Codigo_Cliente", zModTipos.TipoRes.TRTextoLargo, Nothing, Nothing)
-        ObjetoFoco.AddGridR(Grid, "Nombre_Fiscal", zModTipos.TipoRes.TRTextoLargo, Nothing, Nothing)
+        ObjetoFoco.AddGridR(Grid, "Serie", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        ObjetoFoco.AddGridR(Grid, "Num_Factura", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        ObjetoFoco.AddGridR(Grid, "Fecha", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        ObjetoFoco.AddGridR(Grid, "Importe", zModTipos.TipoRes.Numerico9, Nothing, Restriccion_Importe)
+        ObjetoFoco.AddGridR(Grid, "Medio_De_Cobro", zModTipos.TipoRes.Numerico9, Nothing, Rest_CodigoMedio)
+        ObjetoFoco.AddGridR(Grid, "Desc_MedioCobro", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        ObjetoFoco.AddGridR(Grid, "Fecha_Pago", zModTipos.TipoRes.Numerico9, Nothing, Restriccion_Fecha)
+        ObjetoFoco.AddGridR(Grid, "Seleccion", zModTipos.TipoRes.Numerico9, False, Nothing)
+        ObjetoFoco.AddGridR(Grid, "Codigo_Cliente", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        ObjetoFoco.AddGridR(Grid, "Nombre_Fiscal", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         If ReferenceSettingsRoot.ReferenceOptions.ReferenceModuleEnabled Then
-            ObjetoFoco.AddGridR(Grid, "Referencia", zModTipos.TipoRes.TRNumerico, Nothing, Nothing)
+            ObjetoFoco.AddGridR(Grid, "Referencia", zModTipos.TipoRes.Numerico9, Nothing, Nothing)
         End If
 
         ' Runs only after every grid column has been registered with ObjetoFoco.

@@ -996,7 +996,7 @@ Partial Class CreateNotesFromInvoicesForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancel
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(47, 24)
         Me.ExitButton.Name = "Funcion2"
@@ -1005,7 +1005,7 @@ Partial Class CreateNotesFromInvoicesForm
         Me.ExitButton.TabIndex = 95
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancel
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'CreateNotesButton
         '
@@ -1014,7 +1014,7 @@ Partial Class CreateNotesFromInvoicesForm
         Me.CreateNotesButton.ConHover = True
         Me.CreateNotesButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CreateNotesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CreateNotesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ejecutar
+        Me.CreateNotesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.CreateNotesButton.Image = Nothing
         Me.CreateNotesButton.Location = New System.Drawing.Point(774, 24)
         Me.CreateNotesButton.Name = "Funcion1"
@@ -1023,7 +1023,7 @@ Partial Class CreateNotesFromInvoicesForm
         Me.CreateNotesButton.TabIndex = 96
         Me.CreateNotesButton.Text = "Crear Albaranes"
         Me.CreateNotesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CreateNotesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ejecutar
+        Me.CreateNotesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'FinalDate
         '

@@ -394,7 +394,7 @@ Partial Class CustomerAccountForm
         Me.TotalPendingValue.TabIndex = 90
         Me.TotalPendingValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalPendingValue.Value = Nothing
-        Me.TotalPendingValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.NoFijarDecimales
+        Me.TotalPendingValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalPendingValue.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalPendingValue.VerMoneda = True
         '
@@ -409,7 +409,7 @@ Partial Class CustomerAccountForm
         Me.TotalPaidValue.TabIndex = 89
         Me.TotalPaidValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalPaidValue.Value = Nothing
-        Me.TotalPaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.NoFijarDecimales
+        Me.TotalPaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalPaidValue.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalPaidValue.VerMoneda = True
         '
@@ -424,7 +424,7 @@ Partial Class CustomerAccountForm
         Me.TotalInvoicedValue.TabIndex = 88
         Me.TotalInvoicedValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalInvoicedValue.Value = Nothing
-        Me.TotalInvoicedValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.NoFijarDecimales
+        Me.TotalInvoicedValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalInvoicedValue.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalInvoicedValue.VerMoneda = True
         '
@@ -978,7 +978,7 @@ Partial Class CustomerAccountForm
         Me.HelpButton.TabIndex = 91
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Listado
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imprimir
         '
         'DetailedPrintButton
         '
@@ -996,7 +996,7 @@ Partial Class CustomerAccountForm
         Me.DetailedPrintButton.TabIndex = 90
         Me.DetailedPrintButton.Text = "Impresión Detallado"
         Me.DetailedPrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DetailedPrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Matricial
+        Me.DetailedPrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imprimir
         '
         'GeneralPrintButton
         '
@@ -1014,7 +1014,7 @@ Partial Class CustomerAccountForm
         Me.GeneralPrintButton.TabIndex = 89
         Me.GeneralPrintButton.Text = "Impresión General"
         Me.GeneralPrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GeneralPrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Matricial
+        Me.GeneralPrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imprimir
         '
         'ReadButton
         '
@@ -1023,7 +1023,7 @@ Partial Class CustomerAccountForm
         Me.ReadButton.ConHover = True
         Me.ReadButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Pesquisar
+        Me.ReadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ReadButton.Image = Nothing
         Me.ReadButton.Location = New System.Drawing.Point(723, 10)
         Me.ReadButton.Name = "Leer"
@@ -1032,7 +1032,7 @@ Partial Class CustomerAccountForm
         Me.ReadButton.TabIndex = 83
         Me.ReadButton.Text = "Leer"
         Me.ReadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Consultar
+        Me.ReadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -1050,7 +1050,7 @@ Partial Class CustomerAccountForm
         Me.ExitButton.TabIndex = 82
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cerrar
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'CustomerAccountForm
         '

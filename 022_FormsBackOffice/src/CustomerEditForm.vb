@@ -4,7 +4,7 @@ Partial Public Class CustomerEditForm
 #Region "Código fuente"
     Private Sub AddCustomerFields(ByVal x As CapaUtil.zClsFoco)
 
-        Dim restriccionArticulo As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Referencia)
+        Dim restriccionArticulo As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         restriccionArticulo.ColumnaBotonBusqueda = True
         restriccionArticulo.SQL_Tabla = "Articulos"
         restriccionArticulo.SQL_Columnas = "Codigo,Descripcion,Descripcion_Abreviada,Cod_Depto_Venta"
@@ -16,23 +16,23 @@ Partial Public Class CustomerEditForm
         restriccionArticulo.GridInfo_Mostrar = "Descripcion"
         restriccionArticulo.GridInfo_ColumnaDestino = "Descripcion"
 
-        Dim restriccionAgencia As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Referencia)
+        Dim restriccionAgencia As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         restriccionAgencia.ColumnaBotonBusqueda = True
         restriccionAgencia.SQL_Tabla = "Agencias_Transporte"
         restriccionAgencia.SQL_Columnas = "Codigo,Nombre"
 
-        Dim restriccionPoblacion As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Referencia)
+        Dim restriccionPoblacion As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         restriccionPoblacion.ColumnaBotonBusqueda = True
         restriccionPoblacion.SQL_Tabla = "Poblaciones"
         restriccionPoblacion.SQL_Columnas = "Codigo,Poblacion,Provincia"
 
-        Dim restriccionDepartamento As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Referencia)
+        Dim restriccionDepartamento As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         restriccionDepartamento.ColumnaBotonBusqueda = True
         restriccionDepartamento.SQL_Tabla = "Departamentos"
         restriccionDepartamento.SQL_Columnas = "Codigo,Descripcion,Descripcion_Abreviada"
 
         ' The customer code must be a positive integer, and zero is rejected.
-        x.Add(Codigo, CapaUtil.zModTipos.TipoRes.Integer_Positivo_Sin_Cero, Nothing)
+        x.Add(Codigo, CapaUtil.zModTipos.TipoRes.Numerico9, Nothing)
 
         'Sección 1 Datos Corresponden Factura
         x.Add(Nombre_Fiscal, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
@@ -42,7 +42,7 @@ Partial Public Class CustomerEditForm
         x.Add(Direccion2, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
         x.Add(Codigo_Postal, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
-        x.Add(Enviar_Email_Publicidad, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Enviar_Email_Publicidad, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
         x.Add(Poblacion, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(Provincia, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
@@ -59,21 +59,21 @@ Partial Public Class CustomerEditForm
         x.Add(Nif, CapaUtil.zModTipos.TipoRes.Texto, Nothing)                                  ' Puede ser vacio => Import Dic 2010
         ' Date.Now is read when the fields are registered, so the default includes the time of day
         ' and not just the date.
-        x.Add(Fecha_Alta, CapaUtil.zModTipos.TipoRes.Fecha, Date.Now)
+        x.Add(Fecha_Alta, CapaUtil.zModTipos.TipoRes.FechaCorta, Date.Now)
         ' The minimum SQL date is the "no date" default used by every optional date field on this
         ' form.
-        x.Add(Fecha_Nacimiento, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(NoEnviar_Documentacion_Email, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Fecha_Nacimiento, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(NoEnviar_Documentacion_Email, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
         x.Add(Tipo_Cliente, CapaUtil.zModTipos.TipoRes.Texto, Nothing)                       ' Puede ser vacio => Import Dic 2010
 
         x.Add(Numero_Identificacion_Local_TarjetasPrepago, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
         'Sección 2 Multiples Direcciones de Envio
-        x.AddGrid(lgh, CapaUtil.zModTipos.TipoRes.GridEditable_BaseDatos)
+        x.AddGrid(lgh, CapaUtil.zModTipos.TipoRes.GridEditable)
         ' Codigo and Linea are label columns in every grid here, so the user cannot type the row
         ' key.
-        x.AddGridR(lgh, "Codigo", CapaUtil.zModTipos.TipoRes.LabelGrid, Nothing)
-        x.AddGridR(lgh, "Linea", CapaUtil.zModTipos.TipoRes.LabelGrid, Nothing)
+        x.AddGridR(lgh, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.AddGridR(lgh, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
         x.Add(Nombre_Fiscal_Largo, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
@@ -94,38 +94,38 @@ Partial Public Class CustomerEditForm
         x.Add(Telefono2_Envio, CapaUtil.zModTipos.TipoRes.Texto, Nothing)  ' Puede ser vacio => Import Dic 2010
         x.Add(Fax_Envio, CapaUtil.zModTipos.TipoRes.Texto, Nothing)      ' Puede ser vacio => Import Dic 2010
 
-        x.AddGrid(lgk, CapaUtil.zModTipos.TipoRes.GridEditable_BaseDatos)
-        x.AddGridR(lgk, "Codigo", CapaUtil.zModTipos.TipoRes.LabelGrid, Nothing)
-        x.AddGridR(lgk, "Linea", CapaUtil.zModTipos.TipoRes.LabelGrid, Nothing)
+        x.AddGrid(lgk, CapaUtil.zModTipos.TipoRes.GridEditable)
+        x.AddGridR(lgk, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.AddGridR(lgk, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
         ' The postcode column uses the Poblaciones lookup, which returns Codigo, Poblacion and
         ' Provincia.
-        x.AddGridR(lgk, "Codigo_Postal", CapaUtil.zModTipos.TipoRes.Referencia, Nothing, restriccionPoblacion)
+        x.AddGridR(lgk, "Codigo_Postal", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionPoblacion)
         ' The agency column uses the Agencias_Transporte lookup, which returns Codigo and Nombre.
-        x.AddGridR(lgk, "Codigo_Agencia", CapaUtil.zModTipos.TipoRes.Referencia, Nothing, restriccionAgencia)
+        x.AddGridR(lgk, "Codigo_Agencia", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionAgencia)
 
         'Sección 3 Condiciones Comerciales: Numerico
-        x.Add(Num_Copias_Fra, CapaUtil.zModTipos.TipoRes.Numerico_Positivo_con_Cero, 1)
+        x.Add(Num_Copias_Fra, CapaUtil.zModTipos.TipoRes.Numerico9, 1)
         ' Tariff starts at 1, but the type still accepts zero.
-        x.Add(Tarifa_Cliente, CapaUtil.zModTipos.TipoRes.Numerico_Positivo_con_Cero, 1)
+        x.Add(Tarifa_Cliente, CapaUtil.zModTipos.TipoRes.Numerico9, 1)
         x.Add(Descuento, CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing)
-        x.Add(Minimo_A_Facturar, CapaUtil.zModTipos.TipoRes.Decimales_2, Nothing)
+        x.Add(Minimo_A_Facturar, CapaUtil.zModTipos.TipoRes.Precio, Nothing)
         'Sección 3 Condiciones Comerciales: Numerico, Fecha y Sí/No
         x.Add(Codigo_Iva, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(Zona, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
         x.Add(Representante, CapaUtil.zModTipos.TipoRes.Texto, Nothing)  ' Puede ser vacio => Import Dic 2010
         x.Add(Porcen_Comision, CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing)
-        x.Add(Albaranes_No_Valorados, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
-        x.Add(Recargo_Equiv, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
-        x.Add(Una_Fra_Por_Albaran, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
-        x.Add(UnaFra_Por_Delegacion, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Albaranes_No_Valorados, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.Add(Recargo_Equiv, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.Add(Una_Fra_Por_Albaran, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.Add(UnaFra_Por_Delegacion, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
-        x.Add(UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
-        x.Add(Bloquear_Ventas, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Bloquear_Ventas, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
         ' Both block dates start at the minimum date, so a new customer has no block period.
-        x.Add(Fecha_Inicio_Bloqueo, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Final_Bloqueo, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Inicio_Bloqueo, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Final_Bloqueo, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
         x.Add(Motivo_Bloqueo, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(Persona_QueEfectua_BloqueoVentas, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
@@ -135,7 +135,7 @@ Partial Public Class CustomerEditForm
         x.Add(Dia_Pago1, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(Dia_Pago2, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
-        x.Add(Retencion, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Retencion, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
         x.Add(Porcen_Retencion, CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing)
         ' Commercial withholding has its own percentage, separate from the general withholding
         ' percentage.
@@ -143,37 +143,37 @@ Partial Public Class CustomerEditForm
 
         ' The credit limit takes two decimals, and the option below decides whether exceeding it
         ' blocks sales.
-        x.Add(Imp_Max_Credito, CapaUtil.zModTipos.TipoRes.Decimales_2, Nothing)
-        x.Add(Bloquear_Si_Credito_Superado, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Imp_Max_Credito, CapaUtil.zModTipos.TipoRes.Precio, Nothing)
+        x.Add(Bloquear_Si_Credito_Superado, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
-        x.Add(RiesgoEnEmpresaDeCredito, CapaUtil.zModTipos.TipoRes.Decimales_2, Nothing)
+        x.Add(RiesgoEnEmpresaDeCredito, CapaUtil.zModTipos.TipoRes.Precio, Nothing)
 
         ' There are four holiday periods, each with a start, an end, a due date and a number of
         ' days. All four follow the same pattern, so any change to one should be made to the other
         ' three.
-        x.Add(Fecha_Inicio_Vacaciones1, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Final_Vacaciones1, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Vto_Vacaciones1, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Dias_Vto_Vacaciones1, CapaUtil.zModTipos.TipoRes.Integer, Nothing)
+        x.Add(Fecha_Inicio_Vacaciones1, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Final_Vacaciones1, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Vto_Vacaciones1, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Dias_Vto_Vacaciones1, CapaUtil.zModTipos.TipoRes.Numerico9, Nothing)
 
-        x.Add(Fecha_Inicio_Vacaciones2, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Final_Vacaciones2, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Vto_Vacaciones2, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Dias_Vto_Vacaciones2, CapaUtil.zModTipos.TipoRes.Integer, Nothing)
+        x.Add(Fecha_Inicio_Vacaciones2, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Final_Vacaciones2, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Vto_Vacaciones2, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Dias_Vto_Vacaciones2, CapaUtil.zModTipos.TipoRes.Numerico9, Nothing)
 
-        x.Add(Fecha_Inicio_Vacaciones3, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Final_Vacaciones3, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Vto_Vacaciones3, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Dias_Vto_Vacaciones3, CapaUtil.zModTipos.TipoRes.Integer, Nothing)
+        x.Add(Fecha_Inicio_Vacaciones3, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Final_Vacaciones3, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Vto_Vacaciones3, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Dias_Vto_Vacaciones3, CapaUtil.zModTipos.TipoRes.Numerico9, Nothing)
 
-        x.Add(Fecha_Inicio_Vacaciones4, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Final_Vacaciones4, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Fecha_Vto_Vacaciones4, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
-        x.Add(Dias_Vto_Vacaciones4, CapaUtil.zModTipos.TipoRes.Integer, Nothing)
+        x.Add(Fecha_Inicio_Vacaciones4, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Final_Vacaciones4, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Fecha_Vto_Vacaciones4, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
+        x.Add(Dias_Vto_Vacaciones4, CapaUtil.zModTipos.TipoRes.Numerico9, Nothing)
 
-        x.Add(En_Vacaciones_No_Pedidos, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
-        x.Add(En_Vacaciones_No_Albaranes, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
-        x.Add(En_Vacaciones_No_Facturas, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(En_Vacaciones_No_Pedidos, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.Add(En_Vacaciones_No_Albaranes, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.Add(En_Vacaciones_No_Facturas, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
         x.Add(Inicio_Cta_IBAN, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(Cuenta_Corriente, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
@@ -181,15 +181,15 @@ Partial Public Class CustomerEditForm
         x.Add(SEPA_IBAM_Anterior, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(SEPA_Cta_Corriente_Anterior, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(SEPA_Estado_Recibos, CapaUtil.zModTipos.TipoRes.Entero, 1)
-        x.Add(SEPA_Notificar_Cambio_Cuenta, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(SEPA_Notificar_Cambio_Cuenta, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
         x.Add(SEPA_BIC, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
-        x.Add(SEPA_Notificar_cambio_Banco, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(SEPA_Notificar_cambio_Banco, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
         x.Add(SEPA_Codigo_Mandato, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
         ' Unlike the other date fields, the mandate date gets no minimum-date default, so it
         ' starts with whatever Nothing gives a Fecha field.
-        x.Add(SEPA_Fecha_Mandato, CapaUtil.zModTipos.TipoRes.Fecha, Nothing)
-        x.Add(SEPA_Comunicar_Ref_Mandato, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(SEPA_Fecha_Mandato, CapaUtil.zModTipos.TipoRes.FechaCorta, Nothing)
+        x.Add(SEPA_Comunicar_Ref_Mandato, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
         x.Add(Nombre_Banco, CapaUtil.zModTipos.TipoRes.Texto, Nothing)   ' Puede ser vacio => Import Dic 2010
         x.Add(Direccion_Banco, CapaUtil.zModTipos.TipoRes.Texto, Nothing) ' Puede ser vacio => Import Dic 2010
@@ -198,11 +198,11 @@ Partial Public Class CustomerEditForm
         x.Add(EMail_Banco, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(SEPA_Codigo_Pais, CapaUtil.zModTipos.TipoRes.Texto, Nothing)    ' Puede ser vacio => Import Dic 2010
 
-        x.AddGrid(lhn, CapaUtil.zModTipos.TipoRes.GridEditable_BaseDatos)
-        x.AddGridR(lhn, "Codigo", CapaUtil.zModTipos.TipoRes.LabelGrid, Nothing, Nothing)
-        x.AddGridR(lhn, "Linea", CapaUtil.zModTipos.TipoRes.LabelGrid, Nothing, Nothing)
+        x.AddGrid(lhn, CapaUtil.zModTipos.TipoRes.GridEditable)
+        x.AddGridR(lhn, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(lhn, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         ' This article column is the only grid column that uses the article lookup.
-        x.AddGridR(lhn, "Articulo", CapaUtil.zModTipos.TipoRes.Referencia, Nothing, restriccionArticulo)
+        x.AddGridR(lhn, "Articulo", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionArticulo)
 
         ' The article lookup fills this column when an article is chosen, and it stays plain text
         ' so the description can still be typed.
@@ -210,16 +210,16 @@ Partial Public Class CustomerEditForm
 
         ' Prices with and without VAT are registered separately, and nothing in this method
         ' derives one from the other.
-        x.AddGridR(lhn, "Precio_Con_Iva", CapaUtil.zModTipos.TipoRes.Decimales_2, Nothing, Nothing)
-        x.AddGridR(lhn, "Precio_Sin_Iva", CapaUtil.zModTipos.TipoRes.Decimales_2, Nothing, Nothing)
+        x.AddGridR(lhn, "Precio_Con_Iva", CapaUtil.zModTipos.TipoRes.Precio, Nothing, Nothing)
+        x.AddGridR(lhn, "Precio_Sin_Iva", CapaUtil.zModTipos.TipoRes.Precio, Nothing, Nothing)
 
         ' Two separate discount percentages apply to each special-price row.
         x.AddGridR(lhn, "Dto1", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
         x.AddGridR(lhn, "Dto2", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
 
         ' Every new special-price row starts with both validity dates at the minimum date.
-        x.AddGridR(lhn, "Fecha_Inicial", CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima(), Nothing)
-        x.AddGridR(lhn, "Fecha_Final", CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima(), Nothing)
+        x.AddGridR(lhn, "Fecha_Inicial", CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
+        x.AddGridR(lhn, "Fecha_Final", CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
 
         x.AddGridR(lhn, "Porcen_Comision", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
 
@@ -239,18 +239,18 @@ Partial Public Class CustomerEditForm
         x.Add(Tpv_QueTarifaAplicar, CapaUtil.zModTipos.TipoRes.Entero, 1)
         x.Add(Tipo_Precio, CapaUtil.zModTipos.TipoRes.Entero, 1)
 
-        x.Add(Aplicar_Ofertas_En_TPV, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Aplicar_Ofertas_En_TPV, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
-        x.Add(Cliente_Habitual, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Cliente_Habitual, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
         ' FechaMinima is called here without parentheses, which VB allows, so this is the same
         ' minimum-date default the other date fields use.
-        x.Add(Fecha_CaducidadTarjeta, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima)
+        x.Add(Fecha_CaducidadTarjeta, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima)
 
         ' The default is passed as a Decimal literal to match the zero-decimal numeric type.
-        x.Add(Num_Perfil_DepArt, CapaUtil.zModTipos.TipoRes.Decimales_0, 0D)
+        x.Add(Num_Perfil_DepArt, CapaUtil.zModTipos.TipoRes.Numerico9, 0D)
 
-        x.Add(Cliente_Inactivo, CapaUtil.zModTipos.TipoRes.Checkbox, Nothing)
+        x.Add(Cliente_Inactivo, CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
         x.Add(Motivo_Cliente_Inactivo, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
         ' Activación de codigo trazabilidad
@@ -271,7 +271,7 @@ Partial Public Class CustomerEditForm
             ' These two fields are registered only when the default establishment type flag is
             ' set, and the second one is a date while the first is plain text.
             x.Add(FechaAltaLabelFormat, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
-            x.Add(FechaAltaLabelFormat2, CapaUtil.zModTipos.TipoRes.Fecha, CapaUtil.zSQL.FechaMinima())
+            x.Add(FechaAltaLabelFormat2, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima())
         End If
     End Sub
 #End Region

@@ -1487,7 +1487,7 @@ Partial Class DeliveryNoteForm3
         Me.Importe_Pendiente_Servir.TabIndex = 502
         Me.Importe_Pendiente_Servir.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Importe_Pendiente_Servir.Value = Nothing
-        Me.Importe_Pendiente_Servir.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal6Decimales
+        Me.Importe_Pendiente_Servir.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Importe_Pendiente_Servir.VerFechaLimite = New Date(CType(0, Long))
         Me.Importe_Pendiente_Servir.VerMoneda = True
         '
@@ -1504,7 +1504,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel12.Value = Nothing
         Me.PedidoFormatLabel12.VerCeros = False
-        Me.PedidoFormatLabel12.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel12.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel12.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel12.VerMoneda = True
         '
@@ -1520,7 +1520,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel27.TabIndex = 37
         Me.PedidoFormatLabel27.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel27.Value = Nothing
-        Me.PedidoFormatLabel27.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal6Decimales
+        Me.PedidoFormatLabel27.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel27.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel27.VerMoneda = True
         '
@@ -1536,7 +1536,7 @@ Partial Class DeliveryNoteForm3
         Me.LabelFormatOne.TabIndex = 36
         Me.LabelFormatOne.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormatOne.Value = Nothing
-        Me.LabelFormatOne.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.LabelFormatOne.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LabelFormatOne.VerFechaLimite = New Date(CType(0, Long))
         Me.LabelFormatOne.VerMoneda = True
         '
@@ -1552,7 +1552,7 @@ Partial Class DeliveryNoteForm3
         Me.LabelFormatTwo.TabIndex = 35
         Me.LabelFormatTwo.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormatTwo.Value = Nothing
-        Me.LabelFormatTwo.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.LabelFormatTwo.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LabelFormatTwo.VerFechaLimite = New Date(CType(0, Long))
         Me.LabelFormatTwo.VerMoneda = True
         '
@@ -1568,7 +1568,7 @@ Partial Class DeliveryNoteForm3
         Me.LabelFormatThree.TabIndex = 34
         Me.LabelFormatThree.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LabelFormatThree.Value = Nothing
-        Me.LabelFormatThree.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.LabelFormatThree.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LabelFormatThree.VerFechaLimite = New Date(CType(0, Long))
         Me.LabelFormatThree.VerMoneda = True
         '
@@ -1585,7 +1585,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel22.Value = Nothing
         Me.PedidoFormatLabel22.VerCeros = False
-        Me.PedidoFormatLabel22.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel22.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel22.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel22.VerMoneda = True
         '
@@ -1632,7 +1632,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel23.Value = Nothing
         Me.PedidoFormatLabel23.VerCeros = False
-        Me.PedidoFormatLabel23.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel23.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel23.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel23.VerMoneda = True
         '
@@ -1649,7 +1649,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel13.Value = Nothing
         Me.PedidoFormatLabel13.VerCeros = False
-        Me.PedidoFormatLabel13.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel13.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel13.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel13.VerMoneda = True
         '
@@ -1681,7 +1681,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel24.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel24.Value = Nothing
         Me.PedidoFormatLabel24.VerCeros = False
-        Me.PedidoFormatLabel24.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel24.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel24.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel24.VerMoneda = True
         '
@@ -1698,7 +1698,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel1.Value = Nothing
         Me.PedidoFormatLabel1.VerCeros = False
-        Me.PedidoFormatLabel1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel1.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel1.VerMoneda = True
         '
@@ -1715,7 +1715,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel14.Value = Nothing
         Me.PedidoFormatLabel14.VerCeros = False
-        Me.PedidoFormatLabel14.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel14.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel14.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel14.VerMoneda = True
         '
@@ -1732,7 +1732,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel25.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel25.Value = Nothing
         Me.PedidoFormatLabel25.VerCeros = False
-        Me.PedidoFormatLabel25.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel25.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel25.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel25.VerMoneda = True
         '
@@ -1779,7 +1779,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel26.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel26.Value = Nothing
         Me.PedidoFormatLabel26.VerCeros = False
-        Me.PedidoFormatLabel26.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel26.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel26.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel26.VerMoneda = True
         '
@@ -1796,7 +1796,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel15.Value = Nothing
         Me.PedidoFormatLabel15.VerCeros = False
-        Me.PedidoFormatLabel15.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel15.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel15.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel15.VerMoneda = True
         '
@@ -1828,7 +1828,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel2.Value = Nothing
         Me.PedidoFormatLabel2.VerCeros = False
-        Me.PedidoFormatLabel2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel2.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel2.VerMoneda = True
         '
@@ -1845,7 +1845,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel16.Value = Nothing
         Me.PedidoFormatLabel16.VerCeros = False
-        Me.PedidoFormatLabel16.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel16.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel16.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel16.VerMoneda = True
         '
@@ -1892,7 +1892,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel3.Value = Nothing
         Me.PedidoFormatLabel3.VerCeros = False
-        Me.PedidoFormatLabel3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel3.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel3.VerMoneda = True
         '
@@ -1948,7 +1948,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel4.Value = Nothing
         Me.PedidoFormatLabel4.VerCeros = False
-        Me.PedidoFormatLabel4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel4.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel4.VerMoneda = True
         '
@@ -1965,7 +1965,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel5.Value = Nothing
         Me.PedidoFormatLabel5.VerCeros = False
-        Me.PedidoFormatLabel5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel5.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel5.VerMoneda = True
         '
@@ -1982,7 +1982,7 @@ Partial Class DeliveryNoteForm3
         Me.PedidoFormatLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PedidoFormatLabel6.Value = Nothing
         Me.PedidoFormatLabel6.VerCeros = False
-        Me.PedidoFormatLabel6.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.PedidoFormatLabel6.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PedidoFormatLabel6.VerFechaLimite = New Date(CType(0, Long))
         Me.PedidoFormatLabel6.VerMoneda = True
         '
@@ -2134,7 +2134,7 @@ Partial Class DeliveryNoteForm3
         Me.Total_Pedido.TabIndex = 34
         Me.Total_Pedido.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Pedido.Value = Nothing
-        Me.Total_Pedido.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal6Decimales
+        Me.Total_Pedido.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Pedido.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Pedido.VerMoneda = True
         '
@@ -2150,7 +2150,7 @@ Partial Class DeliveryNoteForm3
         Me.Total_Rec.TabIndex = 34
         Me.Total_Rec.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Rec.Value = Nothing
-        Me.Total_Rec.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.Total_Rec.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Rec.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Rec.VerMoneda = True
         '
@@ -2166,7 +2166,7 @@ Partial Class DeliveryNoteForm3
         Me.Total_Ivas.TabIndex = 34
         Me.Total_Ivas.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Ivas.Value = Nothing
-        Me.Total_Ivas.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.Total_Ivas.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Ivas.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Ivas.VerMoneda = True
         '
@@ -2182,7 +2182,7 @@ Partial Class DeliveryNoteForm3
         Me.Total_Bases.TabIndex = 34
         Me.Total_Bases.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Bases.Value = Nothing
-        Me.Total_Bases.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Normal1Decimal
+        Me.Total_Bases.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Bases.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Bases.VerMoneda = True
         '

@@ -659,7 +659,7 @@ Partial Class DeliveryNoteInvoicingForm
         Me.PendingLabel.TabIndex = 120
         Me.PendingLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PendingLabel.Value = Nothing
-        Me.PendingLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.PendingLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingLabel.VerFechaLimite = New Date(0L)
         Me.TotalLabel.BackColor = System.Drawing.Color.White
         Me.TotalLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -671,7 +671,7 @@ Partial Class DeliveryNoteInvoicingForm
         Me.TotalLabel.TabIndex = 116
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalLabel.Value = Nothing
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalLabel.VerFechaLimite = New Date(0L)
         Me.TotalToInvoiceCaption.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TotalToInvoiceCaption.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

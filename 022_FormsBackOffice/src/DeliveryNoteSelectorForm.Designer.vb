@@ -689,7 +689,7 @@ Partial Class DeliveryNoteSelectorForm
     Me.MoveAllLeftButton.BackColor = System.Drawing.Color.Transparent
     Me.MoveAllLeftButton.ConHover = True
     Me.MoveAllLeftButton.DialogResult = System.Windows.Forms.DialogResult.None
-    Me.MoveAllLeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.OutlookAzul
+    Me.MoveAllLeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
     Me.MoveAllLeftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.MoveAllLeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
     Me.MoveAllLeftButton.Image = Nothing
@@ -708,7 +708,7 @@ Partial Class DeliveryNoteSelectorForm
     Me.MoveLeftButton.BackColor = System.Drawing.Color.Transparent
     Me.MoveLeftButton.ConHover = True
     Me.MoveLeftButton.DialogResult = System.Windows.Forms.DialogResult.None
-    Me.MoveLeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.OutlookAzul
+    Me.MoveLeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
     Me.MoveLeftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.MoveLeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
     Me.MoveLeftButton.Image = Nothing
@@ -727,7 +727,7 @@ Partial Class DeliveryNoteSelectorForm
     Me.MoveAllRightButton.BackColor = System.Drawing.Color.Transparent
     Me.MoveAllRightButton.ConHover = True
     Me.MoveAllRightButton.DialogResult = System.Windows.Forms.DialogResult.None
-    Me.MoveAllRightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.OutlookAzul
+    Me.MoveAllRightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
     Me.MoveAllRightButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.MoveAllRightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
     Me.MoveAllRightButton.Image = Nothing
@@ -746,7 +746,7 @@ Partial Class DeliveryNoteSelectorForm
     Me.MoveRightButton.BackColor = System.Drawing.Color.Transparent
     Me.MoveRightButton.ConHover = True
     Me.MoveRightButton.DialogResult = System.Windows.Forms.DialogResult.None
-    Me.MoveRightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.OutlookAzul
+    Me.MoveRightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
     Me.MoveRightButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.MoveRightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
     Me.MoveRightButton.Image = Nothing

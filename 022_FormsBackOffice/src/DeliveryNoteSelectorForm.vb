@@ -87,10 +87,10 @@ Public Class DeliveryNoteSelectorForm
         Next
         ' All four totals labels use the same amount format so bases, tax, surcharge and grand
         ' total line up.
-        BasesLabel.ConfigurarDecimales(TipoDecimales.Importe, -1, False, False)
-        IvasLabel.ConfigurarDecimales(TipoDecimales.Importe, -1, False, False)
-        ReLabel.ConfigurarDecimales(TipoDecimales.Importe, -1, False, False)
-        TotalsLabel.ConfigurarDecimales(TipoDecimales.Importe, -1, False, False)
+        BasesLabel.ConfigurarDecimales(TipoDecimales.PrecioParaTotal, -1, False, False)
+        IvasLabel.ConfigurarDecimales(TipoDecimales.PrecioParaTotal, -1, False, False)
+        ReLabel.ConfigurarDecimales(TipoDecimales.PrecioParaTotal, -1, False, False)
+        TotalsLabel.ConfigurarDecimales(TipoDecimales.PrecioParaTotal, -1, False, False)
         For I As Integer = 1 To 2
             If I = 1 Then Grd = Me.UG1 Else Grd = Me.UG2
             With Grd.DisplayLayout.Bands(0)

@@ -207,7 +207,7 @@ Partial Public Class EnviosPendientesPdfForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'HelpButton
         '
@@ -216,7 +216,7 @@ Partial Public Class EnviosPendientesPdfForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.QuestionMark24
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(123, 13)
         Me.HelpButton.Name = "btn_ayuda"
@@ -225,7 +225,7 @@ Partial Public Class EnviosPendientesPdfForm
         Me.HelpButton.TabIndex = 4
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAyuda
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'SendEmailButton
         '
@@ -234,7 +234,7 @@ Partial Public Class EnviosPendientesPdfForm
         Me.SendEmailButton.ConHover = True
         Me.SendEmailButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SendEmailButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SendEmailButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CorreoEnviado36
+        Me.SendEmailButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SendEmailButton.Image = Nothing
         Me.SendEmailButton.Location = New System.Drawing.Point(711, 13)
         Me.SendEmailButton.Name = "btn_enviar"
@@ -243,7 +243,7 @@ Partial Public Class EnviosPendientesPdfForm
         Me.SendEmailButton.TabIndex = 6
         Me.SendEmailButton.Text = "ENVIAR E-MAIL"
         Me.SendEmailButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SendEmailButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGuardar
+        Me.SendEmailButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'ManagementCheckList
         '

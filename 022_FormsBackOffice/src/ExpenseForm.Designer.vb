@@ -231,7 +231,7 @@ Partial Class ExpenseForm
         Me.TotalReceiptsValue.TabIndex = 520
         Me.TotalReceiptsValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalReceiptsValue.Value = Nothing
-        Me.TotalReceiptsValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.TotalReceiptsValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalReceiptsValue.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalReceiptsValue.VerMoneda = True
         '
@@ -256,7 +256,7 @@ Partial Class ExpenseForm
         Me.Total_Pendiente.TabIndex = 519
         Me.Total_Pendiente.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Pendiente.Value = Nothing
-        Me.Total_Pendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Total_Pendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Pendiente.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Pendiente.VerMoneda = True
         '
@@ -281,7 +281,7 @@ Partial Class ExpenseForm
         Me.TotalPaidValue.TabIndex = 517
         Me.TotalPaidValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalPaidValue.Value = Nothing
-        Me.TotalPaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.TotalPaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalPaidValue.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalPaidValue.VerMoneda = True
         '

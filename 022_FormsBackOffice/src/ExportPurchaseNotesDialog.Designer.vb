@@ -251,7 +251,7 @@ Partial Class ExportPurchaseNotesDialog
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Contabilizar
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(459, 12)
         Me.AcceptButton.Name = "btnAceptar"

@@ -399,7 +399,7 @@ Partial Class FacturasSustitutivasForm
         Me.TipAmount.TabIndex = 559
         Me.TipAmount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TipAmount.Value = Nothing
-        Me.TipAmount.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.TipAmount.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TipAmount.VerFechaLimite = New Date(CType(0, Long))
         Me.TipAmount.VerMoneda = True
         '
@@ -423,7 +423,7 @@ Partial Class FacturasSustitutivasForm
         Me.TotalAmount.TabIndex = 557
         Me.TotalAmount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalAmount.Value = Nothing
-        Me.TotalAmount.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.TotalAmount.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalAmount.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalAmount.VerMoneda = True
         '
@@ -447,7 +447,7 @@ Partial Class FacturasSustitutivasForm
         Me.TotalWithTip.TabIndex = 555
         Me.TotalWithTip.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalWithTip.Value = Nothing
-        Me.TotalWithTip.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.TotalWithTip.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalWithTip.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalWithTip.VerMoneda = True
         '
@@ -462,7 +462,7 @@ Partial Class FacturasSustitutivasForm
         Me.Total_Ivas.TabIndex = 554
         Me.Total_Ivas.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Ivas.Value = Nothing
-        Me.Total_Ivas.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.Total_Ivas.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Ivas.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Ivas.VerMoneda = True
         '
@@ -477,7 +477,7 @@ Partial Class FacturasSustitutivasForm
         Me.Total_Bases.TabIndex = 553
         Me.Total_Bases.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Bases.Value = Nothing
-        Me.Total_Bases.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.Total_Bases.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Bases.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Bases.VerMoneda = True
         '
@@ -493,7 +493,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatAmount5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatAmount5.Value = Nothing
         Me.VatAmount5.VerCeros = False
-        Me.VatAmount5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.VatAmount5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.VatAmount5.VerFechaLimite = New Date(CType(0, Long))
         Me.VatAmount5.VerMoneda = True
         Me.VatAmount5.Visible = False
@@ -510,7 +510,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatAmount4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatAmount4.Value = Nothing
         Me.VatAmount4.VerCeros = False
-        Me.VatAmount4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.VatAmount4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.VatAmount4.VerFechaLimite = New Date(CType(0, Long))
         Me.VatAmount4.VerMoneda = True
         Me.VatAmount4.Visible = False
@@ -527,7 +527,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatAmount3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatAmount3.Value = Nothing
         Me.VatAmount3.VerCeros = False
-        Me.VatAmount3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.VatAmount3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.VatAmount3.VerFechaLimite = New Date(CType(0, Long))
         Me.VatAmount3.VerMoneda = True
         Me.VatAmount3.Visible = False
@@ -544,7 +544,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatAmount2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatAmount2.Value = Nothing
         Me.VatAmount2.VerCeros = False
-        Me.VatAmount2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.VatAmount2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.VatAmount2.VerFechaLimite = New Date(CType(0, Long))
         Me.VatAmount2.VerMoneda = True
         Me.VatAmount2.Visible = False
@@ -561,7 +561,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatAmount1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatAmount1.Value = Nothing
         Me.VatAmount1.VerCeros = False
-        Me.VatAmount1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.VatAmount1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.VatAmount1.VerFechaLimite = New Date(CType(0, Long))
         Me.VatAmount1.VerMoneda = True
         '
@@ -577,7 +577,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatPercent5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatPercent5.Value = Nothing
         Me.VatPercent5.VerCeros = False
-        Me.VatPercent5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_5
+        Me.VatPercent5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.VatPercent5.VerFechaLimite = New Date(CType(0, Long))
         Me.VatPercent5.Visible = False
         '
@@ -593,7 +593,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatPercent4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatPercent4.Value = Nothing
         Me.VatPercent4.VerCeros = False
-        Me.VatPercent4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_5
+        Me.VatPercent4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.VatPercent4.VerFechaLimite = New Date(CType(0, Long))
         Me.VatPercent4.Visible = False
         '
@@ -609,7 +609,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatPercent3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatPercent3.Value = Nothing
         Me.VatPercent3.VerCeros = False
-        Me.VatPercent3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_5
+        Me.VatPercent3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.VatPercent3.VerFechaLimite = New Date(CType(0, Long))
         Me.VatPercent3.Visible = False
         '
@@ -625,7 +625,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatPercent2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatPercent2.Value = Nothing
         Me.VatPercent2.VerCeros = False
-        Me.VatPercent2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_5
+        Me.VatPercent2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.VatPercent2.VerFechaLimite = New Date(CType(0, Long))
         Me.VatPercent2.Visible = False
         '
@@ -641,7 +641,7 @@ Partial Class FacturasSustitutivasForm
         Me.VatPercent1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.VatPercent1.Value = Nothing
         Me.VatPercent1.VerCeros = False
-        Me.VatPercent1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_5
+        Me.VatPercent1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Porcentaje
         Me.VatPercent1.VerFechaLimite = New Date(CType(0, Long))
         '
         'Base5
@@ -656,7 +656,7 @@ Partial Class FacturasSustitutivasForm
         Me.Base5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base5.Value = Nothing
         Me.Base5.VerCeros = False
-        Me.Base5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.Base5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base5.VerFechaLimite = New Date(CType(0, Long))
         Me.Base5.VerMoneda = True
         Me.Base5.Visible = False
@@ -673,7 +673,7 @@ Partial Class FacturasSustitutivasForm
         Me.Base4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base4.Value = Nothing
         Me.Base4.VerCeros = False
-        Me.Base4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.Base4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base4.VerFechaLimite = New Date(CType(0, Long))
         Me.Base4.VerMoneda = True
         Me.Base4.Visible = False
@@ -690,7 +690,7 @@ Partial Class FacturasSustitutivasForm
         Me.Base3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base3.Value = Nothing
         Me.Base3.VerCeros = False
-        Me.Base3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.Base3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base3.VerFechaLimite = New Date(CType(0, Long))
         Me.Base3.VerMoneda = True
         Me.Base3.Visible = False
@@ -707,7 +707,7 @@ Partial Class FacturasSustitutivasForm
         Me.Base2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base2.Value = Nothing
         Me.Base2.VerCeros = False
-        Me.Base2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.Base2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base2.VerFechaLimite = New Date(CType(0, Long))
         Me.Base2.VerMoneda = True
         Me.Base2.Visible = False
@@ -724,7 +724,7 @@ Partial Class FacturasSustitutivasForm
         Me.Base1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base1.Value = Nothing
         Me.Base1.VerCeros = False
-        Me.Base1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dec_6
+        Me.Base1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base1.VerFechaLimite = New Date(CType(0, Long))
         Me.Base1.VerMoneda = True
         '

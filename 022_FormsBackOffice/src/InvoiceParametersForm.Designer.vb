@@ -175,7 +175,7 @@ Partial Class InvoiceParametersForm
         Me.AcceptInvoiceButton.TabIndex = 2
         Me.AcceptInvoiceButton.Text = "ACEPTAR"
         Me.AcceptInvoiceButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptInvoiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImagenTextoAlineacionIzquierda
+        Me.AcceptInvoiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelInvoiceButton
         '
@@ -193,7 +193,7 @@ Partial Class InvoiceParametersForm
         Me.CancelInvoiceButton.TabIndex = 1
         Me.CancelInvoiceButton.Text = "CANCELAR"
         Me.CancelInvoiceButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelInvoiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImagenTextoAlineacionIzquierdaEsquinasRectas
+        Me.CancelInvoiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel1
         '

@@ -296,7 +296,7 @@ Partial Class InvoiceProcessForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Esc
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(33, 21)
         Me.ExitButton.Name = "Salir"
@@ -320,7 +320,7 @@ Partial Class InvoiceProcessForm
         Me.InvoiceButton.ConHover = True
         Me.InvoiceButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.InvoiceButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InvoiceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Facturar
+        Me.InvoiceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.InvoiceButton.Image = Nothing
         Me.InvoiceButton.Location = New System.Drawing.Point(474, 21)
         Me.InvoiceButton.Name = "Facturar"
@@ -330,7 +330,7 @@ Partial Class InvoiceProcessForm
         Me.InvoiceButton.TabIndex = 96
         Me.InvoiceButton.Text = "Facturar"
         Me.InvoiceButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InvoiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Seleccionar
+        Me.InvoiceButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'IssueDateEditor
         '
@@ -663,7 +663,7 @@ Partial Class InvoiceProcessForm
         Me.PrintButton.ConHover = True
         Me.PrintButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Facturar
+        Me.PrintButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.PrintButton.Image = Nothing
         Me.PrintButton.Location = New System.Drawing.Point(437, 10)
         Me.PrintButton.Name = "Funcion4"
@@ -673,7 +673,7 @@ Partial Class InvoiceProcessForm
         Me.PrintButton.TabIndex = 98
         Me.PrintButton.Text = "Imprimir -F2-"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Seleccionar
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'EscapeExitButton
         '
@@ -687,7 +687,7 @@ Partial Class InvoiceProcessForm
         Me.EscapeExitButton.ConHover = True
         Me.EscapeExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.EscapeExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EscapeExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Esc
+        Me.EscapeExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.EscapeExitButton.Image = Nothing
         Me.EscapeExitButton.Location = New System.Drawing.Point(24, 10)
         Me.EscapeExitButton.Name = "Funcion3"

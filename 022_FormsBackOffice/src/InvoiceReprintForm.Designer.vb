@@ -322,7 +322,7 @@ Partial Public Class InvoiceReprintForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Regresar
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(49, 11)
         Me.ExitButton.Name = "btnSalir"

@@ -600,7 +600,7 @@ Partial Class InvoiceSelectionForm
         Me.TotalPendingLabel.TabIndex = 75
         Me.TotalPendingLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalPendingLabel.Value = Nothing
-        Me.TotalPendingLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioTotal
+        Me.TotalPendingLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalPendingLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalPendingLabel.VerMoneda = True
         '

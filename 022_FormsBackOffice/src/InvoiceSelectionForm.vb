@@ -26,30 +26,30 @@ Partial Public Class InvoiceSelectionForm
         Dim Res As CapaUtil.zClsRestriccion
         ' The grid is registered read-only but with line changes allowed, so the per-column rules
         ' below decide which cells accept input.
-        Res = New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ValNulosNo)
+        Res = New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.SiempreValidar)
         Res.GridPermitirModificarLineas = True
 
         ' No editable 
-        Dim ResNoEditar As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Grid_Lectura)
+        Dim ResNoEditar As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
         ResNoEditar.ColumnaEditable = False
 
 
         ' Editables / no obligatorias 
-        Dim ResEditOpc As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Grid_Lectura)
+        Dim ResEditOpc As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
         ResEditOpc.ColumnaEditable = True
 
         ' Fecha por defecto 
-        Dim ResFechaDef As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.GridfechaDefecto)
+        Dim ResFechaDef As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.FechaCorta)
         ResFechaDef.ValorPorDefecto = CapaUtil.zSQL.FechaMinima
 
         ' Boton Busqueda
-        Dim ResBusq As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.BusquedaNoExigir)
+        Dim ResBusq As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         ResBusq.ColumnaBotonBusqueda = True
         ResBusq.SQL_Tabla = "MedioDeCobros"
         ResBusq.SQL_Columnas = "Codigo,Descripcion"
         ResBusq.ColumnaBotonBusqueda = True
         ' AddGrid( , tipo, restriccion)
-        FocoGrid.AddGrid(Grid, CapaUtil.zModTipos.TipoRes.Grid_SoloLectura, Res)
+        FocoGrid.AddGrid(Grid, CapaUtil.zModTipos.TipoRes.GridNoEditable, Res)
 
         ' Every column starts hidden, so a column added to the view stays hidden until it is
         ' unhidden here.
@@ -75,17 +75,17 @@ Partial Public Class InvoiceSelectionForm
 
         ' Only Seleccion and Total_A_Pagar are left editable; Total_Documento and
         ' Importe_Pendiente get ResNoEditar, and the rest are read-only.
-        FocoGrid.AddGridR(Grid, "Terminal", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        FocoGrid.AddGridR(Grid, "Numero_Documento", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        FocoGrid.AddGridR(Grid, "Fecha_Sistema", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        FocoGrid.AddGridR(Grid, "Codigo_Cliente", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
+        FocoGrid.AddGridR(Grid, "Terminal", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        FocoGrid.AddGridR(Grid, "Numero_Documento", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        FocoGrid.AddGridR(Grid, "Fecha_Sistema", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        FocoGrid.AddGridR(Grid, "Codigo_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
         FocoGrid.AddGridR(Grid, "Seleccion", CapaUtil.zModTipos.TipoRes.Ninguna, False, Nothing)
-        FocoGrid.AddGridR(Grid, "Nombre_Fiscal", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
+        FocoGrid.AddGridR(Grid, "Nombre_Fiscal", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
         FocoGrid.AddGridR(Grid, "Total_Documento", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, ResNoEditar)
         FocoGrid.AddGridR(Grid, "Importe_Pendiente", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, ResNoEditar)
         FocoGrid.AddGridR(Grid, "Total_A_Pagar", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, ResEditOpc)
-        FocoGrid.AddGridR(Grid, "Comentario_Error", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        FocoGrid.AddGridR(Grid, "Importe_Pagado", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
+        FocoGrid.AddGridR(Grid, "Comentario_Error", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        FocoGrid.AddGridR(Grid, "Importe_Pagado", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
         FocoGrid.AsignarFiltrosEdicion(Me, Nothing, Nothing)
 
         With Grid.DisplayLayout.Bands(0)

@@ -157,7 +157,7 @@ Partial Class LabelByDeliveryNoteForm
         Me.EmitLabelsButton.ConHover = True
         Me.EmitLabelsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.EmitLabelsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EmitLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BuscarInforme
+        Me.EmitLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.EmitLabelsButton.Image = Nothing
         Me.EmitLabelsButton.Location = New System.Drawing.Point(13, 14)
         Me.EmitLabelsButton.Name = "btnEmitirEtiquetas"

@@ -140,7 +140,7 @@ Partial Class LotSelectionForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Disk
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(680, 13)
         Me.AcceptButton.Name = "btnAceptar"
@@ -185,7 +185,7 @@ Partial Class LotSelectionForm
         Me.CreateButton.TabIndex = 0
         Me.CreateButton.Text = "CREAR"
         Me.CreateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CreateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Crear
+        Me.CreateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SelectionDataSet
         '

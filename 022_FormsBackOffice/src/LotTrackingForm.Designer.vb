@@ -468,7 +468,7 @@ Partial Class LotTrackingForm
         Me.ExitButton.TabIndex = 4
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FORMATO_TELLANO2
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PrintButton
         '
@@ -486,7 +486,7 @@ Partial Class LotTrackingForm
         Me.PrintButton.TabIndex = 3
         Me.PrintButton.Text = "IMPRIMIR"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FORMATO_TELLANO3
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ClearButton
         '
@@ -504,7 +504,7 @@ Partial Class LotTrackingForm
         Me.ClearButton.TabIndex = 2
         Me.ClearButton.Text = "BORRAR"
         Me.ClearButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FORMATO_TELLANO3
+        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '
@@ -522,7 +522,7 @@ Partial Class LotTrackingForm
         Me.HelpButton.TabIndex = 0
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FORMATO_TELLANO5
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TraceabilityDataSet
         '

@@ -247,7 +247,7 @@ Partial Class LotesAutomaticosForm
         Me.ActivateButton.TabIndex = 5
         Me.ActivateButton.Text = "ACTIVAR"
         Me.ActivateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ActivateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.B_ACEPTAR
+        Me.ActivateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'DeactivateButton
         '
@@ -265,7 +265,7 @@ Partial Class LotesAutomaticosForm
         Me.DeactivateButton.TabIndex = 4
         Me.DeactivateButton.Text = "DESACTIVAR"
         Me.DeactivateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeactivateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.B_ACEPTAR
+        Me.DeactivateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelButton
         '
@@ -283,7 +283,7 @@ Partial Class LotesAutomaticosForm
         Me.CancelButton.TabIndex = 3
         Me.CancelButton.Text = "CANCELAR"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.B_CANCELAR3
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'Panel1
         '

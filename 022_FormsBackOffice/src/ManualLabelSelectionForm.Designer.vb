@@ -117,7 +117,7 @@ Partial Class ManualLabelSelectionForm
         Me.EmitButton.ConHover = True
         Me.EmitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.EmitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EmitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.EtiquetasVenta
+        Me.EmitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.EmitButton.Image = Nothing
         Me.EmitButton.Location = New System.Drawing.Point(468, 13)
         Me.EmitButton.Name = "btnEmitirEtiquetas"
@@ -126,7 +126,7 @@ Partial Class ManualLabelSelectionForm
         Me.EmitButton.TabIndex = 6
         Me.EmitButton.Text = "EMITIR ETIQUETAS"
         Me.EmitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EmitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Accion
+        Me.EmitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label11
         '
@@ -267,7 +267,7 @@ Partial Class ManualLabelSelectionForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Volver
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(24, 13)
         Me.ExitButton.Name = "btnSalir"
@@ -276,7 +276,7 @@ Partial Class ManualLabelSelectionForm
         Me.ExitButton.TabIndex = 4
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Volver
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'HelpButton
         '
@@ -294,7 +294,7 @@ Partial Class ManualLabelSelectionForm
         Me.HelpButton.TabIndex = 5
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AyudaLogica
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'TycDataSet
         '

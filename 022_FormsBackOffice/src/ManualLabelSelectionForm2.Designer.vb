@@ -134,7 +134,7 @@ Partial Class ManualLabelSelectionForm2
         Me.CaptureDataButton.ConHover = True
         Me.CaptureDataButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CaptureDataButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptureDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CAPTURAR
+        Me.CaptureDataButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CaptureDataButton.Image = Nothing
         Me.CaptureDataButton.Location = New System.Drawing.Point(242, 7)
         Me.CaptureDataButton.Name = "btnImportar"
@@ -179,7 +179,7 @@ Partial Class ManualLabelSelectionForm2
         Me.EmitLabelsButton.ConHover = True
         Me.EmitLabelsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.EmitLabelsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EmitLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CONTINUAR
+        Me.EmitLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.EmitLabelsButton.Image = Nothing
         Me.EmitLabelsButton.Location = New System.Drawing.Point(385, 7)
         Me.EmitLabelsButton.Name = "btnEmitirEtiquetas"

@@ -201,7 +201,7 @@ Partial Class ManualReceiptSelectionForm
         Me.Total_Factura.TabIndex = 491
         Me.Total_Factura.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Factura.Value = Nothing
-        Me.Total_Factura.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SinEspecificar
+        Me.Total_Factura.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Factura.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Factura.VerMoneda = True
         '
@@ -643,7 +643,7 @@ Partial Class ManualReceiptSelectionForm
         Me.GoToInvoiceButton.ConHover = True
         Me.GoToInvoiceButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.GoToInvoiceButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GoToInvoiceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AvanzadoNormal
+        Me.GoToInvoiceButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.GoToInvoiceButton.Image = Nothing
         Me.GoToInvoiceButton.Location = New System.Drawing.Point(415, 15)
         Me.GoToInvoiceButton.Name = "IrFactura"
@@ -661,7 +661,7 @@ Partial Class ManualReceiptSelectionForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.AceptarNormal
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(744, 15)
         Me.AcceptButton.Name = "Aceptar"
@@ -679,7 +679,7 @@ Partial Class ManualReceiptSelectionForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CancelarNormal
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(86, 15)
         Me.CancelButton.Name = "Cancelar"

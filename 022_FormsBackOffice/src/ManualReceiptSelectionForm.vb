@@ -39,23 +39,23 @@ Public Class ManualReceiptSelectionForm
         With ResCab6
             .GridPermitirModificarLineas = True
         End With
-        Dim ResCab2 As New zClsRestriccion(zModTipos.TipoRes.Decimal)
+        Dim ResCab2 As New zClsRestriccion(zModTipos.TipoRes.Precio)
         With ResCab2
             .ColumnaEditable = False
         End With
-        Dim ResCab13 As New zClsRestriccion(zModTipos.TipoRes.FechaEdicionConTodoNull)
+        Dim ResCab13 As New zClsRestriccion(zModTipos.TipoRes.FechaCorta)
         With ResCab13
             .ValorPorDefecto = zSQL.FechaMinima
             .ColumnaEditable = False
         End With
-        Dim ResCab18 As New zClsRestriccion(zModTipos.TipoRes.BuscarEnTabla)
+        Dim ResCab18 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         With ResCab18
             .ColumnaBotonBusqueda = True
             .SQL_Tabla = "MedioDeCobros"
             .SQL_Columnas = "Codigo,Descripcion"
             .ColumnaBotonBusqueda = True
         End With
-        Dim ResCab21 As New zClsRestriccion(zModTipos.TipoRes.BuscarEnTablaPagos)
+        Dim ResCab21 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         With ResCab21
             .ColumnaBotonBusqueda = True
             .SQL_Tabla = "MediosDePagos"
@@ -68,7 +68,7 @@ Public Class ManualReceiptSelectionForm
         ' to VistaTransferenciasCompras, not to the band set up in the designer, so the grid must
         ' be bound to that view before this runs.
         If Compras Then
-            Focus.AddGrid(ReceiptGrid, zModTipos.TipoRes.PK, ResCab6)
+            Focus.AddGrid(ReceiptGrid, zModTipos.TipoRes.GridEditable, ResCab6)
             With ReceiptGrid.DisplayLayout.Bands(0)
                 ' Every column is hidden first, so a column later added to the view stays hidden
                 ' unless it is listed below.
@@ -87,17 +87,17 @@ Public Class ManualReceiptSelectionForm
                 .Columns("Comentario_Devolucion").Hidden = False
                 .Columns("Seleccion").Hidden = False
             End With
-            Focus.AddGridR(ReceiptGrid, "Fecha", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Importe", zModTipos.TipoRes.Edicion, , ResCab2)
-            Focus.AddGridR(ReceiptGrid, "Transferencia", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Medio_De_Pago", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Desc_MedioPago", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Num_Transferencia", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Pagado", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Fecha_Pago", zModTipos.TipoRes.Edicion, , ResCab13)
-            Focus.AddGridR(ReceiptGrid, "Devolucion", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Comentario_Devolucion", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Seleccion", zModTipos.TipoRes.Edicion, False)
+            Focus.AddGridR(ReceiptGrid, "Fecha", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Importe", zModTipos.TipoRes.Ninguna, , ResCab2)
+            Focus.AddGridR(ReceiptGrid, "Transferencia", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Medio_De_Pago", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Desc_MedioPago", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Num_Transferencia", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Pagado", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Fecha_Pago", zModTipos.TipoRes.Ninguna, , ResCab13)
+            Focus.AddGridR(ReceiptGrid, "Devolucion", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Comentario_Devolucion", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Seleccion", zModTipos.TipoRes.Ninguna, False)
 
             Focus.AsignarFiltrosEdicion(Me)
 
@@ -149,7 +149,7 @@ Public Class ManualReceiptSelectionForm
         Else
             ' The sales branch mirrors the purchase one, using Recibo, Medio_De_Cobro, Num_Remesa
             ' and Seleccionada in place of the transfer columns.
-            Focus.AddGrid(ReceiptGrid, zModTipos.TipoRes.PK, ResCab6)
+            Focus.AddGrid(ReceiptGrid, zModTipos.TipoRes.GridEditable, ResCab6)
             With ReceiptGrid.DisplayLayout.Bands(0)
                 For I As Integer = 0 To .Columns.Count - 1
                     .Columns(I).Hidden = True
@@ -166,19 +166,19 @@ Public Class ManualReceiptSelectionForm
                 .Columns("Comentario_Devolucion").Hidden = False
                 .Columns("Seleccionada").Hidden = False
             End With
-            Focus.AddGridR(ReceiptGrid, "Fecha", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Importe", zModTipos.TipoRes.Edicion, , ResCab2)
-            Focus.AddGridR(ReceiptGrid, "Recibo", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Medio_De_Cobro", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Desc_MedioCobro", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Num_Remesa", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Pagado", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Fecha_Pago", zModTipos.TipoRes.Edicion, , ResCab13)
-            Focus.AddGridR(ReceiptGrid, "Devolucion", zModTipos.TipoRes.Fix)
-            Focus.AddGridR(ReceiptGrid, "Comentario_Devolucion", zModTipos.TipoRes.Fix)
+            Focus.AddGridR(ReceiptGrid, "Fecha", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Importe", zModTipos.TipoRes.Ninguna, , ResCab2)
+            Focus.AddGridR(ReceiptGrid, "Recibo", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Medio_De_Cobro", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Desc_MedioCobro", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Num_Remesa", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Pagado", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Fecha_Pago", zModTipos.TipoRes.Ninguna, , ResCab13)
+            Focus.AddGridR(ReceiptGrid, "Devolucion", zModTipos.TipoRes.ColumnaNoEditable)
+            Focus.AddGridR(ReceiptGrid, "Comentario_Devolucion", zModTipos.TipoRes.ColumnaNoEditable)
             ' Seleccionada is the only column registered for editing without a restriction object.
             ' Every other visible column is fixed or read-only.
-            Focus.AddGridR(ReceiptGrid, "Seleccionada", zModTipos.TipoRes.Edicion, False)
+            Focus.AddGridR(ReceiptGrid, "Seleccionada", zModTipos.TipoRes.Ninguna, False)
 
             Focus.AsignarFiltrosEdicion(Me)
             With ReceiptGrid.DisplayLayout.Bands(0)

@@ -468,7 +468,7 @@ Partial Class ManualSepaDueDatesForm
         Me.AcceptButton.TabIndex = 4
         Me.AcceptButton.Text = "ACEPTAR Y SALIR"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Sec
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -486,7 +486,7 @@ Partial Class ManualSepaDueDatesForm
         Me.CancelButton.TabIndex = 3
         Me.CancelButton.Text = "CANCELAR"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Canc
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'Label19
         '

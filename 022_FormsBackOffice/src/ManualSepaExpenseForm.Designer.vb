@@ -175,7 +175,7 @@ Partial Class ManualSepaExpenseForm
         Me.TotalAmountField.TabIndex = 491
         Me.TotalAmountField.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalAmountField.Value = Nothing
-        Me.TotalAmountField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.TotalAmountField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalAmountField.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalAmountField.VerMoneda = True
         '
@@ -351,7 +351,7 @@ Partial Class ManualSepaExpenseForm
         Me.ViewExpenseButton.TabIndex = 71
         Me.ViewExpenseButton.Text = "Consultar"
         Me.ViewExpenseButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ViewExpenseButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Importar
+        Me.ViewExpenseButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AcceptButton
         '

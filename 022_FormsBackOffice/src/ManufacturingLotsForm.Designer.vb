@@ -172,7 +172,7 @@ Partial Class ManufacturingLotsForm
         Me.CancelarButton.TabIndex = 1
         Me.CancelarButton.Text = "CANCELAR"
         Me.CancelarButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.CancelarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AyudaButton
         '
@@ -190,7 +190,7 @@ Partial Class ManufacturingLotsForm
         Me.AyudaButton.TabIndex = 0
         Me.AyudaButton.Text = "AYUDA"
         Me.AyudaButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AyudaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Interrogacion
+        Me.AyudaButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'DesasignarTodosButton
         '

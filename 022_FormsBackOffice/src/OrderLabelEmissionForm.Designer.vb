@@ -146,7 +146,7 @@ Partial Class OrderLabelEmissionForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Man
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(12, 69)
         Me.HelpButton.Name = "btnAyuda"
@@ -155,7 +155,7 @@ Partial Class OrderLabelEmissionForm
         Me.HelpButton.TabIndex = 5
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnAyuda
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'ExitButton
         '
@@ -173,7 +173,7 @@ Partial Class OrderLabelEmissionForm
         Me.ExitButton.TabIndex = 4
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'EmitButton
         '
@@ -182,7 +182,7 @@ Partial Class OrderLabelEmissionForm
         Me.EmitButton.ConHover = True
         Me.EmitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.EmitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EmitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.EmitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.EmitButton.Image = Nothing
         Me.EmitButton.Location = New System.Drawing.Point(12, 14)
         Me.EmitButton.Name = "btnAceptar"
@@ -191,7 +191,7 @@ Partial Class OrderLabelEmissionForm
         Me.EmitButton.TabIndex = 3
         Me.EmitButton.Text = "EMITIR ETIQUETAS"
         Me.EmitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EmitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnGrabar
+        Me.EmitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'GroupBox2
         '

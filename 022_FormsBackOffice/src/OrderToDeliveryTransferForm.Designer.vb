@@ -106,7 +106,7 @@ Partial Class OrderToDeliveryTransferForm
         Me.TransferSelectedButton.ConHover = True
         Me.TransferSelectedButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.TransferSelectedButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TransferSelectedButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Right
+        Me.TransferSelectedButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.TransferSelectedButton.Image = Nothing
         Me.TransferSelectedButton.Location = New System.Drawing.Point(524, 10)
         Me.TransferSelectedButton.Name = "btnTraspaParcial"
@@ -115,7 +115,7 @@ Partial Class OrderToDeliveryTransferForm
         Me.TransferSelectedButton.TabIndex = 5
         Me.TransferSelectedButton.Text = "TRASPASAR SÓLO" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "LÍNEAS MARCADAS"
         Me.TransferSelectedButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TransferSelectedButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ocultar
+        Me.TransferSelectedButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TransferAllButton
         '
@@ -124,7 +124,7 @@ Partial Class OrderToDeliveryTransferForm
         Me.TransferAllButton.ConHover = True
         Me.TransferAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.TransferAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TransferAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Right
+        Me.TransferAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.TransferAllButton.Image = Nothing
         Me.TransferAllButton.Location = New System.Drawing.Point(275, 10)
         Me.TransferAllButton.Name = "btnTraspaTodo"
@@ -133,7 +133,7 @@ Partial Class OrderToDeliveryTransferForm
         Me.TransferAllButton.TabIndex = 4
         Me.TransferAllButton.Text = "TRASPASAR TODO" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "EL PEDIDO"
         Me.TransferAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TransferAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ocultar
+        Me.TransferAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -142,7 +142,7 @@ Partial Class OrderToDeliveryTransferForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar_Barrado
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(26, 10)
         Me.CancelButton.Name = "btnCancelar"
@@ -164,7 +164,7 @@ Partial Class OrderToDeliveryTransferForm
         Me.TotalValueField.TabIndex = 112
         Me.TotalValueField.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValueField.Value = Nothing
-        Me.TotalValueField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimal_6
+        Me.TotalValueField.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValueField.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalValueField.VerMoneda = True
         '
@@ -303,7 +303,7 @@ Partial Class OrderToDeliveryTransferForm
         Me.TransferUnitsButton.ConHover = True
         Me.TransferUnitsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.TransferUnitsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TransferUnitsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Right
+        Me.TransferUnitsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.TransferUnitsButton.Image = Nothing
         Me.TransferUnitsButton.Location = New System.Drawing.Point(773, 10)
         Me.TransferUnitsButton.Name = "TraspasaUnidades"
@@ -312,7 +312,7 @@ Partial Class OrderToDeliveryTransferForm
         Me.TransferUnitsButton.TabIndex = 6
         Me.TransferUnitsButton.Text = "TRASPASAR SÓLO" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "UNIDADES SELECCIONADAS"
         Me.TransferUnitsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TransferUnitsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ocultar
+        Me.TransferUnitsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel2
         '

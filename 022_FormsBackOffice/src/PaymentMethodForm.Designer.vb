@@ -369,7 +369,7 @@ Partial Class PaymentMethodForm
         Me.SalirButton.ConHover = True
         Me.SalirButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SalirButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SalirButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.IconoSalir
+        Me.SalirButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.SalirButton.Image = Nothing
         Me.SalirButton.Location = New System.Drawing.Point(247, 12)
         Me.SalirButton.Name = "btnSalir"

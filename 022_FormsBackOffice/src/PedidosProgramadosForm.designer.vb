@@ -974,7 +974,7 @@ Partial Class PedidosProgramadosForm
         Me.TotalsPageOrderTotal.TabIndex = 561
         Me.TotalsPageOrderTotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalsPageOrderTotal.Value = Nothing
-        Me.TotalsPageOrderTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.TotalsPageOrderTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalsPageOrderTotal.VerFechaLimite = New Date(0)
         Me.TotalsPageOrderTotal.VerMoneda = True
         '
@@ -990,7 +990,7 @@ Partial Class PedidosProgramadosForm
         Me.TotalsPageSurchargeTotal.TabIndex = 560
         Me.TotalsPageSurchargeTotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalsPageSurchargeTotal.Value = Nothing
-        Me.TotalsPageSurchargeTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.TotalsPageSurchargeTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalsPageSurchargeTotal.VerFechaLimite = New Date(0)
         Me.TotalsPageSurchargeTotal.VerMoneda = True
         '
@@ -1006,7 +1006,7 @@ Partial Class PedidosProgramadosForm
         Me.TotalsPageTaxTotal.TabIndex = 559
         Me.TotalsPageTaxTotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalsPageTaxTotal.Value = Nothing
-        Me.TotalsPageTaxTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.TotalsPageTaxTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalsPageTaxTotal.VerFechaLimite = New Date(0)
         Me.TotalsPageTaxTotal.VerMoneda = True
         '
@@ -1022,7 +1022,7 @@ Partial Class PedidosProgramadosForm
         Me.TotalsPageBaseTotal.TabIndex = 558
         Me.TotalsPageBaseTotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalsPageBaseTotal.Value = Nothing
-        Me.TotalsPageBaseTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.TotalsPageBaseTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalsPageBaseTotal.VerFechaLimite = New Date(0)
         Me.TotalsPageBaseTotal.VerMoneda = True
         '
@@ -1039,7 +1039,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Rec5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Rec5.Value = Nothing
         Me.Impor_Rec5.VerCeros = False
-        Me.Impor_Rec5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Rec5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Rec5.VerFechaLimite = New Date(0)
         Me.Impor_Rec5.VerMoneda = True
         '
@@ -1056,7 +1056,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Rec4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Rec4.Value = Nothing
         Me.Impor_Rec4.VerCeros = False
-        Me.Impor_Rec4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Rec4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Rec4.VerFechaLimite = New Date(0)
         Me.Impor_Rec4.VerMoneda = True
         '
@@ -1073,7 +1073,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Rec3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Rec3.Value = Nothing
         Me.Impor_Rec3.VerCeros = False
-        Me.Impor_Rec3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Rec3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Rec3.VerFechaLimite = New Date(0)
         Me.Impor_Rec3.VerMoneda = True
         '
@@ -1090,7 +1090,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Rec2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Rec2.Value = Nothing
         Me.Impor_Rec2.VerCeros = False
-        Me.Impor_Rec2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Rec2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Rec2.VerFechaLimite = New Date(0)
         Me.Impor_Rec2.VerMoneda = True
         '
@@ -1107,7 +1107,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Rec1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Rec1.Value = Nothing
         Me.Impor_Rec1.VerCeros = False
-        Me.Impor_Rec1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Rec1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Rec1.VerFechaLimite = New Date(0)
         Me.Impor_Rec1.VerMoneda = True
         '
@@ -1199,7 +1199,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Iva5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Iva5.Value = Nothing
         Me.Impor_Iva5.VerCeros = False
-        Me.Impor_Iva5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Iva5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Iva5.VerFechaLimite = New Date(0)
         Me.Impor_Iva5.VerMoneda = True
         '
@@ -1216,7 +1216,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Iva4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Iva4.Value = Nothing
         Me.Impor_Iva4.VerCeros = False
-        Me.Impor_Iva4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Iva4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Iva4.VerFechaLimite = New Date(0)
         Me.Impor_Iva4.VerMoneda = True
         '
@@ -1233,7 +1233,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Iva3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Iva3.Value = Nothing
         Me.Impor_Iva3.VerCeros = False
-        Me.Impor_Iva3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Iva3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Iva3.VerFechaLimite = New Date(0)
         Me.Impor_Iva3.VerMoneda = True
         '
@@ -1250,7 +1250,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Iva2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Iva2.Value = Nothing
         Me.Impor_Iva2.VerCeros = False
-        Me.Impor_Iva2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Iva2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Iva2.VerFechaLimite = New Date(0)
         Me.Impor_Iva2.VerMoneda = True
         '
@@ -1267,7 +1267,7 @@ Partial Class PedidosProgramadosForm
         Me.Impor_Iva1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Impor_Iva1.Value = Nothing
         Me.Impor_Iva1.VerCeros = False
-        Me.Impor_Iva1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Impor_Iva1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Impor_Iva1.VerFechaLimite = New Date(0)
         Me.Impor_Iva1.VerMoneda = True
         '
@@ -1359,7 +1359,7 @@ Partial Class PedidosProgramadosForm
         Me.Base5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base5.Value = Nothing
         Me.Base5.VerCeros = False
-        Me.Base5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Base5.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base5.VerFechaLimite = New Date(0)
         Me.Base5.VerMoneda = True
         '
@@ -1376,7 +1376,7 @@ Partial Class PedidosProgramadosForm
         Me.Base4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base4.Value = Nothing
         Me.Base4.VerCeros = False
-        Me.Base4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Base4.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base4.VerFechaLimite = New Date(0)
         Me.Base4.VerMoneda = True
         '
@@ -1393,7 +1393,7 @@ Partial Class PedidosProgramadosForm
         Me.Base3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base3.Value = Nothing
         Me.Base3.VerCeros = False
-        Me.Base3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Base3.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base3.VerFechaLimite = New Date(0)
         Me.Base3.VerMoneda = True
         '
@@ -1410,7 +1410,7 @@ Partial Class PedidosProgramadosForm
         Me.Base2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base2.Value = Nothing
         Me.Base2.VerCeros = False
-        Me.Base2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Base2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base2.VerFechaLimite = New Date(0)
         Me.Base2.VerMoneda = True
         '
@@ -1427,7 +1427,7 @@ Partial Class PedidosProgramadosForm
         Me.Base1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Base1.Value = Nothing
         Me.Base1.VerCeros = False
-        Me.Base1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Base1.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Base1.VerFechaLimite = New Date(0)
         Me.Base1.VerMoneda = True
         '
@@ -1551,7 +1551,7 @@ Partial Class PedidosProgramadosForm
         Me.Total_Pedido.TabIndex = 460
         Me.Total_Pedido.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Pedido.Value = Nothing
-        Me.Total_Pedido.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Total_Pedido.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Pedido.VerFechaLimite = New Date(0)
         Me.Total_Pedido.VerMoneda = True
         '
@@ -1567,7 +1567,7 @@ Partial Class PedidosProgramadosForm
         Me.Total_Rec.TabIndex = 460
         Me.Total_Rec.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Rec.Value = Nothing
-        Me.Total_Rec.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Total_Rec.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Rec.VerFechaLimite = New Date(0)
         Me.Total_Rec.VerMoneda = True
         '
@@ -1583,7 +1583,7 @@ Partial Class PedidosProgramadosForm
         Me.Total_Ivas.TabIndex = 460
         Me.Total_Ivas.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Ivas.Value = Nothing
-        Me.Total_Ivas.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Total_Ivas.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Ivas.VerFechaLimite = New Date(0)
         Me.Total_Ivas.VerMoneda = True
         '
@@ -1599,7 +1599,7 @@ Partial Class PedidosProgramadosForm
         Me.Total_Bases.TabIndex = 460
         Me.Total_Bases.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Bases.Value = Nothing
-        Me.Total_Bases.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.Total_Bases.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Bases.VerFechaLimite = New Date(0)
         Me.Total_Bases.VerMoneda = True
         '

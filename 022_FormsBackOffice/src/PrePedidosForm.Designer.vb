@@ -458,7 +458,7 @@ Partial Class PrePedidosForm
         Me.SalirButton.TabIndex = 4
         Me.SalirButton.Text = "Salir"
         Me.SalirButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SalirButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.SalirButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BorrarPantallaButton
         '

@@ -65,7 +65,7 @@ Partial Class PriceCostUpdateForm
         Me.ExportButton.ConHover = True
         Me.ExportButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExportButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Radios
+        Me.ExportButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExportButton.Image = Nothing
         Me.ExportButton.Location = New System.Drawing.Point(457, 12)
         Me.ExportButton.Name = "btnExportar"
@@ -74,7 +74,7 @@ Partial Class PriceCostUpdateForm
         Me.ExportButton.TabIndex = 70
         Me.ExportButton.Text = "ACTUALIZAR"
         Me.ExportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Exportar_Archivo
+        Me.ExportButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

@@ -248,7 +248,7 @@ Partial Class PrintModifiedLabelsForm
     Me.UnmarkButton.TabIndex = 6
     Me.UnmarkButton.Text = "DESMARCAR MODIFICADOS"
     Me.UnmarkButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-    Me.UnmarkButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinIcono
+    Me.UnmarkButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
     '
     'HelpButton
     '
@@ -257,7 +257,7 @@ Partial Class PrintModifiedLabelsForm
     Me.HelpButton.ConHover = True
     Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
     Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.InterrogacionSimple
+    Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
     Me.HelpButton.Image = Nothing
     Me.HelpButton.Location = New System.Drawing.Point(14, 119)
     Me.HelpButton.Name = "btnAyuda"
@@ -275,7 +275,7 @@ Partial Class PrintModifiedLabelsForm
     Me.ExitButton.ConHover = True
     Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
     Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Puerta
+    Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
     Me.ExitButton.Image = Nothing
     Me.ExitButton.Location = New System.Drawing.Point(14, 171)
     Me.ExitButton.Name = "btnSalir"

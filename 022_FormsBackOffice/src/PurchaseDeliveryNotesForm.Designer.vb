@@ -227,7 +227,7 @@ Partial Class PurchaseDeliveryNotesForm
 		Me.Leer.ConHover = True
 		Me.Leer.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.Leer.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Leer.Icono = CapaRecursos.BotonNaranja.IconoBoton.Nuevo
+		Me.Leer.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
 		Me.Leer.Image = Nothing
 		Me.Leer.Location = New System.Drawing.Point(23, 17)
 		Me.Leer.Name = "Leer"
@@ -236,7 +236,7 @@ Partial Class PurchaseDeliveryNotesForm
 		Me.Leer.TabIndex = 83
 		Me.Leer.Text = "Leer"
 		Me.Leer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.Leer.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.CON_RELIEVE
+		Me.Leer.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
 		'
 		'Funcion6
 		'

@@ -73,7 +73,7 @@ Partial Class PurchaseNoteTransferForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.erase
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(33, 12)
         Me.CancelButton.Name = "btnCancelar"
@@ -91,7 +91,7 @@ Partial Class PurchaseNoteTransferForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.accept
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(443, 12)
         Me.AcceptButton.Name = "btnAceptar"

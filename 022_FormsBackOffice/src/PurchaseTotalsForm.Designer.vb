@@ -132,7 +132,7 @@ Partial Class PurchaseTotalsForm
         Me.DismissButton.TabIndex = 1
         Me.DismissButton.Text = "CANCELAR"
         Me.DismissButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DismissButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.PlanoSinLinea
+        Me.DismissButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel1
         '

@@ -171,7 +171,7 @@ Partial Class RectifiedInvoiceForm
         Me.AmountFormatLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.AmountFormatLabel.Value = Nothing
         Me.AmountFormatLabel.VerCeros = False
-        Me.AmountFormatLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.AmountFormatLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountFormatLabel.VerFechaLimite = New Date(0L)
         '
         'Fra_Rectificada_ImporteLabel

@@ -345,7 +345,7 @@ Partial Class RecurringTemplateTransferForm
         Me.TransferButton.ConHover = True
         Me.TransferButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.TransferButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TransferButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Generar
+        Me.TransferButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.TransferButton.Image = Nothing
         Me.TransferButton.Location = New System.Drawing.Point(498, 14)
         Me.TransferButton.Name = "Traspasar"

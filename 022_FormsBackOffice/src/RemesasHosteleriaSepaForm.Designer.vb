@@ -225,7 +225,7 @@ Partial Class RemesasHosteleriaSepaForm
         Me.Fecha_Y_Hora_Emision.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Fecha_Y_Hora_Emision.Value = Nothing
         Me.Fecha_Y_Hora_Emision.VerCeros = False
-        Me.Fecha_Y_Hora_Emision.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.FechaYHoraCorta
+        Me.Fecha_Y_Hora_Emision.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Larga
         Me.Fecha_Y_Hora_Emision.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         '
         'Total_Remesa
@@ -239,7 +239,7 @@ Partial Class RemesasHosteleriaSepaForm
         Me.Total_Remesa.TabIndex = 4
         Me.Total_Remesa.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Total_Remesa.Value = Nothing
-        Me.Total_Remesa.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Aceptado
+        Me.Total_Remesa.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Remesa.VerFechaLimite = New Date(CType(0, Long))
         '
         'Fecha_EmisionLabel

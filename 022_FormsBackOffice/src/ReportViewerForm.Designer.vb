@@ -114,7 +114,7 @@ Partial Class ReportViewerForm
         Me.SalirButton.TabIndex = 6
         Me.SalirButton.Text = "SALIR"
         Me.SalirButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SalirButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonSalir
+        Me.SalirButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'BorrarButton
         '

@@ -375,7 +375,7 @@ Partial Class ReprintInvoicesForm
         Me.PrintButton.TabIndex = 2
         Me.PrintButton.Text = "IMPRIMIR"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BaseNaranja
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -393,7 +393,7 @@ Partial Class ReprintInvoicesForm
         Me.ExitButton.TabIndex = 1
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BaseLila
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel1
         '

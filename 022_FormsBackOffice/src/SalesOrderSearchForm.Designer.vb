@@ -369,7 +369,7 @@ Partial Class SalesOrderSearchForm
         Me.SelectButton.ConHover = True
         Me.SelectButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SelectButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SelectButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Seleccionar
+        Me.SelectButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.SelectButton.Image = Nothing
         Me.SelectButton.Location = New System.Drawing.Point(807, 13)
         Me.SelectButton.Name = "Seleccionar"
@@ -387,7 +387,7 @@ Partial Class SalesOrderSearchForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Retornar
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(38, 13)
         Me.ExitButton.Name = "Salir"

@@ -68,7 +68,7 @@ Partial Class SalesTransferForm
         Me.btnAceptar.ConHover = True
         Me.btnAceptar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnAceptar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnAceptar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar_checkV
+        Me.btnAceptar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.btnAceptar.Image = Nothing
         Me.btnAceptar.Location = New System.Drawing.Point(479, 16)
         Me.btnAceptar.Name = "Button3"
@@ -86,7 +86,7 @@ Partial Class SalesTransferForm
         Me.btnCancelar.ConHover = True
         Me.btnCancelar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnCancelar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnCancelar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cerrar_X
+        Me.btnCancelar.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.btnCancelar.Image = Nothing
         Me.btnCancelar.Location = New System.Drawing.Point(20, 16)
         Me.btnCancelar.Name = "Button2"
@@ -104,7 +104,7 @@ Partial Class SalesTransferForm
         Me.btnAyuda.ConHover = True
         Me.btnAyuda.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnAyuda.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnAyuda.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda_Interrogacion
+        Me.btnAyuda.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.btnAyuda.Image = Nothing
         Me.btnAyuda.Location = New System.Drawing.Point(248, 16)
         Me.btnAyuda.Name = "Button1"

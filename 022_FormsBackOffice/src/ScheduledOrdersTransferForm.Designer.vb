@@ -490,7 +490,7 @@ Partial Class ScheduledOrdersTransferForm
         Me.TransferButton.TabIndex = 96
         Me.TransferButton.Text = "Traspasar"
         Me.TransferButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TransferButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ok
+        Me.TransferButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'FormTraspasoPedidosProgramados
         '

@@ -203,7 +203,7 @@ Partial Class SearchByConceptsForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ver
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.VistaPrevia
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(421, 18)
         Me.HelpButton.Name = "Ayuda"
@@ -212,7 +212,7 @@ Partial Class SearchByConceptsForm
         Me.HelpButton.TabIndex = 71
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconExcel
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -230,7 +230,7 @@ Partial Class SearchByConceptsForm
         Me.ExitButton.TabIndex = 67
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'SearchDeliveryNotesButton
         '
@@ -239,7 +239,7 @@ Partial Class SearchByConceptsForm
         Me.SearchDeliveryNotesButton.ConHover = True
         Me.SearchDeliveryNotesButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SearchDeliveryNotesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SearchDeliveryNotesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.SearchDeliveryNotesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SearchDeliveryNotesButton.Image = Nothing
         Me.SearchDeliveryNotesButton.Location = New System.Drawing.Point(781, 18)
         Me.SearchDeliveryNotesButton.Name = "BuscarAlbaranes"
@@ -248,7 +248,7 @@ Partial Class SearchByConceptsForm
         Me.SearchDeliveryNotesButton.TabIndex = 70
         Me.SearchDeliveryNotesButton.Text = "Buscar"
         Me.SearchDeliveryNotesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchDeliveryNotesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconLupa
+        Me.SearchDeliveryNotesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel2
         '

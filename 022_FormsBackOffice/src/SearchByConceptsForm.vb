@@ -7,16 +7,16 @@ Public Class SearchByConceptsForm
     Private auxiliaryText As String
 
     Private Sub ConfigureGrid()
-        Dim gridRestriction As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.TablaDetalle)
+        Dim gridRestriction As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.GridNoEditable)
         ' The grid is registered with this restriction so its lines cannot be modified.
         gridRestriction.GridPermitirModificarLineas = False
 
         Dim integerRestriction As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Entero)
         integerRestriction.ColumnaEditable = False
 
-        Dim dateRestriction As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Fecha)
+        Dim dateRestriction As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.FechaCorta)
         dateRestriction.ValorPorDefecto = CapaUtil.zSQL.FechaMinima
-        FocusManager.AddGrid(DeliveryNotesGrid, CapaUtil.zModTipos.TipoRes.Memo, gridRestriction)
+        FocusManager.AddGrid(DeliveryNotesGrid, CapaUtil.zModTipos.TipoRes.GridEditable, gridRestriction)
 
         ' Every column is hidden first and only the listed ones are shown again, so Codigo_Marca,
         ' CodFamilia, CodSubfamilia and any column added to the band later stay hidden.
@@ -91,20 +91,20 @@ Public Class SearchByConceptsForm
             .Columns("Total").CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
 
         End With
-        FocusManager.Add(DeliveryNotesGrid, CapaUtil.zModTipos.TipoRes.TablaDetalle, Nothing, Nothing)
+        FocusManager.Add(DeliveryNotesGrid, CapaUtil.zModTipos.TipoRes.GridNoEditable, Nothing, Nothing)
 
         ' Columns are registered in the same order as their visible positions above, so keep both
         ' lists in step when adding a column.
-        FocusManager.AddGridR(DeliveryNotesGrid, "Fecha_Albaran", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Serie", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Num_Albaran", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Facturado", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Codigo_Cliente", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Nombre_Cliente", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Linea", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Articulo", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.CadenaCorta, Nothing, Nothing)
-        FocusManager.AddGridR(DeliveryNotesGrid, "Unidades", CapaUtil.zModTipos.TipoRes.Numerica, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Fecha_Albaran", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Serie", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Num_Albaran", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Facturado", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Codigo_Cliente", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Nombre_Cliente", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Articulo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        FocusManager.AddGridR(DeliveryNotesGrid, "Unidades", CapaUtil.zModTipos.TipoRes.Unidades, Nothing, Nothing)
         FocusManager.AddGridR(DeliveryNotesGrid, "Total", CapaUtil.zModTipos.TipoRes.Precio, Nothing, Nothing)
 
         FocusManager.AsignarFiltrosEdicion(Me, Nothing, Nothing)

@@ -189,7 +189,7 @@ Partial Class SelectionManualVtoForm
         Me.Total_Factura.TabIndex = 491
         Me.Total_Factura.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Factura.Value = Nothing
-        Me.Total_Factura.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.importe
+        Me.Total_Factura.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Factura.VerFechaLimite = New Date(CType(0, Long))
         Me.Total_Factura.VerMoneda = True
         '
@@ -640,7 +640,7 @@ Partial Class SelectionManualVtoForm
         Me.GoToInvoice.TabIndex = 71
         Me.GoToInvoice.Text = "Consultar Factura"
         Me.GoToInvoice.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GoToInvoice.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ir
+        Me.GoToInvoice.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Avanzar
         '
         'AcceptAction
         '

@@ -230,7 +230,7 @@ Partial Class SepaBatchForm
         Me.Fecha_Y_Hora_Emision.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Fecha_Y_Hora_Emision.Value = Nothing
         Me.Fecha_Y_Hora_Emision.VerCeros = False
-        Me.Fecha_Y_Hora_Emision.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Normal
+        Me.Fecha_Y_Hora_Emision.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloFecha
         Me.Fecha_Y_Hora_Emision.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         '
         'Total_Remesa
@@ -245,7 +245,7 @@ Partial Class SepaBatchForm
         Me.Total_Remesa.TabIndex = 4
         Me.Total_Remesa.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Remesa.Value = Nothing
-        Me.Total_Remesa.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.Total_Remesa.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Remesa.VerFechaLimite = New Date(CType(0, Long))
         '
         'EmissionDateLabel

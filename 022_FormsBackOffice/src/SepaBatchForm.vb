@@ -353,27 +353,27 @@ Partial Public Class SepaBatchForm
         '----------------------------------
         'Restringir 
         '-----------------------------------
-        Dim Res_CP_Cliente As New zClsRestriccion(zModTipos.TipoRes.Campo_Editable_Busqueda)
+        Dim Res_CP_Cliente As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         ' CP_Cliente gets a search button that looks up Codigo and Poblacion in the Poblaciones
         ' table.
         Res_CP_Cliente.ColumnaBotonBusqueda = True
         Res_CP_Cliente.SQL_Tabla = "Poblaciones"
         Res_CP_Cliente.SQL_Columnas = "Codigo,Poblacion"
 
-        Dim Res_NoModificable As New zClsRestriccion(zModTipos.TipoRes.Campo_No_Editable)
+        Dim Res_NoModificable As New zClsRestriccion(zModTipos.TipoRes.ColumnaNoEditable)
         ' This restriction is shared by the Importe column of both bands, so the amount cannot be
         ' edited on any line.
         Res_NoModificable.ColumnaEditable = False
 
-        Dim Res_Permitir_Modificar As New zClsRestriccion(zModTipos.TipoRes.Grid_Editable)
+        Dim Res_Permitir_Modificar As New zClsRestriccion(zModTipos.TipoRes.GridEditable)
         ' The grid is registered as non-editable, and this restriction then re-enables changing
         ' existing lines. Columns without their own rule below become editable through it.
         Res_Permitir_Modificar.GridPermitirModificarLineas = True
 
 
         x.Add(Num_Remesa)
-        x.Add(Fecha_Y_Hora_Confeccion, zModTipos.TipoRes.Campo_Fecha_Hora)
-        x.Add(Fecha_Cargo, zModTipos.TipoRes.Campo_Fecha)
+        x.Add(Fecha_Y_Hora_Confeccion, zModTipos.TipoRes.FechaConHora)
+        x.Add(Fecha_Cargo, zModTipos.TipoRes.FechaCorta)
         ' 2 is the data value of the "Recibo Fichero" option defined on this control.
         x.Add(Recibo_Papel_Fichero, , 2)
         x.Add(Medio_Cobro)
@@ -386,22 +386,22 @@ Partial Public Class SepaBatchForm
 
         ' Only parent-band columns without an explicit rule remain editable. These are status,
         ' IBAN/account, bank, BIC, mandate, concept, address, postcode, town and country.
-        x.AddGrid(GridRemesas_Lineas, zModTipos.TipoRes.Grid_No_Editable, Res_Permitir_Modificar)
+        x.AddGrid(GridRemesas_Lineas, zModTipos.TipoRes.GridNoEditable, Res_Permitir_Modificar)
 
         ' The columns that identify the receipt and its invoice and customer are read-only. This
         ' keeps each line tied to its original due item.
-        x.AddGridR(GridRemesas_Lineas, "Apunte_Manual", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(GridRemesas_Lineas, "Num_Serie", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(GridRemesas_Lineas, "Num_Recibo", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(GridRemesas_Lineas, "Num_Factura", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(GridRemesas_Lineas, "Fecha_Factura", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(GridRemesas_Lineas, "Codigo_Cliente", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(GridRemesas_Lineas, "Nombre_Cliente", zModTipos.TipoRes.Columna_No_Editable)
+        x.AddGridR(GridRemesas_Lineas, "Apunte_Manual", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(GridRemesas_Lineas, "Num_Serie", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(GridRemesas_Lineas, "Num_Recibo", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(GridRemesas_Lineas, "Num_Factura", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(GridRemesas_Lineas, "Fecha_Factura", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(GridRemesas_Lineas, "Codigo_Cliente", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(GridRemesas_Lineas, "Nombre_Cliente", zModTipos.TipoRes.ColumnaNoEditable)
 
         ' Importe is locked through the shared Res_NoModificable restriction rather than the
         ' Columna_No_Editable type.
         x.AddGridR(GridRemesas_Lineas, "Importe", , , Res_NoModificable)
-        x.AddGridR(GridRemesas_Lineas, "Fecha_Vto", zModTipos.TipoRes.Columna_No_Editable)
+        x.AddGridR(GridRemesas_Lineas, "Fecha_Vto", zModTipos.TipoRes.ColumnaNoEditable)
         ' Estado_Recibo stays editable in the parent band, restricted to the "Lista1" codes.
         x.AddGridR(GridRemesas_Lineas, "Estado_Recibo")
 
@@ -422,41 +422,41 @@ Partial Public Class SepaBatchForm
         x.AddGridR(GridRemesas_Lineas, "Concepto_Recibo")
         x.AddGridR(GridRemesas_Lineas, "Direccion_Cliente")
         ' The postcode column is the only grid column with a search restriction.
-        x.AddGridR(GridRemesas_Lineas, "CP_Cliente", zModTipos.TipoRes.Campo_Editable_Busqueda, , Res_CP_Cliente)
+        x.AddGridR(GridRemesas_Lineas, "CP_Cliente", zModTipos.TipoRes.ColumnaBotonBusqueda, , Res_CP_Cliente)
         x.AddGridR(GridRemesas_Lineas, "Poblacion_Cliente")
         x.AddGridR(GridRemesas_Lineas, "Codigo_Pais")
 
         ' The band index 1 targets the sublines. Every subline column is read-only, so changes are
         ' only made on the parent lines.
-        x.AddGridR(1, GridRemesas_Lineas, "Num_Serie", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Num_Recibo", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Num_Factura", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Fecha_Factura", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Codigo_Cliente", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Nombre_Cliente", zModTipos.TipoRes.Columna_No_Editable)
+        x.AddGridR(1, GridRemesas_Lineas, "Num_Serie", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Num_Recibo", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Num_Factura", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Fecha_Factura", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Codigo_Cliente", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Nombre_Cliente", zModTipos.TipoRes.ColumnaNoEditable)
 
-        x.AddGridR(1, GridRemesas_Lineas, "Importe", zModTipos.TipoRes.Columna_No_Editable, , Res_NoModificable)
-        x.AddGridR(1, GridRemesas_Lineas, "Fecha_Vto", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Estado_Recibo", zModTipos.TipoRes.Columna_No_Editable)
+        x.AddGridR(1, GridRemesas_Lineas, "Importe", zModTipos.TipoRes.ColumnaNoEditable, , Res_NoModificable)
+        x.AddGridR(1, GridRemesas_Lineas, "Fecha_Vto", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Estado_Recibo", zModTipos.TipoRes.ColumnaNoEditable)
 
-        x.AddGridR(1, GridRemesas_Lineas, "Cta_IBAN", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Cta_Cliente", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Cta_IBAN_Anterior", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Cta_Cliente_Anterior", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Notificar_Cambio_Cta", zModTipos.TipoRes.Columna_No_Editable)
+        x.AddGridR(1, GridRemesas_Lineas, "Cta_IBAN", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Cta_Cliente", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Cta_IBAN_Anterior", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Cta_Cliente_Anterior", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Notificar_Cambio_Cta", zModTipos.TipoRes.ColumnaNoEditable)
 
-        x.AddGridR(1, GridRemesas_Lineas, "Nombre_Banco", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "BIC", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Notificar_Cambio_Banco", zModTipos.TipoRes.Columna_No_Editable)
+        x.AddGridR(1, GridRemesas_Lineas, "Nombre_Banco", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "BIC", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Notificar_Cambio_Banco", zModTipos.TipoRes.ColumnaNoEditable)
 
-        x.AddGridR(1, GridRemesas_Lineas, "Ref_Mandato", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Fecha_Mandato", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Notificar_Cambio_Mandato", zModTipos.TipoRes.Columna_No_Editable)
+        x.AddGridR(1, GridRemesas_Lineas, "Ref_Mandato", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Fecha_Mandato", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Notificar_Cambio_Mandato", zModTipos.TipoRes.ColumnaNoEditable)
 
-        x.AddGridR(1, GridRemesas_Lineas, "Concepto_Recibo", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Direccion_Cliente", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "CP_Cliente", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Poblacion_Cliente", zModTipos.TipoRes.Columna_No_Editable)
-        x.AddGridR(1, GridRemesas_Lineas, "Codigo_Pais", zModTipos.TipoRes.Columna_No_Editable)
+        x.AddGridR(1, GridRemesas_Lineas, "Concepto_Recibo", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Direccion_Cliente", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "CP_Cliente", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Poblacion_Cliente", zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(1, GridRemesas_Lineas, "Codigo_Pais", zModTipos.TipoRes.ColumnaNoEditable)
     End Sub
 End Class

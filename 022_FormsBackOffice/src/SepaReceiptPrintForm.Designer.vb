@@ -390,7 +390,7 @@ Partial Class SepaReceiptPrintForm
         Me.ReadButton.TabIndex = 7
         Me.ReadButton.Text = "Buscar Vto."
         Me.ReadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnNinguno
+        Me.ReadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'GroupButton
         '
@@ -408,7 +408,7 @@ Partial Class SepaReceiptPrintForm
         Me.GroupButton.TabIndex = 6
         Me.GroupButton.Text = "Agrupar Recibos"
         Me.GroupButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GroupButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnNinguno
+        Me.GroupButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'CreateDueButton
         '
@@ -426,7 +426,7 @@ Partial Class SepaReceiptPrintForm
         Me.CreateDueButton.TabIndex = 5
         Me.CreateDueButton.Text = "Crear Vto. Manual"
         Me.CreateDueButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CreateDueButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnNinguno
+        Me.CreateDueButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'ManualSelectButton
         '
@@ -444,7 +444,7 @@ Partial Class SepaReceiptPrintForm
         Me.ManualSelectButton.TabIndex = 4
         Me.ManualSelectButton.Text = "Selección Manual Vto."
         Me.ManualSelectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ManualSelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnNinguno
+        Me.ManualSelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'CancelLineButton
         '
@@ -462,7 +462,7 @@ Partial Class SepaReceiptPrintForm
         Me.CancelLineButton.TabIndex = 3
         Me.CancelLineButton.Text = "Eliminar Línea"
         Me.CancelLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnNinguno
+        Me.CancelLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'PrintButton
         '
@@ -480,7 +480,7 @@ Partial Class SepaReceiptPrintForm
         Me.PrintButton.TabIndex = 2
         Me.PrintButton.Text = "Imprimir"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnNinguno
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'ExitButton
         '
@@ -498,7 +498,7 @@ Partial Class SepaReceiptPrintForm
         Me.ExitButton.TabIndex = 1
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'PrintSetupDialog
         '

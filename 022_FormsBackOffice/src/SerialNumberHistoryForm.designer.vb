@@ -143,7 +143,7 @@ Partial Class SerialNumberHistoryForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Documento
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(417, 16)
         Me.HelpButton.Name = "Ayuda"
@@ -152,7 +152,7 @@ Partial Class SerialNumberHistoryForm
         Me.HelpButton.TabIndex = 70
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Boton_sin_foco
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ViewMovementsButton
         '
@@ -161,7 +161,7 @@ Partial Class SerialNumberHistoryForm
         Me.ViewMovementsButton.ConHover = True
         Me.ViewMovementsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ViewMovementsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ViewMovementsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.ViewMovementsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ViewMovementsButton.Image = Nothing
         Me.ViewMovementsButton.Location = New System.Drawing.Point(764, 16)
         Me.ViewMovementsButton.Name = "ConsultarMov"

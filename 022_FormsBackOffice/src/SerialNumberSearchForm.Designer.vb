@@ -182,7 +182,7 @@ Partial Class SerialNumberSearchForm
         Me.HistoryButton.ConHover = True
         Me.HistoryButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HistoryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HistoryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Historico
+        Me.HistoryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HistoryButton.Image = Nothing
         Me.HistoryButton.Location = New System.Drawing.Point(516, 16)
         Me.HistoryButton.Name = "Historico"
@@ -191,7 +191,7 @@ Partial Class SerialNumberSearchForm
         Me.HistoryButton.TabIndex = 69
         Me.HistoryButton.Text = "Histórico"
         Me.HistoryButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HistoryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Historico
+        Me.HistoryButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

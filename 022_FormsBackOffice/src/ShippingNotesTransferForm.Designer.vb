@@ -208,7 +208,7 @@ Partial Class ShippingNotesTransferForm
         Me.PrintButton.TabIndex = 98
         Me.PrintButton.Text = "Imprimir -F2-"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NaranjaT1
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ErrorTitleLabel
         '
@@ -242,7 +242,7 @@ Partial Class ShippingNotesTransferForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FLECHA_ATRAS_BAR
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(85, 14)
         Me.ExitButton.Name = "Salir"
@@ -251,7 +251,7 @@ Partial Class ShippingNotesTransferForm
         Me.ExitButton.TabIndex = 96
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NaranjaT4
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SaveButton
         '
@@ -269,7 +269,7 @@ Partial Class ShippingNotesTransferForm
         Me.SaveButton.TabIndex = 123
         Me.SaveButton.Text = "Grabar Albaranes"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NaranjaT1
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'EditButton
         '
@@ -287,7 +287,7 @@ Partial Class ShippingNotesTransferForm
         Me.EditButton.TabIndex = 122
         Me.EditButton.Text = "Editar Albarán"
         Me.EditButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EditButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NaranjaT1
+        Me.EditButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label8
         '

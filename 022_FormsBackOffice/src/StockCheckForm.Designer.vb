@@ -139,7 +139,7 @@ Partial Class StockCheckForm
         Me.ZeroOutButton.BackColor = System.Drawing.Color.Transparent
         Me.ZeroOutButton.ConHover = True
         Me.ZeroOutButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ZeroOutButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.ZeroOutButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ZeroOutButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZeroOutButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ZeroOutButton.Image = Nothing
@@ -169,7 +169,7 @@ Partial Class StockCheckForm
         Me.ImportItemsButton.BackColor = System.Drawing.Color.Transparent
         Me.ImportItemsButton.ConHover = True
         Me.ImportItemsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ImportItemsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.ImportItemsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ImportItemsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImportItemsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ImportItemsButton.Image = Nothing
@@ -188,7 +188,7 @@ Partial Class StockCheckForm
         Me.ImportTycButton.BackColor = System.Drawing.Color.Transparent
         Me.ImportTycButton.ConHover = True
         Me.ImportTycButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ImportTycButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.ImportTycButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ImportTycButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImportTycButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ImportTycButton.Image = Nothing
@@ -220,7 +220,7 @@ Partial Class StockCheckForm
         Me.SendStockCheckButton.BackColor = System.Drawing.Color.Transparent
         Me.SendStockCheckButton.ConHover = True
         Me.SendStockCheckButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SendStockCheckButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.SendStockCheckButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.SendStockCheckButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SendStockCheckButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SendStockCheckButton.Image = Nothing
@@ -239,7 +239,7 @@ Partial Class StockCheckForm
         Me.PrintStockCheckValuationButton.BackColor = System.Drawing.Color.Transparent
         Me.PrintStockCheckValuationButton.ConHover = True
         Me.PrintStockCheckValuationButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrintStockCheckValuationButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.PrintStockCheckValuationButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.PrintStockCheckValuationButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintStockCheckValuationButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PrintStockCheckValuationButton.Image = Nothing
@@ -258,7 +258,7 @@ Partial Class StockCheckForm
         Me.PrintStockCheckButton.BackColor = System.Drawing.Color.Transparent
         Me.PrintStockCheckButton.ConHover = True
         Me.PrintStockCheckButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PrintStockCheckButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.PrintStockCheckButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.PrintStockCheckButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrintStockCheckButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PrintStockCheckButton.Image = Nothing
@@ -526,7 +526,7 @@ Partial Class StockCheckForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Informacion
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(29, 55)
         Me.HelpButton.Name = "Ayuda"
@@ -535,7 +535,7 @@ Partial Class StockCheckForm
         Me.HelpButton.TabIndex = 5
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Informacion
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'RegularizeButton
         '
@@ -544,7 +544,7 @@ Partial Class StockCheckForm
         Me.RegularizeButton.ConHover = True
         Me.RegularizeButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.RegularizeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RegularizeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Editar
+        Me.RegularizeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RegularizeButton.Image = Nothing
         Me.RegularizeButton.Location = New System.Drawing.Point(29, 15)
         Me.RegularizeButton.Name = "btnRegularizar"
@@ -553,7 +553,7 @@ Partial Class StockCheckForm
         Me.RegularizeButton.TabIndex = 2
         Me.RegularizeButton.Text = "Regularizar"
         Me.RegularizeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RegularizeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Editar
+        Me.RegularizeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -562,7 +562,7 @@ Partial Class StockCheckForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Izquierda_Blanco
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(29, 187)
         Me.ExitButton.Name = "btnSalir"
@@ -670,7 +670,7 @@ Partial Class StockCheckForm
         Me.LoadIntervalButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadIntervalButton.ConHover = True
         Me.LoadIntervalButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadIntervalButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.LoadIntervalButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LoadIntervalButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadIntervalButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadIntervalButton.Image = Nothing
@@ -689,7 +689,7 @@ Partial Class StockCheckForm
         Me.LoadMovementsButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadMovementsButton.ConHover = True
         Me.LoadMovementsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadMovementsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.LoadMovementsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LoadMovementsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadMovementsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadMovementsButton.Image = Nothing
@@ -708,7 +708,7 @@ Partial Class StockCheckForm
         Me.LoadAllItemsButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadAllItemsButton.ConHover = True
         Me.LoadAllItemsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadAllItemsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.LoadAllItemsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LoadAllItemsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadAllItemsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadAllItemsButton.Image = Nothing
@@ -740,7 +740,7 @@ Partial Class StockCheckForm
         Me.LoadIntervalOtherDateButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadIntervalOtherDateButton.ConHover = True
         Me.LoadIntervalOtherDateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadIntervalOtherDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.LoadIntervalOtherDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LoadIntervalOtherDateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadIntervalOtherDateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadIntervalOtherDateButton.Image = Nothing
@@ -759,7 +759,7 @@ Partial Class StockCheckForm
         Me.LoadAllOtherDateButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadAllOtherDateButton.ConHover = True
         Me.LoadAllOtherDateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadAllOtherDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.recortado
+        Me.LoadAllOtherDateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LoadAllOtherDateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadAllOtherDateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadAllOtherDateButton.Image = Nothing

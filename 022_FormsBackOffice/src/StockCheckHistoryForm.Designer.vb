@@ -77,9 +77,9 @@ Partial Class StockCheckHistoryForm
         Me.LoadButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonVistaNoFoco
+        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Carpeta
+        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.LoadButton.Image = Nothing
         Me.LoadButton.Location = New System.Drawing.Point(437, 65)
         Me.LoadButton.Name = "CmdCargar"
@@ -88,7 +88,7 @@ Partial Class StockCheckHistoryForm
         Me.LoadButton.TabIndex = 436
         Me.LoadButton.Text = "CARGAR"
         Me.LoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Fijo
+        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Label2
         '
@@ -196,7 +196,7 @@ Partial Class StockCheckHistoryForm
         Me.ViewButton.ConHover = True
         Me.ViewButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ViewButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ViewButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Impresora_Visualizar
+        Me.ViewButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.VistaPrevia
         Me.ViewButton.Image = Nothing
         Me.ViewButton.Location = New System.Drawing.Point(458, 11)
         Me.ViewButton.Name = "cmdVisualizar"
@@ -223,7 +223,7 @@ Partial Class StockCheckHistoryForm
         Me.ExitButton.TabIndex = 4
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Remarcado
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FileListBox
         '

@@ -132,7 +132,7 @@ Partial Class StockClearForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BorrarTodo
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(560, 16)
         Me.AcceptButton.Name = "TellaNoBotonSinFoco2"

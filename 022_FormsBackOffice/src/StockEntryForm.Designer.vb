@@ -182,7 +182,7 @@ Partial Class StockEntryForm
         Me.PartialLoadButton.TabIndex = 5
         Me.PartialLoadButton.Text = "Carga Selectiva de Artículos"
         Me.PartialLoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PartialLoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonHTML
+        Me.PartialLoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ImportFileButton
         '
@@ -200,7 +200,7 @@ Partial Class StockEntryForm
         Me.ImportFileButton.TabIndex = 4
         Me.ImportFileButton.Text = "Importar de Fichero"
         Me.ImportFileButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ImportFileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonHTML
+        Me.ImportFileButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DeleteScreenButton
         '
@@ -218,7 +218,7 @@ Partial Class StockEntryForm
         Me.DeleteScreenButton.TabIndex = 3
         Me.DeleteScreenButton.Text = "Borrar Pantalla"
         Me.DeleteScreenButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonHTML
+        Me.DeleteScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LoadWarehouseButton
         '
@@ -236,7 +236,7 @@ Partial Class StockEntryForm
         Me.LoadWarehouseButton.TabIndex = 2
         Me.LoadWarehouseButton.Text = "Cargar Todos los Artículos de un Almacén"
         Me.LoadWarehouseButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadWarehouseButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonHTML
+        Me.LoadWarehouseButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LoadAllButton
         '
@@ -254,7 +254,7 @@ Partial Class StockEntryForm
         Me.LoadAllButton.TabIndex = 1
         Me.LoadAllButton.Text = "Cargar Todos los Artículos"
         Me.LoadAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonHTML
+        Me.LoadAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupBox1
         '

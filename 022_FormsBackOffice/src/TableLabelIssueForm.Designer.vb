@@ -132,7 +132,7 @@ Partial Class TableLabelIssueForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Interrogante
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(398, 22)
         Me.HelpButton.Name = "btnAyuda"
@@ -141,7 +141,7 @@ Partial Class TableLabelIssueForm
         Me.HelpButton.TabIndex = 1
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Hoja
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -150,7 +150,7 @@ Partial Class TableLabelIssueForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Puerta
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(70, 22)
         Me.ExitButton.Name = "btnSalir"
@@ -159,7 +159,7 @@ Partial Class TableLabelIssueForm
         Me.ExitButton.TabIndex = 0
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Puerta
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'IssueLabelsButton
         '
@@ -168,7 +168,7 @@ Partial Class TableLabelIssueForm
         Me.IssueLabelsButton.ConHover = True
         Me.IssueLabelsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.IssueLabelsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.IssueLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Impresora
+        Me.IssueLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Imprimir
         Me.IssueLabelsButton.Image = Nothing
         Me.IssueLabelsButton.Location = New System.Drawing.Point(726, 22)
         Me.IssueLabelsButton.Name = "btnEmitirEtiquetas"
@@ -177,7 +177,7 @@ Partial Class TableLabelIssueForm
         Me.IssueLabelsButton.TabIndex = 2
         Me.IssueLabelsButton.Text = "EMITIR ETIQUETAS"
         Me.IssueLabelsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.IssueLabelsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Impresora
+        Me.IssueLabelsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imprimir
         '
         'DesignCombo
         '

@@ -159,7 +159,7 @@ Partial Class TransferenciasSepaForm
         Me.Fecha_Y_Hora_Emision.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Fecha_Y_Hora_Emision.Value = Nothing
         Me.Fecha_Y_Hora_Emision.VerCeros = False
-        Me.Fecha_Y_Hora_Emision.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.FechaHoraCorta
+        Me.Fecha_Y_Hora_Emision.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.Larga
         Me.Fecha_Y_Hora_Emision.VerFechaLimite = New Date(1900, 1, 1, 0, 0, 0, 0)
         'Total_Transferencia
         Me.Total_Transferencia.BackColor = System.Drawing.Color.WhiteSmoke
@@ -172,7 +172,7 @@ Partial Class TransferenciasSepaForm
         Me.Total_Transferencia.TabIndex = 4
         Me.Total_Transferencia.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Transferencia.Value = Nothing
-        Me.Total_Transferencia.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimales2
+        Me.Total_Transferencia.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Transferencia.VerFechaLimite = New Date(CType(0, Long))
         'EmissionDateLabel
         Me.EmissionDateLabel.AutoSize = True

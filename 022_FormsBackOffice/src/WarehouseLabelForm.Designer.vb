@@ -315,7 +315,7 @@ Partial Class WarehouseLabelForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar_16x16
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(23, 15)
         Me.ExitButton.Name = "btnSalir"
@@ -330,7 +330,7 @@ Partial Class WarehouseLabelForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda_16x16
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(177, 15)
         Me.HelpButton.Name = "btnAyuda"
@@ -345,7 +345,7 @@ Partial Class WarehouseLabelForm
         Me.PrintLabelsButton.ConHover = True
         Me.PrintLabelsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.PrintLabelsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PrintLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Imprimir_16x16
+        Me.PrintLabelsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Imprimir
         Me.PrintLabelsButton.Image = Nothing
         Me.PrintLabelsButton.Location = New System.Drawing.Point(331, 15)
         Me.PrintLabelsButton.Name = "btnEmitirEtiquetas"
