@@ -2347,7 +2347,7 @@ Partial Class BudgetForm
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExportDropDown, Me.OpenButton, Me.SaveButton, Me.CancelButton, Me.SearchButton, Me.FirstPageButton, Me.LastPageButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Predeterminado
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.MainToolStrip.TabIndex = 33
         Me.MainToolStrip.Text = "ToolStrip1"

@@ -3066,7 +3066,7 @@ Partial Class CustomerEditForm2
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSendButton, Me.GuardarToolButton, Me.ToolbarSaveButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 675)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Rojo
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(937, 25)
         Me.ActionToolStrip.TabIndex = 32
         Me.ActionToolStrip.Text = "ToolStrip1"

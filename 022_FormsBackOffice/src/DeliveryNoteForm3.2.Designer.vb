@@ -2399,7 +2399,7 @@ Partial Class DeliveryNoteForm3
         Me.ToolStripMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintDropDownButton, Me.PreviousRecordButton, Me.SearchButton, Me.FirstRecordButton, Me.NextRecordButton, Me.LastRecordButton, Me.SaveButton, Me.PrintButton, Me.CloseButton, Me.RefreshButton, Me.ExportButton})
         Me.ToolStripMenu.Location = New System.Drawing.Point(0, 679)
         Me.ToolStripMenu.Name = "ToolStrip1"
-        Me.ToolStripMenu.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Plateado
+        Me.ToolStripMenu.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ToolStripMenu.Size = New System.Drawing.Size(984, 25)
         Me.ToolStripMenu.TabIndex = 33
         Me.ToolStripMenu.Text = "ToolStrip1"

@@ -523,7 +523,7 @@ Partial Class FabricationMaintenanceForm
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnListarMP, Me.btnListarOrden, Me.btnListarOR, Me.ToolStripButtonImprimirEtiquetas, Me.btnOrdenFabricacion, Me.btnListarProducto})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 633)
         Me.ToolStrip1.Name = "ToolStrip1"
-        Me.ToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Defecto
+        Me.ToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ToolStrip1.Size = New System.Drawing.Size(919, 25)
         Me.ToolStrip1.TabIndex = 33
         Me.ToolStrip1.Text = "ToolStrip1"

@@ -1199,7 +1199,7 @@ Partial Class FacturasSustitutivasForm
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 675)
         Me.MainToolStrip.Name = "ToolStrip1"
         Me.MainToolStrip.Padding = New System.Windows.Forms.Padding(0, 0, 1, 5)
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Azul
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Azul
         Me.MainToolStrip.Size = New System.Drawing.Size(986, 28)
         Me.MainToolStrip.TabIndex = 33
         Me.MainToolStrip.Text = "ToolStrip1"

@@ -368,7 +368,7 @@ Partial Class LoteForm
     Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToggleLoteButton, Me.ToolSeparator, Me.CopyLoteButton})
     Me.BottomToolStrip.Location = New System.Drawing.Point(0, 654)
     Me.BottomToolStrip.Name = "tsInferior"
-    Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Descripcion
+    Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
     Me.BottomToolStrip.Size = New System.Drawing.Size(902, 25)
     Me.BottomToolStrip.TabIndex = 34
     Me.BottomToolStrip.Text = "ToolStrip1"

@@ -366,7 +366,7 @@ Partial Class PedidosCentralForm
         Me.BottomToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 544)
         Me.BottomToolStrip.Name = "tsInferior"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Azul
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Azul
         Me.BottomToolStrip.Size = New System.Drawing.Size(923, 46)
         Me.BottomToolStrip.TabIndex = 32
         Me.BottomToolStrip.Text = "ToolStrip1"

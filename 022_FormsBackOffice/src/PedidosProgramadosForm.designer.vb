@@ -1820,7 +1820,7 @@ Partial Class PedidosProgramadosForm
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintOrderButton, Me.TransferToDeliveryNoteButton, Me.TransferToManufacturingButton, Me.UpdatePricesButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Ninguno
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(904, 25)
         Me.ActionToolStrip.TabIndex = 40
         Me.ActionToolStrip.Text = "ToolStrip1"

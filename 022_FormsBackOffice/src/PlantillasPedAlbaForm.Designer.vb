@@ -335,7 +335,7 @@ Partial Class PlantillasPedAlbaForm
         Me.BottomToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 478)
         Me.BottomToolStrip.Name = "tsInferior"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Naranja
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(697, 23)
         Me.BottomToolStrip.TabIndex = 37
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -1603,7 +1603,7 @@ Partial Public Class PurchaseDeliveryNoteForm
         Me.BottomToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 640)
         Me.BottomToolStrip.Name = "tsInferior"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Predeterminado
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(974, 69)
         Me.BottomToolStrip.TabIndex = 31
         Me.BottomToolStrip.Text = "ToolStrip1"

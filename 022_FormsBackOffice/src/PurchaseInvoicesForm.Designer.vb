@@ -1623,7 +1623,7 @@ Partial Class PurchaseInvoicesForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TransferButton, Me.ModifyTotalsButton, Me.RestoreTotalsButton, Me.PaymentReturnButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.BottomToolStrip.Name = "tsInferior"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Acceso
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(969, 25)
         Me.BottomToolStrip.TabIndex = 388
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -1335,7 +1335,7 @@ Partial Class PurchaseOrdersForm
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PlantillasButton, Me.ImprimirPedidoButton, Me.ImportarButton, Me.CrearArticulosButton, Me.TraspasarSerieButton, Me.VerStockLineaButton, Me.VerTyCButton, Me.TeldalinButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 668)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Azul
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Azul
         Me.MainToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.MainToolStrip.TabIndex = 32
         Me.MainToolStrip.Text = "ToolStrip1"

@@ -639,7 +639,7 @@ Partial Class RecurringTemplatesForm
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintOrderButton, Me.TransferToSalesNoteButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 676)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.RojoPDP
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(988, 25)
         Me.ActionToolStrip.TabIndex = 41
         Me.ActionToolStrip.Text = "ToolStrip1"

@@ -519,7 +519,7 @@ Partial Class RegularizacionesForm
         Me.ActionsToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportButton, Me.ViewStockButton})
         Me.ActionsToolStrip.Location = New System.Drawing.Point(0, 531)
         Me.ActionsToolStrip.Name = "ToolStrip1"
-        Me.ActionsToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Azul
+        Me.ActionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Azul
         Me.ActionsToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.ActionsToolStrip.TabIndex = 35
         Me.ActionsToolStrip.Text = "ToolStrip1"

@@ -4,7 +4,7 @@ Imports CapaUtil
 Imports Infragistics.Win.UltraWinEditors
 Imports System.Data.SqlClient
 Imports CapaUtil.Utilidades
-Imports CapaUtil.ToolStripBDP
+Imports CapaUtil.ToolStripRENVEREL
 Imports CapaUtil.Cultura
 Imports CapaUtil.Construcción
 Imports CapaUtil.zHerramientas

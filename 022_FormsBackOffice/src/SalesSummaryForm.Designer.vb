@@ -393,7 +393,7 @@ Partial Class SalesSummaryForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintButton, Me.BottomSeparator})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 486)
         Me.BottomToolStrip.Name = "tsInferior"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Blanco
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(747, 25)
         Me.BottomToolStrip.TabIndex = 33
         Me.BottomToolStrip.Text = "ToolStrip1"

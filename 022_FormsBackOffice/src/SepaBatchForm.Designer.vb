@@ -747,7 +747,7 @@ Partial Class SepaBatchForm
         Me.ActionToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Estandar
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(974, 25)
         Me.ActionToolStrip.TabIndex = 34
         Me.ActionToolStrip.Text = "ToolStrip1"

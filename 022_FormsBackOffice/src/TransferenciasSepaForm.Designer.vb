@@ -491,7 +491,7 @@ Partial Class TransferenciasSepaForm
         Me.ToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.ToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.ToolStrip.Name = "ToolStrip1"
-        Me.ToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office2003
+        Me.ToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ToolStrip.Size = New System.Drawing.Size(974, 25)
         Me.ToolStrip.TabIndex = 34
         Me.ToolStrip.Text = "ToolStrip1"

@@ -563,7 +563,7 @@ Partial Class WarehouseTransferForm2
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportButton, Me.VerStockButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 541)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office2003
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.ActionToolStrip.TabIndex = 34
         Me.ActionToolStrip.Text = "ToolStrip1"
