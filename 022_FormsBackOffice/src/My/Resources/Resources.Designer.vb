@@ -435,5 +435,15 @@ Namespace My.Resources
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Icon.
+        '''</summary>
+        Friend ReadOnly Property ICO() As System.Drawing.Icon
+            Get
+                Dim obj As Object = ResourceManager.GetObject("ICO", resourceCulture)
+                Return CType(obj,System.Drawing.Icon)
+            End Get
+        End Property
     End Module
 End Namespace
