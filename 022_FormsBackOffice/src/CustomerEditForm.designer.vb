@@ -324,4 +324,7 @@ Partial Class CustomerEditForm
     Friend WithEvents _traceabilityPostalCodeEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _twentyFourthLabel As System.Windows.Forms.Label
     Friend WithEvents _longFiscalNameEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents GridPersonasContacto As CapaUtil.TellaNoGrid
+    Friend WithEvents GridClientes_Delegaciones As CapaUtil.TellaNoGrid
+    Friend WithEvents GridClientes_PreciosPactadosArticulos As CapaUtil.TellaNoGrid
 End Class

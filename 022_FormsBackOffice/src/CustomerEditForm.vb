@@ -11,7 +11,7 @@ Partial Public Class CustomerEditForm
         restriccionArticulo.GridInfo_Tabla = "Articulos"
         ' The lookup searches Articulos by Codigo and writes the matching Descripcion into the
         ' grid column named Descripcion, so that column name must stay in step with the one
-        ' registered for lhn.
+        ' registered for GridClientes_PreciosPactadosArticulos.
         restriccionArticulo.GridInfo_Buscar = "Codigo"
         restriccionArticulo.GridInfo_Mostrar = "Descripcion"
         restriccionArticulo.GridInfo_ColumnaDestino = "Descripcion"
@@ -69,11 +69,11 @@ Partial Public Class CustomerEditForm
         x.Add(Numero_Identificacion_Local_TarjetasPrepago, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
         'Sección 2 Multiples Direcciones de Envio
-        x.AddGrid(lgh, CapaUtil.zModTipos.TipoRes.GridEditable)
+        x.AddGrid(GridPersonasContacto, CapaUtil.zModTipos.TipoRes.GridEditable)
         ' Codigo and Linea are label columns in every grid here, so the user cannot type the row
         ' key.
-        x.AddGridR(lgh, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
-        x.AddGridR(lgh, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.AddGridR(GridPersonasContacto, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.AddGridR(GridPersonasContacto, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
 
         x.Add(Nombre_Fiscal_Largo, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
@@ -94,14 +94,14 @@ Partial Public Class CustomerEditForm
         x.Add(Telefono2_Envio, CapaUtil.zModTipos.TipoRes.Texto, Nothing)  ' Puede ser vacio => Import Dic 2010
         x.Add(Fax_Envio, CapaUtil.zModTipos.TipoRes.Texto, Nothing)      ' Puede ser vacio => Import Dic 2010
 
-        x.AddGrid(lgk, CapaUtil.zModTipos.TipoRes.GridEditable)
-        x.AddGridR(lgk, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
-        x.AddGridR(lgk, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.AddGrid(GridClientes_Delegaciones, CapaUtil.zModTipos.TipoRes.GridEditable)
+        x.AddGridR(GridClientes_Delegaciones, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
+        x.AddGridR(GridClientes_Delegaciones, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing)
         ' The postcode column uses the Poblaciones lookup, which returns Codigo, Poblacion and
         ' Provincia.
-        x.AddGridR(lgk, "Codigo_Postal", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionPoblacion)
+        x.AddGridR(GridClientes_Delegaciones, "Codigo_Postal", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionPoblacion)
         ' The agency column uses the Agencias_Transporte lookup, which returns Codigo and Nombre.
-        x.AddGridR(lgk, "Codigo_Agencia", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionAgencia)
+        x.AddGridR(GridClientes_Delegaciones, "Codigo_Agencia", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionAgencia)
 
         'Sección 3 Condiciones Comerciales: Numerico
         x.Add(Num_Copias_Fra, CapaUtil.zModTipos.TipoRes.Numerico9, 1)
@@ -198,30 +198,30 @@ Partial Public Class CustomerEditForm
         x.Add(EMail_Banco, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
         x.Add(SEPA_Codigo_Pais, CapaUtil.zModTipos.TipoRes.Texto, Nothing)    ' Puede ser vacio => Import Dic 2010
 
-        x.AddGrid(lhn, CapaUtil.zModTipos.TipoRes.GridEditable)
-        x.AddGridR(lhn, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
-        x.AddGridR(lhn, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGrid(GridClientes_PreciosPactadosArticulos, CapaUtil.zModTipos.TipoRes.GridEditable)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         ' This article column is the only grid column that uses the article lookup.
-        x.AddGridR(lhn, "Articulo", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionArticulo)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Articulo", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, restriccionArticulo)
 
         ' The article lookup fills this column when an article is chosen, and it stays plain text
         ' so the description can still be typed.
-        x.AddGridR(lhn, "Descripcion", CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Descripcion", CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
 
         ' Prices with and without VAT are registered separately, and nothing in this method
         ' derives one from the other.
-        x.AddGridR(lhn, "Precio_Con_Iva", CapaUtil.zModTipos.TipoRes.Precio, Nothing, Nothing)
-        x.AddGridR(lhn, "Precio_Sin_Iva", CapaUtil.zModTipos.TipoRes.Precio, Nothing, Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Precio_Con_Iva", CapaUtil.zModTipos.TipoRes.Precio, Nothing, Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Precio_Sin_Iva", CapaUtil.zModTipos.TipoRes.Precio, Nothing, Nothing)
 
         ' Two separate discount percentages apply to each special-price row.
-        x.AddGridR(lhn, "Dto1", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
-        x.AddGridR(lhn, "Dto2", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Dto1", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Dto2", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
 
         ' Every new special-price row starts with both validity dates at the minimum date.
-        x.AddGridR(lhn, "Fecha_Inicial", CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
-        x.AddGridR(lhn, "Fecha_Final", CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Fecha_Inicial", CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Fecha_Final", CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
 
-        x.AddGridR(lhn, "Porcen_Comision", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
+        x.AddGridR(GridClientes_PreciosPactadosArticulos, "Porcen_Comision", CapaUtil.zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
 
         x.Add(Observaciones, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 

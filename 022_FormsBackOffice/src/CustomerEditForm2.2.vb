@@ -33,7 +33,7 @@ Partial Public Class CustomerEditForm2
 	Friend WithEvents Nombre_Fiscal_Largo As CapaUtil.TellaNoEditorTexto
 
     Private Sub RegisterFocusControls(ByVal x As zClsFoco)
-        ' Lookup over Articulos, used only by the Articulo column of lnw. Codigo is searched, and
+        ' Lookup over Articulos, used only by the Articulo column of GridClientes_PreciosPactadosArticulos. Codigo is searched, and
         ' Descripcion is both displayed and written back into the grid.
         Dim lrep As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         lrep.ColumnaBotonBusqueda = True
@@ -96,17 +96,17 @@ Partial Public Class CustomerEditForm2
         x.Add(Me.Numero_Identificacion_Local_TarjetasPrepago, zModTipos.TipoRes.Ninguna)
 
 
-        ' Only the key columns Codigo and Linea of lnb are registered. Unlike lnw, this grid is
+        ' Only the key columns Codigo and Linea of GridPersonasContacto are registered. Unlike GridClientes_PreciosPactadosArticulos, this grid is
         ' added for every installation.
-        x.AddGrid(Me.lnb, zModTipos.TipoRes.GridEditable)
-        x.AddGridR(Me.lnb, "Codigo", zModTipos.TipoRes.Ninguna)
-        x.AddGridR(Me.lnb, "Linea", zModTipos.TipoRes.Ninguna)
+        x.AddGrid(Me.GridPersonasContacto, zModTipos.TipoRes.GridEditable)
+        x.AddGridR(Me.GridPersonasContacto, "Codigo", zModTipos.TipoRes.Ninguna)
+        x.AddGridR(Me.GridPersonasContacto, "Linea", zModTipos.TipoRes.Ninguna)
 
         x.Add(Me.Nombre_Fiscal_Largo, zModTipos.TipoRes.Ninguna)
 
         ' This test is the exact complement of the one around LimiteCredito. A ObneVan
         ' installation gets LimiteCredito but none of the commercial, bank or SEPA fields, and no
-        ' lnw grid. Every other installation gets the reverse.
+        ' GridClientes_PreciosPactadosArticulos grid. Every other installation gets the reverse.
         If MyBase.zPrincipal.BaseDatosCliente <> zGlobal.IDCliente.ClientePais_ObneVan Then
             'Datos Comerciales
             x.Add(Me.Representante, zModTipos.TipoRes.Ninguna)
@@ -161,25 +161,25 @@ Partial Public Class CustomerEditForm2
 
             x.Add(Me.SEPA_Codigo_Pais, zModTipos.TipoRes.Ninguna)
 
-            x.AddGrid(Me.lnw, zModTipos.TipoRes.GridEditable)
-            x.AddGridR(Me.lnw, "Codigo", zModTipos.TipoRes.Ninguna)
-            x.AddGridR(Me.lnw, "Linea", zModTipos.TipoRes.Ninguna)
+            x.AddGrid(Me.GridClientes_PreciosPactadosArticulos, zModTipos.TipoRes.GridEditable)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Codigo", zModTipos.TipoRes.Ninguna)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Linea", zModTipos.TipoRes.Ninguna)
             ' The Articulo cell is looked up through lrep. The typed value is searched in
             ' Articulos.Codigo, and that article's Descripcion is copied into this grid's
             ' Descripcion column.
-            x.AddGridR(Me.lnw, "Articulo", zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, lrep)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Articulo", zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, lrep)
             ' This column is read-only because its value comes from the Articulo lookup, which
             ' names Descripcion as lrep.GridInfo_ColumnaDestino.
-            x.AddGridR(Me.lnw, "Descripcion", zModTipos.TipoRes.ColumnaNoEditable)
-            x.AddGridR(Me.lnw, "Precio_Con_Iva", zModTipos.TipoRes.Precio)
-            x.AddGridR(Me.lnw, "Precio_Sin_Iva", zModTipos.TipoRes.Precio)
-            x.AddGridR(Me.lnw, "Dto1", zModTipos.TipoRes.Numerico)
-            x.AddGridR(Me.lnw, "Dto2", zModTipos.TipoRes.Numerico)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Descripcion", zModTipos.TipoRes.ColumnaNoEditable)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Precio_Con_Iva", zModTipos.TipoRes.Precio)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Precio_Sin_Iva", zModTipos.TipoRes.Precio)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Dto1", zModTipos.TipoRes.Numerico)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Dto2", zModTipos.TipoRes.Numerico)
             ' Both validity dates pass zSQL.FechaMinima, the same value used for Fecha_Nacimiento
             ' and Fecha_CaducidadTarjeta.
-            x.AddGridR(Me.lnw, "Fecha_Inicial", zModTipos.TipoRes.FechaCorta, zSQL.FechaMinima)
-            x.AddGridR(Me.lnw, "Fecha_Final", zModTipos.TipoRes.FechaCorta, zSQL.FechaMinima)
-            x.AddGridR(Me.lnw, "Porcen_Comision", zModTipos.TipoRes.Numerico)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Fecha_Inicial", zModTipos.TipoRes.FechaCorta, zSQL.FechaMinima)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Fecha_Final", zModTipos.TipoRes.FechaCorta, zSQL.FechaMinima)
+            x.AddGridR(Me.GridClientes_PreciosPactadosArticulos, "Porcen_Comision", zModTipos.TipoRes.Numerico)
         End If
 
         'Cliente con Configuraciones logicas diferentes y con opcion LOV activa, en representacion ponemos Codigo alternativo

@@ -289,4 +289,6 @@ Partial Public Class CustomerForm
     Friend WithEvents FichaEntrada5 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Label31 As Label
     Friend WithEvents NombreFiscalLargo As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents uGrid_Clientes_CCC As CapaUtil.TellaNoGrid
+    Friend WithEvents uGrid_Clientes_Precios As CapaUtil.TellaNoGrid
 End Class

@@ -89,4 +89,7 @@ Partial Class DeliveryNoteForm2
     Friend WithEvents SecondSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents SecondSearchLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents PrintDialog As System.Windows.Forms.PrintDialog
+    Friend WithEvents Grid_Busq_Albaranes As CapaUtil.TellaNoGrid
+    Friend WithEvents Grid_Resumen_Forma_Pago As CapaUtil.TellaNoGrid
+    Friend WithEvents ShippingLabel As CapaUtil.TellaNoLabelAsociado
 End Class

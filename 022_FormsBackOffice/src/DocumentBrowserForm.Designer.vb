@@ -27,4 +27,7 @@ Partial Class DocumentBrowserForm
     Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ltsCab As CapaUtil.TellaNoGrid
+    Friend WithEvents ltsAlb As CapaUtil.TellaNoGrid
+    Friend WithEvents ltsDoc As CapaUtil.TellaNoGrid
 End Class
