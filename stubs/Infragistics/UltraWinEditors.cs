@@ -47,9 +47,15 @@ namespace Infragistics.Win.UltraWinEditors
     }
     public delegate void EditorButtonEventHandler(object sender, EditorButtonEventArgs e);
 
+    /// <summary>Base of the editors with buttons: what a caller reaches through that type, the data filter.</summary>
+    public abstract class EditorButtonControlBase : TextBox
+    {
+        public abstract IEditorDataFilter DataFilter { get; set; }
+    }
+
     /// <summary>Base of the text-like editors: a TextBox holding a Value.</summary>
     [DefaultBindingProperty("Value")]
-    public class TextEditorControlBase : TextBox, ISupportInitialize, IEditorOwnerControl
+    public class TextEditorControlBase : EditorButtonControlBase, ISupportInitialize, IEditorOwnerControl
     {
         private readonly AppearanceHolder appearance;
         private readonly EmbeddableEditorBase editor;
@@ -77,7 +83,7 @@ namespace Infragistics.Win.UltraWinEditors
         public AppearanceBase Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
         public void ResetAppearance() { appearance.Reset(); }
         public EmbeddableEditorBase Editor { get { return editor; } }
-        public IEditorDataFilter DataFilter { get { return editor.DataFilter; } set { editor.DataFilter = value; ShowValue(); } }
+        public override IEditorDataFilter DataFilter { get { return editor.DataFilter; } set { editor.DataFilter = value; ShowValue(); } }
         public new UIElementBorderStyle BorderStyle { get; set; }
         public EditorButtonsCollection ButtonsLeft { get { return buttonsLeft; } }
         public EditorButtonsCollection ButtonsRight { get { return buttonsRight; } }

@@ -25,6 +25,9 @@ namespace Infragistics.Win.UltraWinTabControl
 
         public UltraTab() { }
         public UltraTab(string key, string text) { Key = key; this.text = text; }
+        /// <summary>The designer's form for a tab that starts as the selected one.</summary>
+        public UltraTab(bool selected) { initiallySelected = selected; }
+        internal bool initiallySelected;
 
         public string Key { get; set; }
         public string Text { get { return text; } set { text = value; Control?.Invalidate(); } }
@@ -53,7 +56,7 @@ namespace Infragistics.Win.UltraWinTabControl
         public UltraTab this[string key] { get { return tabs.Find(t => string.Equals(t.Key, key, StringComparison.OrdinalIgnoreCase)); } }
         public UltraTab Add(UltraTab tab) { tab.Control = owner; tabs.Add(tab); owner.OnTabsChanged(); return tab; }
         public UltraTab Add(string key, string text) { return Add(new UltraTab(key, text)); }
-        public void AddRange(UltraTab[] range) { foreach (var t in range) { t.Control = owner; tabs.Add(t); } owner.OnTabsChanged(); }
+        public void AddRange(UltraTab[] range) { foreach (var t in range) { t.Control = owner; tabs.Add(t); } owner.OnTabsChanged(); foreach (var t in range) if (t.initiallySelected) t.Selected = true; }
         public void Remove(UltraTab tab) { tabs.Remove(tab); owner.OnTabsChanged(); }
         public bool Exists(string key) { return this[key] != null; }
         public int IndexOf(UltraTab tab) { return tabs.IndexOf(tab); }

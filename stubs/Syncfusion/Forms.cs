@@ -15,6 +15,7 @@ namespace Syncfusion.Windows.Forms
         public Color CaptionBarColor { get; set; }
         public int CaptionBarHeight { get; set; } = 30;
         public Color CaptionButtonColor { get; set; }
+        public Color CaptionButtonHoverColor { get; set; }
         public Font CaptionFont { get; set; }
         public Color CaptionForeColor { get; set; }
         public Color MetroColor { get; set; }
