@@ -67,6 +67,29 @@ Public Class zClsFoco
         End Get
     End Property
 
+    ''' <summary>
+    ''' Index of the focused field in registration order.
+    ''' </summary>
+    Public ReadOnly Property IL_Indice() As Integer
+        Get
+            Return Puntero
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Moves focus to the next registered field, as Enter does.
+    ''' </summary>
+    Public Sub Siguiente()
+        zEnfocaHaciaAdelante(Puntero + 1)
+    End Sub
+
+    ''' <summary>
+    ''' Moves focus to the previous registered field, as Up does.
+    ''' </summary>
+    Public Sub Anterior()
+        zEnfocaHaciaAtras(Puntero - 1)
+    End Sub
+
     Public Sub Inicializar()        'reinicia foco
         TextoInicialControl = ""
     End Sub
