@@ -9826,3 +9826,63 @@ CREATE TABLE [dbo].[Zonas_Facturacion] (
 )
 GO
 
+
+CREATE TABLE [dbo].[CodigoBarrasCompuesto_Cabecera] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Encriptar] bit NULL,
+    CONSTRAINT [PK_CodigoBarrasCompuesto_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[CodigoBarrasCompuesto_Lineas] (
+    [CodBarrasCompuesto] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Tipo] decimal(1, 0) NULL,
+    [CodigoCampo] decimal(5, 0) NULL,
+    [Texto] varchar(255) NULL,
+    CONSTRAINT [PK_CodigoBarrasCompuesto_Lineas] PRIMARY KEY ([CodBarrasCompuesto], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[ReservasCalendario_Cabecera] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [PerfilPorDefecto] decimal(5, 0) NULL,
+    CONSTRAINT [PK_ReservasCalendario_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[ReservasCalendario_Lineas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Fecha_Inicial] datetime NULL,
+    [Fecha_Final] datetime NULL,
+    [Codigo_Perfil] decimal(5, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_ReservasCalendario_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[TipoAlbaranCompra] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_TipoAlbaranCompra] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[NSerie_Cabecera] (
+    [Articulo] decimal(13, 0) NOT NULL,
+    [N_Serie] varchar(255) NOT NULL,
+    [Activo] bit NULL,
+    [Almacen] decimal(6, 0) NULL,
+    CONSTRAINT [PK_NSerie_Cabecera] PRIMARY KEY ([Articulo], [N_Serie])
+)
+GO
+
+CREATE TABLE [dbo].[PlantillasRecurrentes_Cabecera] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [CodigoCliente] decimal(9, 0) NULL,
+    [Observaciones] varchar(255) NULL,
+    CONSTRAINT [PK_PlantillasRecurrentes_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO

@@ -9,6 +9,8 @@ Partial Public Class DsAlbaranesC
     Private tableAlbaranesC_Lineas As AlbaranesC_LineasDataTable
     Private tableAlbaranesC_Cabecera As AlbaranesC_CabeceraDataTable
     Private tableAlbaranesC_Sublineas As AlbaranesC_SublineasDataTable
+
+    Private relationFK_AlbaranesC_Lineas_AlbaranesC_Cabecera As Global.System.Data.DataRelation
     Private tableAlbaranesC_Sublineas_TyC As AlbaranesC_Sublineas_TyCDataTable
 
     Public Sub New()
@@ -86,6 +88,7 @@ Partial Public Class DsAlbaranesC
                 Me.tableAlbaranesC_Sublineas_TyC.InitVars
             End If
         End If
+        Me.relationFK_AlbaranesC_Lineas_AlbaranesC_Cabecera = Me.Relations("FK_AlbaranesC_Lineas_AlbaranesC_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -102,6 +105,8 @@ Partial Public Class DsAlbaranesC
         MyBase.Tables.Add(Me.tableAlbaranesC_Sublineas)
         Me.tableAlbaranesC_Sublineas_TyC = New AlbaranesC_Sublineas_TyCDataTable()
         MyBase.Tables.Add(Me.tableAlbaranesC_Sublineas_TyC)
+        Me.relationFK_AlbaranesC_Lineas_AlbaranesC_Cabecera = New Global.System.Data.DataRelation("FK_AlbaranesC_Lineas_AlbaranesC_Cabecera", New Global.System.Data.DataColumn() {Me.tableAlbaranesC_Cabecera.Serie_AlbaranColumn, Me.tableAlbaranesC_Cabecera.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableAlbaranesC_Lineas.Serie_AlbaranColumn, Me.tableAlbaranesC_Lineas.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_AlbaranesC_Lineas_AlbaranesC_Cabecera)
     End Sub
 
     Public Delegate Sub AlbaranesC_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As AlbaranesC_LineasRowChangeEvent)

@@ -10,6 +10,12 @@ Partial Public Class DsFacturasC
     Private tableFacturasC_Vtos As FacturasC_VtosDataTable
     Private tableFacturasC_Cabecera As FacturasC_CabeceraDataTable
 
+    Private tableVistaTransferenciasCompras As VistaTransferenciasComprasDataTable
+
+    Private relationFK_FacturasC_Vtos_FacturasC_Cabecera As Global.System.Data.DataRelation
+
+    Private relationFK_FacturasC_Lineas_FacturasC_Cabecera As Global.System.Data.DataRelation
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -38,6 +44,14 @@ Partial Public Class DsFacturasC
     Public ReadOnly Property FacturasC_Cabecera() As FacturasC_CabeceraDataTable
         Get
             Return Me.tableFacturasC_Cabecera
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property VistaTransferenciasCompras() As VistaTransferenciasComprasDataTable
+        Get
+            Return Me.tableVistaTransferenciasCompras
         End Get
     End Property
 
@@ -71,6 +85,14 @@ Partial Public Class DsFacturasC
                 Me.tableFacturasC_Cabecera.InitVars
             End If
         End If
+        Me.relationFK_FacturasC_Lineas_FacturasC_Cabecera = Me.Relations("FK_FacturasC_Lineas_FacturasC_Cabecera")
+        Me.relationFK_FacturasC_Vtos_FacturasC_Cabecera = Me.Relations("FK_FacturasC_Vtos_FacturasC_Cabecera")
+        Me.tableVistaTransferenciasCompras = CType(MyBase.Tables("VistaTransferenciasCompras"),VistaTransferenciasComprasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVistaTransferenciasCompras) Is Nothing) Then
+                Me.tableVistaTransferenciasCompras.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -85,6 +107,12 @@ Partial Public Class DsFacturasC
         MyBase.Tables.Add(Me.tableFacturasC_Vtos)
         Me.tableFacturasC_Cabecera = New FacturasC_CabeceraDataTable()
         MyBase.Tables.Add(Me.tableFacturasC_Cabecera)
+        Me.tableVistaTransferenciasCompras = New VistaTransferenciasComprasDataTable()
+        MyBase.Tables.Add(Me.tableVistaTransferenciasCompras)
+        Me.relationFK_FacturasC_Lineas_FacturasC_Cabecera = New Global.System.Data.DataRelation("FK_FacturasC_Lineas_FacturasC_Cabecera", New Global.System.Data.DataColumn() {Me.tableFacturasC_Cabecera.SerieColumn, Me.tableFacturasC_Cabecera.N_FRAColumn}, New Global.System.Data.DataColumn() {Me.tableFacturasC_Lineas.SerieColumn, Me.tableFacturasC_Lineas.N_FRAColumn}, false)
+        Me.Relations.Add(Me.relationFK_FacturasC_Lineas_FacturasC_Cabecera)
+        Me.relationFK_FacturasC_Vtos_FacturasC_Cabecera = New Global.System.Data.DataRelation("FK_FacturasC_Vtos_FacturasC_Cabecera", New Global.System.Data.DataColumn() {Me.tableFacturasC_Cabecera.SerieColumn, Me.tableFacturasC_Cabecera.N_FRAColumn}, New Global.System.Data.DataColumn() {Me.tableFacturasC_Vtos.SerieColumn, Me.tableFacturasC_Vtos.N_FRAColumn}, false)
+        Me.Relations.Add(Me.relationFK_FacturasC_Vtos_FacturasC_Cabecera)
     End Sub
 
     Public Delegate Sub FacturasC_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As FacturasC_LineasRowChangeEvent)
@@ -1963,6 +1991,683 @@ Partial Public Class DsFacturasC
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub VistaTransferenciasComprasRowChangeEventHandler(ByVal sender As Object, ByVal e As VistaTransferenciasComprasRowChangeEvent)
+
+    Partial Public Class VistaTransferenciasComprasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VistaTransferenciasComprasRow)
+        Private columnFecha_FRA_Prov As Global.System.Data.DataColumn
+        Private columnCod_Proveedor As Global.System.Data.DataColumn
+        Private columnNombre As Global.System.Data.DataColumn
+        Private columnInicio_Cta_IBAN As Global.System.Data.DataColumn
+        Private columnCuenta_Corriente As Global.System.Data.DataColumn
+        Private columnSerie As Global.System.Data.DataColumn
+        Private columnN_FRA As Global.System.Data.DataColumn
+        Private columnN_Linea As Global.System.Data.DataColumn
+        Private columnFecha As Global.System.Data.DataColumn
+        Private columnImporte As Global.System.Data.DataColumn
+        Private columnTransferencia As Global.System.Data.DataColumn
+        Private columnMedio_De_Pago As Global.System.Data.DataColumn
+        Private columnDesc_MedioPago As Global.System.Data.DataColumn
+        Private columnNum_Transferencia As Global.System.Data.DataColumn
+        Private columnPagado As Global.System.Data.DataColumn
+        Private columnFecha_Pago As Global.System.Data.DataColumn
+        Private columnSeleccion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "VistaTransferenciasCompras"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property Fecha_FRA_ProvColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_FRA_Prov
+            End Get
+        End Property
+
+        Public ReadOnly Property Cod_ProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCod_Proveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property NombreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre
+            End Get
+        End Property
+
+        Public ReadOnly Property Inicio_Cta_IBANColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInicio_Cta_IBAN
+            End Get
+        End Property
+
+        Public ReadOnly Property Cuenta_CorrienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCuenta_Corriente
+            End Get
+        End Property
+
+        Public ReadOnly Property SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSerie
+            End Get
+        End Property
+
+        Public ReadOnly Property N_FRAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN_FRA
+            End Get
+        End Property
+
+        Public ReadOnly Property N_LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN_Linea
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property ImporteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImporte
+            End Get
+        End Property
+
+        Public ReadOnly Property TransferenciaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransferencia
+            End Get
+        End Property
+
+        Public ReadOnly Property Medio_De_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMedio_De_Pago
+            End Get
+        End Property
+
+        Public ReadOnly Property Desc_MedioPagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesc_MedioPago
+            End Get
+        End Property
+
+        Public ReadOnly Property Num_TransferenciaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNum_Transferencia
+            End Get
+        End Property
+
+        Public ReadOnly Property PagadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPagado
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Pago
+            End Get
+        End Property
+
+        Public ReadOnly Property SeleccionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSeleccion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VistaTransferenciasComprasRow
+            Get
+                Return CType(Me.Rows(index),VistaTransferenciasComprasRow)
+            End Get
+        End Property
+
+        Public Event VistaTransferenciasComprasRowChanging As VistaTransferenciasComprasRowChangeEventHandler
+
+        Public Event VistaTransferenciasComprasRowChanged As VistaTransferenciasComprasRowChangeEventHandler
+
+        Public Event VistaTransferenciasComprasRowDeleting As VistaTransferenciasComprasRowChangeEventHandler
+
+        Public Event VistaTransferenciasComprasRowDeleted As VistaTransferenciasComprasRowChangeEventHandler
+
+        Public Overloads Sub AddVistaTransferenciasComprasRow(ByVal row As VistaTransferenciasComprasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddVistaTransferenciasComprasRow(ByVal Fecha_FRA_Prov As Date, ByVal Cod_Proveedor As Decimal, ByVal Nombre As String, ByVal Inicio_Cta_IBAN As String, ByVal Cuenta_Corriente As String, ByVal Serie As String, ByVal N_FRA As Decimal, ByVal N_Linea As Decimal, ByVal Fecha As Date, ByVal Importe As Decimal, ByVal Transferencia As Boolean, ByVal Medio_De_Pago As Decimal, ByVal Desc_MedioPago As String, ByVal Num_Transferencia As Decimal, ByVal Pagado As Boolean, ByVal Fecha_Pago As Date, ByVal Seleccion As Boolean) As VistaTransferenciasComprasRow
+            Dim rowVistaTransferenciasComprasRow As VistaTransferenciasComprasRow = CType(Me.NewRow,VistaTransferenciasComprasRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha_FRA_Prov, Cod_Proveedor, Nombre, Inicio_Cta_IBAN, Cuenta_Corriente, Serie, N_FRA, N_Linea, Fecha, Importe, Transferencia, Medio_De_Pago, Desc_MedioPago, Num_Transferencia, Pagado, Fecha_Pago, Seleccion}
+            rowVistaTransferenciasComprasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowVistaTransferenciasComprasRow)
+            Return rowVistaTransferenciasComprasRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VistaTransferenciasComprasDataTable = CType(MyBase.Clone,VistaTransferenciasComprasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VistaTransferenciasComprasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnFecha_FRA_Prov = MyBase.Columns("Fecha_FRA_Prov")
+            Me.columnCod_Proveedor = MyBase.Columns("Cod_Proveedor")
+            Me.columnNombre = MyBase.Columns("Nombre")
+            Me.columnInicio_Cta_IBAN = MyBase.Columns("Inicio_Cta_IBAN")
+            Me.columnCuenta_Corriente = MyBase.Columns("Cuenta_Corriente")
+            Me.columnSerie = MyBase.Columns("Serie")
+            Me.columnN_FRA = MyBase.Columns("N_FRA")
+            Me.columnN_Linea = MyBase.Columns("N_Linea")
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnImporte = MyBase.Columns("Importe")
+            Me.columnTransferencia = MyBase.Columns("Transferencia")
+            Me.columnMedio_De_Pago = MyBase.Columns("Medio_De_Pago")
+            Me.columnDesc_MedioPago = MyBase.Columns("Desc_MedioPago")
+            Me.columnNum_Transferencia = MyBase.Columns("Num_Transferencia")
+            Me.columnPagado = MyBase.Columns("Pagado")
+            Me.columnFecha_Pago = MyBase.Columns("Fecha_Pago")
+            Me.columnSeleccion = MyBase.Columns("Seleccion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnFecha_FRA_Prov = New Global.System.Data.DataColumn("Fecha_FRA_Prov", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_FRA_Prov)
+            Me.columnCod_Proveedor = New Global.System.Data.DataColumn("Cod_Proveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Proveedor)
+            Me.columnNombre = New Global.System.Data.DataColumn("Nombre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre)
+            Me.columnInicio_Cta_IBAN = New Global.System.Data.DataColumn("Inicio_Cta_IBAN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInicio_Cta_IBAN)
+            Me.columnCuenta_Corriente = New Global.System.Data.DataColumn("Cuenta_Corriente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCuenta_Corriente)
+            Me.columnSerie = New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSerie)
+            Me.columnN_FRA = New Global.System.Data.DataColumn("N_FRA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnN_FRA)
+            Me.columnN_Linea = New Global.System.Data.DataColumn("N_Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnN_Linea)
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnImporte = New Global.System.Data.DataColumn("Importe", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImporte)
+            Me.columnTransferencia = New Global.System.Data.DataColumn("Transferencia", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransferencia)
+            Me.columnMedio_De_Pago = New Global.System.Data.DataColumn("Medio_De_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMedio_De_Pago)
+            Me.columnDesc_MedioPago = New Global.System.Data.DataColumn("Desc_MedioPago", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesc_MedioPago)
+            Me.columnNum_Transferencia = New Global.System.Data.DataColumn("Num_Transferencia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNum_Transferencia)
+            Me.columnPagado = New Global.System.Data.DataColumn("Pagado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPagado)
+            Me.columnFecha_Pago = New Global.System.Data.DataColumn("Fecha_Pago", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Pago)
+            Me.columnSeleccion = New Global.System.Data.DataColumn("Seleccion", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSeleccion)
+        End Sub
+
+        Public Function NewVistaTransferenciasComprasRow() As VistaTransferenciasComprasRow
+            Return CType(Me.NewRow,VistaTransferenciasComprasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VistaTransferenciasComprasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VistaTransferenciasComprasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent VistaTransferenciasComprasRowChanged(Me, New VistaTransferenciasComprasRowChangeEvent(CType(e.Row,VistaTransferenciasComprasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent VistaTransferenciasComprasRowChanging(Me, New VistaTransferenciasComprasRowChangeEvent(CType(e.Row,VistaTransferenciasComprasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent VistaTransferenciasComprasRowDeleted(Me, New VistaTransferenciasComprasRowChangeEvent(CType(e.Row,VistaTransferenciasComprasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent VistaTransferenciasComprasRowDeleting(Me, New VistaTransferenciasComprasRowChangeEvent(CType(e.Row,VistaTransferenciasComprasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveVistaTransferenciasComprasRow(ByVal row As VistaTransferenciasComprasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class VistaTransferenciasComprasRow
+        Inherits Global.System.Data.DataRow
+        Private tableVistaTransferenciasCompras As VistaTransferenciasComprasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVistaTransferenciasCompras = CType(Me.Table,VistaTransferenciasComprasDataTable)
+        End Sub
+
+        Public Property Fecha_FRA_Prov() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.Fecha_FRA_ProvColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_FRA_Prov' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.Fecha_FRA_ProvColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFecha_FRA_ProvNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.Fecha_FRA_ProvColumn)
+        End Function
+
+        Public Sub SetFecha_FRA_ProvNull()
+            Me(Me.tableVistaTransferenciasCompras.Fecha_FRA_ProvColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Cod_Proveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.Cod_ProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Proveedor' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.Cod_ProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCod_ProveedorNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.Cod_ProveedorColumn)
+        End Function
+
+        Public Sub SetCod_ProveedorNull()
+            Me(Me.tableVistaTransferenciasCompras.Cod_ProveedorColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Nombre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.NombreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.NombreColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNombreNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.NombreColumn)
+        End Function
+
+        Public Sub SetNombreNull()
+            Me(Me.tableVistaTransferenciasCompras.NombreColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Inicio_Cta_IBAN() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.Inicio_Cta_IBANColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Inicio_Cta_IBAN' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.Inicio_Cta_IBANColumn) = value
+            End Set
+        End Property
+
+        Public Function IsInicio_Cta_IBANNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.Inicio_Cta_IBANColumn)
+        End Function
+
+        Public Sub SetInicio_Cta_IBANNull()
+            Me(Me.tableVistaTransferenciasCompras.Inicio_Cta_IBANColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Cuenta_Corriente() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.Cuenta_CorrienteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cuenta_Corriente' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.Cuenta_CorrienteColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCuenta_CorrienteNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.Cuenta_CorrienteColumn)
+        End Function
+
+        Public Sub SetCuenta_CorrienteNull()
+            Me(Me.tableVistaTransferenciasCompras.Cuenta_CorrienteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Serie() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Serie' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.SerieColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSerieNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.SerieColumn)
+        End Function
+
+        Public Sub SetSerieNull()
+            Me(Me.tableVistaTransferenciasCompras.SerieColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property N_FRA() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.N_FRAColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N_FRA' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.N_FRAColumn) = value
+            End Set
+        End Property
+
+        Public Function IsN_FRANull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.N_FRAColumn)
+        End Function
+
+        Public Sub SetN_FRANull()
+            Me(Me.tableVistaTransferenciasCompras.N_FRAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property N_Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.N_LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N_Linea' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.N_LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsN_LineaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.N_LineaColumn)
+        End Function
+
+        Public Sub SetN_LineaNull()
+            Me(Me.tableVistaTransferenciasCompras.N_LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.FechaColumn)
+        End Function
+
+        Public Sub SetFechaNull()
+            Me(Me.tableVistaTransferenciasCompras.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Importe() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.ImporteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Importe' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.ImporteColumn) = value
+            End Set
+        End Property
+
+        Public Function IsImporteNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.ImporteColumn)
+        End Function
+
+        Public Sub SetImporteNull()
+            Me(Me.tableVistaTransferenciasCompras.ImporteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Transferencia() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.TransferenciaColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Transferencia' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.TransferenciaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTransferenciaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.TransferenciaColumn)
+        End Function
+
+        Public Sub SetTransferenciaNull()
+            Me(Me.tableVistaTransferenciasCompras.TransferenciaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Medio_De_Pago() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.Medio_De_PagoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Medio_De_Pago' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.Medio_De_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsMedio_De_PagoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.Medio_De_PagoColumn)
+        End Function
+
+        Public Sub SetMedio_De_PagoNull()
+            Me(Me.tableVistaTransferenciasCompras.Medio_De_PagoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Desc_MedioPago() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.Desc_MedioPagoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Desc_MedioPago' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.Desc_MedioPagoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDesc_MedioPagoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.Desc_MedioPagoColumn)
+        End Function
+
+        Public Sub SetDesc_MedioPagoNull()
+            Me(Me.tableVistaTransferenciasCompras.Desc_MedioPagoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Num_Transferencia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.Num_TransferenciaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Transferencia' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.Num_TransferenciaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNum_TransferenciaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.Num_TransferenciaColumn)
+        End Function
+
+        Public Sub SetNum_TransferenciaNull()
+            Me(Me.tableVistaTransferenciasCompras.Num_TransferenciaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Pagado() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.PagadoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pagado' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.PagadoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPagadoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.PagadoColumn)
+        End Function
+
+        Public Sub SetPagadoNull()
+            Me(Me.tableVistaTransferenciasCompras.PagadoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha_Pago() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.Fecha_PagoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Pago' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.Fecha_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFecha_PagoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.Fecha_PagoColumn)
+        End Function
+
+        Public Sub SetFecha_PagoNull()
+            Me(Me.tableVistaTransferenciasCompras.Fecha_PagoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Seleccion() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaTransferenciasCompras.SeleccionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Seleccion' in table 'VistaTransferenciasCompras' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaTransferenciasCompras.SeleccionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSeleccionNull() As Boolean
+            Return Me.IsNull(Me.tableVistaTransferenciasCompras.SeleccionColumn)
+        End Function
+
+        Public Sub SetSeleccionNull()
+            Me(Me.tableVistaTransferenciasCompras.SeleccionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class VistaTransferenciasComprasRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As VistaTransferenciasComprasRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As VistaTransferenciasComprasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As VistaTransferenciasComprasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

@@ -8,6 +8,10 @@ Partial Public Class DsNSerie
 
     Private tableNSerie_Lineas As NSerie_LineasDataTable
 
+    Private tableNSerie_Cabecera As NSerie_CabeceraDataTable
+
+    Private relationFK_NSerie_Lineas_NSerie_Cabecera As Global.System.Data.DataRelation
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -20,6 +24,14 @@ Partial Public Class DsNSerie
     Public ReadOnly Property NSerie_Lineas() As NSerie_LineasDataTable
         Get
             Return Me.tableNSerie_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property NSerie_Cabecera() As NSerie_CabeceraDataTable
+        Get
+            Return Me.tableNSerie_Cabecera
         End Get
     End Property
 
@@ -41,6 +53,13 @@ Partial Public Class DsNSerie
                 Me.tableNSerie_Lineas.InitVars
             End If
         End If
+        Me.tableNSerie_Cabecera = CType(MyBase.Tables("NSerie_Cabecera"),NSerie_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableNSerie_Cabecera) Is Nothing) Then
+                Me.tableNSerie_Cabecera.InitVars
+            End If
+        End If
+        Me.relationFK_NSerie_Lineas_NSerie_Cabecera = Me.Relations("FK_NSerie_Lineas_NSerie_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -51,6 +70,10 @@ Partial Public Class DsNSerie
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableNSerie_Lineas = New NSerie_LineasDataTable()
         MyBase.Tables.Add(Me.tableNSerie_Lineas)
+        Me.tableNSerie_Cabecera = New NSerie_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableNSerie_Cabecera)
+        Me.relationFK_NSerie_Lineas_NSerie_Cabecera = New Global.System.Data.DataRelation("FK_NSerie_Lineas_NSerie_Cabecera", New Global.System.Data.DataColumn() {Me.tableNSerie_Cabecera.ArticuloColumn, Me.tableNSerie_Cabecera.N_SerieColumn}, New Global.System.Data.DataColumn() {Me.tableNSerie_Lineas.ArticuloColumn, Me.tableNSerie_Lineas.N_SerieColumn}, false)
+        Me.Relations.Add(Me.relationFK_NSerie_Lineas_NSerie_Cabecera)
     End Sub
 
     Public Delegate Sub NSerie_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As NSerie_LineasRowChangeEvent)
@@ -549,6 +572,283 @@ Partial Public Class DsNSerie
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub NSerie_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As NSerie_CabeceraRowChangeEvent)
+
+    Partial Public Class NSerie_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of NSerie_CabeceraRow)
+        Private columnArticulo As Global.System.Data.DataColumn
+        Private columnN_Serie As Global.System.Data.DataColumn
+        Private columnActivo As Global.System.Data.DataColumn
+        Private columnAlmacen As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "NSerie_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property N_SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN_Serie
+            End Get
+        End Property
+
+        Public ReadOnly Property ActivoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActivo
+            End Get
+        End Property
+
+        Public ReadOnly Property AlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmacen
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As NSerie_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),NSerie_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event NSerie_CabeceraRowChanging As NSerie_CabeceraRowChangeEventHandler
+
+        Public Event NSerie_CabeceraRowChanged As NSerie_CabeceraRowChangeEventHandler
+
+        Public Event NSerie_CabeceraRowDeleting As NSerie_CabeceraRowChangeEventHandler
+
+        Public Event NSerie_CabeceraRowDeleted As NSerie_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddNSerie_CabeceraRow(ByVal row As NSerie_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddNSerie_CabeceraRow(ByVal Articulo As Decimal, ByVal N_Serie As String, ByVal Activo As Boolean, ByVal Almacen As Decimal) As NSerie_CabeceraRow
+            Dim rowNSerie_CabeceraRow As NSerie_CabeceraRow = CType(Me.NewRow,NSerie_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Articulo, N_Serie, Activo, Almacen}
+            rowNSerie_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowNSerie_CabeceraRow)
+            Return rowNSerie_CabeceraRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As NSerie_CabeceraDataTable = CType(MyBase.Clone,NSerie_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New NSerie_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnArticulo = MyBase.Columns("Articulo")
+            Me.columnN_Serie = MyBase.Columns("N_Serie")
+            Me.columnActivo = MyBase.Columns("Activo")
+            Me.columnAlmacen = MyBase.Columns("Almacen")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnArticulo = New Global.System.Data.DataColumn("Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArticulo)
+            Me.columnN_Serie = New Global.System.Data.DataColumn("N_Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnN_Serie)
+            Me.columnActivo = New Global.System.Data.DataColumn("Activo", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActivo)
+            Me.columnAlmacen = New Global.System.Data.DataColumn("Almacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmacen)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnArticulo, Me.columnN_Serie}, true))
+            Me.columnArticulo.AllowDBNull = false
+            Me.columnN_Serie.AllowDBNull = false
+        End Sub
+
+        Public Function NewNSerie_CabeceraRow() As NSerie_CabeceraRow
+            Return CType(Me.NewRow,NSerie_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New NSerie_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(NSerie_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent NSerie_CabeceraRowChanged(Me, New NSerie_CabeceraRowChangeEvent(CType(e.Row,NSerie_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent NSerie_CabeceraRowChanging(Me, New NSerie_CabeceraRowChangeEvent(CType(e.Row,NSerie_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent NSerie_CabeceraRowDeleted(Me, New NSerie_CabeceraRowChangeEvent(CType(e.Row,NSerie_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent NSerie_CabeceraRowDeleting(Me, New NSerie_CabeceraRowChangeEvent(CType(e.Row,NSerie_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveNSerie_CabeceraRow(ByVal row As NSerie_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class NSerie_CabeceraRow
+        Inherits Global.System.Data.DataRow
+        Private tableNSerie_Cabecera As NSerie_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableNSerie_Cabecera = CType(Me.Table,NSerie_CabeceraDataTable)
+        End Sub
+
+        Public Property Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableNSerie_Cabecera.ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Articulo' in table 'NSerie_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNSerie_Cabecera.ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Function IsArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableNSerie_Cabecera.ArticuloColumn)
+        End Function
+
+        Public Sub SetArticuloNull()
+            Me(Me.tableNSerie_Cabecera.ArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property N_Serie() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNSerie_Cabecera.N_SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N_Serie' in table 'NSerie_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNSerie_Cabecera.N_SerieColumn) = value
+            End Set
+        End Property
+
+        Public Function IsN_SerieNull() As Boolean
+            Return Me.IsNull(Me.tableNSerie_Cabecera.N_SerieColumn)
+        End Function
+
+        Public Sub SetN_SerieNull()
+            Me(Me.tableNSerie_Cabecera.N_SerieColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Activo() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableNSerie_Cabecera.ActivoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activo' in table 'NSerie_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNSerie_Cabecera.ActivoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsActivoNull() As Boolean
+            Return Me.IsNull(Me.tableNSerie_Cabecera.ActivoColumn)
+        End Function
+
+        Public Sub SetActivoNull()
+            Me(Me.tableNSerie_Cabecera.ActivoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Almacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableNSerie_Cabecera.AlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen' in table 'NSerie_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNSerie_Cabecera.AlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableNSerie_Cabecera.AlmacenColumn)
+        End Function
+
+        Public Sub SetAlmacenNull()
+            Me(Me.tableNSerie_Cabecera.AlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class NSerie_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As NSerie_CabeceraRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As NSerie_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As NSerie_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

@@ -7,6 +7,8 @@ Partial Public Class DsPedidosCentral
     Inherits Global.System.Data.DataSet
 
     Private tablePedidosCentral_Cabecera As PedidosCentral_CabeceraDataTable
+
+    Private relationFK_PedidosCentral_Lineas_PedidosCentral_Cabecera As Global.System.Data.DataRelation
     Private tablePedidosCentral_Lineas As PedidosCentral_LineasDataTable
 
     Public Sub New()
@@ -56,6 +58,7 @@ Partial Public Class DsPedidosCentral
                 Me.tablePedidosCentral_Lineas.InitVars
             End If
         End If
+        Me.relationFK_PedidosCentral_Lineas_PedidosCentral_Cabecera = Me.Relations("FK_PedidosCentral_Lineas_PedidosCentral_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -68,6 +71,8 @@ Partial Public Class DsPedidosCentral
         MyBase.Tables.Add(Me.tablePedidosCentral_Cabecera)
         Me.tablePedidosCentral_Lineas = New PedidosCentral_LineasDataTable()
         MyBase.Tables.Add(Me.tablePedidosCentral_Lineas)
+        Me.relationFK_PedidosCentral_Lineas_PedidosCentral_Cabecera = New Global.System.Data.DataRelation("FK_PedidosCentral_Lineas_PedidosCentral_Cabecera", New Global.System.Data.DataColumn() {Me.tablePedidosCentral_Cabecera.TerminalColumn, Me.tablePedidosCentral_Cabecera.Cod_PedidoColumn}, New Global.System.Data.DataColumn() {Me.tablePedidosCentral_Lineas.TerminalColumn, Me.tablePedidosCentral_Lineas.Cod_PedidoColumn}, false)
+        Me.Relations.Add(Me.relationFK_PedidosCentral_Lineas_PedidosCentral_Cabecera)
     End Sub
 
     Public Delegate Sub PedidosCentral_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As PedidosCentral_CabeceraRowChangeEvent)

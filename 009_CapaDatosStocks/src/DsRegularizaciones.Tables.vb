@@ -12,6 +12,8 @@ Partial Public Class DsRegularizaciones
 
     Private tableRegularizaciones_Cabecera As Regularizaciones_CabeceraDataTable
 
+    Private relationFK_Regularizaciones_Lineas_Regularizaciones_Cabecera As Global.System.Data.DataRelation
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -86,6 +88,7 @@ Partial Public Class DsRegularizaciones
                 Me.tableRegularizaciones_Cabecera.InitVars
             End If
         End If
+        Me.relationFK_Regularizaciones_Lineas_Regularizaciones_Cabecera = Me.Relations("FK_Regularizaciones_Lineas_Regularizaciones_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -102,6 +105,8 @@ Partial Public Class DsRegularizaciones
         MyBase.Tables.Add(Me.tableRegularizaciones_Sublineas_TyC)
         Me.tableRegularizaciones_Cabecera = New Regularizaciones_CabeceraDataTable()
         MyBase.Tables.Add(Me.tableRegularizaciones_Cabecera)
+        Me.relationFK_Regularizaciones_Lineas_Regularizaciones_Cabecera = New Global.System.Data.DataRelation("FK_Regularizaciones_Lineas_Regularizaciones_Cabecera", New Global.System.Data.DataColumn() {Me.tableRegularizaciones_Cabecera.FechaColumn}, New Global.System.Data.DataColumn() {Me.tableRegularizaciones_Lineas.FechaColumn}, false)
+        Me.Relations.Add(Me.relationFK_Regularizaciones_Lineas_Regularizaciones_Cabecera)
     End Sub
 
     Public Delegate Sub Regularizaciones_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Regularizaciones_LineasRowChangeEvent)

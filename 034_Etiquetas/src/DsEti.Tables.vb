@@ -9,6 +9,8 @@ Partial Public Class DsEti
     Private tableEtiquetasCamposArticulosTYC As EtiquetasCamposArticulosTYCDataTable
     Private tableEtiquetasTrazabilidadArticulos As EtiquetasTrazabilidadArticulosDataTable
     Private tableDTManual As DTManualDataTable
+
+    Private tableMesas As MesasDataTable
     Private tableJalsaVelnda As JalsaVelndaDataTable
 
     Public Sub New()
@@ -50,6 +52,14 @@ Partial Public Class DsEti
         End Get
     End Property
 
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Mesas() As MesasDataTable
+        Get
+            Return Me.tableMesas
+        End Get
+    End Property
+
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As DsEti = CType(MyBase.Clone,DsEti)
         cln.InitVars
@@ -86,6 +96,12 @@ Partial Public Class DsEti
                 Me.tableJalsaVelnda.InitVars
             End If
         End If
+        Me.tableMesas = CType(MyBase.Tables("Mesas"),MesasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableMesas) Is Nothing) Then
+                Me.tableMesas.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -102,6 +118,8 @@ Partial Public Class DsEti
         MyBase.Tables.Add(Me.tableDTManual)
         Me.tableJalsaVelnda = New JalsaVelndaDataTable()
         MyBase.Tables.Add(Me.tableJalsaVelnda)
+        Me.tableMesas = New MesasDataTable()
+        MyBase.Tables.Add(Me.tableMesas)
     End Sub
 
     Public Delegate Sub EtiquetasCamposArticulosTYCRowChangeEventHandler(ByVal sender As Object, ByVal e As EtiquetasCamposArticulosTYCRowChangeEvent)
@@ -4602,6 +4620,342 @@ Partial Public Class DsEti
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub MesasRowChangeEventHandler(ByVal sender As Object, ByVal e As MesasRowChangeEvent)
+
+    Partial Public Class MesasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of MesasRow)
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnSalon As Global.System.Data.DataColumn
+        Private columnMesa As Global.System.Data.DataColumn
+        Private columnNumEti As Global.System.Data.DataColumn
+        Private columnSalonDescripcion As Global.System.Data.DataColumn
+        Private columnIdComandaTPV As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Mesas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property SalonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalon
+            End Get
+        End Property
+
+        Public ReadOnly Property MesaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMesa
+            End Get
+        End Property
+
+        Public ReadOnly Property NumEtiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumEti
+            End Get
+        End Property
+
+        Public ReadOnly Property SalonDescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalonDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property IdComandaTPVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIdComandaTPV
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As MesasRow
+            Get
+                Return CType(Me.Rows(index),MesasRow)
+            End Get
+        End Property
+
+        Public Event MesasRowChanging As MesasRowChangeEventHandler
+
+        Public Event MesasRowChanged As MesasRowChangeEventHandler
+
+        Public Event MesasRowDeleting As MesasRowChangeEventHandler
+
+        Public Event MesasRowDeleted As MesasRowChangeEventHandler
+
+        Public Overloads Sub AddMesasRow(ByVal row As MesasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddMesasRow(ByVal Linea As Decimal, ByVal Salon As Decimal, ByVal Mesa As Decimal, ByVal NumEti As Decimal, ByVal SalonDescripcion As String, ByVal IdComandaTPV As String) As MesasRow
+            Dim rowMesasRow As MesasRow = CType(Me.NewRow,MesasRow)
+            Dim columnValuesArray() As Object = New Object() {Linea, Salon, Mesa, NumEti, SalonDescripcion, IdComandaTPV}
+            rowMesasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowMesasRow)
+            Return rowMesasRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As MesasDataTable = CType(MyBase.Clone,MesasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New MesasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnSalon = MyBase.Columns("Salon")
+            Me.columnMesa = MyBase.Columns("Mesa")
+            Me.columnNumEti = MyBase.Columns("NumEti")
+            Me.columnSalonDescripcion = MyBase.Columns("SalonDescripcion")
+            Me.columnIdComandaTPV = MyBase.Columns("IdComandaTPV")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnSalon = New Global.System.Data.DataColumn("Salon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalon)
+            Me.columnMesa = New Global.System.Data.DataColumn("Mesa", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMesa)
+            Me.columnNumEti = New Global.System.Data.DataColumn("NumEti", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumEti)
+            Me.columnSalonDescripcion = New Global.System.Data.DataColumn("SalonDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalonDescripcion)
+            Me.columnIdComandaTPV = New Global.System.Data.DataColumn("IdComandaTPV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIdComandaTPV)
+        End Sub
+
+        Public Function NewMesasRow() As MesasRow
+            Return CType(Me.NewRow,MesasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MesasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(MesasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent MesasRowChanged(Me, New MesasRowChangeEvent(CType(e.Row,MesasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent MesasRowChanging(Me, New MesasRowChangeEvent(CType(e.Row,MesasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent MesasRowDeleted(Me, New MesasRowChangeEvent(CType(e.Row,MesasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent MesasRowDeleting(Me, New MesasRowChangeEvent(CType(e.Row,MesasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveMesasRow(ByVal row As MesasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class MesasRow
+        Inherits Global.System.Data.DataRow
+        Private tableMesas As MesasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableMesas = CType(Me.Table,MesasDataTable)
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMesas.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Mesas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMesas.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableMesas.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableMesas.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Salon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMesas.SalonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Salon' in table 'Mesas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMesas.SalonColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSalonNull() As Boolean
+            Return Me.IsNull(Me.tableMesas.SalonColumn)
+        End Function
+
+        Public Sub SetSalonNull()
+            Me(Me.tableMesas.SalonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Mesa() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMesas.MesaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Mesa' in table 'Mesas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMesas.MesaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsMesaNull() As Boolean
+            Return Me.IsNull(Me.tableMesas.MesaColumn)
+        End Function
+
+        Public Sub SetMesaNull()
+            Me(Me.tableMesas.MesaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property NumEti() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMesas.NumEtiColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumEti' in table 'Mesas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMesas.NumEtiColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNumEtiNull() As Boolean
+            Return Me.IsNull(Me.tableMesas.NumEtiColumn)
+        End Function
+
+        Public Sub SetNumEtiNull()
+            Me(Me.tableMesas.NumEtiColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property SalonDescripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMesas.SalonDescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SalonDescripcion' in table 'Mesas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMesas.SalonDescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSalonDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableMesas.SalonDescripcionColumn)
+        End Function
+
+        Public Sub SetSalonDescripcionNull()
+            Me(Me.tableMesas.SalonDescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property IdComandaTPV() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMesas.IdComandaTPVColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IdComandaTPV' in table 'Mesas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMesas.IdComandaTPVColumn) = value
+            End Set
+        End Property
+
+        Public Function IsIdComandaTPVNull() As Boolean
+            Return Me.IsNull(Me.tableMesas.IdComandaTPVColumn)
+        End Function
+
+        Public Sub SetIdComandaTPVNull()
+            Me(Me.tableMesas.IdComandaTPVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class MesasRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As MesasRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As MesasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As MesasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

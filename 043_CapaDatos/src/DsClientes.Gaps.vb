@@ -19,6 +19,10 @@ Partial Public Class DsClientes
 
     Private tableCliente_Empleados As Cliente_EmpleadosDataTable
 
+    Private relationFK_Clientes_PreciosPactadosArticulos_Clientes As Global.System.Data.DataRelation
+
+    Private relationFK_Clientes_PersonasContacto_Clientes As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -148,6 +152,8 @@ Partial Public Class DsClientes
                 Me.tableCliente_Empleados.InitVars
             End If
         End If
+        Me.relationFK_Clientes_PersonasContacto_Clientes = Me.Relations("FK_Clientes_PersonasContacto_Clientes")
+        Me.relationFK_Clientes_PreciosPactadosArticulos_Clientes = Me.Relations("FK_Clientes_PreciosPactadosArticulos_Clientes")
     End Sub
 
     Private Sub InitClass()
@@ -168,6 +174,10 @@ Partial Public Class DsClientes
         MyBase.Tables.Add(Me.tableClientes_PreciosPactadosArticulos)
         Me.tableCliente_Empleados = New Cliente_EmpleadosDataTable()
         MyBase.Tables.Add(Me.tableCliente_Empleados)
+        Me.relationFK_Clientes_PersonasContacto_Clientes = New Global.System.Data.DataRelation("FK_Clientes_PersonasContacto_Clientes", New Global.System.Data.DataColumn() {Me.tableClientes.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableClientes_PersonasContacto.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_Clientes_PersonasContacto_Clientes)
+        Me.relationFK_Clientes_PreciosPactadosArticulos_Clientes = New Global.System.Data.DataRelation("FK_Clientes_PreciosPactadosArticulos_Clientes", New Global.System.Data.DataColumn() {Me.tableClientes.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableClientes_PreciosPactadosArticulos.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_Clientes_PreciosPactadosArticulos_Clientes)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)

@@ -10,6 +10,8 @@ Partial Public Class DsConfig_Jalsavelnda
 
     Private tableConfig_Jalsavelnda As Config_JalsavelndaDataTable
 
+    Private tableVistaJalsavelndaInfoURL As VistaJalsavelndaInfoURLDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -26,6 +28,14 @@ Partial Public Class DsConfig_Jalsavelnda
     Public ReadOnly Property Config_Jalsavelnda() As Config_JalsavelndaDataTable
         Get
             Return Me.tableConfig_Jalsavelnda
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property VistaJalsavelndaInfoURL() As VistaJalsavelndaInfoURLDataTable
+        Get
+            Return Me.tableVistaJalsavelndaInfoURL
         End Get
     End Property
 
@@ -74,6 +84,12 @@ Partial Public Class DsConfig_Jalsavelnda
                 Me.tableConfig_Jalsavelnda.InitVars
             End If
         End If
+        Me.tableVistaJalsavelndaInfoURL = CType(MyBase.Tables("VistaJalsavelndaInfoURL"),VistaJalsavelndaInfoURLDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVistaJalsavelndaInfoURL) Is Nothing) Then
+                Me.tableVistaJalsavelndaInfoURL.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +100,8 @@ Partial Public Class DsConfig_Jalsavelnda
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableConfig_Jalsavelnda = New Config_JalsavelndaDataTable()
         MyBase.Tables.Add(Me.tableConfig_Jalsavelnda)
+        Me.tableVistaJalsavelndaInfoURL = New VistaJalsavelndaInfoURLDataTable()
+        MyBase.Tables.Add(Me.tableVistaJalsavelndaInfoURL)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -700,4 +718,371 @@ Partial Public Class DsConfig_Jalsavelnda
             End Get
         End Property
     End Class
+    Public Delegate Sub VistaJalsavelndaInfoURLRowChangeEventHandler(ByVal sender As Object, ByVal e As VistaJalsavelndaInfoURLRowChangeEvent)
+
+    Partial Public Class VistaJalsavelndaInfoURLDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VistaJalsavelndaInfoURLRow)
+        Private columnPerfil As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+        Private columnIp As Global.System.Data.DataColumn
+        Private columnPuerto As Global.System.Data.DataColumn
+        Private columnTerminal As Global.System.Data.DataColumn
+        Private columnLocal As Global.System.Data.DataColumn
+        Private columnIdentificacion_Local_Jalsavelnda As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "VistaJalsavelndaInfoURL"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property PerfilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPerfil
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property IpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIp
+            End Get
+        End Property
+
+        Public ReadOnly Property PuertoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPuerto
+            End Get
+        End Property
+
+        Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property LocalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocal
+            End Get
+        End Property
+
+        Public ReadOnly Property Identificacion_Local_JalsavelndaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIdentificacion_Local_Jalsavelnda
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VistaJalsavelndaInfoURLRow
+            Get
+                Return CType(Me.Rows(index),VistaJalsavelndaInfoURLRow)
+            End Get
+        End Property
+
+        Public Event VistaJalsavelndaInfoURLRowChanging As VistaJalsavelndaInfoURLRowChangeEventHandler
+
+        Public Event VistaJalsavelndaInfoURLRowChanged As VistaJalsavelndaInfoURLRowChangeEventHandler
+
+        Public Event VistaJalsavelndaInfoURLRowDeleting As VistaJalsavelndaInfoURLRowChangeEventHandler
+
+        Public Event VistaJalsavelndaInfoURLRowDeleted As VistaJalsavelndaInfoURLRowChangeEventHandler
+
+        Public Overloads Sub AddVistaJalsavelndaInfoURLRow(ByVal row As VistaJalsavelndaInfoURLRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddVistaJalsavelndaInfoURLRow(ByVal Perfil As Decimal, ByVal Descripcion As String, ByVal Ip As String, ByVal Puerto As Decimal, ByVal Terminal As Decimal, ByVal Local As Decimal, ByVal Identificacion_Local_Jalsavelnda As String) As VistaJalsavelndaInfoURLRow
+            Dim rowVistaJalsavelndaInfoURLRow As VistaJalsavelndaInfoURLRow = CType(Me.NewRow,VistaJalsavelndaInfoURLRow)
+            Dim columnValuesArray() As Object = New Object() {Perfil, Descripcion, Ip, Puerto, Terminal, Local, Identificacion_Local_Jalsavelnda}
+            rowVistaJalsavelndaInfoURLRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowVistaJalsavelndaInfoURLRow)
+            Return rowVistaJalsavelndaInfoURLRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VistaJalsavelndaInfoURLDataTable = CType(MyBase.Clone,VistaJalsavelndaInfoURLDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VistaJalsavelndaInfoURLDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnPerfil = MyBase.Columns("Perfil")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnIp = MyBase.Columns("Ip")
+            Me.columnPuerto = MyBase.Columns("Puerto")
+            Me.columnTerminal = MyBase.Columns("Terminal")
+            Me.columnLocal = MyBase.Columns("Local")
+            Me.columnIdentificacion_Local_Jalsavelnda = MyBase.Columns("Identificacion_Local_Jalsavelnda")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnPerfil = New Global.System.Data.DataColumn("Perfil", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPerfil)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnIp = New Global.System.Data.DataColumn("Ip", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIp)
+            Me.columnPuerto = New Global.System.Data.DataColumn("Puerto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPuerto)
+            Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTerminal)
+            Me.columnLocal = New Global.System.Data.DataColumn("Local", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocal)
+            Me.columnIdentificacion_Local_Jalsavelnda = New Global.System.Data.DataColumn("Identificacion_Local_Jalsavelnda", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIdentificacion_Local_Jalsavelnda)
+        End Sub
+
+        Public Function NewVistaJalsavelndaInfoURLRow() As VistaJalsavelndaInfoURLRow
+            Return CType(Me.NewRow,VistaJalsavelndaInfoURLRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VistaJalsavelndaInfoURLRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VistaJalsavelndaInfoURLRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent VistaJalsavelndaInfoURLRowChanged(Me, New VistaJalsavelndaInfoURLRowChangeEvent(CType(e.Row,VistaJalsavelndaInfoURLRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent VistaJalsavelndaInfoURLRowChanging(Me, New VistaJalsavelndaInfoURLRowChangeEvent(CType(e.Row,VistaJalsavelndaInfoURLRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent VistaJalsavelndaInfoURLRowDeleted(Me, New VistaJalsavelndaInfoURLRowChangeEvent(CType(e.Row,VistaJalsavelndaInfoURLRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent VistaJalsavelndaInfoURLRowDeleting(Me, New VistaJalsavelndaInfoURLRowChangeEvent(CType(e.Row,VistaJalsavelndaInfoURLRow), e.Action))
+        End Sub
+
+        Public Sub RemoveVistaJalsavelndaInfoURLRow(ByVal row As VistaJalsavelndaInfoURLRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class VistaJalsavelndaInfoURLRow
+        Inherits Global.System.Data.DataRow
+        Private tableVistaJalsavelndaInfoURL As VistaJalsavelndaInfoURLDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVistaJalsavelndaInfoURL = CType(Me.Table,VistaJalsavelndaInfoURLDataTable)
+        End Sub
+
+        Public Property Perfil() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaInfoURL.PerfilColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Perfil' in table 'VistaJalsavelndaInfoURL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaInfoURL.PerfilColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPerfilNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaInfoURL.PerfilColumn)
+        End Function
+
+        Public Sub SetPerfilNull()
+            Me(Me.tableVistaJalsavelndaInfoURL.PerfilColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaInfoURL.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'VistaJalsavelndaInfoURL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaInfoURL.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaInfoURL.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableVistaJalsavelndaInfoURL.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Ip() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaInfoURL.IpColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ip' in table 'VistaJalsavelndaInfoURL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaInfoURL.IpColumn) = value
+            End Set
+        End Property
+
+        Public Function IsIpNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaInfoURL.IpColumn)
+        End Function
+
+        Public Sub SetIpNull()
+            Me(Me.tableVistaJalsavelndaInfoURL.IpColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Puerto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaInfoURL.PuertoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Puerto' in table 'VistaJalsavelndaInfoURL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaInfoURL.PuertoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPuertoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaInfoURL.PuertoColumn)
+        End Function
+
+        Public Sub SetPuertoNull()
+            Me(Me.tableVistaJalsavelndaInfoURL.PuertoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Terminal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaInfoURL.TerminalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal' in table 'VistaJalsavelndaInfoURL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaInfoURL.TerminalColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTerminalNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaInfoURL.TerminalColumn)
+        End Function
+
+        Public Sub SetTerminalNull()
+            Me(Me.tableVistaJalsavelndaInfoURL.TerminalColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Local() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaInfoURL.LocalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Local' in table 'VistaJalsavelndaInfoURL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaInfoURL.LocalColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLocalNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaInfoURL.LocalColumn)
+        End Function
+
+        Public Sub SetLocalNull()
+            Me(Me.tableVistaJalsavelndaInfoURL.LocalColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Identificacion_Local_Jalsavelnda() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaInfoURL.Identificacion_Local_JalsavelndaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Identificacion_Local_Jalsavelnda' in table 'VistaJalsavelndaInfoURL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaInfoURL.Identificacion_Local_JalsavelndaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsIdentificacion_Local_JalsavelndaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaInfoURL.Identificacion_Local_JalsavelndaColumn)
+        End Function
+
+        Public Sub SetIdentificacion_Local_JalsavelndaNull()
+            Me(Me.tableVistaJalsavelndaInfoURL.Identificacion_Local_JalsavelndaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class VistaJalsavelndaInfoURLRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As VistaJalsavelndaInfoURLRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As VistaJalsavelndaInfoURLRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As VistaJalsavelndaInfoURLRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

@@ -13,6 +13,8 @@ Partial Public Class DsFacturasSustitutivas
 
     Private tableFacturasSustitutivas_Lineas As FacturasSustitutivas_LineasDataTable
 
+    Private relationFK_FacturasSustitutivas_Lineas_FacturasSustitutivas_Cabecera As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -103,6 +105,7 @@ Partial Public Class DsFacturasSustitutivas
                 Me.tableFacturasSustitutivas_Lineas.InitVars
             End If
         End If
+        Me.relationFK_FacturasSustitutivas_Lineas_FacturasSustitutivas_Cabecera = Me.Relations("FK_FacturasSustitutivas_Lineas_FacturasSustitutivas_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -117,6 +120,8 @@ Partial Public Class DsFacturasSustitutivas
         MyBase.Tables.Add(Me.tableFacturasSustitutivas_Cabecera)
         Me.tableFacturasSustitutivas_Lineas = New FacturasSustitutivas_LineasDataTable()
         MyBase.Tables.Add(Me.tableFacturasSustitutivas_Lineas)
+        Me.relationFK_FacturasSustitutivas_Lineas_FacturasSustitutivas_Cabecera = New Global.System.Data.DataRelation("FK_FacturasSustitutivas_Lineas_FacturasSustitutivas_Cabecera", New Global.System.Data.DataColumn() {Me.tableFacturasSustitutivas_Cabecera.SerieColumn, Me.tableFacturasSustitutivas_Cabecera.NumeroColumn}, New Global.System.Data.DataColumn() {Me.tableFacturasSustitutivas_Lineas.SerieColumn, Me.tableFacturasSustitutivas_Lineas.NumeroColumn}, false)
+        Me.Relations.Add(Me.relationFK_FacturasSustitutivas_Lineas_FacturasSustitutivas_Cabecera)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)

@@ -12,6 +12,10 @@ Partial Public Class DsGastos
 
     Private tableGastos_Lineas As Gastos_LineasDataTable
 
+    Private tableVistaGastosSEPA As VistaGastosSEPADataTable
+
+    Private relationFK_Gastos_Lineas_Gastos_Cabecera As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -35,6 +39,14 @@ Partial Public Class DsGastos
     Public ReadOnly Property Gastos_Lineas() As Gastos_LineasDataTable
         Get
             Return Me.tableGastos_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property VistaGastosSEPA() As VistaGastosSEPADataTable
+        Get
+            Return Me.tableVistaGastosSEPA
         End Get
     End Property
 
@@ -89,6 +101,13 @@ Partial Public Class DsGastos
                 Me.tableGastos_Lineas.InitVars
             End If
         End If
+        Me.relationFK_Gastos_Lineas_Gastos_Cabecera = Me.Relations("FK_Gastos_Lineas_Gastos_Cabecera")
+        Me.tableVistaGastosSEPA = CType(MyBase.Tables("VistaGastosSEPA"),VistaGastosSEPADataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVistaGastosSEPA) Is Nothing) Then
+                Me.tableVistaGastosSEPA.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -101,6 +120,10 @@ Partial Public Class DsGastos
         MyBase.Tables.Add(Me.tableGastos_Cabecera)
         Me.tableGastos_Lineas = New Gastos_LineasDataTable()
         MyBase.Tables.Add(Me.tableGastos_Lineas)
+        Me.tableVistaGastosSEPA = New VistaGastosSEPADataTable()
+        MyBase.Tables.Add(Me.tableVistaGastosSEPA)
+        Me.relationFK_Gastos_Lineas_Gastos_Cabecera = New Global.System.Data.DataRelation("FK_Gastos_Lineas_Gastos_Cabecera", New Global.System.Data.DataColumn() {Me.tableGastos_Cabecera.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableGastos_Lineas.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_Gastos_Lineas_Gastos_Cabecera)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -1004,4 +1027,146 @@ Partial Public Class DsGastos
             End Get
         End Property
     End Class
+    Public Delegate Sub VistaGastosSEPARowChangeEventHandler(ByVal sender As Object, ByVal e As VistaGastosSEPARowChangeEvent)
+
+    Partial Public Class VistaGastosSEPADataTable
+        Inherits Global.System.Data.TypedTableBase(Of VistaGastosSEPARow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "VistaGastosSEPA"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VistaGastosSEPARow
+            Get
+                Return CType(Me.Rows(index),VistaGastosSEPARow)
+            End Get
+        End Property
+
+        Public Event VistaGastosSEPARowChanging As VistaGastosSEPARowChangeEventHandler
+
+        Public Event VistaGastosSEPARowChanged As VistaGastosSEPARowChangeEventHandler
+
+        Public Event VistaGastosSEPARowDeleting As VistaGastosSEPARowChangeEventHandler
+
+        Public Event VistaGastosSEPARowDeleted As VistaGastosSEPARowChangeEventHandler
+
+        Public Overloads Sub AddVistaGastosSEPARow(ByVal row As VistaGastosSEPARow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VistaGastosSEPADataTable = CType(MyBase.Clone,VistaGastosSEPADataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VistaGastosSEPADataTable()
+        End Function
+
+        Friend Sub InitVars()
+        End Sub
+
+        Private Sub InitClass()
+        End Sub
+
+        Public Function NewVistaGastosSEPARow() As VistaGastosSEPARow
+            Return CType(Me.NewRow,VistaGastosSEPARow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VistaGastosSEPARow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VistaGastosSEPARow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent VistaGastosSEPARowChanged(Me, New VistaGastosSEPARowChangeEvent(CType(e.Row,VistaGastosSEPARow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent VistaGastosSEPARowChanging(Me, New VistaGastosSEPARowChangeEvent(CType(e.Row,VistaGastosSEPARow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent VistaGastosSEPARowDeleted(Me, New VistaGastosSEPARowChangeEvent(CType(e.Row,VistaGastosSEPARow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent VistaGastosSEPARowDeleting(Me, New VistaGastosSEPARowChangeEvent(CType(e.Row,VistaGastosSEPARow), e.Action))
+        End Sub
+
+        Public Sub RemoveVistaGastosSEPARow(ByVal row As VistaGastosSEPARow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class VistaGastosSEPARow
+        Inherits Global.System.Data.DataRow
+        Private tableVistaGastosSEPA As VistaGastosSEPADataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVistaGastosSEPA = CType(Me.Table,VistaGastosSEPADataTable)
+        End Sub
+
+    End Class
+
+    Public Class VistaGastosSEPARowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As VistaGastosSEPARow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As VistaGastosSEPARow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As VistaGastosSEPARow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

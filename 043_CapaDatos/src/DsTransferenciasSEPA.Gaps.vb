@@ -12,6 +12,10 @@ Partial Public Class DsTransferenciasSEPA
 
     Private tableTransferencias_Lineas_SEPA As Transferencias_Lineas_SEPADataTable
 
+    Private tableVistaLineasTransferencias As VistaLineasTransferenciasDataTable
+
+    Private relationFK_Transferencias_Lineas_SEPA_Transferencias_Cabecera_SEPA As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -35,6 +39,14 @@ Partial Public Class DsTransferenciasSEPA
     Public ReadOnly Property Transferencias_Lineas_SEPA() As Transferencias_Lineas_SEPADataTable
         Get
             Return Me.tableTransferencias_Lineas_SEPA
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property VistaLineasTransferencias() As VistaLineasTransferenciasDataTable
+        Get
+            Return Me.tableVistaLineasTransferencias
         End Get
     End Property
 
@@ -89,6 +101,13 @@ Partial Public Class DsTransferenciasSEPA
                 Me.tableTransferencias_Lineas_SEPA.InitVars
             End If
         End If
+        Me.relationFK_Transferencias_Lineas_SEPA_Transferencias_Cabecera_SEPA = Me.Relations("FK_Transferencias_Lineas_SEPA_Transferencias_Cabecera_SEPA")
+        Me.tableVistaLineasTransferencias = CType(MyBase.Tables("VistaLineasTransferencias"),VistaLineasTransferenciasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVistaLineasTransferencias) Is Nothing) Then
+                Me.tableVistaLineasTransferencias.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -101,6 +120,10 @@ Partial Public Class DsTransferenciasSEPA
         MyBase.Tables.Add(Me.tableTransferencias_Cabecera_SEPA)
         Me.tableTransferencias_Lineas_SEPA = New Transferencias_Lineas_SEPADataTable()
         MyBase.Tables.Add(Me.tableTransferencias_Lineas_SEPA)
+        Me.tableVistaLineasTransferencias = New VistaLineasTransferenciasDataTable()
+        MyBase.Tables.Add(Me.tableVistaLineasTransferencias)
+        Me.relationFK_Transferencias_Lineas_SEPA_Transferencias_Cabecera_SEPA = New Global.System.Data.DataRelation("FK_Transferencias_Lineas_SEPA_Transferencias_Cabecera_SEPA", New Global.System.Data.DataColumn() {Me.tableTransferencias_Cabecera_SEPA.Num_TransferenciaColumn}, New Global.System.Data.DataColumn() {Me.tableTransferencias_Lineas_SEPA.Num_TransferenciaColumn}, false)
+        Me.Relations.Add(Me.relationFK_Transferencias_Lineas_SEPA_Transferencias_Cabecera_SEPA)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -1060,4 +1083,146 @@ Partial Public Class DsTransferenciasSEPA
             End Get
         End Property
     End Class
+    Public Delegate Sub VistaLineasTransferenciasRowChangeEventHandler(ByVal sender As Object, ByVal e As VistaLineasTransferenciasRowChangeEvent)
+
+    Partial Public Class VistaLineasTransferenciasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VistaLineasTransferenciasRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "VistaLineasTransferencias"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VistaLineasTransferenciasRow
+            Get
+                Return CType(Me.Rows(index),VistaLineasTransferenciasRow)
+            End Get
+        End Property
+
+        Public Event VistaLineasTransferenciasRowChanging As VistaLineasTransferenciasRowChangeEventHandler
+
+        Public Event VistaLineasTransferenciasRowChanged As VistaLineasTransferenciasRowChangeEventHandler
+
+        Public Event VistaLineasTransferenciasRowDeleting As VistaLineasTransferenciasRowChangeEventHandler
+
+        Public Event VistaLineasTransferenciasRowDeleted As VistaLineasTransferenciasRowChangeEventHandler
+
+        Public Overloads Sub AddVistaLineasTransferenciasRow(ByVal row As VistaLineasTransferenciasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VistaLineasTransferenciasDataTable = CType(MyBase.Clone,VistaLineasTransferenciasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VistaLineasTransferenciasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+        End Sub
+
+        Private Sub InitClass()
+        End Sub
+
+        Public Function NewVistaLineasTransferenciasRow() As VistaLineasTransferenciasRow
+            Return CType(Me.NewRow,VistaLineasTransferenciasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VistaLineasTransferenciasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VistaLineasTransferenciasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent VistaLineasTransferenciasRowChanged(Me, New VistaLineasTransferenciasRowChangeEvent(CType(e.Row,VistaLineasTransferenciasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent VistaLineasTransferenciasRowChanging(Me, New VistaLineasTransferenciasRowChangeEvent(CType(e.Row,VistaLineasTransferenciasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent VistaLineasTransferenciasRowDeleted(Me, New VistaLineasTransferenciasRowChangeEvent(CType(e.Row,VistaLineasTransferenciasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent VistaLineasTransferenciasRowDeleting(Me, New VistaLineasTransferenciasRowChangeEvent(CType(e.Row,VistaLineasTransferenciasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveVistaLineasTransferenciasRow(ByVal row As VistaLineasTransferenciasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class VistaLineasTransferenciasRow
+        Inherits Global.System.Data.DataRow
+        Private tableVistaLineasTransferencias As VistaLineasTransferenciasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVistaLineasTransferencias = CType(Me.Table,VistaLineasTransferenciasDataTable)
+        End Sub
+
+    End Class
+
+    Public Class VistaLineasTransferenciasRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As VistaLineasTransferenciasRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As VistaLineasTransferenciasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As VistaLineasTransferenciasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

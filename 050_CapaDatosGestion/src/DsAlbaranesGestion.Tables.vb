@@ -11,6 +11,8 @@ Partial Public Class DsAlbaranesGestion
     Private tableVistaConsumosGestion As VistaConsumosGestionDataTable
     Private tableVistaPlusAlbaranesPorCliente As VistaPlusAlbaranesPorClienteDataTable
     Private tableAlbaranesVenta_SubLineas_Stock As AlbaranesVenta_SubLineas_StockDataTable
+
+    Private tableVistaAlbaranesVentaTraspaso As VistaAlbaranesVentaTraspasoDataTable
     Private tableAlbaranesVenta_Sublineas_TyC As AlbaranesVenta_Sublineas_TyCDataTable
 
     Public Sub New()
@@ -68,6 +70,14 @@ Partial Public Class DsAlbaranesGestion
         End Get
     End Property
 
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property VistaAlbaranesVentaTraspaso() As VistaAlbaranesVentaTraspasoDataTable
+        Get
+            Return Me.tableVistaAlbaranesVentaTraspaso
+        End Get
+    End Property
+
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As DsAlbaranesGestion = CType(MyBase.Clone,DsAlbaranesGestion)
         cln.InitVars
@@ -116,6 +126,12 @@ Partial Public Class DsAlbaranesGestion
                 Me.tableAlbaranesVenta_Sublineas_TyC.InitVars
             End If
         End If
+        Me.tableVistaAlbaranesVentaTraspaso = CType(MyBase.Tables("VistaAlbaranesVentaTraspaso"),VistaAlbaranesVentaTraspasoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVistaAlbaranesVentaTraspaso) Is Nothing) Then
+                Me.tableVistaAlbaranesVentaTraspaso.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -136,6 +152,8 @@ Partial Public Class DsAlbaranesGestion
         MyBase.Tables.Add(Me.tableAlbaranesVenta_SubLineas_Stock)
         Me.tableAlbaranesVenta_Sublineas_TyC = New AlbaranesVenta_Sublineas_TyCDataTable()
         MyBase.Tables.Add(Me.tableAlbaranesVenta_Sublineas_TyC)
+        Me.tableVistaAlbaranesVentaTraspaso = New VistaAlbaranesVentaTraspasoDataTable()
+        MyBase.Tables.Add(Me.tableVistaAlbaranesVentaTraspaso)
     End Sub
 
     Public Delegate Sub AlbaranesVenta_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As AlbaranesVenta_CabeceraRowChangeEvent)
@@ -4691,6 +4709,466 @@ Partial Public Class DsAlbaranesGestion
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub VistaAlbaranesVentaTraspasoRowChangeEventHandler(ByVal sender As Object, ByVal e As VistaAlbaranesVentaTraspasoRowChangeEvent)
+
+    Partial Public Class VistaAlbaranesVentaTraspasoDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VistaAlbaranesVentaTraspasoRow)
+        Private columnSerie As Global.System.Data.DataColumn
+        Private columnNum_Albaran As Global.System.Data.DataColumn
+        Private columnCodigo_Cliente As Global.System.Data.DataColumn
+        Private columnFecha_Albaran As Global.System.Data.DataColumn
+        Private columnNombre_Cliente As Global.System.Data.DataColumn
+        Private columnTotal_Albaran As Global.System.Data.DataColumn
+        Private columnDelegacion As Global.System.Data.DataColumn
+        Private columnNombre_Delegacion As Global.System.Data.DataColumn
+        Private columnTieneError As Global.System.Data.DataColumn
+        Private columnIndice As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "VistaAlbaranesVentaTraspaso"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSerie
+            End Get
+        End Property
+
+        Public ReadOnly Property Num_AlbaranColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNum_Albaran
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_ClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Cliente
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_AlbaranColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Albaran
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_ClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_Cliente
+            End Get
+        End Property
+
+        Public ReadOnly Property Total_AlbaranColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotal_Albaran
+            End Get
+        End Property
+
+        Public ReadOnly Property DelegacionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDelegacion
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_DelegacionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_Delegacion
+            End Get
+        End Property
+
+        Public ReadOnly Property TieneErrorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTieneError
+            End Get
+        End Property
+
+        Public ReadOnly Property IndiceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIndice
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VistaAlbaranesVentaTraspasoRow
+            Get
+                Return CType(Me.Rows(index),VistaAlbaranesVentaTraspasoRow)
+            End Get
+        End Property
+
+        Public Event VistaAlbaranesVentaTraspasoRowChanging As VistaAlbaranesVentaTraspasoRowChangeEventHandler
+
+        Public Event VistaAlbaranesVentaTraspasoRowChanged As VistaAlbaranesVentaTraspasoRowChangeEventHandler
+
+        Public Event VistaAlbaranesVentaTraspasoRowDeleting As VistaAlbaranesVentaTraspasoRowChangeEventHandler
+
+        Public Event VistaAlbaranesVentaTraspasoRowDeleted As VistaAlbaranesVentaTraspasoRowChangeEventHandler
+
+        Public Overloads Sub AddVistaAlbaranesVentaTraspasoRow(ByVal row As VistaAlbaranesVentaTraspasoRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddVistaAlbaranesVentaTraspasoRow(ByVal Serie As String, ByVal Num_Albaran As Decimal, ByVal Codigo_Cliente As Decimal, ByVal Fecha_Albaran As Date, ByVal Nombre_Cliente As String, ByVal Total_Albaran As Decimal, ByVal Delegacion As Decimal, ByVal Nombre_Delegacion As String, ByVal TieneError As Boolean, ByVal Indice As Decimal) As VistaAlbaranesVentaTraspasoRow
+            Dim rowVistaAlbaranesVentaTraspasoRow As VistaAlbaranesVentaTraspasoRow = CType(Me.NewRow,VistaAlbaranesVentaTraspasoRow)
+            Dim columnValuesArray() As Object = New Object() {Serie, Num_Albaran, Codigo_Cliente, Fecha_Albaran, Nombre_Cliente, Total_Albaran, Delegacion, Nombre_Delegacion, TieneError, Indice}
+            rowVistaAlbaranesVentaTraspasoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowVistaAlbaranesVentaTraspasoRow)
+            Return rowVistaAlbaranesVentaTraspasoRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VistaAlbaranesVentaTraspasoDataTable = CType(MyBase.Clone,VistaAlbaranesVentaTraspasoDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VistaAlbaranesVentaTraspasoDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnSerie = MyBase.Columns("Serie")
+            Me.columnNum_Albaran = MyBase.Columns("Num_Albaran")
+            Me.columnCodigo_Cliente = MyBase.Columns("Codigo_Cliente")
+            Me.columnFecha_Albaran = MyBase.Columns("Fecha_Albaran")
+            Me.columnNombre_Cliente = MyBase.Columns("Nombre_Cliente")
+            Me.columnTotal_Albaran = MyBase.Columns("Total_Albaran")
+            Me.columnDelegacion = MyBase.Columns("Delegacion")
+            Me.columnNombre_Delegacion = MyBase.Columns("Nombre_Delegacion")
+            Me.columnTieneError = MyBase.Columns("TieneError")
+            Me.columnIndice = MyBase.Columns("Indice")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnSerie = New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSerie)
+            Me.columnNum_Albaran = New Global.System.Data.DataColumn("Num_Albaran", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNum_Albaran)
+            Me.columnCodigo_Cliente = New Global.System.Data.DataColumn("Codigo_Cliente", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Cliente)
+            Me.columnFecha_Albaran = New Global.System.Data.DataColumn("Fecha_Albaran", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Albaran)
+            Me.columnNombre_Cliente = New Global.System.Data.DataColumn("Nombre_Cliente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_Cliente)
+            Me.columnTotal_Albaran = New Global.System.Data.DataColumn("Total_Albaran", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotal_Albaran)
+            Me.columnDelegacion = New Global.System.Data.DataColumn("Delegacion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDelegacion)
+            Me.columnNombre_Delegacion = New Global.System.Data.DataColumn("Nombre_Delegacion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_Delegacion)
+            Me.columnTieneError = New Global.System.Data.DataColumn("TieneError", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTieneError)
+            Me.columnIndice = New Global.System.Data.DataColumn("Indice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIndice)
+        End Sub
+
+        Public Function NewVistaAlbaranesVentaTraspasoRow() As VistaAlbaranesVentaTraspasoRow
+            Return CType(Me.NewRow,VistaAlbaranesVentaTraspasoRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VistaAlbaranesVentaTraspasoRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VistaAlbaranesVentaTraspasoRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent VistaAlbaranesVentaTraspasoRowChanged(Me, New VistaAlbaranesVentaTraspasoRowChangeEvent(CType(e.Row,VistaAlbaranesVentaTraspasoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent VistaAlbaranesVentaTraspasoRowChanging(Me, New VistaAlbaranesVentaTraspasoRowChangeEvent(CType(e.Row,VistaAlbaranesVentaTraspasoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent VistaAlbaranesVentaTraspasoRowDeleted(Me, New VistaAlbaranesVentaTraspasoRowChangeEvent(CType(e.Row,VistaAlbaranesVentaTraspasoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent VistaAlbaranesVentaTraspasoRowDeleting(Me, New VistaAlbaranesVentaTraspasoRowChangeEvent(CType(e.Row,VistaAlbaranesVentaTraspasoRow), e.Action))
+        End Sub
+
+        Public Sub RemoveVistaAlbaranesVentaTraspasoRow(ByVal row As VistaAlbaranesVentaTraspasoRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class VistaAlbaranesVentaTraspasoRow
+        Inherits Global.System.Data.DataRow
+        Private tableVistaAlbaranesVentaTraspaso As VistaAlbaranesVentaTraspasoDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVistaAlbaranesVentaTraspaso = CType(Me.Table,VistaAlbaranesVentaTraspasoDataTable)
+        End Sub
+
+        Public Property Serie() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Serie' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.SerieColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSerieNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.SerieColumn)
+        End Function
+
+        Public Sub SetSerieNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.SerieColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Num_Albaran() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.Num_AlbaranColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Albaran' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.Num_AlbaranColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNum_AlbaranNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.Num_AlbaranColumn)
+        End Function
+
+        Public Sub SetNum_AlbaranNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.Num_AlbaranColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Codigo_Cliente() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.Codigo_ClienteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Cliente' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.Codigo_ClienteColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_ClienteNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.Codigo_ClienteColumn)
+        End Function
+
+        Public Sub SetCodigo_ClienteNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.Codigo_ClienteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha_Albaran() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.Fecha_AlbaranColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Albaran' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.Fecha_AlbaranColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFecha_AlbaranNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.Fecha_AlbaranColumn)
+        End Function
+
+        Public Sub SetFecha_AlbaranNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.Fecha_AlbaranColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Nombre_Cliente() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.Nombre_ClienteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Cliente' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.Nombre_ClienteColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNombre_ClienteNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.Nombre_ClienteColumn)
+        End Function
+
+        Public Sub SetNombre_ClienteNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.Nombre_ClienteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Total_Albaran() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.Total_AlbaranColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Albaran' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.Total_AlbaranColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTotal_AlbaranNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.Total_AlbaranColumn)
+        End Function
+
+        Public Sub SetTotal_AlbaranNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.Total_AlbaranColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Delegacion() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.DelegacionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Delegacion' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.DelegacionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDelegacionNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.DelegacionColumn)
+        End Function
+
+        Public Sub SetDelegacionNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.DelegacionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Nombre_Delegacion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.Nombre_DelegacionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Delegacion' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.Nombre_DelegacionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNombre_DelegacionNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.Nombre_DelegacionColumn)
+        End Function
+
+        Public Sub SetNombre_DelegacionNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.Nombre_DelegacionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property TieneError() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.TieneErrorColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TieneError' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.TieneErrorColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTieneErrorNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.TieneErrorColumn)
+        End Function
+
+        Public Sub SetTieneErrorNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.TieneErrorColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Indice() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaAlbaranesVentaTraspaso.IndiceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Indice' in table 'VistaAlbaranesVentaTraspaso' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaAlbaranesVentaTraspaso.IndiceColumn) = value
+            End Set
+        End Property
+
+        Public Function IsIndiceNull() As Boolean
+            Return Me.IsNull(Me.tableVistaAlbaranesVentaTraspaso.IndiceColumn)
+        End Function
+
+        Public Sub SetIndiceNull()
+            Me(Me.tableVistaAlbaranesVentaTraspaso.IndiceColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class VistaAlbaranesVentaTraspasoRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As VistaAlbaranesVentaTraspasoRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As VistaAlbaranesVentaTraspasoRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As VistaAlbaranesVentaTraspasoRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

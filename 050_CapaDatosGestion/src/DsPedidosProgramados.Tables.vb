@@ -7,6 +7,8 @@ Partial Public Class DsPedidosProgramados
     Inherits Global.System.Data.DataSet
 
     Private tablePedidosProgramadosVenta_Cabecera As PedidosProgramadosVenta_CabeceraDataTable
+
+    Private relationFK_PedidosProgramadosVenta_Lineas_PedidosProgramadosVenta_Cabecera As Global.System.Data.DataRelation
     Private tablePedidosProgramadosVenta_Lineas As PedidosProgramadosVenta_LineasDataTable
 
     Public Sub New()
@@ -56,6 +58,7 @@ Partial Public Class DsPedidosProgramados
                 Me.tablePedidosProgramadosVenta_Lineas.InitVars
             End If
         End If
+        Me.relationFK_PedidosProgramadosVenta_Lineas_PedidosProgramadosVenta_Cabecera = Me.Relations("FK_PedidosProgramadosVenta_Lineas_PedidosProgramadosVenta_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -68,6 +71,8 @@ Partial Public Class DsPedidosProgramados
         MyBase.Tables.Add(Me.tablePedidosProgramadosVenta_Cabecera)
         Me.tablePedidosProgramadosVenta_Lineas = New PedidosProgramadosVenta_LineasDataTable()
         MyBase.Tables.Add(Me.tablePedidosProgramadosVenta_Lineas)
+        Me.relationFK_PedidosProgramadosVenta_Lineas_PedidosProgramadosVenta_Cabecera = New Global.System.Data.DataRelation("FK_PedidosProgramadosVenta_Lineas_PedidosProgramadosVenta_Cabecera", New Global.System.Data.DataColumn() {Me.tablePedidosProgramadosVenta_Cabecera.SerieColumn, Me.tablePedidosProgramadosVenta_Cabecera.Num_PedidoColumn}, New Global.System.Data.DataColumn() {Me.tablePedidosProgramadosVenta_Lineas.SerieColumn, Me.tablePedidosProgramadosVenta_Lineas.Num_PedidoColumn}, false)
+        Me.Relations.Add(Me.relationFK_PedidosProgramadosVenta_Lineas_PedidosProgramadosVenta_Cabecera)
     End Sub
 
     Public Delegate Sub PedidosProgramadosVenta_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As PedidosProgramadosVenta_CabeceraRowChangeEvent)

@@ -8,6 +8,10 @@ Partial Public Class DsPlantillasRecurrentes
 
     Private tablePlantillasRecurrentes_Lineas As PlantillasRecurrentes_LineasDataTable
 
+    Private tablePlantillasRecurrentes_Cabecera As PlantillasRecurrentes_CabeceraDataTable
+
+    Private relationFK_PlantillasRecurrentes_Lineas_PlantillasRecurrentes_Cabecera As Global.System.Data.DataRelation
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -20,6 +24,14 @@ Partial Public Class DsPlantillasRecurrentes
     Public ReadOnly Property PlantillasRecurrentes_Lineas() As PlantillasRecurrentes_LineasDataTable
         Get
             Return Me.tablePlantillasRecurrentes_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PlantillasRecurrentes_Cabecera() As PlantillasRecurrentes_CabeceraDataTable
+        Get
+            Return Me.tablePlantillasRecurrentes_Cabecera
         End Get
     End Property
 
@@ -41,6 +53,13 @@ Partial Public Class DsPlantillasRecurrentes
                 Me.tablePlantillasRecurrentes_Lineas.InitVars
             End If
         End If
+        Me.tablePlantillasRecurrentes_Cabecera = CType(MyBase.Tables("PlantillasRecurrentes_Cabecera"),PlantillasRecurrentes_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePlantillasRecurrentes_Cabecera) Is Nothing) Then
+                Me.tablePlantillasRecurrentes_Cabecera.InitVars
+            End If
+        End If
+        Me.relationFK_PlantillasRecurrentes_Lineas_PlantillasRecurrentes_Cabecera = Me.Relations("FK_PlantillasRecurrentes_Lineas_PlantillasRecurrentes_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -51,6 +70,10 @@ Partial Public Class DsPlantillasRecurrentes
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tablePlantillasRecurrentes_Lineas = New PlantillasRecurrentes_LineasDataTable()
         MyBase.Tables.Add(Me.tablePlantillasRecurrentes_Lineas)
+        Me.tablePlantillasRecurrentes_Cabecera = New PlantillasRecurrentes_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tablePlantillasRecurrentes_Cabecera)
+        Me.relationFK_PlantillasRecurrentes_Lineas_PlantillasRecurrentes_Cabecera = New Global.System.Data.DataRelation("FK_PlantillasRecurrentes_Lineas_PlantillasRecurrentes_Cabecera", New Global.System.Data.DataColumn() {Me.tablePlantillasRecurrentes_Cabecera.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tablePlantillasRecurrentes_Lineas.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_PlantillasRecurrentes_Lineas_PlantillasRecurrentes_Cabecera)
     End Sub
 
     Public Delegate Sub PlantillasRecurrentes_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As PlantillasRecurrentes_LineasRowChangeEvent)
@@ -773,6 +796,251 @@ Partial Public Class DsPlantillasRecurrentes
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub PlantillasRecurrentes_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As PlantillasRecurrentes_CabeceraRowChangeEvent)
+
+    Partial Public Class PlantillasRecurrentes_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PlantillasRecurrentes_CabeceraRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnCodigoCliente As Global.System.Data.DataColumn
+        Private columnObservaciones As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PlantillasRecurrentes_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property CodigoClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigoCliente
+            End Get
+        End Property
+
+        Public ReadOnly Property ObservacionesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObservaciones
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PlantillasRecurrentes_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),PlantillasRecurrentes_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event PlantillasRecurrentes_CabeceraRowChanging As PlantillasRecurrentes_CabeceraRowChangeEventHandler
+
+        Public Event PlantillasRecurrentes_CabeceraRowChanged As PlantillasRecurrentes_CabeceraRowChangeEventHandler
+
+        Public Event PlantillasRecurrentes_CabeceraRowDeleting As PlantillasRecurrentes_CabeceraRowChangeEventHandler
+
+        Public Event PlantillasRecurrentes_CabeceraRowDeleted As PlantillasRecurrentes_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddPlantillasRecurrentes_CabeceraRow(ByVal row As PlantillasRecurrentes_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPlantillasRecurrentes_CabeceraRow(ByVal Codigo As Decimal, ByVal CodigoCliente As Decimal, ByVal Observaciones As String) As PlantillasRecurrentes_CabeceraRow
+            Dim rowPlantillasRecurrentes_CabeceraRow As PlantillasRecurrentes_CabeceraRow = CType(Me.NewRow,PlantillasRecurrentes_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, CodigoCliente, Observaciones}
+            rowPlantillasRecurrentes_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPlantillasRecurrentes_CabeceraRow)
+            Return rowPlantillasRecurrentes_CabeceraRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PlantillasRecurrentes_CabeceraDataTable = CType(MyBase.Clone,PlantillasRecurrentes_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PlantillasRecurrentes_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnCodigoCliente = MyBase.Columns("CodigoCliente")
+            Me.columnObservaciones = MyBase.Columns("Observaciones")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnCodigoCliente = New Global.System.Data.DataColumn("CodigoCliente", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoCliente)
+            Me.columnObservaciones = New Global.System.Data.DataColumn("Observaciones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObservaciones)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewPlantillasRecurrentes_CabeceraRow() As PlantillasRecurrentes_CabeceraRow
+            Return CType(Me.NewRow,PlantillasRecurrentes_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PlantillasRecurrentes_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PlantillasRecurrentes_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent PlantillasRecurrentes_CabeceraRowChanged(Me, New PlantillasRecurrentes_CabeceraRowChangeEvent(CType(e.Row,PlantillasRecurrentes_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent PlantillasRecurrentes_CabeceraRowChanging(Me, New PlantillasRecurrentes_CabeceraRowChangeEvent(CType(e.Row,PlantillasRecurrentes_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent PlantillasRecurrentes_CabeceraRowDeleted(Me, New PlantillasRecurrentes_CabeceraRowChangeEvent(CType(e.Row,PlantillasRecurrentes_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent PlantillasRecurrentes_CabeceraRowDeleting(Me, New PlantillasRecurrentes_CabeceraRowChangeEvent(CType(e.Row,PlantillasRecurrentes_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemovePlantillasRecurrentes_CabeceraRow(ByVal row As PlantillasRecurrentes_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class PlantillasRecurrentes_CabeceraRow
+        Inherits Global.System.Data.DataRow
+        Private tablePlantillasRecurrentes_Cabecera As PlantillasRecurrentes_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePlantillasRecurrentes_Cabecera = CType(Me.Table,PlantillasRecurrentes_CabeceraDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantillasRecurrentes_Cabecera.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'PlantillasRecurrentes_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantillasRecurrentes_Cabecera.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePlantillasRecurrentes_Cabecera.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePlantillasRecurrentes_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property CodigoCliente() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantillasRecurrentes_Cabecera.CodigoClienteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoCliente' in table 'PlantillasRecurrentes_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantillasRecurrentes_Cabecera.CodigoClienteColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoClienteNull() As Boolean
+            Return Me.IsNull(Me.tablePlantillasRecurrentes_Cabecera.CodigoClienteColumn)
+        End Function
+
+        Public Sub SetCodigoClienteNull()
+            Me(Me.tablePlantillasRecurrentes_Cabecera.CodigoClienteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Observaciones() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantillasRecurrentes_Cabecera.ObservacionesColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Observaciones' in table 'PlantillasRecurrentes_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantillasRecurrentes_Cabecera.ObservacionesColumn) = value
+            End Set
+        End Property
+
+        Public Function IsObservacionesNull() As Boolean
+            Return Me.IsNull(Me.tablePlantillasRecurrentes_Cabecera.ObservacionesColumn)
+        End Function
+
+        Public Sub SetObservacionesNull()
+            Me(Me.tablePlantillasRecurrentes_Cabecera.ObservacionesColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class PlantillasRecurrentes_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As PlantillasRecurrentes_CabeceraRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As PlantillasRecurrentes_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As PlantillasRecurrentes_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

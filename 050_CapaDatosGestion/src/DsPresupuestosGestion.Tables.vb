@@ -7,6 +7,8 @@ Partial Public Class DsPresupuestosGestion
     Inherits Global.System.Data.DataSet
 
     Private tablePresupuestosVenta_Cabecera As PresupuestosVenta_CabeceraDataTable
+
+    Private relationFK_PresupuestosVenta_Lineas_PresupuestosVenta_Cabecera As Global.System.Data.DataRelation
     Private tablePresupuestosVenta_Lineas As PresupuestosVenta_LineasDataTable
 
     Public Sub New()
@@ -56,6 +58,7 @@ Partial Public Class DsPresupuestosGestion
                 Me.tablePresupuestosVenta_Lineas.InitVars
             End If
         End If
+        Me.relationFK_PresupuestosVenta_Lineas_PresupuestosVenta_Cabecera = Me.Relations("FK_PresupuestosVenta_Lineas_PresupuestosVenta_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -68,6 +71,8 @@ Partial Public Class DsPresupuestosGestion
         MyBase.Tables.Add(Me.tablePresupuestosVenta_Cabecera)
         Me.tablePresupuestosVenta_Lineas = New PresupuestosVenta_LineasDataTable()
         MyBase.Tables.Add(Me.tablePresupuestosVenta_Lineas)
+        Me.relationFK_PresupuestosVenta_Lineas_PresupuestosVenta_Cabecera = New Global.System.Data.DataRelation("FK_PresupuestosVenta_Lineas_PresupuestosVenta_Cabecera", New Global.System.Data.DataColumn() {Me.tablePresupuestosVenta_Cabecera.SerieColumn, Me.tablePresupuestosVenta_Cabecera.Num_PresupuestoColumn}, New Global.System.Data.DataColumn() {Me.tablePresupuestosVenta_Lineas.SerieColumn, Me.tablePresupuestosVenta_Lineas.Num_PresupuestoColumn}, false)
+        Me.Relations.Add(Me.relationFK_PresupuestosVenta_Lineas_PresupuestosVenta_Cabecera)
     End Sub
 
     Public Delegate Sub PresupuestosVenta_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As PresupuestosVenta_CabeceraRowChangeEvent)
