@@ -76,7 +76,7 @@ Public Class JalsavelndaLabelsForm
         Acceso_ConfiguracionJalsavelnda.cargar_vista_config_infoURL(JalsavelndaConfigDataSet.VistaJalsavelndaInfoURL)
     End Sub
 
-    Private Sub FormEtiJalsaVelndaMesas_FormBaseVisual1_cmd_FormAsignarDatos() Handles Me.FormBaseVisual1_cmd_FormAsignarDatos
+    Private Sub FormEtiJalsaVelndaMesas_FormBaseVisual1_cmd_FormAsignarDatos() Handles Me.Load
         InicializarControles()
         AsignarPermisos()
 
@@ -86,15 +86,15 @@ Public Class JalsavelndaLabelsForm
         CargarDatos()
     End Sub
 
-    Private Sub FormEtiJalsaVelndaMesas_FormBaseVisual1_cmd_FormActivadoOnce() Handles Me.FormBaseVisual1_cmd_FormActivadoOnce
+    Private Sub FormEtiJalsaVelndaMesas_FormBaseVisual1_cmd_FormActivadoOnce() Handles Me.Shown
         InicializarControles()
     End Sub
 
-    Private Sub FormEtiJalsaVelndaMesas_FormBaseVisual1_cmd_FormDesactivado() Handles Me.FormBaseVisual1_cmd_FormDesactivado
+    Private Sub FormEtiJalsaVelndaMesas_FormBaseVisual1_cmd_FormDesactivado() Handles Me.Deactivate
         Me.KeyPreview = False
     End Sub
 
-    Private Sub FormEtiJalsaVelndaMesas_FormBaseVisual1_cmd_FormActivado() Handles Me.FormBaseVisual1_cmd_FormActivado
+    Private Sub FormEtiJalsaVelndaMesas_FormBaseVisual1_cmd_FormActivado() Handles Me.Activated
         ' KeyPreview is on only while the form is active, so the form sees KeyUp before its
         ' controls do.
         Me.KeyPreview = True

@@ -311,7 +311,7 @@ Partial Class LotTrackingForm
         '
         'LotCodeEditor
         '
-        Me.LotCodeEditor.Cfg01_TipoBuscador = CapaUtil.TellaNoEditorCodigo.enumTipoBuscadorCodigo.Primero
+        Me.LotCodeEditor.Cfg01_TipoBuscador = CapaUtil.TellaNoEditorCodigo.enumTipoBuscadorCodigo.Numerico
         Me.LotCodeEditor.Cfg06_VerCombo = False
         Me.LotCodeEditor.Cfg07_VerBuscador = True
         Me.LotCodeEditor.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal

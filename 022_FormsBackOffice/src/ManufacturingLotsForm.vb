@@ -44,7 +44,7 @@ Public Class ManufacturingLotsForm
         ' format.
         Dim oResFecha As New CapaUtil.zClsRestriccion()
         oResFecha.EsDatetime = True
-        oResFecha.MostrarFechaComo = CapaUtil.zFecha.TipoFecha.Corta
+        oResFecha.MostrarFechaComo = CapaUtil.zFecha.TipoFecha.FechaCorta
         oResFecha.ValorPorDefecto = CapaUtil.zSQL.FechaMaxima()
         oResFecha.ColumnaEditable = False
 

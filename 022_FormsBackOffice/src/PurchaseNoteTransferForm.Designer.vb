@@ -134,7 +134,7 @@ Partial Class PurchaseNoteTransferForm
         Appearance9.FontData.SizeInPoints = 9.0!
         Me.CopyQuantitiesCheck.Appearance = Appearance9
         Me.CopyQuantitiesCheck.BackColor = System.Drawing.Color.Transparent
-        Me.CopyQuantitiesCheck.BitAsociado = CapaUtil.TellaNoEditorCheck.BitAsociadoCheck.BoolNone
+        Me.CopyQuantitiesCheck.BitAsociado = 0
         Me.CopyQuantitiesCheck.BloquearEdicion = False
         Me.CopyQuantitiesCheck.Location = New System.Drawing.Point(285, 138)
         Me.CopyQuantitiesCheck.Name = "chkCopiar"

@@ -18,7 +18,7 @@ Partial Class SepaReceiptPrintForm
     ''' Sets up focus colouring and edit rules for the filters and for both grid bands, sets the
     ''' default options, and lays out the grid columns last.
     ''' </summary>
-    Private Sub SepaReceiptPrintForm_FormBaseLoadAfterPaint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormBaseLoadAfterPaint
+    Private Sub SepaReceiptPrintForm_FormBaseLoadAfterPaint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
         ' This restriction is shared by the Importe column of both bands and is created with
         ' ColumnaEditable False.
@@ -443,7 +443,7 @@ Partial Class SepaReceiptPrintForm
 
                 ' Any answer other than No continues. No is the default button, so pressing Enter
                 ' alone cancels.
-                If zInterCU.MessageBoxBDP(String.Format(Traduc(4132)), Traduc(4133), MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.No Then
+                If zInterCU.MessageBoxRENVEREL(String.Format(Traduc(4132)), Traduc(4133), MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.No Then
 
 
                     For Each gridRow In LinesGrid.Rows
@@ -633,5 +633,23 @@ Partial Class SepaReceiptPrintForm
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' The highest line number in the remittance lines, 0 when there are none.
+    ''' </summary>
+    Private Function CalcularMaxLinea() As Decimal
+        Dim maximo As Object = DsRemesasSEPA.Remesas_Lineas_SEPA.Compute("Max(Linea)", "")
+        If IsDBNull(maximo) Then Return 0
+        Return CDec(maximo)
+    End Function
+
+    ''' <summary>
+    ''' The highest sub-line number in the remittance sub-lines, 0 when there are none.
+    ''' </summary>
+    Private Function CalcularMaxSubLinea() As Decimal
+        Dim maximo As Object = DsRemesasSEPA.Remesas_SubLineas_SEPA.Compute("Max(SubLinea)", "")
+        If IsDBNull(maximo) Then Return 0
+        Return CDec(maximo)
+    End Function
 
 End Class

@@ -20,7 +20,7 @@ Partial Public Class StockCheckHistoryForm
     ''' holds no reference.
     ''' </summary>
     Private Sub FormComprobacionStock_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        formFocus.LiberarMemoria()
+        formFocus.Dispose()
         formFocus = Nothing
     End Sub
 
