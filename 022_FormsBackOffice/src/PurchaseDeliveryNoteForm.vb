@@ -10,6 +10,9 @@ Partial Public Class PurchaseDeliveryNoteForm
     Dim ListaIdsTemporales As List(Of String)
     Dim ListaUdxID As List(Of Decimal)
     Dim ListaRegistrosPorCrear As List(Of String)
+    Dim ArticleRestriction As New CapaUtil.zClsRestriccion()
+    Dim WarehouseRestriction As New CapaUtil.zClsRestriccion()
+    Dim LineWarehouseRestriction As New CapaUtil.zClsRestriccion()
 
     ''' <summary>
     ''' Registers each header control and grid column with the given focus manager, together with
