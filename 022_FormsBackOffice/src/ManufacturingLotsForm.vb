@@ -30,11 +30,11 @@ Public Class ManufacturingLotsForm
     Private Sub ConfigurarGrids()
         ' A single restriction object is shared by every read-only numeric column in both grids,
         ' so changing it changes all of them.
-        Dim oResNumero As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Decimal)
+        Dim oResNumero As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Precio)
         oResNumero.ColumnaEditable = False
         ' Only UdsSeleccionadas in the lot band uses this. Its identifier string is what separates
         ' its button from the ProdLotes button on Lote in UG1.
-        Dim oResAsignar As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Decimal)
+        Dim oResAsignar As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Precio)
         oResAsignar.ColumnaBotonAccion = True
         oResAsignar.IdentificadorAccion = "AsignarLotes"
         Dim oResLotes As New CapaUtil.zClsRestriccion()
@@ -44,51 +44,51 @@ Public Class ManufacturingLotsForm
         ' format.
         Dim oResFecha As New CapaUtil.zClsRestriccion()
         oResFecha.EsDatetime = True
-        oResFecha.MostrarFechaComo = CapaUtil.zFecha.TipoFecha.Corta
+        oResFecha.MostrarFechaComo = CapaUtil.zFecha.TipoFecha.FechaCorta
         oResFecha.ValorPorDefecto = CapaUtil.zSQL.FechaMaxima()
         oResFecha.ColumnaEditable = False
 
         moFocos.AddGrid(UG1, CapaUtil.zModTipos.TipoRes.Grid, Nothing)
-        moFocos.AddGridR(UG1, "Cod_Articulo", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(UG1, "Descripcion", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(UG1, "Uds", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResNumero)
-        moFocos.AddGridR(UG1, "Lote", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResLotes)
-        moFocos.AddGridR(UG1, "Trazabilidad", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
+        moFocos.AddGridR(UG1, "Cod_Articulo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(UG1, "Descripcion", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(UG1, "Uds", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResNumero)
+        moFocos.AddGridR(UG1, "Lote", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResLotes)
+        moFocos.AddGridR(UG1, "Trazabilidad", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
 
         moFocos.AddGrid(UG2, CapaUtil.zModTipos.TipoRes.Grid, Nothing)
-        moFocos.AddGridR(UG2, "NLin", CapaUtil.zModTipos.TipoRes.Oculto, Nothing, Nothing)
-        moFocos.AddGridR(UG2, "Uds", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResNumero)
-        moFocos.AddGridR(UG2, "CodArticulo", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(UG2, "Descripcion", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(UG2, "UdsAsignadas", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResNumero)
-        moFocos.AddGridR(UG2, "Trazabilidad", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
+        moFocos.AddGridR(UG2, "NLin", CapaUtil.zModTipos.TipoRes.ColumnaOculta, Nothing, Nothing)
+        moFocos.AddGridR(UG2, "Uds", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResNumero)
+        moFocos.AddGridR(UG2, "CodArticulo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(UG2, "Descripcion", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(UG2, "UdsAsignadas", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResNumero)
+        moFocos.AddGridR(UG2, "Trazabilidad", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
         ' The leading 1 addresses band 1 of UG2, the lot lines in DTCabIngred_DTLinIngred. NSubLin
         ' and every column from here down exist only in that band, while NLin exists in both
         ' bands, so each needs its own registration.
-        moFocos.AddGridR(1, UG2, "NLin", CapaUtil.zModTipos.TipoRes.Oculto, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "NSubLin", CapaUtil.zModTipos.TipoRes.Oculto, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Lote", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "UdsSeleccionadas", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResAsignar)
-        moFocos.AddGridR(1, UG2, "StockActual", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResNumero)
-        moFocos.AddGridR(1, UG2, "FechaCaducidad", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResFecha)
-        moFocos.AddGridR(1, UG2, "Caducidad", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "FechaConsumoPreferente", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResFecha)
-        moFocos.AddGridR(1, UG2, "ConsumoPreferente", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "FechaEnvasado", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResFecha)
-        moFocos.AddGridR(1, UG2, "FechaProduccion", CapaUtil.zModTipos.TipoRes.Normal, Nothing, oResFecha)
-        moFocos.AddGridR(1, UG2, "Lugar_despiece", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Ruta", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta1", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta2", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta3", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta4", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta5", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta6", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta7", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta8", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta9", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta10", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
-        moFocos.AddGridR(1, UG2, "Respuesta_Extensa", CapaUtil.zModTipos.TipoRes.SoloLectura, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "NLin", CapaUtil.zModTipos.TipoRes.ColumnaOculta, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "NSubLin", CapaUtil.zModTipos.TipoRes.ColumnaOculta, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Lote", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "UdsSeleccionadas", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResAsignar)
+        moFocos.AddGridR(1, UG2, "StockActual", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResNumero)
+        moFocos.AddGridR(1, UG2, "FechaCaducidad", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResFecha)
+        moFocos.AddGridR(1, UG2, "Caducidad", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "FechaConsumoPreferente", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResFecha)
+        moFocos.AddGridR(1, UG2, "ConsumoPreferente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "FechaEnvasado", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResFecha)
+        moFocos.AddGridR(1, UG2, "FechaProduccion", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, oResFecha)
+        moFocos.AddGridR(1, UG2, "Lugar_despiece", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Ruta", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta1", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta2", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta3", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta4", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta5", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta6", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta7", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta8", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta9", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta10", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
+        moFocos.AddGridR(1, UG2, "Respuesta_Extensa", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, Nothing)
         moFocos.AsignarFiltrosEdicion(Me, Nothing, Nothing)
         moFocos.AsignarModoEdicion(CapaUtil.zModTipos.TipoModoMto.Edicion, True)
 

@@ -18,86 +18,86 @@ Partial Class SepaReceiptPrintForm
     ''' Sets up focus colouring and edit rules for the filters and for both grid bands, sets the
     ''' default options, and lays out the grid columns last.
     ''' </summary>
-    Private Sub SepaReceiptPrintForm_FormBaseLoadAfterPaint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormBaseLoadAfterPaint
+    Private Sub SepaReceiptPrintForm_FormBaseLoadAfterPaint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
         ' This restriction is shared by the Importe column of both bands and is created with
         ' ColumnaEditable False.
-        Dim importeRestriccion As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Gr_DecimalSinSigno6)
+        Dim importeRestriccion As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.PrecioCalculoPreciso)
         importeRestriccion.ColumnaEditable = False
-        Dim gridRestriccion As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.GridConEdicion)
+        Dim gridRestriccion As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.GridEditable)
         gridRestriccion.GridPermitirModificarLineas = True
-        Dim cpRestriccion As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.GrCp)
+        Dim cpRestriccion As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         cpRestriccion.ColumnaBotonBusqueda = True
         cpRestriccion.SQL_Tabla = "Poblaciones"
         cpRestriccion.SQL_Columnas = "Codigo,Poblacion"
 
-        FocusManager.Add(StartDateEditor, CapaUtil.zModTipos.TipoRes.Gr_ColorAzulPorDefectoFocoBlanco)
-        FocusManager.Add(EndDateEditor, CapaUtil.zModTipos.TipoRes.Gr_ColorAzulPorDefectoFocoBlanco)
-        FocusManager.Add(PrintedModeOptions, CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.Add(DateModeOptions, CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
+        FocusManager.Add(StartDateEditor, CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.Add(EndDateEditor, CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.Add(PrintedModeOptions, CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.Add(DateModeOptions, CapaUtil.zModTipos.TipoRes.Ninguna)
 
         ' gridRestriccion carries GridPermitirModificarLineas True for the whole grid.
-        FocusManager.AddGrid(LinesGrid, CapaUtil.zModTipos.TipoRes.GridSinColoresConBusecador, gridRestriccion)
+        FocusManager.AddGrid(LinesGrid, CapaUtil.zModTipos.TipoRes.GridEditable, gridRestriccion)
 
         'Control de Grid de Detalle. 
-        FocusManager.AddGridR(LinesGrid, "Apunte_Manual", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(LinesGrid, "Num_Serie", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(LinesGrid, "Num_Recibo", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(LinesGrid, "Num_Factura", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(LinesGrid, "Fecha_Factura", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(LinesGrid, "Codigo_Cliente", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(LinesGrid, "Nombre_Cliente", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(LinesGrid, "Importe", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco, Nothing, importeRestriccion)
-        FocusManager.AddGridR(LinesGrid, "Fecha_Vto", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(LinesGrid, "Estado_Recibo", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Cta_IBAN", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Cta_Cliente", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Cta_IBAN_Anterior", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Cta_Cliente_Anterior", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Notificar_Cambio_Cta", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Nombre_Banco", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "BIC", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Notificar_Cambio_Banco", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Ref_Mandato", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Fecha_Mandato", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Notificar_Cambio_Mandato", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Concepto_Recibo", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Direccion_Cliente", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
+        FocusManager.AddGridR(LinesGrid, "Apunte_Manual", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(LinesGrid, "Num_Serie", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(LinesGrid, "Num_Recibo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(LinesGrid, "Num_Factura", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(LinesGrid, "Fecha_Factura", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(LinesGrid, "Codigo_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(LinesGrid, "Nombre_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(LinesGrid, "Importe", CapaUtil.zModTipos.TipoRes.Ninguna, Nothing, importeRestriccion)
+        FocusManager.AddGridR(LinesGrid, "Fecha_Vto", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(LinesGrid, "Estado_Recibo", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Cta_IBAN", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Cta_Cliente", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Cta_IBAN_Anterior", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Cta_Cliente_Anterior", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Notificar_Cambio_Cta", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Nombre_Banco", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "BIC", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Notificar_Cambio_Banco", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Ref_Mandato", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Fecha_Mandato", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Notificar_Cambio_Mandato", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Concepto_Recibo", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Direccion_Cliente", CapaUtil.zModTipos.TipoRes.Ninguna)
         ' The postal code column gets a search button that looks up Codigo and Poblacion in the
         ' Poblaciones table.
-        FocusManager.AddGridR(LinesGrid, "CP_Cliente", CapaUtil.zModTipos.TipoRes.GrCp, Nothing, cpRestriccion)
-        FocusManager.AddGridR(LinesGrid, "Poblacion_Cliente", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
-        FocusManager.AddGridR(LinesGrid, "Codigo_Pais", CapaUtil.zModTipos.TipoRes.Gr_ColorBlancoPorDefectoSinFoco)
+        FocusManager.AddGridR(LinesGrid, "CP_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, cpRestriccion)
+        FocusManager.AddGridR(LinesGrid, "Poblacion_Cliente", CapaUtil.zModTipos.TipoRes.Ninguna)
+        FocusManager.AddGridR(LinesGrid, "Codigo_Pais", CapaUtil.zModTipos.TipoRes.Ninguna)
 
         ' The calls with a leading 1 repeat the column list and give every column
         ' NoEditableNiColorLabel. This differs from the line columns above, most of which use
         ' Gr_ColorBlancoPorDefectoSinFoco.
-        FocusManager.AddGridR(1, LinesGrid, "Num_Serie", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Num_Recibo", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Num_Factura", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Fecha_Factura", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Codigo_Cliente", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Nombre_Cliente", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Importe", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel, Nothing, importeRestriccion)
-        FocusManager.AddGridR(1, LinesGrid, "Fecha_Vto", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Estado_Recibo", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Cta_IBAN", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Cta_Cliente", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Cta_IBAN_Anterior", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Cta_Cliente_Anterior", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Notificar_Cambio_Cta", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Nombre_Banco", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "BIC", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Notificar_Cambio_Banco", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Ref_Mandato", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Fecha_Mandato", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Notificar_Cambio_Mandato", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
+        FocusManager.AddGridR(1, LinesGrid, "Num_Serie", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Num_Recibo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Num_Factura", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Fecha_Factura", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Codigo_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Nombre_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Importe", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable, Nothing, importeRestriccion)
+        FocusManager.AddGridR(1, LinesGrid, "Fecha_Vto", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Estado_Recibo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Cta_IBAN", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Cta_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Cta_IBAN_Anterior", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Cta_Cliente_Anterior", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Notificar_Cambio_Cta", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Nombre_Banco", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "BIC", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Notificar_Cambio_Banco", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Ref_Mandato", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Fecha_Mandato", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Notificar_Cambio_Mandato", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
 
-        FocusManager.AddGridR(1, LinesGrid, "Concepto_Recibo", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Direccion_Cliente", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "CP_Cliente", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Poblacion_Cliente", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
-        FocusManager.AddGridR(1, LinesGrid, "Codigo_Pais", CapaUtil.zModTipos.TipoRes.NoEditableNiColorLabel)
+        FocusManager.AddGridR(1, LinesGrid, "Concepto_Recibo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Direccion_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "CP_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Poblacion_Cliente", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        FocusManager.AddGridR(1, LinesGrid, "Codigo_Pais", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
 
         FocusManager.AsignarFiltrosEdicion(Me, Nothing, Nothing)
         FocusManager.AsignarModoEdicion(zModTipos.TipoModoMto.Edicion, True)
@@ -443,7 +443,7 @@ Partial Class SepaReceiptPrintForm
 
                 ' Any answer other than No continues. No is the default button, so pressing Enter
                 ' alone cancels.
-                If zInterCU.MessageBoxBDP(String.Format(Traduc(4132)), Traduc(4133), MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.No Then
+                If zInterCU.MessageBoxRENVEREL(String.Format(Traduc(4132)), Traduc(4133), MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.No Then
 
 
                     For Each gridRow In LinesGrid.Rows
@@ -633,5 +633,23 @@ Partial Class SepaReceiptPrintForm
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' The highest line number in the remittance lines, 0 when there are none.
+    ''' </summary>
+    Private Function CalcularMaxLinea() As Decimal
+        Dim maximo As Object = DsRemesasSEPA.Remesas_Lineas_SEPA.Compute("Max(Linea)", "")
+        If IsDBNull(maximo) Then Return 0
+        Return CDec(maximo)
+    End Function
+
+    ''' <summary>
+    ''' The highest sub-line number in the remittance sub-lines, 0 when there are none.
+    ''' </summary>
+    Private Function CalcularMaxSubLinea() As Decimal
+        Dim maximo As Object = DsRemesasSEPA.Remesas_SubLineas_SEPA.Compute("Max(SubLinea)", "")
+        If IsDBNull(maximo) Then Return 0
+        Return CDec(maximo)
+    End Function
 
 End Class

@@ -127,7 +127,7 @@ Partial Class TableLabelForm
         Me.HelpButton.TabIndex = 5
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aportar
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -605,4 +605,5 @@ Partial Class TableLabelForm
     Friend WithEvents CodeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents RoomLabelLink As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents RoomSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents TablesGrid As CapaUtil.TellaNoGrid
 End Class
