@@ -102,7 +102,7 @@ namespace PriraRex
 
                 var setup = AppDomain.CurrentDomain.SetupInformation;
                 setup.CachePath = "agent";
-                setup.ApplicationBase = "";
+                setup.ApplicationBase = ".";
                 setup.ShadowCopyFiles = "true";
 
                 _agentAppDomain = AppDomain.CreateDomain("AgentAppDomain" + _appDomainCounter++,

@@ -8,72 +8,56 @@ using Xunit;
 
 namespace Backend.Tests
 {
-    // 001_BDPAgent: the data uploader logs each transaction to its trans-log and exports it over HTTP
-    // to the upload server (here the stand-in in stubs/BDPExportServer on loopback, address from App.config).
-    public class BDPAgentTests
-    {
-        static readonly BDPExportServer.ExportServer Server =
-            new BDPExportServer.ExportServer(ConfigurationManager.AppSettings["BDPAgent.ExportUrl"]);
-
-        static readonly Lazy<BDPAgent.BDPInterface.INCRDataUploader> Uploader =
-            new Lazy<BDPAgent.BDPInterface.INCRDataUploader>(() =>
-            {
-                File.Delete("TransLog.txt");
-                File.Delete("BatchId.txt");
-                GC.KeepAlive(Server);
-                return BDPAgent.FENVIVIADataUploaderFactory.CreateUploader("company-1", "store-1");
-            });
-
-        [Fact]
-        public void TransactionIsLoggedAndExported()
-        {
-            var checkId = Guid.NewGuid();
-            var emp = new PriraRex.BDPInterface.EmpInfo { EmpName = "Ana", EmpId = 7 };
-
-            Uploader.Value.OpenTableCheck("room-1", "T4", checkId, emp, "POS1");
-
-            Assert.Contains(checkId.ToString(), File.ReadAllText("TransLog.txt"));
-
-            var watch = Stopwatch.StartNew();
-            List<object> received;
-            while ((received = Server.Received("store-1")).Count == 0 && watch.Elapsed < TimeSpan.FromSeconds(20))
-                Thread.Sleep(200);
-
-            var trans = Assert.IsType<Dictionary<string, object>>(Assert.Single(received));
-            Assert.Equal((int)BDPAgent.TransactionModel.TransType.OpenTableCheck, Convert.ToInt32(trans["Type"]));
-            Assert.Equal("T4", trans["TableId"]);
-            Assert.Equal("store-1", trans["StoreId"]);
-            Assert.Equal("Ana", ((Dictionary<string, object>)trans["Emp"])["EmpName"]);
-            Assert.Equal(200, Uploader.Value.GetLastServerOpStatus().Code);
-        }
-
-        [Fact]
-        public void TestRequestReachesServer()
-        {
-            var result = Uploader.Value.PostTestRequest();
-
-            Assert.Equal(200, result.Code);
-        }
-    }
-
-    // 039_PriraRex: the facade that loads the newest BDPAgent_<n>.dll; with none present, calls are
-    // logged (log4net, PriraRexLog.txt) as failed instead of reaching the caller as exceptions.
+    // 039_PriraRex: the facade that loads the newest BDPAgent_<n>.dll (001_BDPAgent) in its own AppDomain
+    // and forwards each call to the uploader that library's factory makes; 001 logs each transaction
+    // and exports it over HTTP to the upload server (the stand-in in stubs/BDPExportServer on loopback,
+    // address from App.config). Until a library is present, calls are logged (PriraRexLog.txt) as failed.
     public class PriraRexTests
     {
         [Fact]
-        public void CallWithoutAgentLibraryIsLogged()
+        public void UploaderSendsTransactionsOnceAgentLibraryIsPresent()
         {
-            var uploader = PriraRex.FENVIVIADataUploaderFactory.CreateUploader("company-1", "store-1", "term-1");
-            Assert.NotNull(uploader);
+            foreach (var file in Directory.GetFiles(".", "BDPAgent_*.dll"))
+                File.Delete(file);
+            foreach (var file in new[] { "TransLog.txt", "BatchId.txt", "PriraRexLog.txt" })
+                File.Delete(file);
+            using (var server = new BDPExportServer.ExportServer(ConfigurationManager.AppSettings["BDPAgent.ExportUrl"]))
+            {
+                var uploader = PriraRex.FENVIVIADataUploaderFactory.CreateUploader("company-1", "store-1", "term-1");
+                var emp = new PriraRex.BDPInterface.EmpInfo { EmpName = "Ana", EmpId = 7 };
+                uploader.OpenTableCheck("room-1", "T1", Guid.NewGuid(), emp, "POS1");
+                string log;
+                using (var stream = new FileStream("PriraRexLog.txt", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+                using (var reader = new StreamReader(stream))
+                    log = reader.ReadToEnd();
+                Assert.Contains("No BDPAgent library present", log);
+                Assert.Contains("OpenTableCheck failed", log);
 
-            uploader.OpenTableCheck("room-1", "T1", Guid.NewGuid(), new PriraRex.BDPInterface.EmpInfo { EmpName = "Ana" }, "POS1");
+                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BDPAgent.dll"), "BDPAgent_1.dll");
+                var watch = Stopwatch.StartNew();
+                while (uploader.PostTestRequest().Code != 200 && watch.Elapsed < TimeSpan.FromSeconds(20))
+                    Thread.Sleep(200);
 
-            string log;
-            using (var stream = new FileStream("PriraRexLog.txt", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            using (var reader = new StreamReader(stream))
-                log = reader.ReadToEnd();
-            Assert.Contains("No BDPAgent library present", log);
-            Assert.Contains("OpenTableCheck failed", log);
+                var checkId = Guid.NewGuid();
+                uploader.OpenTableCheck("room-1", "T4", checkId, emp, "POS1");
+                uploader.AddUpdateItems(checkId, new List<PriraRex.BDPInterface.Item>
+                    { new PriraRex.BDPInterface.Item { ItemId = "12", ItemName = "Caña", Price = 2.5m } }, emp, "POS1");
+
+                List<object> received;
+                while ((received = server.Received("store-1")).Count < 2 && watch.Elapsed < TimeSpan.FromSeconds(40))
+                    Thread.Sleep(200);
+
+                Assert.Equal(2, received.Count);
+                var open = (Dictionary<string, object>)received[0];
+                Assert.Equal((int)BDPAgent.TransactionModel.TransType.OpenTableCheck, Convert.ToInt32(open["Type"]));
+                Assert.Equal("T4", open["TableId"]);
+                Assert.Equal(checkId.ToString(), open["CheckId"]);
+                Assert.Equal("Ana", ((Dictionary<string, object>)open["Emp"])["EmpName"]);
+                var items = (Dictionary<string, object>)received[1];
+                Assert.Equal((int)BDPAgent.TransactionModel.TransType.AddUpdateItems, Convert.ToInt32(items["Type"]));
+                Assert.Equal("Caña", ((Dictionary<string, object>)((object[])items["Items"])[0])["ItemName"]);
+                Assert.Equal(200, uploader.GetLastServerOpStatus().Code);
+            }
         }
     }
 }

@@ -1,14 +1,15 @@
 using BDPAgent.TransactionModel;
-using BDPAgent.BDPInterface;
 using System;
-using PriraRex.Interface;
+using PriraRex.BDPInterface;
+using PriraRex.RENVERELInterface;
 using System.Collections.Generic;
+using System.Linq;
 using EmpInfo = PriraRex.BDPInterface.EmpInfo;
 using System.Reflection;
 
 namespace BDPAgent
 {
-    class TransProcessor : INCRDataUploader
+    class TransProcessor : MarshalByRefObject, INCRDataUploader
     {
         public string CompanyId { get; set; }
         public string StoreId { get; set; }
@@ -88,13 +89,13 @@ namespace BDPAgent
             StoreTrans(c);
         }
 
-        public void TransferItems(Guid sourceCheckId, Guid destCheckId, List<Guid> entryIds, EmpInfo emp, string pos)
+        public void TransferItems(Guid sourceCheckId, Item sourceItem, Dictionary<Guid, Item> transferredItems, EmpInfo emp, string pos)
         {
             var c = new TransferItemsTrans
             {
                 SourceCheckId = sourceCheckId,
-                DestCheckId = destCheckId,
-                EntryIds = entryIds,
+                SourceItem = sourceItem,
+                TransferredItems = transferredItems.ToDictionary(i => i.Key.ToString(), i => i.Value),
                 Emp = emp,
                 Pos = pos
             };
@@ -128,7 +129,7 @@ namespace BDPAgent
         }
 
         public void FinalizeCheck(Guid checkId, string docId, DocType docType, string customerTaxId, string customerName,
-            DateTime date, CheckState checkState, EmpInfo emp, string pos)
+            DateTime date, CheckState checkState, bool willPrint, EmpInfo emp, string pos)
         {
             var c = new FinalizeCheckTrans
             {
@@ -139,6 +140,7 @@ namespace BDPAgent
                 CustomerName = customerName,
                 Date = date.ToString("yyyy/dd/MM"),
                 CheckState = checkState,
+                WillPrint = willPrint,
                 Emp = emp,
                 Pos = pos
             };
@@ -235,6 +237,45 @@ namespace BDPAgent
             StoreTrans(c);
         }
 
+        public void ClockIn(string shiftNumber, EmpInfo empInfo, DateTime startDate, DateTime endDate, string pos)
+        {
+            var c = new ClockInTrans
+            {
+                ShiftNumber = shiftNumber,
+                StartDate = startDate,
+                EndDate = endDate,
+                Emp = empInfo,
+                Pos = pos
+            };
+
+            StoreTrans(c);
+        }
+
+        public void ClockIn(string shiftNumber, EmpInfo empInfo, DateTime startDate, string pos)
+        {
+            ClockIn(shiftNumber, empInfo, startDate, DateTime.MinValue, pos);
+        }
+
+        public void ClockOut(string shiftNumber, EmpInfo empInfo, DateTime startDate, DateTime endDate, string pos)
+        {
+            var c = new ClockOutTrans
+            {
+                ShiftNumber = shiftNumber,
+                StartDate = startDate,
+                EndDate = endDate,
+                Emp = empInfo,
+                Pos = pos
+            };
+
+            StoreTrans(c);
+        }
+
+        public void StartOfDay(string dob)
+        {
+            var c = new StartOfDayTrans { Dob = dob };
+            StoreTrans(c);
+        }
+
         public void EndOfDay()
         {
             var c = new EndOfDayTrans();
@@ -273,6 +314,11 @@ namespace BDPAgent
         }
 
         #endregion
+
+        public override object InitializeLifetimeService()
+        {
+            return null;
+        }
 
         #region Private methods
 

@@ -2,11 +2,12 @@ using System;
 using System.Text.RegularExpressions;
 using System.Timers;
 using BDPAgent.TransactionModel;
-using PriraRex.Interface;
+using PriraRex.BDPInterface;
+using PriraRex.AgentServiceInterface;
 
 namespace BDPAgent.Connectivity
 {
-    public static class ExportAgent
+    public class ExportAgent : MarshalByRefObject, IAgentManager
     {
         static readonly string BaseUrl = System.Configuration.ConfigurationManager.AppSettings["BDPAgent.ExportUrl"] ?? "https://export.example/ImportFrameworkWeb/transdata";
         const int UploadInterval = 5000;
@@ -29,6 +30,26 @@ namespace BDPAgent.Connectivity
             _timer = new Timer(UploadInterval);
             _timer.Elapsed += TimerElapsed;
             _timer.Start();
+        }
+
+        public void StartProcessing()
+        {
+            Start();
+        }
+
+        public void StopProcessing()
+        {
+            _timer?.Stop();
+        }
+
+        public void SetStoreId(string storeId)
+        {
+            StoreId = storeId;
+        }
+
+        public override object InitializeLifetimeService()
+        {
+            return null;
         }
 
         static void ProceedWithExport()

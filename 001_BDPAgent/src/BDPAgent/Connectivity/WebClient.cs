@@ -1,4 +1,4 @@
-using PriraRex.Interface;
+using PriraRex.BDPInterface;
 using System;
 using System.IO;
 using System.Net;

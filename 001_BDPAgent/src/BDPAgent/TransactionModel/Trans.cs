@@ -1,6 +1,7 @@
 using System;
 using EmpInfo = PriraRex.BDPInterface.EmpInfo;
-using BDPAgent.BDPInterface;
+using PriraRex.BDPInterface;
+using PriraRex.RENVERELInterface;
 
 namespace BDPAgent.TransactionModel
 {
@@ -56,7 +57,7 @@ namespace BDPAgent.TransactionModel
 
         public Guid CheckId { get; set; }
 
-        public System.Collections.Generic.List<PriraRex.Interface.Item> Items { get; set; }
+        public System.Collections.Generic.List<Item> Items { get; set; }
     }
 
     public class RemoveItemsTrans : EmpTrans
@@ -105,8 +106,8 @@ namespace BDPAgent.TransactionModel
         }
 
         public Guid SourceCheckId { get; set; }
-        public Guid DestCheckId { get; set; }
-        public System.Collections.Generic.List<Guid> EntryIds { get; set; }
+        public Item SourceItem { get; set; }
+        public System.Collections.Generic.Dictionary<string, Item> TransferredItems { get; set; }
     }
 
     public class SplitCheckTrans : EmpTrans
@@ -145,7 +146,8 @@ namespace BDPAgent.TransactionModel
         public string CustomerName { get; set; }
         public string Date { get; set; }
 
-        public PriraRex.Interface.CheckState CheckState { get; set; }
+        public CheckState CheckState { get; set; }
+        public bool WillPrint { get; set; }
     }
 
     public class PrintCheckTrans : EmpTrans
@@ -158,7 +160,7 @@ namespace BDPAgent.TransactionModel
         public Guid CheckId { get; set; }
         public string DocId { get; set; }
         public int PrintCount { get; set; }
-        public PriraRex.Interface.CheckState CheckState { get; set; }
+        public CheckState CheckState { get; set; }
     }
 
     public class ApplyPaymentTrans : EmpTrans
@@ -170,7 +172,7 @@ namespace BDPAgent.TransactionModel
 
         public Guid CheckId { get; set; }
         public string DocId { get; set; }
-        public PriraRex.Interface.TenderType Tender { get; set; }
+        public TenderType Tender { get; set; }
         public decimal Amount { get; set; }
         public decimal ReturnAmount { get; set; }
         public decimal Balance { get; set; }
@@ -217,7 +219,7 @@ namespace BDPAgent.TransactionModel
         }
 
         public string DocId { get; set; }
-        public PriraRex.Interface.TenderType Tender { get; set; }
+        public TenderType Tender { get; set; }
         public decimal Amount { get; set; }
         public string CustomerTaxId { get; set; }
         public string CustomerName { get; set; }
@@ -232,6 +234,36 @@ namespace BDPAgent.TransactionModel
 
         public string Body { get; set; }
         public int PriorityLevel { get; set; }
+    }
+
+    public class ClockInTrans : EmpTrans
+    {
+        public ClockInTrans()
+        {
+            Type = TransType.ClockIn;
+        }
+
+        public string ShiftNumber { get; set; }
+        public DateTime StartDate { get; set; }
+        public DateTime EndDate { get; set; }
+    }
+
+    public class ClockOutTrans : ClockInTrans
+    {
+        public ClockOutTrans()
+        {
+            Type = TransType.ClockOut;
+        }
+    }
+
+    public class StartOfDayTrans : Trans
+    {
+        public StartOfDayTrans()
+        {
+            Type = TransType.StartOfDay;
+        }
+
+        public string Dob { get; set; }
     }
 
     #endregion

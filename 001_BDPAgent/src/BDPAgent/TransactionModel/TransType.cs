@@ -18,6 +18,9 @@ namespace BDPAgent.TransactionModel
         OpenDrawer,
         CloseTable,
         Refund,
-        Custom
+        Custom,
+        ClockIn,
+        ClockOut,
+        StartOfDay
     }
 }
