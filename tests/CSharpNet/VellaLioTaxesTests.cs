@@ -100,6 +100,16 @@ namespace Backend.Tests.Net
             Assert.Equal(second.Value.Hash, alta.Huella);
             var anterior = Assert.IsType<EncadenamientoFacturaAnteriorType>(alta.Encadenamiento.Item);
             Assert.Equal(first.Value.Hash, anterior.Huella);
+
+            // The receipt's QR: the values stand where the version config's address places them.
+            var qr = new Uri(second.Value.QR);
+            Assert.Equal("/wlpl/TIKE-CONT/ValidarQR", qr.AbsolutePath);
+            var query = System.Web.HttpUtility.ParseQueryString(qr.Query);
+            Assert.Equal(new[] { "nif", "num", "fecha", "importe" }, query.AllKeys);
+            Assert.Equal(NIF, query["nif"]);
+            Assert.Equal(second.Value.InvoiceSeriesNumber, query["num"]);
+            Assert.Equal(alta.IDFactura.FechaExpedicionFactura, query["fecha"]);
+            Assert.Equal("4.40", query["importe"]);
         }
             // 054: no record is made for a seller the manager doesn't hold, nor without the software's VERI*FACTU id.
         [Fact]

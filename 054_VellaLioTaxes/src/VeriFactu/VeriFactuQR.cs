@@ -30,7 +30,7 @@ public class VeriFactuQR
         var sImporte = importe.ToVeriFactuString2D();
 
         return new ResultBuilder<string>(
-            $"{sBaseUrl}?nif={sNIF}&num={HttpUtility.UrlEncode(invoiceSeriesNumber)}&fecha={sFecha}&importe={sImporte}"
+            sBaseUrl.Replace("{ValoresQR}", $"nif={sNIF}&num={HttpUtility.UrlEncode(invoiceSeriesNumber)}&fecha={sFecha}&importe={sImporte}")
         );
     }
 
