@@ -1,14 +1,19 @@
 // Stand-in for the tax agency's SII web service (SuministroLRFacturasEmitidas). It is not the
-// agency's service: it answers the SOAP submissions the AEAT client sends, on 127.0.0.1 over plain
-// HTTP, with an answer computed from what was sent. Rules it applies to each invoice record: the
-// issuer's NIF must be the holder's NIF of the header, and an invoice (issuer, series/number, date)
-// already accepted by this server is refused as a duplicate. Other operations get a SOAP fault.
+// agency's service: it answers the SOAP submissions the AEAT client sends, on 127.0.0.1 over HTTPS
+// (its own certificate for 127.0.0.1, ServidorSII.pfx, which the client must trust; a client
+// certificate must be presented, as the agency asks), with an answer computed from what was sent.
+// Rules it applies to each invoice record: the issuer's NIF must be the holder's NIF of the header,
+// and an invoice (issuer, series/number, date) already accepted by this server is refused as a
+// duplicate. Other operations get a SOAP fault.
 using System;
 using System.IO;
 using System.Linq;
 using System.Net;
+using System.Net.Security;
 using System.Net.Sockets;
+using System.Security.Authentication;
 using System.Security.Cryptography;
+using System.Security.Cryptography.X509Certificates;
 using System.Text;
 using System.Threading;
 using System.Xml.Linq;
@@ -24,9 +29,12 @@ namespace ServicioSII
         static readonly XNamespace SiiLR = Base + "SuministroLR.xsd";
         static readonly XNamespace SiiR = Base + "RespuestaSuministro.xsd";
 
-        readonly HttpListener listener = new HttpListener();
+        readonly TcpListener listener = new TcpListener(IPAddress.Loopback, 0);
         readonly Thread hilo;
         readonly HashSet<string> aceptadas = new HashSet<string>();
+
+        /// <summary>The server's certificate (for 127.0.0.1).</summary>
+        public static X509Certificate2 Certificado { get; } = CargarCertificado();
 
         /// <summary>Address to give the client (the SII path on this machine).</summary>
         public string Url { get; }
@@ -36,42 +44,89 @@ namespace ServicioSII
 
         public ServidorSII()
         {
-            var libre = new TcpListener(IPAddress.Loopback, 0);
-            libre.Start();
-            int puerto = ((IPEndPoint)libre.LocalEndpoint).Port;
-            libre.Stop();
-            Url = "http://127.0.0.1:" + puerto + "/wlpl/SSII-FACT/ws/fe/SiiFactFEV1SOAP";
-            listener.Prefixes.Add("http://127.0.0.1:" + puerto + "/");
             listener.Start();
+            Url = "https://127.0.0.1:" + ((IPEndPoint)listener.LocalEndpoint).Port + "/wlpl/SSII-FACT/ws/fe/SiiFactFEV1SOAP";
             hilo = new Thread(Atender) { IsBackground = true };
             hilo.Start();
         }
 
+        static X509Certificate2 CargarCertificado()
+        {
+            using (var s = typeof(ServidorSII).Assembly.GetManifestResourceStream("ServicioSII.ServidorSII.pfx"))
+            using (var m = new MemoryStream())
+            {
+                s.CopyTo(m);
+                return new X509Certificate2(m.ToArray(), "", X509KeyStorageFlags.Exportable);
+            }
+        }
+
         void Atender()
         {
-            while (listener.IsListening)
+            while (true)
             {
-                HttpListenerContext ctx;
-                try { ctx = listener.GetContext(); } catch { return; }
-                string cuerpo;
-                using (var r = new StreamReader(ctx.Request.InputStream, Encoding.UTF8)) cuerpo = r.ReadToEnd();
-                lock (Recibidos) Recibidos.Add(cuerpo);
-                int estado = 200;
-                XDocument respuesta;
+                TcpClient cliente;
+                try { cliente = listener.AcceptTcpClient(); } catch { return; }
+                ThreadPool.QueueUserWorkItem(_ => Conversar(cliente));
+            }
+        }
+
+        // One request a connection: TLS asking for the client's certificate, the HTTP request
+        // (headers, a Content-Length body), the answer, then the connection closes.
+        void Conversar(TcpClient cliente)
+        {
+            using (cliente)
+            using (var ssl = new SslStream(cliente.GetStream(), false, (o, certificado, cadena, errores) => certificado != null))
+            {
                 try
                 {
-                    var op = XDocument.Parse(cuerpo).Root.Element(Env + "Body").Elements().First();
-                    if (op.Name.LocalName == "SuministroLRFacturasEmitidas") respuesta = Sobre(Suministro(op, cuerpo));
-                    else { estado = 500; respuesta = Fallo("Operación no atendida: " + op.Name.LocalName); }
+                    ssl.AuthenticateAsServer(Certificado, true, SslProtocols.Tls12, false);
+                    var cabeceras = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
+                    LeerLinea(ssl);
+                    for (var linea = LeerLinea(ssl); linea != ""; linea = LeerLinea(ssl))
+                        cabeceras[linea.Substring(0, linea.IndexOf(':'))] = linea.Substring(linea.IndexOf(':') + 1).Trim();
+                    if (cabeceras.TryGetValue("Expect", out var espera) && espera == "100-continue")
+                        Escribir(ssl, "HTTP/1.1 100 Continue\r\n\r\n");
+                    var datos = new byte[int.Parse(cabeceras["Content-Length"])];
+                    for (int leidos = 0, n; leidos < datos.Length; leidos += n)
+                        if ((n = ssl.Read(datos, leidos, datos.Length - leidos)) == 0) throw new EndOfStreamException();
+                    var (estado, respuesta) = Responder(Encoding.UTF8.GetString(datos));
+                    var bytes = Encoding.UTF8.GetBytes(respuesta.ToString(SaveOptions.DisableFormatting));
+                    Escribir(ssl, "HTTP/1.1 " + estado + (estado == 200 ? " OK" : " Internal Server Error") +
+                        "\r\nContent-Type: text/xml; charset=utf-8\r\nContent-Length: " + bytes.Length + "\r\nConnection: close\r\n\r\n");
+                    ssl.Write(bytes, 0, bytes.Length);
+                    ssl.Flush();
                 }
-                catch (Exception ex) { estado = 500; respuesta = Fallo(ex.Message); }
-                var bytes = Encoding.UTF8.GetBytes(respuesta.ToString(SaveOptions.DisableFormatting));
-                ctx.Response.StatusCode = estado;
-                ctx.Response.ContentType = "text/xml; charset=utf-8";
-                ctx.Response.ContentLength64 = bytes.Length;
-                ctx.Response.OutputStream.Write(bytes, 0, bytes.Length);
-                ctx.Response.Close();
+                catch (Exception) { }
             }
+        }
+
+        static string LeerLinea(Stream s)
+        {
+            var b = new List<byte>();
+            for (int c = s.ReadByte(); c != '\n'; c = s.ReadByte())
+            {
+                if (c < 0) throw new EndOfStreamException();
+                if (c != '\r') b.Add((byte)c);
+            }
+            return Encoding.ASCII.GetString(b.ToArray());
+        }
+
+        static void Escribir(Stream s, string texto)
+        {
+            var b = Encoding.ASCII.GetBytes(texto);
+            s.Write(b, 0, b.Length);
+        }
+
+        (int, XDocument) Responder(string cuerpo)
+        {
+            lock (Recibidos) Recibidos.Add(cuerpo);
+            try
+            {
+                var op = XDocument.Parse(cuerpo).Root.Element(Env + "Body").Elements().First();
+                if (op.Name.LocalName == "SuministroLRFacturasEmitidas") return (200, Sobre(Suministro(op, cuerpo)));
+                return (500, Fallo("Operación no atendida: " + op.Name.LocalName));
+            }
+            catch (Exception ex) { return (500, Fallo(ex.Message)); }
         }
 
         XElement Suministro(XElement op, string cuerpo)
@@ -133,7 +188,7 @@ namespace ServicioSII
 
         public void Dispose()
         {
-            listener.Close();
+            listener.Stop();
             hilo.Join(2000);
         }
     }

@@ -1,4 +1,6 @@
-Imports System.ServiceModel
+Imports System.IO
+Imports System.Net
+Imports System.Security.Cryptography.X509Certificates
 Imports AEAT
 Imports AEAT.SuministroFactEmitidas
 Imports ServicioSII
@@ -20,10 +22,19 @@ Public Class AEATTests
                 .DescripcionOperacion = SII_Convertir.CadenaCodificada("Venta & servicio")}}
     End Function
 
+    ''' <summary>The client the program makes, with the holder's certificate to present.</summary>
+    Private Shared Function Cliente() As siiSOAPClient
+        Dim C = SII_Factory.ClienteSoapFacturasEmitidas(True, SII_Convertir.TipoCertificadoDigital.Normal)
+        C.ClientCredentials.ClientCertificate.Certificate = New X509Certificate2(Path.Combine(AppContext.BaseDirectory, "Datos", "CertificadoPruebas.pfx"), "pruebas")
+        Return C
+    End Function
+
     <Fact>
     Public Sub SuministroFacturasEmitidas_SeEnviaAlServicioYSeLeeSuRespuesta()
         Using Servidor As New ServidorSII()
             AEAT.My.MySettings.Default.SII_UrlServicio = Servidor.Url
+            ' The stand-in's own certificate for 127.0.0.1 is the one trusted.
+            ServicePointManager.ServerCertificateValidationCallback = Function(o, Certificado, Cadena, Errores) ServidorSII.Certificado.Equals(New X509Certificate2(Certificado))
             Try
                 Dim Direccion = SII_Factory.GetServiceEndpoint(True, SII_Convertir.TipoCertificadoDigital.Normal)
                 Assert.Equal(New Uri(Servidor.Url), Direccion.Uri)
@@ -37,10 +48,9 @@ Public Class AEATTests
                         Registro("B12345674", "T-0001", New Date(2024, 3, 5), 121D),
                         Registro("A99999999", "T-0002", New Date(2024, 3, 5), 60.5D)}}
 
-                ' Transport security needs the agency's HTTPS host; the stand-in on this machine talks plain HTTP.
-                Dim Cliente As New siiSOAPClient(New BasicHttpBinding(), Direccion)
-                Dim Respuesta As RespuestaLRFEmitidasType = Cliente.SuministroLRFacturasEmitidas(Envio)
-                Cliente.Close()
+                Dim Cliente1 = Cliente()
+                Dim Respuesta As RespuestaLRFEmitidasType = Cliente1.SuministroLRFacturasEmitidas(Envio)
+                Cliente1.Close()
 
                 Assert.Contains(">121.00</ImporteTotal>", Servidor.Recibidos(0))
                 Assert.Contains("Venta &amp;amp; servicio", Servidor.Recibidos(0))
@@ -54,7 +64,7 @@ Public Class AEATTests
                 Assert.Equal("1117", Respuesta.RespuestaLinea(1).CodigoErrorRegistro)
 
                 ' The same invoice sent again is refused as a duplicate.
-                Dim Cliente2 As New siiSOAPClient(New BasicHttpBinding(), Direccion)
+                Dim Cliente2 = Cliente()
                 Envio.RegistroLRFacturasEmitidas = {Envio.RegistroLRFacturasEmitidas(0)}
                 Dim Repetida = Cliente2.SuministroLRFacturasEmitidas(Envio)
                 Cliente2.Close()
@@ -62,6 +72,7 @@ Public Class AEATTests
                 Assert.Equal("3000", Repetida.RespuestaLinea(0).CodigoErrorRegistro)
             Finally
                 AEAT.My.MySettings.Default.SII_UrlServicio = ""
+                ServicePointManager.ServerCertificateValidationCallback = Nothing
             End Try
         End Using
     End Sub
