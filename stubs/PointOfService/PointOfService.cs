@@ -229,12 +229,13 @@ namespace Microsoft.PointOfService
         public void CloseByHand() { DrawerOpened = false; RaiseStatus(0); }
     }
 
-    /// <summary>A scale that answers the weight (in grams) put on it.</summary>
+    /// <summary>A scale that answers the weight (in grams) put on it, and its price: the unit price
+    /// is per kilogram in thousandths of the currency, as the HAL sets it; the sales price a currency amount.</summary>
     public class Scale : PosCommon
     {
         int? weight;
         public int UnitPrice { get; set; }
-        public long SalesPrice { get; private set; }
+        public decimal SalesPrice { get; private set; }
         public int TareWeight { get; set; }
         public string LastText { get; private set; }
 
@@ -245,7 +246,7 @@ namespace Microsoft.PointOfService
         {
             CheckEnabled();
             if (weight == null) throw new PosControlException("Timeout: no stable weight");
-            SalesPrice = (long)weight.Value * UnitPrice / 1000;
+            SalesPrice = weight.Value / 1000m * UnitPrice / 1000m;
             return weight.Value - TareWeight;
         }
 

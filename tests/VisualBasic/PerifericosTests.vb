@@ -126,6 +126,30 @@ Public Class PerifericosTests
     End Sub
 
     <Fact>
+    Public Sub LaBalanzaDibalPosForNetPesaYDaElImporte()
+        Dim plato As New Scale()
+        plato.PutWeight(1250)
+        PosExplorer.Register("DIBAL SCALE", Function() plato)
+        Try
+            Dim fila = FilaDispositivo(PosForNet.TipoDispositivo.Balanza, "DIBAL SCALE", "Tipo_Balanza_Enlazada", "AvisarPeso1kg")
+            fila("Tipo_Balanza_Enlazada") = "2"
+            fila("AvisarPeso1kg") = "False"
+
+            Dim escala = HAL_SelectorBalanza.DameBalanza(True, fila)
+            Assert.IsType(Of HAL_BalanzaPosForNet_DIBAL)(escala)
+            Dim peso As Decimal = 1, tara As Decimal, taraPrefijada As Boolean, importe As Decimal, hePesado As Boolean
+            Assert.True(escala.VenderPLU(1, True, "PAN", 2.35D, False, peso, tara, taraPrefijada, importe, hePesado, False))
+
+            Assert.True(hePesado)
+            Assert.Equal(1.25D, peso)
+            Assert.Equal(2.9375D, importe)
+            Assert.Equal("PAN", plato.LastText)
+        Finally
+            PosExplorer.Unregister("DIBAL SCALE")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ElCajonAutomaticoCobraYDevuelveElCambio()
         ' Cents: coins 0.10 to 2.00, notes 5, 10, 20 (no 20 € note in it yet).
         Dim maquina As New CashChanger({
