@@ -1,6 +1,6 @@
 -- Schema of the TpvNet database (T-SQL), derived from the typed DataSets and TableAdapters of
 -- 043_CapaDatos, 009_CapaDatosStocks, 050_CapaDatosGestion, 051_CapaDatosComunicaciones,
--- 058_CapaDatosCocina and 062_CopiasProgramables: each table and column their statements use, with keys.
+-- 058_CapaDatosCocina, 062_CopiasProgramables and 040_ServidorDePrecios: each table and column their statements use, with keys.
 -- The SQL Server stand-in (stubs/SqlServer) creates it in a new database at start.
 
 CREATE TABLE [dbo].[Agencias_Transporte] (
@@ -9425,5 +9425,156 @@ CREATE TABLE [dbo].[Documentos_Cabecera] (
     [VendedorNIF] varchar(255) NULL,
     [Nombre_Fiscal_Largo] varchar(255) NULL,
     CONSTRAINT [PK_Documentos_Cabecera] PRIMARY KEY ([Serie], [Numero])
+)
+GO
+
+-- 040_ServidorDePrecios: the price reader's objects, as its table adapter's SQL and DsLectorPrecios
+-- describe them. LectorPrecio_Articulos shows the articles of Tpv_Articulos (with the stock side's
+-- unit, proportion and size/colour definitions from Articulos), no column null; the others are tables.
+
+CREATE VIEW [dbo].[LectorPrecio_Articulos] AS
+SELECT T.[Codigo],
+    ISNULL(T.[Descripcion], '') AS [Descripcion],
+    ISNULL(A.[Tipo_Envase_Unidad], '') AS [Tipo_Envase_Unidad],
+    ISNULL(A.[Proporcion_Ud_Superior], 0) AS [Proporcion_Ud_Superior],
+    ISNULL(A.[Precio_Venta_Ud_Superior], 0) AS [Precio_Venta_Ud_Superior],
+    ISNULL(T.[Descripcion_Display], '') AS [Descripcion_Display],
+    ISNULL(T.[Descripcion_Ticket], '') AS [Descripcion_Ticket],
+    ISNULL(T.[PVP1], 0) AS [PVP1],
+    ISNULL(T.[PVP2], 0) AS [PVP2],
+    ISNULL(T.[PVP3], 0) AS [PVP3],
+    ISNULL(T.[PVP4], 0) AS [PVP4],
+    ISNULL(T.[PVP5], 0) AS [PVP5],
+    ISNULL(T.[Es_Peso], 0) AS [Es_Peso],
+    ISNULL(T.[Es_Articulo_Con_Puntos], 0) AS [Es_Articulo_Con_Puntos],
+    ISNULL(T.[Puntos_Extra], 0) AS [Puntos_Extra],
+    ISNULL(T.[Fecha_Inicial_Oferta], '1900-01-01 00:00:00') AS [Fecha_Inicial_Oferta],
+    ISNULL(T.[Fecha_Final_Oferta], '1900-01-01 00:00:00') AS [Fecha_Final_Oferta],
+    ISNULL(T.[Tipo_Oferta_Activa], 0) AS [Tipo_Oferta_Activa],
+    ISNULL(T.[Oferta1_Precio], 0) AS [Oferta1_Precio],
+    ISNULL(T.[Oferta1_Dto], 0) AS [Oferta1_Dto],
+    ISNULL(T.[Oferta2_Cada_x_Uds], 0) AS [Oferta2_Cada_x_Uds],
+    ISNULL(T.[Oferta2_x_Uds_Regalo], 0) AS [Oferta2_x_Uds_Regalo],
+    ISNULL(T.[Oferta2_Plu_Regalo], 0) AS [Oferta2_Plu_Regalo],
+    ISNULL(T.[Oferta2_Descrip_Regalo], '') AS [Oferta2_Descrip_Regalo],
+    ISNULL(T.[Oferta3_Primeras_x_Uds], 0) AS [Oferta3_Primeras_x_Uds],
+    ISNULL(T.[Oferta3_TipoPrecio_Primeras], 0) AS [Oferta3_TipoPrecio_Primeras],
+    ISNULL(T.[Oferta3_Precio_Primeras], 0) AS [Oferta3_Precio_Primeras],
+    ISNULL(T.[Oferta3_Siguientes_x_Uds], 0) AS [Oferta3_Siguientes_x_Uds],
+    ISNULL(T.[Oferta3_Precio_Siguientes], 0) AS [Oferta3_Precio_Siguientes],
+    ISNULL(T.[Oferta4_Cada_x_Uds], 0) AS [Oferta4_Cada_x_Uds],
+    ISNULL(T.[Oferta4_Precio], 0) AS [Oferta4_Precio],
+    ISNULL(T.[Precio_Rebajas_1], 0) AS [Precio_Rebajas_1],
+    ISNULL(T.[Precio_Rebajas_2], 0) AS [Precio_Rebajas_2],
+    ISNULL(T.[Precio_Rebajas_3], 0) AS [Precio_Rebajas_3],
+    ISNULL(T.[Dto_Rebajas_1], 0) AS [Dto_Rebajas_1],
+    ISNULL(T.[Dto_Rebajas_2], 0) AS [Dto_Rebajas_2],
+    ISNULL(T.[Dto_Rebajas_3], 0) AS [Dto_Rebajas_3],
+    ISNULL(T.[TyC], 0) AS [Articulo_TyC],
+    ISNULL(A.[Activar_DefinicionTyC_1], 0) AS [Activar_DefinicionTyC_1],
+    ISNULL(A.[Activar_DefinicionTyC_2], 0) AS [Activar_DefinicionTyC_2],
+    ISNULL(A.[Activar_DefinicionTyC_3], 0) AS [Activar_DefinicionTyC_3],
+    ISNULL(A.[Nombre_DefinicionTyC_1], '') AS [Nombre_DefinicionTyC_1],
+    ISNULL(A.[Nombre_DefinicionTyC_2], '') AS [Nombre_DefinicionTyC_2],
+    ISNULL(A.[Nombre_DefinicionTyC_3], '') AS [Nombre_DefinicionTyC_3],
+    ISNULL(T.[ConRebajas], 0) AS [Articulo_ConRebajas],
+    ISNULL(T.[Aplicar_Precio_PorTyc], 0) AS [Aplicar_Precio_PorTyc],
+    ISNULL(T.[Es_Vendible], 0) AS [Es_Vendible]
+FROM [dbo].[Tpv_Articulos] T LEFT JOIN [dbo].[Articulos] A ON A.[Codigo] = T.[Codigo]
+GO
+
+CREATE TABLE [dbo].[LectorPrecio_ArticulosPerfil] (
+    [Perfil] decimal(18, 2) NOT NULL,
+    [Linea] decimal(18, 2) NOT NULL,
+    [Vendible] bit NOT NULL,
+    [Cod_Articulo] decimal(18, 2) NOT NULL,
+    [Descripcion] nvarchar(40) NOT NULL,
+    [Descripcion_Display] nvarchar(40) NOT NULL,
+    [Descripcion_Ticket] nvarchar(40) NOT NULL,
+    [Es_Peso] bit NOT NULL,
+    [PVP1] decimal(18, 2) NOT NULL,
+    [PVP2] decimal(18, 2) NOT NULL,
+    [PVP3] decimal(18, 2) NOT NULL,
+    [PVP4] decimal(18, 2) NOT NULL,
+    [PVP5] decimal(18, 2) NOT NULL,
+    [Articulo_Con_Puntos] bit NOT NULL,
+    [Puntos_Extras] decimal(18, 2) NOT NULL,
+    [Fecha_Inicial_Oferta] datetime NOT NULL,
+    [Fecha_Final_Oferta] datetime NOT NULL,
+    [Tipo_Oferta_Activa] decimal(18, 2) NOT NULL,
+    [Oferta1_Precio] decimal(18, 2) NOT NULL,
+    [Oferta1_Dto] decimal(18, 2) NOT NULL,
+    [Oferta2_Cada_x_Uds] decimal(18, 2) NOT NULL,
+    [Oferta2_x_Uds_Regalo] decimal(18, 2) NOT NULL,
+    [Oferta2_Plu_Regalo] decimal(18, 2) NOT NULL,
+    [Oferta2_Descrip_Regalo] nvarchar(8) NOT NULL,
+    [Oferta3_Primeras_x_Uds] decimal(18, 2) NOT NULL,
+    [Oferta3_TipoPrecio_Primeras] decimal(18, 2) NOT NULL,
+    [Oferta3_Precio_Primeras] decimal(18, 2) NOT NULL,
+    [Oferta3_Siguientes_x_Uds] decimal(18, 2) NOT NULL,
+    [Oferta3_Precio_Siguientes] decimal(18, 2) NOT NULL,
+    [Oferta4_Cada_x_Uds] decimal(18, 2) NOT NULL,
+    [Oferta4_Precio] decimal(18, 2) NOT NULL,
+    [Precio_Rebajas_1] decimal(18, 2) NOT NULL,
+    [Precio_Rebajas_2] decimal(18, 2) NOT NULL,
+    [Precio_Rebajas_3] decimal(18, 2) NOT NULL,
+    [Dto_Rebajas_1] decimal(18, 2) NOT NULL,
+    [Dto_Rebajas_2] decimal(18, 2) NOT NULL,
+    [Dto_Rebajas_3] decimal(18, 2) NOT NULL,
+    [Articulo_ConRebajas] bit NOT NULL,
+    [Aplicar_Precio_PorTyc] bit NOT NULL,
+    CONSTRAINT [PK_LectorPrecio_ArticulosPerfil] PRIMARY KEY ([Perfil], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[LectorPrecio_TYC] (
+    [Articulo] decimal(18, 2) NOT NULL,
+    [D1] decimal(18, 2) NOT NULL,
+    [D2] decimal(18, 2) NOT NULL,
+    [D3] decimal(18, 2) NOT NULL,
+    [DescripcionD1] nvarchar(10) NULL,
+    [DescripcionD2] nvarchar(10) NULL,
+    [DescripcionD3] nvarchar(10) NULL,
+    [PVP1] decimal(18, 2) NOT NULL,
+    [PVP2] decimal(18, 2) NOT NULL,
+    [PVP3] decimal(18, 2) NOT NULL,
+    [PVP4] decimal(18, 2) NOT NULL,
+    [PVP5] decimal(18, 2) NOT NULL,
+    [Precio_Rebajas_1] decimal(18, 2) NOT NULL,
+    [Dto_Rebajas_1] decimal(18, 2) NOT NULL,
+    [Precio_Rebajas_2] decimal(18, 2) NOT NULL,
+    [Dto_Rebajas_2] decimal(18, 2) NOT NULL,
+    [Precio_Rebajas_3] decimal(18, 2) NOT NULL,
+    [Dto_Rebajas_3] decimal(18, 2) NOT NULL,
+    [Precio_Rebajado_1] decimal(18, 2) NULL,
+    [Precio_Rebajado_2] decimal(18, 2) NULL,
+    [Precio_Rebajado_3] decimal(18, 2) NULL,
+    [CodigoAlternativoTYC] nvarchar(30) NOT NULL,
+    [CodigoAlternativoBDP] int NOT NULL,
+    CONSTRAINT [PK_LectorPrecio_TYC] PRIMARY KEY ([Articulo], [D1], [D2], [D3])
+)
+GO
+
+CREATE TABLE [dbo].[LectorPrecio_TipoPrecio] (
+    [Cod_Terminal] decimal(18, 2) NOT NULL,
+    [Fecha] datetime NULL,
+    [Turno_Activo] smallint NULL,
+    [Tipo_Precio] smallint NULL,
+    [Perfil_Plus] decimal(18, 2) NULL
+)
+GO
+
+CREATE TABLE [dbo].[LectorPrecio_TemporadasRebajas] (
+    [Cod_Articulo] decimal(18, 2) NULL,
+    [Rebajas_Activas] smallint NULL,
+    [Todas_Las_Temporadas] bit NOT NULL
+)
+GO
+
+CREATE TABLE [dbo].[LectorPrecio_Alternativo] (
+    [Codigo_Alternativo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(18, 2) NOT NULL,
+    [Unidades] decimal(18, 2) NOT NULL,
+    CONSTRAINT [PK_LectorPrecio_Alternativo] PRIMARY KEY ([Codigo_Alternativo])
 )
 GO

@@ -530,6 +530,10 @@ Public Class ClsInicializacion
         End Select
         sb.AppendFormat("_{0}", Version)
         Dim OCon As New zClsAplicacion.ConexBdp.ConexionSQL(zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQL, "ServPrecios", dr.SQL_Nombre_Maquina, sb.ToString)
+        ' The instance and SQL login typed in the configuration screen.
+        If Not dr.IsSQL_InstanciaNull Then OCon.Instancia = dr.SQL_Instancia
+        If Not dr.IsSQL_UsuarioNull Then OCon.Usuario = dr.SQL_Usuario
+        If Not dr.IsSQL_PasswordNull Then OCon.Password = dr.SQL_Password
         Return (OCon)
     End Function
 
