@@ -77,12 +77,11 @@ Partial Public Class zClsAplicacion
             End Function
 
             ''' <summary>
-            ''' 0 = master, -1 = this connection's database, -2 = the version before, ...;
-            ''' a positive index names one of SqlBD.
+            ''' 0 (zMantenimiento's default) and -1 = this connection's database, -2 = the version
+            ''' before, ...; a positive index names one of SqlBD.
             ''' </summary>
             Public Function CadenaConexionBD(IndiceBD As Integer) As String
-                If IndiceBD = 0 Then Return CadenaConexionMaster()
-                If IndiceBD = -1 Then Return CadenaConexionBD()
+                If IndiceBD = 0 OrElse IndiceBD = -1 Then Return CadenaConexionBD()
                 If IndiceBD < 0 Then Return CadenaConexionBD(Sql.CadenaNombreBD(mVersion + IndiceBD + 1, Nothing), True)
                 Return CadenaConexionBD(SqlBD(IndiceBD), True)
             End Function
@@ -182,8 +181,7 @@ Partial Public Class zClsAplicacion
         End Sub
 
         Private Function NombreBD(IndiceBD As Integer) As String
-            If IndiceBD = -1 Then Return BaseDatosConexion
-            If IndiceBD = 0 Then Return "master"
+            If IndiceBD = 0 OrElse IndiceBD = -1 Then Return BaseDatosConexion
             If IndiceBD < 0 Then Return Sql.CadenaNombreBD(mVersion + IndiceBD + 1, Nothing)
             Return SqlBD(IndiceBD)
         End Function
