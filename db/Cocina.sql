@@ -280,3 +280,36 @@ CREATE TABLE HistoricoSubLineas (
     PRIMARY KEY (NumComandaHistorico, Linea, Sublinea)
 )
 GO
+
+-- The monitor's summary of dishes (030's FormMonitorCocina, CtrlResumenPlatos): the units of each dish
+-- still to go out (lines neither passed nor cancelled) by level, and the orders they are in; the
+-- SoloCantadas pair keeps the lines called out (EstadoLinea 1).
+CREATE VIEW VistaResumen AS
+SELECT SUM(L.Unidades) AS Unidades, L.Descripcion, N.Descripcion AS NivelCadena, L.Nivel AS CodNivel
+FROM ComandasLineas L LEFT JOIN NivelPlatos N ON N.Codigo = L.Nivel
+WHERE L.Pasado = 0 AND L.Anulado = 0
+GROUP BY L.Descripcion, L.Nivel, N.Descripcion
+GO
+
+CREATE VIEW VistaResumenPlatosDetalle AS
+SELECT C.Terminal, C.Num_Comanda, C.Tipo_Comanda, C.Salon_Barra, C.NumeroReferencia, C.SuTurno, C.NombreSalon,
+    SUM(L.Unidades) AS SumUnidades, L.Descripcion, L.Nivel
+FROM ComandasLineas L JOIN CabeceraComanda C ON C.Terminal = L.Terminal AND C.Num_Comanda = L.Num_Comanda
+WHERE L.Pasado = 0 AND L.Anulado = 0
+GROUP BY C.Terminal, C.Num_Comanda, C.Tipo_Comanda, C.Salon_Barra, C.NumeroReferencia, C.SuTurno, C.NombreSalon, L.Descripcion, L.Nivel
+GO
+
+CREATE VIEW VistaResumenSoloCantadas AS
+SELECT SUM(L.Unidades) AS Unidades, L.Descripcion, N.Descripcion AS NivelCadena, L.Nivel AS CodNivel
+FROM ComandasLineas L LEFT JOIN NivelPlatos N ON N.Codigo = L.Nivel
+WHERE L.Pasado = 0 AND L.Anulado = 0 AND L.EstadoLinea = 1
+GROUP BY L.Descripcion, L.Nivel, N.Descripcion
+GO
+
+CREATE VIEW VistaResumenPlatosDetalleSoloCantadas AS
+SELECT C.Terminal, C.Num_Comanda, C.Tipo_Comanda, C.Salon_Barra, C.NumeroReferencia, C.SuTurno, C.NombreSalon,
+    SUM(L.Unidades) AS SumUnidades, L.Descripcion, L.Nivel
+FROM ComandasLineas L JOIN CabeceraComanda C ON C.Terminal = L.Terminal AND C.Num_Comanda = L.Num_Comanda
+WHERE L.Pasado = 0 AND L.Anulado = 0 AND L.EstadoLinea = 1
+GROUP BY C.Terminal, C.Num_Comanda, C.Tipo_Comanda, C.Salon_Barra, C.NumeroReferencia, C.SuTurno, C.NombreSalon, L.Descripcion, L.Nivel
+GO

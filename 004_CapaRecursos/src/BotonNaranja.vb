@@ -202,7 +202,8 @@ Public Class BotonNaranja : Inherits UserControl
     <Bindable(True)>
     Public Overrides Property Text As String
         Get
-            Return xText
+            ' No text set reads as "", as a control's text does (a window caption can't be Nothing).
+            Return If(xText, "")
         End Get
         Set(valor As String)
             ' VB compares Nothing and "" as equal here, so the first Text = "" in New returns at

@@ -426,6 +426,9 @@ Partial Public Class ClsMonitorCocina
         End If
         ResumenDePlatos = mDrConfiguracion.MostrarResumen
         mServei.Open()
+        ' Mono's ServiceHost.Open leaves an ambient transaction on the calling thread; the monitor's
+        ' later SQL on this thread is in none.
+        System.Transactions.Transaction.Current = Nothing
 
     End Sub
 

@@ -85,7 +85,13 @@ namespace Infragistics.Win
         public void ApplyTo(System.Windows.Forms.Control control)
         {
             if (control == null) return;
-            if (!backColor.IsEmpty) control.BackColor = backColor;
+            if (!backColor.IsEmpty)
+            {
+                // WinForms refuses a transparent colour on controls that can't show one (a text
+                // box): such a control keeps its own colour.
+                try { control.BackColor = backColor; }
+                catch (ArgumentException) { }
+            }
             if (!foreColor.IsEmpty) control.ForeColor = foreColor;
             if (fontData.IsSet) control.Font = GetFont(control.Font);
         }

@@ -444,6 +444,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal RowsCollection(UltraGridBase grid, UltraGridBand band, UltraGridRow parentRow)
         {
             Grid = grid; Band = band; ParentRow = parentRow;
+            if (parentRow != null && band != null) columnFilters = band.ColumnFilters;
         }
 
         internal UltraGridBase Grid { get; }

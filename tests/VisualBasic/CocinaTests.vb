@@ -1,8 +1,10 @@
+Imports System.Windows.Forms
 Imports Xunit
 Imports CapaDatosCocina
+Imports CapaUtil
 
 ' Cocina (the kitchen display): an order is named in the notices to the terminals by its type and
-' reference.
+' reference; the monitor screen shows the orders of the kitchen's database (the stand-in .ci/run starts).
 Public Class CocinaTests
 
     Private Shared Function Comanda(tipo As Byte, referencia As Decimal) As DsMonitorCocina.CabeceraComandaRow
@@ -17,6 +19,42 @@ Public Class CocinaTests
         Assert.Equal("SDO 8", Cocina.FormMonitorCocina.ObtenerCadenaIdDeLaComanda(Comanda(2, 8)))
         ' Without a reference it is the bar.
         Assert.Equal("Barra", Cocina.FormMonitorCocina.ObtenerCadenaIdDeLaComanda(Comanda(1, 0)))
+    End Sub
+
+    ''' <summary>The tiles of a screen that show an order.</summary>
+    Private Shared Function ComandasMostradas(c As Control) As List(Of DsMonitorCocina.CabeceraComandaRow)
+        Dim r As New List(Of DsMonitorCocina.CabeceraComandaRow)
+        For Each hijo As Control In c.Controls
+            Dim ficha = TryCast(hijo, CtrlComandaCocina)
+            If ficha IsNot Nothing AndAlso ficha.Visible AndAlso ficha.ComandaMostrada IsNot Nothing Then r.Add(ficha.ComandaMostrada)
+            r.AddRange(ComandasMostradas(hijo))
+        Next
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub LaPantallaDelMonitorMuestraLasComandasDeSuBaseDeDatos()
+        ' The kitchen's start, as its main menu makes it (version 39.3, data id 2): its database on
+        ' the stand-in, then its minimum data.
+        Assert.Equal("", If(zsCapaDatos.Inicializar(39, 3, "", 2, #10/21/2026#, New Cocina.GestorReconexionCocina), ""))
+        ClsDatosMinimos.CrearDatosMinimos()
+
+        Dim Ta As New zTableAdapter
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM CabeceraComanda"))
+        For Each numero In {57, 58}
+            Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO CabeceraComanda (Terminal, Num_Comanda, Salon_Barra, NumeroReferencia, NombreSalon, NombreEmpleadoApertura, Comensales, " &
+                "Tipo_Comanda, HoraAlta, SuTurno, HoraModificacion, CodEmpleadoApertura, CodEmpleadoUltimoEnvio, NombreEmpleadoUltimoEnvio, IdVending) " &
+                $"VALUES (3, {numero}, 4, {numero - 45}, 'TERRAZA', 'ANA', 2, 1, '2026-03-05 13:30:00', 1, '2026-03-05 13:35:00', 7, 7, 'ANA', 0)"))
+        Next
+
+        Using monitor As New Cocina.FormMonitorCocina
+            monitor.Show()
+            Application.DoEvents()
+            Dim mostradas = ComandasMostradas(monitor)
+            Assert.Equal({57D, 58D}, mostradas.Select(Function(m) m.Num_Comanda).OrderBy(Function(x) x).ToArray())
+            monitor.Close()
+        End Using
     End Sub
 
 End Class
