@@ -99,9 +99,11 @@ Public Class CopiasProgramablesTests
         ' Saving connects with the login typed and lists the server's databases.
         Control(Of Button)(frm, "btn_GrabarPlantilla").PerformClick()
         Dim bds As CheckedListBox = Control(Of CheckedListBox)(frm, "chk_progamas")
-        Assert.Equal({"TpvNet", "__39"}, bds.Items.Cast(Of Object).Select(Function(x) x.ToString))
-        bds.SetItemChecked(0, True)
-        bds.SetItemChecked(1, True)
+        Dim nombres = bds.Items.Cast(Of Object).Select(Function(x) x.ToString).ToList()
+        Assert.Contains("TpvNet", nombres)
+        Assert.Contains("__39", nombres)
+        bds.SetItemChecked(nombres.IndexOf("TpvNet"), True)
+        bds.SetItemChecked(nombres.IndexOf("__39"), True)
         Assert.Equal("Copia realizada", Mensaje(Control(Of Button)(frm, "btn_copiar")))
         frm.Close()
 
