@@ -629,4 +629,235 @@ Partial Public Class NativeInvoiceDocument
 #End Region
 
 
+#Region "Facturación de albaranes"
+
+    ''' <summary>
+    ''' Rounding of the amounts worked out while totalling (before they are stored).
+    ''' </summary>
+    Private ReadOnly PrecisionRedondeoInterno As zDecimales.TipoRedondeo = zDecimales.TipoRedondeo.CalculoPreciso
+
+    ''' <summary>
+    ''' The invoice of a customer's delivery notes (Albaranes, those of the payment method and
+    ''' branch given): one invoice line per note with its bases by VAT rate, the header from the
+    ''' customer (Cliente, read with its branches), its totals and its due dates. The invoice is
+    ''' left to be saved by the caller.
+    ''' </summary>
+    Public Sub CargarDesdeAlbaranes(ByVal Albaranes As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraDataTable, ByVal CodigoCliente As Decimal,
+                                    ByVal FechaFactura As Date, ByVal FechaOperacion As Date, ByVal Serie As String, ByVal ForzarDecimales As Boolean,
+                                    ByVal Delegacion As Decimal, ByVal FormaPago As Decimal, ByVal NumFactura As Decimal, ByVal Cliente As CustomerMaintenance,
+                                    ByVal Rectificada As ExportParameters)
+        Nuevo(Serie, NumFactura)
+        If DatosDelegacion(1) Is Nothing OrElse DatosDelegacion(1) = "" Then DatosDelegacion(1) = Delegacion.ToString()
+        For n As Integer = 2 To 12
+            If DatosDelegacion(n) Is Nothing Then DatosDelegacion(n) = ""
+        Next
+        Dim ConRecargo As Boolean = Cliente.CustomerRow IsNot Nothing AndAlso Not Cliente.CustomerRow.IsNull("Recargo_Equiv") AndAlso CBool(Cliente.CustomerRow("Recargo_Equiv"))
+        vCabeceras(FormaPago, NumFactura, CodigoCliente, Serie, FechaFactura, FechaOperacion, ConRecargo, Delegacion, Cliente, Rectificada)
+        RegistroFactura.Es_FraRectificada = Rectificada IsNot Nothing
+
+        Dim Linea As Decimal = 0
+        For Each Albaran As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraRow In Albaranes.Select("", "Fecha_Albaran, Num_Albaran")
+            If Albaran.Codigo_Cliente <> CodigoCliente OrElse Albaran.Forma_Pago <> FormaPago Then Continue For
+            Linea += 1
+            Dim L As FacturasVenta_LineasRow = CType(Lin(1).NewRow, FacturasVenta_LineasRow)
+            L.Serie = Serie
+            L.Num_Factura = NumFactura
+            L.Linea = Linea
+            L.Serie_Albaran = Albaran.Serie
+            L.Num_Albaran = Albaran.Num_Albaran
+            L.Fecha_Albaran = Albaran.Fecha_Albaran
+            L.Referencia_Albaran = If(Albaran.IsNull("Referencia"), "", Albaran.Referencia)
+            For n As Integer = 1 To 5
+                L("Base" & n) = Albaran("Base" & n)
+                L("Porcen_Iva" & n) = Albaran("Porcen_Iva" & n)
+                L("Impor_Iva" & n) = Albaran("Impor_Iva" & n)
+                L("Porcen_Rec" & n) = Albaran("Porcen_Rec" & n)
+                L("Impor_Rec" & n) = Albaran("Impor_Rec" & n)
+                L("Total_" & n) = CDec(Albaran("Base" & n)) + CDec(Albaran("Impor_Iva" & n)) + CDec(Albaran("Impor_Rec" & n))
+            Next
+            L.Total_Bases = Albaran.Total_Bases
+            L.Total_Ivas = Albaran.Total_Ivas
+            L.Total_Recargos = Albaran.Total_Rec
+            L.Total_Punto_Verde = If(Albaran.IsNull("Total_Punto_Verde"), 0D, Albaran.Total_Punto_Verde)
+            L.Total = Albaran.Total_Albaran
+            Lin(1).Rows.Add(L)
+        Next
+
+        vTotales(False, Cliente)
+        If ForzarDecimales Then
+            RegistroFactura.Total_Factura = zDecimales.FPrecioParaTotal(RegistroFactura.Total_Factura)
+            RegistroFactura.Total_A_Liquidar = zDecimales.FPrecioParaTotal(RegistroFactura.Total_A_Liquidar)
+        End If
+        If Lin(2) IsNot Nothing Then Calculo_Vtos(Cliente, SeriesChecker.DateBasis.EsFechaFactura)
+    End Sub
+
+    ''' <summary>
+    ''' The green point of the invoice: the sum of its lines'.
+    ''' </summary>
+    Private Sub AplicarPuntoVerde()
+        Dim Total As Decimal = 0
+        For Each L As FacturasVenta_LineasRow In Lin(1).Select()
+            Total += L.Total_Punto_Verde
+        Next
+        RegistroFactura.Total_Punto_Verde = zDecimales.FPrecioParaTotal(Total)
+    End Sub
+
+    ''' <summary>
+    ''' The header's bases, VAT and surcharge by rate (up to five) and its totals, from the amounts
+    ''' worked out.
+    ''' </summary>
+    Private Sub AsignarIva(ByVal Total As zClsDinero)
+        Dim TotalBases, TotalIvas, TotalRec As Decimal
+        For n As Integer = 0 To 4
+            Dim Base, Iva, Rec, PIva, PRec As Decimal
+            If n < Total.NumeroIvas Then
+                Dim D As zClsDineroUnitario = Total.Desglose(n)
+                Base = zDecimales.FPrecioParaTotal(D.ValorBase)
+                Iva = zDecimales.FPrecioParaTotal(D.ValorIva)
+                Rec = If(LlevaRecargo, zDecimales.FPrecioParaTotal(D.ValorRE), 0D)
+                PIva = D.Iva
+                PRec = If(LlevaRecargo, D.RecargoEquiv, 0D)
+            End If
+            RegistroFactura("Base" & (n + 1)) = Base
+            RegistroFactura("Impor_Iva" & (n + 1)) = Iva
+            RegistroFactura("Impor_Rec" & (n + 1)) = Rec
+            RegistroFactura("Porcen_Iva" & (n + 1)) = PIva
+            RegistroFactura("Porcen_Rec" & (n + 1)) = PRec
+            TotalBases += Base
+            TotalIvas += Iva
+            TotalRec += Rec
+        Next
+        RegistroFactura.Total_Bases = TotalBases
+        RegistroFactura.Total_Ivas = TotalIvas
+        RegistroFactura.Total_Rec = TotalRec
+        RegistroFactura.Total_Factura = TotalBases + TotalIvas + TotalRec + RegistroFactura.Total_Punto_Verde
+    End Sub
+
+    ''' <summary>
+    ''' The header of an invoice, Nothing when it does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerCabeceraFactura(ByVal Serie As String, ByVal Numero As Decimal) As FacturasVenta_CabeceraRow
+        Dim Factura As New NativeInvoiceDocument(False, False)
+        If Not Factura.Leer(Serie, Numero) Then Return Nothing
+        Return Factura.RegistroFactura
+    End Function
+
+    ''' <summary>
+    ''' Prints the invoice read with the design Informe, Copias times. Mensaje comes back with the
+    ''' error, "" when it printed.
+    ''' </summary>
+    Public Sub ImprimirInforme(ByVal Informe As String, ByVal Copias As Integer, ByVal Configuracion As zClsImpresion.ConfiguracionImpresora, ByRef Mensaje As String)
+        Mensaje = ""
+        Dim Impresion As zClsImpresion = If(Configuracion Is Nothing, zClsImpresion.CargarDisenyoDesdeXML(Informe), zClsImpresion.CargarDisenyoDesdeXML(Informe, Configuracion))
+        If Impresion Is Nothing Then
+            Mensaje = Informe
+            Return
+        End If
+        Dim Datos As ClsPruebaDeDisenyos.PruebaDisenyo.DatosImpresion = GetPrintData()
+        For n As Integer = 1 To Math.Max(1, Copias)
+            Mensaje = Impresion.ImprimirDisenyo(False, RegistroFactura.Table.DataSet, RegistroFactura.Table)
+            If Mensaje <> "" Then Return
+        Next
+        RegistroFactura.Num_Impresiones += 1
+        Grabar(False, True, True, True)
+    End Sub
+
+    ''' <summary>
+    ''' The invoice read printed to a PDF file with the design Informe. Returns "" or the error.
+    ''' </summary>
+    Public Function InformePDF(ByVal Informe As String) As String
+        Dim Configuracion As New zClsImpresion.ConfiguracionImpresora(zModImpresionDeclaracions.enumMascaraNombreDisenyo.FRADRV, RegistroFactura.Serie, RegistroFactura.Num_Factura.ToString("0"))
+        Dim Impresion As zClsImpresion = zClsImpresion.CargarDisenyoDesdeXML(Informe, Configuracion)
+        If Impresion Is Nothing Then Return Informe
+        Return Impresion.ImprimirDisenyo(False, RegistroFactura.Table.DataSet, RegistroFactura.Table)
+    End Function
+
+    ''' <summary>
+    ''' The invoice's data for its print design.
+    ''' </summary>
+    Public Function GetPrintData() As ClsPruebaDeDisenyos.PruebaDisenyo.DatosImpresion Implements IPrintableDesign.GetPrintData
+        Dim Ds As New CapaDatos_Gestion.DsFacturasGestion With {.EnforceConstraints = False}
+        If HayDatos() Then
+            Ds.FacturasVenta_Cabecera.ImportRow(RegistroFactura)
+            If Lin(1) IsNot Nothing Then
+                For Each L As DataRow In Lin(1).Select()
+                    Ds.FacturasVenta_Lineas.ImportRow(L)
+                Next
+            End If
+        End If
+        Return New ClsPruebaDeDisenyos.PruebaDisenyo.DatosImpresion(Ds, Ds.FacturasVenta_Cabecera)
+    End Function
+
+#End Region
+
+#Region "IDocumentoFiscalNativo"
+    Public Property VendedorNIF As String Implements IDocumentoFiscalNativo.VendedorNIF
+        Get
+            Return RegistroFactura.VendedorNIF
+        End Get
+        Set(value As String)
+            RegistroFactura.VendedorNIF = value
+        End Set
+    End Property
+
+    Public Sub AsignaResultadoFirma(sQR As String, sIdentificativo As String, sIdentificativoSub1 As String, sIdentificativoSub2 As String) Implements IDocumentoFiscalNativo.AsignaResultadoFirma
+        RegistroFactura.ControlFiscalQR = sQR
+        RegistroFactura.ControlFiscalIdentificativo = sIdentificativo
+        RegistroFactura.ControlFiscalIdentificativo1 = sIdentificativoSub1
+        RegistroFactura.ControlFiscalIdentificativo2 = sIdentificativoSub2
+    End Sub
+
+    ''' <summary>
+    ''' Invoices of delivery notes are made in the back office, not on a sale terminal.
+    ''' </summary>
+    Public Function TerminalDeFactura() As Integer Implements IDocumentoFiscalNativo.TerminalDeFactura
+        Return 0
+    End Function
+
+    Public Function SerieDeFactura() As String Implements IDocumentoFiscalNativo.SerieDeFactura
+        Return RegistroFactura.Serie
+    End Function
+
+    Public Sub GrabarCorreccion() Implements IDocumentoFiscalNativo.GrabarCorreccion
+        Grabar(False, True, True, True)
+    End Sub
+
+    ''' <summary>
+    ''' The invoice as the fiscal control sends it: its customer, header and one line per delivery
+    ''' note invoiced (its bases at each VAT rate).
+    ''' </summary>
+    Public Function ObtenerFacturaInfo(InfoGlobal As InfoGlobalControlFiscal, InfoFraRectificada As Object, Optional EsChequeo As Boolean = False, Optional RecargarInfoCliente As Boolean = False) As FacturaInfo Implements IDocumentoFiscalNativo.ObtenerFacturaInfo
+        Dim Info As New FacturaInfo
+        Info.TipoDocumento = If(RegistroFactura.Es_FraRectificada, EnumeracionesFiscales.TipoDocumentoEmitir.RectificativaFactura, EnumeracionesFiscales.TipoDocumentoEmitir.Factura)
+        If RegistroFactura.Es_FraRectificada Then
+            Info.FacturaRectificada_Serie = RegistroFactura.Fra_Rectidicada_Serie
+            Info.FacturaRectificada_Numero = RegistroFactura.Fra_Rectificada_NumFactura.ToString("0")
+            Info.FacturaRectificada_Fecha = RegistroFactura.Fra_Rectificada_Fecha
+            Info.FacturaRectificada_ImporteTotal = RegistroFactura.Fra_Rectificada_Importe
+        End If
+        Info.Destinatario_Identificador.AsignarDesdeTipoDocumento_Cliente(RegistroFactura.Nif_Cliente, RegistroFactura.TipoDocumento_Cliente, RegistroFactura.CodigoPaisResidencia_Cliente)
+        Info.Destinatario_Descripcion = If(RegistroFactura.Nombre_Fiscal_Largo.Trim() <> "", RegistroFactura.Nombre_Fiscal_Largo, RegistroFactura.Nombre_Fiscal)
+        Info.Destinatario_CodigoPostal = RegistroFactura.CP_Cliente
+        Info.Destinatario_Direccion = RegistroFactura.Direccion1_Cliente
+        Info.CabeceraFactura_Serie = RegistroFactura.Serie
+        Info.CabeceraFactura_Numero = RegistroFactura.Num_Factura.ToString("0")
+        Info.CabeceraFactura_Terminal = "0"
+        Info.CabeceraFactura_FechaHora = RegistroFactura.Fecha_Sistema
+        Info.CabeceraFactura_FechaOperacion = RegistroFactura.Fecha_Operacion
+        Info.CabeceraFactura_Descripcion = RegistroFactura.Serie & "-" & RegistroFactura.Num_Factura.ToString("0")
+        Info.CabeceraFactura_ImporteTotal = RegistroFactura.Total_Factura
+        Info.ControlarDesajusteLineas = True
+        For Each L As FacturasVenta_LineasRow In Lin(1).Select()
+            For n As Integer = 1 To 5
+                Dim Base As Decimal = CDec(L("Base" & n))
+                If Base = 0 Then Continue For
+                Info.Lineas.Add(New FacturaInfo_Linea(L.Serie_Albaran & "-" & L.Num_Albaran.ToString("0"), 1D, CDec(L("Total_" & n)), Base, CDec(L("Porcen_Iva" & n)), Base,
+                                                      EnumeracionesFiscales.TipoItemLinea.Producto, EnumeracionesFiscales.TipoOperacionIVA.T00_NoExentaSinInversionSujetoPasivo,
+                                                      CDec(L("Impor_Iva" & n)), CDec(L("Porcen_Rec" & n)), CDec(L("Impor_Rec" & n)), 0D, 0D))
+            Next
+        Next
+        Return Info
+    End Function
+#End Region
+
 End Class

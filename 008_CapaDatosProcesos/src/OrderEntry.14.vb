@@ -1347,7 +1347,7 @@ Partial Public Class OrderEntry
     ''' </summary>
     Private Function obw(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Linea As DsComandas.Comandas_LineasRow) As Boolean
         Dim Ta As New zTableAdapter
-        Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT SUM(Stock) FROM Stocks WHERE Articulo = @Articulo",
+        Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT SUM(Stock_Actual) FROM Articulos_Stock WHERE Codigo = @Articulo",
                                                              New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", Articulo.Codigo)})
         If Valor Is Nothing OrElse IsDBNull(Valor) Then Return False
         Return CDec(Valor) - Linea.Unidades < 0

@@ -243,7 +243,7 @@ Partial Public Class StockSummaryBuilder
 				NumAlbaranVta = .Num_Albaran
 				_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8743), ClaveAlbaranVta, NumAlbaranVta))
 				If AlbVtasPost.Leer(ClaveAlbaranVta, NumAlbaranVta) Then
-					MensError = AlbVtasPost.ggu(True)
+					MensError = AlbVtasPost.ActualizarStock(Nothing)
 					If MensError <> "" Then
 						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 					End If
@@ -527,7 +527,7 @@ Partial Public Class StockSummaryBuilder
 				ClaveAlbaranVta = .Serie
 				NumAlbaranVta = .Num_Albaran
 				If AlbVtasPost.Leer(ClaveAlbaranVta, NumAlbaranVta) Then
-					MensError = AlbVtasPost.ggv(ArticulosAfectados)
+					MensError = AlbVtasPost.ActualizarStock(ArticulosAfectados)
 					If MensError <> "" Then
 						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 					End If
