@@ -452,4 +452,90 @@ Partial Public Class LineFieldCalculator
         End If
     End Sub
 
+
+    ''' <summary>
+    ''' The article of the line being edited (Nothing when it does not exist).
+    ''' </summary>
+    Private ReadOnly Property DatosArticulo As CapaDatos.DsArticulos.ArticulosRow
+        Get
+            If LineaPedido Is Nothing OrElse LineaPedido.IsNull("Cod_Articulo") Then Return Nothing
+            Dim Tabla As New CapaDatos.DsArticulos.ArticulosDataTable
+            Dim Ta As New zTableAdapter
+            Ta.FillConParametros(Tabla, "*", "Articulos", "Codigo = @Codigo",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", LineaPedido.Cod_Articulo)}, "", True)
+            If Tabla.Count = 0 Then Return Nothing
+            Return Tabla(0)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The price agreed with the order's supplier for the article of the line, at the line's
+    ''' coefficient and the order's date (Articulos_PreciosPactados); Nothing when there is none.
+    ''' </summary>
+    Private ReadOnly Property DatosTarifa As DataRow
+        Get
+            If LineaPedido Is Nothing OrElse CabeceraPedido Is Nothing OrElse LineaPedido.IsNull("Cod_Articulo") Then Return Nothing
+            Dim Indice As Decimal = If(LineaPedido.IsNull("Indice_Coeficiente"), 0D, LineaPedido.Indice_Coeficiente)
+            Dim Fecha As Date = If(CabeceraPedido.IsNull("Fecha_Pedido"), Date.Today, CabeceraPedido.Fecha_Pedido)
+            Dim Proveedor As Decimal = If(CabeceraPedido.IsNull("Cod_Proveedor"), 0D, CabeceraPedido.Cod_Proveedor)
+            Dim Tabla As New DataTable("Articulos_PreciosPactados")
+            Dim Ta As New zTableAdapter
+            Ta.FillConParametros(Tabla, "Precio, Dto", "Articulos_PreciosPactados",
+                                 "Codigo = @Articulo AND Codigo_Proveedor = @Proveedor AND Numero = @Indice AND Fecha_Inicial <= @Fecha AND Fecha_Final >= @Fecha",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", LineaPedido.Cod_Articulo),
+                                 New SqlClient.SqlParameter("@Proveedor", Proveedor), New SqlClient.SqlParameter("@Indice", Indice),
+                                 New SqlClient.SqlParameter("@Fecha", Fecha.Date)}, "Linea", True, True, "")
+            If Tabla.Rows.Count = 0 Then Return Nothing
+            Return Tabla.Rows(0)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The equivalence surcharge (RE) of the purchase tax of the line's article.
+    ''' </summary>
+    Private ReadOnly Property PorcentajeRE As Decimal
+        Get
+            Dim Articulo As CapaDatos.DsArticulos.ArticulosRow = DatosArticulo
+            If Articulo Is Nothing OrElse Articulo.IsNull("Cod_IVA_Compra") Then Return 0D
+            Dim Porcentaje, Recargo As Decimal
+            TaxCalculator.ObtenerPorcentajes(Articulo.Cod_IVA_Compra, Porcentaje, Recargo)
+            Return Recargo
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Fills the fields of an order line that come from its article: description, purchase tax
+    ''' and surcharge (PorcRE, 0 when the order has none), coefficient, and the price and discount
+    ''' agreed with the supplier (Tarifa) or else the article's last purchase price.
+    ''' </summary>
+    Private Sub Cargar_Linea_Hijos_Articulo(ByVal Linea As CapaDatos_Stocks.DsPedidos.Pedidos_LineasRow, ByVal Articulo As CapaDatos.DsArticulos.ArticulosRow,
+                                           ByVal Tarifa As DataRow, ByVal PorcRE As Decimal)
+        If Linea Is Nothing OrElse Articulo Is Nothing Then Return
+        If Not Articulo.IsNull("Descripcion") Then Linea.Descripcion_Articulo = Articulo.Descripcion
+        Dim CodigoIva As Decimal = If(Articulo.IsNull("Cod_IVA_Compra"), 0D, Articulo.Cod_IVA_Compra)
+        Dim Porcentaje, Recargo As Decimal
+        TaxCalculator.ObtenerPorcentajes(CodigoIva, Porcentaje, Recargo)
+        Linea.Cod_IVA = CodigoIva
+        Linea.Por_IVA = Porcentaje
+        Linea.Por_RE = PorcRE
+
+        Dim Indice As Decimal = If(Linea.IsNull("Indice_Coeficiente"), 0D, Linea.Indice_Coeficiente)
+        Dim Coeficiente As Decimal = 1
+        If Indice > 0 Then
+            Dim Ta As New zTableAdapter
+            Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT Coeficiente FROM Articulos_Coeficientes WHERE Codigo = @Codigo AND Numero = @Numero",
+                                                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Articulo.Codigo), New SqlClient.SqlParameter("@Numero", Indice)})
+            If Valor IsNot Nothing AndAlso Not IsDBNull(Valor) AndAlso CDec(Valor) <> 0 Then Coeficiente = CDec(Valor)
+        End If
+        Linea.Coeficiente = Coeficiente
+
+        If Tarifa IsNot Nothing AndAlso Not IsDBNull(Tarifa("Precio")) Then
+            Linea.Precio = CDec(Tarifa("Precio"))
+            Linea.Dto = If(IsDBNull(Tarifa("Dto")), 0D, CDec(Tarifa("Dto")))
+        Else
+            Linea.Precio = If(Articulo.IsNull("UPC"), 0D, Articulo.UPC) * Coeficiente
+            Linea.Dto = 0
+        End If
+    End Sub
+
 End Class

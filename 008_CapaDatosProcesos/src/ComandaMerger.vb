@@ -156,4 +156,28 @@ Partial Public Class ComandaMerger
 
     End Sub
 
+
+    ''' <summary>
+    ''' Takes out of an order the menu components to merge: those of Componentes whose key is not
+    ''' in Excluidas (a component with its own comment stays where it is). Each one taken comes
+    ''' back as a new row of the order's menu table, a copy not yet added, while the component
+    ''' itself is removed, so the caller can add it again under the shared line.
+    ''' </summary>
+    Private Function agpl(ByVal Comanda As Order2, ByVal Componentes As DsComandas.Comandas_MenusRow(), ByVal Excluidas As List(Of ComandaLines.ClaveLineaComanda)) As List(Of DsComandas.Comandas_MenusRow)
+        Dim Resultado As New List(Of DsComandas.Comandas_MenusRow)
+        Dim Menus As DsComandas.Comandas_MenusDataTable = Comanda.Lin(3)
+        For Each Componente As DsComandas.Comandas_MenusRow In Componentes
+            If Componente.RowState = DataRowState.Deleted OrElse Componente.RowState = DataRowState.Detached Then Continue For
+            Dim Clave As New ComandaLines.ClaveLineaComanda
+            Clave.IdComanda = CInt(Componente.Linea_Comanda)
+            Clave.IdLinea = CInt(Componente.Linea)
+            If Excluidas.Contains(Clave) Then Continue For
+            Dim Copia As DsComandas.Comandas_MenusRow = Menus.NewComandas_MenusRow()
+            zDatos.CopiaDataRow(Copia, Componente)
+            Resultado.Add(Copia)
+            Componente.Delete()
+        Next
+        Return Resultado
+    End Function
+
 End Class

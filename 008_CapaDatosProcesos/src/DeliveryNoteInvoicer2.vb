@@ -7,7 +7,7 @@ Partial Public Class DeliveryNoteInvoicer2
     Private Shared MensajeErrorDatos As String
 
     Private MensajesUsuario As List(Of String)
-    Private RegistrosBloqueados As List(Of LockRecord)
+    Private RegistrosBloqueados As List(Of CapaUtil.zClsBloqueo)
 
     ''' <summary>
     ''' Keeps a message for the user and adds it to the message the run returns.
@@ -186,7 +186,7 @@ Partial Public Class DeliveryNoteInvoicer2
                     ' Concurrency means the customer could not be locked because another user
                     ' holds it. In both cases the customer is skipped and all its notes stay
                     ' pending.
-                    If vVentaClientes.TipoExcepcion = CapaUtil.zMantenimiento.TipoExcep.Concurrencia Then
+                    If vVentaClientes.TipoExcepcion = CapaUtil.zMantenimiento.TipoExcep.ErrorDeBloqueo Then
                         AgregarMensaje(Traducs.Traducs.Traduc(1038) & vCli(i) & vbCrLf & Traducs.Traducs.Traduc(7314) & vbCrLf & Traducs.Traducs.Traduc(7315))
                     Else
                         AgregarMensaje(Traducs.Traducs.Traduc(1038) & vCli(i) & vbCrLf & Traducs.Traducs.Traduc(7319) & vbCrLf & Traducs.Traducs.Traduc(7315))
@@ -687,5 +687,108 @@ Partial Public Class DeliveryNoteInvoicer2
 
         Return MensajeErrorDatos
     End Function
+
+
+    ' The series this run works on (the ones EliminarTemporales cleaned), whose pending notes
+    ' BuscarErroresDatos checks.
+    Private SeriesRevisadas As New List(Of String)
+
+    ''' <summary>
+    ''' Starts a run: the messages and locks of an earlier run are dropped.
+    ''' </summary>
+    Private Sub EliminarTemporales()
+        MensajesUsuario = New List(Of String)
+        If RegistrosBloqueados IsNot Nothing Then
+            For Each Bloqueo As CapaUtil.zClsBloqueo In RegistrosBloqueados
+                Bloqueo.Dispose()
+            Next
+        End If
+        RegistrosBloqueados = New List(Of CapaUtil.zClsBloqueo)
+        SeriesRevisadas.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Drops what an interrupted earlier run left of the notes of Serie (as delivery-note series
+    ''' or as invoice series): notes marked invoiced whose invoice was never saved go back to
+    ''' pending, so this run invoices them again.
+    ''' </summary>
+    Private Sub EliminarTemporales(ByVal Serie As String)
+        If String.IsNullOrWhiteSpace(Serie) Then Return
+        Serie = Serie.Trim().ToUpper()
+        If Not SeriesRevisadas.Contains(Serie) Then SeriesRevisadas.Add(Serie)
+        Dim Ta As New CapaUtil.zTableAdapter
+        Ta.EjecutarEscalarConParametros(
+            "UPDATE AlbaranesVenta_Cabecera SET Facturado = 0, Numero_Factura = 0, Serie_Factura = '', Fecha_Factura = NULL" &
+            " WHERE (Serie = @Serie OR Serie_Factura = @Serie) AND Facturado = 1" &
+            " AND NOT EXISTS (SELECT 1 FROM FacturasVenta_Cabecera F WHERE F.Serie = AlbaranesVenta_Cabecera.Serie_Factura AND F.Num_Factura = AlbaranesVenta_Cabecera.Numero_Factura)",
+            New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Serie)})
+    End Sub
+
+    ''' <summary>The same for every series of the notes of a caller's table.</summary>
+    Private Sub EliminarTemporales(ByVal Albaranes As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraDataTable)
+        If Albaranes Is Nothing Then Return
+        For Each Albaran As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraRow In Albaranes.Select()
+            If Not Albaran.IsNull("Serie") Then EliminarTemporales(Albaran.Serie)
+        Next
+    End Sub
+
+    ''' <summary>The same for every series of a list of series.</summary>
+    Private Sub EliminarTemporales(ByVal Series As CapaDatos.DsSeries.SeriesDataTable)
+        If Series Is Nothing Then Return
+        For Each Fila As CapaDatos.DsSeries.SeriesRow In Series.Select()
+            EliminarTemporales(Fila.Serie)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The data errors that stop the run ("" when there is none): pending notes of the run's
+    ''' series whose customer does not exist.
+    ''' </summary>
+    Private Function BuscarErroresDatos() As String
+        Dim Errores As New System.Text.StringBuilder
+        Dim Ta As New CapaUtil.zTableAdapter
+        For Each Serie As String In SeriesRevisadas
+            Dim Tabla As New DataTable
+            Ta.FillRawconParametros(Tabla,
+                "SELECT A.Serie, A.Num_Albaran, A.Codigo_Cliente FROM AlbaranesVenta_Cabecera A" &
+                " WHERE A.Serie = @Serie AND ISNULL(A.Facturado, 0) = 0" &
+                " AND NOT EXISTS (SELECT 1 FROM Clientes C WHERE C.Codigo = A.Codigo_Cliente)",
+                True, True, New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Serie)})
+            For Each Fila As DataRow In Tabla.Rows
+                Errores.AppendLine(String.Format("{0}/{1}: {2} {3}", Fila("Serie"), Fila("Num_Albaran"), Traducs.Traducs.Traduc(1038), Fila("Codigo_Cliente")))
+            Next
+        Next
+        Return Errores.ToString().Trim()
+    End Function
+
+    ''' <summary>
+    ''' The amount of a group of notes (their Total_Albaran), checked against the customer's
+    ''' minimum to invoice.
+    ''' </summary>
+    Private Function TotalAlbaranes(ByVal Albaranes As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraDataTable) As Decimal
+        Dim Total As Decimal = 0
+        For Each Albaran As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraRow In Albaranes.Select()
+            If Not Albaran.IsNull("Total_Albaran") Then Total += Albaran.Total_Albaran
+        Next
+        Return Total
+    End Function
+
+    ''' <summary>
+    ''' Ends the run: its messages go to the application's log (the caller gets them in the
+    ''' returned text) and the locks it held are released.
+    ''' </summary>
+    Private Sub ProcesarMensajes()
+        If MensajesUsuario IsNot Nothing Then
+            For Each Mensaje As String In MensajesUsuario
+                EventLogger.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 0, 0, 0, "")
+            Next
+        End If
+        If RegistrosBloqueados IsNot Nothing Then
+            For Each Bloqueo As CapaUtil.zClsBloqueo In RegistrosBloqueados
+                Bloqueo.Dispose()
+            Next
+            RegistrosBloqueados.Clear()
+        End If
+    End Sub
 
 End Class

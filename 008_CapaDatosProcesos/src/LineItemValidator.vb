@@ -380,4 +380,148 @@ Partial Public Class LineItemValidator
     End Function
 
 
+
+#Region "Stock"
+    ''' <summary>
+    ''' The technician and terminal of the last regularization saved from a remote request; the
+    ''' request stores them before its checks, and SaveRegularization notes them in the log.
+    ''' </summary>
+    Public Shared pCodTecnicoConfeccion_UltimoSave As Decimal
+    Public Shared pTerminal_UltimoSave As Decimal
+
+    ''' <summary>
+    ''' Checks the size/colour sub-lines of a line of a size/colour article: their units must add
+    ''' up to the line's units. Sublineas: the sub-lines to check (Nothing: this adjustment's own,
+    ''' Lin(3)). A line with no sub-lines yet is not checked.
+    ''' </summary>
+    Private Sub ComprobarNumCompra(ByVal Linea As CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow, ByVal Sublineas As DataTable)
+        If Sublineas Is Nothing Then Sublineas = Lin(3)
+        If Sublineas Is Nothing OrElse Linea Is Nothing Then Return
+        Dim Filas() As DataRow = Sublineas.Select(String.Format("Linea = {0}", zSQL.Numero(Linea.Linea)))
+        If Filas.Length = 0 Then Return
+        Dim Total As Decimal = 0
+        For Each Fila As DataRow In Filas
+            If Not IsDBNull(Fila("Uds")) Then Total += CDec(Fila("Uds"))
+        Next
+        Dim Uds As Decimal = If(Linea.IsNull("Uds"), 0D, Linea.Uds)
+        If Total <> Uds Then ActivaError("")
+    End Sub
+
+    ''' <summary>
+    ''' The stock movements of this adjustment: each line moves its units into its warehouse
+    ''' (out when negative), with its lot and size/colour sub-lines. Articulos: only the lines of
+    ''' these articles (Nothing: all). "" or the error.
+    ''' </summary>
+    Private Function ActualizarStock(ByVal Articulos As HashSet(Of Decimal), ByVal ConLotes As Boolean, Optional ByVal SoloLinea As Decimal = -1D) As String
+        Dim Movimientos As New CapaDatos_Stocks.DsStock.DTStockDataTable
+        Dim Lotes As New CapaDatos_Stocks.DSTrazabilidad.StockLotes_LineasDataTable
+        Dim TyC As New CapaDatos_Stocks.DsTyC.DTStockTyCDataTable
+        For Each Linea As CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow In Lin(1).Select()
+            If Linea.IsNull("Cod_Articulo") OrElse (Articulos IsNot Nothing AndAlso Not Articulos.Contains(Linea.Cod_Articulo)) Then Continue For
+            If SoloLinea >= 0 AndAlso Linea.Linea <> SoloLinea Then Continue For
+            Dim Uds As Decimal = If(Linea.IsNull("Uds"), 0D, Linea.Uds)
+            If Uds = 0 Then Continue For
+            Dim PMC As Decimal = If(Linea.IsNull("PMC"), 0D, Linea.PMC)
+            Dim Almacen As Decimal = If(Linea.IsNull("Almacen"), 0D, Linea.Almacen)
+            Movimientos.AddDTStockRow(Cabecera.Fecha, Linea.Cod_Articulo, Almacen, 0, 0, If(Linea.IsNull("Indice_Coeficiente"), 0D, Linea.Indice_Coeficiente),
+                                      Uds, PMC, 0, PMC * Uds)
+            If ConLotes AndAlso Not Linea.IsNull("Articulo_Trazabilidad") AndAlso Linea.Articulo_Trazabilidad AndAlso Not Linea.IsNull("Lote") AndAlso Linea.Lote <> "" Then
+                Lotes.AddStockLotes_LineasRow(Linea.Cod_Articulo, Linea.Lote, Almacen, Uds)
+            End If
+        Next
+        If ConLotes AndAlso Lin(3) IsNot Nothing Then
+            For Each Sublinea As CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_Sublineas_TyCRow In Lin(3).Select()
+                If Articulos IsNot Nothing AndAlso Not Articulos.Contains(Sublinea.Cod_Articulo) Then Continue For
+                If SoloLinea >= 0 AndAlso Sublinea.Linea <> SoloLinea Then Continue For
+                TyC.AddDTStockTyCRow(Sublinea.Cod_Articulo, If(Sublinea.IsNull("Almacen"), 0D, Sublinea.Almacen), Sublinea.D1, Sublinea.D2, Sublinea.D3,
+                                     If(Sublinea.IsNull("Uds"), 0D, Sublinea.Uds))
+            Next
+        End If
+        Return StockSummaryBuilder.PostStockMovements(Movimientos, MovementKind.Ajuste, Cabecera.Fecha, Lotes, TyC)
+    End Function
+
+    ''' <summary>
+    ''' Posts the whole adjustment to stock when the stock is rebuilt (ConLotes: with its lots and
+    ''' size/colour units). "" or the error.
+    ''' </summary>
+    Public Function ajfn(ByVal ConLotes As Boolean) As String
+        Return ActualizarStock(Nothing, ConLotes)
+    End Function
+
+    ''' <summary>
+    ''' Posts again the lines of the articles whose stock is being recalculated. "" or the error.
+    ''' </summary>
+    Public Function ajfo(ByVal Articulos As HashSet(Of Decimal)) As String
+        Return ActualizarStock(Articulos, True)
+    End Function
+
+    ''' <summary>
+    ''' How many stock-adjustment lines of a warehouse there are from Desde to Hasta (whole days):
+    ''' the stock counts the stock listings start and end from.
+    ''' </summary>
+    Public Shared Function ajgp(ByVal Desde As Date, ByVal Hasta As Date, ByVal Almacen As Decimal) As Integer
+        Dim Ta As New zTableAdapter
+        Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Regularizaciones_Lineas WHERE Almacen = @Almacen AND Fecha >= @Desde AND Fecha < @Hasta",
+                                                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Almacen", Almacen),
+                                                             New SqlClient.SqlParameter("@Desde", Desde.Date), New SqlClient.SqlParameter("@Hasta", Hasta.Date.AddDays(1))})
+        If Valor Is Nothing OrElse IsDBNull(Valor) Then Return 0
+        Return Convert.ToInt32(Valor)
+    End Function
+
+    ''' <summary>
+    ''' Saves a stock adjustment asked for remotely: a line of Units of the article in the store
+    ''' for the reason, on the day DateReg (added to that day's adjustment, or a new one), with its
+    ''' size/colour sub-line when the article has sizes (Def1..Def3, the definitions' lines), and
+    ''' posts it to stock. "" when saved, the error otherwise.
+    ''' </summary>
+    Public Shared Function SaveRegularization(ByVal Datos As BrabeRo.WebLink_Comandos_InOut.wsInputRegularizations, ByVal Def1 As Decimal, ByVal Def2 As Decimal,
+                                              ByVal Def3 As Decimal, ByVal ConTyC As Boolean) As String
+        Dim Reg As New LineItemValidator(True)
+        Reg.Almacen = Datos.Store
+        Reg.Leer_o_Nuevo(Datos.DateReg.Date)
+
+        Dim Linea As CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow = DirectCast(Reg.Lin(1).NewRow(), CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow)
+        Linea.Fecha = Datos.DateReg.Date
+        Linea.Linea = Reg.Lineas_MaximoValorEntero(1) + 1
+        Linea.Almacen = Datos.Store
+        Linea.Motivo = Datos.CodReg
+        Linea.Cod_Articulo = Datos.Article
+        Linea.Coeficiente = 1
+        Linea.Indice_Coeficiente = 0
+        Linea.UdsCoef = Datos.Units
+        Linea.Uds = Datos.Units
+        Linea.Trasp_Comunicaciones = False
+        Linea.Articulo_Trazabilidad = False
+        Linea.Lote = ""
+        Linea.Uds_Lote_Trazabilidad = 0
+        Linea.Desglose = False
+        Linea.Articulo_NSerie = False
+        Linea.N_Serie = ""
+        Linea.Articulo_TyC = ConTyC
+        Reg.Lin(1).Rows.Add(Linea)
+
+        If ConTyC AndAlso Reg.Lin(3) IsNot Nothing Then
+            Dim Sublinea As CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_Sublineas_TyCRow = DirectCast(Reg.Lin(3).NewRow(), CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_Sublineas_TyCRow)
+            Sublinea.Fecha = Linea.Fecha
+            Sublinea.Linea = Linea.Linea
+            Sublinea.Cod_Articulo = Linea.Cod_Articulo
+            Sublinea.D1 = Def1
+            Sublinea.D2 = Def2
+            Sublinea.D3 = Def3
+            Sublinea.Uds = Datos.Units
+            Sublinea.Almacen = Datos.Store
+            Sublinea.Trasp_Comunicaciones = False
+            Reg.Lin(3).Rows.Add(Sublinea)
+        End If
+
+        If Not Reg.Grabar(False, True, True, True) Then Return Reg.RapportErroresMantenimiento()
+
+        EventLogger.WriteLog(zClsAplicacion.Rutas.Logs, String.Format("Regularización {0:d} artículo {1} uds {2} almacén {3} (técnico {4}, terminal {5})",
+                             Datos.DateReg, Datos.Article, Datos.Units, Datos.Store, pCodTecnicoConfeccion_UltimoSave, pTerminal_UltimoSave), 0, 0, 0, "")
+
+        ' Only the new line moves the stock: the day's other lines were posted when they were saved.
+        Return Reg.ActualizarStock(Nothing, True, Linea.Linea)
+    End Function
+#End Region
+
 End Class

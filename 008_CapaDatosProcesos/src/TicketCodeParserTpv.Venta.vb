@@ -42,7 +42,7 @@ Partial Public Class TicketCodeParser
 
     Public ReadOnly Property ParsedDescription() As String
         Get
-
+            Return decodedText
         End Get
     End Property
 
@@ -348,5 +348,173 @@ Partial Public Class TicketCodeParser
         Base6 = 6
         Base7 = 7
     End Enum
+
+    ' Whether the shop works with Jalterix (its customers' cards are read as any other card).
+    Private usesJalterix As Boolean
+    ' The card state found while reading the code: TC customer card, TA anonymous card.
+    Private cardState As CardPaymentService.CardTransactionState
+
+    ' Prefix of the seven packed forms: "B" and the form's digit ("B1" ... "B7").
+    Private Const PrefixBase As String = "B"
+
+    ''' <summary>
+    ''' A parser for one terminal: localId is the terminal's Numero_Identificacion_Local, the
+    ''' five-character prefix its recharge and VIP cards carry; fecha is the sale date vouchers
+    ''' are checked against. The expected lengths follow the layouts TryParseCode reads.
+    ''' </summary>
+    Public Sub New(ByVal localId As String, ByVal hasJalterix As Boolean, ByVal fecha As Date)
+        codePrefix = If(localId, "").Trim().ToUpper()
+        If codePrefix.Length > 5 Then codePrefix = codePrefix.Substring(0, 5)
+        usesJalterix = hasJalterix
+        referenceDate = fecha
+        ' CL + 6-digit id + 6 check characters.
+        regularLength = 14
+        ' EM + 6-digit id, optionally followed by a 5-digit second id.
+        cronoLength = 8
+        ' prefix(5) + check(3) + TC/TA(2) + id(6), and the same with the month (2) at the end.
+        rechargeLength = 16
+        rechargeExactLength = 18
+        multiMonthLength = 18
+        ' prefix(5) + VIP(3) + level(1) + check(2).
+        meterLength = 11
+        voucherDateChar = "F"
+        voucherDateBase = "20"
+        isInitialized = True
+        ResetState()
+    End Sub
+
+    ''' <summary>Forgets the last code read.</summary>
+    Private Sub ResetState()
+        isParsed = False
+        currentFormat = CodeFormat.Unknown
+        cardState = CardPaymentService.CardTransactionState.None
+        primaryId = 0
+        secondaryId = 0
+        numericCode = ""
+        decodedText = ""
+        errorMessage = ""
+        sourceKind = 0
+    End Sub
+
+    ''' <summary>Regular customer card: CL + id + check.</summary>
+    Private Function IsFormatA(ByVal code As String) As Boolean
+        Return code.StartsWith(PrefixCustomer)
+    End Function
+
+    ''' <summary>Timed (crono) card of an employee: EM + id [+ second id].</summary>
+    Private Function IsFormatB(ByVal code As String) As Boolean
+        Return code.StartsWith(PrefixEmployee)
+    End Function
+
+    ''' <summary>Rechargeable customer card: this shop's prefix with TC at characters 8-9.</summary>
+    Private Function IsFormatCType1(ByVal code As String) As Boolean
+        Return IsLocalCard(code, 10) AndAlso code.Substring(8, 2) = PrefixTc
+    End Function
+
+    ''' <summary>Rechargeable anonymous card: this shop's prefix with TA at characters 8-9.</summary>
+    Private Function IsFormatCType2(ByVal code As String) As Boolean
+        Return IsLocalCard(code, 10) AndAlso code.Substring(8, 2) = PrefixTa
+    End Function
+
+    ''' <summary>VIP voucher: this shop's prefix followed by VIP.</summary>
+    Private Function IsFormatD(ByVal code As String) As Boolean
+        Return IsLocalCard(code, 8) AndAlso code.Substring(5, 3) = PrefixVip
+    End Function
+
+    ''' <summary>Wallet (monedero) code: starts with 92.</summary>
+    Private Function IsFormatE(ByVal code As String) As Boolean
+        Return code.StartsWith(PrefixWallet)
+    End Function
+
+    ''' <summary>A person's own code (employee or customer) after a P.</summary>
+    Private Function IsFormatF(ByVal code As String) As Boolean
+        Return code.Length > 1 AndAlso code.StartsWith(PrefixP)
+    End Function
+
+    Private Function IsLocalCard(ByVal code As String, ByVal minLength As Integer) As Boolean
+        Return codePrefix.Length = 5 AndAlso code.Length >= minLength AndAlso code.StartsWith(codePrefix)
+    End Function
+
+    ''' <summary>The packed forms: B and the form's digit (1 to 7), then the packed value.</summary>
+    Private Function TryDetectBaseFormat(ByVal code As String, ByRef format As CodeFormat) As Boolean
+        If code.Length < 3 OrElse Not code.StartsWith(PrefixBase) Then Return False
+        Dim digit As Integer
+        If Not Integer.TryParse(code.Substring(1, 1), digit) OrElse digit < 1 OrElse digit > 7 Then Return False
+        format = CType(digit, CodeFormat)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The check characters of the cards and the packed forms. A check is a weighted sum of the
+    ''' characters of what it guards; packed values are written in base 60 (ClsConversorBases),
+    ''' the last two decimal digits of the value being its check.
+    ''' </summary>
+    Private NotInheritable Class cit
+
+        Private Shared Function Checksum(ByVal text As String) As Integer
+            Dim total As Integer = 0
+            For i As Integer = 0 To text.Length - 1
+                total = (total + AscW(text(i)) * (i + 1)) Mod 99991
+            Next
+            Return total
+        End Function
+
+        ''' <summary>The text packed in the six check characters of a regular card ("" if they are not base 60).</summary>
+        Public Shared Function aidc(ByVal packed As String) As String
+            Try
+                Return ClsConversorBases.ConvierteDesdeBase60(packed, False).ToString()
+            Catch ex As FormatException
+                Return ""
+            Catch ex As OverflowException
+                Return ""
+            End Try
+        End Function
+
+        ''' <summary>Check (2 digits) of a VIP voucher of a level.</summary>
+        Public Shared Function aidb(ByVal prefix As String, ByVal level As Integer) As String
+            Return (Checksum(prefix & level.ToString()) Mod 100).ToString("00")
+        End Function
+
+        ''' <summary>Check (3 digits) of a rechargeable card.</summary>
+        Public Shared Function aidb(ByVal cardType As CardPaymentService.CardTransactionState, ByVal id As Decimal, ByVal prefix As String) As String
+            Return (Checksum(prefix & CInt(cardType).ToString() & Decimal.Truncate(id).ToString()) Mod 1000).ToString("000")
+        End Function
+
+        ''' <summary>Packed customer (B1): id and check.</summary>
+        Public Shared Function aidb(ByVal code As String, ByVal lowerCase As Boolean, ByVal prefix As String, ByRef customerId As Decimal, ByRef errorMessage As String) As Boolean
+            Dim value As Integer
+            If Not Unpack(code, lowerCase, prefix, value, errorMessage) Then Return False
+            customerId = value
+            Return True
+        End Function
+
+        ''' <summary>Packed customer and sub-card (B2): main id, 3-digit sub id and check.</summary>
+        Public Shared Function aidb(ByVal code As String, ByVal lowerCase As Boolean, ByVal prefix As String, ByRef subId As Decimal, ByRef mainId As Decimal, ByRef errorMessage As String) As Boolean
+            Dim value As Integer
+            If Not Unpack(code, lowerCase, prefix, value, errorMessage) Then Return False
+            mainId = value \ 1000
+            subId = value Mod 1000
+            Return True
+        End Function
+
+        Private Shared Function Unpack(ByVal code As String, ByVal lowerCase As Boolean, ByVal prefix As String, ByRef value As Integer, ByRef errorMessage As String) As Boolean
+            Dim packed As Integer
+            Try
+                packed = ClsConversorBases.ConvierteDesdeBase60(code.Substring(2), lowerCase)
+            Catch ex As FormatException
+                errorMessage = Traducs.Traducs.Traduc(9581)
+                Return False
+            Catch ex As OverflowException
+                errorMessage = Traducs.Traducs.Traduc(9581)
+                Return False
+            End Try
+            value = packed \ 100
+            If packed Mod 100 <> Checksum(prefix & value.ToString()) Mod 100 Then
+                errorMessage = Traducs.Traducs.Traduc(9587)
+                Return False
+            End If
+            Return True
+        End Function
+    End Class
 
 End Class

@@ -160,7 +160,7 @@ Partial Public Class DeliveryNoteInvoicer
                 ' whose text yields no addresses is left out.
                 If cliente.aghr.NoEnviar_Documentacion_Email AndAlso Not String.IsNullOrEmpty(cliente.aghr.E_Mail) Then
                     If Not estruct._mailsByCustomer.ContainsKey(cliente.aghr.Codigo) Then
-                        Dim mailAdds As New Mail.MailAddressCollection
+                        Dim mailAdds As New System.Net.Mail.MailAddressCollection
                         mailAdds = MailAddressParser.bllx(cliente.aghr.E_Mail)
                         If mailAdds.Count > 0 Then estruct._mailsByCustomer.Add(cliente.aghr.Codigo, mailAdds)
                     End If
@@ -479,9 +479,184 @@ Partial Public Class DeliveryNoteInvoicer
         Public _lastIndex As Integer
         Public _seriesNames() As String
         Public _invoiceNumbers() As Decimal
-        Public _mailsByCustomer As Dictionary(Of Decimal, Mail.MailAddressCollection)
+        Public _mailsByCustomer As Dictionary(Of Decimal, System.Net.Mail.MailAddressCollection)
 
     End Structure
 
+
+
+    Public Sub New()
+        _cabeceras = New Documentos_CabeceraDataTable
+        _bloqueos = New Dictionary(Of Decimal, LockHolder)
+        _cobrosAlbaranes = New DtCobrosAlbaranesDataTable
+    End Sub
+
+    ''' <summary>
+    ''' Invoices the delivery notes of Cabeceras (one invoice per customer, or per sub-customer
+    ''' when the customer asks for it) in the terminal's series for invoices of delivery notes.
+    ''' ConCobro: the invoice is charged with Pagos (delivered amount and change as given) and
+    ''' printed. Mensaje holds the errors; EsAviso is True when an invoice was saved anyway
+    ''' (NumeroFactura is then its number), False when none was. IvaIncluido is the way the
+    ''' notes' prices are stated: a note stated otherwise is not invoiced with them.
+    ''' </summary>
+    Public Function Facturar(ByVal Pagos As DocumentoVenta.PaymentSet, ByVal Terminal As Decimal, ByVal FechaDesde As Date, ByVal FechaHasta As Date,
+                             ByRef Mensaje As String, ByVal ConCobro As Boolean, ByVal Cabeceras As Documentos_CabeceraDataTable, ByRef NumeroFactura As Decimal,
+                             ByRef EsAviso As Boolean, ByVal IvaIncluido As Boolean, ByVal ImporteEntregado As Decimal, ByVal Cambio As Decimal,
+                             ByVal EnviarEmail As Boolean) As Boolean
+        Dim Errores As String = ""
+        Dim Grabado As Boolean = False
+        Dim Albaranes As New Documentos_CabeceraDataTable
+        For Each Cabecera As Documentos_CabeceraRow In Cabeceras
+            If Cabecera.RowState = DataRowState.Deleted Then Continue For
+            If Cabecera.IVA_Incluido <> IvaIncluido Then
+                Errores &= String.Format("{0}: IVA", Cabecera.Numero_Documento) & vbNewLine
+                Continue For
+            End If
+            Albaranes.ImportRow(Cabecera)
+        Next
+        If Pagos Is Nothing Then Pagos = New DocumentoVenta.PaymentSet
+        InvoiceDeliveryNotes(ConCobro, Pagos, Terminal, FechaDesde, FechaHasta, False, Errores, True, Albaranes, NumeroFactura, Grabado, ImporteEntregado, Cambio, EnviarEmail)
+        Mensaje = Errores.Trim()
+        EsAviso = Grabado
+        Return Grabado
+    End Function
+
+    ''' <summary>
+    ''' The terminal's series for invoices of delivery notes (its TerminalesSeries row of
+    ''' movement 2); Nothing, with the error, when it has none.
+    ''' </summary>
+    Private Function aigx(ByVal Terminal As Decimal, ByRef MensajeError As String) As DsSeriesTpv.SeriesTpvRow
+        Dim Ta As New zTableAdapter
+        Dim Serie As Object = Ta.EjecutarEscalarConParametros("SELECT Serie FROM TerminalesSeries WHERE Terminal = @Terminal AND TipoMovimiento = 2",
+                                                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", Terminal)})
+        Dim Fila As DsSeriesTpv.SeriesTpvRow = Nothing
+        If Serie IsNot Nothing AndAlso Not IsDBNull(Serie) AndAlso CStr(Serie).Trim() <> "" Then Fila = FiscalRegistry.LeerSerieFiltrada(CStr(Serie).Trim())
+        If Fila Is Nothing Then MensajeError = String.Format("NO EXISTE NINGUNA SERIE DE FACTURAS DE ALBARÁN PARA EL TERMINAL {0}", Terminal) & vbNewLine
+        Return Fila
+    End Function
+
+    ''' <summary>
+    ''' The customer whose notes are invoiced; Nothing, with the error, when it cannot be read.
+    ''' </summary>
+    Private Function aigx(ByVal Cliente As Decimal, ByVal Cabeceras As Documentos_CabeceraDataTable, ByRef MensajeError As String) As CustomerMaintenance
+        Dim Mto As New CustomerMaintenance(True, False, False, False, False)
+        If Not Mto.Leer(Cliente) Then
+            MensajeError = String.Format("NO EXISTE EL CLIENTE {0}", Cliente) & vbNewLine
+            Return Nothing
+        End If
+        Return Mto
+    End Function
+
+    ''' <summary>
+    ''' Checks the notes of a customer before invoicing them: each is a delivery note of that
+    ''' customer not invoiced yet. False, with the notes that fail, otherwise.
+    ''' </summary>
+    Private Function aigx(ByVal Cliente As Decimal, ByVal Cabeceras As Documentos_CabeceraDataTable, ByVal Albaranes As Documentos_CabeceraDataTable, ByRef MensajeError As String) As Boolean
+        If Albaranes Is Nothing OrElse Albaranes.Count = 0 Then
+            MensajeError = String.Format("EL CLIENTE {0} NO TIENE ALBARANES PARA FACTURAR", Cliente) & vbNewLine
+            Return False
+        End If
+        Dim Errores As New System.Text.StringBuilder
+        For Each Albaran As Documentos_CabeceraRow In Albaranes
+            If Albaran.Codigo_Cliente <> Cliente OrElse Albaran.Facturado OrElse
+                    Albaran.Tipo <> CapaUtil.ModTiposTpv.TiposDocumento.Albaran Then
+                Errores.AppendLine(String.Format("ALBARÁN {0} NO FACTURABLE", Albaran.Numero_Documento))
+            End If
+        Next
+        MensajeError = Errores.ToString()
+        Return MensajeError = ""
+    End Function
+
+    ''' <summary>
+    ''' Saves the payments of Pagos on the invoice Serie/Numero just saved (ConCobro: it is
+    ''' charged now). "" when saved, the error otherwise.
+    ''' </summary>
+    Private Function aigx(ByVal ConCobro As Boolean, ByVal Serie As String, ByVal NumeroDocumento As String, ByVal Pagos As DocumentoVenta.PaymentSet,
+                          ByVal Cliente As Decimal, ByVal Numero As Decimal, ByVal Empleado As Decimal) As String
+        If Not ConCobro OrElse Pagos Is Nothing OrElse Pagos.Entries.Count = 0 Then Return ""
+        Dim Factura As New DocumentoVenta(False, False, False, False, False, False, False, True)
+        If Not Factura.Leer(Serie, Numero) Then Return String.Format("NO EXISTE LA FACTURA {0}", NumeroDocumento)
+        Factura.Cabecera.Empleado_Cierre = Empleado
+        Factura.guv(Pagos)
+        If Not Factura.Grabar(False, True, True, True) Then Return Factura.RapportErroresMantenimiento()
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Adds the points of the invoice (less the gift points spent) to the customer and gives back
+    ''' the points the customer has; the error, if any, in MensajeError.
+    ''' </summary>
+    Private Function aigx(ByVal Cliente As Decimal, ByVal Puntos As Decimal, ByVal PuntosRegalo As Decimal, ByVal Terminal As Decimal,
+                          ByVal Fecha As Date, ByRef MensajeError As String) As Decimal
+        Dim Neto As Decimal = Puntos - PuntosRegalo
+        If Neto <> 0 Then CustomerMaintenance.AnotarPuntos(Cliente, Neto, Fecha, Terminal, MensajeError)
+        Return CustomerMaintenance.PuntosAcumulados(Cliente, "")
+    End Function
+
+    ''' <summary>
+    ''' The last pass over the invoices made: each is printed with its series' invoice design when
+    ''' it was charged, and e-mailed to the customers that take their documents by e-mail. The
+    ''' errors, "" when there is none.
+    ''' </summary>
+    Private Function aigx(ByVal Contexto As InvoiceContext) As String
+        Dim Errores As New System.Text.StringBuilder
+        For i As Integer = 0 To Contexto._lastIndex
+            Dim Factura As New DocumentoVenta(True, False, False, False, False, False, False, True)
+            If Not Factura.Leer(Contexto._seriesNames(i), Contexto._invoiceNumbers(i)) Then Continue For
+            Dim PorEmail As Boolean = Contexto._sendEmail AndAlso Contexto._mailsByCustomer IsNot Nothing AndAlso
+                                      Contexto._mailsByCustomer.ContainsKey(Factura.Cabecera.Codigo_Cliente)
+            If Not Contexto._printAfterSave AndAlso Not PorEmail Then Continue For
+            Dim Serie As DsSeriesTpv.SeriesTpvRow = FiscalRegistry.LeerSerieFiltrada(Factura.Cabecera.Serie)
+            If Serie Is Nothing OrElse Serie.IsNull("Diseno_Facturas") OrElse Serie.Diseno_Facturas.Trim() = "" Then Continue For
+            Dim Impresion As zClsImpresion = zClsImpresion.CargarDisenyoDesdeXML(Serie.Diseno_Facturas.Trim())
+            If Impresion Is Nothing Then Continue For
+            Dim Resultado As String = Impresion.ImprimirDisenyo(False, Factura.Cabecera.Table.DataSet, Factura.Cabecera.Table)
+            If Resultado <> "" Then Errores.AppendLine(Factura.Cabecera.Numero_Documento & ": " & Resultado)
+        Next
+        Return Errores.ToString()
+    End Function
+
+    ''' <summary>
+    ''' Loads into _cobrosAlbaranes the payments collected on the notes (not deferred), which the
+    ''' invoice takes over.
+    ''' </summary>
+    Private Sub blgi(ByVal Albaranes As Documentos_CabeceraDataTable)
+        Dim Ta As New zTableAdapter
+        For Each Albaran As Documentos_CabeceraRow In Albaranes
+            Dim Pagos As New Documentos_PagosDataTable
+            Ta.FillConParametros(Pagos, "*", "Documentos_Pagos", "Serie = @Serie AND Numero = @Numero AND ISNULL(Pago_Aplazado, 0) = 0",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Albaran.Serie), New SqlClient.SqlParameter("@Numero", Albaran.Numero)}, "Linea", True)
+            For Each Pago As Documentos_PagosRow In Pagos
+                Dim Cobro As DtCobrosAlbaranesRow = _cobrosAlbaranes.NewDtCobrosAlbaranesRow()
+                Cobro.Serie = Pago.Serie
+                Cobro.Numero = Pago.Numero
+                Cobro.Linea = _cobrosAlbaranes.Count + 1
+                Cobro.Forma_Pago = Pago.Forma_Pago
+                Cobro.Importe_Pago = Pago.Importe_Pago
+                Cobro.Fecha_Pago = Pago.Fecha_Pago
+                Cobro.TPV_Pago = Pago.TPV_Pago
+                _cobrosAlbaranes.AddDtCobrosAlbaranesRow(Cobro)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The tips of a group of notes, which become the invoice's tip.
+    ''' </summary>
+    Private Function aigy(ByVal Albaranes As Documentos_CabeceraDataTable) As Decimal
+        Dim Total As Decimal = 0
+        For Each Albaran As Documentos_CabeceraRow In Albaranes
+            If Not Albaran.IsNull("Propina") Then Total += Albaran.Propina
+        Next
+        Return Total
+    End Function
+
+    Partial Private Structure InvoiceContext
+        Public Sub New(ByVal terminal As Decimal)
+            _terminalId = terminal
+            _lastIndex = -1
+            _mailsByCustomer = New Dictionary(Of Decimal, System.Net.Mail.MailAddressCollection)
+        End Sub
+    End Structure
 
 End Class
