@@ -160,7 +160,7 @@ Partial Public Class DeliveryNoteInvoicer
                 ' whose text yields no addresses is left out.
                 If cliente.aghr.NoEnviar_Documentacion_Email AndAlso Not String.IsNullOrEmpty(cliente.aghr.E_Mail) Then
                     If Not estruct._mailsByCustomer.ContainsKey(cliente.aghr.Codigo) Then
-                        Dim mailAdds As New System.Net.Mail.MailAddressCollection
+                        Dim mailAdds As New Mail.MailAddressCollection
                         mailAdds = MailAddressParser.bllx(cliente.aghr.E_Mail)
                         If mailAdds.Count > 0 Then estruct._mailsByCustomer.Add(cliente.aghr.Codigo, mailAdds)
                     End If
