@@ -157,4 +157,102 @@ Partial Public Class FiscalInvoiceBuilder
         Return (failModel, "")
     End Function
 
+
+    ''' <summary>
+    ''' The customer's name for the fiscal record: the long fiscal name when the document has one,
+    ''' else the customer's name.
+    ''' </summary>
+    Private Shared Function bjzd(ByVal cabecera As DsDocumentos.Documentos_CabeceraRow) As String
+        If Not cabecera.IsNull("Nombre_Fiscal_Largo") AndAlso cabecera.Nombre_Fiscal_Largo.Trim() <> "" Then Return cabecera.Nombre_Fiscal_Largo.Trim()
+        If cabecera.IsNull("Nombre_Cliente") Then Return ""
+        Return cabecera.Nombre_Cliente.Trim()
+    End Function
+
+    ''' <summary>The document type stored in a header.</summary>
+    Private Shared Function hpj(ByVal tipo As Decimal) As ModTiposTpv.TiposDocumento
+        Return CType(CInt(tipo), ModTiposTpv.TiposDocumento)
+    End Function
+
+    ''' <summary>
+    ''' The fiscal type a sale document is reported as, and whether it is reported at all: tickets
+    ''' are simplified invoices (identified when the customer is known), table, automatic and
+    ''' delivery-note invoices complete invoices, a ticket to correct the invoice that replaces it,
+    ''' credit notes and returns corrective invoices (of a simplified one when the document they
+    ''' correct was a ticket). Delivery notes, orders, gift and zero tickets and cash entries are
+    ''' not reported.
+    ''' </summary>
+    Private Shared Function hpj(ByVal tipo As ModTiposTpv.TiposDocumento, ByVal conCliente As Boolean, ByVal tipoOrigen As ModTiposTpv.TiposDocumento) As (VellaLio.Taxes.FiscalDocumentTypeID, Boolean)
+        Select Case tipo
+            Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.TicketMesa, ModTiposTpv.TiposDocumento.FacturaSimplificada
+                Return (If(conCliente, VellaLio.Taxes.FiscalDocumentTypeID.FacturaSimplificadaIdentificada, VellaLio.Taxes.FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada), True)
+            Case ModTiposTpv.TiposDocumento.FacturaMesa, ModTiposTpv.TiposDocumento.FacturaDeAlbaran, ModTiposTpv.TiposDocumento.FacturaAutomatica
+                Return (VellaLio.Taxes.FiscalDocumentTypeID.FacturaCompleta, True)
+            Case ModTiposTpv.TiposDocumento.TicketARectificar
+                Return (VellaLio.Taxes.FiscalDocumentTypeID.FacturaSustitutiva, True)
+            Case ModTiposTpv.TiposDocumento.FacturaRectificativa, ModTiposTpv.TiposDocumento.Devolucion
+                Select Case tipoOrigen
+                    Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.TicketMesa, ModTiposTpv.TiposDocumento.FacturaSimplificada
+                        Return (VellaLio.Taxes.FiscalDocumentTypeID.FacturaRectifDeFraSimplif, True)
+                    Case Else
+                        Return (VellaLio.Taxes.FiscalDocumentTypeID.FacturaRectif, True)
+                End Select
+            Case Else
+                Return (VellaLio.Taxes.FiscalDocumentTypeID.FacturaCompleta, False)
+        End Select
+    End Function
+
+    ''' <summary>The fiscal identification type of the customer's document.</summary>
+    Private Shared Function hpj(ByVal tipoID As ControlFiscal.ParticipanteFiscal.EnumTipoID) As VellaLio.Taxes.IdDocumentTypeID
+        Select Case tipoID
+            Case ControlFiscal.ParticipanteFiscal.EnumTipoID.T01_NIF : Return VellaLio.Taxes.IdDocumentTypeID.NIF
+            Case ControlFiscal.ParticipanteFiscal.EnumTipoID.T02_NIF_IVA : Return VellaLio.Taxes.IdDocumentTypeID.EU_VAT
+            Case ControlFiscal.ParticipanteFiscal.EnumTipoID.T03_Pasaporte : Return CType(2, VellaLio.Taxes.IdDocumentTypeID) ' PASSPORT (its name clashes with Passport in VB)
+            Case ControlFiscal.ParticipanteFiscal.EnumTipoID.T04_IDEnPaisResidencia : Return VellaLio.Taxes.IdDocumentTypeID.FOREIGN_OFFICIAL_ID
+            Case ControlFiscal.ParticipanteFiscal.EnumTipoID.T05_CertificadoResidencia : Return VellaLio.Taxes.IdDocumentTypeID.RESIDENCE_CERT
+            Case ControlFiscal.ParticipanteFiscal.EnumTipoID.T06_OtroDocumentoProbatorio : Return VellaLio.Taxes.IdDocumentTypeID.OTHER
+            Case Else : Return VellaLio.Taxes.IdDocumentTypeID.NO_ID
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' When the sale took place: the document's date at its closing time, in the run's offset.
+    ''' </summary>
+    Private Shared Function hpj(ByVal cabecera As DsDocumentos.Documentos_CabeceraRow, ByVal offset As TimeSpan) As DateTimeOffset
+        Dim fecha As Date = If(cabecera.IsNull("Fecha"), Date.Today, cabecera.Fecha.Date)
+        If Not cabecera.IsNull("Hora_Cierre") Then fecha = fecha.Add(cabecera.Hora_Cierre.TimeOfDay)
+        Return New DateTimeOffset(fecha, offset)
+    End Function
+
+    ''' <summary>
+    ''' Adds a sold line to the fiscal record (lines without units are left out). The line's own
+    ''' VAT regime, when forced, replaces the document's. "" or the error.
+    ''' </summary>
+    Private Shared Function hpj(ByVal info As FraCoreInfo, ByVal regimenIva As VellaLio.Taxes.ES.RegimenIvaID, ByVal linea As DsDocumentos.Documentos_LineasRow) As String
+        Dim unidades As Decimal = If(linea.IsNull("Unidades"), 0D, linea.Unidades)
+        If unidades = 0 Then Return ""
+        If linea.IsNull("IVA") Then Return String.Format("LÍNEA {0} SIN IVA", linea.Linea)
+        Dim regimen As VellaLio.Taxes.ES.RegimenIvaID = regimenIva
+        If Not linea.IsNull("RegimenIvaForzado") AndAlso linea.RegimenIvaForzado > 0 Then regimen = CType(linea.RegimenIvaForzado, VellaLio.Taxes.ES.RegimenIvaID)
+        info.Lineas.Add(New FraCoreInfo_Linea With {
+            .Descripcion = If(linea.IsNull("Descripcion"), "", linea.Descripcion),
+            .Cantidad = unidades,
+            .Precio = If(linea.IsNull("Precio"), 0D, linea.Precio),
+            .IVA_Incluido = Not linea.IsNull("IVA_Incluido") AndAlso linea.IVA_Incluido,
+            .PorcentajeIVA = linea.IVA,
+            .PorcentajeRE = 0D,
+            .Total_Sin_Dto_Linea = If(linea.IsNull("Total_Sin_Dto_Linea"), 0D, linea.Total_Sin_Dto_Linea),
+            .Total_Real_Linea = If(linea.IsNull("Total_Real_Linea"), 0D, linea.Total_Real_Linea),
+            .ProductoServicio = If(Not linea.IsNull("Producto_Servicio") AndAlso linea.Producto_Servicio = 1D, VellaLio.Taxes.ProductOrService.Service, VellaLio.Taxes.ProductOrService.Product),
+            .IvaModo = VellaLio.Taxes.ES.ModoOperacionIvaID.T00_NoExentaSinInversionSujetoPasivo,
+            .IvaRegimen = regimen})
+        Return ""
+    End Function
+
+    ''' <summary>Adds one VAT rate of the header to the breakdown (rates with no base are left out).</summary>
+    Private Shared Sub hpj(ByVal desglose As List(Of FraCoreInfo_DesgloseIva), ByVal base As Decimal, ByVal porcentaje As Decimal, ByVal cuota As Decimal,
+                           ByVal porcentajeRE As Decimal, ByVal cuotaRE As Decimal)
+        If base = 0D AndAlso cuota = 0D Then Return
+        desglose.Add(New FraCoreInfo_DesgloseIva With {.BaseImponible = base, .PorcentajeIVA = porcentaje, .CuotaIVA = cuota, .PorcentajeRE = porcentajeRE, .CuotaRE = cuotaRE})
+    End Sub
+
 End Class

@@ -360,10 +360,10 @@ Partial Public Class InvoiceCommandService
             If terminalConfig.HasLoyalty Then
                 If document.Cabecera.Total_Puntos <> 0 OrElse document.Cabecera.Total_Puntos_Regalo <> 0 Then
                     loyaltyMessage = ""
-                    customerDocument.AddLoyaltyPoints(document.Cabecera.Total_Puntos - document.Cabecera.Total_Puntos_Regalo, workDate, document.Cabecera.Terminal, loyaltyMessage)
+                    customerDocument.AcumularPuntos(document.Cabecera.Total_Puntos - document.Cabecera.Total_Puntos_Regalo, workDate, document.Cabecera.Terminal, loyaltyMessage)
                 End If
             End If
-            document.Cabecera.Puntos_Acumulados = customerDocument.GetAccumulatedPoints(String.Empty)
+            document.Cabecera.Puntos_Acumulados = customerDocument.ObtenerPuntos(String.Empty)
         End If
 
         ' Invoicing is blocked only when Ticket_0 came from the pending or weblink series rule.
@@ -410,7 +410,7 @@ Partial Public Class InvoiceCommandService
 
         End If
 
-        customerDocument.LinkDocument(document)
+        customerDocument.AsociarDocumento(document)
 
         If header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Imprimir Then
             ' The status is read but not acted on, so printing, sending or publishing does not
@@ -427,7 +427,7 @@ Partial Public Class InvoiceCommandService
             CapaDatos_Gestion.TableManager.ReleaseTable(order.Cabecera.Salon_Barra, order.Cabecera.Numero_Referencia, False)
         End If
 
-        OrderHistory.RegisterInvoice(order, document.Cabecera.Numero_Documento, document.Cabecera.Serie, document.Cabecera.Numero)
+        OrderHistory.Registrar(order, document.Cabecera.Numero_Documento, document.Cabecera.Serie, document.Cabecera.Numero)
 
         _priceCatalog.CloseOrder(order, terminal)
 
@@ -438,6 +438,141 @@ Partial Public Class InvoiceCommandService
         Return New InvoiceResult(document)
 
     End Function
+
+#End Region
+
+
+#Region "Pasos de la facturación"
+
+    ''' <summary>
+    ''' The orders invoiced by this service, with the document each became.
+    ''' </summary>
+    Private ReadOnly OrderHistory As New ComandaLines
+
+    ''' <summary>
+    ''' Checks the fiscal identifier of the customer the order is invoiced to (its document type
+    ''' and country of residence): a sale without identifier is correct.
+    ''' </summary>
+    Private Function ValidateCustomerId(ByVal identificador As String, ByVal tipoDocumento As Integer, ByVal paisResidencia As Integer) As InvoiceResult.ResultCode
+        If String.IsNullOrWhiteSpace(identificador) Then Return InvoiceResult.ResultCode.Correcto
+        Dim participante As New ControlFiscal.ParticipanteFiscal
+        participante.AsignarDesdeTipoDocumento_Cliente(identificador.Trim(), tipoDocumento, paisResidencia)
+        If participante.ValorID_Error <> "" Then Return InvoiceResult.ResultCode.Identificador_Cliente_Incorrecto
+        Return InvoiceResult.ResultCode.Correcto
+    End Function
+
+    ''' <summary>
+    ''' The customer of the order (its customer file, or the anonymous customer).
+    ''' </summary>
+    Private Function GetCustomerDocument(ByVal order As Order2) As SalesDocumentBase
+        Return LoyaltyAccountFactory.LoadDocument(order.Cabecera)
+    End Function
+
+    ''' <summary>
+    ''' The terminal's series for the order's type ("" when the terminal has none).
+    ''' </summary>
+    Private Function GetInvoiceSeries(ByVal header As DsComandas.Comandas_CabeceraRow, ByVal catalog As TerminalSeriesCatalog) As String
+        If catalog Is Nothing Then Return ""
+        Return If(catalog.ObtenerSerieTipo(CType(header.Tipo, TiposComanda)), "").Trim()
+    End Function
+
+    ''' <summary>
+    ''' The document an order of this type is invoiced as: sales at the bar, tables and delivery
+    ''' or take-away orders make simplified invoices; other kinds of order cannot be invoiced here
+    ''' (Indistinto).
+    ''' </summary>
+    Private Function GetDocumentType(ByVal header As DsComandas.Comandas_CabeceraRow) As TiposDocumento
+        Select Case CType(header.Tipo, TiposComanda)
+            Case TiposComanda.Barra, TiposComanda.Mesa, TiposComanda.Comanda, TiposComanda.Domicilio, TiposComanda.Recoger,
+                 TiposComanda.Servir, TiposComanda.Jalsavelnda, TiposComanda.Venta, TiposComanda.Normal
+                Return TiposDocumento.FacturaSimplificada
+            Case Else
+                Return TiposDocumento.Indistinto
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Whether one more document may be issued. The installation carries no licence (see
+    ''' AppConfiguration), so no demo limit applies.
+    ''' </summary>
+    Private Function CheckDemoLimit() As Boolean
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Reserves the next number of Serie for the document (reserved: a number is held and must be
+    ''' confirmed or released). False when the series does not exist or has no number left.
+    ''' </summary>
+    Private Function ReserveDocumentNumber(ByVal serie As String, ByVal fecha As Date, ByRef numero As Decimal, ByRef reservado As Boolean, ByVal log As ILog) As Boolean
+        reservado = False
+        If FiscalRegistry.LeerSerieFiltrada(serie) Is Nothing Then
+            log.AnyadirMensaje(String.Format("  La serie {0} no existe.", serie))
+            Return False
+        End If
+        numero = 0
+        DocumentoVenta.ReservarNumero(serie, numero)
+        If numero > FiscalRegistry.ObtenerNumeroMaximo(serie, False) Then
+            DocumentoVenta.LiberarNumero(serie, numero)
+            log.AnyadirMensaje(String.Format("  La serie {0} no tiene más números.", serie))
+            Return False
+        End If
+        reservado = True
+        log.AnyadirMensaje(String.Format("  Número {0} reservado en la serie {1} ({2:d}).", numero, serie, fecha))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Gives back a reserved number that no document took.
+    ''' </summary>
+    Private Function ReleaseDocumentNumber(ByVal serie As String, ByVal numero As Decimal, ByVal log As ILog) As Boolean
+        DocumentoVenta.LiberarNumero(serie, numero)
+        log.AnyadirMensaje(String.Format("  Número {0} de la serie {1} liberado.", numero, serie))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' After the document is created: its payments go into the day's cash. Cobrado, Entregado and
+    ''' Cambio come back with what was collected, handed over and the change. Nothing when it went
+    ''' well, the refusal otherwise.
+    ''' </summary>
+    Private Function FinalizeDocument(ByVal document As DocumentoVenta, ByVal venta As DatosVenta, ByRef cobrado As Decimal, ByRef entregado As Decimal,
+                                      ByRef cambio As Decimal, ByVal log As ILog) As InvoiceResult
+        Try
+            CashClosing.RegistrarDocumento(document)
+            cobrado = document.ImporteCobrado
+            entregado = document.Cabecera.Importe_Entregado
+            cambio = document.Cabecera.Cambio
+            Return Nothing
+        Catch ex As Exception
+            log.AnyadirMensaje(String.Format("  Error finalizando el documento {0}: {1}", document.Cabecera.Numero_Documento, ex.Message))
+            Return New InvoiceResult(InvoiceResult.ResultCode.Error_Finalizando_Documento)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The kitchen order of an invoiced order leaves the kitchen monitor of the terminal (when the
+    ''' terminal has one).
+    ''' </summary>
+    Private Sub CloseKitchenOrder(ByVal tipo As TiposComanda, ByVal numeroCocina As Decimal, ByVal terminalConfig As PosTerminalConfig)
+        If numeroCocina <= 0 OrElse terminalConfig Is Nothing OrElse terminalConfig.TerminalSettings Is Nothing Then Return
+        Dim parametros As DsParametrosTpv.ParametrosDelTerminalRow = terminalConfig.TerminalSettings
+        If parametros.IsNull("MonitorDeEntrega_Activo") OrElse Not parametros.MonitorDeEntrega_Activo Then Return
+        If parametros.IsNull("Direccion_MonitorDeEntrega") OrElse parametros.Direccion_MonitorDeEntrega.Trim() = "" Then Return
+        Dim direccion As String = parametros.Direccion_MonitorDeEntrega.Trim()
+        Try
+            Dim binding As System.ServiceModel.Channels.Binding
+            If direccion.StartsWith("net.tcp", StringComparison.OrdinalIgnoreCase) Then
+                binding = New System.ServiceModel.NetTcpBinding()
+            Else
+                binding = New System.ServiceModel.BasicHttpBinding()
+            End If
+            Dim cocina As New ClienteWCFCocina.CocinaClient(binding, New System.ServiceModel.EndpointAddress(direccion))
+            cocina.BorrarComanda(CInt(numeroCocina), CInt(parametros.Codigo))
+            cocina.Close()
+        Catch ex As Exception
+            _log.AnyadirMensaje(String.Format("  No se pudo cerrar la comanda {0} ({1}) en cocina: {2}", numeroCocina, tipo, ex.Message))
+        End Try
+    End Sub
 
 #End Region
 

@@ -26,6 +26,8 @@ Public Class InvoiceResult
         Error_Obteniendo_Numero_Documento = 18
         Error_Retrocediendo_Contador = 19
         Error_Creando_Documento = 20
+        Identificador_Cliente_Incorrecto = 21
+        Error_Finalizando_Documento = 22
     End Enum
 
     Public ReadOnly Code As ResultCode

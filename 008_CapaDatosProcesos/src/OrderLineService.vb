@@ -11,7 +11,6 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
   Private receipt As ReceiptTemplate
   Private config As ConfigRecord
   Private settings As SettingsReader
-  Private texts As TextBatch
   Private logger As CapaUtil.ILog
   Private serviceLock As ServiceLockHolder
   Private syncRoot As Object

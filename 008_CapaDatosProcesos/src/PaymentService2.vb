@@ -22,7 +22,6 @@ Partial Public Class PaymentService2
 
     Private gestorComandas As ReceiptComposer
     Private gestorFormasPago As ReceiptTemplate
-    Private configuracion As SettingsHolder
     Private mapeadorArticulos As ArticleOrderMapper
     Private bloqueo As Object
 

@@ -5,6 +5,5 @@ Public Class ReceiptBuilder
     ''' </summary>
     Private _session As SessionContext
     Private _priceRules As PriceRules
-    Private _sortBuilder As SortClauseBuilder
     Private _orderMapper As ArticleOrderMapper
 End Class

@@ -75,4 +75,60 @@ Public Class TicketCounter
     Protected Delegate Sub ProcessStepHandler()
     Protected Delegate Sub ProcessFinishedHandler()
 
+
+#Region " Dispositivo "
+    ' The counter as a device: it is available while its data is loaded; its "screen" is the
+    ' list of amounts (_amounts), one line each, and the operator shown is the waiter.
+
+    Public Overrides Function GetDisplayText(ByVal session As CashierSession, ByVal item As ced, ByVal amount As Decimal) As String
+        Return String.Format("{0} {1}", If(_operatorName, "").Trim(), amount.ToString("N2")).Trim()
+    End Function
+
+    Public Overrides Function IsAvailable(ByVal session As CashierSession) As Boolean
+        Return _isLoaded AndAlso Not _stopRequested
+    End Function
+
+    Public Overrides Sub ResetDevice()
+        _currentIndex = 0
+        _currentAmount = 0
+        _lastAmount = 0
+        _totalDue = 0
+        _stepCount = 0
+        _hasChanges = False
+        _isPaused = False
+        _stopRequested = False
+    End Sub
+
+    Public Overrides Function ShowConfiguration(ByVal owner As System.Windows.Forms.IWin32Window, ByVal mode As Integer) As Boolean
+        ' The counter has no settings screen of its own.
+        Return False
+    End Function
+
+    Public Overrides Function CheckConnection() As Boolean
+        Return String.IsNullOrEmpty(_sourcePath) OrElse IO.Directory.Exists(_sourcePath)
+    End Function
+
+    Public Overrides Function GetDeviceName() As String
+        Return Me.GetType().Name
+    End Function
+
+    Public Overrides Sub ShowWaiterInfo(ByVal owner As System.Windows.Forms.IWin32Window, ByVal waiter As DsCamareros.CamarerosRow, ByVal showDetails As Boolean, Optional ByVal forceRefresh As Boolean = False)
+        If waiter Is Nothing Then Return
+        _operatorCode = waiter.Codigo.ToString()
+        _operatorName = If(waiter.IsNull("Nombre"), "", waiter.Nombre)
+        If forceRefresh Then LastUpdate = Date.Now
+    End Sub
+
+    Public Overrides Sub ClearScreen()
+        _amounts = Nothing
+        _pageSizes = Nothing
+        LastUpdate = Date.Now
+    End Sub
+
+    Public Overrides Function GetLineText(ByVal line As Integer) As String
+        If _amounts Is Nothing OrElse line < 0 OrElse line >= _amounts.Length Then Return ""
+        Return _amounts(line).ToString("N2")
+    End Function
+#End Region
+
 End Class

@@ -2,7 +2,6 @@ Public Class TicketPrintRequest
 
     Private _session As SessionContext
     Private _priceRules As PriceRules
-    Private _sortBuilder As SortClauseBuilder
     Private _orderMapper As ArticleOrderMapper
     ''' <summary>
     ''' Filter, sort order and table name are plain strings, Nothing until set.
