@@ -12,6 +12,10 @@ Partial Public Class OrderLineBuilder
     Private mConfigTpv As PosTerminalConfig
     Private mCalculoPrecio As ArticlePriceCalculator
     Private mCantidadActual As Decimal
+    ''' <summary>
+    ''' The order the lines are built for.
+    ''' </summary>
+    Private qje As Order2
 
     Private mTablaPacks As DsComandas.Comandas_PacksDataTable
     Private mTablaSuplementos As DsComandas.Comandas_SuplementosDataTable
@@ -460,7 +464,7 @@ Partial Public Class OrderLineBuilder
             Dim Ahora As Date = Date.Now
             ' Keeps the date of qje.mhb.Fecha and takes only the time from the clock. A session
             ' dated the previous day therefore stays on that day after midnight.
-            .Hora = New Date(qje.mhb.Fecha.Year, qje.mhb.Fecha.Month, qje.mhb.Fecha.Day, Ahora.Hour, Ahora.Minute, Ahora.Second)
+            .Hora = New Date(qje.Cabecera.Fecha.Year, qje.Cabecera.Fecha.Month, qje.Cabecera.Fecha.Day, Ahora.Hour, Ahora.Minute, Ahora.Second)
             .Invitacion = CuerpoSub.IsEatIn
             .Motivo_Invitacion = CuerpoSub.ProfileName
             .Linea_Pax_Auto = False

@@ -266,13 +266,13 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
         Next
 
         Dim comentarios As CapaDatos.DsComandas.Comandas_ComentariosRow() = DirectCast(c.Lin(2).Select, CapaDatos.DsComandas.Comandas_ComentariosRow())
-        Dim r_Coment As ListCommandA = Me.settings.bkgi(comentarios.Select(Function(f) f.Comentario), P.CodigoIdioma)
+        Dim r_Coment As ListCommandA = Me.settings.bkgi(comentarios.Select(Function(f) f.Codigo), P.CodigoIdioma)
         Dim lc As New List(Of DecimalCodeDescription)
         ' A failed comment lookup is tolerated, and those comments keep their text.
         If r_Coment.Estado = 0 Then lc = r_Coment.Contenido.ToList
 
         For Each Comment As CapaDatos.DsComandas.Comandas_ComentariosRow In c.Lin(2).Select
-          Dim co As DecimalCodeDescription = lc.Find(Function(p0) p0.Comentario = Comment.Comentario)
+          Dim co As DecimalCodeDescription = lc.Find(Function(p0) p0.Comentario = Comment.Codigo)
           If co IsNot Nothing Then
             Comment.Descripcion = co.DescripcionTraducida
           End If
