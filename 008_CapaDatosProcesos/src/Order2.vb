@@ -3778,10 +3778,18 @@ Partial Public Class Order2
    End Sub
 
    ''' <summary>
-   ''' The lines of the order.
+   ''' The lines of the order by their key (IdComanda = the line, IdLinea = 0, as ObtenerImpresoras
+   ''' takes them), each with its row, for comparing two states of the order.
    ''' </summary>
-   Public Function ObtenerTablaLineas() As CapaDatos.DsComandas.Comandas_LineasDataTable
-      Return DirectCast(Lin(Tabla.Lineas), CapaDatos.DsComandas.Comandas_LineasDataTable)
+   Public Function ObtenerTablaLineas() As Hashtable
+      Dim Lineas As New Hashtable
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select()
+         Dim Clave As New ComandaLines.ClaveLineaComanda
+         Clave.IdComanda = CInt(Linea.Linea)
+         Clave.IdLinea = 0
+         Lineas(Clave) = Linea
+      Next
+      Return Lineas
    End Function
 
    ''' <summary>

@@ -15213,6 +15213,14 @@ Partial Public Class DsDocumentos
 
         Private columnUnidades As Global.System.Data.DataColumn
 
+        Private columnPrecio As Global.System.Data.DataColumn
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnTerminal As Global.System.Data.DataColumn
+
+        Private columnNumero As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "VistaVentasTpvTyc"
@@ -15297,6 +15305,30 @@ Partial Public Class DsDocumentos
             End Get
         End Property
 
+        Public ReadOnly Property PrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecio
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property NumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumero
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -15322,6 +15354,32 @@ Partial Public Class DsDocumentos
             Me.Rows.Add(row)
         End Sub
 
+        ''' <summary>
+        ''' A sold line of a size/colour article, as the sales listings by size and colour build it
+        ''' (Todas_TyC: the article and its three size/colour codes as one key).
+        ''' </summary>
+        Public Overloads Function AddVistaVentasTpvTycRow(ByVal PLU As Decimal, ByVal Unidades As Decimal, ByVal Descripcion As String, ByVal Precio As Decimal, ByVal Fecha As Date,
+                                                      ByVal Expr1 As String, ByVal Expr2 As String, ByVal Expr3 As String, ByVal Terminal As Decimal, ByVal Numero As Decimal,
+                                                      ByVal TyCD1 As Decimal, ByVal TyCD2 As Decimal, ByVal TyCD3 As Decimal, ByVal Todas_TyC As String) As VistaVentasTpvTycRow
+            Dim rowVistaVentasTpvTycRow As VistaVentasTpvTycRow = CType(Me.NewRow,VistaVentasTpvTycRow)
+            rowVistaVentasTpvTycRow.PLU = PLU
+            rowVistaVentasTpvTycRow.Unidades = Unidades
+            rowVistaVentasTpvTycRow.Descripcion = Descripcion
+            rowVistaVentasTpvTycRow.Precio = Precio
+            rowVistaVentasTpvTycRow.Fecha = Fecha
+            rowVistaVentasTpvTycRow.Expr1 = Expr1
+            rowVistaVentasTpvTycRow.Expr2 = Expr2
+            rowVistaVentasTpvTycRow.Expr3 = Expr3
+            rowVistaVentasTpvTycRow.Terminal = Terminal
+            rowVistaVentasTpvTycRow.Numero = Numero
+            rowVistaVentasTpvTycRow.TyCD1 = TyCD1
+            rowVistaVentasTpvTycRow.TyCD2 = TyCD2
+            rowVistaVentasTpvTycRow.TyCD3 = TyCD3
+            rowVistaVentasTpvTycRow.Todas_TyC = Todas_TyC
+            Me.Rows.Add(rowVistaVentasTpvTycRow)
+            Return rowVistaVentasTpvTycRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VistaVentasTpvTycDataTable = CType(MyBase.Clone,VistaVentasTpvTycDataTable)
             cln.InitVars
@@ -15343,6 +15401,10 @@ Partial Public Class DsDocumentos
             Me.columnExpr2 = MyBase.Columns("Expr2")
             Me.columnExpr3 = MyBase.Columns("Expr3")
             Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnPrecio = MyBase.Columns("Precio")
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnTerminal = MyBase.Columns("Terminal")
+            Me.columnNumero = MyBase.Columns("Numero")
         End Sub
 
         Private Sub InitClass()
@@ -15366,6 +15428,14 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnExpr3)
             Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnPrecio = New Global.System.Data.DataColumn("Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecio)
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTerminal)
+            Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumero)
         End Sub
 
         Public Function NewVistaVentasTpvTycRow() As VistaVentasTpvTycRow
@@ -15556,6 +15626,90 @@ Partial Public Class DsDocumentos
         Public Function IsExpr3Null() As Boolean
             Return Me.IsNull(Me.tableVistaVentasTpvTyc.Expr3Column)
         End Function
+        Public Property Precio() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.PrecioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Precio' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.PrecioColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPrecioNull() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTpvTyc.PrecioColumn)
+        End Function
+
+        Public Sub SetPrecioNull()
+            Me(Me.tableVistaVentasTpvTyc.PrecioColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTpvTyc.FechaColumn)
+        End Function
+
+        Public Sub SetFechaNull()
+            Me(Me.tableVistaVentasTpvTyc.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Terminal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.TerminalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.TerminalColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTerminalNull() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTpvTyc.TerminalColumn)
+        End Function
+
+        Public Sub SetTerminalNull()
+            Me(Me.tableVistaVentasTpvTyc.TerminalColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Numero() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.NumeroColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Numero' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.NumeroColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNumeroNull() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTpvTyc.NumeroColumn)
+        End Function
+
+        Public Sub SetNumeroNull()
+            Me(Me.tableVistaVentasTpvTyc.NumeroColumn) = Global.System.Convert.DBNull
+        End Sub
+
     End Class
 
     Public Class VistaVentasTpvTycRowChangeEvent
