@@ -36,7 +36,7 @@ Partial Public Class ArticleImporter
             clientTypeCode = 1
 
             clientTypeEditor.Nuevo(1)
-            clientTypeEditor.akfa.Descripcion = "Tipo Genérico"
+            clientTypeEditor.CurrentRow.Descripcion = "Tipo Genérico"
 
             ' If the save fails the code falls back to 0. Customers are still imported with
             ' Tipo_Cliente 0.
@@ -50,7 +50,7 @@ Partial Public Class ArticleImporter
         ' failed save leaves the code at 0.
         remittanceTypeCode = 1
         remittanceType.Nuevo(1)
-        remittanceType.akfc.Descripcion = "Remesa Genérica"
+        remittanceType.CurrentRow.Descripcion = "Remesa Genérica"
         If Not remittanceType.Grabar(False, True, True, True) Then
             remittanceTypeCode = 0
         End If

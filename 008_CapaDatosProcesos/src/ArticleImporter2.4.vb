@@ -494,7 +494,7 @@ Partial Public Class ArticleImporter2
                 RTCs = TTCs.FindByCodigo(CodigoTipoCliente)
                 If RTCs Is Nothing Then
                     NT.Nuevo(CodigoTipoCliente)
-                    NT.DTCb.Descripcion = String.Format("TIPO CLIENTE {0}", CodigoTipoCliente)
+                    NT.CurrentRow.Descripcion = String.Format("TIPO CLIENTE {0}", CodigoTipoCliente)
                     NT.RellenaNulosCabecera()
                     If NT.Grabar(False, True, True, True) Then
                         ' Registers the new type in memory, so later lines do not save it again.

@@ -329,9 +329,9 @@ Partial Public Class ArticleImporter2
                         If k Then
                             'no existe, la creamos
                             calle.Nuevo(dp)
-                            calle.Grava.Codigo_Postal = y(5)
-                            calle.Grava.Poblacion = y(6)
-                            calle.Grava.Nombre_Calle = y(3)
+                            calle.Cabecera.Codigo_Postal = y(5)
+                            calle.Cabecera.Poblacion = y(6)
+                            calle.Cabecera.Nombre_Calle = y(3)
 
                             ' Every created street goes into zone 1, which is created first when
                             ' the zone table loaded at start lacks it.
@@ -346,7 +346,7 @@ Partial Public Class ArticleImporter2
 
                             End If
 
-                            calle.Grava.Codigo_Zona = 1
+                            calle.Cabecera.Codigo_Zona = 1
                             calle.RellenaNulosCabecera()
 
                             If calle.Grabar(False, True, True, True) Then

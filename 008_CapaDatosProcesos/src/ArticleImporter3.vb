@@ -389,20 +389,20 @@ Siguiente:
         _progressCallback?.Invoke(Traducs.Traducs.Traduc(11929))
         If Not ocCalleZona_Previo_A_Grabar.Leer(99) Then
             ocCalleZona_Previo_A_Grabar.Nuevo(99)
-            ocCalleZona_Previo_A_Grabar.ahvy.Codigo_Zona = 99
-            ocCalleZona_Previo_A_Grabar.ahvy.Nombre_Calle = Traducs.Traducs.Traduc(11930)
+            ocCalleZona_Previo_A_Grabar.Cabecera.Codigo_Zona = 99
+            ocCalleZona_Previo_A_Grabar.Cabecera.Nombre_Calle = Traducs.Traducs.Traduc(11930)
             ' Even numbers 0 to 100 and odd numbers 1 to 99 cover house numbers 0 through 100.
             ' This includes the "0" given to every client.
-            ocCalleZona_Previo_A_Grabar.ahvy.Num_Inicial_Par = "0"
-            ocCalleZona_Previo_A_Grabar.ahvy.Num_Final_Par = "100"
-            ocCalleZona_Previo_A_Grabar.ahvy.Num_Inicial_Impar = "1"
-            ocCalleZona_Previo_A_Grabar.ahvy.Num_Final_Impar = "99"
-            ocCalleZona_Previo_A_Grabar.ahvy.Codigo_Postal = "00000"
-            ocCalleZona_Previo_A_Grabar.ahvy.Poblacion = Traducs.Traducs.Traduc(11932)
+            ocCalleZona_Previo_A_Grabar.Cabecera.Num_Inicial_Par = "0"
+            ocCalleZona_Previo_A_Grabar.Cabecera.Num_Final_Par = "100"
+            ocCalleZona_Previo_A_Grabar.Cabecera.Num_Inicial_Impar = "1"
+            ocCalleZona_Previo_A_Grabar.Cabecera.Num_Final_Impar = "99"
+            ocCalleZona_Previo_A_Grabar.Cabecera.Codigo_Postal = "00000"
+            ocCalleZona_Previo_A_Grabar.Cabecera.Poblacion = Traducs.Traducs.Traduc(11932)
 
-            ocCalleZona_Previo_A_Grabar.ahvy.Tipo_Oferta = 1
-            ocCalleZona_Previo_A_Grabar.ahvy.Tipo_Precio_Oferta = 1
-            ocCalleZona_Previo_A_Grabar.ahvy.Dto_Oferta = 0
+            ocCalleZona_Previo_A_Grabar.Cabecera.Tipo_Oferta = 1
+            ocCalleZona_Previo_A_Grabar.Cabecera.Tipo_Precio_Oferta = 1
+            ocCalleZona_Previo_A_Grabar.Cabecera.Dto_Oferta = 0
             If Not ocCalleZona_Previo_A_Grabar.Grabar() Then
                 ImportClients = ocCalleZona_Previo_A_Grabar.CadenaExcepcion
                 Exit Function
