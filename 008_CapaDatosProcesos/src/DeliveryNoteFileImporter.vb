@@ -799,4 +799,29 @@ Partial Public Class DeliveryNoteFileImporter
 
     End Sub
 
+    ''' <summary>
+    ''' The code the next purchase note of a series takes: one above the highest, 1 for an empty
+    ''' series; -1 when the series does not exist.
+    ''' </summary>
+    Private Shared Function GetNextPurchaseNoteNumber(ByVal series As String) As Decimal
+        If Not SeriesChecker.SeriesExists(series) Then Return -1
+        Return New PriceUpdater2(False, False).SiguienteNumero(series, "")
+    End Function
+
+    ''' <summary>
+    ''' The number the next sales note of a series takes: one above the highest in
+    ''' AlbaranesVenta_Cabecera, 1 for an empty series; -1 when the series does not exist, -2 when it
+    ''' is blocked for notes.
+    ''' </summary>
+    Private Shared Function GetNextSalesNoteNumber(ByVal series As String) As Decimal
+        If Not SeriesChecker.SeriesExists(series) Then Return -1
+        If SeriesChecker.SerieBloqueada(series, SeriesChecker.TipoDoc.Albaranes) Then Return -2
+        Using adapter As New zTableAdapter
+            Dim highest As Object = adapter.EjecutarEscalarConParametros("SELECT MAX(Num_Albaran) FROM AlbaranesVenta_Cabecera WHERE Serie = @Serie",
+                                                                         New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", series)})
+            If highest Is Nothing OrElse IsDBNull(highest) Then Return 1
+            Return CDec(highest) + 1
+        End Using
+    End Function
+
 End Class

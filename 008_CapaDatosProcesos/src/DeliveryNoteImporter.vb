@@ -1,6 +1,6 @@
 Partial Public Class DeliveryNoteImporter
 
-    Public Shared Sub ImportDeliveryNotes(parametros As CapaDatos.DsImportaciones2.DTZensalix3Row,
+    Public Shared Sub ImportDeliveryNotes(parametros As CapaDatos.DsImportaciones.DTZensalix3Row,
                           Serie As String, Filtros As Boolean,
                           ByRef listaAlbaranesCProcesados As List(Of String), ByRef listaCodigosCProcesados As List(Of Decimal), ByRef listaCodigosAProveedor As List(Of String))
 
@@ -534,5 +534,80 @@ Partial Public Class DeliveryNoteImporter
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' The series check of a purchase-note import: the next free note number of the series, or 0
+    ''' with the reason in pMensaje when the series does not exist or is blocked for notes.
+    ''' </summary>
+    Private Shared Function ControlSerie(ByVal pSerie As String, ByRef pMensaje As String) As Decimal
+        pMensaje = ""
+        If Not SeriesChecker.SeriesExists(pSerie) Then
+            pMensaje = String.Format("LA SERIE {0} NO EXISTE", pSerie)
+            Return 0
+        End If
+        If SeriesChecker.SerieBloqueada(pSerie, SeriesChecker.TipoDoc.Albaranes) Then
+            pMensaje = String.Format("LA SERIE {0} ESTÁ BLOQUEADA PARA ALBARANES", pSerie)
+            Return 0
+        End If
+        Return New PriceUpdater2(False, False).SiguienteNumero(pSerie, "")
+    End Function
+
+    ''' <summary>
+    ''' True when a note date of the XML file is written year first (yyyy-MM-dd, with or without
+    ''' its time, as the file's dates are), the form FechaALaInversa reads.
+    ''' </summary>
+    Private Shared Function BuscarMalFecha(ByVal pFecha As String) As Boolean
+        Dim fFecha As Date
+        Return pFecha IsNot Nothing AndAlso Date.TryParseExact(pFecha.Trim(), FormatosFecha, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, fFecha)
+    End Function
+
+    ''' <summary>
+    ''' The date (day only) of a year-first text that BuscarMalFecha accepts.
+    ''' </summary>
+    Private Shared Function FechaALaInversa(ByVal pFecha As String) As Date
+        Return Date.ParseExact(pFecha.Trim(), FormatosFecha, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None).Date
+    End Function
+
+    Private Shared ReadOnly FormatosFecha() As String = {"yyyy-MM-dd", "yyyy-MM-ddTHH:mm:ss", "yyyy-MM-dd HH:mm:ss", "yyyy/MM/dd"}
+
+    ''' <summary>
+    ''' Gives every null column of a new row a value, as RellenaNulosCabecera does for a header: the
+    ''' column's default, else "", 0, False or today.
+    ''' </summary>
+    Private Shared Sub RellenaNulosFila(ByVal pFila As DataRow)
+        For Each fColumna As DataColumn In pFila.Table.Columns
+            If Not pFila.IsNull(fColumna) Then Continue For
+            If fColumna.DefaultValue IsNot DBNull.Value Then
+                pFila(fColumna) = fColumna.DefaultValue
+            ElseIf fColumna.DataType Is GetType(String) Then
+                pFila(fColumna) = ""
+            ElseIf fColumna.DataType Is GetType(Integer) Then
+                pFila(fColumna) = 0
+            ElseIf fColumna.DataType Is GetType(Decimal) Then
+                pFila(fColumna) = 0D
+            ElseIf fColumna.DataType Is GetType(Boolean) Then
+                pFila(fColumna) = False
+            ElseIf fColumna.DataType Is GetType(Date) Then
+                pFila(fColumna) = Date.Now.Date
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The article a supplier's reference (SupplierSKU) stands for: the article itself when the
+    ''' reference is an article code, else the article of that supplier's alternative code. 0 for
+    ''' an empty reference; 0 with the reason in pMensaje when no article has it.
+    ''' </summary>
+    Private Shared Function BuscarPrinci(ByVal pReferencia As String, ByVal pProveedor As Decimal, ByRef pMensaje As String) As Decimal
+        pMensaje = ""
+        If pReferencia Is Nothing OrElse pReferencia.Trim() = "" Then Return 0
+        Dim fUnidades As Decimal
+        Dim fCodigo As String = StockSummaryBuilder.ResolveArticleCode(pReferencia, pProveedor, fUnidades)
+        If fCodigo = "" Then
+            pMensaje = String.Format("El código del artículo {0} no corresponde a ningún artículo ni código alternativo del proveedor {1} y la línea no será procesada", pReferencia, pProveedor)
+            Return 0
+        End If
+        Return CDec(fCodigo)
+    End Function
 
 End Class

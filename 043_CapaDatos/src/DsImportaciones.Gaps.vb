@@ -3110,6 +3110,18 @@ Partial Public Class DsImportaciones
     Partial Public Class DTZensalix3DataTable
         Inherits Global.System.Data.TypedTableBase(Of DTZensalix3Row)
 
+        Private columnRapport As Global.System.Data.DataColumn
+
+        Private columnFicheroRapport As Global.System.Data.DataColumn
+
+        Private columnRutaAlbaC As Global.System.Data.DataColumn
+
+        Private columnAlbaCProveedor As Global.System.Data.DataColumn
+
+        Private columnAlbaCAlmacen As Global.System.Data.DataColumn
+
+        Private columnAlbaCTipo As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTZensalix3"
@@ -3133,6 +3145,48 @@ Partial Public Class DsImportaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property RapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapport
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property FicheroRapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroRapport
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property RutaAlbaCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaAlbaC
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property AlbaCProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCProveedor
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property AlbaCAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCAlmacen
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property AlbaCTipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCTipo
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -3170,9 +3224,27 @@ Partial Public Class DsImportaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnRapport = MyBase.Columns("Rapport")
+            Me.columnFicheroRapport = MyBase.Columns("FicheroRapport")
+            Me.columnRutaAlbaC = MyBase.Columns("RutaAlbaC")
+            Me.columnAlbaCProveedor = MyBase.Columns("AlbaCProveedor")
+            Me.columnAlbaCAlmacen = MyBase.Columns("AlbaCAlmacen")
+            Me.columnAlbaCTipo = MyBase.Columns("AlbaCTipo")
         End Sub
 
         Private Sub InitClass()
+            Me.columnRapport = New Global.System.Data.DataColumn("Rapport", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRapport)
+            Me.columnFicheroRapport = New Global.System.Data.DataColumn("FicheroRapport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroRapport)
+            Me.columnRutaAlbaC = New Global.System.Data.DataColumn("RutaAlbaC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaAlbaC)
+            Me.columnAlbaCProveedor = New Global.System.Data.DataColumn("AlbaCProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCProveedor)
+            Me.columnAlbaCAlmacen = New Global.System.Data.DataColumn("AlbaCAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCAlmacen)
+            Me.columnAlbaCTipo = New Global.System.Data.DataColumn("AlbaCTipo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCTipo)
         End Sub
 
         Public Function NewDTZensalix3Row() As DTZensalix3Row
@@ -3221,6 +3293,132 @@ Partial Public Class DsImportaciones
             MyBase.New(rb)
             Me.tableDTZensalix3 = CType(Me.Table,DTZensalix3DataTable)
         End Sub
+        Public Property Rapport() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix3.RapportColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rapport' in table 'DTZensalix3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix3.RapportColumn) = value
+            End Set
+        End Property
+
+        Public Function IsRapportNull() As Boolean
+            Return Me.IsNull(Me.tableDTZensalix3.RapportColumn)
+        End Function
+
+        Public Sub SetRapportNull()
+            Me(Me.tableDTZensalix3.RapportColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property FicheroRapport() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix3.FicheroRapportColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroRapport' in table 'DTZensalix3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix3.FicheroRapportColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFicheroRapportNull() As Boolean
+            Return Me.IsNull(Me.tableDTZensalix3.FicheroRapportColumn)
+        End Function
+
+        Public Sub SetFicheroRapportNull()
+            Me(Me.tableDTZensalix3.FicheroRapportColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property RutaAlbaC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix3.RutaAlbaCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaAlbaC' in table 'DTZensalix3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix3.RutaAlbaCColumn) = value
+            End Set
+        End Property
+
+        Public Function IsRutaAlbaCNull() As Boolean
+            Return Me.IsNull(Me.tableDTZensalix3.RutaAlbaCColumn)
+        End Function
+
+        Public Sub SetRutaAlbaCNull()
+            Me(Me.tableDTZensalix3.RutaAlbaCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property AlbaCProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix3.AlbaCProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCProveedor' in table 'DTZensalix3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix3.AlbaCProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAlbaCProveedorNull() As Boolean
+            Return Me.IsNull(Me.tableDTZensalix3.AlbaCProveedorColumn)
+        End Function
+
+        Public Sub SetAlbaCProveedorNull()
+            Me(Me.tableDTZensalix3.AlbaCProveedorColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property AlbaCAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix3.AlbaCAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCAlmacen' in table 'DTZensalix3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix3.AlbaCAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAlbaCAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableDTZensalix3.AlbaCAlmacenColumn)
+        End Function
+
+        Public Sub SetAlbaCAlmacenNull()
+            Me(Me.tableDTZensalix3.AlbaCAlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property AlbaCTipo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix3.AlbaCTipoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCTipo' in table 'DTZensalix3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix3.AlbaCTipoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAlbaCTipoNull() As Boolean
+            Return Me.IsNull(Me.tableDTZensalix3.AlbaCTipoColumn)
+        End Function
+
+        Public Sub SetAlbaCTipoNull()
+            Me(Me.tableDTZensalix3.AlbaCTipoColumn) = Global.System.Convert.DBNull
+        End Sub
+
     End Class
 
     Public Class DTZensalix3RowChangeEvent
