@@ -1270,7 +1270,7 @@ Partial Public Class PackageImporter
 
             ' This is True when the active connection points at the same database as aknb. That
             ' means the connection strings are equal. Failing that, with the same connection type,
-            ' both connections are local or on the same machine, and for anything other than GTWin
+            ' both connections are local or on the same machine, and for anything other than a named instance
             ' also on the same port. With different types, only the machine is compared.
             Dim vmlocalismoUltimaPlataformaCargada As Boolean = (
                 zClsAplicacion.ConexionActiva.ConexSql.CadenaConexionBD = aknb.CadenaConexionBD)
@@ -1281,7 +1281,7 @@ Partial Public Class PackageImporter
                     vmlocalismoUltimaPlataformaCargada = zClsAplicacion.ConexionActiva.ConexSql.EsConexionLocal AndAlso aknb.EsConexionLocal
 
                     If vmlocalismoUltimaPlataformaCargada = False Then
-                        If zClsAplicacion.ConexionActiva.ConexSql.TipoConexionDatos = CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.GTWin Then
+                        If zClsAplicacion.ConexionActiva.ConexSql.TipoConexionDatos = CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQLBrowser Then
                             vmlocalismoUltimaPlataformaCargada =
                                 zClsAplicacion.ConexionActiva.ConexSql.Maquina = aknb.Maquina
                         Else
@@ -1624,6 +1624,536 @@ Partial Public Class PackageImporter
         StepTen = 10
     End Enum
 #End Region
+#End Region
+
+#Region "Recepción de un paquete"
+
+    ''' <summary>
+    ''' The platform connection of the package being imported (akoo sets it); the adapters aknt
+    ''' gives write there.
+    ''' </summary>
+    Private aknb As CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL
+
+    ''' <summary>
+    ''' A new table adapter on the platform connection (the active connection before any package
+    ''' set one).
+    ''' </summary>
+    Private Function aknt() As CapaUtil.zTableAdapter
+        If aknb Is Nothing Then Return New CapaUtil.zTableAdapter()
+        Return New CapaUtil.zTableAdapter(aknb)
+    End Function
+
+    ''' <summary>
+    ''' Imports one package into the database of conexion, section by section in the order their
+    ''' references need: articles, profiles, stock adjustments, transfers, purchase notes and
+    ''' invoices, sales notes, the days' sales. Returns "" or the first error text.
+    ''' </summary>
+    Private Function akoo(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal conexion As CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL) As String
+        aknb = conexion
+        Dim zResultado As String
+
+        If objDataSetDiasOperativa.Tables.Contains("Articulos") OrElse objDataSetDiasOperativa.Tables.Contains("Articulos_Borrados") OrElse objDataSetDiasOperativa.Tables.Contains("ArticulosAlter_Borrados") Then
+            zResultado = ImportarArticulos(objDataSetDiasOperativa)
+            If zResultado.Length > 0 Then Return zResultado
+        End If
+
+        If objDataSetDiasOperativa.Tables.Contains("Perfiles_Terminal") OrElse objDataSetDiasOperativa.Tables.Contains("Departamentos_Perfiles") OrElse
+           objDataSetDiasOperativa.Tables.Contains("DepartamentosAsociados_Perfiles") OrElse objDataSetDiasOperativa.Tables.Contains("Articulos_Perfil") Then
+            zResultado = ImportarPerfiles(objDataSetDiasOperativa)
+            If zResultado.Length > 0 Then Return zResultado
+        End If
+
+        zResultado = ImportarRegularizaciones(objDataSetDiasOperativa)
+        If zResultado.Length > 0 Then Return zResultado
+
+        zResultado = ImportarTraspasos(objDataSetDiasOperativa)
+        If zResultado.Length > 0 Then Return zResultado
+
+        zResultado = ImportarAlbaranesFacturas(objDataSetDiasOperativa)
+        If zResultado.Length > 0 Then Return zResultado
+
+        zResultado = ImportarAlbaranesVenta(objDataSetDiasOperativa)
+        If zResultado.Length > 0 Then Return zResultado
+
+        If objDataSetDiasOperativa.Tables.Contains("Documentos_Cabecera") OrElse objDataSetDiasOperativa.Tables.Contains("Caja_Arqueo") OrElse
+           objDataSetDiasOperativa.Tables.Contains("ResumenVentas_Cabecera") OrElse objDataSetDiasOperativa.Tables.Contains("ControlFiscal_ResultadoFirma") OrElse
+           objDataSetDiasOperativa.Tables.Contains("CFCoreTaxRegistry") OrElse objDataSetDiasOperativa.Tables.Contains("CFCoreTaxEventRegistry") Then
+            zResultado = ImportarDiasOperativa(objDataSetDiasOperativa)
+            If zResultado.Length > 0 Then Return zResultado
+        End If
+
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The sales delivery notes of the package: a note AlbaranConErrores refuses is left out with
+    ''' its lines; the others are written, header before lines and sublines.
+    ''' </summary>
+    Private Function ImportarAlbaranesVenta(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones) As String
+        If Not objDataSetDiasOperativa.Tables.Contains("AlbaranesVenta_Cabecera") Then Return ""
+        Dim vdtCabeceras As DataTable = objDataSetDiasOperativa.Tables("AlbaranesVenta_Cabecera")
+        Dim vNotasValidas As New List(Of DataRow)
+
+        For Each vdrNota As DataRow In vdtCabeceras.Select()
+            Dim vNota As New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraDataTable
+            Dim vFilaTipada As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraRow = vNota.NewAlbaranesVenta_CabeceraRow()
+            For Each vColumna As DataColumn In vdtCabeceras.Columns
+                If vNota.Columns.Contains(vColumna.ColumnName) Then vFilaTipada(vColumna.ColumnName) = vdrNota(vColumna)
+            Next
+            CapaUtil.zDatos.ControlaNulosFila(vFilaTipada)
+            If AlbaranConErrores(vFilaTipada, "") Then Continue For
+            vNotasValidas.Add(vdrNota)
+        Next
+
+        For Each vTabla As String In {"AlbaranesVenta_Cabecera", "AlbaranesVenta_Lineas", "AlbaranesVenta_Sublineas_Stock", "AlbaranesVenta_Sublineas_TyC"}
+            If Not objDataSetDiasOperativa.Tables.Contains(vTabla) Then Continue For
+            Dim vdtPaquete As DataTable = objDataSetDiasOperativa.Tables(vTabla)
+            Dim vda As CapaUtil.zTableAdapter = aknt()
+            Dim vdtDestino As New DataTable
+            vda.Fill(vdtDestino, "*", vTabla, "1 = 0")
+            If vda.ErrorDescripcion.Length > 0 Then Return vda.ErrorDescripcion
+            For Each vdrNota As DataRow In vNotasValidas
+                For Each vdrFila As DataRow In vdtPaquete.Select(String.Format("Serie = '{0}' AND Num_Albaran = {1}", CStr(vdrNota("Serie")).Replace("'", "''"), CapaUtil.zSQL.Numero(CDec(vdrNota("Num_Albaran")))))
+                    AnyadirComoNueva(vdtDestino, vdrFila)
+                Next
+            Next
+            vda.Update(vdtDestino)
+            If vda.ErrorDescripcion.Length > 0 Then Return vda.ErrorDescripcion
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Adds a package row to a table read from the database, as a new row whatever state it came
+    ''' in, so that Update inserts it.
+    ''' </summary>
+    Private Shared Sub AnyadirComoNueva(ByVal vdtDestino As DataTable, ByVal vdrFila As DataRow)
+        Dim vdrNueva As DataRow = vdtDestino.NewRow()
+        For Each vColumna As DataColumn In vdtDestino.Columns
+            If vdrFila.Table.Columns.Contains(vColumna.ColumnName) Then vdrNueva(vColumna) = vdrFila(vColumna.ColumnName)
+        Next
+        vdtDestino.Rows.Add(vdrNueva)
+    End Sub
+
+    ''' <summary>
+    ''' Lists in the log every table the package carries and its rows (the detailed reception log
+    ''' option).
+    ''' </summary>
+    Private Sub akot(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
+        For Each vdt As DataTable In objDataSetDiasOperativa.Tables
+            ComunConsola.AnyadirMensaje(String.Format("{0}: {1}", vdt.TableName, vdt.Rows.Count))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The sales documents of the package (Documentos_Cabecera and its line tables), one terminal at
+    ''' a time. A document already stored is replaced when vActualizar is set and kept otherwise.
+    ''' A terminal whose documents cannot be written is returned, with the reason in zMsgError and
+    ''' vContinuar False, so its other tables are not imported; a database that cannot be read
+    ''' leaves vContinuar True and the reason, which stops the import.
+    ''' </summary>
+    Private Function akoq(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByRef vContinuar As Boolean, ByRef zMsgError As String, ByVal vActualizar As Boolean) As List(Of Decimal)
+        Dim vFallidos As New List(Of Decimal)
+        If Not objDataSetDiasOperativa.Tables.Contains("Documentos_Cabecera") Then Return vFallidos
+
+        Dim vTablas() As String = {"Documentos_Cabecera", "Documentos_Lineas", "Documentos_Suplementos", "Documentos_Menus", "Documentos_Fastfood",
+                                   "Documentos_Packs", "Documentos_Tratamientos", "Documentos_Pagos"}
+        Dim vdtCabeceras As DataTable = objDataSetDiasOperativa.Tables("Documentos_Cabecera")
+        Dim vTerminales As New List(Of Decimal)
+        For Each vdr As DataRow In vdtCabeceras.Select()
+            If Not vTerminales.Contains(CDec(vdr("Terminal"))) Then vTerminales.Add(CDec(vdr("Terminal")))
+        Next
+
+        For Each vTerminal As Decimal In vTerminales
+            Dim vDocumentos As New List(Of DataRow)
+            For Each vdrDoc As DataRow In vdtCabeceras.Select("Terminal = " & CapaUtil.zSQL.Numero(vTerminal))
+                Dim vParametros As New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", vdrDoc("Serie")), New SqlClient.SqlParameter("@Numero", vdrDoc("Numero"))}
+                Dim vda As CapaUtil.zTableAdapter = aknt()
+                Dim vExiste As Object = vda.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Documentos_Cabecera WHERE Serie = @Serie AND Numero = @Numero", vParametros)
+                If vda.ErrorDescripcion.Length > 0 Then
+                    zMsgError = vda.ErrorDescripcion
+                    vContinuar = True
+                    Return vFallidos
+                End If
+                If vExiste IsNot Nothing AndAlso Not IsDBNull(vExiste) AndAlso CInt(vExiste) > 0 Then
+                    If Not vActualizar Then Continue For
+                    For n As Integer = vTablas.Length - 1 To 0 Step -1
+                        aknt().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie = @Serie AND Numero = @Numero", vTablas(n)),
+                                                            New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", vdrDoc("Serie")), New SqlClient.SqlParameter("@Numero", vdrDoc("Numero"))})
+                    Next
+                End If
+                vDocumentos.Add(vdrDoc)
+            Next
+
+            For Each vTabla As String In vTablas
+                If Not objDataSetDiasOperativa.Tables.Contains(vTabla) Then Continue For
+                Dim vdtPaquete As DataTable = objDataSetDiasOperativa.Tables(vTabla)
+                Dim vda As CapaUtil.zTableAdapter = aknt()
+                Dim vdtDestino As New DataTable
+                vda.Fill(vdtDestino, "*", vTabla, "1 = 0")
+                If vda.ErrorDescripcion.Length > 0 Then
+                    zMsgError = vda.ErrorDescripcion
+                    vContinuar = True
+                    Return vFallidos
+                End If
+                For Each vdrDoc As DataRow In vDocumentos
+                    For Each vdrFila As DataRow In vdtPaquete.Select(String.Format("Serie = '{0}' AND Numero = {1}", CStr(vdrDoc("Serie")).Replace("'", "''"), CapaUtil.zSQL.Numero(CDec(vdrDoc("Numero")))))
+                        AnyadirComoNueva(vdtDestino, vdrFila)
+                    Next
+                Next
+                vda.Update(vdtDestino)
+                If vda.ErrorDescripcion.Length > 0 Then
+                    vFallidos.Add(vTerminal)
+                    zMsgError = vda.ErrorDescripcion
+                    vContinuar = False
+                    Exit For
+                End If
+            Next
+        Next
+        Return vFallidos
+    End Function
+
+    ''' <summary>
+    ''' Before a terminal's tables are written: the cash lines stored for the days whose cash count
+    ''' (Caja_Arqueo) the package brings for that terminal are removed, so the day's lines are those
+    ''' of the package.
+    ''' </summary>
+    Private Sub akpd(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTerminal As Decimal)
+        If Not objDataSetDiasOperativa.Tables.Contains("Caja_Arqueo") Then Exit Sub
+        For Each vdr As DataRow In objDataSetDiasOperativa.Tables("Caja_Arqueo").Select("Terminal = " & CapaUtil.zSQL.Numero(vTerminal))
+            Dim vDia As Date = CDate(vdr("Fecha")).Date
+            For Each vTabla As String In {"Caja_SubLineas", "Caja_Lineas", "Caja_LineasArqueo"}
+                aknt().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Terminal = @Terminal AND Fecha >= @Desde AND Fecha < @Hasta", vTabla),
+                                                    New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", vTerminal),
+                                                                                             New SqlClient.SqlParameter("@Desde", vDia), New SqlClient.SqlParameter("@Hasta", vDia.AddDays(1))})
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' akoz for each table of the list, stopping at the first error.
+    ''' </summary>
+    Private Function akoy(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTablas As List(Of String), ByVal vFiltroBD As String, ByVal vFiltroPaquete As String) As String
+        For Each vTabla As String In vTablas
+            Dim zResultado As String = akoz(objDataSetDiasOperativa, vTabla, vFiltroBD, vFiltroPaquete)
+            If zResultado.Length > 0 Then Return zResultado
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Writes one table of the package: the stored rows of vFiltroBD are read and the package rows
+    ''' of vFiltroPaquete ("" all) merged into them by key, then saved. Returns "" (also when the
+    ''' package lacks the table) or the error text.
+    ''' </summary>
+    Private Function akoz(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTabla As String, ByVal vFiltroBD As String, ByVal vFiltroPaquete As String) As String
+        If Not objDataSetDiasOperativa.Tables.Contains(vTabla) Then Return ""
+        Dim vda As CapaUtil.zTableAdapter = aknt()
+        vda.TimeOut = 600
+        Dim vdtDestino As New DataTable
+        vda.Fill(vdtDestino, "*", vTabla, vFiltroBD)
+        If vda.ErrorDescripcion.Length > 0 Then Return vda.ErrorDescripcion
+        Dim vdtPaquete As DataTable = akui(objDataSetDiasOperativa.Tables(vTabla), vFiltroPaquete)
+        vdtDestino.Merge(vdtPaquete)
+        vda.Update(vdtDestino)
+        Return vda.ErrorDescripcion
+    End Function
+
+    ''' <summary>
+    ''' A copy of the rows of a package table that vFiltro selects ("" all of them).
+    ''' </summary>
+    Private Shared Function akui(ByVal vdt As DataTable, ByVal vFiltro As String) As DataTable
+        Dim vCopia As DataTable = vdt.Clone()
+        For Each vdr As DataRow In vdt.Select(vFiltro)
+            vCopia.ImportRow(vdr)
+        Next
+        Return vCopia
+    End Function
+
+    ''' <summary>
+    ''' The fiscal documents the package brings besides the signatures: the substitute invoices
+    ''' (FacturasSustitutivas) of its dates.
+    ''' </summary>
+    Private Sub akov(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
+        If Not objDataSetDiasOperativa.Tables.Contains("FacturasSustitutivas_Cabecera") Then Exit Sub
+        Dim fechaini As Date = CDate(objDataSetDiasOperativa.Tables("ParametrosPaquete").Rows(0).Item("Fechaini"))
+        Dim fechafin As Date = CDate(objDataSetDiasOperativa.Tables("ParametrosPaquete").Rows(0).Item("Fechafin"))
+        Dim zResultado As String = akoz(objDataSetDiasOperativa, "FacturasSustitutivas_Cabecera", zSQL.FechaEntre("Fecha", fechaini, fechafin), "")
+        If zResultado.Length = 0 Then
+            zResultado = akoz(objDataSetDiasOperativa, "FacturasSustitutivas_Lineas",
+                              "EXISTS (SELECT 1 FROM FacturasSustitutivas_Cabecera C WHERE C.Serie = FacturasSustitutivas_Lineas.Serie AND C.Numero = FacturasSustitutivas_Lineas.Numero AND " &
+                              zSQL.FechaEntre("C.Fecha", fechaini, fechafin) & ")", "")
+        End If
+        If zResultado.Length > 0 Then ComunConsola.AnyadirMensaje(zResultado)
+    End Sub
+
+    ''' <summary>
+    ''' The cash counts the package brought (dated from vDesde on) are marked as brought up to date
+    ''' now, once the documents they count are in.
+    ''' </summary>
+    Private Function aktd(ByVal vdtArqueos As DataTable, ByVal vDesde As DateTime) As String
+        Dim vAhora As Date = Date.Now
+        For Each vdr As DataRow In vdtArqueos.Select()
+            If CDate(vdr("Fecha")) < vDesde Then Continue For
+            Dim vda As CapaUtil.zTableAdapter = aknt()
+            vda.EjecutarEscalarConParametros("UPDATE Caja_Arqueo SET Fecha_Ult_Actualizacion = @Dia, Hora_Ult_Actualizacion = @Hora WHERE Terminal = @Terminal AND Fecha = @Fecha",
+                                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Dia", vAhora.Date), New SqlClient.SqlParameter("@Hora", vAhora),
+                                                                                      New SqlClient.SqlParameter("@Terminal", vdr("Terminal")), New SqlClient.SqlParameter("@Fecha", vdr("Fecha"))})
+            If vda.ErrorDescripcion.Length > 0 Then Return vda.ErrorDescripcion
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' A purchase note the platform already holds is replaced by the package's: its stored lines,
+    ''' serial-number and size/colour sublines are removed (those the package brings).
+    ''' </summary>
+    Private Sub akps(ByVal serie As String, ByVal numalba As String, ByVal vdtCabecera As DataTable, ByVal vdtLineas As DataTable, ByVal vdtSublineas As DataTable, ByVal vdtTyC As DataTable)
+        Dim vTablas As New List(Of String)
+        If vdtTyC IsNot Nothing Then vTablas.Add("AlbaranesC_Sublineas_TyC")
+        If vdtSublineas IsNot Nothing Then vTablas.Add("AlbaranesC_Sublineas")
+        If vdtLineas IsNot Nothing Then vTablas.Add("AlbaranesC_Lineas")
+        For Each vTabla As String In vTablas
+            aknt().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie_Albaran = @Serie AND Codigo = @Codigo", vTabla),
+                                                New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", serie), New SqlClient.SqlParameter("@Codigo", CDec(numalba))})
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A purchase invoice the platform already holds is replaced by the package's: its stored lines
+    ''' and due dates are removed (those the package brings), and so are the parts of the notes it
+    ''' invoices that the package brings again (akps).
+    ''' </summary>
+    Private Sub akpt(ByVal serie As String, ByVal numfra As String, ByVal vdtFacCabecera As DataTable, ByVal vdtFacLineas As DataTable, ByVal vdtFacVtos As DataTable,
+                     ByVal vdtAlbCabecera As DataTable, ByVal vdtAlbLineas As DataTable, ByVal vdtAlbSublineas As DataTable, ByVal vdtAlbTyC As DataTable)
+        Dim vTablas As New List(Of String)
+        If vdtFacVtos IsNot Nothing Then vTablas.Add("FacturasC_Vtos")
+        If vdtFacLineas IsNot Nothing Then vTablas.Add("FacturasC_Lineas")
+        For Each vTabla As String In vTablas
+            aknt().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie = @Serie AND N_FRA = @Numero", vTabla),
+                                                New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", serie), New SqlClient.SqlParameter("@Numero", CDec(numfra))})
+        Next
+        If vdtAlbCabecera Is Nothing Then Exit Sub
+        For Each vdrNota As DataRow In vdtAlbCabecera.Select(String.Format("Serie_Factura = '{0}' AND Cod_Factura = {1}", serie.Replace("'", "''"), CapaUtil.zSQL.Numero(CDec(numfra))))
+            akps(CStr(vdrNota("Serie_Albaran")), CStr(vdrNota("Codigo")), vdtAlbCabecera, vdtAlbLineas, vdtAlbSublineas, vdtAlbTyC)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Stock of the received purchase notes: each note whose lines the package brought posts the
+    ''' articles of those lines as a purchase (PriceUpdater2.ActualizarStock).
+    ''' </summary>
+    Private Function akta(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtLineas As DataTable) As String
+        Dim vNotas As New Dictionary(Of String, HashSet(Of Decimal))
+        For Each vdr As DataRow In vdtLineas.Select()
+            Dim vClave As String = CStr(vdr("Serie_Albaran")) & ControlChars.Tab & CStr(vdr("Codigo"))
+            If Not vNotas.ContainsKey(vClave) Then vNotas(vClave) = New HashSet(Of Decimal)
+            vNotas(vClave).Add(CDec(vdr("Cod_Articulo")))
+        Next
+        For Each vNota As KeyValuePair(Of String, HashSet(Of Decimal)) In vNotas
+            Dim vPartes() As String = vNota.Key.Split(ControlChars.Tab)
+            Dim vAlbaran As New PriceUpdater2(True, False)
+            If Not vAlbaran.Leer(vPartes(0), CDec(vPartes(1))) Then Continue For
+            Dim zResultado As String = vAlbaran.ActualizarStock(vNota.Value)
+            If zResultado.Length > 0 Then Return zResultado
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Stock of the received adjustments: their warehouse sublines are posted as adjustments, one
+    ''' posting per date.
+    ''' </summary>
+    Private Function aktb(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtSublineas As DataTable) As String
+        If vdtSublineas Is Nothing Then Return ""
+        Dim vPorFecha As New Dictionary(Of Date, CapaDatos_Stocks.DsStock.DTStockDataTable)
+        For Each vdr As DataRow In vdtSublineas.Select()
+            Dim vFecha As Date = CDate(vdr("Fecha"))
+            If Not vPorFecha.ContainsKey(vFecha) Then vPorFecha(vFecha) = New CapaDatos_Stocks.DsStock.DTStockDataTable
+            Dim vUds As Decimal = ValorDecimal(vdr, "Uds")
+            Dim vPMC As Decimal = ValorDecimal(vdr, "PMC")
+            vPorFecha(vFecha).AddDTStockRow(vFecha, CDec(vdr("Cod_Articulo")), ValorDecimal(vdr, "Almacen"), 0, 0, ValorDecimal(vdr, "Indice_Coeficiente"), vUds, vPMC, 0, vPMC * vUds)
+        Next
+        For Each vDia As KeyValuePair(Of Date, CapaDatos_Stocks.DsStock.DTStockDataTable) In vPorFecha
+            Dim zResultado As String = StockSummaryBuilder.PostStockMovements(vDia.Value, MovementKind.Ajuste, vDia.Key)
+            If zResultado.Length > 0 Then Return zResultado
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Stock of the received transfers: their lines move the units from Alma_Salida to Alma_Entrada,
+    ''' one posting per date.
+    ''' </summary>
+    Private Function aktc(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtLineas As DataTable) As String
+        If vdtLineas Is Nothing Then Return ""
+        Dim vPorFecha As New Dictionary(Of Date, CapaDatos_Stocks.DsStock.DTStockDataTable)
+        For Each vdr As DataRow In vdtLineas.Select()
+            Dim vFecha As Date = CDate(vdr("Fecha"))
+            If Not vPorFecha.ContainsKey(vFecha) Then vPorFecha(vFecha) = New CapaDatos_Stocks.DsStock.DTStockDataTable
+            Dim vUds As Decimal = ValorDecimal(vdr, "Uds")
+            Dim vPMC As Decimal = ValorDecimal(vdr, "PMC")
+            vPorFecha(vFecha).AddDTStockRow(vFecha, CDec(vdr("Cod_Articulo")), ValorDecimal(vdr, "Alma_Salida"), ValorDecimal(vdr, "Alma_Entrada"), 0, ValorDecimal(vdr, "Indice_Coeficiente"), vUds, vPMC, 0, vPMC * vUds)
+        Next
+        For Each vDia As KeyValuePair(Of Date, CapaDatos_Stocks.DsStock.DTStockDataTable) In vPorFecha
+            Dim zResultado As String = StockSummaryBuilder.PostStockMovements(vDia.Value, MovementKind.Traspaso, vDia.Key)
+            If zResultado.Length > 0 Then Return zResultado
+        Next
+        Return ""
+    End Function
+
+    Private Shared Function ValorDecimal(ByVal vdr As DataRow, ByVal vColumna As String) As Decimal
+        If Not vdr.Table.Columns.Contains(vColumna) OrElse vdr.IsNull(vColumna) Then Return 0
+        Return CDec(vdr(vColumna))
+    End Function
+
+    ''' <summary>
+    ''' True when the platform already holds the sales note (series and number).
+    ''' </summary>
+    Private Function akqo(ByVal objLinea As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraRow) As Boolean
+        Dim vCuantos As Object = aknt().EjecutarEscalarConParametros("SELECT COUNT(*) FROM AlbaranesVenta_Cabecera WHERE Serie = @Serie AND Num_Albaran = @Numero",
+                                                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", objLinea.Serie), New SqlClient.SqlParameter("@Numero", objLinea.Num_Albaran)})
+        Return vCuantos IsNot Nothing AndAlso Not IsDBNull(vCuantos) AndAlso CInt(vCuantos) > 0
+    End Function
+
+    ''' <summary>
+    ''' Creates a payment form a received note names and the platform lacks. "" or the error text.
+    ''' </summary>
+    Private Function akqs(ByVal vCodigo As Decimal) As String
+        Return CrearRegistroMaestro("FormasDePago", "Descripcion", vCodigo, String.Format("FORMA DE PAGO {0}", vCodigo))
+    End Function
+
+    ''' <summary>
+    ''' Creates a sales representative a received note names and the platform lacks.
+    ''' </summary>
+    Private Function akqr(ByVal vCodigo As Decimal) As String
+        Return CrearRegistroMaestro("Representantes", "Nombre", vCodigo, String.Format("REPRESENTANTE {0}", vCodigo))
+    End Function
+
+    ''' <summary>
+    ''' Creates a carrier a received note names and the platform lacks.
+    ''' </summary>
+    Private Function akqt(ByVal vCodigo As Decimal) As String
+        Return CrearRegistroMaestro("Agencias_Transporte", "Nombre", vCodigo, String.Format("AGENCIA DE TRANSPORTE {0}", vCodigo))
+    End Function
+
+    ''' <summary>
+    ''' A new row of a master table, its code and name, the other columns filled as a new record's.
+    ''' </summary>
+    Private Function CrearRegistroMaestro(ByVal vTabla As String, ByVal vColumnaNombre As String, ByVal vCodigo As Decimal, ByVal vNombre As String) As String
+        Dim vda As CapaUtil.zTableAdapter = aknt()
+        Dim vdt As New DataTable
+        vda.Fill(vdt, "*", vTabla, "1 = 0")
+        If vda.ErrorDescripcion.Length > 0 Then Return vda.ErrorDescripcion
+        Dim vdr As DataRow = vdt.NewRow()
+        vdr("Codigo") = vCodigo
+        vdr(vColumnaNombre) = vNombre
+        CapaUtil.zDatos.ControlaNulosFila(vdr)
+        vdt.Rows.Add(vdr)
+        vda.Update(vdt)
+        Return vda.ErrorDescripcion
+    End Function
+
+    ''' <summary>
+    ''' True when a VAT band of a received note is right: an empty base, or a VAT percentage of the
+    ''' Iva table whose surcharge is the band's (or the band has none).
+    ''' </summary>
+    Private Function akqh(ByVal vBase As Decimal, ByVal vPorcentajeIva As Decimal, ByVal vPorcentajeRecargo As Decimal) As Boolean
+        If vBase = 0 Then Return True
+        Dim vCuantos As Object = aknt().EjecutarEscalarConParametros("SELECT COUNT(*) FROM Iva WHERE Iva = @Iva AND (@Recargo = 0 OR Recargo = @Recargo)",
+                                                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Iva", vPorcentajeIva), New SqlClient.SqlParameter("@Recargo", vPorcentajeRecargo)})
+        Return vCuantos IsNot Nothing AndAlso Not IsDBNull(vCuantos) AndAlso CInt(vCuantos) > 0
+    End Function
+
+    ''' <summary>
+    ''' Messages of the package reader go to the log and to whoever listens to MessageReported.
+    ''' </summary>
+    Private Sub aktw(ByVal mensaje As String)
+        ComunConsola.AnyadirMensaje(mensaje)
+        RaiseEvent MessageReported(mensaje)
+    End Sub
+
+    ''' <summary>
+    ''' The terminal that generated a package, from its file name (the number that follows the
+    ''' kind prefix, as in ECAT321-Datos-3-20240131120000.xml); 0 when the name has none.
+    ''' </summary>
+    Private Shared Function akom(ByVal vNombre As String) As Integer
+        For Each vParte As String In PartesNombrePaquete(vNombre)
+            Dim vNumero As Integer
+            If vParte.Length < 8 AndAlso Integer.TryParse(vParte, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, vNumero) Then Return vNumero
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' The date in a package's file name (yyyyMMddHHmmss or yyyyMMdd); the minimum date when it has
+    ''' none.
+    ''' </summary>
+    Private Shared Function akol(ByVal vNombre As String) As Date
+        Dim vFecha As Date
+        For Each vParte As String In PartesNombrePaquete(vNombre)
+            If Date.TryParseExact(vParte, {"yyyyMMddHHmmss", "yyyyMMdd"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, vFecha) Then Return vFecha
+        Next
+        Return zSQL.FechaMinima
+    End Function
+
+    ''' <summary>
+    ''' The parts of a package file name after its kind prefix, split at '-' and '_'.
+    ''' </summary>
+    Private Shared Function PartesNombrePaquete(ByVal vNombre As String) As String()
+        Dim vSinExtension As String = IO.Path.GetFileNameWithoutExtension(vNombre)
+        For Each vPrefijo As String In {prefFicheroBaseTerminal, prefFicheroBaseTerminalVentas, prefFicheroBaseComercio, FxcPrefix, prefFicheroBaseTrasladoMercancias,
+                                        EcatConfigSyncPrefix, EcatSyncPrefix, EtacSyncPrefix}
+            If vSinExtension.StartsWith(vPrefijo, StringComparison.OrdinalIgnoreCase) Then
+                vSinExtension = vSinExtension.Substring(vPrefijo.Length)
+                Exit For
+            End If
+        Next
+        Return vSinExtension.Split({"-"c, "_"c}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>
+    ''' True when the package carries management data (ParametrosPaquete.PaqueteConGestion).
+    ''' </summary>
+    Private Shared Function aktv(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones) As Boolean
+        Dim vdt As DataTable = objDataSetDiasOperativa.Tables("ParametrosPaquete")
+        If vdt Is Nothing OrElse vdt.Rows.Count = 0 OrElse Not vdt.Columns.Contains("PaqueteConGestion") OrElse vdt.Rows(0).IsNull("PaqueteConGestion") Then Return False
+        Return CBool(vdt.Rows(0)("PaqueteConGestion"))
+    End Function
+
+    ''' <summary>
+    ''' A package that could not be imported is moved to the Erroneos folder beside it, so the next
+    ''' reception does not take it again.
+    ''' </summary>
+    Private Sub aktu(ByVal vFichero As IO.FileInfo)
+        Try
+            Dim vCarpeta As String = Path.Combine(vFichero.DirectoryName, "Erroneos")
+            Directory.CreateDirectory(vCarpeta)
+            Dim vDestino As String = Path.Combine(vCarpeta, vFichero.Name)
+            If File.Exists(vDestino) Then File.Delete(vDestino)
+            vFichero.MoveTo(vDestino)
+        Catch ex As Exception
+            ComunConsola.AnyadirMensaje(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' After a package is imported: the files it carries (FicherosExternos, the articles'
+    ''' photographs) are written to the images folder.
+    ''' </summary>
+    Private Sub aksz(ByVal vNombre As String, ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
+        If Not objDataSetDiasOperativa.Tables.Contains("FicherosExternos") Then Exit Sub
+        For Each vdr As DataRow In objDataSetDiasOperativa.Tables("FicherosExternos").Select()
+            If vdr.IsNull("NombreFichero") OrElse vdr.IsNull("Contenido") Then Continue For
+            Try
+                Directory.CreateDirectory(zClsAplicacion.Rutas.Imagenes)
+                File.WriteAllBytes(Path.Combine(zClsAplicacion.Rutas.Imagenes, Path.GetFileName(CStr(vdr("NombreFichero")))), CType(vdr("Contenido"), Byte()))
+            Catch ex As Exception
+                ComunConsola.AnyadirMensaje(String.Format("{0}: {1}", vNombre, ex.Message))
+            End Try
+        Next
+    End Sub
+
 #End Region
 
     Private Class DecimalRange
