@@ -1125,9 +1125,9 @@ Public Class ArticleOrderMapper
                     Next
                 End If
 
-                ' Tariff codes are kept only for invitation lines. Other lines get 0, and their
+                ' Size and colour codes are kept only for size-and-colour lines. Other lines get 0, and their
                 ' OnSale is left unset.
-                If wLin.OrderItemType = WebLink_Enums.EnumOrderItemType.Invitation Then
+                If wLin.OrderItemType = WebLink_Enums.EnumOrderItemType.SizeAndColor Then
                     ' Negative tariff codes are set to 0 in wLin itself, so the caller's order
                     ' object changes too.
                     If wLin.TyC_D1 < 0 Then wLin.TyC_D1 = 0
@@ -1154,10 +1154,10 @@ Public Class ArticleOrderMapper
                 If wPayment IsNot Nothing Then
                     Dim estado As CapaDatosProcesos.Tpv.Cobros.EstadosCobros = CapaDatosProcesos.Tpv.Cobros.EstadosCobros.Realizado
                     ' With excludeNotPaid False, every payment is recorded as done whatever its
-                    ' state. With True, only Paid counts as done, and Pending, Failed and Returned
+                    ' state. With True, only Valid counts as done, and ValidationPending, Denied and Refunded
                     ' all become pending.
                     If excludeNotPaid Then
-                        estado = If(wPayment.State = WebLink_Comandos_InOut.EnumOrderPaymentState.Paid, CapaDatosProcesos.Tpv.Cobros.EstadosCobros.Realizado, CapaDatosProcesos.Tpv.Cobros.EstadosCobros.Pendiente)
+                        estado = If(wPayment.State = WebLink_Comandos_InOut.EnumOrderPaymentState.Valid, CapaDatosProcesos.Tpv.Cobros.EstadosCobros.Realizado, CapaDatosProcesos.Tpv.Cobros.EstadosCobros.Pendiente)
                     End If
                     ' A missing PaymentId becomes an empty string, while TenderName is copied as
                     ' sent.
@@ -1355,7 +1355,7 @@ Public Class ArticleOrderMapper
                     })
                 Next
 
-            Case WebLink_Enums.EnumOrderItemType.Invitation
+            Case WebLink_Enums.EnumOrderItemType.SizeAndColor
                 ' As in ToComandaFromOrder, negative tariff codes are written back as 0 into
                 ' pItemDt, so the caller sees the change.
                 If pItemDt.TyC_D1 < 0 Then pItemDt.TyC_D1 = 0
@@ -1545,7 +1545,7 @@ Public Class ArticleOrderMapper
             Next
             oli.Supplements = supplements
 
-            oli.OrderItemType = WebLink_Enums.EnumOrderItemType.Goods
+            oli.OrderItemType = WebLink_Enums.EnumOrderItemType.Standard
 
             items.Add(oli)
         Next
@@ -1719,7 +1719,7 @@ Public Class ArticleOrderMapper
             Next
 
             ' The line starts as goods, and the three checks below may change that.
-            oli.OrderItemType = WebLink_Enums.EnumOrderItemType.Goods
+            oli.OrderItemType = WebLink_Enums.EnumOrderItemType.Standard
 
             ' A line with menu rows is sent as a menu. The fastfood and pack checks run after this
             ' one and overwrite both the type and the JSON, so when a line has more than one kind,
@@ -1847,17 +1847,17 @@ Public Class ArticleOrderMapper
         For Each dr As CapaDatos.DsComandas.Comandas_PagosRow In pCd.Lin(9).Select        'Pagos
             ' Any Estado other than the three mapped below stays at -1 cast to the enum.
             Dim idPayment As WebLink_Comandos_InOut.EnumOrderPaymentState = CType(-1, WebLink_Comandos_InOut.EnumOrderPaymentState)
-            ' A return is reported as Returned whatever its Estado says.
+            ' A return is reported as Refunded whatever its Estado says.
             If dr.Devolucion = 1 Then
-                idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.Returned
+                idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.Refunded
             Else
                 Select Case CType(dr.Estado, CapaDatosProcesos.Tpv.Cobros.EstadosCobros)
                     Case CapaDatosProcesos.Tpv.Cobros.EstadosCobros.Pendiente
-                        idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.Pending
+                        idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.ValidationPending
                     Case CapaDatosProcesos.Tpv.Cobros.EstadosCobros.Realizado
-                        idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.Paid
+                        idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.Valid
                     Case CapaDatosProcesos.Tpv.Cobros.EstadosCobros.Denegado
-                        idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.Failed
+                        idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.Denied
                 End Select
             End If
 
