@@ -979,7 +979,7 @@ Partial Public Class ArticleSynchronizer
 
         ' The printer list is checked for content as well as length. This second check runs only
         ' when creating an article, not in ModifyArticleAndUpdateProfiles.
-        hayError_dto8 = HasInvalidAuxPrinters(aux.ArticleData.AuxPrinters)
+        hayError_dto8 = Not ResponseParser.Instancia().ImpresoraValida(aux.ArticleData.AuxPrinters)
 
         If aux.ArticleData.Dct1 < 0 OrElse aux.ArticleData.Dct1 > 99.99 Then
             hayError_dto11 = 1
@@ -1482,6 +1482,20 @@ Partial Public Class ArticleSynchronizer
 
         ' The returned job carries every row message gathered during the loop.
         Return New ImportAlternativeCodesJob(msg)
+    End Function
+
+    ''' <summary>
+    ''' The code a new article takes when the request asks for an automatic one: one above the
+    ''' highest article code (1 for none). Not a success when the articles cannot be read or the
+    ''' code would pass 13 digits.
+    ''' </summary>
+    Private Function GenerateAutomaticCode() As ToggleState
+        Dim fAdaptador As New zTableAdapter
+        fAdaptador.MostrarMensajesError = False
+        Dim fMaximo As Object = fAdaptador.EjecutarEscalar("SELECT MAX(Codigo) FROM Articulos")
+        If fAdaptador.ErrorCodigo <> 0 Then Return New ToggleState(0, False)
+        Dim fCodigo As Long = If(fMaximo Is Nothing OrElse IsDBNull(fMaximo), 0L, CLng(fMaximo)) + 1
+        Return New ToggleState(fCodigo, fCodigo <= 9999999999999L)
     End Function
 
 End Class

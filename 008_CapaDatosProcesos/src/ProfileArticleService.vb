@@ -738,12 +738,12 @@ Partial Public Class ProfileArticleService
         Dim Tipo As String = Me.clsOrden.SelecTipoOrden(tipoOrden)
 
         ' SQL Server accepts OFFSET ... FETCH only after an ORDER BY, so paging is applied only
-        ' when a sort order is requested. With Sin_orden, every matching row is returned even when
+        ' when a sort order is requested. With None, every matching row is returned even when
         ' a valid page and size were given. With a page or size of zero or less, the rows are
         ' sorted but not paged.
-        If numPagina > 0 AndAlso cantidad > 0 AndAlso tipoOrden <> BrabeRo.WebLink_Enums.OrderType.Sin_orden Then
+        If numPagina > 0 AndAlso cantidad > 0 AndAlso tipoOrden <> BrabeRo.WebLink_Enums.OrderType.None Then
             Orden = Campo + " " + Tipo + " OFFSET " + desplazamiento.ToString + " ROWS FETCH NEXT " + cantidad.ToString + " ROWS ONLY"
-        ElseIf tipoOrden <> BrabeRo.WebLink_Enums.OrderType.Sin_orden Then
+        ElseIf tipoOrden <> BrabeRo.WebLink_Enums.OrderType.None Then
             Orden = Campo + " " + Tipo
         Else
             Orden = ""
@@ -1129,6 +1129,87 @@ Partial Public Class ProfileArticleService
         CType(artWL, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).ApplyDiscountsInProp = artPerfilEntry.AplicarDtosDelArticuloEn_Proporciones
         CType(artWL, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).NotAllowedAsInvitation = artPerfilEntry.NO_VenderComoInvitacion
     End Sub
+
+#End Region
+
+#Region "Perfiles y búsqueda"
+
+    ''' <summary>
+    ''' Every sales profile (Perfiles_Terminal), by code.
+    ''' </summary>
+    Public Function GetAllProfiles() As List(Of BrabeRo.WebLink_Comandos_InOut.ProfilesListInfo)
+        Return LeerPerfiles("", New List(Of SqlClient.SqlParameter))
+    End Function
+
+    ''' <summary>
+    ''' The profiles that list the article (Articulos_Perfil).
+    ''' </summary>
+    Public Function GetArticleProfiles(ByVal pArticulo As Long) As List(Of BrabeRo.WebLink_Comandos_InOut.ProfilesListInfo)
+        Return LeerPerfiles("Codigo IN (SELECT Perfil FROM Articulos_Perfil WHERE Cod_Articulo = @Articulo)",
+                            New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", pArticulo)})
+    End Function
+
+    ''' <summary>
+    ''' The profiles that list the department (Departamentos_Perfiles).
+    ''' </summary>
+    Public Function GetDepartmentProfiles(ByVal pDepartamento As Long) As List(Of BrabeRo.WebLink_Comandos_InOut.ProfilesListInfo)
+        Return LeerPerfiles("Codigo IN (SELECT Perfil FROM Departamentos_Perfiles WHERE Departamento = @Departamento)",
+                            New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Departamento", pDepartamento)})
+    End Function
+
+    Private Function LeerPerfiles(ByVal pFiltro As String, ByVal pParametros As List(Of SqlClient.SqlParameter)) As List(Of BrabeRo.WebLink_Comandos_InOut.ProfilesListInfo)
+        Dim fLista As New List(Of BrabeRo.WebLink_Comandos_InOut.ProfilesListInfo)
+        Dim fPerfiles As New DsPerfilesArticulos.Perfiles_TerminalDataTable
+        Using fAdaptador As New CapaUtil.zTableAdapter
+            fAdaptador.FillConParametros(fPerfiles, "Codigo, Descripcion", "Perfiles_Terminal", pFiltro, pParametros, "Codigo", True)
+        End Using
+        For Each fPerfil As DsPerfilesArticulos.Perfiles_TerminalRow In fPerfiles.Rows
+            fLista.Add(New BrabeRo.WebLink_Comandos_InOut.ProfilesListInfo With {.Profile = CInt(fPerfil.Codigo), .ProfileName = If(fPerfil.IsNull("Descripcion"), "", fPerfil.Descripcion)})
+        Next
+        Return fLista
+    End Function
+
+    ''' <summary>
+    ''' What a profile allows the web orders: a profile that exists takes orders and deliveries;
+    ''' an unknown one neither.
+    ''' </summary>
+    Private Function ObtenerRestriccionesPerfil(ByVal idPerfil As Integer) As OrderOptions
+        Dim fExiste As Boolean = New ProfileLineValidator(False).ExisteRegistroEnDisco(CDec(idPerfil))
+        Return New OrderOptions With {.AllowOrders = fExiste, .AllowDelivery = fExiste}
+    End Function
+
+    ''' <summary>
+    ''' Builds the search table nombreRutina (the profile's articles with their article's
+    ''' Es_Vendible) that the filter of datosFiltro (City) names, and counts the rows the filter
+    ''' keeps. The table is kept in textoAuxiliar for ObtenerSuministros_Perfil.
+    ''' </summary>
+    Private Function ObtenerRutinaFiltroPerfil(ByVal datosFiltro As CustomerData.CustomerInfo, ByVal nombreRutina As String, ByVal parametros As List(Of SqlClient.SqlParameter)) As FlagData
+        Me.textoAuxiliar = "(SELECT Articulos_Perfil.*, Articulos.Es_Vendible FROM Articulos_Perfil INNER JOIN Articulos ON Articulos.Codigo = Articulos_Perfil.Cod_Articulo) AS " & nombreRutina
+        Dim fCuenta As New DataTable
+        Using fAdaptador As New CapaUtil.zTableAdapter
+            fAdaptador.FillConParametros(fCuenta, "COUNT(*)", Me.textoAuxiliar, datosFiltro.City, New List(Of SqlClient.SqlParameter)(ClonarParametros(parametros)))
+            If fAdaptador.ErrorCodigo <> 0 OrElse fCuenta.Rows.Count = 0 Then Return New FlagData(0, True)
+        End Using
+        Return New FlagData(CInt(fCuenta.Rows(0)(0)), False)
+    End Function
+
+    ''' <summary>
+    ''' Fills tabla with the rows of the search table ObtenerRutinaFiltroPerfil built that the
+    ''' filter keeps, in Orden (with its paging); False when the query fails.
+    ''' </summary>
+    Private Function ObtenerSuministros_Perfil(ByVal tabla As DsArticulosPerfiles.Articulos_PerfilDataTable, ByVal datosFiltro As CustomerData.CustomerInfo, ByVal parametros As List(Of SqlClient.SqlParameter), ByVal Orden As String) As Boolean
+        Using fAdaptador As New CapaUtil.zTableAdapter
+            fAdaptador.FillConParametros(tabla, "*", Me.textoAuxiliar, datosFiltro.City, New List(Of SqlClient.SqlParameter)(ClonarParametros(parametros)), Orden, True)
+            Return fAdaptador.ErrorCodigo = 0
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Copies of the parameters (a SqlParameter belongs to one command only).
+    ''' </summary>
+    Private Shared Function ClonarParametros(ByVal parametros As List(Of SqlClient.SqlParameter)) As IEnumerable(Of SqlClient.SqlParameter)
+        Return parametros.Select(Function(p) New SqlClient.SqlParameter(p.ParameterName, p.Value))
+    End Function
 
 #End Region
 
