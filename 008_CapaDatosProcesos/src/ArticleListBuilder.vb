@@ -227,4 +227,60 @@ Partial Public Class ArticleListBuilder
 
 #End Region
 
+#Region " PRECIOS POR TALLA Y COLOR "
+
+  ''' <summary>
+  ''' The price row of one size and colour combination of a SAC article: the combination's
+  ''' price of pTipoPrecio with the article's discount for it, its sale price pNivelRebaja (1 to 3,
+  ''' 0 none) and its stock in the warehouse. Nothing when the article has no such combination,
+  ''' or when it has no price or no stock and the matching include flag is off.
+  ''' </summary>
+  Private Function loi(ByVal pArticulo As InternalArticleListDataType, ByVal pTyC As CapaDatos.DsArticulos.Articulos_TyCDataTable, ByVal pTyCStock As CapaDatos.DsArticulos.Articulos_TyC_StockDataTable,
+                       ByVal pD1 As Integer, ByVal pD2 As Integer, ByVal pD3 As Integer, ByVal pTipoPrecio As ArticlePriceType, ByVal pNivelRebaja As Integer, ByVal pCodigoAlmacen As Integer,
+                       ByVal pIncluirSinPrecio As Boolean, ByVal pIncluirSinStock As Boolean) As SAC_DimensionInfo_PriceRow
+    Dim lFiltro As String = String.Format("Articulo = {0} AND D1 = {1} AND D2 = {2} AND D3 = {3}", pArticulo.ArtCode, pD1, pD2, pD3)
+    Dim lFilas() As DataRow = pTyC.Select(lFiltro)
+    If lFilas.Length = 0 Then Return Nothing
+    Dim lCombinacion As CapaDatos.DsArticulos.Articulos_TyCRow = CType(lFilas(0), CapaDatos.DsArticulos.Articulos_TyCRow)
+
+    Dim lFila As New SAC_DimensionInfo_PriceRow With {.ArticleId = pArticulo.ArtCode, .D1LineId = pD1, .D2LineId = pD2, .D3LineId = pD3, .SaleInfo = New Article_SaleInfo}
+    With lFila.SaleInfo
+      Select Case pTipoPrecio
+        Case ArticlePriceType.Price2
+          .Price = lCombinacion.PVP2 : .Discount = pArticulo.Dct2
+        Case ArticlePriceType.Price3
+          .Price = lCombinacion.PVP3 : .Discount = pArticulo.Dct3
+        Case ArticlePriceType.Price4
+          .Price = lCombinacion.PVP4 : .Discount = pArticulo.Dct4
+        Case ArticlePriceType.Price5
+          .Price = lCombinacion.PVP5 : .Discount = pArticulo.Dct5
+        Case Else
+          .Price = lCombinacion.PVP1 : .Discount = pArticulo.Dct1
+      End Select
+      .Price = zDecimales.FPrecioParaTotal(.Price)
+      .PriceWithDiscount = zDecimales.FPrecioParaTotal(.Price - (.Price * .Discount / 100))
+      Select Case pNivelRebaja
+        Case 1
+          .SalePrice = lCombinacion.PReb1 : .SaleDiscount = lCombinacion.DtoReb1
+        Case 2
+          .SalePrice = lCombinacion.PReb2 : .SaleDiscount = lCombinacion.DtoReb2
+        Case 3
+          .SalePrice = lCombinacion.PReb3 : .SaleDiscount = lCombinacion.DtoReb3
+      End Select
+      .OnSale = pNivelRebaja > 0
+      .SalePriceWithDiscount = zDecimales.FPrecioParaTotal(.SalePrice - (.SalePrice * .SaleDiscount / 100))
+      .PriceToApply = .Price
+      .SalePriceToApply = If(.OnSale, .SalePriceWithDiscount, If(.PriceWithDiscount < .Price, .PriceWithDiscount, 0D))
+
+      For Each lStock As DataRow In pTyCStock.Select(lFiltro & " AND Almacen = " & pCodigoAlmacen.ToString())
+        .CurrentStock += If(lStock.IsNull("SA"), 0D, CDec(lStock("SA")))
+      Next
+      If .Price = 0 AndAlso Not pIncluirSinPrecio Then Return Nothing
+      If .CurrentStock = 0 AndAlso Not pIncluirSinStock Then Return Nothing
+    End With
+    Return lFila
+  End Function
+
+#End Region
+
 End Class

@@ -1498,4 +1498,91 @@ Partial Public Class ArticleSynchronizer
         Return New ToggleState(fCodigo, fCodigo <= 9999999999999L)
     End Function
 
+#Region "Búsquedas"
+
+    ''' <summary>
+    ''' The articles of the codes given (the page a profile search chose), in the web selection
+    ''' of pFiltroWeb; the total is the number found.
+    ''' </summary>
+    Public Function lkz(ByVal pCodigos As IEnumerable(Of Long), ByVal pFiltroWeb As BrabeRo.WebLink_Enums.WebArticleFilter) As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult)
+        Dim fCodigos As List(Of Long) = pCodigos.ToList()
+        If fCodigos.Count = 0 Then Return New FilteredCommand(New List(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalArticleListDataType), 0)
+        Dim fFiltro As String = String.Format("Codigo IN ({0})", String.Join(",", fCodigos)) & FiltroWeb(pFiltroWeb)
+        Return BuscarArticulos(fFiltro, New List(Of SqlClient.SqlParameter), "Codigo", -1)
+    End Function
+
+    ''' <summary>
+    ''' One page of the article catalogue: departments pGrupo to pSubgrupo, codes pDesde to pHasta,
+    ''' the description starting with, holding or ending with pCadenaBusqueda (pTipoBusqueda 1, 2, 3),
+    ''' saleable or not (pFiltroActivos 1, 2), the web selection, sorted and paged; the total counts
+    ''' every article the filters keep.
+    ''' </summary>
+    Public Function lkz(ByVal pGrupo As Integer, ByVal pSubgrupo As Integer, ByVal pDesde As Long, ByVal pHasta As Long, ByVal pCadenaBusqueda As String, ByVal pTipoBusqueda As BrabeRo.WebLink_Enums.StringSearchType,
+                        ByVal pFiltroActivos As BrabeRo.WebLink_Enums.BooleanFilter, ByVal pPagina As Integer, ByVal pRegistrosPorPagina As Integer, ByVal pCampoOrdenacion As BrabeRo.WebLink_Enums.ArticleField,
+                        ByVal pTipoOrden As BrabeRo.WebLink_Enums.OrderType, ByVal pFiltroWeb As BrabeRo.WebLink_Enums.WebArticleFilter, ByVal pCodigoAlmacen As Integer, ByVal pIncluirSinStock As Boolean,
+                        ByVal pIncluirSinPrecio As Boolean, ByVal pTipoPrecio As BrabeRo.WebLink_Enums.ArticlePriceType, ByVal pFecha As DateTime) As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult)
+        Dim fParametros As New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@DeptIni", pGrupo), New SqlClient.SqlParameter("@DeptFin", pSubgrupo),
+                                                                    New SqlClient.SqlParameter("@ArtIni", pDesde), New SqlClient.SqlParameter("@ArtFin", pHasta)}
+        Dim fFiltro As String = "Cod_Depto_Venta BETWEEN @DeptIni AND @DeptFin AND Codigo BETWEEN @ArtIni AND @ArtFin"
+        If Not String.IsNullOrEmpty(pCadenaBusqueda) Then
+            Select Case CInt(pTipoBusqueda)
+                Case 1 : fFiltro &= " AND LOWER(Descripcion) LIKE @Desc+'%'"
+                Case 2 : fFiltro &= " AND LOWER(Descripcion) LIKE '%'+@Desc+'%'"
+                Case 3 : fFiltro &= " AND LOWER(Descripcion) LIKE '%'+@Desc"
+            End Select
+            If CInt(pTipoBusqueda) >= 1 AndAlso CInt(pTipoBusqueda) <= 3 Then fParametros.Add(New SqlClient.SqlParameter("@Desc", pCadenaBusqueda.ToLower()))
+        End If
+        Select Case CInt(pFiltroActivos)
+            Case 1 : fFiltro &= " AND Es_Vendible = 1"
+            Case 2 : fFiltro &= " AND Es_Vendible = 0"
+        End Select
+        fFiltro &= FiltroWeb(pFiltroWeb)
+
+        Dim fCampo As String = SortClauseBuilder.Selecc_CampoOrden(pCampoOrdenacion)
+        If fCampo = "Cod_Articulo" OrElse fCampo = "" Then fCampo = "Codigo"
+        Dim fTipo As String = SortClauseBuilder.SelecTipoOrden(pTipoOrden)
+        Dim fOrden As String = fCampo & If(fTipo = "", "", " " & fTipo)
+        Dim fTotal As Integer = -1
+        If pPagina > 0 AndAlso pRegistrosPorPagina > 0 Then
+            Dim fCuenta As New DataTable
+            Using fAdaptador As New zTableAdapter
+                fAdaptador.FillConParametros(fCuenta, "COUNT(*)", "Articulos", fFiltro, fParametros.Select(Function(p) New SqlClient.SqlParameter(p.ParameterName, p.Value)).ToList())
+                If fAdaptador.ErrorCodigo <> 0 OrElse fCuenta.Rows.Count = 0 Then Return New FilteredCommand(FilteredCommand.FilteredCommandStep.Failed)
+            End Using
+            fTotal = CInt(fCuenta.Rows(0)(0))
+            fOrden &= String.Format(" OFFSET {0} ROWS FETCH NEXT {1} ROWS ONLY", (pPagina - 1) * pRegistrosPorPagina, pRegistrosPorPagina)
+        End If
+        Return BuscarArticulos(fFiltro, fParametros, fOrden, fTotal)
+    End Function
+
+    Private Shared Function FiltroWeb(ByVal pFiltroWeb As BrabeRo.WebLink_Enums.WebArticleFilter) As String
+        Select Case pFiltroWeb
+            Case BrabeRo.WebLink_Enums.WebArticleFilter.OnlyWebArticles : Return " AND Articulo_Web = 1"
+            Case BrabeRo.WebLink_Enums.WebArticleFilter.OnlyNonWebArticles : Return " AND (Articulo_Web = 0 OR Articulo_Web IS NULL)"
+        End Select
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The articles of the filter in the order given, as the web list carries them; pTotal -1 counts
+    ''' the rows read.
+    ''' </summary>
+    Private Function BuscarArticulos(ByVal pFiltro As String, ByVal pParametros As List(Of SqlClient.SqlParameter), ByVal pOrden As String, ByVal pTotal As Integer) As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult)
+        Dim fArticulos As New DsArticulos.ArticulosDataTable
+        Using fAdaptador As New zTableAdapter
+            fAdaptador.FillConParametros(fArticulos, "*", "Articulos", pFiltro, pParametros, pOrden, True)
+            If fAdaptador.ErrorCodigo <> 0 Then Return New FilteredCommand(FilteredCommand.FilteredCommandStep.Failed)
+        End Using
+        Dim fMapeador As ArticleOrderMapper = If(mapeadorArticulos, New ArticleOrderMapper)
+        Dim fLista As New List(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalArticleListDataType)
+        For Each fFila As DsArticulos.ArticulosRow In fArticulos.Rows
+            Dim fArticulo As New LantaZa.WebLink_ComandosEncriptados_InOut.InternalArticleListDataType
+            fMapeador.MapArticleToExport(fFila, fArticulo)
+            fLista.Add(fArticulo)
+        Next
+        Return New FilteredCommand(fLista, If(pTotal < 0, fLista.Count, pTotal))
+    End Function
+
+#End Region
+
 End Class
