@@ -16,7 +16,7 @@ Public Class ArticleSearchForm
     ''' Shows the dialog modally; returns resultValue only after the cashier closes it.
     ''' </summary>
     Public Overloads Function VerFormulario() As Object
-        FechaAviso = Nothing
+        resultValue = Nothing
         ShowDialog()
         Return resultValue
     End Function

@@ -14,6 +14,20 @@ Partial Public Class BalanceImporter
     Private codeLength As Decimal
     Private isProcessed As Boolean
     Private errorsFound As Boolean
+    Private scaleModel As ScaleHeaderValidator.TipoFicheroBalanza
+
+    ''' <summary>
+    ''' A reader of the sales files of the scale configured in Configuracion: the folder they are
+    ''' left in (Fichero_Ruta), their layout (Fichero_Tipo_Balanza) and the width of the article code
+    ''' (from Digito_Inicial_Articulo to Digito_Final_Articulos).
+    ''' </summary>
+    Public Sub New(ByVal Configuracion As CapaDatos.DsConfigBalanzas.Config_BalanzasRow)
+        scaleFolder = If(Configuracion.IsNull("Fichero_Ruta"), "", Configuracion.Fichero_Ruta)
+        scaleModel = CType(If(Configuracion.IsNull("Fichero_Tipo_Balanza"), 0, Configuracion.Fichero_Tipo_Balanza), ScaleHeaderValidator.TipoFicheroBalanza)
+        If Not Configuracion.IsNull("Digito_Inicial_Articulo") AndAlso Not Configuracion.IsNull("Digito_Final_Articulos") Then
+            codeLength = Configuracion.Digito_Final_Articulos - Configuracion.Digito_Inicial_Articulo + 1
+        End If
+    End Sub
 
     Public ReadOnly Property IsLoaded() As Boolean
         Get

@@ -64,7 +64,7 @@ Partial Public Class InvoiceCommandService
         Dim terminalConfig As PosTerminalConfig
 
         Dim optionsStatus = terminalOptions.GetStatus()
-        If optionsStatus <> ProductOptions.ProductOptionsKind.Correcto Then
+        If optionsStatus <> ProductOptions.ProductOptionsKind.ProductOptionsKindZero Then
             _log.AnyadirMensaje(String.Format("  Imposible facturar: Error al obtener ParamTpv {0}", CInt(optionsStatus)))
             Return New InvoiceResult(optionsStatus)
         End If

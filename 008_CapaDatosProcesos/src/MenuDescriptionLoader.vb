@@ -6,9 +6,9 @@ Partial Public Class MenuDescriptionLoader
     Private _config As ConfigRecord
     Private _lectorAjustes As SettingsReader
     Private _CacheDiccPluMenuBase As Dictionary(Of Decimal, Dictionary(Of Integer, String))
-    Private _lockCacheDiccPluMenuBase As Object
+    Private _lockCacheDiccPluMenuBase As New Object
     Private _CacheDiccPluMenus As Dictionary(Of Integer, Dictionary(Of Decimal, Dictionary(Of Integer, String)))
-    Private _lockCacheDiccPluMenus As Object
+    Private _lockCacheDiccPluMenus As New Object
 
     ''' <summary>
     ''' crea un diccionario que para cada plu tendra un diccionario con los códigos de los grupos y sus descriptores. 
@@ -163,6 +163,52 @@ Partial Public Class MenuDescriptionLoader
             diccFinal.Add(CInt(rowPlu.Item("Plu")), diccGrupoDescr)
         Next
         Return New MenuPriceTable(diccFinal)
+    End Function
+
+    ''' <summary>
+    ''' For each PLU with a menu definition, its group slots (1 to 9) and the groups' descriptions
+    ''' as the menu definition stores them (no translation); kept in the base cache, so a PLU is
+    ''' read once.
+    ''' </summary>
+    Public Function GetDescriptionsByPlu(listaPLU As List(Of Decimal)) As MenuPriceTable
+        Dim listaPluNoCache As New List(Of Decimal)
+        SyncLock _lockCacheDiccPluMenuBase
+            If _CacheDiccPluMenuBase Is Nothing Then _CacheDiccPluMenuBase = New Dictionary(Of Decimal, Dictionary(Of Integer, String))
+            For Each plu As Decimal In listaPLU
+                If Not _CacheDiccPluMenuBase.ContainsKey(plu) AndAlso Not listaPluNoCache.Contains(plu) Then listaPluNoCache.Add(plu)
+            Next
+        End SyncLock
+        If listaPluNoCache.Count = 0 Then Return New MenuPriceTable(_CacheDiccPluMenuBase)
+
+        Dim sql As New Text.StringBuilder("SELECT Articulos.Codigo AS Plu")
+        For n As Integer = 1 To 9
+            sql.AppendFormat(", DM.CodGrupo{0}, DM.Descripcion{0}", n)
+        Next
+        sql.Append(" FROM Articulos INNER JOIN DefinicionMenu AS DM ON DM.Codigo = Articulos.CodigoAsocMenu WHERE Articulos.Codigo IN (")
+        Dim paramsSQL As New List(Of SqlClient.SqlParameter)
+        For Each plu As Decimal In listaPluNoCache
+            If paramsSQL.Count > 0 Then sql.Append(",")
+            sql.Append("@CodigoPlu" & (paramsSQL.Count + 1).ToString)
+            paramsSQL.Add(New SqlClient.SqlParameter("@CodigoPlu" & (paramsSQL.Count + 1).ToString, plu))
+        Next
+        sql.Append(")")
+        Dim dtPlus As New DataTable
+        If Not If(_sesion, New SessionContext).ejecutarSelect(dtPlus, sql.ToString, paramsSQL) Then
+            Return New MenuPriceTable(MenuPriceTable.MenuPriceTableKind.qError)
+        End If
+
+        SyncLock _lockCacheDiccPluMenuBase
+            For Each rowPlu As DataRow In dtPlus.Rows
+                Dim diccGrupoDescr As New Dictionary(Of Integer, String)
+                For n As Integer = 1 To 9
+                    If Not rowPlu.IsNull("CodGrupo" & n) AndAlso CInt(rowPlu("CodGrupo" & n)) > 0 Then
+                        diccGrupoDescr.Add(n, If(rowPlu.IsNull("Descripcion" & n), "", CStr(rowPlu("Descripcion" & n))))
+                    End If
+                Next
+                _CacheDiccPluMenuBase(CDec(rowPlu("Plu"))) = diccGrupoDescr
+            Next
+        End SyncLock
+        Return New MenuPriceTable(_CacheDiccPluMenuBase)
     End Function
 
 End Class

@@ -3,6 +3,30 @@ Imports CapaUtil
 
 Partial Public Class ProgrammedPriceSync
     Inherits zMantenimiento
+
+#Region "Declaraciones"
+    ''' <summary>
+    ''' The programmed price schedule (PreciosProgramados_Cabecera); Lin(1) its article lines, general
+    ''' (Perfil 0, Tipo 0) and per profile (Tipo 1).
+    ''' </summary>
+    Public prog As DsPreciosProgramados.PreciosProgramados_CabeceraRow
+
+    ''' <summary>
+    ''' The profile whose prices SyncProfilePrices copies into the schedule.
+    ''' </summary>
+    Public prog_Perfil As Decimal
+
+    Public Sub New()
+        MyBase.New(0)
+        Dim Ds As New DsPreciosProgramados
+        EnlaceCabecera(Ds.PreciosProgramados_Cabecera)
+        EnlaceLineas(1, Ds.PreciosProgramados_Lineas)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        prog = DirectCast(dr, DsPreciosProgramados.PreciosProgramados_CabeceraRow)
+    End Sub
+#End Region
 #Region "Tab Regularizar"
     Public Sub SyncArticlePrices(ByVal todosLosArticulos As DsArticulos.ArticulosDataTable, ByVal listaCampos As String)
         Dim encontrado As Boolean = False
