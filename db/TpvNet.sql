@@ -6725,6 +6725,36 @@ CREATE TABLE [dbo].[Proveedores] (
 )
 GO
 
+CREATE TABLE [dbo].[Puntos_Clientes] (
+    [Cod_Cliente] decimal(18, 0) NOT NULL,
+    [Nombre] varchar(255) NULL,
+    [Total_Puntos] decimal(18, 2) NULL,
+    [Ult_Fecha_Mov_Puntos] datetime NULL,
+    [Ult_Terminal] decimal(5, 0) NULL,
+    CONSTRAINT [PK_Puntos_Clientes] PRIMARY KEY ([Cod_Cliente])
+)
+GO
+
+CREATE TABLE [dbo].[Puntos_Manuales] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Codigo_Cliente] decimal(18, 0) NULL,
+    [Fecha] datetime NULL,
+    [Motivo] varchar(255) NULL,
+    [Puntos] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Puntos_Manuales] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Puntos_ManualesSDO] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Codigo_Cliente] decimal(18, 0) NULL,
+    [Fecha] datetime NULL,
+    [Motivo] varchar(255) NULL,
+    [Puntos] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Puntos_ManualesSDO] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Puntos_Historico] (
     [Fecha] datetime NOT NULL,
     [Nlinea] decimal(5, 0) NOT NULL,
