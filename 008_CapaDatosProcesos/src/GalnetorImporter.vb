@@ -3,7 +3,7 @@ Partial Public Class GalnetorImporter
     ''' <summary>
     ''' Amount of a digits-only field with two implied decimals: "12345" is 123.45.
     ''' </summary>
-    Private Shared Function PrecioDesdeDigitos(ByVal pDigitos As String) As Decimal
+    Friend Shared Function PrecioDesdeDigitos(ByVal pDigitos As String) As Decimal
         Return CapaUtil.zDecimales.CDecRenverel(pDigitos, 0) / 100
     End Function
 

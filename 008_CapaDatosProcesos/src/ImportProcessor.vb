@@ -253,7 +253,7 @@ salif:
                         GoTo sigl
                     End If
                     ' Cost price field, columns 67 to 73.
-                    dpreciocoste = zPrecio_Import(sto(8))
+                    dpreciocoste = GalnetorImporter.PrecioDesdeDigitos(sto(8))
                     If Not CapaUtil.zRutinas.IsNumericoPuro(sto(10)) Then
                         If bimporta Then
                             sbrapport &= String.Format("EL CAMPO DE PRECIO DE VENTA ({0}) NO TIENE UN FORMATO VÁLIDO >>> {1}", sto(10), slinea) & vbCrLf
@@ -261,7 +261,7 @@ salif:
                         GoTo sigl
                     End If
                     ' Selling price field, columns 81 to 87. It is stored as all five PVP levels.
-                    dpvp = zPrecio_Import(sto(10))                      'Precio de venta
+                    dpvp = GalnetorImporter.PrecioDesdeDigitos(sto(10))                      'Precio de venta
 
                     RaiseEvent StatusReported("CREANDO ARTÍCULO: " & dcodigo_articulo)
 
@@ -659,13 +659,13 @@ sigl:
                     End If
                     Continue For
                 End If
-                If Not FechaValida(sto(5)) Then
+                If Not ArticleImporter2.EsFechaValida(sto(5)) Then
                     If bimporta Then
                         sbrapport &= String.Format("LA FECHA INICIAL {0} NO ES VÁLIDA >>> {1}", sto(5), slinea) & vbCrLf
                     End If
                     Continue For
                 End If
-                If Not FechaValida(sto(6)) Then
+                If Not ArticleImporter2.EsFechaValida(sto(6)) Then
                     If bimporta Then
                         sbrapport &= String.Format("LA FECHA FINAL {0} NO ES VÁLIDA >>> {1}", sto(6), slinea) & vbCrLf
                     End If
@@ -692,7 +692,7 @@ sigl:
                     End If
                     Continue For
                 End If
-                dpvp = zPrecio_Import(sto(8)) 'Precio de venta
+                dpvp = GalnetorImporter.PrecioDesdeDigitos(sto(8)) 'Precio de venta
 
                 RaiseEvent StatusReported("CREANDO OFERTA PARA EL ARTÍCULO: " & dcodigo_articulo)
                 If oal.Leer(dcodigo_articulo) Then
@@ -995,7 +995,7 @@ sigl:
                 scodigo_articulo = scodigo_articulo.TrimStart("0"c)
                 If scodigo_articulo.Substring(0, 1) = "." Then scodigo_articulo = "0" & scodigo_articulo
                 scodigo_articulo = scodigo_articulo.Replace(".", "")
-                dcosteneto = zPrecio_Import(scodigo_articulo)
+                dcosteneto = GalnetorImporter.PrecioDesdeDigitos(scodigo_articulo)
 
                 If Not CapaUtil.zRutinas.IsNumericoPuro(sto(11)) Then
                     If bimporta Then
@@ -1010,7 +1010,7 @@ sigl:
                 scodigo_articulo = scodigo_articulo.TrimStart("0"c)
                 If scodigo_articulo.Substring(0, 1) = "." Then scodigo_articulo = "0" & scodigo_articulo
                 scodigo_articulo = scodigo_articulo.Replace(".", "")
-                dIVA = zPrecio_Import(scodigo_articulo)
+                dIVA = GalnetorImporter.PrecioDesdeDigitos(scodigo_articulo)
 
                 ' The VAT code is found by its rate. A rate with no row drops the line.
                 liva.Fill(viva, "*", "Iva", "Iva=" & CapaUtil.zSQL.Numero(dIVA), "", False, True, "")

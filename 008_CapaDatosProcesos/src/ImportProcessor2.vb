@@ -300,7 +300,7 @@ Partial Public Class ImportProcessor2
                     End If
 
                   Else
-                    Dim costPrice As Decimal = ahbw(fields(8))
+                    Dim costPrice As Decimal = GalnetorImporter.PrecioDesdeDigitos(fields(8))
 
                     If Not CapaUtil.zRutinas.IsNumericoPuro(fields(10)) Then
                       If writeReport Then
@@ -308,7 +308,7 @@ Partial Public Class ImportProcessor2
                       End If
 
                     Else
-                      Dim salePrice As Decimal = ahbw(fields(10))
+                      Dim salePrice As Decimal = GalnetorImporter.PrecioDesdeDigitos(fields(10))
 
                       If Not CapaUtil.zRutinas.IsNumericoPuro(fields(15)) Then
                         If writeReport Then
@@ -785,12 +785,12 @@ Partial Public Class ImportProcessor2
                   End If
 
                 Else
-                  If Not blct(fields(5)) Then
+                  If Not ArticleImporter2.EsFechaValida(fields(5)) Then
                     If writeReport Then
                       report &= String.Format("LA FECHA INICIAL {0} NO ES VÁLIDA >>> {1}", fields(5), trimmedLine) & vbCrLf
                     End If
 
-                  ElseIf Not blct(fields(6)) Then
+                  ElseIf Not ArticleImporter2.EsFechaValida(fields(6)) Then
                     If writeReport Then
                       report &= String.Format("LA FECHA FINAL {0} NO ES VÁLIDA >>> {1}", fields(6), trimmedLine) & vbCrLf
                     End If
@@ -813,7 +813,7 @@ Partial Public Class ImportProcessor2
                       End If
 
                     Else
-                      Dim offerPrice As Decimal = ahbw(fields(8))
+                      Dim offerPrice As Decimal = GalnetorImporter.PrecioDesdeDigitos(fields(8))
                       RaiseEvent Progress("CREANDO OFERTA PARA EL ARTÍCULO: " & code)
 
                       ' Only an existing article gets an offer. Offer type 1, with the file's
@@ -1116,7 +1116,7 @@ Partial Public Class ImportProcessor2
                               text = fields(9)
                               ' The 8-digit price has 6 integer and 2 decimal digits. The dot is
                               ' inserted, leading zeros are stripped, a lone leading dot is given
-                              ' a "0", and the dot is removed again, so ahbw receives the digits
+                              ' a "0", and the dot is removed again, so PrecioDesdeDigitos receives the digits
                               ' only. For example, "00012345" becomes "12345" and "00000045"
                               ' becomes "045".
                               text = text.Substring(0, 6) & "." & text.Substring(6, 2)
@@ -1125,7 +1125,7 @@ Partial Public Class ImportProcessor2
                                 text = "0" & text
                               End If
                               text = text.Replace(".", "")
-                              Dim price As Decimal = ahbw(text)
+                              Dim price As Decimal = GalnetorImporter.PrecioDesdeDigitos(text)
 
                               If Not CapaUtil.zRutinas.IsNumericoPuro(fields(11)) Then
                                 If writeReport Then
@@ -1143,7 +1143,7 @@ Partial Public Class ImportProcessor2
                                   text = "0" & text
                                 End If
                                 text = text.Replace(".", "")
-                                Dim vatRate As Decimal = ahbw(text)
+                                Dim vatRate As Decimal = GalnetorImporter.PrecioDesdeDigitos(text)
 
                                 ' The line's VAT code is looked up by its rate, and both the code
                                 ' and the file's rate are stored on the line. A rate missing from

@@ -376,7 +376,7 @@ Partial Public Class ImportProcessor3
                         fields(9) = fields(9).TrimStart({"0"c})
                         If fields(9).Substring(0, 1) = "." Then fields(9) = "0" & fields(9)
                         fields(9) = fields(9).Replace(".", "")
-                        price = ahcb(fields(9))
+                        price = ImportePrecioDigitos(fields(9))
                         description = fields(4)
                         ' Article is reused for every line; Leer or Nuevo loads the current code
                         ' each time. An existing article is changed only when SobreArticulos
@@ -627,12 +627,12 @@ Partial Public Class ImportProcessor3
                                 Continue For
                             End If
                             ' This is the same ten-digit conversion as for article prices. For
-                            ' example, "0000098750" reaches ahcb as "98750".
+                            ' example, "0000098750" reaches ImportePrecioDigitos as "98750".
                             fields(4) = fields(4).Substring(0, 6) & "." & fields(4).Substring(6, 4)
                             fields(4) = fields(4).TrimStart({"0"c})
                             If fields(4).Substring(0, 1) = "." Then fields(4) = "0" & fields(4)
                             fields(4) = fields(4).Replace(".", "")
-                            offerPrice = ahcb(fields(4))
+                            offerPrice = ImportePrecioDigitos(fields(4))
 
                             'COMPRUEBA LA FECHA INICIO
                             If Not zRutinas.IsNumericoPuro(fields(7)) Then
@@ -644,13 +644,13 @@ Partial Public Class ImportProcessor3
                                     Continue For
                                 Else
                                     ' The text is rearranged as day/month/year only for the IsDate
-                                    ' check. blcv below receives the original eight digits.
+                                    ' check. ConvertirFecha below receives the original eight digits.
                                     dateText = fields(7).Substring(6, 2) & "/" & fields(7).Substring(4, 2) & "/" & fields(7).Substring(0, 4)
                                     If Not IsDate(dateText) Then
                                         If report Then reportText &= String.Format("LA FECHA INICIAL {0} ES INCORRECTA >>> {1}", dateText, line) & vbNewLine
                                         Continue For
                                     End If
-                                    startDate = blcv(fields(7))
+                                    startDate = ArticleImporter2.ConvertirFecha(fields(7))
                                 End If
                             End If
 
@@ -668,7 +668,7 @@ Partial Public Class ImportProcessor3
                                         If report Then reportText &= String.Format("LA FECHA FINAL {0} ES INCORRECTA >>> {1}", dateText, line) & vbNewLine
                                         Continue For
                                     End If
-                                    endDate = blcv(fields(8))
+                                    endDate = ArticleImporter2.ConvertirFecha(fields(8))
                                 End If
                             End If
 
@@ -924,7 +924,7 @@ Partial Public Class ImportProcessor3
                                 Next
 
                                 'COMPROBAMOS LA FECHA DEL MOVIMIENTO
-                                If Not blcu(headerFields(5)) Then
+                                If Not ArticleImporter2.EsFechaValida(headerFields(5)) Then
                                     noteFailed = True
                                     If report Then
                                         reportText &= String.Format("LA FECHA DEL ALBARÁN DE COMPRA: {0} ES INCORRECTA >>> {1}", headerFields(5), line) & vbNewLine
@@ -932,7 +932,7 @@ Partial Public Class ImportProcessor3
                                     End If
                                     Exit For
                                 End If
-                                noteDate = blcv(headerFields(5))
+                                noteDate = ArticleImporter2.ConvertirFecha(headerFields(5))
 
                                 'GENERAMOS EL ALBARÁN DE COMPRA
                                 'TOMAMOS EL NUMERO DE ALBARAN DEL PROVEEDOR
@@ -1020,7 +1020,7 @@ Partial Public Class ImportProcessor3
                                     If report Then reportText &= String.Format("EL CAMPO 'UNIDADES' {0} NO ES CORRECTO >>> {1}", lineFields(4), line) & vbNewLine
                                     Continue For
                                 End If
-                                units = ahcc(unitsText)
+                                units = UnidadesDigitos(unitsText)
                                 units = sign * units
 
                                 'COMPROBAMOS EL IMPORTE UNITARIO
@@ -1028,7 +1028,7 @@ Partial Public Class ImportProcessor3
                                     If report Then reportText &= String.Format("EL CAMPO 'IMPORTE UNITARIO' {0} NO ES CORRECTO >>> {1}", lineFields(6), line) & vbNewLine
                                     Continue For
                                 End If
-                                unitPrice = ahcb(lineFields(6))
+                                unitPrice = ImportePrecioDigitos(lineFields(6))
 
                                 'COMPROBAMOS EL TIPO DE IVA'S
                                 If lineFields(8) <> "N" And lineFields(8) <> "R" And lineFields(8) <> "S" And lineFields(8) <> "E" Then
@@ -1133,5 +1133,19 @@ Partial Public Class ImportProcessor3
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Amount of a digits-only price field with four implied decimals: "98750" is 9.8750.
+    ''' </summary>
+    Private Shared Function ImportePrecioDigitos(ByVal digitos As String) As Decimal
+        Return zDecimales.CDecRenverel(digitos, 0) / 10000
+    End Function
+
+    ''' <summary>
+    ''' Quantity of a digits-only units field with three implied decimals: "00001500" is 1.500.
+    ''' </summary>
+    Private Shared Function UnidadesDigitos(ByVal digitos As String) As Decimal
+        Return zDecimales.CDecRenverel(digitos, 0) / 1000
+    End Function
 
 End Class

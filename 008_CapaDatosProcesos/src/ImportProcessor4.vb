@@ -834,7 +834,7 @@ Partial Public Class ImportProcessor4
                         ' must be "D"; any other value is refused as a rectification.
                         If beca.GetUpperBound(0) >= Campo_FechaDocumento Then
                             Dim esFechaCorrecta As Date
-                            If Not FechaCorrecta(beca(2)) Then
+                            If Not ArticleImporter2.EsFechaValida(beca(2)) Then
                                 'La fecha no es correcta
                                 ContErroresFichero = True
                                 If lRapport Then
@@ -843,7 +843,7 @@ Partial Public Class ImportProcessor4
                                 Exit For
                             Else
                                 'La fecha ES correcta
-                                esFechaCorrecta = FechaDeZensalix(beca(2))
+                                esFechaCorrecta = ArticleImporter2.ConvertirFecha(beca(2))
 
                                 If beca(4) <> "D" Then
                                     ContErroresFichero = True

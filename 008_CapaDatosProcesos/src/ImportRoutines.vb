@@ -793,9 +793,9 @@ Partial Public Class ImportRoutines
                             recordType = fields(0)
                             If recordType = "CAB" Then
                                 If fields.GetUpperBound(0) >= minHeaderFields Then
-                                    ' Field 2 must pass gsr before bjyi converts it. The date
+                                    ' Field 2 must pass EsFechaValida before ConvertirFecha converts it. The date
                                     ' becomes both the note date and the delivery date.
-                                    If Not gsr(fields(2)) Then
+                                    If Not ArticleImporter2.EsFechaValida(fields(2)) Then
                                         hasErrors = True
                                         If writeReport Then
                                             report &= String.Format("LA FECHA DEL ALBARÁN DE COMPRA: {0} ES INCORRECTA >>> {1}", fields(2), line) & vbCrLf
@@ -805,7 +805,7 @@ Partial Public Class ImportRoutines
                                         ' still renamed further down.
                                         Exit For
                                     End If
-                                    noteDate = bjyi(fields(2))
+                                    noteDate = ArticleImporter2.ConvertirFecha(fields(2))
                                     ' Field 4 must be "D". Any other value rejects the whole file.
                                     If fields(4) <> "D" Then
                                         hasErrors = True

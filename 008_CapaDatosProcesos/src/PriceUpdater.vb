@@ -20,7 +20,7 @@ Public Class PriceUpdater
         Dim Tran As CapaUtil.zTransaction
 
         Try
-            Tran = CapaUtil.zTransactionManager.NewTransaction(CapaUtil.zTransactionManager.TipoTransaccion.Requiere)
+            Tran = CapaUtil.zTransactionManager.NewTransaction(CapaUtil.zTransactionManager.TipoTransaccion.Nueva_o_Existente)
             Try
 
                 ' Only this terminal's temporary price rows are read. The later profile and
@@ -65,7 +65,7 @@ Public Class PriceUpdater
                                 For Each qTarifaFacturar In Art.Lin(6).Select("Codigo_Tarifa = " & pTarifas(j))
                                     nIVA = Art.Article.Codigo_IVA_Venta
 
-                                    cka.aiko(nIVA, pIVA, 0)
+                                    TaxCalculator.ObtenerPorcentajes(nIVA, pIVA, 0)
 
                                     Din.Asignar(Precios_Temporal.Precio, pIVA, True, 0)
 
@@ -84,7 +84,7 @@ Public Class PriceUpdater
                             For Each qTarifaFacturar In Art.Lin(6).Select
                                 nIVA = Art.Article.Codigo_IVA_Venta
 
-                                cka.aiko(nIVA, pIVA, 0)
+                                TaxCalculator.ObtenerPorcentajes(nIVA, pIVA, 0)
 
                                 Din.Asignar(Precios_Temporal.Precio, pIVA, True, 0)
 
@@ -114,7 +114,7 @@ Public Class PriceUpdater
                                 ' Unlike the article loop, this applies every temporary row,
                                 ' including rows with no price flagged.
                                 For Each Precios_Temporal In TPrecios_Temporales.Select
-                                    Per.ajce(Precios_Temporal.Articulo, Precios_Temporal.Precio, _
+                                    Per.AplicarPrecioTemporal(Precios_Temporal.Articulo, Precios_Temporal.Precio, _
                                           Precios_Temporal.Precio1, Precios_Temporal.Precio2, Precios_Temporal.Precio3, _
                                           Precios_Temporal.Precio4, Precios_Temporal.Precio5)
 
@@ -145,7 +145,7 @@ Public Class PriceUpdater
                     For Each Perfil In TPerfiles.Select
                         If Per.LeerConBloqueo(False, Perfil.Codigo) = True Then
                             For Each Precios_Temporal In TPrecios_Temporales.Select
-                                Per.ajce(Precios_Temporal.Articulo, Precios_Temporal.Precio, _
+                                Per.AplicarPrecioTemporal(Precios_Temporal.Articulo, Precios_Temporal.Precio, _
                                       Precios_Temporal.Precio1, Precios_Temporal.Precio2, Precios_Temporal.Precio3, _
                                       Precios_Temporal.Precio4, Precios_Temporal.Precio5)
 
@@ -184,9 +184,9 @@ Public Class PriceUpdater
                                 Dim nIVA As Decimal
                                 ' The VAT code here is taken from the customer, not from the
                                 ' article as in the tariff steps.
-                                nIVA = Cli.aghr.Codigo_Iva
+                                nIVA = Cli.CustomerRow.Codigo_Iva
 
-                                cka.aiko(nIVA, pIVA, 0)
+                                TaxCalculator.ObtenerPorcentajes(nIVA, pIVA, 0)
 
                                 Din.Asignar(Precios_Temporal.Precio, pIVA, True, 0)
 

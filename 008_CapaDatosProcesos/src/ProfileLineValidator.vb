@@ -497,4 +497,21 @@ Partial Public Class ProfileLineValidator
         ' Marks the line as filled from the article.
         DrPerfil.ArticuloModificado = True
     End Sub
+    ''' <summary>
+    ''' A terminal's temporary price of an article written into the profile's line for it: the
+    ''' price types marked (pPrecio1 to pPrecio5) take pPrecio. A profile without the article is
+    ''' left as it is.
+    ''' </summary>
+    Public Sub AplicarPrecioTemporal(ByVal pArticulo As Decimal, ByVal pPrecio As Decimal, ByVal pPrecio1 As Boolean, ByVal pPrecio2 As Boolean,
+                                     ByVal pPrecio3 As Boolean, ByVal pPrecio4 As Boolean, ByVal pPrecio5 As Boolean)
+        For Each fFila As DsPerfilesArticulos.Articulos_PerfilRow In Lin(2).Select()
+            If fFila.Cod_Articulo <> pArticulo Then Continue For
+            If pPrecio1 Then fFila.PVP1 = pPrecio
+            If pPrecio2 Then fFila.PVP2 = pPrecio
+            If pPrecio3 Then fFila.PVP3 = pPrecio
+            If pPrecio4 Then fFila.PVP4 = pPrecio
+            If pPrecio5 Then fFila.PVP5 = pPrecio
+        Next
+    End Sub
+
 End Class
