@@ -1477,9 +1477,14 @@ Partial Public Class ArticlePriceCalculator
     ''' also without invitation.
     ''' </summary>
     Private Sub rrv(ByRef slot As PriceSlot)
+        Dim fila As DataRow = If(ProfileArticleRow IsNot Nothing, CType(ProfileArticleRow, DataRow), ArticleRow)
+        Dim conRebajas As Boolean = False
+        For n As Integer = 1 To 3
+            If Valor(fila, "Precio_Rebajas_" & n) <> 0 OrElse Valor(fila, "Dto_Rebajas_" & n) <> 0 Then conRebajas = True
+        Next
+        If Not conRebajas Then Return
         Dim nivel As Integer = NivelRebajas()
         If nivel = 0 Then Return
-        Dim fila As DataRow = If(ProfileArticleRow IsNot Nothing, CType(ProfileArticleRow, DataRow), ArticleRow)
         Dim precio As Decimal = Valor(fila, "Precio_Rebajas_" & nivel)
         Dim dto As Decimal = Valor(fila, "Dto_Rebajas_" & nivel)
         If precio = 0 AndAlso dto = 0 Then Return
