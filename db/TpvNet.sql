@@ -8074,13 +8074,6 @@ CREATE TABLE [dbo].[TerminalesBloqueosAperturaCaja] (
 )
 GO
 
-CREATE TABLE [dbo].[TipoAlbaranCompra] (
-    [Codigo] decimal(3, 0) NOT NULL,
-    [Descripcion] varchar(255) NULL,
-    CONSTRAINT [PK_TipoAlbaranCompra] PRIMARY KEY ([Codigo])
-)
-GO
-
 CREATE TABLE [dbo].[Tpv_Articulos] (
     [Codigo] decimal(18, 2) NOT NULL,
     [Descripcion] nvarchar(40) NULL,
