@@ -289,4 +289,48 @@ Partial Public Class BalanceImporter
 
     End Function
 
+    ''' <summary>
+    ''' Prefix of the code a ticket or delivery note sent to the scale carries (CadenaBalanza:
+    ''' prefix, number and terminal); credit notes carry TotalTax instead.
+    ''' </summary>
+    Public Prefijo As Decimal
+
+    ''' <summary>
+    ''' Sends a sale to the scale (a scale-sending terminal's tickets become the scale's delivery
+    ''' notes): its lines go to a file named by its code in the scale's folder. False when it
+    ''' cannot be written.
+    ''' </summary>
+    Public Function Enviar(ByVal documento As DocumentoVenta) As Boolean
+        Return EscribirDocumento(documento, Prefijo)
+    End Function
+
+    ''' <summary>
+    ''' Sends a credit note to the scale, as Enviar does a sale, under the credit notes' prefix.
+    ''' </summary>
+    Public Function pth(ByVal documento As DocumentoVenta) As Boolean
+        Return EscribirDocumento(documento, TotalTax)
+    End Function
+
+    ''' <summary>
+    ''' One line per article line of the document: PLU;units;price;amount.
+    ''' </summary>
+    Private Function EscribirDocumento(ByVal documento As DocumentoVenta, ByVal prefijoCodigo As Decimal) As Boolean
+        If documento Is Nothing OrElse String.IsNullOrEmpty(scaleFolder) Then Return False
+        Dim codigo As String = prefijoCodigo.ToString() & documento.Cabecera.Numero.ToString().PadLeft(6, "0"c) & documento.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
+        Dim texto As New System.Text.StringBuilder
+        For Each linea As CapaDatos.DsDocumentos.Documentos_LineasRow In documento.Lin(1).Select()
+            texto.AppendLine(String.Join(";", linea.PLU.ToString(Globalization.CultureInfo.InvariantCulture), linea.Unidades.ToString(Globalization.CultureInfo.InvariantCulture),
+                                         linea.Precio.ToString(Globalization.CultureInfo.InvariantCulture), linea.Total_Linea.ToString(Globalization.CultureInfo.InvariantCulture)))
+        Next
+        Try
+            IO.Directory.CreateDirectory(scaleFolder)
+            IO.File.WriteAllText(IO.Path.Combine(scaleFolder, codigo & ".txt"), texto.ToString(), System.Text.Encoding.GetEncoding(1252))
+            isProcessed = True
+            Return True
+        Catch ex As Exception
+            errorsFound = True
+            Return False
+        End Try
+    End Function
+
 End Class
