@@ -8,25 +8,36 @@ Imports CapaDatos
 Partial Public Class TerminalConfigForm
     Inherits zFormBase
 
+    ''' <summary>
+    ''' The terminal being edited: its header and its price types by shift (the shifts grid).
+    ''' </summary>
+    Private Terminal As New TerminalMaintenanceValidator(True, False, False, False, False)
+
+    Private Sub ActivateTable(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = Terminal
+        c.Ref_DataSet = DsTerminales
+        c.AddBs(TerminalsBindingSource)
+        c.AddBs(bsDatos1)
+    End Sub
 
     ''' <summary>
     ''' Registers the editable controls and the tabs grid columns with zFocos, using the type, third
     ''' argument and restriction given per entry.
     ''' </summary>
-    Private Sub BindControls(ByVal zFocos As zClsFoco)
+    Private Sub BindControls(ByVal zFocos As zClsFoco) Handles Me.cfg_OrdenControles
         ' Columns.Add fails on a key the band already has, so the column is added only when
         ' missing. It must exist before the bindings below, because zrTurno writes into it and it
         ' is registered as a column of its own.
-        If Not Me.TabsGrid.DisplayLayout.Bands.Item(0).Columns.Exists("Descripcion") Then
-            Me.TabsGrid.DisplayLayout.Bands.Item(0).Columns.Add("Descripcion")
+        If Not Me.ShiftsGrid.DisplayLayout.Bands.Item(0).Columns.Exists("Descripcion") Then
+            Me.ShiftsGrid.DisplayLayout.Bands.Item(0).Columns.Add("Descripcion")
         End If
 
         ' Lookup for the Turno column: searches Turnos by Codigo and puts the matching Descripcion
         ' into this row's Descripcion column, so that column has to stay in the grid.
         Dim zrTurno As New zClsRestriccion(zModTipos.TipoRes.GridNoEditable) With {.ColumnaBotonBusqueda = True, .SQL_Tabla = "Turnos", .SQL_Columnas = "Codigo,Descripcion", .GridInfo_Tabla = "Turnos",
                                                                                  .GridInfo_Buscar = "Codigo", .GridInfo_Mostrar = "Descripcion", .GridInfo_ColumnaDestino = "Descripcion"}
-        ' One instance is shared by every copy and repetition count editor below, so a change here
-        ' alters all five.
+        ' One instance is shared by every series printer editor below, so a change here alters all
+        ' five.
         Dim zrDescuento As New zClsRestriccion(zModTipos.TipoRes.Precio) With {.MostrarMoneda = False}
 
         With zFocos
@@ -51,26 +62,27 @@ Partial Public Class TerminalConfigForm
 
 
             'Además del control, introducimos el rm
-            .AddGrid(TabsGrid, zModTipos.TipoRes.GridEditable)
+            .AddGrid(ShiftsGrid, zModTipos.TipoRes.GridEditable)
             ' Codigo and Linea share the ordinal type, unlike the description column.
-            .AddGridR(TabsGrid, "Codigo", zModTipos.TipoRes.Numerico9)
-            .AddGridR(TabsGrid, "Linea", zModTipos.TipoRes.Numerico9)
-            .AddGridR(TabsGrid, "Turno", , , zrTurno)
-            .AddGridR(TabsGrid, "Descripcion", zModTipos.TipoRes.Ninguna)
-            .AddGridR(TabsGrid, "Tipo_Precio", , 1)
+            .AddGridR(ShiftsGrid, "Codigo", zModTipos.TipoRes.Numerico9)
+            .AddGridR(ShiftsGrid, "Linea", zModTipos.TipoRes.Numerico9)
+            .AddGridR(ShiftsGrid, "Turno", , , zrTurno)
+            .AddGridR(ShiftsGrid, "Descripcion", zModTipos.TipoRes.Ninguna)
+            .AddGridR(ShiftsGrid, "Tipo_Precio", , 1)
 
-            ' Each selector is followed by its count editors. These are numeric with third
-            ' argument 0 and use zrDescuento, which hides the currency symbol.
-            .Add(CopiesSelector)
+            ' Each series editor (counter, tables, rectifying) is followed by its printer editors.
+            ' These are numeric with third argument 0 and use zrDescuento, which hides the currency
+            ' symbol.
+            .Add(Series1Editor)
             .Add(TicketCopiesEditor, zModTipos.TipoRes.Numerico, 0, zrDescuento)
             .Add(ReceiptCopiesEditor, zModTipos.TipoRes.Numerico, 0, zrDescuento)
 
-            .Add(RepeatSelector)
+            .Add(Series2Editor)
             .Add(NumberingEditor, zModTipos.TipoRes.Numerico, 0, zrDescuento)
             .Add(RepeatMaxEditor, zModTipos.TipoRes.Numerico, 0, zrDescuento)
 
-            .Add(ExtraSelector)
-            .Add(ExtraCountEditor, zModTipos.TipoRes.Numerico, 0, zrDescuento)
+            .Add(RectifyingSeriesEditor)
+            .Add(Impresora_Fra_Rectificativas, zModTipos.TipoRes.Numerico, 0, zrDescuento)
 
 
             .Add(Aparca_Tic_Empleado, , 0)

@@ -11,7 +11,7 @@ Partial Public Class TerminalConfigForm
     ''' maintenance button gets the form type to open. Run this after ShiftsGrid is bound, because
     ''' the band columns it touches come from the data.
     ''' </summary>
-    Private Sub ConfigureLookupsAndGrid()
+    Private Sub ConfigureLookupsAndGrid() Handles Me.cfg_ConfigurarControles
 
         ''CARGA CONTROLES
         CodigoBuscar.Cfg01_ControlEnlace = Codigo
@@ -84,7 +84,7 @@ Partial Public Class TerminalConfigForm
         NumberingLookupButton.Cfg02_TablaSQL = "Impresoras"
         NumberingLookupButton.Cfg03_ColumnasSQL = "Codigo,Nombre"
 
-        ExtraPrinterLookupButton.Cfg01_ControlEnlace = ExtraPrinterEditor
+        ExtraPrinterLookupButton.Cfg01_ControlEnlace = Impresora_Fra_Rectificativas
         ExtraPrinterLookupButton.Cfg02_TablaSQL = "Impresoras"
         ExtraPrinterLookupButton.Cfg03_ColumnasSQL = "Codigo,Nombre"
 
@@ -179,7 +179,7 @@ Partial Public Class TerminalConfigForm
         NumberingLabel.cfg03_ColumnaLectura = "Codigo"
         NumberingLabel.cfg04_ColumnaMostrar = "Nombre"
 
-        ExtraPrinterLabel.Cfg01_ControlEnlace = ExtraPrinterEditor
+        ExtraPrinterLabel.Cfg01_ControlEnlace = Impresora_Fra_Rectificativas
         ExtraPrinterLabel.cfg02_TablaLectura = "Impresoras"
         ExtraPrinterLabel.cfg03_ColumnaLectura = "Codigo"
         ExtraPrinterLabel.cfg04_ColumnaMostrar = "Nombre"
@@ -281,7 +281,7 @@ Partial Public Class TerminalConfigForm
         NumberingMaintenanceButton.Cfg01_ControlEnlace = RepeatMaxEditor
         NumberingMaintenanceButton.Cfg02_FormMto = GetType(PrinterForm)
 
-        ExtraPrinterMaintenanceButton.Cfg01_ControlEnlace = ExtraPrinterEditor
+        ExtraPrinterMaintenanceButton.Cfg01_ControlEnlace = Impresora_Fra_Rectificativas
         ExtraPrinterMaintenanceButton.Cfg02_FormMto = GetType(PrinterForm)
 
         PrintersMaintenanceButton.Cfg01_ControlEnlace = Impresora_Comprobante_Tic_Aparc

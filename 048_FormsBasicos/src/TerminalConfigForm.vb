@@ -29,22 +29,22 @@ Partial Public Class TerminalConfigForm
     Friend WithEvents bsDatos15 As System.Windows.Forms.BindingSource
     Friend WithEvents bsDatos16 As System.Windows.Forms.BindingSource
     Friend WithEvents bsDatos17 As System.Windows.Forms.BindingSource
-    Friend WithEvents btnBuscar1 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents txtCodigo1 As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents lblAsociado1 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents btnBuscar2 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents txtCodigo2 As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents lblAsociado2 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents btnMto1 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents btnMto2 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents btnMto3 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents btnBuscar3 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents lblAsociado3 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents btnMto4 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents btnBuscar4 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents lblAsociado4 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents btnMto5 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents btnBuscar5 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents Series1SearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents Series1Editor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Series1Label As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Series2SearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents Series2Editor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Series2Label As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Series1MtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents Series2MtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents DisplayMtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents DisplaySearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents DisplayLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents ReportsMtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents ReportsSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents ReportsLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents DrawerMtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents DrawerSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents ZlbCajon As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents LblImpresora_Display As System.Windows.Forms.Label
     Friend WithEvents Impresora_Display As CapaUtil.TellaNoEditorNumerico
@@ -63,22 +63,22 @@ Partial Public Class TerminalConfigForm
     Friend WithEvents bsDatos22 As System.Windows.Forms.BindingSource
     Friend WithEvents gbGrupo1 As System.Windows.Forms.GroupBox
     Friend WithEvents btnClick3 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents btnMto6 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents ExtraPrinterMaintenanceButton As CapaUtil.TellaNoBotonMto
     Friend WithEvents lblTexto1 As System.Windows.Forms.Label
-    Friend WithEvents btnBuscarSerieRectificativa As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents txtSerieRectificativa As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents RectifyingSeriesSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents RectifyingSeriesEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents LblSerieRectificativa As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents btnMto7 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents btnBuscar6 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents lblAsociado5 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents RectifyingSeriesMtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents ExtraPrinterLookupButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents ExtraPrinterLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Impresora_Fra_RectificativasLabel As System.Windows.Forms.Label
     Friend WithEvents Impresora_Fra_Rectificativas As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents gbGrupo2 As System.Windows.Forms.GroupBox
-    Friend WithEvents btnBuscar7 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents lblAsociado6 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents btnMto8 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents btnBuscar8 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents lblAsociado7 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents MaxiScreenSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents MaxiScreenLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents WaiterMtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents WaiterSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents WaiterLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents LblMaxiPantalla_Defecto As System.Windows.Forms.Label
     Friend WithEvents MaxiPantalla_Defecto As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents LblCamarero_Defecto As System.Windows.Forms.Label
@@ -97,11 +97,11 @@ Partial Public Class TerminalConfigForm
     Friend WithEvents No_Permitir_Cambio_Empleado_Por_Operacion As CapaUtil.TellaNoEditorCheck
     Friend WithEvents Recuperar_Empleado_Ultima_Linea As CapaUtil.TellaNoEditorCheck
     Friend WithEvents gbGrupo3 As System.Windows.Forms.GroupBox
-    Friend WithEvents grdDatos As CapaUtil.TellaNoGrid
+    Friend WithEvents ShiftsGrid As CapaUtil.TellaNoGrid
     Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
-    Friend WithEvents btnMto9 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents btnBuscar9 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents lblAsociado8 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Row0MtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents Row0SearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents Row0Label As CapaUtil.TellaNoLabelAsociado
 #End Region
 
 End Class
