@@ -396,7 +396,7 @@ Partial Class ArticleForm3
         AplicarDtosDelArticuloEn_Tyc.Text = Traducs.Traducs.Traduc(17350)
         ' The business type picks the Libre1 caption: text 20542 when Es_Hotel is false, 14416
         ' when it is true. Both branches assign, so the caption is always set.
-        If Not SettingsFlags.FeatureSwitches.Es_Hotel Then
+        If Not FeatureFlags.Es_Hotel Then
             Libre1.Text = Traducs.Traducs.Traduc(20542)
         Else
             Libre1.Text = Traducs.Traducs.Traduc(14416)

@@ -26,18 +26,18 @@ Partial Class ArticleOffersForm
     Private Sub InicializarBuscadores()
         '' CONSULTAS A UTILIZAR 
 
-        LblRegimenIVA_Forzado.Visible = DisplayFlags.ShowRegimeLabel
-        VatRegimeCombo.Visible = DisplayFlags.ShowRegimeCombo
+        LblRegimenIVA_Forzado.Visible = ControlLayoutHelper.EsModoBaresOHosteleria
+        VatRegimeCombo.Visible = ControlLayoutHelper.PermitirForzarIVA
 
         ' The second regime group follows the same two flags as the first, so both groups always
         ' show or hide their label and combo together.
-        LblRegimenIVA_ForzadoDos.Visible = DisplayFlags.ShowRegimeLabel
-        VatRegimeSecondCombo.Visible = DisplayFlags.ShowRegimeCombo
+        LblRegimenIVA_ForzadoDos.Visible = ControlLayoutHelper.EsModoBaresOHosteleria
+        VatRegimeSecondCombo.Visible = ControlLayoutHelper.PermitirForzarIVA
 
         ''Sistema de Combos
-        DisplayFlags.FillRegimeCombo(VatRegimeCombo)
+        ControlLayoutHelper.Combo(VatRegimeCombo)
         ' Both combos are filled by the same call, so they offer the same regime list.
-        DisplayFlags.FillRegimeCombo(VatRegimeSecondCombo)
+        ControlLayoutHelper.Combo(VatRegimeSecondCombo)
 
         ' ButtonSearchDepto writes into Depto_Asoc_Combinado, the same control
         ' LabelAssociatedDepto reads, so the caption describes the chosen department.

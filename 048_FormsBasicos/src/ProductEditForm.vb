@@ -18,6 +18,8 @@ Partial Public Class ProductEditForm
     Private RestriccionProporcion9 As New zClsRestriccion(zModTipos.TipoRes.Precio)
     Private RestriccionCombinado As New zClsRestriccion(zModTipos.TipoRes.Precio)
     Private RestriccionCombinadoOpcional As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    ' The article being edited, with the line tables the form's grids show.
+    Private Articulo As New ArticuloMantenimiento(True, True, True, True, True, True, True, True, True, True, True)
 
 #End Region
 
@@ -26,6 +28,13 @@ Partial Public Class ProductEditForm
 #Region " Métodos "
 #Region " Private "
 #Region "Coherencias"
+    Private Sub ActivateTable(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        ' The form edits the article maintenance object over its DataSet and header binding source.
+        c.Ref_Mto = Articulo
+        c.Ref_DataSet = DsArticulos
+        c.AddBs(ArticulosBindingSource)
+    End Sub
+
     ''' <summary>
     ''' Registers every editable control of the form with af, together with the rule each one
     ''' follows. Registration only happens here; this method validates nothing itself.

@@ -198,7 +198,7 @@ Partial Public Class ProfileDepartmentArticlesForm
 
         ' The designer creates this button hidden. It is only ever made visible here, never hidden
         ' again.
-        If FeatureSwitches.Current.SpecialOptionEnabled Then
+        If FeatureFlags.SpecialOptionEnabled Then
             SpecialOptionButton.Visible = True
         End If
     End Sub
