@@ -760,6 +760,7 @@ Partial Public Class ArticleForm
         '
         'NumericEditor1
         '
+        Me.NumericEditor1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DataSource, "Codigo", True))
         Me.NumericEditor1.Location = New System.Drawing.Point(290, 20)
         Me.NumericEditor1.Name = "NumericEditor1"
         Me.NumericEditor1.Size = New System.Drawing.Size(130, 22)
@@ -775,6 +776,7 @@ Partial Public Class ArticleForm
         '
         'NumericEditor2
         '
+        Me.NumericEditor2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DataSource, "Term_ini", True))
         Me.NumericEditor2.Location = New System.Drawing.Point(150, 48)
         Me.NumericEditor2.Name = "NumericEditor2"
         Me.NumericEditor2.Size = New System.Drawing.Size(130, 22)
@@ -1312,6 +1314,7 @@ Partial Public Class ArticleForm
         '
         'TextEditor01
         '
+        Me.TextEditor01.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DataSource, "Ruta", True))
         Me.TextEditor01.Location = New System.Drawing.Point(150, 272)
         Me.TextEditor01.Name = "TextEditor01"
         Me.TextEditor01.Size = New System.Drawing.Size(130, 22)

@@ -32,6 +32,38 @@ Partial Public Class ArticleForm
 
 #Region "Métodos de inicio"
 
+    ' The template being edited, with the fields it exports by section.
+    Private Plantilla As New ExportTemplateMaintenance
+
+    Private Sub ActivateTable(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = Plantilla
+        c.Ref_DataSet = DsConfigExport
+        c.AddBs(DataSource)
+    End Sub
+
+    ''' <summary>
+    ''' The template's code first (the key), then its fields as the designer binds them.
+    ''' </summary>
+    Private Sub RegisterFields(ByVal f As CapaUtil.zClsFoco) Handles Me.cfg_OrdenControles
+        f.Add(NumericEditor1)
+        f.Add(txt_Descripcion)
+        f.Add(NumericEditor2)
+        f.Add(txt_Term_fin)
+        f.Add(txt_Prefijo)
+        f.Add(TextEditor01)
+        f.Add(opt_tipo, , 0)
+        For Each Casilla As Control In {chk_TB, chk_TM, chk_FA, chk_AL, chk_FACV, chk_FAC, OptionCheckBox, chk_Articulos, chk_CLIENTESSDO,
+                                        chk_PROV, chk_DEP, chk_FAM, chk_SUBF, chk_CA, chk_puntos, IncluirSerieCheckBox, SubLineas_Documentos}
+            f.Add(Casilla)
+        Next
+    End Sub
+
+    Private Sub ConfigureLookups() Handles Me.cfg_ConfigurarControles
+        zbusca_codigo.Cfg01_ControlEnlace = NumericEditor1
+        zbusca_codigo.Cfg02_TablaSQL = "Config_Export"
+        zbusca_codigo.Cfg03_ColumnasSQL = "Codigo,Descripcion"
+    End Sub
+
     ''' <summary>
     ''' For every ticked category, this filters that category's selector tables through
     ''' ScriptTablas.FilEmpTablas with a group code, then registers each table with AddFila. If
