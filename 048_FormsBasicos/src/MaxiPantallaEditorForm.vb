@@ -37,70 +37,58 @@ Partial Public Class MaxiPantallaEditorForm
     ''' </summary>
     Public Sub AplicarRecursos()
 
-        Dim eRecursosBasicos As List(Of cRecursoIdiomaCliente)
-
         '*******************************************************************
         'Aplicación multilenguaje de los recurso de cabecera de la ventana
         '*******************************************************************
 
-        zAplicarRecursosBasicos(Me, ZERP_Idioma.IdiomaAplicacion, ZERP_Idioma.FuenteLetraPpal)
-
-        ' Resources are looked up by client, language and the executable's name without folder or
-        ' extension, e.g. Editor.exe gives Editor.
-        eRecursosBasicos = ZERP_Idioma.zObtenerRecursoBasicoCliente(ZERP_Usuario.Cliente, ZERP_Idioma.IdiomaAplicacion, System.IO.Path.GetFileNameWithoutExtension(Application.ExecutablePath))
+        MyBase.TraducirFormulario()
 
         '*******************************************************************
         'BOTONES DE LA BARRA DE MENUS
         '*******************************************************************
-        OptionsToolStrip.ListaRecursos_A_Localizar.Clear()
-
         'Elemento de ToolStripButton
-        Me.OptionsToolStrip.Items("ToolStripButtonCopiar").ToolTipText = ZERP_Traduc.zLang(30594)
-        Me.OptionsToolStrip.Items("BuscarArticulosGeneral").ToolTipText = ZERP_Traduc.zLang(22217, ZERP_Configuracion.zNombrePlu(2))
-        Me.OptionsToolStrip.Items("BuscarPlus").ToolTipText = ZERP_Traduc.zLang(30595, ZERP_Configuracion.zNombrePlu(2))
-        Me.OptionsToolStrip.Items("ToolStripButtonCopiar").Text = ZERP_Traduc.zLang(30596)
+        Me.OptionsToolStrip.Items("ToolStripButtonCopiar").ToolTipText = Traducs.Traducs.Traduc(30594)
+        Me.OptionsToolStrip.Items("BuscarArticulosGeneral").ToolTipText = String.Format(Traducs.Traducs.Traduc(22217), Traducs.Traducs.Traduc(229))
+        Me.OptionsToolStrip.Items("BuscarPlus").ToolTipText = String.Format(Traducs.Traducs.Traduc(30595), Traducs.Traducs.Traduc(229))
+        Me.OptionsToolStrip.Items("ToolStripButtonCopiar").Text = Traducs.Traducs.Traduc(30596)
 
 
         '********************************************************************************
         'ETIQUETAS
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(30597), Me.Label1)
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(30598), Me.Label2)
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(30599), Me.Label5)
+        Me.Label1.Text = Traducs.Traducs.Traduc(30597)
+        Me.Label2.Text = Traducs.Traducs.Traduc(30598)
+        Me.Label5.Text = Traducs.Traducs.Traduc(30599)
         ' Both line labels share one resource text.
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(30599), Me.Label3)
+        Me.Label3.Text = Traducs.Traducs.Traduc(30599)
 
         '********************************************************************************
         ' BOTONES
         '********************************************************************************
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(101), Me.ButtonCambiarTecla)
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(100), Me.ChangeRowButton)
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(102), Me.ChangeColumnButton)
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(152), Me.ReorderButton)
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(163), Me.ButtonMaxipantalla)
+        Me.ButtonCambiarTecla.Text = Traducs.Traducs.Traduc(101)
+        Me.ChangeRowButton.Text = Traducs.Traducs.Traduc(100)
+        Me.ChangeColumnButton.Text = Traducs.Traducs.Traduc(102)
+        Me.ReorderButton.Text = Traducs.Traducs.Traduc(152)
+        Me.ButtonMaxipantalla.Text = Traducs.Traducs.Traduc(163)
 
-        zAplicarRecursoControlWinForm(ZERP_Traduc.zLang(282), Me.ClearKeyButton)
+        Me.ClearKeyButton.Text = Traducs.Traducs.Traduc(282)
 
 
         '--> Fin Aplicacion de idioma
 
-        zActualizarRecursosPersonlizados()
-
-        ' These captions are set after zActualizarRecursosPersonlizados, so that call cannot
-        ' replace them.
-        Me.KeyChangeGroupBox.Text = ZERP_Traduc.zLang(30602)
-        Me.MaxiPantallaLinkGroupBox.Text = ZERP_Traduc.zLang(30603)
-        Me.PreviewGroupBox.Text = ZERP_Traduc.zLang(30604)
-        Me.Text = ZERP_Traduc.zLang(30605)
+        Me.KeyChangeGroupBox.Text = Traducs.Traducs.Traduc(30602)
+        Me.MaxiPantallaLinkGroupBox.Text = Traducs.Traducs.Traduc(30603)
+        Me.PreviewGroupBox.Text = Traducs.Traducs.Traduc(30604)
+        Me.Text = Traducs.Traducs.Traduc(30605)
         ' Replaces the BuscarPlus tooltip set above, so this later text is the one shown.
-        Me.OptionsToolStrip.Items.Item("BuscarPlus").ToolTipText = ZERP_Traduc.zLang(30608, ZERP_Configuracion.zNombrePlu(2))
+        Me.OptionsToolStrip.Items.Item("BuscarPlus").ToolTipText = String.Format(Traducs.Traducs.Traduc(30608), Traducs.Traducs.Traduc(229))
 
 
         ' Only the display texts change. The stored Tipo_Visualizacion values 0, 1 and 2 from the
         ' designer stay as they are.
         With PlusTypeOptionSet
-            .Items("0").DisplayText = ZERP_Traduc.zLang(711)
-            .Items("1").DisplayText = ZERP_Traduc.zLang(712)
-            .Items("2").DisplayText = ZERP_Traduc.zLang(713)
+            .Items("0").DisplayText = Traducs.Traducs.Traduc(711)
+            .Items("1").DisplayText = Traducs.Traducs.Traduc(712)
+            .Items("2").DisplayText = Traducs.Traducs.Traduc(713)
         End With
 
     End Sub
