@@ -13,7 +13,31 @@ Partial Public Class ProfileDepartmentArticlesForm
     Private FilaPerfilGridEn_Modo_Edicion As DataRow
     Private PermitirCopiarArticulosAperfil As Boolean
 
-    Private Sub ConfigurarGrids()
+    ' The profile being edited with its departments (Lin 1), articles (Lin 2) and the departments
+    ' associated with each department (Lin 3); a grid manager for each line table.
+    Private Mantenimiento As New CapaDatosProcesos.ProfileLineValidator(True)
+    Private cfgCol_Departamentos As New zClsGestorUltraGrid
+    Private cfgCol_DepartamentosAsociados As New zClsGestorUltraGrid
+    Private cfgCol_Articulos As New zClsGestorUltraGrid
+
+    Private Sub ActivarTabla(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = Mantenimiento
+        c.Ref_DataSet = ProfileDataSet
+        ' In the order of the line tables: the header, then Lin 1 to 3.
+        c.AddBs(ProfileBindingSource)
+        c.AddBs(DepartmentBindingSource)
+        c.AddBs(ItemBindingSource)
+        c.AddBs(DepartmentLinkBindingSource)
+    End Sub
+
+    Private Sub OrdenControles(ByVal f As zClsFoco) Handles Me.cfg_OrdenControles
+        f.Add(Codigo)
+        f.Add(Descripcion)
+        f.AddGrid(DepartmentGrid)
+        f.AddGrid(ItemGrid)
+    End Sub
+
+    Private Sub ConfigurarGrids() Handles Me.cfg_ConfigurarControles
         ' The designer leaves the searcher unlinked. It is bound here to Codigo and lists Codigo
         ' and Descripcion from Perfiles_Terminal.
         CodigoBuscar.Cfg01_ControlEnlace = Codigo
