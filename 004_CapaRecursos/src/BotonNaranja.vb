@@ -651,6 +651,13 @@ Public Class BotonNaranja : Inherits UserControl
         ' Whichever child was clicked, sender is always this control.
         RaiseEvent Click(Me, e)
     End Sub
+
+    ''' <summary>
+    ''' Raises Click as a click on the button would.
+    ''' </summary>
+    Public Sub PerformClick()
+        LanzarEventoClick(Me, EventArgs.Empty)
+    End Sub
     Public Shadows Event MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
     Protected Overridable Sub LanzarEventoMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         ' The arguments pass through unchanged, so coordinates are relative to the child that was

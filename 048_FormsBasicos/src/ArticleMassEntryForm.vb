@@ -231,52 +231,52 @@ Public Class ArticleMassEntryForm
 
                 Art.NuevoConBloqueo(PvpManual)
 
-                Art.Tabla.Es_Articulo_Vendible_TPV = True
+                Art.Article.Es_Articulo_Vendible_TPV = True
                 ' One description feeds the ticket, display and kitchen texts as well.
-                Art.Tabla.Descripcion = row.Descripcion
-                Art.Tabla.Cod_Depto_Venta = row.Departamento
-                Art.Tabla.Descripcion_Ticket = row.Descripcion
-                Art.Tabla.Descripcion_Display = row.Descripcion
-                Art.Tabla.Descripcion_Cocina = row.Descripcion
-                Art.Tabla.PVP1 = row.PVP1
-                Art.Tabla.PVP2 = row.PVP2
-                Art.Tabla.PVP3 = row.PVP3
-                Art.Tabla.PVP4 = row.PVP4
-                Art.Tabla.PVP5 = row.PVP5
-                Art.Tabla.Dto1 = row.Dto1
-                Art.Tabla.Dto2 = row.Dto2
-                Art.Tabla.Dto3 = row.Dto3
-                Art.Tabla.Dto4 = row.Dto4
-                Art.Tabla.Dto5 = row.Dto5
-                Art.Tabla.Codigo_IVA_Venta = row.Codigo_Iva
-                Art.Tabla.Descripcion_Graf_Lin_1 = row.Desc_Graf_Lin1
-                Art.Tabla.Descripcion_Graf_Lin_2 = row.Desc_Graf_Lin2
-                Art.Tabla.Descripcion_Graf_Lin_3 = row.Desc_Graf_Lin3
-                Art.Tabla.Impresora_Aux = row.Imp_Aux
-                Art.Tabla.Activar_Coste_Manual_En_Ventas = row.Coste_Manual
-                Art.Tabla.Coste_Manual = row.Importe_Coste
+                Art.Article.Descripcion = row.Descripcion
+                Art.Article.Cod_Depto_Venta = row.Departamento
+                Art.Article.Descripcion_Ticket = row.Descripcion
+                Art.Article.Descripcion_Display = row.Descripcion
+                Art.Article.Descripcion_Cocina = row.Descripcion
+                Art.Article.PVP1 = row.PVP1
+                Art.Article.PVP2 = row.PVP2
+                Art.Article.PVP3 = row.PVP3
+                Art.Article.PVP4 = row.PVP4
+                Art.Article.PVP5 = row.PVP5
+                Art.Article.Dto1 = row.Dto1
+                Art.Article.Dto2 = row.Dto2
+                Art.Article.Dto3 = row.Dto3
+                Art.Article.Dto4 = row.Dto4
+                Art.Article.Dto5 = row.Dto5
+                Art.Article.Codigo_IVA_Venta = row.Codigo_Iva
+                Art.Article.Descripcion_Graf_Lin_1 = row.Desc_Graf_Lin1
+                Art.Article.Descripcion_Graf_Lin_2 = row.Desc_Graf_Lin2
+                Art.Article.Descripcion_Graf_Lin_3 = row.Desc_Graf_Lin3
+                Art.Article.Impresora_Aux = row.Imp_Aux
+                Art.Article.Activar_Coste_Manual_En_Ventas = row.Coste_Manual
+                Art.Article.Coste_Manual = row.Importe_Coste
                 ' These flags come from the shared boxes, not from the row, so every article in
                 ' the batch gets the same options.
-                Art.Tabla.Es_Confirmacion_Precio = PriceConfirmationCheck.Checked
-                Art.Tabla.Es_Peso = WeightItemCheck.Checked
-                Art.Tabla.Es_Comisionable = CommissionableCheck.Checked
-                Art.Tabla.Es_Descripcion_Libre = FreeDescriptionCheck.Checked
-                Art.Tabla.Es_No_Imprimir_Ticket_Si_Cero = NoPrintZeroCheck.Checked
-                Art.Tabla.Es_No_Avisar_Si_Precio_O_Uds_Cero = NoWarningZeroCheck.Checked
-                Art.Tabla.Es_Avisar_Modific_Precio_Peso = WarnOnPriceChangeCheck.Checked
-                Art.Tabla.Es_Articulo_Dos_Por_Uno = TwoForOneCheck.Checked
-                Art.Tabla.Es_PlatoDeMenu = MenuDishCheck.Checked
-                Art.Tabla.Precio_Modificable = PriceEditableCheck.Checked
-                Art.Tabla.NO_VenderComoInvitacion = NoInvitationSaleCheck.Checked
+                Art.Article.Es_Confirmacion_Precio = PriceConfirmationCheck.Checked
+                Art.Article.Es_Peso = WeightItemCheck.Checked
+                Art.Article.Es_Comisionable = CommissionableCheck.Checked
+                Art.Article.Es_Descripcion_Libre = FreeDescriptionCheck.Checked
+                Art.Article.Es_No_Imprimir_Ticket_Si_Cero = NoPrintZeroCheck.Checked
+                Art.Article.Es_No_Avisar_Si_Precio_O_Uds_Cero = NoWarningZeroCheck.Checked
+                Art.Article.Es_Avisar_Modific_Precio_Peso = WarnOnPriceChangeCheck.Checked
+                Art.Article.Es_Articulo_Dos_Por_Uno = TwoForOneCheck.Checked
+                Art.Article.Es_PlatoDeMenu = MenuDishCheck.Checked
+                Art.Article.Precio_Modificable = PriceEditableCheck.Checked
+                Art.Article.NO_VenderComoInvitacion = NoInvitationSaleCheck.Checked
                 If AppState.GeneralParams.EnPlus_HeredarColorDepar = True Then
                     ' Department 0 is skipped; a department that cannot be read leaves the colours
                     ' unchanged.
-                    If Art.Tabla.Cod_Depto_Venta > 0 Then
-                        Dim Dep As New DepartmentMaintenance(False, False)
+                    If Art.Article.Cod_Depto_Venta > 0 Then
+                        Dim Dep As New DepartmentLookup(False, False)
 
-                        If Dep.Leer(Art.Tabla.Cod_Depto_Venta) = True Then
-                            Art.Tabla.Color_Fondo = Dep.Tabla.Color_Fondo
-                            Art.Tabla.Color_Letra = Dep.Tabla.Color_Letra
+                        If Dep.Leer(Art.Article.Cod_Depto_Venta) = True Then
+                            Art.Article.Color_Fondo = Dep.CurrentRow.Color_Fondo
+                            Art.Article.Color_Letra = Dep.CurrentRow.Color_Letra
                         End If
                     End If
                 End If
@@ -292,25 +292,25 @@ Public Class ArticleMassEntryForm
             If hayalguno = 2 Then
                 For i = 0 To perfileterminal.GetUpperBound(0)
                     ' Example filter: "Perfil = 3 AND Cod_Departamento = 12".
-                    rowperfileterminal = DepartamentosPerfiles.Select("Perfil = " & perfileterminal(i).ToString & " AND Cod_Departamento = " & Art.Tabla.Cod_Depto_Venta)
+                    rowperfileterminal = DepartamentosPerfiles.Select("Perfil = " & perfileterminal(i).ToString & " AND Cod_Departamento = " & Art.Article.Cod_Depto_Venta)
 
                     For numerofilas = 0 To rowperfileterminal.Length - 1
                         DepartamentosPerfil = CType(rowperfileterminal(numerofilas), CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesRow)
 
                         ' A profile that cannot be read is passed over without a message.
                         If PerfilesArticulos.Leer(perfileterminal(i).ToString) Then
-                            PerfilesArticulos.Nueva_Asignacion(Art.Tabla, True)
+                            PerfilesArticulos.Nueva_Asignacion(Art.Article, True)
                             PerfilesArticulos.Grabar(False, True, True, True)
                         End If
                     Next
 
-                    rowperfileterminal = DepartamentosAsociadosPerfiles.Select("Perfil = " & perfileterminal(i).ToString & " AND SubDepartamento = " & Art.Tabla.Cod_Depto_Venta)
+                    rowperfileterminal = DepartamentosAsociadosPerfiles.Select("Perfil = " & perfileterminal(i).ToString & " AND SubDepartamento = " & Art.Article.Cod_Depto_Venta)
 
                     For numerofilas = 0 To rowperfileterminal.Length - 1
                         DepartamentosAsociadosPerfil = CType(rowperfileterminal(numerofilas), CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesRow)
 
                         If PerfilesArticulos.Leer(perfileterminal(i).ToString) Then
-                            PerfilesArticulos.Nueva_Asignacion(Art.Tabla, True)
+                            PerfilesArticulos.Nueva_Asignacion(Art.Article, True)
                             PerfilesArticulos.Grabar(False, True, True, True)
                         End If
                     Next
@@ -322,24 +322,24 @@ Public Class ArticleMassEntryForm
             ' With hayalguno = 3, no profile list is used; every profile tied to the department,
             ' directly or as SubDepartamento, gets the article.
             If hayalguno = 3 Then
-                rowperfileterminal = DepartamentosPerfiles.Select("Cod_Departamento = " & Art.Tabla.Cod_Depto_Venta)
+                rowperfileterminal = DepartamentosPerfiles.Select("Cod_Departamento = " & Art.Article.Cod_Depto_Venta)
 
                 For numerofilas = 0 To rowperfileterminal.Length - 1
                     DepartamentosPerfil = CType(rowperfileterminal(numerofilas), CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesRow)
 
                     If PerfilesArticulos.Leer(DepartamentosPerfil.Perfil) Then
-                        PerfilesArticulos.Nueva_Asignacion(Art.Tabla, True)
+                        PerfilesArticulos.Nueva_Asignacion(Art.Article, True)
                         PerfilesArticulos.Grabar(False, True, True, True)
                     End If
                 Next
 
-                rowperfileterminal = DepartamentosAsociadosPerfiles.Select("SubDepartamento = " & Art.Tabla.Cod_Depto_Venta)
+                rowperfileterminal = DepartamentosAsociadosPerfiles.Select("SubDepartamento = " & Art.Article.Cod_Depto_Venta)
 
                 For numerofilas = 0 To rowperfileterminal.Length - 1
                     DepartamentosAsociadosPerfil = CType(rowperfileterminal(numerofilas), CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesRow)
 
                     If PerfilesArticulos.Leer(DepartamentosAsociadosPerfil.Perfil) Then
-                        PerfilesArticulos.Nueva_Asignacion(Art.Tabla, True)
+                        PerfilesArticulos.Nueva_Asignacion(Art.Article, True)
                         PerfilesArticulos.Grabar(False, True, True, True)
                     End If
                 Next

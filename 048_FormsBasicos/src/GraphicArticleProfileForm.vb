@@ -82,7 +82,7 @@ Partial Public Class GraphicArticleProfileForm
             TemplatePreview.ColorFondo = InsertionPluContainer.PLUSeleccActivo.ColorFondo
             TemplatePreview.ColorBorde = InsertionPluContainer.PLUSeleccActivo.ColorBorde
             TemplatePreview.ColorLetra = InsertionPluContainer.PLUSeleccActivo.ColorLetra
-            TemplatePreview.Imagen = InsertionPluContainer.PLUSeleccActivo.Imagen
+            TemplatePreview.Foto = InsertionPluContainer.PLUSeleccActivo.Foto
             TemplatePreview.ColorDegradado = InsertionPluContainer.PLUSeleccActivo.ColorDegradado
             mColorFondoActual = TemplatePreview.ColorFondo
             mColorLetraActual = TemplatePreview.ColorLetra

@@ -65,7 +65,7 @@ Partial Public Class PaymentGatewayConfigForm
             ' Android terminals stay visible, but 7 cannot be picked from the Tipo list.
             filterValues.Add(7)
             filterValues.Add(6)
-            typeFilter.FilterConditions.Add(New ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
+            typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
 
             Dim establishmentReceiptList As New Infragistics.Win.ValueList With {.Key = "TipoImpReciboEstablecimiento"}
             With establishmentReceiptList
@@ -114,7 +114,7 @@ Partial Public Class PaymentGatewayConfigForm
             Dim filterValues As New List(Of Integer)
             filterValues.Add(29)
             filterValues.Add(28)
-            typeFilter.FilterConditions.Add(New ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
+            typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
 
             Dim establishmentReceiptList As New Infragistics.Win.ValueList With {.Key = "TipoImpReciboEstablecimiento"}
             With establishmentReceiptList
@@ -172,7 +172,7 @@ Partial Public Class PaymentGatewayConfigForm
             Dim filterValues As New List(Of Integer)
             filterValues.Add(8)
             filterValues.Add(9)
-            typeFilter.FilterConditions.Add(New ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
+            typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
         End With
 
         ' TPV is 3 and Android is 11. The filter keeps both codes whatever showAndroid is.
@@ -197,7 +197,7 @@ Partial Public Class PaymentGatewayConfigForm
             Dim filterValues As New List(Of Integer)
             filterValues.Add(3)
             filterValues.Add(11)
-            typeFilter.FilterConditions.Add(New ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
+            typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
         End With
         ' TPV is 15 and Android is 16. The filter keeps both codes whatever showAndroid is.
         With ProductsGrid.DisplayLayout.Bands(0)
@@ -221,7 +221,7 @@ Partial Public Class PaymentGatewayConfigForm
             Dim filterValues As New List(Of Integer)
             filterValues.Add(15)
             filterValues.Add(16)
-            typeFilter.FilterConditions.Add(New ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
+            typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
 
             ProductsGrid.DisplayLayout.Bands(0).Columns("Descripcion").Width = 220
         End With
@@ -249,7 +249,7 @@ Partial Public Class PaymentGatewayConfigForm
             Dim filterValues As New List(Of Integer)
             filterValues.Add(23)
             filterValues.Add(22)
-            typeFilter.FilterConditions.Add(New ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
+            typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
 
             Dim establishmentReceiptList As New Infragistics.Win.ValueList With {.Key = "TipoImpReciboEstablecimiento"}
             With establishmentReceiptList
@@ -293,7 +293,7 @@ Partial Public Class PaymentGatewayConfigForm
             ' Rows of type 20 stay visible even though 20 has no entry in the Tipo list.
             filterValues.Add(20)
             filterValues.Add(21)
-            typeFilter.FilterConditions.Add(New ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
+            typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
 
             .Columns("Descripcion").Width = 220
         End With
@@ -317,7 +317,7 @@ Partial Public Class PaymentGatewayConfigForm
             typeFilter.FilterConditions.Clear()
             Dim filterValues As New List(Of Integer)
             filterValues.Add(26)
-            typeFilter.FilterConditions.Add(New ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
+            typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
 
             Dim establishmentReceiptList As New Infragistics.Win.ValueList With {.Key = "TipoImpReciboEstablecimiento"}
             With establishmentReceiptList

@@ -195,7 +195,7 @@ Partial Class PaymentGatewayConfigForm
         ' rows in TransactionsGrid are tied to that gateway type. In the grids where Tipo is
         ' Requerido, no value is given and the user picks it.
         foco.AddGridR(TransactionsGrid, "Tipo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable,
-                     CTEModCompartido.TpvComercioPagoElectronico.TipoPasarela.PayComet_PayJarVPos, Nothing)
+                     PaymentGatewayManager.TipoPasarela.PayComet_PayJarVPos, Nothing)
         foco.AddGridR(TransactionsGrid, "Servidor", CapaUtil.zModTipos.TipoRes.SiempreValidar, Nothing, Nothing)
         foco.AddGridR(TransactionsGrid, "Activo", CapaUtil.zModTipos.TipoRes.SiempreValidar, True, Nothing)
         foco.AddGridR(TransactionsGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.SiempreValidar, Nothing, Nothing)
@@ -225,7 +225,7 @@ Partial Class PaymentGatewayConfigForm
         ' Changing the gateway of this grid means changing this value, because the user cannot
         ' edit it.
         foco.AddGridR(AndroidOnlyGrid, "Tipo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable,
-                     CTEModCompartido.TpvComercioPagoElectronico.TipoPasarela.ClearOne, Nothing)
+                     PaymentGatewayManager.TipoPasarela.ClearOne, Nothing)
         foco.AddGridR(AndroidOnlyGrid, "Servidor", CapaUtil.zModTipos.TipoRes.SiempreValidar, Nothing, Nothing)
         foco.AddGridR(AndroidOnlyGrid, "Activo", CapaUtil.zModTipos.TipoRes.SiempreValidar, True, Nothing)
         foco.AddGridR(AndroidOnlyGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.SiempreValidar, Nothing, Nothing)
@@ -248,7 +248,7 @@ Partial Class PaymentGatewayConfigForm
         ' DebugLogGrid's Tipo is fixed to TipoPasarela.ProsegurPay. Its read-only Descripcion
         ' below is set to the matching text, so the two values should be changed together.
         foco.AddGridR(DebugLogGrid, "Tipo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable,
-                     CTEModCompartido.TpvComercioPagoElectronico.TipoPasarela.ProsegurPay, Nothing)
+                     PaymentGatewayManager.TipoPasarela.Prosegur, Nothing)
         foco.AddGridR(DebugLogGrid, "Servidor", CapaUtil.zModTipos.TipoRes.SiempreValidar, Nothing, Nothing)
         foco.AddGridR(DebugLogGrid, "Activo", CapaUtil.zModTipos.TipoRes.SiempreValidar, True, Nothing)
         ' Descripcion is read-only with a fixed text here, while it is Requerido in every other

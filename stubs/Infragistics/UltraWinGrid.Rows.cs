@@ -372,6 +372,19 @@ namespace Infragistics.Win.UltraWinGrid
     public class ColumnValueFilterCondition : FilterCondition
     {
         public ColumnValueFilterCondition(UltraGridColumn column, FilterComparisionOperator comparisionOperator, object compareValue) : base(column, comparisionOperator, compareValue) { }
+
+        private readonly IEnumerable values;
+        /// <summary>Met by the rows whose cell holds one of the values (048's payment gateway grids).</summary>
+        public ColumnValueFilterCondition(UltraGridColumn column, IEnumerable values) : base(column, FilterComparisionOperator.Equals, null) { this.values = values; }
+
+        public override bool MeetsCriteria(UltraGridRow row)
+        {
+            if (values == null) return base.MeetsCriteria(row);
+            object v = row.Cells[Column].Value;
+            foreach (object value in values)
+                if (ValueList.SameValue(v, value) || Compare(v, value) == 0) return true;
+            return false;
+        }
     }
 
     public enum FilterLogicalOperator { And, Or }
