@@ -11,6 +11,53 @@ Partial Public Class MainMenuForm
 
     Public Delegate Sub RefreshCallback()
 
+    Private networkLock As CapaUtil.FormBloqueoPorRed
+
+    ''' <summary>
+    ''' The mode option follows the licence's sector: the tables of a hospitality one, the
+    ''' appointments of a hairdresser's.
+    ''' </summary>
+    Public Sub New()
+        firstModeEnabled = CapaDatosProcesos.AppConfiguration.SectorHosteleria()
+        secondModeEnabled = CapaDatosProcesos.AppConfiguration.SectorPeluqueria()
+    End Sub
+
+    Private Sub MainMenuForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        powerResume = New CapaUtil.zClsPowerResume(Me)
+    End Sub
+
+    Private Sub MainMenuForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        powerResume.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The network is back: the lock screen shown when it dropped closes.
+    ''' </summary>
+    Public Sub onRedReactivada() Implements CapaUtil.zClsPowerResume.IEstadoRedListener.onRedReactivada
+        If InvokeRequired Then
+            BeginInvoke(New RefreshCallback(AddressOf onRedReactivada))
+            Return
+        End If
+        If networkLock IsNot Nothing Then networkLock.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The network dropped: 046's lock screen covers the menu until it is back, and the program ends
+    ''' when the user answers there that it is to end.
+    ''' </summary>
+    Public Sub onRedDesactivada() Implements CapaUtil.zClsPowerResume.IEstadoRedListener.onRedDesactivada
+        If InvokeRequired Then
+            BeginInvoke(New RefreshCallback(AddressOf onRedDesactivada))
+            Return
+        End If
+        If networkLock IsNot Nothing Then Return
+        networkLock = New CapaUtil.FormBloqueoPorRed
+        Dim Salir As Boolean = (networkLock.ShowDialog(Me) = DialogResult.Yes)
+        networkLock.Dispose()
+        networkLock = Nothing
+        If Salir Then Close()
+    End Sub
+
     ''' <summary>
     ''' Rebuilds all three menus. Each one is cleared before adding so repeated calls do not pile up
     ''' options. The mode flags decide which mode option, if any, goes after MenuOption5.
