@@ -4,7 +4,7 @@
 namespace Infragistics.Win
 {
     public enum Alpha { Default, Disabled, Opaque, Transparent, UseAlphaLevel }
-    public enum AlphaBlendMode { Default, Disabled, Off, Optimized, Standard }
+    public enum AlphaBlendMode { Default, Disabled, Off, On, Optimized, Standard }
     public enum BackHatchStyle { ShingleDown }
     public enum ButtonDisplayStyle { Always, Never, OnMouseEnter }
     public enum ColorRenderMode { Color }
