@@ -17,8 +17,13 @@ Public NotInheritable Class AccessRights
         Call New CapaUtil.zTableAdapter().FillConParametros(Datos.PassWords, "*", "PassWords", "Usuario = @Usuario", Params)
         CurrentUser = Datos.PassWords.FindByUsuario(CDec(Usuario))
         If CurrentUser Is Nothing Then
+            ' A user with no row yet starts with no password and every right off.
             CurrentUser = Datos.PassWords.NewPassWordsRow()
             CurrentUser.Usuario = CDec(Usuario)
+            CurrentUser.PassWord = ""
+            For Each Columna As DataColumn In Datos.PassWords.Columns
+                If Columna.DataType Is GetType(Boolean) Then CurrentUser(Columna) = False
+            Next
             Datos.PassWords.AddPassWordsRow(CurrentUser)
         End If
     End Sub

@@ -207,7 +207,7 @@ Partial Class ButtonPanelForm
         Me.FilterOption.Items(1).DisplayText = Traduc(1838) 'T
 
         'Combos mixtos
-        Me.DateFormatList.Items(0) = String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Cobrado
+        Me.DateFormatList.Items(0) = String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Cobrado
         Me.DateFormatList.Items(1) = Traduc(1426) 'Desglose importes
         Me.DateFormatList.Items(2) = Traduc(1901) 'Pasapalo
         Me.DateFormatList.Items(3) = Traduc(1904) 'Precoste
@@ -226,13 +226,13 @@ Partial Class ButtonPanelForm
         ' so a "{0}" in it becomes that name. A text without a placeholder shows unchanged. A
         ' stray brace throws FormatException and leaves every later caption in this method unset.
         ' The same applies to the other lists that use this entry.
-        Me.WeekStartList.Items(0) = String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Cobrado
+        Me.WeekStartList.Items(0) = String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Cobrado
         Me.WeekStartList.Items(1) = Traduc(1426) 'Desglose importes
         Me.WeekStartList.Items(2) = Traduc(1901) 'Pasapalo
         Me.WeekStartList.Items(3) = Traduc(237) 'No imprimir
         Me.WeekStartList.Items(4) = Traduc(14841) 'No (marca invisible)
 
-        Me.ScaleList.Items(0) = String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Cobrado
+        Me.ScaleList.Items(0) = String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Cobrado
         Me.ScaleList.Items(1) = Traduc(1426) 'Desglose importes
         Me.ScaleList.Items(2) = Traduc(1901) 'Pasapalo
         Me.ScaleList.Items(3) = Traduc(1904) 'Precoste
@@ -244,14 +244,14 @@ Partial Class ButtonPanelForm
         ' WeekStartList and SectionCheckList1 hold the same five texts in the same order. This
         ' list matches them up to index 3, then inserts the manual tax entry at 4, which pushes
         ' the invisible-mark entry to 5.
-        Me.TimeZoneList.Items(0) = String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Cobrado
+        Me.TimeZoneList.Items(0) = String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Cobrado
         Me.TimeZoneList.Items(1) = Traduc(1426) 'Desglose importes
         Me.TimeZoneList.Items(2) = Traduc(1901) 'Pasapalo
         Me.TimeZoneList.Items(3) = Traduc(237) 'No imprimir
         Me.TimeZoneList.Items(4) = Traduc(1889) 'Impuesto manual
         Me.TimeZoneList.Items(5) = Traduc(14841) 'No (marca invisible)
 
-        Me.SectionCheckList1.Items(0) = String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Cobrado
+        Me.SectionCheckList1.Items(0) = String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Cobrado
         Me.SectionCheckList1.Items(1) = Traduc(1426) 'Desglose importes
         Me.SectionCheckList1.Items(2) = Traduc(1901) 'Pasapalo
         Me.SectionCheckList1.Items(3) = Traduc(237) 'No imprimir

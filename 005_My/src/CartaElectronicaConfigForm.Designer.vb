@@ -45,7 +45,7 @@ Partial Class CartaElectronicaConfigForm
         Dim UltraTab2 As Infragistics.Win.UltraWinTabControl.UltraTab = New Infragistics.Win.UltraWinTabControl.UltraTab
         Me.UltraTabPageControl1 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.ImagePreview = New CapaUtil.PluTile
+        Me.ImagePreview = New CapaUtil.zPLU
         Me.HeaderBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ConfigDataSet = New CapaDatos.DsConfigCartaElectronica
         Me.ClearImageButton = New CapaUtil.TellaNoBotonClick
@@ -205,7 +205,7 @@ Partial Class CartaElectronicaConfigForm
         Me.ImagePreview.TabIndex = 0
         Me.ImagePreview.TabStop = False
         Me.ImagePreview.TamanyoBorde = 1
-        Me.ImagePreview.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.Grafico
+        Me.ImagePreview.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.Grafico
         '
         'HeaderBindingSource
         '
@@ -956,7 +956,7 @@ Partial Class CartaElectronicaConfigForm
     Friend WithEvents Nombre_EstablecimientoLabel As System.Windows.Forms.Label
     Friend WithEvents ActionToolStrip As CapaUtil.TellaNoToolStrip
     Friend WithEvents SendDataButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ImagePreview As CapaUtil.PluTile
+    Friend WithEvents ImagePreview As CapaUtil.zPLU
     Friend WithEvents ReceiveDataButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox

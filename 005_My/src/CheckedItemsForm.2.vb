@@ -18,7 +18,7 @@ Partial Class CheckedItemsForm
         ' The translated text is a format string that receives the short tax name as {0}. If the
         ' translation has no {0}, the name is left out. If it uses {1} or higher, String.Format
         ' throws a FormatException.
-        CheckedList1.Items.Add(String.Format(Traducs.Traducs.Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False)
+        CheckedList1.Items.Add(String.Format(Traducs.Traducs.Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False)
         CheckedList1.Items.Add(Traducs.Traducs.Traduc(1426), False)
         CheckedList1.Items.Add(Traducs.Traducs.Traduc(3557), False)
         CheckedList1.Items.Add(Traducs.Traducs.Traduc(2228), False)

@@ -55,7 +55,7 @@ Partial Public Class CheckedItemsForm
             ' ConfigLabware is forced False in the same way. Column 29, between FusionCortesRed at
             ' 28 and ConectarRenverelClassic at 30, is never read.
             AccessRights.CurrentUser.Utilidades_ConfigLabware = False
-            AccessRights.CurrentUser.Utilidades_ConectarRenverelClassic = _checkStates2(x, 30)
+            AccessRights.CurrentUser.Utilidades_ConectarBdpClassic = _checkStates2(x, 30)
             AccessRights.CurrentUser.Utilidades_ActualizarDatosDelCalT = _checkStates2(x, 31)
             AccessRights.CurrentUser.Utilidades_ConfigPossControl = _checkStates2(x, 32)
             AccessRights.CurrentUser.Utilidades_Multiempresa = _checkStates2(x, 33)
@@ -150,7 +150,7 @@ Partial Public Class CheckedItemsForm
             AccessRights.CurrentUser.Utilidades_Config_PGC = _checkStates2(x, 24)
             AccessRights.CurrentUser.Utilidades_Traspaso_PGC = _checkStates2(x, 25)
             AccessRights.CurrentUser.Utilidades_FusionCortesRed = _checkStates2(x, 26)
-            AccessRights.CurrentUser.Utilidades_ConectarRenverelClassic = _checkStates2(x, 27)
+            AccessRights.CurrentUser.Utilidades_ConectarBdpClassic = _checkStates2(x, 27)
             AccessRights.CurrentUser.Utilidades_ActualizarDatosDelCalT = _checkStates2(x, 28)
             AccessRights.CurrentUser.Utilidades_ConfigPossControl = _checkStates2(x, 29)
             AccessRights.CurrentUser.Utilidades_Multiempresa = _checkStates2(x, 30)
@@ -266,7 +266,7 @@ Partial Public Class CheckedItemsForm
             AccessRights.CurrentUser.Utilidades_Traspaso_PGC = _checkStates2(x, 27)
             AccessRights.CurrentUser.Utilidades_FusionCortesRed = _checkStates2(x, 28)
             AccessRights.CurrentUser.Utilidades_ConfigLabware = False
-            AccessRights.CurrentUser.Utilidades_ConectarRenverelClassic = _checkStates2(x, 30)
+            AccessRights.CurrentUser.Utilidades_ConectarBdpClassic = _checkStates2(x, 30)
             AccessRights.CurrentUser.Utilidades_ActualizarDatosDelCalT = _checkStates2(x, 31)
             AccessRights.CurrentUser.Utilidades_ConfigPossControl = _checkStates2(x, 32)
             AccessRights.CurrentUser.Utilidades_Multiempresa = _checkStates2(x, 33)
@@ -359,7 +359,7 @@ Partial Public Class CheckedItemsForm
             AccessRights.CurrentUser.Utilidades_Config_PGC = _checkStates2(x, 23)
             AccessRights.CurrentUser.Utilidades_Traspaso_PGC = _checkStates2(x, 24)
             AccessRights.CurrentUser.Utilidades_FusionCortesRed = _checkStates2(x, 25)
-            AccessRights.CurrentUser.Utilidades_ConectarRenverelClassic = _checkStates2(x, 26)
+            AccessRights.CurrentUser.Utilidades_ConectarBdpClassic = _checkStates2(x, 26)
             AccessRights.CurrentUser.Utilidades_ActualizarDatosDelCalT = _checkStates2(x, 27)
             AccessRights.CurrentUser.Utilidades_ConfigPossControl = _checkStates2(x, 28)
             AccessRights.CurrentUser.Utilidades_Multiempresa = _checkStates2(x, 29)
@@ -440,7 +440,7 @@ Partial Public Class CheckedItemsForm
             AccessRights.CurrentUser.Utilidades_Config_PGC = _checkStates2(x, 24)
             AccessRights.CurrentUser.Utilidades_Traspaso_PGC = _checkStates2(x, 25)
             AccessRights.CurrentUser.Utilidades_FusionCortesRed = _checkStates2(x, 26)
-            AccessRights.CurrentUser.Utilidades_ConectarRenverelClassic = _checkStates2(x, 27)
+            AccessRights.CurrentUser.Utilidades_ConectarBdpClassic = _checkStates2(x, 27)
             AccessRights.CurrentUser.Utilidades_ActualizarDatosDelCalT = _checkStates2(x, 28)
             AccessRights.CurrentUser.Utilidades_ConfigPossControl = _checkStates2(x, 29)
             ' NumeracionClientes is assigned only for kinds 12 and 19. Here it takes the column
@@ -527,7 +527,7 @@ Partial Public Class CheckedItemsForm
             AccessRights.CurrentUser.Utilidades_Traspaso_PGC = _checkStates2(x, 27)
             AccessRights.CurrentUser.Utilidades_FusionCortesRed = _checkStates2(x, 28)
             AccessRights.CurrentUser.Utilidades_ConfigLabware = False
-            AccessRights.CurrentUser.Utilidades_ConectarRenverelClassic = _checkStates2(x, 30)
+            AccessRights.CurrentUser.Utilidades_ConectarBdpClassic = _checkStates2(x, 30)
             AccessRights.CurrentUser.Utilidades_ActualizarDatosDelCalT = _checkStates2(x, 31)
             AccessRights.CurrentUser.Utilidades_ConfigPossControl = _checkStates2(x, 32)
             ' Adding this slot moves every later column one above the kind 9 layout.
@@ -617,7 +617,7 @@ Partial Public Class CheckedItemsForm
             AccessRights.CurrentUser.Utilidades_Traspaso_PGC = _checkStates2(x, 27)
             AccessRights.CurrentUser.Utilidades_FusionCortesRed = _checkStates2(x, 28)
             AccessRights.CurrentUser.Utilidades_ConfigLabware = False
-            AccessRights.CurrentUser.Utilidades_ConectarRenverelClassic = _checkStates2(x, 30)
+            AccessRights.CurrentUser.Utilidades_ConectarBdpClassic = _checkStates2(x, 30)
             AccessRights.CurrentUser.Utilidades_ActualizarDatosDelCalT = _checkStates2(x, 31)
             AccessRights.CurrentUser.Utilidades_ConfigPossControl = _checkStates2(x, 32)
             AccessRights.CurrentUser.Utilidades_Multiempresa = _checkStates2(x, 33)

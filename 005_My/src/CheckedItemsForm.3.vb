@@ -21,7 +21,7 @@ Partial Public Class CheckedItemsForm
         CheckedList1.Items.Add(Traduc(764), False)
         ' The template gets the short tax name from the configuration, so this label changes with
         ' the tax setup as well as with the language.
-        CheckedList1.Items.Add(String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False)
+        CheckedList1.Items.Add(String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False)
 
         CheckedList1.Items.Add(Traduc(1426), False)
         CheckedList1.Items.Add(Traduc(3557), False)

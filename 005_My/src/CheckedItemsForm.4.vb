@@ -25,8 +25,8 @@ Partial Public Class CheckedItemsForm
         CheckedList1.Items.Add(Traduc(764), False)
         ' The configured short tax name is placed into the {0} of Traduc(1429) once, when the
         ' label is built. The stored text does not follow later changes to
-        ' ConfigurationFlags.TaxInfo.
-        CheckedList1.Items.Add(String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False)
+        ' AppState.GeneralParams.
+        CheckedList1.Items.Add(String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False)
         CheckedList1.Items.Add(Traduc(1426), False)
         CheckedList1.Items.Add(Traduc(3557), False)
         CheckedList1.Items.Add(Traduc(2228), False)

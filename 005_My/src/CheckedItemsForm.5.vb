@@ -32,13 +32,13 @@ Partial Public Class CheckedItemsForm
         Me.CheckedList2.Items.Add(Traduc(20441), False) 'Bateria de Fórmula de Compra
         'Facturación'
         Me.CheckedList1.Items.Add(Traduc(764), False) 'Facturas de Ventas
-        ' String.Format puts the short tax name read from ConfigurationFlags.TaxInfo into the {0}
+        ' String.Format puts the short tax name read from AppState.GeneralParams into the {0}
         ' slot of the text from Traduc(1429). For example, the text "Liquidaciones {0}" with the
         ' name "IGIC" gives "Liquidaciones IGIC". If the text has no {0}, the name is silently
         ' dropped. A {1} or higher placeholder, or an unmatched brace, throws FormatException;
         ' filling then stops here and this list and all later lists stay incomplete. The name is
         ' read once, so the label does not follow later changes to it.
-        Me.CheckedList1.Items.Add(String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False) 'Liquidaciones IGIC
+        Me.CheckedList1.Items.Add(String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False) 'Liquidaciones IGIC
         Me.CheckedList1.Items.Add(Traduc(1426), False) 'Libro de Facturas de Ventas
         Me.CheckedList1.Items.Add(Traduc(3557), False) 'Libro Facturas de Compras
         Me.CheckedList1.Items.Add(Traduc(2228), False) 'Recargo de Equivalencia
@@ -266,7 +266,7 @@ Partial Public Class CheckedItemsForm
         Me.CheckedList1.Items.Add(Traduc(764), False) 'Facturas de Ventas
         ' Same String.Format rule as in the full filler. A FormatException here leaves
         ' CheckedList1 and every list after it only partly filled.
-        Me.CheckedList1.Items.Add(String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False) 'Liquidaciones IGIC
+        Me.CheckedList1.Items.Add(String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False) 'Liquidaciones IGIC
         Me.CheckedList1.Items.Add(Traduc(1426), False) 'Libro de Facturas de Ventas
         Me.CheckedList1.Items.Add(Traduc(3557), False) 'Libro Facturas de Compras
         Me.CheckedList1.Items.Add(Traduc(2228), False) 'Recargo de Equivalencia

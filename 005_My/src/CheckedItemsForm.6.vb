@@ -19,11 +19,11 @@ Partial Public Class CheckedItemsForm
         CheckedList2.Items.Add(Traduc(20441), False) 'Últimas Facturas de Compra
         CheckedList1.Items.Add(Traduc(764), False)  'seleccion de registros facurados
         ' The translated text 1429 is used as a composite format string, and the short tax name
-        ' from ConfigurationFlags.TaxInfo is its only argument, so {0} in the text becomes that
+        ' from AppState.GeneralParams is its only argument, so {0} in the text becomes that
         ' name. If a translation holds a placeholder such as {1} or an unescaped brace,
         ' String.Format throws a FormatException and none of the later entries or lists get
         ' filled.
-        CheckedList1.Items.Add(String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False) 'Liquidación de impuestos
+        CheckedList1.Items.Add(String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False) 'Liquidación de impuestos
         CheckedList1.Items.Add(Traduc(1426), False) 'Informes de liquidación de impuestos
         CheckedList1.Items.Add(Traduc(3557), False) 'Errores en el Cálculo del Impuesto
         CheckedList1.Items.Add(Traduc(2228), False) 'Ventas por Provincia de Destino

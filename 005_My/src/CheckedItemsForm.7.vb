@@ -25,7 +25,7 @@ Partial Public Class CheckedItemsForm
         ' zero. It needs a {0} placeholder. A higher placeholder such as {1}, or an unescaped
         ' brace, throws a FormatException while the list is being filled. For example, a text of
         ' the form "Facturas {0}" with a short tax name "VAT" gives the entry "Facturas VAT".
-        Me.CheckedList1.Items.Add(String.Format(Traducs.Traducs.Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False) '"Facturas Emitidas"
+        Me.CheckedList1.Items.Add(String.Format(Traducs.Traducs.Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False) '"Facturas Emitidas"
         Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(1426), False) ' "Albaranes Emitidos"
         Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(3557), False) ' "Pedidos Emitidos"
         Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(2228), False)     '"Clientes"

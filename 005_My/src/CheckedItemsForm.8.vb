@@ -21,7 +21,7 @@ Partial Class CheckedItemsForm : Inherits CapaUtil.FormBaseVisualConPie
 		' The label joins translation 1429 with the configured short tax name, so its text changes
 		' with the tax configuration. A Nothing tax name is formatted as an empty string. A stray
 		' brace in the translation throws FormatException before any later list is filled.
-		Me.CheckedList1.Items.Add(String.Format(Traducs.Traducs.Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False)	'Gestion CReb + Recargo
+		Me.CheckedList1.Items.Add(String.Format(Traducs.Traducs.Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False)	'Gestion CReb + Recargo
 		Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(1426), False)				'Gestion Grupos de Clientes
 		Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(3557), False)				'Gestion Codigo Postal
 		Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(2228), False) 			'Gestion Condiciones Pago

@@ -20,7 +20,7 @@ Partial Class CheckedItemsForm
         ' The translated text is a format string, and the short tax name fills its {0}. If the
         ' text has no {0}, the name does not appear. If it has {1} or higher, String.Format throws
         ' a FormatException. A Nothing tax name formats as an empty string.
-        Me.CheckedList1.Items.Add(String.Format(Traducs.Traducs.Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False)
+        Me.CheckedList1.Items.Add(String.Format(Traducs.Traducs.Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto), False)
         Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(1426), False)
         Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(3557), False)
         Me.CheckedList1.Items.Add(Traducs.Traducs.Traduc(2228), False)

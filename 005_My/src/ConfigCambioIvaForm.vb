@@ -3,12 +3,25 @@ Imports CapaDatosProcesos
 Imports System.Data.SqlClient
 
 Partial Public Class ConfigCambioIvaForm
+
+    ''' <summary>
+    ''' The VAT change settings the screen edits: 008's HeaderDefaults over DsCambioIVA, whose header
+    ''' row (CambiosIVA_Cabecera) is SELECTOR; its lines and articles bind through their relations.
+    ''' </summary>
+    Private CambioIvaConfig As New HeaderDefaults
+
+    Private Sub ActivateTable(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = CambioIvaConfig
+        c.Ref_DataSet = DsCambioIVA
+        c.AddBs(CabeceraBindingSource)
+    End Sub
+
     ''' <summary>
     ''' Sets the captions and colours of both grids and fills every checked list. Items are added
     ''' without clearing first, so a second call appends a second copy of each entry. It must run
     ''' before LoadInfo, which sets checks by index and would fail on an empty list.
     ''' </summary>
-    Private Sub VerTextos()
+    Private Sub VerTextos() Handles Me.cfg_ConfigurarControles
         Dim Grid As Infragistics.Win.UltraWinGrid.UltraGridBand
 
         ' Band 0 is the only band the Designer defines for this grid. The columns are looked up by
@@ -18,16 +31,16 @@ Partial Public Class ConfigCambioIvaForm
 
         ' The short tax name only appears in the caption if the translated text carries a {0}
         ' placeholder for String.Format to fill.
-        Grid.Columns("Codigo_Iva").Header.Caption = String.Format(Traducs.Traducs.Traduc(13428), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Codigo impuesto antiguo
-        Grid.Columns("Iva").Header.Caption = String.Format(Traducs.Traducs.Traduc(13429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Tipo impuesto antiguo
+        Grid.Columns("Codigo_Iva").Header.Caption = String.Format(Traducs.Traducs.Traduc(13428), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Codigo impuesto antiguo
+        Grid.Columns("Iva").Header.Caption = String.Format(Traducs.Traducs.Traduc(13429), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Tipo impuesto antiguo
         Grid.Columns("Recargo").Header.Caption = Traducs.Traducs.Traduc(13432)
         ' Light yellow marks the columns holding the current tax code, rate and surcharge.
         Grid.Columns("Codigo_Iva").CellAppearance.BackColor = Color.LightYellow
         Grid.Columns("Iva").CellAppearance.BackColor = Color.LightYellow
         Grid.Columns("Recargo").CellAppearance.BackColor = Color.LightYellow
 
-        Grid.Columns("Codigo_IvaNuevo").Header.Caption = String.Format(Traducs.Traducs.Traduc(13430), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Codigo impuesto nuevo
-        Grid.Columns("IvaNuevo").Header.Caption = String.Format(Traducs.Traducs.Traduc(13431), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto) 'Tipo impuesto nuevo
+        Grid.Columns("Codigo_IvaNuevo").Header.Caption = String.Format(Traducs.Traducs.Traduc(13430), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Codigo impuesto nuevo
+        Grid.Columns("IvaNuevo").Header.Caption = String.Format(Traducs.Traducs.Traduc(13431), AppState.GeneralParams.Nombre_Impuesto_Corto) 'Tipo impuesto nuevo
         Grid.Columns("RecargoNuevo").Header.Caption = Traducs.Traducs.Traduc(13433)
         ' Light blue marks what the user fills in for the change: the new code, rate and
         ' surcharge, plus the per-line rise, rounding and round-up settings.
@@ -257,7 +270,7 @@ Partial Public Class ConfigCambioIvaForm
             ' holds only the list. The controls named TarifasNButton and TarifasTButton sit on the
             ' Tratamientos page.
             MainTabControl.Tabs("tarifas").Visible = True
-            Me.TarifasList.Items.Add(String.Format(Traducs.Traducs.Traduc(2573), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto), False)
+            Me.TarifasList.Items.Add(String.Format(Traducs.Traducs.Traduc(2573), AppState.GeneralParams.Nombre_Impuesto_Corto), False)
         End If
 
         If FeatureFlags.ModuloTratamientos() Then
@@ -288,7 +301,7 @@ Partial Public Class ConfigCambioIvaForm
     ''' filled. Every block is guarded by the same flag that filled its list, so no index beyond
     ''' what was added is touched.
     ''' </summary>
-    Private Sub LoadInfo()
+    Private Sub LoadInfo() Handles Me.cfg_EntrarModo3_Edicion
         Me.ArticulosList.SetItemChecked(0, CambioIvaConfig.SELECTOR.P1)
         Me.ArticulosList.SetItemChecked(1, CambioIvaConfig.SELECTOR.P2)
         Me.ArticulosList.SetItemChecked(2, CambioIvaConfig.SELECTOR.P3)
@@ -469,7 +482,7 @@ Partial Public Class ConfigCambioIvaForm
     ''' indexes. Fields of sections whose flag is off are not assigned here, so they keep whatever
     ''' SELECTOR held before.
     ''' </summary>
-    Private Sub storeTemporal(ByRef x As Boolean)
+    Private Sub storeTemporal(ByRef x As Boolean) Handles Me.cfg_AntesDeGrabarRegistro
 
         ' This index-to-field mapping has to mirror LoadInfo line for line. A mismatch throws no
         ' error; it just saves a tick under a different price level.

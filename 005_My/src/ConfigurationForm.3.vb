@@ -249,9 +249,9 @@ Partial Class ConfigurationForm
         ' Its translation must therefore hold the placeholder {0} and no higher numbered
         ' placeholder. Stray braces or a {1} make String.Format throw, and then no caption after
         ' this point is set.
-        CheckEditorQ.Text = String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
-        DG_ivaLabel.Text = String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
-        LanguageLabel.Text = String.Format(Traduc(1429), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
+        CheckEditorQ.Text = String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        DG_ivaLabel.Text = String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        LanguageLabel.Text = String.Format(Traduc(1429), AppState.GeneralParams.Nombre_Impuesto_Corto)
         DGes_Tarifas.Text = Traduc(1908) 'Tarifas
         Label74.Text = Traduc(1908) 'Tarifas
         chk_Temporada.Text = Traduc(1909) 'Temporada en tarifas

@@ -55,5 +55,11 @@ Public Class ConnectionSelectionMoreDataPage
             Return Nothing
         End Get
     End Property
+
+    ''' <summary>
+    ''' The page sets nothing up on entering, refreshing or resetting, as the terminal selection page.
+    ''' </summary>
+    Private Sub PosicionarControles() Implements IControlHost.Initialize, IControlHost.Refresh, IControlHost.Reset
+    End Sub
 #End Region
 End Class

@@ -6,13 +6,14 @@ Imports CapaUtil
 
 Public Class DeletedReportForm
 	Dim DsRapportBDLocal As DsRapportBD
-	Protected Overrides Sub TeclasPulsadas(ByVal sender As System.Object, ByVal e As KeyEventArgs, ByVal hs As HotKeys)
-		Select Case hs
-			Case HotKeys.Enter
-				' Loads only when the key code itself is Enter; Escape closes the form without
-				' that check.
-				If e.KeyCode = Keys.Enter Then Cargar()
-			Case HotKeys.Escape
+	''' <summary>
+	''' The form's keys (KeyPreview): Enter loads, Escape closes.
+	''' </summary>
+	Private Sub TeclasPulsadas(ByVal sender As System.Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+		Select Case e.KeyCode
+			Case Keys.Enter
+				Cargar()
+			Case Keys.Escape
 				Salir()
 		End Select
 	End Sub

@@ -5,44 +5,44 @@ Imports Infragistics.Win.UltraWinGrid
 
 Public Class FormConfigSubscripcionesExtendidas
 #Region "Cabecera"
-    Overrides Sub AlCargar()
+    Private Sub AlCargar() Handles Me.Load
 
         Me.TabControl.SelectedTab = Me.TabControl.Tabs(0)
 
 
         ' Adds a new row so the bound editors have a current row to edit.
-        DsConfigSubscripcionesExtendidas.Config_SubscripcionesExtendidas.AddConfig_SubscripcionesExtendidasRow()
+        DsConfigSubscripcionesExtendidas.Config_SubscripcionesExtendidas.AddConfig_SubscripcionesExtendidasRow(DsConfigSubscripcionesExtendidas.Config_SubscripcionesExtendidas.NewConfig_SubscripcionesExtendidasRow())
 
     End Sub
 
-    Overrides Sub Consultar()
+    Sub Consultar()
     End Sub
 
-    Overrides Sub Primero()
+    Sub Primero()
     End Sub
 
-    Overrides Sub Siguiente()
+    Sub Siguiente()
     End Sub
 
-    Overrides Sub Anterior()
-    End Sub
-
-
-    Overrides Sub Ultimo()
+    Sub Anterior()
     End Sub
 
 
-    Overrides Sub AlEntrarEdicion()
+    Sub Ultimo()
+    End Sub
+
+
+    Private Sub AlEntrarEdicion() Handles Me.cfg_EntrarModo3_Edicion
 
 
     End Sub
 
-    Overrides Sub AlSalirDeEdicion()
+    Sub AlSalirDeEdicion()
 
     End Sub
 
 
-    Overrides Sub Modificacion()
+    Private Sub Modificacion() Handles Me.cfg_AntesDeGrabarRegistro
 
         ' Validate runs first so the focused editor's value reaches the row before EndEdit commits
         ' it to the table.
@@ -53,15 +53,15 @@ Public Class FormConfigSubscripcionesExtendidas
 
     End Sub
 
-    Overrides Sub Borrar()
+    Sub Borrar()
     End Sub
 
 
-    Overrides Function HayDatosEnPantalla() As Boolean
+    Function HayDatosEnPantalla() As Boolean
         Return Me.ValidateChildren
     End Function
 
-    Overrides Function ObtenerTablaPrincipal() As DataTable
+    Function ObtenerTablaPrincipal() As DataTable
         Return DsConfigSubscripcionesExtendidas.Config_SubscripcionesExtendidas
     End Function
 #End Region

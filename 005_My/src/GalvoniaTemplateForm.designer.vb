@@ -28,7 +28,7 @@ Partial Class GalvoniaTemplateForm
         Me.InicializarButton = New CapaUtil.TellaNoBotonClick
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.SeleccionPlu = New CapaUtil.PluTile
+        Me.SeleccionPlu = New CapaUtil.zPLU
         Me.BorrarButton = New CapaUtil.TellaNoBotonClick
         Me.DepartamentosContainer = New CapaUtil.zContenedorPLUs
         Me.PlusContainer = New CapaUtil.zContenedorPLUs
@@ -227,7 +227,7 @@ Partial Class GalvoniaTemplateForm
         Me.SeleccionPlu.TabStop = False
         Me.SeleccionPlu.TamanyoBorde = 1
         Me.SeleccionPlu.Text = "ZPLU1"
-        Me.SeleccionPlu.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.Rectangulo
+        Me.SeleccionPlu.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.SeleccionPlu.Visible = False
         '
         'BorrarButton
@@ -268,7 +268,7 @@ Partial Class GalvoniaTemplateForm
         Me.DepartamentosContainer.TabStop = False
         Me.DepartamentosContainer.TamanyoBordePLUs = 1
         Me.DepartamentosContainer.Text = "ZContenedorPLUs1"
-        Me.DepartamentosContainer.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.Rectangulo
+        Me.DepartamentosContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartamentosContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'PlusContainer
@@ -297,7 +297,7 @@ Partial Class GalvoniaTemplateForm
         Me.PlusContainer.TabStop = False
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
-        Me.PlusContainer.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.Rectangulo
+        Me.PlusContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'PanelPlantilla
@@ -338,7 +338,7 @@ Partial Class GalvoniaTemplateForm
         Me.ZContenedorPlantilla.TabStop = False
         Me.ZContenedorPlantilla.TamanyoBordePLUs = 1
         Me.ZContenedorPlantilla.Text = "ZContenedorPLUs1"
-        Me.ZContenedorPlantilla.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.Rectangulo
+        Me.ZContenedorPlantilla.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.ZContenedorPlantilla.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'TellaNoPestanyaGeneral
@@ -410,7 +410,7 @@ Partial Class GalvoniaTemplateForm
     Friend WithEvents BorrarButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents SeleccionPlu As CapaUtil.PluTile
+    Friend WithEvents SeleccionPlu As CapaUtil.zPLU
     Friend WithEvents PlusContainer As CapaUtil.zContenedorPLUs
     Friend WithEvents DepartamentosContainer As CapaUtil.zContenedorPLUs
     Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage

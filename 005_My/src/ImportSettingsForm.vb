@@ -161,9 +161,9 @@ Partial Class ImportSettingsForm
         ' The translated text is used as a format string, and its placeholder is filled with the
         ' short tax name. Text that refers to {1} or higher, or that has unbalanced braces, throws
         ' FormatException.
-        ArtCrearIVALabel.Text = String.Format(Traducs.Traducs.Traduc(981), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
-        ArtCrearIVAVLabel.Text = String.Format(Traducs.Traducs.Traduc(982), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
-        AlbaCCrearIVALabel.Text = String.Format(Traducs.Traducs.Traduc(983), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
+        ArtCrearIVALabel.Text = String.Format(Traducs.Traducs.Traduc(981), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        ArtCrearIVAVLabel.Text = String.Format(Traducs.Traducs.Traduc(982), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        AlbaCCrearIVALabel.Text = String.Format(Traducs.Traducs.Traduc(983), AppState.GeneralParams.Nombre_Impuesto_Corto)
         ArtCrearProveedorLabel.Text = Traducs.Traducs.Traduc(984)
         RapportLabel.Text = Traducs.Traducs.Traduc(985)
         TopHintLabel.Text = Traducs.Traducs.Traduc(986)
@@ -222,8 +222,8 @@ Partial Class ImportSettingsForm
         ' The browse handler reads this box's text as a path for btn14. A caption with no
         ' backslash leaves the dialog at the default folder.
         FicheroArticulosTyCTextBox.Text = Traducs.Traducs.Traduc(14622)
-        VatCheckBox.Text = String.Format(Traducs.Traducs.Traduc(981), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
-        ArtTyCCrearIVAVCheckBox.Text = String.Format(Traducs.Traducs.Traduc(982), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
+        VatCheckBox.Text = String.Format(Traducs.Traducs.Traduc(981), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        ArtTyCCrearIVAVCheckBox.Text = String.Format(Traducs.Traducs.Traduc(982), AppState.GeneralParams.Nombre_Impuesto_Corto)
         ArtTyCCrearProveedorCheckBox.Text = Traducs.Traducs.Traduc(984)
         ArtTyCCrearFamiliaCheckBox.Text = Traducs.Traducs.Traduc(979)
         ArtTyCCrearSubfamiliaCheckBox.Text = Traducs.Traducs.Traduc(986)

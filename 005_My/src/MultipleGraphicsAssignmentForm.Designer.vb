@@ -74,8 +74,8 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.NewThumbnail = New CapaUtil.PluTile()
-        Me.ActualThumbnail = New CapaUtil.PluTile()
+        Me.NewThumbnail = New CapaUtil.zPLU()
+        Me.ActualThumbnail = New CapaUtil.zPLU()
         Me.CancelAndExitButton = New CapaUtil.TellaNoBotonSinFoco()
         Me.LoadDataButton = New CapaUtil.TellaNoBotonSinFoco()
         Me.DeleteTableButton = New CapaUtil.TellaNoBotonSinFoco()
@@ -577,7 +577,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.NewThumbnail.TabStop = False
         Me.NewThumbnail.TamanyoBorde = 1
         Me.NewThumbnail.Text = "ZPLU2"
-        Me.NewThumbnail.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.normal
+        Me.NewThumbnail.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'ActualThumbnail
         '
@@ -602,7 +602,7 @@ Partial Class MultipleGraphicsAssignmentForm
         Me.ActualThumbnail.TabIndex = 0
         Me.ActualThumbnail.TabStop = False
         Me.ActualThumbnail.TamanyoBorde = 1
-        Me.ActualThumbnail.TipoVisualizacion = CapaUtil.PluTile.enumTipoVisualizacion.normal
+        Me.ActualThumbnail.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'CancelAndExitButton
         '
@@ -716,7 +716,7 @@ Partial Class MultipleGraphicsAssignmentForm
     Friend WithEvents LoadDataButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents Label1 As Label
     Friend WithEvents GraphicsListBox As ListBox
-    Friend WithEvents ActualThumbnail As CapaUtil.PluTile
+    Friend WithEvents ActualThumbnail As CapaUtil.zPLU
     Friend WithEvents GroupBox6 As GroupBox
     Friend WithEvents GroupBox5 As GroupBox
     Friend WithEvents GroupBox4 As GroupBox
@@ -725,7 +725,7 @@ Partial Class MultipleGraphicsAssignmentForm
     Friend WithEvents ItemTypeOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents Label3 As Label
     Friend WithEvents Label2 As Label
-    Friend WithEvents NewThumbnail As CapaUtil.PluTile
+    Friend WithEvents NewThumbnail As CapaUtil.zPLU
     Friend WithEvents DeptoSearchEnd As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents DeptoEndUnit As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Label4 As Label

@@ -7,6 +7,34 @@ Partial Public Class ProfileListingsConfigForm
     Dim Tabla As DataTable
     Dim _Fila As DataRow
     ''' <summary>
+    ''' The listings of the chosen category and position, shown in ListingsGrid.
+    ''' </summary>
+    Private _Listados As CapaUtil.zClsSelectorListados
+
+    ''' <summary>
+    ''' Adds listing number Numero (its 008 ReportKind) to the selector.
+    ''' </summary>
+    Private Sub CargarListadoBorde(ByVal Numero As Integer, ByVal Selector As CapaUtil.zClsSelectorListados)
+        Selector.Add(ReportFactory.CreateReport(CType(Numero, ReportFactory.ReportKind)))
+    End Sub
+
+    ''' <summary>
+    ''' Shows the selector's listings, number and title, in ListingsGrid.
+    ''' </summary>
+    Private Sub CargarEnGrid()
+        Tabla = New DataTable
+        Tabla.Columns.Add("Codigo", GetType(Integer))
+        Tabla.Columns.Add("Descripcion", GetType(String))
+        For i As Integer = 0 To _Listados.nListados - 1
+            _Fila = Tabla.NewRow
+            _Fila("Codigo") = _Listados.Listados(i).ID
+            _Fila("Descripcion") = _Listados.Listados(i).TituloListado
+            Tabla.Rows.Add(_Fila)
+        Next
+        ListingsGrid.DataSource = Tabla
+    End Sub
+
+    ''' <summary>
     ''' Maps the current category (_opcion, 1 to 9) and a zero-based position x inside it to a
     ''' listing number for CargarListadoBorde, then refreshes the grid. The mapping is positional,
     ''' so inserting or reordering a case changes which listing every later position loads.
@@ -55,7 +83,7 @@ Partial Public Class ProfileListingsConfigForm
                 Case 16
                     ' Only this position depends on a setting: with UnificarClientesSDO set,
                     ' position 16 of category 1 loads listing 90 instead of 31.
-                    If Not UnificarClientesSDO Then
+                    If Not AppState.GeneralParams.UnificarClientesSDO Then
                         CargarListadoBorde(31, _Listados)
                     Else
                         CargarListadoBorde(90, _Listados)

@@ -58,7 +58,7 @@ Partial Public Class ShipmentDataForm
         ShippingOptions.Items(0).DisplayText = Traduc(807)
         ShippingOptions.Items(1).DisplayText = Traduc(1632)
         ' The first caption is a format string filled with the short tax name from configuration.
-        GeneralDataList.Items(0) = String.Format(Traduc(8504), ConfigurationFlags.TaxInfo.Nombre_Impuesto_Corto)
+        GeneralDataList.Items(0) = String.Format(Traduc(8504), AppState.GeneralParams.Nombre_Impuesto_Corto)
         GeneralDataList.Items(1) = Traduc(1426)
         GeneralDataList.Items(2) = Traduc(1901)
         GeneralDataList.Items(3) = Traduc(1904)

@@ -86,7 +86,7 @@ Partial Class AllergenQueryForm
 		Me.DepartmentsContainer.TabStop = False
 		Me.DepartmentsContainer.TamanyoBordePLUs = 1
 		Me.DepartmentsContainer.Text = "ZContenedorPLUs1"
-		Me.DepartmentsContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.ConSubTitulo
+		Me.DepartmentsContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
 		Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
 		'
 		'PluContainer
@@ -117,7 +117,7 @@ Partial Class AllergenQueryForm
 		Me.PluContainer.TabStop = False
 		Me.PluContainer.TamanyoBordePLUs = 1
 		Me.PluContainer.Text = "ZContenedorPLUs1"
-		Me.PluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.ConSubTitulo
+		Me.PluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
 		Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
 		'
 		'CodeValueLabel

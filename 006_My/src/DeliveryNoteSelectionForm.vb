@@ -75,7 +75,7 @@ Public Class DeliveryNoteSelectionForm
         Banda.Columns("Unidades").Hidden = False
         ' The lot column shows only when the traceability flag and the module setting are both on.
         ' The width logic below reads this Hidden value, so this line must run first.
-        Banda.Columns("Num_Lote").Hidden = Not FeatureFlags.VerCamposTrazabilidad() OrElse Not AppConfig.ModuleSettings.Activar_Trazabilidad
+        Banda.Columns("Num_Lote").Hidden = Not FeatureFlags.VerCamposTrazabilidad() OrElse Not AppState.GeneralParams.Activar_Trazabilidad
         Banda.Columns("Precio").Hidden = False
         Banda.Columns("Dto1").Hidden = False
         Banda.Columns("Total").Hidden = False

@@ -312,8 +312,8 @@ Partial Public Class DocumentPrintForm
                 ' The header is 11 + 8 + 10 spaces + 11 = 40 columns. It matches the rows below:
                 ' 11 + 1 + 6 + "%" + 10 spaces + 11 = 40.
                 texto_producto = sString(Traducs.Traducs.Traduc(4068), 11, TipoAlineado.Izquierda)
-                texto_importe = sString("%" & AppConfig.ModuleSettings.Nombre_Impuesto_Corto, 8, TipoAlineado.Derecha)
-                Total_Documento = sString(Traducs.Traducs.Traduc(1072) & " " & AppConfig.ModuleSettings.Nombre_Impuesto_Corto, 11, TipoAlineado.Derecha)
+                texto_importe = sString("%" & AppState.GeneralParams.Nombre_Impuesto_Corto, 8, TipoAlineado.Derecha)
+                Total_Documento = sString(Traducs.Traducs.Traduc(1072) & " " & AppState.GeneralParams.Nombre_Impuesto_Corto, 11, TipoAlineado.Derecha)
 
                 Impresion.EscribirTexto(texto_producto & texto_importe & "          " & Total_Documento)
 

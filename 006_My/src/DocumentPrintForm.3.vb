@@ -211,9 +211,9 @@ Partial Public Class DocumentPrintForm
 
             Cadena = sString(Traducs.Traducs.Traduc(4068), 11, TipoAlineado.Izquierda)
 
-            ImporteV = sString("%" & AppConfig.ModuleSettings.Nombre_Impuesto_Corto, 8, TipoAlineado.Derecha)
+            ImporteV = sString("%" & AppState.GeneralParams.Nombre_Impuesto_Corto, 8, TipoAlineado.Derecha)
 
-            Estado = sString(Traducs.Traducs.Traduc(1072) & " " & AppConfig.ModuleSettings.Nombre_Impuesto_Corto, 11, TipoAlineado.Derecha)
+            Estado = sString(Traducs.Traducs.Traduc(1072) & " " & AppState.GeneralParams.Nombre_Impuesto_Corto, 11, TipoAlineado.Derecha)
 
             oImp.EscribirTexto(Cadena & ImporteV & "          " & Estado)
 

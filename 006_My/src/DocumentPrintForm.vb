@@ -292,8 +292,8 @@ Partial Public Class DocumentPrintForm
 
                 If EsPedido = False Then
                     part1 = sString(Traduc(4068), 11, TipoAlineado.Izquierda)
-                    part2 = sString("%" & AppConfig.ModuleSettings.Nombre_Impuesto_Corto, 8, TipoAlineado.Derecha)
-                    part3 = sString(Traduc(1072) & " " & AppConfig.ModuleSettings.Nombre_Impuesto_Corto, 11, TipoAlineado.Derecha)
+                    part2 = sString("%" & AppState.GeneralParams.Nombre_Impuesto_Corto, 8, TipoAlineado.Derecha)
+                    part3 = sString(Traduc(1072) & " " & AppState.GeneralParams.Nombre_Impuesto_Corto, 11, TipoAlineado.Derecha)
 
                     CrCabecera.EscribirTexto(part1 & part2 & "          " & part3)
 

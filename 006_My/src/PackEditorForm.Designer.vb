@@ -977,7 +977,7 @@ Partial Class PackEditorForm
         Me.ItemsContainer.TabStop = False
         Me.ItemsContainer.TamanyoBordePLUs = 1
         Me.ItemsContainer.Text = "ZContenedorPLUs1"
-        Me.ItemsContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.PluFavorito
+        Me.ItemsContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.ItemsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ContenedorDepartamentos
@@ -1009,7 +1009,7 @@ Partial Class PackEditorForm
         Me.DepartmentsContainer.TabStop = False
         Me.DepartmentsContainer.TamanyoBordePLUs = 1
         Me.DepartmentsContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentsContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.PluFavorito
+        Me.DepartmentsContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'FormEditorPacks

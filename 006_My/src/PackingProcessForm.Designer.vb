@@ -841,7 +841,7 @@ Partial Class PackingProcessForm
         Me.ContainerDepartments.TabStop = False
         Me.ContainerDepartments.TamanyoBordePLUs = 1
         Me.ContainerDepartments.Text = "ZContenedorPLUs1"
-        Me.ContainerDepartments.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Los2
+        Me.ContainerDepartments.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.ContainerDepartments.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ContainerPlus
@@ -872,7 +872,7 @@ Partial Class PackingProcessForm
         Me.ContainerPlus.TabStop = False
         Me.ContainerPlus.TamanyoBordePLUs = 1
         Me.ContainerPlus.Text = "ZContenedorPLUs2"
-        Me.ContainerPlus.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Los2
+        Me.ContainerPlus.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.ContainerPlus.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'Label3

@@ -264,7 +264,7 @@ Public Class PaymentCollectionForm
     ''' <summary>
     ''' Recuperamos el Valor inicial de los campos a Modificar
     ''' </summary>
-    Protected Overrides Sub ProcesoRecuperarValoresAntesModificar()
+    Protected Sub ProcesoRecuperarValoresAntesModificar()
 
         Dim pOpciones() As String
         ' Erase on the array just declared leaves it Nothing, so the grid call below receives no
@@ -283,7 +283,7 @@ Public Class PaymentCollectionForm
     ''' Que guardemos los datos que tenia el grid e Importante, adjuntar los que 
     ''' se hayan Insertado, Actualizado y Borrado
     ''' </summary>
-    Protected Overrides Sub ProcesoRecuperarValoresDespuesModificar()
+    Protected Sub ProcesoRecuperarValoresDespuesModificar()
 
         'Recuperamos los valores iniciales de los campos Modificable del Grid
         Grid.RecuperarDatosModificarExtra(ta)
@@ -339,7 +339,7 @@ Public Class PaymentCollectionForm
     ''' <summary>
     ''' The delete step has no body, so deleting does nothing on this form.
     ''' </summary>
-    Protected Overrides Sub ProcesoBorrarRegistro()
+    Protected Sub ProcesoBorrarRegistro()
 
     End Sub
 #End Region

@@ -529,8 +529,8 @@ Partial Public Class PaymentMethodsForm2
                 ' give 42.50; tendering 60 gives 17.50 * 1.1765 = 20.59.
                 If context._paymentRow.Activar_Divisa_Gibraltar And context._paymentRow.UnaLibra_x_Euros_Gibraltar > 0D Then
                     Dim poundRate As Decimal = 1D / context._paymentRow.UnaLibra_x_Euros_Gibraltar
-                    poundRate = CapaUtil.zDecimales.RoundBdp(poundRate, 4, MidpointRounding.AwayFromZero)
-                    Dim totalInPounds As Decimal = CapaUtil.zDecimales.RoundBdp(_documentTotal * context._paymentRow.UnaLibra_x_Euros_Gibraltar, 2, MidpointRounding.AwayFromZero)
+                    poundRate = CapaUtil.zDecimales.RoundRenverel(poundRate, 4, MidpointRounding.AwayFromZero)
+                    Dim totalInPounds As Decimal = CapaUtil.zDecimales.RoundRenverel(_documentTotal * context._paymentRow.UnaLibra_x_Euros_Gibraltar, 2, MidpointRounding.AwayFromZero)
                     tenderedTotal = tenderedTotal - totalInPounds
                     tenderedTotal = tenderedTotal * poundRate
                 Else
@@ -549,8 +549,8 @@ Partial Public Class PaymentMethodsForm2
                     If _cashOverpayment > _documentTotal Then
                         If context._paymentRow.Activar_Divisa_Gibraltar And context._paymentRow.UnaLibra_x_Euros_Gibraltar > 0D Then
                             Dim poundRate As Decimal = 1D / context._paymentRow.UnaLibra_x_Euros_Gibraltar
-                            poundRate = CapaUtil.zDecimales.RoundBdp(poundRate, 4, MidpointRounding.AwayFromZero)
-                            Dim totalInPounds As Decimal = CapaUtil.zDecimales.RoundBdp(_documentTotal * context._paymentRow.UnaLibra_x_Euros_Gibraltar, 2, MidpointRounding.AwayFromZero)
+                            poundRate = CapaUtil.zDecimales.RoundRenverel(poundRate, 4, MidpointRounding.AwayFromZero)
+                            Dim totalInPounds As Decimal = CapaUtil.zDecimales.RoundRenverel(_documentTotal * context._paymentRow.UnaLibra_x_Euros_Gibraltar, 2, MidpointRounding.AwayFromZero)
                             _cashOverpayment = _cashOverpayment - totalInPounds
                             tenderedTotal = _cashOverpayment * poundRate
                         Else

@@ -632,7 +632,7 @@ Partial Class PlanningAppointmentForm
 		Me.DepartmentsPluContainer.TabStop = false
 		Me.DepartmentsPluContainer.TamanyoBordePLUs = 1
 		Me.DepartmentsPluContainer.Text = "ZContenedorPLUs1"
-		Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Texto
+		Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.LetraYColor
 		Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
 		'
 		'PLUs
@@ -663,7 +663,7 @@ Partial Class PlanningAppointmentForm
 		Me.PluContainer.TabStop = false
 		Me.PluContainer.TamanyoBordePLUs = 1
 		Me.PluContainer.Text = "ZContenedorPLUs1"
-		Me.PluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Texto
+		Me.PluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.LetraYColor
 		Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
 		'
 		'ZTecladoTactil1

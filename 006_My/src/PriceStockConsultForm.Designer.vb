@@ -108,7 +108,7 @@ Partial Class PriceStockConsultForm
         Me.DepartmentsPanel.TabStop = False
         Me.DepartmentsPanel.TamanyoBordePLUs = 1
         Me.DepartmentsPanel.Text = "ZContenedorPLUs1"
-        Me.DepartmentsPanel.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Imagen_Arriba_Texto_Centrado_Abajo
+        Me.DepartmentsPanel.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartmentsPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ProductsPanel
@@ -139,7 +139,7 @@ Partial Class PriceStockConsultForm
         Me.ProductsPanel.TabStop = False
         Me.ProductsPanel.TamanyoBordePLUs = 1
         Me.ProductsPanel.Text = "ZContenedorPLUs1"
-        Me.ProductsPanel.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Imagen_Arriba_Texto_Centrado_Abajo
+        Me.ProductsPanel.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.ProductsPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'CodeLabel

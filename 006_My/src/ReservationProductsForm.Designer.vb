@@ -460,7 +460,7 @@ Partial Class ReservationProductsForm
         Me.DepartmentsPluContainer.TabStop = False
         Me.DepartmentsPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentsPluContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Texto
+        Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.LetraYColor
         Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         '_plusPanel
@@ -500,7 +500,7 @@ Partial Class ReservationProductsForm
         Me.PlusPluContainer.TabStop = False
         Me.PlusPluContainer.TamanyoBordePLUs = 1
         Me.PlusPluContainer.Text = "ZContenedorPLUs2"
-        Me.PlusPluContainer.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Texto
+        Me.PlusPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.LetraYColor
         Me.PlusPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         '_lastConsumptionButton

@@ -1,7 +1,7 @@
 Imports CapaUtil
 Imports CapaDatos
 Imports CapaRecursos
-Imports CapaUtil.PluItem
+Imports CapaUtil.zPLU
 
 Partial Public Class ReservationProductsForm
     Inherits CapaUtil.FormBaseVisualConPie

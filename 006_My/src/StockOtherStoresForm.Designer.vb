@@ -42,7 +42,7 @@ Partial Class StockOtherStoresForm
         Me.HelpButton = New CapaUtil.TellaNoBotonSinFoco
         Me.StockOnlineTellaNoGrid = New CapaUtil.TellaNoGrid
         Me.ExitButton = New CapaUtil.TellaNoBotonSinFoco
-        Me.PluControl = New CapaUtil.PluItem
+        Me.PluControl = New CapaUtil.zPLU
         Me.OtherModelsButton = New CapaUtil.TellaNoBotonSinFoco
         Me.PanelPpal.SuspendLayout()
         CType(Me.Dimension1Combo, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -385,7 +385,7 @@ Partial Class StockOtherStoresForm
         Me.PluControl.TabStop = False
         Me.PluControl.TamanyoBorde = 1
         Me.PluControl.Text = "Plu"
-        Me.PluControl.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Activo
+        Me.PluControl.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'OtherModelsButton
         '
@@ -437,7 +437,7 @@ Partial Class StockOtherStoresForm
     End Sub
 #End Region
     Friend WithEvents ArticleLabel As System.Windows.Forms.Label
-    Friend WithEvents PluControl As CapaUtil.PluItem
+    Friend WithEvents PluControl As CapaUtil.zPLU
     Friend WithEvents ExitButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents GridPanel As System.Windows.Forms.Panel
     Friend WithEvents StockOnlineTellaNoGrid As CapaUtil.TellaNoGrid

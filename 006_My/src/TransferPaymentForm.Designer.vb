@@ -612,6 +612,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
     Friend WithEvents PointsLayoutPanel As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents ExitButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents PaymentsPanel As System.Windows.Forms.Panel
+    Friend WithEvents PaymentsGrid As CapaUtil.TellaNoGrid
     Friend WithEvents PendingAmountLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents PendingDescriptionLabel As System.Windows.Forms.Label
     Friend WithEvents CancelPaymentButton As CapaUtil.TellaNoBotonClick

@@ -137,7 +137,7 @@ Partial Class TyCSelectionForm
         Me.End2Button = New CapaUtil.TellaNoBotonSinFoco()
         Me.Grid2 = New CapaUtil.TellaNoGrid()
         Me.OtherSizesButton = New CapaUtil.TellaNoBotonSinFoco()
-        Me.PluControl = New CapaUtil.PluItem()
+        Me.PluControl = New CapaUtil.zPLU()
         Me.DismissButton = New CapaUtil.TellaNoBotonSinFoco()
         Me.ConfirmButton = New CapaUtil.TellaNoBotonSinFoco()
         Me.ButtonsPanel.SuspendLayout()
@@ -993,7 +993,7 @@ Partial Class TyCSelectionForm
         Me.PluControl.TabStop = False
         Me.PluControl.TamanyoBorde = 1
         Me.PluControl.Text = "Plu"
-        Me.PluControl.TipoVisualizacion = CapaUtil.PluItem.enumTipoVisualizacion.Mostrar_Boton
+        Me.PluControl.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'DismissButton
         '
@@ -1074,7 +1074,7 @@ Partial Class TyCSelectionForm
     Friend WithEvents Up1Button As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents Start1Button As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents ArticlePanel As System.Windows.Forms.Panel
-    Friend WithEvents PluControl As CapaUtil.PluItem
+    Friend WithEvents PluControl As CapaUtil.zPLU
     Friend WithEvents ArticleLabel As System.Windows.Forms.Label
     Friend WithEvents TyCBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DsParametrosTpv As CapaDatos.DsParametrosTpv

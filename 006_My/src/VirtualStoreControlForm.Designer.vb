@@ -351,7 +351,7 @@ Partial Class VirtualStoreControlForm
         Me.DepartmentsContainer.TabStop = False
         Me.DepartmentsContainer.TamanyoBordePLUs = 1
         Me.DepartmentsContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentsContainer.TipoVisualizacion = PluItem.enumTipoVisualizacion.DesabilitaDeshabilita
+        Me.DepartmentsContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartmentsContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'PlusContainer
@@ -380,7 +380,7 @@ Partial Class VirtualStoreControlForm
         Me.PlusContainer.TabStop = False
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
-        Me.PlusContainer.TipoVisualizacion = PluItem.enumTipoVisualizacion.DesabilitaDeshabilita
+        Me.PlusContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'Control_AlmacenVirtual
