@@ -10,9 +10,9 @@ Partial Public Class ComandaForm
     ''' applied: comanda keeps the remaining units and comandaSeparada receives the moved ones. Both
     ''' bills are then recalculated.
     ''' </summary>
-    Public Sub EditAndSplit(ByRef comanda As BillRow, _
+    Public Sub EditAndSplit(ByRef comanda As Order2, _
                    ByVal notifier As NetworkStatusNotifier, _
-                   ByRef comandaSeparada As BillRow, _
+                   ByRef comandaSeparada As Order2, _
                    ByRef isDirty As Boolean, _
                    ByRef isSearching As Boolean, _
                    ByRef parteComanda As OrderPart, _
@@ -29,7 +29,7 @@ Partial Public Class ComandaForm
         _isSearching = isSearching
         ' The dialog works on this copy bound to OrdersDataSet. The original bill's lines are
         ' changed only after the dialog closes.
-        _comandaEditada = New BillRow(True, True, True, True, True, True, True, True, True)
+        _comandaEditada = New Order2(True, True, True, True, True, True, True, True, True)
         _notifier = notifier
         _comandaEditada.EnlazaConDataSet(OrdersDataSet)
 
@@ -51,7 +51,7 @@ Partial Public Class ComandaForm
         _isConfirmed = _comandaEditada.Cabecera.Dto_Total <> 0
         _isEditing = _comandaEditada.Cabecera.Propina <> 0
 
-        _preciosSeparados = New BillRow(True, True, True, True, True, True, True, True, True)
+        _preciosSeparados = New Order2(True, True, True, True, True, True, True, True, True)
         Call zDatos.CopiaMtoParaEditar(_preciosSeparados, _comandaEditada)
         _preciosSeparados.PonRecargo(0, True) 'Reseteamos Recargo y Descuento para que se inicie el cálculo de su peso sobre las líneas.
         ' The rate is reassigned after PonRecargo and PonDescuento, so the amounts start at zero

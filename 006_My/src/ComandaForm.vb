@@ -83,6 +83,12 @@ Partial Public Class ComandaForm
             _isValid As Boolean
 
     ''' <summary>
+    ''' The copy of the bill the dialog edits, and the copy that weighs surcharge and discount over
+    ''' the lines moved to the separate bill.
+    ''' </summary>
+    Private _comandaEditada As Order2, _preciosSeparados As Order2
+
+    ''' <summary>
     ''' Until assigned, both colours hold the structure default, Color.Empty, not a visible colour.
     ''' </summary>
     Private _selectedBackColor As Drawing.Color

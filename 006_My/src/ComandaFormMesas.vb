@@ -159,7 +159,7 @@ Partial Class ComandaForm
     ''' totals appear on the other panel.
     ''' </summary>
     Private Sub RecalculateTotals(ByVal grid As CapaUtil.TellaNoGrid)
-        Dim bill As BillRow
+        Dim bill As Order2
         If grid.Name = "GridComanda" Then bill = SourceBill Else bill = TargetBill
 
         ' An empty grid clears only the total, surcharge and discount displays, and the tip

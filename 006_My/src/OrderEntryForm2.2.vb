@@ -3,13 +3,13 @@ Imports Infragistics.Win.UltraWinGrid
 Partial Public Class OrderEntryForm2
     Inherits System.Windows.Forms.Form
 
-    Public Sub SplitOrderIntoParts(ByRef pr_zmComanda As BillRow, ByVal pr_Notificador As NetworkStatusNotifier, ByRef pr_Codigo_Nueva_Comanda() As BillRow, ByRef pr_Modificado As Boolean, ByRef pr_Calculando As Boolean, ByRef pr_Partes() As OrderPart, ByRef pr_Importes() As Decimal, ByRef pr_Cancelado As Boolean)
+    Public Sub SplitOrderIntoParts(ByRef pr_zmComanda As Order2, ByVal pr_Notificador As NetworkStatusNotifier, ByRef pr_Codigo_Nueva_Comanda() As Order2, ByRef pr_Modificado As Boolean, ByRef pr_Calculando As Boolean, ByRef pr_Partes() As OrderPart, ByRef pr_Importes() As Decimal, ByRef pr_Cancelado As Boolean)
         ' Stays False unless the dialog sets it. After ShowDialog, True skips building the new
         ' bills and is returned as pr_Cancelado.
         _isLoaded = False
         _isDirty = pr_Modificado
         _isCalculating = pr_Calculando
-        _workingOrder = New BillRow(True, True, True, True, True, True, True, True, True)
+        _workingOrder = New Order2(True, True, True, True, True, True, True, True, True)
         _notifier = pr_Notificador
         _orderTable = _notifier.OrderSource.LoadOrders(False, New OrderOptions.Defaults())
         _workingOrder.EnlazaConDataSet(OrdersData)
@@ -18,21 +18,21 @@ Partial Public Class OrderEntryForm2
         ' A percentage surcharge with a non-zero total is switched to a fixed amount on the
         ' working order, so the split works from the stored total rather than recomputing a
         ' percentage.
-        If _workingOrder.rwComanda.Recargo_Total <> 0 AndAlso _workingOrder.rwComanda.Recargo_De_Pct Then
-            _workingOrder.rwComanda.Recargo_De_Pct = False
+        If _workingOrder.Cabecera.Recargo_Total <> 0 AndAlso _workingOrder.Cabecera.Recargo_De_Pct Then
+            _workingOrder.Cabecera.Recargo_De_Pct = False
         End If
         ' Same rule for the discount: a non-zero percentage discount is kept as its amount.
-        If _workingOrder.rwComanda.Dto_Total <> 0 AndAlso _workingOrder.rwComanda.Dto_De_Pct Then
-            _workingOrder.rwComanda.Dto_De_Pct = False
+        If _workingOrder.Cabecera.Dto_Total <> 0 AndAlso _workingOrder.Cabecera.Dto_De_Pct Then
+            _workingOrder.Cabecera.Dto_De_Pct = False
         End If
 
         If _notifier.ShowTerminal Then
-            SectionLabel48.Text = String.Format("{0} - {1}", _workingOrder.rwComanda.Numero_Referencia, _notifier.TerminalName)
+            SectionLabel48.Text = String.Format("{0} - {1}", _workingOrder.Cabecera.Numero_Referencia, _notifier.TerminalName)
         Else
-            SectionLabel48.Text = _workingOrder.rwComanda.Numero_Referencia.ToString()
+            SectionLabel48.Text = _workingOrder.Cabecera.Numero_Referencia.ToString()
         End If
-        SectionLabel46.Text = _workingOrder.rwComanda.Salon_Barra.ToString()
-        SectionLabel45.Text = _workingOrder.rwComanda.Comensales.ToString()
+        SectionLabel46.Text = _workingOrder.Cabecera.Salon_Barra.ToString()
+        SectionLabel45.Text = _workingOrder.Cabecera.Comensales.ToString()
 
         ' Simple layout hides whole columns and moves the remaining panels left. Each panel's old
         ' Left is read before another line overwrites it, so these assignments must keep their
@@ -204,7 +204,7 @@ Partial Public Class OrderEntryForm2
                 Next
                 ' At least one part must be active here, because PartesUsadas is the divisor.
                 ' Example: 7 diners over 3 parts gives Floor(7 / 3) = 2 per part.
-                ComensalesPorParte = Convert.ToInt32(Math.Floor(_workingOrder.rwComanda.Comensales / PartesUsadas))
+                ComensalesPorParte = Convert.ToInt32(Math.Floor(_workingOrder.Cabecera.Comensales / PartesUsadas))
 
                 ' Runs from the highest index down. Part i deletes rows from the sources below it,
                 ' so those deletions must happen before the lower sources are copied on later
@@ -228,7 +228,7 @@ Partial Public Class OrderEntryForm2
                             Continue For
                     End Select
 
-                    pr_Codigo_Nueva_Comanda(i) = New BillRow(True, True, True, True, True, True, True, True, True)
+                    pr_Codigo_Nueva_Comanda(i) = New Order2(True, True, True, True, True, True, True, True, True)
                     CapaUtil.zDatos.CopiaMtoParaEditar(pr_Codigo_Nueva_Comanda(i), _sourceOrders(i))
 
                     For Each FilaClase_Gr As UltraGridRow In Grid.Rows
@@ -400,15 +400,15 @@ Partial Public Class OrderEntryForm2
                     ' 7 diners, 3 parts, 2 each: this bill gets 7 - 2 * 2 = 3, and the others get
                     ' 2.
                     If i = UBound(_sourceOrders) Then
-                        pr_Codigo_Nueva_Comanda(i).rwComanda.Comensales = _workingOrder.rwComanda.Comensales - (PartesUsadas - 1) * ComensalesPorParte
+                        pr_Codigo_Nueva_Comanda(i).Cabecera.Comensales = _workingOrder.Cabecera.Comensales - (PartesUsadas - 1) * ComensalesPorParte
                     Else
-                        pr_Codigo_Nueva_Comanda(i).rwComanda.Comensales = ComensalesPorParte
+                        pr_Codigo_Nueva_Comanda(i).Cabecera.Comensales = ComensalesPorParte
                     End If
                 Next
             Else
                 ' _selectedIndex is above 6 here, so the divisor is never zero. Example: 10 diners
                 ' with _selectedIndex 8 gives Floor(10 / 8) = 1 per bill.
-                Dim ComensalesPorParte As Integer = Convert.ToInt32(Math.Floor(_workingOrder.rwComanda.Comensales / _selectedIndex))
+                Dim ComensalesPorParte As Integer = Convert.ToInt32(Math.Floor(_workingOrder.Cabecera.Comensales / _selectedIndex))
                 Dim Indice As Integer = UBound(_sourceOrders)
                 Dim Unidades, UdsTraspasadas, UdsCocina, UdsCocinaNuevas As Decimal
                 Dim Completa As Boolean
@@ -417,7 +417,7 @@ Partial Public Class OrderEntryForm2
 
                 ' The last source is built from PartGrid1. It is also the only one whose lines
                 ' trigger deletions in pr_zmComanda and in the lower sources.
-                pr_Codigo_Nueva_Comanda(Indice) = New BillRow(True, True, True, True, True, True, True, True, True)
+                pr_Codigo_Nueva_Comanda(Indice) = New Order2(True, True, True, True, True, True, True, True, True)
                 CapaUtil.zDatos.CopiaMtoParaEditar(pr_Codigo_Nueva_Comanda(Indice), _sourceOrders(Indice))
 
                 For Each FilaClase_Gr As UltraGridRow In PartGrid1.Rows
@@ -530,11 +530,11 @@ Partial Public Class OrderEntryForm2
                 pr_Codigo_Nueva_Comanda(Indice).QuitarUnidadesATodasLasAnuladas()
                 ' The last bill takes the remainder. Example: 10 diners with _selectedIndex 8
                 ' gives 10 - 7 * 1 = 3.
-                pr_Codigo_Nueva_Comanda(Indice).rwComanda.Comensales = _workingOrder.rwComanda.Comensales - (_selectedIndex - 1) * ComensalesPorParte
+                pr_Codigo_Nueva_Comanda(Indice).Cabecera.Comensales = _workingOrder.Cabecera.Comensales - (_selectedIndex - 1) * ComensalesPorParte
 
                 ' Bill 0 comes from PartGrid2 and deletes nothing from other bills.
                 Indice = 0
-                pr_Codigo_Nueva_Comanda(Indice) = New BillRow(True, True, True, True, True, True, True, True, True)
+                pr_Codigo_Nueva_Comanda(Indice) = New Order2(True, True, True, True, True, True, True, True, True)
                 CapaUtil.zDatos.CopiaMtoParaEditar(pr_Codigo_Nueva_Comanda(Indice), _sourceOrders(Indice))
 
                 For Each FilaClase_Gr As UltraGridRow In PartGrid2.Rows
@@ -590,40 +590,40 @@ Partial Public Class OrderEntryForm2
                 pr_Codigo_Nueva_Comanda(Indice).QuitarUnidadesATodasLasAnuladas()
                 ' Set before the copies below, so every bill copied from bill 0 also gets
                 ' ComensalesPorParte.
-                pr_Codigo_Nueva_Comanda(Indice).rwComanda.Comensales = ComensalesPorParte
+                pr_Codigo_Nueva_Comanda(Indice).Cabecera.Comensales = ComensalesPorParte
 
                 ' Bills 1 to the second-to-last are copies of the finished bill 0, not of their
                 ' own sources. Their lines and amounts match bill 0.
                 For Indice = 1 To UBound(_sourceOrders) - 1
-                    pr_Codigo_Nueva_Comanda(Indice) = New BillRow(True, True, True, True, True, True, True, True, True)
+                    pr_Codigo_Nueva_Comanda(Indice) = New Order2(True, True, True, True, True, True, True, True, True)
                     CapaUtil.zDatos.CopiaMtoParaEditar(pr_Codigo_Nueva_Comanda(Indice), pr_Codigo_Nueva_Comanda(0))
                 Next
 
                 ' Customer details are restored from each bill's own source, but only up to index
                 ' 5. Bills above index 5, other than the last, keep bill 0's customer details.
                 For Indice = 0 To Math.Min(5, UBound(_sourceOrders) - 1)
-                    With pr_Codigo_Nueva_Comanda(Indice).rwComanda
-                        .Codigo_Cliente = _sourceOrders(Indice).rwComanda.Codigo_Cliente
-                        .Codigo_Cliente_Pago = _sourceOrders(Indice).rwComanda.Codigo_Cliente_Pago
-                        .Codigo_Cliente_SD = _sourceOrders(Indice).rwComanda.Codigo_Cliente_SD
-                        .Nombre_Cliente = _sourceOrders(Indice).rwComanda.Nombre_Cliente
-                        .Nombre_Fiscal_Largo = _sourceOrders(Indice).rwComanda.Nombre_Fiscal_Largo
-                        .Codigo_Zona = _sourceOrders(Indice).rwComanda.Codigo_Zona
-                        .Codigo_Calle_Entrega = _sourceOrders(Indice).rwComanda.Codigo_Calle_Entrega
-                        .Direccion_Entrega = _sourceOrders(Indice).rwComanda.Direccion_Entrega
-                        .Numero_Puerta_Entrega = _sourceOrders(Indice).rwComanda.Numero_Puerta_Entrega
-                        .CP_Cliente = _sourceOrders(Indice).rwComanda.CP_Cliente
-                        .Poblacion_Cliente = _sourceOrders(Indice).rwComanda.Poblacion_Cliente
-                        .Provincia_Cliente = _sourceOrders(Indice).rwComanda.Provincia_Cliente
-                        .Pais_Cliente = _sourceOrders(Indice).rwComanda.Pais_Cliente
-                        .Tel_Fijo_Cliente = _sourceOrders(Indice).rwComanda.Tel_Fijo_Cliente
-                        .Tel_Movil_Cliente = _sourceOrders(Indice).rwComanda.Tel_Movil_Cliente
-                        .CIF_Cliente = _sourceOrders(Indice).rwComanda.CIF_Cliente
-                        .Email_Cliente = _sourceOrders(Indice).rwComanda.Email_Cliente
-                        .Provincia_Cliente = _sourceOrders(Indice).rwComanda.Provincia_Cliente
-                        .Pais_Cliente = _sourceOrders(Indice).rwComanda.Pais_Cliente
-                        .SubCliente = _sourceOrders(Indice).rwComanda.SubCliente
-                        .Nombre_SubCliente = _sourceOrders(Indice).rwComanda.Nombre_SubCliente
+                    With pr_Codigo_Nueva_Comanda(Indice).Cabecera
+                        .Codigo_Cliente = _sourceOrders(Indice).Cabecera.Codigo_Cliente
+                        .Codigo_Cliente_Pago = _sourceOrders(Indice).Cabecera.Codigo_Cliente_Pago
+                        .Codigo_Cliente_SD = _sourceOrders(Indice).Cabecera.Codigo_Cliente_SD
+                        .Nombre_Cliente = _sourceOrders(Indice).Cabecera.Nombre_Cliente
+                        .Nombre_Fiscal_Largo = _sourceOrders(Indice).Cabecera.Nombre_Fiscal_Largo
+                        .Codigo_Zona = _sourceOrders(Indice).Cabecera.Codigo_Zona
+                        .Codigo_Calle_Entrega = _sourceOrders(Indice).Cabecera.Codigo_Calle_Entrega
+                        .Direccion_Entrega = _sourceOrders(Indice).Cabecera.Direccion_Entrega
+                        .Numero_Puerta_Entrega = _sourceOrders(Indice).Cabecera.Numero_Puerta_Entrega
+                        .CP_Cliente = _sourceOrders(Indice).Cabecera.CP_Cliente
+                        .Poblacion_Cliente = _sourceOrders(Indice).Cabecera.Poblacion_Cliente
+                        .Provincia_Cliente = _sourceOrders(Indice).Cabecera.Provincia_Cliente
+                        .Pais_Cliente = _sourceOrders(Indice).Cabecera.Pais_Cliente
+                        .Tel_Fijo_Cliente = _sourceOrders(Indice).Cabecera.Tel_Fijo_Cliente
+                        .Tel_Movil_Cliente = _sourceOrders(Indice).Cabecera.Tel_Movil_Cliente
+                        .CIF_Cliente = _sourceOrders(Indice).Cabecera.CIF_Cliente
+                        .Email_Cliente = _sourceOrders(Indice).Cabecera.Email_Cliente
+                        .Provincia_Cliente = _sourceOrders(Indice).Cabecera.Provincia_Cliente
+                        .Pais_Cliente = _sourceOrders(Indice).Cabecera.Pais_Cliente
+                        .SubCliente = _sourceOrders(Indice).Cabecera.SubCliente
+                        .Nombre_SubCliente = _sourceOrders(Indice).Cabecera.Nombre_SubCliente
                     End With
                 Next
             End If

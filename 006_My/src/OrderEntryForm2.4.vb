@@ -22,7 +22,7 @@ Partial Public Class OrderEntryForm2
     ''' </summary>
     Private Sub RecalculateGridTotals(ByVal p As TellaNoGrid)
         Dim sumaLineas As Decimal = 0
-        Dim fila As BillRow
+        Dim fila As Order2
 
         Dim lblRecargo As CapaUtil.TellaNoLabelFormat
         Dim lblDto As CapaUtil.TellaNoLabelFormat

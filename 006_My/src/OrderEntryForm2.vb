@@ -193,6 +193,11 @@ Partial Public Class OrderEntryForm2
     Private _amounts As Decimal()
     Private _orderTable As System.Data.DataTable
     ''' <summary>
+    ''' The order being split (a copy of the caller's) and the orders of its parts, one a part.
+    ''' </summary>
+    Private _workingOrder As Order2
+    Private _sourceOrders() As Order2
+    ''' <summary>
     ''' Both colours start as Color.Empty rather than any visible colour. Assigning Color.Empty to a
     ''' control's ForeColor or BackColor makes it take the colour from its parent.
     ''' </summary>
