@@ -174,10 +174,10 @@ Partial Class NumericEntryForm
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.ModernoRedondeado
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.IOS
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.redondo
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = "123"
         Me.Calculator.Location = New System.Drawing.Point(0, 62)
         Me.Calculator.MargenDer = 3

@@ -169,7 +169,7 @@ Partial Class PackVendingForm
         Me.CancelButton.SombraTexto = False
         Me.CancelButton.TabIndex = 485
         Me.CancelButton.Text = "CANCELAR Y SALIR"
-        Me.CancelButton.TipoBoton = CapaUtil.BotonTextoImagen.TipoBotonTextoImagen.Rectangulo_MostrarOcultar_boton_click
+        Me.CancelButton.TipoBoton = 3
         '
         'PulseHintPanel
         '
@@ -245,7 +245,7 @@ Partial Class PackVendingForm
         Me.GroupExitButton.SombraTexto = False
         Me.GroupExitButton.TabIndex = 429
         Me.GroupExitButton.Text = "SALIR"
-        Me.GroupExitButton.TipoBoton = CapaUtil.BotonTextoImagen.TipoBotonTextoImagen.Rectangulo_MostrarOcultar_boton_click
+        Me.GroupExitButton.TipoBoton = 3
         '
         'AcceptButton
         '
@@ -281,7 +281,7 @@ Partial Class PackVendingForm
         Me.AcceptButton.SombraTexto = False
         Me.AcceptButton.TabIndex = 427
         Me.AcceptButton.Text = "ACEPTAR"
-        Me.AcceptButton.TipoBoton = CapaUtil.BotonTextoImagen.TipoBotonTextoImagen.Rectangulo_MostrarOcultar_boton_click
+        Me.AcceptButton.TipoBoton = 3
         '
         'CommandsSidePanel
         '
@@ -381,7 +381,7 @@ Partial Class PackVendingForm
         Me.ScrollUpButton.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.ScrollUpButton.SombraTexto = True
         Me.ScrollUpButton.TabIndex = 476
-        Me.ScrollUpButton.TipoBoton = CapaUtil.BotonTextoImagen.TipoBotonTextoImagen.Rectangulo_MostrarOcultar_boton_click
+        Me.ScrollUpButton.TipoBoton = 3
         '
         'CommandGrid
         '
@@ -667,7 +667,7 @@ Partial Class PackVendingForm
         Me.ScrollDownButton.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.ScrollDownButton.SombraTexto = True
         Me.ScrollDownButton.TabIndex = 481
-        Me.ScrollDownButton.TipoBoton = CapaUtil.BotonTextoImagen.TipoBotonTextoImagen.Rectangulo_MostrarOcultar_boton_click
+        Me.ScrollDownButton.TipoBoton = 3
         '
         'GroupsPanel
         '
@@ -785,7 +785,7 @@ Partial Class PackVendingForm
         Me.TotalLabel.TabIndex = 478
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalLabel.Value = New Decimal(New Integer() {3450, 0, 0, 131072})
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.TotalLabel.VerMoneda = True
         '
         'SupplementBindingSource

@@ -13,8 +13,8 @@ Partial Public Class PrepaidCardSaleProcessor
     ''' </summary>
     Public Function IssuePrepaidCardDocument(ByVal amount As Decimal, ByVal cardReference As String, ByVal context As SaleContext, ByVal mode As PaymentRoute.OperationMode, ByVal cardRow As DsTarjetasPrepago.TarjetasPrepagoRow) As String
         Dim request As New DocumentRequest
-        request.PrintMode = ModTiposTpv.TiposImpresionDocumentos.Detallado
-        request.DocumentType = ModTiposTpv.TiposDocumento.Factura
+        request.PrintMode = ModTiposTpv.TiposImpresionDocumentos.Cerrar
+        request.DocumentType = ModTiposTpv.TiposDocumento.FacturaMesa
 
         Dim validationError As String = DemoMode.ValidateDocument(request, Me, PosState.TerminalConfig.Terminal, PosState.Database, PosState.Branch, Nothing, False, Nothing, PosState.CurrentUser.CodEmpleado)
         If validationError.Length > 0 Then Return "ERROR 7: " & validationError

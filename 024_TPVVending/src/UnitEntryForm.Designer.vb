@@ -49,10 +49,10 @@ Partial Class UnitEntryForm
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Gradiente
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Diseno
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangulo
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = "123"
         Me.Calculator.Location = New System.Drawing.Point(0, 76)
         Me.Calculator.MargenDer = 3

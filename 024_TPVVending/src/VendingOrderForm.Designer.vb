@@ -532,7 +532,7 @@ Partial Class VendingOrderForm
         Me.ScrollUpButton.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.ScrollUpButton.SombraTexto = False
         Me.ScrollUpButton.TabIndex = 21
-        Me.ScrollUpButton.TipoBoton = CapaUtil.Constantes.TiposBoton.Redondeado2
+        Me.ScrollUpButton.TipoBoton = 2
         '
         'LinesGrid
         '
@@ -1344,7 +1344,7 @@ Partial Class VendingOrderForm
         Me.ScrollDownButton.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.ScrollDownButton.SombraTexto = False
         Me.ScrollDownButton.TabIndex = 22
-        Me.ScrollDownButton.TipoBoton = CapaUtil.Constantes.TiposBoton.Redondeado2
+        Me.ScrollDownButton.TipoBoton = 2
         '
         'TotalLabel
         '
@@ -1366,7 +1366,7 @@ Partial Class VendingOrderForm
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalLabel.Value = New Decimal(New Integer() {10, 0, 0, 0})
         Me.TotalLabel.VerCeros = False
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDec
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.TotalLabel.VerMoneda = True
         '
         'TotalsBindingSource
@@ -1446,7 +1446,7 @@ Partial Class VendingOrderForm
         Me.ExitButton.SombraTexto = False
         Me.ExitButton.TabIndex = 17
         Me.ExitButton.Text = "SALIR"
-        Me.ExitButton.TipoBoton = CapaUtil.Constantes.TiposBoton.Redondeado2
+        Me.ExitButton.TipoBoton = 2
         '
         'PayButton
         '
@@ -1482,7 +1482,7 @@ Partial Class VendingOrderForm
         Me.PayButton.SombraTexto = False
         Me.PayButton.TabIndex = 19
         Me.PayButton.Text = "PAGAR"
-        Me.PayButton.TipoBoton = CapaUtil.Constantes.TiposBoton.Redondeado2
+        Me.PayButton.TipoBoton = 2
         '
         'EraseButton
         '
@@ -1517,7 +1517,7 @@ Partial Class VendingOrderForm
         Me.EraseButton.SombraTexto = False
         Me.EraseButton.TabIndex = 20
         Me.EraseButton.Text = "BORRAR"
-        Me.EraseButton.TipoBoton = CapaUtil.Constantes.TiposBoton.Redondeado2
+        Me.EraseButton.TipoBoton = 2
         '
         'HelpLabel
         '

@@ -229,7 +229,7 @@ Public Class VendingOrderForm
             ' The question is asked only when HabilitarOkSinPagoYTicket is active; the second
             ' button is the default, and Yes routes the order to counter payment without the
             ' method form.
-            Dim Yes As Boolean = DemoSettings.HabilitarOkSinPagoYTicket.Activo AndAlso zInterCU.MessageBoxQuestion(MessageResources.GetText(1000), MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.HACHE_DefaultColors, 0, False) = DialogResult.Yes
+            Dim Yes As Boolean = DemoSettings.HabilitarOkSinPagoYTicket.Activo AndAlso zInterCU.MessageBoxQuestion(MessageResources.GetText(1000), MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.Yes
 
             If Yes Then
 
@@ -251,7 +251,7 @@ Public Class VendingOrderForm
         ' In demo mode, checkout is refused once the current Z number is above the cap.
         If DemoLicense.IsDemo() AndAlso DocumentNumbering.NumeroZActual() > NumMaxDocsDemo Then
 
-            zInterCU.MessageBoxOk(String.Format("EN VERSIÓN DEMOSTRACIÓN NO ES POSIBLE HACER MÁS DE {0} DOCUMENTOS", NumMaxDocsDemo), zMsgBox.EstiloBasico.Basico, 0, False)
+            zInterCU.MessageBoxOk(String.Format("EN VERSIÓN DEMOSTRACIÓN NO ES POSIBLE HACER MÁS DE {0} DOCUMENTOS", NumMaxDocsDemo), zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 
@@ -356,7 +356,7 @@ Public Class VendingOrderForm
 
                 If DemoLicense.IsDemo() Then
 
-                    zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(15628), zMsgBox.EstiloBasico.Basico, 0, False)
+                    zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(15628), zMsgBox.EstiloBasico.Medio, 0, False)
 
                     If Not Me.Disposing AndAlso Not Me.IsDisposed Then Me.Show()
 
