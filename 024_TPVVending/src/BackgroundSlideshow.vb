@@ -37,5 +37,9 @@ Partial Public Class BackgroundSlideshow
 
 #End Region
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If TimerCambioImagen IsNot Nothing Then TimerCambioImagen.Dispose()
+        If wmVideos IsNot Nothing Then wmVideos.Ctlcontrols.stop()
+    End Sub
 
 End Class

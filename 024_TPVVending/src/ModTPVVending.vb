@@ -29,6 +29,13 @@ Partial Public Class FormTimerController
     Private isPaused As Boolean
     Private isPending As Boolean
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        isRunning = False
+        isPaused = False
+        isPending = False
+        If refreshTimer IsNot Nothing Then refreshTimer.Dispose()
+    End Sub
+
 End Class
 
 Partial Public Class TimeoutMonitor
@@ -70,5 +77,10 @@ Partial Public Class TimeoutMonitor
     Private warningText As String
     Private isDisposed As Boolean
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If isDisposed Then Return
+        isDisposed = True
+        If countdownTimer IsNot Nothing Then countdownTimer.Dispose()
+    End Sub
 
 End Class

@@ -24,6 +24,13 @@ Partial Public Class VendingProfileLoader
 
     Private isLoaded As Boolean
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If articlesData IsNot Nothing Then articlesData.Dispose()
+        If previousArticlesData IsNot Nothing Then previousArticlesData.Dispose()
+        If hotItems IsNot Nothing Then hotItems.Dispose()
+        If hotItemsCopy IsNot Nothing Then hotItemsCopy.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Rebuilds articlesData for profileCode. A departmentCode of 0 loads the whole profile; above
     ''' 0 it loads only that department and its articles where Entrada is 1.

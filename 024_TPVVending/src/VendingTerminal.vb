@@ -35,6 +35,27 @@ Partial Public Class VendingTerminal
 
 #End Region
 
+    ''' <summary>
+    ''' The vending terminal of the given terminal code; LoadTerminalSetup loads its set-up.
+    ''' </summary>
+    Public Sub New(ByVal Terminal As Decimal)
+        terminalActual = Terminal
+        Layout = New LayoutMap
+        ModosTrabajoTabla = New DsConfig_Vending.ModosTrabajoDataTable
+    End Sub
+
+    ''' <summary>
+    ''' Releases the opening monitor and the loaded profiles.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If loginOApertura IsNot Nothing Then loginOApertura.Dispose()
+        If dicPerfiles IsNot Nothing Then
+            For Each Perfil As VendingProfileLoader In dicPerfiles.Values
+                Perfil.Dispose()
+            Next
+        End If
+    End Sub
+
 #Region " Inicializaciones "
     '----------------------------------------------------------------
     'Carga los datos iniciales de la clase AppConfig
@@ -196,9 +217,9 @@ Partial Public Class VendingTerminal
 
 
         'Carga variable con los diferentes perfiles con artículos de vending
-        ModosTrabajo.Clear()
+        ModosTrabajoTabla.Clear()
         ' Mode 1 is always added, and it is the only mode whose values come from typed columns.
-        ModosTrabajo.AddModosTrabajoRow(1, _
+        ModosTrabajoTabla.AddModosTrabajoRow(1, _
                                                 ConfigVending.Descripcion_Modo1, _
                                                 ConfigVending.Comentario_Comanda_Modo1, _
                                                 ConfigVending.Tipo_Precio, _
@@ -233,7 +254,7 @@ Partial Public Class VendingTerminal
                 Dim Empleado As Decimal = CDec(ConfigVending.Item(String.Format("Empleado_Modo{0}", i)))
                 Dim EntradaDeCodigoNumerica As Boolean = CBool(ConfigVending.Item(String.Format("EntradaDeCodigoNumerica_Modo{0}", i)))
 
-                ModosTrabajo.AddModosTrabajoRow(i, _
+                ModosTrabajoTabla.AddModosTrabajoRow(i, _
                                                         Descripcion, _
                                                         ComentarioComanda, _
                                                         tipoPrecio, _
@@ -260,7 +281,7 @@ Partial Public Class VendingTerminal
             Dim i As Integer = 4
             Dim Descripcion As String = ConfigVending.Item("Descripcion_RecargaTarjetas").ToString
             Dim RutaGrafico As String = ConfigVending.Item("Ruta_Grafico_RecargaTarjetas").ToString
-            ModosTrabajo.AddModosTrabajoRow(i, _
+            ModosTrabajoTabla.AddModosTrabajoRow(i, _
                                                         Descripcion, _
                                                         "", _
                                                         0, _
@@ -273,8 +294,8 @@ Partial Public Class VendingTerminal
 
         ' With exactly one mode, that mode can only be mode 1, whose profile is always in
         ' dicPerfiles. With more modes, rModoApertura and perfil stay unset here.
-        If ModosTrabajo.Count = 1 Then
-            rModoApertura = ModosTrabajo(0)
+        If ModosTrabajoTabla.Count = 1 Then
+            rModoApertura = ModosTrabajoTabla(0)
             perfil = dicPerfiles.Item(rModoApertura.CodPerfil)
         End If
         ' An empty string signals that the whole setup completed.

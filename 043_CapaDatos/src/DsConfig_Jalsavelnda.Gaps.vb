@@ -10,6 +10,8 @@ Partial Public Class DsConfig_Jalsavelnda
 
     Private tableConfig_Jalsavelnda As Config_JalsavelndaDataTable
 
+    Private tableConfig_Jalsavelnda_Precios As Config_Jalsavelnda_PreciosDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -26,6 +28,13 @@ Partial Public Class DsConfig_Jalsavelnda
     Public ReadOnly Property Config_Jalsavelnda() As Config_JalsavelndaDataTable
         Get
             Return Me.tableConfig_Jalsavelnda
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Config_Jalsavelnda_Precios() As Config_Jalsavelnda_PreciosDataTable
+        Get
+            Return Me.tableConfig_Jalsavelnda_Precios
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsConfig_Jalsavelnda
                 Me.tableConfig_Jalsavelnda.InitVars
             End If
         End If
+        Me.tableConfig_Jalsavelnda_Precios = CType(MyBase.Tables("Config_Jalsavelnda_Precios"),Config_Jalsavelnda_PreciosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableConfig_Jalsavelnda_Precios) Is Nothing) Then
+                Me.tableConfig_Jalsavelnda_Precios.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsConfig_Jalsavelnda
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableConfig_Jalsavelnda = New Config_JalsavelndaDataTable()
         MyBase.Tables.Add(Me.tableConfig_Jalsavelnda)
+        Me.tableConfig_Jalsavelnda_Precios = New Config_Jalsavelnda_PreciosDataTable()
+        MyBase.Tables.Add(Me.tableConfig_Jalsavelnda_Precios)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -91,6 +108,149 @@ Partial Public Class DsConfig_Jalsavelnda
             Me.InitVars
         End If
     End Sub
+
+    Public Delegate Sub Config_Jalsavelnda_PreciosRowChangeEventHandler(ByVal sender As Object, ByVal e As Config_Jalsavelnda_PreciosRowChangeEvent)
+    Partial Public Class Config_Jalsavelnda_PreciosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Config_Jalsavelnda_PreciosRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Config_Jalsavelnda_Precios"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Config_Jalsavelnda_PreciosRow
+            Get
+                Return CType(Me.Rows(index),Config_Jalsavelnda_PreciosRow)
+            End Get
+        End Property
+
+        Public Event Config_Jalsavelnda_PreciosRowChanging As Config_Jalsavelnda_PreciosRowChangeEventHandler
+
+        Public Event Config_Jalsavelnda_PreciosRowChanged As Config_Jalsavelnda_PreciosRowChangeEventHandler
+
+        Public Event Config_Jalsavelnda_PreciosRowDeleting As Config_Jalsavelnda_PreciosRowChangeEventHandler
+
+        Public Event Config_Jalsavelnda_PreciosRowDeleted As Config_Jalsavelnda_PreciosRowChangeEventHandler
+
+        Public Overloads Sub AddConfig_Jalsavelnda_PreciosRow(ByVal row As Config_Jalsavelnda_PreciosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Config_Jalsavelnda_PreciosDataTable = CType(MyBase.Clone,Config_Jalsavelnda_PreciosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Config_Jalsavelnda_PreciosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+        End Sub
+
+        Private Sub InitClass()
+        End Sub
+
+        Public Function NewConfig_Jalsavelnda_PreciosRow() As Config_Jalsavelnda_PreciosRow
+            Return CType(Me.NewRow,Config_Jalsavelnda_PreciosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Config_Jalsavelnda_PreciosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Config_Jalsavelnda_PreciosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Config_Jalsavelnda_PreciosRowChanged(Me, New Config_Jalsavelnda_PreciosRowChangeEvent(CType(e.Row,Config_Jalsavelnda_PreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Config_Jalsavelnda_PreciosRowChanging(Me, New Config_Jalsavelnda_PreciosRowChangeEvent(CType(e.Row,Config_Jalsavelnda_PreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Config_Jalsavelnda_PreciosRowDeleted(Me, New Config_Jalsavelnda_PreciosRowChangeEvent(CType(e.Row,Config_Jalsavelnda_PreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Config_Jalsavelnda_PreciosRowDeleting(Me, New Config_Jalsavelnda_PreciosRowChangeEvent(CType(e.Row,Config_Jalsavelnda_PreciosRow), e.Action))
+        End Sub
+
+        Public Sub RemoveConfig_Jalsavelnda_PreciosRow(ByVal row As Config_Jalsavelnda_PreciosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Config_Jalsavelnda_PreciosRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableConfig_Jalsavelnda_Precios As Config_Jalsavelnda_PreciosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableConfig_Jalsavelnda_Precios = CType(Me.Table,Config_Jalsavelnda_PreciosDataTable)
+        End Sub
+    End Class
+
+    Public Class Config_Jalsavelnda_PreciosRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Config_Jalsavelnda_PreciosRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Config_Jalsavelnda_PreciosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Config_Jalsavelnda_PreciosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 
     Public Delegate Sub Config_JalsavelndaRowChangeEventHandler(ByVal sender As Object, ByVal e As Config_JalsavelndaRowChangeEvent)
 

@@ -2351,6 +2351,22 @@ Partial Public Class DsConfig_Vending
     Partial Public Class ModosTrabajoDataTable
         Inherits Global.System.Data.TypedTableBase(Of ModosTrabajoRow)
 
+        Private columnCodModo As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnComentario_Comanda As Global.System.Data.DataColumn
+
+        Private columnTipo_Precio As Global.System.Data.DataColumn
+
+        Private columnCodPerfil As Global.System.Data.DataColumn
+
+        Private columnRuta_Grafico As Global.System.Data.DataColumn
+
+        Private columnEmpleado As Global.System.Data.DataColumn
+
+        Private columnEntradaDeCodigoNumerica As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "ModosTrabajo"
@@ -2374,6 +2390,54 @@ Partial Public Class DsConfig_Vending
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodModoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodModo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property Comentario_ComandaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComentario_Comanda
+            End Get
+        End Property
+
+        Public ReadOnly Property Tipo_PrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo_Precio
+            End Get
+        End Property
+
+        Public ReadOnly Property CodPerfilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodPerfil
+            End Get
+        End Property
+
+        Public ReadOnly Property Ruta_GraficoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRuta_Grafico
+            End Get
+        End Property
+
+        Public ReadOnly Property EmpleadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmpleado
+            End Get
+        End Property
+
+        Public ReadOnly Property EntradaDeCodigoNumericaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEntradaDeCodigoNumerica
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2400,6 +2464,14 @@ Partial Public Class DsConfig_Vending
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddModosTrabajoRow(ByVal CodModo As Decimal, ByVal Descripcion As String, ByVal Comentario_Comanda As String, ByVal Tipo_Precio As Decimal, ByVal CodPerfil As Decimal, ByVal Ruta_Grafico As String, ByVal Empleado As Decimal, ByVal EntradaDeCodigoNumerica As Boolean) As ModosTrabajoRow
+            Dim rowModosTrabajoRow As ModosTrabajoRow = CType(Me.NewRow,ModosTrabajoRow)
+            Dim columnValuesArray() As Object = New Object() {CodModo, Descripcion, Comentario_Comanda, Tipo_Precio, CodPerfil, Ruta_Grafico, Empleado, EntradaDeCodigoNumerica}
+            rowModosTrabajoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowModosTrabajoRow)
+            Return rowModosTrabajoRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ModosTrabajoDataTable = CType(MyBase.Clone,ModosTrabajoDataTable)
             cln.InitVars
@@ -2411,9 +2483,33 @@ Partial Public Class DsConfig_Vending
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodModo = MyBase.Columns("CodModo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnComentario_Comanda = MyBase.Columns("Comentario_Comanda")
+            Me.columnTipo_Precio = MyBase.Columns("Tipo_Precio")
+            Me.columnCodPerfil = MyBase.Columns("CodPerfil")
+            Me.columnRuta_Grafico = MyBase.Columns("Ruta_Grafico")
+            Me.columnEmpleado = MyBase.Columns("Empleado")
+            Me.columnEntradaDeCodigoNumerica = MyBase.Columns("EntradaDeCodigoNumerica")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodModo = New Global.System.Data.DataColumn("CodModo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodModo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnComentario_Comanda = New Global.System.Data.DataColumn("Comentario_Comanda", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComentario_Comanda)
+            Me.columnTipo_Precio = New Global.System.Data.DataColumn("Tipo_Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo_Precio)
+            Me.columnCodPerfil = New Global.System.Data.DataColumn("CodPerfil", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodPerfil)
+            Me.columnRuta_Grafico = New Global.System.Data.DataColumn("Ruta_Grafico", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRuta_Grafico)
+            Me.columnEmpleado = New Global.System.Data.DataColumn("Empleado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmpleado)
+            Me.columnEntradaDeCodigoNumerica = New Global.System.Data.DataColumn("EntradaDeCodigoNumerica", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEntradaDeCodigoNumerica)
         End Sub
 
         Public Function NewModosTrabajoRow() As ModosTrabajoRow
@@ -2462,6 +2558,110 @@ Partial Public Class DsConfig_Vending
             MyBase.New(rb)
             Me.tableModosTrabajo = CType(Me.Table,ModosTrabajoDataTable)
         End Sub
+
+        Public Property CodModo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModosTrabajo.CodModoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodModo' in table 'ModosTrabajo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModosTrabajo.CodModoColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableModosTrabajo.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'ModosTrabajo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModosTrabajo.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Comentario_Comanda() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableModosTrabajo.Comentario_ComandaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario_Comanda' in table 'ModosTrabajo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModosTrabajo.Comentario_ComandaColumn) = value
+            End Set
+        End Property
+
+        Public Property Tipo_Precio() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModosTrabajo.Tipo_PrecioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio' in table 'ModosTrabajo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModosTrabajo.Tipo_PrecioColumn) = value
+            End Set
+        End Property
+
+        Public Property CodPerfil() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModosTrabajo.CodPerfilColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodPerfil' in table 'ModosTrabajo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModosTrabajo.CodPerfilColumn) = value
+            End Set
+        End Property
+
+        Public Property Ruta_Grafico() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableModosTrabajo.Ruta_GraficoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ruta_Grafico' in table 'ModosTrabajo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModosTrabajo.Ruta_GraficoColumn) = value
+            End Set
+        End Property
+
+        Public Property Empleado() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModosTrabajo.EmpleadoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado' in table 'ModosTrabajo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModosTrabajo.EmpleadoColumn) = value
+            End Set
+        End Property
+
+        Public Property EntradaDeCodigoNumerica() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableModosTrabajo.EntradaDeCodigoNumericaColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EntradaDeCodigoNumerica' in table 'ModosTrabajo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModosTrabajo.EntradaDeCodigoNumericaColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class ModosTrabajoRowChangeEvent

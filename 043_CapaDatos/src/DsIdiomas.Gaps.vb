@@ -8,6 +8,8 @@ Partial Public Class DsIdiomas
 
     Private tableIdiomas As IdiomasDataTable
 
+    Private tableIdiomas_Vending As Idiomas_VendingDataTable
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -20,6 +22,13 @@ Partial Public Class DsIdiomas
     Public ReadOnly Property Idiomas() As IdiomasDataTable
         Get
             Return Me.tableIdiomas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Idiomas_Vending() As Idiomas_VendingDataTable
+        Get
+            Return Me.tableIdiomas_Vending
         End Get
     End Property
 
@@ -41,6 +50,12 @@ Partial Public Class DsIdiomas
                 Me.tableIdiomas.InitVars
             End If
         End If
+        Me.tableIdiomas_Vending = CType(MyBase.Tables("Idiomas_Vending"),Idiomas_VendingDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableIdiomas_Vending) Is Nothing) Then
+                Me.tableIdiomas_Vending.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -51,7 +66,152 @@ Partial Public Class DsIdiomas
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableIdiomas = New IdiomasDataTable()
         MyBase.Tables.Add(Me.tableIdiomas)
+        Me.tableIdiomas_Vending = New Idiomas_VendingDataTable()
+        MyBase.Tables.Add(Me.tableIdiomas_Vending)
     End Sub
+
+    Public Delegate Sub Idiomas_VendingRowChangeEventHandler(ByVal sender As Object, ByVal e As Idiomas_VendingRowChangeEvent)
+    Partial Public Class Idiomas_VendingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Idiomas_VendingRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Idiomas_Vending"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Idiomas_VendingRow
+            Get
+                Return CType(Me.Rows(index),Idiomas_VendingRow)
+            End Get
+        End Property
+
+        Public Event Idiomas_VendingRowChanging As Idiomas_VendingRowChangeEventHandler
+
+        Public Event Idiomas_VendingRowChanged As Idiomas_VendingRowChangeEventHandler
+
+        Public Event Idiomas_VendingRowDeleting As Idiomas_VendingRowChangeEventHandler
+
+        Public Event Idiomas_VendingRowDeleted As Idiomas_VendingRowChangeEventHandler
+
+        Public Overloads Sub AddIdiomas_VendingRow(ByVal row As Idiomas_VendingRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Idiomas_VendingDataTable = CType(MyBase.Clone,Idiomas_VendingDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Idiomas_VendingDataTable()
+        End Function
+
+        Friend Sub InitVars()
+        End Sub
+
+        Private Sub InitClass()
+        End Sub
+
+        Public Function NewIdiomas_VendingRow() As Idiomas_VendingRow
+            Return CType(Me.NewRow,Idiomas_VendingRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Idiomas_VendingRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Idiomas_VendingRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Idiomas_VendingRowChanged(Me, New Idiomas_VendingRowChangeEvent(CType(e.Row,Idiomas_VendingRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Idiomas_VendingRowChanging(Me, New Idiomas_VendingRowChangeEvent(CType(e.Row,Idiomas_VendingRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Idiomas_VendingRowDeleted(Me, New Idiomas_VendingRowChangeEvent(CType(e.Row,Idiomas_VendingRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Idiomas_VendingRowDeleting(Me, New Idiomas_VendingRowChangeEvent(CType(e.Row,Idiomas_VendingRow), e.Action))
+        End Sub
+
+        Public Sub RemoveIdiomas_VendingRow(ByVal row As Idiomas_VendingRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Idiomas_VendingRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableIdiomas_Vending As Idiomas_VendingDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableIdiomas_Vending = CType(Me.Table,Idiomas_VendingDataTable)
+        End Sub
+    End Class
+
+    Public Class Idiomas_VendingRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Idiomas_VendingRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Idiomas_VendingRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Idiomas_VendingRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 
     Public Delegate Sub IdiomasRowChangeEventHandler(ByVal sender As Object, ByVal e As IdiomasRowChangeEvent)
 

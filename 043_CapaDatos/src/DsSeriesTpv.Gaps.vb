@@ -11,6 +11,8 @@ Partial Public Class DsSeriesTpv
 
     Private tableSeriesTpv_IvasPGC As SeriesTpv_IvasPGCDataTable
 
+    Private tableVistaImpresorasYDidenyosPorSerieYTerminal As VistaImpresorasYDidenyosPorSerieYTerminalDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -34,6 +36,13 @@ Partial Public Class DsSeriesTpv
     Public ReadOnly Property SeriesTpv_IvasPGC() As SeriesTpv_IvasPGCDataTable
         Get
             Return Me.tableSeriesTpv_IvasPGC
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property VistaImpresorasYDidenyosPorSerieYTerminal() As VistaImpresorasYDidenyosPorSerieYTerminalDataTable
+        Get
+            Return Me.tableVistaImpresorasYDidenyosPorSerieYTerminal
         End Get
     End Property
 
@@ -88,6 +97,12 @@ Partial Public Class DsSeriesTpv
                 Me.tableSeriesTpv_IvasPGC.InitVars
             End If
         End If
+        Me.tableVistaImpresorasYDidenyosPorSerieYTerminal = CType(MyBase.Tables("VistaImpresorasYDidenyosPorSerieYTerminal"),VistaImpresorasYDidenyosPorSerieYTerminalDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVistaImpresorasYDidenyosPorSerieYTerminal) Is Nothing) Then
+                Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -100,6 +115,8 @@ Partial Public Class DsSeriesTpv
         MyBase.Tables.Add(Me.tableSeriesTpv)
         Me.tableSeriesTpv_IvasPGC = New SeriesTpv_IvasPGCDataTable()
         MyBase.Tables.Add(Me.tableSeriesTpv_IvasPGC)
+        Me.tableVistaImpresorasYDidenyosPorSerieYTerminal = New VistaImpresorasYDidenyosPorSerieYTerminalDataTable()
+        MyBase.Tables.Add(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -109,6 +126,277 @@ Partial Public Class DsSeriesTpv
     End Sub
 
     Public Delegate Sub SeriesTpvRowChangeEventHandler(ByVal sender As Object, ByVal e As SeriesTpvRowChangeEvent)
+
+    Public Delegate Sub VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEventHandler(ByVal sender As Object, ByVal e As VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEvent)
+    Partial Public Class VistaImpresorasYDidenyosPorSerieYTerminalDataTable
+        Inherits Global.System.Data.TypedTableBase(Of VistaImpresorasYDidenyosPorSerieYTerminalRow)
+
+        Private columnSerie As Global.System.Data.DataColumn
+
+        Private columnTerminal As Global.System.Data.DataColumn
+
+        Private columnImpNormalOpcionalComprobante As Global.System.Data.DataColumn
+
+        Private columnCodImpresora As Global.System.Data.DataColumn
+
+        Private columnDisenyo As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "VistaImpresorasYDidenyosPorSerieYTerminal"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSerie
+            End Get
+        End Property
+
+        Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property ImpNormalOpcionalComprobanteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImpNormalOpcionalComprobante
+            End Get
+        End Property
+
+        Public ReadOnly Property CodImpresoraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodImpresora
+            End Get
+        End Property
+
+        Public ReadOnly Property DisenyoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDisenyo
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As VistaImpresorasYDidenyosPorSerieYTerminalRow
+            Get
+                Return CType(Me.Rows(index),VistaImpresorasYDidenyosPorSerieYTerminalRow)
+            End Get
+        End Property
+
+        Public Event VistaImpresorasYDidenyosPorSerieYTerminalRowChanging As VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEventHandler
+
+        Public Event VistaImpresorasYDidenyosPorSerieYTerminalRowChanged As VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEventHandler
+
+        Public Event VistaImpresorasYDidenyosPorSerieYTerminalRowDeleting As VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEventHandler
+
+        Public Event VistaImpresorasYDidenyosPorSerieYTerminalRowDeleted As VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEventHandler
+
+        Public Overloads Sub AddVistaImpresorasYDidenyosPorSerieYTerminalRow(ByVal row As VistaImpresorasYDidenyosPorSerieYTerminalRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddVistaImpresorasYDidenyosPorSerieYTerminalRow(ByVal Serie As String, ByVal Terminal As Decimal, ByVal ImpNormalOpcionalComprobante As Decimal, ByVal CodImpresora As Decimal, ByVal Disenyo As String) As VistaImpresorasYDidenyosPorSerieYTerminalRow
+            Dim rowVistaImpresorasYDidenyosPorSerieYTerminalRow As VistaImpresorasYDidenyosPorSerieYTerminalRow = CType(Me.NewRow,VistaImpresorasYDidenyosPorSerieYTerminalRow)
+            Dim columnValuesArray() As Object = New Object() {Serie, Terminal, ImpNormalOpcionalComprobante, CodImpresora, Disenyo}
+            rowVistaImpresorasYDidenyosPorSerieYTerminalRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowVistaImpresorasYDidenyosPorSerieYTerminalRow)
+            Return rowVistaImpresorasYDidenyosPorSerieYTerminalRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As VistaImpresorasYDidenyosPorSerieYTerminalDataTable = CType(MyBase.Clone,VistaImpresorasYDidenyosPorSerieYTerminalDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New VistaImpresorasYDidenyosPorSerieYTerminalDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnSerie = MyBase.Columns("Serie")
+            Me.columnTerminal = MyBase.Columns("Terminal")
+            Me.columnImpNormalOpcionalComprobante = MyBase.Columns("ImpNormalOpcionalComprobante")
+            Me.columnCodImpresora = MyBase.Columns("CodImpresora")
+            Me.columnDisenyo = MyBase.Columns("Disenyo")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnSerie = New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSerie)
+            Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTerminal)
+            Me.columnImpNormalOpcionalComprobante = New Global.System.Data.DataColumn("ImpNormalOpcionalComprobante", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpNormalOpcionalComprobante)
+            Me.columnCodImpresora = New Global.System.Data.DataColumn("CodImpresora", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodImpresora)
+            Me.columnDisenyo = New Global.System.Data.DataColumn("Disenyo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDisenyo)
+        End Sub
+
+        Public Function NewVistaImpresorasYDidenyosPorSerieYTerminalRow() As VistaImpresorasYDidenyosPorSerieYTerminalRow
+            Return CType(Me.NewRow,VistaImpresorasYDidenyosPorSerieYTerminalRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New VistaImpresorasYDidenyosPorSerieYTerminalRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(VistaImpresorasYDidenyosPorSerieYTerminalRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent VistaImpresorasYDidenyosPorSerieYTerminalRowChanged(Me, New VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEvent(CType(e.Row,VistaImpresorasYDidenyosPorSerieYTerminalRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent VistaImpresorasYDidenyosPorSerieYTerminalRowChanging(Me, New VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEvent(CType(e.Row,VistaImpresorasYDidenyosPorSerieYTerminalRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent VistaImpresorasYDidenyosPorSerieYTerminalRowDeleted(Me, New VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEvent(CType(e.Row,VistaImpresorasYDidenyosPorSerieYTerminalRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent VistaImpresorasYDidenyosPorSerieYTerminalRowDeleting(Me, New VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEvent(CType(e.Row,VistaImpresorasYDidenyosPorSerieYTerminalRow), e.Action))
+        End Sub
+
+        Public Sub RemoveVistaImpresorasYDidenyosPorSerieYTerminalRow(ByVal row As VistaImpresorasYDidenyosPorSerieYTerminalRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class VistaImpresorasYDidenyosPorSerieYTerminalRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableVistaImpresorasYDidenyosPorSerieYTerminal As VistaImpresorasYDidenyosPorSerieYTerminalDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVistaImpresorasYDidenyosPorSerieYTerminal = CType(Me.Table,VistaImpresorasYDidenyosPorSerieYTerminalDataTable)
+        End Sub
+
+        Public Property Serie() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Serie' in table 'VistaImpresorasYDidenyosPorSerieYTerminal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.SerieColumn) = value
+            End Set
+        End Property
+
+        Public Property Terminal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.TerminalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal' in table 'VistaImpresorasYDidenyosPorSerieYTerminal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.TerminalColumn) = value
+            End Set
+        End Property
+
+        Public Property ImpNormalOpcionalComprobante() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.ImpNormalOpcionalComprobanteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImpNormalOpcionalComprobante' in table 'VistaImpresorasYDidenyosPorSerieYTerminal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.ImpNormalOpcionalComprobanteColumn) = value
+            End Set
+        End Property
+
+        Public Property CodImpresora() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.CodImpresoraColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodImpresora' in table 'VistaImpresorasYDidenyosPorSerieYTerminal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.CodImpresoraColumn) = value
+            End Set
+        End Property
+
+        Public Property Disenyo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.DisenyoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Disenyo' in table 'VistaImpresorasYDidenyosPorSerieYTerminal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaImpresorasYDidenyosPorSerieYTerminal.DisenyoColumn) = value
+            End Set
+        End Property
+    End Class
+
+    Public Class VistaImpresorasYDidenyosPorSerieYTerminalRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As VistaImpresorasYDidenyosPorSerieYTerminalRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As VistaImpresorasYDidenyosPorSerieYTerminalRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As VistaImpresorasYDidenyosPorSerieYTerminalRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 
     Public Delegate Sub SeriesTpv_IvasPGCRowChangeEventHandler(ByVal sender As Object, ByVal e As SeriesTpv_IvasPGCRowChangeEvent)
 
