@@ -53,7 +53,7 @@ Partial Public Class PackLineModifier
 
                 Dim item_Articulo As CapaUtil.IPluTPVVisualizacion = New CapaUtil.PluTpvVisuaizacionNeutro
                 If drArticulo.IsColor_Fondo_VendingNull Then
-                    item_Articulo.ColorFondoOLE = ClsEstiloVending.ActivarEstilo.PLUColor
+                    item_Articulo.ColorFondoOLE = ClsEstiloVending.ObtenEstilo.PLUColor
                 ElseIf ColorTranslator.FromOle(drArticulo.Color_Fondo_Vending).A = 0 Then
                     item_Articulo.ColorFondoOLE = Color_Fondo_PantallaLinea
                 Else
@@ -62,14 +62,14 @@ Partial Public Class PackLineModifier
                 If Not drArticulo.IsColor_Letra1_VendingNull Then
                     item_Articulo.ColorLetraOLE = drArticulo.Color_Letra1_Vending
                 Else
-                    item_Articulo.ColorLetraOLE = ClsEstiloVending.ActivarEstilo.PLUColorLetra
+                    item_Articulo.ColorLetraOLE = ClsEstiloVending.ObtenEstilo.PLUColorLetra
                 End If
                 ' When a caption colour is set, the price uses it too. Only a null colour takes
                 ' the style's separate price colour.
                 If Not drArticulo.IsColor_Letra1_VendingNull Then
                     item_Articulo.ColorLetraPrecioOLE = drArticulo.Color_Letra1_Vending
                 Else
-                    item_Articulo.ColorLetraPrecioOLE = ClsEstiloVending.ActivarEstilo.PLUColorLetraPrecio
+                    item_Articulo.ColorLetraPrecioOLE = ClsEstiloVending.ObtenEstilo.PLUColorLetraPrecio
                 End If
                 item_Articulo.ColorSubtituloOLE = ColorSubtitulos
                 item_Articulo.Descripcion = drArticulo.Descripcion
@@ -92,7 +92,7 @@ Partial Public Class PackLineModifier
                     End If
                     ' A zero or missing price leaves the caption without a price.
                     If dbPrecio > 0 Then
-                        item_Articulo.Precio = zDecimales.bDecPrecioParaTotal(dbPrecio) & " " & ClsEstiloVending.ActivarEstilo.Moneda
+                        item_Articulo.Precio = zDecimales.bDecPrecioParaTotal(dbPrecio) & " " & ClsEstiloVending.ObtenEstilo.Moneda
                     End If
                 End If
 
@@ -103,7 +103,7 @@ Partial Public Class PackLineModifier
                 If Not drArticulo.IsColor_Borde_VendingNull Then
                     item_Articulo.ColorBordeOLE = drArticulo.Color_Borde_Vending
                 Else
-                    item_Articulo.ColorBordeOLE = ClsEstiloVending.ActivarEstilo.PLUColorBorde
+                    item_Articulo.ColorBordeOLE = ClsEstiloVending.ObtenEstilo.PLUColorBorde
                 End If
                 ' Article items carry the article row, while single-article items carry the pack
                 ' line row, so readers of drDatos get different row types.
@@ -135,7 +135,7 @@ Partial Public Class PackLineModifier
             End If
 
             If art_padre.IsColor_Fondo_VendingNull Then
-                item.ColorFondoOLE = ClsEstiloVending.ActivarEstilo.PLUColor
+                item.ColorFondoOLE = ClsEstiloVending.ObtenEstilo.PLUColor
             ElseIf ColorTranslator.FromOle(art_padre.Color_Fondo_Vending).A = 0 Then
                 item.ColorFondoOLE = TpvRuntime.General.Color_Fondo_PantallaPrincipal
             Else
@@ -144,12 +144,12 @@ Partial Public Class PackLineModifier
             If Not art_padre.IsColor_Letra1_VendingNull Then
                 item.ColorLetraOLE = art_padre.Color_Letra1_Vending
             Else
-                item.ColorLetraOLE = ClsEstiloVending.ActivarEstilo.PLUColorLetra
+                item.ColorLetraOLE = ClsEstiloVending.ObtenEstilo.PLUColorLetra
             End If
             If Not art_padre.IsColor_Letra1_VendingNull Then
                 item.ColorLetraPrecioOLE = art_padre.Color_Letra1_Vending
             Else
-                item.ColorLetraPrecioOLE = ClsEstiloVending.ActivarEstilo.PLUColorLetraPrecio
+                item.ColorLetraPrecioOLE = ClsEstiloVending.ObtenEstilo.PLUColorLetraPrecio
             End If
             item.ColorSubtituloOLE = ColorSubtitulos
             item.Descripcion = art_padre.Descripcion
@@ -164,7 +164,7 @@ Partial Public Class PackLineModifier
             End If
             If PriceSettingsRoot.ConfigSistem.PrecioFijo_SumasPrecio = 2 AndAlso drPLUPadreArt.Aplicar_Precio Then
                 ' Unlike articles under a department, a zero price is still shown here.
-                item.Precio = zDecimales.bDecPrecioParaTotal(CType(art_padre(NombreColumnaPrecio), Decimal)) & " " & ClsEstiloVending.ActivarEstilo.Moneda
+                item.Precio = zDecimales.bDecPrecioParaTotal(CType(art_padre(NombreColumnaPrecio), Decimal)) & " " & ClsEstiloVending.ObtenEstilo.Moneda
             End If
             If Not art_padre.IsRuta_Grafico_VendingNull Then
                 item.RutaImagen = art_padre.Ruta_Grafico_Vending
@@ -173,7 +173,7 @@ Partial Public Class PackLineModifier
             If Not art_padre.IsColor_Borde_VendingNull Then
                 item.ColorBordeOLE = art_padre.Color_Borde_Vending
             Else
-                item.ColorBordeOLE = ClsEstiloVending.ActivarEstilo.PLUColorBorde
+                item.ColorBordeOLE = ClsEstiloVending.ObtenEstilo.PLUColorBorde
             End If
             item.drDatos = drPLUPadreArt
 

@@ -28,9 +28,9 @@ Partial Public Class PackVendingForm
         '---------------------------------
         'establecemos su apariencia....
         '----------------------------------
-        ColorDeFondoAUsar = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Fondo_PantallaPacks)
+        ColorDeFondoAUsar = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Fondo_PantallaPacks)
         ' Style colours are stored as OLE integers and converted here.
-        ColorLetraAUsar = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Letra_Articulos_SubTitulos_Packs)
+        ColorLetraAUsar = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Letra_Articulos_SubTitulos_Packs)
         Me.BackColor = ColorDeFondoAUsar
         TitleLabel.ForeColor = ColorLetraAUsar
 
@@ -38,16 +38,16 @@ Partial Public Class PackVendingForm
 
         Dim ColumnasVisibles As List(Of String)
         With CommandGrid.DisplayLayout
-            .Appearance.BorderColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Borde_Comanda)
-            .BorderStyle = If(StruDatosEditado.Devolver_StruEstilo.Comanda_Con_Borde, Infragistics.Win.UIElementBorderStyle.Solid, Infragistics.Win.UIElementBorderStyle.None)
-            .Appearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Fondo_Comanda)
-            .Override.RowAppearance.ForeColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Letra_Comanda)
-            .Override.RowAppearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_FondoRow_Comanda)
-            .Override.RowAlternateAppearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_FondoRowAlternate_Comanda)
-            .Override.SelectedRowAppearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_FondoRowSelected_Comanda)
-            .Override.SelectedRowAppearance.ForeColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_LetraRowSelected_Comanda)
-            .Override.GroupByRowAppearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_FondoGroupRow_GridPacks)
-            .Override.GroupByRowAppearance.ForeColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_LetraGroupRow_GridPacks)
+            .Appearance.BorderColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Borde_Comanda)
+            .BorderStyle = If(StruDatosEditado.Cliente.Comanda_Con_Borde, Infragistics.Win.UIElementBorderStyle.Solid, Infragistics.Win.UIElementBorderStyle.None)
+            .Appearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Fondo_Comanda)
+            .Override.RowAppearance.ForeColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Letra_Comanda)
+            .Override.RowAppearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_FondoRow_Comanda)
+            .Override.RowAlternateAppearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_FondoRowAlternate_Comanda)
+            .Override.SelectedRowAppearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_FondoRowSelected_Comanda)
+            .Override.SelectedRowAppearance.ForeColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_LetraRowSelected_Comanda)
+            .Override.GroupByRowAppearance.BackColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_FondoGroupRow_GridPacks)
+            .Override.GroupByRowAppearance.ForeColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_LetraGroupRow_GridPacks)
         End With
 
         ColumnasVisibles = New List(Of String) From {"Unidades", "Descripcion", "Total_Linea", "ImgDesglose"}
@@ -60,10 +60,10 @@ Partial Public Class PackVendingForm
             Next
         End With
 
-        ScrollUpButton.ColorBoton = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Boton_Scroll_Packs)
-        ScrollUpButton.ColorBotonPulsado = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Boton_Scroll_Packs_Pulsado)
-        ScrollUpButton.ColorBorde = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Boton_Scroll_Packs_Borde)
-        ScrollUpButton.Imagen = zClsGraf.bCargarImagen(StruDatosEditado.Devolver_StruEstilo.Ruta_Grafico_Scroll_Packs_Up)
+        ScrollUpButton.ColorBoton = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Boton_Scroll_Packs)
+        ScrollUpButton.ColorBotonPulsado = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Boton_Scroll_Packs_Pulsado)
+        ScrollUpButton.ColorBorde = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Boton_Scroll_Packs_Borde)
+        ScrollUpButton.Imagen = zClsGraf.bCargarImagen(StruDatosEditado.Cliente.Ruta_Grafico_Scroll_Packs_Up)
         ' The configured image path may fail to load, so the style's default arrow is used
         ' instead.
         If ScrollUpButton.Imagen Is Nothing Then ScrollUpButton.Imagen = TPVVending.ClsEstiloVending.DefaultImageScrollUp
@@ -73,21 +73,21 @@ Partial Public Class PackVendingForm
         ScrollDownButton.ColorBoton = ScrollUpButton.ColorBoton
         ScrollDownButton.ColorBotonPulsado = ScrollUpButton.ColorBotonPulsado
         ScrollDownButton.ColorBorde = ScrollUpButton.ColorBorde
-        ScrollDownButton.Imagen = zClsGraf.bCargarImagen(StruDatosEditado.Devolver_StruEstilo.Ruta_Grafico_Scroll_Packs_Down)
+        ScrollDownButton.Imagen = zClsGraf.bCargarImagen(StruDatosEditado.Cliente.Ruta_Grafico_Scroll_Packs_Down)
         If ScrollDownButton.Imagen Is Nothing Then ScrollDownButton.Imagen = TPVVending.ClsEstiloVending.DefaultImageScrollDown
 
         'Las gráficas del Total
         TotalLabel.BackColor = System.Drawing.Color.Transparent
-        TotalLabel.ColorInterior = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_TotalPack_Fondo)
-        TotalLabel.ForeColor = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_TotalPack_Texto)
-        TotalLabel.ColorBorde = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_TotalPack_Borde)
+        TotalLabel.ColorInterior = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_TotalPack_Fondo)
+        TotalLabel.ForeColor = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_TotalPack_Texto)
+        TotalLabel.ColorBorde = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_TotalPack_Borde)
         TotalLabel.Borde = True
 
         '-- Botones del pie --
 
-        AcceptButton.ColorBoton = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Botones_PantallaPacks)
-        AcceptButton.ColorBotonPulsado = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Botones_PantallaPacks_Pulsado)
-        AcceptButton.ColorBorde = ColorTranslator.FromOle(StruDatosEditado.Devolver_StruEstilo.Color_Botones_PantallaPacks_Borde)
+        AcceptButton.ColorBoton = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Botones_PantallaPacks)
+        AcceptButton.ColorBotonPulsado = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Botones_PantallaPacks_Pulsado)
+        AcceptButton.ColorBorde = ColorTranslator.FromOle(StruDatosEditado.Cliente.Color_Botones_PantallaPacks_Borde)
 
         ' Cancel and exit reuse the accept button's colours.
         CancelButton.ColorBoton = AcceptButton.ColorBoton

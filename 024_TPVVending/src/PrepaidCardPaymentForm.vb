@@ -46,14 +46,14 @@ Partial Public Class PrepaidCardPaymentForm
         Dim WarningText As String
         Dim CardCreated As Boolean = False
         If Not CardReader.Decode(CardText) Then
-            Using Msg As New TimedMessageForm(Terminal.Config, 30)
+            Using Msg As New TimedMessageForm(Terminal.Idioma, 30)
                 Msg.BackColor = BackColor
                 Msg.Text = MessageResources.GetText(46D)
                 Msg.ShowDialog()
                 Application.DoEvents()
             End Using
         ElseIf CardReader.PaymentType <> PaymentTypeCode.Code.PrepaidCard Then
-            Using Msg As New TimedMessageForm(Terminal.Config, 30)
+            Using Msg As New TimedMessageForm(Terminal.Idioma, 30)
                 Msg.BackColor = BackColor
                 Msg.Text = MessageResources.GetText(47D)
                 Msg.ShowDialog()
@@ -72,7 +72,7 @@ Partial Public Class PrepaidCardPaymentForm
                         ErrorText = MessageResources.GetText(49D)
                 End Select
                 If ErrorText <> "" Then
-                    Using Msg As New TimedMessageForm(Terminal.Config, 30)
+                    Using Msg As New TimedMessageForm(Terminal.Idioma, 30)
                         Msg.BackColor = BackColor
                         Msg.Text = ErrorText
                         Msg.ShowDialog()
@@ -98,7 +98,7 @@ Partial Public Class PrepaidCardPaymentForm
                     End If
                 End If
                 If Expired Then
-                    Using Msg As New TimedMessageForm(Terminal.Config, 30)
+                    Using Msg As New TimedMessageForm(Terminal.Idioma, 30)
                         Msg.BackColor = BackColor
                         Msg.Text = MessageResources.GetText(50D) & " " & ExpiredOn.ToShortDateString()
                         Msg.ShowDialog()
@@ -110,7 +110,7 @@ Partial Public Class PrepaidCardPaymentForm
                 If Card.Tipo = 1 Then
                     WarningText = ""
                     If CardExpiryService.HasWarning(Card.Numero, WarningText) Then
-                        Using Msg As New TimedMessageForm(Terminal.Config, 30)
+                        Using Msg As New TimedMessageForm(Terminal.Idioma, 30)
                             Msg.BackColor = BackColor
                             Msg.Text = String.Format(WarningText, ExpiredOn.ToShortDateString())
                             Msg.ShowDialog()
@@ -140,7 +140,7 @@ Partial Public Class PrepaidCardPaymentForm
                 ' Also reached when Grabar fails, so a card that could not be saved is rejected
                 ' like an unknown one.
                 If Not CardCreated Then
-                    Using Msg As New TimedMessageForm(Terminal.Config, 30)
+                    Using Msg As New TimedMessageForm(Terminal.Idioma, 30)
                         Msg.BackColor = BackColor
                         Msg.Text = MessageResources.GetText(51D)
                         Msg.ShowDialog()
@@ -153,7 +153,7 @@ Partial Public Class PrepaidCardPaymentForm
             ' Balance is checked only in Sale mode. A short balance still closes the form, but
             ' with SelectedCard cleared, e.g. 10.00 available against 12.50 due.
             If CurrentMode = PaymentTypeCode.Mode.Sale AndAlso Balance < AmountDue Then
-                Using Msg As New TimedMessageForm(Terminal.Config, 30)
+                Using Msg As New TimedMessageForm(Terminal.Idioma, 30)
                     Msg.BackColor = BackColor
                     Msg.Text = Message & vbCrLf & String.Format(MessageResources.GetText(43D) & ": {0:C}", Balance)
                     Msg.ShowDialog()

@@ -90,7 +90,7 @@ Partial Public Class PrepaidCardSaleProcessor
                         Exit For
                     End If
                 Next
-                ConsumptionBuilder.AssignDocument(consumptions.Consumiciones, document.DocumentRow)
+                ConsumptionBuilder.AssignDocument(consumptions.ConsumicionesDiscoteca, document.DocumentRow)
                 PosState.SaveConsumptions(consumptions, document.DocumentRow.Hora_Cierre)
             End If
         End If

@@ -24,6 +24,31 @@ Partial Public Class VendingProfileLoader
 
     Private isLoaded As Boolean
 
+    ''' <summary>
+    ''' The profile's department of that code, or Nothing when the profile doesn't show it.
+    ''' </summary>
+    Public Function Departamentos_VendingPerfil(ByVal Codigo As Decimal) As DsArticulosTPVVending.VistaVendingDepartamentosPerfilRow
+        Dim Filas() As DataRow = articlesData.VistaVendingDepartamentosPerfil.Select(String.Format("Cod_Departamento = {0}", Codigo))
+        If Filas.Length = 0 Then Return Nothing
+        Return CType(Filas(0), DsArticulosTPVVending.VistaVendingDepartamentosPerfilRow)
+    End Function
+
+    ''' <summary>
+    ''' The profile's articles of a sales department, in their screen order.
+    ''' </summary>
+    Public Function VistaVendingArticulos_PerfilDepartamento(ByVal Departamento As Decimal) As DsArticulosTPVVending.VistaVendingArticulosPerfilRow()
+        Return articlesData.VistaVendingArticulosPerfil.Select(String.Format("Cod_Depto_Venta = {0}", Departamento), "Posicion_Pantalla").Cast(Of DsArticulosTPVVending.VistaVendingArticulosPerfilRow)().ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The profile's article of that code, or Nothing when the profile doesn't hold it.
+    ''' </summary>
+    Public Function VistaVendingArticulos_PerfilArticulo(ByVal Articulo As Decimal) As DsArticulosTPVVending.VistaVendingArticulosPerfilRow
+        Dim Filas() As DataRow = articlesData.VistaVendingArticulosPerfil.Select(String.Format("Cod_Articulo = {0}", Articulo))
+        If Filas.Length = 0 Then Return Nothing
+        Return CType(Filas(0), DsArticulosTPVVending.VistaVendingArticulosPerfilRow)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If articlesData IsNot Nothing Then articlesData.Dispose()
         If previousArticlesData IsNot Nothing Then previousArticlesData.Dispose()
@@ -95,9 +120,9 @@ Partial Public Class VendingProfileLoader
         'ESTILOS DEL VENDING
         For Each Articulo As DsArticulosTPVVending.VistaVendingArticulosPerfilRow In articlesData.VistaVendingArticulosPerfil.Select()
             ' Colours left null on an article fall back to the default vending style.
-            If Articulo.IsColor_Letra1_VendingNull Then Articulo.Color_Letra1_Vending = TPVVending.ClsEstiloVending.GetStyle().PLUColorLetra
-            If Articulo.IsColor_Precio_VendingNull Then Articulo.Color_Precio_Vending = TPVVending.ClsEstiloVending.GetStyle().PLUColorLetraPrecio
-            If Articulo.IsColor_Borde_VendingNull Then Articulo.Color_Borde_Vending = TPVVending.ClsEstiloVending.GetStyle().PLUColorBorde
+            If Articulo.IsColor_Letra1_VendingNull Then Articulo.Color_Letra1_Vending = TPVVending.ClsEstiloVending.ObtenEstilo().PLUColorLetra
+            If Articulo.IsColor_Precio_VendingNull Then Articulo.Color_Precio_Vending = TPVVending.ClsEstiloVending.ObtenEstilo().PLUColorLetraPrecio
+            If Articulo.IsColor_Borde_VendingNull Then Articulo.Color_Borde_Vending = TPVVending.ClsEstiloVending.ObtenEstilo().PLUColorBorde
         Next
 
         'Eliminando Subdepartamentos (Que no traen artículos con stock)

@@ -33,6 +33,21 @@ Partial Public Class VendingTerminal
     Private Property ControladorTemporizador As FormTimerController
     Private mBloqueado As Boolean
 
+    ''' <summary>
+    ''' The terminal's vending configuration (Config_Vending): its screens' colours, graphics,
+    ''' payment methods and times.
+    ''' </summary>
+    Public ReadOnly Property Cliente As DsConfig_Vending.Config_VendingRow
+        Get
+            Return ConfigVending
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The language the customer chose; the messages are shown in it.
+    ''' </summary>
+    Public Property Idioma As Integer
+
 #End Region
 
     ''' <summary>
@@ -338,6 +353,14 @@ Public Class ClsEstiloVending
     Public Shared DefaultImageDepSiguiente As Image
 
     Private dicOpciones As Dictionary(Of ScreenOption, CapaUtil.IOpcionesTPVVisualizacion)
+
+    ''' <summary>
+    ''' The vending style in use (one per process).
+    ''' </summary>
+    Public Shared Function ObtenEstilo() As ClsEstiloVending
+        If shEstiloVending Is Nothing Then shEstiloVending = New ClsEstiloVending
+        Return shEstiloVending
+    End Function
     Private mBotonPluSiguiente As CapaUtil.IPluTPVVisualizacion
     Private mBotonPluAnterior As CapaUtil.IPluTPVVisualizacion
 

@@ -489,7 +489,7 @@ Public Class ComandaService
 
                 oCom.Lin(eTab_Comanda.Lineas).Rows.Add(drLin)
 
-                Dim tipoDesglose As ModTiposTpv.TiposDesgloseComandas = ModTiposTpv.TiposDesgloseComandas.Sin_Desglose
+                Dim tipoDesglose As ModTiposTpv.TiposDesgloseComandas = ModTiposTpv.TiposDesgloseComandas.SinDesglose
 
                 If a_Diccionario.ContainsKey(oltemLinea) Then
 
@@ -547,7 +547,7 @@ Public Class ComandaService
                         drLin.Imp_Aux = sImpAux
                     End If
 
-                    tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Menus
+                    tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Menu
                     drLin.Codigo_Desglose = oltemLinea("CodMenuAsociado")
                     drLin.Obligatoriedad_Menu = True
 
@@ -586,7 +586,7 @@ Public Class ComandaService
                     dra.GUID_Item = CapaUtil.zGUID.VALOR_NULO
                     oCom.Lin(eTab_Comanda.Comentarios).Rows.Add(dra)
 
-                    If Not tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Menus Then tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Comentarios
+                    If Not tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Menu Then tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Comentarios
 
                 Next
 
@@ -690,13 +690,13 @@ Public Class ComandaService
                     If dra.Descripcion_Ticket.Trim = "" Then dra.Descripcion_Ticket = dra.Descripcion
                     If dra.Descripcion_Display.Trim = "" Then dra.Descripcion_Display = dra.Descripcion
 
-                    dra.Suplemento_De_Menu = tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Menus
+                    dra.Suplemento_De_Menu = tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Menu
 
                     oCom.LINEA_COMANDAS_SUPLEMENTOS_PON_VALORES_PRECIOS_UPC_PMC(dra)
 
                     oCom.Lin(eTab_Comanda.Suplementos).Rows.Add(dra)
 
-                    If Not tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Menus Then tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Suplementos_y_Precios
+                    If Not tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Menu Then tipoDesglose = ModTiposTpv.TiposDesgloseComandas.Suplementos
 
                 Next
 

@@ -15,13 +15,23 @@ End Class
 ''' unchanged.
 ''' </summary>
 Public Class Totals
-    Property Sec As Integer
-    Property Modulo As Decimal
+    Property Linea As Integer
+    Property CodArticulo As Decimal
     Property Subtotal As Decimal
-    Property n_componente As String
+    Property Descripcion As String
     Property Tax As Decimal
     Property Discount As Decimal
     Property Total As Decimal
+
+    Public Sub New(ByVal Linea As Integer, ByVal CodArticulo As Decimal, ByVal Subtotal As Decimal, ByVal Descripcion As String, ByVal Discount As Decimal, ByVal Total As Decimal, ByVal Tax As Decimal)
+        Me.Linea = Linea
+        Me.CodArticulo = CodArticulo
+        Me.Subtotal = Subtotal
+        Me.Descripcion = Descripcion
+        Me.Discount = Discount
+        Me.Total = Total
+        Me.Tax = Tax
+    End Sub
 End Class
 
 Public Class ExternalServiceConfig
