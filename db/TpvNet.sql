@@ -10250,6 +10250,35 @@ CREATE TABLE [dbo].[Webhook_Parametros] (
     [Valor] varchar(1024) NULL,
     CONSTRAINT [PK_Webhook_Parametros] PRIMARY KEY ([Codigo], [Linea_Webhook], [Linea_Evento], [Linea])
 )
+GO
+
+CREATE TABLE [dbo].[Config_SyleNex_Idiomas] (
+    [Perfil] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Idioma] decimal(10, 0) NULL,
+    CONSTRAINT [PK_Config_SyleNex_Idiomas] PRIMARY KEY ([Perfil], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Config_SyleNex_Precios] (
+    [Perfil] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Salon] decimal(5, 0) NULL,
+    [Codigo_PerfilPlus] decimal(5, 0) NULL,
+    [Tipo_Precio] decimal(1, 0) NULL,
+    CONSTRAINT [PK_Config_SyleNex_Precios] PRIMARY KEY ([Perfil], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[TraducCustomerAndFood] (
+    [Codigo_Idioma] decimal(10, 0) NOT NULL,
+    [Id] decimal(10, 0) NOT NULL,
+    [Literal] varchar(1024) NULL,
+    [Traduccion] varchar(1024) NULL,
+    CONSTRAINT [PK_TraducCustomerAndFood] PRIMARY KEY ([Codigo_Idioma], [Id])
+)
+GO
+
 CREATE TABLE [dbo].[Zonas] (
     [Codigo] decimal(5, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,

@@ -92,7 +92,7 @@ Partial Public Class SyleNexPublisher
             If _allergenRows IsNot Nothing Then
                 _allergens = _allergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                 For Each allergen As DatosAlergeno In _allergens
-                    allergen.Icono = Await syp(_connection, allergen.Codigo)
+                    allergen.Icono = Await SubirImagenAsync(_connection, allergen.Codigo)
                 Next
             End If
 
@@ -124,7 +124,7 @@ Partial Public Class SyleNexPublisher
                 .CodigosPerfilesSuplementos = New List(Of Decimal)(),
                 .Proporciones = New List(Of DatosArticulo_Proporcion)(),
                 .Menu = _articleRow.CodigoAsocMenu,
-                .RutaImagen = Await syp(_connection, _articleData.RutaGrafico_SyleNex),
+                .RutaImagen = Await SubirImagenAsync(_connection, _articleData.RutaGrafico_SyleNex),
                 .ForzarComentarioLibre = _articleData.ForzarComentarioLibre_SyleNex}
 
             Dim _supplementTable As New DsArticulos.Articulos_PerfilSuplementosDataTable()
@@ -238,7 +238,7 @@ Partial Public Class SyleNexPublisher
                             If dishAllergenRows IsNot Nothing Then
                                 _menuAllergens = dishAllergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                                 For Each allergen As DatosAlergeno In _menuAllergens
-                                    allergen.Icono = Await syp(_connection, allergen.Codigo)
+                                    allergen.Icono = Await SubirImagenAsync(_connection, allergen.Codigo)
                                 Next
                             End If
 
@@ -249,7 +249,7 @@ Partial Public Class SyleNexPublisher
                                 .Nombre = _menuDishRow.Descripcion,
                                 .Descripcion = _menuDishRow.Descripcion_Ampliada,
                                 .InformacionAdicional = _menuDishRow.Descripcion_Adicional,
-                                .RutaImagen = Await syp(_connection, _menuDishRow.RutaGrafico_SyleNex),
+                                .RutaImagen = Await SubirImagenAsync(_connection, _menuDishRow.RutaGrafico_SyleNex),
                                 .Suplemento = CDbl(_menuSupplement),
                                 .Alergenos = _menuAllergens,
                                 .PerfilAgrupacionesComentarios = _dishCommentProfileCode})
@@ -334,7 +334,7 @@ Partial Public Class SyleNexPublisher
             If supplementAllergenRows IsNot Nothing Then
                 _supplementAllergens = supplementAllergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                 For Each allergen As DatosAlergeno In _supplementAllergens
-                    allergen.Icono = Await syp(_connection, allergen.Codigo)
+                    allergen.Icono = Await SubirImagenAsync(_connection, allergen.Codigo)
                 Next
             End If
 
@@ -346,7 +346,7 @@ Partial Public Class SyleNexPublisher
                 .InformacionAdicional = _supplementRow.Descripcion_Adicional,
                 .Precio = CDbl(_supplementPrice),
                 .Alergenos = _supplementAllergens,
-                .RutaImagen = Await syp(_connection, _supplementRow.RutaGrafico_SyleNex),
+                .RutaImagen = Await SubirImagenAsync(_connection, _supplementRow.RutaGrafico_SyleNex),
                 .SuplementoIncluido = _supplementRow.Suplemento_Incluido,
                 .ActuarComoComentario = Not _supplementRow.SumarPrecioAlAnyadir})
         Next

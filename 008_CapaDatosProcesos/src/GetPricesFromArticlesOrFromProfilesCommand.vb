@@ -23,7 +23,7 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
     ''' <param name="salida">Datos de respuesta
     ''' </param>
     Public Overrides Sub EjecutarProceso(ByVal entrada As wsInputGetPricesFromArticlesOrFromProfiles, ByVal salida As wsOutputGetPricesFromArticlesOrFromProfiles, ByVal sesion As CapaUtil.IBdpSocketSessionInfo)
-        Dim registro As ServiceRegistry = ServiceRegistry.abwk()
+        Dim registro As ServiceRegistry = ServiceRegistry.Current()
         Dim deptoInicial As Integer = entrada.Dept1
         Dim deptoFinal As Integer = entrada.Dept2
 

@@ -65,4 +65,41 @@ Partial Public Class LookupCache
 	Public Sub Limpiar() Implements LabelProviderBase.Limpiar
 		cache.Clear()
 	End Sub
+
+	''' <summary>
+	''' The app literals of the last language loaded, with their translation.
+	''' </summary>
+	Private literalesCargados As CapaDatosProcesos.DsConfigTraduccionLiterales.TraduccionLiteralesDataTable
+
+	''' <summary>
+	''' Loads a language's app literals and translations (TraducCustomerAndFood) and keeps each
+	''' one's text (its translation, else the literal) by code. "" when loaded, else the reason.
+	''' </summary>
+	Public Function CargarLiterales(ByVal idioma As Decimal) As String
+		Dim tabla As New CapaDatosProcesos.DsConfigTraduccionLiterales.TraduccionLiteralesDataTable()
+		Dim ta As New CapaUtil.zTableAdapter()
+		ta.MostrarMensajesError = False
+		ta.FillConParametros(tabla, "*", "TraducCustomerAndFood", "Codigo_Idioma = @Idioma",
+		                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Idioma", idioma)}, "Id", True)
+		If ta.ErrorCodigo <> 0 Then Return String.Format("Error leyendo los literales del idioma {0}.", idioma)
+
+		cache.Clear()
+		For Each fila As CapaDatosProcesos.DsConfigTraduccionLiterales.TraduccionLiteralesRow In tabla
+			' Missing texts read as "", so callers can test their length.
+			If fila.IsNull("Literal") Then fila.Literal = ""
+			If fila.IsNull("Traduccion") Then fila.Traduccion = ""
+			cache(fila.Id) = If(fila.Traduccion.Length > 0, fila.Traduccion, fila.Literal)
+		Next
+		tabla.AcceptChanges()
+		literalesCargados = tabla
+		Return ""
+	End Function
+
+	''' <summary>
+	''' The literals CargarLiterales loaded (an empty table before any load).
+	''' </summary>
+	Public Function Literales() As CapaDatosProcesos.DsConfigTraduccionLiterales.TraduccionLiteralesDataTable
+		If literalesCargados Is Nothing Then literalesCargados = New CapaDatosProcesos.DsConfigTraduccionLiterales.TraduccionLiteralesDataTable()
+		Return literalesCargados
+	End Function
 End Class

@@ -145,7 +145,7 @@ Partial Public Class PaymentService2
                         rspta = New StartTransactionCommand(baddIn)
                     End If
 
-                Case EnumPaymentGatewayType.EcopaynetW1
+                Case EnumPaymentGatewayType.Ecopaynet
                     '██ Servicio Web Ecopaynet
                     Dim pasa = DameConfiguracionEcopaynet()
                     If (pasa Is Nothing) Then Return New StartTransactionCommand(StartTransactionCommand.StartTransactionStep.PasarelaDeUsoNoConfigurada)
@@ -166,7 +166,7 @@ Partial Public Class PaymentService2
                             .RequestID = rEco.PPS_Reference,
                             .SessionUUID = Guid.NewGuid.ToString(),
                             .TransactionURL = rEco.PPS_PayByLinkURL,
-                            .PaymentGateway = EnumPaymentGatewayType.EcopaynetW1,
+                            .PaymentGateway = EnumPaymentGatewayType.Ecopaynet,
                             .TransactionMethod = TransactionMethod.Link,
                             .TransactionType = TransactionType.Redirect,
                             .TransactionParameters = New Dictionary(Of String, String)
@@ -297,7 +297,7 @@ Partial Public Class PaymentService2
                 ' Refunds are not offered for Redsys.
                 Return New RefundCommand(RefundCommand.RefundStep.NoDisponible)
 
-            Case EnumPaymentGatewayType.EcopaynetW1
+            Case EnumPaymentGatewayType.Ecopaynet
                 '█ Servicio Web Ecopaynet
                 Dim pasa = DameConfiguracionEcopaynet()
                 If (pasa Is Nothing) Then Return New RefundCommand(RefundCommand.RefundStep.PasarelaDeUsoNoConfigurada)
@@ -325,7 +325,7 @@ Partial Public Class PaymentService2
                     If (Not String.IsNullOrEmpty(rDevolucion.MensajeError)) Then Return New RefundCommand(RefundCommand.RefundStep.ErrorPasarela)
                     rta = New RefundCommand(New ResultadoRealizarDevolucion With {
                         .RequestID = pRequestID,
-                        .PaymentGateway = EnumPaymentGatewayType.EcopaynetW1,
+                        .PaymentGateway = EnumPaymentGatewayType.Ecopaynet,
                         .Ammount = pImporte,
                         .Success = String.IsNullOrEmpty(rDevolucion.CodigoError)
                     })

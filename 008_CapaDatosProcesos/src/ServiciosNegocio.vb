@@ -73,21 +73,92 @@ Public Class ServiceRegistry
     Private _paymentService As PaymentService2
     Private _printerSettings As PrinterSettings2
     Private _documentPrinter As DocumentPrinter
-    Private _settingsHolder As SettingsHolder
     Private _receiptTemplate As ReceiptTemplate
     Private _configPair As ConfigPair
     Private _ticketLayout As TicketLayout
     Private _imageEncoder As ImageEncoder
-    Private _stateHolder As StateHolder
     Private _documentSalesQuery As DocumentSalesQuery
-    Private _textBatch As TextBatch
-    Private _configHolder As ConfigHolder
-    Private _requestEnvelope As RequestEnvelope
     Private _planningBooker As PlanningBooker
     Private _connectionHolder As ConnectionHolder
     Private _documentBundle As DocumentBundle
     Private _taxRule As TaxRule
     Private _checkoutState As CheckoutState
+    Private ReadOnly _sessions As New WorkSessions()
+
+    ''' <summary>
+    ''' The registry of this application domain, made on first use.
+    ''' </summary>
+    Public Shared Function Current() As ServiceRegistry
+        If _instance Is Nothing Then _instance = New ServiceRegistry()
+        Return _instance
+    End Function
+
+    ''' <summary>
+    ''' The work sessions of the terminals: the cash day and shift each one sells in.
+    ''' </summary>
+    Public ReadOnly Property Sessions As WorkSessions
+        Get
+            Return _sessions
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The terminal configurations (articles, profiles, prices) the services keep per terminal.
+    ''' </summary>
+    Public ReadOnly Property Catalog As CatalogIndex
+        Get
+            If _catalogIndex Is Nothing Then _catalogIndex = New CatalogIndex()
+            Return _catalogIndex
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' A terminal's work session: its last cash day (Caja_Arqueo) and the shift active in it.
+    ''' </summary>
+    Public Class WorkSession
+        Public ReadOnly WorkDate As Date
+        Public ReadOnly ShiftNumber As Integer
+
+        Public Sub New(ByVal workDate As Date, ByVal shiftNumber As Integer)
+            Me.WorkDate = workDate
+            Me.ShiftNumber = shiftNumber
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' The answer to a session query: status 0 with the session, or -1 when the terminal has
+    ''' no cash day.
+    ''' </summary>
+    Public Class WorkSessionResult
+        Private ReadOnly _status As Integer
+        Private ReadOnly _session As WorkSession
+
+        Public Sub New(ByVal status As Integer, ByVal session As WorkSession)
+            _status = status
+            _session = session
+        End Sub
+
+        Public Function GetStatus() As Integer
+            Return _status
+        End Function
+
+        Public Function GetValue() As WorkSession
+            Return _session
+        End Function
+    End Class
+
+    Public Class WorkSessions
+        ''' <summary>
+        ''' The terminal's current work session, read from its last cash day each time (another
+        ''' till may close the day or the shift at any moment).
+        ''' </summary>
+        Public Function GetSession(ByVal terminal As Decimal) As WorkSessionResult
+            Dim fecha As Date
+            Dim turno As Integer
+            If Not CashClosing.ytp(CInt(terminal), fecha, turno) Then Return New WorkSessionResult(-1, Nothing)
+            Return New WorkSessionResult(0, New WorkSession(fecha, turno))
+        End Function
+    End Class
 End Class
 
 Public Class ArticleService
@@ -96,11 +167,9 @@ Public Class ArticleService
     ''' </summary>
     Private Shared _instance As ArticleService
     Private _sessionContext As SessionContext
-    Private _sessionProvider As bcn
     Private _sortClauseBuilder As SortClauseBuilder
     Private _priceRules As PriceRules
     Private _articleOrderMapper As ArticleOrderMapper
-    Private _articleRules As bcu
     Private _customerData As CustomerData
     Private _sessionData As SessionData
     Private _sessionCarrier As SessionCarrier
@@ -111,14 +180,11 @@ Public Class ArticleService
     Private _contextHolder As ContextHolder
     Private _paqueteria As DominioCustomerAndFood_TPV.PaqueteriaTPV
     Private _log As CapaUtil.ILog
-    Private _intListIndex As IntListIndex
-    Private _articleIndex As wt
 End Class
 
 Public Class ProfileSettings
     Private _priceRules As PriceRules
     Private _sortClauseBuilder As SortClauseBuilder
-    Private _articleRules As bcu
     Private _sessionContext As SessionContext
 End Class
 

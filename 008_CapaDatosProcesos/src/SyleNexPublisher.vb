@@ -8,7 +8,7 @@ Partial Public Class SyleNexPublisher
 
     Private _imageUrlCache As Dictionary(Of String, String)
     Private _allergenTable As DsCartaElectronica_Alergias.CartaElectronica_AlergiasDataTable
-    Private _session As ProcessingSession
+    Private _session As New ProcessingSession()
     Private _sessionCarrier As SessionCarrier
     Private _establishmentId As String
     Private _establishmentKey As String
@@ -24,9 +24,9 @@ Partial Public Class SyleNexPublisher
     ''' </summary>
     Public Async Function PublishAsync(_profileCode As Decimal, _publishConnectionData As Boolean, _publishMenus As Boolean) As Task(Of String)
 
-        ServiceRegistry.abwk().bejr.lmh()
+        ServiceRegistry.Current().Catalog.Limpiar()
         Dim _connection As New ClienteConexion()
-        Dim connectionError As String = bkge(_connection)
+        Dim connectionError As String = AutenticarConexion(_connection)
         If Not String.IsNullOrEmpty(connectionError) Then
             Return connectionError
         End If
@@ -62,11 +62,12 @@ Partial Public Class SyleNexPublisher
         Dim _tempImageDirectory As New IO.DirectoryInfo(CapaUtil.zClsAplicacion.Rutas.TempPublicacionImagenesCAF)
         Dim _callWaiterEnabled As Boolean = _profileLoader.vcb.LlamarAlCamarero
         Dim _appType As EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF = CType(CInt(_profileLoader.vcb.Tipo_Funcionamiento), EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF)
-        ' Only pickup, order-and-pay and delivery need a web payment gateway. Other modes skip the
-        ' block at 87 and publish gateway type None.
-        Dim requiresPaymentGateway As Boolean = (_appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.PedidoRecogida OrElse
-                                                 _appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.PedidoYPago OrElse
-                                                 _appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.PedidoDomicilio)
+        ' Only the modes that take payments (menu plus payments, Customer & Food, order payment
+        ' only) need a web payment gateway. Other modes skip the gateway block and publish gateway
+        ' type 0 (Paytef, the contract's unset value).
+        Dim requiresPaymentGateway As Boolean = (_appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.SoloCartaMasPagos OrElse
+                                                 _appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.CustomerAndFood OrElse
+                                                 _appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.SoloCobroComandas)
         ' Test mode is on if either the global flag or the profile flag is set.
         Dim _testMode As Boolean = AppConfiguration.absc() OrElse _profileLoader.vcb.ActivarModoTest
         Dim _allowSeparateBilling As Boolean = _profileLoader.vcb.PedirPagarPorSeparado
@@ -89,7 +90,7 @@ Partial Public Class SyleNexPublisher
         Next
 
         Dim _orderEndType As WebLink_Comandos_InOut.EnumOrderEndType = CType(CInt(_profileLoader.vcb.Tipo_Cierre), WebLink_Comandos_InOut.EnumOrderEndType)
-        Dim _gatewayType As WebLink_Comandos_InOut.EnumPaymentGatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.None
+        Dim _gatewayType As WebLink_Comandos_InOut.EnumPaymentGatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.Paytef
         Dim paymentForms As New PaymentFormNames()
         paymentForms.Leer(New Object() {_profileLoader.vcb.Forma_Pago})
 
@@ -104,15 +105,15 @@ Partial Public Class SyleNexPublisher
             If gatewayConfig Is Nothing Then
                 Return "Pasarela de Pago no configurada. Por favor configurela en Utilidades -> Configuración Periféricos -> Configuración Pasarelas de Pago"
             End If
-            ' A Tipo_Pasarela_Web value outside 0 to 3 leaves the gateway type as None without an
-            ' error.
+            ' A Tipo_Pasarela_Web value outside 0 to 3 leaves the gateway type at 0 (unset) without
+            ' an error.
             Select Case paymentForms.Datos.Tipo_Pasarela_Web
                 Case 0D
-                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.None
+                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.Paytef
                 Case 1D
                     _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.Redsys
                 Case 2D
-                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.EcopaynetWeb
+                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.Ecopaynet
                     ' The Ecopaynet Web credentials must be blank exactly when the profile's own
                     ' test flag is on. Blank credentials with the flag off are rejected, and so
                     ' are filled credentials with the flag on. The global flag folded into
@@ -124,22 +125,22 @@ Partial Public Class SyleNexPublisher
                         Return "Por favor, para continuar, configure la pasarela de pago de Ecopaynet Web."
                     End If
                 Case 3D
-                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.Paylink
+                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.MultiSafePay
             End Select
         End If
 
         ' Every configuration check above returns before this point, so a setup error leaves the
         ' remote data as it was.
-        Await syp(_connection)
+        Await PrepararImagenesAsync(_connection)
         ' From here on the establishment's remote data has been cleared, and any later return
         ' leaves it only partly filled.
         Await _connection.BorrarTodoAsync()
 
-        _session.tih(_profileCode, _tempImageDirectory)
-        _languages = _session.tih().Select(Function(item) New DatosIdiomas() With {.Codigo = item.Codigo, .Ruta_Grafico = item.Ruta_Grafico}).ToList()
+        _session.CargarIdiomas(_profileCode, _tempImageDirectory)
+        _languages = _session.Idiomas().Select(Function(item) New DatosIdiomas() With {.Codigo = item.Codigo, .Ruta_Grafico = item.Ruta_Grafico}).ToList()
 
         For Each _currentLanguage As DatosIdiomas In _languages
-            _currentLanguage.Ruta_Grafico = Await syp(_connection, _currentLanguage.Ruta_Grafico)
+            _currentLanguage.Ruta_Grafico = Await SubirImagenAsync(_connection, _currentLanguage.Ruta_Grafico)
         Next
 
         ' This check runs after the remote data has been cleared. Without languages, no
@@ -166,7 +167,7 @@ Partial Public Class SyleNexPublisher
             Dim invoiceMailDesign As CapaUtil.ClsDisenyosEmailHtml = CapaUtil.ClsDisenyosEmailHtml.CrearGeneradorMailParaImpresion(CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo.ENVIODOCUMENTOHTML)
             ' Invoices are offered to diners only when the terminal has billing configuration and
             ' the invoice email design file exists on disk.
-            Dim canSendInvoices As Boolean = BillingConfigHelper.akvb(CDec(_terminalId)) IsNot Nothing AndAlso IO.File.Exists(invoiceMailDesign.RutaDisenyo)
+            Dim canSendInvoices As Boolean = BillingConfigHelper.ObtenerConfiguracion(CDec(_terminalId)) IsNot Nothing AndAlso IO.File.Exists(invoiceMailDesign.RutaDisenyo)
 
             If Not Await _connection.GuardarDatosArranqueAsync(_establishmentKey, New EstructuraConfiguracionArranqueApp_VB() With {
                 .TipoAplicacion = _appType,
@@ -191,7 +192,7 @@ Partial Public Class SyleNexPublisher
                     .Latitud = latitude,
                     .Longitud = longitude,
                     .RadioPermitidoEnMetros = allowedRadius,
-                    .UrlFoto_Portada = Await syp(_connection, _profileLoader.vcb.ImagenPortada)},
+                    .UrlFoto_Portada = Await SubirImagenAsync(_connection, _profileLoader.vcb.ImagenPortada)},
                 .Pasarela = New DatosPasarelaPago() With {
                     .IdFormaDePagoRENVEREL = CLng(_profileLoader.vcb.Forma_Pago),
                     .TipoPasarela = _gatewayType}}) Then
@@ -205,13 +206,13 @@ Partial Public Class SyleNexPublisher
         For Each language As DatosIdiomas In _languages
             ' The same Int2Guid mapping keys the menu cards at 230, so translations and cards
             ' refer to the same language id.
-            Dim languageGuid As String = GuidUtils_VB.Int2Guid(language.Codigo).ToString()
+            Dim languageGuid As String = DominioCustomerAndFood.Utilidades.GuidUtils.Int2Guid(language.Codigo).ToString()
             ' A non-empty result is an error and stops the run before any translation is sent.
-            Dim loadError As String = _translationBuilder.__n9847b334958a02e21b3aee82(CDec(language.Codigo))
+            Dim loadError As String = _translationBuilder.CargarLiterales(CDec(language.Codigo))
             If Not String.IsNullOrEmpty(loadError) Then
                 Return loadError
             End If
-            For Each literalRow As CapaDatosProcesos.DsConfigTraduccionLiterales.TraduccionLiteralesRow In _translationBuilder.__na1d149d2d52edcb9153882f8().Select()
+            For Each literalRow As CapaDatosProcesos.DsConfigTraduccionLiterales.TraduccionLiteralesRow In _translationBuilder.Literales().Select()
                 translations.Add(New DatosTraduccion() With {
                     .Codigo = Guid.NewGuid(),
                     .CodigoTraduccion = literalRow.Id.ToString(),
@@ -251,7 +252,7 @@ Partial Public Class SyleNexPublisher
             For Each _salonPrice As SalonPriceRule In _salonPrices
                 ' The card key is built from the salon code, not the article profile code. Two
                 ' salons sharing one article profile still get separate cards.
-                Dim _profileGuid As String = GuidUtils_VB.Int2Guid(_salonPrice._salonCode).ToString()
+                Dim _profileGuid As String = DominioCustomerAndFood.Utilidades.GuidUtils.Int2Guid(_salonPrice._salonCode).ToString()
                 Dim _priceType As Integer = _salonPrice._priceType
                 Dim _catalogRepository As New JalsavelndaDataLoader(_tempImageDirectory, _profileTag, True)
                 _catalogRepository.LoadProfile(_salonPrice._profileCode)
@@ -259,7 +260,7 @@ Partial Public Class SyleNexPublisher
                 Dim _plusPhotoPath As String = String.Format("{0}\perfil{1}\plus\", _tempImageDirectory, _salonPrice._profileCode)
 
                 For Each _language As DatosIdiomas In _languages
-                    Dim _languageGuid As String = GuidUtils_VB.Int2Guid(_language.Codigo).ToString()
+                    Dim _languageGuid As String = DominioCustomerAndFood.Utilidades.GuidUtils.Int2Guid(_language.Codigo).ToString()
                     ' These lists are fresh for each card. The duplicate checks here and in
                     ' PublishArticlesAsync only hold within one salon and language.
                     Dim _departments As New List(Of DatosDepartamento)()
@@ -296,7 +297,7 @@ Partial Public Class SyleNexPublisher
                         Dim _parentDepartment As New DatosDepartamento() With {
                             .Codigo = _departmentRow.Cod_Departamento,
                             .Nombre = _departmentRow.Descripcion,
-                            .RutaImagen = Await syp(_connection, departmentData?.RutaGrafico_SyleNex)}
+                            .RutaImagen = Await SubirImagenAsync(_connection, departmentData?.RutaGrafico_SyleNex)}
 
                         Dim _linkedDepartments As DsArticulosJalsavelnda.VistaJalsavelndaDepAsociadosPerfilRow() = _catalogRepository.adkb(_language.Codigo, _departmentRow.Cod_Departamento)
                         If AppConfiguration.absc() AndAlso _linkedDepartments.Length > 2 Then
@@ -315,7 +316,7 @@ Partial Public Class SyleNexPublisher
                                     .Codigo = _subDepartmentRow.SubDepartamento,
                                     .Nombre = _subDepartmentRow.Descripcion,
                                     .SubDepartamentos = New List(Of DatosDepartamento)(),
-                                    .RutaImagen = Await syp(_connection, subDepartmentData?.RutaGrafico_SyleNex)})
+                                    .RutaImagen = Await SubirImagenAsync(_connection, subDepartmentData?.RutaGrafico_SyleNex)})
 
                                 Dim subDepartmentArticles As DsArticulosJalsavelnda.VistaJalsavelndaArticulosPerfilRow() = _catalogRepository.bksp(_language.Codigo, _subDepartmentRow.SubDepartamento)
                                 If AppConfiguration.absc() AndAlso subDepartmentArticles.Length > 5 Then
@@ -363,6 +364,126 @@ Partial Public Class SyleNexPublisher
 
         Return ""
 
+    End Function
+
+#End Region
+
+#Region "Conexión e imágenes"
+
+    ''' <summary>
+    ''' Identifies the point of sale to the Customer &amp; Food service: the establishment is the
+    ''' Customer &amp; Food identification of the default terminal's premises (Locales), the key every
+    ''' save is made under is the program's version, and the connection is given the session token
+    ''' signed with DatosAutenticacion's issuer, audience and key. "" when the connection is ready,
+    ''' else the reason it is not.
+    ''' </summary>
+    Private Function AutenticarConexion(ByVal _connection As ClienteConexion) As String
+        Dim codigoLocal As Decimal = TerminalMaintenanceValidator.ObtenerCodigoLocal(CapaUtil.zClsAplicacion.TerminalPorDefecto)
+        Dim locales As New DsLocales.LocalesDataTable()
+        Dim ta As New CapaUtil.zTableAdapter()
+        ta.FillConParametros(locales, "*", "Locales", "Codigo = @Codigo",
+                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", codigoLocal)})
+        If locales.Rows.Count = 0 OrElse locales(0).IsNull("Identificacion_Local_Jalsavelnda") OrElse String.IsNullOrWhiteSpace(locales(0).Identificacion_Local_Jalsavelnda) Then
+            Return String.Format("Falta la identificación Customer & Food del local del terminal {0}.", CapaUtil.zClsAplicacion.TerminalPorDefecto)
+        End If
+
+        _establishmentId = locales(0).Identificacion_Local_Jalsavelnda.Trim()
+        _establishmentKey = CapaUtil.zClsAplicacion.CadenaVersionNormalizadaSinRevision()
+
+        Try
+            Dim autenticacion As New DatosAutenticacion()
+            Dim ahora As Long = CLng(Date.UtcNow.Subtract(New Date(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc)).TotalSeconds)
+            ' The token lasts the longest a publication takes (image uploads may wait 5 minutes
+            ' each), so it is made for one hour.
+            Dim datosToken As New Dictionary(Of String, Object) From {
+                {"iss", autenticacion.Issuer},
+                {"aud", autenticacion.Audience},
+                {"sub", _establishmentId},
+                {"jti", Guid.NewGuid().ToString()},
+                {"iat", ahora},
+                {"exp", ahora + 3600}}
+            Dim codificador As New JWT.JwtEncoder(New JWT.Algorithms.HMACSHAAlgorithmFactory().Create(JWT.JwtHashAlgorithm.HS256),
+                                                  New JWT.Serializers.JsonNetSerializer(), New JWT.JwtBase64UrlEncoder())
+            _connection.Autenticar(codificador.Encode(datosToken, autenticacion.SecretKey))
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Starts a publication's images: forgets the addresses of earlier uploads, reads the
+    ''' allergens and uploads their icons, which every card refers to.
+    ''' </summary>
+    Private Async Function PrepararImagenesAsync(ByVal _connection As ClienteConexion) As Task
+        _imageUrlCache = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        _allergenTable = New DsCartaElectronica_Alergias.CartaElectronica_AlergiasDataTable()
+        Dim ta As New CapaUtil.zTableAdapter()
+        ta.FillConParametros(_allergenTable, "*", "CartaElectronica_Alergias", "", New List(Of SqlClient.SqlParameter)(), "Codigo")
+        For Each alergeno As DsCartaElectronica_Alergias.CartaElectronica_AlergiasRow In _allergenTable
+            Await SubirImagenAsync(_connection, alergeno.Codigo)
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Uploads a picture (a local file) as the JPEGs of the sizes the app shows and returns the
+    ''' address the service gives it; "" for no picture, a missing file or a refused upload. A
+    ''' file already uploaded in this publication is not sent again.
+    ''' </summary>
+    Private Async Function SubirImagenAsync(ByVal _connection As ClienteConexion, ByVal ruta As String) As Task(Of String)
+        If String.IsNullOrWhiteSpace(ruta) Then Return ""
+        If _imageUrlCache Is Nothing Then _imageUrlCache = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Dim url As String = Nothing
+        If _imageUrlCache.TryGetValue(ruta, url) Then Return url
+        If Not IO.File.Exists(ruta) Then Return ""
+
+        If _photoManager Is Nothing Then _photoManager = New CapaUtil.ClsFotografiasSyleNex()
+        Dim imagenes As New List(Of InSubirImagenes_Imagen)()
+        Using imagen As Drawing.Image = Drawing.Image.FromFile(ruta)
+            For Each tamanyo In _photoManager.ObtenerImagenesJpgMultiTamanyo(imagen)
+                imagenes.Add(New InSubirImagenes_Imagen() With {.Ancho = tamanyo.Anchura, .Bytes = tamanyo.Datos})
+            Next
+        End Using
+        Return Await EnviarImagenesAsync(_connection, ruta, imagenes)
+    End Function
+
+    ''' <summary>
+    ''' Uploads an allergen's icon (Ruta_Icono, as a PNG of at most 100 pixels a side) and returns
+    ''' its address; "" when the allergen has no icon or the upload fails.
+    ''' </summary>
+    Private Async Function SubirImagenAsync(ByVal _connection As ClienteConexion, ByVal codigoAlergeno As Decimal) As Task(Of String)
+        If _allergenTable Is Nothing Then Return ""
+        Dim fila As DsCartaElectronica_Alergias.CartaElectronica_AlergiasRow = _allergenTable.AsEnumerable().FirstOrDefault(Function(a) a.Codigo = codigoAlergeno)
+        If fila Is Nothing OrElse fila.IsNull("Ruta_Icono") OrElse String.IsNullOrWhiteSpace(fila.Ruta_Icono) Then Return ""
+        Dim clave As String = "alergeno:" & fila.Ruta_Icono
+        If _imageUrlCache Is Nothing Then _imageUrlCache = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Dim url As String = Nothing
+        If _imageUrlCache.TryGetValue(clave, url) Then Return url
+        If Not IO.File.Exists(fila.Ruta_Icono) Then Return ""
+
+        If _photoManager Is Nothing Then _photoManager = New CapaUtil.ClsFotografiasSyleNex()
+        Dim icono As Byte() = _photoManager.ObtenerImagenIconoPng(fila.Ruta_Icono)
+        If icono Is Nothing Then Return ""
+        Dim ancho As Integer
+        Using ms As New IO.MemoryStream(icono), imagen As Drawing.Image = Drawing.Image.FromStream(ms)
+            ancho = imagen.Width
+        End Using
+        Return Await EnviarImagenesAsync(_connection, clave, New List(Of InSubirImagenes_Imagen) From {New InSubirImagenes_Imagen() With {.Ancho = ancho, .Bytes = icono}})
+    End Function
+
+    ''' <summary>
+    ''' Sends one picture's sizes under a new base name and keeps the returned address under the
+    ''' given key.
+    ''' </summary>
+    Private Async Function EnviarImagenesAsync(ByVal _connection As ClienteConexion, ByVal clave As String, ByVal imagenes As List(Of InSubirImagenes_Imagen)) As Task(Of String)
+        If imagenes.Count = 0 Then Return ""
+        Dim respuesta As RespuestaSubirImagenes = Await _connection.GuardarImagenes(New InSubirImagenes() With {
+            .NombreBaseImagen = Guid.NewGuid().ToString("N"),
+            .Imagenes = imagenes,
+            .BorrarImagenesAnteriores = False})
+        Dim url As String = If(respuesta?.UrlBase, "")
+        _imageUrlCache(clave) = url
+        Return url
     End Function
 
 #End Region

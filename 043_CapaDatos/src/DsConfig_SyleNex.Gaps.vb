@@ -9,6 +9,8 @@ Partial Public Class DsConfig_SyleNex
     Inherits Global.System.Data.DataSet
 
     Private tableConfig_SyleNex As Config_SyleNexDataTable
+    Private tableConfig_SyleNex_Idiomas As Config_SyleNex_IdiomasDataTable
+    Private tableConfig_SyleNex_Precios As Config_SyleNex_PreciosDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +28,22 @@ Partial Public Class DsConfig_SyleNex
     Public ReadOnly Property Config_SyleNex() As Config_SyleNexDataTable
         Get
             Return Me.tableConfig_SyleNex
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Config_SyleNex_Idiomas() As Config_SyleNex_IdiomasDataTable
+        Get
+            Return Me.tableConfig_SyleNex_Idiomas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Config_SyleNex_Precios() As Config_SyleNex_PreciosDataTable
+        Get
+            Return Me.tableConfig_SyleNex_Precios
         End Get
     End Property
 
@@ -74,6 +92,18 @@ Partial Public Class DsConfig_SyleNex
                 Me.tableConfig_SyleNex.InitVars
             End If
         End If
+        Me.tableConfig_SyleNex_Idiomas = CType(MyBase.Tables("Config_SyleNex_Idiomas"),Config_SyleNex_IdiomasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableConfig_SyleNex_Idiomas) Is Nothing) Then
+                Me.tableConfig_SyleNex_Idiomas.InitVars
+            End If
+        End If
+        Me.tableConfig_SyleNex_Precios = CType(MyBase.Tables("Config_SyleNex_Precios"),Config_SyleNex_PreciosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableConfig_SyleNex_Precios) Is Nothing) Then
+                Me.tableConfig_SyleNex_Precios.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +114,12 @@ Partial Public Class DsConfig_SyleNex
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableConfig_SyleNex = New Config_SyleNexDataTable()
         MyBase.Tables.Add(Me.tableConfig_SyleNex)
+        Me.tableConfig_SyleNex_Idiomas = New Config_SyleNex_IdiomasDataTable()
+        MyBase.Tables.Add(Me.tableConfig_SyleNex_Idiomas)
+        Me.tableConfig_SyleNex_Precios = New Config_SyleNex_PreciosDataTable()
+        MyBase.Tables.Add(Me.tableConfig_SyleNex_Precios)
+        MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Config_SyleNex_Idiomas_Config_SyleNex", New Global.System.Data.DataColumn() {Me.tableConfig_SyleNex.PerfilColumn}, New Global.System.Data.DataColumn() {Me.tableConfig_SyleNex_Idiomas.PerfilColumn}, false))
+        MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Config_SyleNex_Precios_Config_SyleNex", New Global.System.Data.DataColumn() {Me.tableConfig_SyleNex.PerfilColumn}, New Global.System.Data.DataColumn() {Me.tableConfig_SyleNex_Precios.PerfilColumn}, false))
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -968,4 +1004,566 @@ Partial Public Class DsConfig_SyleNex
             End Get
         End Property
     End Class
+    Public Delegate Sub Config_SyleNex_IdiomasRowChangeEventHandler(ByVal sender As Object, ByVal e As Config_SyleNex_IdiomasRowChangeEvent)
+
+    Partial Public Class Config_SyleNex_IdiomasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Config_SyleNex_IdiomasRow)
+        Private columnPerfil As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnCodigo_Idioma As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Config_SyleNex_Idiomas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property PerfilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPerfil
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_IdiomaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Idioma
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Config_SyleNex_IdiomasRow
+            Get
+                Return CType(Me.Rows(index),Config_SyleNex_IdiomasRow)
+            End Get
+        End Property
+
+        Public Event Config_SyleNex_IdiomasRowChanging As Config_SyleNex_IdiomasRowChangeEventHandler
+
+        Public Event Config_SyleNex_IdiomasRowChanged As Config_SyleNex_IdiomasRowChangeEventHandler
+
+        Public Event Config_SyleNex_IdiomasRowDeleting As Config_SyleNex_IdiomasRowChangeEventHandler
+
+        Public Event Config_SyleNex_IdiomasRowDeleted As Config_SyleNex_IdiomasRowChangeEventHandler
+
+        Public Overloads Sub AddConfig_SyleNex_IdiomasRow(ByVal row As Config_SyleNex_IdiomasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddConfig_SyleNex_IdiomasRow(ByVal Perfil As Decimal, ByVal Linea As Decimal, ByVal Codigo_Idioma As Decimal) As Config_SyleNex_IdiomasRow
+            Dim rowConfig_SyleNex_IdiomasRow As Config_SyleNex_IdiomasRow = CType(Me.NewRow,Config_SyleNex_IdiomasRow)
+            Dim columnValuesArray() As Object = New Object() {Perfil, Linea, Codigo_Idioma}
+            rowConfig_SyleNex_IdiomasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowConfig_SyleNex_IdiomasRow)
+            Return rowConfig_SyleNex_IdiomasRow
+        End Function
+
+        Public Function FindByPerfilLinea(ByVal Perfil As Decimal, ByVal Linea As Decimal) As Config_SyleNex_IdiomasRow
+            Return CType(Me.Rows.Find(New Object() {Perfil, Linea}),Config_SyleNex_IdiomasRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Config_SyleNex_IdiomasDataTable = CType(MyBase.Clone,Config_SyleNex_IdiomasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Config_SyleNex_IdiomasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnPerfil = MyBase.Columns("Perfil")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnCodigo_Idioma = MyBase.Columns("Codigo_Idioma")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnPerfil = New Global.System.Data.DataColumn("Perfil", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPerfil)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnCodigo_Idioma = New Global.System.Data.DataColumn("Codigo_Idioma", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Idioma)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPerfil, Me.columnLinea}, true))
+            Me.columnPerfil.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewConfig_SyleNex_IdiomasRow() As Config_SyleNex_IdiomasRow
+            Return CType(Me.NewRow,Config_SyleNex_IdiomasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Config_SyleNex_IdiomasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Config_SyleNex_IdiomasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Config_SyleNex_IdiomasRowChanged(Me, New Config_SyleNex_IdiomasRowChangeEvent(CType(e.Row,Config_SyleNex_IdiomasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Config_SyleNex_IdiomasRowChanging(Me, New Config_SyleNex_IdiomasRowChangeEvent(CType(e.Row,Config_SyleNex_IdiomasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Config_SyleNex_IdiomasRowDeleted(Me, New Config_SyleNex_IdiomasRowChangeEvent(CType(e.Row,Config_SyleNex_IdiomasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Config_SyleNex_IdiomasRowDeleting(Me, New Config_SyleNex_IdiomasRowChangeEvent(CType(e.Row,Config_SyleNex_IdiomasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveConfig_SyleNex_IdiomasRow(ByVal row As Config_SyleNex_IdiomasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Config_SyleNex_IdiomasRow
+        Inherits Global.System.Data.DataRow
+        Private tableConfig_SyleNex_Idiomas As Config_SyleNex_IdiomasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableConfig_SyleNex_Idiomas = CType(Me.Table,Config_SyleNex_IdiomasDataTable)
+        End Sub
+
+        Public Property Perfil() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_SyleNex_Idiomas.PerfilColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Perfil' in table 'Config_SyleNex_Idiomas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_SyleNex_Idiomas.PerfilColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPerfilNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_SyleNex_Idiomas.PerfilColumn)
+        End Function
+
+        Public Sub SetPerfilNull()
+            Me(Me.tableConfig_SyleNex_Idiomas.PerfilColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_SyleNex_Idiomas.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Config_SyleNex_Idiomas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_SyleNex_Idiomas.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_SyleNex_Idiomas.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableConfig_SyleNex_Idiomas.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Codigo_Idioma() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_SyleNex_Idiomas.Codigo_IdiomaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Idioma' in table 'Config_SyleNex_Idiomas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_SyleNex_Idiomas.Codigo_IdiomaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_IdiomaNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_SyleNex_Idiomas.Codigo_IdiomaColumn)
+        End Function
+
+        Public Sub SetCodigo_IdiomaNull()
+            Me(Me.tableConfig_SyleNex_Idiomas.Codigo_IdiomaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Config_SyleNex_IdiomasRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Config_SyleNex_IdiomasRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Config_SyleNex_IdiomasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Config_SyleNex_IdiomasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub Config_SyleNex_PreciosRowChangeEventHandler(ByVal sender As Object, ByVal e As Config_SyleNex_PreciosRowChangeEvent)
+
+    Partial Public Class Config_SyleNex_PreciosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Config_SyleNex_PreciosRow)
+        Private columnPerfil As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnCodigo_Salon As Global.System.Data.DataColumn
+        Private columnCodigo_PerfilPlus As Global.System.Data.DataColumn
+        Private columnTipo_Precio As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Config_SyleNex_Precios"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property PerfilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPerfil
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_SalonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Salon
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_PerfilPlusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_PerfilPlus
+            End Get
+        End Property
+
+        Public ReadOnly Property Tipo_PrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo_Precio
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Config_SyleNex_PreciosRow
+            Get
+                Return CType(Me.Rows(index),Config_SyleNex_PreciosRow)
+            End Get
+        End Property
+
+        Public Event Config_SyleNex_PreciosRowChanging As Config_SyleNex_PreciosRowChangeEventHandler
+
+        Public Event Config_SyleNex_PreciosRowChanged As Config_SyleNex_PreciosRowChangeEventHandler
+
+        Public Event Config_SyleNex_PreciosRowDeleting As Config_SyleNex_PreciosRowChangeEventHandler
+
+        Public Event Config_SyleNex_PreciosRowDeleted As Config_SyleNex_PreciosRowChangeEventHandler
+
+        Public Overloads Sub AddConfig_SyleNex_PreciosRow(ByVal row As Config_SyleNex_PreciosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddConfig_SyleNex_PreciosRow(ByVal Perfil As Decimal, ByVal Linea As Decimal, ByVal Codigo_Salon As Decimal, ByVal Codigo_PerfilPlus As Decimal, ByVal Tipo_Precio As Decimal) As Config_SyleNex_PreciosRow
+            Dim rowConfig_SyleNex_PreciosRow As Config_SyleNex_PreciosRow = CType(Me.NewRow,Config_SyleNex_PreciosRow)
+            Dim columnValuesArray() As Object = New Object() {Perfil, Linea, Codigo_Salon, Codigo_PerfilPlus, Tipo_Precio}
+            rowConfig_SyleNex_PreciosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowConfig_SyleNex_PreciosRow)
+            Return rowConfig_SyleNex_PreciosRow
+        End Function
+
+        Public Function FindByPerfilLinea(ByVal Perfil As Decimal, ByVal Linea As Decimal) As Config_SyleNex_PreciosRow
+            Return CType(Me.Rows.Find(New Object() {Perfil, Linea}),Config_SyleNex_PreciosRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Config_SyleNex_PreciosDataTable = CType(MyBase.Clone,Config_SyleNex_PreciosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Config_SyleNex_PreciosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnPerfil = MyBase.Columns("Perfil")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnCodigo_Salon = MyBase.Columns("Codigo_Salon")
+            Me.columnCodigo_PerfilPlus = MyBase.Columns("Codigo_PerfilPlus")
+            Me.columnTipo_Precio = MyBase.Columns("Tipo_Precio")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnPerfil = New Global.System.Data.DataColumn("Perfil", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPerfil)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnCodigo_Salon = New Global.System.Data.DataColumn("Codigo_Salon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Salon)
+            Me.columnCodigo_PerfilPlus = New Global.System.Data.DataColumn("Codigo_PerfilPlus", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_PerfilPlus)
+            Me.columnTipo_Precio = New Global.System.Data.DataColumn("Tipo_Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo_Precio)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPerfil, Me.columnLinea}, true))
+            Me.columnPerfil.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewConfig_SyleNex_PreciosRow() As Config_SyleNex_PreciosRow
+            Return CType(Me.NewRow,Config_SyleNex_PreciosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Config_SyleNex_PreciosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Config_SyleNex_PreciosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Config_SyleNex_PreciosRowChanged(Me, New Config_SyleNex_PreciosRowChangeEvent(CType(e.Row,Config_SyleNex_PreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Config_SyleNex_PreciosRowChanging(Me, New Config_SyleNex_PreciosRowChangeEvent(CType(e.Row,Config_SyleNex_PreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Config_SyleNex_PreciosRowDeleted(Me, New Config_SyleNex_PreciosRowChangeEvent(CType(e.Row,Config_SyleNex_PreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Config_SyleNex_PreciosRowDeleting(Me, New Config_SyleNex_PreciosRowChangeEvent(CType(e.Row,Config_SyleNex_PreciosRow), e.Action))
+        End Sub
+
+        Public Sub RemoveConfig_SyleNex_PreciosRow(ByVal row As Config_SyleNex_PreciosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Config_SyleNex_PreciosRow
+        Inherits Global.System.Data.DataRow
+        Private tableConfig_SyleNex_Precios As Config_SyleNex_PreciosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableConfig_SyleNex_Precios = CType(Me.Table,Config_SyleNex_PreciosDataTable)
+        End Sub
+
+        Public Property Perfil() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_SyleNex_Precios.PerfilColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Perfil' in table 'Config_SyleNex_Precios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_SyleNex_Precios.PerfilColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPerfilNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_SyleNex_Precios.PerfilColumn)
+        End Function
+
+        Public Sub SetPerfilNull()
+            Me(Me.tableConfig_SyleNex_Precios.PerfilColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_SyleNex_Precios.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Config_SyleNex_Precios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_SyleNex_Precios.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_SyleNex_Precios.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableConfig_SyleNex_Precios.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Codigo_Salon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_SyleNex_Precios.Codigo_SalonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Salon' in table 'Config_SyleNex_Precios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_SyleNex_Precios.Codigo_SalonColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_SalonNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_SyleNex_Precios.Codigo_SalonColumn)
+        End Function
+
+        Public Sub SetCodigo_SalonNull()
+            Me(Me.tableConfig_SyleNex_Precios.Codigo_SalonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Codigo_PerfilPlus() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_SyleNex_Precios.Codigo_PerfilPlusColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_PerfilPlus' in table 'Config_SyleNex_Precios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_SyleNex_Precios.Codigo_PerfilPlusColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_PerfilPlusNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_SyleNex_Precios.Codigo_PerfilPlusColumn)
+        End Function
+
+        Public Sub SetCodigo_PerfilPlusNull()
+            Me(Me.tableConfig_SyleNex_Precios.Codigo_PerfilPlusColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Tipo_Precio() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_SyleNex_Precios.Tipo_PrecioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio' in table 'Config_SyleNex_Precios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_SyleNex_Precios.Tipo_PrecioColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTipo_PrecioNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_SyleNex_Precios.Tipo_PrecioColumn)
+        End Function
+
+        Public Sub SetTipo_PrecioNull()
+            Me(Me.tableConfig_SyleNex_Precios.Tipo_PrecioColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Config_SyleNex_PreciosRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Config_SyleNex_PreciosRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Config_SyleNex_PreciosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Config_SyleNex_PreciosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
