@@ -35,6 +35,30 @@ Public Class GatewayTextBundle
 #Region " Propiedades "
 
   ''' <summary>
+  ''' The article (PLU) the texts belong to.
+  ''' </summary>
+  Public Property Plu() As Decimal
+    Get
+      Return _numericValue
+    End Get
+    Set(ByVal value As Decimal)
+      Me._numericValue = value
+    End Set
+  End Property
+
+  ''' <summary>
+  ''' The article's general description.
+  ''' </summary>
+  Public Property Descripcion() As String
+    Get
+      Return _textValue15
+    End Get
+    Set(ByVal value As String)
+      Me._textValue15 = value
+    End Set
+  End Property
+
+  ''' <summary>
   ''' Like every TextValue property, the setter stores the value as given. Nothing and empty strings
   ''' pass through unchanged, so readers must check before use.
   ''' </summary>

@@ -208,7 +208,7 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
   Private Function Regs_Inmr_Idm_Im(ByVal P As CapaDatosProcesos.InterfacesComanda.IdentificadorComanda, ByVal Cmd As List(Of Order2)) As MultichannelOrderQuery
     ' Translation runs only for a language code above zero whose language entry has content.
     ' Otherwise the code is reset to 0 and the call still returns OK.
-    If P.CodigoIdioma > 0 AndAlso Me.config.tli(P.CodigoIdioma).Contenido.Any() Then
+    If P.CodigoIdioma > 0 AndAlso Me.config.ObtenerIdiomas(New Decimal() {P.CodigoIdioma}).Datos.Any() Then
       Dim lt As New List(Of Decimal)
       For Each c As Order2 In Cmd
         For Each R As CapaDatos.DsComandas.Comandas_LineasRow In c.Lin(1).Select
@@ -232,7 +232,7 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
         Next
       Next
 
-      Dim r_Plu As ListCommandB = Me.settings.tle(lt.Distinct, P.CodigoIdioma)
+      Dim r_Plu As ListCommandB = Me.settings.ObtenerDescripcionesArticulos(lt.Distinct, P.CodigoIdioma)
       ' A failed PLU lookup stops the whole batch before any description is changed.
       If r_Plu.Estado <> 0 Then Return New MultichannelOrderQuery(MultichannelOrderQuery.MultichannelOrderKind.DataError)
 
@@ -267,7 +267,7 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
         Next
 
         Dim comentarios As CapaDatos.DsComandas.Comandas_ComentariosRow() = DirectCast(c.Lin(2).Select, CapaDatos.DsComandas.Comandas_ComentariosRow())
-        Dim r_Coment As ListCommandA = Me.settings.bkgi(comentarios.Select(Function(f) f.Comentario), P.CodigoIdioma)
+        Dim r_Coment As ListCommandA = Me.settings.ObtenerDescripcionesComentarios(comentarios.Select(Function(f) f.Comentario), P.CodigoIdioma)
         Dim lc As New List(Of DecimalCodeDescription)
         ' A failed comment lookup is tolerated, and those comments keep their text.
         If r_Coment.Estado = 0 Then lc = r_Coment.Contenido.ToList
