@@ -257,4 +257,82 @@ Partial Public Class DocumentLabelForm
 
 #End Region
 
+
+#Region "Bandas de sublíneas"
+
+    ''' <summary>
+    ''' Band 0's columns by key, kept after the layout so later code reaches them without a lookup.
+    ''' </summary>
+    Private _columnasLineas As New Dictionary(Of String, UltraGridColumn)(StringComparer.OrdinalIgnoreCase)
+
+    ''' <summary>
+    ''' Shows a sub-line band (menus, fastfood, supplements or packs of a document line) with its
+    ''' article, description and units, plus the listed extra columns, captioned and masked like
+    ''' band 0. Columns the band lacks are skipped.
+    ''' </summary>
+    Private Sub MostrarBandaSublineas(ByVal banda As UltraGridBand, ByVal ParamArray extras As String())
+        If banda Is Nothing Then Exit Sub
+        banda.Hidden = False
+        For n As Integer = 0 To banda.Columns.Count - 1
+            banda.Columns(n).Hidden = True
+        Next n
+        Dim visibles As New List(Of String) From {"PLU", "Descripcion", "Unidades"}
+        visibles.AddRange(extras)
+        For Each clave As String In visibles
+            If Not banda.Columns.Exists(clave) Then Continue For
+            With banda.Columns(clave)
+                .Hidden = False
+                Select Case clave
+                    Case "PLU" : .Header.Caption = Traduc(10840) : .Width = 80
+                    Case "Descripcion" : .Header.Caption = Traduc(3794) : .Width = 200
+                    Case "Unidades"
+                        .Header.Caption = Traduc(3529) : .Width = 60
+                        .MaskInput = "{LOC}{double:-10." & zDecimales.Uds & "}"
+                        .CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
+                    Case "Precio"
+                        .Header.Caption = Traduc(3530) : .Width = 60
+                        .MaskInput = "{LOC}{double:-10." & zDecimales.Precio & "}"
+                        .CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
+                    Case "Total_Linea"
+                        .Header.Caption = Traduc(3777) : .Width = 70
+                        .MaskInput = "{LOC}{double:-10." & zDecimales.PrecioParaTotal & "}"
+                        .CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
+                End Select
+            End With
+        Next
+    End Sub
+
+    Private Sub Grid_Inicialitza_Columnes_Menus(ByVal banda As UltraGridBand)
+        MostrarBandaSublineas(banda)
+    End Sub
+
+    ''' <summary>
+    ''' Fastfood items also show which half of a half-and-half article they belong to.
+    ''' </summary>
+    Private Sub Grid_Inicialitza_Columnes_Fastfood(ByVal banda As UltraGridBand)
+        MostrarBandaSublineas(banda, "Mitad")
+    End Sub
+
+    ''' <summary>
+    ''' Supplements and packs carry their own price and line total.
+    ''' </summary>
+    Private Sub Grid_Inicialitza_Columnes_Suplementos(ByVal banda As UltraGridBand)
+        MostrarBandaSublineas(banda, "Precio", "Total_Linea")
+    End Sub
+
+    Private Sub Grid_Inicialitza_Columnes_Packs(ByVal banda As UltraGridBand)
+        MostrarBandaSublineas(banda, "Precio", "Total_Linea")
+    End Sub
+
+    ''' <summary>
+    ''' Keeps band 0's columns by key (see _columnasLineas).
+    ''' </summary>
+    Private Sub GridLineas_Cachear_Columnas()
+        _columnasLineas.Clear()
+        For Each columna As UltraGridColumn In DocumentsGrid.DisplayLayout.Bands(0).Columns
+            _columnasLineas(columna.Key) = columna
+        Next
+    End Sub
+
+#End Region
 End Class
