@@ -37,6 +37,32 @@ CREATE TABLE [dbo].[Agencias_Transporte] (
 )
 GO
 
+CREATE TABLE [dbo].[Almacenes_Virtuales] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Almacenes_Virtuales] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Almacenes_Virtuales_Articulos] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Linea] decimal(9, 0) NOT NULL,
+    [Articulo] decimal(9, 0) NULL,
+    [Valor_Inicial] decimal(18, 4) NULL,
+    [Valor_Aviso] decimal(18, 4) NULL,
+    [AvisarEnVentas] bit NULL,
+    CONSTRAINT [PK_Almacenes_Virtuales_Articulos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Almacenes_Virtuales_Terminales] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Linea] decimal(9, 0) NOT NULL,
+    [Terminal] decimal(9, 0) NULL,
+    CONSTRAINT [PK_Almacenes_Virtuales_Terminales] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[AlbaranesC_Cabecera] (
     [Serie_Albaran] varchar(6) NOT NULL,
     [Codigo] decimal(6, 0) NOT NULL,
@@ -1233,6 +1259,13 @@ CREATE TABLE [dbo].[Articulos_TyC_Stock] (
 )
 GO
 
+CREATE TABLE [dbo].[Avisos_Cocina] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Avisos_Cocina] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Autocomanda_Mensajes] (
     [Codigo_Terminal] int NULL,
     [Tipo] int NULL,
@@ -2186,6 +2219,14 @@ CREATE TABLE [dbo].[Comentarios] (
 )
 GO
 
+CREATE TABLE [dbo].[Comentarios_Abonos_Anulaciones] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Tipo_Comentario] decimal(9, 0) NULL,
+    CONSTRAINT [PK_Comentarios_Abonos_Anulaciones] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[ComuConfig] (
     [Codigo] decimal(6, 0) NOT NULL,
     [Tipo] decimal(3, 0) NULL,
@@ -2683,6 +2724,26 @@ CREATE TABLE [dbo].[Config_Export_Lineas] (
     [Campo] varchar(255) NULL,
     [Nombre] varchar(255) NULL,
     CONSTRAINT [PK_Config_Export_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Config_CierresAutomaticos] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Tipo_Cierre] decimal(9, 0) NULL,
+    [HoraActivacionProceso] datetime NULL,
+    [Terminal_QueEfectuaElCierre] decimal(9, 0) NULL,
+    [Empleado_Cierre] decimal(9, 0) NULL,
+    CONSTRAINT [PK_Config_CierresAutomaticos] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[ConfigGuardarropa] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Rango_Inicial] decimal(9, 0) NULL,
+    [Rango_Final] decimal(9, 0) NULL,
+    [Tipo] decimal(9, 0) NULL,
+    CONSTRAINT [PK_ConfigGuardarropa] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -6494,6 +6555,15 @@ CREATE TABLE [dbo].[Poblaciones] (
 )
 GO
 
+CREATE TABLE [dbo].[TerminalesTAC] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Cod_Comu] decimal(9, 0) NULL,
+    [Ruta_Dest] varchar(255) NULL,
+    CONSTRAINT [PK_TerminalesTAC] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Precios_Temporales] (
     [Terminal] decimal(5, 0) NULL,
     [Articulo] decimal(13, 0) NULL,
@@ -6808,6 +6878,13 @@ CREATE TABLE [dbo].[RapportEnviosPDF] (
     [MsgErrorEnEnvio] varchar(255) NULL,
     [idDocumento] varchar(255) NULL,
     CONSTRAINT [PK_RapportEnviosPDF] PRIMARY KEY ([Cod_Terminal], [FechaSistema])
+)
+GO
+
+CREATE TABLE [dbo].[RapportBD] (
+    [Fecha_Hora] datetime NULL,
+    [TipoMovimiento] varchar(255) NULL,
+    [Descripcion] varchar(255) NULL
 )
 GO
 
@@ -9894,6 +9971,7 @@ CREATE TABLE [dbo].[Conceptos_Caja] (
     [Concepto] varchar(40) NULL,
     [Descripcion_Apunte] varchar(40) NULL,
     [Opcion_Concepto] decimal(1, 0) NULL,
+    [FP_Defecto] decimal(9, 0) NULL,
     CONSTRAINT [PK_Conceptos_Caja] PRIMARY KEY ([Codigo])
 )
 GO

@@ -16,7 +16,7 @@ Partial Public Class SpecialStatisticsForm
         'Rellenando las Tablas
         If Not RellenaTablas() Then
             ' If the tables cannot be filled, a warning is shown and nothing is processed.
-            CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4124), MessageBoxIcon.Warning, CapaUtil.MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+            CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4124), MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 
@@ -31,7 +31,7 @@ Partial Public Class SpecialStatisticsForm
                         "dbo.Articulos.Codigo_Marca = dbo.Marcas.Codigo RIGHT OUTER JOIN dbo.Documentos_Lineas ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU"
         ' The brand range is inclusive at both ends. Lines with a null brand fail the comparison
         ' and are excluded.
-        Condiciones = "(dbo.Articulos.Codigo_Marca >= " & MarcaDesde & " AND dbo.Articulos.Codigo_Marca <= " & MarcaHasta & ") AND " & CapaUtil.SqlQueryBuilder.FechaEntre("Fecha", CDate(FechaInicial.Value), CDate(DateEditor1.Value))
+        Condiciones = "(dbo.Articulos.Codigo_Marca >= " & MarcaDesde & " AND dbo.Articulos.Codigo_Marca <= " & MarcaHasta & ") AND " & CapaUtil.zSQL.FechaEntre("Fecha", CDate(FechaInicial.Value), CDate(DateEditor1.Value))
         TaV.Fill(DtV, CamposV, Tablas, Condiciones, "", False, True, "")
 
         'Recorrer las Marcas
@@ -143,7 +143,7 @@ Partial Public Class SpecialStatisticsForm
         ReDim ImpVentaSF(999)
         ReDim UPCSF(999)
         ReDim PMCSF(999)
-        Dinero = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.ConDecimales)
+        Dinero = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
 
         'Rellenar las SubLineas de Articulos
         For I = 0 To NumProducto

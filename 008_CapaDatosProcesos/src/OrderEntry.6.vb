@@ -567,7 +567,7 @@ Partial Public Class OrderEntry
 
     If Not skipPrompts AndAlso Not approximateWeight Then
       ' A False result from the scale cancels the line before any stock check.
-      If Not ScaleLock.VenderPLU(CashDesk.Codigo, isWeight, displayDescription, priceCalculator.Result.Price1, requestWeight,
+      If Not ScaleLock.VenderPLU(CurrentWaiter.Codigo, isWeight, displayDescription, priceCalculator.Result.Price1, requestWeight,
                                  units, tare, isPresetTare, weighedAmount, scaleFlag, _isWeighing, AppConfig.Settings.WeighingOptions) Then
         Return Nothing
       End If
@@ -576,7 +576,7 @@ Partial Public Class OrderEntry
       ' line.
       weighingId = ScaleLock.IdentificadorPesaje()
 
-      If Not oce(isWeight, description, displayDescription, zDecimales.FUds(units), priceCalculator.Result.RoundedPrice1,
+      If Not ConfirmarPesada(isWeight, description, displayDescription, zDecimales.FUds(units), priceCalculator.Result.RoundedPrice1,
                  zDecimales.FPorcentaje(priceCalculator.Result.Price4), priceCalculator.IsEatIn, priceCalculator.IsMixed) Then
         Return Nothing
       End If
@@ -587,10 +587,10 @@ Partial Public Class OrderEntry
       End If
     End If
 
-    ' Stock control runs only when ppd() is true, and before the row exists, so a refusal here
+    ' Stock control runs only when IsUnitControlActive() is true, and before the row exists, so a refusal here
     ' leaves nothing to undo. For a proportion the check uses the units actually taken from stock:
     ' 2 portions × 0.5 = 1 unit.
-    If DocumentLedger.ppd() Then
+    If DocumentLedger.IsUnitControlActive() Then
       Dim checkUnits As Decimal = units
       Dim message As String = ""
 
@@ -602,13 +602,13 @@ Partial Public Class OrderEntry
       ' main PLU is checked. A warning level of 1 or 2 only shows the message, and 2 then cancels
       ' the line. Any other level asks Yes/No with Yes as the default, and No cancels the line.
       If IsSplit Then
-        DocumentLedger.ppc(auxComboPlu, checkUnits, 0D)
+        DocumentLedger.CheckUnits(auxComboPlu, checkUnits, 0D)
 
-        If DocumentLedger.ppc(message) Then
-          If DocumentLedger.bctg = 1 OrElse DocumentLedger.bctg = 2 Then
-            ntg(message, False)
+        If DocumentLedger.CheckUnits(message) Then
+          If DocumentLedger.WarningLevel = 1 OrElse DocumentLedger.WarningLevel = 2 Then
+            MostrarAviso(message, False)
 
-            If DocumentLedger.bctg = 2 Then
+            If DocumentLedger.WarningLevel = 2 Then
               Return Nothing
             End If
           Else
@@ -621,13 +621,13 @@ Partial Public Class OrderEntry
         End If
       End If
 
-      DocumentLedger.ppc(plu, checkUnits, 0D)
+      DocumentLedger.CheckUnits(plu, checkUnits, 0D)
 
-      If DocumentLedger.ppc(message) Then
-        If DocumentLedger.bctg = 1 OrElse DocumentLedger.bctg = 2 Then
-          ntg(message, False)
+      If DocumentLedger.CheckUnits(message) Then
+        If DocumentLedger.WarningLevel = 1 OrElse DocumentLedger.WarningLevel = 2 Then
+          MostrarAviso(message, False)
 
-          If DocumentLedger.bctg = 2 Then
+          If DocumentLedger.WarningLevel = 2 Then
             Return Nothing
           End If
         Else
@@ -662,18 +662,18 @@ Partial Public Class OrderEntry
 
     ' A negative value means no forced tax. Any value of 0 or more replaces the article tax code,
     ' with the rate taken from nqg().
-    forcedTaxCode = nqe()
+    forcedTaxCode = IVACocktailsYNoCocktails()
 
     If forcedTaxCode < 0D Then
       line.Codigo_IVA = taxCode
       line.IVA = taxRate
     Else
       line.Codigo_IVA = forcedTaxCode
-      line.IVA = nqg()
+      line.IVA = ObtenerIVACocktails()
     End If
 
-    If CashDesk IsNot Nothing Then
-      line.Empleado = CashDesk.Codigo
+    If CurrentWaiter IsNot Nothing Then
+      line.Empleado = CurrentWaiter.Codigo
     Else
       line.Empleado = 0D
     End If
@@ -864,7 +864,7 @@ Partial Public Class OrderEntry
     line.Submesa = CInt(IIf(_submesaNumber = 0, 1, _submesaNumber))
 
     If line.Invitacion Then
-      line.EmpleadoQueEfectuaLaInvitacion = CashDesk.Codigo
+      line.EmpleadoQueEfectuaLaInvitacion = CurrentWaiter.Codigo
     Else
       line.EmpleadoQueEfectuaLaInvitacion = 0D
     End If

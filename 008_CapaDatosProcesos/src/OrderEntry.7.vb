@@ -175,7 +175,7 @@ Partial Public Class OrderEntry
                                 Listatipos.Add(ModTiposTpv.TiposDocumento.Pickings)
                                 _documentTypeSelector?.Invoke(Listatipos, i)
                             Else
-                                ShowInfoMessage(Traduc(20449), False)
+                                MostrarAviso(Traduc(20449), False)
                                 i = ModTiposTpv.TiposDocumento.Pedidos
                             End If
 
@@ -292,7 +292,7 @@ Partial Public Class OrderEntry
 
                     If _orderType = ModTiposTpv.TiposComanda.Barra Then
                         If Documento.ManualReason.Trim <> "" Then
-                            ShowInfoMessage(Documento.ManualReason, False)
+                            MostrarAviso(Documento.ManualReason, False)
                         End If
 
                         ' An automatic new order is prepared only for an order that was already
@@ -401,7 +401,7 @@ Partial Public Class OrderEntry
                         If ArticleSelection.IsEnabled = False OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.NoPedir OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EnLasDos Then
                             InfoTrabajarEmp.TerminalParametersRow = _configuration.TerminalSettings
                             InfoTrabajarEmp.ValidFrom = _sessionDate
-                            InfoTrabajarEmp.PriceMode = GetPriceMode()
+                            InfoTrabajarEmp.rqm = GetPriceMode()
                             InfoTrabajarEmp.OrderType = Me._orderType
                             InfoTrabajarEmp.FirstIndex = Me.OrderNumber
 
@@ -431,7 +431,7 @@ Partial Public Class OrderEntry
                     If AppConfiguration.EmployeePromotionsEnabled OrElse Not AppConfiguration.DocumentTypesEnabled OrElse (ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.SoloEnDetalles OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EnLasDos) Then
                         InfoTrabajarEmpDet.TerminalParametersRow = _configuration.TerminalSettings
                         InfoTrabajarEmpDet.ValidFrom = _sessionDate
-                        InfoTrabajarEmpDet.PriceMode = GetPriceMode()
+                        InfoTrabajarEmpDet.rqm = GetPriceMode()
                         InfoTrabajarEmpDet.OrderType = Me._orderType
                         InfoTrabajarEmpDet.FirstIndex = Me.OrderNumber
 

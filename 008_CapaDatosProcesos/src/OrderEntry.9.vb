@@ -10,7 +10,7 @@ Partial Public Class OrderEntry
 #Region "Declaraciones"
     Private _cancelHandler As CancelHandler
     Private _completedHandler As CompletedHandler2
-    Private _linesHandler As LineActionHandler
+    Private _linesHandler As DrawerOpenedHandler
     ''' <summary>
     ''' Called with the offer's department code, its description and the offer units still unsold.
     ''' </summary>
@@ -291,7 +291,7 @@ Partial Public Class OrderEntry
                                     Case 1103
                                         ocz()
                                     Case 1102
-                                        PrinterHolder._printer.__n3cbc013618f307c08d2cbbb3(Nothing, CashDesk, False, False)
+                                        PrinterHolder._printer.__n3cbc013618f307c08d2cbbb3(Nothing, CurrentWaiter, False, False)
                                     Case 1104
                                         oha()
                                     Case 1105
@@ -389,9 +389,9 @@ Partial Public Class OrderEntry
 
             ' This works on a full copy, so CurrentOrder stays unchanged if the request is
             ' refused. Lines are matched by Linea number in Copia.Lin(1), using a filter such as
-            ' "Linea = 5". After moi() recomputes the copy, a bcfb above Total_Con_Propina refuses
+            ' "Linea = 5". After TotalizarComanda_Ajustes() recomputes the copy, a PaidAmount above Total_Con_Propina refuses
             ' the whole request.
-            If CurrentOrder.bceu Then
+            If CurrentOrder.BolDocumIniciado Then
                 Copia = New Order2(True, True, True, True, True, True, True, True, True)
                 CapaUtil.zDatos.CopiaMto(Copia, CurrentOrder)
                 For Each dr As DsComandas.Comandas_LineasRow In Lineas
@@ -399,8 +399,8 @@ Partial Public Class OrderEntry
                         Fila.Delete()
                     Next
                 Next
-                Copia.moi()
-                If Copia.bcfb > Copia.Cabecera.Total_Con_Propina Then
+                Copia.TotalizarComanda_Ajustes()
+                If Copia.PaidAmount > Copia.Cabecera.Total_Con_Propina Then
                     Mensaje = Traducs.Traducs.Traduc(22457)
                     ' Text 22458 is used for one line. 22459 is appended in both cases.
                     If UnaLinea Then
@@ -512,7 +512,7 @@ Partial Public Class OrderEntry
             ' When nothing is cancellable, no prompt is shown and the code goes straight to the
             ' report. Otherwise, if okj(2) returns False, the call ends with nothing cancelled and
             ' no refusal reported.
-            If Anulables Is Nothing OrElse okj(2, MotivoAnulacion) Then
+            If Anulables Is Nothing OrElse RequestReason(2, MotivoAnulacion) Then
                 ' Only when MotivoAnulacion is still empty, the selected lines are searched for
                 ' one with Comprobante_Emitido or kitchen-printed units. Refused lines are
                 ' included in this search.
@@ -522,12 +522,12 @@ Partial Public Class OrderEntry
                             ' A line with Comprobante_Emitido asks okj(4) first, and an empty
                             ' answer falls back to okj(5). A kitchen-only line goes straight to
                             ' okj(5). A False from either ends the call with nothing cancelled.
-                            If LinMotivo.Comprobante_Emitido AndAlso Not okj(4, MotivoEmitido) Then
+                            If LinMotivo.Comprobante_Emitido AndAlso Not RequestReason(4, MotivoEmitido) Then
                                 Return
                             End If
                             MotivoAnulacion = MotivoEmitido
                             If MotivoEmitido = "" Then
-                                If Not okj(5, MotivoCocina) Then
+                                If Not RequestReason(5, MotivoCocina) Then
                                     Return
                                 End If
                                 MotivoAnulacion = MotivoCocina
