@@ -575,6 +575,14 @@ Public Class AppConfiguration
         Return False
     End Function
 
+    ''' <summary>
+    ''' Edition check of the shop-offer return control (OrderEntry refuses returning an article
+    ''' with an active shop offer while it holds); no licence enables it here.
+    ''' </summary>
+    Public Shared Function abno() As Boolean
+        Return False
+    End Function
+
     Public Shared Function abnz() As Boolean
         Return False
     End Function

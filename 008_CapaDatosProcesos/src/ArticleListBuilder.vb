@@ -105,7 +105,7 @@ Partial Public Class ArticleListBuilder
 
     For Each lArticulo As InternalArticleListDataType In lArticulos
       Dim lArticuloEcommerce As EccommerceArticleListDataType = Me.mOrderMapper.ToEcommerceArticle(lArticulo, pTipoPrecio)
-      lArticuloEcommerce.Alergenos = Me.mArticleFilter.abyo(New List(Of Decimal) From {CDec(lArticuloEcommerce.ArtCode)}, lCodigoFiltro).GetData().Allergens
+      lArticuloEcommerce.Alergenos = Me.mArticleFilter.ObtenerAlergenos(New List(Of Decimal) From {CDec(lArticuloEcommerce.ArtCode)}, lCodigoFiltro).GetData().Allergens
 
       ' Stock is copied only for inventoried non-SAC articles with a matching row. Otherwise
       ' CurrentStock keeps what ToEcommerceArticle set.

@@ -43,7 +43,7 @@ Partial Class CoverManagerConsoleForm
         Me.InitialDateButton = New CapaUtil.TellaNoBotonClick()
         Me.FinalDateButton = New CapaUtil.TellaNoBotonClick()
         Me.FinalDateValue = New CapaUtil.TellaNoLabelFormat()
-        Me.ReservationGrid = New ReservationGridView()
+        Me.ReservationGrid = New System.Windows.Forms.DataGridView()
         Me.RecoveringLabel = New System.Windows.Forms.Label()
         Me.BottomPanel.SuspendLayout()
         Me.InfoPanel.SuspendLayout()
@@ -571,7 +571,7 @@ Partial Class CoverManagerConsoleForm
     Friend WithEvents InitialDateValue As CapaUtil.TellaNoLabelFormat
     Friend WithEvents FinalDateButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents FinalDateValue As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents ReservationGrid As ReservationGridView
+    Friend WithEvents ReservationGrid As System.Windows.Forms.DataGridView
     Friend WithEvents TodayButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents TitleLabel As Label
     Friend WithEvents BottomPanel As Panel

@@ -114,3 +114,16 @@ Public Class CoverManager_Reserva
     Public zEstado As CoverManager_EstadoReserva
     Public Property DescripEstado As String
 End Class
+
+''' <summary>
+''' A payment taken with a reservation (its pays list): the product paid for, its description,
+''' units and price, kept as the service sends them (text), as the reservation's own fields are.
+''' The console shows one in its payment panel.
+''' </summary>
+<Serializable>
+Public Class CoverManager_Pagos
+    Public Property product As String
+    Public Property description As String
+    Public Property units As String
+    Public Property price As String
+End Class

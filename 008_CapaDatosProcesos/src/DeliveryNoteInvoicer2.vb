@@ -7,7 +7,7 @@ Partial Public Class DeliveryNoteInvoicer2
     Private Shared MensajeErrorDatos As String
 
     Private MensajesUsuario As List(Of String)
-    Private RegistrosBloqueados As List(Of LockRecord)
+    Private RegistrosBloqueados As List(Of CapaUtil.zBloqueoWCF)
 
     ''' <summary>
     ''' Keeps a message for the user and adds it to the message the run returns.

@@ -28,6 +28,15 @@ Partial Public Class DeviceSession2 : Implements IDisposable
 
     Public Property Active As Boolean
 
+    ''' <summary>
+    ''' Whether this session is in the shared list (the ones Dispose takes out).
+    ''' </summary>
+    Private ReadOnly Property Registered As Boolean
+        Get
+            Return sessions IsNot Nothing AndAlso sessions.Contains(Me)
+        End Get
+    End Property
+
     Public Event StateChanged As StateChangedHandler
 
     ''' <summary>

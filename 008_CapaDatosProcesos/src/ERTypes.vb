@@ -9,9 +9,9 @@ Public Class DepartmentArticlesView
     Private pluContainer As zContenedorPLUs
     Private secondaryPluContainer As zContenedorPLUs
     Private departmentsDataSet As DsDepartamentosYArticulosVisuales
-    Private visualArticlesTable As DsDepartamentosYArticulosVisuales.ArticulosVisualesDataTable
+    Private visualArticlesTable As DsArticulos.ArticulosDataTable
     Private departmentsTable As DsDepartamentosYArticulosVisuales.DepartamentosDataTable
-    Private associatedDepartmentsTable As DsDepartamentosYArticulosVisuales.DepartamentosAsociadosDataTable
+    Private associatedDepartmentsTable As DsDepartamentos.DepartamentosAsociadosDataTable
     Private Enum SelectionMode As Integer
         Normal = 0
         Multiple = 1

@@ -5,7 +5,7 @@ Partial Public Class LockHandle
 
     Private _key As String
     Private _owner As String
-    Private _lock As LockRecord
+    Private _lock As CapaUtil.zBloqueoWCF
     ''' <summary>
     ''' Dispose can legally be called more than once. _disposed starts False.
     ''' </summary>

@@ -5,17 +5,12 @@ Partial Public Class LogSession
     Implements IDisposable
 
     Private _sessionId As String
-    ''' <summary>
-    ''' ReadOnly fields can be assigned only during construction.
-    ''' </summary>
-    Private ReadOnly _pipeFactory As IPipeFactory
     Private _charges As List(Of HotelChargeData)
     Private ReadOnly _directory As DirectoryInfo
     ''' <summary>
     ''' Shared, so one flag spans every LogSession in the process.
     ''' </summary>
     Private Shared _running As Boolean
-    Private ReadOnly _credentials As Credentials
     Private _log As ILog
     Private _disposedValue As Boolean
 

@@ -79,9 +79,7 @@ Partial Public Class MenuNoticeScheduler
 End Class
 
 Public Class LoggingContext
-    Private PipeFactory As IPipeFactory
     Private _Log As CapaUtil.ILog
-    Private _Credentials As Credentials
 
     Private Property CurrentLog As CapaUtil.ILog
         Get

@@ -455,7 +455,7 @@ Partial Public Class OrderEntry
                                 If Not Global.TicketPrinter.ahgt(creditNote, document, _configuration, printError) Then
                                     MostrarAviso(Traducs.Traducs.Traduc(16138) & vbCrLf & vbCrLf & printError, False)
                                 End If
-                                TicketPrinter.agzx(creditNote.Cabecera.Tipo, creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Cambio)
+                                TicketPrinter.MostrarTotal(creditNote.Cabecera.Tipo, creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Cambio)
                                 If printCopy Then
                                     creditNote.ConfirmNumber()
                                 End If

@@ -593,7 +593,7 @@ Partial Public Class OrderEntry
 
                 If Not IsPrinting Then
                     CurrentOrder.mqr()
-                    TicketPrinter.ahaa()
+                    TicketPrinter.FinalizarTicket()
 
                     ScaleLock.BalanzaPC_InicializarDisplayBalanza()
 

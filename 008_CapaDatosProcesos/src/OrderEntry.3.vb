@@ -352,7 +352,7 @@ Partial Public Class OrderEntry
             MostrarAviso(Traduc(16138) & vbCrLf & vbCrLf & rsp, False)
         End If
 
-        TicketPrinter.agzx(abono.Cabecera.Tipo, abono.Cabecera.Total_Con_Propina, abono.Cabecera.Cambio)
+        TicketPrinter.MostrarTotal(abono.Cabecera.Tipo, abono.Cabecera.Total_Con_Propina, abono.Cabecera.Cambio)
 
         If PresupuestoSeriado Then
             abono.ConfirmNumber()

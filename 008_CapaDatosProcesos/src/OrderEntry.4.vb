@@ -412,7 +412,7 @@ Partial Public Class OrderEntry
             opd()
 
             TicketPrinter = New CashDrawerJournal(Not IsHandy, _configuration.TerminalSettings, CurrentOrder.Lin(1))
-            TicketPrinter.blck()
+            TicketPrinter.Iniciar()
             oph()
 
             CashDrawer = New CashDrawer(Not IsHandy, _configuration.TerminalSettings.Impresora_Cajon, TerminalNumber, _sessionDate, TerminalId)
@@ -452,8 +452,8 @@ Partial Public Class OrderEntry
                 End If
             End If
 
-            nTiempo = TicketPrinter.blci()
-            ' A positive value from blci sets bcxn and turns IsEnabled off on InactivityWatcher.
+            nTiempo = TicketPrinter.SegundosMensajeCortesia()
+            ' A positive value from SegundosMensajeCortesia sets bcxn and turns IsEnabled off on InactivityWatcher.
             If nTiempo > 0 Then
                 InactivityWatcher.bcxn = nTiempo
                 InactivityWatcher.IsEnabled = False

@@ -583,7 +583,7 @@ Partial Public Class OrderEntry
 
       ' The journal amount is units × rsa: 0.750 × 12.00 = 9.00.
       If _isWeighing Then
-        TicketPrinter.agzx(displayDescription, units, priceCalculator.Result.Price1, units * priceCalculator.Result.Price1, isWeight)
+        TicketPrinter.ShowWeighedItem(displayDescription, units, priceCalculator.Result.Price1, units * priceCalculator.Result.Price1, isWeight)
       End If
     End If
 

@@ -291,7 +291,7 @@ Partial Public Class OrderEntry
                                     Case 1103
                                         ocz()
                                     Case 1102
-                                        PrinterHolder._printer.__n3cbc013618f307c08d2cbbb3(Nothing, CurrentWaiter, False, False)
+                                        PrinterHolder._printer.ShowWaiterInfo(Nothing, CurrentWaiter, False, False)
                                     Case 1104
                                         oha()
                                     Case 1105

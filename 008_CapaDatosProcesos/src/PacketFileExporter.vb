@@ -7,10 +7,8 @@ Partial Public Class PacketFileExporter
     Implements System.IDisposable
 
     Private DirectorioDestino As String
-    Private FactoriaPipe As IPipeFactory
     Private ListaPasosLogCopiasErroneas As List(Of ChargeDetails)
     Private DirectorioTrabajo As DirectoryInfo
-    Private Credenciales As Credentials
     Private LogProceso As ILog
     Private EstoyDeshaciendo As Boolean
 

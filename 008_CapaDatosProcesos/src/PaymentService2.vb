@@ -241,7 +241,7 @@ Partial Public Class PaymentService2
             Dim path As String = DameRutaFicheroPago(pParams.DatosInicioTransaccion.RequestID)
             ' pParams is serialized after DatosInicioTransaccion is set on it, so the encrypted
             ' file also holds the gateway response. The file name comes from the same RequestID.
-            Dim contenidoFichero As String = cifrador.Cifrar(Newtonsoft.Json.JsonConvert.SerializeObject(pParams))
+            Dim contenidoFichero As String = cifrador.Encrypt(Newtonsoft.Json.JsonConvert.SerializeObject(pParams))
             Try
                 ' By now the gateway transaction has started and the order is saved with its
                 ' pending payment. A failed write only turns the result into ErrorInterno and does

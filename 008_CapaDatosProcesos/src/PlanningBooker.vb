@@ -19,7 +19,7 @@ Partial Public Class PlanningBooker
     ''' and a non-empty message from that release replaces whatever result was being returned.
     ''' </summary>
     Public Function CheckLockMessage(ByVal plngCodPlanning As Decimal, ByVal pdtFecha As DateTime, ByVal pwcService As WebLink_ComandosEncriptados_InOut.ModifyPlanningElement_Weblink) As ModifyPlanningElementCommand
-        Dim zLock As New LockRecord
+        Dim zLock As New zBloqueoWCF
         Try
             ' A non-empty string means the lock was not obtained; nothing has been changed and
             ' nothing needs releasing.

@@ -24,4 +24,12 @@ Public MustInherit Class PosDeviceBase
     Public MustOverride Property LastUpdate As DateTime
     Public MustOverride Function GetLineText(ByVal line As Integer) As String
 
+    ''' <summary>
+    ''' The warning the device gives before a waiter sells (OrderEntry blocks the sale on any
+    ''' text); "" lets the sale go on. A device that does not restrict waiters keeps this one.
+    ''' </summary>
+    Public Overridable Function ComprobarCamarero(ByVal camarero As Integer) As String
+        Return ""
+    End Function
+
 End Class

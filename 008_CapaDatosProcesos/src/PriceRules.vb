@@ -27,9 +27,3 @@ Public Class PriceRules
     End Function
 
 End Class
-
-''' <summary>
-''' Price rule held by the business services.
-''' </summary>
-Public Class PriceRule
-End Class

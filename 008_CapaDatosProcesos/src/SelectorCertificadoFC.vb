@@ -2,12 +2,12 @@ Imports CapaUtil
 
 <Serializable>
 Public Class SelectorCertificadoFC
-    Public TipoCertificado As TipoCertificadoFC
+    Public TipoCertificado As ControlFiscal.EnumeracionesFiscales.TipoCertificado
     Public ReadOnly Property TipoCertificadoDescripcion As String
         Get
             ' Computed on each read from TipoCertificado, so it is never stored and always follows
-            ' the current field value.
-            Return EDocumentos_Publico.GetDescripcionTipoCertificado(TipoCertificado)
+            ' the current field value; the texts are fiscal control's certificate selector's.
+            Return New ControlFiscal.SelectorCertificado() With {.TipoCertificado = TipoCertificado}.TipoCertificadoDescripcion
         End Get
     End Property
 

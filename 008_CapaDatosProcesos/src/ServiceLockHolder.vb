@@ -6,7 +6,7 @@ Partial Public Class ServiceLockHolder : Implements IDisposable
     ''' Disposable holder of a local, a remote and a secondary lock; dispose every instance.
     ''' </summary>
     Private _lock As zClsBloqueo
-    Private _remoteLock As LockRecord
+    Private _remoteLock As zBloqueoWCF
 
     Private _secondaryLock As zClsBloqueo
     Private _disposed As Boolean

@@ -194,6 +194,38 @@ Public Class ArticleFilter
     Private _sortClauseBuilder As SortClauseBuilder
     Private _articleOrderMapper As ArticleOrderMapper
     Private _filterText As String
+
+    ''' <summary>
+    ''' The allergens of the articles (Articulos_Alergias), each once, with its description in
+    ''' the language asked for (CartaElectronica_Alergias.Descripcion_Idioma1 to 4; language 1's
+    ''' where the other is empty or the language is outside 1 to 4).
+    ''' </summary>
+    Public Function ObtenerAlergenos(ByVal articulos As List(Of Decimal), ByVal idioma As Integer) As ExportSet
+        Dim salida As New List(Of BrabeRo.WebLink_Comandos_InOut.AlergenoDataType)
+        If articulos Is Nothing OrElse articulos.Count = 0 Then Return New ExportSet(New AllergenList(salida))
+
+        Dim parametros As New List(Of SqlClient.SqlParameter)
+        Dim nombres As New List(Of String)
+        For Each codigo As Decimal In articulos.Distinct()
+            nombres.Add("@Articulo" & nombres.Count)
+            parametros.Add(New SqlClient.SqlParameter(nombres.Last(), codigo))
+        Next
+        Dim tabla As New DataTable
+        Dim ta As New CapaUtil.zTableAdapter
+        ta.MostrarMensajesError = False
+        ta.FillConParametros(tabla, "DISTINCT CartaElectronica_Alergias.*",
+                             "Articulos_Alergias INNER JOIN CartaElectronica_Alergias ON CartaElectronica_Alergias.Codigo = Articulos_Alergias.Cod_Alergia",
+                             "Articulos_Alergias.Codigo IN (" & String.Join(", ", nombres) & ")", parametros, "CartaElectronica_Alergias.Codigo", True)
+        If ta.ErrorCodigo <> 0 Then Return New ExportSet(ExportSet.ExportKind.Failed, ta.ErrorDescripcion)
+
+        Dim columna As String = If(idioma >= 1 AndAlso idioma <= 4, "Descripcion_Idioma" & idioma, "Descripcion_Idioma1")
+        For Each fila As DataRow In tabla.Rows
+            Dim texto As String = If(fila.IsNull(columna), "", CStr(fila(columna)))
+            If texto = "" AndAlso Not fila.IsNull("Descripcion_Idioma1") Then texto = CStr(fila("Descripcion_Idioma1"))
+            salida.Add(New BrabeRo.WebLink_Comandos_InOut.AlergenoDataType With {.Codigo = CDec(fila("Codigo")), .Descripcion = texto})
+        Next
+        Return New ExportSet(New AllergenList(salida))
+    End Function
 End Class
 
 Partial Public Class ProfileRecordSet

@@ -368,6 +368,28 @@ Partial Public Class SyleNexPublisher
 
 #End Region
 
+#Region "Configuración publicada"
+
+    ''' <summary>
+    ''' The app's startup configuration as the Customer &amp; Food service holds it for this
+    ''' establishment (what PublishAsync last sent): ("", configuration), or the reason it could not
+    ''' be read and Nothing.
+    ''' </summary>
+    Public Async Function DameConfiguracionArranque() As Task(Of (String, EstructuraConfiguracionArranqueApp_VB))
+        Dim _connection As New ClienteConexion()
+        Dim connectionError As String = AutenticarConexion(_connection)
+        If Not String.IsNullOrEmpty(connectionError) Then Return (connectionError, Nothing)
+        Try
+            Dim datos As EstructuraConfiguracionArranqueApp_VB = Await _connection.LeerDatosArranque(_establishmentId)
+            If datos Is Nothing Then Return ("La configuración de la aplicación no está publicada.", Nothing)
+            Return ("", datos)
+        Catch ex As Exception
+            Return (ex.Message, Nothing)
+        End Try
+    End Function
+
+#End Region
+
 #Region "Conexión e imágenes"
 
     ''' <summary>

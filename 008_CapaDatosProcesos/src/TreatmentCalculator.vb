@@ -11,7 +11,7 @@ Public Class TreatmentCalculator
     Private mCantidadTratamiento As Decimal
     Private mPrecioTratamiento As Decimal
     Private mTratamiento As DsTratamientos.TratamientosRow
-    Private mLineasTratamiento As DsTratamientos.Pel_Tratamientos_LineasDataTable
+    Private mLineasTratamiento As DsTratamientos.Tratamientos_LineasDataTable
     Private mIndiceLinea As Integer
     Private mNumLineas As Integer
     Private mNumSesiones As Integer

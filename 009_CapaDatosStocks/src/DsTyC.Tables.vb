@@ -8,6 +8,7 @@ Partial Public Class DsTyC
     Inherits Global.System.Data.DataSet
 
     Private tableDTStockTyC As DTStockTyCDataTable
+    Private tableDTEdicion As DTEdicionDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -25,6 +26,14 @@ Partial Public Class DsTyC
     Public ReadOnly Property DTStockTyC() As DTStockTyCDataTable
         Get
             Return Me.tableDTStockTyC
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property DTEdicion() As DTEdicionDataTable
+        Get
+            Return Me.tableDTEdicion
         End Get
     End Property
 
@@ -73,6 +82,12 @@ Partial Public Class DsTyC
                 Me.tableDTStockTyC.InitVars
             End If
         End If
+        Me.tableDTEdicion = CType(MyBase.Tables("DTEdicion"),DTEdicionDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDTEdicion) Is Nothing) Then
+                Me.tableDTEdicion.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -83,6 +98,8 @@ Partial Public Class DsTyC
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableDTStockTyC = New DTStockTyCDataTable()
         MyBase.Tables.Add(Me.tableDTStockTyC)
+        Me.tableDTEdicion = New DTEdicionDataTable()
+        MyBase.Tables.Add(Me.tableDTEdicion)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -376,4 +393,381 @@ Partial Public Class DsTyC
             End Get
         End Property
     End Class
+    Public Delegate Sub DTEdicionRowChangeEventHandler(ByVal sender As Object, ByVal e As DTEdicionRowChangeEvent)
+
+    Partial Public Class DTEdicionDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DTEdicionRow)
+        Private columnArticulo As Global.System.Data.DataColumn
+        Private columnAlmacen As Global.System.Data.DataColumn
+        Private columnD1 As Global.System.Data.DataColumn
+        Private columnD2 As Global.System.Data.DataColumn
+        Private columnD3 As Global.System.Data.DataColumn
+        Private columnMinimo As Global.System.Data.DataColumn
+        Private columnMaximo As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DTEdicion"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property AlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property D1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD1
+            End Get
+        End Property
+
+        Public ReadOnly Property D2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD2
+            End Get
+        End Property
+
+        Public ReadOnly Property D3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD3
+            End Get
+        End Property
+
+        Public ReadOnly Property MinimoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMinimo
+            End Get
+        End Property
+
+        Public ReadOnly Property MaximoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMaximo
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As DTEdicionRow
+            Get
+                Return CType(Me.Rows(index),DTEdicionRow)
+            End Get
+        End Property
+
+        Public Event DTEdicionRowChanging As DTEdicionRowChangeEventHandler
+
+        Public Event DTEdicionRowChanged As DTEdicionRowChangeEventHandler
+
+        Public Event DTEdicionRowDeleting As DTEdicionRowChangeEventHandler
+
+        Public Event DTEdicionRowDeleted As DTEdicionRowChangeEventHandler
+
+        Public Overloads Sub AddDTEdicionRow(ByVal row As DTEdicionRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddDTEdicionRow(ByVal Articulo As Decimal, ByVal Almacen As Decimal, ByVal D1 As String, ByVal D2 As String, ByVal D3 As String, ByVal Minimo As Decimal, ByVal Maximo As Decimal) As DTEdicionRow
+            Dim rowDTEdicionRow As DTEdicionRow = CType(Me.NewRow,DTEdicionRow)
+            Dim columnValuesArray() As Object = New Object() {Articulo, Almacen, D1, D2, D3, Minimo, Maximo}
+            rowDTEdicionRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTEdicionRow)
+            Return rowDTEdicionRow
+        End Function
+
+        Public Function FindByArticuloAlmacenD1D2D3(ByVal Articulo As Decimal, ByVal Almacen As Decimal, ByVal D1 As String, ByVal D2 As String, ByVal D3 As String) As DTEdicionRow
+            Return CType(Me.Rows.Find(New Object() {Articulo, Almacen, D1, D2, D3}),DTEdicionRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DTEdicionDataTable = CType(MyBase.Clone,DTEdicionDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DTEdicionDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnArticulo = MyBase.Columns("Articulo")
+            Me.columnAlmacen = MyBase.Columns("Almacen")
+            Me.columnD1 = MyBase.Columns("D1")
+            Me.columnD2 = MyBase.Columns("D2")
+            Me.columnD3 = MyBase.Columns("D3")
+            Me.columnMinimo = MyBase.Columns("Minimo")
+            Me.columnMaximo = MyBase.Columns("Maximo")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnArticulo = New Global.System.Data.DataColumn("Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArticulo)
+            Me.columnAlmacen = New Global.System.Data.DataColumn("Almacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmacen)
+            Me.columnD1 = New Global.System.Data.DataColumn("D1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD1)
+            Me.columnD2 = New Global.System.Data.DataColumn("D2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD2)
+            Me.columnD3 = New Global.System.Data.DataColumn("D3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD3)
+            Me.columnMinimo = New Global.System.Data.DataColumn("Minimo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMinimo)
+            Me.columnMaximo = New Global.System.Data.DataColumn("Maximo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaximo)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnArticulo, Me.columnAlmacen, Me.columnD1, Me.columnD2, Me.columnD3}, true))
+            Me.columnArticulo.AllowDBNull = false
+            Me.columnAlmacen.AllowDBNull = false
+            Me.columnD1.AllowDBNull = false
+            Me.columnD2.AllowDBNull = false
+            Me.columnD3.AllowDBNull = false
+        End Sub
+
+        Public Function NewDTEdicionRow() As DTEdicionRow
+            Return CType(Me.NewRow,DTEdicionRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DTEdicionRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DTEdicionRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent DTEdicionRowChanged(Me, New DTEdicionRowChangeEvent(CType(e.Row,DTEdicionRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent DTEdicionRowChanging(Me, New DTEdicionRowChangeEvent(CType(e.Row,DTEdicionRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent DTEdicionRowDeleted(Me, New DTEdicionRowChangeEvent(CType(e.Row,DTEdicionRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent DTEdicionRowDeleting(Me, New DTEdicionRowChangeEvent(CType(e.Row,DTEdicionRow), e.Action))
+        End Sub
+
+        Public Sub RemoveDTEdicionRow(ByVal row As DTEdicionRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class DTEdicionRow
+        Inherits Global.System.Data.DataRow
+        Private tableDTEdicion As DTEdicionDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDTEdicion = CType(Me.Table,DTEdicionDataTable)
+        End Sub
+
+        Public Property Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEdicion.ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Articulo' in table 'DTEdicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEdicion.ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Function IsArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDTEdicion.ArticuloColumn)
+        End Function
+
+        Public Sub SetArticuloNull()
+            Me(Me.tableDTEdicion.ArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Almacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEdicion.AlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen' in table 'DTEdicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEdicion.AlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableDTEdicion.AlmacenColumn)
+        End Function
+
+        Public Sub SetAlmacenNull()
+            Me(Me.tableDTEdicion.AlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property D1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEdicion.D1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D1' in table 'DTEdicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEdicion.D1Column) = value
+            End Set
+        End Property
+
+        Public Function IsD1Null() As Boolean
+            Return Me.IsNull(Me.tableDTEdicion.D1Column)
+        End Function
+
+        Public Sub SetD1Null()
+            Me(Me.tableDTEdicion.D1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property D2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEdicion.D2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D2' in table 'DTEdicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEdicion.D2Column) = value
+            End Set
+        End Property
+
+        Public Function IsD2Null() As Boolean
+            Return Me.IsNull(Me.tableDTEdicion.D2Column)
+        End Function
+
+        Public Sub SetD2Null()
+            Me(Me.tableDTEdicion.D2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property D3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEdicion.D3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D3' in table 'DTEdicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEdicion.D3Column) = value
+            End Set
+        End Property
+
+        Public Function IsD3Null() As Boolean
+            Return Me.IsNull(Me.tableDTEdicion.D3Column)
+        End Function
+
+        Public Sub SetD3Null()
+            Me(Me.tableDTEdicion.D3Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Minimo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEdicion.MinimoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Minimo' in table 'DTEdicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEdicion.MinimoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsMinimoNull() As Boolean
+            Return Me.IsNull(Me.tableDTEdicion.MinimoColumn)
+        End Function
+
+        Public Sub SetMinimoNull()
+            Me(Me.tableDTEdicion.MinimoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Maximo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTEdicion.MaximoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Maximo' in table 'DTEdicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTEdicion.MaximoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsMaximoNull() As Boolean
+            Return Me.IsNull(Me.tableDTEdicion.MaximoColumn)
+        End Function
+
+        Public Sub SetMaximoNull()
+            Me(Me.tableDTEdicion.MaximoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class DTEdicionRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As DTEdicionRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As DTEdicionRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As DTEdicionRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

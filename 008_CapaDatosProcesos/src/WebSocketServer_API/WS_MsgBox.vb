@@ -30,7 +30,7 @@ Namespace WebSocketServer_API
         ''' <summary>
         ''' Tipo de la ventana
         ''' </summary>
-        Public Tipo As MessageBoxType
+        Public Tipo As System.Windows.Forms.MessageBoxIcon
     End Class
 
 #End Region
