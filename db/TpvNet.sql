@@ -10357,6 +10357,30 @@ CREATE TABLE [dbo].[TraducCustomerAndFood] (
 )
 GO
 
+CREATE TABLE [dbo].[TablaTransacciones] (
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Fecha] datetime NOT NULL,
+    [Turno] decimal(3, 0) NOT NULL,
+    [Linea] decimal(9, 0) NOT NULL,
+    [IdTransaccion] varchar(255) NULL,
+    [IdTipo] int NULL,
+    [DocumentoTipo] int NULL,
+    [DocumentoNumero] decimal(10, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    [ImporteEfectivo] decimal(14, 5) NULL,
+    [HayDiscrepancia] bit NULL,
+    [ValorDiscrepancia] decimal(14, 5) NULL,
+    [EmpleadoCodigo] decimal(6, 0) NULL,
+    [EmpleadoNombre] varchar(255) NULL,
+    [EsCorrecion] bit NULL,
+    [TotalReal] decimal(14, 5) NULL,
+    [Hora] datetime NULL,
+    [EsBulk] bit NULL,
+    [Finalizada] bit NULL,
+    CONSTRAINT [PK_TablaTransacciones] PRIMARY KEY ([Terminal], [Fecha], [Turno], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Zonas] (
     [Codigo] decimal(5, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,

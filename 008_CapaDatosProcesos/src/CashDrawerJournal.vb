@@ -25,7 +25,7 @@ Public Class CashDrawerJournal : Implements System.IDisposable
         _parametros = parametros
         _displays = New Collections.Generic.List(Of Perifericos.HAL_DisplayBase)
         If Not mostrar OrElse parametros Is Nothing OrElse parametros.IsNull("Impresora_Display") OrElse parametros.Impresora_Display = 0 Then Exit Sub
-        _terminal = CInt(parametros.Terminal)
+        _terminal = CInt(parametros.Codigo)
         Try
             Dim impresora As CapaDatos.DsImpresoras.ImpresorasRow = PrintSettings.DatosImpresora(parametros.Impresora_Display)
             If impresora Is Nothing Then Exit Sub

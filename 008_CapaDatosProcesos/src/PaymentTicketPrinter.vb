@@ -22,7 +22,8 @@ Partial Public Class PaymentTicketPrinter
     ''' <summary>
     ''' Imprime el justificante del pago con tarjeta (copia del comercio y copia del cliente)
     ''' </summary>
-    Public Shared Sub PrintTicket(ByVal printerRow As ImpresorasRow, ByVal config As Config_VisaPaylinkRow, ByVal data As PaymentGatewayManager.PaymentData, Optional ByVal onlyCustomerCopy As Boolean = False)
+    ''' <param name="onlyMerchantCopy">Only the merchant copy (pass 1) is printed.</param>
+    Public Shared Sub PrintTicket(ByVal printerRow As ImpresorasRow, ByVal config As Config_VisaPaylinkRow, ByVal data As PaymentGatewayManager.PaymentData, Optional ByVal onlyCustomerCopy As Boolean = False, Optional ByVal onlyMerchantCopy As Boolean = False)
         Dim centered As Boolean
         Dim expanded As Boolean
 
@@ -60,7 +61,8 @@ Partial Public Class PaymentTicketPrinter
                 firstPass = 2
             End If
 
-            For copy As Integer = firstPass To 2
+            Dim lastPass As Integer = If(onlyMerchantCopy, 1, 2)
+            For copy As Integer = firstPass To lastPass
                 If copy = 2 Then
                     firstCopy = False
                 End If

@@ -30,8 +30,6 @@ Partial Public Class PaymentsenseGateway
     Private _baseUri As Uri
     Private _transactionUri As Uri
 
-    Private _tablesServer As DojoTablesServer
-
     ''' <summary>
     ''' Fixed for the life of the instance, so switching between test and live needs a new gateway.
     ''' </summary>

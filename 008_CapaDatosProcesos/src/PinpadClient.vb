@@ -249,4 +249,18 @@ Partial Public Class PinpadClient
     Public Delegate Sub ActivityHandler(ByVal active As Boolean)
     Public Delegate Sub StatusHandler(ByVal message As String)
 
+
+    ''' <summary>
+    ''' The merchant's copy of the card receipt.
+    ''' </summary>
+    Private Sub ImprimirReciboEstablecimiento(ByVal impresora As CapaDatos.DsImpresoras.ImpresorasRow, ByVal configuracion As CapaDatos.DsConfigPasarelaPago.Config_VisaPaylinkRow, ByVal operacion As PaymentGatewayManager.PaymentData)
+        PaymentTicketPrinter.PrintTicket(impresora, configuracion, operacion, False, True)
+    End Sub
+
+    ''' <summary>
+    ''' The customer's copy of the card receipt, or both copies when soloCliente is False (refunds).
+    ''' </summary>
+    Private Sub ImprimirRecibo(ByVal impresora As CapaDatos.DsImpresoras.ImpresorasRow, ByVal configuracion As CapaDatos.DsConfigPasarelaPago.Config_VisaPaylinkRow, ByVal operacion As PaymentGatewayManager.PaymentData, Optional ByVal soloCliente As Boolean = True)
+        PaymentTicketPrinter.PrintTicket(impresora, configuracion, operacion, soloCliente)
+    End Sub
 End Class

@@ -177,4 +177,104 @@ Partial Public Class TransactionTableAdapter
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Finalizada", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Finalizada", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
     End Sub
     
+    ' The adapter's other half, as the TableAdapter designer writes it: its connection (the
+    ' program's TpvNet connection string), transaction, data adapter, select command, Fill, GetData
+    ' and Update.
+    Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Get
+            If (Me._connection Is Nothing) Then
+                Me.InitConnection()
+            End If
+            Return Me._connection
+        End Get
+        Set(ByVal value As Global.System.Data.SqlClient.SqlConnection)
+            Me._connection = value
+            If (Not (Me.Adapter.InsertCommand) Is Nothing) Then Me.Adapter.InsertCommand.Connection = value
+            If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then Me.Adapter.DeleteCommand.Connection = value
+            If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then Me.Adapter.UpdateCommand.Connection = value
+            For Each comando As Global.System.Data.SqlClient.SqlCommand In Me.CommandCollection
+                If (Not (comando) Is Nothing) Then comando.Connection = value
+            Next
+        End Set
+    End Property
+
+    Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
+        Get
+            Return Me._transaction
+        End Get
+        Set(ByVal value As Global.System.Data.SqlClient.SqlTransaction)
+            Me._transaction = value
+            For Each comando As Global.System.Data.SqlClient.SqlCommand In Me.CommandCollection
+                comando.Transaction = Me._transaction
+            Next
+            If ((Not (Me.Adapter) Is Nothing) AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then Me.Adapter.DeleteCommand.Transaction = Me._transaction
+            If ((Not (Me.Adapter) Is Nothing) AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then Me.Adapter.InsertCommand.Transaction = Me._transaction
+            If ((Not (Me.Adapter) Is Nothing) AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then Me.Adapter.UpdateCommand.Transaction = Me._transaction
+        End Set
+    End Property
+
+    Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+        Get
+            If (Me._adapter Is Nothing) Then
+                Me.InitAdapter()
+            End If
+            Return Me._adapter
+        End Get
+    End Property
+
+    Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+        Get
+            If (Me._commandCollection Is Nothing) Then
+                Me.InitCommandCollection()
+            End If
+            Return Me._commandCollection
+        End Get
+    End Property
+
+    Public Property ClearBeforeFill() As Boolean
+        Get
+            Return Me._clearBeforeFill
+        End Get
+        Set(ByVal value As Boolean)
+            Me._clearBeforeFill = value
+        End Set
+    End Property
+
+    Public Sub New()
+        MyBase.New()
+        Me.ClearBeforeFill = True
+    End Sub
+
+    Private Sub InitConnection()
+        Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+        Me._connection.ConnectionString = Global.CapaDatosProcesos.My.MySettings.Default.TpvNetConnectionString
+    End Sub
+
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+        Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+        Me._commandCollection(0).Connection = Me.Connection
+        Me._commandCollection(0).CommandText = "SELECT * FROM [dbo].[TablaTransacciones]"
+        Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+    End Sub
+
+    Public Overridable Function Fill(ByVal dataTable As DsSMARTtill.TablaTransaccionesDataTable) As Integer
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        If (Me.ClearBeforeFill = True) Then
+            dataTable.Clear()
+        End If
+        Return Me.Adapter.Fill(dataTable)
+    End Function
+
+    Public Overridable Function GetData() As DsSMARTtill.TablaTransaccionesDataTable
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        Dim dataTable As New DsSMARTtill.TablaTransaccionesDataTable()
+        Me.Adapter.Fill(dataTable)
+        Return dataTable
+    End Function
+
+    Public Overridable Function Update(ByVal dataTable As DsSMARTtill.TablaTransaccionesDataTable) As Integer
+        Return Me.Adapter.Update(dataTable)
+    End Function
+
 End Class
