@@ -1521,6 +1521,11 @@ Partial Public Class DsArticulosJalsavelnda
 
     Partial Public Class VistaJalsavelndaComentariosDataTable
         Inherits Global.System.Data.TypedTableBase(Of VistaJalsavelndaComentariosRow)
+        Private columnPerfilComentarios As Global.System.Data.DataColumn
+        Private columnCodigo_Grupo As Global.System.Data.DataColumn
+        Private columnCodigo_Comentario As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+        Private columnCodigo_Idioma As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -1545,6 +1550,36 @@ Partial Public Class DsArticulosJalsavelnda
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property PerfilComentariosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPerfilComentarios
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_GrupoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Grupo
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_ComentarioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Comentario
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_IdiomaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Idioma
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1582,9 +1617,24 @@ Partial Public Class DsArticulosJalsavelnda
         End Function
 
         Friend Sub InitVars()
+            Me.columnPerfilComentarios = MyBase.Columns("PerfilComentarios")
+            Me.columnCodigo_Grupo = MyBase.Columns("Codigo_Grupo")
+            Me.columnCodigo_Comentario = MyBase.Columns("Codigo_Comentario")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnCodigo_Idioma = MyBase.Columns("Codigo_Idioma")
         End Sub
 
         Private Sub InitClass()
+            Me.columnPerfilComentarios = New Global.System.Data.DataColumn("PerfilComentarios", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPerfilComentarios)
+            Me.columnCodigo_Grupo = New Global.System.Data.DataColumn("Codigo_Grupo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Grupo)
+            Me.columnCodigo_Comentario = New Global.System.Data.DataColumn("Codigo_Comentario", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Comentario)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnCodigo_Idioma = New Global.System.Data.DataColumn("Codigo_Idioma", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Idioma)
         End Sub
 
         Public Function NewVistaJalsavelndaComentariosRow() As VistaJalsavelndaComentariosRow
@@ -1633,6 +1683,111 @@ Partial Public Class DsArticulosJalsavelnda
             MyBase.New(rb)
             Me.tableVistaJalsavelndaComentarios = CType(Me.Table,VistaJalsavelndaComentariosDataTable)
         End Sub
+        Public Property PerfilComentarios() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaComentarios.PerfilComentariosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PerfilComentarios' in table 'VistaJalsavelndaComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaComentarios.PerfilComentariosColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPerfilComentariosNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaComentarios.PerfilComentariosColumn)
+        End Function
+
+        Public Sub SetPerfilComentariosNull()
+            Me(Me.tableVistaJalsavelndaComentarios.PerfilComentariosColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Codigo_Grupo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaComentarios.Codigo_GrupoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Grupo' in table 'VistaJalsavelndaComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaComentarios.Codigo_GrupoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_GrupoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaComentarios.Codigo_GrupoColumn)
+        End Function
+
+        Public Sub SetCodigo_GrupoNull()
+            Me(Me.tableVistaJalsavelndaComentarios.Codigo_GrupoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Codigo_Comentario() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaComentarios.Codigo_ComentarioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Comentario' in table 'VistaJalsavelndaComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaComentarios.Codigo_ComentarioColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_ComentarioNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaComentarios.Codigo_ComentarioColumn)
+        End Function
+
+        Public Sub SetCodigo_ComentarioNull()
+            Me(Me.tableVistaJalsavelndaComentarios.Codigo_ComentarioColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaComentarios.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'VistaJalsavelndaComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaComentarios.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaComentarios.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableVistaJalsavelndaComentarios.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Codigo_Idioma() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaComentarios.Codigo_IdiomaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Idioma' in table 'VistaJalsavelndaComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaComentarios.Codigo_IdiomaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_IdiomaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaJalsavelndaComentarios.Codigo_IdiomaColumn)
+        End Function
+
+        Public Sub SetCodigo_IdiomaNull()
+            Me(Me.tableVistaJalsavelndaComentarios.Codigo_IdiomaColumn) = Global.System.Convert.DBNull
+        End Sub
+
     End Class
 
     Public Class VistaJalsavelndaComentariosRowChangeEvent
