@@ -26,22 +26,22 @@ Partial Public Class PlanningBooker
             Dim lRet As String = zCibrarLlave(zLock, plngCodPlanning, pdtFecha)
             If Not String.IsNullOrEmpty(lRet) Then Return New ModifyPlanningElementCommand(lRet)
 
-            Dim lPlanning As New TableVisualizer
+            Dim lPlanning As New CapaUtil.TableLayoutPlanning
             Dim lDts As New DsPlanning
             Dim obj As New AppointmentPlanner(lPlanning, lDts)
             obj.qqz(plngCodPlanning)
             obj.qqz(pdtFecha)
 
             Dim lCoord, lCoordFin As ValueTuple(Of Integer, Integer)
-            lCoord = lPlanning.tmq(pwcService.Column, pwcService.InitialRow)
+            lCoord = lPlanning.CeldaADatos(pwcService.Column, pwcService.InitialRow)
             ' End coordinates are looked up one row past FinalRow, so the stored end line is the
             ' row after the last occupied one: rows 3 to 5 give an end lookup at row 6. Item1 is
             ' stored as the employee-service line and Item2 as the schedule line.
-            lCoordFin = lPlanning.tmq(pwcService.Column, pwcService.FinalRow + 1)
+            lCoordFin = lPlanning.CeldaADatos(pwcService.Column, pwcService.FinalRow + 1)
 
             Dim lCoordNew, lCoordFinNew As ValueTuple(Of Integer, Integer)
-            lCoordNew = lPlanning.tmq(pwcService.NewColumn, pwcService.NewInitialRow)
-            lCoordFinNew = lPlanning.tmq(pwcService.NewColumn, pwcService.NewFinalRow + 1)
+            lCoordNew = lPlanning.CeldaADatos(pwcService.NewColumn, pwcService.NewInitialRow)
+            lCoordFinNew = lPlanning.CeldaADatos(pwcService.NewColumn, pwcService.NewFinalRow + 1)
 
             ' The old appointment must match start, end and employee-service line exactly. If it
             ' does not, the caller's view is stale and is told to reload.
@@ -86,7 +86,7 @@ Partial Public Class PlanningBooker
             Dim lintEmployee As Integer
             ' The employee is changed only when the email resolves with status EmployeeQueryKindZero. Otherwise
             ' lintEmployee stays 0 and the current CodEmpleado is kept.
-            Dim lEmployeeRoot As EmployeeQuery = zDocumentPrinter.lez(pwcService.EmployeeEmail)
+            Dim lEmployeeRoot As EmployeeQuery = zDocumentPrinter.ObtenerEmpleadoPorEmail(pwcService.EmployeeEmail)
             lintEmployee = 0
             If lEmployeeRoot.GetStatus() = EmployeeQuery.EmployeeQueryKind.EmployeeQueryKindZero Then
                 lintEmployee = lEmployeeRoot.GetData().Id
@@ -220,4 +220,48 @@ L0:
 
 #End Region
 
+
+#Region "Bloqueo del día"
+
+    ''' <summary>
+    ''' Takes the edit lock of a planning's day (the record lock of Planning_Cita for the planning
+    ''' code and date); "" when taken, else why not.
+    ''' </summary>
+    Private Function zCibrarLlave(ByVal zLock As zBloqueoWCF, ByVal plngCodPlanning As Decimal, ByVal pdtFecha As DateTime) As String
+        Try
+            If zLock.Bloquear(zClsBloqueo.CadenaBloquearEdicion("Planning_Cita", New Object() {plngCodPlanning, pdtFecha.Date})) Then Return ""
+            Return Traducs.Traducs.Traduc(7838)
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Releases the day's lock when it is held; "" when released (or not held), else why not.
+    ''' </summary>
+    Private Function zDescibrarLlave(ByVal zLock As zBloqueoWCF, ByVal plngCodPlanning As Decimal, ByVal pdtFecha As DateTime) As String
+        Try
+            If zLock Is Nothing OrElse Not zLock.BloqueoActivo Then Return ""
+            If zLock.Desbloquear() Then Return ""
+            Return String.Format("No se ha podido liberar el planning {0} del {1:d}.", plngCodPlanning, pdtFecha)
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The appointment among those of one employee-service column that takes any schedule line from
+    ''' lineaInicio up to (not including) lineaFin, or Nothing when the slot is free.
+    ''' </summary>
+    Private Function zFindLocked_Planning_Cita(ByVal citas As DsPlanning.Planning_CitaRow(), ByVal columna As Integer, ByVal lineaInicio As Integer, ByVal lineaFin As Integer) As DsPlanning.Planning_CitaRow
+        If citas Is Nothing Then Return Nothing
+        For Each cita As DsPlanning.Planning_CitaRow In citas
+            If cita.LinServicioEmpleado <> columna Then Continue For
+            Dim fin As Decimal = If(cita.IsNull("LinHorarioFin"), cita.LinHorario + 1, cita.LinHorarioFin)
+            If cita.LinHorario < lineaFin AndAlso fin > lineaInicio Then Return cita
+        Next
+        Return Nothing
+    End Function
+
+#End Region
 End Class

@@ -650,6 +650,16 @@ Public Class TableLayoutPlanning
         End If
     End Sub
 
+    ''' <summary>
+    ''' The resource key (Item1, X) and interval key (Item2, Y) InicializarFilasYColumnas gave a grid
+    ''' cell (column, row; 1, 1 is the first resource and interval). A cell outside the grid throws
+    ''' KeyNotFoundException.
+    ''' </summary>
+    Public Function CeldaADatos(Columna As Integer, Fila As Integer) As (Integer, Integer)
+        Dim punto As Point = DicCoordenadasADatos(New TableLayoutPanelCellPosition(Columna, Fila))
+        Return (punto.X, punto.Y)
+    End Function
+
     Public Sub InicializarFilasYColumnas(Filas As Dictionary(Of Integer, String), Columnas As Dictionary(Of Integer, String), FilasVisibles As Short, ColumnasVisibles As Short) Implements IVisorCitas.InicializarFilasYColumnas
         Me.SuspendLayout()
 
