@@ -6224,6 +6224,15 @@ CREATE TABLE [dbo].[PerfilReservas_Lineas] (
 )
 GO
 
+CREATE TABLE [dbo].[Planning] (
+    [Codigo] decimal(2, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [HorariosVisibles] decimal(3, 0) NULL,
+    [ServiciosVisibles] decimal(3, 0) NULL,
+    CONSTRAINT [PK_Planning] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Planning_Cita] (
     [CodPlanning] decimal(2, 0) NOT NULL,
     [LinHorario] decimal(5, 0) NOT NULL,
@@ -6273,6 +6282,14 @@ CREATE TABLE [dbo].[Planning_Cita_Articulo] (
     [CodArticulo] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
     CONSTRAINT [PK_Planning_Cita_Articulo] PRIMARY KEY ([CodPlanning], [Fecha], [LinHorario], [LinServicioEmpleado], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Planning_Horario] (
+    [Codigo] decimal(2, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Planning_Horario] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
 

@@ -29,8 +29,8 @@ Partial Public Class PlanningBooker
             Dim lPlanning As New CapaUtil.TableLayoutPlanning
             Dim lDts As New DsPlanning
             Dim obj As New AppointmentPlanner(lPlanning, lDts)
-            obj.qqz(plngCodPlanning)
-            obj.qqz(pdtFecha)
+            obj.Cargar(plngCodPlanning)
+            obj.Cargar(pdtFecha)
 
             Dim lCoord, lCoordFin As ValueTuple(Of Integer, Integer)
             lCoord = lPlanning.CeldaADatos(pwcService.Column, pwcService.InitialRow)

@@ -18,6 +18,7 @@ Partial Public Class DsPlanning
     Private tablePlanning_Cita_Articulo As Planning_Cita_ArticuloDataTable
 
     Private tablePlanning_Servicios_Empleados_CalendarioBloqueos As Planning_Servicios_Empleados_CalendarioBloqueosDataTable
+    Private tablePlanning_Horario As Planning_HorarioDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -70,6 +71,14 @@ Partial Public Class DsPlanning
     Public ReadOnly Property Planning_Servicios_Empleados_CalendarioBloqueos() As Planning_Servicios_Empleados_CalendarioBloqueosDataTable
         Get
             Return Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Planning_Horario() As Planning_HorarioDataTable
+        Get
+            Return Me.tablePlanning_Horario
         End Get
     End Property
 
@@ -148,6 +157,12 @@ Partial Public Class DsPlanning
                 Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos.InitVars
             End If
         End If
+        Me.tablePlanning_Horario = CType(MyBase.Tables("Planning_Horario"),Planning_HorarioDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePlanning_Horario) Is Nothing) Then
+                Me.tablePlanning_Horario.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -168,6 +183,11 @@ Partial Public Class DsPlanning
         MyBase.Tables.Add(Me.tablePlanning_Cita_Articulo)
         Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos = New Planning_Servicios_Empleados_CalendarioBloqueosDataTable()
         MyBase.Tables.Add(Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos)
+        Me.tablePlanning_Horario = New Planning_HorarioDataTable()
+        MyBase.Tables.Add(Me.tablePlanning_Horario)
+        MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Planning_Horario_Planning", New Global.System.Data.DataColumn() {Me.tablePlanning.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tablePlanning_Horario.CodigoColumn}, false))
+        MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Planning_Servicios_Empleados_Planning", New Global.System.Data.DataColumn() {Me.tablePlanning.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tablePlanning_Servicios_Empleados.CodigoColumn}, false))
+        MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Planning_Servicios_Empleados_CalendarioBloqueos_Planning_Servicios_Empleados", New Global.System.Data.DataColumn() {Me.tablePlanning_Servicios_Empleados.CodigoColumn, Me.tablePlanning_Servicios_Empleados.LineaColumn}, New Global.System.Data.DataColumn() {Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos.CodigoColumn, Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos.LineaColumn}, false))
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -767,6 +787,10 @@ Partial Public Class DsPlanning
 
     Partial Public Class PlanningDataTable
         Inherits Global.System.Data.TypedTableBase(Of PlanningRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+        Private columnHorariosVisibles As Global.System.Data.DataColumn
+        Private columnServiciosVisibles As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -791,6 +815,30 @@ Partial Public Class DsPlanning
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property HorariosVisiblesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHorariosVisibles
+            End Get
+        End Property
+
+        Public ReadOnly Property ServiciosVisiblesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnServiciosVisibles
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -828,9 +876,21 @@ Partial Public Class DsPlanning
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnHorariosVisibles = MyBase.Columns("HorariosVisibles")
+            Me.columnServiciosVisibles = MyBase.Columns("ServiciosVisibles")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnHorariosVisibles = New Global.System.Data.DataColumn("HorariosVisibles", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHorariosVisibles)
+            Me.columnServiciosVisibles = New Global.System.Data.DataColumn("ServiciosVisibles", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServiciosVisibles)
         End Sub
 
         Public Function NewPlanningRow() As PlanningRow
@@ -879,6 +939,90 @@ Partial Public Class DsPlanning
             MyBase.New(rb)
             Me.tablePlanning = CType(Me.Table,PlanningDataTable)
         End Sub
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanning.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Planning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanning.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePlanning.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePlanning.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanning.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Planning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanning.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlanning.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tablePlanning.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property HorariosVisibles() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanning.HorariosVisiblesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HorariosVisibles' in table 'Planning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanning.HorariosVisiblesColumn) = value
+            End Set
+        End Property
+
+        Public Function IsHorariosVisiblesNull() As Boolean
+            Return Me.IsNull(Me.tablePlanning.HorariosVisiblesColumn)
+        End Function
+
+        Public Sub SetHorariosVisiblesNull()
+            Me(Me.tablePlanning.HorariosVisiblesColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property ServiciosVisibles() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanning.ServiciosVisiblesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ServiciosVisibles' in table 'Planning' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanning.ServiciosVisiblesColumn) = value
+            End Set
+        End Property
+
+        Public Function IsServiciosVisiblesNull() As Boolean
+            Return Me.IsNull(Me.tablePlanning.ServiciosVisiblesColumn)
+        End Function
+
+        Public Sub SetServiciosVisiblesNull()
+            Me(Me.tablePlanning.ServiciosVisiblesColumn) = Global.System.Convert.DBNull
+        End Sub
+
     End Class
 
     Public Class PlanningRowChangeEvent
@@ -2026,4 +2170,254 @@ Partial Public Class DsPlanning
             End Get
         End Property
     End Class
+    Public Delegate Sub Planning_HorarioRowChangeEventHandler(ByVal sender As Object, ByVal e As Planning_HorarioRowChangeEvent)
+
+    Partial Public Class Planning_HorarioDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Planning_HorarioRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Planning_Horario"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Planning_HorarioRow
+            Get
+                Return CType(Me.Rows(index),Planning_HorarioRow)
+            End Get
+        End Property
+
+        Public Event Planning_HorarioRowChanging As Planning_HorarioRowChangeEventHandler
+
+        Public Event Planning_HorarioRowChanged As Planning_HorarioRowChangeEventHandler
+
+        Public Event Planning_HorarioRowDeleting As Planning_HorarioRowChangeEventHandler
+
+        Public Event Planning_HorarioRowDeleted As Planning_HorarioRowChangeEventHandler
+
+        Public Overloads Sub AddPlanning_HorarioRow(ByVal row As Planning_HorarioRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPlanning_HorarioRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Descripcion As String) As Planning_HorarioRow
+            Dim rowPlanning_HorarioRow As Planning_HorarioRow = CType(Me.NewRow,Planning_HorarioRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Descripcion}
+            rowPlanning_HorarioRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPlanning_HorarioRow)
+            Return rowPlanning_HorarioRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As Planning_HorarioRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),Planning_HorarioRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Planning_HorarioDataTable = CType(MyBase.Clone,Planning_HorarioDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Planning_HorarioDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewPlanning_HorarioRow() As Planning_HorarioRow
+            Return CType(Me.NewRow,Planning_HorarioRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Planning_HorarioRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Planning_HorarioRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Planning_HorarioRowChanged(Me, New Planning_HorarioRowChangeEvent(CType(e.Row,Planning_HorarioRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Planning_HorarioRowChanging(Me, New Planning_HorarioRowChangeEvent(CType(e.Row,Planning_HorarioRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Planning_HorarioRowDeleted(Me, New Planning_HorarioRowChangeEvent(CType(e.Row,Planning_HorarioRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Planning_HorarioRowDeleting(Me, New Planning_HorarioRowChangeEvent(CType(e.Row,Planning_HorarioRow), e.Action))
+        End Sub
+
+        Public Sub RemovePlanning_HorarioRow(ByVal row As Planning_HorarioRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Planning_HorarioRow
+        Inherits Global.System.Data.DataRow
+        Private tablePlanning_Horario As Planning_HorarioDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePlanning_Horario = CType(Me.Table,Planning_HorarioDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanning_Horario.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Planning_Horario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanning_Horario.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePlanning_Horario.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePlanning_Horario.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanning_Horario.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Planning_Horario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanning_Horario.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tablePlanning_Horario.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tablePlanning_Horario.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanning_Horario.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Planning_Horario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanning_Horario.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlanning_Horario.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tablePlanning_Horario.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Planning_HorarioRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Planning_HorarioRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Planning_HorarioRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Planning_HorarioRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
