@@ -10213,6 +10213,8 @@ CREATE TABLE [dbo].[DepartamentosAsociados] (
     [Codigo] decimal(10, 0) NOT NULL,
     [Linea] decimal(10, 0) NOT NULL,
     [Departamento] decimal(18, 5) NULL,
+    [SubDepartamento] decimal(18, 5) NULL,
+    [Descripcion] varchar(255) NULL,
     CONSTRAINT [PK_DepartamentosAsociados] PRIMARY KEY ([Codigo], [Linea])
 )
 GO

@@ -216,6 +216,16 @@ Public Class AppConfig
                 Return Boolean.Parse(Valor)
             End Get
         End Property
+        ''' <summary>
+        ''' The main menu without its ninth option (014's MainMenuForm drops it).
+        ''' </summary>
+        Public Shared ReadOnly Property ReducedMenu As Boolean
+            Get
+                Dim Valor As String = Texto("AppFlags.ReducedMenu")
+                If Valor Is Nothing Then Return False
+                Return Boolean.Parse(Valor)
+            End Get
+        End Property
     End Class
 
     Public Class Settings

@@ -1416,6 +1416,8 @@ Partial Public Class DsDepartamentos
 
     Partial Public Class DepartamentosAsociadosDataTable
         Inherits Global.System.Data.TypedTableBase(Of DepartamentosAsociadosRow)
+        Private columnSubDepartamento As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
         Private columnCodigo As Global.System.Data.DataColumn
         Private columnLinea As Global.System.Data.DataColumn
         Private columnDepartamento As Global.System.Data.DataColumn
@@ -1459,6 +1461,18 @@ Partial Public Class DsDepartamentos
         Public ReadOnly Property DepartamentoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnDepartamento
+            End Get
+        End Property
+
+        Public ReadOnly Property SubDepartamentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubDepartamento
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
             End Get
         End Property
 
@@ -1513,6 +1527,8 @@ Partial Public Class DsDepartamentos
             Me.columnCodigo = MyBase.Columns("Codigo")
             Me.columnLinea = MyBase.Columns("Linea")
             Me.columnDepartamento = MyBase.Columns("Departamento")
+            Me.columnSubDepartamento = MyBase.Columns("SubDepartamento")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
         End Sub
 
         Private Sub InitClass()
@@ -1525,6 +1541,10 @@ Partial Public Class DsDepartamentos
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
             Me.columnCodigo.AllowDBNull = false
             Me.columnLinea.AllowDBNull = false
+            Me.columnSubDepartamento = New Global.System.Data.DataColumn("SubDepartamento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubDepartamento)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
         End Sub
 
         Public Function NewDepartamentosAsociadosRow() As DepartamentosAsociadosRow
@@ -1634,6 +1654,48 @@ Partial Public Class DsDepartamentos
 
         Public Sub SetDepartamentoNull()
             Me(Me.tableDepartamentosAsociados.DepartamentoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property SubDepartamento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDepartamentosAsociados.SubDepartamentoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SubDepartamento' in table 'DepartamentosAsociados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDepartamentosAsociados.SubDepartamentoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSubDepartamentoNull() As Boolean
+            Return Me.IsNull(Me.tableDepartamentosAsociados.SubDepartamentoColumn)
+        End Function
+
+        Public Sub SetSubDepartamentoNull()
+            Me(Me.tableDepartamentosAsociados.SubDepartamentoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDepartamentosAsociados.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'DepartamentosAsociados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDepartamentosAsociados.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableDepartamentosAsociados.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableDepartamentosAsociados.DescripcionColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class

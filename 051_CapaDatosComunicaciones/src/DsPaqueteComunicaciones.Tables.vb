@@ -77,6 +77,7 @@ Partial Public Class DsPaqueteComunicaciones
 
     Partial Public Class ParametrosPaqueteDataTable
         Inherits Global.System.Data.TypedTableBase(Of ParametrosPaqueteRow)
+        Private columnBorrar As Global.System.Data.DataColumn
         Private columnFechaini As Global.System.Data.DataColumn
         Private columnFechafin As Global.System.Data.DataColumn
         Private columnTermini As Global.System.Data.DataColumn
@@ -179,6 +180,12 @@ Partial Public Class DsPaqueteComunicaciones
             End Get
         End Property
 
+        Public ReadOnly Property BorrarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBorrar
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -234,6 +241,7 @@ Partial Public Class DsPaqueteComunicaciones
             Me.columnOtrosDatos = MyBase.Columns("OtrosDatos")
             Me.columnComentario = MyBase.Columns("Comentario")
             Me.columnPaqueteConGestion = MyBase.Columns("PaqueteConGestion")
+            Me.columnBorrar = MyBase.Columns("Borrar")
         End Sub
 
         Private Sub InitClass()
@@ -259,6 +267,8 @@ Partial Public Class DsPaqueteComunicaciones
             MyBase.Columns.Add(Me.columnComentario)
             Me.columnPaqueteConGestion = New Global.System.Data.DataColumn("PaqueteConGestion", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPaqueteConGestion)
+            Me.columnBorrar = New Global.System.Data.DataColumn("Borrar", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBorrar)
         End Sub
 
         Public Function NewParametrosPaqueteRow() As ParametrosPaqueteRow
@@ -536,6 +546,27 @@ Partial Public Class DsPaqueteComunicaciones
 
         Public Sub SetPaqueteConGestionNull()
             Me(Me.tableParametrosPaquete.PaqueteConGestionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Borrar() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.BorrarColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Borrar' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.BorrarColumn) = value
+            End Set
+        End Property
+
+        Public Function IsBorrarNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.BorrarColumn)
+        End Function
+
+        Public Sub SetBorrarNull()
+            Me(Me.tableParametrosPaquete.BorrarColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
