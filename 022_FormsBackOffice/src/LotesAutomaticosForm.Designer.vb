@@ -247,7 +247,7 @@ Partial Class LotesAutomaticosForm
         Me.ActivateButton.TabIndex = 5
         Me.ActivateButton.Text = "ACTIVAR"
         Me.ActivateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ActivateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.B_ACEPTAR
+        Me.ActivateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'DeactivateButton
         '
@@ -265,7 +265,7 @@ Partial Class LotesAutomaticosForm
         Me.DeactivateButton.TabIndex = 4
         Me.DeactivateButton.Text = "DESACTIVAR"
         Me.DeactivateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeactivateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.B_ACEPTAR
+        Me.DeactivateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelButton
         '
@@ -283,7 +283,7 @@ Partial Class LotesAutomaticosForm
         Me.CancelButton.TabIndex = 3
         Me.CancelButton.Text = "CANCELAR"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.B_CANCELAR3
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'Panel1
         '
@@ -330,4 +330,5 @@ Partial Class LotesAutomaticosForm
     Friend WithEvents DeactivateButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents CancelButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents Panel1 As Panel
+    Friend WithEvents UG As CapaUtil.TellaNoGrid
 End Class

@@ -563,7 +563,7 @@ Partial Class WarehouseTransferForm2
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportButton, Me.VerStockButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 541)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office2003
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.ActionToolStrip.TabIndex = 34
         Me.ActionToolStrip.Text = "ToolStrip1"
@@ -640,4 +640,5 @@ Partial Class WarehouseTransferForm2
     Friend WithEvents MotivoLabel As System.Windows.Forms.Label
     Friend WithEvents AlmacenLabel As System.Windows.Forms.Label
     Friend WithEvents VerStockButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TraspasoAlmacenes_LineasUltraGrid As CapaUtil.TellaNoGrid
 End Class
