@@ -6502,6 +6502,15 @@ CREATE TABLE [dbo].[PerfilReservas_Lineas] (
 )
 GO
 
+CREATE TABLE [dbo].[Planning] (
+    [Codigo] decimal(2, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [HorariosVisibles] decimal(3, 0) NULL,
+    [ServiciosVisibles] decimal(3, 0) NULL,
+    CONSTRAINT [PK_Planning] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Planning_Cita] (
     [CodPlanning] decimal(2, 0) NOT NULL,
     [LinHorario] decimal(5, 0) NOT NULL,
@@ -6551,6 +6560,14 @@ CREATE TABLE [dbo].[Planning_Cita_Articulo] (
     [CodArticulo] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
     CONSTRAINT [PK_Planning_Cita_Articulo] PRIMARY KEY ([CodPlanning], [Fecha], [LinHorario], [LinServicioEmpleado], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Planning_Horario] (
+    [Codigo] decimal(2, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Planning_Horario] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
 
@@ -10504,6 +10521,8 @@ CREATE TABLE [dbo].[DepartamentosAsociados] (
     [Codigo] decimal(10, 0) NOT NULL,
     [Linea] decimal(10, 0) NOT NULL,
     [Departamento] decimal(18, 5) NULL,
+    [SubDepartamento] decimal(18, 5) NULL,
+    [Descripcion] varchar(255) NULL,
     CONSTRAINT [PK_DepartamentosAsociados] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
@@ -10636,6 +10655,59 @@ CREATE TABLE [dbo].[Webhook_Parametros] (
     [Valor] varchar(1024) NULL,
     CONSTRAINT [PK_Webhook_Parametros] PRIMARY KEY ([Codigo], [Linea_Webhook], [Linea_Evento], [Linea])
 )
+GO
+
+CREATE TABLE [dbo].[Config_SyleNex_Idiomas] (
+    [Perfil] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Idioma] decimal(10, 0) NULL,
+    CONSTRAINT [PK_Config_SyleNex_Idiomas] PRIMARY KEY ([Perfil], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Config_SyleNex_Precios] (
+    [Perfil] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Salon] decimal(5, 0) NULL,
+    [Codigo_PerfilPlus] decimal(5, 0) NULL,
+    [Tipo_Precio] decimal(1, 0) NULL,
+    CONSTRAINT [PK_Config_SyleNex_Precios] PRIMARY KEY ([Perfil], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[TraducCustomerAndFood] (
+    [Codigo_Idioma] decimal(10, 0) NOT NULL,
+    [Id] decimal(10, 0) NOT NULL,
+    [Literal] varchar(1024) NULL,
+    [Traduccion] varchar(1024) NULL,
+    CONSTRAINT [PK_TraducCustomerAndFood] PRIMARY KEY ([Codigo_Idioma], [Id])
+)
+GO
+
+CREATE TABLE [dbo].[TablaTransacciones] (
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Fecha] datetime NOT NULL,
+    [Turno] decimal(3, 0) NOT NULL,
+    [Linea] decimal(9, 0) NOT NULL,
+    [IdTransaccion] varchar(255) NULL,
+    [IdTipo] int NULL,
+    [DocumentoTipo] int NULL,
+    [DocumentoNumero] decimal(10, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    [ImporteEfectivo] decimal(14, 5) NULL,
+    [HayDiscrepancia] bit NULL,
+    [ValorDiscrepancia] decimal(14, 5) NULL,
+    [EmpleadoCodigo] decimal(6, 0) NULL,
+    [EmpleadoNombre] varchar(255) NULL,
+    [EsCorrecion] bit NULL,
+    [TotalReal] decimal(14, 5) NULL,
+    [Hora] datetime NULL,
+    [EsBulk] bit NULL,
+    [Finalizada] bit NULL,
+    CONSTRAINT [PK_TablaTransacciones] PRIMARY KEY ([Terminal], [Fecha], [Turno], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Zonas] (
     [Codigo] decimal(5, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,

@@ -144,7 +144,7 @@ Partial Public Class PaymentService2
                         rspta = New StartTransactionCommand(baddIn)
                     End If
 
-                Case EnumPaymentGatewayType.EcopaynetW1
+                Case EnumPaymentGatewayType.Ecopaynet
                     '██ Servicio Web Ecopaynet
                     Dim pasa = DameConfiguracionEcopaynet()
                     If (pasa Is Nothing) Then Return New StartTransactionCommand(StartTransactionCommand.StartTransactionStep.PasarelaDeUsoNoConfigurada)
@@ -165,7 +165,7 @@ Partial Public Class PaymentService2
                             .RequestID = rEco.PPS_Reference,
                             .SessionUUID = Guid.NewGuid.ToString(),
                             .TransactionURL = rEco.PPS_PayByLinkURL,
-                            .PaymentGateway = EnumPaymentGatewayType.EcopaynetW1,
+                            .PaymentGateway = EnumPaymentGatewayType.Ecopaynet,
                             .TransactionMethod = TransactionMethod.Link,
                             .TransactionType = TransactionType.Redirect,
                             .TransactionParameters = New Dictionary(Of String, String)
@@ -240,7 +240,7 @@ Partial Public Class PaymentService2
             Dim path As String = DameRutaFicheroPago(pParams.DatosInicioTransaccion.RequestID)
             ' pParams is serialized after DatosInicioTransaccion is set on it, so the encrypted
             ' file also holds the gateway response. The file name comes from the same RequestID.
-            Dim contenidoFichero As String = cifrador.Cifrar(Newtonsoft.Json.JsonConvert.SerializeObject(pParams))
+            Dim contenidoFichero As String = cifrador.Encrypt(Newtonsoft.Json.JsonConvert.SerializeObject(pParams))
             Try
                 ' By now the gateway transaction has started and the order is saved with its
                 ' pending payment. A failed write only turns the result into ErrorInterno and does
@@ -296,7 +296,7 @@ Partial Public Class PaymentService2
                 ' Refunds are not offered for Redsys.
                 Return New RefundCommand(RefundCommand.RefundStep.NoDisponible)
 
-            Case EnumPaymentGatewayType.EcopaynetW1
+            Case EnumPaymentGatewayType.Ecopaynet
                 '█ Servicio Web Ecopaynet
                 Dim pasa = DameConfiguracionEcopaynet()
                 If (pasa Is Nothing) Then Return New RefundCommand(RefundCommand.RefundStep.PasarelaDeUsoNoConfigurada)
@@ -324,7 +324,7 @@ Partial Public Class PaymentService2
                     If (Not String.IsNullOrEmpty(rDevolucion.MensajeError)) Then Return New RefundCommand(RefundCommand.RefundStep.ErrorPasarela)
                     rta = New RefundCommand(New ResultadoRealizarDevolucion With {
                         .RequestID = pRequestID,
-                        .PaymentGateway = EnumPaymentGatewayType.EcopaynetW1,
+                        .PaymentGateway = EnumPaymentGatewayType.Ecopaynet,
                         .Ammount = pImporte,
                         .Success = String.IsNullOrEmpty(rDevolucion.CodigoError)
                     })
