@@ -85,7 +85,7 @@ Partial Public Class CustomerEditForm
         Me.CodigoLabel.Text = Traduc(1)
         ' The short tax name from the settings is added after the translated text with a space.
         ' For example, with key 1 and a short name "X", the caption becomes Traduc(1) & " X".
-        Me.TaxCodeLabel.Text = Traduc(1) & " " & AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto
+        Me.TaxCodeLabel.Text = Traduc(1) & " " & CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto
         ' The same key captions the postal code on two tabs, so both always read the same.
         Me.PostalCodeTrackLabel.Text = Traduc(2)
         Me.Codigo_PostalLabel.Text = Traduc(2)

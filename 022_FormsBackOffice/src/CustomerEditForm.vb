@@ -254,7 +254,7 @@ Partial Public Class CustomerEditForm
         x.Add(Motivo_Cliente_Inactivo, CapaUtil.zModTipos.TipoRes.Texto, Nothing)
 
         ' Activación de codigo trazabilidad
-        If AppSettingsHolder.TaxSettings.Activar_Trazabilidad = True Then
+        If CapaDatosProcesos.AppState.GeneralParams.Activar_Trazabilidad = True Then
             ' The traceability contact fields are registered only when traceability is switched on
             ' in the tax settings; otherwise these controls get no input rule or default from this
             ' method.

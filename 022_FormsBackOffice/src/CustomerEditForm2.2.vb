@@ -73,7 +73,7 @@ Partial Public Class CustomerEditForm2
         x.Add(Me.Web, zModTipos.TipoRes.Ninguna)
         ' Only the ObneVan installation registers LimiteCredito. Its other differences are
         ' handled by the negated test further down.
-        If MyBase.zPrincipal.BaseDatosCliente = zGlobal.IDCliente.ClientePais_ObneVan Then
+        If zGlobal.BaseDatosCliente = zGlobal.IDCliente.ClientePais_ObneVan Then
             x.Add(Me.LimiteCredito, zModTipos.TipoRes.Ninguna)
         End If
         x.Add(Me.Cliente_Habitual, zModTipos.TipoRes.Ninguna)
@@ -107,7 +107,7 @@ Partial Public Class CustomerEditForm2
         ' This test is the exact complement of the one around LimiteCredito. A ObneVan
         ' installation gets LimiteCredito but none of the commercial, bank or SEPA fields, and no
         ' GridClientes_PreciosPactadosArticulos grid. Every other installation gets the reverse.
-        If MyBase.zPrincipal.BaseDatosCliente <> zGlobal.IDCliente.ClientePais_ObneVan Then
+        If zGlobal.BaseDatosCliente <> zGlobal.IDCliente.ClientePais_ObneVan Then
             'Datos Comerciales
             x.Add(Me.Representante, zModTipos.TipoRes.Ninguna)
             x.Add(Me.Porcen_Comision, zModTipos.TipoRes.Numerico)
@@ -208,7 +208,7 @@ Partial Public Class CustomerEditForm2
         x.Add(Me.AvisosEnAlbaranes, zModTipos.TipoRes.Ninguna)
 
         'NOta:Este engordado duplica las lineas del pedido 
-        If MyBase.zPrincipal.BaseDatosCliente = zGlobal.IDCliente.ClientePelvaRel Then
+        If zGlobal.BaseDatosCliente = zGlobal.IDCliente.ClientePelvaRel Then
             ' This pair is registered only for the ClientePelvaRel installation.
             x.Add(Me.FormatLabelLeft, zModTipos.TipoRes.Ninguna)
             ' Unlike its left counterpart, this one passes zSQL.FechaMinima as the third argument.

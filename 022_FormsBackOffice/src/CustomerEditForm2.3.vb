@@ -32,7 +32,7 @@ Partial Public Class CustomerEditForm2
         Me.CodigoLabel.Text = Traduc(1)
         ' This caption includes the configured sales tax short name, read when this method runs,
         ' so a later change to that setting shows only after translating again.
-        Me.FormaPagoLabel.Text = Traduc(1) & " " & AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto
+        Me.FormaPagoLabel.Text = Traduc(1) & " " & CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto
         Me.Codigo_PostalLabel.Text = Traduc(2)
         Me.MonedaLabel.Text = Traduc(140)
         Me.ToolStripSendButton.Text = Traduc(141)

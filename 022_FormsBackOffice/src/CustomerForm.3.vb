@@ -33,7 +33,7 @@ Partial Class CustomerForm
         CodigoLabel.Text = Traducs.Traducs.Traduc(1)   ' Codigo
         ' The caption joins the translated code caption with the short tax name from the settings.
         ' For example, with "Codigo" and a short name of "IVA", it reads "Codigo IVA".
-        FieldLabel2.Text = Traducs.Traducs.Traduc(1) & " " & AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto  ' Codigo
+        FieldLabel2.Text = Traducs.Traducs.Traduc(1) & " " & CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto  ' Codigo
         Codigo_PostalLabel.Text = Traducs.Traducs.Traduc(2)   ' Codigo Postal
         FieldLabel3.Text = Traducs.Traducs.Traduc(140)   ' Documentacion Por Email
         ToolBarButton2.Text = Traducs.Traducs.Traduc(141)   ' Documentacion

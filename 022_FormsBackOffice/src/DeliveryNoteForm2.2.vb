@@ -86,7 +86,7 @@ Partial Public Class DeliveryNoteForm2
             ' bases only. The same check guards each of these lines.
             If Not FormModeChecker.EsEmpresaSoloBases() Then .Columns("Total_Recargos").Hidden = False
             .Columns("Total").Hidden = False
-            If AppSettingsHolder.TaxSettings.Punto_Verde_En_Ventas Then
+            If CapaDatosProcesos.AppState.GeneralParams.Punto_Verde_En_Ventas Then
                 .Columns("Total_Punto_Verde").Hidden = False
             End If
 
@@ -106,7 +106,7 @@ Partial Public Class DeliveryNoteForm2
             .Columns("Total_Bases").Header.Caption = Traduc(4068)
             ' This caption is the configured short tax name rather than a translation, so it
             ' follows the tax settings.
-            .Columns("Total_Ivas").Header.Caption = AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto
+            .Columns("Total_Ivas").Header.Caption = CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto
             If Not FormModeChecker.EsEmpresaSoloBases() Then .Columns("Total_Recargos").Header.Caption = Traduc(4070)
             .Columns("Total_Punto_Verde").Header.Caption = Traduc(4071)
             .Columns("Total").Header.Caption = Traduc(3777)
@@ -171,7 +171,7 @@ Partial Public Class DeliveryNoteForm2
 
 		' With serial numbers turned off the whole band is hidden. Otherwise only N_Serie is
 		' shown.
-		If AppSettingsHolder.TaxSettings.Activar_NumerosDeSerie = False Then
+		If CapaDatosProcesos.AppState.GeneralParams.Activar_NumerosDeSerie = False Then
 			Grid_Busq_Albaranes.DisplayLayout.Bands("VistaLineasFactura_VistaSublineasFactura").Hidden = True
 		Else
 			With Me.Grid_Busq_Albaranes.DisplayLayout.Bands("VistaLineasFactura_VistaSublineasFactura")

@@ -105,45 +105,45 @@ Public Class DeliveryNoteSelectorForm
                 .Columns("Tipo_Albaran").Header.Caption = Traduc(747)
                 ' Tax captions take the short tax name from the settings instead of a fixed word.
                 ' For example, with a short name of "IVA", Por_IVA_1 reads "% IVA 1".
-                .Columns("IVA_Exento").Header.Caption = String.Format(Traduc(10947), AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto)
+                .Columns("IVA_Exento").Header.Caption = String.Format(Traduc(10947), CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto)
                 ' The suffixes 1 to 5 match the five tax slots of a note, so each slot's code,
                 ' rates and totals share one number.
-                .Columns("Cod_IVA_1").Header.Caption = AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 1"
-                .Columns("Por_IVA_1").Header.Caption = "% " & AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 1"
+                .Columns("Cod_IVA_1").Header.Caption = CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 1"
+                .Columns("Por_IVA_1").Header.Caption = "% " & CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 1"
                 .Columns("Por_RE_1").Header.Caption = Traduc(14) & " 1"
                 .Columns("Total_Base_1").Header.Caption = Traduc(3579) & " 1"
                 ' String.Format puts the short tax name into the placeholder of the translated
                 ' text before the slot number is added.
-                .Columns("Total_IVA_1").Header.Caption = String.Format(Traduc(8840), AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto) & " 1"
+                .Columns("Total_IVA_1").Header.Caption = String.Format(Traduc(8840), CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto) & " 1"
                 .Columns("Total_RE_1").Header.Caption = Traduc(11744) & " 1"
-                .Columns("Cod_IVA_2").Header.Caption = AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 2"
-                .Columns("Por_IVA_2").Header.Caption = "% " & AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 2"
+                .Columns("Cod_IVA_2").Header.Caption = CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 2"
+                .Columns("Por_IVA_2").Header.Caption = "% " & CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 2"
                 .Columns("Por_RE_2").Header.Caption = Traduc(14) & " 2"
                 .Columns("Total_Base_2").Header.Caption = Traduc(3579) & " 2"
-                .Columns("Total_IVA_2").Header.Caption = String.Format(Traduc(8840), AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto) & " 2"
+                .Columns("Total_IVA_2").Header.Caption = String.Format(Traduc(8840), CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto) & " 2"
                 .Columns("Total_RE_2").Header.Caption = Traduc(11744) & " 2"
-                .Columns("Cod_IVA_3").Header.Caption = AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 3"
-                .Columns("Por_IVA_3").Header.Caption = "% " & AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 3"
+                .Columns("Cod_IVA_3").Header.Caption = CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 3"
+                .Columns("Por_IVA_3").Header.Caption = "% " & CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 3"
                 .Columns("Por_RE_3").Header.Caption = Traduc(14) & " 3"
                 .Columns("Total_Base_3").Header.Caption = Traduc(3579) & " 3"
-                .Columns("Total_IVA_3").Header.Caption = String.Format(Traduc(8840), AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto) & " 3"
+                .Columns("Total_IVA_3").Header.Caption = String.Format(Traduc(8840), CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto) & " 3"
                 .Columns("Total_RE_3").Header.Caption = Traduc(11744) & " 3"
-                .Columns("Cod_IVA_4").Header.Caption = AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 4"
-                .Columns("Por_IVA_4").Header.Caption = "% " & AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 4"
+                .Columns("Cod_IVA_4").Header.Caption = CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 4"
+                .Columns("Por_IVA_4").Header.Caption = "% " & CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 4"
                 .Columns("Por_RE_4").Header.Caption = Traduc(14) & " 4"
                 .Columns("Total_Base_4").Header.Caption = Traduc(3579) & " 4"
-                .Columns("Total_IVA_4").Header.Caption = String.Format(Traduc(8840), AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto) & " 4"
+                .Columns("Total_IVA_4").Header.Caption = String.Format(Traduc(8840), CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto) & " 4"
                 .Columns("Total_RE_4").Header.Caption = Traduc(11744) & " 4"
-                .Columns("Cod_IVA_5").Header.Caption = AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 5"
-                .Columns("Por_IVA_5").Header.Caption = "% " & AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto & " 5"
+                .Columns("Cod_IVA_5").Header.Caption = CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 5"
+                .Columns("Por_IVA_5").Header.Caption = "% " & CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto & " 5"
                 .Columns("Por_RE_5").Header.Caption = Traduc(14) & " 5"
                 .Columns("Total_Base_5").Header.Caption = Traduc(3579) & " 5"
-                .Columns("Total_IVA_5").Header.Caption = String.Format(Traduc(8840), AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto) & " 5"
+                .Columns("Total_IVA_5").Header.Caption = String.Format(Traduc(8840), CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto) & " 5"
                 .Columns("Total_RE_5").Header.Caption = Traduc(11744) & " 5"
                 ' The unsuffixed totals get the same translated captions as the slots, but with no
                 ' slot number.
                 .Columns("Total_Base").Header.Caption = Traduc(3579)
-                .Columns("Total_IVA").Header.Caption = String.Format(Traduc(8840), AppSettingsHolder.TaxSettings.Nombre_Impuesto_Corto)
+                .Columns("Total_IVA").Header.Caption = String.Format(Traduc(8840), CapaDatosProcesos.AppState.GeneralParams.Nombre_Impuesto_Corto)
                 .Columns("Total_RE").Header.Caption = Traduc(11744)
                 .Columns("Total_Albaran").Header.Caption = Traduc(3583)
             End With

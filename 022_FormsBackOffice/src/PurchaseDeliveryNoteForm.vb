@@ -53,7 +53,7 @@ Partial Public Class PurchaseDeliveryNoteForm
         Dim unitsRestriction As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Unidades)
         ' The units cell gets an action button only when serial numbers are enabled or the form
         ' runs in primary mode. Otherwise Uds is a plain quantity with no action.
-        If AppSettingsHolder.TaxSettings.Activar_NumerosDeSerie OrElse FormModeChecker.IsPrimaryMode() Then
+        If CapaDatosProcesos.AppState.GeneralParams.Activar_NumerosDeSerie OrElse FormModeChecker.IsPrimaryMode() Then
             unitsRestriction.IdentificadorAccion = "AccionUds"
             unitsRestriction.ColumnaBotonAccion = True
         End If
@@ -107,7 +107,7 @@ Partial Public Class PurchaseDeliveryNoteForm
         ' The lot columns depend on the traceability setting. When it is off, both are hidden.
         ' When it is on, Lote starts empty and triggers the EntrarLote action, while lot units
         ' stay read-only through lotUnitsRestriction.
-        If Not AppSettingsHolder.TaxSettings.Activar_Trazabilidad Then
+        If Not CapaDatosProcesos.AppState.GeneralParams.Activar_Trazabilidad Then
             foco.AddGridR(AlbaranesC_LineasUltraGrid, "Lote", CapaUtil.zModTipos.TipoRes.ColumnaOculta, Nothing, Nothing)
             foco.AddGridR(AlbaranesC_LineasUltraGrid, "Uds_Lote_Trazabilidad", CapaUtil.zModTipos.TipoRes.ColumnaOculta, Nothing, Nothing)
         Else

@@ -14,8 +14,8 @@ Public Class RecurringTemplateTransferForm
     Private lector As System.IO.StreamReader
 
     ''' <summary>
-    ''' Sets up Enter-as-Tab routing; each EntregadosAEnrutar call groups an editor with its search
-    ''' button and description label.
+    ''' Sets up Enter-as-Tab routing over the editors of each group (editor, search button,
+    ''' description label).
     ''' </summary>
     Private Sub ConfigurarFocos()
         '======================================================================================================================================
@@ -23,15 +23,24 @@ Public Class RecurringTemplateTransferForm
         'Asignamos Foco a los Controles con Focus
         MisFocos = New CapaUtil.zClsFoco
         'ENRUTADO DE PANELES
-        MisFocos.EntregadosAEnrutar(InitialClientEditor, ClientSearchButton1, ClientDescription1)
-        MisFocos.EntregadosAEnrutar(FinalClientEditor, ClientSearchButton2, ClientDescription2)
-        MisFocos.EntregadosAEnrutar(DeliverySeriesEditor, DeliverySeriesSearchButton, SeriesDescription2)
-        MisFocos.EntregadosAEnrutar(Almacen, BuscarAlmacen, WarehouseDescription)
+        MisFocos.Add(InitialClientEditor)
+        MisFocos.Add(FinalClientEditor)
+        MisFocos.Add(DeliverySeriesEditor)
+        MisFocos.Add(Almacen)
 
         ' Focus starts on the initial client, the first field the user fills.
         Me.InitialClientEditor.Focus()
 
         CargarValoresDefecto()
+    End Sub
+
+    ''' <summary>
+    ''' The dates of the transfer start at today.
+    ''' </summary>
+    Private Sub CargarValoresDefecto()
+        InitialDateEditor.Value = Date.Today
+        FinalDateEditor.Value = Date.Today
+        DeliveryDateEditor.Value = Date.Today
     End Sub
 
 End Class
