@@ -43,8 +43,19 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        ' The back office's database: server, database and SQL login the start connects with. The
+        ' default points at the SQL Server on this machine, as the data layers' settings do.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=TpvNet;Persist Security Info=True;User ID=usuario;Password=<password>"),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
+        Public ReadOnly Property TpvNetConnectionString() As String
+            Get
+                Return CType(Me("TpvNetConnectionString"),String)
+            End Get
+        End Property
     End Class
-End Namespace
 
 <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -58,3 +69,4 @@ Friend Module SettingsAccess
         End Get
     End Property
 End Module
+End Namespace
