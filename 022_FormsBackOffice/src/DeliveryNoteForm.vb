@@ -230,4 +230,61 @@ Partial Public Class DeliveryNoteForm
     Public _allowEdit As Boolean
     Public _canSave As Boolean
     Private _suppressEvents As Boolean
+
+    ''' <summary>
+    ''' The screen edits the sales delivery notes (008's SalesNoteMaintenance) over its DataSet: the
+    ''' header and, in Lin(1), its lines.
+    ''' </summary>
+    Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = New CapaDatosProcesos.SalesNoteMaintenance(True, False)
+        c.Ref_DataSet = DsAlbaranesGestion
+        c.AddBs(DeliveryBindingSource)
+        c.AddBs(ArticleBindingSource)
+    End Sub
+
+    ''' <summary>
+    ''' Registers the header fields, the series and number first (the note's key; the series is
+    ''' shown, not typed), then the lines grid with the article lookup on its article column.
+    ''' </summary>
+    Private Sub OrdenControles(ByVal x As CapaUtil.zClsFoco) Handles Me.cfg_OrdenControles
+        Dim RestriccionArticulo As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
+        RestriccionArticulo.ColumnaBotonBusqueda = True
+        RestriccionArticulo.SQL_Tabla = "Articulos"
+        RestriccionArticulo.SQL_Columnas = "Codigo,Descripcion"
+
+        x.AddClaveNoEditable(Serie)
+        x.Add(Num_Albaran, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.Add(Fecha_Albaran, CapaUtil.zModTipos.TipoRes.FechaCorta, Date.Today)
+        x.Add(Codigo_Cliente, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.Add(Representante, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.Add(Almacen, CapaUtil.zModTipos.TipoRes.Numerico9, 1)
+        x.Add(Forma_Pago, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.Add(Tarifa_Venta, CapaUtil.zModTipos.TipoRes.Numerico9, 1)
+        x.Add(Agencia_Transporte, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.Add(Referencia)
+        x.Add(Num_Bultos, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.Add(Forma_Envio)
+        x.Add(Albaran_NO_Valorado)
+        x.Add(Aceptar_Credito_Superado)
+        x.Add(Delegacion, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.Add(Notas_Albaran1)
+        x.Add(Notas_Albaran2)
+        x.Add(Notas_Albaran3)
+        x.Add(Notas_Albaran4)
+        x.Add(Notas_Albaran5)
+        x.Add(Fra_Rectificada_Concepto1)
+        x.Add(Fra_Rectificada_Concepto2)
+        x.Add(Fra_Rectificada_Concepto3)
+
+        x.AddGrid(GridAlbaranesVenta_Lineas, CapaUtil.zModTipos.TipoRes.GridEditable)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Serie", CapaUtil.zModTipos.TipoRes.ColumnaOculta)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Num_Albaran", CapaUtil.zModTipos.TipoRes.ColumnaOculta)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Linea", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Articulo", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, Nothing, RestriccionArticulo)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Unidades", CapaUtil.zModTipos.TipoRes.Unidades)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Precio", CapaUtil.zModTipos.TipoRes.Precio)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Dto1", CapaUtil.zModTipos.TipoRes.Porcentaje)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Dto2", CapaUtil.zModTipos.TipoRes.Porcentaje)
+        x.AddGridR(GridAlbaranesVenta_Lineas, "Total", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+    End Sub
 End Class

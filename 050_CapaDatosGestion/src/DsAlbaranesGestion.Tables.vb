@@ -154,6 +154,9 @@ Partial Public Class DsAlbaranesGestion
         MyBase.Tables.Add(Me.tableAlbaranesVenta_Sublineas_TyC)
         Me.tableVistaAlbaranesVentaTraspaso = New VistaAlbaranesVentaTraspasoDataTable()
         MyBase.Tables.Add(Me.tableVistaAlbaranesVentaTraspaso)
+        ' A delivery note's lines and their stock sub-lines.
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_AlbaranesVenta_Lineas_AlbaranesVenta_Cabecera", New Global.System.Data.DataColumn() {Me.tableAlbaranesVenta_Cabecera.Columns("Serie"), Me.tableAlbaranesVenta_Cabecera.Columns("Num_Albaran")}, New Global.System.Data.DataColumn() {Me.tableAlbaranesVenta_Lineas.Columns("Serie"), Me.tableAlbaranesVenta_Lineas.Columns("Num_Albaran")}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_AlbaranesVenta_SubLineas_AlbaranesVenta_Lineas", New Global.System.Data.DataColumn() {Me.tableAlbaranesVenta_Lineas.Columns("Serie"), Me.tableAlbaranesVenta_Lineas.Columns("Num_Albaran"), Me.tableAlbaranesVenta_Lineas.Columns("Linea")}, New Global.System.Data.DataColumn() {Me.tableAlbaranesVenta_SubLineas_Stock.Columns("Serie"), Me.tableAlbaranesVenta_SubLineas_Stock.Columns("Num_Albaran"), Me.tableAlbaranesVenta_SubLineas_Stock.Columns("Linea")}, false))
     End Sub
 
     Public Delegate Sub AlbaranesVenta_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As AlbaranesVenta_CabeceraRowChangeEvent)

@@ -43,6 +43,13 @@ Partial Public Class DsFacturasGestion
         MyBase.Tables.Add(Me.tableFacturasVentaNSeriesImpresionAux)
         Me.tableAlbaranesVentaSublineasTyCImpresionAux = New AlbaranesVentaSublineasTyCImpresionAuxDataTable()
         MyBase.Tables.Add(Me.tableAlbaranesVentaSublineasTyCImpresionAux)
+        ' An invoice's lines (one a delivery note) and due dates; a note's lines and serial numbers.
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_FacturasVenta_Lineas_FacturasVenta_Cabecera", New Global.System.Data.DataColumn() {Me.tableFacturasVenta_Cabecera.Columns("Serie"), Me.tableFacturasVenta_Cabecera.Columns("Num_Factura")}, New Global.System.Data.DataColumn() {Me.tableFacturasVenta_Lineas.Columns("Serie"), Me.tableFacturasVenta_Lineas.Columns("Num_Factura")}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_Facturasventa_Vto_Facturasventa_Cabecera", New Global.System.Data.DataColumn() {Me.tableFacturasVenta_Cabecera.Columns("Serie"), Me.tableFacturasVenta_Cabecera.Columns("Num_Factura")}, New Global.System.Data.DataColumn() {Me.tableFacturasVenta_Vto.Columns("Serie"), Me.tableFacturasVenta_Vto.Columns("Num_Factura")}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FacturasVenta_Lineas_FacturasVentaLineasDetalle", New Global.System.Data.DataColumn() {Me.tableFacturasVenta_Lineas.Columns("Serie_Albaran"), Me.tableFacturasVenta_Lineas.Columns("Num_Albaran")}, New Global.System.Data.DataColumn() {Me.tableFacturasVentaLineasDetalle.Columns("Serie"), Me.tableFacturasVentaLineasDetalle.Columns("Num_Albaran")}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FacturasVentaLineasDetalle_FacturasVentaNSeriesImpresionAux", New Global.System.Data.DataColumn() {Me.tableFacturasVentaLineasDetalle.Columns("Serie"), Me.tableFacturasVentaLineasDetalle.Columns("Num_Albaran"), Me.tableFacturasVentaLineasDetalle.Columns("Linea")}, New Global.System.Data.DataColumn() {Me.tableFacturasVentaNSeriesImpresionAux.Columns("Serie"), Me.tableFacturasVentaNSeriesImpresionAux.Columns("Num_Albaran"), Me.tableFacturasVentaNSeriesImpresionAux.Columns("Linea")}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FacturasVenta_Lineas_VistaLineasFactura", New Global.System.Data.DataColumn() {Me.tableFacturasVenta_Lineas.Columns("Serie_Albaran"), Me.tableFacturasVenta_Lineas.Columns("Num_Albaran")}, New Global.System.Data.DataColumn() {Me.tableVistaLineasFactura.Columns("Serie"), Me.tableVistaLineasFactura.Columns("Num_Albaran")}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("VistaLineasFactura_VistaSubLineasFactura", New Global.System.Data.DataColumn() {Me.tableVistaLineasFactura.Columns("Serie"), Me.tableVistaLineasFactura.Columns("Num_Albaran"), Me.tableVistaLineasFactura.Columns("Linea")}, New Global.System.Data.DataColumn() {Me.tableVistaSubLineasFactura.Columns("Serie"), Me.tableVistaSubLineasFactura.Columns("Num_Albaran"), Me.tableVistaSubLineasFactura.Columns("Linea")}, false))
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -4711,6 +4718,17 @@ Partial Public Class DsFacturasGestion
         End Sub
 
         Private Sub InitClass()
+            ' The lines of an invoiced delivery note, as the invoice screens show them.
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Num_Albaran", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Dto1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Dto2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Total", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Public Function NewVistaLineasFacturaRow() As VistaLineasFacturaRow
@@ -4852,6 +4870,11 @@ Partial Public Class DsFacturasGestion
         End Sub
 
         Private Sub InitClass()
+            ' The serial numbers of those lines.
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Num_Albaran", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("N_Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Public Function NewVistaSubLineasFacturaRow() As VistaSubLineasFacturaRow
@@ -7770,6 +7793,11 @@ Partial Public Class DsFacturasGestion
         End Sub
 
         Private Sub InitClass()
+            ' The serial numbers of an invoice's note lines, for printing.
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Num_Albaran", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("N_Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Public Function NewFacturasVentaNSeriesImpresionAuxRow() As FacturasVentaNSeriesImpresionAuxRow
