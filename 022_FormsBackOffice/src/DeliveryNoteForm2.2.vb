@@ -35,7 +35,7 @@ Partial Public Class DeliveryNoteForm2
 
 #Region "Form - Propiedades"
 
-	Private Sub InitializeGridsAndLookups()
+	Private Sub InitializeGridsAndLookups() Handles Me.cfg_ConfigurarControles
 
         '---------------------------------------------------------------------------------------------------------------------
         '----- Configuración del buscador

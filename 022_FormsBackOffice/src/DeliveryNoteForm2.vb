@@ -95,4 +95,29 @@ Partial Public Class DeliveryNoteForm2
     ''' </summary>
     Public IsLocked As Boolean
 
+
+    ''' <summary>
+    ''' The screen shows the sales invoices (008's NativeInvoiceDocument) over its DataSet: the
+    ''' header, its lines (one a delivery note) in Lin(1) and its due dates in Lin(2).
+    ''' </summary>
+    Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = New CapaDatosProcesos.NativeInvoiceDocument(True, True)
+        c.Ref_DataSet = InvoiceDataSet
+        c.AddBs(InvoiceBindingSource)
+        c.AddBs(Bindings)
+        c.AddBs(ReceiptBindingSource)
+    End Sub
+
+    ''' <summary>
+    ''' The series and number are the invoice's key (the series is shown, not typed); the
+    ''' remittance type is the one field of the header the screen edits. The delivery notes are
+    ''' shown, the due dates edited.
+    ''' </summary>
+    Private Sub OrdenControles(ByVal x As CapaUtil.zClsFoco) Handles Me.cfg_OrdenControles
+        x.AddClaveNoEditable(Serie)
+        x.Add(Num_Factura, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.Add(Tipo_Remesa, CapaUtil.zModTipos.TipoRes.Numerico9)
+        x.AddGrid(Grid_Busq_Albaranes, CapaUtil.zModTipos.TipoRes.GridNoEditable)
+        x.AddGrid(Grid_Resumen_Forma_Pago, CapaUtil.zModTipos.TipoRes.GridEditable)
+    End Sub
 End Class
