@@ -32,7 +32,7 @@ Partial Public Class CustomerEditForm2
 	Friend WithEvents Label31 As System.Windows.Forms.Label
 	Friend WithEvents Nombre_Fiscal_Largo As CapaUtil.TellaNoEditorTexto
 
-    Private Sub RegisterFocusControls(ByVal x As zClsFoco)
+    Private Sub RegisterFocusControls(ByVal x As zClsFoco) Handles Me.cfg_OrdenControles
         ' Lookup over Articulos, used only by the Articulo column of GridClientes_PreciosPactadosArticulos. Codigo is searched, and
         ' Descripcion is both displayed and written back into the grid.
         Dim lrep As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)

@@ -117,4 +117,27 @@ Partial Public Class CustomerEditForm2
 #End Region
 
 
+
+    ''' <summary>
+    ''' The screen edits the customers (008's CustomerMaintenance) over its DataSet: the customer,
+    ''' its agreed prices (Lin(2)) and its contacts (Lin(4)).
+    ''' </summary>
+    Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = New CapaDatosProcesos.CustomerMaintenance(False, True, False, True, False)
+        c.Ref_DataSet = DsClientes
+        c.AddBs(ClientBindingSource)
+        c.AddBs(CommissionBindingSource)
+        c.AddBs(DiscountBindingSource)
+    End Sub
+
+    ''' <summary>
+    ''' The customer search returns the chosen code into Codigo, the key, as the other customer
+    ''' searches of the back office list them.
+    ''' </summary>
+    Private Sub ConfigurarControles() Handles Me.cfg_ConfigurarControles
+        CodigoBuscar.Cfg01_ControlEnlace = Codigo
+        CodigoBuscar.Cfg02_TablaSQL = "Clientes"
+        CodigoBuscar.Cfg03_ColumnasSQL = "Codigo,Nombre_Fiscal,Nombre_Comercial,Codigo_Postal,Poblacion,Tel_Fijo,Tel_Movil,Nif"
+    End Sub
+
 End Class
