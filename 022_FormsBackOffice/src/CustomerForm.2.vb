@@ -7,7 +7,7 @@ Partial Public Class CustomerForm
     ''' Registers every customer control with x. Which controls are added depends on the two
     ''' Clientes flags, so x holds a different set of fields under each configuration.
     ''' </summary>
-    Private Sub AddCustomerFields(ByVal x As zClsFoco)
+    Private Sub AddCustomerFields(ByVal x As zClsFoco) Handles Me.cfg_OrdenControles
 
         ' Built before the feature check but passed to x only inside it. When
         ' _NO_PROCESOS_VENTANAS_TRABAJO is True, this object is configured and never used.

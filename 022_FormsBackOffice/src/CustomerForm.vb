@@ -39,4 +39,17 @@ Partial Public Class CustomerForm
     Friend WithEvents Nombre_Fiscal_Largo As CapaUtil.TellaNoEditorTexto
 #End Region
 
+
+    ''' <summary>
+    ''' The screen edits the customers (008's CustomerMaintenance) over its DataSet: the customer,
+    ''' its agreed prices (Lin(2)) and its contacts (Lin(4)).
+    ''' </summary>
+    Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = New CapaDatosProcesos.CustomerMaintenance(False, True, False, True, False)
+        c.Ref_DataSet = DsClientes
+        c.AddBs(ClientsBindingSource)
+        c.AddBs(CommissionBindingSource)
+        c.AddBs(DiscountBindingSource)
+    End Sub
+
 End Class
