@@ -2,7 +2,7 @@ Partial Public Class CustomerEditForm
     Inherits CapaUtil.zFormBase
 
 #Region "Código fuente"
-    Private Sub AddCustomerFields(ByVal x As CapaUtil.zClsFoco)
+    Private Sub AddCustomerFields(ByVal x As CapaUtil.zClsFoco) Handles Me.cfg_OrdenControles
 
         Dim restriccionArticulo As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         restriccionArticulo.ColumnaBotonBusqueda = True
@@ -275,5 +275,19 @@ Partial Public Class CustomerEditForm
         End If
     End Sub
 #End Region
+
+
+    ''' <summary>
+    ''' The screen edits the customers (008's CustomerMaintenance) over its DataSet: the customer,
+    ''' its agreed prices (Lin(2)), branches (Lin(3)) and contacts (Lin(4)).
+    ''' </summary>
+    Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = New CapaDatosProcesos.CustomerMaintenance(False, True, True, True, False)
+        c.Ref_DataSet = DsClientes
+        c.AddBs(ClientBindingSource)
+        c.AddBs(BloqueoBindingSource)
+        c.AddBs(ShippingBindingSource)
+        c.AddBs(DiscountBindingSource)
+    End Sub
 
 End Class

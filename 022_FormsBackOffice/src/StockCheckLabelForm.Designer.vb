@@ -45,6 +45,8 @@ Partial Class StockCheckLabelForm
         '
         'StockCheckLabelForm
         '
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Name = "Panel1"
         Me.ClientSize = New System.Drawing.Size(320, 130)
         Me.Controls.Add(Me.Panel1)
         Me.Name = "StockCheckLabelForm"

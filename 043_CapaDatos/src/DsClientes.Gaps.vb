@@ -23,6 +23,8 @@ Partial Public Class DsClientes
 
     Private relationFK_Clientes_PersonasContacto_Clientes As Global.System.Data.DataRelation
 
+    Private relationFK_Clientes_Delegaciones_Clientes As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -153,6 +155,7 @@ Partial Public Class DsClientes
             End If
         End If
         Me.relationFK_Clientes_PersonasContacto_Clientes = Me.Relations("FK_Clientes_PersonasContacto_Clientes")
+        Me.relationFK_Clientes_Delegaciones_Clientes = Me.Relations("FK_Clientes_Delegaciones_Clientes")
         Me.relationFK_Clientes_PreciosPactadosArticulos_Clientes = Me.Relations("FK_Clientes_PreciosPactadosArticulos_Clientes")
     End Sub
 
@@ -176,6 +179,8 @@ Partial Public Class DsClientes
         MyBase.Tables.Add(Me.tableCliente_Empleados)
         Me.relationFK_Clientes_PersonasContacto_Clientes = New Global.System.Data.DataRelation("FK_Clientes_PersonasContacto_Clientes", New Global.System.Data.DataColumn() {Me.tableClientes.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableClientes_PersonasContacto.CodigoColumn}, false)
         Me.Relations.Add(Me.relationFK_Clientes_PersonasContacto_Clientes)
+        Me.relationFK_Clientes_Delegaciones_Clientes = New Global.System.Data.DataRelation("FK_Clientes_Delegaciones_Clientes", New Global.System.Data.DataColumn() {Me.tableClientes.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableClientes_Delegaciones.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_Clientes_Delegaciones_Clientes)
         Me.relationFK_Clientes_PreciosPactadosArticulos_Clientes = New Global.System.Data.DataRelation("FK_Clientes_PreciosPactadosArticulos_Clientes", New Global.System.Data.DataColumn() {Me.tableClientes.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableClientes_PreciosPactadosArticulos.CodigoColumn}, false)
         Me.Relations.Add(Me.relationFK_Clientes_PreciosPactadosArticulos_Clientes)
     End Sub
