@@ -9,7 +9,7 @@ Partial Public Class SepaBatchForm
     Private sr As StreamReader
     Private Const NumeroLineasPorPagina As Int32 = 45
 
-    Private Sub Definir_Propiedades()
+    Private Sub Definir_Propiedades() Handles Me.cfg_ConfigurarControles
         '-------------------------------------------------------
         'Botones de busqueda
         '-------------------------------------------------------
@@ -348,7 +348,7 @@ Partial Public Class SepaBatchForm
     ''' Registers the header controls and the grid columns with the focus and restriction object,
     ''' together with the edit rule for each one.
     ''' </summary>
-    Private Sub DefinirFoco(ByVal x As CapaUtil.zClsFoco)
+    Private Sub DefinirFoco(ByVal x As CapaUtil.zClsFoco) Handles Me.cfg_OrdenControles
 
         '----------------------------------
         'Restringir 
