@@ -12,6 +12,10 @@ Partial Public Class ManualSepaDueDatesForm
 
     Private pbCargado As Boolean = False
     Private dsLineas As DsRemesasSEPA.VistaLineasRemesasDataTable
+    ''' <summary>
+    ''' Whether the dialog offers Cancel.
+    ''' </summary>
+    Private bConCancelar As Boolean = True
 
     Private Sub FormLineasRemesasManual_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -31,14 +35,9 @@ Partial Public Class ManualSepaDueDatesForm
 
     Private Sub CargarEventos()
 
-        ' Each button uses one Appearance object for both its normal and pressed states, so each
-        ' pair of lines sets the same instance.
-        Me.CancelButton.Appearance.ForeColor = Recursos.BotonCancelar.ForeColor
-        Me.CancelButton.PressedAppearance.ForeColor = Recursos.BotonCancelar.ForeColor
-
-
-        Me.AcceptButton.Appearance.ForeColor = Recursos.BotonAceptar.ForeColor
-        Me.AcceptButton.PressedAppearance.ForeColor = Recursos.BotonAceptar.ForeColor
+        ' The buttons take the accept and cancel looks (colours and images, pressed or not).
+        Me.CancelButton.VerBotonComo = TellaNoBotonSinFoco.TipoBoton.Cancelar
+        Me.AcceptButton.VerBotonComo = TellaNoBotonSinFoco.TipoBoton.Aceptar
 
         ' Test-only prefill. Names in lsCol and values in lsVal are paired by position, so both
         ' arrays must keep the same length and order (20 each).
@@ -52,12 +51,6 @@ Partial Public Class ManualSepaDueDatesForm
                                      "DIRECCIÓN DEL DEUDOR", "CP DEL DEUDOR", "POBLACIÓN DEL DEUDOR", "00000000T", "CONCEPTO1", "CONCEPTO2", "CONCEPTO3", "CONCEPTO4", "NUMFAC", Date.Now, Date.Now, 1}
             MDFunciones.zCargarEditoresAutorrellenables(Me.GeneralDataTabPage, lsCol, lsVal)
         End If
-
-        Me.CancelButton.Image = BotonCancelar.Image
-        Me.CancelButton.ImagePressed = BotonCancelarPressed.Image
-
-        Me.AcceptButton.Image = BotonAceptar.Image
-        Me.AcceptButton.ImagePressed = BotonAceptarPressed.Image
 
     End Sub  'CargarEventos
 
@@ -81,33 +74,61 @@ Partial Public Class ManualSepaDueDatesForm
     End Sub  'btnAceptar_Click
 
     Private Sub BuscarCliente_Click(sender As Object, e As EventArgs) Handles SearchCustomerButton.Click
-        Dim loRow As DsRegConta.VistaClientesRow
+        Dim loRow As DataRow
 
-        Dim lofrmBuscarCliente As BuscarCliente = Me.goMant.pFormBuscarCliente()
+        Using lofrmBuscarCliente As New zFormBuscador
+            lofrmBuscarCliente.EnlaceDatos("Clientes", "Codigo,Nombre_Fiscal")
 
-        lofrmBuscarCliente.ShowDialog()
+            ' Any other result leaves the current code and name unchanged.
+            If lofrmBuscarCliente.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                loRow = lofrmBuscarCliente.RowSeleccionado
 
-        ' Any other result leaves the current code and name unchanged.
-        If lofrmBuscarCliente.DialogResult = Windows.Forms.DialogResult.OK Then
-            loRow = lofrmBuscarCliente.oRowSalida
-
-            Me.Cliente.Value = loRow.CCuenta
-            Me.CustomerNameEditor.Value = loRow.ApelCuenta
-        End If
+                Me.Cliente.Value = loRow("Codigo")
+                Me.CustomerNameEditor.Value = loRow("Nombre_Fiscal")
+            End If
+        End Using
 
     End Sub  'BuscarCliente_Click
 
     Private Sub BuscarPoblacion_Click(sender As Object, e As EventArgs) Handles SearchCityButton.Click
-        Dim lofrmBuscadorPoblacionesGridUnica As BuscadorPoblacionesGridUnica = New BuscadorPoblacionesGridUnica()
+        Using lofrmBuscadorPoblacionesGridUnica As New zFormBuscador
+            lofrmBuscadorPoblacionesGridUnica.EnlaceDatos("Poblaciones", "Codigo,Poblacion")
 
-        lofrmBuscadorPoblacionesGridUnica.ShowDialog(Me)
+            ' Postal code and city are replaced together, and only when the search returns OK.
+            If lofrmBuscadorPoblacionesGridUnica.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                Me.HolderPostalCodeEditor.Value = lofrmBuscadorPoblacionesGridUnica.RowSeleccionado("Codigo")
+                Me.HolderCityEditor.Value = lofrmBuscadorPoblacionesGridUnica.RowSeleccionado("Poblacion")
+            End If
+        End Using
+    End Sub
 
-
-        ' Postal code and city are replaced together, and only when the search returns OK.
-        If lofrmBuscadorPoblacionesGridUnica.DialogResult = Windows.Forms.DialogResult.OK Then
-            Me.HolderPostalCodeEditor.Value = lofrmBuscadorPoblacionesGridUnica.oRowPoblacion.CPostal
-            Me.HolderCityEditor.Value = lofrmBuscadorPoblacionesGridUnica.oRowPoblacion.Poblacion
+    ''' <summary>
+    ''' Asks for one manual due date of the customer for the amount given; on Accept it is added to
+    ''' Vencimientos as a remittance line, on Cancel Salir is set and nothing is added.
+    ''' </summary>
+    Public Sub ShowDueDates(ByVal Modo As Integer, ByVal Importe As Decimal, ByVal CodigoCliente As Decimal, ByRef Salir As Boolean, ByVal Vencimientos As DsRemesasSEPA.VistaLineasRemesasDataTable)
+        dsLineas = Vencimientos
+        Me.AmountEditor.Value = Importe
+        Me.Cliente.Value = CodigoCliente
+        If Me.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Salir = True
+            Exit Sub
         End If
+        Dim Fila As DsRemesasSEPA.VistaLineasRemesasRow = dsLineas.NewVistaLineasRemesasRow()
+        Fila.Num_Serie = CStr(Me.Serie.Value)
+        Fila.Num_Factura = CDec(Me.InvoiceNumberEditor.Value)
+        Fila.Num_Recibo = CDec(Me.ReceiptNumberEditor.Value)
+        Fila.Fecha_Factura = CDate(Me.InvoiceDateEditor.Value)
+        Fila.Codigo_Cliente = CDec(Me.Cliente.Value)
+        Fila.Nombre_Cliente = CStr(Me.CustomerNameEditor.Value)
+        Fila.Importe = CDec(Me.AmountEditor.Value)
+        Fila.Fecha_Vto = CDate(Me.DueDateEditor.Value)
+        Fila.Concepto_Recibo = CStr(Me.ReceiptConceptEditor.Value)
+        Fila.Direccion_Cliente = CStr(Me.HolderAddressEditor.Value)
+        Fila.CP_Cliente = CStr(Me.HolderPostalCodeEditor.Value)
+        Fila.Poblacion_Cliente = CStr(Me.HolderCityEditor.Value)
+        Fila.Apunte_Manual = True
+        dsLineas.AddVistaLineasRemesasRow(Fila)
     End Sub
 
 End Class
