@@ -28,6 +28,12 @@ Public Class ManualReceiptSelectionForm
     ''' </summary>
     Private TypeRecibo As Integer
     Private Compras As Boolean
+    ''' <summary>
+    ''' The invoice header read by series and number: sales (008's NativeInvoiceDocument) or
+    ''' purchases.
+    ''' </summary>
+    Private LeerCBF As New CapaDatosProcesos.NativeInvoiceDocument(False, False)
+    Private LeerBDC As New LectorFacturaCompra
 
 #End Region
 
@@ -245,7 +251,7 @@ Public Class ManualReceiptSelectionForm
             Fecha_Factura.Value = LeerBDC.DatosTabla.Fecha_FRA_Prov
             Forma_Pago.Value = LeerBDC.DatosTabla.Forma_De_Pago
 
-            PaymentFormLabel.Text = PlazoDT.Leer(LeerBDC.DatosTabla.Forma_De_Pago)
+            PaymentFormLabel.Text = CapaDatosProcesos.PaymentFormNames.FindPaymentMethod(LeerBDC.DatosTabla.Forma_De_Pago)
             If Not VTer Is Nothing Then AccountEditor.Text = VTer.Inicio_Cta_IBAN Else AccountEditor.Text = ""
             If Not VTer Is Nothing Then AccountLabel.Text = VTer.Cuenta_Corriente Else AccountLabel.Text = ""
             If Not VTer Is Nothing Then Nif_Cliente.Text = VTer.Nif Else Nif_Cliente.Text = ""
@@ -288,30 +294,30 @@ Public Class ManualReceiptSelectionForm
                 Exit Sub
             End If
 
-            Fecha_Factura.Value = LeerCBF.DatosTabla.Fecha_Factura
+            Fecha_Factura.Value = LeerCBF.RegistroFactura.Fecha_Factura
 
-            Forma_Pago.Value = LeerCBF.DatosTabla.Forma_Pago
-            PaymentFormLabel.Text = PlazoDT.Leer(LeerCBF.DatosTabla.Forma_Pago)
-            AccountEditor.Text = LeerCBF.DatosTabla.Inicio_Cta_IBAN
-            AccountLabel.Text = LeerCBF.DatosTabla.Cuenta_Corriente
+            Forma_Pago.Value = LeerCBF.RegistroFactura.Forma_Pago
+            PaymentFormLabel.Text = CapaDatosProcesos.PaymentFormNames.FindPaymentMethod(LeerCBF.RegistroFactura.Forma_Pago)
+            AccountEditor.Text = LeerCBF.RegistroFactura.Inicio_Cta_IBAN
+            AccountLabel.Text = LeerCBF.RegistroFactura.Cuenta_Corriente
 
             ' Sales show Total_A_Liquidar, while purchases show the invoice's Total_Factura.
-            Total_Factura.Value = LeerCBF.DatosTabla.Total_A_Liquidar
+            Total_Factura.Value = LeerCBF.RegistroFactura.Total_A_Liquidar
 
             ' Only the sales branch sets the remittance type. The purchase branch leaves both
             ' remittance controls as they were.
-            RemittanceTypeEditor.Value = LeerCBF.DatosTabla.Tipo_Remesa
-            RemittanceTypeLabel.Text = TipoRemesaDT.Leer(LeerCBF.DatosTabla.Tipo_Remesa)
+            RemittanceTypeEditor.Value = LeerCBF.RegistroFactura.Tipo_Remesa
+            RemittanceTypeLabel.Text = TipoRemesaDT.Leer(LeerCBF.RegistroFactura.Tipo_Remesa)
 
-            Codigo_Cliente.Value = LeerCBF.DatosTabla.Codigo_Cliente
-            Nif_Cliente.Text = LeerCBF.DatosTabla.Nif_Cliente
-            Nombre_Comercial.Text = LeerCBF.DatosTabla.Nombre_Comercial
-            Nombre_Fiscal.Text = LeerCBF.DatosTabla.Nombre_Fiscal
-            Direccion1_Cliente.Text = LeerCBF.DatosTabla.Direccion1_Cliente
-            Direccion2_Cliente.Text = LeerCBF.DatosTabla.Direccion2_Cliente
-            Poblacion_Cliente.Text = LeerCBF.DatosTabla.Poblacion_Cliente
-            CP_Cliente.Text = LeerCBF.DatosTabla.CP_Cliente
-            Provincia_Cliente.Text = LeerCBF.DatosTabla.Provincia_Cliente
+            Codigo_Cliente.Value = LeerCBF.RegistroFactura.Codigo_Cliente
+            Nif_Cliente.Text = LeerCBF.RegistroFactura.Nif_Cliente
+            Nombre_Comercial.Text = LeerCBF.RegistroFactura.Nombre_Comercial
+            Nombre_Fiscal.Text = LeerCBF.RegistroFactura.Nombre_Fiscal
+            Direccion1_Cliente.Text = LeerCBF.RegistroFactura.Direccion1_Cliente
+            Direccion2_Cliente.Text = LeerCBF.RegistroFactura.Direccion2_Cliente
+            Poblacion_Cliente.Text = LeerCBF.RegistroFactura.Poblacion_Cliente
+            CP_Cliente.Text = LeerCBF.RegistroFactura.CP_Cliente
+            Provincia_Cliente.Text = LeerCBF.RegistroFactura.Provincia_Cliente
             ' The series is escaped the same way in both filters. The invoice number is appended
             ' as a bare numeric literal.
             If TypeRecibo = 1 Then
