@@ -7,7 +7,7 @@ Partial Public Class ManualPriceChangeForm
     Private WithEvents focusManager As CapaUtil.zClsFoco
 
 
-    Private eArt As CapaDatos_Gestion.clsArticulo
+    Private eArt As CapaDatosProcesos.ArticuloMantenimiento
 
 #End Region
 
@@ -16,15 +16,15 @@ Partial Public Class ManualPriceChangeForm
 
         InitializeComponent()
 
-        AsignarProyectoRecursos(Me)
+        Me.Icon = CapaUtil.zClsAplicacion.IconoDeLaAplicacion
 
     End Sub
 
     ''' <summary>
     ''' Write-only; the form reads the article only on Load and when restoring prices.
     ''' </summary>
-    Public Overloads WriteOnly Property Art() As CapaDatos_Gestion.clsArticulo
-        Set(ByVal Value As CapaDatos_Gestion.clsArticulo)
+    Public Overloads WriteOnly Property Art() As CapaDatosProcesos.ArticuloMantenimiento
+        Set(ByVal Value As CapaDatosProcesos.ArticuloMantenimiento)
             eArt = Value
         End Set
     End Property
@@ -32,22 +32,22 @@ Partial Public Class ManualPriceChangeForm
     Private Sub SelecInicial()
         ' The article must be assigned through Art before the form loads.
         With eArt
-            OriginalPriceValue1.Value = .VP_PreVenta
-            OriginalPriceValue2.Value = .VP_PreVenta2
-            OriginalPriceValue3.Value = .VP_PreVenta3
-            OriginalPriceValue4.Value = .VP_PreVenta4
-            OriginalPriceValue5.Value = .VP_PreVenta5
+            OriginalPriceValue1.Value = .Article.PVP1
+            OriginalPriceValue2.Value = .Article.PVP2
+            OriginalPriceValue3.Value = .Article.PVP3
+            OriginalPriceValue4.Value = .Article.PVP4
+            OriginalPriceValue5.Value = .Article.PVP5
 
-            FinalPriceInput1.Value = .VP_PreVenta
-            FinalPriceInput2.Value = .VP_PreVenta2
-            FinalPriceInput3.Value = .VP_PreVenta3
-            FinalPriceInput4.Value = .VP_PreVenta4
-            FinalPriceInput5.Value = .VP_PreVenta5
+            FinalPriceInput1.Value = .Article.PVP1
+            FinalPriceInput2.Value = .Article.PVP2
+            FinalPriceInput3.Value = .Article.PVP3
+            FinalPriceInput4.Value = .Article.PVP4
+            FinalPriceInput5.Value = .Article.PVP5
 
-            AmountValue.Value = .VLCosteUdArticulo.ToString
+            AmountValue.Value = .Article.UPC.ToString
             DiscountValue.Value = 1
-            NewCostValue.Value = .VPCosteValoracion.ToString
-            OldCostValue.Value = .VPCosteMedio.ToString
+            NewCostValue.Value = .Article.Coste_Manual.ToString
+            OldCostValue.Value = .Article.PMC.ToString
 
             ' The editors are registered in price order, one to five.
             mtoVincularFoco()
@@ -63,30 +63,24 @@ Partial Public Class ManualPriceChangeForm
 
     Private Sub mtoVincularFoco()
         With focusManager
-            .mtoAddFoco(FinalPriceInput1)
-            .mtoAddFoco(FinalPriceInput2)
-            .mtoAddFoco(FinalPriceInput3)
-            .mtoAddFoco(FinalPriceInput4)
-            .mtoAddFoco(FinalPriceInput5)
+            .Add(FinalPriceInput1)
+            .Add(FinalPriceInput2)
+            .Add(FinalPriceInput3)
+            .Add(FinalPriceInput4)
+            .Add(FinalPriceInput5)
         End With
 
     End Sub
 
-    Private Sub mtoEnlazarFoco(ByVal edt As Infragistics.Win.UltraWinEditors.UltraNumericEditor, ByVal lfoc As CapaUtil.zClsFoco)
+    Private Sub mtoEnlazarFoco(ByVal edt As CapaUtil.TellaNoEditorNumerico, ByVal lfoc As CapaUtil.zClsFoco)
         edt.Focus()
-        lfoc.mtoFocoEdicion(edt)
+        lfoc.Enfocar(edt)
 
     End Sub
 
 
 #Region "Grabar"
-    Private mo_SQL As BasicoSql.clsInstruc
-    Private mo_MSQL As clsInstrucP
-
     Private Sub mtoGrabar()
-
-        mo_SQL = New BasicoSql.clsInstruc(sAp)
-        mo_MSQL = mo_SQL.oInst
 
         Dim tx As String
 
@@ -95,30 +89,33 @@ Partial Public Class ManualPriceChangeForm
         tx = "Update articulo Set "
 
         col = "VP_PreVenta"
-        tx = tx & col & " = " & mo_MSQL.mFixValorNumeric(FinalPriceInput1.Value, False) & ", "
+        tx = tx & col & " = " & CapaUtil.zSQL.Numero(FinalPriceInput1.Value) & ", "
 
         col = "VP_PreVenta2"
-        tx = tx & col & " = " & mo_MSQL.mFixValorNumeric(FinalPriceInput2.Value, False) & ", "
+        tx = tx & col & " = " & CapaUtil.zSQL.Numero(FinalPriceInput2.Value) & ", "
 
         col = "VP_PreVenta3"
-        tx = tx & col & " = " & mo_MSQL.mFixValorNumeric(FinalPriceInput3.Value, False) & ", "
+        tx = tx & col & " = " & CapaUtil.zSQL.Numero(FinalPriceInput3.Value) & ", "
 
         col = "VP_PreVenta4"
-        tx = tx & col & " = " & mo_MSQL.mFixValorNumeric(FinalPriceInput4.Value, False) & ", "
+        tx = tx & col & " = " & CapaUtil.zSQL.Numero(FinalPriceInput4.Value) & ", "
 
         col = "VP_PreVenta5"
         ' The last column ends with a space, not a comma, so the Where clause follows directly.
-        tx = tx & col & " = " & mo_MSQL.mFixValorNumeric(FinalPriceInput5.Value, False) & " "
+        tx = tx & col & " = " & CapaUtil.zSQL.Numero(FinalPriceInput5.Value) & " "
 
         ' Single quotes are doubled so the article code stays inside the SQL literal.
-        tx = tx & "Where CodArticulo = '" & Replace(eArt.VPCodArticulo, "'", "''") & "'"
+        tx = tx & "Where CodArticulo = '" & Replace(eArt.Article.Codigo.ToString, "'", "''") & "'"
 
         Try
-            CapaDatos.clsDatos.mFtxTransactSql(tx)
+            Using Ta As New CapaUtil.zTableAdapter
+                Dim Filas As Integer
+                If Not Ta.EjecutarNonQuery(Filas, tx) Then Throw New Exception(Ta.ErrorDescripcion)
+            End Using
 
         Catch ex As Exception
             ' The error is shown and not rethrown, so Grabar still sets OK and closes.
-            ShowError(ex)
+            CapaUtil.zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Error)
             Exit Sub
         End Try
 
@@ -144,13 +141,13 @@ Partial Public Class ManualPriceChangeForm
                 ' key is still marked handled.
                 Select Case sender.Name
                     Case "txt1"
-                        focusManager.mtoFocoEdicion(FinalPriceInput2)
+                        focusManager.Enfocar(FinalPriceInput2)
                     Case "txt2"
-                        focusManager.mtoFocoEdicion(FinalPriceInput3)
+                        focusManager.Enfocar(FinalPriceInput3)
                     Case "txt3"
-                        focusManager.mtoFocoEdicion(FinalPriceInput4)
+                        focusManager.Enfocar(FinalPriceInput4)
                     Case "txt4"
-                        focusManager.mtoFocoEdicion(FinalPriceInput5)
+                        focusManager.Enfocar(FinalPriceInput5)
                 End Select
                 e.Handled = True
         End Select
@@ -187,15 +184,15 @@ Partial Public Class ManualPriceChangeForm
             Select Case sender.name
 
                 Case "lbl1"
-                    FinalPriceInput1.Value = eArt.VP_PreVenta
+                    FinalPriceInput1.Value = eArt.Article.PVP1
                 Case "lbl2"
-                    FinalPriceInput2.Value = eArt.VP_PreVenta2
+                    FinalPriceInput2.Value = eArt.Article.PVP2
                 Case "lbl3"
-                    FinalPriceInput3.Value = eArt.VP_PreVenta3
+                    FinalPriceInput3.Value = eArt.Article.PVP3
                 Case "lbl4"
-                    FinalPriceInput4.Value = eArt.VP_PreVenta4
+                    FinalPriceInput4.Value = eArt.Article.PVP4
                 Case "lbl5"
-                    FinalPriceInput5.Value = eArt.VP_PreVenta5
+                    FinalPriceInput5.Value = eArt.Article.PVP5
             End Select
         End If
 

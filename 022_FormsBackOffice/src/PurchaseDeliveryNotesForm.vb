@@ -28,12 +28,12 @@ Public Class PurchaseDeliveryNotesForm
 
 			' An empty date shows up as its KNullValue date. Focus goes to the empty field before
 			' the throw, so the user lands on it when the message appears, and no query runs.
-			If FechaInicial.Value.Date = FechaInicial.KNullValue.Date Then
+			If FechaInicial.Value Is Nothing OrElse FechaInicial.Value.Date = FechaInicial.KNullValue.Date Then
 				FechaInicial.Focus()
 				Throw New Exception("Fecha de factura " & TellaNoEditorFecha.TXTCampoObligatorio)
 			End If
 
-			If FechaFinal.Value.Date = FechaFinal.KNullValue.Date Then
+			If FechaFinal.Value Is Nothing OrElse FechaFinal.Value.Date = FechaFinal.KNullValue.Date Then
 				FechaFinal.Focus()
 				Throw New Exception("Fecha de factura " & TellaNoEditorFecha.TXTCampoObligatorio)
 			End If
@@ -56,7 +56,7 @@ Public Class PurchaseDeliveryNotesForm
 			AlbaranesDataSet.AlbaranesC_Cabecera.Clear()
 			GCAbono.Fill(AlbaranesDataSet, "AlbaranesC_Cabecera", strWhere)
 
-			Grid.IrArriba()
+			Grid.MostrarPrimeraLinea()
 			Grid.Focus()
 
 			op.AvanzarTarea()
@@ -81,7 +81,7 @@ Public Class PurchaseDeliveryNotesForm
 	End Sub
 
 	Private Sub Constructor(ByVal FrmPadreMenu As Form)
-		Cargar(FrmPadreMenu)
+		zForm.Mostrar(Me, True, FrmPadreMenu)
 	End Sub
 
 	Private Sub Iniciar()
@@ -91,42 +91,24 @@ Public Class PurchaseDeliveryNotesForm
 
 		Grid.FrmPadre = Me
 
-		zFoc = New zClsFoco(SerieIni, SerieFin, TipoIni, BuscarTipoIni, TipoFin, BuscarTipoFin, _
-							FechaInicial, FechaFinal)
-		zFoc.Fade_Focus(True)
+		zFoc = New zClsFoco
+		For Each Campo As Control In {SerieIni, SerieFin, TipoIni, BuscarTipoIni, TipoFin, BuscarTipoFin, FechaInicial, FechaFinal}
+			zFoc.Add(Campo)
+		Next
+		' zClsFoco highlights the field with the focus.
 
-		Dim ks As New CapaUtil.zFiltroGridFecha
-		ks.CodigoGrid = CapaUtil.TellaNoGrid.CodigoFiltro(FechaFinal, "AlbaranesC_Cabecera")
-		With FechaFinal.DataFilter.FiltroDeEditorDeFechas
-			.IsDurationMode = Infragistics.Win.UltraWinMaskedEdit.DurationMode.None
-			.IsMaskDisplayModeAllowed = True
-			.IsMaskMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Always
-			.Mask = "dd/mm/yyyy"
-
-			.ColumnaAFiltrar = "Codigo"
-		End With
-
-		Dim kz As New CapaUtil.zFiltroGridFecha
-
-		kz.CodigoGrid = CapaUtil.TellaNoGrid.CodigoFiltro(FechaInicial, "AlbaranesC_Cabecera")
-		With FechaInicial.DataFilter.FiltroDeEditorDeFechas
-			.IsDurationMode = Infragistics.Win.UltraWinMaskedEdit.DurationMode.None
-			.IsMaskDisplayModeAllowed = True
-			.IsMaskMode = Infragistics.Win.UltraWinMaskedEdit.MaskMode.Always
-			.Mask = "dd/mm/yyyy"
-
-			.ColumnaAFiltrar = "Codigo"
-		End With
+		' Both dates are typed day/month/year; the dates they bound are read from
+		' AlbaranesC_Cabecera.Codigo (FiltrarPedidos).
+		FechaFinal.MaskInput = "dd/mm/yyyy"
+		FechaInicial.MaskInput = "dd/mm/yyyy"
 
 		FechaFinal.Focus()
 
 	End Sub
 
 	Private Sub LimpiarInforme()
-		Grid.Activate()
+		Grid.Select()
 		Grid.ActiveRow = Nothing
-		Grid.InitializeLayout(Nothing, Nothing)
-		Layout = Nothing
 
 		AlbaranesDataSet.AlbaranesC_Cabecera.Clear()
 		AlbaranesDataSet.AlbaranesC_Lineas.Clear()
@@ -157,8 +139,8 @@ Public Class PurchaseDeliveryNotesForm
 
 		' Rows.Count is used as a Boolean here, so any nonzero count is True.
 		If Grid.Rows.Count Then
-			Grid.IrArriba()
-			Grid.Activate()
+			Grid.MostrarPrimeraLinea()
+			Grid.Select()
 		End If
 
 		' All four tables (headers, lines, sub-lines and TyC sub-lines) are cleared and the layout
@@ -172,7 +154,7 @@ Public Class PurchaseDeliveryNotesForm
 	End Sub
 
 	Private Sub Funcion6_Click(ByVal sender As System.Object, ByVal e As System.Object) Handles Funcion6.Click
-		Cerrar()
+		Me.Close()
 	End Sub
 
 	Private Sub FormConsultaalbaranesCompra_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

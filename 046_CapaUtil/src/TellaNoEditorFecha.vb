@@ -11,6 +11,21 @@ Public Class TellaNoEditorFecha
 
     End Sub
 
+    ''' <summary>
+    ''' Told after a required date's name when the date is left empty.
+    ''' </summary>
+    Public Shared ReadOnly Property TXTCampoObligatorio As String = "es un campo obligatorio"
+
+    ''' <summary>
+    ''' The date an empty field stands for: zSQL's minimum date, as the maintenance screens keep
+    ''' an empty date.
+    ''' </summary>
+    Public ReadOnly Property KNullValue As Date
+        Get
+            Return zSQL.FechaMinima()
+        End Get
+    End Property
+
     Protected Overrides Sub OnCreateControl()
         MyBase.Appearance.BackColor = Color.White
         MyBase.Appearance.BackColorDisabled = Color.White

@@ -974,11 +974,16 @@ Public Class TellaNoGrid
 
     End Sub
 
+    ''' <summary>
+    ''' The form the grid's search windows open over; when not set they open on their own.
+    ''' </summary>
+    Public Property FrmPadre As Form
+
     Private Sub LanzarAccionBotonBuscadorGrid(ByVal xR As zClsRestriccion, ByVal Cell As UltraGridCell)
         Using frmB As New zFormBuscador
             frmB.EnlaceDatos(xR.SQL_Tabla, xR.SQL_Columnas, xR.SQL_Where, xR.SQL_OrderBy, 0)
             ' The cell changes only when the search form closes with OK.
-            If frmB.ShowDialog = Windows.Forms.DialogResult.OK Then Cell.Value = frmB.CodSeleccionado
+            If If(FrmPadre Is Nothing, frmB.ShowDialog, frmB.ShowDialog(FrmPadre)) = Windows.Forms.DialogResult.OK Then Cell.Value = frmB.CodSeleccionado
         End Using
     End Sub
 
