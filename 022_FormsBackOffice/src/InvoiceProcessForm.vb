@@ -16,6 +16,11 @@ Partial Public Class InvoiceProcessForm
     Private dtSeriesTodas As SeriesDataTable
     Private dtSeries As SeriesDataTable
     Dim urSerie As UltraGridRow
+    ''' <summary>
+    ''' The error log the invoicing writes to and the panel that holds it.
+    ''' </summary>
+    Private gVentana As System.Windows.Forms.TextBox
+    Private gPanelFunciones As System.Windows.Forms.Panel
 
 #End Region
 
@@ -26,7 +31,9 @@ Partial Public Class InvoiceProcessForm
     End Sub
 
     Private Sub FormFacturacionGestionRENVEREL_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        TellaNoFuncion.CambiarIMEs(CapaRecursos.Enumeraciones.zls_Ingles)
+        ' Typing starts in English (the codes and numbers the screen asks for).
+        Dim Ingles As InputLanguage = InputLanguage.FromCulture(New Globalization.CultureInfo("en"))
+        If Ingles IsNot Nothing Then InputLanguage.CurrentInputLanguage = Ingles
         ' Panel2 starts hidden at the same location as Panel1 and holds the error log, so the base
         ' form is given that panel and text box as its error view.
         Me.gVentana = ErrorLogTextBox
@@ -42,14 +49,13 @@ Partial Public Class InvoiceProcessForm
         MyBase.Icon = My.Resources.ICO
 
         ' FUNCIONES
-        Me.EscapeExitButton.ConfigurarBoton(TellaNoBotonSinFoco.TipoBoton.Salir)
+        Me.EscapeExitButton.VerBotonComo = TellaNoBotonSinFoco.TipoBoton.Salir
         ' This runs on Load, after the designer has set this button to Seleccionar.
-        Me.PrintButton.ConfigurarBoton(TellaNoBotonSinFoco.TipoBoton.Imprimir)
+        Me.PrintButton.VerBotonComo = TellaNoBotonSinFoco.TipoBoton.Imprimir
 
         ' foco
 
         Me.fco = New CapaUtil.zClsFoco
-        AddHandler fco.FocoCambiado, AddressOf FocoCambiado
 
     End Sub
 
@@ -62,7 +68,7 @@ Partial Public Class InvoiceProcessForm
         ' Click is raised after the checkbox has toggled, by mouse or space bar, so Checked
         ' already holds the new state. The series grid is enabled only while the minimum is
         ' respected.
-        Me.GridSeries.ActivarGrid(Me.RespectMinimumCheckBox.Checked)
+        Me.GridSeries.Enabled = Me.RespectMinimumCheckBox.Checked
 
     End Sub
 
@@ -75,37 +81,36 @@ Partial Public Class InvoiceProcessForm
         ' The label is filled before the search window opens because the same label is passed to
         ' it.
         Me.InitialClientDescriptionLabel.Value = CapString.SacarNumerosCadena(Me.InitialClientTextBox.Text + Space(6))
-        Me.InitialClientDescriptionLabel.VerFechaLimite = CapDate.dFechaMinimaLimite
-        TellaNoBusquedasF.fMostrarVentanaBusqueda(Me, Me.InitialClientTextBox, Me.InitialClientDescriptionLabel, 0, CapaRecursos.zEnumsCodigoFormularios.BUSCARCLIENTEBUSQUEDA, CInt(CapaConstantesComerciales.Enumeraciones.ZLS_Producto))
+        Me.InitialClientDescriptionLabel.VerFechaLimite = zSQL.FechaMinima
+        BuscarCliente(Me.InitialClientTextBox, Me.InitialClientDescriptionLabel)
 
     End Sub
 
     Private Sub BuscarCliente2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FinalClientSearchButton.Click
 
         Me.FinalClientDescriptionLabel.Value = CapString.SacarNumerosCadena(Me.FinalClientTextBox.Text + Space(6))
-        Me.FinalClientDescriptionLabel.VerFechaLimite = CapDate.dFechaMinimaLimite
-        TellaNoBusquedasF.fMostrarVentanaBusqueda(Me, Me.FinalClientTextBox, Me.FinalClientDescriptionLabel, 0, CapaRecursos.zEnumsCodigoFormularios.BUSCARCLIENTEBUSQUEDA, CInt(CapaConstantesComerciales.Enumeraciones.ZLS_Producto))
+        Me.FinalClientDescriptionLabel.VerFechaLimite = zSQL.FechaMinima
+        BuscarCliente(Me.FinalClientTextBox, Me.FinalClientDescriptionLabel)
 
     End Sub
 
     Private Sub BuscarSerie2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchSeriesButton.Click
-        Dim frmTmp As New FormBasicoListado("LISTADO DE SERIES", "GestionRENVEREL", "CodigoSerie")
+        ' The list of series (code and description) is a search window of 046.
+        Dim Series As New DataTable("Series")
+        Using Ta As New zTableAdapter
+            Ta.FillRaw(Series, "Select CodigoSerie, DescripcionSerie From Series Order By CodigoSerie", True, True)
+        End Using
+        Using frmTmp As New zFormBuscador
+            frmTmp.EnlaceDatos(Series)
 
-        frmTmp.HelpContextStr = "XcF76AB3A"
-        frmTmp.ConSeleccion = True
-
-        frmTmp.AddColumnaGridIngles("CodigoSerie", "Código", False, CapaUtil.CResGrid.Anchura_Codigo, CResGrid.Alineacion_Izq)
-        frmTmp.AddColumnaGridIngles("DescripcionSerie", "Descripción", False, CapaUtil.CResGrid.Anchura_Descripcion, CResGrid.Alineacion_Izq)
-
-        frmTmp.SQL = "Select CodigoSerie, DescripcionSerie From Series Order By CodigoSerie"
-        frmTmp.ShowDialog()
-
-        ' When the list is closed without a selection, the previous destination series and its
-        ' description stay unchanged.
-        If frmTmp.Resultado Then
-            Me.DestinationSeriesDescriptionLabel.VerFechaLimite = CapDate.dFechaMinimaLimite
-            frmTmp.ColocarValores(DestinationSeriesTextBox, DestinationSeriesDescriptionLabel)
-        End If
+            ' When the list is closed without a selection, the previous destination series and its
+            ' description stay unchanged.
+            If frmTmp.ShowDialog(Me) = DialogResult.OK Then
+                Me.DestinationSeriesDescriptionLabel.VerFechaLimite = zSQL.FechaMinima
+                DestinationSeriesTextBox.Text = frmTmp.RowSeleccionado("CodigoSerie").ToString
+                DestinationSeriesDescriptionLabel.Value = frmTmp.RowSeleccionado("DescripcionSerie")
+            End If
+        End Using
     End Sub
 
     Private Sub BuscarFecha1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InitialDateSearchButton.Click
@@ -113,12 +118,11 @@ Partial Public Class InvoiceProcessForm
         Dim Fecha As System.DateTime
         If Me.InitialDateEditor.Value Is Nothing Then
             Fecha = Today
-        ElseIf Me.InitialDateEditor.Date = CapDate.dFechaMinimaLimite Then
+        ElseIf Me.InitialDateEditor.DateTime = zSQL.FechaMinima Then
             Fecha = Today
         Else
-            Fecha = Me.InitialDateEditor.Date
+            Fecha = Me.InitialDateEditor.DateTime
         End If
-        FMuestraCalendario.Fecha = Fecha
 
         fSeleccionarFechaEnEditor(Fecha, Me.InitialDateEditor)
     End Sub
@@ -128,12 +132,11 @@ Partial Public Class InvoiceProcessForm
         Dim Fecha As System.DateTime
         If Me.FinalDateEditor.Value Is Nothing Then
             Fecha = Today
-        ElseIf Me.FinalDateEditor.Date = CapDate.dFechaMinimaLimite Then
+        ElseIf Me.FinalDateEditor.DateTime = zSQL.FechaMinima Then
             Fecha = Today
         Else
-            Fecha = Me.FinalDateEditor.Date
+            Fecha = Me.FinalDateEditor.DateTime
         End If
-        FMuestraCalendario.Fecha = Fecha
 
         fSeleccionarFechaEnEditor(Fecha, Me.FinalDateEditor)
     End Sub
@@ -143,12 +146,11 @@ Partial Public Class InvoiceProcessForm
         Dim Fecha As System.DateTime
         If Me.IssueDateEditor.Value Is Nothing Then
             Fecha = Today
-        ElseIf Me.IssueDateEditor.Date = CapDate.dFechaMinimaLimite Then
+        ElseIf Me.IssueDateEditor.DateTime = zSQL.FechaMinima Then
             Fecha = Today
         Else
-            Fecha = Me.IssueDateEditor.Date
+            Fecha = Me.IssueDateEditor.DateTime
         End If
-        FMuestraCalendario.Fecha = Fecha
 
         fSeleccionarFechaEnEditor(Fecha, Me.IssueDateEditor)
     End Sub
@@ -159,14 +161,37 @@ Partial Public Class InvoiceProcessForm
         Dim Fecha As System.DateTime
         If Me.OperationDateEditor.Value Is Nothing Then
             Fecha = Today
-        ElseIf Me.OperationDateEditor.Date = CapDate.dFechaMinimaLimite Then
+        ElseIf Me.OperationDateEditor.DateTime = zSQL.FechaMinima Then
             Fecha = Today
         Else
-            Fecha = Me.OperationDateEditor.Date
+            Fecha = Me.OperationDateEditor.DateTime
         End If
-        FMuestraCalendario.Fecha = Fecha
 
         fSeleccionarFechaEnEditor(Fecha, Me.OperationDateEditor)
+    End Sub
+    ''' <summary>
+    ''' The customer search (code and fiscal name of Clientes): the code chosen goes into the box
+    ''' and the name into the label.
+    ''' </summary>
+    Private Sub BuscarCliente(ByVal Codigo As Infragistics.Win.UltraWinEditors.UltraTextEditor, ByVal Nombre As TellaNoLabelFormat)
+        Using Buscador As New zFormBuscador
+            Buscador.EnlaceDatos("Clientes", "Codigo,Nombre_Fiscal")
+            If Buscador.ShowDialog(Me) = DialogResult.OK Then
+                Codigo.Text = Buscador.CodSeleccionado
+                Nombre.Value = Buscador.RowSeleccionado("Nombre_Fiscal")
+            End If
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The calendar (046's FormCalendario) opens on Fecha; the day chosen goes into the editor.
+    ''' </summary>
+    Private Sub fSeleccionarFechaEnEditor(ByVal Fecha As Date, ByVal Editor As TellaNoEditorFecha)
+        Using Calendario As New FormCalendario
+            Dim Cancelado As Boolean
+            Calendario.Seleccionar(Cancelado, Fecha)
+            If Not Cancelado Then Editor.Value = Fecha
+        End Using
     End Sub
 #End Region
 
