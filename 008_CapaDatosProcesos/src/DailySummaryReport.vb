@@ -135,7 +135,7 @@ Partial Public Class SalesReports3
                 If TipoDocumento > 0 Then
                     If ResumenDiario.Tipo <> TipoDocumento Then
                         IvasEncontrados = IvasEncontrados + 1
-                        AxfSqlDs.AxWhatsTicket(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
+                        AxfSqlDs.AddGeneralRow(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
                                               TipoDocumento, 0, 0, 0, 0, "", "", Desc,
                                               "", "", "", "", "",
                                               "", "")
@@ -145,7 +145,7 @@ Partial Public Class SalesReports3
                             If vBaseImponible(I) <> 0 Then
                                 ' Numbers breakdown rows across all types and is never reset.
                                 IvasParaDesglosar = IvasParaDesglosar + 1
-                                AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
+                                AxfSqlDsIvas.AddIvaRow(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
                                                            TipoDocumento, 0, 0, NombreImpuesto, "", "",
                                                            0)
                             End If
@@ -264,7 +264,7 @@ Partial Public Class SalesReports3
             ' were read, TipoDocumento is 0 and nothing is emitted.
             If TipoDocumento > 0 Then
                 IvasEncontrados = IvasEncontrados + 1
-                AxfSqlDs.AxWhatsTicket(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
+                AxfSqlDs.AddGeneralRow(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
                                       TipoDocumento, 0, 0, 0, 0, "", "", Desc,
                                       "", "", "", "", "",
                                       "", "")
@@ -273,7 +273,7 @@ Partial Public Class SalesReports3
                 For I = 0 To 99
                     If vBaseImponible(I) <> 0 Then
                         IvasParaDesglosar = IvasParaDesglosar + 1
-                        AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
+                        AxfSqlDsIvas.AddIvaRow(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
                                                    TipoDocumento, 0, 0, NombreImpuesto, "", "",
                                                    0)
                     End If
@@ -361,7 +361,7 @@ Partial Public Class SalesReports3
                 If CuantosFp(Italicaos) > 0 Then
                     TotalFP += 1
                     VecDescFP(Italicaos) = PaymentFormNames.FindPaymentMethod(CuantosFp(Italicaos))
-                    AxfSqlDsFp.AxWhatsFp(TotalFP, zSQL.FechaMinima, CuantosFisicas(Italicaos), VecFP(Italicaos), CuantosFp(Italicaos), 0, 0, 0, VecDescFP(Italicaos), " ", " ", 0)
+                    AxfSqlDsFp.AddFpRow(TotalFP, zSQL.FechaMinima, CuantosFisicas(Italicaos), VecFP(Italicaos), CuantosFp(Italicaos), 0, 0, 0, VecDescFP(Italicaos), " ", " ", 0)
                 End If
                 Italicaos = Italicaos + 1
             Loop
@@ -371,7 +371,7 @@ Partial Public Class SalesReports3
             If VecFP(0) <> 0 Then
                 TotalFP += 1
                 VecDescFP(0) = "Pendiente de Cobro"
-                AxfSqlDsFp.AxWhatsFp(TotalFP, zSQL.FechaMinima, CuantosFisicas(0), VecFP(0), 999, 0, 0, 0, VecDescFP(0), " ", " ", 0)
+                AxfSqlDsFp.AddFpRow(TotalFP, zSQL.FechaMinima, CuantosFisicas(0), VecFP(0), 999, 0, 0, 0, VecDescFP(0), " ", " ", 0)
             End If
             For Italicaos = 1 To 99
                 CuantosFp(Italicaos) = 0

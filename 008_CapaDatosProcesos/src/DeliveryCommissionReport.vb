@@ -153,7 +153,7 @@ Partial Public Class SalesReports3
                             ' For example, a total of 250.00 at a rate of 4 gives a commission of
                             ' 10.00.
                             comision = (total * porcentaje) / 100
-                            CommissionResultTable2.axgx(j, zSQL.FechaMinima, plus(j), total, porcentaje, comision, 0, 0, 0, 0, 0, 0, Convert.ToInt32(repartidor.Codigo), 0, 0, 0, 0, descripciones(j), repartidor.Nombre)
+                            CommissionResultTable2.AddGeneralRow(j, zSQL.FechaMinima, plus(j), total, porcentaje, comision, 0, 0, 0, 0, 0, 0, Convert.ToInt32(repartidor.Codigo), 0, 0, 0, 0, descripciones(j), repartidor.Nombre, "", "", "", "", "", "", "", "")
                         End If
                     End If
                     ' Total and commission are reset for each product and driver pair, so sales
@@ -260,7 +260,7 @@ Partial Public Class SalesReports3
                         End If
                         If esComisionable = True And porcentaje > 0 Then
                             comision = (total * porcentaje) / 100
-                            CommissionResultTable2.axgx(j, zSQL.FechaMinima, plus(j), total, porcentaje, comision, 0, 0, 0, 0, 0, 0, Convert.ToInt32(repartidor.Codigo), 0, 0, 0, 0, descripciones(j), repartidor.Nombre)
+                            CommissionResultTable2.AddGeneralRow(j, zSQL.FechaMinima, plus(j), total, porcentaje, comision, 0, 0, 0, 0, 0, 0, Convert.ToInt32(repartidor.Codigo), 0, 0, 0, 0, descripciones(j), repartidor.Nombre, "", "", "", "", "", "", "", "")
                         End If
                     End If
                     ' Reset per product and driver, as in the plain pass.

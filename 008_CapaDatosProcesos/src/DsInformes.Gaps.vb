@@ -13353,7 +13353,7 @@ Partial Public Class DsInformes
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddDtDetalleHorasRow(ByVal Hora As Date, ByVal PLU As Decimal, ByVal PLU_Aux_Combinado As Decimal, ByVal DescripcionPLU As String, ByVal Descripcion As String, ByVal Unidades As Decimal, ByVal Total_Con_Rec_Dto As Decimal) As DtDetalleHorasRow
+        Public Overloads Function AddDtDetalleHorasRow(ByVal Hora As Integer, ByVal PLU As Decimal, ByVal PLU_Aux_Combinado As Decimal, ByVal DescripcionPLU As String, ByVal Descripcion As String, ByVal Unidades As Decimal, ByVal Total_Con_Rec_Dto As Decimal) As DtDetalleHorasRow
             Dim rowDtDetalleHorasRow As DtDetalleHorasRow = CType(Me.NewRow,DtDetalleHorasRow)
             Dim columnValuesArray() As Object = New Object() {Hora, PLU, PLU_Aux_Combinado, DescripcionPLU, Descripcion, Unidades, Total_Con_Rec_Dto}
             rowDtDetalleHorasRow.ItemArray = columnValuesArray
@@ -13382,7 +13382,7 @@ Partial Public Class DsInformes
         End Sub
 
         Private Sub InitClass()
-            Me.columnHora = New Global.System.Data.DataColumn("Hora", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHora = New Global.System.Data.DataColumn("Hora", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHora)
             Me.columnPLU = New Global.System.Data.DataColumn("PLU", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU)
@@ -13445,10 +13445,10 @@ Partial Public Class DsInformes
             Me.tableDtDetalleHoras = CType(Me.Table,DtDetalleHorasDataTable)
         End Sub
 
-        Public Property Hora() As Date
+        Public Property Hora() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableDtDetalleHoras.HoraColumn),Date)
+                    Return CType(Me(Me.tableDtDetalleHoras.HoraColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Hora' in table 'DtDetalleHoras' is DBNull.", e)
                 End Try
@@ -13701,7 +13701,7 @@ Partial Public Class DsInformes
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddDtHorasRow(ByVal Hora As Date, ByVal Minutos As Decimal, ByVal Operaciones As Decimal, ByVal Total_Documento As Decimal) As DtHorasRow
+        Public Overloads Function AddDtHorasRow(ByVal Hora As Integer, ByVal Minutos As Decimal, ByVal Operaciones As Decimal, ByVal Total_Documento As Decimal) As DtHorasRow
             Dim rowDtHorasRow As DtHorasRow = CType(Me.NewRow,DtHorasRow)
             Dim columnValuesArray() As Object = New Object() {Hora, Minutos, Operaciones, Total_Documento}
             rowDtHorasRow.ItemArray = columnValuesArray
@@ -13727,7 +13727,7 @@ Partial Public Class DsInformes
         End Sub
 
         Private Sub InitClass()
-            Me.columnHora = New Global.System.Data.DataColumn("Hora", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHora = New Global.System.Data.DataColumn("Hora", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHora)
             Me.columnMinutos = New Global.System.Data.DataColumn("Minutos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMinutos)
@@ -13784,10 +13784,10 @@ Partial Public Class DsInformes
             Me.tableDtHoras = CType(Me.Table,DtHorasDataTable)
         End Sub
 
-        Public Property Hora() As Date
+        Public Property Hora() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableDtHoras.HoraColumn),Date)
+                    Return CType(Me(Me.tableDtHoras.HoraColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Hora' in table 'DtHoras' is DBNull.", e)
                 End Try

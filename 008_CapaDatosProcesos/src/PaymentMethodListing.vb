@@ -138,7 +138,7 @@ Partial Public Class PaymentMethodListing
 
                 For xForma As Integer = 1 To 99
                     If FpImporte(xForma) > 0 Then
-                        DsImpuestosAcumuladosFp.axfs(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
+                        DsImpuestosAcumuladosFp.AddFpRow(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
                     End If
                 Next
 
@@ -147,7 +147,7 @@ Partial Public Class PaymentMethodListing
                 ' outside the 1 to 99 method range, so it cannot collide with a real method.
                 If SumVentas <> xVentas Then
                     Dim Diferencia As Decimal = xVentas - SumVentas
-                    DsImpuestosAcumuladosFp.axfs(100, zSQL.FechaMinima, 0, Diferencia, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", xEmpAct)
+                    DsImpuestosAcumuladosFp.AddFpRow(100, zSQL.FechaMinima, 0, Diferencia, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", xEmpAct)
                 End If
 
                 ' All accumulators are cleared before the next employee. Otherwise that employee's
@@ -186,7 +186,7 @@ Partial Public Class PaymentMethodListing
 
         For xForma As Integer = 1 To 99
             If FpImporte(xForma) > 0 Then
-                DsImpuestosAcumuladosFp.axfs(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
+                DsImpuestosAcumuladosFp.AddFpRow(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
             End If
         Next
 

@@ -308,7 +308,7 @@ R3:
 			vNumLin += 1
 			' R3 is the first pass to write rows, so it creates one per PLU without looking for an
 			' existing row.
-			DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+			DtInfDos.AddDeparPlusRow(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			Tot_Uni = 0
 			Tot_Imp = 0
 		Next
@@ -427,7 +427,7 @@ R5:
 
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(CVPLU), 0, 0, 0, Des_Det(CVPLU), "", "", 0)
+				DtInfDos.AddDeparPlusRow(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(CVPLU), 0, 0, 0, Des_Det(CVPLU), "", "", 0)
 			End If
 
 
@@ -480,7 +480,7 @@ R7:
 			Next
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.AddDeparPlusRow(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0
@@ -531,7 +531,7 @@ RVarios2:
 
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.AddDeparPlusRow(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0
@@ -578,7 +578,7 @@ R8:
 			Next
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.AddDeparPlusRow(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0
@@ -625,7 +625,7 @@ R9:
 			Next
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.AddDeparPlusRow(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0
@@ -675,7 +675,7 @@ R10:
 			Next
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.AddDeparPlusRow(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0

@@ -49,7 +49,7 @@ Partial Public Class SalesReports
                     ' INum and VIva are not reset in this method, so numbering continues from
                     ' their current values.
                     INum = INum + 1
-                    DtInfGeneral.AxGx(INum, zSQL.FechaMinima, K, L, Terminal,
+                    DtInfGeneral.AddGeneralRow(INum, zSQL.FechaMinima, K, L, Terminal,
                                       TotalArqueo, 0, 0, 0, 0, 0, 0, LineasGrabadas, 0, 0, 0, 0,
                                       PrimerDocumento, UltimoDocumento, Descripcion, "", "", "", "", "", "", "")
                     K = 0
@@ -61,7 +61,7 @@ Partial Public Class SalesReports
                             VIva = VIva + 1
                             ' CInt rounds the cash total to a whole number using banker's
                             ' rounding, so 12.5 becomes 12 and 13.5 becomes 14.
-                            DtIVADinamico.AxGc(VIva, _
+                            DtIVADinamico.AddIvaRow(VIva, _
                             zSQL.FechaMinima, IVA(U), _
                             TotalBase(U), TotalImporteIVA(U), _
                             LineasGrabadas, CInt(TotalArqueo), _
@@ -175,7 +175,7 @@ Partial Public Class SalesReports
             ' empty table writes nothing.
             If Terminal > 0 AndAlso LineasGrabadas > 0 Then
                 INum = INum + 1
-                DtInfGeneral.AxGx(INum, zSQL.FechaMinima, K, L, Terminal,
+                DtInfGeneral.AddGeneralRow(INum, zSQL.FechaMinima, K, L, Terminal,
                                   TotalArqueo, 0, 0, 0, 0, 0, 0, LineasGrabadas, 0, 0, 0, 0, PrimerDocumento, UltimoDocumento,
                                   Descripcion, "", "", "", "", "", "", "")
                 K = 0
@@ -186,7 +186,7 @@ Partial Public Class SalesReports
                 For U = 0 To 99
                     If TotalBase(U) <> 0 Then
                         VIva = VIva + 1
-                        DtIVADinamico.AxGc(VIva, zSQL.FechaMinima, IVA(U), TotalBase(U), TotalImporteIVA(U), LineasGrabadas, CInt(TotalArqueo), 0, NombreImpuesto, "", "", Terminal)
+                        DtIVADinamico.AddIvaRow(VIva, zSQL.FechaMinima, IVA(U), TotalBase(U), TotalImporteIVA(U), LineasGrabadas, CInt(TotalArqueo), 0, NombreImpuesto, "", "", Terminal)
                     End If
                 Next
                 For U = 0 To 99
@@ -237,7 +237,7 @@ Partial Public Class SalesReports
                     For I = 1 To 99
                         If FormaPago(I) > 0 Then
                             CaptaDivisas = CaptaDivisas + 1
-                            DtInfTel.AxFs(CaptaDivisas, zSQL.FechaMinima,
+                            DtInfTel.AddFpRow(CaptaDivisas, zSQL.FechaMinima,
                                       NumOperaciones(I), Importe(I), FormaPago(I),
                                       0, 0, 0, Descripcion(I), " ", " ", ElIndice)
                         End If
@@ -279,7 +279,7 @@ Partial Public Class SalesReports
             For I = 1 To 99
                 If FormaPago(I) > 0 Then
                     CaptaDivisas = CaptaDivisas + 1
-                    DtInfTel.AxFs(CaptaDivisas, zSQL.FechaMinima,
+                    DtInfTel.AddFpRow(CaptaDivisas, zSQL.FechaMinima,
                               NumOperaciones(I), Importe(I), FormaPago(I),
                               0, 0, 0, Descripcion(I), " ", " ", ElIndice)
                 End If
@@ -303,7 +303,7 @@ Partial Public Class SalesReports
                     For I = 1 To 99
                         If FormaPago(I) > 0 Then
                             CaptaDivisas = CaptaDivisas + 1
-                            DtInfTel.AxFs(CaptaDivisas, zSQL.FechaMinima,
+                            DtInfTel.AddFpRow(CaptaDivisas, zSQL.FechaMinima,
                                       NumOperaciones(I), Importe(I), FormaPago(I),
                                       0, 0, 0, Descripcion(I), " ", " ", ElIndice)
                         End If
@@ -325,7 +325,7 @@ Partial Public Class SalesReports
             For I = 1 To 99
                 If FormaPago(I) > 0 Then
                     CaptaDivisas = CaptaDivisas + 1
-                    DtInfTel.AxFs(CaptaDivisas, zSQL.FechaMinima,
+                    DtInfTel.AddFpRow(CaptaDivisas, zSQL.FechaMinima,
                               NumOperaciones(I), Importe(I), FormaPago(I),
                               0, 0, 9, Descripcion(I), " ", " ", ElIndice)
                 End If

@@ -100,7 +100,7 @@ Partial Public Class SalesReports
                 Case "L"
                     Dim terminales As String
                     terminales = ""
-                    terminales = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                    terminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                     ' The text is joined as "AND" & terminales & "AND" with no added spaces, so
                     ' the replacement carries its own spaces. An empty "()" list would leave an
                     ' invalid "AND ()" clause, so Terminal = 0 stands in for it.
@@ -123,7 +123,7 @@ Partial Public Class SalesReports
                 Case "L"
                     Dim terminales As String
                     terminales = ""
-                    terminales = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                    terminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                     If terminales.Trim = "()" Then terminales = " (Terminal = 0) "
                     filtro = "(Tipo = 1 OR Tipo = 6) AND" & terminales & "AND Fecha >= " & fechaDesdeB & " AND Fecha <= " & fechaHastaB & " AND Departamento > = " & ParametroSQL("DeparInicial") & " AND Departamento <= " & ParametroSQL("DeparFinal")
 

@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
             End If
 
             If Numerar Then
-                Terminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                Terminal = CInt(TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial"))))
                 obje.EscribirTexto(Traduc(5897) & CStr(Terminal))
             End If
 
@@ -362,7 +362,7 @@ Partial Public Class SalesReports3
                         ' TotalMesaDesc holds diners, e.g. tickets of 2, 4 and 3 diners give 9 / 3
                         ' = 3.
                         MediaComensales = TotalMesaDesc / CDec(CuantasMesas)
-                        Call TablaSalones.axfs(CDec(Contar), CapaUtil.zSQL.FechaMinima, TotalMesa, TotalMesaDesc, MediaComensales, Salones(I), CInt(Mesa), CuantasMesas, "", DtoSalones(I), "", 0.0D)
+                        Call TablaSalones.AddFpRow(CDec(Contar), CapaUtil.zSQL.FechaMinima, TotalMesa, TotalMesaDesc, MediaComensales, Salones(I), CInt(Mesa), CuantasMesas, "", DtoSalones(I), "", 0.0D)
                         CuantasMesas = 0
                         TotalMesaDesc = 0.0D
                         TotalMesa = 0.0D
@@ -378,7 +378,7 @@ Partial Public Class SalesReports3
                 If Mesa > 0 Then
                     Contar = Contar + 1
                     MediaComensales = TotalMesaDesc / CDec(CuantasMesas)
-                    Call TablaSalones.axfs(CDec(Contar), CapaUtil.zSQL.FechaMinima, TotalMesa, TotalMesaDesc, MediaComensales, Salones(I), CInt(Mesa), CuantasMesas, "", DtoSalones(I), "", 0.0D)
+                    Call TablaSalones.AddFpRow(CDec(Contar), CapaUtil.zSQL.FechaMinima, TotalMesa, TotalMesaDesc, MediaComensales, Salones(I), CInt(Mesa), CuantasMesas, "", DtoSalones(I), "", 0.0D)
                 End If
                 ' Without this reset, the next salon's first row would compare against the old
                 ' table number. It would then flush a group with CuantasMesas = 0 and divide by

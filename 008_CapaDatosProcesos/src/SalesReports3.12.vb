@@ -134,7 +134,7 @@ Partial Public Class SalesReports3
                 For Each menuRow In menusTable.Select("PLU = " & pluCodes(index))
                     units = units + menuRow.Unidades
                 Next
-                MenuReportRows.axgm(index, zSQL.FechaMinima, units, 0, pluCodes(index), 0, 0, 0, descriptions(index), "", "", 0)
+                MenuReportRows.AddDeparPlusRow(index, zSQL.FechaMinima, units, 0, pluCodes(index), 0, 0, 0, descriptions(index), "", "", 0)
                 ' Reset so the next PLU does not carry over this one's units.
                 units = 0
             Next
@@ -227,7 +227,7 @@ Partial Public Class SalesReports3
                 total = 0
             End If
 
-            TotalReportRows.axfs(1, zSQL.FechaMinima, total, 0, 0, 0, 0, 0, Traduc(6267), "", "", 0)
+            TotalReportRows.AddFpRow(1, zSQL.FechaMinima, total, 0, 0, 0, 0, 0, Traduc(6267), "", "", 0)
 
             Dim filterDescription As String = ""
 

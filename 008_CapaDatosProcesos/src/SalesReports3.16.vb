@@ -90,7 +90,7 @@ Partial Public Class SalesReports3
                         ' return, is left out of the summary.
                         If v_Base(i) <> 0 Then
                             v_PosicionT = v_PosicionT + 1
-                            dtResumenIva.AddItem(v_PosicionT, zSQL.FechaMinima(), v_Iva(i), v_Base(i), v_CuotaIva(i), 0, 0, 0, " ", " ", Terminal, v_TerminalActual)
+                            dtResumenIva.AddIvaRow(v_PosicionT, zSQL.FechaMinima(), v_Iva(i), v_Base(i), v_CuotaIva(i), 0, 0, 0, " ", " ", Terminal, v_TerminalActual)
                         End If
                     Next
                     For i = 0 To 99
@@ -213,7 +213,7 @@ Partial Public Class SalesReports3
                 For i = 0 To 99
                     If v_Base(i) <> 0 Then
                         v_PosicionT = v_PosicionT + 1
-                        dtResumenIva.AddItem(v_PosicionT, zSQL.FechaMinima(), v_Iva(i), v_Base(i), v_CuotaIva(i), 0, 0, 0, " ", " ", Terminal, v_TerminalActual)
+                        dtResumenIva.AddIvaRow(v_PosicionT, zSQL.FechaMinima(), v_Iva(i), v_Base(i), v_CuotaIva(i), 0, 0, 0, " ", " ", Terminal, v_TerminalActual)
                     End If
                 Next
             End If
@@ -272,7 +272,7 @@ Partial Public Class SalesReports3
                             v_PosicionT = v_PosicionT + 1
                             ' The label is the translated text followed by the rate, e.g. rate 21
                             ' ends in "21%".
-                            dtResumenIvaClienteTotal.AddItem(v_PosicionT, zSQL.FechaMinima(), v_Iva(i), v_Base(i), v_CuotaIva(i), 0, 0, 0, Traduc(1384) & v_Iva(i).ToString & "%", " ", " ", 0)
+                            dtResumenIvaClienteTotal.AddIvaRow(v_PosicionT, zSQL.FechaMinima(), v_Iva(i), v_Base(i), v_CuotaIva(i), 0, 0, 0, Traduc(1384) & v_Iva(i).ToString & "%", " ", " ", 0)
                         End If
                     Next
                 End If

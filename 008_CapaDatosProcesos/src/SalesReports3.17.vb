@@ -113,7 +113,7 @@ Partial Public Class SalesReports3
                             k = k + 1
                             ' Each written row holds a running line number, the minimum date, the
                             ' rate, the base, the VAT and the terminal.
-                            dtDocIvaI.AddRow(k, zSQL.FechaMinima(), B(a), C(a), _
+                            dtDocIvaI.AddIvaRow(k, zSQL.FechaMinima(), B(a), C(a), _
                                         D(a), 0, 0, 0, " ", " ", " ", Terminal)
                         End If
                         a = a + 1
@@ -223,7 +223,7 @@ Partial Public Class SalesReports3
                 Do
                     If C(a) <> 0 Then
                         k = k + 1
-                        dtDocIvaI.AddRow(k, zSQL.FechaMinima(), B(a), C(a), _
+                        dtDocIvaI.AddIvaRow(k, zSQL.FechaMinima(), B(a), C(a), _
                                     D(a), 0, 0, 0, " ", " ", " ", Terminal)
                     End If
                     a = a + 1
@@ -286,7 +286,7 @@ Partial Public Class SalesReports3
                             k = k + 1
                             ' Total rows carry terminal 0 and a translated label followed by the
                             ' rate and "%".
-                            dtDocIvaIT.AddRow(k, zSQL.FechaMinima(), B(lin), C(lin), _
+                            dtDocIvaIT.AddIvaRow(k, zSQL.FechaMinima(), B(lin), C(lin), _
                                         D(lin), 0, 0, 0, Traduc(1384) & B(lin).ToString & "%", " ", " ", 0)
                         End If
 

@@ -91,7 +91,7 @@ Partial Public Class SalesReports3
             ' hay que imprimir los rangos de albaranes
             If bNumerado Then
                 ' The next number is taken for the initial terminal only.
-                vNumAFactura = TerminalMaintenanceValidator.Siguiente(CDec(Parametro("TerminalInicial")))
+                vNumAFactura = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 oPDE.EscribirTexto(Traduc(5897) & CStr(vNumAFactura))
 
             End If

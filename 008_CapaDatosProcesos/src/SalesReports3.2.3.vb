@@ -92,7 +92,7 @@ Partial Public Class SalesReports3
                 Next
 
                 ' Row keys for this block run 0, 1, 2, and so on.
-                SummaryRows.AddRow(Iter, zSQL.FechaMinima(), TotUnidPlu, TotImportePlu, ListPLU(Iter), 0, 0, 0, ListNom(Iter), "", "", 0)
+                SummaryRows.AddDeparPlusRow(Iter, zSQL.FechaMinima(), TotUnidPlu, TotImportePlu, ListPLU(Iter), 0, 0, 0, ListNom(Iter), "", "", 0)
 
                 TotUnidPlu = 0
                 TotImportePlu = 0
@@ -209,7 +209,7 @@ Partial Public Class SalesReports3
 
                 IX = IX + 1
 
-                SummaryRows.AddRow(IX, zSQL.FechaMinima(), TotUnidPlu, TotImportePlu, ListPLU(Its), 0, 0, 0, ListNom(Its), "", "", 0)
+                SummaryRows.AddDeparPlusRow(IX, zSQL.FechaMinima(), TotUnidPlu, TotImportePlu, ListPLU(Its), 0, 0, 0, ListNom(Its), "", "", 0)
                 TotUnidPlu = 0
                 TotImportePlu = 0
 

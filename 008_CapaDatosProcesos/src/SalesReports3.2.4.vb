@@ -9,7 +9,7 @@ Partial Public Class SalesReports3
   Public Class ListingReport
 
     Inherits ParameterListing
-      Private TablaInforme As New DsInformes.GeneralDataTable
+      Private TablaInforme As New DsInformes.DeparPlusDataTable
 
     Protected Overrides Sub GenerarDatos()
 
@@ -282,7 +282,7 @@ Partial Public Class SalesReports3
 
           Next
 
-          TablaInforme.AddGeneralRow(CDec(i), zSQL.FechaMinima, nUnidades, nImporte, Ids(i), NumProporciones(iProporcion), 0, 0, Descripciones(i), Proporcione(iProporcion), "", 0)
+          TablaInforme.AddDeparPlusRow(CDec(i), zSQL.FechaMinima, nUnidades, nImporte, Ids(i), NumProporciones(iProporcion), 0, 0, Descripciones(i), Proporcione(iProporcion), "", 0)
 
           ' A Dim without initializer inside a loop keeps its value between iterations in VB.
           ' Without this reset, the sums would carry into the next portion.

@@ -128,7 +128,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.AddGeneralRow(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -156,7 +156,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.AddGeneralRow(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -185,7 +185,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.AddGeneralRow(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -311,7 +311,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.AddGeneralRow(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -337,7 +337,7 @@ Partial Public Class SalesReports3
 				For g As Integer = 0 To 99
 					If usados(g) = True Then
 						contador += 1
-						TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+						TablaGeneral.AddGeneralRow(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 						indice = 0
 					End If
 				Next
@@ -451,7 +451,7 @@ Partial Public Class SalesReports3
 			For t1 = 0 To 99
 				If usados(t1) = True Then
 					' Summary rows carry FechaMinima instead of a real date.
-					TablaIva.axgc(t1, zSQL.FechaMinima, porcentajes(t1), bases(t1), cuotas(t1), 0, 0, 0, " ", " ", " ", terminalResumen)
+					TablaIva.AddIvaRow(t1, zSQL.FechaMinima, porcentajes(t1), bases(t1), cuotas(t1), 0, 0, 0, " ", " ", " ", terminalResumen)
 				End If
 			Next
 

@@ -242,7 +242,7 @@ Partial Public Class SalesReports3
             str1 = CapaUtil.zFormatStr.sString(Traduc(5898), 22, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             ' Sale total uses the formatter's default decimals, while the two cost totals force
             ' two decimals.
-            str2 = CapaUtil.zFormatStr.sDecimal(txVentaPLU, , , True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            str2 = CapaUtil.zFormatStr.sDecimal(txVentaPLU, CapaUtil.zFormatStr.TipoDecimales.Basico, , True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(str1 & " " & str2)
 
             str1 = CapaUtil.zFormatStr.sString(Traduc(6568), 22, CapaUtil.zFormatStr.TipoAlineado.Izquierda)

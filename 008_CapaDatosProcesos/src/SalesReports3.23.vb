@@ -270,7 +270,7 @@ Partial Public Class SalesReports3
                             zImporteComision = (zTotalPrecioData * zPorComision) / 100
                             ' The first argument is the index in the current pass's list, and it
                             ' starts again at 0 in the auxiliary pass.
-                            TablaGeneral.axgx(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
+                            TablaGeneral.AddGeneralRow(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
 
                         End If
 
@@ -410,7 +410,7 @@ Partial Public Class SalesReports3
 
                         If zProdComision = True And zPorComision > 0 Then
                             zImporteComision = (zTotalPrecioData * zPorComision) / 100
-                            TablaGeneral.axgx(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
+                            TablaGeneral.AddGeneralRow(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
 
                         End If
 

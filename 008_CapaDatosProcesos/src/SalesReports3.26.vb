@@ -340,7 +340,7 @@ Partial Public Class SalesReports3
                 dNumAperturas(17) = ParametroDec("DEPOSITO")
 
                 '<<Insertamos los resultados Totales por FP
-                TablaGeneral.axhm(1D, zSQL.FechaMinima(), dNumAperturas(1), dNumAperturas(4), dNumAperturas(7), _
+                TablaGeneral.AddGeneral1Row(1D, zSQL.FechaMinima(), dNumAperturas(1), dNumAperturas(4), dNumAperturas(7), _
                           dNumAperturas(10), dNumAperturas(11), dNumAperturas(12), dNumAperturas(13), dNumAperturas(14), dNumAperturas(15), dNumAperturas(16), _
                           iPersonas(1), iPersonas(2), iPersonas(3), iPersonas(4), iPersonas(5), iPersonas(6), dNumAperturas(17), _
                           iPersonas(7), iPersonas(8), dNumAperturas(19), dNumAperturas(18), "", "", "", "", "", "", "", "", "", dNumAperturas(20), 0D, 0D, 0D, 0D)
@@ -364,7 +364,7 @@ Partial Public Class SalesReports3
                             dImporte2(i) += dNumAperturas(17) 'Deposito
                         End If
                         dTotalCaja = dTotalCaja + dImporte2(i)
-                        TablaFormasPago.axfs(i, zSQL.FechaMinima(), dImporte2(i), 0D, 0D, 0, 0, 0, sConcepto2(i), "", "", 0D)
+                        TablaFormasPago.AddFpRow(i, zSQL.FechaMinima(), dImporte2(i), 0D, 0D, 0, 0, 0, sConcepto2(i), "", "", 0D)
                     End If
                 Next
 
@@ -376,7 +376,7 @@ Partial Public Class SalesReports3
                     sConcepto2(1) = Traducs.Traducs.Traduc(6762)
                     dImporte2(1) = dNumAperturas(17) 'Deposito
                     dTotalCaja = dTotalCaja + dImporte2(1)
-                    TablaFormasPago.axfs(i, zSQL.FechaMinima(), dImporte2(1), 0D, 0D, 0, 0, 0, sConcepto2(1), "", "", 0D)
+                    TablaFormasPago.AddFpRow(i, zSQL.FechaMinima(), dImporte2(1), 0D, 0D, 0, 0, 0, sConcepto2(1), "", "", 0D)
                 End If
 
                 'Calculamos el Desglose de la Cuadratura FP (Arqueo)
@@ -399,7 +399,7 @@ Partial Public Class SalesReports3
                         sFormaPago = PaymentFormNames.FindPaymentMethod(drFila.FormaPago)
                         sFormas(drFila.FormaPago) = sFormaPago
                         r += 1
-                        TablaIvas.axgc(r, zSQL.FechaMinima(), drFila.Importe, 0D, 0D, drFila.FormaPago, 0, 0, sFormaPago, "", "", 0D)
+                        TablaIvas.AddIvaRow(r, zSQL.FechaMinima(), drFila.Importe, 0D, 0D, drFila.FormaPago, 0, 0, sFormaPago, "", "", 0D)
                     End If
                 Next
 
@@ -423,7 +423,7 @@ Partial Public Class SalesReports3
                         ' computed gives 20. A form that is only counted shows its full counted
                         ' amount.
                         dSubtotal = dImportes(c) - dImporte2(c)
-                        TablaDependientes.axgm(c, zSQL.FechaMinima(), dSubtotal, 0D, 0D, 0, 0, 0, sFormaC, "", "", 0D)
+                        TablaDependientes.AddDeparPlusRow(c, zSQL.FechaMinima(), dSubtotal, 0D, 0D, 0, 0, 0, sFormaC, "", "", 0D)
                     End If
 
                 Next

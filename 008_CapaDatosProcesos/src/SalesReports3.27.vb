@@ -253,7 +253,7 @@ Partial Public Class SalesReports3
                     ' numFila counts only appended rows, so row numbers stay consecutive when rows
                     ' are merged.
                     numFila += 1
-                    DeparPlus_dt.AgregarCursor(numFila, CapaUtil.zSQL.FechaMinima(), dr.Total_Documento, numHora, 0, dr.Operaciones, 0, 0, numHora, nombGrupo, "", 0)
+                    DeparPlus_dt.AddDeparPlusRow(numFila, CapaUtil.zSQL.FechaMinima(), dr.Total_Documento, numHora, 0, dr.Operaciones, 0, 0, numHora, nombGrupo, "", 0)
                 End If
             Next
             Dim strMensaje As String = ""

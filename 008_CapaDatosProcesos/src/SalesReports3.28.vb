@@ -97,11 +97,11 @@ Partial Public Class SalesReports3
                             If ImporteEntrada(j) <> 0 Then
                                 ' Con numbers the rows in sequence across all terminals.
                                 Con += 1
-                                ListingTable.Add(Con, CapaUtil.zSQL.FechaMinima(), ImporteEntrada(j), 0, Terminal, ContadorConceptos(j), 0, 0, 0, 0, 0, 0, NumeroEntradas(j), 0, 0, 0, 0, DescripcioNCoNCeptos(j), "", "", "", "", "", "", "", "", "")
+                                ListingTable.AddGeneralRow(Con, CapaUtil.zSQL.FechaMinima(), ImporteEntrada(j), 0, Terminal, ContadorConceptos(j), 0, 0, 0, 0, 0, 0, NumeroEntradas(j), 0, 0, 0, 0, DescripcioNCoNCeptos(j), "", "", "", "", "", "", "", "", "")
                             End If
                             If ImporteSalida(j) <> 0 Then
                                 Con += 1
-                                ListingTable.Add(Con, CapaUtil.zSQL.FechaMinima(), 0, ImporteSalida(j), Terminal, ContadorConceptos(j), 0, 0, 0, 0, 0, 0, NumeroSalidas(j), 0, 0, 0, 0, DescripcioNCoNCeptos(j), "", "", "", "", "", "", "", "", "")
+                                ListingTable.AddGeneralRow(Con, CapaUtil.zSQL.FechaMinima(), 0, ImporteSalida(j), Terminal, ContadorConceptos(j), 0, 0, 0, 0, 0, 0, NumeroSalidas(j), 0, 0, 0, 0, DescripcioNCoNCeptos(j), "", "", "", "", "", "", "", "", "")
                             End If
                         End If
                     Next
@@ -166,11 +166,11 @@ Partial Public Class SalesReports3
                 If ContadorConceptos(j) > 0 Then
                     If ImporteEntrada(j) <> 0 Then
                         Con += 1
-                        ListingTable.Add(Con, CapaUtil.zSQL.FechaMinima(), ImporteEntrada(j), 0, Terminal, ContadorConceptos(j), 0, 0, 0, 0, 0, 0, NumeroEntradas(j), 0, 0, 0, 0, DescripcioNCoNCeptos(j), "", "", "", "", "", "", "", "", "")
+                        ListingTable.AddGeneralRow(Con, CapaUtil.zSQL.FechaMinima(), ImporteEntrada(j), 0, Terminal, ContadorConceptos(j), 0, 0, 0, 0, 0, 0, NumeroEntradas(j), 0, 0, 0, 0, DescripcioNCoNCeptos(j), "", "", "", "", "", "", "", "", "")
                     End If
                     If ImporteSalida(j) <> 0 Then
                         Con += 1
-                        ListingTable.Add(Con, CapaUtil.zSQL.FechaMinima(), 0, ImporteSalida(j), Terminal, ContadorConceptos(j), 0, 0, 0, 0, 0, 0, NumeroSalidas(j), 0, 0, 0, 0, DescripcioNCoNCeptos(j), "", "", "", "", "", "", "", "", "")
+                        ListingTable.AddGeneralRow(Con, CapaUtil.zSQL.FechaMinima(), 0, ImporteSalida(j), Terminal, ContadorConceptos(j), 0, 0, 0, 0, 0, 0, NumeroSalidas(j), 0, 0, 0, 0, DescripcioNCoNCeptos(j), "", "", "", "", "", "", "", "", "")
                     End If
                 End If
             Next

@@ -96,7 +96,7 @@ Partial Public Class SalesReports3
                         If Bases_IVA(x) <> 0 Then
                             ' The slot index is used as the line key and restarts at 0 for each
                             ' terminal.
-                            Dt_ResumenIVA.Insertar(x, CapaUtil.zSQL.FechaMinima, Porcentajes_IVA(x), Bases_IVA(x), Cuotas_IVA(x), 0, 0, 0, NombreImpuesto, " ", " ", Term)
+                            Dt_ResumenIVA.AddIvaRow(x, CapaUtil.zSQL.FechaMinima, Porcentajes_IVA(x), Bases_IVA(x), Cuotas_IVA(x), 0, 0, 0, NombreImpuesto, " ", " ", Term)
                         End If
                     Next
                     For x As Integer = 0 To 99
@@ -164,7 +164,7 @@ Partial Public Class SalesReports3
             ' no rows, nothing is inserted.
             For x As Integer = 0 To 99
                 If Bases_IVA(x) <> 0 Then
-                    Dt_ResumenIVA.Insertar(x, CapaUtil.zSQL.FechaMinima, Porcentajes_IVA(x), Bases_IVA(x), Cuotas_IVA(x), 0, 0, 0, NombreImpuesto, " ", " ", Term)
+                    Dt_ResumenIVA.AddIvaRow(x, CapaUtil.zSQL.FechaMinima, Porcentajes_IVA(x), Bases_IVA(x), Cuotas_IVA(x), 0, 0, 0, NombreImpuesto, " ", " ", Term)
                 End If
             Next
             Dim Descripcion As String

@@ -257,7 +257,7 @@ Partial Public Class SalesReports3
 
                     For index = 0 To 99
                         If vatBases(index) <> Decimal.Zero Then
-                            TablaIva.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
+                            TablaIva.AddIvaRow(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -287,7 +287,7 @@ Partial Public Class SalesReports3
 
                     For index = 1 To 99
                         If paymentCodes(index) > 0 Then
-                            TablaFormasPago.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
+                            TablaFormasPago.AddFpRow(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -399,7 +399,7 @@ Partial Public Class SalesReports3
             ' terminal 0 can be summarised.
             For index = 0 To 99
                 If vatBases(index) <> Decimal.Zero Then
-                    TablaIva.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
+                    TablaIva.AddIvaRow(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
                 End If
             Next
 
@@ -418,7 +418,7 @@ Partial Public Class SalesReports3
 
             For index = 1 To 99
                 If paymentCodes(index) > 0 Then
-                    TablaFormasPago.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
+                    TablaFormasPago.AddFpRow(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
                 End If
             Next
 

@@ -77,7 +77,7 @@ Partial Public Class SalesReports3
                         ' A slot whose bases net out to exactly zero is skipped, so no summary
                         ' line is written for it.
                         If importes(h) <> 0 Then
-                            tablaIva.AnadirFila(h, zSQL.FechaMinima, bases(h), importes(h), iva(h), 0, 0, 0, NombreImpuesto, " ", " ", UltimoTerminal)
+                            tablaIva.AddIvaRow(h, zSQL.FechaMinima, bases(h), importes(h), iva(h), 0, 0, 0, NombreImpuesto, " ", " ", UltimoTerminal)
                         End If
                         h = h + 1
                     Loop While h <= 99
@@ -176,7 +176,7 @@ Partial Public Class SalesReports3
             ' no rows, every slot is zero and nothing is added.
             Dim j As Integer = 0
             Do
-                If importes(j) <> 0 Then tablaIva.AnadirFila(j, zSQL.FechaMinima, bases(j), importes(j), iva(j), 0, 0, 0, NombreImpuesto, " ", " ", UltimoTerminal)
+                If importes(j) <> 0 Then tablaIva.AddIvaRow(j, zSQL.FechaMinima, bases(j), importes(j), iva(j), 0, 0, 0, NombreImpuesto, " ", " ", UltimoTerminal)
                 j = j + 1
             Loop While j <= 99
 

@@ -312,7 +312,7 @@ Partial Public Class SalesReports3
 
                     mStrNombreEmpleado = EmployeeMaintenance.ObtenerNombreEmpleado(SBDr.Empleado)
 
-                    ListingTable.AddListingRow(mintLineasSub, dr.Fecha, dr.Terminal, dr.Num_Concepto, dr.FormaPago, SBDr.Importe, SBDr.Cod_Cliente, SBDr.Empleado, 0, 0, 0, 0, 0, 0, 0, 0, 0, dr.Concepto, SBDr.Num_Documento, SBDr.Descripcion, mStrNombreFiscal, SBDr.DescripcionFP, mStrNumerosTerm, mStrNombreEmpleado, "", "", "")
+                    ListingTable.AddGeneralRow(mintLineasSub, dr.Fecha, dr.Terminal, dr.Num_Concepto, dr.FormaPago, SBDr.Importe, SBDr.Cod_Cliente, SBDr.Empleado, 0, 0, 0, 0, 0, 0, 0, 0, 0, dr.Concepto, SBDr.Num_Documento, SBDr.Descripcion, mStrNombreFiscal, SBDr.DescripcionFP, mStrNumerosTerm, mStrNombreEmpleado, "", "", "")
                 Next
 
             Next
@@ -331,7 +331,7 @@ Partial Public Class SalesReports3
                         ' Only methods with a positive value in SumImporteFP produce a summary
                         ' row.
                         If SumImporteFP(i1) > 0 Then
-                            PaymentSummaryTable.AddPaymentSummaryRow(CDec(i1), zSQL.FechaMinima(), SumImporteFP(i1), impEntrada(i1), 0, 0, 0, 0, dwDesFormaPago(i1), " ", " ", varSumImporteFPTerm)
+                            PaymentSummaryTable.AddFpRow(CDec(i1), zSQL.FechaMinima(), SumImporteFP(i1), impEntrada(i1), 0, 0, 0, 0, dwDesFormaPago(i1), " ", " ", varSumImporteFPTerm)
                         End If
                     Next
                     For j1 = 1 To 99 Step 1
@@ -357,7 +357,7 @@ Partial Public Class SalesReports3
             ' terminal's summary is written here.
             For ind = 1 To 99
                 If SumImporteFP(ind) > 0 Then
-                    PaymentSummaryTable.AddPaymentSummaryRow(CDec(ind), zSQL.FechaMinima(), SumImporteFP(ind), impEntrada(ind), 0, 0, 0, 0, dwDesFormaPago(ind), " ", " ", varSumImporteFPTerm)
+                    PaymentSummaryTable.AddFpRow(CDec(ind), zSQL.FechaMinima(), SumImporteFP(ind), impEntrada(ind), 0, 0, 0, 0, dwDesFormaPago(ind), " ", " ", varSumImporteFPTerm)
                 End If
             Next
 

@@ -346,7 +346,7 @@ Partial Public Class SalesReports3
                 If tipo = 3 Then
                     cadtipo = AppState.GeneralParams.Agrupacion3
                 End If
-                dtListado.AddListadoRow(linea, CapaUtil.zSQL.FechaMinima, Unidades, Total_Con_Rec_Dto, 0, cd(cPLU), tipo, 0, cdescr(cPLU), cadtipo, "", 0)
+                dtListado.AddDeparPlusRow(linea, CapaUtil.zSQL.FechaMinima, Unidades, Total_Con_Rec_Dto, 0, cd(cPLU), tipo, 0, cdescr(cPLU), cadtipo, "", 0)
                 TotalGeneral = TotalGeneral + Total_Con_Rec_Dto
                 Unidades = 0
                 Total_Con_Rec_Dto = 0

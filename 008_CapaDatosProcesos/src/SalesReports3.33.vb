@@ -332,7 +332,7 @@ Partial Public Class SalesReports3
                     PVPUni = drLinea.Unidades * drLinea.Precio
                     PVPUni = PVPUni + drLinea.Suplemento
 
-                    TablaGeneral.axgx(NumeroNotas, zSQL.FechaMinima, PLUAnt, PVPUni, drLinea.Dto1_Importe, drLinea.Total_Linea, drLinea.Unidades, PLU_Aux_CombinadoAnt, 0, 0, 0, 0, 0, 0, 0, 0, 0, Descripcion, "", "", "", "", "", "", "", "", "")
+                    TablaGeneral.AddGeneralRow(NumeroNotas, zSQL.FechaMinima, PLUAnt, PVPUni, drLinea.Dto1_Importe, drLinea.Total_Linea, drLinea.Unidades, PLU_Aux_CombinadoAnt, 0, 0, 0, 0, 0, 0, 0, 0, 0, Descripcion, "", "", "", "", "", "", "", "", "")
                 End If
             Next
 

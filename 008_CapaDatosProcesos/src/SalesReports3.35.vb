@@ -404,7 +404,7 @@ Partial Public Class SalesReports3
                     Next
                     ' NumVeces numbers output rows in sequence across all agents, starting at 1.
                     NumVeces = NumVeces + 1
-                    TablaComisiones.axjo(NumVeces, vComisionamostrar(i), vNombrecomercial(i), "", 0, vDescripcionarticulo(j), vDescriRecortada(j), TotalVenta, vPorcentajecomisionDescri(j), TotalUnidades, 0, 0)
+                    TablaComisiones.AddComisionesRow(NumVeces, vComisionamostrar(i), vNombrecomercial(i), "", 0, vDescripcionarticulo(j), vDescriRecortada(j), TotalVenta, vPorcentajecomisionDescri(j), TotalUnidades, 0, 0)
                     ' The sums reset for each pair, so each output row carries only its own PLU's
                     ' figures.
                     TotalVenta = 0

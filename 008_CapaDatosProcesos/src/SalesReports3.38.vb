@@ -394,7 +394,7 @@ Public Class SalesReports3
                         End If
                         ' The scan above finds this row again by NumericoInt5 and Fecha, so the
                         ' key and the day must stay in the arguments that fill those fields.
-                        TablaGeneral.axgx(aa_LinIni, aa_DiaAnt, f, 0, 0, 0, 0, 0, 0, 0, 0, 0, i, aa_DiaSemana, 0, 0, CInt(aa_TotAnt), aa_TerAnt, "", "", "", "", "", "", "", "", "")
+                        TablaGeneral.AddGeneralRow(aa_LinIni, aa_DiaAnt, f, 0, 0, 0, 0, 0, 0, 0, 0, 0, i, aa_DiaSemana, 0, 0, CInt(aa_TotAnt), aa_TerAnt, "", "", "", "", "", "", "", "", "")
                     End If
                     ' Both running totals are reset after storing, so the current row below starts
                     ' the next group.
@@ -459,7 +459,7 @@ Public Class SalesReports3
                     If aa_DiaAnt.DayOfWeek = DayOfWeek.Sunday Then
                         aa_DiaSemana = 7
                     End If
-                    TablaGeneral.axgx(aa_LinIni, aa_DiaAnt, f, 0, 0, 0, 0, 0, 0, 0, 0, 0, i, aa_DiaSemana, 0, 0, CInt(aa_TotAnt), aa_TerAnt, "", "", "", "", "", "", "", "", "")
+                    TablaGeneral.AddGeneralRow(aa_LinIni, aa_DiaAnt, f, 0, 0, 0, 0, 0, 0, 0, 0, 0, i, aa_DiaSemana, 0, 0, CInt(aa_TotAnt), aa_TerAnt, "", "", "", "", "", "", "", "", "")
                 End If
             End If
 

@@ -348,7 +348,7 @@ Partial Class SalesReports3
                         ' The finished day is written before the current row is added, so the
                         ' current row counts toward its own date. The trailing zeros and empty
                         ' strings fill columns this report leaves unused.
-                        Dt.DtTotalVentas_Add(NumeroFila, FechaAnterior, Total, Tickets, TotalFacturadoAlbaran, TotalAlbaran, TotalTaras, TotalRectificativa, 0, 0, 0, 0, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
+                        Dt.AddGeneralRow(NumeroFila, FechaAnterior, Total, Tickets, TotalFacturadoAlbaran, TotalAlbaran, TotalTaras, TotalRectificativa, 0, 0, 0, 0, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
                         Total = 0
                         Tickets = 0
                         TotalFacturadoAlbaran = 0
@@ -387,7 +387,7 @@ Partial Class SalesReports3
             ' nothing is added.
             If FechaAnterior > CDate("01/01/1500") Then
                 NumeroFila += 1
-                Dt.DtTotalVentas_Add(NumeroFila, FechaAnterior, Total, Tickets, TotalFacturadoAlbaran, TotalAlbaran, TotalTaras, TotalRectificativa, 0, 0, 0, 0, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
+                Dt.AddGeneralRow(NumeroFila, FechaAnterior, Total, Tickets, TotalFacturadoAlbaran, TotalAlbaran, TotalTaras, TotalRectificativa, 0, 0, 0, 0, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
             End If
 
             If ParametroSQL("HayQueNumerarDos") Then

@@ -353,7 +353,7 @@ Partial Public Class SalesReports3
                     ' The slot index becomes the row key, and empty slots are skipped.
                     For ibase = 0 To 99
                         If GrupoBaseFp(ibase) <> 0 Then
-                            Me.TablaResumenIva.AddResumenIvaRow(ibase, zSQL.FechaMinima(), GrupoIvaFp(ibase), GrupoBaseFp(ibase), GrupoImporteIvaFp(ibase), 0, 0, 0, NombreImpuesto, " ", " ", iTerminal)
+                            Me.TablaResumenIva.AddIvaRow(ibase, zSQL.FechaMinima(), GrupoIvaFp(ibase), GrupoBaseFp(ibase), GrupoImporteIvaFp(ibase), 0, 0, 0, NombreImpuesto, " ", " ", iTerminal)
                         End If
                     Next
 
@@ -397,7 +397,7 @@ Partial Public Class SalesReports3
 
                         If FpPrimraFp(iFp) <= 0 Then Continue For
 
-                        Me.TablaResumenFp.AddResumenFpRow(iFp, zSQL.FechaMinima(), FpPrimraFp(iFp), BaseResumen128(iFp), 0, FpNumero(iFp), 0, 0, FpDescipcion(iFp), " ", " ", iTerminal)
+                        Me.TablaResumenFp.AddFpRow(iFp, zSQL.FechaMinima(), FpPrimraFp(iFp), BaseResumen128(iFp), 0, FpNumero(iFp), 0, 0, FpDescipcion(iFp), " ", " ", iTerminal)
                     Next iFp
 
                     ' Pasamos Resto
@@ -406,7 +406,7 @@ Partial Public Class SalesReports3
                         ' carries what the payments do not cover. Documents totalling 120.00 with
                         ' payments of 100.00 give 20.00, and overpayment gives a negative amount.
                         TotaBaseIvaFp = IvaGrande - Fp
-                        Me.TablaResumenFp.AddResumenFpRow(100, zSQL.FechaMinima(), 0, TotaBaseIvaFp, 0, 0, 0, 0, Traduc(5889), " ", " ", iTerminal)
+                        Me.TablaResumenFp.AddFpRow(100, zSQL.FechaMinima(), 0, TotaBaseIvaFp, 0, 0, 0, 0, Traduc(5889), " ", " ", iTerminal)
                     End If
 
                     IvaGrande = 0
@@ -536,7 +536,7 @@ Partial Public Class SalesReports3
             ' iTerminal stays 0 and every slot is empty, so no tax rows are added.
             For IBase = 0 To 99
                 If GrupoBaseFp(IBase) <> 0 Then
-                    Me.TablaResumenIva.AddResumenIvaRow(IBase, zSQL.FechaMinima(), GrupoIvaFp(IBase), GrupoBaseFp(IBase), GrupoImporteIvaFp(IBase), 0, 0, 0, NombreImpuesto, " ", " ", iTerminal)
+                    Me.TablaResumenIva.AddIvaRow(IBase, zSQL.FechaMinima(), GrupoIvaFp(IBase), GrupoBaseFp(IBase), GrupoImporteIvaFp(IBase), 0, 0, 0, NombreImpuesto, " ", " ", iTerminal)
                 End If
             Next
 
@@ -568,14 +568,14 @@ Partial Public Class SalesReports3
 
             For iFp = 1 To 99
                 If FpPrimraFp(iFp) <= 0 Then Continue For
-                Me.TablaResumenFp.AddResumenFpRow(iFp, zSQL.FechaMinima(), FpPrimraFp(iFp), BaseResumen128(iFp), 0, FpNumero(iFp), 0, 0, FpDescipcion(iFp), " ", " ", iTerminal)
+                Me.TablaResumenFp.AddFpRow(iFp, zSQL.FechaMinima(), FpPrimraFp(iFp), BaseResumen128(iFp), 0, FpNumero(iFp), 0, 0, FpDescipcion(iFp), " ", " ", iTerminal)
             Next iFp
 
             ' Pasamos Resto
             If Fp <> IvaGrande Then
                 ' Same remainder rule as inside the loop, applied to the last terminal.
                 TotaBaseIvaFp = IvaGrande - Fp
-                Me.TablaResumenFp.AddResumenFpRow(100, zSQL.FechaMinima(), 0, TotaBaseIvaFp, 0, 0, 0, 0, Traduc(5889), " ", " ", iTerminal)
+                Me.TablaResumenFp.AddFpRow(100, zSQL.FechaMinima(), 0, TotaBaseIvaFp, 0, 0, 0, 0, Traduc(5889), " ", " ", iTerminal)
             End If
 
 

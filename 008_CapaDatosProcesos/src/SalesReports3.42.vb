@@ -238,7 +238,7 @@ Partial Public Class SalesReports3
 
                         'Ponemos las cantidades del sumatorio del camarero:
                         Idg = Idg + 1
-                        TablaDeparPlus.AgregarClienteTemporal(Idg, zSQL.FechaMinima, TotUnidades, TotImporte, MiCamarero, CInt(arrDepartamentos(I1)), 0, 0, arrDenDep(I1), MiNomCam, "", 0)
+                        TablaDeparPlus.AddDeparPlusRow(Idg, zSQL.FechaMinima, TotUnidades, TotImporte, MiCamarero, CInt(arrDepartamentos(I1)), 0, 0, arrDenDep(I1), MiNomCam, "", 0)
                         Total_General = Total_General + TotImporte
                         'Lo inicializamos
                         TotUnidades = 0
@@ -301,7 +301,7 @@ Partial Public Class SalesReports3
                 ' so it is written here.
                 If MiCamarero > 0 Then
                     Idg = Idg + 1
-                    TablaDeparPlus.AgregarClienteTemporal(Idg, zSQL.FechaMinima, TotUnidades, TotImporte, MiCamarero, CInt(arrDepartamentos(I1)), 0, 0, arrDenDep(I1), MiNomCam, "", 0)
+                    TablaDeparPlus.AddDeparPlusRow(Idg, zSQL.FechaMinima, TotUnidades, TotImporte, MiCamarero, CInt(arrDepartamentos(I1)), 0, 0, arrDenDep(I1), MiNomCam, "", 0)
                     Total_General = Total_General + TotImporte
 
                     'Inicializamos

@@ -154,7 +154,7 @@ Partial Public Class SalesReports3
                     UnidadesPLU = UnidadesPLU + Row.Unidades
                 Next Row
                 ' The first argument is the PLU's position, 0-based, in the order found above.
-                ClsListado.InsertarListado(CDec(Plu1), zSQL.FechaMinima(), UnidadesPLU, 0, Plus(Plu1), 0, 0, 0, Nombre(Plu1), "", "", 0)
+                ClsListado.AddDeparPlusRow(CDec(Plu1), zSQL.FechaMinima(), UnidadesPLU, 0, Plus(Plu1), 0, 0, 0, Nombre(Plu1), "", "", 0)
                 ' The accumulator must be cleared after each insert, or the next PLU would carry
                 ' these units.
                 UnidadesPLU = 0
@@ -263,7 +263,7 @@ Partial Public Class SalesReports3
             Else
                 NumPacks = 0
             End If
-            ClsTotalListado.InsertarTotal(1, zSQL.FechaMinima(), NumPacks, 0, 0, 0, 0, 0, "TOTAL PACKS", "", "", 0)
+            ClsTotalListado.AddDeparPlusRow(1, zSQL.FechaMinima(), NumPacks, 0, 0, 0, 0, 0, "TOTAL PACKS", "", "", 0)
 
             'mostramos filtro
             Dim DescParam As String = ""
@@ -487,7 +487,7 @@ Partial Public Class SalesReports3
                             ' Camp numbers the output rows from 1, consecutively across all
                             ' drivers.
                             Camp = Camp + 1
-                            ClsListado.InsertarComision(Camp, FechaAnt, TerminalFila, Repartidor, Total_ConRecDtoFiltrado, TotalComisionFiltrado, _
+                            ClsListado.AddGeneralRow(Camp, FechaAnt, TerminalFila, Repartidor, Total_ConRecDtoFiltrado, TotalComisionFiltrado, _
                                                0, 0, _
                                                0, 0, 0, 0, _
                                                0, 0, 0, 0, 0, _

@@ -156,7 +156,7 @@ Public Class SalesReports3
                         ' DescTerminal still belong to the previous type. One row is written per
                         ' type even when the group spans several terminals, and it carries the
                         ' description from the group's last row.
-                        DsInf1.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
+                        DsInf1.AddGeneralRow(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
                         0, 0, 0, 0, 0, 0, 0, 0, xTipoDoc, 0, 0, 0, 0, "", "", DescTerminal, "", "",
                         "", "", "", "", "")
                         xBase = 0
@@ -166,7 +166,7 @@ Public Class SalesReports3
                         For zNum = 0 To 99
                             If zBase(zNum) <> 0 Then
                                 xRegistroIva = xRegistroIva + 1
-                                DsIVA.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
+                                DsIVA.AddIvaRow(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
                             End If
                         Next zNum
                         ' Clearing every slot keeps rates and amounts from carrying into the next
@@ -286,7 +286,7 @@ Public Class SalesReports3
             ' ----- Impresion del Resumen Diario -----
             If xTipoDoc > 0 Then
                 xRegistro = xRegistro + 1
-                DsInf1.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
+                DsInf1.AddGeneralRow(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
                 0, 0, 0, 0, 0, 0, 0, 0, xTipoDoc, 0, 0, 0, 0, "", "", DescTerminal, "", "",
                 "", "", "", "", "")
                 xBase = 0
@@ -294,7 +294,7 @@ Public Class SalesReports3
                 For zNum = 0 To 99
                     If zBase(zNum) <> 0 Then
                         xRegistroIva = xRegistroIva + 1
-                        DsIVA.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
+                        DsIVA.AddIvaRow(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
                     End If
                 Next zNum
                 For xRegIva = 0 To 99
@@ -394,7 +394,7 @@ Public Class SalesReports3
                 For xRecorreFp = 1 To 99
                     If zImporte(xRecorreFp) > 0 Then
                         xRegistroFp = xRegistroFp + 1
-                        DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                        DsInf3.AddFpRow(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                            zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                     End If
                 Next xRecorreFp
@@ -439,7 +439,7 @@ Public Class SalesReports3
             For xRecorreFp = 1 To 99
                 If zImporte(xRecorreFp) > 0 Then
                     xRegistroFp = xRegistroFp + 1
-                    DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                    DsInf3.AddFpRow(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                       zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                 End If
             Next xRecorreFp
@@ -463,7 +463,7 @@ Public Class SalesReports3
                 For xRecorreFp = 1 To 99
                     If zImporte(xRecorreFp) > 0 Then
                         xRegistroFp = xRegistroFp + 1
-                        DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                        DsInf3.AddFpRow(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                            zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                     End If
                 Next xRecorreFp
@@ -493,7 +493,7 @@ Public Class SalesReports3
             For xRecorreFp = 1 To 99
                 If zImporte(xRecorreFp) > 0 Then
                     xRegistroFp = xRegistroFp + 1
-                    DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                    DsInf3.AddFpRow(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                       zImporte(xRecorreFp), 0, 0, 9, zDescr(xRecorreFp), " ", " ", 0)
                 End If
             Next xRecorreFp

@@ -138,7 +138,7 @@ Partial Public Class SalesReports3
                     'Esta intervalo horario no existe, lo grabo
                     nNumeroFila = nNumeroFila + 1
 
-                    DeparPlus_dt.axgm(nNumeroFila, zSQL.FechaMinima, drCabeceras.Total_Documento, cIntervaloHora, 0, CInt(drCabeceras.Operaciones), 0, 0, cIntervaloHora, cDescripcionFiltrada, "", 0)
+                    DeparPlus_dt.AddDeparPlusRow(nNumeroFila, zSQL.FechaMinima, drCabeceras.Total_Documento, cIntervaloHora, 0, CInt(drCabeceras.Operaciones), 0, 0, cIntervaloHora, cDescripcionFiltrada, "", 0)
                 End If
             Next
 

@@ -311,7 +311,7 @@ Partial Public Class SalesReports3
 
                     For BoCont As Integer = 0 To 99
                         If VBase(BoCont) <> 0 Then
-                            _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, NombreImpuesto, " ", " ", VTerminal)
+                            _NewTablaGlobalIva.AddIvaRow(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, NombreImpuesto, " ", " ", VTerminal)
                         End If
                     Next
 
@@ -341,7 +341,7 @@ Partial Public Class SalesReports3
                     ' never output, which is why the reset loop below also starts at 1.
                     For ContFPG2 As Integer = 1 To 99
                         If VCodigoFpago(ContFPG2) > 0 Then
-                            _NewTablaGlobalFp.InsertarFila(CInt(ContFPG2), zSQL.FechaMinima, VCodigoFpago(ContFPG2), VImporteTipoFpago(ContFPG2), 0, VContTipoFpago(ContFPG2), 0, 0, VDescripcionTratadaGlobal(ContFPG2), " ", " ", VTerminal)
+                            _NewTablaGlobalFp.AddFpRow(CInt(ContFPG2), zSQL.FechaMinima, VCodigoFpago(ContFPG2), VImporteTipoFpago(ContFPG2), 0, VContTipoFpago(ContFPG2), 0, 0, VDescripcionTratadaGlobal(ContFPG2), " ", " ", VTerminal)
                         End If
                     Next
                     For ContFPG2 As Integer = 1 To 99
@@ -448,7 +448,7 @@ Partial Public Class SalesReports3
             ' runs for Terminal = 0.
             For BoCont As Integer = 0 To 99
                 If VBase(BoCont) <> 0 Then
-                    _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, NombreImpuesto, " ", " ", VTerminal)
+                    _NewTablaGlobalIva.AddIvaRow(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, NombreImpuesto, " ", " ", VTerminal)
                 End If
             Next
 
@@ -465,7 +465,7 @@ Partial Public Class SalesReports3
 
             For ContFPG2 As Integer = 1 To 99
                 If VCodigoFpago(ContFPG2) > 0 Then
-                    _NewTablaGlobalFp.InsertarFila(CInt(ContFPG2), zSQL.FechaMinima, VCodigoFpago(ContFPG2), VImporteTipoFpago(ContFPG2), 0, VContTipoFpago(ContFPG2), 0, 0, VDescripcionTratadaGlobal(ContFPG2), " ", " ", VTerminal)
+                    _NewTablaGlobalFp.AddFpRow(CInt(ContFPG2), zSQL.FechaMinima, VCodigoFpago(ContFPG2), VImporteTipoFpago(ContFPG2), 0, VContTipoFpago(ContFPG2), 0, 0, VDescripcionTratadaGlobal(ContFPG2), " ", " ", VTerminal)
                 End If
             Next
 

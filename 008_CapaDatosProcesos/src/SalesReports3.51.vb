@@ -451,7 +451,7 @@ Partial Public Class SalesReports3
             ' AddCajaRow takes its values by position. Entradas(19) follows aNumeracion(8),
             ' Entradas(18) comes before the blank strings and Entradas(20) comes after them, so
             ' any reordering shifts report columns.
-            dtCaja.AddCajaRow(1, zSQL.FechaMinima, Entradas(1), Entradas(4), Entradas(7), Entradas(10), Entradas(11),
+            dtCaja.AddGeneral1Row(1, zSQL.FechaMinima, Entradas(1), Entradas(4), Entradas(7), Entradas(10), Entradas(11),
                        Entradas(12), Entradas(13), Entradas(14), Entradas(15), Entradas(16),
                        aNumeracion(1), aNumeracion(2), aNumeracion(3), aNumeracion(4), aNumeracion(5), aNumeracion(6),
                        Entradas(17), aNumeracion(7), aNumeracion(8), Entradas(19), Entradas(18), "", "", "", "", "", "", "", "", "", Entradas(20),
@@ -481,7 +481,7 @@ Partial Public Class SalesReports3
                     End If
 
                     Salidas += aImportes(i)
-                    dtDesgloseCaja.AddDesgloseCajaRow(i, zSQL.FechaMinima, aImportes(i), 0, 0, 0, 0, 0, aDescripcion(i), "", "", 0)
+                    dtDesgloseCaja.AddFpRow(i, zSQL.FechaMinima, aImportes(i), 0, 0, 0, 0, 0, aDescripcion(i), "", "", 0)
                 End If
             Next
 
@@ -493,7 +493,7 @@ Partial Public Class SalesReports3
                 aDescripcion(1) = Traducs.Traducs.Traduc(6762)
                 aImportes(1) = Entradas(17)
                 Salidas += aImportes(1)
-                dtDesgloseCaja.AddDesgloseCajaRow(i, zSQL.FechaMinima, aImportes(1), 0, 0, 0, 0, 0, aDescripcion(1), "", "", 0)
+                dtDesgloseCaja.AddFpRow(i, zSQL.FechaMinima, aImportes(1), 0, 0, 0, 0, 0, aDescripcion(1), "", "", 0)
             End If
 
             Dim aCantidad(99) As Decimal
@@ -512,7 +512,7 @@ Partial Public Class SalesReports3
                     Dim Descripcion As String = PaymentFormNames.FindPaymentMethod(drArq.FormaPago)
                     aDescCaja(CInt(drArq.FormaPago)) = Descripcion
                     Numero += 1
-                    dtArqueo.AddArqueoRow(Numero, zSQL.FechaMinima, drArq.Importe, 0, 0, CInt(drArq.FormaPago), 0, 0, Descripcion, "", "", 0)
+                    dtArqueo.AddIvaRow(Numero, zSQL.FechaMinima, drArq.Importe, 0, 0, CInt(drArq.FormaPago), 0, 0, Descripcion, "", "", 0)
                 End If
             Next
 
@@ -541,7 +541,7 @@ Partial Public Class SalesReports3
                     ' Salidas is reused here and overwritten each pass. Discrepancy is counted
                     ' minus expected: counted 500 against expected 520 gives -20.
                     Salidas = aImportesCaja(i) - aImportes(i)
-                    dtDescuadre.AddDescuadreRow(i, zSQL.FechaMinima, Salidas, 0, 0, 0, 0, 0, Desc, "", "", 0)
+                    dtDescuadre.AddDeparPlusRow(i, zSQL.FechaMinima, Salidas, 0, 0, 0, 0, 0, Desc, "", "", 0)
                 End If
             Next
 

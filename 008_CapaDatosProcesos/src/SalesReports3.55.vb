@@ -238,7 +238,7 @@ Partial Public Class SalesReports3
 
 
                                     NLine += 1
-                                    ReportRows.axgx(NLine, vF3(n2), vivai(m), vbasei(m), vtotal(m), KParaSubt, vF1A, vF2A, vF3A, vF4A, vF5A, vF6A,
+                                    ReportRows.AddGeneralRow(NLine, vF3(n2), vivai(m), vbasei(m), vtotal(m), KParaSubt, vF1A, vF2A, vF3A, vF4A, vF5A, vF6A,
                                             ctienes, 0, 0, 0, 0, vVN, vFP, vDocFin, vSerie, vD(n1), "", "", "", "", "")
 
                                     ctienes = 0
@@ -439,7 +439,7 @@ Partial Public Class SalesReports3
                     If vqiva(m) Then
 
                         NLine += 1
-                        ReportRows.axgx(NLine, vF3(n2), vivai(m), vbasei(m), vtotal(m), KParaSubt, vF1A1, vF2A1, vF3A1, vF4A1, vF5A1, vF6A1,
+                        ReportRows.AddGeneralRow(NLine, vF3(n2), vivai(m), vbasei(m), vtotal(m), KParaSubt, vF1A1, vF2A1, vF3A1, vF4A1, vF5A1, vF6A1,
                                     ctienes1, 0, 0, 0, 0, vVN, vFP, vDocFin, vSerie, vD(n1), "", "", "", "", "")
 
                         ctienes1 = 0
@@ -588,7 +588,7 @@ Partial Public Class SalesReports3
 
         For scev As Integer = 0 To 99
             If vqiva(scev) = True Then
-                VatSummaryTable.axgc(scev, CapaUtil.zSQL.FechaMinima, vbasei(scev), vivai(scev), vtotal(scev), 0, 0, 0, " ", " ", " ", TerminalQ1)
+                VatSummaryTable.AddIvaRow(scev, CapaUtil.zSQL.FechaMinima, vbasei(scev), vivai(scev), vtotal(scev), 0, 0, 0, " ", " ", " ", TerminalQ1)
             End If
         Next
 
@@ -623,7 +623,7 @@ Partial Public Class SalesReports3
             If vFormasPago(KK) > 0 Then
                 Contador += 1
                 vDescFormaPago(KK) = PaymentFormNames.FindPaymentMethod(vFormasPago(KK))
-                PaymentSummaryTable.axfs(Contador, CapaUtil.zSQL.FechaMinima, vNumeroFPago(KK), vImporteFormaPago(KK), vFormasPago(KK), 0, 0, 0, vDescFormaPago(KK), " ", " ", 0)
+                PaymentSummaryTable.AddFpRow(Contador, CapaUtil.zSQL.FechaMinima, vNumeroFPago(KK), vImporteFormaPago(KK), vFormasPago(KK), 0, 0, 0, vDescFormaPago(KK), " ", " ", 0)
 
             End If
         Next
@@ -631,7 +631,7 @@ Partial Public Class SalesReports3
         If vImporteFormaPago(0) <> 0 Then
             Contador += 1
             vDescFormaPago(0) = "Pendiente de Cobro"
-            PaymentSummaryTable.axfs(Contador, CapaUtil.zSQL.FechaMinima, vNumeroFPago(0), vImporteFormaPago(0), 999, 0, 0, 0, vDescFormaPago(0), " ", " ", 0)
+            PaymentSummaryTable.AddFpRow(Contador, CapaUtil.zSQL.FechaMinima, vNumeroFPago(0), vImporteFormaPago(0), 999, 0, 0, 0, vDescFormaPago(0), " ", " ", 0)
         End If
 
         Dim vFP1 As String = ""

@@ -145,7 +145,7 @@ Partial Public Class SalesReports3
                 If terminal <> 0 And Documentos.Terminal <> terminal Then
                     For term1 = 0 To 99
                         If iva_base(term1) <> 0 Then
-                            TablaResumenIva.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
+                            TablaResumenIva.AddIvaRow((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
                         End If
                     Next
 
@@ -182,7 +182,7 @@ Partial Public Class SalesReports3
                     ' accumulated but never written.
                     For term1 = 1 To 99
                         If Forma(term1) > 0 Then
-                            TablaResumenFp.axfs((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
+                            TablaResumenFp.AddFpRow((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
                         End If
                     Next
                     ' Resets the payment accumulators for the next terminal. Index 0 is not
@@ -286,7 +286,7 @@ Partial Public Class SalesReports3
             ' would be summarized.
             For term1 = 0 To 99
                 If iva_base(term1) <> 0 Then
-                    TablaResumenIva.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
+                    TablaResumenIva.AddIvaRow((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
                 End If
             Next
 
@@ -304,7 +304,7 @@ Partial Public Class SalesReports3
             Next
             For term1 = 1 To 99
                 If Forma(term1) > 0 Then
-                    TablaResumenFp.axfs((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
+                    TablaResumenFp.AddFpRow((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
                 End If
             Next
 

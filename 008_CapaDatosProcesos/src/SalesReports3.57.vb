@@ -87,7 +87,7 @@ Partial Public Class SalesReports3
                         If bases(i) <> 0 Then
                             ' Each slot with a base becomes one summary row tagged with Term.
                             ' WriteReportBody selects these rows by terminal.
-                            DtIva.axgc(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, NombreImpuesto, " ", " ", Term)
+                            DtIva.AddIvaRow(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, NombreImpuesto, " ", " ", Term)
                         End If
                     Next
 
@@ -177,7 +177,7 @@ Partial Public Class SalesReports3
             ' slots are written here.
             For i = 0 To 99
                 If bases(i) <> 0 Then
-                    DtIva.axgc(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, NombreImpuesto, " ", " ", Term)
+                    DtIva.AddIvaRow(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, NombreImpuesto, " ", " ", Term)
 
                 End If
             Next

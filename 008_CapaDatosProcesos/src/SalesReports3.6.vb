@@ -235,7 +235,7 @@ Partial Public Class SalesReports3
                 ' 101. They keep main departments first, then auxiliary-only ones.
                 Orden = Orden + 1
 #Disable Warning BC42016
-                DeparPlusTable.AnadirFila(Orden, zSQL.FechaMinima, TUni, TCRD, 0, CInt(ArrDepar(i)), 0, 0, ArrNomDepar(i), "", "", 0)
+                DeparPlusTable.AddDeparPlusRow(Orden, zSQL.FechaMinima, TUni, TCRD, 0, CInt(ArrDepar(i)), 0, 0, ArrNomDepar(i), "", "", 0)
 #Enable Warning BC42016
                 Suma = Suma + TCRD
                 ' Totals are reset per department. Suma keeps the grand total for the percentages.

@@ -90,7 +90,7 @@ Partial Public Class SalesReports3
 
                 ' The date column gets FechaMinima because Fecha is not among the columns fetched.
                 ' Line numbers run 1, 2, 3… in Numero_Documento order.
-                dtInformePropinas.AddDtInformePropinasRow(vNumeroLinea, zSQL.FechaMinima(), oDtDoc.Propina, oDtDoc.Total_Documento, oDtDoc.Total_Con_Propina, 0, 0, 0, oDtDoc.Numero_Documento, sDescripcionTpv, "", oDtDoc.Terminal)
+                dtInformePropinas.AddFpRow(vNumeroLinea, zSQL.FechaMinima(), oDtDoc.Propina, oDtDoc.Total_Documento, oDtDoc.Total_Con_Propina, 0, 0, 0, oDtDoc.Numero_Documento, sDescripcionTpv, "", oDtDoc.Terminal)
 
                 nImportePropinas += oDtDoc.Propina
 

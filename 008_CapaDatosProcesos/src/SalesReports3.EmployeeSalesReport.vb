@@ -228,7 +228,7 @@ Partial Public Class SalesReports3
                         Desc_PLU_Ant = ""
                     End If
 
-                    TablaGeneral.axgx(NumLin, zSQL.FechaMinima(), RowT.Empleado, RowT.Unidades, Tot_Ant_con_Dto, Precio_Unit_Ant, PLU_ant,
+                    TablaGeneral.AddGeneralRow(NumLin, zSQL.FechaMinima(), RowT.Empleado, RowT.Unidades, Tot_Ant_con_Dto, Precio_Unit_Ant, PLU_ant,
                                PLU_Aux_Combinado_Ant, Num_Prop_Ant, PMC, 0, 0, 0, 0, 0, 0, 0,
                                Nom_Emp_Ant, Desc_PLU_Ant, " ", " ", " ", " ", " ", " ", " ", " ")
                 End If

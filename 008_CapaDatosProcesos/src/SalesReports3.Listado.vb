@@ -108,7 +108,7 @@ Partial Public Class SalesReports3
                 If sSerieAnt <> "" Then
                     If oResumenDiarioRow.Serie <> sSerieAnt Then
                         nLineaListado += 1
-                        DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
+                        DtListado.AddGeneralRow(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
                                   sTerminal, sSerieAnt, "", "", "", "", "", "")
                         nB1 = 0
                         nBN = 0
@@ -127,7 +127,7 @@ Partial Public Class SalesReports3
                     ' would duplicate it.
                     If Not bEstaVacio Then
                         nLineaListado += 1
-                        DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
+                        DtListado.AddGeneralRow(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
                                   sTerminal, sSerieAnt, "", "", "", "", "", "")
                         nB1 = 0
                         nBN = 0
@@ -139,7 +139,7 @@ Partial Public Class SalesReports3
                     For nIVA = 0 To 99
                         If aBaseIVA(nIVA) <> 0 Then
                             nLineaIva += 1
-                            DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, NombreImpuesto, sSerieAnt, "", nTerminalAnt)
+                            DtIvas.AddIvaRow(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, NombreImpuesto, sSerieAnt, "", nTerminalAnt)
                         End If
                     Next
                     For nIVA = 0 To 99
@@ -247,7 +247,7 @@ Partial Public Class SalesReports3
             ' An empty result leaves both values at 0, so nothing is written for the last group.
             If nTerminalAnt > 0 AndAlso nTipoAnt > 0 Then
                 nLineaListado += 1
-                DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
+                DtListado.AddGeneralRow(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
                           sTerminal, sSerieAnt, "", "", "", "", "", "")
                 nB1 = 0
                 nBN = 0
@@ -256,7 +256,7 @@ Partial Public Class SalesReports3
                 For nIVA = 0 To 99
                     If aBaseIVA(nIVA) <> 0 Then
                         nLineaIva += 1
-                        DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, NombreImpuesto, sSerieAnt, "", nTerminalAnt)
+                        DtIvas.AddIvaRow(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, NombreImpuesto, sSerieAnt, "", nTerminalAnt)
                     End If
                 Next
                 For nIVA = 0 To 99
@@ -364,7 +364,7 @@ Partial Public Class SalesReports3
                     For nFPX = 1 To 99
                         If aImporteFP(nFPX) > 0 Then
                             nLineaListadoFP = nLineaListadoFP + 1
-                            DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
+                            DtResumenFP.AddFpRow(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
                         End If
                     Next
                     For nFPX = 1 To 99
@@ -414,7 +414,7 @@ Partial Public Class SalesReports3
             For nFPX = 1 To 99
                 If aImporteFP(nFPX) > 0 Then
                     nLineaListadoFP = nLineaListadoFP + 1
-                    DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
+                    DtResumenFP.AddFpRow(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
                 End If
             Next
             For nFPX = 1 To 99
@@ -444,7 +444,7 @@ Partial Public Class SalesReports3
                     For nFPX = 1 To 99
                         If aImporteFP(nFPX) > 0 Then
                             nLineaListadoFP = nLineaListadoFP + 1
-                            DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
+                            DtResumenFP.AddFpRow(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
                         End If
                     Next
                     For nFPX = 1 To 99
@@ -476,7 +476,7 @@ Partial Public Class SalesReports3
             For nFPX = 1 To 99
                 If aImporteFP(nFPX) > 0 Then
                     nLineaListadoFP = nLineaListadoFP + 1
-                    DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 9, aDescFP(nFPX), " ", " ", sTerminalAnt2)
+                    DtResumenFP.AddFpRow(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 9, aDescFP(nFPX), " ", " ", sTerminalAnt2)
                 End If
             Next
 

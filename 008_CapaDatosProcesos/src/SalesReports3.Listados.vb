@@ -89,7 +89,7 @@ Partial Public Class SalesReports3
 
                 ' The arguments are positional, so their order must match AgregarCierreTurno
                 ' exactly. The empty strings fill text columns that this report leaves blank.
-                TablaCierreTurno.AgregarCierreTurno(1, CapaUtil.zSQL.FechaMinima, prmRst(1), prmRst(4), prmRst(7), prmRst(10), prmRst(11), prmRst(12), prmRst(13), prmRst(14), prmRst(15), prmRst(16), prmRstInt(1), prmRstInt(2), prmRstInt(3), prmRstInt(4), prmRstInt(5), prmRstInt(6), prmRst(17), prmRstInt(7), prmRstInt(8), prmRst(19), prmRst(18), "", "", "", "", "", "", "", "", "", prmRst(20), prmDepRedInt(1), prmDepRedInt(2), prmDepRedInt(3), prmDepRedInt(4))
+                TablaCierreTurno.AddGeneral1Row(1, CapaUtil.zSQL.FechaMinima, prmRst(1), prmRst(4), prmRst(7), prmRst(10), prmRst(11), prmRst(12), prmRst(13), prmRst(14), prmRst(15), prmRst(16), prmRstInt(1), prmRstInt(2), prmRstInt(3), prmRstInt(4), prmRstInt(5), prmRstInt(6), prmRst(17), prmRstInt(7), prmRstInt(8), prmRst(19), prmRst(18), "", "", "", "", "", "", "", "", "", prmRst(20), prmDepRedInt(1), prmDepRedInt(2), prmDepRedInt(3), prmDepRedInt(4))
 
                 'Desglose de caja
                 Dim vTipoDesglose() As Decimal = Nothing
@@ -109,7 +109,7 @@ Partial Public Class SalesReports3
                             vImpDesglose(IntDes) += prmRst(17)
                         End If
                         ImpDes += vImpDesglose(IntDes)
-                        TablaDesgloseCaja.AgregarDesglose(IntDes, CapaUtil.zSQL.FechaMinima, vImpDesglose(IntDes), Nothing, Nothing, 0, 0, 0, vDescrDesglose(IntDes), "", "", Nothing)
+                        TablaDesgloseCaja.AddFpRow(IntDes, CapaUtil.zSQL.FechaMinima, vImpDesglose(IntDes), Nothing, Nothing, 0, 0, 0, vDescrDesglose(IntDes), "", "", Nothing)
                     End If
                 Next
                 ' With no type-1 row, slot 1 is set to the deposit alone so it still takes part in
@@ -119,7 +119,7 @@ Partial Public Class SalesReports3
                     vDescrDesglose(1) = Traducs.Traducs.Traduc(6762)
                     vImpDesglose(1) = prmRst(17)
                     ImpDes += vImpDesglose(1)
-                    TablaDesgloseCaja.AgregarDesglose(IntDes, CapaUtil.zSQL.FechaMinima, vImpDesglose(1), Nothing, Nothing, 0, 0, 0, vDescrDesglose(1), "", "", Nothing)
+                    TablaDesgloseCaja.AddFpRow(IntDes, CapaUtil.zSQL.FechaMinima, vImpDesglose(1), Nothing, Nothing, 0, 0, 0, vDescrDesglose(1), "", "", Nothing)
                 End If
 
                 'Arqueo de caja
@@ -137,7 +137,7 @@ Partial Public Class SalesReports3
                         Dim DescFpago As String = PaymentFormNames.FindPaymentMethod(drAR.FormaPago)
                         vDescr(drAR.FormaPago) = DescFpago
                         indice = indice + 1
-                        TablaArqueo.AgregarArqueo(indice, CapaUtil.zSQL.FechaMinima, drAR.Importe, Nothing, Nothing, drAR.FormaPago, 0, 0, DescFpago, "", "", Nothing)
+                        TablaArqueo.AddIvaRow(indice, CapaUtil.zSQL.FechaMinima, drAR.Importe, Nothing, Nothing, drAR.FormaPago, 0, 0, DescFpago, "", "", Nothing)
                     End If
                 Next
 
@@ -164,7 +164,7 @@ Partial Public Class SalesReports3
                         ' The discrepancy is the counted amount minus the breakdown amount. For
                         ' example, 150 counted against 120 in the breakdown gives 30.
                         ImpDes = vOrden(IntDes) - vImpDesglose(IntDes)
-                        TablaDescuadre.AgregarDescuadre(IntDes, CapaUtil.zSQL.FechaMinima, ImpDes, Nothing, Nothing, 0, 0, 0, IndicadesDescr, "", "", Nothing)
+                        TablaDescuadre.AddDeparPlusRow(IntDes, CapaUtil.zSQL.FechaMinima, ImpDes, Nothing, Nothing, 0, 0, 0, IndicadesDescr, "", "", Nothing)
 
 
                     End If

@@ -319,7 +319,7 @@ Partial Public Class SalesReports3
                     CadenaTermianl = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(iTerminales_Double(liTer))
 
                     'ahora pongo la linea del total
-                    IngresosBancarios.axgm(liTer, zSQL.FechaMinima, _
+                    IngresosBancarios.AddDeparPlusRow(liTer, zSQL.FechaMinima, _
                     iTerminales_Double(liTer), i_Terminal, 0, _
                     0, 0, 0, CadenaTermianl, "", "", 0)
 
@@ -425,7 +425,7 @@ Partial Public Class SalesReports3
                         ' A slot is written when its code was stored, even if the net amount is
                         ' zero or negative.
                         If aArMatImp1(i) > 0 Then
-                            FormasPagoArqueo.axfs(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
+                            FormasPagoArqueo.AddFpRow(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
                                        0, 0, 0, aArMatImp1D(i), " ", " ", iTerminal_Ant)
                         End If
                     Next
@@ -458,7 +458,7 @@ Partial Public Class SalesReports3
             ' loop never reaches.
             For i As Int32 = 1 To 99
                 If aArMatImp1(i) > 0 Then
-                    FormasPagoArqueo.axfs(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
+                    FormasPagoArqueo.AddFpRow(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
                                0, 0, 0, aArMatImp1D(i), " ", " ", iTerminal_Ant)
                 End If
             Next
@@ -514,7 +514,7 @@ Partial Public Class SalesReports3
                 Dim iFindEmpl As String
                 iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T1)
 
-                TotalesGeneral1.axhm(secuenciaWT, _
+                TotalesGeneral1.AddGeneral1Row(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 1, s_Caja_Arqueo.Empleado_Cierre_T1, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -525,7 +525,7 @@ Partial Public Class SalesReports3
 
                 secuenciaWT = secuenciaWT + 1
                 iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T2)
-                TotalesGeneral1.axhm(secuenciaWT, _
+                TotalesGeneral1.AddGeneral1Row(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 2, s_Caja_Arqueo.Empleado_Cierre_T2, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -537,7 +537,7 @@ Partial Public Class SalesReports3
 
                 secuenciaWT = secuenciaWT + 1
                 iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T3)
-                TotalesGeneral1.axhm(secuenciaWT, _
+                TotalesGeneral1.AddGeneral1Row(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 3, s_Caja_Arqueo.Empleado_Cierre_T3, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -549,7 +549,7 @@ Partial Public Class SalesReports3
 
                 secuenciaWT = secuenciaWT + 1
                 iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T4)
-                TotalesGeneral1.axhm(secuenciaWT, _
+                TotalesGeneral1.AddGeneral1Row(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 4, s_Caja_Arqueo.Empleado_Cierre_T4, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -561,7 +561,7 @@ Partial Public Class SalesReports3
 
                 secuenciaWT = secuenciaWT + 1
                 iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T5)
-                TotalesGeneral1.axhm(secuenciaWT, _
+                TotalesGeneral1.AddGeneral1Row(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 5, s_Caja_Arqueo.Empleado_Cierre_T5, _
                           0, 0, 0, 0, 0, 0, 0, _

@@ -180,15 +180,15 @@ Partial Public Class SalesReports3
                     ' Orden numbers report rows in the order they are created and runs on across
                     ' all sections, so it is never reset.
                     Orden += 1
-                    vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                    vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                 End If
                 If APer <> 0 Then
                     Orden += 1
-                    vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                    vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                 End If
                 If AVen <> 0 Then
                     Orden += 1
-                    vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                    vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                 End If
                 ' The six totals are shared by every PLU and every section. They must be cleared
                 ' after each PLU, or one product's figures carry into the next.
@@ -351,7 +351,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(x), 3, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(x), 3, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -369,7 +369,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(x), 2, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(x), 2, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -387,7 +387,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(x), 1, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(x), 1, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -459,7 +459,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -477,7 +477,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -495,7 +495,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -566,7 +566,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -584,7 +584,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -602,7 +602,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -672,7 +672,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -690,7 +690,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -708,7 +708,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -778,7 +778,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -796,7 +796,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -814,7 +814,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -884,7 +884,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -902,7 +902,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -920,7 +920,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.AddDeparPlusRow(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0

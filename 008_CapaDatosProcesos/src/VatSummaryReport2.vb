@@ -192,7 +192,7 @@ Partial Public Class SalesReports3
                         For j As Integer = 0 To 99
                             If VectorHayImporte(j) Then
                                 ContadorL = ContadorL + 1
-                                TablaGeneral.NumerosInf(ContadorL, VectorFechas(i), VectorBases(j), VectorIvas(j), VectorCuotas(j), Terminales,
+                                TablaGeneral.AddGeneralRow(ContadorL, VectorFechas(i), VectorBases(j), VectorIvas(j), VectorCuotas(j), Terminales,
                                                      0, 0, 0, 0, 0, 0, ContadorLinesDev, 0, 0, 0, 0, NumerosTickets, CuentaSuper, Cuenta, SerieCuenta,
                                                      SerieCuenta, "", "", "", "", "")
                                 ContadorLinesDev = 0
@@ -326,7 +326,7 @@ Partial Public Class SalesReports3
                 For j As Integer = 0 To 99
                     If VectorHayImporte(j) Then
                         ContadorL = ContadorL + 1
-                        TablaGeneral.NumerosInf(ContadorL, VectorFechas(i), VectorBases(j), VectorIvas(j), VectorCuotas(j), Terminales,
+                        TablaGeneral.AddGeneralRow(ContadorL, VectorFechas(i), VectorBases(j), VectorIvas(j), VectorCuotas(j), Terminales,
                                              0, 0, 0, 0, 0, 0, ContadorLinesDev, 0, 0, 0, 0, NumerosTickets, CuentaSuper, Cuenta, SerieCuenta,
                                              "", "", "", "", "", "")
                         ContadorLinesDev = 0
@@ -458,7 +458,7 @@ Partial Public Class SalesReports3
                 If VectorHayImporte(i) Then
                     ' Summary rows belong to no single day, so CapaUtil.zSQL.FechaMinima
                     ' fills the date.
-                    TablaIva.ResumenIvaInf(i, CapaUtil.zSQL.FechaMinima, VectorIvas(i), VectorBases(i), VectorCuotas(i), 0, 0, 0, " ", " ", " ", NumeroTerminalIva)
+                    TablaIva.AddIvaRow(i, CapaUtil.zSQL.FechaMinima, VectorIvas(i), VectorBases(i), VectorCuotas(i), 0, 0, 0, " ", " ", " ", NumeroTerminalIva)
                 End If
             Next
 

@@ -103,7 +103,7 @@ Partial Public Class IvaTerminalListing
                 For I As Integer = 0 To 99
                     If DtResBase(I) <> 0 Then
                         xPosF = xPosF + 1
-                        DtResumenIva.Agregar(xPosF, zSQL.FechaMinima(), DtResIva(I), DtResBase(I), DtResImporte(I), 0, 0, 0, " ", " ", xRazoSocialTpv, xTerminal)
+                        DtResumenIva.AddIvaRow(xPosF, zSQL.FechaMinima(), DtResIva(I), DtResBase(I), DtResImporte(I), 0, 0, 0, " ", " ", xRazoSocialTpv, xTerminal)
                     End If
                 Next
 
@@ -224,7 +224,7 @@ Partial Public Class IvaTerminalListing
             For I As Integer = 0 To 99
                 If DtResBase(I) <> 0 Then
                     xPosF = xPosF + 1
-                    DtResumenIva.Agregar(xPosF, zSQL.FechaMinima(), DtResIva(I), DtResBase(I), DtResImporte(I), 0, 0, 0, " ", " ", xRazoSocialTpv, xTerminal)
+                    DtResumenIva.AddIvaRow(xPosF, zSQL.FechaMinima(), DtResIva(I), DtResBase(I), DtResImporte(I), 0, 0, 0, " ", " ", xRazoSocialTpv, xTerminal)
                 End If
             Next
         End If
@@ -287,7 +287,7 @@ Partial Public Class IvaTerminalListing
                         ' The label is translated text followed by the rate, e.g. rate 21 gives
                         ' the text plus "21%". Name and terminal are left blank because the row
                         ' covers all terminals.
-                        DtResumenIva_Total.Agregar(xPosF, zSQL.FechaMinima(), DtResIva(I), DtResBase(I), DtResImporte(I), 0, 0, 0, Traducs.Traducs.Traduc(1384) & DtResIva(I).ToString & "%", " ", " ", 0)
+                        DtResumenIva_Total.AddIvaRow(xPosF, zSQL.FechaMinima(), DtResIva(I), DtResBase(I), DtResImporte(I), 0, 0, 0, Traducs.Traducs.Traduc(1384) & DtResIva(I).ToString & "%", " ", " ", 0)
                     End If
                 Next
             End If

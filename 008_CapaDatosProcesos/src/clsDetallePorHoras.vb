@@ -266,7 +266,7 @@ Inherits ParameterListing
                     ' nReg counts only new rows, so the ids run 1, 2, 3… with no gaps, whatever
                     ' the number of merged rows.
                     nReg = nReg + 1
-                    TablaGeneral.axgx(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
+                    TablaGeneral.AddGeneralRow(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
                               0, 0, 0, 0, 0, 0, 0, 0, 0, wDescripcion, "", "", "", "", "", "", "", "", "")
                 End If
             End If
@@ -728,7 +728,7 @@ Inherits ParameterListing
                     CliVoz(0).Numerico2 = wUnidades
                 Else
                     nReg = nReg + 1
-                    General_dt.axgx(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
+                    General_dt.AddGeneralRow(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
                               0, 0, 0, 0, 0, 0, 0, 0, 0, wDescripcion, "", "", "", "", "", "", "", "", "")
                 End If
             End If
