@@ -33,9 +33,9 @@ Public Class DocumentSalesQuery
         ' An empty types list leaves the type filter off.
         For Each doc In types
             Select Case doc
-                ' Desconocido anywhere in types drops every code collected so far and ends the
+                ' Indistinto anywhere in types drops every code collected so far and ends the
                 ' loop, so no type filter applies.
-                Case WebLink_Enums.EnumDocumentType.Desconocido
+                Case WebLink_Enums.EnumDocumentType.Indistinto
                     liDocsTypeString.Clear()
                     Exit For ' para estos casos, no filtramos por tipo
                 Case Else
@@ -134,11 +134,11 @@ Public Class DocumentSalesQuery
             End If
         Next
 
-        Dim dsEmpleados As EmployeesQuery = moEmpleados.lez(liEmpleados, False)
+        Dim dsEmpleados As EmployeesQuery = moEmpleados.ObtenerEmpleados(liEmpleados, False)
         dsEmpleados.GetStatus()
 
         ' Payment methods are loaded in full, independent of the documents found.
-        Dim dsFormasPagos As TenderListCommand = moFormasPago.lfb()
+        Dim dsFormasPagos As TenderListCommand = moFormasPago.ObtenerFormasPago()
         dsFormasPagos.GetStatus()
 
         ' Menus, fastfood, packs y suplementos
@@ -259,8 +259,8 @@ Public Class DocumentSalesQuery
         End If
 
         'Ahora vamos con las formas de pago
-        Dim liConfFpagoTypes As New List(Of WebLink_Enums.EnumDocumentType) From {WebLink_Enums.EnumDocumentType.Ticket}
-        ' Ticket and Presupuesto are always included; the other types depend on the same
+        Dim liConfFpagoTypes As New List(Of WebLink_Enums.EnumDocumentType) From {WebLink_Enums.EnumDocumentType.TicketBarra}
+        ' TicketBarra and Presupuesto are always included; the other types depend on the same
         ' configuration flags used above.
         If AppConfiguration.abnz() OrElse AppConfiguration.abod() Then
             liConfFpagoTypes.Add(WebLink_Enums.EnumDocumentType.FacturaSimplificada)
@@ -271,7 +271,7 @@ Public Class DocumentSalesQuery
 
         If AppConfiguration.abnz() Then
             liConfFpagoTypes.Add(WebLink_Enums.EnumDocumentType.Albaran)
-            liConfFpagoTypes.Add(WebLink_Enums.EnumDocumentType.Factura)
+            liConfFpagoTypes.Add(WebLink_Enums.EnumDocumentType.FacturaDeAlbaran)
         End If
         liConfFpagoTypes.Add(WebLink_Enums.EnumDocumentType.Presupuesto)
 

@@ -112,3 +112,22 @@ Public Class FilterParameterFactory
         Return lista
     End Function
 End Class
+
+''' <summary>
+''' The export lists whose filter fields BuildFilterParameters gives, numbered in the order of its
+''' cases; the plain list codes 236, 237 and 240 it also answers are not among them.
+''' </summary>
+Public Enum ExportacionEnum
+    AlbaranesClientes = 1
+    AlbaranesClientesI = 2
+    AlbaranesClientesFechaAlbaran = 3
+    AlbaranesGastos = 4
+    articulos = 5
+    articulosexcel = 6
+    articuloconstocksexcel = 7
+    facturasCliente = 8
+    IME = 9
+    pedidoscliente = 10
+    pedidoscliente03 = 11
+    pedidosClienteConLineas = 12
+End Enum

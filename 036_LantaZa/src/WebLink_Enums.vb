@@ -94,13 +94,19 @@ Namespace WebLink_Enums
         Indistinto
         TicketBarra = 1
         ''' <summary>
-        ''' Value 2 is not used. The next members follow on as 4, 5 and 6.
+        ''' The table tickets and invoices together (Documentos.Tipo 2 and 6).
+        ''' </summary>
+        FacturaSimplificada = 2
+        ''' <summary>
+        ''' The next members follow on as 4, 5 and 6.
         ''' </summary>
         Albaran = 3
         FacturaDeAlbaran
         FacturaRectificativa
         TicketMesa
         TicketServicioDomicilio = 100
+        Recibo = 101
+        Presupuesto = 102
     End Enum
 
     <Serializable>
