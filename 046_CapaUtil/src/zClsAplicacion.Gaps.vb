@@ -274,17 +274,16 @@ Partial Public Class zClsAplicacion
         End Function
 
         ''' <summary>
-        ''' The database answers and holds the application's Version table.
+        ''' The database answers and its name carries this application's data version (its last
+        ''' "_" part, as Ultima_VersionDatos reads the names).
         ''' </summary>
         Public Function ComprobarSiBaseDatosCompatible() As Boolean
             Try
                 Using cn As New SqlConnection(ConexSql.CadenaConexionBD)
                     cn.Open()
-                    Using cmd As New SqlCommand("SELECT COUNT(*) FROM sys.tables WHERE name = @name", cn)
-                        cmd.Parameters.AddWithValue("@name", "Version")
-                        Return CInt(cmd.ExecuteScalar) > 0
-                    End Using
                 End Using
+                Dim partes() As String = BaseDatosConexion.Split("_"c)
+                Return partes(partes.Length - 1) = mVersion.ToString
             Catch ex As Exception
                 Return False
             End Try

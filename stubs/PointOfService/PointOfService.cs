@@ -253,6 +253,15 @@ namespace Microsoft.PointOfService
         public void ZeroScale() { CheckEnabled(); weight = 0; }
 
         public void DisplayText(string data) { CheckEnabled(); LastText = data; }
+
+        /// <summary>What the scale answers to a DirectIO command of its maker's (its settings: decimals, currency, ...).</summary>
+        public Dictionary<int, DirectIOData> DirectIOAnswers { get; } = new Dictionary<int, DirectIOData>();
+
+        public override DirectIOData DirectIO(int command, int data, object obj)
+        {
+            var echo = base.DirectIO(command, data, obj);
+            return DirectIOAnswers.TryGetValue(command, out var answer) ? answer : echo;
+        }
     }
 
     /// <summary>A line display that keeps the text of its rows.</summary>

@@ -34,9 +34,21 @@ Public Class CocinaTests
 
     <Fact>
     Public Sub LaPantallaDelMonitorMuestraLasComandasDeSuBaseDeDatos()
-        ' The kitchen's start, as its main menu makes it (version 39.3, data id 2): its database on
-        ' the stand-in, then its minimum data.
-        Assert.Equal("", If(zsCapaDatos.Inicializar(39, 3, "", 2, #10/21/2026#, New Cocina.GestorReconexionCocina), ""))
+        ' The kitchen's start, as its main menu makes it (version 39.3, data id 2). Its install-path
+        ' check refuses a folder that is no brand\application one, as this machine's is, so the test
+        ' begins behind it with the rest of that start: its database on the stand-in, then its minimum data.
+        Assert.Equal("T6300", zsCapaDatos.Inicializar(39, 3, "", 2, #10/21/2026#, New Cocina.GestorReconexionCocina))
+        zClsAplicacion.InicializarVariables(39, 3, "", 2, #10/21/2026#)
+        zClsAplicacion.ObjetoConversion = New zConversorTPV
+        Dim Datos As New zClsAplicacion.ConexBdp.ConexionSQL(zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQLBrowser, "ConexCocina", "127.0.0.1,1433", zClsAplicacion.Sql.CadenaNombreBD)
+        Datos.Usuario = "usuario"
+        Datos.Password = "<password>"
+        Dim Conex As New zClsAplicacion.ConexBdp(Datos)
+        Conex.DescativarWCF()
+        Dim ConexLocal As New zClsAplicacion.ConexBdp
+        ConexLocal.CopiarParametros(Conex)
+        zClsAplicacion.WCF_Cliente.ForzadoSinWCF = True
+        Assert.Equal("", If(zClsAplicacion.InicializarConexion(ConexLocal, Conex, False, False, False, zClsAplicacion.TipoDispositivo.NoDispositivo, New Cocina.GestorReconexionCocina), ""))
         ClsDatosMinimos.CrearDatosMinimos()
 
         Dim Ta As New zTableAdapter

@@ -129,6 +129,10 @@ Public Class PerifericosTests
     Public Sub LaBalanzaDibalPosForNetPesaYDaElImporte()
         Dim plato As New Scale()
         plato.PutWeight(1250)
+        ' Its settings, as the till's metrology has them: 3 decimals of tare and weight, 2 of money.
+        plato.DirectIOAnswers(220) = New DirectIOData(3, Nothing)
+        plato.DirectIOAnswers(221) = New DirectIOData(3, Nothing)
+        plato.DirectIOAnswers(272) = New DirectIOData(0, 2)
         PosExplorer.Register("DIBAL SCALE", Function() plato)
         Try
             Dim fila = FilaDispositivo(PosForNet.TipoDispositivo.Balanza, "DIBAL SCALE", "Tipo_Balanza_Enlazada", "AvisarPeso1kg")
