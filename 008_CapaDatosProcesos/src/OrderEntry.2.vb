@@ -450,17 +450,17 @@ Partial Public Class OrderEntry
             End If
         ElseIf eTipoDocumentoSerie = ModTiposTpv.TiposDocumento.TicketBarra AndAlso Not purd.BolDocumIniciado Then
             Select Case _configuration.ModoPagosDirectos
-                Case ModTiposTpv.PagosDirectos.Siempre
+                Case ModTiposTpv.PagosDirectos.Activado
                     pPagoDirecto = True
                     pFormaPago = _configuration.FormaPagoEfectivo
-                Case ModTiposTpv.PagosDirectos.Nunca
+                Case ModTiposTpv.PagosDirectos.Desactivado
                     pPagoDirecto = False
-                Case ModTiposTpv.PagosDirectos.SinCliente
+                Case ModTiposTpv.PagosDirectos.ActivadoSoloSinCliente
                     pPagoDirecto = Not pMensajesAuxiliaresCruzado.IsEnabled
                     If pPagoDirecto Then
                         pFormaPago = _configuration.FormaPagoEfectivo
                     End If
-                Case ModTiposTpv.PagosDirectos.Tarjeta
+                Case ModTiposTpv.PagosDirectos.ActivadoSoloConCliente
                     pPagoDirecto = pMensajesAuxiliaresCruzado.IsExempt AndAlso _configuration.TerminalSettings.Forma_Pago_Directo_Tarjeta > 0
                     If pPagoDirecto Then
                         pFormaPago = _configuration.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago_Directo_Tarjeta, True)
@@ -1158,19 +1158,19 @@ Partial Public Class OrderEntry
             For Each pPagoComanda As DsComandas.Comandas_PagosRow In pDoc.Item1.Lin(9).Select(String.Format("Estado = {0}", 0))
                 Dim pVale As New VoucherPayment
                 Select Case _configuration.ObtenerTipoFormaPagoEspecial(pPagoComanda.Forma_Pago, True)
-                    Case ModTiposTpv.TiposFPEspeciales.TarjetaCliente
+                    Case ModTiposTpv.TiposFPEspeciales.TarjetaPrepago
                         CardPaymentService.ConfirmarPago(pPagoComanda.MetaInfo, pDoc.Item2.Cabecera.Serie, pDoc.Item2.Cabecera.Tipo, pDoc.Item2.Cabecera.Numero,
                                                          pDoc.Item2.Cabecera.Terminal, pDoc.Item2.Cabecera.Fecha)
                         If pDoc.Item2.Cabecera.Saldo_Tarjeta = 0 Then
                             pDoc.Item2.Cabecera.Saldo_Tarjeta = CardPaymentService.ObtenerSaldo(pPagoComanda.MetaInfo)
                         End If
-                    Case ModTiposTpv.TiposFPEspeciales.ValeDescuento
+                    Case ModTiposTpv.TiposFPEspeciales.ValeRecibido
                         pVale = VoucherPayment.Cargar(pPagoComanda.MetaInfo)
                         If pVale.HayDatos() Then
                             pVale.AsignarDocumento(pDoc.Item2.Cabecera.Tipo, pDoc.Item2.Cabecera.Numero, pDoc.Item2.Cabecera.Terminal,
                                                    pDoc.Item2.Cabecera.Fecha, pDoc.Item2.Cabecera.Serie)
                         End If
-                    Case ModTiposTpv.TiposFPEspeciales.ValeRegalo
+                    Case ModTiposTpv.TiposFPEspeciales.ChequeRegalo
                         Dim pValeRegalo As VoucherPayment = VoucherPayment.Cargar(pPagoComanda.MetaInfo)
                         If pValeRegalo.HayDatos() Then
                             pValeRegalo.Cargar(pDoc.Item2.Cabecera, pVale)
@@ -1184,17 +1184,17 @@ Partial Public Class OrderEntry
                         If pPagoExterno.HayDatos() Then
                             pPagosExternos.Add(pPagoExterno)
                         End If
-                    Case ModTiposTpv.TiposFPEspeciales.Visa
+                    Case ModTiposTpv.TiposFPEspeciales.TarjetaExterna
                         ' The first card or gateway reference is kept, and later ones do not
                         ' overwrite it.
                         If String.IsNullOrEmpty(pDoc.Item2.Cabecera.Referencia_Visa) Then
                             pDoc.Item2.Cabecera.Referencia_Visa = pPagoComanda.IdPago
                         End If
-                    Case ModTiposTpv.TiposFPEspeciales.Habitacion
+                    Case ModTiposTpv.TiposFPEspeciales.TraspasoHotel
                         If String.IsNullOrEmpty(pDoc.Item2.Cabecera.Num_Habitacion_Hotel) Then
                             pDoc.Item2.Cabecera.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.ObtenerHabitacion(pPagoComanda.MetaInfo).Item1
                         End If
-                    Case ModTiposTpv.TiposFPEspeciales.Pasarela
+                    Case ModTiposTpv.TiposFPEspeciales.PasarelaDePago
                         If String.IsNullOrEmpty(pDoc.Item2.Cabecera.Referencia_Visa) Then
                             pDoc.Item2.Cabecera.Referencia_Visa = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.ObtenerReferencia(pPagoComanda.MetaInfo).Item2
                         End If

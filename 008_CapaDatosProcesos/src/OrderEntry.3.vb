@@ -635,7 +635,7 @@ Partial Public Class OrderEntry
                 ' payment supplies the room that ChargeRoom uses after saving.
                 Case TiposFPEspeciales.TraspasoHotel
                     If String.IsNullOrEmpty(documento.Cabecera.Num_Habitacion_Hotel) Then
-                        documento.Cabecera.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.bkcf(pago.MetaInfo).Item1
+                        documento.Cabecera.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.ObtenerHabitacion(pago.MetaInfo).Item1
                     End If
             End Select
         Next

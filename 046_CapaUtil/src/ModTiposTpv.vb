@@ -744,6 +744,8 @@ Public Class ModTiposTpv
         Propina = 26
         Tarjeta_ConCtaRelacionada = 27
         AplazarCobroDeudaTarjetas = 28
+        PagoExterno = 29 'Pago tomado por un proveedor externo, pendiente de confirmar
+        PagoExternoConfirmado = 30
     End Enum
     <System.ComponentModel.DefaultValue(0)>
     Public Enum TiposPeticionCambio As Short

@@ -42,6 +42,34 @@ Namespace Tpv.Cobros
         <JsonProperty("puntos")>
         Public Puntos As MetaInfoCobro_Puntos
 
+        Private Shared Function Leer(ByVal MetaInfo As String) As MetaInfoCobro
+            If String.IsNullOrWhiteSpace(MetaInfo) Then Return Nothing
+            Try
+                Return JsonConvert.DeserializeObject(Of MetaInfoCobro)(MetaInfo)
+            Catch ex As JsonException
+                Return Nothing
+            End Try
+        End Function
+
+        ''' <summary>
+        ''' The room a hotel charge names and whether it goes to the agency ("" and False when the
+        ''' MetaInfo names none).
+        ''' </summary>
+        Public Shared Function ObtenerHabitacion(ByVal MetaInfo As String) As (String, Boolean)
+            Dim Info As MetaInfoCobro = Leer(MetaInfo)
+            If Info Is Nothing OrElse Info.Hotel Is Nothing Then Return ("", False)
+            Return (If(Info.Hotel.Habitacion, ""), Info.Hotel.CargarEnAgencia)
+        End Function
+
+        ''' <summary>
+        ''' The gateway's payment reference and operation id ("" when the MetaInfo names none).
+        ''' </summary>
+        Public Shared Function ObtenerReferencia(ByVal MetaInfo As String) As (String, String)
+            Dim Info As MetaInfoCobro = Leer(MetaInfo)
+            If Info Is Nothing OrElse Info.Pasarela Is Nothing Then Return ("", "")
+            Return (If(Info.Pasarela.ReferenciaPago, ""), If(Info.Pasarela.IdOperacion, ""))
+        End Function
+
     End Class
 
 
