@@ -60,6 +60,60 @@ Public Class InactivityMonitor
         End Get
     End Property
 
+    ''' <summary>
+    ''' The waiting-screen notice: on, and the idle seconds before it.
+    ''' </summary>
+    Public Property WarningOn As Boolean
+        Get
+            Return warningEnabled
+        End Get
+        Set(ByVal value As Boolean)
+            warningEnabled = value
+        End Set
+    End Property
+
+    Public Property WarningSeconds As Integer
+        Get
+            Return warningLimit
+        End Get
+        Set(ByVal value As Integer)
+            warningLimit = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The automatic lock: on, and the idle seconds before it.
+    ''' </summary>
+    Public Property ExpiredOn As Boolean
+        Get
+            Return expiredEnabled
+        End Get
+        Set(ByVal value As Boolean)
+            expiredEnabled = value
+        End Set
+    End Property
+
+    Public Property ExpiredSeconds As Integer
+        Get
+            Return expiredLimit
+        End Get
+        Set(ByVal value As Integer)
+            expiredLimit = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The seconds the display's courtesy message stays before the next tick.
+    ''' </summary>
+    Public Property TickSeconds As Decimal
+        Get
+            Return tickElapsed
+        End Get
+        Set(ByVal value As Decimal)
+            tickElapsed = value
+        End Set
+    End Property
+
     Public Delegate Sub TickHandler()
     Public Delegate Sub WarningHandler()
     Public Delegate Sub ExpiredHandler()

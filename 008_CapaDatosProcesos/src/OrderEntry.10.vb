@@ -502,7 +502,7 @@ Partial Public Class OrderEntry
                                 ' Gift credit notes skip CashierNotices. Lin(8) is cast to the
                                 ' payments table type.
                                 If Not creditNote.Cabecera.Regalo Then
-                                    CashierNotices.pqw(CType(creditNote.Lin(8), CapaDatos.DsDocumentos.Documentos_PagosDataTable), _configuration, False)
+                                    CashierNotices.RegistrarPagos(CType(creditNote.Lin(8), CapaDatos.DsDocumentos.Documentos_PagosDataTable), _configuration, False)
                                 End If
                                 RefreshScreen()
                                 Dim totalsHandler As DocumentTotalsHandler = _saleCompleted

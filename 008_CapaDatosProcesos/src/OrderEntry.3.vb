@@ -411,7 +411,7 @@ Partial Public Class OrderEntry
 
         ' Gift documents produce no cashier notices.
         If Not abono.Cabecera.Regalo Then
-            CashierNotices.pqw(CType(abono.Lin(8), Documentos_PagosDataTable), _configuration, False)
+            CashierNotices.RegistrarPagos(CType(abono.Lin(8), Documentos_PagosDataTable), _configuration, False)
         End If
 
         RefreshScreen()
@@ -661,8 +661,8 @@ Partial Public Class OrderEntry
         ProcesarPagosExternos(pagosExternos)
 
         ' Only payments whose Fecha_Pago equals the session date reach the cashier notices.
-        CashierNotices.pqz(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), True)
-        CashierNotices.pqw(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), False)
+        CashierNotices.RegistrarPagos(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), True)
+        CashierNotices.RegistrarPagos(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), False)
 
         RefreshScreen()
 

@@ -423,7 +423,7 @@ Partial Public Class OrderEntry
             If CashierNotices Is Nothing Then
                 CashierNotices = New AmountTracker(_configuration.TerminalSettings.Imp_Aviso_Caja1, _configuration.TerminalSettings.Imp_Aviso_Caja2, _configuration.TerminalSettings.Imp_Aviso_Caja3)
             Else
-                CashierNotices.pqw(_configuration.TerminalSettings.Imp_Aviso_Caja1, _configuration.TerminalSettings.Imp_Aviso_Caja2, _configuration.TerminalSettings.Imp_Aviso_Caja3)
+                CashierNotices.AsignarAvisos(_configuration.TerminalSettings.Imp_Aviso_Caja1, _configuration.TerminalSettings.Imp_Aviso_Caja2, _configuration.TerminalSettings.Imp_Aviso_Caja3)
             End If
             ' Created once and bound to the first instance and its configuration.
             If DocumentLedger Is Nothing Then
@@ -437,8 +437,8 @@ Partial Public Class OrderEntry
                 ' time and a non-blank lock password.
                 nSegundosBloqueo = _configuration.TerminalSettings.Tiempo_Bloqueo_Automatico.Minute * 60 + _configuration.TerminalSettings.Tiempo_Bloqueo_Automatico.Second
                 If nSegundosBloqueo > 0 AndAlso _configuration.TerminalSettings.Password_Bloqueo.Trim() <> "" Then
-                    InactivityWatcher.bcxk = nSegundosBloqueo
-                    InactivityWatcher.bcxj = True
+                    InactivityWatcher.ExpiredSeconds = nSegundosBloqueo
+                    InactivityWatcher.ExpiredOn = True
                 End If
                 If _configuration.TerminalSettings.Activar_Fondo_Espera Then
                     ' AndAlso binds tighter than OrElse, so this reads as mode 1, or mode 3, or
@@ -446,16 +446,16 @@ Partial Public Class OrderEntry
                     If _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 1 OrElse _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 3 OrElse _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 2 AndAlso My.Computer.FileSystem.FileExists(zClsGraf.RutaGrafico_Desrelativiza(_configuration.TerminalSettings.Fondo_Espera_Ruta_Imagen)) Then
                         ' Uses the same minutes-and-seconds rule as the lock time.
                         nSegundosEspera = _configuration.TerminalSettings.Fondo_Espera_Tiempo_Activacion.Minute * 60 + _configuration.TerminalSettings.Fondo_Espera_Tiempo_Activacion.Second
-                        InactivityWatcher.bcxh = nSegundosEspera
-                        InactivityWatcher.bcxg = True
+                        InactivityWatcher.WarningSeconds = nSegundosEspera
+                        InactivityWatcher.WarningOn = True
                     End If
                 End If
             End If
 
             nTiempo = TicketPrinter.SegundosMensajeCortesia()
-            ' A positive value from SegundosMensajeCortesia sets bcxn and turns IsEnabled off on InactivityWatcher.
+            ' A positive value from SegundosMensajeCortesia sets TickSeconds and turns IsEnabled off on InactivityWatcher.
             If nTiempo > 0 Then
-                InactivityWatcher.bcxn = nTiempo
+                InactivityWatcher.TickSeconds = nTiempo
                 InactivityWatcher.IsEnabled = False
             End If
 
