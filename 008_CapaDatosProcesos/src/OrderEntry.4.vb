@@ -495,7 +495,7 @@ Partial Public Class OrderEntry
             ' Loyalty is ReadOnly and assigned only here, so it stays Nothing whenever the
             ' constructor returns early.
             Loyalty = mt.jtg()
-            PromotionEngine = bwb.adnt(_configuration, bcgd)
+            PromotionEngine = PrinterDriverBase.Crear(_configuration, bcgd)
 
             ' Handy terminals always use shift profile 0.
             nPerfilTurno = _configuration.TerminalSettings.Perfil_SuTurno
