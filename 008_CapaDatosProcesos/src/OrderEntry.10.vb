@@ -572,7 +572,7 @@ Partial Public Class OrderEntry
                 MessageBoxError(Traducs.Traducs.Traduc(9626), False, False)
                 Return
             End If
-            ' Half price is dropped without a message when the price isn't editable or the device
+            ' Half price is dropped without a message when the price isn't editable or the waiter
             ' lacks ModificarPrecio.
             If halfPrice Then
                 Dim priceEditable As Boolean = False
@@ -581,7 +581,7 @@ Partial Public Class OrderEntry
                 Else
                     priceEditable = article.Precio_Modificable
                 End If
-                If Not priceEditable OrElse Not Device.pps(WaiterTableMap.Seat.ModificarPrecio) Then
+                If Not priceEditable OrElse Not HandyManager.pps(WaiterTableMap.Seat.ModificarPrecio) Then
                     halfPrice = False
                 End If
             End If

@@ -2049,6 +2049,7 @@ Partial Public Class OrderEntry
             Return
         End If
         CurrentWaiter = Tabla(0)
+        HandyManager.WaiterAssignment = CurrentWaiter
         RaiseEvent WaiterSelected(CurrentWaiter, False)
     End Sub
 

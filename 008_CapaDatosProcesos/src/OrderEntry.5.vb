@@ -52,7 +52,7 @@ Partial Public Class OrderEntry
 		End If
 
 		If units < Decimal.Zero OrElse Me._isWeighing Then
-			If Not Device.pps(WaiterTableMap.Seat.Devolucion_Vale) Then
+			If Not HandyManager.pps(WaiterTableMap.Seat.Devolucion_Vale) Then
 				MessageBoxError(Traducs.Traducs.Traduc(9442), False, False)
 				Return
 			End If
@@ -120,7 +120,7 @@ Partial Public Class OrderEntry
 			Else
 				priceEditable = articleRow.Precio_Modificable
 			End If
-			If priceEditable = False OrElse Not (Device.pps(WaiterTableMap.Seat.Modificar_Precio)) Then
+			If priceEditable = False OrElse Not (HandyManager.pps(WaiterTableMap.Seat.ModificarPrecio)) Then
 				manualPrice = False
 			End If
 		End If
