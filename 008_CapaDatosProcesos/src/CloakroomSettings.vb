@@ -116,6 +116,32 @@ Partial Public Class CloakroomSettings
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The hangers tied to the document, for their tickets: each with the premises' identification
+    ''' (Local), and one more print counted on the hanger.
+    ''' </summary>
+    Public Shared Function ActualizarPerchas(ByVal Cabecera As CapaDatos.DsDocumentos.Documentos_CabeceraRow, ByVal Local As String) As CapaDatos.DsGuardarropaTPV.PerchasImpresionDataTable
+        Dim Resultado As New CapaDatos.DsGuardarropaTPV.PerchasImpresionDataTable
+        Using ta As New CapaUtil.zTableAdapter
+            Dim Perchas As New CapaDatos.DsGuardarropaTPV.PerchaDataTable
+            ta.FillConParametros(Perchas, "*", "Percha", "DocSerie = @Serie AND DocNumero = @Numero AND DocTerminal = @Terminal",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Cabecera.Serie), New SqlClient.SqlParameter("@Numero", Cabecera.Numero),
+                                                                            New SqlClient.SqlParameter("@Terminal", Cabecera.Terminal)},
+                                 "Guardarropa_Codigo, Numero", True)
+            For Each Percha As CapaDatos.DsGuardarropaTPV.PerchaRow In Perchas
+                Percha.NumImpresiones = If(Percha.IsNull("NumImpresiones"), 0D, Percha.NumImpresiones) + 1D
+                Dim Fila As DataRow = Resultado.NewRow()
+                For Each Columna As DataColumn In Perchas.Columns
+                    Fila(Columna.ColumnName) = Percha(Columna)
+                Next
+                Fila("Local") = Local
+                Resultado.Rows.Add(Fila)
+            Next
+            If Perchas.Rows.Count > 0 Then ta.Update(Perchas, "*", "Percha")
+        End Using
+        Return Resultado
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If mdtConfigGuardarropas IsNot Nothing Then mdtConfigGuardarropas.Dispose()
         If mObjDatos IsNot Nothing Then mObjDatos.Dispose()
