@@ -15,6 +15,10 @@ Partial Public Class DsParametrosTpv
 
     Private tableTpv_ArticulosTyCPrecios As Tpv_ArticulosTyCPreciosDataTable
 
+    Private tableTpv_ArticulosTyC As Tpv_ArticulosTyCDataTable
+
+    Private tableEmpleadosParaTpvLecturas As EmpleadosParaTpvLecturasDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -52,6 +56,20 @@ Partial Public Class DsParametrosTpv
     Public ReadOnly Property Tpv_ArticulosTyCPrecios() As Tpv_ArticulosTyCPreciosDataTable
         Get
             Return Me.tableTpv_ArticulosTyCPrecios
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Tpv_ArticulosTyC() As Tpv_ArticulosTyCDataTable
+        Get
+            Return Me.tableTpv_ArticulosTyC
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property EmpleadosParaTpvLecturas() As EmpleadosParaTpvLecturasDataTable
+        Get
+            Return Me.tableEmpleadosParaTpvLecturas
         End Get
     End Property
 
@@ -113,9 +131,17 @@ Partial Public Class DsParametrosTpv
             End If
         End If
         Me.tableTpv_ArticulosTyCPrecios = CType(MyBase.Tables("Tpv_ArticulosTyCPrecios"),Tpv_ArticulosTyCPreciosDataTable)
+        Me.tableTpv_ArticulosTyC = CType(MyBase.Tables("Tpv_ArticulosTyC"),Tpv_ArticulosTyCDataTable)
+        Me.tableEmpleadosParaTpvLecturas = CType(MyBase.Tables("EmpleadosParaTpvLecturas"),EmpleadosParaTpvLecturasDataTable)
         If (initTable = true) Then
             If (Not (Me.tableTpv_ArticulosTyCPrecios) Is Nothing) Then
                 Me.tableTpv_ArticulosTyCPrecios.InitVars
+            End If
+            If (Not (Me.tableTpv_ArticulosTyC) Is Nothing) Then
+                Me.tableTpv_ArticulosTyC.InitVars
+            End If
+            If (Not (Me.tableEmpleadosParaTpvLecturas) Is Nothing) Then
+                Me.tableEmpleadosParaTpvLecturas.InitVars
             End If
         End If
     End Sub
@@ -134,6 +160,10 @@ Partial Public Class DsParametrosTpv
         MyBase.Tables.Add(Me.tableParametrosDelTerminal)
         Me.tableTpv_ArticulosTyCPrecios = New Tpv_ArticulosTyCPreciosDataTable()
         MyBase.Tables.Add(Me.tableTpv_ArticulosTyCPrecios)
+        Me.tableTpv_ArticulosTyC = New Tpv_ArticulosTyCDataTable()
+        MyBase.Tables.Add(Me.tableTpv_ArticulosTyC)
+        Me.tableEmpleadosParaTpvLecturas = New EmpleadosParaTpvLecturasDataTable()
+        MyBase.Tables.Add(Me.tableEmpleadosParaTpvLecturas)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -9069,6 +9099,587 @@ Partial Public Class DsParametrosTpv
         End Property
     End Class
 
+
+    ' Tpv_ArticulosTyC: the size/colour/cup definition lines of an article (Articulos_TyC_Definicion
+    ' with the article's definition switches and names), as the point of sale's selection screens
+    ' bind them. EmpleadosParaTpvLecturas: the employees handed to the till's employee selection
+    ' (no caller reads a column of it).
+
+    Public Delegate Sub Tpv_ArticulosTyCRowChangeEventHandler(ByVal sender As Object, ByVal e As Tpv_ArticulosTyCRowChangeEvent)
+    Partial Public Class Tpv_ArticulosTyCDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Tpv_ArticulosTyCRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnNumD As Global.System.Data.DataColumn
+        Private columnIdLinea As Global.System.Data.DataColumn
+        Private columnPosicion_Visual As Global.System.Data.DataColumn
+        Private columnArticulo As Global.System.Data.DataColumn
+        Private columnActivar_DefinicionTyC_1 As Global.System.Data.DataColumn
+        Private columnNombre_DefinicionTyC_1 As Global.System.Data.DataColumn
+        Private columnActivar_DefinicionTyC_2 As Global.System.Data.DataColumn
+        Private columnNombre_DefinicionTyC_2 As Global.System.Data.DataColumn
+        Private columnActivar_DefinicionTyC_3 As Global.System.Data.DataColumn
+        Private columnNombre_DefinicionTyC_3 As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Tpv_ArticulosTyC"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property NumDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumD
+            End Get
+        End Property
+
+        Public ReadOnly Property IdLineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIdLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Posicion_VisualColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPosicion_Visual
+            End Get
+        End Property
+
+        Public ReadOnly Property ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property Activar_DefinicionTyC_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActivar_DefinicionTyC_1
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_DefinicionTyC_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_DefinicionTyC_1
+            End Get
+        End Property
+
+        Public ReadOnly Property Activar_DefinicionTyC_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActivar_DefinicionTyC_2
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_DefinicionTyC_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_DefinicionTyC_2
+            End Get
+        End Property
+
+        Public ReadOnly Property Activar_DefinicionTyC_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActivar_DefinicionTyC_3
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_DefinicionTyC_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_DefinicionTyC_3
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Tpv_ArticulosTyCRow
+            Get
+                Return CType(Me.Rows(index),Tpv_ArticulosTyCRow)
+            End Get
+        End Property
+
+        Public Event Tpv_ArticulosTyCRowChanging As Tpv_ArticulosTyCRowChangeEventHandler
+
+        Public Event Tpv_ArticulosTyCRowChanged As Tpv_ArticulosTyCRowChangeEventHandler
+
+        Public Event Tpv_ArticulosTyCRowDeleting As Tpv_ArticulosTyCRowChangeEventHandler
+
+        Public Event Tpv_ArticulosTyCRowDeleted As Tpv_ArticulosTyCRowChangeEventHandler
+
+        Public Overloads Sub AddTpv_ArticulosTyCRow(ByVal row As Tpv_ArticulosTyCRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTpv_ArticulosTyCRow(ByVal Codigo As Decimal, ByVal NumD As Decimal, ByVal IdLinea As Decimal, ByVal Posicion_Visual As Decimal, ByVal Articulo As Decimal, ByVal Activar_DefinicionTyC_1 As Boolean, ByVal Nombre_DefinicionTyC_1 As String, ByVal Activar_DefinicionTyC_2 As Boolean, ByVal Nombre_DefinicionTyC_2 As String, ByVal Activar_DefinicionTyC_3 As Boolean, ByVal Nombre_DefinicionTyC_3 As String, ByVal Descripcion As String) As Tpv_ArticulosTyCRow
+            Dim rowTpv_ArticulosTyCRow As Tpv_ArticulosTyCRow = CType(Me.NewRow,Tpv_ArticulosTyCRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, NumD, IdLinea, Posicion_Visual, Articulo, Activar_DefinicionTyC_1, Nombre_DefinicionTyC_1, Activar_DefinicionTyC_2, Nombre_DefinicionTyC_2, Activar_DefinicionTyC_3, Nombre_DefinicionTyC_3, Descripcion}
+            rowTpv_ArticulosTyCRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTpv_ArticulosTyCRow)
+            Return rowTpv_ArticulosTyCRow
+        End Function
+
+        Public Function FindByCodigoNumDIdLinea(ByVal Codigo As Decimal, ByVal NumD As Decimal, ByVal IdLinea As Decimal) As Tpv_ArticulosTyCRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, NumD, IdLinea}),Tpv_ArticulosTyCRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Tpv_ArticulosTyCDataTable = CType(MyBase.Clone,Tpv_ArticulosTyCDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Tpv_ArticulosTyCDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnNumD = MyBase.Columns("NumD")
+            Me.columnIdLinea = MyBase.Columns("IdLinea")
+            Me.columnPosicion_Visual = MyBase.Columns("Posicion_Visual")
+            Me.columnArticulo = MyBase.Columns("Articulo")
+            Me.columnActivar_DefinicionTyC_1 = MyBase.Columns("Activar_DefinicionTyC_1")
+            Me.columnNombre_DefinicionTyC_1 = MyBase.Columns("Nombre_DefinicionTyC_1")
+            Me.columnActivar_DefinicionTyC_2 = MyBase.Columns("Activar_DefinicionTyC_2")
+            Me.columnNombre_DefinicionTyC_2 = MyBase.Columns("Nombre_DefinicionTyC_2")
+            Me.columnActivar_DefinicionTyC_3 = MyBase.Columns("Activar_DefinicionTyC_3")
+            Me.columnNombre_DefinicionTyC_3 = MyBase.Columns("Nombre_DefinicionTyC_3")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnNumD = New Global.System.Data.DataColumn("NumD", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumD)
+            Me.columnIdLinea = New Global.System.Data.DataColumn("IdLinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIdLinea)
+            Me.columnPosicion_Visual = New Global.System.Data.DataColumn("Posicion_Visual", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPosicion_Visual)
+            Me.columnArticulo = New Global.System.Data.DataColumn("Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArticulo)
+            Me.columnActivar_DefinicionTyC_1 = New Global.System.Data.DataColumn("Activar_DefinicionTyC_1", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActivar_DefinicionTyC_1)
+            Me.columnNombre_DefinicionTyC_1 = New Global.System.Data.DataColumn("Nombre_DefinicionTyC_1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_DefinicionTyC_1)
+            Me.columnActivar_DefinicionTyC_2 = New Global.System.Data.DataColumn("Activar_DefinicionTyC_2", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActivar_DefinicionTyC_2)
+            Me.columnNombre_DefinicionTyC_2 = New Global.System.Data.DataColumn("Nombre_DefinicionTyC_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_DefinicionTyC_2)
+            Me.columnActivar_DefinicionTyC_3 = New Global.System.Data.DataColumn("Activar_DefinicionTyC_3", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActivar_DefinicionTyC_3)
+            Me.columnNombre_DefinicionTyC_3 = New Global.System.Data.DataColumn("Nombre_DefinicionTyC_3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_DefinicionTyC_3)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnNumD, Me.columnIdLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnNumD.AllowDBNull = false
+            Me.columnIdLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewTpv_ArticulosTyCRow() As Tpv_ArticulosTyCRow
+            Return CType(Me.NewRow,Tpv_ArticulosTyCRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Tpv_ArticulosTyCRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Tpv_ArticulosTyCRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Tpv_ArticulosTyCRowChanged(Me, New Tpv_ArticulosTyCRowChangeEvent(CType(e.Row,Tpv_ArticulosTyCRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Tpv_ArticulosTyCRowChanging(Me, New Tpv_ArticulosTyCRowChangeEvent(CType(e.Row,Tpv_ArticulosTyCRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Tpv_ArticulosTyCRowDeleted(Me, New Tpv_ArticulosTyCRowChangeEvent(CType(e.Row,Tpv_ArticulosTyCRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Tpv_ArticulosTyCRowDeleting(Me, New Tpv_ArticulosTyCRowChangeEvent(CType(e.Row,Tpv_ArticulosTyCRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTpv_ArticulosTyCRow(ByVal row As Tpv_ArticulosTyCRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Tpv_ArticulosTyCRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableTpv_ArticulosTyC As Tpv_ArticulosTyCDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTpv_ArticulosTyC = CType(Me.Table,Tpv_ArticulosTyCDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property NumD() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.NumDColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumD' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.NumDColumn) = value
+            End Set
+        End Property
+
+        Public Property IdLinea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.IdLineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IdLinea' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.IdLineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Posicion_Visual() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.Posicion_VisualColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Posicion_Visual' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.Posicion_VisualColumn) = value
+            End Set
+        End Property
+
+        Public Property Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Articulo' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Activar_DefinicionTyC_1() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.Activar_DefinicionTyC_1Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_DefinicionTyC_1' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.Activar_DefinicionTyC_1Column) = value
+            End Set
+        End Property
+
+        Public Property Nombre_DefinicionTyC_1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.Nombre_DefinicionTyC_1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_DefinicionTyC_1' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.Nombre_DefinicionTyC_1Column) = value
+            End Set
+        End Property
+
+        Public Property Activar_DefinicionTyC_2() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.Activar_DefinicionTyC_2Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_DefinicionTyC_2' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.Activar_DefinicionTyC_2Column) = value
+            End Set
+        End Property
+
+        Public Property Nombre_DefinicionTyC_2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.Nombre_DefinicionTyC_2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_DefinicionTyC_2' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.Nombre_DefinicionTyC_2Column) = value
+            End Set
+        End Property
+
+        Public Property Activar_DefinicionTyC_3() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.Activar_DefinicionTyC_3Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_DefinicionTyC_3' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.Activar_DefinicionTyC_3Column) = value
+            End Set
+        End Property
+
+        Public Property Nombre_DefinicionTyC_3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.Nombre_DefinicionTyC_3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_DefinicionTyC_3' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.Nombre_DefinicionTyC_3Column) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyC.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Tpv_ArticulosTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyC.DescripcionColumn) = value
+            End Set
+        End Property
+    End Class
+
+    Public Class Tpv_ArticulosTyCRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Tpv_ArticulosTyCRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Tpv_ArticulosTyCRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Tpv_ArticulosTyCRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub EmpleadosParaTpvLecturasRowChangeEventHandler(ByVal sender As Object, ByVal e As EmpleadosParaTpvLecturasRowChangeEvent)
+    Partial Public Class EmpleadosParaTpvLecturasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of EmpleadosParaTpvLecturasRow)
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "EmpleadosParaTpvLecturas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As EmpleadosParaTpvLecturasRow
+            Get
+                Return CType(Me.Rows(index),EmpleadosParaTpvLecturasRow)
+            End Get
+        End Property
+
+        Public Event EmpleadosParaTpvLecturasRowChanging As EmpleadosParaTpvLecturasRowChangeEventHandler
+
+        Public Event EmpleadosParaTpvLecturasRowChanged As EmpleadosParaTpvLecturasRowChangeEventHandler
+
+        Public Event EmpleadosParaTpvLecturasRowDeleting As EmpleadosParaTpvLecturasRowChangeEventHandler
+
+        Public Event EmpleadosParaTpvLecturasRowDeleted As EmpleadosParaTpvLecturasRowChangeEventHandler
+
+        Public Overloads Sub AddEmpleadosParaTpvLecturasRow(ByVal row As EmpleadosParaTpvLecturasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As EmpleadosParaTpvLecturasDataTable = CType(MyBase.Clone,EmpleadosParaTpvLecturasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New EmpleadosParaTpvLecturasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+        End Sub
+
+        Private Sub InitClass()
+        End Sub
+
+        Public Function NewEmpleadosParaTpvLecturasRow() As EmpleadosParaTpvLecturasRow
+            Return CType(Me.NewRow,EmpleadosParaTpvLecturasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New EmpleadosParaTpvLecturasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(EmpleadosParaTpvLecturasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent EmpleadosParaTpvLecturasRowChanged(Me, New EmpleadosParaTpvLecturasRowChangeEvent(CType(e.Row,EmpleadosParaTpvLecturasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent EmpleadosParaTpvLecturasRowChanging(Me, New EmpleadosParaTpvLecturasRowChangeEvent(CType(e.Row,EmpleadosParaTpvLecturasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent EmpleadosParaTpvLecturasRowDeleted(Me, New EmpleadosParaTpvLecturasRowChangeEvent(CType(e.Row,EmpleadosParaTpvLecturasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent EmpleadosParaTpvLecturasRowDeleting(Me, New EmpleadosParaTpvLecturasRowChangeEvent(CType(e.Row,EmpleadosParaTpvLecturasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveEmpleadosParaTpvLecturasRow(ByVal row As EmpleadosParaTpvLecturasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class EmpleadosParaTpvLecturasRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableEmpleadosParaTpvLecturas As EmpleadosParaTpvLecturasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableEmpleadosParaTpvLecturas = CType(Me.Table,EmpleadosParaTpvLecturasDataTable)
+        End Sub
+    End Class
+
+    Public Class EmpleadosParaTpvLecturasRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As EmpleadosParaTpvLecturasRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As EmpleadosParaTpvLecturasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As EmpleadosParaTpvLecturasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 End Class
 
 Namespace DsParametrosTpvTableAdapters
