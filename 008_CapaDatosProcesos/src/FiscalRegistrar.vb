@@ -20,6 +20,25 @@ Public Class FiscalRegistrar : Implements System.IDisposable
 #End Region
 
 
+    ''' <summary>
+    ''' The terminal's document register: a serial device (XPort, display, LED) that records each
+    ''' saved document. Its settings and protocol are in no file, so this is a plain stand-in:
+    ''' no port is opened and registering records nothing.
+    ''' </summary>
+    Public Sub New(ByVal Terminal As Integer)
+        _puerto = ""
+        _configuracion = Terminal.ToString()
+    End Sub
+
+    ''' <summary>
+    ''' Records a saved document (series, number, type) on the device: nothing to record without
+    ''' the device, so True with no message.
+    ''' </summary>
+    Public Function Registrar(ByVal Serie As String, ByVal Numero As Decimal, ByVal Tipo As Decimal, ByRef Mensaje As String) As Boolean
+        Mensaje = ""
+        Return True
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         _serialBalanza?.Dispose()
         _disposed = True

@@ -257,6 +257,14 @@ Partial Public Class GatewayManager
 	End Sub
 
 
+	''' <summary>
+	''' The till notifies the gateways after each sale; what a gateway does with it is in no file,
+	''' so only the time of the last activity is kept.
+	''' </summary>
+	Public Sub Notificar()
+		_lastActivity = DateTime.Now
+	End Sub
+
 	Public Sub Dispose() Implements IDisposable.Dispose
 		If _gateways IsNot Nothing Then
 			For Each gateway As GatewayBase In _gateways.Values

@@ -24,6 +24,36 @@ Public Class LicenseKeyStore : Implements System.IDisposable
 #End Region
 
 
+    ''' <summary>
+    ''' The licensed link that hands the till's orders and collections to another program over
+    ''' TCP. Its licence data and its messages are in no file: the licence is never found, so the
+    ''' link is never created, and its members below are plain stand-ins.
+    ''' </summary>
+    Public Shared Function LeerLicencia(ByVal Terminal As Integer, ByRef Dato As Integer, ByRef Opcion1 As Boolean, ByVal Clave() As Byte, ByRef Opcion2 As Boolean) As Boolean
+        Return False
+    End Function
+
+    Public Sub New(ByVal Dato As Integer, ByVal Opcion1 As Boolean, ByVal Clave() As Byte, ByVal Opcion2 As Boolean)
+        _puerto = PuertoPorDefecto
+        _clave = Clave
+        _activo = Opcion1
+    End Sub
+
+    Public Sub Iniciar()
+    End Sub
+
+    Public Sub EnviarComanda(ByVal Comanda As Order2)
+    End Sub
+
+    Public Sub Limpiar()
+    End Sub
+
+    Public Sub RegistrarCobro(ByVal Comanda As Order2, ByVal Entregado As Decimal, ByVal Cambio As Decimal)
+    End Sub
+
+    Public Sub CreateWorkOrder(ByVal Comanda As Order2)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         _cliente?.Close()
         _disposed = True

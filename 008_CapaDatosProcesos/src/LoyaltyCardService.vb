@@ -49,6 +49,22 @@ Public Class LoyaltyCardService
         Public Decoder As Decoder
     End Class
 
+    ''' <summary>
+    ''' The terminal's Pointex settings (establishment and gift PLUs).
+    ''' </summary>
+    Private mConfig As DsJalterix.Config_JalterixRow
+
+    Public Sub Configurar(ByVal Config As DsJalterix.Config_JalterixRow)
+        mConfig = Config
+    End Sub
+
+    ''' <summary>
+    ''' Tells the Pointex service the customer's card (Cliente) bought the document. The fields the
+    ''' service's com.php page takes are in no file, so this is a plain stand-in: nothing is sent.
+    ''' </summary>
+    Public Sub AsignarFactura(ByVal Cliente As Decimal, ByVal Documento As DocumentoVenta)
+    End Sub
+
     Public Delegate Sub MessageBoxHandler(ByVal msg As String, ByVal icon As MessageBoxIcon)
     Public Delegate Sub CompletedHandler()
     Public Delegate Sub StartedHandler()

@@ -493,7 +493,7 @@ Partial Public Class OrderEntry
                                 ' A registration failure is only shown.
                                 If LocalRegister IsNot Nothing Then
                                     Dim registerError As String = ""
-                                    If Not LocalRegister.agwv(creditNote.Cabecera.Serie, creditNote.Cabecera.Numero, creditNote.Cabecera.Tipo, registerError) Then
+                                    If Not LocalRegister.Registrar(creditNote.Cabecera.Serie, creditNote.Cabecera.Numero, creditNote.Cabecera.Tipo, registerError) Then
                                         MessageBoxError(registerError, False, False)
                                     End If
                                 End If

@@ -609,7 +609,7 @@ Partial Public Class OrderEntry
                     If _linesHandler IsNot Nothing Then _linesHandler.Invoke(DgVentasNoAdmitidas)
                 End If
 
-                If LicenseKey IsNot Nothing Then LicenseKey.ajdh(CurrentOrder)
+                If LicenseKey IsNot Nothing Then LicenseKey.EnviarComanda(CurrentOrder)
             End If
         End If
 

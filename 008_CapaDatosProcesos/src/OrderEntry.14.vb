@@ -1164,7 +1164,7 @@ Partial Public Class OrderEntry
     ''' The pending lists (documents, parked tickets) are read again.
     ''' </summary>
     Private Sub RefreshPendingItems()
-        If ListRefresher IsNot Nothing Then ListRefresher.abdc()
+        If ListRefresher IsNot Nothing Then ListRefresher.Refrescar()
     End Sub
 
 #End Region

@@ -400,7 +400,7 @@ Partial Public Class OrderEntry
         If LocalRegister IsNot Nothing Then
             Dim stmsg As String = ""
             ' A fiscal register failure is shown, but the credit note still counts as done.
-            If Not LocalRegister.agwv(abono.Cabecera.Serie, abono.Cabecera.Numero, abono.Cabecera.Tipo, stmsg) Then
+            If Not LocalRegister.Registrar(abono.Cabecera.Serie, abono.Cabecera.Numero, abono.Cabecera.Tipo, stmsg) Then
                 MessageBoxError(stmsg, False, False)
             End If
         End If
@@ -641,11 +641,11 @@ Partial Public Class OrderEntry
         Next
 
         If Notifier IsNot Nothing Then
-            Notifier.bkik()
+            Notifier.Notificar()
         End If
 
         If ListRefresher IsNot Nothing Then
-            ListRefresher.abdc()
+            ListRefresher.Refrescar()
         End If
 
         ' The document is saved before the room charge, vouchers and external payments are

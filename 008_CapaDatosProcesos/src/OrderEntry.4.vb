@@ -467,16 +467,16 @@ Partial Public Class OrderEntry
                 nhd = New cmu(_sessionDate, TerminalNumber, True)
             End If
 
-            ' License data is read only on fixed terminals when absc or ably holds. If ajdh fails,
+            ' License data is read only on fixed terminals when absc or ably holds. If LeerLicencia fails,
             ' LicenseKey stays Nothing.
             If Not IsHandy Then
                 If AppConfiguration.absc() OrElse AppConfiguration.ably() Then
                     ' A VB array bound is the upper index, so this buffer holds 33 bytes, indices
                     ' 0 to 32.
                     Dim clave(32) As Byte
-                    If LicenseKeyStore.ajdh(TerminalNumber, nDatoLicencia, bDatoLicencia1, clave, bDatoLicencia2) Then
+                    If LicenseKeyStore.LeerLicencia(TerminalNumber, nDatoLicencia, bDatoLicencia1, clave, bDatoLicencia2) Then
                         LicenseKey = New LicenseKeyStore(nDatoLicencia, bDatoLicencia1, clave, bDatoLicencia2)
-                        LicenseKey.ajdh()
+                        LicenseKey.Iniciar()
                     End If
                 End If
             End If
@@ -488,7 +488,7 @@ Partial Public Class OrderEntry
 
             CurrentSession2 = New LoyaltyCardService()
             If _configuration.HasJalterix Then
-                CurrentSession2.agyl(_configuration.JalterixConfig)
+                CurrentSession2.Configurar(_configuration.JalterixConfig)
             End If
             oqj()
 

@@ -569,17 +569,17 @@ Partial Public Class OrderEntry
                 End If
 
                 ' This follow-up runs only when at least one line was cancelled. mof() runs only
-                ' while IsPrinting is False. LicenseKey gets ajdh with the order while printing,
-                ' and ajdj otherwise.
+                ' while IsPrinting is False. LicenseKey gets the order (EnviarComanda) while printing,
+                ' and Limpiar otherwise.
                 If Anulables IsNot Nothing Then
                     If Not IsPrinting Then
                         CurrentOrder.mof()
                     End If
                     If LicenseKey IsNot Nothing Then
                         If IsPrinting Then
-                            LicenseKey.ajdh(CurrentOrder)
+                            LicenseKey.EnviarComanda(CurrentOrder)
                         Else
-                            LicenseKey.ajdj()
+                            LicenseKey.Limpiar()
                         End If
                     End If
                     If UnaLinea Then

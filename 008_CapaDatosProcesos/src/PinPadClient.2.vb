@@ -76,6 +76,15 @@ Partial Public Class PinPadClient
 
 
     ''' <summary>
+    ''' The till refreshes the pinpad after each sale. The pinpad library has no refresh entry
+    ''' and no file says what the device does then: the last response is dropped and nothing is
+    ''' sent to the device.
+    ''' </summary>
+    Public Sub Refrescar()
+        _response = Nothing
+    End Sub
+
+    ''' <summary>
     ''' It holds nothing that needs releasing.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -25,6 +25,13 @@ Public Class TicketReceiptClient
     ''' </summary>
     Private Shared _instance As TicketReceiptClient
 
+    Public Shared ReadOnly Property Instancia As TicketReceiptClient
+        Get
+            If _instance Is Nothing Then _instance = New TicketReceiptClient()
+            Return _instance
+        End Get
+    End Property
+
 #Region "public properties"
 
     Public ReadOnly Property Host As String
@@ -773,6 +780,17 @@ Public Class TicketReceiptClient
     Private _ticketEntries As Dictionary(Of Decimal, TicketEntry)
 
 #End Region
+
+    ''' <summary>
+    ''' Sends a saved document's ticket to the customer's receipt account (Codigo). The receipt
+    ''' service's address, sign-in and endpoints are in no file (Host, Realm and Region are never
+    ''' set), so this is a plain stand-in: nothing is sent and the answer is False.
+    ''' </summary>
+    Public Function Enviar(ByVal Documento As DocumentoVenta, ByVal Codigo As String, ByVal Exportado As Boolean, ByRef Respuesta As String, ByRef ErrorEnvio As String) As Boolean
+        Respuesta = ""
+        ErrorEnvio = ""
+        Return False
+    End Function
 
     ''' <summary>
     ''' Also field-based, so the same serializer rule applies. The underscored names are the keys as
