@@ -13,4 +13,11 @@ Public Class AppSettings3
     Public Shared IsOfflineMode As Boolean
     Public Shared IsTrainingMode As Boolean
 
+    ''' <summary>
+    ''' The till the reservations service works with (the last session started).
+    ''' </summary>
+    Public Shared Sub AsignarTpv(ByVal Tpv As OrderEntry)
+        _order = Tpv
+    End Sub
+
 End Class

@@ -346,8 +346,8 @@ Partial Public Class OrderEntry
                                     End If
                                     MessageBoxError(errorTitle & vbCrLf & vbCrLf & errorDetail, False, False)
                                 ElseIf reportOk Then
-                                    Dim cashTotal As Decimal = ReportTotals.yyr(header, 1D)
-                                    Dim methodCode As Decimal = ReportTotals.yyr(header, _configuration.PaymentMethod3.Codigo)
+                                    Dim cashTotal As Decimal = ReportTotals.ImporteFormaPago(header, 1D)
+                                    Dim methodCode As Decimal = ReportTotals.ImporteFormaPago(header, _configuration.PaymentMethod3.Codigo)
                                     ' A positive cash total goes to the drawer handler as a
                                     ' Devolucion transaction. A negative total goes to nmu as its
                                     ' absolute value, so -12.50 becomes 12.50. Only the nmu path

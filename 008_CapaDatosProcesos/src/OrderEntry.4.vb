@@ -511,7 +511,7 @@ Partial Public Class OrderEntry
             If Not _configuration.HasPendingSync AndAlso IsHandy Then
                 ovn()
             End If
-            AppSettings3.iis(Me)
+            AppSettings3.AsignarTpv(Me)
             CurrentOrder.mss()
             CurrentOrder.mqf()
         End If
