@@ -16,6 +16,13 @@ Partial Public MustInherit Class LoyaltyProviderBase
     Public MustOverride ReadOnly Property RequiresCustomer As Boolean
 
     ''' <summary>
+    ''' Registers a saved sale with the provider (employee, document, the order's loyalty code and
+    ''' the coupons it used): Item1 tells whether it was accepted, Item2 the provider's reason.
+    ''' </summary>
+    Public MustOverride Function RegistrarVenta(ByVal Empleado As Integer, ByVal NombreEmpleado As String, ByVal Documento As DocumentoVenta,
+                                                ByVal CodigoLoyalty As String, ByVal Cupones As IEnumerable(Of CapaDatosProcesos.Loyalty.Models.Cupon)) As (Boolean, String)
+
+    ''' <summary>
     ''' Default is 0, so an unset value reads as Default.
     ''' </summary>
     Public Enum ProviderMode As Integer
@@ -23,5 +30,10 @@ Partial Public MustInherit Class LoyaltyProviderBase
         Pending = 1
         Completed = 2
         Failed = 3
+        ''' <summary>
+        ''' A provider of its own cloud service: the sale's amount and points go to it by the
+        ''' customer's loyalty id.
+        ''' </summary>
+        Externo = 4
     End Enum
 End Class
