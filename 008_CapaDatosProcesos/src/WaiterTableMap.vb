@@ -12,7 +12,9 @@ Public Class WaiterTableMap
 #Region " ENUMERACIONES "
 
     ''' <summary>
-    ''' Zero-based seat positions: First = 0 up to Eighth = 7, eight in all.
+    ''' The waiter permissions pps checks: positions First = 0 up to Eighth = 7 (0 cancel lines with
+    ''' a receipt issued, 1 of a parked order, 2 sent to the kitchen), then price change and
+    ''' negative units.
     ''' </summary>
     Public Enum Seat As Integer
 
@@ -81,8 +83,8 @@ Public Class WaiterTableMap
         Dim Columna As String
         Select Case Permiso
             Case Seat.First
-                Columna = If(mEsHandy, "Handy_Anular_Linea_Comprobante", "")
-                If Columna = "" Then Return mUsuarioEnUso.IsNull("Opc_NoBorrar_SiComprobante") OrElse Not mUsuarioEnUso.Opc_NoBorrar_SiComprobante
+                If Not mEsHandy Then Return mUsuarioEnUso.IsNull("Opc_NoBorrar_SiComprobante") OrElse Not mUsuarioEnUso.Opc_NoBorrar_SiComprobante
+                Columna = "Handy_Anular_Linea_Comprobante"
             Case Seat.Second
                 Columna = If(mEsHandy, "Handy_AnularLineaComandaAparcada", "Opc_AnularLineaComandaAparcada")
             Case Seat.Third
