@@ -346,8 +346,8 @@ Partial Public Class OrderEntry
                                     End If
                                     MessageBoxError(errorTitle & vbCrLf & vbCrLf & errorDetail, False, False)
                                 ElseIf reportOk Then
-                                    Dim cashTotal As Decimal = ReportTotals.yyr(header, 1D)
-                                    Dim methodCode As Decimal = ReportTotals.yyr(header, _configuration.PaymentMethod3.Codigo)
+                                    Dim cashTotal As Decimal = ReportTotals.ImporteFormaPago(header, 1D)
+                                    Dim methodCode As Decimal = ReportTotals.ImporteFormaPago(header, _configuration.PaymentMethod3.Codigo)
                                     ' A positive cash total goes to the drawer handler as a
                                     ' Devolucion transaction. A negative total goes to nmu as its
                                     ' absolute value, so -12.50 becomes 12.50. Only the nmu path
@@ -493,7 +493,7 @@ Partial Public Class OrderEntry
                                 ' A registration failure is only shown.
                                 If LocalRegister IsNot Nothing Then
                                     Dim registerError As String = ""
-                                    If Not LocalRegister.agwv(creditNote.Cabecera.Serie, creditNote.Cabecera.Numero, creditNote.Cabecera.Tipo, registerError) Then
+                                    If Not LocalRegister.Registrar(creditNote.Cabecera.Serie, creditNote.Cabecera.Numero, creditNote.Cabecera.Tipo, registerError) Then
                                         MessageBoxError(registerError, False, False)
                                     End If
                                 End If
@@ -502,7 +502,7 @@ Partial Public Class OrderEntry
                                 ' Gift credit notes skip CashierNotices. Lin(8) is cast to the
                                 ' payments table type.
                                 If Not creditNote.Cabecera.Regalo Then
-                                    CashierNotices.pqw(CType(creditNote.Lin(8), CapaDatos.DsDocumentos.Documentos_PagosDataTable), _configuration, False)
+                                    CashierNotices.RegistrarPagos(CType(creditNote.Lin(8), CapaDatos.DsDocumentos.Documentos_PagosDataTable), _configuration, False)
                                 End If
                                 RefreshScreen()
                                 Dim totalsHandler As DocumentTotalsHandler = _saleCompleted
@@ -572,7 +572,7 @@ Partial Public Class OrderEntry
                 MessageBoxError(Traducs.Traducs.Traduc(9626), False, False)
                 Return
             End If
-            ' Half price is dropped without a message when the price isn't editable or the device
+            ' Half price is dropped without a message when the price isn't editable or the waiter
             ' lacks ModificarPrecio.
             If halfPrice Then
                 Dim priceEditable As Boolean = False
@@ -581,7 +581,7 @@ Partial Public Class OrderEntry
                 Else
                     priceEditable = article.Precio_Modificable
                 End If
-                If Not priceEditable OrElse Not Device.pps(WaiterTableMap.Seat.ModificarPrecio) Then
+                If Not priceEditable OrElse Not HandyManager.pps(WaiterTableMap.Seat.ModificarPrecio) Then
                     halfPrice = False
                 End If
             End If

@@ -272,7 +272,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.HasLoyalty Then
-            If Loyalty.ProviderKind = LoyaltyProviderBase.ProviderMode.DojoCloud Then
+            If Loyalty.ProviderKind = LoyaltyProviderBase.ProviderMode.Externo Then
                 If Not String.IsNullOrWhiteSpace(abono.Cabecera.LoyaltyClientId) Then
                     ' The task is not awaited, so the credit note goes on whatever the outcome of
                     ' the cloud points update.
@@ -400,7 +400,7 @@ Partial Public Class OrderEntry
         If LocalRegister IsNot Nothing Then
             Dim stmsg As String = ""
             ' A fiscal register failure is shown, but the credit note still counts as done.
-            If Not LocalRegister.agwv(abono.Cabecera.Serie, abono.Cabecera.Numero, abono.Cabecera.Tipo, stmsg) Then
+            If Not LocalRegister.Registrar(abono.Cabecera.Serie, abono.Cabecera.Numero, abono.Cabecera.Tipo, stmsg) Then
                 MessageBoxError(stmsg, False, False)
             End If
         End If
@@ -411,7 +411,7 @@ Partial Public Class OrderEntry
 
         ' Gift documents produce no cashier notices.
         If Not abono.Cabecera.Regalo Then
-            CashierNotices.pqw(CType(abono.Lin(8), Documentos_PagosDataTable), _configuration, False)
+            CashierNotices.RegistrarPagos(CType(abono.Lin(8), Documentos_PagosDataTable), _configuration, False)
         End If
 
         RefreshScreen()
@@ -576,7 +576,7 @@ Partial Public Class OrderEntry
 
         ' DojoCloud accounts are not adjusted here. A failed adjustment is reported but does not
         ' stop the redistribution.
-        If _configuration.HasLoyalty AndAlso Loyalty.ProviderKind <> LoyaltyProviderBase.ProviderMode.DojoCloud Then
+        If _configuration.HasLoyalty AndAlso Loyalty.ProviderKind <> LoyaltyProviderBase.ProviderMode.Externo Then
             ' This is computed after Total_Puntos_Regalo has been adjusted, so it is the net
             ' change to send. Example: puntosAnteriores 50, Total_Puntos_Regalo 50 and
             ' puntosNuevos 30 give Total_Puntos_Regalo 30 and a difference of 20.
@@ -635,17 +635,17 @@ Partial Public Class OrderEntry
                 ' payment supplies the room that ChargeRoom uses after saving.
                 Case TiposFPEspeciales.TraspasoHotel
                     If String.IsNullOrEmpty(documento.Cabecera.Num_Habitacion_Hotel) Then
-                        documento.Cabecera.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.bkcf(pago.MetaInfo).Item1
+                        documento.Cabecera.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.ObtenerHabitacion(pago.MetaInfo).Item1
                     End If
             End Select
         Next
 
         If Notifier IsNot Nothing Then
-            Notifier.bkik()
+            Notifier.Notificar()
         End If
 
         If ListRefresher IsNot Nothing Then
-            ListRefresher.abdc()
+            ListRefresher.Refrescar()
         End If
 
         ' The document is saved before the room charge, vouchers and external payments are
@@ -661,8 +661,8 @@ Partial Public Class OrderEntry
         ProcesarPagosExternos(pagosExternos)
 
         ' Only payments whose Fecha_Pago equals the session date reach the cashier notices.
-        CashierNotices.pqz(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), True)
-        CashierNotices.pqw(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), False)
+        CashierNotices.RegistrarPagos(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), True)
+        CashierNotices.RegistrarPagos(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), False)
 
         RefreshScreen()
 

@@ -423,7 +423,7 @@ Partial Public Class OrderEntry
             If CashierNotices Is Nothing Then
                 CashierNotices = New AmountTracker(_configuration.TerminalSettings.Imp_Aviso_Caja1, _configuration.TerminalSettings.Imp_Aviso_Caja2, _configuration.TerminalSettings.Imp_Aviso_Caja3)
             Else
-                CashierNotices.pqw(_configuration.TerminalSettings.Imp_Aviso_Caja1, _configuration.TerminalSettings.Imp_Aviso_Caja2, _configuration.TerminalSettings.Imp_Aviso_Caja3)
+                CashierNotices.AsignarAvisos(_configuration.TerminalSettings.Imp_Aviso_Caja1, _configuration.TerminalSettings.Imp_Aviso_Caja2, _configuration.TerminalSettings.Imp_Aviso_Caja3)
             End If
             ' Created once and bound to the first instance and its configuration.
             If DocumentLedger Is Nothing Then
@@ -437,8 +437,8 @@ Partial Public Class OrderEntry
                 ' time and a non-blank lock password.
                 nSegundosBloqueo = _configuration.TerminalSettings.Tiempo_Bloqueo_Automatico.Minute * 60 + _configuration.TerminalSettings.Tiempo_Bloqueo_Automatico.Second
                 If nSegundosBloqueo > 0 AndAlso _configuration.TerminalSettings.Password_Bloqueo.Trim() <> "" Then
-                    InactivityWatcher.bcxk = nSegundosBloqueo
-                    InactivityWatcher.bcxj = True
+                    InactivityWatcher.ExpiredSeconds = nSegundosBloqueo
+                    InactivityWatcher.ExpiredOn = True
                 End If
                 If _configuration.TerminalSettings.Activar_Fondo_Espera Then
                     ' AndAlso binds tighter than OrElse, so this reads as mode 1, or mode 3, or
@@ -446,16 +446,16 @@ Partial Public Class OrderEntry
                     If _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 1 OrElse _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 3 OrElse _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 2 AndAlso My.Computer.FileSystem.FileExists(zClsGraf.RutaGrafico_Desrelativiza(_configuration.TerminalSettings.Fondo_Espera_Ruta_Imagen)) Then
                         ' Uses the same minutes-and-seconds rule as the lock time.
                         nSegundosEspera = _configuration.TerminalSettings.Fondo_Espera_Tiempo_Activacion.Minute * 60 + _configuration.TerminalSettings.Fondo_Espera_Tiempo_Activacion.Second
-                        InactivityWatcher.bcxh = nSegundosEspera
-                        InactivityWatcher.bcxg = True
+                        InactivityWatcher.WarningSeconds = nSegundosEspera
+                        InactivityWatcher.WarningOn = True
                     End If
                 End If
             End If
 
             nTiempo = TicketPrinter.SegundosMensajeCortesia()
-            ' A positive value from SegundosMensajeCortesia sets bcxn and turns IsEnabled off on InactivityWatcher.
+            ' A positive value from SegundosMensajeCortesia sets TickSeconds and turns IsEnabled off on InactivityWatcher.
             If nTiempo > 0 Then
-                InactivityWatcher.bcxn = nTiempo
+                InactivityWatcher.TickSeconds = nTiempo
                 InactivityWatcher.IsEnabled = False
             End If
 
@@ -467,16 +467,16 @@ Partial Public Class OrderEntry
                 nhd = New cmu(_sessionDate, TerminalNumber, True)
             End If
 
-            ' License data is read only on fixed terminals when absc or ably holds. If ajdh fails,
+            ' License data is read only on fixed terminals when absc or ably holds. If LeerLicencia fails,
             ' LicenseKey stays Nothing.
             If Not IsHandy Then
                 If AppConfiguration.absc() OrElse AppConfiguration.ably() Then
                     ' A VB array bound is the upper index, so this buffer holds 33 bytes, indices
                     ' 0 to 32.
                     Dim clave(32) As Byte
-                    If LicenseKeyStore.ajdh(TerminalNumber, nDatoLicencia, bDatoLicencia1, clave, bDatoLicencia2) Then
+                    If LicenseKeyStore.LeerLicencia(TerminalNumber, nDatoLicencia, bDatoLicencia1, clave, bDatoLicencia2) Then
                         LicenseKey = New LicenseKeyStore(nDatoLicencia, bDatoLicencia1, clave, bDatoLicencia2)
-                        LicenseKey.ajdh()
+                        LicenseKey.Iniciar()
                     End If
                 End If
             End If
@@ -488,14 +488,14 @@ Partial Public Class OrderEntry
 
             CurrentSession2 = New LoyaltyCardService()
             If _configuration.HasJalterix Then
-                CurrentSession2.agyl(_configuration.JalterixConfig)
+                CurrentSession2.Configurar(_configuration.JalterixConfig)
             End If
             oqj()
 
             ' Loyalty is ReadOnly and assigned only here, so it stays Nothing whenever the
             ' constructor returns early.
             Loyalty = mt.jtg()
-            PromotionEngine = bwb.adnt(_configuration, bcgd)
+            PromotionEngine = PrinterDriverBase.Crear(_configuration, bcgd)
 
             ' Handy terminals always use shift profile 0.
             nPerfilTurno = _configuration.TerminalSettings.Perfil_SuTurno
@@ -511,7 +511,7 @@ Partial Public Class OrderEntry
             If Not _configuration.HasPendingSync AndAlso IsHandy Then
                 ovn()
             End If
-            AppSettings3.iis(Me)
+            AppSettings3.AsignarTpv(Me)
             CurrentOrder.mss()
             CurrentOrder.mqf()
         End If
