@@ -367,7 +367,7 @@ Partial Public Class SalesNoteMaintenance
 
         RepresentanteCabecera = CabeceraActual.Representante
 
-        If CarritoVenta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Tarjeta Then
+        If CarritoVenta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.AlContado Then
             CabeceraActual.Forma_Pago = AppConfig.Codigos.FormaPagoTarjeta
         End If
 
@@ -391,9 +391,9 @@ Partial Public Class SalesNoteMaintenance
 
                 ' When a cart line modifies an existing register, its module, program, extension
                 ' and update items are skipped. Other items are always added.
-                If (Item.TipoItem <> EnumeracionesVentaWeb.TipoVentaWeb.Modulo AndAlso Item.TipoItem <> EnumeracionesVentaWeb.TipoVentaWeb.Programa AndAlso Item.TipoItem <> EnumeracionesVentaWeb.TipoVentaWeb.Ampliacion AndAlso Item.TipoItem <> EnumeracionesVentaWeb.TipoVentaWeb.Actualizacion) OrElse Linea.NumeroRegistroAModificar <= 0 Then
+                If (Item.TipoItem <> EnumeracionesVentaWeb.TipoVentaWeb.Modulos AndAlso Item.TipoItem <> EnumeracionesVentaWeb.TipoVentaWeb.ProgramasONE AndAlso Item.TipoItem <> EnumeracionesVentaWeb.TipoVentaWeb.Ampliacion AndAlso Item.TipoItem <> EnumeracionesVentaWeb.TipoVentaWeb.Actualizacion) OrElse Linea.NumeroRegistroAModificar <= 0 Then
 
-                    If Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Mantenimiento Then
+                    If Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Mantenimientos Then
                         ' A maintenance item is written as article 20 with no units or price. Its
                         ' real article, price and discount are kept for the licence lines below.
                         ' They keep the values of the last maintenance item seen, across cart
@@ -447,7 +447,7 @@ Partial Public Class SalesNoteMaintenance
                         PrecioLinea = Item.PrecioSinIva
                         DtoLinea = Item.Dto
 
-                        If Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Modulo OrElse Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Programa OrElse Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Ampliacion Then
+                        If Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Modulos OrElse Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.ProgramasONE OrElse Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Ampliacion Then
                             AnyadirVersion = True
                         End If
                     End If
@@ -471,7 +471,7 @@ Partial Public Class SalesNoteMaintenance
                         HayArticuloLicencia = EsArticuloConLicencia(Item.IdFacturacion)
                     End If
 
-                    If Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Mantenimiento Then
+                    If Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.Mantenimientos Then
                         HayMantenimiento = True
                     End If
 
@@ -507,7 +507,7 @@ Partial Public Class SalesNoteMaintenance
                         Lin(1).Rows.Add(DRW)
                     End If
 
-                    If Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.KitManager Then
+                    If Item.TipoItem = EnumeracionesVentaWeb.TipoVentaWeb.KitManagerONE Then
                         FechaInicial = CabeceraActual.Fecha_Albaran.ToString("dd/MM/yy")
                         FechaFinal = CabeceraActual.Fecha_Albaran.AddYears(1).ToString("dd/MM/yy")
 
@@ -685,7 +685,7 @@ Partial Public Class SalesNoteMaintenance
         DescripcionCobro = ""
         ' Card payments add five text lines: three blank spacers, the payment notice and the
         ' transaction id. A card payment without a transaction id adds none.
-        If CarritoVenta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Tarjeta AndAlso CarritoVenta.ID_CobroTarjeta <> "" Then
+        If CarritoVenta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.AlContado AndAlso CarritoVenta.ID_CobroTarjeta <> "" Then
 
             Dim n As Integer
             For n = 0 To 4
@@ -788,23 +788,23 @@ Partial Public Class SalesNoteMaintenance
             End If
         End If
 
-        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Albaran Then
+        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.CreditoFinalMes Then
             SerieConsulta = Consulta.SerieAlbaranesProg
         End If
 
-        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Factura OrElse Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Tarjeta Then
+        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.CreditoFactura OrElse Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.AlContado Then
             SerieConsulta = Consulta.SerieFacturasProg
         End If
 
         DRSerie = SeriesChecker.GetSerie(SerieConsulta)
         If DRSerie Is Nothing Then
-            If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Albaran Then
+            If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.CreditoFinalMes Then
                 Return "SERIE DE ALBARANES INCORRECTA."
             End If
-            If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Factura Then
+            If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.CreditoFactura Then
                 Return "SERIE DE FACTURAS INCORRECTA."
             End If
-            If Consulta.TipoFacturacion <> EnumeracionesVentaWeb.TipoCredito.Tarjeta Then
+            If Consulta.TipoFacturacion <> EnumeracionesVentaWeb.TipoCredito.AlContado Then
                 Return "OPCIÓN CONSULTA DE CREDITO NO VÁLIDA"
             End If
         End If
@@ -823,11 +823,11 @@ Partial Public Class SalesNoteMaintenance
         PorcentajeIva = TaxCalculator.Obtener_Porcentaje_TAV(DRSerieAlbaranes.Codigo_Iva)
 
         ' Card payment only needs the VAT percentage. No amount is summed.
-        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Tarjeta Then
+        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.AlContado Then
             Return ""
         End If
 
-        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Albaran Then
+        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.CreditoFinalMes Then
             Sql = "SELECT SUM(Total_Albaran) FROM AlbaranesVenta_Cabecera" & vbCrLf
             ' The billing series and up to ten control series are all counted. Series codes are
             ' escaped by SqlTexto so they can sit inside quoted literals.
@@ -852,7 +852,7 @@ Partial Public Class SalesNoteMaintenance
         ' Only due amounts dated on or after the sale date are counted for invoice credit.
         FiltroFecha = "(Fecha >= " & zSQL.Fecha(Consulta.FechaVenta) & ")"
 
-        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Factura Then
+        If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.CreditoFactura Then
             Sql = "SELECT SUM(Importe) FROM FacturasVenta_Vto" & vbCrLf
             Sql = Sql & "WHERE (Codigo_Cliente = " & CStr(Consulta.CodigoClienteFacturacion) & ") AND " & FiltroFecha & " AND (Serie = '" & SqlTexto(Consulta.SerieFacturasProg) &
                 "' OR Serie = '" & SqlTexto(Consulta.SerieControlFacturas1) &

@@ -41,6 +41,8 @@ Public Module EnumeracionesVentaWeb
         ProgramasONE = 7
         KitManagerONE = 8
         SubscripcionesONE = 9
+        Ampliacion = 10 ' extension of an existing register, billed with its version
+        Actualizacion = 11 ' update of an existing register
 
     End Enum
     ''' <summary>
