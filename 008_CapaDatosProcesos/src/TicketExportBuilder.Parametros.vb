@@ -1,5 +1,6 @@
 ''' <summary>
-''' Only Quantity is reachable outside; the other values are private.
+''' The invoice that a rectifying invoice corrects: its series, number, date, concept lines and
+''' amount (Quantity); the other values are private.
 ''' </summary>
 Public Class ExportParameters
 
@@ -14,5 +15,11 @@ Public Class ExportParameters
 	Private _Concept As String
 	Private _Document As String
 	Public Property Quantity As Decimal
+	Public Property Serie As String
+	Public Property NumFactura As Decimal
+	Public Property Fecha As DateTime
+	Public Property Concepto1 As String
+	Public Property Concepto2 As String
+	Public Property Concepto3 As String
 
 End Class
