@@ -160,8 +160,8 @@ Partial Public Class DeliveryNoteInvoicer
                 ' whose text yields no addresses is left out.
                 If cliente.CustomerRow.NoEnviar_Documentacion_Email AndAlso Not String.IsNullOrEmpty(cliente.CustomerRow.E_Mail) Then
                     If Not estruct._mailsByCustomer.ContainsKey(cliente.CustomerRow.Codigo) Then
-                        Dim mailAdds As New Mail.MailAddressCollection
-                        mailAdds = MailAddressParser.bllx(cliente.CustomerRow.E_Mail)
+                        Dim mailAdds As New System.Net.Mail.MailAddressCollection
+                        mailAdds = MailAddressParser.Parse(cliente.CustomerRow.E_Mail)
                         If mailAdds.Count > 0 Then estruct._mailsByCustomer.Add(cliente.CustomerRow.Codigo, mailAdds)
                     End If
                 End If
