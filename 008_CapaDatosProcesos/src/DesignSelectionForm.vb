@@ -186,11 +186,22 @@ Partial Public Class DesignSelectionForm
     End Sub
 
     ''' <summary>
-    ''' Adds to Lista the names of the saved designs of the mask's group.
+    ''' Adds to Lista the names of the saved designs of the mask's group; a mask the design
+    ''' selector holds no entry for has no saved designs.
     ''' </summary>
     Private Sub LoadDesigns(ByVal Lista As ListBox, ByVal Mascara As enumMascaraNombreDisenyo)
+        If StrMascaraNombreDisenyo(Mascara) = "TIPODISEÑONOVALIDO" Then Exit Sub
         For Each Nombre As String In ListaNombresDisenyosGuardados(Mascara)
             Lista.Items.Add(Nombre)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Adds to Lista the names, without extension, of the design files matching the pattern.
+    ''' </summary>
+    Private Sub LoadDesigns(ByVal Lista As ListBox, ByVal Patron As String)
+        For Each Fichero As String In zClsAplicacion.RemoteFileSystem().GetFilesIO(zClsAplicacion.Rutas.Disenyos, Patron, IO.SearchOption.TopDirectoryOnly)
+            Lista.Items.Add(IO.Path.GetFileNameWithoutExtension(Fichero))
         Next
     End Sub
 

@@ -218,6 +218,49 @@ Public Module zModImpresionDeclaracions
         EMPDRV = 603
         TPAVALRV = 604
         REMESRV = 605
+        ' Masks of the report layouts DesignSelectionForm lists (kinds 1 to 30, its matricial and
+        ' driver lists); no selector holds their file prefixes yet:
+        disenyosCabeceraGrid = 700
+        disenyosLineasGrid = 701
+        disenyosFsif = 702
+        disenyosFsff = 703
+        disenyosFaif = 704
+        disenyosFaff = 705
+        disenyosTickPedidosManipulador = 706
+        disenyosTickPedManipuladorCocina = 707
+        disenyoFacturasClientesCab = 708
+        disenyoFacturasClientesColumna = 709
+        disenyoFacturasClientesCabArts = 710
+        disenyoFacturasClientesColumnaArts = 711
+        disenyoNotasEntrada = 712
+        disenyosReparto = 713
+        disenyoFactura = 714
+        disenyoTKFactura = 715
+        disenyosInformeTPV = 716
+        disenyosMovCaja = 717
+        disenyosMovCajaEstandar = 718
+        disenyos = 719
+        disenyosCliente = 720
+        disenyosProveedor = 721
+        disenyosPrf = 722
+        disenyosNveh = 723
+        disenyosCveh = 724
+        disenyosHistoricos = 725
+        disenyosHistoricosformat = 726
+        disenyosMenuMod = 727
+        disenyosMenuModformat = 728
+        disenyosPTR = 729
+        disenyoCliCatalogo = 730
+        disenyoRegaloridFormat = 731
+        disenyoRegaloridColFormat = 732
+        disenyoADSFormat = 733
+        disenyoADSColFormat = 734
+        disenyoAPFormat = 735
+        disenyoAPColFormat = 736
+        disenyoEstrategyformat = 737
+        disenyoEstrategyColFormat = 738
+        disenyoRuleta = 739
+        disenyoPresupuestosTPV = 740
     End Enum
 
     Public Enum enumTipoCondicion As Short
