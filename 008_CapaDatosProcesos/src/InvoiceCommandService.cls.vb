@@ -81,11 +81,11 @@ Partial Public Class InvoiceCommandService
 
         terminalConfig = terminalOptions.GetValue()
 
-        ' Every payment must be Normal or Pago_A_Cuenta. The first payment of any other type
-        ' rejects the whole order.
+        ' Every payment must be of no special kind (SinEspecificar) or on account (EntregaCuenta). The
+        ' first payment of any other kind rejects the whole order.
         For Each payment As CapaDatos.DsComandas.Comandas_PagosRow In order.Lin(9).Select()
             Select Case terminalConfig.ObtenerTipoFormaPagoEspecial(payment.Forma_Pago, True)
-                Case ModTiposTpv.TiposFPEspeciales.Normal, ModTiposTpv.TiposFPEspeciales.Pago_A_Cuenta
+                Case ModTiposTpv.TiposFPEspeciales.SinEspecificar, ModTiposTpv.TiposFPEspeciales.EntregaCuenta
                     Continue For
             End Select
             _log.AnyadirMensaje("  Imposible facturar: Comanda con pagos con FP de tipo no válido.")
