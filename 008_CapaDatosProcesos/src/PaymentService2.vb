@@ -62,10 +62,10 @@ Partial Public Class PaymentService2
             If (pParams.Comanda.TotalComanda - pParams.Comanda.Pagos.Sum(Function(f) f.Importe) < pParams.Importe) Then Return New StartTransactionCommand(StartTransactionCommand.StartTransactionStep.NoProcesaPorUnaComandaEnImporteCero)
 
             '█ Verficamos que tenemos una Forma de Pago
-            Dim ResultadoFormaPago = gestorFormasPago.DameFormasDePago(New Decimal() {pParams.IdFormaDePagoRENVEREL})
-            If (ResultadoFormaPago.Codigo <> 0) Then Return New StartTransactionCommand(ResultadoFormaPago.Codigo)
+            Dim ResultadoFormaPago = gestorFormasPago.ObtenerFormasPago()
+            If (ResultadoFormaPago.GetStatus() <> 0) Then Return New StartTransactionCommand(CInt(ResultadoFormaPago.GetStatus()))
             ' Only the first payment method returned for the requested id is used.
-            Dim FormaDePago = ResultadoFormaPago.ShallowCopy.FirstOrDefault
+            Dim FormaDePago = ResultadoFormaPago.GetData().FirstOrDefault(Function(f) f.Id = pParams.IdFormaDePagoBDP)
             ' With no matching payment method the result is Cancelado, not a data error.
             If (FormaDePago Is Nothing) Then Return New StartTransactionCommand(StartTransactionCommand.StartTransactionStep.Cancelado)
 
@@ -109,7 +109,7 @@ Partial Public Class PaymentService2
                             .SessionUUID = rTef.sessionUUID,
                             .TransactionURL = rTef.transactionURL,
                             .PaymentGateway = EnumPaymentGatewayType.PayTef,
-                            .TransactionMethod = TransactionMethod.Link,
+                            .TransactionMethod = TransactionMethod.Get,
                             .TransactionType = TransactionType.Direct,
                             .TransactionParameters = New Dictionary(Of String, String)
                         })
@@ -166,7 +166,7 @@ Partial Public Class PaymentService2
                             .SessionUUID = Guid.NewGuid.ToString(),
                             .TransactionURL = rEco.PPS_PayByLinkURL,
                             .PaymentGateway = EnumPaymentGatewayType.Ecopaynet,
-                            .TransactionMethod = TransactionMethod.Link,
+                            .TransactionMethod = TransactionMethod.Get,
                             .TransactionType = TransactionType.Redirect,
                             .TransactionParameters = New Dictionary(Of String, String)
                         }
@@ -192,7 +192,7 @@ Partial Public Class PaymentService2
                             .SessionUUID = rMulti.data.session_id,
                             .TransactionURL = rMulti.data.payment_url,
                             .PaymentGateway = EnumPaymentGatewayType.MultiSafepay,
-                            .TransactionMethod = TransactionMethod.Link,
+                            .TransactionMethod = TransactionMethod.Get,
                             .TransactionType = TransactionType.Redirect,
                             .TransactionParameters = New Dictionary(Of String, String)
                         })
