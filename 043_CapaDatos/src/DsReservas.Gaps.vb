@@ -12,6 +12,8 @@ Partial Public Class DsReservas
 
     Private tableReservas_Cabecera As Reservas_CabeceraDataTable
 
+    Private tableReservaXmesa As ReservaXmesaDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -35,6 +37,13 @@ Partial Public Class DsReservas
     Public ReadOnly Property Reservas_Cabecera() As Reservas_CabeceraDataTable
         Get
             Return Me.tableReservas_Cabecera
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ReservaXmesa() As ReservaXmesaDataTable
+        Get
+            Return Me.tableReservaXmesa
         End Get
     End Property
 
@@ -89,6 +98,12 @@ Partial Public Class DsReservas
                 Me.tableReservas_Cabecera.InitVars
             End If
         End If
+        Me.tableReservaXmesa = CType(MyBase.Tables("ReservaXmesa"),ReservaXmesaDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableReservaXmesa) Is Nothing) Then
+                Me.tableReservaXmesa.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -101,6 +116,8 @@ Partial Public Class DsReservas
         MyBase.Tables.Add(Me.tableReservas_CabeceraConsulta)
         Me.tableReservas_Cabecera = New Reservas_CabeceraDataTable()
         MyBase.Tables.Add(Me.tableReservas_Cabecera)
+        Me.tableReservaXmesa = New ReservaXmesaDataTable()
+        MyBase.Tables.Add(Me.tableReservaXmesa)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -852,6 +869,354 @@ Partial Public Class DsReservas
             Get
                 Return Me.eventAction
             End Get
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' The reservations of each table (Mesa, of the salon Salon) that the reservation screens list.
+    ''' </summary>
+    Partial Public Class ReservaXmesaDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ReservaXmesaRow)
+
+        Private columnMesa As Global.System.Data.DataColumn
+
+        Private columnDescripcionSalon As Global.System.Data.DataColumn
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnTurno As Global.System.Data.DataColumn
+
+        Private columnDiaYHora As Global.System.Data.DataColumn
+
+        Private columnCliente As Global.System.Data.DataColumn
+
+        Private columnTelefono1 As Global.System.Data.DataColumn
+
+        Private columnTelefono2 As Global.System.Data.DataColumn
+
+        Private columnComensales As Global.System.Data.DataColumn
+
+        Private columnSalon As Global.System.Data.DataColumn
+
+        Private columnNotas As Global.System.Data.DataColumn
+
+        Private columnCodCliente As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ReservaXmesa"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property MesaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMesa
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionSalonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcionSalon
+            End Get
+        End Property
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property TurnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTurno
+            End Get
+        End Property
+
+        Public ReadOnly Property DiaYHoraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiaYHora
+            End Get
+        End Property
+
+        Public ReadOnly Property ClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCliente
+            End Get
+        End Property
+
+        Public ReadOnly Property Telefono1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefono1
+            End Get
+        End Property
+
+        Public ReadOnly Property Telefono2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefono2
+            End Get
+        End Property
+
+        Public ReadOnly Property ComensalesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComensales
+            End Get
+        End Property
+
+        Public ReadOnly Property SalonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalon
+            End Get
+        End Property
+
+        Public ReadOnly Property NotasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNotas
+            End Get
+        End Property
+
+        Public ReadOnly Property CodClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodCliente
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As ReservaXmesaRow
+            Get
+                Return CType(Me.Rows(index),ReservaXmesaRow)
+            End Get
+        End Property
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ReservaXmesaDataTable = CType(MyBase.Clone,ReservaXmesaDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ReservaXmesaDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnMesa = MyBase.Columns("Mesa")
+            Me.columnDescripcionSalon = MyBase.Columns("DescripcionSalon")
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnTurno = MyBase.Columns("Turno")
+            Me.columnDiaYHora = MyBase.Columns("DiaYHora")
+            Me.columnCliente = MyBase.Columns("Cliente")
+            Me.columnTelefono1 = MyBase.Columns("Telefono1")
+            Me.columnTelefono2 = MyBase.Columns("Telefono2")
+            Me.columnComensales = MyBase.Columns("Comensales")
+            Me.columnSalon = MyBase.Columns("Salon")
+            Me.columnNotas = MyBase.Columns("Notas")
+            Me.columnCodCliente = MyBase.Columns("CodCliente")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnMesa = New Global.System.Data.DataColumn("Mesa", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMesa)
+            Me.columnDescripcionSalon = New Global.System.Data.DataColumn("DescripcionSalon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcionSalon)
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnTurno = New Global.System.Data.DataColumn("Turno", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTurno)
+            Me.columnDiaYHora = New Global.System.Data.DataColumn("DiaYHora", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiaYHora)
+            Me.columnCliente = New Global.System.Data.DataColumn("Cliente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCliente)
+            Me.columnTelefono1 = New Global.System.Data.DataColumn("Telefono1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefono1)
+            Me.columnTelefono2 = New Global.System.Data.DataColumn("Telefono2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefono2)
+            Me.columnComensales = New Global.System.Data.DataColumn("Comensales", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComensales)
+            Me.columnSalon = New Global.System.Data.DataColumn("Salon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalon)
+            Me.columnNotas = New Global.System.Data.DataColumn("Notas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotas)
+            Me.columnCodCliente = New Global.System.Data.DataColumn("CodCliente", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodCliente)
+        End Sub
+
+        Public Function NewReservaXmesaRow() As ReservaXmesaRow
+            Return CType(Me.NewRow,ReservaXmesaRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ReservaXmesaRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ReservaXmesaRow)
+        End Function
+    End Class
+
+    Partial Public Class ReservaXmesaRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableReservaXmesa As ReservaXmesaDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableReservaXmesa = CType(Me.Table,ReservaXmesaDataTable)
+        End Sub
+
+        Public Property Mesa() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.MesaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Mesa' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.MesaColumn) = value
+            End Set
+        End Property
+
+        Public Property DescripcionSalon() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.DescripcionSalonColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DescripcionSalon' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.DescripcionSalonColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Turno() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.TurnoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Turno' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.TurnoColumn) = value
+            End Set
+        End Property
+
+        Public Property DiaYHora() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.DiaYHoraColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiaYHora' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.DiaYHoraColumn) = value
+            End Set
+        End Property
+
+        Public Property Cliente() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.ClienteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cliente' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.ClienteColumn) = value
+            End Set
+        End Property
+
+        Public Property Telefono1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.Telefono1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono1' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.Telefono1Column) = value
+            End Set
+        End Property
+
+        Public Property Telefono2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.Telefono2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono2' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.Telefono2Column) = value
+            End Set
+        End Property
+
+        Public Property Comensales() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.ComensalesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comensales' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.ComensalesColumn) = value
+            End Set
+        End Property
+
+        Public Property Salon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.SalonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Salon' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.SalonColumn) = value
+            End Set
+        End Property
+
+        Public Property Notas() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.NotasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Notas' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.NotasColumn) = value
+            End Set
+        End Property
+
+        Public Property CodCliente() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservaXmesa.CodClienteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodCliente' in table 'ReservaXmesa' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservaXmesa.CodClienteColumn) = value
+            End Set
         End Property
     End Class
 End Class
