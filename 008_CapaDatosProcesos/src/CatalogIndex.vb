@@ -14,4 +14,19 @@ Public Class CatalogIndex
         If _terminals IsNot Nothing Then _terminals.Clear()
     End Sub
 
+    ''' <summary>
+    ''' The configuration of the terminal, read on its first use and kept until Limpiar;
+    ''' ProductOptionsKindNegativeOne when the terminal is not configured.
+    ''' </summary>
+    Public Function GetTerminalOptions(ByVal Terminal As Decimal) As ProductOptions
+        If _terminals Is Nothing Then _terminals = New Dictionary(Of Decimal, PosTerminalConfig)
+        Dim Config As PosTerminalConfig = Nothing
+        If Not _terminals.TryGetValue(Terminal, Config) Then
+            Config = New PosTerminalConfig(CInt(Terminal), Date.Today, CInt(Terminal), True)
+            If Config.HasPendingSync Then Return New ProductOptions(ProductOptions.ProductOptionsKind.ProductOptionsKindNegativeOne)
+            _terminals.Add(Terminal, Config)
+        End If
+        Return New ProductOptions(Config)
+    End Function
+
 End Class

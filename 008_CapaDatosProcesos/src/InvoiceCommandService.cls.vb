@@ -79,7 +79,7 @@ Partial Public Class InvoiceCommandService
         Dim workDate As Date = employeeSession.GetValue().WorkDate
         Dim shiftNumber As Integer = employeeSession.GetValue().ShiftNumber
 
-        terminalConfig = terminalOptions.GetValue()
+        terminalConfig = terminalOptions.GetData()
 
         ' Every payment must be of no special kind (SinEspecificar) or on account (EntregaCuenta). The
         ' first payment of any other kind rejects the whole order.
@@ -92,12 +92,7 @@ Partial Public Class InvoiceCommandService
             Return New InvoiceResult(InvoiceResult.ResultCode.FormaPago_No_Valida)
         Next
 
-        Dim seriesCommand = _storeRegistry.GetSeriesCatalog(terminal)
-        Dim seriesCatalog As TerminalSeriesCatalog
-
-        seriesCommand.GetStatus()
-
-        seriesCatalog = seriesCommand.GetValue()
+        Dim seriesCatalog As TerminalSeriesCatalog = _storeRegistry.GetSeriesCatalog(terminal)
 
         Dim customerDocument = Me.GetCustomerDocument(order)
         Dim invoiceSeries = Me.GetInvoiceSeries(order.Cabecera, seriesCatalog)
