@@ -19,7 +19,7 @@ End Class
 #End Region
 
 Partial Public Class ExternalServiceHost
-    Implements IRenverelServicioExterno, IDisposable
+    Implements IBdpServicioExterno, IDisposable
 
     Protected _port As Integer
     Private ReadOnly _log As ILog
@@ -28,15 +28,20 @@ Partial Public Class ExternalServiceHost
     Public Host As NancyHost
     Public _hostAddress As String
 
+    Public Sub New(ByVal nombreServicio As String, ByVal log As ILog)
+        ServiceName = nombreServicio
+        _log = log
+    End Sub
+
     ''' <summary>
-    ''' prConfiguracion must implement both INancyBootstrapper and IRenverelServerBootstrapper. Both
+    ''' prConfiguracion must implement both INancyBootstrapper and IBdpServerBootstrapper. Both
     ''' casts run before the Try, so an InvalidCastException reaches the caller instead of coming
     ''' back as text. The same applies to a Nothing ConfigServer. On success this returns an empty
     ''' string, otherwise the exception message.
     ''' </summary>
-    Public Function Configuracion(prConfiguracion As IConfiguracionServicioExterno) As String Implements IRenverelServicioExterno.Configuracion
+    Public Function Configuracion(prConfiguracion As IConfiguracionServicioExterno) As String Implements IBdpServicioExterno.Configuracion
         Dim bootstrapper As INancyBootstrapper = CType(prConfiguracion, INancyBootstrapper)
-        Dim configServidor As IConfiguracionServidorSeguro = CType(prConfiguracion, IRenverelServerBootstrapper).ConfigServer
+        Dim configServidor As IConfiguracionServidorSeguro = CType(prConfiguracion, IBdpServerBootstrapper).ConfigServer
         _port = configServidor.Puerto
         Try
             ' netsh http urlacl changes need an elevated process, so without admin rights no
@@ -170,6 +175,31 @@ Partial Public Class ExternalServiceHost
             ' Failures inside the Try are logged and returned as text rather than rethrown. Host
             ' keeps its previous value in that case.
             _log.AnyadirMensaje("Configurando: " & ex.Message.ToString())
+            Return ex.Message.ToString()
+        End Try
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Starts listening on the host Configuracion built. "" when started, the error otherwise.
+    ''' </summary>
+    Public Function Iniciar() As String Implements IBdpServicioExterno.Iniciar
+        Try
+            Host.Start()
+            _log.AnyadirMensaje("Iniciado {0} en el puerto {1}", ServiceName, _port)
+        Catch ex As Exception
+            _log.AnyadirMensaje("Iniciando: " & ex.Message.ToString())
+            Return ex.Message.ToString()
+        End Try
+        Return ""
+    End Function
+
+    Public Function Parar() As String Implements IBdpServicioExterno.Parar
+        Try
+            Host?.Stop()
+            _log.AnyadirMensaje("Parado {0}", ServiceName)
+        Catch ex As Exception
+            _log.AnyadirMensaje("Parando: " & ex.Message.ToString())
             Return ex.Message.ToString()
         End Try
         Return ""

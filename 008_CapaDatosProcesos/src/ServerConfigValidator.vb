@@ -141,7 +141,7 @@ Partial Public Class ServerConfigValidator
 
         If Tabla = 3 AndAlso Columna.ColumnName = "Comando" Then
             If ComandoActual.LineaServidor = 5 OrElse ComandoActual.LineaServidor = 8 OrElse ComandoActual.LineaServidor = 10 Then
-                For Each Par As KeyValuePair(Of CommandCode, String) In ListaComandos
+                For Each Par As KeyValuePair(Of BrabeRo.BdpSockets_Enumerados.Comando, String) In BrabeRo.BdpSockets_Enumerados.CommandListProvider.GetCommandList()
                     If ComandoActual.Comando = CInt(Par.Key).ToString() Then
                         Encontrado = True
                         Exit For

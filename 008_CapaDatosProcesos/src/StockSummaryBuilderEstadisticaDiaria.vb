@@ -711,7 +711,7 @@ Partial Public Class StockSummaryBuilder
     ''' <summary>
     ''' The average cost (PMC) of the article in a warehouse, 0 when it has no stock line there.
     ''' </summary>
-    Private Shared Function WarehouseAverageCost(ByVal articleCode As Decimal, ByVal warehouse As Decimal) As Decimal
+    Friend Shared Function WarehouseAverageCost(ByVal articleCode As Decimal, ByVal warehouse As Decimal) As Decimal
         Dim stockLines As New Articulos_StockDataTable
         Dim adapter As New CapaUtil.zTableAdapter
         adapter.FillConParametros(stockLines, "*", "Articulos_Stock", "Codigo = @Codigo AND Codigo_Almacen = @Almacen",

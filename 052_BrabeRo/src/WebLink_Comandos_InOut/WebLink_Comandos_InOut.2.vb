@@ -200,6 +200,11 @@ Namespace WebLink_Comandos_InOut
         ''' Fecha de Regularización
         ''' </summary>
         Public Property DateReg As DateTime
+        ''' <summary>
+        ''' Tecnico y terminal que envian el movimiento (se anotan en el registro)
+        ''' </summary>
+        Public Property TechnicianNumber As Decimal
+        Public Property Terminal As Decimal
 
 
     End Class
@@ -272,6 +277,11 @@ Namespace WebLink_Comandos_InOut
         ''' Fecha de Movimiento de Transferencia
         ''' </summary>
         Public Property DateTransfer As Date
+        ''' <summary>
+        ''' Tecnico y terminal que envian el movimiento (se anotan en el registro)
+        ''' </summary>
+        Public Property TechnicianNumber As Decimal
+        Public Property Terminal As Decimal
 
 
     End Class
