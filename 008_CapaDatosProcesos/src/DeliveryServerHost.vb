@@ -9,4 +9,8 @@ Public Class DeliveryServerHost
   ''' Keeps settings next to its own context; the base fields stay separate.
   ''' </summary>
   Private _configuracion As ConfigSettings
+
+  Public Sub New(ByVal configuracion As CapaUtil.IConfiguracionServidorSeguro)
+    MyBase.New(configuracion)
+  End Sub
 End Class

@@ -7,4 +7,8 @@ Public Class EstadoEntregaServerHost
   ''' A separate field from the base ServerHost's private _contexto.
   ''' </summary>
   Private ReadOnly _contexto As ContextHolder
+
+  Public Sub New(ByVal configuracion As CapaUtil.IConfiguracionServidorSeguro)
+    MyBase.New(configuracion)
+  End Sub
 End Class

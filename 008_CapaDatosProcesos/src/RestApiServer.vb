@@ -7,4 +7,8 @@ Public Class RestApiServer
   ''' Keeps its own context; the base class field stays private and separate.
   ''' </summary>
   Private _contexto As ContextHolder
+
+  Public Sub New(ByVal configuracion As CapaUtil.IConfiguracionServidorSeguro)
+    MyBase.New(configuracion)
+  End Sub
 End Class

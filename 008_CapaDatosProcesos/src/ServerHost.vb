@@ -11,4 +11,18 @@ Public Class ServerHost
   ''' </summary>
   Private Const BearerPrefix As String = "Bearer "
 
+  Public Sub New(ByVal configuracion As CapaUtil.IConfiguracionServidorSeguro)
+    _configuracion = configuracion
+  End Sub
+
+  ''' <summary>
+  ''' The secure server settings the host was made with; ExternalServiceHost reads its port and SSL
+  ''' flag from here.
+  ''' </summary>
+  Public ReadOnly Property ConfigServer As CapaUtil.IConfiguracionServidorSeguro Implements CapaUtil.IBdpServerBootstrapper.ConfigServer
+    Get
+      Return _configuracion
+    End Get
+  End Property
+
 End Class
