@@ -294,7 +294,7 @@ Partial Public Class ConfigWebServiceForm
             ' catalog name. The Comando cell therefore holds the number, and DisplayText shows the
             ' name in the drop-down.
             .ValueLists.Add("ListaComandos2")
-            For Each elto As KeyValuePair(Of CommandCatalog.CommandType, String) In CommandListProvider.GetCommandList()
+            For Each elto As KeyValuePair(Of BrabeRo.BdpSockets_Enumerados.Comando, String) In BrabeRo.BdpSockets_Enumerados.CommandListProvider.GetCommandList()
                 .ValueLists("ListaComandos2").ValueListItems.Add(CType(elto.Key, Integer).ToString, elto.Value)
             Next
             .ValueLists("ListaComandos2").DisplayStyle = Infragistics.Win.ValueListDisplayStyle.DisplayText
