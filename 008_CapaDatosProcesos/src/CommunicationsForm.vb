@@ -6,6 +6,5 @@ Public Class CommunicationsForm
     Private currentLogSession As LogSession
     Private exporter As PacketFileExporter
     Private logger As CapaUtil.ILog
-    Private currentCredentials As Credentials
 
 End Class

@@ -1,5 +1,4 @@
 Partial Public Class LogWriter
-    Inherits LoggerBase
 
     ''' <summary>
     ''' Calling a member on it before it is assigned throws NullReferenceException.
