@@ -123,6 +123,51 @@ Public Class ComandaLines : Implements System.IDisposable
     _juegos.Add(Clave(Pedido))
   End Sub
 
+  ''' <summary>
+  ''' An article line has no menu line (IdLinea 0); a menu component has one.
+  ''' </summary>
+  Protected Shared Function EsArticulo(ByVal Clave As ClaveLineaComanda) As Boolean
+    Return Clave.IdLinea = 0
+  End Function
+
+  Protected Shared Function EsMenu(ByVal Clave As ClaveLineaComanda) As Boolean
+    Return Clave.IdLinea <> 0
+  End Function
+
+  ''' <summary>
+  ''' Compares two versions of an order's lines (rows by key, as Order2.ObtenerTablaLineas gives
+  ''' them). A line only in the current version, or with more units, is new; a line gone from the
+  ''' current version, or with fewer units, is cancelled when the kitchen already had it printed
+  ''' (Uds_Impre_Cocina above 0), else it is only deleted; a line whose kitchen text, print level or
+  ''' printers changed is modified. The previous version's tables get the EstadoAnuladaAVoluntad
+  ''' flag column (False) that marks the cancelled lines.
+  ''' </summary>
+  Protected Shared Sub CompararLineas(ByVal Anterior As Hashtable, ByVal Actual As Hashtable,
+                                      ByVal Nuevas As List(Of ClaveLineaComanda), ByVal Modificadas As List(Of ClaveLineaComanda),
+                                      ByVal Borradas As List(Of ClaveLineaComanda), ByVal Anuladas As List(Of ClaveLineaComanda))
+    For Each Clave As ClaveLineaComanda In Anterior.Keys
+      Dim Previa As DataRow = DirectCast(Anterior(Clave), DataRow)
+      If Not Previa.Table.Columns.Contains(EstadoAnuladaAVoluntad) Then Previa.Table.Columns.Add(EstadoAnuladaAVoluntad, GetType(Boolean)).DefaultValue = False
+      If Previa.IsNull(EstadoAnuladaAVoluntad) Then Previa(EstadoAnuladaAVoluntad) = False
+      If Not Actual.ContainsKey(Clave) Then
+        If CDec(Previa("Uds_Impre_Cocina")) > 0 Then Anuladas.Add(Clave) Else Borradas.Add(Clave)
+        Continue For
+      End If
+      Dim Fila As DataRow = DirectCast(Actual(Clave), DataRow)
+      If CDec(Fila("Unidades")) > CDec(Previa("Unidades")) Then
+        Nuevas.Add(Clave)
+      ElseIf CDec(Fila("Unidades")) < CDec(Previa("Unidades")) Then
+        If CDec(Previa("Uds_Impre_Cocina")) > 0 Then Anuladas.Add(Clave) Else Borradas.Add(Clave)
+      ElseIf Not Fila("Descripcion_Cocina").Equals(Previa("Descripcion_Cocina")) OrElse Not Fila("Nivel_Impresion").Equals(Previa("Nivel_Impresion")) OrElse
+             Not Fila("Imp_Aux").Equals(Previa("Imp_Aux")) Then
+        Modificadas.Add(Clave)
+      End If
+    Next
+    For Each Clave As ClaveLineaComanda In Actual.Keys
+      If Not Anterior.ContainsKey(Clave) Then Nuevas.Add(Clave)
+    Next
+  End Sub
+
   Public Sub Dispose() Implements System.IDisposable.Dispose
     _disposed = True
     _comandas.Clear()

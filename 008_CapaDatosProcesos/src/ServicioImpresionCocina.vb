@@ -24,6 +24,7 @@ Partial Public Class ServicioImpresionCocina
     Private ReadOnly _emisorMensajes As IEmisorMensajes
     Private _plantillas As Dictionary(Of String, PlantillaImpresion)
     Private _inicializado As Boolean
+    Private ReadOnly _gestorComandas As New GestorComandas
 
     ''' <summary>
     ''' When False, fixed fastfood items are printed only if their units are zero.
@@ -658,5 +659,162 @@ Partial Public Class ServicioImpresionCocina
 
     End Sub
 
+
+    ''' <summary>
+    ''' The version of each order last sent to the kitchen, by the order's key (mrd). An order not
+    ''' sent yet compares against an empty order with the same tables.
+    ''' </summary>
+    Private NotInheritable Class GestorComandas
+        Private ReadOnly _enviadas As New Dictionary(Of String, Order2)
+
+        Public Sub ObtenerComandas(ByVal pComanda As Order2, ByRef pAnterior As Order2, ByRef pActual As Order2)
+            pActual = pComanda
+            If Not _enviadas.TryGetValue(pComanda.mrd, pAnterior) Then pAnterior = Copia(pComanda, False)
+        End Sub
+
+        Public Sub Registrar(ByVal pComanda As Order2)
+            _enviadas(pComanda.mrd) = Copia(pComanda, True)
+        End Sub
+
+        Private Shared Function Copia(ByVal pComanda As Order2, ByVal pConDatos As Boolean) As Order2
+            Dim copiaComanda As New Order2(pComanda.Lin(1) IsNot Nothing, pComanda.Lin(2) IsNot Nothing, pComanda.Lin(3) IsNot Nothing, pComanda.Lin(4) IsNot Nothing,
+                                           pComanda.Lin(5) IsNot Nothing, pComanda.Lin(6) IsNot Nothing, pComanda.Lin(7) IsNot Nothing, pComanda.Lin(8) IsNot Nothing,
+                                           pComanda.Lin(9) IsNot Nothing)
+            If pConDatos Then copiaComanda.DataSet_MtoLeer(pComanda.DataSet_Crear("DsComandas"))
+            Return copiaComanda
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' The order as sent is kept, so the next send prints only what changed since.
+    ''' </summary>
+    Private Sub RegistrarEnvioCocina(pComanda As Order2)
+        _gestorComandas.Registrar(pComanda)
+    End Sub
+
+    ''' <summary>
+    ''' Adds a menu component to the send: its menu line goes into Cocina_Lineas once per Id and
+    ''' level (not as a main line), and the component hangs on it in Cocina_Menu with its comments
+    ''' (Tipo_Desglose 1, Linea_Desglose = the component). Units and the negative line of a change
+    ''' follow CreaLineaEnvioCocina. Menu rows have no highlight column, so pDestacar only reaches
+    ''' the menu line.
+    ''' </summary>
+    Private Sub CreaLineaEnvioCocinaMenu(pComan As Order2, pMenu As DsComandas.Comandas_MenusRow, pLineaComanda As DsComandas.Comandas_LineasRow, ByRef pDsCocina As CapaDatosCocina.DsCocina, pId As Integer, pNivel As Integer, pDestacar As Boolean, pCambio As Boolean, pSustituta As Boolean, pEsCambioUnidades As Boolean, pUnidadesEnComanda As Decimal)
+
+        Dim lineaEnvio As Decimal = pMenu.Linea
+        Dim lineaSustituida As Decimal = 0
+        Dim unidades As Decimal
+        If pCambio Then
+            unidades = pMenu.Unidades
+            If pSustituta Then lineaEnvio = -pMenu.Linea Else lineaSustituida = -pMenu.Linea
+        Else
+            unidades = pMenu.Unidades - pMenu.Uds_Impre_Cocina
+        End If
+
+        If unidades = 0 Then Return
+
+        If pDsCocina.Cocina_Nivel.FindByIdNivel(pId, pNivel) Is Nothing Then
+            Dim nivelCocina As CapaDatosCocina.DsCocina.Cocina_NivelRow
+            nivelCocina = pDsCocina.Cocina_Nivel.NewCocina_NivelRow
+            nivelCocina.Id = pId : nivelCocina.Nivel = pNivel
+            pDsCocina.Cocina_Nivel.AddCocina_NivelRow(nivelCocina)
+        End If
+        If pDsCocina.Cocina_Lineas.Select(String.Format("Id = {0} AND Nivel = {1} AND Linea = {2}", pId, pNivel, pLineaComanda.Linea)).Length = 0 Then
+            pDsCocina.Cocina_Lineas.AddCocina_LineasRow(pId, pNivel, pLineaComanda.Linea, pLineaComanda.Unidades, pLineaComanda.Unidades, pLineaComanda.Descripcion_Cocina, pLineaComanda.Descripcion_Ticket, pLineaComanda.Precio, pLineaComanda.Total_Linea, False, False, pDestacar, 0, pLineaComanda.Submesa)
+        End If
+
+        Dim menuCocina As CapaDatosCocina.DsCocina.Cocina_MenuRow = DirectCast(pDsCocina.Cocina_Menu.NewRow, CapaDatosCocina.DsCocina.Cocina_MenuRow)
+        menuCocina.Id = pId : menuCocina.Nivel = pNivel : menuCocina.Linea_Cocina = pLineaComanda.Linea : menuCocina.Linea = lineaEnvio
+        menuCocina.Unidades = unidades : menuCocina.UnidadesEnComanda = pUnidadesEnComanda : menuCocina.Descripcion = pMenu.Descripcion_Cocina
+        menuCocina.EsCambioDeUnidades = pEsCambioUnidades : menuCocina("Linea_Cambio") = lineaSustituida
+        pDsCocina.Cocina_Menu.Rows.Add(menuCocina)
+
+        For Each comentario As DsComandas.Comandas_ComentariosRow In pComan.Lin(2).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 1 AND Linea_Desglose = {1}", pMenu.Linea_Comanda, pMenu.Linea), _ordenComentarios)
+            Dim comentarioCocina As CapaDatosCocina.DsCocina.Cocina_Comentarios_MenuRow = DirectCast(pDsCocina.Cocina_Comentarios_Menu.NewRow, CapaDatosCocina.DsCocina.Cocina_Comentarios_MenuRow)
+            comentarioCocina.Id = pId : comentarioCocina.Nivel = pNivel : comentarioCocina.Linea_Cocina = pLineaComanda.Linea : comentarioCocina.Linea_Menu = lineaEnvio
+            comentarioCocina.Linea = comentario.Linea : comentarioCocina.Unidades = comentario.Unidades : comentarioCocina.Descripcion = comentario.Descripcion
+            pDsCocina.Cocina_Comentarios_Menu.Rows.Add(comentarioCocina)
+        Next
+
+    End Sub
+
+    ''' <summary>
+    ''' The header of one printer's ticket: the columns it shares by name with the order's header,
+    ''' then the send's Id, type, printer, time and employee. Columns still empty take "" or 0, and
+    ''' dates the send's time.
+    ''' </summary>
+    Private Sub CrearCabeceraCocina(pTabla As CapaDatosCocina.DsCocina.Cocina_CabeceraDataTable, pTipoEnvio As zClsImpresion.TiposEnvioCocina, pEmpleado As Decimal, pNombreEmpleado As String, pComanda As Order2, pId As Integer, pImpresora As Integer, pFecha As DateTime)
+
+        Dim cabecera As CapaDatosCocina.DsCocina.Cocina_CabeceraRow = pTabla.NewCocina_CabeceraRow
+        For Each columna As DataColumn In pTabla.Columns
+            If pComanda.Cabecera.Table.Columns.Contains(columna.ColumnName) AndAlso Not pComanda.Cabecera.IsNull(columna.ColumnName) Then cabecera(columna) = pComanda.Cabecera(columna.ColumnName)
+        Next
+        cabecera.Id = pId : cabecera.Tipo_Envio = pTipoEnvio : cabecera.Impresora = pImpresora
+        cabecera.Hora = pFecha : cabecera.Empleado_Envio = pEmpleado : cabecera.Nombre_Empleado_Envio = pNombreEmpleado
+        If _configTerminal IsNot Nothing Then cabecera.Nombre_Terminal = _configTerminal.TerminalName
+        If Not cabecera.IsNull("Empleado_Apertura") Then cabecera.Nombre_Empleado_Apertura = EmployeeMaintenance.ObtenerNombreEmpleado(cabecera.Empleado_Apertura)
+        For Each columna As DataColumn In pTabla.Columns
+            If cabecera.IsNull(columna) Then
+                If columna.DataType Is GetType(String) Then
+                    cabecera(columna) = ""
+                ElseIf columna.DataType Is GetType(Date) Then
+                    cabecera(columna) = pFecha
+                Else
+                    cabecera(columna) = System.Convert.ChangeType(0, columna.DataType)
+                End If
+            End If
+        Next
+        pTabla.AddCocina_CabeceraRow(cabecera)
+
+    End Sub
+
+    ''' <summary>
+    ''' Hands the tickets of pDsCocina to each printer they name. The terminal's auxiliary printer
+    ''' with that code sends them to its kitchen monitor (Ruta_Monitor_Cocina) and prints them with
+    ''' its design on its printer (Codigo_Impresora); a code the terminal does not have is skipped.
+    ''' A print error is shown through the message sender.
+    ''' </summary>
+    Private Sub ProcesoImprimirCocina(pDsCocina As CapaDatosCocina.DsCocina, pReimprimir As Boolean, pTerminal As Decimal)
+
+        Dim impresoras As New SortedSet(Of Integer)
+        For Each cabecera As CapaDatosCocina.DsCocina.Cocina_CabeceraRow In pDsCocina.Cocina_Cabecera
+            impresoras.Add(System.Convert.ToInt32(cabecera.Impresora))
+        Next
+
+        For Each codigo As Integer In impresoras
+            Dim impresoraAux As DsTerminales.Terminales_Impresoras_AuxiliaresRow = _configTerminal.ObtenerImpresoraAuxiliar(codigo, pTerminal, _identificadorDispositivo.SoyHandy)
+            If impresoraAux Is Nothing Then Continue For
+            Dim mensajeError As String = ""
+
+            If Not String.IsNullOrEmpty(impresoraAux.Ruta_Monitor_Cocina.Trim) Then
+                Dim direccion As String = impresoraAux.Ruta_Monitor_Cocina.Trim
+                Try
+                    Dim binding As System.ServiceModel.Channels.Binding
+                    If direccion.StartsWith("net.tcp", StringComparison.OrdinalIgnoreCase) Then
+                        binding = New System.ServiceModel.NetTcpBinding()
+                    Else
+                        binding = New System.ServiceModel.BasicHttpBinding()
+                    End If
+                    Dim cocina As New CocinaClient(binding, New System.ServiceModel.EndpointAddress(direccion))
+                    cocina.ActualizarComanda(pDsCocina, codigo)
+                    cocina.Close()
+                Catch ex As Exception
+                    mensajeError = ex.Message
+                End Try
+            End If
+
+            If impresoraAux.Codigo_Impresora <> 0 AndAlso Not String.IsNullOrEmpty(impresoraAux.Diseno.Trim) AndAlso _proveedorDisenyos IsNot Nothing Then
+                Dim disenyo As zClsImpresion = _proveedorDisenyos.DameDisenyo(impresoraAux.Diseno.Trim)
+                If disenyo IsNot Nothing Then
+                    Dim configuracion As New zClsImpresion.ConfiguracionImpresora(PrintSettings.DatosImpresora(impresoraAux.Codigo_Impresora))
+                    Dim errorImpresion As String = disenyo.ImprimirCocina(pDsCocina, pDsCocina.Cocina_Cabecera, codigo, pReimprimir, _identificadorDispositivo, configuracion)
+                    If errorImpresion <> "" Then mensajeError = errorImpresion
+                End If
+            End If
+
+            If mensajeError <> "" AndAlso _emisorMensajes IsNot Nothing Then _emisorMensajes.MessageBoxError(mensajeError)
+        Next
+
+    End Sub
 
 End Class
