@@ -33,3 +33,10 @@ Public MustInherit Class PosDeviceBase
     End Function
 
 End Class
+
+''' <summary>
+''' The item a device is asked to show with an amount (GetDisplayText). Nothing calls it with one
+''' and no file gives it members or another name.
+''' </summary>
+Public Class ced
+End Class

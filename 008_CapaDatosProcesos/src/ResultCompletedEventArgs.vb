@@ -78,9 +78,10 @@ End Class
 
 ''' <summary>
 ''' Setters store values exactly as given, with no range check. Setting DisplayColumns or
-''' DisplayRows does not change LastUpdate, so callers must set it themselves.
+''' DisplayRows does not change LastUpdate, so callers must set it themselves. It holds only the
+''' display size and time of a device, none of its other members, so it stays abstract.
 ''' </summary>
-Public Class SequenceRecord
+Public MustInherit Class SequenceRecord
     Inherits PosDeviceBase
 
     Private columnCount As Integer
@@ -121,7 +122,7 @@ End Class
 ''' Same shape as SequenceRecord: values are stored without validation, and LastUpdate changes only
 ''' when set directly.
 ''' </summary>
-Public Class SequenceLog
+Public MustInherit Class SequenceLog
     Inherits PosDeviceBase
 
     Private columnCount As Integer
