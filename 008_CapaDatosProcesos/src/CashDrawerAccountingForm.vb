@@ -8,11 +8,6 @@ Partial Class CashDrawerAccountingForm
     Dim importeAretirar As Decimal
 
     Private WithEvents TimerVisual As System.Windows.Forms.Timer
-    ''' <summary>
-    ''' Shared, so one printer controller is created for the class and used by every instance of
-    ''' this form.
-    ''' </summary>
-    Shared OControladorImpresora As Object = New Perifericos.ControladorImpresora
 
     Dim GuiSalirFormulario As Boolean
     Dim GuiVaciarStackerSalir As Boolean

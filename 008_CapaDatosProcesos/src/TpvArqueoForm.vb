@@ -10,8 +10,6 @@ Imports System.Xml.Serialization
 
 Partial Public Class TpvArqueoForm
 
-    'Datatable global para los datos del puente de conexión con la caja
-    Private dtpdtPuente As CapaDatos.DsCaja.DtPuenteDataTable
 
     Private vValorTipoCli As Object
     Private vEvitarEntrarEditRow As Integer
