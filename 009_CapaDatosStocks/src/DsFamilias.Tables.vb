@@ -278,6 +278,10 @@ Partial Public Class DsFamilias
             End Set
         End Property
 
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableFamilias.DescripcionColumn)
+        End Function
+
     End Class
 
     Public Class FamiliasRowChangeEvent
