@@ -10,6 +10,10 @@ Partial Public Class DsBotoneraConfigTeclas
 
     Private tableBotoneraTPVConfigTeclas As BotoneraTPVConfigTeclasDataTable
 
+    Private tableBotoneraTPVConfigTeclas_Cabecera As BotoneraTPVConfigTeclas_CabeceraDataTable
+
+    Private relationFK_BotoneraTPVConfigTeclas_BotoneraTPVConfigTeclas_Cabecera As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -26,6 +30,13 @@ Partial Public Class DsBotoneraConfigTeclas
     Public ReadOnly Property BotoneraTPVConfigTeclas() As BotoneraTPVConfigTeclasDataTable
         Get
             Return Me.tableBotoneraTPVConfigTeclas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property BotoneraTPVConfigTeclas_Cabecera() As BotoneraTPVConfigTeclas_CabeceraDataTable
+        Get
+            Return Me.tableBotoneraTPVConfigTeclas_Cabecera
         End Get
     End Property
 
@@ -74,6 +85,13 @@ Partial Public Class DsBotoneraConfigTeclas
                 Me.tableBotoneraTPVConfigTeclas.InitVars
             End If
         End If
+        Me.tableBotoneraTPVConfigTeclas_Cabecera = CType(MyBase.Tables("BotoneraTPVConfigTeclas_Cabecera"),BotoneraTPVConfigTeclas_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableBotoneraTPVConfigTeclas_Cabecera) Is Nothing) Then
+                Me.tableBotoneraTPVConfigTeclas_Cabecera.InitVars
+            End If
+        End If
+        Me.relationFK_BotoneraTPVConfigTeclas_BotoneraTPVConfigTeclas_Cabecera = Me.Relations("FK_BotoneraTPVConfigTeclas_BotoneraTPVConfigTeclas_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +102,10 @@ Partial Public Class DsBotoneraConfigTeclas
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableBotoneraTPVConfigTeclas = New BotoneraTPVConfigTeclasDataTable()
         MyBase.Tables.Add(Me.tableBotoneraTPVConfigTeclas)
+        Me.tableBotoneraTPVConfigTeclas_Cabecera = New BotoneraTPVConfigTeclas_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableBotoneraTPVConfigTeclas_Cabecera)
+        Me.relationFK_BotoneraTPVConfigTeclas_BotoneraTPVConfigTeclas_Cabecera = New Global.System.Data.DataRelation("FK_BotoneraTPVConfigTeclas_BotoneraTPVConfigTeclas_Cabecera", New Global.System.Data.DataColumn() {Me.tableBotoneraTPVConfigTeclas_Cabecera.CodigoTerminalColumn}, New Global.System.Data.DataColumn() {Me.tableBotoneraTPVConfigTeclas.CodigoTerminalColumn}, false)
+        Me.Relations.Add(Me.relationFK_BotoneraTPVConfigTeclas_BotoneraTPVConfigTeclas_Cabecera)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -93,6 +115,8 @@ Partial Public Class DsBotoneraConfigTeclas
     End Sub
 
     Public Delegate Sub BotoneraTPVConfigTeclasRowChangeEventHandler(ByVal sender As Object, ByVal e As BotoneraTPVConfigTeclasRowChangeEvent)
+
+    Public Delegate Sub BotoneraTPVConfigTeclas_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As BotoneraTPVConfigTeclas_CabeceraRowChangeEvent)
 
     Partial Public Class BotoneraTPVConfigTeclasDataTable
         Inherits Global.System.Data.TypedTableBase(Of BotoneraTPVConfigTeclasRow)
@@ -395,6 +419,237 @@ Partial Public Class DsBotoneraConfigTeclas
         End Sub
 
         Public ReadOnly Property Row() As BotoneraTPVConfigTeclasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    ' The header of a terminal's key configuration: the terminal, its description and whether it is
+    ' a PC scale (the key editor shows them above the keys).
+    Partial Public Class BotoneraTPVConfigTeclas_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of BotoneraTPVConfigTeclas_CabeceraRow)
+
+        Private columnCodigoTerminal As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnEsBalanzaPC As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "BotoneraTPVConfigTeclas_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoTerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigoTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property EsBalanzaPCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEsBalanzaPC
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BotoneraTPVConfigTeclas_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),BotoneraTPVConfigTeclas_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event BotoneraTPVConfigTeclas_CabeceraRowChanging As BotoneraTPVConfigTeclas_CabeceraRowChangeEventHandler
+
+        Public Event BotoneraTPVConfigTeclas_CabeceraRowChanged As BotoneraTPVConfigTeclas_CabeceraRowChangeEventHandler
+
+        Public Event BotoneraTPVConfigTeclas_CabeceraRowDeleting As BotoneraTPVConfigTeclas_CabeceraRowChangeEventHandler
+
+        Public Event BotoneraTPVConfigTeclas_CabeceraRowDeleted As BotoneraTPVConfigTeclas_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddBotoneraTPVConfigTeclas_CabeceraRow(ByVal row As BotoneraTPVConfigTeclas_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddBotoneraTPVConfigTeclas_CabeceraRow(ByVal CodigoTerminal As Decimal, ByVal Descripcion As String, ByVal EsBalanzaPC As Boolean) As BotoneraTPVConfigTeclas_CabeceraRow
+            Dim rowBotoneraTPVConfigTeclas_CabeceraRow As BotoneraTPVConfigTeclas_CabeceraRow = CType(Me.NewRow,BotoneraTPVConfigTeclas_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {CodigoTerminal, Descripcion, EsBalanzaPC}
+            rowBotoneraTPVConfigTeclas_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowBotoneraTPVConfigTeclas_CabeceraRow)
+            Return rowBotoneraTPVConfigTeclas_CabeceraRow
+        End Function
+
+        Public Function FindByCodigoTerminal(ByVal CodigoTerminal As Decimal) As BotoneraTPVConfigTeclas_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {CodigoTerminal}),BotoneraTPVConfigTeclas_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As BotoneraTPVConfigTeclas_CabeceraDataTable = CType(MyBase.Clone,BotoneraTPVConfigTeclas_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New BotoneraTPVConfigTeclas_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigoTerminal = MyBase.Columns("CodigoTerminal")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnEsBalanzaPC = MyBase.Columns("EsBalanzaPC")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigoTerminal = New Global.System.Data.DataColumn("CodigoTerminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoTerminal)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnEsBalanzaPC = New Global.System.Data.DataColumn("EsBalanzaPC", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEsBalanzaPC)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigoTerminal}, true))
+            Me.columnCodigoTerminal.AllowDBNull = false
+        End Sub
+
+        Public Function NewBotoneraTPVConfigTeclas_CabeceraRow() As BotoneraTPVConfigTeclas_CabeceraRow
+            Return CType(Me.NewRow,BotoneraTPVConfigTeclas_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New BotoneraTPVConfigTeclas_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(BotoneraTPVConfigTeclas_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent BotoneraTPVConfigTeclas_CabeceraRowChanged(Me, New BotoneraTPVConfigTeclas_CabeceraRowChangeEvent(CType(e.Row,BotoneraTPVConfigTeclas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent BotoneraTPVConfigTeclas_CabeceraRowChanging(Me, New BotoneraTPVConfigTeclas_CabeceraRowChangeEvent(CType(e.Row,BotoneraTPVConfigTeclas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent BotoneraTPVConfigTeclas_CabeceraRowDeleted(Me, New BotoneraTPVConfigTeclas_CabeceraRowChangeEvent(CType(e.Row,BotoneraTPVConfigTeclas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent BotoneraTPVConfigTeclas_CabeceraRowDeleting(Me, New BotoneraTPVConfigTeclas_CabeceraRowChangeEvent(CType(e.Row,BotoneraTPVConfigTeclas_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveBotoneraTPVConfigTeclas_CabeceraRow(ByVal row As BotoneraTPVConfigTeclas_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class BotoneraTPVConfigTeclas_CabeceraRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableBotoneraTPVConfigTeclas_Cabecera As BotoneraTPVConfigTeclas_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableBotoneraTPVConfigTeclas_Cabecera = CType(Me.Table,BotoneraTPVConfigTeclas_CabeceraDataTable)
+        End Sub
+
+        Public Property CodigoTerminal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableBotoneraTPVConfigTeclas_Cabecera.CodigoTerminalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoTerminal' in table 'BotoneraTPVConfigTeclas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBotoneraTPVConfigTeclas_Cabecera.CodigoTerminalColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBotoneraTPVConfigTeclas_Cabecera.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'BotoneraTPVConfigTeclas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBotoneraTPVConfigTeclas_Cabecera.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property EsBalanzaPC() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableBotoneraTPVConfigTeclas_Cabecera.EsBalanzaPCColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EsBalanzaPC' in table 'BotoneraTPVConfigTeclas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBotoneraTPVConfigTeclas_Cabecera.EsBalanzaPCColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class BotoneraTPVConfigTeclas_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As BotoneraTPVConfigTeclas_CabeceraRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As BotoneraTPVConfigTeclas_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As BotoneraTPVConfigTeclas_CabeceraRow
             Get
                 Return Me.eventRow
             End Get

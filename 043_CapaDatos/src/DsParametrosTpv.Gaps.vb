@@ -9069,6 +9069,17 @@ Partial Public Class DsParametrosTpv
         End Property
     End Class
 
+    ''' <summary>
+    ''' The employees the till offers for its readings (OrderEntry.EmployeeLoad). No file reads a
+    ''' column of it, so it is a plain table of that name.
+    ''' </summary>
+    Partial Public Class EmpleadosParaTpvLecturasDataTable
+        Inherits Global.System.Data.DataTable
+
+        Public Sub New()
+            MyBase.New("EmpleadosParaTpvLecturas")
+        End Sub
+    End Class
 End Class
 
 Namespace DsParametrosTpvTableAdapters
