@@ -5375,6 +5375,15 @@ CREATE TABLE [dbo].[Modistas] (
 )
 GO
 
+CREATE TABLE [dbo].[Modistas_Lineas] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NULL,
+    [Precio] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Modistas_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Monedas] (
     [Codigo] decimal(2, 0) NOT NULL,
     [Moneda1] varchar(255) NULL,
@@ -7622,6 +7631,16 @@ CREATE TABLE [dbo].[Reservas_Cabecera] (
     [Notas] varchar(255) NULL,
     [CodCliente] decimal(6, 0) NULL,
     CONSTRAINT [PK_Reservas_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Reservas_Productos] (
+    [Codigo_Reserva] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Articulo] decimal(13, 0) NULL,
+    [Unidades] decimal(18, 2) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Reservas_Productos] PRIMARY KEY ([Codigo_Reserva], [Linea])
 )
 GO
 

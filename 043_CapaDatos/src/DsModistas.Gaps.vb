@@ -10,6 +10,10 @@ Partial Public Class DsModistas
 
     Private tableModistas As ModistasDataTable
 
+    Private tableModistas_Lineas As Modistas_LineasDataTable
+
+    Private relationFK_Modistas_Lineas_Modistas As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -26,6 +30,13 @@ Partial Public Class DsModistas
     Public ReadOnly Property Modistas() As ModistasDataTable
         Get
             Return Me.tableModistas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Modistas_Lineas() As Modistas_LineasDataTable
+        Get
+            Return Me.tableModistas_Lineas
         End Get
     End Property
 
@@ -74,6 +85,13 @@ Partial Public Class DsModistas
                 Me.tableModistas.InitVars
             End If
         End If
+        Me.tableModistas_Lineas = CType(MyBase.Tables("Modistas_Lineas"),Modistas_LineasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableModistas_Lineas) Is Nothing) Then
+                Me.tableModistas_Lineas.InitVars
+            End If
+        End If
+        Me.relationFK_Modistas_Lineas_Modistas = Me.Relations("FK_Modistas_Lineas_Modistas")
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +102,10 @@ Partial Public Class DsModistas
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableModistas = New ModistasDataTable()
         MyBase.Tables.Add(Me.tableModistas)
+        Me.tableModistas_Lineas = New Modistas_LineasDataTable()
+        MyBase.Tables.Add(Me.tableModistas_Lineas)
+        Me.relationFK_Modistas_Lineas_Modistas = New Global.System.Data.DataRelation("FK_Modistas_Lineas_Modistas", New Global.System.Data.DataColumn() {Me.tableModistas.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableModistas_Lineas.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_Modistas_Lineas_Modistas)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -93,6 +115,8 @@ Partial Public Class DsModistas
     End Sub
 
     Public Delegate Sub ModistasRowChangeEventHandler(ByVal sender As Object, ByVal e As ModistasRowChangeEvent)
+
+    Public Delegate Sub Modistas_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Modistas_LineasRowChangeEvent)
 
     Partial Public Class ModistasDataTable
         Inherits Global.System.Data.TypedTableBase(Of ModistasRow)
@@ -510,6 +534,262 @@ Partial Public Class DsModistas
         End Sub
 
         Public ReadOnly Property Row() As ModistasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    ' A seamstress's lines: the articles she works on and their price (048's ModistasForm grid;
+    ' ArticuloMantenimiento checks an article against them).
+    Partial Public Class Modistas_LineasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Modistas_LineasRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnArticulo As Global.System.Data.DataColumn
+
+        Private columnPrecio As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Modistas_Lineas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecio
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Modistas_LineasRow
+            Get
+                Return CType(Me.Rows(index),Modistas_LineasRow)
+            End Get
+        End Property
+
+        Public Event Modistas_LineasRowChanging As Modistas_LineasRowChangeEventHandler
+
+        Public Event Modistas_LineasRowChanged As Modistas_LineasRowChangeEventHandler
+
+        Public Event Modistas_LineasRowDeleting As Modistas_LineasRowChangeEventHandler
+
+        Public Event Modistas_LineasRowDeleted As Modistas_LineasRowChangeEventHandler
+
+        Public Overloads Sub AddModistas_LineasRow(ByVal row As Modistas_LineasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddModistas_LineasRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Articulo As Decimal, ByVal Precio As Decimal) As Modistas_LineasRow
+            Dim rowModistas_LineasRow As Modistas_LineasRow = CType(Me.NewRow,Modistas_LineasRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Articulo, Precio}
+            rowModistas_LineasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowModistas_LineasRow)
+            Return rowModistas_LineasRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As Modistas_LineasRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),Modistas_LineasRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Modistas_LineasDataTable = CType(MyBase.Clone,Modistas_LineasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Modistas_LineasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnArticulo = MyBase.Columns("Articulo")
+            Me.columnPrecio = MyBase.Columns("Precio")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnArticulo = New Global.System.Data.DataColumn("Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArticulo)
+            Me.columnPrecio = New Global.System.Data.DataColumn("Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecio)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewModistas_LineasRow() As Modistas_LineasRow
+            Return CType(Me.NewRow,Modistas_LineasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Modistas_LineasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Modistas_LineasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Modistas_LineasRowChanged(Me, New Modistas_LineasRowChangeEvent(CType(e.Row,Modistas_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Modistas_LineasRowChanging(Me, New Modistas_LineasRowChangeEvent(CType(e.Row,Modistas_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Modistas_LineasRowDeleted(Me, New Modistas_LineasRowChangeEvent(CType(e.Row,Modistas_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Modistas_LineasRowDeleting(Me, New Modistas_LineasRowChangeEvent(CType(e.Row,Modistas_LineasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveModistas_LineasRow(ByVal row As Modistas_LineasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Modistas_LineasRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableModistas_Lineas As Modistas_LineasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableModistas_Lineas = CType(Me.Table,Modistas_LineasDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModistas_Lineas.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Modistas_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModistas_Lineas.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModistas_Lineas.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Modistas_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModistas_Lineas.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModistas_Lineas.ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Articulo' in table 'Modistas_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModistas_Lineas.ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Precio() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModistas_Lineas.PrecioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Precio' in table 'Modistas_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModistas_Lineas.PrecioColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class Modistas_LineasRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Modistas_LineasRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Modistas_LineasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Modistas_LineasRow
             Get
                 Return Me.eventRow
             End Get

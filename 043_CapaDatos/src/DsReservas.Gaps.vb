@@ -12,6 +12,10 @@ Partial Public Class DsReservas
 
     Private tableReservas_Cabecera As Reservas_CabeceraDataTable
 
+    Private tableReservas_Productos As Reservas_ProductosDataTable
+
+    Private relationFK_Reservas_Productos_Reservas_Cabecera As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -35,6 +39,13 @@ Partial Public Class DsReservas
     Public ReadOnly Property Reservas_Cabecera() As Reservas_CabeceraDataTable
         Get
             Return Me.tableReservas_Cabecera
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Reservas_Productos() As Reservas_ProductosDataTable
+        Get
+            Return Me.tableReservas_Productos
         End Get
     End Property
 
@@ -89,6 +100,13 @@ Partial Public Class DsReservas
                 Me.tableReservas_Cabecera.InitVars
             End If
         End If
+        Me.tableReservas_Productos = CType(MyBase.Tables("Reservas_Productos"),Reservas_ProductosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableReservas_Productos) Is Nothing) Then
+                Me.tableReservas_Productos.InitVars
+            End If
+        End If
+        Me.relationFK_Reservas_Productos_Reservas_Cabecera = Me.Relations("FK_Reservas_Productos_Reservas_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -101,6 +119,10 @@ Partial Public Class DsReservas
         MyBase.Tables.Add(Me.tableReservas_CabeceraConsulta)
         Me.tableReservas_Cabecera = New Reservas_CabeceraDataTable()
         MyBase.Tables.Add(Me.tableReservas_Cabecera)
+        Me.tableReservas_Productos = New Reservas_ProductosDataTable()
+        MyBase.Tables.Add(Me.tableReservas_Productos)
+        Me.relationFK_Reservas_Productos_Reservas_Cabecera = New Global.System.Data.DataRelation("FK_Reservas_Productos_Reservas_Cabecera", New Global.System.Data.DataColumn() {Me.tableReservas_Cabecera.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableReservas_Productos.Codigo_ReservaColumn}, false)
+        Me.Relations.Add(Me.relationFK_Reservas_Productos_Reservas_Cabecera)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -112,6 +134,8 @@ Partial Public Class DsReservas
     Public Delegate Sub Reservas_CabeceraConsultaRowChangeEventHandler(ByVal sender As Object, ByVal e As Reservas_CabeceraConsultaRowChangeEvent)
 
     Public Delegate Sub Reservas_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Reservas_CabeceraRowChangeEvent)
+
+    Public Delegate Sub Reservas_ProductosRowChangeEventHandler(ByVal sender As Object, ByVal e As Reservas_ProductosRowChangeEvent)
 
     Partial Public Class Reservas_CabeceraConsultaDataTable
         Inherits Global.System.Data.TypedTableBase(Of Reservas_CabeceraConsultaRow)
@@ -843,6 +867,286 @@ Partial Public Class DsReservas
         End Sub
 
         Public ReadOnly Property Row() As Reservas_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    ' The products of a reservation (006's reservation screens; ArticuloMantenimiento checks an
+    ' article against them).
+    Partial Public Class Reservas_ProductosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Reservas_ProductosRow)
+
+        Private columnCodigo_Reserva As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnCodigo_Articulo As Global.System.Data.DataColumn
+
+        Private columnUnidades As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Reservas_Productos"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property Codigo_ReservaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Reserva
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Articulo
+            End Get
+        End Property
+
+        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnidades
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Reservas_ProductosRow
+            Get
+                Return CType(Me.Rows(index),Reservas_ProductosRow)
+            End Get
+        End Property
+
+        Public Event Reservas_ProductosRowChanging As Reservas_ProductosRowChangeEventHandler
+
+        Public Event Reservas_ProductosRowChanged As Reservas_ProductosRowChangeEventHandler
+
+        Public Event Reservas_ProductosRowDeleting As Reservas_ProductosRowChangeEventHandler
+
+        Public Event Reservas_ProductosRowDeleted As Reservas_ProductosRowChangeEventHandler
+
+        Public Overloads Sub AddReservas_ProductosRow(ByVal row As Reservas_ProductosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddReservas_ProductosRow(ByVal Codigo_Reserva As Decimal, ByVal Linea As Decimal, ByVal Codigo_Articulo As Decimal, ByVal Unidades As Decimal, ByVal Descripcion As String) As Reservas_ProductosRow
+            Dim rowReservas_ProductosRow As Reservas_ProductosRow = CType(Me.NewRow,Reservas_ProductosRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo_Reserva, Linea, Codigo_Articulo, Unidades, Descripcion}
+            rowReservas_ProductosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowReservas_ProductosRow)
+            Return rowReservas_ProductosRow
+        End Function
+
+        Public Function FindByCodigo_ReservaLinea(ByVal Codigo_Reserva As Decimal, ByVal Linea As Decimal) As Reservas_ProductosRow
+            Return CType(Me.Rows.Find(New Object() {Codigo_Reserva, Linea}),Reservas_ProductosRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Reservas_ProductosDataTable = CType(MyBase.Clone,Reservas_ProductosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Reservas_ProductosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo_Reserva = MyBase.Columns("Codigo_Reserva")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnCodigo_Articulo = MyBase.Columns("Codigo_Articulo")
+            Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo_Reserva = New Global.System.Data.DataColumn("Codigo_Reserva", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Reserva)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnCodigo_Articulo = New Global.System.Data.DataColumn("Codigo_Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Articulo)
+            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo_Reserva, Me.columnLinea}, true))
+            Me.columnCodigo_Reserva.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewReservas_ProductosRow() As Reservas_ProductosRow
+            Return CType(Me.NewRow,Reservas_ProductosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Reservas_ProductosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Reservas_ProductosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Reservas_ProductosRowChanged(Me, New Reservas_ProductosRowChangeEvent(CType(e.Row,Reservas_ProductosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Reservas_ProductosRowChanging(Me, New Reservas_ProductosRowChangeEvent(CType(e.Row,Reservas_ProductosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Reservas_ProductosRowDeleted(Me, New Reservas_ProductosRowChangeEvent(CType(e.Row,Reservas_ProductosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Reservas_ProductosRowDeleting(Me, New Reservas_ProductosRowChangeEvent(CType(e.Row,Reservas_ProductosRow), e.Action))
+        End Sub
+
+        Public Sub RemoveReservas_ProductosRow(ByVal row As Reservas_ProductosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Reservas_ProductosRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableReservas_Productos As Reservas_ProductosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableReservas_Productos = CType(Me.Table,Reservas_ProductosDataTable)
+        End Sub
+
+        Public Property Codigo_Reserva() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Productos.Codigo_ReservaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Reserva' in table 'Reservas_Productos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Productos.Codigo_ReservaColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Productos.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Reservas_Productos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Productos.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo_Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Productos.Codigo_ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Articulo' in table 'Reservas_Productos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Productos.Codigo_ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Unidades() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Productos.UnidadesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unidades' in table 'Reservas_Productos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Productos.UnidadesColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Productos.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Reservas_Productos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Productos.DescripcionColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class Reservas_ProductosRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Reservas_ProductosRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Reservas_ProductosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Reservas_ProductosRow
             Get
                 Return Me.eventRow
             End Get
