@@ -191,6 +191,24 @@ Public Class SetKitchenMonitorNoticeListCommand
 		End Get
 	End Property
 
+	''' <summary>
+	''' Sends the notice to each monitor through the kitchen service; one answer per monitor.
+	''' </summary>
+	Public Overrides Sub EjecutarProceso(Vin As LantaZa.EstadoEntrega_Comandos_InOut.wsInputSetAvisoMonitorCocina, Vo As List(Of LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina), Session As CapaUtil.IBdpSocketSessionInfo)
+		For Each Monitor As String In Vin.Monitores
+			Vo.Add(SetKitchenMonitorNoticeCommand.EnviarAviso(Vin, Monitor))
+		Next
+	End Sub
+
+	Public Overrides Function CrearObjetoSalida(sError As String) As List(Of LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina)
+		Dim Lista As New List(Of LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina)
+		If sError <> "" Then Lista.Add(New LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina With {.ErrorMessage = sError})
+		Return Lista
+	End Function
+
+	Public Overrides Sub onDispose()
+	End Sub
+
 End Class
 ''' <summary>
 ''' Single-output version of SetKitchenMonitorNoticeListCommand.
@@ -203,6 +221,45 @@ Public Class SetKitchenMonitorNoticeCommand
 			Return System.Reflection.MethodInfo.GetCurrentMethod.DeclaringType.Name
 		End Get
 	End Property
+
+	''' <summary>
+	''' Sends the notice to the first monitor given.
+	''' </summary>
+	Public Overrides Sub EjecutarProceso(Vin As LantaZa.EstadoEntrega_Comandos_InOut.wsInputSetAvisoMonitorCocina, Vo As LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina, Session As CapaUtil.IBdpSocketSessionInfo)
+		Dim Respuesta = EnviarAviso(Vin, Vin.Monitores.FirstOrDefault)
+		Vo.Monitor = Respuesta.Monitor
+		Vo.Resultado = Respuesta.Resultado
+		Vo.ErrorMessage = Respuesta.ErrorMessage
+	End Sub
+
+	''' <summary>
+	''' The kitchen service's Aviso at the monitor's address (net.tcp or http, as the order closing
+	''' reaches it); the error text where it can't be reached.
+	''' </summary>
+	Friend Shared Function EnviarAviso(Vin As LantaZa.EstadoEntrega_Comandos_InOut.wsInputSetAvisoMonitorCocina, Monitor As String) As LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina
+		Dim Respuesta As New LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina With {.Monitor = Monitor}
+		Try
+			Dim binding As System.ServiceModel.Channels.Binding
+			If Monitor.StartsWith("net.tcp", StringComparison.OrdinalIgnoreCase) Then
+				binding = New System.ServiceModel.NetTcpBinding()
+			Else
+				binding = New System.ServiceModel.BasicHttpBinding()
+			End If
+			Dim cocina As New ClienteWCFCocina.CocinaClient(binding, New System.ServiceModel.EndpointAddress(Monitor))
+			Respuesta.Resultado = cocina.Aviso(Vin.Mensaje, Vin.Terminal, Vin.CodEmpleado, Vin.NombreEmpleado)
+			cocina.Close()
+		Catch ex As Exception
+			Respuesta.ErrorMessage = ex.Message
+		End Try
+		Return Respuesta
+	End Function
+
+	Public Overrides Function CrearObjetoSalida(sError As String) As LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina
+		Return New LantaZa.EstadoEntrega_Comandos_InOut.wsOutputSetAvisoMonitorCocina With {.ErrorMessage = sError}
+	End Function
+
+	Public Overrides Sub onDispose()
+	End Sub
 
 
 End Class

@@ -138,7 +138,7 @@ Partial Public Class ArticleListBuilder
         ' A SAC article gets one price row per combination of up to three dimension values.
         If lArticulo.Is_SAC_Article Then
           lArticuloEcommerce.SAC_PricesTable = New List(Of SAC_DimensionInfo_PriceRow)
-          Dim lResultadoSac As IResultSet(Of ItemSacSet.ItemSacStatus, ItemSacData) = Me.mReceiptBuilder.lkr(lArticuloEcommerce.ArtCode)
+          Dim lResultadoSac As IResultSet(Of ItemSacSet.ItemSacStatus, ItemSacData) = Me.mReceiptBuilder.ObtenerDimensionesSAC(lArticuloEcommerce.ArtCode)
           If lResultadoSac.GetStatus() = ItemSacSet.ItemSacStatus.Ok Then
             lArticuloEcommerce.SAC_Dimensions = lResultadoSac.GetData().Dimensions
           Else

@@ -79,6 +79,23 @@ Partial Public Class FileLogger
         AnyadirMensaje(String.Format(format, args))
     End Sub
 
+    ''' <summary>
+    ''' Gets the reception ready: the communications folder (Rutas.Entsal) where packages arrive.
+    ''' </summary>
+    Public Sub PrepararRecepcion()
+        IO.Directory.CreateDirectory(zClsAplicacion.Rutas.Entsal)
+        AnyadirMensaje(zClsAplicacion.Rutas.Entsal)
+    End Sub
+
+    ''' <summary>
+    ''' The package files waiting in the communications folder, oldest first.
+    ''' </summary>
+    Public ReadOnly Property PaquetesPendientes As List(Of IO.FileInfo)
+        Get
+            Return New IO.DirectoryInfo(zClsAplicacion.Rutas.Entsal).GetFiles().OrderBy(Function(f) f.LastWriteTime).ToList()
+        End Get
+    End Property
+
     Public Sub Dispose() Implements IDisposable.Dispose
         _senders?.Clear()
         _disposedValue = True

@@ -57,6 +57,27 @@ End Class
 
 Public Class DataModels
 
+    ''' <summary>
+    ''' Prints listing Numero (ReportFactory's kind of that number) for the terminals and dates
+    ''' given, without showing it where Imprimir is set; the other values go to the listing as its
+    ''' parameters under their names here.
+    ''' </summary>
+    Public Shared Sub ListadoNormal(Numero As Integer, Origen As Object, TerminalDesde As Decimal, TerminalHasta As Decimal, FechaDesde As Date, FechaHasta As Date,
+                                    Texto As String, Series As String, Imprimir As Boolean, ConUnidades As Boolean, Agrupado As Boolean, Filtro As Object, Copias As Integer,
+                                    Exportacion As ReportUtilCRXI.EnumTipoFicheroExportacionCrystal)
+        Dim Listado As ReportUtilCRXI.zClsListadoCrystal = ReportFactory.CreateReport(CType(Numero, ReportFactory.ReportKind))
+        If Listado Is Nothing Then Return
+        Listado.AsignarParametro("TerminalDesde", TerminalDesde)
+        Listado.AsignarParametro("TerminalHasta", TerminalHasta)
+        Listado.AsignarParametro("FechaDesde", FechaDesde)
+        Listado.AsignarParametro("FechaHasta", FechaHasta)
+        Listado.AsignarParametro("Texto", Texto)
+        Listado.AsignarParametro("Series", Series)
+        Listado.AsignarParametro("ConUnidades", ConUnidades)
+        Listado.AsignarParametro("Agrupado", Agrupado)
+        If Imprimir Then Listado.ImprimirSinVisualizar() Else Listado.Visualizar(False)
+    End Sub
+
     Public Class ResultRecord
         Public Property Description As String
 

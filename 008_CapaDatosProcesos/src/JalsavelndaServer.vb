@@ -6,7 +6,7 @@ Imports WebSocket4Net
 Imports Newtonsoft.Json
 Imports CapaDatosProcesos.WebSocketServer_API
 
-Partial Public Class JalsavelndaServer
+Partial Public MustInherit Class JalsavelndaServer
     Inherits CapaDatosProcesos.WebSocketServer_API.WS_Servidor
 
     ''' <summary>

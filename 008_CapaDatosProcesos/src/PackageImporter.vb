@@ -1441,12 +1441,12 @@ Partial Public Class PackageImporter
 
         AddHandler aplica.MessageLogged, AddressOf aktw
 
-        aplica.znc()
+        aplica.PrepararRecepcion()
 
         Dim vmsolret As String = ""
         Dim vmitetrans As Integer = 0
 
-        Dim vconpendrecepsnumtot As List(Of IO.FileInfo) = aplica.bklz
+        Dim vconpendrecepsnumtot As List(Of IO.FileInfo) = aplica.PaquetesPendientes
 
         If vconpendrecepsnumtot.Count = 0 Then
             ComunConsola.AnyadirMensaje(Traduc(20373))

@@ -96,21 +96,9 @@ Public Class RefundCommand
 
 End Class
 
+''' <summary>
+''' The web payment gateways' service. Its body (PaymentService2.vb) is left out of the build (see
+''' the README): the four gateway clients and their configuration readers that it calls are in no file.
+''' </summary>
 Partial Public Class PaymentService2
-
-    ''' <summary>
-    ''' Where the data of a started payment is kept (encrypted), by its gateway request id: the
-    ''' operations folder of the service, or the application's data folder.
-    ''' </summary>
-    Private Function DameRutaFicheroPago(ByVal requestID As String) As String
-        Dim carpeta As String = rutaOperacion
-        If String.IsNullOrWhiteSpace(carpeta) Then carpeta = IO.Path.Combine(CapaUtil.zClsAplicacion.Rutas.DatosAplicacion, "PagosPasarela")
-        If Not IO.Directory.Exists(carpeta) Then IO.Directory.CreateDirectory(carpeta)
-        Dim nombre As String = requestID
-        For Each c As Char In IO.Path.GetInvalidFileNameChars()
-            nombre = nombre.Replace(c, "_"c)
-        Next
-        Return IO.Path.Combine(carpeta, nombre & ".pay")
-    End Function
-
 End Class

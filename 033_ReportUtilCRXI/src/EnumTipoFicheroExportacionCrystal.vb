@@ -14,4 +14,5 @@ Public Enum EnumTipoFicheroExportacionCrystal
     ExcelSoloDatos = 2
     Word = 3
     Text = 4
+    Ninguno = -1 ' printed, not exported (the cash closing's listings)
 End Enum

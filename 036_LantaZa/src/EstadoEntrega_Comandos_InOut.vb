@@ -23,4 +23,26 @@ Namespace EstadoEntrega_Comandos_InOut
         End Sub
     End Class
 
+    ''' <summary>
+    ''' A notice for the kitchen monitors (008's SetKitchenMonitorNotice commands): its text, the
+    ''' terminal and employee that send it, as the kitchen service's Aviso takes them, and the
+    ''' monitors' addresses.
+    ''' </summary>
+    <Serializable>
+    Public Class wsInputSetAvisoMonitorCocina
+        Public Property Mensaje As String
+        Public Property Terminal As Integer
+        Public Property CodEmpleado As Integer
+        Public Property NombreEmpleado As String
+        Public Property Monitores As New List(Of String)
+    End Class
+
+    ''' <summary>What one monitor answered to the notice, or the error that stopped it.</summary>
+    <Serializable>
+    Public Class wsOutputSetAvisoMonitorCocina
+        Public Property Monitor As String
+        Public Property Resultado As Integer
+        Public Property ErrorMessage As String
+    End Class
+
 End Namespace
