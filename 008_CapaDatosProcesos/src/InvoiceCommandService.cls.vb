@@ -381,7 +381,7 @@ Partial Public Class InvoiceCommandService
 
 
                 Dim coupons = order.ObtenerCupones()
-                Dim sendResult = provider.SendInvoice(CInt(employee), $"Empleado {employee}", document, order.CodigoLoyalty, coupons)
+                Dim sendResult = provider.RegistrarVenta(CInt(employee), $"Empleado {employee}", document, order.CodigoLoyalty, coupons)
 
 
                 If Not sendResult.Item1 Then

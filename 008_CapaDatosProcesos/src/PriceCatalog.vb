@@ -5,4 +5,11 @@ Public Class PriceCatalog
     ''' </summary>
     Private _lines As Dictionary(Of Decimal, ComandaLines)
     Private _index As CatalogIndex
+
+    ''' <summary>
+    ''' Closes the till's order once it is invoiced: the stored order is deleted and its lock ends.
+    ''' </summary>
+    Public Sub CloseOrder(ByVal order As Order2, ByVal terminal As Decimal)
+        order.mqr()
+    End Sub
 End Class
