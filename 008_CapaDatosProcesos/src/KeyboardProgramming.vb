@@ -38,4 +38,16 @@ Public Class KeyboardProgramming
         Slot15 = 15
     End Enum
 
+    ''' <summary>
+    ''' The programmed keys of keyboard Codigo. Which functions a keyboard blocks is kept in no
+    ''' file, so FuncionesBloqueadas stays empty and every function runs.
+    ''' </summary>
+    Public Sub New(ByVal Codigo As Decimal, ByVal EnTpv As Boolean)
+        _keyboardId = Codigo
+        _functions = New List(Of FuncionesTpv)
+        _scripts = New List(Of Decimal)
+    End Sub
+
+    Public ReadOnly Property FuncionesBloqueadas As New List(Of FuncionesTpv)
+
 End Class

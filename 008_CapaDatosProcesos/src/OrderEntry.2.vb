@@ -1128,7 +1128,7 @@ Partial Public Class OrderEntry
             ' Loyalty is skipped for delivery notes and native documents. An external provider
             ' needs a client id.
             If eTipoDocumento <> ModTiposTpv.TiposDocumento.Albaran AndAlso Not esDocumentoGestion Then
-                If _configuration.HasLoyalty Then
+                If _configuration.HasLoyalty AndAlso Loyalty IsNot Nothing Then
                     If Loyalty.ProviderKind = LoyaltyProviderBase.ProviderMode.Externo Then
                         If Loyalty.Settings IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(pDoc.Item2.Cabecera.LoyaltyClientId) Then
                             Task.WhenAll(New Task(Of (Boolean, String))() {
@@ -1250,7 +1250,7 @@ Partial Public Class OrderEntry
 
             ' Coupons are passed only with the first document, so they are registered once. A
             ' failure aborts only with a non-external provider.
-            If purd.TieneCupones Then
+            If purd.TieneCupones AndAlso Loyalty IsNot Nothing Then
                 Dim pCupones As IEnumerable(Of CapaDatosProcesos.Loyalty.Models.Cupon)
                 If esPrimero Then
                     pCupones = purd.ObtenerCupones()

@@ -271,7 +271,7 @@ Partial Public Class OrderEntry
             Next
         End If
 
-        If _configuration.HasLoyalty Then
+        If _configuration.HasLoyalty AndAlso Loyalty IsNot Nothing Then
             If Loyalty.ProviderKind = LoyaltyProviderBase.ProviderMode.Externo Then
                 If Not String.IsNullOrWhiteSpace(abono.Cabecera.LoyaltyClientId) Then
                     ' The task is not awaited, so the credit note goes on whatever the outcome of
@@ -576,7 +576,7 @@ Partial Public Class OrderEntry
 
         ' DojoCloud accounts are not adjusted here. A failed adjustment is reported but does not
         ' stop the redistribution.
-        If _configuration.HasLoyalty AndAlso Loyalty.ProviderKind <> LoyaltyProviderBase.ProviderMode.Externo Then
+        If _configuration.HasLoyalty AndAlso Loyalty IsNot Nothing AndAlso Loyalty.ProviderKind <> LoyaltyProviderBase.ProviderMode.Externo Then
             ' This is computed after Total_Puntos_Regalo has been adjusted, so it is the net
             ' change to send. Example: puntosAnteriores 50, Total_Puntos_Regalo 50 and
             ' puntosNuevos 30 give Total_Puntos_Regalo 30 and a difference of 20.

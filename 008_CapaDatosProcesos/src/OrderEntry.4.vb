@@ -493,8 +493,8 @@ Partial Public Class OrderEntry
             oqj()
 
             ' Loyalty is ReadOnly and assigned only here, so it stays Nothing whenever the
-            ' constructor returns early.
-            Loyalty = mt.jtg()
+            ' constructor returns early, or when no provider is at hand: the sale steps then skip it.
+            Loyalty = LoyaltyService.GetProvider()
             PromotionEngine = PrinterDriverBase.Crear(_configuration, bcgd)
 
             ' Handy terminals always use shift profile 0.
@@ -506,7 +506,7 @@ Partial Public Class OrderEntry
             osp()
 
             DeviceProfile = New SyncFlag()
-            DeviceProfile.pqd(Device2.Tipo)
+            DeviceProfile.AsignarTipoDispositivo(Device2.Tipo)
             ovp(Me)
             If Not _configuration.HasPendingSync AndAlso IsHandy Then
                 ovn()

@@ -494,11 +494,11 @@ Partial Public Class OrderEntry
 													End If
 
 
-													' A voucher runs SessionLog.ptn only for positive
+													' A voucher runs SessionLog.IniciarBono only for positive
 													' units outside sporadic ticket lines. A registered
-													' voucher line always runs ptm.
+													' voucher line always runs RegistrarLineaBono.
 													If articleRow.CodigoAsocBono > Decimal.Zero AndAlso units > Decimal.Zero AndAlso Me._orderType <> CapaUtil.ModTiposTpv.TiposComanda.LineaTicketEsporadico Then
-														Me.SessionLog.ptn()
+														Me.SessionLog.IniciarBono()
 													End If
 
 
@@ -530,7 +530,7 @@ Partial Public Class OrderEntry
 													CurrentOrder.RegisterLine(newLine, False)
 
 													If articleRow.CodigoAsocBono > Decimal.Zero Then
-														Me.SessionLog.ptm()
+														Me.SessionLog.RegistrarLineaBono()
 													End If
 
 

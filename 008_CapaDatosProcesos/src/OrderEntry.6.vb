@@ -825,9 +825,9 @@ Partial Public Class OrderEntry
     line.Codigo_Guardarropa = article.Codigo_Guardarropa
     line.Numero_Percha = PerchaWriter.bdaf
 
-    If SessionLog.bctz Then
+    If SessionLog.EnBono Then
       line.Tipo_Bono = 1D
-      line.Numero_Bono = SessionLog.bcua
+      line.Numero_Bono = SessionLog.NumeroBono
     Else
       line.Tipo_Bono = 0D
       line.Numero_Bono = 0D

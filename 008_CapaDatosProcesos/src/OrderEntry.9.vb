@@ -41,9 +41,9 @@ Partial Public Class OrderEntry
             ' 1036 and 1070 are skipped without a message when their terminal setting is off.
             If Func <> 1036 OrElse _configuration.TerminalSettings.Con_Suplementos Then
                 If Func <> 1070 OrElse _configuration.TerminalSettings.Con_Dto_Linea Then
-                    ' AndAlso binds tighter than OrElse. A function listed in CustomerDisplay.bdey
+                    ' AndAlso binds tighter than OrElse. A function listed in CustomerDisplay.FuncionesBloqueadas
                     ' is blocked, except 1032 while OfferManager.pva is 4.
-                    If OfferManager.pva = 4 AndAlso Func = 1032 OrElse (CustomerDisplay Is Nothing OrElse Not CustomerDisplay.bdey.Contains(Func)) Then
+                    If OfferManager.pva = 4 AndAlso Func = 1032 OrElse (CustomerDisplay Is Nothing OrElse Not CustomerDisplay.FuncionesBloqueadas.Contains(Func)) Then
                         If Forzar OrElse Not IsProcessing Then
                             ' This is set before opc() and the permission check, so the early
                             ' Return below must clear it again.
@@ -468,11 +468,11 @@ Partial Public Class OrderEntry
                         Motivo = Traducs.Traducs.Traduc(9271)
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
                         Order2.muk(NoAnulables, Lin)
-                    ElseIf RechargeClient.ahsi(Lin.Tipo_Recarga) Then
+                    ElseIf RechargeClient.EsRecargaMovil(Lin.Tipo_Recarga) Then
                         oqh(Lin)
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, "")
                         Order2.muk(NoAnulables, Lin)
-                    ElseIf RechargeClient.ahsj(Lin.Tipo_Recarga) Then
+                    ElseIf RechargeClient.EsOtraRecarga(Lin.Tipo_Recarga) Then
                         Motivo = Traducs.Traducs.Traduc(9272)
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
                         Order2.muk(NoAnulables, Lin)

@@ -72,4 +72,19 @@ Public Class RechargeClient
 	Public Delegate Sub CancelledHandler()
 	Public Delegate Sub StatusHandler(ByVal status As String)
 
+	''' <summary>
+	''' Top-up types of an order line (Comandas_Lineas.Tipo_Recarga); 0 is no top-up. The codes
+	''' are in no file: 1 is taken as this client's mobile top-up, any other non-zero one as
+	''' another top-up.
+	''' </summary>
+	Public Const TipoRecargaMovil As Decimal = 1D
+
+	Public Shared Function EsRecargaMovil(ByVal Tipo As Decimal) As Boolean
+		Return Tipo = TipoRecargaMovil
+	End Function
+
+	Public Shared Function EsOtraRecarga(ByVal Tipo As Decimal) As Boolean
+		Return Tipo <> 0D AndAlso Tipo <> TipoRecargaMovil
+	End Function
+
 End Class
