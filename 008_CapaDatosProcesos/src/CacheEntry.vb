@@ -27,14 +27,14 @@ Public Class CacheEntry
     End Property
 
     ''' <summary>
-    ''' A voucher article was sold with positive units.
+    ''' A voucher article's line was not added: the voucher held for it is let go.
     ''' </summary>
-    Public Sub IniciarBono()
-        _isValid = True
+    Public Sub LiberarBono()
+        _isValid = False
     End Sub
 
     ''' <summary>
-    ''' A voucher article's line was registered: the voucher is done.
+    ''' A voucher article's line was registered: the voucher held for it is used.
     ''' </summary>
     Public Sub RegistrarLineaBono()
         _isValid = False

@@ -494,11 +494,11 @@ Partial Public Class OrderEntry
 													End If
 
 
-													' A voucher runs SessionLog.IniciarBono only for positive
+													' A voucher runs SessionLog.LiberarBono only for positive
 													' units outside sporadic ticket lines. A registered
 													' voucher line always runs RegistrarLineaBono.
 													If articleRow.CodigoAsocBono > Decimal.Zero AndAlso units > Decimal.Zero AndAlso Me._orderType <> CapaUtil.ModTiposTpv.TiposComanda.LineaTicketEsporadico Then
-														Me.SessionLog.IniciarBono()
+														Me.SessionLog.LiberarBono()
 													End If
 
 
