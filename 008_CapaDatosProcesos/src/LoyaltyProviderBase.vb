@@ -23,6 +23,20 @@ Partial Public MustInherit Class LoyaltyProviderBase
                                                 ByVal CodigoLoyalty As String, ByVal Cupones As IEnumerable(Of CapaDatosProcesos.Loyalty.Models.Cupon)) As (Boolean, String)
 
     ''' <summary>
+    ''' The cloud service an Externo provider registers the sale's amount and points with.
+    ''' </summary>
+    Public ReadOnly Property Settings As New ExternalLoyaltyService
+
+    ''' <summary>
+    ''' Stand-in: the external loyalty cloud's protocol is in no file, so it refuses every sale.
+    ''' </summary>
+    Public Class ExternalLoyaltyService
+        Public Function RegistrarVenta(ByVal Total As Decimal, ByVal Puntos As Integer, ByVal ClienteId As String) As Task(Of (Boolean, String))
+            Return Task.FromResult((False, "External loyalty service not available"))
+        End Function
+    End Class
+
+    ''' <summary>
     ''' Default is 0, so an unset value reads as Default.
     ''' </summary>
     Public Enum ProviderMode As Integer

@@ -332,10 +332,10 @@ Partial Public Class OrderEntry
                             Dim errorDetail As String = ""
                             ' bcga gates the whole cash step.
                             If bcga Then
-                                Dim reportOk As Boolean = ReportTotals.yyr(TerminalNumber, closingText, errorDetail, -1D)
-                                ' An error text from ReportTotals.yyr is shown but does not stop
+                                Dim reportOk As Boolean = ReportTotals.ComprobarCajaTerminal(TerminalNumber, closingText, errorDetail, -1D)
+                                ' An error text from ReportTotals.ComprobarCajaTerminal is shown but does not stop
                                 ' the refund. The refund also goes on without the cash step when
-                                ' yyr returns False with no error text. The title depends on
+                                ' it returns False with no error text. The title depends on
                                 ' whether the detail spans several lines.
                                 If errorDetail <> "" Then
                                     Dim errorTitle As String
@@ -450,9 +450,9 @@ Partial Public Class OrderEntry
                                 Dim printError As String = ""
                                 ' Inside this class the name TicketPrinter means the
                                 ' CashDrawerJournal field, so the Global prefix is needed to reach
-                                ' the type of the same name. A print failure is only reported
-                                ' through ntg, and the refund carries on.
-                                If Not Global.TicketPrinter.ahgt(creditNote, document, _configuration, printError) Then
+                                ' the type of the same name. A fiscal control failure is only reported
+                                ' through MostrarAviso, and the refund carries on.
+                                If Not Global.TicketPrinter.ImprimirComprobanteAbono(creditNote, document, _configuration, printError) Then
                                     MostrarAviso(Traducs.Traducs.Traduc(16138) & vbCrLf & vbCrLf & printError, False)
                                 End If
                                 TicketPrinter.MostrarTotal(creditNote.Cabecera.Tipo, creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Cambio)

@@ -45,7 +45,7 @@ Partial Public Class OrderEntry
         ' for a waiter without free charging. Any non-empty text blocks the sale.
         If AppConfig.PrinterSettings.ComprobarCamarero AndAlso IsReadOnly AndAlso
                 PrinterHolder._printer IsNot Nothing AndAlso
-                Not WaiterPermissions.Obtener(False).CobroLibre Then
+                Not WaiterPermissions.Obtener(False).Opc_Cobros Then
             Dim pAvisoCamarero As String = PrinterHolder._printer.ComprobarCamarero(CInt(CurrentWaiter.Codigo))
             If pAvisoCamarero <> "" Then
                 MessageBoxError(pAvisoCamarero, False, False)

@@ -276,7 +276,7 @@ Partial Public Class OrderEntry
                 If Not String.IsNullOrWhiteSpace(abono.Cabecera.LoyaltyClientId) Then
                     ' The task is not awaited, so the credit note goes on whatever the outcome of
                     ' the cloud points update.
-                    Task.WhenAll(New Task(Of (Boolean, String))() {Loyalty.Settings.fwb(abono.Cabecera.Total_Con_Propina, CInt(abono.Cabecera.Total_Puntos), abono.Cabecera.LoyaltyClientId)})
+                    Task.WhenAll(New Task(Of (Boolean, String))() {Loyalty.Settings.RegistrarVenta(abono.Cabecera.Total_Con_Propina, CInt(abono.Cabecera.Total_Puntos), abono.Cabecera.LoyaltyClientId)})
                 End If
             ElseIf abono.Cabecera.Codigo_Cliente > 0 Then
                 ' Delivery customers go through ClientEditor and the rest through
@@ -348,7 +348,7 @@ Partial Public Class OrderEntry
 
         'Si falla el control fiscal se informa pero no se detiene el proceso.
         Dim rsp As String = ""
-        If Not Global.TicketPrinter.ahgt(abono, documento, _configuration, rsp) Then
+        If Not Global.TicketPrinter.ImprimirComprobanteAbono(abono, documento, _configuration, rsp) Then
             MostrarAviso(Traduc(16138) & vbCrLf & vbCrLf & rsp, False)
         End If
 
