@@ -10416,6 +10416,16 @@ CREATE TABLE [dbo].[FichaSalud_Preguntas] (
 )
 GO
 
+CREATE TABLE [dbo].[FichaSalud_Lineas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Cod_Cliente] decimal(10, 0) NOT NULL,
+    [Nlinea] decimal(10, 0) NOT NULL,
+    [Pregunta] varchar(255) NULL,
+    [Respuesta] varchar(255) NULL,
+    CONSTRAINT [PK_FichaSalud_Lineas] PRIMARY KEY ([Codigo], [Cod_Cliente], [Nlinea])
+)
+GO
+
 CREATE TABLE [dbo].[Bonos_Cabecera] (
     [Codigo] decimal(10, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,

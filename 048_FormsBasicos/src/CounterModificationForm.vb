@@ -198,4 +198,23 @@ Partial Public Class CounterModificationForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' Prepares the screen: the focus list the editors are registered in, and the dialog counted as
+    ''' cancelled until it is confirmed (closing it any other way keeps the caller's counters).
+    ''' </summary>
+    Private Sub Carga_Pant_MOD_NumSerieCont()
+        mvcFoco = New CapaUtil.zClsFoco
+        nm_Cancelar = True
+    End Sub
+
+    Private Sub ConfirmButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
+        nm_Cancelar = False
+        Me.Close()
+    End Sub
+
+    Private Sub CancelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+        nm_Cancelar = True
+        Me.Close()
+    End Sub
+
 End Class

@@ -187,7 +187,7 @@ Partial Public Class EditorCheckForm
         ' delay them until the screen has loaded. Each flag has its own If with no Else, so any
         ' mix of flags can be active at once and their groups add to one another. No group unticks
         ' a box set by the base set or by an earlier group.
-        If FeatureFlags.IsFlag1Set() Then
+        If FeatureFlags.IsGroup1Enabled() Then
 
             EditorCheck173.Checked = True
 
@@ -356,11 +356,11 @@ Partial Public Class EditorCheckForm
             EditorCheck195.Checked = True
         End If
 
-        ' This group is ticked when FeatureFlags.IsFlag2Set() returns True at the moment of the
+        ' This group is ticked when FeatureFlags.IsGroup2Enabled() returns True at the moment of the
         ' call. The result is read again on each call and is not kept on the form, so a change in
         ' the flag shows up the next time this method runs. A later False does not untick boxes
         ' already ticked here.
-        If FeatureFlags.IsFlag2Set() Then
+        If FeatureFlags.IsGroup2Enabled() Then
 
             EditorCheck813.Checked = True
 
@@ -526,7 +526,7 @@ Partial Public Class EditorCheckForm
         ' This group mixes OptionCheck and EditorCheck boxes, as the base set does. Both kinds are
         ' set through the same Checked property, so a box can move between groups by moving its
         ' line into another If.
-        If FeatureFlags.IsFlag3Set() Then
+        If FeatureFlags.IsGroup3Enabled() Then
 
             OptionCheck53.Checked = True
 
@@ -621,9 +621,9 @@ Partial Public Class EditorCheckForm
             EditorCheck145.Checked = True
         End If
 
-        ' This group is ticked only when FeatureFlags.IsFlag4Set() is True. It does not depend on
+        ' This group is ticked only when FeatureFlags.IsGroup4Enabled() is True. It does not depend on
         ' _isLoaded, so it can be applied before the base set on an early call.
-        If FeatureFlags.IsFlag4Set() Then
+        If FeatureFlags.IsGroup4Enabled() Then
 
             EditorCheck16.Checked = True
 
@@ -774,9 +774,9 @@ Partial Public Class EditorCheckForm
             EditorCheck535.Checked = True
         End If
 
-        ' This group is ticked only when FeatureFlags.IsFlag5Set() is True. Like every other
+        ' This group is ticked only when FeatureFlags.IsGroup5Enabled() is True. Like every other
         ' group, it only adds ticks and leaves boxes outside its list untouched.
-        If FeatureFlags.IsFlag5Set() Then
+        If FeatureFlags.IsGroup5Enabled() Then
 
             EditorCheck50.Checked = True
 
@@ -877,9 +877,9 @@ Partial Public Class EditorCheckForm
             EditorCheck165.Checked = True
         End If
 
-        ' This group is ticked only when FeatureFlags.IsFlag6Set() is True. It is independent of
+        ' This group is ticked only when FeatureFlags.IsGroup6Enabled() is True. It is independent of
         ' the other flags, so it applies the same whether flags 1 to 5 are on or off.
-        If FeatureFlags.IsFlag6Set() Then
+        If FeatureFlags.IsGroup6Enabled() Then
 
             EditorCheck364.Checked = True
 
@@ -972,10 +972,10 @@ Partial Public Class EditorCheckForm
             EditorCheck175.Checked = True
         End If
 
-        ' This group is ticked only when FeatureFlags.IsFlag7Set() is True. It is the last group,
+        ' This group is ticked only when FeatureFlags.IsGroup7Enabled() is True. It is the last group,
         ' so any box it shares with an earlier group is already True by the time this block runs,
         ' and setting it again changes nothing.
-        If FeatureFlags.IsFlag7Set() Then
+        If FeatureFlags.IsGroup7Enabled() Then
 
             EditorCheck515.Checked = True
 

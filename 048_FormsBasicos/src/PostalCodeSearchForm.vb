@@ -20,7 +20,7 @@ Partial Public Class PostalCodeSearchForm
 		Public Property Provincia As String
 	End Class
 
-	Private _populations As DsCodigosPostalesLice.PoblacionesDataTable
+	Private _populations As CapaDatos.DsPoblaciones.PoblacionesDataTable
 	Private _selectedLocation As PostalCodeSearchForm.LocationInfo
 #End Region
 

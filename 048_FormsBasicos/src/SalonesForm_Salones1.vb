@@ -120,7 +120,7 @@ Partial Public Class SalonesForm
         Me.RangoMesasBindingSource.Sort = "Mesa"
         ' In bar mode the surcharge editor is both hidden and disabled, and its label hidden, so
         ' the bound Recargo value cannot be edited from this screen.
-        If FeatureFlags.esBarHosteleria() Then
+        If ControlLayoutHelper.EsModoBaresOHosteleria() Then
             Me.Recargo.Visible = False
             Me.Recargo.Enabled = False
             Me.LblRecargo.Visible = False
