@@ -105,7 +105,7 @@ Partial Public Class CustomerForm
 
         ' These two are registered only when the POS flag is on. With the flag off, they get no
         ' rule or default from this method.
-        If Clientes._TPV_Activo Then
+        If AppConfiguration.IsTpvEnabled() Then
             foco.Add(AccountingTotalLabel)
             foco.Add(ReferenceLabel, , zSQL.FechaMinima())
         End If

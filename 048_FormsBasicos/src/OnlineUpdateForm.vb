@@ -33,11 +33,4 @@ Public Class OnlineUpdateForm
     Private encryptionIV() As Byte
     Private currentState As ScreenState
 
-    ''' <summary>
-    ''' The screen's state; nothing sets it beyond the start yet.
-    ''' </summary>
-    Private Enum ScreenState
-        Inicial = 0
-    End Enum
-
 End Class

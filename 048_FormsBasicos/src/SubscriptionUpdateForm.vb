@@ -19,13 +19,13 @@ Public Class SubscriptionUpdateForm
 
     ' Registramos el formulario actual.
     myForm = pMyForm
-    ' The form is registered before wlj runs and before the fields below are set.
+    ' The form is registered before InicializarFormulario runs and before the fields below are set.
     ComprobarFrmRegistrado(myForm)
 
     ' Inicializamos el formulario.
-    wlj(pModoFormulario, pID_Elemento, False, True, False, True, APPTitle)
+    InicializarFormulario(pModoFormulario, pID_Elemento, False, True, False, True, CapaUtil.zClsAplicacion.CadenaAplicacion())
 
-    ' These fields are assigned only after wlj returns, so anything wlj runs sees their defaults.
+    ' These fields are assigned only after InicializarFormulario returns, so anything it runs sees their defaults.
     ModoFormulario = pModoFormulario
     ID_Elemento = pID_Elemento
     Situacion = pSituacion

@@ -90,4 +90,29 @@ Public Class TouchKeyboardForm
     Public Property Caption As String = Nothing
     Public Property Subtitle As String = Nothing
 
+    ''' <summary>
+    ''' Starts a dialog in its mode for one element, under the title given (its caption). The four
+    ''' options are the opener's display choices, which no screen of this program reads.
+    ''' </summary>
+    Protected Sub InicializarFormulario(ByVal Modo As Integer, ByVal IdElemento As String, ByVal Opcion1 As Boolean, ByVal Opcion2 As Boolean, ByVal Opcion3 As Boolean, ByVal Opcion4 As Boolean, ByVal Titulo As String)
+        Caption = Titulo
+        Me.Text = Titulo
+    End Sub
+
+    ''' <summary>
+    ''' A dialog of the subscription screen is opened from its subscription data; without it there
+    ''' is nothing to release, renew or use.
+    ''' </summary>
+    Protected Shared Sub ComprobarFrmRegistrado(ByVal Datos As SubscriptionData)
+        If Datos Is Nothing Then Throw New ArgumentNullException(NameOf(Datos))
+    End Sub
+
+    ''' <summary>
+    ''' The text of a caption in the user's language. Translations are kept by number (Traducs), not
+    ''' by text, so a caption given as text stays as written.
+    ''' </summary>
+    Protected Shared Function ML(ByVal Texto As String) As String
+        Return Texto
+    End Function
+
 End Class
