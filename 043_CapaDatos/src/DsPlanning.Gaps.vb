@@ -19,6 +19,7 @@ Partial Public Class DsPlanning
 
     Private tablePlanning_Servicios_Empleados_CalendarioBloqueos As Planning_Servicios_Empleados_CalendarioBloqueosDataTable
     Private tablePlanning_Horario As Planning_HorarioDataTable
+    Private tablePlanningCitas As PlanningCitasDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -79,6 +80,17 @@ Partial Public Class DsPlanning
     Public ReadOnly Property Planning_Horario() As Planning_HorarioDataTable
         Get
             Return Me.tablePlanning_Horario
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The appointments of a query with their client, times, service and planning described.
+    ''' </summary>
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PlanningCitas() As PlanningCitasDataTable
+        Get
+            Return Me.tablePlanningCitas
         End Get
     End Property
 
@@ -163,6 +175,12 @@ Partial Public Class DsPlanning
                 Me.tablePlanning_Horario.InitVars
             End If
         End If
+        Me.tablePlanningCitas = CType(MyBase.Tables("PlanningCitas"),PlanningCitasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePlanningCitas) Is Nothing) Then
+                Me.tablePlanningCitas.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -185,6 +203,9 @@ Partial Public Class DsPlanning
         MyBase.Tables.Add(Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos)
         Me.tablePlanning_Horario = New Planning_HorarioDataTable()
         MyBase.Tables.Add(Me.tablePlanning_Horario)
+        Me.tablePlanningCitas = New PlanningCitasDataTable()
+        MyBase.Tables.Add(Me.tablePlanningCitas)
+        MyBase.Relations.Add(New Global.System.Data.DataRelation("PlanningCitas_Planning_Cita_Articulo", New Global.System.Data.DataColumn() {Me.tablePlanningCitas.CodPlanningColumn, Me.tablePlanningCitas.HoraInicialLineaColumn, Me.tablePlanningCitas.ServicioEmpleadoLineaColumn, Me.tablePlanningCitas.FechaColumn}, New Global.System.Data.DataColumn() {Me.tablePlanning_Cita_Articulo.CodPlanningColumn, Me.tablePlanning_Cita_Articulo.LinHorarioColumn, Me.tablePlanning_Cita_Articulo.LinServicioEmpleadoColumn, Me.tablePlanning_Cita_Articulo.FechaColumn}, false))
         MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Planning_Horario_Planning", New Global.System.Data.DataColumn() {Me.tablePlanning.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tablePlanning_Horario.CodigoColumn}, false))
         MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Planning_Servicios_Empleados_Planning", New Global.System.Data.DataColumn() {Me.tablePlanning.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tablePlanning_Servicios_Empleados.CodigoColumn}, false))
         MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Planning_Servicios_Empleados_CalendarioBloqueos_Planning_Servicios_Empleados", New Global.System.Data.DataColumn() {Me.tablePlanning_Servicios_Empleados.CodigoColumn, Me.tablePlanning_Servicios_Empleados.LineaColumn}, New Global.System.Data.DataColumn() {Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos.CodigoColumn, Me.tablePlanning_Servicios_Empleados_CalendarioBloqueos.LineaColumn}, false))
@@ -207,6 +228,8 @@ Partial Public Class DsPlanning
     Public Delegate Sub Planning_Cita_ArticuloRowChangeEventHandler(ByVal sender As Object, ByVal e As Planning_Cita_ArticuloRowChangeEvent)
 
     Public Delegate Sub Planning_Servicios_Empleados_CalendarioBloqueosRowChangeEventHandler(ByVal sender As Object, ByVal e As Planning_Servicios_Empleados_CalendarioBloqueosRowChangeEvent)
+
+    Public Delegate Sub PlanningCitasRowChangeEventHandler(ByVal sender As Object, ByVal e As PlanningCitasRowChangeEvent)
 
     Partial Public Class Planning_Servicios_EmpleadosDataTable
 
@@ -2420,4 +2443,656 @@ Partial Public Class DsPlanning
         End Property
     End Class
 
+    Partial Public Class PlanningCitasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PlanningCitasRow)
+        Private columnCodPlanning As Global.System.Data.DataColumn
+        Private columnFecha As Global.System.Data.DataColumn
+        Private columnServicioEmpleadoLinea As Global.System.Data.DataColumn
+        Private columnHoraInicialLinea As Global.System.Data.DataColumn
+        Private columnPlanningDescripcion As Global.System.Data.DataColumn
+        Private columnHoraFinalLinea As Global.System.Data.DataColumn
+        Private columnCodEmpleado As Global.System.Data.DataColumn
+        Private columnClienteCodigo As Global.System.Data.DataColumn
+        Private columnClienteNombre As Global.System.Data.DataColumn
+        Private columnHoraFinalDescripcion As Global.System.Data.DataColumn
+        Private columnHoraInicialDescripcion As Global.System.Data.DataColumn
+        Private columnServicioEmpleadoDescripcion As Global.System.Data.DataColumn
+        Private columnCitaDescripcion As Global.System.Data.DataColumn
+        Private columnTel_Fijo As Global.System.Data.DataColumn
+        Private columnTel_Movil As Global.System.Data.DataColumn
+        Private columnServicioEmpleadoCodigo As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PlanningCitas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodPlanningColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodPlanning
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property ServicioEmpleadoLineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnServicioEmpleadoLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property HoraInicialLineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHoraInicialLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property PlanningDescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPlanningDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property HoraFinalLineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHoraFinalLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property CodEmpleadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodEmpleado
+            End Get
+        End Property
+
+        Public ReadOnly Property ClienteCodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClienteCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property ClienteNombreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClienteNombre
+            End Get
+        End Property
+
+        Public ReadOnly Property HoraFinalDescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHoraFinalDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property HoraInicialDescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHoraInicialDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property ServicioEmpleadoDescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnServicioEmpleadoDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property CitaDescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCitaDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property Tel_FijoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTel_Fijo
+            End Get
+        End Property
+
+        Public ReadOnly Property Tel_MovilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTel_Movil
+            End Get
+        End Property
+
+        Public ReadOnly Property ServicioEmpleadoCodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnServicioEmpleadoCodigo
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PlanningCitasRow
+            Get
+                Return CType(Me.Rows(index),PlanningCitasRow)
+            End Get
+        End Property
+
+        Public Event PlanningCitasRowChanging As PlanningCitasRowChangeEventHandler
+
+        Public Event PlanningCitasRowChanged As PlanningCitasRowChangeEventHandler
+
+        Public Event PlanningCitasRowDeleting As PlanningCitasRowChangeEventHandler
+
+        Public Event PlanningCitasRowDeleted As PlanningCitasRowChangeEventHandler
+
+        Public Overloads Sub AddPlanningCitasRow(ByVal row As PlanningCitasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPlanningCitasRow(ByVal CodPlanning As Decimal, ByVal Fecha As Date, ByVal ServicioEmpleadoLinea As Decimal, ByVal HoraInicialLinea As Decimal, ByVal PlanningDescripcion As String, ByVal HoraFinalLinea As Decimal, ByVal CodEmpleado As Decimal, ByVal ClienteCodigo As Decimal, ByVal ClienteNombre As String, ByVal HoraFinalDescripcion As String, ByVal HoraInicialDescripcion As String, ByVal ServicioEmpleadoDescripcion As String, ByVal CitaDescripcion As String, ByVal Tel_Fijo As String, ByVal Tel_Movil As String, ByVal ServicioEmpleadoCodigo As Decimal) As PlanningCitasRow
+            Dim rowPlanningCitasRow As PlanningCitasRow = CType(Me.NewRow,PlanningCitasRow)
+            Dim columnValuesArray() As Object = New Object() {CodPlanning, Fecha, ServicioEmpleadoLinea, HoraInicialLinea, PlanningDescripcion, HoraFinalLinea, CodEmpleado, ClienteCodigo, ClienteNombre, HoraFinalDescripcion, HoraInicialDescripcion, ServicioEmpleadoDescripcion, CitaDescripcion, Tel_Fijo, Tel_Movil, ServicioEmpleadoCodigo}
+            rowPlanningCitasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPlanningCitasRow)
+            Return rowPlanningCitasRow
+        End Function
+
+        Public Function FindByCodPlanningHoraInicialLineaServicioEmpleadoLineaFecha(ByVal CodPlanning As Decimal, ByVal HoraInicialLinea As Decimal, ByVal ServicioEmpleadoLinea As Decimal, ByVal Fecha As Date) As PlanningCitasRow
+            Return CType(Me.Rows.Find(New Object() {CodPlanning, HoraInicialLinea, ServicioEmpleadoLinea, Fecha}),PlanningCitasRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PlanningCitasDataTable = CType(MyBase.Clone,PlanningCitasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PlanningCitasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodPlanning = MyBase.Columns("CodPlanning")
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnServicioEmpleadoLinea = MyBase.Columns("ServicioEmpleadoLinea")
+            Me.columnHoraInicialLinea = MyBase.Columns("HoraInicialLinea")
+            Me.columnPlanningDescripcion = MyBase.Columns("PlanningDescripcion")
+            Me.columnHoraFinalLinea = MyBase.Columns("HoraFinalLinea")
+            Me.columnCodEmpleado = MyBase.Columns("CodEmpleado")
+            Me.columnClienteCodigo = MyBase.Columns("ClienteCodigo")
+            Me.columnClienteNombre = MyBase.Columns("ClienteNombre")
+            Me.columnHoraFinalDescripcion = MyBase.Columns("HoraFinalDescripcion")
+            Me.columnHoraInicialDescripcion = MyBase.Columns("HoraInicialDescripcion")
+            Me.columnServicioEmpleadoDescripcion = MyBase.Columns("ServicioEmpleadoDescripcion")
+            Me.columnCitaDescripcion = MyBase.Columns("CitaDescripcion")
+            Me.columnTel_Fijo = MyBase.Columns("Tel_Fijo")
+            Me.columnTel_Movil = MyBase.Columns("Tel_Movil")
+            Me.columnServicioEmpleadoCodigo = MyBase.Columns("ServicioEmpleadoCodigo")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodPlanning = New Global.System.Data.DataColumn("CodPlanning", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodPlanning)
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnServicioEmpleadoLinea = New Global.System.Data.DataColumn("ServicioEmpleadoLinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServicioEmpleadoLinea)
+            Me.columnHoraInicialLinea = New Global.System.Data.DataColumn("HoraInicialLinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHoraInicialLinea)
+            Me.columnPlanningDescripcion = New Global.System.Data.DataColumn("PlanningDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPlanningDescripcion)
+            Me.columnHoraFinalLinea = New Global.System.Data.DataColumn("HoraFinalLinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHoraFinalLinea)
+            Me.columnCodEmpleado = New Global.System.Data.DataColumn("CodEmpleado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodEmpleado)
+            Me.columnClienteCodigo = New Global.System.Data.DataColumn("ClienteCodigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClienteCodigo)
+            Me.columnClienteNombre = New Global.System.Data.DataColumn("ClienteNombre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClienteNombre)
+            Me.columnHoraFinalDescripcion = New Global.System.Data.DataColumn("HoraFinalDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHoraFinalDescripcion)
+            Me.columnHoraInicialDescripcion = New Global.System.Data.DataColumn("HoraInicialDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHoraInicialDescripcion)
+            Me.columnServicioEmpleadoDescripcion = New Global.System.Data.DataColumn("ServicioEmpleadoDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServicioEmpleadoDescripcion)
+            Me.columnCitaDescripcion = New Global.System.Data.DataColumn("CitaDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCitaDescripcion)
+            Me.columnTel_Fijo = New Global.System.Data.DataColumn("Tel_Fijo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTel_Fijo)
+            Me.columnTel_Movil = New Global.System.Data.DataColumn("Tel_Movil", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTel_Movil)
+            Me.columnServicioEmpleadoCodigo = New Global.System.Data.DataColumn("ServicioEmpleadoCodigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServicioEmpleadoCodigo)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodPlanning, Me.columnHoraInicialLinea, Me.columnServicioEmpleadoLinea, Me.columnFecha}, true))
+            Me.columnCodPlanning.AllowDBNull = false
+            Me.columnHoraInicialLinea.AllowDBNull = false
+            Me.columnServicioEmpleadoLinea.AllowDBNull = false
+            Me.columnFecha.AllowDBNull = false
+        End Sub
+
+        Public Function NewPlanningCitasRow() As PlanningCitasRow
+            Return CType(Me.NewRow,PlanningCitasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PlanningCitasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PlanningCitasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent PlanningCitasRowChanged(Me, New PlanningCitasRowChangeEvent(CType(e.Row,PlanningCitasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent PlanningCitasRowChanging(Me, New PlanningCitasRowChangeEvent(CType(e.Row,PlanningCitasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent PlanningCitasRowDeleted(Me, New PlanningCitasRowChangeEvent(CType(e.Row,PlanningCitasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent PlanningCitasRowDeleting(Me, New PlanningCitasRowChangeEvent(CType(e.Row,PlanningCitasRow), e.Action))
+        End Sub
+
+        Public Sub RemovePlanningCitasRow(ByVal row As PlanningCitasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class PlanningCitasRow
+        Inherits Global.System.Data.DataRow
+        Private tablePlanningCitas As PlanningCitasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePlanningCitas = CType(Me.Table,PlanningCitasDataTable)
+        End Sub
+
+        Public Property CodPlanning() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.CodPlanningColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodPlanning' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.CodPlanningColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodPlanningNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.CodPlanningColumn)
+        End Function
+
+        Public Sub SetCodPlanningNull()
+            Me(Me.tablePlanningCitas.CodPlanningColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechaNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.FechaColumn)
+        End Function
+
+        Public Sub SetFechaNull()
+            Me(Me.tablePlanningCitas.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property ServicioEmpleadoLinea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.ServicioEmpleadoLineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ServicioEmpleadoLinea' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.ServicioEmpleadoLineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsServicioEmpleadoLineaNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.ServicioEmpleadoLineaColumn)
+        End Function
+
+        Public Sub SetServicioEmpleadoLineaNull()
+            Me(Me.tablePlanningCitas.ServicioEmpleadoLineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property HoraInicialLinea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.HoraInicialLineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HoraInicialLinea' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.HoraInicialLineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsHoraInicialLineaNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.HoraInicialLineaColumn)
+        End Function
+
+        Public Sub SetHoraInicialLineaNull()
+            Me(Me.tablePlanningCitas.HoraInicialLineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property PlanningDescripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.PlanningDescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PlanningDescripcion' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.PlanningDescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPlanningDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.PlanningDescripcionColumn)
+        End Function
+
+        Public Sub SetPlanningDescripcionNull()
+            Me(Me.tablePlanningCitas.PlanningDescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property HoraFinalLinea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.HoraFinalLineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HoraFinalLinea' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.HoraFinalLineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsHoraFinalLineaNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.HoraFinalLineaColumn)
+        End Function
+
+        Public Sub SetHoraFinalLineaNull()
+            Me(Me.tablePlanningCitas.HoraFinalLineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property CodEmpleado() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.CodEmpleadoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodEmpleado' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.CodEmpleadoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodEmpleadoNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.CodEmpleadoColumn)
+        End Function
+
+        Public Sub SetCodEmpleadoNull()
+            Me(Me.tablePlanningCitas.CodEmpleadoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property ClienteCodigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.ClienteCodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ClienteCodigo' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.ClienteCodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsClienteCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.ClienteCodigoColumn)
+        End Function
+
+        Public Sub SetClienteCodigoNull()
+            Me(Me.tablePlanningCitas.ClienteCodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property ClienteNombre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.ClienteNombreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ClienteNombre' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.ClienteNombreColumn) = value
+            End Set
+        End Property
+
+        Public Function IsClienteNombreNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.ClienteNombreColumn)
+        End Function
+
+        Public Sub SetClienteNombreNull()
+            Me(Me.tablePlanningCitas.ClienteNombreColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property HoraFinalDescripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.HoraFinalDescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HoraFinalDescripcion' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.HoraFinalDescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsHoraFinalDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.HoraFinalDescripcionColumn)
+        End Function
+
+        Public Sub SetHoraFinalDescripcionNull()
+            Me(Me.tablePlanningCitas.HoraFinalDescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property HoraInicialDescripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.HoraInicialDescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HoraInicialDescripcion' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.HoraInicialDescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsHoraInicialDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.HoraInicialDescripcionColumn)
+        End Function
+
+        Public Sub SetHoraInicialDescripcionNull()
+            Me(Me.tablePlanningCitas.HoraInicialDescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property ServicioEmpleadoDescripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.ServicioEmpleadoDescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ServicioEmpleadoDescripcion' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.ServicioEmpleadoDescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsServicioEmpleadoDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.ServicioEmpleadoDescripcionColumn)
+        End Function
+
+        Public Sub SetServicioEmpleadoDescripcionNull()
+            Me(Me.tablePlanningCitas.ServicioEmpleadoDescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property CitaDescripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.CitaDescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CitaDescripcion' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.CitaDescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCitaDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.CitaDescripcionColumn)
+        End Function
+
+        Public Sub SetCitaDescripcionNull()
+            Me(Me.tablePlanningCitas.CitaDescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Tel_Fijo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.Tel_FijoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tel_Fijo' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.Tel_FijoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTel_FijoNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.Tel_FijoColumn)
+        End Function
+
+        Public Sub SetTel_FijoNull()
+            Me(Me.tablePlanningCitas.Tel_FijoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Tel_Movil() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.Tel_MovilColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tel_Movil' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.Tel_MovilColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTel_MovilNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.Tel_MovilColumn)
+        End Function
+
+        Public Sub SetTel_MovilNull()
+            Me(Me.tablePlanningCitas.Tel_MovilColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property ServicioEmpleadoCodigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlanningCitas.ServicioEmpleadoCodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ServicioEmpleadoCodigo' in table 'PlanningCitas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlanningCitas.ServicioEmpleadoCodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsServicioEmpleadoCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePlanningCitas.ServicioEmpleadoCodigoColumn)
+        End Function
+
+        Public Sub SetServicioEmpleadoCodigoNull()
+            Me(Me.tablePlanningCitas.ServicioEmpleadoCodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class PlanningCitasRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As PlanningCitasRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As PlanningCitasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As PlanningCitasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 End Class

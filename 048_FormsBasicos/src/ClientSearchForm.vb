@@ -107,11 +107,11 @@ Partial Public Class ClientSearchForm
     ''' A class-level Dim is Private, and this row is Nothing until something assigns it. Any member
     ''' access before that throws a NullReferenceException.
     ''' </summary>
-    Dim _appointmentRow As CapaDatos.DsPlanning.Planning_CitaRow
+    Dim _appointmentRow As CapaDatos.DsPlanning.PlanningCitasRow
     ''' <summary>
     ''' This table is also Nothing until assigned, on its own and apart from the row above.
     ''' </summary>
-    Dim _appointmentTable As CapaDatos.DsPlanning.Planning_CitaDataTable
+    Dim _appointmentTable As CapaDatos.DsPlanning.PlanningCitasDataTable
     ''' <summary>
     ''' This starts at 0 on every new instance. Decimal keeps exact decimal fractions, so 0.10 +
     ''' 0.20 is exactly 0.30, where Double would give 0.30000000000000004.

@@ -10,10 +10,12 @@ Public Class LocalesForm
 
 #Region "--- >>> CONFIGURACION <<< ---"
 
-    Private Sub ConfigurarAntesDelInicializar() Handles Me.cfg_ActivarTabla
+    Private Sub ConfigurarAntesDelInicializar(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         ' Set in the before-initialize hook, so the base form already has this table when it
         ' initializes.
-        Me.Cfg_TablaEHCS = cGlobal.CONST_TABLA_EHCS_BASICO_LOCALES
+        c.Ref_Mto = New CapaDatosProcesos.LocalesMaintenance
+        c.Ref_DataSet = LocalesDataSet
+        c.AddBs(LocalesBindingSource)
     End Sub
 
     Private Sub ConfigurarDespuesDelInicializar() Handles Me.cfg_ConfigurarControles
