@@ -141,7 +141,7 @@ Public Class ClientBulkEditForm
         'Componemos el array de campos con la cadena misma que en la rejilla
         'Sacamo la descripcion pasada a mano
 
-        ColumnParamsLoader.zGeneraCadenaDescripcionesColumnasGrid(arrcampos, arrfilas)
+        zGeneraCadenaDescripcionesColumnasGrid(arrcampos, arrfilas)
 
 
         ' arrcampos and arrfilas must stay index-aligned. Position i is both the dictHash key and
@@ -198,5 +198,17 @@ Public Class ClientBulkEditForm
         ' Resets the range to the full span of codes the editors allow.
         ClientEndEditor.ValueDecimal = 999999
 
+    End Sub
+
+    ''' <summary>
+    ''' The fields the list offers (ListaCampos, in its order) and, index-aligned, the caption the
+    ''' client grid shows for each one's column.
+    ''' </summary>
+    Private Sub zGeneraCadenaDescripcionesColumnasGrid(ByRef Campos() As String, ByRef Descripciones() As String)
+        Campos = ListaCampos.ToArray()
+        ReDim Descripciones(Campos.Length - 1)
+        For i As Integer = 0 To Campos.Length - 1
+            Descripciones(i) = ClientsGrid.DisplayLayout.Bands(0).Columns(Campos(i)).Header.Caption
+        Next
     End Sub
 End Class

@@ -205,4 +205,16 @@ Partial Public Class ClientSearchForm
 
     End Sub
 
+    ''' <summary>
+    ''' Reads what the grids list: every management client and every home-delivery client. The
+    ''' appointment grid shows the appointment rows the screen was given (none until then).
+    ''' </summary>
+    Private Sub LoadGridData()
+        Using Ta As New zTableAdapter
+            Ta.Fill(Me.ClientsDataSet.Clientes, "*", "Clientes", "", "Nombre_Fiscal", True)
+            Ta.Fill(Me.ClientsSdoDataSet.Tpv_ClientesSD, "*", "Tpv_ClientesSD", "", "Nombre", True)
+        End Using
+        If _appointmentTable Is Nothing Then _appointmentTable = New CapaDatos.DsPlanning.PlanningCitasDataTable
+    End Sub
+
 End Class

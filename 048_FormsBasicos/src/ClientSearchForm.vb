@@ -123,4 +123,9 @@ Partial Public Class ClientSearchForm
     ''' </summary>
     Private _isLoaded As Boolean
 
+    ''' <summary>
+    ''' The screen the search serves; the budgets screen (Presupuestos) keeps its own grid layout.
+    ''' </summary>
+    Private _visibilityType As ComponentesVisuales.TipoVisibilidadControl
+
 End Class
