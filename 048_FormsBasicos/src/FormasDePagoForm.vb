@@ -21,6 +21,13 @@ Public Class FormasDePagoForm
 
     End Sub
 
+    Private Sub ActivarTabla(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        ' The form edits the payment forms maintenance over its DataSet and binding source.
+        c.Ref_Mto = New CapaDatosProcesos.PaymentFormNames
+        c.Ref_DataSet = FormasDePagoDataSet
+        c.AddBs(FormasDePagoBinding)
+    End Sub
+
     Private Sub FormasDePagoForm_DataBase_Nuevo() Handles Me.DataBase_Nuevo
         ' Needs a row at index 0 before this runs; an empty table throws.
         With FormasDePagoDataSet.FormasDePago(0)
