@@ -167,6 +167,20 @@ Public Class TellaNoEditorTexto
             Return True
         End If
     End Function
+    ''' <summary>
+    ''' Puts the bindings of every text editor inside a container back to writing on validation,
+    ''' the mode an edit leaves them in (see OnValidated).
+    ''' </summary>
+    Public Shared Sub InicializarDataBinding(ByVal Contenedor As Control)
+        For Each C As Control In Contenedor.Controls
+            If TypeOf C Is TellaNoEditorTexto Then
+                For Each B As Binding In C.DataBindings
+                    B.DataSourceUpdateMode = System.Windows.Forms.DataSourceUpdateMode.OnValidation
+                Next
+            End If
+            InicializarDataBinding(C)
+        Next
+    End Sub
 #End Region
 #Region "DISPOSE"
     Private disposedValue As Boolean = False        ' Para detectar llamadas redundantes

@@ -1212,7 +1212,7 @@ Public Class zFormBase
         mInhibirTeclado = False
     End Sub
 
-    Private Sub Nuevo()
+    Protected Overridable Sub Nuevo()
         SyncLock ObjetoBloqueoProcesos
             If Not tsbNuevo.Enabled Then Exit Sub
             zMto.BloquearEventoCambioCabecera = True

@@ -30,8 +30,8 @@ Partial Public Class ConfigEncargosRapidosForm
 #Region "CRUD Tabla"
 
 #Region "Crear"
-    Protected Overrides Sub Crear()
-        Call MyBase.Crear()
+    Protected Overrides Sub Nuevo()
+        Call MyBase.Nuevo()
         ' Adding through CabeceraBindingSource makes the new header row current, so the lines
         ' grid, bound through the header-to-lines relation, switches to that header's lines, which
         ' start empty.

@@ -415,7 +415,7 @@ Partial Class ConfigurationForm
                 oFoco.Add(Me.CheckSetting18)
                 oFoco.Add(Me.CheckSetting4)
                 oFoco.Add(Me.OptionCheck49)
-                oFoco.Add(Me.CheckSettingExtra)
+                oFoco.Add(Me.CheckSetting35)
                 oFoco.Add(Me.CheckSetting32)
                 oFoco.Add(Me.TotalVentasActivo)
                 oFoco.Add(Me.FeatureToggle41)

@@ -14,6 +14,11 @@ Public Class HotelTransferConfigForm
 
     Private IdTerminal As Decimal
 
+    ''' <summary>
+    ''' The terminal whose hotel transfer is configured; whoever opens the screen sets it.
+    ''' </summary>
+    Public Property PC_Parametro As Object
+
 #End Region
 
 #Region " Inicio "
@@ -27,11 +32,15 @@ Public Class HotelTransferConfigForm
             Me.ConsultarDatos()
 
             Me.TerminalEditor.Value = Me.IdTerminal
-            Me.CodTerminalLabel.Text = Me.IdTerminal
+            Me.CodTerminalLabel.Text = Me.IdTerminal.ToString
 
             ' No saved row for this terminal: add one keyed by IdTerminal so the bound editors
             ' have a record to edit.
-            If .Config_TraspasoHotel.Count = 0 Then .Config_TraspasoHotel.AddConfig_TraspasoHotelRow(Me.IdTerminal)
+            If .Config_TraspasoHotel.Count = 0 Then
+                Dim Fila As DsConfig_TraspasoHotel.Config_TraspasoHotelRow = .Config_TraspasoHotel.NewConfig_TraspasoHotelRow()
+                Fila.Terminal = Me.IdTerminal
+                .Config_TraspasoHotel.AddConfig_TraspasoHotelRow(Fila)
+            End If
         End With
     End Sub
 #End Region
@@ -48,11 +57,9 @@ Public Class HotelTransferConfigForm
     End Sub
 
     Private Sub ConsultarDatos()
-        Dim bd As New BdDatosProc
-        Dim S As New CapaDatos.FuncionesSqlClient(bd)
-
-        S.FillWithParams(Me.ConfigDataSet, S.S_Call_Config_TraspasoHotels, Me.IdTerminal)
-        bd.CerrarConexion()
+        Using ta As New zTableAdapter
+            ta.FillConParametros(Me.ConfigDataSet.Config_TraspasoHotel, "*", "Config_TraspasoHotel", "Terminal=@Terminal", New List(Of SqlParameter) From {New SqlParameter("@Terminal", Me.IdTerminal)})
+        End Using
 
     End Sub
 #End Region

@@ -151,6 +151,10 @@ Partial Class PosSettingsForm2
     Friend WithEvents Enviar_Datos_Por_Red_AlCierre As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _sectionGroup11 As System.Windows.Forms.GroupBox
     Friend WithEvents Apagar_Ordenador As CapaUtil.TellaNoEditorOption
+    Friend WithEvents Minutos_Inactividad_Apagar As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Activar_DescargaOutlook As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Optimizar_Zoom_Articulos_Grandes As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Optimizar_Zoom_Categorias_Grandes As CapaUtil.TellaNoEditorCheck
     Friend WithEvents Control_Empleados As CapaUtil.TellaNoEditorCheck
     Friend WithEvents Numeracion_Informes As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Hora_Informes As CapaUtil.TellaNoEditorCheck

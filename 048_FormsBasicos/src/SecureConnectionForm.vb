@@ -41,4 +41,11 @@ Public Class SecureConnectionForm
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The screen of this assembly named after a control, Nothing when there is none.
+    ''' </summary>
+    Private Function CrearNombreForm(ByVal NombreControl As String) As System.Type
+        Return Me.GetType().Assembly.GetType(Me.GetType().Namespace & "." & NombreControl, False, True)
+    End Function
+
 End Class

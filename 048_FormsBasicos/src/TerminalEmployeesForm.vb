@@ -20,7 +20,7 @@ Public Class TerminalEmployeesForm
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         'VistaPrevia
-        Me.CapturarVentana = True
+        Me.KeyPreview = True
         '
         Me.MostrarFilas()
     End Sub

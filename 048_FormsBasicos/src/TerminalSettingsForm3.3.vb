@@ -5,6 +5,12 @@ Partial Public Class TerminalSettingsForm3
     Inherits CapaUtil.zFormBase
 
     ''' <summary>
+    ''' The workstation's grouping switch: installation data that no file of this program holds, so
+    ''' it stays off.
+    ''' </summary>
+    Private ReadOnly DatosPuestoTrabajoAgrupacionActivada As Boolean = False
+
+    ''' <summary>
     ''' Registers every settings control with the focus manager: its restriction type, its default
     ''' value (third argument) and an optional restriction object (fourth argument).
     ''' </summary>

@@ -33,7 +33,7 @@ Public Class TouchKeyboardForm
     Private _savedOption As String
     Private _dataBuffer As Byte()
     Private _checkBuffer As Byte()
-    Private _screenState As ScreenState
+    Private _screenState As System.Windows.Forms.FormWindowState
 
 #Region "Eventos básicos (teclado,click pin,movimiento pin)"
     ''' <summary>
