@@ -86,7 +86,7 @@ Partial Class PrinterForm
         Me.BuscarEnRed = New CapaUtil.TellaNoBotonClick()
         Me.AssignmentCombo = New CapaUtil.TellaNoEditorCombo()
         Me.ResourceBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.ResourceDataSet = New CapaDatosProcesos.DSRecursosRed()
+        Me.ResourceDataSet = New CapaDatosCocina.DSRecursosRed()
         Me.ParametersButton = New CapaUtil.TellaNoBotonClick()
         Me.Usar_Caracteres_Control = New CapaUtil.TellaNoEditorCheck()
         Me.LblCaracteres_Display = New System.Windows.Forms.Label()
@@ -1243,7 +1243,7 @@ Partial Class PrinterForm
     Friend WithEvents LblAncho_Expandido As System.Windows.Forms.Label
     Friend WithEvents ParametersButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents ResourceBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ResourceDataSet As CapaDatosProcesos.DSRecursosRed
+    Friend WithEvents ResourceDataSet As CapaDatosCocina.DSRecursosRed
     Friend WithEvents AssignmentCombo As CapaUtil.TellaNoEditorCombo
     Friend WithEvents Cancelar_Negrita As CapaUtil.TellaNoEditorTexto
     Friend WithEvents Activar_Negrita As CapaUtil.TellaNoEditorTexto
