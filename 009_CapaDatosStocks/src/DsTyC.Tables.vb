@@ -88,6 +88,19 @@ Partial Public Class DsTyC
                 Me.tableDTEdicion.InitVars
             End If
         End If
+        Me.tableDTD1_D2 = CType(MyBase.Tables("DTD1_D2"),DTD1_D2DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDTD1_D2) Is Nothing) Then
+                Me.tableDTD1_D2.InitVars
+            End If
+        End If
+        Me.tableDTD2_D3 = CType(MyBase.Tables("DTD2_D3"),DTD2_D3DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDTD2_D3) Is Nothing) Then
+                Me.tableDTD2_D3.InitVars
+            End If
+        End If
+        Me.relationDTD1_D2_DTD2_D3 = Me.Relations("DTD1_D2_DTD2_D3")
     End Sub
 
     Private Sub InitClass()
@@ -100,6 +113,12 @@ Partial Public Class DsTyC
         MyBase.Tables.Add(Me.tableDTStockTyC)
         Me.tableDTEdicion = New DTEdicionDataTable()
         MyBase.Tables.Add(Me.tableDTEdicion)
+        Me.tableDTD1_D2 = New DTD1_D2DataTable()
+        MyBase.Tables.Add(Me.tableDTD1_D2)
+        Me.tableDTD2_D3 = New DTD2_D3DataTable()
+        MyBase.Tables.Add(Me.tableDTD2_D3)
+        Me.relationDTD1_D2_DTD2_D3 = New Global.System.Data.DataRelation("DTD1_D2_DTD2_D3", New Global.System.Data.DataColumn() {Me.tableDTD1_D2.D2Column}, New Global.System.Data.DataColumn() {Me.tableDTD2_D3.D2Column}, false)
+        Me.Relations.Add(Me.relationDTD1_D2_DTD2_D3)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)

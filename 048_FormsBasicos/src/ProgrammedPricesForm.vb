@@ -78,8 +78,8 @@ Partial Public Class ProgrammedPricesForm
 
             ' Proportional and combined columns are sized only when one of these calculation modes
             ' is on. Otherwise they keep the designer width and stay hidden from the loop above.
-            If zModosCalculo.CalculoConCentimosRedondeadosVB6() Or
-                    zModosCalculo.CalculoConCentimosSinRedondeosHastaFinal Then
+            If FeatureFlags.ProportionalPricesEnabled() Or
+                    FeatureFlags.CombinedPricesEnabled() Then
                 .Columns("Pvp1_Proporcion2").Width = 90
                 .Columns("Pvp1_Proporcion3").Width = 90
                 .Columns("Pvp1_Proporcion4").Width = 90
@@ -141,7 +141,7 @@ Partial Public Class ProgrammedPricesForm
 
             ' Sale price columns get their width only when sale prices are enabled. Their
             ' discounts use 90 like prices, not the 60 of Dto1 to Dto5.
-            If zModosCalculo.PreciosRebajas Then
+            If FeatureFlags.FuncionesConRebajas() Then
                 .Columns("Precio_Rebajas1").Width = 90
                 .Columns("Precio_Rebajas2").Width = 90
                 .Columns("Precio_Rebajas3").Width = 90
@@ -177,8 +177,8 @@ Partial Public Class ProgrammedPricesForm
 
             ' Captions are applied under the same condition as the widths above, so both sets of
             ' columns must be added or removed together.
-            If zModosCalculo.CalculoConCentimosRedondeadosVB6() Or
-                    zModosCalculo.CalculoConCentimosSinRedondeosHastaFinal Then
+            If FeatureFlags.ProportionalPricesEnabled() Or
+                    FeatureFlags.CombinedPricesEnabled() Then
                 .Columns("Pvp1_Proporcion2").Header.Caption = Traduc(13951)
                 .Columns("Pvp1_Proporcion3").Header.Caption = Traduc(13952)
                 .Columns("Pvp1_Proporcion4").Header.Caption = Traduc(13953)
@@ -238,7 +238,7 @@ Partial Public Class ProgrammedPricesForm
 
             End If
 
-            If zModosCalculo.PreciosRebajas Then
+            If FeatureFlags.FuncionesConRebajas() Then
                 .Columns("Precio_Rebajas1").Header.Caption = Traduc(14001)
                 .Columns("Precio_Rebajas2").Header.Caption = Traduc(14002)
                 .Columns("Precio_Rebajas3").Header.Caption = Traduc(14003)
@@ -304,8 +304,8 @@ Partial Public Class ProgrammedPricesForm
             .Columns("Dto4").Hidden = False
             .Columns("Dto5").Hidden = False
 
-            If zModosCalculo.CalculoConCentimosRedondeadosVB6() Or
-                    zModosCalculo.CalculoConCentimosSinRedondeosHastaFinal Then
+            If FeatureFlags.ProportionalPricesEnabled() Or
+                    FeatureFlags.CombinedPricesEnabled() Then
                 .Columns("Pvp1_Proporcion2").Width = 90
                 .Columns("Pvp1_Proporcion3").Width = 90
                 .Columns("Pvp1_Proporcion4").Width = 90
@@ -364,7 +364,7 @@ Partial Public Class ProgrammedPricesForm
                 .Columns("Precio_Aux_Combinado5").Width = 110
             End If
 
-            If zModosCalculo.PreciosRebajas Then
+            If FeatureFlags.FuncionesConRebajas() Then
                 .Columns("Precio_Rebajas1").Width = 90
                 .Columns("Precio_Rebajas2").Width = 90
                 .Columns("Precio_Rebajas3").Width = 90
@@ -397,8 +397,8 @@ Partial Public Class ProgrammedPricesForm
             .Columns("Dto4").Header.Caption = "Dto. 4"
             .Columns("Dto5").Header.Caption = "Dto. 5"
 
-            If zModosCalculo.CalculoConCentimosRedondeadosVB6() Or
-                    zModosCalculo.CalculoConCentimosSinRedondeosHastaFinal Then
+            If FeatureFlags.ProportionalPricesEnabled() Or
+                    FeatureFlags.CombinedPricesEnabled() Then
                 .Columns("Pvp1_Proporcion2").Header.Caption = Traduc(13951)
                 .Columns("Pvp1_Proporcion3").Header.Caption = Traduc(13952)
                 .Columns("Pvp1_Proporcion4").Header.Caption = Traduc(13953)
@@ -458,7 +458,7 @@ Partial Public Class ProgrammedPricesForm
 
             End If
 
-            If zModosCalculo.PreciosRebajas Then
+            If FeatureFlags.FuncionesConRebajas() Then
                 .Columns("Precio_Rebajas1").Header.Caption = Traduc(14001)
                 .Columns("Precio_Rebajas2").Header.Caption = Traduc(14002)
                 .Columns("Precio_Rebajas3").Header.Caption = Traduc(14003)
@@ -539,8 +539,8 @@ Partial Public Class ProgrammedPricesForm
         ' Adds 50 unchecked toggles for 5 prices times 8 proportions (2 to 9), which is 40, plus 5
         ' base combined and 5 auxiliary combined prices. They pair with ColumnasGrid(10) to
         ' ColumnasGrid(59). They start unchecked because those columns were left hidden.
-        If zModosCalculo.CalculoConCentimosRedondeadosVB6() Or
-                zModosCalculo.CalculoConCentimosSinRedondeosHastaFinal Then
+        If FeatureFlags.ProportionalPricesEnabled() Or
+                FeatureFlags.CombinedPricesEnabled() Then
 
             CheckColumnas.Items.Add(Traduc(14007), False)
             CheckColumnas.Items.Add(Traduc(14008), False)
@@ -665,7 +665,7 @@ Partial Public Class ProgrammedPricesForm
 
         ' Sale price toggles start unchecked because their columns were never unhidden in either
         ' grid.
-        If zModosCalculo.PreciosRebajas Then
+        If FeatureFlags.FuncionesConRebajas() Then
 
             CheckColumnas.Items.Add(Traduc(14057), False)
             CheckColumnas.Items.Add(Traduc(14058), False)
@@ -767,8 +767,8 @@ Partial Public Class ProgrammedPricesForm
         ' This condition and column list must stay the same as the width and caption blocks in
         ' CrearAppGrid. Otherwise a column could be registered without being configured, or
         ' configured without being registered.
-        If zModosCalculo.CalculoConCentimosRedondeadosVB6() Or
-                zModosCalculo.CalculoConCentimosSinRedondeosHastaFinal Then
+        If FeatureFlags.ProportionalPricesEnabled() Or
+                FeatureFlags.CombinedPricesEnabled() Then
 
             Obj.AddGridR(Me.ArticlesGrid, "Pvp1_Proporcion2", CapaUtil.zModTipos.TipoRes.Precio)
             Obj.AddGridR(Me.ArticlesGrid, "Pvp1_Proporcion3", CapaUtil.zModTipos.TipoRes.Precio)
@@ -830,7 +830,7 @@ Partial Public Class ProgrammedPricesForm
         End If
 
         ' Sale columns are registered only when sale prices are enabled, matching CrearAppGrid.
-        If zModosCalculo.PreciosRebajas Then
+        If FeatureFlags.FuncionesConRebajas() Then
 
             Obj.AddGridR(Me.ArticlesGrid, "Precio_Rebajas1", CapaUtil.zModTipos.TipoRes.Precio)
             Obj.AddGridR(Me.ArticlesGrid, "Precio_Rebajas2", CapaUtil.zModTipos.TipoRes.Precio)
@@ -871,8 +871,8 @@ Partial Public Class ProgrammedPricesForm
 
         ' Keep this condition and list the same as the ArticlesGrid block above and the
         ' ProfileArticlesGrid blocks in CrearAppGrid.
-        If zModosCalculo.CalculoConCentimosRedondeadosVB6() Or
-                zModosCalculo.CalculoConCentimosSinRedondeosHastaFinal Then
+        If FeatureFlags.ProportionalPricesEnabled() Or
+                FeatureFlags.CombinedPricesEnabled() Then
 
             Obj.AddGridR(Me.ProfileArticlesGrid, "Pvp1_Proporcion2", CapaUtil.zModTipos.TipoRes.Precio)
             Obj.AddGridR(Me.ProfileArticlesGrid, "Pvp1_Proporcion3", CapaUtil.zModTipos.TipoRes.Precio)
@@ -933,7 +933,7 @@ Partial Public Class ProgrammedPricesForm
 
         End If
 
-        If zModosCalculo.PreciosRebajas Then
+        If FeatureFlags.FuncionesConRebajas() Then
 
             Obj.AddGridR(Me.ProfileArticlesGrid, "Precio_Rebajas1", CapaUtil.zModTipos.TipoRes.Precio)
             Obj.AddGridR(Me.ProfileArticlesGrid, "Precio_Rebajas2", CapaUtil.zModTipos.TipoRes.Precio)
