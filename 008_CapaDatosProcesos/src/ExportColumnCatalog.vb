@@ -3219,21 +3219,21 @@ Traduc(15849),
     If AppState.GeneralParams.Activar_NumerosDeSerie = True AndAlso AppState.GeneralParams.Activar_Trazabilidad = True Then
       ' The four tests cover every combination of the two flags, so exactly one of these calls
       ' runs, and it receives the arrays as built so far.
-      aiow(names, captions, priceNames, priceCaptions)
+      AppendColumns(names, captions, TraceSerialColumns, TraceSerialCaptions)
     End If
     If AppState.GeneralParams.Activar_NumerosDeSerie = True AndAlso AppState.GeneralParams.Activar_Trazabilidad = False Then
 
-      aioy(names, captions, priceNames, priceCaptions)
+      AppendColumns(names, captions, SerialBrandColumns, SerialBrandCaptions)
 
     End If
     If AppState.GeneralParams.Activar_Trazabilidad = True AndAlso AppState.GeneralParams.Activar_NumerosDeSerie = False Then
 
-      aiox(names, captions, priceNames, priceCaptions)
+      AppendColumns(names, captions, TraceBrandColumns, TraceBrandCaptions)
 
     End If
     If AppState.GeneralParams.Activar_Trazabilidad = False AndAlso AppState.GeneralParams.Activar_NumerosDeSerie = False Then
 
-      aioz(names, captions, priceNames, priceCaptions)
+      AppendColumns(names, captions, BrandColumns, BrandCaptions)
 
     End If
 
@@ -3283,6 +3283,19 @@ Traduc(15849),
       DepartmentPriceColumns.CopyTo(priceNames, 0)
       DepartmentPriceCaptions.CopyTo(priceCaptions, 0)
     End If
+  End Sub
+
+  ''' <summary>
+  ''' Adds a list of columns and their captions after the names and captions built so far (the
+  ''' brand, traceability and serial-number fields of the enabled modules).
+  ''' </summary>
+  Private Sub AppendColumns(ByRef names() As String, ByRef captions() As String, ByVal extraNames() As String, ByVal extraCaptions() As String)
+    Dim nameCount As Integer = If(names Is Nothing, 0, names.Length)
+    Dim captionCount As Integer = If(captions Is Nothing, 0, captions.Length)
+    ReDim Preserve names(nameCount + extraNames.Length - 1)
+    ReDim Preserve captions(captionCount + extraCaptions.Length - 1)
+    extraNames.CopyTo(names, nameCount)
+    extraCaptions.CopyTo(captions, captionCount)
   End Sub
 End Class
 

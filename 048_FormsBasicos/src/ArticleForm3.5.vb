@@ -358,7 +358,7 @@ Partial Public Class ArticleForm3
 
         ' Everything in this block runs only in the full version. In the compact version these
         ' grids keep their default captions and widths, and the Tipo list is not created.
-        If Not Articulo.VersionCompacta Then
+        If Not FeatureFlags.IsReducedVersion() Then
 
             'setas lista de tipos del grid de codigos alternativos
             With IGGridCodigosAlternativos.DisplayLayout

@@ -18,7 +18,7 @@ Partial Class ArticleOffersForm
 
     ''' <summary>
     ''' Registers the article form's controls into ColFoco with an optional input type (second
-    ''' argument), default (third) and restriction (fourth). Some registrations depend on Aplicacion
+    ''' argument), default (third) and restriction (fourth). Some registrations depend on FeatureFlags
     ''' flags, so the registered set varies with the enabled features. ColFoco must not be Nothing,
     ''' or the first .Add throws.
     ''' </summary>
@@ -51,8 +51,8 @@ Partial Class ArticleOffersForm
             .Add(Descripcion_Graf_Lin_3)
             .Add(Color_Fondo)
             .Add(Color_Letra)
-            If Aplicacion.MostrarRebajas Then
-                ' Registered only when MostrarRebajas is on. The reduced-price block further down
+            If FeatureFlags.FuncionesConRebajas() Then
+                ' Registered only when FuncionesConRebajas is on. The reduced-price block further down
                 ' uses the same flag, so both sets appear or disappear together.
                 .Add(Aplicar_Precio_PorTyc)
                 .Add(Articulo_Visible_EnTpv)
@@ -74,7 +74,7 @@ Partial Class ArticleOffersForm
             .Add(Precio_Modificable)
             ' Registered if either no-commission option is shown; with both off the control is
             ' left out of ColFoco.
-            If Aplicacion.MostrarNo_Comisionar_Ventas OrElse Aplicacion.MostrarNo_Comisionar_Invitaciones Then
+            If FeatureFlags.MostrarNo_Comisionar_Ventas() OrElse FeatureFlags.MostrarNo_Comisionar_Invitaciones() Then
                 .Add(NO_VenderComoInvitacion)
             End If
             ' 1 is passed as default, as for Producto_Servicio, ProductOptionEditor and
@@ -144,7 +144,7 @@ Partial Class ArticleOffersForm
             .Add(ProportionAmountEditor, zModTipos.TipoRes.Porcentaje)
 
             'PRECIOS REBAJADOS
-            If Aplicacion.MostrarRebajas Then
+            If FeatureFlags.FuncionesConRebajas() Then
                 .Add(Precio_Rebajas_1, zModTipos.TipoRes.Precio)
                 .Add(Precio_Rebajas_2, zModTipos.TipoRes.Precio)
                 .Add(Precio_Rebajas_3, zModTipos.TipoRes.Precio)
@@ -153,7 +153,7 @@ Partial Class ArticleOffersForm
                 .Add(Dto_Rebajas_3, zModTipos.TipoRes.Porcentaje)
                 .Add(Articulo_ConRebajas)
                 ' Only one of DiscountAmountEditor and TertiaryPriceEditor is ever registered,
-                ' depending on MostrarRebajas; both get 1 as default.
+                ' depending on FuncionesConRebajas; both get 1 as default.
                 .Add(DiscountAmountEditor, , 1)
             Else
                 .Add(TertiaryPriceEditor, , 1)

@@ -221,7 +221,7 @@ Public Class MassProfileEditForm
         Me.ArticleGrid.DisplayLayout.Bands(0).Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
 
         Me.AllFieldsCheck.Checked = True
-        ColumnCatalog.Terminal_Nombre_Variables_Usuario(generalNames, generalCaptions, priceNames, priceCaptions)
+        Call New ExportColumnCatalog().BuildPriceColumns(generalNames, generalCaptions, priceNames, priceCaptions)
 
         For i = 0 To generalNames.Length - 1
 

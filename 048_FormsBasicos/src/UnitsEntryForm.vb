@@ -44,7 +44,7 @@ Public Class UnitsEntryForm
         End If
 
         ' For example, code 1234 shows as "1234 - " followed by the description.
-        PluLabel.Text = CStr(Articulo.DTMantenimiento.Codigo) & " - " & Articulo.DTMantenimiento.Descripcion
+        PluLabel.Text = CStr(Articulo.Article.Codigo) & " - " & Articulo.Article.Descripcion
 
         ' Expand and collapse only make sense when the third dimension adds a child band.
         If Ncolumnas = 3 Then
