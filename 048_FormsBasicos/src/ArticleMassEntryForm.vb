@@ -227,7 +227,7 @@ Public Class ArticleMassEntryForm
             ' and the profile linking below uses its department, not the row's.
             If Art.Leer(PvpManual) = False Then
 
-                Art.MostrarAvisos = False : Art.esCodigoBarras = True
+                Art.MostrarMensajesError = False : Art.RecalcularCodigoBarras = True
 
                 Art.NuevoConBloqueo(PvpManual)
 
@@ -299,7 +299,7 @@ Public Class ArticleMassEntryForm
 
                         ' A profile that cannot be read is passed over without a message.
                         If PerfilesArticulos.Leer(perfileterminal(i).ToString) Then
-                            PerfilesArticulos.Nueva_Asignacion(Art.Article, True)
+                            PerfilesArticulos.CopiarDatosArticulo(Art.Article, True)
                             PerfilesArticulos.Grabar(False, True, True, True)
                         End If
                     Next
@@ -310,7 +310,7 @@ Public Class ArticleMassEntryForm
                         DepartamentosAsociadosPerfil = CType(rowperfileterminal(numerofilas), CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesRow)
 
                         If PerfilesArticulos.Leer(perfileterminal(i).ToString) Then
-                            PerfilesArticulos.Nueva_Asignacion(Art.Article, True)
+                            PerfilesArticulos.CopiarDatosArticulo(Art.Article, True)
                             PerfilesArticulos.Grabar(False, True, True, True)
                         End If
                     Next
@@ -328,7 +328,7 @@ Public Class ArticleMassEntryForm
                     DepartamentosPerfil = CType(rowperfileterminal(numerofilas), CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesRow)
 
                     If PerfilesArticulos.Leer(DepartamentosPerfil.Perfil) Then
-                        PerfilesArticulos.Nueva_Asignacion(Art.Article, True)
+                        PerfilesArticulos.CopiarDatosArticulo(Art.Article, True)
                         PerfilesArticulos.Grabar(False, True, True, True)
                     End If
                 Next
@@ -339,7 +339,7 @@ Public Class ArticleMassEntryForm
                     DepartamentosAsociadosPerfil = CType(rowperfileterminal(numerofilas), CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesRow)
 
                     If PerfilesArticulos.Leer(DepartamentosAsociadosPerfil.Perfil) Then
-                        PerfilesArticulos.Nueva_Asignacion(Art.Article, True)
+                        PerfilesArticulos.CopiarDatosArticulo(Art.Article, True)
                         PerfilesArticulos.Grabar(False, True, True, True)
                     End If
                 Next
@@ -350,5 +350,21 @@ Public Class ArticleMassEntryForm
         ' saved.
         SplashEspere1.zOcultar()
         Call Cargar_Datos()
+    End Sub
+
+    ''' <summary>
+    ''' The next automatic article code (one above the highest); False when none is left.
+    ''' </summary>
+    Private Function PedirCodigoAutomatico(ByRef pCodigo As Decimal) As Boolean
+        Dim fCodigo As ToggleState = ArticleSynchronizer.GenerateAutomaticCode()
+        pCodigo = fCodigo.Code
+        Return fCodigo.Success
+    End Function
+
+    ''' <summary>
+    ''' Starts a new entry: the saved rows leave the grid.
+    ''' </summary>
+    Private Sub Cargar_Datos()
+        ArticlesDataSet.Articulos.Clear()
     End Sub
 End Class
