@@ -3,9 +3,9 @@ Option Explicit On
 
 ' DsEntradaMasivaArticulos: a typed DataSet that no file of the first commit holds, written in the designer's
 ' own shape (in memory). Articulos: the rows of the bulk article entry and price change screens (048
-' ArticleMassEntryForm, PriceChangeForm), one new article each; ArticulosGraficos: the articles whose key
-' graphic 048 GraphicsAssignmentForm assigns (Modificado marks a changed one).
-
+' ArticleMassEntryForm, PriceChangeForm), one new article each; a cell left empty holds 0, False or "" (the
+' save reads every column). ArticulosGraficos: the articles whose key graphic 048 GraphicsAssignmentForm
+' assigns (Modificado marks a changed one).
 
 Partial Public Class DsEntradaMasivaArticulos
     Inherits Global.System.Data.DataSet
@@ -332,46 +332,67 @@ Partial Public Class DsEntradaMasivaArticulos
             MyBase.Columns.Add(Me.columnCodigo)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnDescripcion.DefaultValue = CType("",String)
             Me.columnDepartamento = New Global.System.Data.DataColumn("Departamento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDepartamento)
+            Me.columnDepartamento.DefaultValue = CType(0D,Decimal)
             Me.columnDesc_Departamento = New Global.System.Data.DataColumn("Desc_Departamento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDesc_Departamento)
+            Me.columnDesc_Departamento.DefaultValue = CType("",String)
             Me.columnPVP1 = New Global.System.Data.DataColumn("PVP1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPVP1)
+            Me.columnPVP1.DefaultValue = CType(0D,Decimal)
             Me.columnPVP2 = New Global.System.Data.DataColumn("PVP2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPVP2)
+            Me.columnPVP2.DefaultValue = CType(0D,Decimal)
             Me.columnPVP3 = New Global.System.Data.DataColumn("PVP3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPVP3)
+            Me.columnPVP3.DefaultValue = CType(0D,Decimal)
             Me.columnPVP4 = New Global.System.Data.DataColumn("PVP4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPVP4)
+            Me.columnPVP4.DefaultValue = CType(0D,Decimal)
             Me.columnPVP5 = New Global.System.Data.DataColumn("PVP5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPVP5)
+            Me.columnPVP5.DefaultValue = CType(0D,Decimal)
             Me.columnCodigo_Iva = New Global.System.Data.DataColumn("Codigo_Iva", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo_Iva)
+            Me.columnCodigo_Iva.DefaultValue = CType(0D,Decimal)
             Me.columnPorcen_Iva = New Global.System.Data.DataColumn("Porcen_Iva", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPorcen_Iva)
+            Me.columnPorcen_Iva.DefaultValue = CType(0D,Decimal)
             Me.columnDesc_Graf_Lin1 = New Global.System.Data.DataColumn("Desc_Graf_Lin1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDesc_Graf_Lin1)
+            Me.columnDesc_Graf_Lin1.DefaultValue = CType("",String)
             Me.columnDesc_Graf_Lin2 = New Global.System.Data.DataColumn("Desc_Graf_Lin2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDesc_Graf_Lin2)
+            Me.columnDesc_Graf_Lin2.DefaultValue = CType("",String)
             Me.columnDesc_Graf_Lin3 = New Global.System.Data.DataColumn("Desc_Graf_Lin3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDesc_Graf_Lin3)
+            Me.columnDesc_Graf_Lin3.DefaultValue = CType("",String)
             Me.columnCoste_Manual = New Global.System.Data.DataColumn("Coste_Manual", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCoste_Manual)
+            Me.columnCoste_Manual.DefaultValue = CType(false,Boolean)
             Me.columnImporte_Coste = New Global.System.Data.DataColumn("Importe_Coste", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImporte_Coste)
+            Me.columnImporte_Coste.DefaultValue = CType(0D,Decimal)
             Me.columnImp_Aux = New Global.System.Data.DataColumn("Imp_Aux", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImp_Aux)
+            Me.columnImp_Aux.DefaultValue = CType("",String)
             Me.columnDto1 = New Global.System.Data.DataColumn("Dto1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDto1)
+            Me.columnDto1.DefaultValue = CType(0D,Decimal)
             Me.columnDto2 = New Global.System.Data.DataColumn("Dto2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDto2)
+            Me.columnDto2.DefaultValue = CType(0D,Decimal)
             Me.columnDto3 = New Global.System.Data.DataColumn("Dto3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDto3)
+            Me.columnDto3.DefaultValue = CType(0D,Decimal)
             Me.columnDto4 = New Global.System.Data.DataColumn("Dto4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDto4)
+            Me.columnDto4.DefaultValue = CType(0D,Decimal)
             Me.columnDto5 = New Global.System.Data.DataColumn("Dto5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDto5)
+            Me.columnDto5.DefaultValue = CType(0D,Decimal)
         End Sub
 
         Public Function NewArticulosRow() As ArticulosRow
