@@ -258,11 +258,11 @@ Partial Public Class ArticleForm3
         ProveedorMto.Cfg01_ControlEnlace = CodigoProveedor
         ProveedorMto.Cfg02_FormMto = GetType(ProveedoresForm)
         DeptoMto.Cfg01_ControlEnlace = Cod_Depto_Venta
-        DeptoMto.Cfg02_FormMto = GetType(DepartmentForm)
+        DeptoMto.Cfg02_FormMto = GetType(DepartmentEditorForm)
         ' Bound to SDO_Depar_Aplicar, the same field BuscarDepartamento1 searches further down,
         ' not to Cod_Depto_Aplicar.
         SDODEptoMto.Cfg01_ControlEnlace = SDO_Depar_Aplicar
-        SDODEptoMto.Cfg02_FormMto = GetType(DepartmentForm)
+        SDODEptoMto.Cfg02_FormMto = GetType(DepartmentEditorForm)
         TipoMenuMto.Cfg01_ControlEnlace = CodigoAsocTipoMenu
         TipoMenuMto.Cfg02_FormMto = GetType(MenuDefinitionForm)
         PackMto.Cfg01_ControlEnlace = CodigoAsocPack
@@ -341,7 +341,7 @@ Partial Public Class ArticleForm3
         SDO_Depar_AplicarBuscar.Cfg02_TablaSQL = "Departamentos"
         SDO_Depar_AplicarBuscar.Cfg03_ColumnasSQL = "Codigo,Descripcion,Descripcion_Abreviada"
         SDO_Depar_AplicarMantenimiento.Cfg01_ControlEnlace = Cod_Depto_Aplicar
-        SDO_Depar_AplicarMantenimiento.Cfg02_FormMto = GetType(DepartmentForm)
+        SDO_Depar_AplicarMantenimiento.Cfg02_FormMto = GetType(DepartmentEditorForm)
         SDO_Depar_AplicarLabelLookup.Cfg01_ControlEnlace = Cod_Depto_Aplicar
         SDO_Depar_AplicarLabelLookup.cfg02_TablaLectura = "Departamentos"
         SDO_Depar_AplicarLabelLookup.cfg03_ColumnaLectura = "Codigo"
