@@ -447,6 +447,17 @@ Public Class FeatureFlags
         Return False
     End Function
 
+    ''' <summary>
+    ''' The articles' no-commission options (on sales, on invitations) are offered.
+    ''' </summary>
+    Public Shared Function MostrarNo_Comisionar_Ventas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function MostrarNo_Comisionar_Invitaciones() As Boolean
+        Return False
+    End Function
+
 #End Region
 
 End Class
