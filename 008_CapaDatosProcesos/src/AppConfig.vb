@@ -69,6 +69,19 @@ Public Class AppConfig
         End Property
     End Class
 
+    ''' <summary>
+    ''' The socket servers of type 3 listen with SSL when this option is on.
+    ''' </summary>
+    Public Class Current
+        Public Shared ReadOnly Property UseSecureSockets As Boolean
+            Get
+                Dim Valor As String = Texto("Current.UseSecureSockets")
+                If Valor Is Nothing Then Return False
+                Return Boolean.Parse(Valor)
+            End Get
+        End Property
+    End Class
+
     Public Class Pickings
         Public Shared ReadOnly Property AllowPendingItems As Boolean
             Get

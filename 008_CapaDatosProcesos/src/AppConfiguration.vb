@@ -559,6 +559,38 @@ Public Class AppConfiguration
         Return False
     End Function
 
+    ''' <summary>
+    ''' The modules of the services ServiceStarter starts (web link sockets, online shop, REST API and
+    ''' its auxiliary and free editions, Customer and Food) and the read-only settings option.
+    ''' </summary>
+    Public Shared Function SocketServicesEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function OnlineShopEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function RestApiEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function RestApiAuxEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function RestApiFreeEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function CustomerAndFoodEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function SettingsReadOnly() As Boolean
+        Return False
+    End Function
+
     Public Shared Function ably() As Boolean
         Return False
     End Function

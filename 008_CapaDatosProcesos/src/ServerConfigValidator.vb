@@ -10,6 +10,20 @@ Partial Public Class ServerConfigValidator
     Public ComandoActual As CapaDatos.DsConfigWebService.Config_WebService_ComandosRow
 
     ''' <summary>
+    ''' Config_WebService_Servidores.TipoServicio: what a server row starts (ServiceStarter). Types 2
+    ''' and 3 are socket servers, grouped by port; 1 starts nothing there.
+    ''' </summary>
+    Public Enum ServiceType
+        Sockets = 2
+        Wordpress = 4
+        WeblinkRestAPI = 5
+        CAF = 6
+        EstadoEntrega = 7
+        WeblinkRestAPIAux = 8
+        WeblinkRestAPIGratuito = 9
+    End Enum
+
+    ''' <summary>
     ''' A terminal's web link settings, with its web service servers (1), their users (2) and the
     ''' commands each user may call (3).
     ''' </summary>
@@ -154,5 +168,32 @@ Partial Public Class ServerConfigValidator
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Reads this terminal's web link settings and its servers, users and commands.
+    ''' </summary>
+    Public Function Load() As Boolean
+        Return Leer(zClsAplicacion.TerminalPorDefecto) AndAlso HayDatos()
+    End Function
+
+    ''' <summary>
+    ''' "" when the settings read are valid, else the validation errors.
+    ''' </summary>
+    Public Function Validate() As String
+        If ComprobarSiTodoBien() Then Return ""
+        Return CadenaExcepcion
+    End Function
+
+    Public Function GetServers() As DataRow()
+        Return Lin(1).Select("", "LineaServidor")
+    End Function
+
+    Public Function GetUsers(ByVal FilaServidor As CapaDatos.DsConfigWebService.Config_WebService_ServidoresRow) As DataRow()
+        Return Lin(2).Select(String.Format("LineaServidor = {0}", FilaServidor.LineaServidor), "LineaUsuario")
+    End Function
+
+    Public Function GetCommands(ByVal FilaUsuario As CapaDatos.DsConfigWebService.Config_WebService_UsuariosRow) As DataRow()
+        Return Lin(3).Select(String.Format("LineaServidor = {0} AND LineaUsuario = {1}", FilaUsuario.LineaServidor, FilaUsuario("LineaUsuario")), "LineaComando")
+    End Function
 
 End Class

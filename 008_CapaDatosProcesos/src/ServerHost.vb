@@ -25,4 +25,23 @@ Public Class ServerHost
     End Get
   End Property
 
+  ''' <summary>
+  ''' Checks the logins of the host's clients (ServiceStarter sets it for the API and CAF hosts).
+  ''' </summary>
+  Public Property Handler As IServerHandler
+    Get
+      Return _handler
+    End Get
+    Set(value As IServerHandler)
+      _handler = value
+    End Set
+  End Property
+
+  ''' <summary>
+  ''' The token check of a host whose clients carry a JWT (EstadoEntrega).
+  ''' </summary>
+  Public Sub AddPlugin(ByVal plugin As IServerPlugin)
+    _plugin = plugin
+  End Sub
+
 End Class

@@ -1,4 +1,4 @@
-Imports ServiceType = ServerConfigValidator.ServiceType
+Imports ServiceType = CapaDatosProcesos.ServerConfigValidator.ServiceType
 
 ''' <summary>
 ''' Arranca los servidores configurados en la base de datos.
@@ -29,7 +29,7 @@ Partial Public Class ServiceStarter
             Return ("", False)
         End If
         ' A failure here stops startup before any server is created; the text is returned as is.
-        Dim errores As String = ValidateServer(ConfigReader.GeneralConfig.IP_ServidorMensajes)
+        Dim errores As String = ValidateServer(ConfigReader.ConfigWebLink.IP_ServidorMensajes)
         If errores.Length > 0 Then
             Return (errores, True)
         End If
@@ -93,7 +93,7 @@ Partial Public Class ServiceStarter
                         Case ServiceType.WeblinkRestAPI, ServiceType.WeblinkRestAPIAux, ServiceType.WeblinkRestAPIGratuito
                             nombreServidor = String.Format("Servidor Weblink REST API: {0}", servidor.ListeningPort)
                             Dim restApi As New RestApiServer(configSegura)
-                            restApi.Handler = New ProductLevelMap()
+                            restApi.Handler = New DefaultServerHandler()
                             host = restApi
                             ' Only the API types take the SSL flag from the row.
                             host.ConfigServer.EsConexionSSL = servidor.ConexionSegura
@@ -206,7 +206,7 @@ Partial Public Class ServiceStarter
                     usarSsl = False
                 End If
                 ' The login command receives only UsersList, not EncryptedAccess.
-                grupoPuerto.Server = New CapaUtil.RenverelSocketServer(grupoPuerto.SocketConfig, New LoginCommand(grupoPuerto.SocketConfig.UsersList), ArticleService.Instance().CommandProcessor, ArticleService.Instance().AuthConfigProvider.GetConfig("Any", grupoPuerto.SocketConfig.ListeningPort), usarSsl)
+                grupoPuerto.Server = New CapaUtil.RenverelSocketServer(grupoPuerto.SocketConfig, New LoginCommand(grupoPuerto.SocketConfig.UsersList), ArticleService.Instance().CommandProcessor, ArticleService.Instance().AuthConfigProvider.GetConfig("Any", grupoPuerto.SocketConfig.Puerto), usarSsl)
                 If grupoPuerto.SettingsEnabled Then
                     ' Settings are writable unless the read-only switch is on.
                     SharedSettingsHolder.Settings.AttachServer(grupoPuerto.Server, Not AppConfiguration.SettingsReadOnly())
@@ -238,5 +238,67 @@ Partial Public Class ServiceStarter
         ''' Type of the last row that contributed users to this port.
         ''' </summary>
         Public ServiceTypeId As Decimal
+        ''' <summary>
+        ''' The port's listening settings, logins and access list (from its first row).
+        ''' </summary>
+        Public SocketConfig As CapaUtil.RenverelSocketConfigServer
     End Class
+
+    ''' <summary>
+    ''' This terminal's servers, users and commands (Config_WebLink and Config_WebService_*).
+    ''' </summary>
+    Private ConfigReader As ServerConfigValidator
+
+    Private Sub Prepare()
+        _restServers = New List(Of ExternalServiceHost)
+        _portGroups = New Dictionary(Of Decimal, PortGroup)
+        ConfigReader = New ServerConfigValidator()
+    End Sub
+
+    ''' <summary>
+    ''' The settings client the services share, made once.
+    ''' </summary>
+    Private Function LoadSettings() As Boolean
+        If SharedSettings Is Nothing Then
+            SharedSettings = New SharedConfig()
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The messages server must be this machine or one of its network ("" when none is set).
+    ''' </summary>
+    Private Function ValidateServer(ByVal IpServidorMensajes As String) As String
+        If String.IsNullOrWhiteSpace(IpServidorMensajes) OrElse CapaUtil.zClsAplicacion.ConexBdp.EsMaquinaLAN(IpServidorMensajes) Then
+            Return ""
+        End If
+        Return String.Format("Servidor de mensajes {0}: no es una máquina de la red local.", IpServidorMensajes)
+    End Function
+
+    ''' <summary>
+    ''' Gives the port's group the socket settings of its first row: listening address ("Any" or
+    ''' an IP) and port, SSL certificate, login required and JWT key. "" or the error.
+    ''' </summary>
+    Private Function ValidateServer(ByVal grupo As PortGroup, ByVal servidor As CapaDatos.DsConfigWebService.Config_WebService_ServidoresRow) As String
+        Dim Config As New CapaUtil.RenverelSocketConfigServer()
+        Dim Ip As Net.IPAddress = Net.IPAddress.Any
+        Dim sIp As String = If(servidor.IsNull("ListeningIP"), "", servidor.ListeningIP.Trim())
+        If sIp <> "" AndAlso sIp <> "Any" AndAlso Not Net.IPAddress.TryParse(sIp, Ip) Then
+            Return String.Format("Servidor de sockets {0}:{1}. Error: IP no válida.", sIp, servidor.ListeningPort)
+        End If
+        If servidor.ListeningPort <= 0 OrElse servidor.ListeningPort > 65535 Then
+            Return String.Format("Servidor de sockets {0}:{1}. Error: {2}", sIp, servidor.ListeningPort, Traducs.Traducs.Traduc(22404))
+        End If
+        Config.IpAddress = Ip
+        Config.Puerto = CInt(servidor.ListeningPort)
+        Config.EsConexionSSL = Not servidor.IsNull("ConexionSegura") AndAlso servidor.ConexionSegura
+        Config.CertificateStore = Not servidor.IsNull("CertificateStore") AndAlso servidor.CertificateStore
+        If Not servidor.IsNull("CertificatePath") Then Config.CertificatePath = servidor.CertificatePath
+        If Not servidor.IsNull("CertificatePassword") Then Config.CertificatePassword = servidor.CertificatePassword
+        Config.ListeningDomain = servidor("CertificateDomain").ToString()
+        Config.ForzarLogin = Not servidor.IsNull("UsarPassword") AndAlso servidor.UsarPassword
+        Config.ClavePrivadaJWT = If(servidor.IsNull("ClaveEncriptacion"), "", servidor.ClaveEncriptacion)
+        grupo.SocketConfig = Config
+        Return ""
+    End Function
 End Class

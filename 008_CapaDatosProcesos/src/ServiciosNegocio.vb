@@ -180,6 +180,51 @@ Public Class ArticleService
     Private _contextHolder As ContextHolder
     Private _paqueteria As DominioCustomerAndFood_TPV.PaqueteriaTPV
     Private _log As CapaUtil.ILog
+
+    ''' <summary>
+    ''' The one instance of the services, made on first use.
+    ''' </summary>
+    Public Shared Function Instance() As ArticleService
+        If _instance Is Nothing Then
+            _instance = New ArticleService()
+        End If
+        Return _instance
+    End Function
+
+    ''' <summary>
+    ''' The JWT validator of the commands that need a token (Nothing while none is given).
+    ''' </summary>
+    Public ReadOnly Property CommandProcessor As CapaUtil.IJWTValidator
+        Get
+            Return _jwtValidator
+        End Get
+    End Property
+
+    Public ReadOnly Property AuthConfigProvider As ArticleService
+        Get
+            Return Me
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The token settings of this terminal's server on the port: its key (ClaveEncriptacion) and
+    ''' audience (Audiencia); Nothing when no server row has the port.
+    ''' </summary>
+    Public Function GetConfig(ByVal ip As String, ByVal puerto As Integer) As CapaUtil.IStatelessAuthConfig
+        Dim Servidores As New CapaDatos.DsConfigWebService.Config_WebService_ServidoresDataTable
+        Using Adaptador As New CapaUtil.zTableAdapter
+            Adaptador.MostrarMensajesError = False
+            Adaptador.FillConParametros(Servidores, "*", "Config_WebService_Servidores", "Terminal = @Terminal AND ListeningPort = @Puerto",
+                                        New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", CapaUtil.zClsAplicacion.TerminalPorDefecto),
+                                                                                  New SqlClient.SqlParameter("@Puerto", puerto)}, "", True)
+        End Using
+        For Each Fila As CapaDatos.DsConfigWebService.Config_WebService_ServidoresRow In Servidores.Rows
+            Dim Clave As String = If(Fila.IsNull("ClaveEncriptacion"), "", Fila.ClaveEncriptacion)
+            Dim Audiencia As String = If(Fila.IsNull("Audiencia"), "", Fila.Audiencia)
+            Return New StatelessAuthConfig(System.Text.Encoding.UTF8.GetBytes(Clave), {Audiencia})
+        Next
+        Return Nothing
+    End Function
 End Class
 
 Public Class ProfileSettings

@@ -6,4 +6,19 @@ Public Class SharedOptionsHolder
 	Private Shared instance As SharedOptionsHolder
 
 	Public Shared ReadOnly Property Options As SharedOptionsHolder
+		Get
+			If instance Is Nothing Then
+				instance = New SharedOptionsHolder()
+			End If
+			Return instance
+		End Get
+	End Property
+
+	''' <summary>
+	''' A server of the options type (its users may run every command) gets all the web link
+	''' commands.
+	''' </summary>
+	Public Sub AttachServer(ByVal Server As CapaUtil.RenverelSocketServer)
+		SharedSettingsHolder.Settings.AttachServer(Server, True)
+	End Sub
 End Class

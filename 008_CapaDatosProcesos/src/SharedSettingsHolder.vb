@@ -6,4 +6,25 @@ Public Class SharedSettingsHolder
 	Private Shared instance As SharedSettingsHolder
 
 	Public Shared ReadOnly Property Settings As SharedSettingsHolder
+		Get
+			If instance Is Nothing Then
+				instance = New SharedSettingsHolder()
+			End If
+			Return instance
+		End Get
+	End Property
+
+	''' <summary>
+	''' Gives a socket server the web link commands: those that read always, those that write the
+	''' data only when the settings are writable.
+	''' </summary>
+	Public Sub AttachServer(ByVal Server As CapaUtil.RenverelSocketServer, ByVal Writable As Boolean)
+		Server.AddCommand(New GetArticleCommand())
+		Server.AddCommand(New GetDepartmentListCommand())
+		If Writable Then
+			Server.AddCommand(New TransfersCommand())
+			Server.AddCommand(New RegularizationsCommand())
+			Server.AddCommand(New CreateDepartmentAndUpdateProfilesCommand())
+		End If
+	End Sub
 End Class

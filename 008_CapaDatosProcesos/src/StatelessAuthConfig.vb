@@ -18,4 +18,15 @@ Public Class StatelessAuthConfig
             Return _signingKey
         End Get
     End Property
+
+    Public ReadOnly Property ValidAudiences As IEnumerable(Of String) Implements IStatelessAuthConfig.ValidAudiences
+        Get
+            Return _values
+        End Get
+    End Property
+
+    Public Sub New(ByVal signingKey As Byte(), ByVal audiences As IEnumerable(Of String))
+        _signingKey = signingKey
+        _values = audiences
+    End Sub
 End Class

@@ -69,6 +69,7 @@ End Interface
 
 Public Interface IStatelessAuthConfig
     ReadOnly Property ValidAudiences() As IEnumerable(Of String)
+    ReadOnly Property CryptoKey() As Byte()
 End Interface
 
 ''' <summary>
