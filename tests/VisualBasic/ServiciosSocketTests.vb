@@ -1,0 +1,102 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+Imports Xunit
+Imports CapaUtil
+Imports CapaDatosProcesos
+Imports BrabeRo.WebLink_Comandos_InOut
+
+' 008's ServiceStarter: the socket server of a configured port, with its login gate and 008's commands,
+' reached through 046's client.
+Public Class ServiciosSocketTests
+
+    Shared Sub New()
+        If zClsAplicacion.ConexionActiva Is Nothing Then
+            Dim ds As New DsConexionesRemotas()
+            Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+            Dim conexion As New zClsAplicacion.ConexBdp(fila)
+            conexion.BaseDatosConexion = "TpvNet"
+            GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
+        End If
+    End Sub
+
+    Private Shared Function PuertoLibre() As Integer
+        Dim Escucha As New TcpListener(IPAddress.Loopback, 0)
+        Escucha.Start()
+        Dim Puerto = CType(Escucha.LocalEndpoint, IPEndPoint).Port
+        Escucha.Stop()
+        Return Puerto
+    End Function
+
+    Private Shared Function Pedir(Of TIn, TOut)(Cliente As BdpSocketClient, sCommand As String, Datos As TIn) As TOut
+        Dim Peticion As New RenverelSocketRequest(Of TIn, TOut)
+        Dim Fin As New ManualResetEventSlim
+        Dim sError As String = Nothing
+        AddHandler Peticion.FinishedOK, Sub() Fin.Set()
+        AddHandler Peticion.FinishedWithError, Sub(e)
+                                                   sError = e
+                                                   Fin.Set()
+                                               End Sub
+        Peticion.SetTransactionData(sCommand, Datos)
+        Peticion.BeginTransaction()
+        Cliente.SendRequest(Peticion)
+        Assert.True(Fin.Wait(10000), "sin respuesta a " & sCommand)
+        Assert.Null(sError)
+        Return Peticion.OutputData
+    End Function
+
+    <Fact>
+    Public Sub ElServidorDeLaConfiguracionPideLoginYPasaElComandoAlDe008()
+        Dim Terminal = zClsAplicacion.TerminalPorDefecto
+        Dim Puerto = PuertoLibre()
+        Dim Ta As New zTableAdapter()
+        Dim n As Integer
+        For Each Tabla In {"Config_WebService_Comandos", "Config_WebService_Usuarios", "Config_WebService_Servidores", "Config_WebLink"}
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format("DELETE FROM {0} WHERE Terminal = {1}", Tabla, Terminal)))
+        Next
+        Assert.True(Ta.EjecutarNonQuery(n, String.Format("INSERT INTO Config_WebLink (Terminal, Activo, IP_ServidorMensajes) VALUES ({0}, 1, '')", Terminal)))
+        ' A socket server of the options type (3) on loopback, that asks for a login, with one user.
+        Assert.True(Ta.EjecutarNonQuery(n, String.Format("INSERT INTO Config_WebService_Servidores (Terminal, LineaServidor, Activo, TipoServicio, ListeningIP, ListeningPort, ConexionSegura, CertificateStore, UsarPassword, ClaveEncriptacion, Audiencia) " &
+                                                         "VALUES ({0}, 1, 1, 3, '127.0.0.1', {1}, 0, 0, 1, '', '')", Terminal, Puerto)))
+        Assert.True(Ta.EjecutarNonQuery(n, String.Format("INSERT INTO Config_WebService_Usuarios (Terminal, LineaServidor, LineaUsuario, Login, Password) VALUES ({0}, 1, 1, 'tienda', 'secreta12')", Terminal)))
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Articulos WHERE Codigo = 4712"))
+        Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (4712, 'PERA CONFERENCIA', 1.85)"))
+        ' The article's other columns hold their empty values, as the article screen saves them.
+        Dim Columnas As New DataTable("Articulos")
+        Ta.FillConParametros(Columnas, "*", "Articulos", "1 = 0", New List(Of SqlClient.SqlParameter))
+        For Each Columna As DataColumn In New CapaDatos.DsArticulos.ArticulosDataTable().Columns
+            If Not Columnas.Columns.Contains(Columna.ColumnName) Then Continue For
+            Dim Vacio As String = If(Columna.DataType Is GetType(String), "''", If(Columna.DataType Is GetType(Date), "'2000-01-01'", If(Columna.DataType Is GetType(Boolean), "'False'", "0")))
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format("UPDATE Articulos SET [{0}] = {1} WHERE Codigo = 4712 AND [{0}] IS NULL", Columna.ColumnName, Vacio)))
+        Next
+
+        Dim Resultado = New ServiceStarter().StartServices()
+        Assert.Equal("", Resultado.Item1)
+        Assert.True(Resultado.Item2)
+
+        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 5000})
+            Assert.Equal("", Cliente.Open())
+            Dim sArticulo = New GetArticleCommand().sID
+            Dim sLogin = New LoginCommand(Nothing).sID
+
+            Dim Respuesta = Pedir(Of wsInputGetArticle, wsOutputGetArticle)(Cliente, sArticulo, New wsInputGetArticle With {.ArtCode = 4712})
+            Assert.True(Respuesta IsNot Nothing, "sin datos en la respuesta")
+            Assert.Equal("DEBE HACER LOGIN PARA EJECUTAR ESTE COMANDO.", Respuesta.ErrorMessage)
+
+            Dim Login = Pedir(Of wsInputLogin, wsOutputLogin)(Cliente, sLogin, New wsInputLogin With {.Login = "tienda", .Password = "otra"})
+            Assert.True(Login IsNot Nothing, "sin datos en la respuesta")
+            Assert.Equal("USUARIO O CLAVE INCORRECTOS", Login.ErrorMessage)
+            Login = Pedir(Of wsInputLogin, wsOutputLogin)(Cliente, sLogin, New wsInputLogin With {.Login = "tienda", .Password = "secreta12"})
+            Assert.Equal("", Login.ErrorMessage)
+
+            ' After the login the server hands the request to 008's command, which reads the article.
+            Respuesta = Pedir(Of wsInputGetArticle, wsOutputGetArticle)(Cliente, sArticulo, New wsInputGetArticle With {.ArtCode = 4712})
+            Assert.True(Respuesta IsNot Nothing, "sin datos en la respuesta")
+            Assert.Equal("", Respuesta.ErrorMessage)
+            Assert.Equal(4712L, Respuesta.ArticleData.ArtCode)
+            Assert.Equal("PERA CONFERENCIA", Respuesta.ArticleData.ArtDescription)
+            Assert.Equal(1.85D, Respuesta.ArticleData.Price1)
+        End Using
+    End Sub
+
+End Class
