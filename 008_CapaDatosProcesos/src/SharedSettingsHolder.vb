@@ -21,6 +21,9 @@ Public Class SharedSettingsHolder
 	Public Sub AttachServer(ByVal Server As CapaUtil.RenverelSocketServer, ByVal Writable As Boolean)
 		Server.AddCommand(New GetArticleCommand())
 		Server.AddCommand(New GetDepartmentListCommand())
+		Server.AddCommand(New GetStockCommand())
+		Server.AddCommand(New IsItemInventoriableCommand())
+		Server.AddCommand(New IsItemWebCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
