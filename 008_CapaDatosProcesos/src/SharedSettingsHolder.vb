@@ -24,6 +24,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetStockCommand())
 		Server.AddCommand(New IsItemInventoriableCommand())
 		Server.AddCommand(New IsItemWebCommand())
+		Server.AddCommand(New GetTenderListCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
