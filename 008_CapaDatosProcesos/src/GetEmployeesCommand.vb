@@ -10,6 +10,21 @@ Public Class GetEmployeesCommand
             Return "WebLink_GetEmployees"
         End Get
     End Property
+
+    ''' <summary>
+    ''' The employees of the codes asked for (all when none), only the salespeople when asked; a
+    ''' failed read answers its error.
+    ''' </summary>
+    Public Overrides Sub EjecutarProceso(pInputParam As BrabeRo.WebLink_Comandos_InOut.xwsInputGetEmployees, pOutputParam As BrabeRo.WebLink_Comandos_InOut.xwsOutputGetEmployees, pSession As CapaUtil.IBdpSocketSessionInfo)
+        Call New DocumentPrinter().ObtenerEmpleados(pInputParam.Ids, pInputParam.OnlySalespeople).FillDocuments(pOutputParam)
+    End Sub
+
+    Public Overrides Function CrearObjetoSalida(sError As String) As BrabeRo.WebLink_Comandos_InOut.xwsOutputGetEmployees
+        Return New BrabeRo.WebLink_Comandos_InOut.xwsOutputGetEmployees With {.ErrorMessage = sError}
+    End Function
+
+    Public Overrides Sub onDispose()
+    End Sub
 #End Region
 
 End Class

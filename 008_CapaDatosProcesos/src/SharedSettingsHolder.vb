@@ -25,6 +25,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New IsItemInventoriableCommand())
 		Server.AddCommand(New IsItemWebCommand())
 		Server.AddCommand(New GetTenderListCommand())
+		Server.AddCommand(New GetEmployeesCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
