@@ -29,6 +29,7 @@ Public Class SharedSettingsHolder
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
+			Server.AddCommand(New UpdateStockCommand())
 			Server.AddCommand(New CreateDepartmentAndUpdateProfilesCommand())
 		End If
 	End Sub
