@@ -26,10 +26,12 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New IsItemWebCommand())
 		Server.AddCommand(New GetTenderListCommand())
 		Server.AddCommand(New GetEmployeesCommand())
+		Server.AddCommand(New ExportDetailedSalesCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
 			Server.AddCommand(New UpdateStockCommand())
+			Server.AddCommand(New ImportAlternativeCodesCommand())
 			Server.AddCommand(New CreateDepartmentAndUpdateProfilesCommand())
 		End If
 	End Sub
