@@ -229,6 +229,16 @@ Public Class AppConfiguration
 
     End Class
 
+    ''' <summary>
+    ''' The synchronization settings of this installation (none set: no synchronization role).
+    ''' </summary>
+    Public Shared ReadOnly Property Configuration As IOComuConfig
+        Get
+            If _configuration Is Nothing Then _configuration = New IOComuConfig()
+            Return _configuration
+        End Get
+    End Property
+
 #End Region
 
 #Region " Licencia de la instalación "
@@ -556,6 +566,117 @@ Public Class AppConfiguration
     End Function
 
     Public Shared Function UsesCustomerAlias() As Boolean
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The licence's modules by their id (GetIsModuleEnabledCommand).
+    ''' </summary>
+    Public Shared Function ModuloEkon() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloReservas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloAlmacen() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloNominas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloSAT() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloCartas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloCitas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloAvisos() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloContabilidad() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloInventario() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloEleGestion() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloAgentes() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloProveedores() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloParcelas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloCentros() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloEleProduccion() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloTelefoniaCrm() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloPresupuestos() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloAlbaranesCliente() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloFacturasCliente() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloContratos() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloAlertasMensajes() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloIAestadisticas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloCajas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloMantenimientoInmuebles() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloOT() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ModuloNFC() As Boolean
         Return False
     End Function
 

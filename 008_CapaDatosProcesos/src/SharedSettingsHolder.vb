@@ -27,6 +27,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetTenderListCommand())
 		Server.AddCommand(New GetEmployeesCommand())
 		Server.AddCommand(New ExportDetailedSalesCommand())
+		Server.AddCommand(New GetIsModuleEnabledCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
