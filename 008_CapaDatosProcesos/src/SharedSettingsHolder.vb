@@ -28,6 +28,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetEmployeesCommand())
 		Server.AddCommand(New ExportDetailedSalesCommand())
 		Server.AddCommand(New GetIsModuleEnabledCommand())
+		Server.AddCommand(New GetVersionCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
