@@ -13,4 +13,18 @@ Public Class ServiceHealthCommand
 		End Get
 	End Property
 
+	''' <summary>
+	''' A service that answers is alive.
+	''' </summary>
+	Public Overrides Sub EjecutarProceso(pInputParam As wsInputServiceHealth, pOutputParam As wsOutputServiceHealth, pSession As IBdpSocketSessionInfo)
+		pOutputParam.IsAlive = True
+	End Sub
+
+	Public Overrides Function CrearObjetoSalida(sError As String) As wsOutputServiceHealth
+		Return New wsOutputServiceHealth
+	End Function
+
+	Public Overrides Sub onDispose()
+	End Sub
+
 End Class

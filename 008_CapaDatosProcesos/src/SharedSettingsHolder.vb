@@ -29,6 +29,10 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New ExportDetailedSalesCommand())
 		Server.AddCommand(New GetIsModuleEnabledCommand())
 		Server.AddCommand(New GetVersionCommand())
+		Server.AddCommand(New GetItemPricesCommand())
+		Server.AddCommand(New GetItemCostPricesCommand())
+		Server.AddCommand(New GetStockListCommand())
+		Server.AddCommand(New ServiceHealthCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
