@@ -1489,7 +1489,7 @@ Partial Public Class ArticleSynchronizer
     ''' highest article code (1 for none). Not a success when the articles cannot be read or the
     ''' code would pass 13 digits.
     ''' </summary>
-    Private Function GenerateAutomaticCode() As ToggleState
+    Friend Function GenerateAutomaticCode() As ToggleState
         Dim fAdaptador As New zTableAdapter
         fAdaptador.MostrarMensajesError = False
         Dim fMaximo As Object = fAdaptador.EjecutarEscalar("SELECT MAX(Codigo) FROM Articulos")

@@ -33,6 +33,10 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetItemCostPricesCommand())
 		Server.AddCommand(New GetStockListCommand())
 		Server.AddCommand(New ServiceHealthCommand())
+		Server.AddCommand(New GetItemsCostPricesCommand())
+		Server.AddCommand(New GetTavListCommand())
+		Server.AddCommand(New GetCountArticlesCommand())
+		Server.AddCommand(New GetNextArticleCodeCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
