@@ -37,6 +37,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetTavListCommand())
 		Server.AddCommand(New GetCountArticlesCommand())
 		Server.AddCommand(New GetNextArticleCodeCommand())
+		Server.AddCommand(New GetMaxiscreensListCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
