@@ -43,6 +43,8 @@ Public Class SharedSettingsHolder
 			Server.AddCommand(New RegularizationsCommand())
 			Server.AddCommand(New UpdateStockCommand())
 			Server.AddCommand(New ImportAlternativeCodesCommand())
+			Server.AddCommand(New CreateFamilyCommand())
+			Server.AddCommand(New CreateSubfamilyCommand())
 			Server.AddCommand(New CreateDepartmentAndUpdateProfilesCommand())
 		End If
 	End Sub

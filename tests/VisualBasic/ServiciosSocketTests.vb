@@ -46,7 +46,7 @@ Public Class ServiciosSocketTests
     End Function
 
     <Fact>
-    Public Sub ElServidorDeLaConfiguracionPideLoginYPasaElComandoAlDe008()
+    Public Sub ElServidorDeLaConfiguracionPideLoginYPasaLosComandosALosDe008()
         Dim Terminal = zClsAplicacion.TerminalPorDefecto
         Dim Puerto = PuertoLibre()
         Dim Ta As New zTableAdapter()
@@ -60,6 +60,7 @@ Public Class ServiciosSocketTests
                                                          "VALUES ({0}, 1, 1, 3, '127.0.0.1', {1}, 0, 0, 1, '', '')", Terminal, Puerto)))
         Assert.True(Ta.EjecutarNonQuery(n, String.Format("INSERT INTO Config_WebService_Usuarios (Terminal, LineaServidor, LineaUsuario, Login, Password) VALUES ({0}, 1, 1, 'tienda', 'secreta12')", Terminal)))
         Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Articulos WHERE Codigo = 4712"))
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Familias WHERE Codigo = 4713"))
         Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (4712, 'PERA CONFERENCIA', 1.85)"))
         ' The article's other columns hold their empty values, as the article screen saves them.
         Dim Columnas As New DataTable("Articulos")
@@ -96,6 +97,15 @@ Public Class ServiciosSocketTests
             Assert.Equal(4712L, Respuesta.ArticleData.ArtCode)
             Assert.Equal("PERA CONFERENCIA", Respuesta.ArticleData.ArtDescription)
             Assert.Equal(1.85D, Respuesta.ArticleData.Price1)
+
+            ' A write command: the family is in the database afterwards; a second one with its code is refused.
+            Dim sFamilia = New CreateFamilyCommand().sID
+            Dim Familia = Pedir(Of wsInputCreateFamily, wsOutputCreateFamily)(Cliente, sFamilia, New wsInputCreateFamily With {.Code = 4713, .Description = "FRUTA"})
+            Assert.Equal("", Familia.ErrorMessage)
+            Assert.Equal("FRUTA", CStr(Ta.EjecutarEscalar("SELECT Descripcion FROM Familias WHERE Codigo = 4713")))
+            Familia = Pedir(Of wsInputCreateFamily, wsOutputCreateFamily)(Cliente, sFamilia, New wsInputCreateFamily With {.Code = 4713, .Description = "VERDURA"})
+            Assert.Equal("LA FAMILIA 4713 YA EXISTE", Familia.ErrorMessage)
+            Assert.Equal("FRUTA", CStr(Ta.EjecutarEscalar("SELECT Descripcion FROM Familias WHERE Codigo = 4713")))
         End Using
     End Sub
 
