@@ -38,6 +38,9 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetCountArticlesCommand())
 		Server.AddCommand(New GetNextArticleCodeCommand())
 		Server.AddCommand(New GetMaxiscreensListCommand())
+		Server.AddCommand(New GetProfilesListCommand())
+		Server.AddCommand(New GetProfilesListCreateArticleCommand())
+		Server.AddCommand(New GetProfilesListModifyArticleCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
