@@ -41,6 +41,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetProfilesListCommand())
 		Server.AddCommand(New GetProfilesListCreateArticleCommand())
 		Server.AddCommand(New GetProfilesListModifyArticleCommand())
+		Server.AddCommand(New GetArticleProfilesCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
