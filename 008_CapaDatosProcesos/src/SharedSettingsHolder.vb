@@ -42,6 +42,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetProfilesListCreateArticleCommand())
 		Server.AddCommand(New GetProfilesListModifyArticleCommand())
 		Server.AddCommand(New GetArticleProfilesCommand())
+		Server.AddCommand(New GetPosListCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
