@@ -43,6 +43,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetProfilesListModifyArticleCommand())
 		Server.AddCommand(New GetArticleProfilesCommand())
 		Server.AddCommand(New GetPosListCommand())
+		Server.AddCommand(New ExportCustomersCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
