@@ -44,6 +44,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetArticleProfilesCommand())
 		Server.AddCommand(New GetPosListCommand())
 		Server.AddCommand(New ExportCustomersCommand())
+		Server.AddCommand(New GetSupplementsProfilesCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
