@@ -17,8 +17,8 @@ Public Class ExportCustomersCommand
 
     ''' <summary>
     ''' The customers with their code between Customer1 and Customer2 (Clientes), with their names,
-    ''' address, tax id, phones, e-mail, type, price type and country; a failed read answers the
-    ''' error.
+    ''' address, tax id, phones, e-mail, type, price type, country and accumulated points; a failed
+    ''' read answers the error.
     ''' </summary>
     Public Overrides Sub EjecutarProceso(pInputParam As wsInputExportCustomers, pOutputParam As wsOutputExportCustomers, pSession As CapaUtil.IBdpSocketSessionInfo)
         Dim Clientes As New CapaDatos.DsClientes.ClientesDataTable
@@ -33,7 +33,7 @@ Public Class ExportCustomersCommand
                 .Address = Texto(Fila, "Direccion"), .PostCode = Texto(Fila, "Codigo_Postal"), .Town = Texto(Fila, "Poblacion"), .Province = Texto(Fila, "Provincia"),
                 .FINType = Numero(Fila, "TipoDocumento_Cliente"), .FIN = Texto(Fila, "Nif"), .Landline = Texto(Fila, "Tel_Fijo"), .MobilePhone = Texto(Fila, "Tel_Movil"),
                 .EMail = Texto(Fila, "E_Mail"), .CustomerType = CInt(Numero(Fila, "Tipo_Cliente")), .PriceType = CInt(Numero(Fila, "Tipo_Precio")),
-                .CountryCode = CInt(Numero(Fila, "CodigoPaisResidencia_Cliente"))})
+                .CountryCode = CInt(Numero(Fila, "CodigoPaisResidencia_Cliente")), .TotalPoints = CustomerMaintenance.PuntosAcumulados(Fila.Codigo, "")})
         Next
     End Sub
 

@@ -45,6 +45,7 @@ Public Class SharedSettingsHolder
 		Server.AddCommand(New GetPosListCommand())
 		Server.AddCommand(New ExportCustomersCommand())
 		Server.AddCommand(New GetSupplementsProfilesCommand())
+		Server.AddCommand(New GetPointsCommand())
 		If Writable Then
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
@@ -52,6 +53,7 @@ Public Class SharedSettingsHolder
 			Server.AddCommand(New ImportAlternativeCodesCommand())
 			Server.AddCommand(New CreateFamilyCommand())
 			Server.AddCommand(New CreateSubfamilyCommand())
+			Server.AddCommand(New AddPointsCommand())
 			Server.AddCommand(New CreateDepartmentAndUpdateProfilesCommand())
 		End If
 	End Sub
