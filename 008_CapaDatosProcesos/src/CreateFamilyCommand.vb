@@ -11,29 +11,30 @@ Public Class CreateFamilyCommand
     End Property
 
     ''' <summary>
-    ''' Creates the family with its code and description (or, asked to overwrite, renames the one that
-    ''' exists); a code out of range, an existing family or a failed save answers the error.
+    ''' Creates the family with its code and description (or, asked to overwrite, renames the one
+    ''' that exists); a code out of range, an existing family or a failed save answers the error.
     ''' </summary>
     Public Overrides Sub EjecutarProceso(pInputParam As BrabeRo.WebLink_Comandos_InOut.wsInputCreateFamily, pOutputParam As BrabeRo.WebLink_Comandos_InOut.wsOutputCreateFamily, pSession As CapaUtil.IBdpSocketSessionInfo)
-        If pInputParam.Code < 1 OrElse pInputParam.Code > 999999 Then
-            pOutputParam.ErrorMessage = String.Format("LA FAMILIA {0} ESTÁ FUERA DE RANGO", pInputParam.Code)
-            Exit Sub
-        End If
         Dim Datos As New FamilyLookup With {.MostrarMensajesError = False}
-        If Datos.Leer(pInputParam.Code) Then
-            If Not pInputParam.Overwrite Then
-                pOutputParam.ErrorMessage = String.Format("LA FAMILIA {0} YA EXISTE", pInputParam.Code)
-                Exit Sub
-            End If
-        Else
-            Datos.Nuevo(pInputParam.Code)
-        End If
-        Datos.Cabecera.Descripcion = If(pInputParam.Description, "")
-        Datos.RellenaNulosCabecera()
-        If Not Datos.Grabar(False, True, True, True) Then
-            pOutputParam.ErrorMessage = String.Format("NO HA SIDO POSIBLE GRABAR LA FAMILIA {0}", pInputParam.Code)
-        End If
+        pOutputParam.ErrorMessage = Grabar(Datos, pInputParam.Code, pInputParam.Overwrite, "FAMILIA", Sub() Datos.Cabecera.Descripcion = If(pInputParam.Description, ""))
     End Sub
+
+    ''' <summary>
+    ''' Saves the record of a family or subfamily code (1 to 999999), new or, when Sobrescribir,
+    ''' the one that exists, with the description PonerDescripcion gives it: "" or the error.
+    ''' </summary>
+    Friend Shared Function Grabar(ByVal Datos As CapaUtil.zMantenimiento, ByVal Codigo As Long, ByVal Sobrescribir As Boolean, ByVal Nombre As String, ByVal PonerDescripcion As Action) As String
+        If Codigo < 1 OrElse Codigo > 999999 Then Return String.Format("LA {0} {1} ESTÁ FUERA DE RANGO", Nombre, Codigo)
+        If Datos.Leer(Codigo) Then
+            If Not Sobrescribir Then Return String.Format("LA {0} {1} YA EXISTE", Nombre, Codigo)
+        Else
+            Datos.Nuevo(Codigo)
+        End If
+        PonerDescripcion()
+        Datos.RellenaNulosCabecera()
+        If Not Datos.Grabar(False, True, True, True) Then Return String.Format("NO HA SIDO POSIBLE GRABAR LA {0} {1}", Nombre, Codigo)
+        Return ""
+    End Function
 
     Public Overrides Function CrearObjetoSalida(sError As String) As BrabeRo.WebLink_Comandos_InOut.wsOutputCreateFamily
         Return New BrabeRo.WebLink_Comandos_InOut.wsOutputCreateFamily With {.ErrorMessage = sError}

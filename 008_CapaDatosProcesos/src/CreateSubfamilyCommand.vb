@@ -11,28 +11,12 @@ Public Class CreateSubfamilyCommand
     End Property
 
     ''' <summary>
-    ''' Creates the subfamily with its code and description (or, asked to overwrite, renames the one that
-    ''' exists); a code out of range, an existing subfamily or a failed save answers the error.
+    ''' Creates the subfamily with its code and description (or, asked to overwrite, renames the
+    ''' one that exists), as CreateFamilyCommand does a family.
     ''' </summary>
     Public Overrides Sub EjecutarProceso(pInputParam As BrabeRo.WebLink_Comandos_InOut.wsInputCreateSubfamily, pOutputParam As BrabeRo.WebLink_Comandos_InOut.wsOutputCreateSubfamily, pSession As CapaUtil.IBdpSocketSessionInfo)
-        If pInputParam.Code < 1 OrElse pInputParam.Code > 999999 Then
-            pOutputParam.ErrorMessage = String.Format("LA SUBFAMILIA {0} ESTÁ FUERA DE RANGO", pInputParam.Code)
-            Exit Sub
-        End If
         Dim Datos As New SubfamilyLookup With {.MostrarMensajesError = False}
-        If Datos.Leer(pInputParam.Code) Then
-            If Not pInputParam.Overwrite Then
-                pOutputParam.ErrorMessage = String.Format("LA SUBFAMILIA {0} YA EXISTE", pInputParam.Code)
-                Exit Sub
-            End If
-        Else
-            Datos.Nuevo(pInputParam.Code)
-        End If
-        Datos.Cabecera.Descripcion = If(pInputParam.Description, "")
-        Datos.RellenaNulosCabecera()
-        If Not Datos.Grabar(False, True, True, True) Then
-            pOutputParam.ErrorMessage = String.Format("NO HA SIDO POSIBLE GRABAR LA SUBFAMILIA {0}", pInputParam.Code)
-        End If
+        pOutputParam.ErrorMessage = CreateFamilyCommand.Grabar(Datos, pInputParam.Code, pInputParam.Overwrite, "SUBFAMILIA", Sub() Datos.Cabecera.Descripcion = If(pInputParam.Description, ""))
     End Sub
 
     Public Overrides Function CrearObjetoSalida(sError As String) As BrabeRo.WebLink_Comandos_InOut.wsOutputCreateSubfamily
