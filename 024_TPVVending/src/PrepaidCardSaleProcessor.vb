@@ -4,7 +4,7 @@ Imports CapaDatosProcesos.Tpv.Cobros
 Imports Newtonsoft.Json
 
 Partial Public Class PrepaidCardSaleProcessor
-    Inherits DocumentBase
+    Inherits CapaDatosProcesos.Order2
     Implements IModificadorLinea
 
     ''' <summary>
@@ -12,11 +12,11 @@ Partial Public Class PrepaidCardSaleProcessor
     ''' returns skip Terminar and the screen refresh.
     ''' </summary>
     Public Function IssuePrepaidCardDocument(ByVal amount As Decimal, ByVal cardReference As String, ByVal context As SaleContext, ByVal mode As PaymentRoute.OperationMode, ByVal cardRow As DsTarjetasPrepago.TarjetasPrepagoRow) As String
-        Dim request As New DocumentRequest
-        request.PrintMode = ModTiposTpv.TiposImpresionDocumentos.Cerrar
+        Dim request As New CapaDatosProcesos.DocumentHeader
+        request.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Cerrar
         request.DocumentType = ModTiposTpv.TiposDocumento.FacturaMesa
 
-        Dim validationError As String = DemoMode.ValidateDocument(request, Me, PosState.TerminalConfig.Terminal, PosState.Database, PosState.Branch, Nothing, False, Nothing, PosState.CurrentUser.CodEmpleado)
+        Dim validationError As String = CapaDatosProcesos.AppSettings.ValidarDocumento(request, Me, PosState.TerminalConfig.Terminal, PosState.Database, PosState.Branch, Nothing, False, Nothing, PosState.CurrentUser.CodEmpleado)
         If validationError.Length > 0 Then Return "ERROR 7: " & validationError
 
         Dim documentCode As String = ""
@@ -24,7 +24,7 @@ Partial Public Class PrepaidCardSaleProcessor
         Dim series As String = PosState.DocumentSeries
         Dim seriesStart As Decimal = 0
         Dim seriesDate As Date = Date.Today
-        DocumentNumbering.ReadSeriesData(series, seriesStart, seriesDate)
+        CapaDatosProcesos.DocumentoVenta.ObtenerUltimoNumero(series, seriesStart, seriesDate)
         ' The number is reserved before the document exists, so every failure from here on must
         ' release it or leave a gap in the series.
         If DocumentNumberService.GetNextNumber(series, documentNumber, documentCode, seriesStart, True) = False Then
@@ -37,16 +37,16 @@ Partial Public Class PrepaidCardSaleProcessor
         If mode = PaymentRoute.OperationMode.PrepaidCardRecharge AndAlso cardRow IsNot Nothing Then
             Dim maintenance As New PrepaidCardMaintenance(True)
             maintenance.Leer(New Object() {CInt(cardRow.Tipo), cardRow.Numero})
-            Dim movement As Integer = maintenance.AddBalance(OrderRow.Total_Con_Propina, PosState.Database, PosState.Shift)
+            Dim movement As Integer = maintenance.AddBalance(Cabecera.Total_Con_Propina, PosState.Database, PosState.Shift)
             maintenance.Grabar(False, True, True, True)
-            Dim info As MetaInfoCobro = MetaInfoCobro.Create(CType(CShort(cardRow.Tipo), PrepaidCardMaintenance.CardType), CInt(cardRow.Numero), movement)
+            Dim info As New MetaInfoCobro With {.TarjetaPrepago = New MetaInfoCobro_Prepago With {.Numero = CInt(cardRow.Numero), .Linea = movement}}
             paymentInfo = JsonConvert.SerializeObject(info)
         End If
 
         Dim result As String = ""
-        MyBase.AddPayment(amount, OrderRow.Total_Con_Propina, cardReference, EstadosCobros.Correcto, PosState.CurrentUser.CodEmpleado, OrderRow.Total_Con_Propina, 0D, paymentInfo, PaymentKind.Standard)
+        MyBase.AddPayment(amount, Cabecera.Total_Con_Propina, cardReference, EstadosCobros.Realizado, PosState.CurrentUser.CodEmpleado, Cabecera.Total_Con_Propina, 0D, paymentInfo, PaymentKind.Standard)
 
-        Dim document As New DocumentNumbering(True, True, True, True, True, True, True, True)
+        Dim document As New CapaDatosProcesos.DocumentoVenta(True, True, True, True, True, True, True, True)
         Dim msg As String = document.CreateDocument(request, Me, PosState.TerminalConfig.Terminal, series, documentNumber, PosState.Database, PosState.Branch, Nothing, False, Nothing, PosState.CurrentUser.CodEmpleado, 0D, 0D, 0D)
         If msg.Length > 0 Then
             Dim releaseError As String = ""
@@ -58,14 +58,14 @@ Partial Public Class PrepaidCardSaleProcessor
             Return msg
         End If
 
-        document.DocumentRow.Referencia_Visa = cardReference
+        document.Cabecera.Referencia_Visa = cardReference
         Dim bi As String = CompleteDocument(document, Nothing, 0D, 0D, 0D)
         If bi.Length > 0 Then Return bi
 
         If mode = PaymentRoute.OperationMode.PrepaidCardRecharge AndAlso cardRow IsNot Nothing Then
-            PrepaidCardMaintenance.LinkDocument(paymentInfo, document.DocumentRow.Serie, document.DocumentRow.Tipo, document.DocumentRow.Numero, document.DocumentRow.Terminal, document.DocumentRow.Fecha)
+            PrepaidCardMaintenance.LinkDocument(paymentInfo, document.Cabecera.Serie, document.Cabecera.Tipo, document.Cabecera.Numero, document.Cabecera.Terminal, document.Cabecera.Fecha)
             ' Only fills the card balance when CompleteDocument left it at zero.
-            If document.DocumentRow.Saldo_Tarjeta = 0D Then document.DocumentRow.Saldo_Tarjeta = PrepaidCardMaintenance.GetBalance(paymentInfo)
+            If document.Cabecera.Saldo_Tarjeta = 0D Then document.Cabecera.Saldo_Tarjeta = PrepaidCardMaintenance.GetBalance(paymentInfo)
         End If
 
         ' Admission consumptions are built only when the ticket printed and the demo license check
@@ -90,8 +90,8 @@ Partial Public Class PrepaidCardSaleProcessor
                         Exit For
                     End If
                 Next
-                ConsumptionBuilder.AssignDocument(consumptions.ConsumicionesDiscoteca, document.DocumentRow)
-                PosState.SaveConsumptions(consumptions, document.DocumentRow.Hora_Cierre)
+                ConsumptionBuilder.AssignDocument(consumptions.ConsumicionesDiscoteca, document.Cabecera)
+                PosState.SaveConsumptions(consumptions, document.Cabecera.Hora_Cierre)
             End If
         End If
 

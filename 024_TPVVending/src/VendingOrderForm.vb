@@ -221,7 +221,7 @@ Public Class VendingOrderForm
 
         ' With a zero total and the coin acceptor active, method selection is skipped and the sale
         ' goes straight to cash.
-        If Me.GestorEventos.ComandaCabecera.Total_Con_Propina = 0 And DemoSettings.AceptorMoneda.Activo Then
+        If Me.GestorEventos.Cabecera.Total_Con_Propina = 0 And DemoSettings.AceptorMoneda.Activo Then
 
             FormaPagoElegida = PaymentRoute.OperationMode.Contado
 
@@ -304,7 +304,7 @@ Public Class VendingOrderForm
             Case PaymentRoute.OperationMode.Contado
 
                 CerrarYPagar_AlMostrarPagos = 1
-                DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_PagoEfectivo(Me.GestorEventos.ComandaCabecera.Total_Con_Propina)
+                DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_PagoEfectivo(Me.GestorEventos.Cabecera.Total_Con_Propina)
 
             Case PaymentRoute.OperationMode.Tarjeta
 
@@ -338,7 +338,7 @@ Public Class VendingOrderForm
                     ' they must stay paired.
                     Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.CancelarComandoOculto()
 
-                    DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_FormasPago2(Metodo_TarjetaFiel, Me.GestorEventos.ComandaCabecera.Total_Con_Propina)
+                    DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_FormasPago2(Metodo_TarjetaFiel, Me.GestorEventos.Cabecera.Total_Con_Propina)
 
                     Application.DoEvents()
 
@@ -375,7 +375,7 @@ Public Class VendingOrderForm
                     ' timeout.
                     Dim TiempoLectura As New System.TimeSpan(0, Me.clsGestorPrincipalDLL.Cliente.TiempoParaCancelarComanda.Minute, Me.clsGestorPrincipalDLL.Cliente.TiempoParaCancelarComanda.Second)
 
-                    Tarjeta = FormLeerTarjeta.Mostrar_Leer_Tarjeta_Prepago_Y_Saldo(Me.clsGestorPrincipalDLL, TiempoLectura, sCodigo_Local, PaymentTypeCode.ConPagosEnTarjetas.AlGuardar, Me.GestorEventos.ComandaCabecera.Total_Con_Propina)
+                    Tarjeta = FormLeerTarjeta.Mostrar_Leer_Tarjeta_Prepago_Y_Saldo(Me.clsGestorPrincipalDLL, TiempoLectura, sCodigo_Local, PaymentTypeCode.ConPagosEnTarjetas.AlGuardar, Me.GestorEventos.Cabecera.Total_Con_Propina)
 
                     Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.ActualizarComandoOculto()
 
