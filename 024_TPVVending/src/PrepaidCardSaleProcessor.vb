@@ -27,7 +27,9 @@ Partial Public Class PrepaidCardSaleProcessor
         CapaDatosProcesos.DocumentoVenta.ObtenerUltimoNumero(series, seriesStart, seriesDate)
         ' The number is reserved before the document exists, so every failure from here on must
         ' release it or leave a gap in the series.
-        If DocumentNumberService.GetNextNumber(series, documentNumber, documentCode, seriesStart, True) = False Then
+        CapaDatosProcesos.DocumentoVenta.ReservarNumero(series, documentNumber)
+        documentCode = CapaDatosProcesos.DocumentoVenta.NumeroDocumento(series, documentNumber)
+        If documentNumber <= seriesStart Then
             Return "ERROR 1: ERROR AL OBTENER NÚMERO DE DOCUMENTO." & vbCrLf & " CONSULTE AL PERSONAL"
         End If
 
@@ -52,7 +54,8 @@ Partial Public Class PrepaidCardSaleProcessor
             Dim releaseError As String = ""
             ' If the release also fails, the message tells staff which number is now missing from
             ' the series.
-            If Not DocumentNumberService.ReleaseNumber(series, documentNumber, releaseError) Then
+            CapaDatosProcesos.DocumentoVenta.LiberarNumero(series, documentNumber)
+            If releaseError <> "" Then
                 msg = msg & vbCrLf & String.Format("NO SE HA PODIDO CREAR EL DOCUMENTO {0} Y HA QUEDADO UN HUECO EN LA NUMERACIÓN.", documentNumber) & vbCrLf & releaseError
             End If
             Return msg
@@ -115,6 +118,194 @@ Partial Public Class PrepaidCardSaleProcessor
         PosState.MainScreen.UpdateDisplay()
         Return result 'el mensaje de error o la cadena vacia
     End Function
+
+    Private ReadOnly TerminalVenta As VendingTerminal
+    Private UltimoError As String = ""
+    Private ReferenciaTransaccion As String = ""
+
+    ''' <summary>
+    ''' The order of the vending terminal, kept in the order screen's DataSet (header, lines,
+    ''' supplements, packs and payments), so the screen's grid shows the lines it holds.
+    ''' </summary>
+    Public Sub New(ByVal Terminal As VendingTerminal, ByVal Datos As DsComandas)
+        MyBase.New(True, False, False, True, False, False, False, True, True)
+        TerminalVenta = Terminal
+        EnlaceCabecera(Datos.Comandas_Cabecera)
+        EnlaceLineas(Tabla.Lineas, Datos.Comandas_Lineas)
+        EnlaceLineas(Tabla.Suplementos, Datos.Comandas_Suplementos)
+        EnlaceLineas(Tabla.Packs, Datos.Comandas_Packs)
+        EnlaceLineas(Tabla.Pagos, Datos.Comandas_Pagos)
+    End Sub
+
+    ''' <summary>
+    ''' Starts a new order of the given kind on the terminal, dated Fecha, with prices with or
+    ''' without VAT. MensajeError comes back "" or with the reason it can't start.
+    ''' </summary>
+    Public Sub InicializarVariables(ByVal Tipo As ModTiposTpv.TiposComanda, ByVal Salon As Decimal, ByVal Referencia As Decimal, ByVal Terminal As Integer,
+                                    ByVal Fecha As Date, ByVal NumeroZ As Decimal, ByVal IvaIncluido As Boolean, ByRef MensajeError As String)
+        MyBase.Nuevo(CInt(Tipo), Salon, Referencia, Terminal)
+        Cabecera.Fecha = Fecha
+        Cabecera.IVA_Incluido = IvaIncluido
+        MensajeError = CadenaExcepcion
+        UltimoError = MensajeError
+    End Sub
+
+    ''' <summary>
+    ''' The order's description (the account the screen was opened with; "" for a plain sale).
+    ''' </summary>
+    Public Sub EstablecerCuentaAbierta(ByVal Cuenta As String)
+        If Cuenta <> "" Then SetDocumentDescription(Cuenta)
+    End Sub
+
+    ''' <summary>
+    ''' True once the order is ready to be paid: it holds a line.
+    ''' </summary>
+    Public ReadOnly Property MontadoSaltoEstado As Boolean
+        Get
+            Return bcdm
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The last error the order left ("" when none).
+    ''' </summary>
+    Public Function getError() As String
+        Return UltimoError
+    End Function
+
+    ''' <summary>
+    ''' The shop's transaction reference the next document is saved with.
+    ''' </summary>
+    Public Sub EstablecerNumeroDeReferencia_TransaccionEnTienda(ByVal Referencia As String)
+        ReferenciaTransaccion = Referencia
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the order for payment at the counter: it is saved as it stands. Returns "" or the
+    ''' error.
+    ''' </summary>
+    Public Function SaveForCounterPayment() As String
+        If Not Grabar(False, False, True, True) Then Return CadenaExcepcion
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Empties the order on screen (header, lines, supplements, packs and payments).
+    ''' </summary>
+    Public Sub ClearOrder()
+        Limpiar()
+    End Sub
+
+    ''' <summary>
+    ''' After a document is closed the order on screen is emptied.
+    ''' </summary>
+    Private Sub Terminar()
+        ClearOrder()
+    End Sub
+
+    ''' <summary>
+    ''' After the document is created: its payments go into the day's cash, and its reserved number
+    ''' is taken for good. Returns "" or the error.
+    ''' </summary>
+    Private Function CompleteDocument(ByVal document As CapaDatosProcesos.DocumentoVenta, ByVal venta As Object, ByRef cobrado As Decimal, ByRef entregado As Decimal, ByRef cambio As Decimal) As String
+        Try
+            CapaDatosProcesos.CashClosing.RegistrarDocumento(document)
+            document.ConfirmNumber()
+            cobrado = document.ImporteCobrado
+            entregado = document.Cabecera.Importe_Entregado
+            cambio = document.Cabecera.Cambio
+            Return ""
+        Catch ex As Exception
+            Return "ERROR 3: " & ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Removes a line with its supplements from the order and totals it again.
+    ''' </summary>
+    Public Sub Borrar_Linea(ByVal Linea As DsComandas.Comandas_LineasRow)
+        For Each Suplemento As DataRow In Lin(Tabla.Suplementos).Select("Linea_Comandas = " & CapaUtil.zSQL.Numero(Linea.Linea))
+            Suplemento.Delete()
+        Next
+        Linea.Delete()
+        TotalizarComanda_Ajustes()
+    End Sub
+
+    ''' <summary>
+    ''' Takes the lines and supplements written into the order into its totals.
+    ''' </summary>
+    Public Sub GrabarLinea()
+        For Each Linea As DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select()
+            RegisterLine(Linea, True)
+        Next
+        TotalizarComanda_Ajustes()
+    End Sub
+
+    ''' <summary>
+    ''' A pack whose edit was cancelled gets back its line's supplements as they were.
+    ''' </summary>
+    Public Sub RestaurarPack(ByVal Linea As DsComandas.Comandas_LineasRow, ByVal Lineas As DataTable, ByVal Suplementos As DataTable, ByVal GrupoAparcado As Object)
+        For Each Suplemento As DataRow In Lin(Tabla.Suplementos).Select("Linea_Comandas = " & CapaUtil.zSQL.Numero(Linea.Linea))
+            Suplemento.Delete()
+        Next
+        If Suplementos IsNot Nothing Then Lin(Tabla.Suplementos).Merge(Suplementos)
+        RegisterLine(Linea)
+    End Sub
+
+#Region "IModificadorLinea: the order screen's line buttons"
+    Default Public ReadOnly Property DesgloseHabilitado(dr As DataRow) As Boolean Implements IModificadorLinea.DesgloseHabilitado
+        Get
+            Return CType(dr, DsComandas.Comandas_LineasRow).Tipo_Desglose = ModTiposTpv.TiposDesgloseComandas.Pack
+        End Get
+    End Property
+
+    Public Sub IncrementarUnidades(dr As DataRow) Implements IModificadorLinea.IncrementarUnidades
+        AsignarUnidades(dr, UnidadesDeLaLinea(dr) + 1)
+    End Sub
+
+    ''' <summary>
+    ''' One unit less; the last unit takes the line away.
+    ''' </summary>
+    Public Sub DecrementarUnidades(dr As DataRow) Implements IModificadorLinea.DecrementarUnidades
+        If UnidadesDeLaLinea(dr) <= 1 Then
+            BorrarLinea(dr)
+        Else
+            AsignarUnidades(dr, UnidadesDeLaLinea(dr) - 1)
+        End If
+    End Sub
+
+    Public Sub AsignarUnidades(dr As DataRow, unidades As Decimal) Implements IModificadorLinea.AsignarUnidades
+        CType(dr, DsComandas.Comandas_LineasRow).Unidades = unidades
+        RegisterLine(CType(dr, DsComandas.Comandas_LineasRow))
+    End Sub
+
+    Public Sub BorrarLinea(dr As DataRow) Implements IModificadorLinea.BorrarLinea
+        Borrar_Linea(CType(dr, DsComandas.Comandas_LineasRow))
+    End Sub
+
+    ''' <summary>
+    ''' A pack line opens the pack screen on it.
+    ''' </summary>
+    Public Sub EditarDesglose(dr As DataRow) Implements IModificadorLinea.EditarDesglose
+        If Not DesgloseHabilitado(dr) Then Return
+        Using Pack As New PackVendingForm
+            Pack.EditPackLine(Me, CType(dr, DsComandas.Comandas_LineasRow), True, TerminalVenta)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Every line can take more or fewer units and be removed; a pack line can also be edited.
+    ''' </summary>
+    Public Function ConfigurarVisibilidad(dr As DataRow) As List(Of IModificadorLinea.enumBotonesOpciones) Implements IModificadorLinea.ConfigurarVisibilidad
+        Dim Botones As New List(Of IModificadorLinea.enumBotonesOpciones) From {IModificadorLinea.enumBotonesOpciones.UnidadesIncrementar, IModificadorLinea.enumBotonesOpciones.UnidadesDecrementar, IModificadorLinea.enumBotonesOpciones.Anular}
+        If DesgloseHabilitado(dr) Then Botones.Add(IModificadorLinea.enumBotonesOpciones.Edicion)
+        Return Botones
+    End Function
+
+    Public Function UnidadesDeLaLinea(dr As DataRow) As Decimal Implements IModificadorLinea.UnidadesDeLaLinea
+        Return CType(dr, DsComandas.Comandas_LineasRow).Unidades
+    End Function
+#End Region
 
     ''' <summary>
     ''' Maps the listed codes to negative values, for example 33 to -4. Any other code gives -1.
