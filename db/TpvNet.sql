@@ -10747,6 +10747,17 @@ GO
 
 -- Size and colour stock per warehouse with the article's limits, family, department and barcode,
 -- read by the TyC replenishment listing (StockSummaryBuilder.BuildReplenishmentTable).
+CREATE VIEW [dbo].[VistaImpresorasYDidenyosPorSerieYTerminal] AS
+SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 1 AS ImpNormalOpcionalComprobante, TS.Impresora AS CodImpresora, S.Diseno_Facturas AS Disenyo
+FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
+UNION ALL
+SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 2, TS.ImpresoraOpcional, S.Diseno_Facturas_Opcional
+FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
+UNION ALL
+SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 3, TS.ImpresoraComprobante, S.Diseno_Comprobantes
+FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
+GO
+
 CREATE VIEW [dbo].[VistaReposicionTyC] AS
 SELECT Articulos_TyC_Stock.Almacen, Articulos_TyC_Stock.Articulo, Articulos.Descripcion,
     Articulos_TyC_Stock.D1, Articulos_TyC_Stock.D2, Articulos_TyC_Stock.D3,

@@ -76,6 +76,48 @@ Partial Public Class TimeoutMonitor
 
     Private warningText As String
     Private isDisposed As Boolean
+    Private terminalCode As Decimal
+    Private workDate As Date
+    Private workShift As Integer
+
+    ''' <summary>
+    ''' The opening of the terminal on Fecha: the working date and shift are those of the
+    ''' terminal's cash day when it has one (CashClosing), else Fecha and shift 1. A failure to read
+    ''' it is kept in MensajeError.
+    ''' </summary>
+    Public Sub New(ByVal Fecha As Date, ByVal CodigoTerminal As Decimal, ByVal Owner As VendingTerminal)
+        terminal = Owner
+        terminalCode = CodigoTerminal
+        workDate = Fecha
+        workShift = 1
+        warningText = ""
+        Try
+            Dim CajaFecha As Date
+            Dim CajaTurno As Integer
+            If CapaDatosProcesos.CashClosing.ytp(CInt(CodigoTerminal), CajaFecha, CajaTurno) Then
+                workDate = CajaFecha
+                workShift = CajaTurno
+            End If
+        Catch ex As Exception
+            warningText = ex.Message
+        End Try
+    End Sub
+
+    Public Function MensajeError() As String
+        Return warningText
+    End Function
+
+    Public Function IdMaquinaTpv() As Decimal
+        Return terminalCode
+    End Function
+
+    Public Function IdCursoTrabajo() As Integer
+        Return workShift
+    End Function
+
+    Public Function FechaTrabajo() As Date
+        Return workDate
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If isDisposed Then Return

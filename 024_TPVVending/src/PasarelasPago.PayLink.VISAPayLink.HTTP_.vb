@@ -30,6 +30,13 @@ Public Class CashDrawerPeripheral
     Private ownerForm As Form
 
     ''' <summary>
+    ''' The recharge drawer of the vending terminal Owner.
+    ''' </summary>
+    Public Sub New(ByVal Owner As VendingTerminal)
+        terminal = Owner
+    End Sub
+
+    ''' <summary>
     ''' ParentForm can only be written; the form is kept in ownerForm.
     ''' </summary>
     Public Overrides WriteOnly Property ParentForm As Form

@@ -23,6 +23,30 @@ Partial Public Class VendingProfileLoader
     Private hotItemsCopy As DsArticulosJalsavelnda.VistaJalsavelndaGruposDeMenuPerfilDataTable
 
     Private isLoaded As Boolean
+    Private ReadOnly vendingStyle As ClsEstiloVending
+    Private ReadOnly context As CapaDatosProcesos.PosTerminalConfig
+
+    ''' <summary>
+    ''' The vending articles of profile Perfil on the terminal Contexto; with a Departamento above 0
+    ''' only that department (the terminal's single department) is loaded.
+    ''' </summary>
+    Public Sub New(ByVal Perfil As Decimal, ByVal Contexto As CapaDatosProcesos.PosTerminalConfig, ByVal Departamento As Decimal)
+        profileCode = Perfil
+        context = Contexto
+        departmentCode = Departamento
+        articlesData = New DsArticulosTPVVending
+        hotItems = New DsArticulosJalsavelnda.VistaJalsavelndaGruposDeMenuPerfilDataTable
+        vendingStyle = ClsEstiloVending.ObtenEstilo()
+    End Sub
+
+    ''' <summary>
+    ''' The load just made becomes the loaded profile; a copy is kept as the previous one.
+    ''' </summary>
+    Private Sub LoadProfile(ByVal Datos As DsArticulosTPVVending)
+        If previousArticlesData IsNot Nothing Then previousArticlesData.Dispose()
+        previousArticlesData = CType(Datos.Copy(), DsArticulosTPVVending)
+        isLoaded = True
+    End Sub
 
     ''' <summary>
     ''' The profile's department of that code, or Nothing when the profile doesn't show it.

@@ -32,6 +32,10 @@ Partial Public Class VendingTerminal
     Public Const DefaultTimeoutSeconds As Integer = 30
     Private Property ControladorTemporizador As FormTimerController
     Private mBloqueado As Boolean
+    Private terminalActualObjeto As CapaDatosProcesos.PosTerminalConfig
+    Private AgrupacionPantalla As Integer
+    Private ControlImpresionTPV As zClsImpresion.ConfiguracionImpresora
+    Private ReadOnly Traduccion As New DisenyosTerminal
 
     ''' <summary>
     ''' The terminal's vending configuration (Config_Vending): its screens' colours, graphics,
@@ -122,13 +126,15 @@ Partial Public Class VendingTerminal
 
         ' The machine and work-course identifiers come from the monitor, so it must be created and
         ' checked first.
-        terminalActualObjeto = New SaleContext(ConfigVending.Terminal, idMaquinaTPV, _idCursoTrabajo, LoadMode.Kind.Normal, True)
+        WorkDate = loginOApertura.FechaTrabajo()
+        Turno = _idCursoTrabajo
+        terminalActualObjeto = New CapaDatosProcesos.PosTerminalConfig(CInt(ConfigVending.Terminal), WorkDate, CInt(idMaquinaTPV), True)
 
-        If terminalActualObjeto.TieneError Then
-            Return terminalActualObjeto.DescripcionError
+        If terminalActualObjeto.HasPendingSync Then
+            Return terminalActualObjeto.TerminalName
         End If
 
-        terminal = terminalActualObjeto.FilaTerminal
+        terminal = terminalActualObjeto.TerminalSettings
         AgrupacionPantalla = CInt(terminal.Tipo_Agrupacion)
 
         'Recarga de tarjetas
@@ -138,12 +144,12 @@ Partial Public Class VendingTerminal
             _cestaTactil = New DefaultPeripheral
         End If
 
-        For Each maquinaAuxiliar As DsTerminales.Terminales_Impresoras_AuxiliaresRow In terminalActualObjeto.ImpresorasAuxiliares
+        For Each maquinaAuxiliar As DsTerminales.Terminales_Impresoras_AuxiliaresRow In ImpresorasAuxiliares()
             Traduccion.Traducir(maquinaAuxiliar.Diseno)
             ' The design is translated for every auxiliary printer, but only printers with a
             ' positive code are fetched.
             If maquinaAuxiliar.Codigo_Impresora > 0 Then
-                terminalActualObjeto.ObtenerImpresora(maquinaAuxiliar.Codigo_Impresora)
+                ObtenerImpresora(maquinaAuxiliar.Codigo_Impresora)
             End If
 
         Next
@@ -168,16 +174,16 @@ Partial Public Class VendingTerminal
 
         'Cargar parámetros impresora ticket
 
-        Dim vImpresoras = PrinterSeriesLookup.Obtener(terminal.Codigo, TipoVendETpv.Serie, CType(0, CapaUtil.ModTiposTpv.TipoSerieEnTerminal))
+        Dim vImpresoras = ImpresorasDeSerie(terminal.Codigo, TipoVendETpv.Serie, CType(0, CapaUtil.ModTiposTpv.TipoSerieEnTerminal))
         ' Type 1 rows are ticket printers. If several match, only the first is used.
         Dim FiltroImpresorasTicket = vImpresoras.Select("ImpNormalOpcionalComprobante=1")
         If FiltroImpresorasTicket.Length > 0 Then
             Dim rImpresora = CType(FiltroImpresorasTicket(0), CapaDatos.DsSeriesTpv.VistaImpresorasYDidenyosPorSerieYTerminalRow)
 
             'Cargando Dataset de Impresoras
-            _printerConfig = New zClsImpresion.ConfiguracionImpresora(terminalActualObjeto.ObtenerImpresora(rImpresora.CodImpresora))
+            _printerConfig = New zClsImpresion.ConfiguracionImpresora(ObtenerImpresora(rImpresora.CodImpresora))
             'Datos del diseño para Ticket
-            If DemoMode.DemoActivada Then
+            If DemoLicense.IsDemo() Then
                 'Carga datos Demo
                 TpvTicket = zClsImpresion.CargarDisenyoDemo(CType(1, CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo))
             Else
@@ -203,7 +209,7 @@ Partial Public Class VendingTerminal
             'Cargando Dataset de Impresoras de Cobro
 
             'datos de demo
-            If DemoMode.DemoActivada Then
+            If DemoLicense.IsDemo() Then
                 'Carga datos Demo
                 TpvTicketCobro = zClsImpresion.CargarDisenyoDemo(CType(1, CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo))
             Else
@@ -226,7 +232,7 @@ Partial Public Class VendingTerminal
             CodigoCommplet = ConfigVending.Cod_Departamento_Unico
         End If
         ' This depends on _printerConfig, which the ticket-printer block above guarantees.
-        ControlImpresionTPV = New PrinterConfig(CType(_printerConfig.DrImpresora, DsImpresoras.ImpresorasRow))
+        ControlImpresionTPV = New zClsImpresion.ConfiguracionImpresora(CType(_printerConfig.DrImpresora, DsImpresoras.ImpresorasRow))
 
         Layout.CargarDistribucion()
 
@@ -318,6 +324,69 @@ Partial Public Class VendingTerminal
     End Function
 #End Region
 
+    ''' <summary>
+    ''' The working date and shift of the terminal's opening (its cash day).
+    ''' </summary>
+    Public Property WorkDate As Date
+    Public Property Turno As Integer
+
+    ''' <summary>
+    ''' The printers and designs of the terminal's series (1 ticket, 2 optional, 3 receipt).
+    ''' </summary>
+    Private Function ImpresorasDeSerie(ByVal Terminal As Decimal, ByVal Serie As String, ByVal Tipo As CapaUtil.ModTiposTpv.TipoSerieEnTerminal) As DsSeriesTpv.VistaImpresorasYDidenyosPorSerieYTerminalDataTable
+        Dim Tabla As New DsSeriesTpv.VistaImpresorasYDidenyosPorSerieYTerminalDataTable
+        Dim Ta As New zTableAdapter
+        Ta.FillConParametros(Tabla, "Serie, Terminal, ImpNormalOpcionalComprobante, CodImpresora, Disenyo", "VistaImpresorasYDidenyosPorSerieYTerminal",
+                             "Terminal = @Terminal AND Serie = @Serie AND TipoMovimiento = @Tipo",
+                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", Terminal), New SqlClient.SqlParameter("@Serie", Serie), New SqlClient.SqlParameter("@Tipo", CInt(Tipo))}, "", True)
+        Return Tabla
+    End Function
+
+    ''' <summary>
+    ''' The terminal's auxiliary printers (kitchen, bar...).
+    ''' </summary>
+    Private Function ImpresorasAuxiliares() As DsTerminales.Terminales_Impresoras_AuxiliaresDataTable
+        Dim Tabla As New DsTerminales.Terminales_Impresoras_AuxiliaresDataTable
+        Dim Ta As New zTableAdapter
+        Ta.FillConParametros(Tabla, "*", "Terminales_Impresoras_Auxiliares", "Codigo = @Codigo",
+                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", terminal.Codigo)}, "Linea", True)
+        Return Tabla
+    End Function
+
+    ''' <summary>
+    ''' The printer of that code (Nothing when it doesn't exist).
+    ''' </summary>
+    Private Function ObtenerImpresora(ByVal Codigo As Decimal) As DsImpresoras.ImpresorasRow
+        Dim Tabla As New DsImpresoras.ImpresorasDataTable
+        Dim Ta As New zTableAdapter
+        Ta.FillConParametros(Tabla, "*", "Impresoras", "Codigo = @Codigo",
+                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Codigo)}, "", True)
+        If Tabla.Count = 0 Then Return Nothing
+        Return Tabla(0)
+    End Function
+
+    ''' <summary>
+    ''' The print designs the terminal uses, each read once from its XML file (Traducir) and handed
+    ''' out by name.
+    ''' </summary>
+    Public Class DisenyosTerminal
+        Implements IProveedorDisenyosImpresion
+        Private ReadOnly Disenyos As New Dictionary(Of String, zClsImpresion)(StringComparer.OrdinalIgnoreCase)
+
+        Public Sub Traducir(ByVal NombreDisenyo As String)
+            If String.IsNullOrWhiteSpace(NombreDisenyo) OrElse Disenyos.ContainsKey(NombreDisenyo) Then Return
+            Dim Disenyo As zClsImpresion = zClsImpresion.CargarDisenyoDesdeXML(NombreDisenyo)
+            If Disenyo IsNot Nothing Then Disenyos.Add(NombreDisenyo, Disenyo)
+        End Sub
+
+        Public Function DameDisenyo(ByVal NombreDisenyo As String) As zClsImpresion Implements IProveedorDisenyosImpresion.DameDisenyo
+            Traducir(NombreDisenyo)
+            Dim Disenyo As zClsImpresion = Nothing
+            If NombreDisenyo IsNot Nothing Then Disenyos.TryGetValue(NombreDisenyo, Disenyo)
+            Return Disenyo
+        End Function
+    End Class
+
     Public Class LayoutMap
         Private nombre As String
         Private dicDepartamentos As Dictionary(Of Decimal, List(Of Integer))
@@ -325,6 +394,18 @@ Partial Public Class VendingTerminal
         Private dicFamilias As Dictionary(Of Decimal, List(Of Integer))
         Private dicPosiciones As Dictionary(Of Integer, Integer)
         Private cargadoFamilias As Boolean
+
+        ''' <summary>
+        ''' The screen's layout starts empty: departments, families and positions are placed as
+        ''' their profile gives them until each is loaded.
+        ''' </summary>
+        Public Sub CargarDistribucion()
+            dicDepartamentos = New Dictionary(Of Decimal, List(Of Integer))
+            dicFamilias = New Dictionary(Of Decimal, List(Of Integer))
+            dicPosiciones = New Dictionary(Of Integer, Integer)
+            cargadoDepartamentos = False
+            cargadoFamilias = False
+        End Sub
     End Class
 
     Public Enum SalesGrouping As Integer
@@ -361,6 +442,31 @@ Public Class ClsEstiloVending
         If shEstiloVending Is Nothing Then shEstiloVending = New ClsEstiloVending
         Return shEstiloVending
     End Function
+    ''' <summary>
+    ''' The default images of the vending screens (payment methods, scroll, previous and next
+    ''' buttons) from the terminal's vending configuration.
+    ''' </summary>
+    Public Shared Sub CargarDatos(ByVal Config As DsConfig_Vending.Config_VendingRow)
+        DefaultImageFPEfectivo = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Pago_Efectivo)
+        DefaultImageFPTarjeta = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Pago_Tarjeta)
+        DefaultImageFPTarjetaPrepago = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Pago_TarjetaPrepago)
+        DefaultImageFPBarra = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Pago_Barra)
+        DefaultImageScrollUp = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Scroll_Comanda_Up)
+        DefaultImageScrollDown = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Scroll_Comanda_Down)
+        DefaultImagePluAnterior = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Anterior_Plus)
+        DefaultImagePluSiguiente = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Siguiente_Plus)
+        DefaultImageDepAnterior = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Anterior_Dep)
+        DefaultImageDepSiguiente = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Siguiente_Dep)
+    End Sub
+    Private perfilEstilo As Decimal
+
+    ''' <summary>
+    ''' The style of profile Perfil: its departments and articles carry their own colours, so the
+    ''' style keeps the configuration's defaults and only notes the profile in use.
+    ''' </summary>
+    Public Sub LoadProfileStyle(ByVal Perfil As Decimal, ByVal Releer As Boolean)
+        perfilEstilo = Perfil
+    End Sub
     Private mBotonPluSiguiente As CapaUtil.IPluTPVVisualizacion
     Private mBotonPluAnterior As CapaUtil.IPluTPVVisualizacion
 
