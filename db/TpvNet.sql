@@ -10745,8 +10745,7 @@ CREATE TABLE [dbo].[Zonas_Facturacion] (
 GO
 
 
--- Size and colour stock per warehouse with the article's limits, family, department and barcode,
--- read by the TyC replenishment listing (StockSummaryBuilder.BuildReplenishmentTable).
+-- The ticket (1), optional (2) and receipt (3) printers and designs of each terminal's series (vending terminal).
 CREATE VIEW [dbo].[VistaImpresorasYDidenyosPorSerieYTerminal] AS
 SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 1 AS ImpNormalOpcionalComprobante, TS.Impresora AS CodImpresora, S.Diseno_Facturas AS Disenyo
 FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
@@ -10758,6 +10757,8 @@ SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 3, TS.ImpresoraComprobante, S.D
 FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
 GO
 
+-- Size and colour stock per warehouse with the article's limits, family, department and barcode,
+-- read by the TyC replenishment listing (StockSummaryBuilder.BuildReplenishmentTable).
 CREATE VIEW [dbo].[VistaReposicionTyC] AS
 SELECT Articulos_TyC_Stock.Almacen, Articulos_TyC_Stock.Articulo, Articulos.Descripcion,
     Articulos_TyC_Stock.D1, Articulos_TyC_Stock.D2, Articulos_TyC_Stock.D3,
