@@ -11,17 +11,17 @@ Partial Public Class PrepaidCardSaleProcessor
     ''' Returns an empty string on success, otherwise a message starting with "ERROR n". Early
     ''' returns skip Terminar and the screen refresh.
     ''' </summary>
-    Public Function IssuePrepaidCardDocument(ByVal amount As Decimal, ByVal cardReference As String, ByVal context As SaleContext, ByVal mode As PaymentRoute.OperationMode, ByVal cardRow As DsTarjetasPrepago.TarjetasPrepagoRow) As String
+    Public Function IssuePrepaidCardDocument(ByVal amount As Decimal, ByVal cardReference As String, ByVal context As CapaDatosProcesos.PosTerminalConfig, ByVal mode As PaymentRoute.OperationMode, ByVal cardRow As DsTarjetasPrepago.TarjetasPrepagoRow) As String
         Dim request As New CapaDatosProcesos.DocumentHeader
         request.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Cerrar
         request.DocumentType = ModTiposTpv.TiposDocumento.FacturaMesa
 
-        Dim validationError As String = CapaDatosProcesos.AppSettings.ValidarDocumento(request, Me, PosState.TerminalConfig.Terminal, PosState.Database, PosState.Branch, Nothing, False, Nothing, PosState.CurrentUser.CodEmpleado)
+        Dim validationError As String = CapaDatosProcesos.AppSettings.ValidarDocumento(request, Me, TerminalVenta.Cliente.Terminal, TerminalVenta.WorkDate, TerminalVenta.Turno, Nothing, False, Nothing, TerminalVenta.Cliente.Empleado)
         If validationError.Length > 0 Then Return "ERROR 7: " & validationError
 
         Dim documentCode As String = ""
         Dim documentNumber As Decimal = 0
-        Dim series As String = PosState.DocumentSeries
+        Dim series As String = TerminalVenta.Serie
         Dim seriesStart As Decimal = 0
         Dim seriesDate As Date = Date.Today
         CapaDatosProcesos.DocumentoVenta.ObtenerUltimoNumero(series, seriesStart, seriesDate)
@@ -39,17 +39,17 @@ Partial Public Class PrepaidCardSaleProcessor
         If mode = PaymentRoute.OperationMode.PrepaidCardRecharge AndAlso cardRow IsNot Nothing Then
             Dim maintenance As New PrepaidCardMaintenance(True)
             maintenance.Leer(New Object() {CInt(cardRow.Tipo), cardRow.Numero})
-            Dim movement As Integer = maintenance.AddBalance(Cabecera.Total_Con_Propina, PosState.Database, PosState.Shift)
+            Dim movement As Integer = maintenance.AddBalance(Cabecera.Total_Con_Propina, TerminalVenta.WorkDate, TerminalVenta.Turno)
             maintenance.Grabar(False, True, True, True)
             Dim info As New MetaInfoCobro With {.TarjetaPrepago = New MetaInfoCobro_Prepago With {.Numero = CInt(cardRow.Numero), .Linea = movement}}
             paymentInfo = JsonConvert.SerializeObject(info)
         End If
 
         Dim result As String = ""
-        MyBase.AddPayment(amount, Cabecera.Total_Con_Propina, cardReference, EstadosCobros.Realizado, PosState.CurrentUser.CodEmpleado, Cabecera.Total_Con_Propina, 0D, paymentInfo, PaymentKind.Standard)
+        MyBase.AddPayment(amount, Cabecera.Total_Con_Propina, cardReference, EstadosCobros.Realizado, TerminalVenta.Cliente.Empleado, Cabecera.Total_Con_Propina, 0D, paymentInfo, PaymentKind.Standard)
 
         Dim document As New CapaDatosProcesos.DocumentoVenta(True, True, True, True, True, True, True, True)
-        Dim msg As String = document.CreateDocument(request, Me, PosState.TerminalConfig.Terminal, series, documentNumber, PosState.Database, PosState.Branch, Nothing, False, Nothing, PosState.CurrentUser.CodEmpleado, 0D, 0D, 0D)
+        Dim msg As String = document.CreateDocument(request, Me, TerminalVenta.Cliente.Terminal, series, documentNumber, TerminalVenta.WorkDate, TerminalVenta.Turno, Nothing, False, Nothing, TerminalVenta.Cliente.Empleado, 0D, 0D, 0D)
         If msg.Length > 0 Then
             Dim releaseError As String = ""
             ' If the release also fails, the message tells staff which number is now missing from
@@ -73,14 +73,14 @@ Partial Public Class PrepaidCardSaleProcessor
 
         ' Admission consumptions are built only when the ticket printed and the demo license check
         ' passes.
-        If Not document.Print(PosState.PrintDevice, False, PosState.PrintLayout, PosState.PrintOptions, PosState.PrintTarget, documentCode, -1D, True, "", Nothing) Then
+        If Not TerminalVenta.ImprimirTicket(document) Then
             result = "ERROR 2: ERROR AL IMPRIMIR EL DOCUMENTO. " & vbCrLf & "CONSULTE AL PERSONAL"
         ElseIf DemoLicense.IsEnabled() Then
             Dim consumptions As New DsConsumiciones
             Dim lines As DsComandas.Comandas_LineasRow() = CType(Lin(1).Select("Entrada = True"), DsComandas.Comandas_LineasRow())
             If lines.Length > 0 Then
                 For Each line As DsComandas.Comandas_LineasRow In lines
-                    Dim article As DsParametrosTpv.Tpv_ArticulosRow = PosState.Parameters.FindArticle(line.PLU)
+                    Dim article As DsParametrosTpv.Tpv_ArticulosRow = TerminalVenta.Configuracion.ObtenerArticulo(line.PLU)
                     If article Is Nothing Then
                         result = "ERROR 4:NO HA SIDO POSIBLE OBTENER EL ARTÍCULO PARA LA VENTA DE ENTRADAS." & vbCrLf & "CONSULTE AL PERSONAL"
                         ' After Exit For, any consumptions already built are still assigned and
@@ -88,13 +88,13 @@ Partial Public Class PrepaidCardSaleProcessor
                         Exit For
                     End If
                     Dim buildError As String = ""
-                    If Not ConsumptionBuilder.BuildConsumption(PosState.Database, article, line, PosState.Warehouse, "", consumptions, buildError) Then
+                    If Not CapaDatosProcesos.SerialNumberRegistry.Registrar(TerminalVenta.WorkDate, article, line, TerminalVenta.Configuracion.TerminalSettings, Nothing, consumptions, buildError) Then
                         result = "ERROR 5:NO HA SIDO POSIBLE CREAR LAS CONSUMICIONES." & vbCrLf & "CONSULTE AL PERSONAL"
                         Exit For
                     End If
                 Next
-                ConsumptionBuilder.AssignDocument(consumptions.ConsumicionesDiscoteca, document.Cabecera)
-                PosState.SaveConsumptions(consumptions, document.Cabecera.Hora_Cierre)
+                CapaDatosProcesos.SerialNumberRegistry.Registrar(consumptions.ConsumicionesDiscoteca, document.Cabecera)
+                Call New CapaDatosProcesos.SerialNumberRegistry().Guardar(consumptions, document.Cabecera.Hora_Cierre)
             End If
         End If
 

@@ -331,6 +331,35 @@ Partial Public Class VendingTerminal
     Public Property Turno As Integer
 
     ''' <summary>
+    ''' The terminal's point of sale configuration (its parameters, articles and payment methods).
+    ''' </summary>
+    Public ReadOnly Property Configuracion As CapaDatosProcesos.PosTerminalConfig
+        Get
+            Return terminalActualObjeto
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The sales series of the terminal.
+    ''' </summary>
+    Public ReadOnly Property Serie As String
+        Get
+            Return TipoVendETpv.Serie
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Prints a saved document on the ticket printer with the ticket design; its number of prints
+    ''' goes up. False when it could not be printed.
+    ''' </summary>
+    Public Function ImprimirTicket(ByVal Documento As CapaDatosProcesos.DocumentoVenta) As Boolean
+        If TpvTicket Is Nothing Then Return False
+        If TpvTicket.ImprimirDisenyo(False, Documento.Cabecera.Table.DataSet, Documento.Cabecera.Table) <> "" Then Return False
+        Documento.Cabecera.Num_Impresiones += 1
+        Return True
+    End Function
+
+    ''' <summary>
     ''' The printers and designs of the terminal's series (1 ticket, 2 optional, 3 receipt).
     ''' </summary>
     Private Function ImpresorasDeSerie(ByVal Terminal As Decimal, ByVal Serie As String, ByVal Tipo As CapaUtil.ModTiposTpv.TipoSerieEnTerminal) As DsSeriesTpv.VistaImpresorasYDidenyosPorSerieYTerminalDataTable
