@@ -29,6 +29,45 @@ Partial Public Class FormTimerController
     Private isPaused As Boolean
     Private isPending As Boolean
 
+    ''' <summary>
+    ''' Closes Pantalla (the order is cancelled) when it is left untouched for Milisegundos; 0
+    ''' leaves it without a limit.
+    ''' </summary>
+    Public Sub New(ByVal Pantalla As Form, ByVal Milisegundos As Integer)
+        ownerForm = Pantalla
+        refreshTimer = New System.Windows.Forms.Timer
+        If Milisegundos > 0 Then
+            refreshTimer.Interval = Milisegundos
+            refreshTimer.Start()
+            isRunning = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The timer waits while a payment or a card read runs out of sight of the order screen.
+    ''' </summary>
+    Public Sub CancelarComandoOculto()
+        If Not isRunning Then Return
+        refreshTimer.Stop()
+        isPaused = True
+    End Sub
+
+    ''' <summary>
+    ''' The timer starts counting again from zero.
+    ''' </summary>
+    Public Sub ActualizarComandoOculto()
+        If Not isRunning Then Return
+        isPaused = False
+        refreshTimer.Stop()
+        refreshTimer.Start()
+    End Sub
+
+    Private Sub refreshTimer_Tick(sender As Object, e As EventArgs) Handles refreshTimer.Tick
+        refreshTimer.Stop()
+        isRunning = False
+        If ownerForm IsNot Nothing AndAlso Not ownerForm.IsDisposed Then ownerForm.Close()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         isRunning = False
         isPaused = False

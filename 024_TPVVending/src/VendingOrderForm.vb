@@ -46,11 +46,11 @@ Public Class VendingOrderForm
             If clsGestorPrincipalDLL.Tpv.VistaVending_SoloUnaColumna Then
                 Me.MainLayout.ColumnStyles(2).Width = 0
             End If
-            ContCL = New VendingContainers(clsGestorPrincipalDLL.Cliente, clsGestorPrincipalDLL.ParamUsuarioCCD.TipoPrecio, clsGestorPrincipalDLL.Tpv, Me.DepartmentsPanel, Me.PlusPanel)
+            ContCL = New VendingContainers(clsGestorPrincipalDLL.Cliente, clsGestorPrincipalDLL.Cliente.Tipo_Precio, clsGestorPrincipalDLL.Tpv, Me.DepartmentsPanel, Me.PlusPanel)
             ContCL.EstablecerEmisorMensajes(GestorEventos)
 
             Dim MensajeError As String = ""
-            GestorEventos.InicializarVariables(ModTiposTpv.TiposComanda.Venta, 0, 0, System.Convert.ToInt32(clsGestorPrincipalDLL.Cliente.Terminal), clsGestorPrincipalDLL.FechaDocumento, clsGestorPrincipalDLL.NumeroZ, clsGestorPrincipalDLL.ClientesCCD_VentasTPV.Iva_Incluido, MensajeError)
+            GestorEventos.InicializarVariables(ModTiposTpv.TiposComanda.Venta, 0, 0, System.Convert.ToInt32(clsGestorPrincipalDLL.Cliente.Terminal), clsGestorPrincipalDLL.WorkDate, clsGestorPrincipalDLL.NumeroZ, clsGestorPrincipalDLL.ClientesCCD_VentasTPV.Iva_Incluido, MensajeError)
 
             GestorEventos.EstablecerCuentaAbierta(Valor)
 
@@ -66,8 +66,8 @@ Public Class VendingOrderForm
             ' Only the Minute and Second parts of TiempoParaCancelarComanda are used, so an hour
             ' part is dropped; 00:02:30 gives 150000 ms.
             Dim TiempoCancelar As New TimeSpan(0, clsGestorPrincipalDLL.Cliente.TiempoParaCancelarComanda.Minute, clsGestorPrincipalDLL.Cliente.TiempoParaCancelarComanda.Second)
-            Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta = New FormTimerController(Me, CInt(TiempoCancelar.TotalMilliseconds))
-            Me.AvisarXSesionInactiva = Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.IsActive
+            Me.clsGestorPrincipalDLL.ControladorTemporizador = New FormTimerController(Me, CInt(TiempoCancelar.TotalMilliseconds))
+            Me.AvisarXSesionInactiva = Me.clsGestorPrincipalDLL.ControladorTemporizador.IsActive
 
             Me.ds_Comanda_Lineas = Me.OrdersDataSet.Comandas_Lineas
 
@@ -171,7 +171,7 @@ Public Class VendingOrderForm
         ' lives exactly as long as the dialog and is disposed after it.
         Me.ShowDialog()
 
-        Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.Dispose()
+        Me.clsGestorPrincipalDLL.ControladorTemporizador.Dispose()
     End Sub
 
     ''' <summary>
@@ -249,7 +249,7 @@ Public Class VendingOrderForm
         Dim NumMaxDocsDemo As Integer = 75
 
         ' In demo mode, checkout is refused once the current Z number is above the cap.
-        If DemoLicense.IsDemo() AndAlso DocumentNumbering.NumeroZActual() > NumMaxDocsDemo Then
+        If DemoLicense.IsDemo() AndAlso Me.clsGestorPrincipalDLL.NumeroZ > NumMaxDocsDemo Then
 
             zInterCU.MessageBoxOk(String.Format("EN VERSIÓN DEMOSTRACIÓN NO ES POSIBLE HACER MÁS DE {0} DOCUMENTOS", NumMaxDocsDemo), zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
@@ -267,11 +267,12 @@ Public Class VendingOrderForm
             Dim IdDoc As Decimal = 0
             Dim FechaDoc As Date = Date.Today
 
-            DocumentNumbering.GetNumero_DocumentoCabecera_NumerarSiHaceFalta(Me.clsGestorPrincipalDLL.Empresa, IdDoc, FechaDoc)
+            CapaDatosProcesos.DocumentoVenta.ObtenerUltimoNumero(Me.clsGestorPrincipalDLL.Serie, IdDoc, FechaDoc)
 
             ' If the number cannot be obtained, the customer is told to ask the staff and the
             ' order screen comes back untouched.
-            If Not DocumentNumberService.GetNumero_DocumentoCabecera(Me.clsGestorPrincipalDLL.Empresa, Docu_ID, ErrorStr, IdDoc, False) Then
+            CapaDatosProcesos.DocumentoVenta.ReservarNumero(Me.clsGestorPrincipalDLL.Serie, Docu_ID)
+            If Docu_ID <= IdDoc Then
                 Dim Formulario_ As TimedMessageForm
 
                 Formulario_ = New TimedMessageForm(Me.clsGestorPrincipalDLL.Idioma, 30)
@@ -331,18 +332,18 @@ Public Class VendingOrderForm
 
                     CerrarYPagar_AlMostrarPagos = System.Convert.ToInt32(ConfigCliente.FormaPago_Tarjeta)
 
-                    Dim Metodo_TarjetaFiel As String = DocumentNumbering.sCreaStrParaNumeroDoc(Me.clsGestorPrincipalDLL.Empresa, ImporteEfectivo)
+                    Dim Metodo_TarjetaFiel As String = CapaDatosProcesos.DocumentoVenta.NumeroDocumento(Me.clsGestorPrincipalDLL.Serie, ImporteEfectivo)
 
                     ' CancelarComandoOculto and ActualizarComandoOculto bracket the card payment
                     ' call; the prepaid branch pairs them the same way around the card read, and
                     ' they must stay paired.
-                    Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.CancelarComandoOculto()
+                    Me.clsGestorPrincipalDLL.ControladorTemporizador.CancelarComandoOculto()
 
                     DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_FormasPago2(Metodo_TarjetaFiel, Me.GestorEventos.Cabecera.Total_Con_Propina)
 
                     Application.DoEvents()
 
-                    Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.ActualizarComandoOculto()
+                    Me.clsGestorPrincipalDLL.ControladorTemporizador.ActualizarComandoOculto()
 
                     XmlPagosTarjeta = DatosForm.Result
 
@@ -365,7 +366,7 @@ Public Class VendingOrderForm
 
             Case PaymentRoute.OperationMode.TarjetaPrepago
 
-                Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.CancelarComandoOculto()
+                Me.clsGestorPrincipalDLL.ControladorTemporizador.CancelarComandoOculto()
 
                 Dim sCodigo_Local As String = LocalCodeService.Formatear(Me.clsGestorPrincipalDLL.GestorParametros.Codigo_Local)
 
@@ -377,7 +378,7 @@ Public Class VendingOrderForm
 
                     Tarjeta = FormLeerTarjeta.Mostrar_Leer_Tarjeta_Prepago_Y_Saldo(Me.clsGestorPrincipalDLL, TiempoLectura, sCodigo_Local, PaymentTypeCode.ConPagosEnTarjetas.AlGuardar, Me.GestorEventos.Cabecera.Total_Con_Propina)
 
-                    Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.ActualizarComandoOculto()
+                    Me.clsGestorPrincipalDLL.ControladorTemporizador.ActualizarComandoOculto()
 
                     ' No card row returned means the read did not complete; the customer goes back
                     ' to the order.

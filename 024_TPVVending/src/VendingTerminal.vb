@@ -30,7 +30,10 @@ Partial Public Class VendingTerminal
     Public ReadOnly Layout As LayoutMap
     Public Const MaxTransitionTime As Integer = 10
     Public Const DefaultTimeoutSeconds As Integer = 30
-    Private Property ControladorTemporizador As FormTimerController
+    ''' <summary>
+    ''' The order screen's cancel timer: an order left untouched is cancelled.
+    ''' </summary>
+    Public Property ControladorTemporizador As FormTimerController
     Private mBloqueado As Boolean
     Private terminalActualObjeto As CapaDatosProcesos.PosTerminalConfig
     Private AgrupacionPantalla As Integer
@@ -328,6 +331,20 @@ Partial Public Class VendingTerminal
     ''' The working date and shift of the terminal's opening (its cash day).
     ''' </summary>
     Public Property WorkDate As Date
+
+    ''' <summary>
+    ''' The documents the terminal has made on its working date (its current Z).
+    ''' </summary>
+    Public ReadOnly Property NumeroZ As Decimal
+        Get
+            Using Ta As New zTableAdapter
+                Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Documentos_Cabecera WHERE Terminal = @Terminal AND Fecha = @Fecha",
+                    New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", terminalActual), New SqlClient.SqlParameter("@Fecha", WorkDate)})
+                If Valor Is Nothing OrElse IsDBNull(Valor) Then Return 0
+                Return CDec(Valor)
+            End Using
+        End Get
+    End Property
     Public Property Turno As Integer
 
     ''' <summary>
