@@ -436,7 +436,7 @@ Public Class VendingOrderForm
             Formu_.Show()
 
             ' A new transaction reference is set before each save.
-            Me.GestorEventos.EstablecerNumeroDeReferencia_TransaccionEnTienda(TransactionReference.NewReference())
+            Me.GestorEventos.EstablecerNumeroDeReferencia_TransaccionEnTienda(Guid.NewGuid().ToString("N"))
 
             Dim ResultadoGuardar As String
 
