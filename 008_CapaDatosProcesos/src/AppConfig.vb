@@ -507,4 +507,30 @@ Public Class AppConfig
         End Property
     End Class
 
+    ''' <summary>
+    ''' The vending terminal takes cash through a coin acceptor (a sale of 0 goes straight to cash).
+    ''' </summary>
+    Public Class AceptorMoneda
+        Public Shared ReadOnly Property Activo As Boolean
+            Get
+                Dim Valor As String = Texto("AceptorMoneda.Activo")
+                If Valor Is Nothing Then Return False
+                Return Boolean.Parse(Valor)
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>
+    ''' The vending terminal may confirm an order without payment or ticket (it is paid at the counter).
+    ''' </summary>
+    Public Class HabilitarOkSinPagoYTicket
+        Public Shared ReadOnly Property Activo As Boolean
+            Get
+                Dim Valor As String = Texto("HabilitarOkSinPagoYTicket.Activo")
+                If Valor Is Nothing Then Return False
+                Return Boolean.Parse(Valor)
+            End Get
+        End Property
+    End Class
+
 End Class

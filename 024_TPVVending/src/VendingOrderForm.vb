@@ -221,7 +221,7 @@ Public Class VendingOrderForm
 
         ' With a zero total and the coin acceptor active, method selection is skipped and the sale
         ' goes straight to cash.
-        If Me.GestorEventos.Cabecera.Total_Con_Propina = 0 And DemoSettings.AceptorMoneda.Activo Then
+        If Me.GestorEventos.Cabecera.Total_Con_Propina = 0 And CapaDatosProcesos.AppConfig.AceptorMoneda.Activo Then
 
             FormaPagoElegida = PaymentRoute.OperationMode.Contado
 
@@ -229,7 +229,7 @@ Public Class VendingOrderForm
             ' The question is asked only when HabilitarOkSinPagoYTicket is active; the second
             ' button is the default, and Yes routes the order to counter payment without the
             ' method form.
-            Dim Yes As Boolean = DemoSettings.HabilitarOkSinPagoYTicket.Activo AndAlso zInterCU.MessageBoxQuestion(MessageResources.GetText(1000), MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.Yes
+            Dim Yes As Boolean = CapaDatosProcesos.AppConfig.HabilitarOkSinPagoYTicket.Activo AndAlso zInterCU.MessageBoxQuestion(MessageResources.GetText(1000), MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.Yes
 
             If Yes Then
 
