@@ -1,22 +1,12 @@
 Imports CapaDatos
 Imports CapaUtil
-Imports CapaDatosProcesos.Tpv.Cobros
-Imports Newtonsoft.Json
 
 ''' <summary>
-''' A prepaid card (TarjetasPrepago, key Tipo and Numero) with its movements: top-ups in, sales
-''' out, each linked to the document that made it.
+''' A prepaid card (TarjetasPrepago, key Tipo and Numero) with its movements (top-ups in, sales out);
+''' CardPaymentService links a movement to its document and reads the balance.
 ''' </summary>
 Public Class PrepaidCardMaintenance
     Inherits zMantenimiento
-
-    ''' <summary>
-    ''' Personal cards are numbered for a holder; anonymous ones carry their own expiry date.
-    ''' </summary>
-    Public Enum CardKind
-        Personal = 1
-        Anonima = 2
-    End Enum
 
     Public CurrentRow As DsTarjetasPrepago.TarjetasPrepagoRow
 
@@ -38,7 +28,7 @@ Public Class PrepaidCardMaintenance
     ''' <summary>
     ''' The card of that kind and number (Nothing when it isn't registered).
     ''' </summary>
-    Public Shared Function GetCard(ByVal Tipo As CardKind, ByVal Numero As Decimal) As DsTarjetasPrepago.TarjetasPrepagoRow
+    Public Shared Function GetCard(ByVal Tipo As CapaDatosProcesos.CardPaymentService.CardTransactionState, ByVal Numero As Decimal) As DsTarjetasPrepago.TarjetasPrepagoRow
         Dim Tarjeta As New PrepaidCardMaintenance(False)
         If Not Tarjeta.Leer(CDec(Tipo), Numero) Then Return Nothing
         Return Tarjeta.CurrentRow
@@ -64,34 +54,6 @@ Public Class PrepaidCardMaintenance
         CurrentRow.Saldo = If(CurrentRow.IsNull("Saldo"), 0D, CurrentRow.Saldo) + Importe
         CurrentRow.Total_Cargas = If(CurrentRow.IsNull("Total_Cargas"), 0D, CurrentRow.Total_Cargas) + Importe
         Return CInt(Linea)
-    End Function
-
-    ''' <summary>
-    ''' The top-up movement a payment names (its MetaInfo) is linked to the document that sold it.
-    ''' </summary>
-    Public Shared Sub LinkDocument(ByVal MetaInfo As String, ByVal Serie As String, ByVal Tipo As Decimal, ByVal Numero As Decimal, ByVal Terminal As Decimal, ByVal Fecha As Date)
-        Dim Info As MetaInfoCobro = JsonConvert.DeserializeObject(Of MetaInfoCobro)(MetaInfo)
-        If Info Is Nothing OrElse Info.TarjetaPrepago Is Nothing Then Return
-        Using Ta As New zTableAdapter
-            Ta.EjecutarEscalarConParametros("UPDATE TarjetasPrepago_Movimientos SET Serie_Documento = @Serie, Tipo_Documento = @Tipo, Numero_Documento = @Numero, Terminal_Documento = @Terminal, Fecha_Documento = @Fecha WHERE Numero = @Tarjeta AND Linea = @Linea",
-                New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Serie), New SqlClient.SqlParameter("@Tipo", Tipo), New SqlClient.SqlParameter("@Numero", Numero),
-                                                          New SqlClient.SqlParameter("@Terminal", Terminal), New SqlClient.SqlParameter("@Fecha", Fecha),
-                                                          New SqlClient.SqlParameter("@Tarjeta", Info.TarjetaPrepago.Numero), New SqlClient.SqlParameter("@Linea", Info.TarjetaPrepago.Linea)})
-        End Using
-    End Sub
-
-    ''' <summary>
-    ''' The balance of the card a payment names (its MetaInfo); 0 when it names none.
-    ''' </summary>
-    Public Shared Function GetBalance(ByVal MetaInfo As String) As Decimal
-        Dim Info As MetaInfoCobro = JsonConvert.DeserializeObject(Of MetaInfoCobro)(MetaInfo)
-        If Info Is Nothing OrElse Info.TarjetaPrepago Is Nothing Then Return 0
-        Using Ta As New zTableAdapter
-            Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT Saldo FROM TarjetasPrepago WHERE Numero = @Tarjeta",
-                New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Tarjeta", Info.TarjetaPrepago.Numero)})
-            If Valor Is Nothing OrElse IsDBNull(Valor) Then Return 0
-            Return CDec(Valor)
-        End Using
     End Function
 
 End Class

@@ -124,7 +124,7 @@ Partial Public Class PrepaidCardPaymentForm
                 Balance = 0
                 ' An unknown card is created only outside Sale mode and only for personal cards.
                 ' It starts with state 0, no expiry, and zero balance and totals.
-                If CurrentMode <> PaymentTypeCode.Mode.Sale AndAlso CardReader.CardKind = PrepaidCardMaintenance.CardKind.Personal Then
+                If CurrentMode <> PaymentTypeCode.Mode.Sale AndAlso CardReader.CardKind = CapaDatosProcesos.CardPaymentService.CardTransactionState.TC Then
                     Dim Maintenance As New PrepaidCardMaintenance(False)
                     Maintenance.Nuevo(New Object() {1, CardReader.Number})
                     Maintenance.CurrentRow.Estado = 0

@@ -66,9 +66,9 @@ Partial Public Class PrepaidCardSaleProcessor
         If bi.Length > 0 Then Return bi
 
         If mode = PaymentRoute.OperationMode.PrepaidCardRecharge AndAlso cardRow IsNot Nothing Then
-            PrepaidCardMaintenance.LinkDocument(paymentInfo, document.Cabecera.Serie, document.Cabecera.Tipo, document.Cabecera.Numero, document.Cabecera.Terminal, document.Cabecera.Fecha)
+            CapaDatosProcesos.CardPaymentService.ConfirmarPago(paymentInfo, document.Cabecera.Serie, document.Cabecera.Tipo, document.Cabecera.Numero, document.Cabecera.Terminal, document.Cabecera.Fecha)
             ' Only fills the card balance when CompleteDocument left it at zero.
-            If document.Cabecera.Saldo_Tarjeta = 0D Then document.Cabecera.Saldo_Tarjeta = PrepaidCardMaintenance.GetBalance(paymentInfo)
+            If document.Cabecera.Saldo_Tarjeta = 0D Then document.Cabecera.Saldo_Tarjeta = CapaDatosProcesos.CardPaymentService.ObtenerSaldo(paymentInfo)
         End If
 
         ' Admission consumptions are built only when the ticket printed and the demo license check
