@@ -27,6 +27,49 @@ Partial Public Class PrepaidCardPaymentForm
     Private Attempts As Integer
 
     Public ReadOnly Property IsReady As Boolean
+    Private CurrentMode As PaymentTypeCode.Mode
+    Private ReadOnly CardReader As New PrepaidCardTrack
+
+    ''' <summary>
+    ''' Asks for the customer's prepaid card to pay Importe; the card is read as the reader types
+    ''' it (ExpectedLength characters, or up to Enter) and checked. Returns the card, or Nothing
+    ''' when it was refused, its balance is short or the time ran out.
+    ''' </summary>
+    Public Function Mostrar_Leer_Tarjeta_Prepago_Y_Saldo(ByVal TerminalVenta As VendingTerminal, ByVal TiempoLectura As TimeSpan, ByVal CodigoLocal As String,
+                                                         ByVal Cobro As PaymentTypeCode.ConPagosEnTarjetas, ByVal Importe As Decimal) As CapaDatos.DsTarjetasPrepago.TarjetasPrepagoRow
+        Terminal = TerminalVenta
+        AmountDue = Importe
+        CurrentMode = PaymentTypeCode.Mode.Sale
+        CardReader.LocalCode = CodigoLocal
+        SelectedCard = Nothing
+        Entered = ""
+        KeyPreview = True
+        If PollTimer Is Nothing Then PollTimer = New Timer
+        If TiempoLectura.TotalMilliseconds > 0 Then
+            PollTimer.Interval = CInt(TiempoLectura.TotalMilliseconds)
+            PollTimer.Start()
+        End If
+        ShowDialog()
+        PollTimer.Stop()
+        Return SelectedCard
+    End Function
+
+    Private Sub PollTimer_Tick(sender As Object, e As EventArgs) Handles PollTimer.Tick
+        PollTimer.Stop()
+        Close()
+    End Sub
+
+    Private Sub PrepaidCardPaymentForm_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+        If e.KeyChar = ControlChars.Cr OrElse Entered.Length + 1 >= ExpectedLength Then
+            If e.KeyChar <> ControlChars.Cr Then Entered &= e.KeyChar
+            LastRead = Entered
+            Entered = ""
+            ProcessCard(LastRead)
+        Else
+            Entered &= e.KeyChar
+        End If
+        e.Handled = True
+    End Sub
 
     ''' <summary>
     ''' Validates a read card. On success it stores the card in SelectedCard and closes the form.

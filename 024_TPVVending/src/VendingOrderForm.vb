@@ -368,7 +368,7 @@ Public Class VendingOrderForm
 
                 Me.clsGestorPrincipalDLL.ControladorTemporizador.CancelarComandoOculto()
 
-                Dim sCodigo_Local As String = LocalCodeService.Formatear(Me.clsGestorPrincipalDLL.GestorParametros.Codigo_Local)
+                Dim sCodigo_Local As String = CStr(Me.clsGestorPrincipalDLL.Configuracion.TerminalSettings.Codigo_Local)
 
                 Using FormLeerTarjeta As New PrepaidCardPaymentForm
 
