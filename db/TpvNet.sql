@@ -10083,6 +10083,7 @@ CREATE TABLE [dbo].[Config_Vending] (
     [Color_Botones_PantallaPrincipal_Pulsado] int NULL,
     [Color_Botones_PantallaPrincipal_Borde] int NULL,
     [Articulos_Con_Borde] bit NULL,
+    [VistaVending_SoloUnaColumna] bit NULL,
     [Departamentos_Con_Borde] bit NULL,
     [Color_Fondo_Boton_Siguiente_Dep] int NULL,
     [Color_Borde_Boton_Siguiente_Dep] int NULL,

@@ -50,7 +50,7 @@ Public Class VendingOrderForm
             ContCL.EstablecerEmisorMensajes(GestorEventos)
 
             Dim MensajeError As String = ""
-            GestorEventos.InicializarVariables(ModTiposTpv.TiposComanda.Venta, 0, 0, System.Convert.ToInt32(clsGestorPrincipalDLL.Cliente.Terminal), clsGestorPrincipalDLL.WorkDate, clsGestorPrincipalDLL.NumeroZ, clsGestorPrincipalDLL.ClientesCCD_VentasTPV.Iva_Incluido, MensajeError)
+            GestorEventos.InicializarVariables(ModTiposTpv.TiposComanda.Venta, 0, 0, System.Convert.ToInt32(clsGestorPrincipalDLL.Cliente.Terminal), clsGestorPrincipalDLL.WorkDate, clsGestorPrincipalDLL.NumeroZ, clsGestorPrincipalDLL.SerieVenta.Iva_Incluido, MensajeError)
 
             GestorEventos.EstablecerCuentaAbierta(Valor)
 

@@ -357,6 +357,66 @@ Partial Public Class VendingTerminal
     End Property
 
     ''' <summary>
+    ''' The terminal's payments (cash, card through its gateway).
+    ''' </summary>
+    Public ReadOnly Property EventosTpv As VendingPaymentEvents
+        Get
+            If _eventosTpv Is Nothing Then _eventosTpv = New VendingPaymentEvents(terminalActual)
+            Return _eventosTpv
+        End Get
+    End Property
+    Private _eventosTpv As VendingPaymentEvents
+
+    ''' <summary>
+    ''' The vending runtime the screens read: itself, with its loaded profile (clsCarga) and its
+    ''' configuration (General).
+    ''' </summary>
+    Public ReadOnly Property Tpv As VendingTerminal
+        Get
+            Return Me
+        End Get
+    End Property
+
+    Public ReadOnly Property clsCarga As VendingProfileLoader
+        Get
+            Return perfil
+        End Get
+    End Property
+
+    Public ReadOnly Property General As DsConfig_Vending.Config_VendingRow
+        Get
+            Return ConfigVending
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The order screen shows its articles in one column, without the departments panel.
+    ''' </summary>
+    Public ReadOnly Property VistaVending_SoloUnaColumna As Boolean
+        Get
+            Return Not ConfigVending.IsNull("VistaVending_SoloUnaColumna") AndAlso CBool(ConfigVending("VistaVending_SoloUnaColumna"))
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The terminal's parameters (its environment on this machine).
+    ''' </summary>
+    Public ReadOnly Property ParamEntornoTPV As DsParametrosTpv.ParametrosDelTerminalRow
+        Get
+            Return terminal
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The terminal's sales series (its prices with or without VAT).
+    ''' </summary>
+    Public ReadOnly Property SerieVenta As DsSeriesTpv.SeriesTpvRow
+        Get
+            Return TipoVendETpv
+        End Get
+    End Property
+
+    ''' <summary>
     ''' The sales series of the terminal.
     ''' </summary>
     Public ReadOnly Property Serie As String
