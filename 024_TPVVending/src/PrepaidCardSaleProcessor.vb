@@ -252,6 +252,29 @@ Partial Public Class PrepaidCardSaleProcessor
         RegisterLine(Linea)
     End Sub
 
+    ''' <summary>
+    ''' A touched article joins the order: one unit at the price of the mode's price type (PVP1 to
+    ''' PVP5 of the profile's article), and the order is totalled again. Returns the new line.
+    ''' </summary>
+    Public Function AddArticleLine(ByVal Articulo As DsArticulosTPVVending.VistaVendingArticulosPerfilRow, ByVal TipoPrecio As Decimal) As DsComandas.Comandas_LineasRow
+        Dim Linea As DsComandas.Comandas_LineasRow = DirectCast(Lin(Tabla.Lineas).NewRow(), DsComandas.Comandas_LineasRow)
+        InitializeLineRow(Linea)
+        Linea.Tipo = Cabecera.Tipo
+        Linea.Salon_Barra = Cabecera.Salon_Barra
+        Linea.Numero_Referencia = Cabecera.Numero_Referencia
+        Linea.Terminal = Cabecera.Terminal
+        Linea.Linea = Lineas_MaximoValorEntero(Tabla.Lineas) + 1
+        Linea.PLU = Articulo.Cod_Articulo
+        Linea.Descripcion = Articulo.Descripcion
+        Linea.Unidades = 1
+        Dim Columna As String = "PVP" & CInt(Math.Min(Math.Max(TipoPrecio, 1), 5))
+        Linea.Precio = If(Articulo.IsNull(Columna), 0D, CDec(Articulo(Columna)))
+        Linea.Precio_Sin_Invita = Linea.Precio
+        Linea.Precio_Teorico_Venta = Linea.Precio
+        RegisterLine(Linea)
+        Return Linea
+    End Function
+
 #Region "IModificadorLinea: the order screen's line buttons"
     Default Public ReadOnly Property DesgloseHabilitado(dr As DataRow) As Boolean Implements IModificadorLinea.DesgloseHabilitado
         Get

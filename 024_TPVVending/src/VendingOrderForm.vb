@@ -175,6 +175,32 @@ Public Class VendingOrderForm
     End Sub
 
     ''' <summary>
+    ''' The screen's buttons: pay (checkout), erase (the order is emptied) and exit (the order is
+    ''' left).
+    ''' </summary>
+    Private Sub AplicarConfiguracion()
+        AddHandler Me.PayButton.Click, AddressOf BotonSalir_Click
+        AddHandler Me.EraseButton.Click, Sub() Me.GestorEventos.ClearOrder()
+        AddHandler Me.ExitButton.Click, Sub() Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The order's lines in the grid.
+    ''' </summary>
+    Private Sub cargar_DS_Introducir_Comanda()
+        Me.LinesBindingSource.DataSource = Me.OrdersDataSet
+        Me.LinesBindingSource.DataMember = Me.OrdersDataSet.Comandas_Lineas.TableName
+    End Sub
+
+    ''' <summary>
+    ''' The order's total on the total label.
+    ''' </summary>
+    Private Sub cargar_DS_Introducir_Comanda2()
+        Me.TotalsBindingSource.DataSource = Me.OrdersDataSet
+        Me.TotalsBindingSource.DataMember = Me.OrdersDataSet.Comandas_Cabecera.TableName
+    End Sub
+
+    ''' <summary>
     ''' Runs checkout: it validates state, picks the payment method, reserves a document number
     ''' where needed, takes payment, saves, clears the order, thanks the customer and closes the
     ''' form.

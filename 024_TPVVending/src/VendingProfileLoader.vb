@@ -60,6 +60,13 @@ Partial Public Class VendingProfileLoader
     ''' <summary>
     ''' The profile's articles of a sales department, in their screen order.
     ''' </summary>
+    ''' <summary>
+    ''' The departments the loaded profile shows.
+    ''' </summary>
+    Public Function Departamentos() As DsArticulosTPVVending.VistaVendingDepartamentosPerfilRow()
+        Return articlesData.VistaVendingDepartamentosPerfil.Select("", "Posicion").Cast(Of DsArticulosTPVVending.VistaVendingDepartamentosPerfilRow)().ToArray()
+    End Function
+
     Public Function VistaVendingArticulos_PerfilDepartamento(ByVal Departamento As Decimal) As DsArticulosTPVVending.VistaVendingArticulosPerfilRow()
         Return articlesData.VistaVendingArticulosPerfil.Select(String.Format("Cod_Depto_Venta = {0}", Departamento), "Posicion_Pantalla").Cast(Of DsArticulosTPVVending.VistaVendingArticulosPerfilRow)().ToArray()
     End Function
