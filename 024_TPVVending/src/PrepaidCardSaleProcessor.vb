@@ -46,7 +46,7 @@ Partial Public Class PrepaidCardSaleProcessor
         End If
 
         Dim result As String = ""
-        MyBase.AddPayment(amount, Cabecera.Total_Con_Propina, cardReference, EstadosCobros.Realizado, TerminalVenta.Cliente.Empleado, Cabecera.Total_Con_Propina, 0D, paymentInfo, PaymentKind.Standard)
+        AddPayment(amount, Cabecera.Total_Con_Propina, cardReference, EstadosCobros.Realizado, TerminalVenta.Cliente.Empleado, Cabecera.Total_Con_Propina, 0D, paymentInfo, PaymentKind.Standard)
 
         Dim document As New CapaDatosProcesos.DocumentoVenta(True, True, True, True, True, True, True, True)
         Dim msg As String = document.CreateDocument(request, Me, TerminalVenta.Cliente.Terminal, series, documentNumber, TerminalVenta.WorkDate, TerminalVenta.Turno, Nothing, False, Nothing, TerminalVenta.Cliente.Empleado, 0D, 0D, 0D)
@@ -100,12 +100,12 @@ Partial Public Class PrepaidCardSaleProcessor
 
         ' Stock is processed even when printing or consumptions failed, because those errors are
         ' only stored in result.
-        If PosState.Parameters.StockMode <> StockSettings.StockKind.NoStock Then
-            Dim register As CashRegister = PosState.GetCashRegister()
+        If TerminalVenta.StockMode <> StockSettings.StockKind.NoStock Then
+            Dim register As CashRegister = TerminalVenta.GetCashRegister()
             Dim updateStock As Boolean = False
             ' Stock is synchronized only in Stocks mode with sync enabled and while connected. In
             ' every other case the register still records the document.
-            If context.StockMode = StockSettings.StockKind.Stocks AndAlso context.SynchronizeStock AndAlso Not zClsAplicacion.EstoyDesconectado Then updateStock = True
+            If TerminalVenta.StockMode = StockSettings.StockKind.Stocks AndAlso TerminalVenta.SynchronizeStock AndAlso Not zClsAplicacion.EstoyDesconectado Then updateStock = True
             If register IsNot Nothing Then
                 register.AddDocument(document)
                 register.UpdateStocks(updateStock, True, Nothing)
@@ -115,11 +115,48 @@ Partial Public Class PrepaidCardSaleProcessor
         ' Reached on every path that got past document completion, including print and consumption
         ' errors.
         Terminar()
-        PosState.MainScreen.UpdateDisplay()
+        RaiseEvent UpdateDisplay()
         Return result 'el mensaje de error o la cadena vacia
     End Function
 
     Private ReadOnly TerminalVenta As VendingTerminal
+
+    ''' <summary>
+    ''' Where a payment comes from (Comandas_Pagos.Origen).
+    ''' </summary>
+    Public Enum PaymentKind
+        Standard = 0
+    End Enum
+
+    ''' <summary>
+    ''' The order changed for good (a document was made): the screen shows it again.
+    ''' </summary>
+    Public Event UpdateDisplay()
+
+    ''' <summary>
+    ''' A payment of the order (Comandas_Pagos): its method, amount, reference, state, employee,
+    ''' amount handed over, change, metadata and origin.
+    ''' </summary>
+    Private Sub AddPayment(ByVal FormaPago As Decimal, ByVal Importe As Decimal, ByVal IdPago As String, ByVal Estado As EstadosCobros, ByVal Empleado As Decimal,
+                           ByVal Entregado As Decimal, ByVal Cambio As Decimal, ByVal MetaInfo As String, ByVal Origen As PaymentKind)
+        Dim Pago As DsComandas.Comandas_PagosRow = DirectCast(Lin(Tabla.Pagos).NewRow(), DsComandas.Comandas_PagosRow)
+        Pago.Tipo = Cabecera.Tipo
+        Pago.Salon_Barra = Cabecera.Salon_Barra
+        Pago.Numero_Referencia = Cabecera.Numero_Referencia
+        Pago.Terminal = Cabecera.Terminal
+        Pago.Linea = Lineas_MaximoValorEntero(Tabla.Pagos) + 1
+        Pago.Hora = Date.Now
+        Pago.Forma_Pago = FormaPago
+        Pago.Importe = Importe
+        Pago.IdPago = IdPago
+        Pago.Estado = Estado
+        Pago.Empleado = Empleado
+        Pago.Entregado = Entregado
+        Pago.Cambio = Cambio
+        Pago.MetaInfo = MetaInfo
+        Pago.Origen = Origen
+        Lin(Tabla.Pagos).Rows.Add(Pago)
+    End Sub
     Private UltimoError As String = ""
     Private ReferenciaTransaccion As String = ""
 

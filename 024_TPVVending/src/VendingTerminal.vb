@@ -417,6 +417,31 @@ Partial Public Class VendingTerminal
     End Property
 
     ''' <summary>
+    ''' The terminal's sales go out of its output warehouse (Almacen_Salida); without one it keeps
+    ''' no stock. Each sale is posted as it is saved.
+    ''' </summary>
+    Public ReadOnly Property StockMode As StockSettings.StockKind
+        Get
+            If terminal Is Nothing OrElse terminal.IsNull("Almacen_Salida") OrElse terminal.Almacen_Salida <= 0 Then Return StockSettings.StockKind.NoStock
+            Return StockSettings.StockKind.Stocks
+        End Get
+    End Property
+
+    Public ReadOnly Property SynchronizeStock As Boolean
+        Get
+            Return StockMode = StockSettings.StockKind.Stocks
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The register of the terminal's sales out of its warehouse.
+    ''' </summary>
+    Public Function GetCashRegister() As CashRegister
+        If StockMode = StockSettings.StockKind.NoStock Then Return Nothing
+        Return New CashRegister(terminal.Almacen_Salida)
+    End Function
+
+    ''' <summary>
     ''' The sales series of the terminal.
     ''' </summary>
     Public ReadOnly Property Serie As String
