@@ -11,7 +11,7 @@ Partial Public Class PackLineModifier
     ''' key is a department code holding that department's articles. For example, one department 5
     ''' with three articles plus one single article gives key 0 with 2 items and key 5 with 3 items.
     ''' </summary>
-    Public Function BuildPluVisualizationGroups(ByVal iIndiceGrupo As Integer) As Dictionary(Of Integer, List(Of CapaUtil.IPluTPVVisualizacion)) Implements CapaUtil.IModificadorLinea.CargarDiccionarioPLUs
+    Public Function BuildPluVisualizationGroups(ByVal iIndiceGrupo As Integer) As Dictionary(Of Integer, List(Of CapaUtil.IPluTPVVisualizacion))
         Dim retorno As New Dictionary(Of Integer, List(Of CapaUtil.IPluTPVVisualizacion))
         Dim temp As New List(Of CapaUtil.IPluTPVVisualizacion)
 
@@ -85,7 +85,7 @@ Partial Public Class PackLineModifier
                 End If
                 ' A price is shown only in this pricing mode and when the pack line applies the
                 ' price. Otherwise Precio stays unset.
-                If PriceSettingsRoot.ConfigSistem.PrecioFijo_SumasPrecio = 2 AndAlso drPLUPadre.Aplicar_Precio Then
+                If Pack.Cabecera.PrecioFijo_SumasPrecio = 2 AndAlso drPLUPadre.Aplicar_Precio Then
                     Dim dbPrecio As Decimal = 0
                     If NombreColumnaPrecio.Length > 0 Then
                         dbPrecio = CType(drArticulo(NombreColumnaPrecio), Decimal)
@@ -162,7 +162,7 @@ Partial Public Class PackLineModifier
             If Not art_padre.IsDesc_Grafico_Lin3_VendingNull Then
                 item.LinGraf3 = art_padre.Desc_Grafico_Lin3_Vending
             End If
-            If PriceSettingsRoot.ConfigSistem.PrecioFijo_SumasPrecio = 2 AndAlso drPLUPadreArt.Aplicar_Precio Then
+            If Pack.Cabecera.PrecioFijo_SumasPrecio = 2 AndAlso drPLUPadreArt.Aplicar_Precio Then
                 ' Unlike articles under a department, a zero price is still shown here.
                 item.Precio = zDecimales.bDecPrecioParaTotal(CType(art_padre(NombreColumnaPrecio), Decimal)) & " " & ClsEstiloVending.ObtenEstilo.Moneda
             End If
@@ -187,6 +187,53 @@ Partial Public Class PackLineModifier
 
         Return retorno
     End Function
+
+#Region "IModificadorLinea: the pack screen's line buttons"
+    ''' <summary>
+    ''' A pack's article has no breakdown of its own.
+    ''' </summary>
+    Default Public ReadOnly Property DesgloseHabilitado(dr As DataRow) As Boolean Implements IModificadorLinea.DesgloseHabilitado
+        Get
+            Return False
+        End Get
+    End Property
+
+    Public Sub IncrementarUnidades(dr As DataRow) Implements IModificadorLinea.IncrementarUnidades
+        AsignarUnidades(dr, UnidadesDeLaLinea(dr) + 1)
+    End Sub
+
+    ''' <summary>
+    ''' One unit less; the last unit takes the article out of the pack.
+    ''' </summary>
+    Public Sub DecrementarUnidades(dr As DataRow) Implements IModificadorLinea.DecrementarUnidades
+        If UnidadesDeLaLinea(dr) <= 1 Then
+            BorrarLinea(dr)
+        Else
+            AsignarUnidades(dr, UnidadesDeLaLinea(dr) - 1)
+        End If
+    End Sub
+
+    Public Sub AsignarUnidades(dr As DataRow, unidades As Decimal) Implements IModificadorLinea.AsignarUnidades
+        Dim Fila As DsComandas.Comandas_PacksRow = CType(dr, DsComandas.Comandas_PacksRow)
+        Fila.Unidades = unidades
+        Fila.Total_Linea = CapaUtil.zDecimales.FPrecioParaTotal(Fila.Unidades * If(Fila.IsNull("Precio"), 0D, Fila.Precio) + If(Fila.IsNull("Suplemento"), 0D, Fila.Suplemento))
+    End Sub
+
+    Public Sub BorrarLinea(dr As DataRow) Implements IModificadorLinea.BorrarLinea
+        dr.Delete()
+    End Sub
+
+    Public Sub EditarDesglose(dr As DataRow) Implements IModificadorLinea.EditarDesglose
+    End Sub
+
+    Public Function ConfigurarVisibilidad(dr As DataRow) As List(Of IModificadorLinea.enumBotonesOpciones) Implements IModificadorLinea.ConfigurarVisibilidad
+        Return New List(Of IModificadorLinea.enumBotonesOpciones) From {IModificadorLinea.enumBotonesOpciones.UnidadesIncrementar, IModificadorLinea.enumBotonesOpciones.UnidadesDecrementar, IModificadorLinea.enumBotonesOpciones.Anular}
+    End Function
+
+    Public Function UnidadesDeLaLinea(dr As DataRow) As Decimal Implements IModificadorLinea.UnidadesDeLaLinea
+        Return If(dr.IsNull("Unidades"), 0D, CDec(dr("Unidades")))
+    End Function
+#End Region
 
     ''' <summary>
     ''' Codes other than 80, 86 and 93 give -1.

@@ -10,6 +10,24 @@ Partial Public Class PackVendingForm
     Private StruDatosRecursos As Dictionary(Of Integer, GroupState)
     Private ReadOnly AnchoBotonCalculado As Integer
     Private Const AnchoBotonGrupo As Integer = 165
+    Private ReadOnly AdaptadorLineasPack As New PackLineModifier
+
+    ''' <summary>
+    ''' A pack group's choice: how many articles it takes and how many are chosen.
+    ''' </summary>
+    Private Class GroupState
+        Public Elementos As Integer
+        Public Elegidos As Integer
+    End Class
+
+    ''' <summary>
+    ''' The supplements panel in the pack screen's colours.
+    ''' </summary>
+    Private Sub EstablecerEstiloDeSuplementos()
+        SupplementInfoPanel.BackColor = ColorDeFondoAUsar
+        SupplementInfoLabel.ForeColor = ColorLetraAUsar
+        SupplementSignLabel.ForeColor = ColorLetraAUsar
+    End Sub
 
     Public Sub EditPackLine(Procesador As PrepaidCardSaleProcessor, CMComandasOcupada As CapaDatos.DsComandas.Comandas_LineasRow, PackValidado As Boolean, StruDatos As VendingTerminal)
         PackEditado = True
