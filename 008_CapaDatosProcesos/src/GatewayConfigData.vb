@@ -13,6 +13,9 @@ Public Class GatewayConfigData
         MyBase.New(0)
         Dim Datos As New DsConfigPasarelaPago
         Datos.Config_VisaPaylink.PrimaryKey = {Datos.Config_VisaPaylink.TerminalColumn}
+        ' The designer's key (Linea, Terminal) is dropped first: a key of the same columns would be
+        ' kept in its own order, and the lines are read by their leading key column, the terminal.
+        Datos.Config_VisaPayLink_HTTP_Lineas.Constraints.Clear()
         Datos.Config_VisaPayLink_HTTP_Lineas.PrimaryKey = {Datos.Config_VisaPayLink_HTTP_Lineas.TerminalColumn, Datos.Config_VisaPayLink_HTTP_Lineas.LineaColumn}
         EnlaceCabecera(Datos.Config_VisaPaylink)
         EnlaceLineas(1, Datos.Config_VisaPayLink_HTTP_Lineas)

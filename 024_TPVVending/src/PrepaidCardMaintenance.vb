@@ -13,6 +13,10 @@ Public Class PrepaidCardMaintenance
     Public Sub New(ByVal ConMovimientos As Boolean)
         MyBase.New(0)
         Dim Ds As New DsTarjetasPrepago
+        ' The designer's keys (Numero, Tipo...) are dropped first: a key of the same columns would be
+        ' kept in its own order, and the callers give the card's kind first.
+        Ds.TarjetasPrepago_Movimientos.Constraints.Clear()
+        Ds.TarjetasPrepago.Constraints.Clear()
         Ds.TarjetasPrepago.PrimaryKey = {Ds.TarjetasPrepago.TipoColumn, Ds.TarjetasPrepago.NumeroColumn}
         EnlaceCabecera(Ds.TarjetasPrepago)
         If ConMovimientos Then

@@ -28,7 +28,7 @@ Public Class TPVVendingTests
     End Function
 
     <Fact>
-    Public Sub UnPedidoConUnPackYUnSuplementoSeTotalizaAlPrecioDelModo()
+    Public Sub UnPedidoConUnPackYUnSuplementoSeTotalizaYSePagaConTarjetaEnLaPasarelaDelTerminal()
         Dim Pantalla As New DsComandas
         Dim Pedido As New PrepaidCardSaleProcessor(New VendingTerminal(1), Pantalla)
         Dim Mensaje As String = ""
@@ -56,10 +56,37 @@ Public Class TPVVendingTests
         Assert.Equal(New List(Of CapaUtil.IModificadorLinea.enumBotonesOpciones) From {CapaUtil.IModificadorLinea.enumBotonesOpciones.UnidadesIncrementar, CapaUtil.IModificadorLinea.enumBotonesOpciones.UnidadesDecrementar, CapaUtil.IModificadorLinea.enumBotonesOpciones.Anular, CapaUtil.IModificadorLinea.enumBotonesOpciones.Edicion},
                      Pedido.ConfigurarVisibilidad(Pack))
 
-        ' Removing the pack takes its supplement with it.
-        Pedido.BorrarLinea(Pack)
-        Assert.Equal(1.2D, Pedido.Cabecera.Total_Con_Propina)
-        Assert.Empty(Pantalla.Comandas_Suplementos.Select())
+        ' Paid by card through the terminal's gateway line (type 28: the card reader's payment app,
+        ' its stand-in at the line's address); an order emptied to 0 is refused there.
+        Using App As New GlobalPaymentsAppStandIn.GlobalPaymentsApp(PuertoLibre())
+            Dim Ta As New CapaUtil.zTableAdapter
+            Dim n As Integer
+            Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Config_VisaPayLink_HTTP_Lineas WHERE Terminal = 24"))
+            Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Config_VisaPaylink WHERE Terminal = 24"))
+            Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Config_VisaPaylink (Terminal) VALUES (24)"))
+            Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Config_VisaPayLink_HTTP_Lineas (Terminal, Linea, Tipo, Servidor, Descripcion, Activo, ReciboClienteTipoImp, ReciboEstablecimientoTipoImp) " &
+                                               $"VALUES (24, 1, 28, '{App.Server}', 'DATAFONO', 1, 0, 0)"))
+            Dim Pagos As New VendingPaymentEvents(24)
+            Dim Pago As z.ActionResult = Pagos.Establecer_FormasPago2("T24-1", Pedido.Cabecera.Total_Con_Propina)
+            Assert.Equal(z.ActionStatus.Ok, Pago.Status)
+            Assert.NotEmpty(Pago.Result)
+
+            ' Removing the pack takes its supplement with it; an empty order pays nothing.
+            Pedido.BorrarLinea(Pack)
+            Assert.Equal(1.2D, Pedido.Cabecera.Total_Con_Propina)
+            Assert.Empty(Pantalla.Comandas_Suplementos.Select())
+            Pedido.DecrementarUnidades(Pantalla.Comandas_Lineas.Select()(0))
+            Assert.Equal(0D, Pedido.Cabecera.Total_Con_Propina)
+            Assert.Equal(z.ActionStatus.Cancel, Pagos.Establecer_FormasPago2("T24-2", Pedido.Cabecera.Total_Con_Propina).Status)
+        End Using
     End Sub
+
+    Private Shared Function PuertoLibre() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim puerto As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Return puerto
+    End Function
 
 End Class
