@@ -10083,6 +10083,7 @@ CREATE TABLE [dbo].[Config_Vending] (
     [Color_Botones_PantallaPrincipal_Pulsado] int NULL,
     [Color_Botones_PantallaPrincipal_Borde] int NULL,
     [Articulos_Con_Borde] bit NULL,
+    [VistaVending_SoloUnaColumna] bit NULL,
     [Departamentos_Con_Borde] bit NULL,
     [Color_Fondo_Boton_Siguiente_Dep] int NULL,
     [Color_Borde_Boton_Siguiente_Dep] int NULL,
@@ -10754,6 +10755,18 @@ CREATE TABLE [dbo].[Zonas_Facturacion] (
 )
 GO
 
+
+-- The ticket (1), optional (2) and receipt (3) printers and designs of each terminal's series (vending terminal).
+CREATE VIEW [dbo].[VistaImpresorasYDidenyosPorSerieYTerminal] AS
+SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 1 AS ImpNormalOpcionalComprobante, TS.Impresora AS CodImpresora, S.Diseno_Facturas AS Disenyo
+FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
+UNION ALL
+SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 2, TS.ImpresoraOpcional, S.Diseno_Facturas_Opcional
+FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
+UNION ALL
+SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 3, TS.ImpresoraComprobante, S.Diseno_Comprobantes
+FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
+GO
 
 -- Size and colour stock per warehouse with the article's limits, family, department and barcode,
 -- read by the TyC replenishment listing (StockSummaryBuilder.BuildReplenishmentTable).

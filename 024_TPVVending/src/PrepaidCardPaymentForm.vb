@@ -27,6 +27,49 @@ Partial Public Class PrepaidCardPaymentForm
     Private Attempts As Integer
 
     Public ReadOnly Property IsReady As Boolean
+    Private CurrentMode As PaymentTypeCode.Mode
+    Private ReadOnly CardReader As New PrepaidCardTrack
+
+    ''' <summary>
+    ''' Asks for the customer's prepaid card to pay Importe; the card is read as the reader types
+    ''' it (ExpectedLength characters, or up to Enter) and checked. Returns the card, or Nothing
+    ''' when it was refused, its balance is short or the time ran out.
+    ''' </summary>
+    Public Function Mostrar_Leer_Tarjeta_Prepago_Y_Saldo(ByVal TerminalVenta As VendingTerminal, ByVal TiempoLectura As TimeSpan, ByVal CodigoLocal As String,
+                                                         ByVal Cobro As PaymentTypeCode.ConPagosEnTarjetas, ByVal Importe As Decimal) As CapaDatos.DsTarjetasPrepago.TarjetasPrepagoRow
+        Terminal = TerminalVenta
+        AmountDue = Importe
+        CurrentMode = PaymentTypeCode.Mode.Sale
+        CardReader.LocalCode = CodigoLocal
+        SelectedCard = Nothing
+        Entered = ""
+        KeyPreview = True
+        If PollTimer Is Nothing Then PollTimer = New Timer
+        If TiempoLectura.TotalMilliseconds > 0 Then
+            PollTimer.Interval = CInt(TiempoLectura.TotalMilliseconds)
+            PollTimer.Start()
+        End If
+        ShowDialog()
+        PollTimer.Stop()
+        Return SelectedCard
+    End Function
+
+    Private Sub PollTimer_Tick(sender As Object, e As EventArgs) Handles PollTimer.Tick
+        PollTimer.Stop()
+        Close()
+    End Sub
+
+    Private Sub PrepaidCardPaymentForm_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+        If e.KeyChar = ControlChars.Cr OrElse Entered.Length + 1 >= ExpectedLength Then
+            If e.KeyChar <> ControlChars.Cr Then Entered &= e.KeyChar
+            LastRead = Entered
+            Entered = ""
+            ProcessCard(LastRead)
+        Else
+            Entered &= e.KeyChar
+        End If
+        e.Handled = True
+    End Sub
 
     ''' <summary>
     ''' Validates a read card. On success it stores the card in SelectedCard and closes the form.
@@ -124,7 +167,7 @@ Partial Public Class PrepaidCardPaymentForm
                 Balance = 0
                 ' An unknown card is created only outside Sale mode and only for personal cards.
                 ' It starts with state 0, no expiry, and zero balance and totals.
-                If CurrentMode <> PaymentTypeCode.Mode.Sale AndAlso CardReader.CardKind = PrepaidCardMaintenance.CardKind.Personal Then
+                If CurrentMode <> PaymentTypeCode.Mode.Sale AndAlso CardReader.CardKind = CapaDatosProcesos.CardPaymentService.CardTransactionState.TC Then
                     Dim Maintenance As New PrepaidCardMaintenance(False)
                     Maintenance.Nuevo(New Object() {1, CardReader.Number})
                     Maintenance.CurrentRow.Estado = 0

@@ -46,11 +46,11 @@ Public Class VendingOrderForm
             If clsGestorPrincipalDLL.Tpv.VistaVending_SoloUnaColumna Then
                 Me.MainLayout.ColumnStyles(2).Width = 0
             End If
-            ContCL = New VendingContainers(clsGestorPrincipalDLL.Cliente, clsGestorPrincipalDLL.ParamUsuarioCCD.TipoPrecio, clsGestorPrincipalDLL.Tpv, Me.DepartmentsPanel, Me.PlusPanel)
+            ContCL = New VendingContainers(clsGestorPrincipalDLL.Cliente, clsGestorPrincipalDLL.Cliente.Tipo_Precio, clsGestorPrincipalDLL.Tpv, Me.DepartmentsPanel, Me.PlusPanel)
             ContCL.EstablecerEmisorMensajes(GestorEventos)
 
             Dim MensajeError As String = ""
-            GestorEventos.InicializarVariables(ModTiposTpv.TiposComanda.Venta, 0, 0, System.Convert.ToInt32(clsGestorPrincipalDLL.Cliente.Terminal), clsGestorPrincipalDLL.FechaDocumento, clsGestorPrincipalDLL.NumeroZ, clsGestorPrincipalDLL.ClientesCCD_VentasTPV.Iva_Incluido, MensajeError)
+            GestorEventos.InicializarVariables(ModTiposTpv.TiposComanda.Venta, 0, 0, System.Convert.ToInt32(clsGestorPrincipalDLL.Cliente.Terminal), clsGestorPrincipalDLL.WorkDate, clsGestorPrincipalDLL.NumeroZ, clsGestorPrincipalDLL.SerieVenta.Iva_Incluido, MensajeError)
 
             GestorEventos.EstablecerCuentaAbierta(Valor)
 
@@ -66,8 +66,8 @@ Public Class VendingOrderForm
             ' Only the Minute and Second parts of TiempoParaCancelarComanda are used, so an hour
             ' part is dropped; 00:02:30 gives 150000 ms.
             Dim TiempoCancelar As New TimeSpan(0, clsGestorPrincipalDLL.Cliente.TiempoParaCancelarComanda.Minute, clsGestorPrincipalDLL.Cliente.TiempoParaCancelarComanda.Second)
-            Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta = New FormTimerController(Me, CInt(TiempoCancelar.TotalMilliseconds))
-            Me.AvisarXSesionInactiva = Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.IsActive
+            Me.clsGestorPrincipalDLL.ControladorTemporizador = New FormTimerController(Me, CInt(TiempoCancelar.TotalMilliseconds))
+            Me.AvisarXSesionInactiva = Me.clsGestorPrincipalDLL.ControladorTemporizador.IsActive
 
             Me.ds_Comanda_Lineas = Me.OrdersDataSet.Comandas_Lineas
 
@@ -171,7 +171,33 @@ Public Class VendingOrderForm
         ' lives exactly as long as the dialog and is disposed after it.
         Me.ShowDialog()
 
-        Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.Dispose()
+        Me.clsGestorPrincipalDLL.ControladorTemporizador.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The screen's buttons: pay (checkout), erase (the order is emptied) and exit (the order is
+    ''' left).
+    ''' </summary>
+    Private Sub AplicarConfiguracion()
+        AddHandler Me.PayButton.Click, AddressOf BotonSalir_Click
+        AddHandler Me.EraseButton.Click, Sub() Me.GestorEventos.ClearOrder()
+        AddHandler Me.ExitButton.Click, Sub() Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The order's lines in the grid.
+    ''' </summary>
+    Private Sub cargar_DS_Introducir_Comanda()
+        Me.LinesBindingSource.DataSource = Me.OrdersDataSet
+        Me.LinesBindingSource.DataMember = Me.OrdersDataSet.Comandas_Lineas.TableName
+    End Sub
+
+    ''' <summary>
+    ''' The order's total on the total label.
+    ''' </summary>
+    Private Sub cargar_DS_Introducir_Comanda2()
+        Me.TotalsBindingSource.DataSource = Me.OrdersDataSet
+        Me.TotalsBindingSource.DataMember = Me.OrdersDataSet.Comandas_Cabecera.TableName
     End Sub
 
     ''' <summary>
@@ -221,7 +247,7 @@ Public Class VendingOrderForm
 
         ' With a zero total and the coin acceptor active, method selection is skipped and the sale
         ' goes straight to cash.
-        If Me.GestorEventos.ComandaCabecera.Total_Con_Propina = 0 And DemoSettings.AceptorMoneda.Activo Then
+        If Me.GestorEventos.Cabecera.Total_Con_Propina = 0 And CapaDatosProcesos.AppConfig.AceptorMoneda.Activo Then
 
             FormaPagoElegida = PaymentRoute.OperationMode.Contado
 
@@ -229,7 +255,7 @@ Public Class VendingOrderForm
             ' The question is asked only when HabilitarOkSinPagoYTicket is active; the second
             ' button is the default, and Yes routes the order to counter payment without the
             ' method form.
-            Dim Yes As Boolean = DemoSettings.HabilitarOkSinPagoYTicket.Activo AndAlso zInterCU.MessageBoxQuestion(MessageResources.GetText(1000), MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.Yes
+            Dim Yes As Boolean = CapaDatosProcesos.AppConfig.HabilitarOkSinPagoYTicket.Activo AndAlso zInterCU.MessageBoxQuestion(MessageResources.GetText(1000), MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.Yes
 
             If Yes Then
 
@@ -249,7 +275,7 @@ Public Class VendingOrderForm
         Dim NumMaxDocsDemo As Integer = 75
 
         ' In demo mode, checkout is refused once the current Z number is above the cap.
-        If DemoLicense.IsDemo() AndAlso DocumentNumbering.NumeroZActual() > NumMaxDocsDemo Then
+        If DemoLicense.IsDemo() AndAlso Me.clsGestorPrincipalDLL.NumeroZ > NumMaxDocsDemo Then
 
             zInterCU.MessageBoxOk(String.Format("EN VERSIÓN DEMOSTRACIÓN NO ES POSIBLE HACER MÁS DE {0} DOCUMENTOS", NumMaxDocsDemo), zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
@@ -267,11 +293,12 @@ Public Class VendingOrderForm
             Dim IdDoc As Decimal = 0
             Dim FechaDoc As Date = Date.Today
 
-            DocumentNumbering.GetNumero_DocumentoCabecera_NumerarSiHaceFalta(Me.clsGestorPrincipalDLL.Empresa, IdDoc, FechaDoc)
+            CapaDatosProcesos.DocumentoVenta.ObtenerUltimoNumero(Me.clsGestorPrincipalDLL.Serie, IdDoc, FechaDoc)
 
             ' If the number cannot be obtained, the customer is told to ask the staff and the
             ' order screen comes back untouched.
-            If Not DocumentNumberService.GetNumero_DocumentoCabecera(Me.clsGestorPrincipalDLL.Empresa, Docu_ID, ErrorStr, IdDoc, False) Then
+            CapaDatosProcesos.DocumentoVenta.ReservarNumero(Me.clsGestorPrincipalDLL.Serie, Docu_ID)
+            If Docu_ID <= IdDoc Then
                 Dim Formulario_ As TimedMessageForm
 
                 Formulario_ = New TimedMessageForm(Me.clsGestorPrincipalDLL.Idioma, 30)
@@ -304,7 +331,7 @@ Public Class VendingOrderForm
             Case PaymentRoute.OperationMode.Contado
 
                 CerrarYPagar_AlMostrarPagos = 1
-                DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_PagoEfectivo(Me.GestorEventos.ComandaCabecera.Total_Con_Propina)
+                DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_PagoEfectivo(Me.GestorEventos.Cabecera.Total_Con_Propina)
 
             Case PaymentRoute.OperationMode.Tarjeta
 
@@ -331,18 +358,18 @@ Public Class VendingOrderForm
 
                     CerrarYPagar_AlMostrarPagos = System.Convert.ToInt32(ConfigCliente.FormaPago_Tarjeta)
 
-                    Dim Metodo_TarjetaFiel As String = DocumentNumbering.sCreaStrParaNumeroDoc(Me.clsGestorPrincipalDLL.Empresa, ImporteEfectivo)
+                    Dim Metodo_TarjetaFiel As String = CapaDatosProcesos.DocumentoVenta.NumeroDocumento(Me.clsGestorPrincipalDLL.Serie, ImporteEfectivo)
 
                     ' CancelarComandoOculto and ActualizarComandoOculto bracket the card payment
                     ' call; the prepaid branch pairs them the same way around the card read, and
                     ' they must stay paired.
-                    Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.CancelarComandoOculto()
+                    Me.clsGestorPrincipalDLL.ControladorTemporizador.CancelarComandoOculto()
 
-                    DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_FormasPago2(Metodo_TarjetaFiel, Me.GestorEventos.ComandaCabecera.Total_Con_Propina)
+                    DatosForm = Me.clsGestorPrincipalDLL.EventosTpv.Establecer_FormasPago2(Metodo_TarjetaFiel, Me.GestorEventos.Cabecera.Total_Con_Propina)
 
                     Application.DoEvents()
 
-                    Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.ActualizarComandoOculto()
+                    Me.clsGestorPrincipalDLL.ControladorTemporizador.ActualizarComandoOculto()
 
                     XmlPagosTarjeta = DatosForm.Result
 
@@ -365,9 +392,9 @@ Public Class VendingOrderForm
 
             Case PaymentRoute.OperationMode.TarjetaPrepago
 
-                Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.CancelarComandoOculto()
+                Me.clsGestorPrincipalDLL.ControladorTemporizador.CancelarComandoOculto()
 
-                Dim sCodigo_Local As String = LocalCodeService.Formatear(Me.clsGestorPrincipalDLL.GestorParametros.Codigo_Local)
+                Dim sCodigo_Local As String = CStr(Me.clsGestorPrincipalDLL.Configuracion.TerminalSettings.Codigo_Local)
 
                 Using FormLeerTarjeta As New PrepaidCardPaymentForm
 
@@ -375,9 +402,9 @@ Public Class VendingOrderForm
                     ' timeout.
                     Dim TiempoLectura As New System.TimeSpan(0, Me.clsGestorPrincipalDLL.Cliente.TiempoParaCancelarComanda.Minute, Me.clsGestorPrincipalDLL.Cliente.TiempoParaCancelarComanda.Second)
 
-                    Tarjeta = FormLeerTarjeta.Mostrar_Leer_Tarjeta_Prepago_Y_Saldo(Me.clsGestorPrincipalDLL, TiempoLectura, sCodigo_Local, PaymentTypeCode.ConPagosEnTarjetas.AlGuardar, Me.GestorEventos.ComandaCabecera.Total_Con_Propina)
+                    Tarjeta = FormLeerTarjeta.Mostrar_Leer_Tarjeta_Prepago_Y_Saldo(Me.clsGestorPrincipalDLL, TiempoLectura, sCodigo_Local, PaymentTypeCode.ConPagosEnTarjetas.AlGuardar, Me.GestorEventos.Cabecera.Total_Con_Propina)
 
-                    Me.clsGestorPrincipalDLL.GestorTiempoCancelarCuenta.ActualizarComandoOculto()
+                    Me.clsGestorPrincipalDLL.ControladorTemporizador.ActualizarComandoOculto()
 
                     ' No card row returned means the read did not complete; the customer goes back
                     ' to the order.
@@ -435,7 +462,7 @@ Public Class VendingOrderForm
             Formu_.Show()
 
             ' A new transaction reference is set before each save.
-            Me.GestorEventos.EstablecerNumeroDeReferencia_TransaccionEnTienda(TransactionReference.NewReference())
+            Me.GestorEventos.EstablecerNumeroDeReferencia_TransaccionEnTienda(Guid.NewGuid().ToString("N"))
 
             Dim ResultadoGuardar As String
 
