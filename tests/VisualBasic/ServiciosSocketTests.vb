@@ -10,14 +10,12 @@ Imports BrabeRo.WebLink_Comandos_InOut
 ' reached through 046's client.
 Public Class ServiciosSocketTests
 
-    Shared Sub New()
-        If zClsAplicacion.ConexionActiva Is Nothing Then
-            Dim ds As New DsConexionesRemotas()
-            Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
-            Dim conexion As New zClsAplicacion.ConexBdp(fila)
-            conexion.BaseDatosConexion = "TpvNet"
-            GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
-        End If
+    Public Sub New()
+        Dim ds As New DsConexionesRemotas()
+        Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+        Dim conexion As New zClsAplicacion.ConexBdp(fila)
+        conexion.BaseDatosConexion = "TpvNet"
+        GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
     End Sub
 
     Private Shared Function PuertoLibre() As Integer

@@ -7,14 +7,12 @@ Public Class TPVVendingTests
 
     ' The order keeps a table adapter on the active connection, which the program's start
     ' (RuntimeState.Iniciar, through zClsAplicacion.InicializarConexion) sets: here the SQL stand-in's.
-    Shared Sub New()
-        If CapaUtil.zClsAplicacion.ConexionActiva Is Nothing Then
-            Dim ds As New CapaUtil.DsConexionesRemotas()
-            Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
-            Dim conexion As New CapaUtil.zClsAplicacion.ConexBdp(fila)
-            conexion.BaseDatosConexion = "TpvNet"
-            GetType(CapaUtil.zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
-        End If
+    Public Sub New()
+        Dim ds As New CapaUtil.DsConexionesRemotas()
+        Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+        Dim conexion As New CapaUtil.zClsAplicacion.ConexBdp(fila)
+        conexion.BaseDatosConexion = "TpvNet"
+        GetType(CapaUtil.zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
     End Sub
 
     Private Shared Function Articulo(ByVal Tabla As DsArticulosTPVVending.VistaVendingArticulosPerfilDataTable, ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal PVP1 As Decimal, ByVal PVP2 As Decimal) As DsArticulosTPVVending.VistaVendingArticulosPerfilRow
