@@ -1414,7 +1414,7 @@ CREATE TABLE [dbo].[Caja_Arqueo] (
     [Empleado_Cierre_T5] decimal(6, 0) NULL,
     [ActualizadoBI] bit NULL,
     [ActualizadoGstock] bit NULL,
-    CONSTRAINT [PK_Caja_Arqueo] PRIMARY KEY ([Fecha], [Terminal])
+    CONSTRAINT [PK_Caja_Arqueo] PRIMARY KEY ([Terminal], [Fecha])
 )
 GO
 
@@ -1459,7 +1459,7 @@ CREATE TABLE [dbo].[Caja_DesgloseMoneda] (
     [Importe16] decimal(18, 2) NULL,
     [Importe17] decimal(18, 2) NULL,
     [Importe18] decimal(18, 2) NULL,
-    CONSTRAINT [PK_Caja_DesgloseMoneda] PRIMARY KEY ([Fecha], [Linea], [Terminal])
+    CONSTRAINT [PK_Caja_DesgloseMoneda] PRIMARY KEY ([Terminal], [Fecha], [Linea])
 )
 GO
 
@@ -1479,7 +1479,7 @@ CREATE TABLE [dbo].[Caja_Lineas] (
     [Num_Impresiones] decimal(2, 0) NULL,
     [Empleado] decimal(6, 0) NULL,
     [CRC] int NULL,
-    CONSTRAINT [PK_Caja_Lineas] PRIMARY KEY ([Fecha], [Linea], [Terminal])
+    CONSTRAINT [PK_Caja_Lineas] PRIMARY KEY ([Terminal], [Fecha], [Linea])
 )
 GO
 
@@ -1490,7 +1490,7 @@ CREATE TABLE [dbo].[Caja_LineasArqueo] (
     [Turno] decimal(1, 0) NULL,
     [FormaPago] decimal(2, 0) NULL,
     [Importe] decimal(14, 5) NULL,
-    CONSTRAINT [PK_Caja_LineasArqueo] PRIMARY KEY ([Fecha], [Linea], [Terminal])
+    CONSTRAINT [PK_Caja_LineasArqueo] PRIMARY KEY ([Terminal], [Fecha], [Linea])
 )
 GO
 
@@ -1513,7 +1513,7 @@ CREATE TABLE [dbo].[Caja_SubLineas] (
     [SerieTpv] varchar(255) NULL,
     [NumeroDoc] decimal(8, 0) NULL,
     [Num_Documento] varchar(255) NULL,
-    CONSTRAINT [PK_Caja_SubLineas] PRIMARY KEY ([Fecha], [Linea], [SubLinea], [Terminal])
+    CONSTRAINT [PK_Caja_SubLineas] PRIMARY KEY ([Terminal], [Fecha], [Linea], [SubLinea])
 )
 GO
 
@@ -8421,7 +8421,7 @@ CREATE TABLE [dbo].[Terminales] (
     [Vending_HoraCierreAutomatico] nvarchar(255) NULL,
     [Perfil_SuTurno] nvarchar(255) NULL,
     [Diseno_Encargos] nvarchar(255) NULL,
-    [Esperar_Avisos_Autocomanda] nvarchar(255) NULL,
+    [Esperar_Avisos_Jalsavelnda] nvarchar(255) NULL,
     [Diseno_Avisos_Cocina] nvarchar(255) NULL,
     [Enviar_Datos_Comunicaciones_Cierre_Turno] nvarchar(255) NULL,
     [Enviar_Datos_Red_Cierre_Turno] nvarchar(255) NULL,

@@ -1398,7 +1398,7 @@ Partial Public Class DsCaja
             MyBase.Columns.Add(Me.columnEmpleado)
             Me.columnCRC = New Global.System.Data.DataColumn("CRC", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCRC)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha, Me.columnLinea, Me.columnTerminal}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTerminal, Me.columnFecha, Me.columnLinea}, true))
             Me.columnFecha.AllowDBNull = false
             Me.columnLinea.AllowDBNull = false
             Me.columnTerminal.AllowDBNull = false
@@ -1957,7 +1957,7 @@ Partial Public Class DsCaja
             MyBase.Columns.Add(Me.columnNumeroDoc)
             Me.columnNum_Documento = New Global.System.Data.DataColumn("Num_Documento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNum_Documento)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha, Me.columnLinea, Me.columnSubLinea, Me.columnTerminal}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTerminal, Me.columnFecha, Me.columnLinea, Me.columnSubLinea}, true))
             Me.columnFecha.AllowDBNull = false
             Me.columnLinea.AllowDBNull = false
             Me.columnSubLinea.AllowDBNull = false

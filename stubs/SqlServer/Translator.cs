@@ -64,6 +64,15 @@ namespace SqlServerStandIn
                         : u == "@@ERROR" ? new Tok(TK.Num, "0") : u == "@@VERSION" ? new Tok(TK.Str, "Microsoft SQL Server (stand-in on SQLite)") : new Tok(TK.Num, "0");
                     continue;
                 }
+                // A date literal compared with a column ('20260305', '2026-03-05 13:30') takes the
+                // form the stand-in stores dates in, as SQL Server converts it to datetime.
+                if (x.K == TK.Str && k > 0 && (t[k - 1].K == TK.Op && t[k - 1].T != "+" && t[k - 1].T != "-" || t[k - 1].Is("BETWEEN") || t[k - 1].Is("AND")))
+                {
+                    DateTime d;
+                    if (DateTime.TryParseExact(x.T.Trim(), DateLiterals, CultureInfo.InvariantCulture, DateTimeStyles.None, out d) && d.Year >= 1753)
+                        t[k] = new Tok(TK.Str, ColType.DateText(d));
+                    continue;
+                }
                 if (x.K != TK.Word || !call) continue;
                 switch (x.U)
                 {
@@ -133,6 +142,7 @@ namespace SqlServerStandIn
         }
 
         static Tok W(string s) => new Tok(TK.Word, s);
+        static readonly string[] DateLiterals = { "yyyyMMdd", "yyyyMMdd HH:mm:ss", "yyyyMMdd HH:mm:ss.FFF", "yyyyMMdd HH:mm", "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm:ss.FFF", "yyyy-MM-ddTHH:mm:ss", "yyyy-MM-dd HH:mm" };
 
         public static int Match(List<Tok> t, int open)
         {

@@ -1,0 +1,317 @@
+Imports CapaDatosProcesos
+Imports CapaUtil
+Imports Xunit
+
+' 008 CapaDatosProcesos: the jobs its screens call on the database (the SQL Server stand-in that
+' .ci/run starts): a sale collected in two tenders, the day's cash from its sales, a listing, an
+' article import from a file, and a mistake the code itself refuses.
+Public Class CapaDatosProcesos2Tests
+
+    Private Const Terminal As Integer = 57
+
+    ''' <summary>
+    ''' The active connection the program's start sets (zClsAplicacion.InicializarConexion), here to the
+    ''' back office's database on the stand-in (the start's own checks are not these jobs').
+    ''' </summary>
+    Private Shared Function Conectar() As zTableAdapter
+        Dim ds As New DsConexionesRemotas()
+        Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+        Dim conexion As New zClsAplicacion.ConexBdp(fila)
+        conexion.BaseDatosConexion = "TpvNet"
+        GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
+        Return New zTableAdapter
+    End Function
+
+    ''' <summary>
+    ''' Runs a job with the data layer's message boxes closed (a SQL error waits for a click); what
+    ''' comes back is the SQL error log the job left ("" none).
+    ''' </summary>
+    Private Shared Function ConAvisos(a As Action) As String
+        Dim log = zClsAplicacion.Rutas.Logs & "\SQLAdapter.log"
+        If IO.File.Exists(log) Then IO.File.Delete(log)
+        Using t As New System.Windows.Forms.Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().ToList()
+                                       If f.Modal Then f.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            a()
+            t.Stop()
+        End Using
+        Return If(IO.File.Exists(log), String.Join(vbLf, IO.File.ReadAllLines(log).Where(Function(l) l.Contains("Exception:") OrElse l.StartsWith("FROM") OrElse l.StartsWith("WHERE") OrElse l.StartsWith("ComandoSQL"))), "")
+    End Function
+
+    Private Shared Sub Ejecutar(Ta As zTableAdapter, ParamArray Sentencias() As String)
+        Dim n As Integer
+        For Each s In Sentencias
+            Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
+        Next
+    End Sub
+
+    ''' <summary>Cash (1) and card (2), the terminal's two payment methods.</summary>
+    Private Shared Sub FormasDePago(Ta As zTableAdapter)
+        Const Resto = ", Sumar_Importe_Aviso_Caja, Pagos_No_Acumulables, Recibo_Bancario, EmitirVencimientos_SinRecibos, Activar_Divisa_Gibraltar, UnaLibra_x_Euros_Gibraltar, Tipo_Pasarela_Web"
+        Const Ceros = ", 0, 0, 0, 0, 0, 0, 0"
+        Ejecutar(Ta, "DELETE FROM FormasDePago WHERE Codigo IN (1, 2)",
+                 "INSERT INTO FormasDePago (Codigo, Descripcion, Tipo_FP, FormaPago_Destino, Tipo_Pasarela, FP_SinCambio, NoAbrirCajon" & Resto & ") VALUES (1, 'EFECTIVO', 0, 0, 0, 0, 1" & Ceros & ")",
+                 "INSERT INTO FormasDePago (Codigo, Descripcion, Tipo_FP, FormaPago_Destino, Tipo_Pasarela, FP_SinCambio, NoAbrirCajon" & Resto & ") VALUES (2, 'TARJETA', 0, 0, 0, 1, 1" & Ceros & ")")
+    End Sub
+
+    ''' <summary>A saved sale of the terminal's day with its payments (method, amount).</summary>
+    Private Shared Function Venta(Numero As Decimal, Fecha As Date, Turno As Decimal, ParamArray Pagos() As Decimal) As DocumentoVenta
+        Dim Doc As New DocumentoVenta(False, False, False, False, False, False, False, True)
+        Doc.Nuevo("T1", Numero)
+        Doc.Cabecera.Serie = "T1"
+        Doc.Cabecera.Numero = Numero
+        Doc.Cabecera.Terminal = Terminal
+        Doc.Cabecera.Fecha = Fecha
+        Doc.Cabecera.Turno = Turno
+        Doc.Cabecera.Tipo = 1
+        For i = 0 To Pagos.Length - 1 Step 2
+            Dim Pago = CType(Doc.Lin(8).NewRow, CapaDatos.DsDocumentos.Documentos_PagosRow)
+            Pago.Serie = "T1"
+            Pago.Numero = Numero
+            Pago.Linea = i \ 2 + 1
+            Pago.Forma_Pago = Pagos(i)
+            Pago.Importe_Pago = Pagos(i + 1)
+            Pago.Pago_Aplazado = False
+            Pago.Estado = 0
+            Pago.Empleado = 7
+            Doc.Lin(8).Rows.Add(Pago)
+        Next
+        Return Doc
+    End Function
+
+    <Fact>
+    Public Sub LaCajaDelDiaSumaLosCobrosDeSusVentasPorFormaDePago()
+        Dim Ta = Conectar()
+        FormasDePago(Ta)
+        Dim Fecha = #3/5/2026#
+        Ejecutar(Ta, $"DELETE FROM Caja_Arqueo WHERE Terminal = {Terminal}", $"DELETE FROM Caja_Lineas WHERE Terminal = {Terminal}", $"DELETE FROM Caja_SubLineas WHERE Terminal = {Terminal}")
+
+        ' Three sales of the day as the till saves them: cash, cash and card, and a cash refund.
+        Dim LogSql As String = ConAvisos(Sub()
+        CashClosing.RegistrarDocumento(Venta(1, Fecha.AddHours(13), 1, 1, 12.5D))
+        CashClosing.RegistrarDocumento(Venta(2, Fecha.AddHours(14), 1, 1, 20D, 2, 30D))
+        CashClosing.RegistrarDocumento(Venta(3, Fecha.AddHours(21), 2, 1, -4D))
+                                                                 End Sub)
+        Assert.True(LogSql = "", LogSql)
+
+        ' The closing reads the day back and sums it by payment method.
+        Dim Cierre As New CashClosing(True, True, False, True)
+        Assert.True(Cierre.Leer(Terminal, Fecha))
+        Dim Formas() As Decimal = Nothing, Nombres() As String = Nothing, Importes() As Decimal = Nothing
+        Cierre.ysc(Formas, Nombres, Importes)
+        Assert.Equal(28.5D, Importes(1))
+        Assert.Equal("EFECTIVO", Nombres(1))
+        Assert.Equal(30D, Importes(2))
+        Assert.Equal("TARJETA", Nombres(2))
+
+        ' What came in and what went out of the sales of shift 1, and of the whole day.
+        Dim Entradas As Decimal = 0, Salidas As Decimal = 0
+        Cierre.SumarRangoFormasPago(1, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 1D, Entradas)
+        Cierre.SumarRangoFormasPago(0, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, False, 2D, Salidas)
+        Assert.Equal(62.5D, Entradas)
+        Assert.Equal(4D, Salidas)
+    End Sub
+
+    ''' <summary>An order line of Unidades of an article at Precio (VAT 10% included).</summary>
+    Private Shared Sub Linea(Pedido As Order2, Numero As Decimal, Articulo As Decimal, Unidades As Decimal, Precio As Decimal)
+        Dim L = CType(Pedido.Lin(Order2.Tabla.Lineas).NewRow, CapaDatos.DsComandas.Comandas_LineasRow)
+        L.Terminal = Terminal
+        L.Linea = Numero
+        Order2.InitializeLineRow(L)
+        L.PLU = Articulo
+        L.Unidades = Unidades
+        L.Precio = Precio
+        L.Codigo_IVA = 2
+        L.IVA = 10
+        Pedido.RegisterLine(L)
+    End Sub
+
+    <Fact>
+    Public Sub UnaVentaSeTotalizaYSeCobraEnDosFormasDePago()
+        Dim Ta = Conectar()
+        FormasDePago(Ta)
+        Ejecutar(Ta, $"DELETE FROM Terminales WHERE Codigo = '{Terminal}'",
+                 $"INSERT INTO Terminales (Codigo, Descripcion, Forma_Pago1, Forma_Pago2) VALUES ('{Terminal}', 'CAJA', '1', '2')")
+
+        ' The sale: two coffees and a sandwich, totalled with their VAT.
+        Dim Pedido As New Order2(True, False, False, False, False, False, False, False, True)
+        Pedido.mqf()
+        Pedido.Cabecera.Terminal = Terminal
+        Pedido.Cabecera.IVA_Incluido = True
+        Linea(Pedido, 1, 101, 2, 1.5D)
+        Linea(Pedido, 2, 102, 1, 4.7D)
+        Assert.Equal(7.7D, Pedido.Cabecera.Total_Con_Propina)
+        Assert.Equal(0.7D, Pedido.Cabecera.Importe_IVA1)
+        Assert.Equal(3D, Pedido.Cabecera.Total_Bultos)
+
+        ' The payment screen's request, as the till builds it for the order.
+        Dim Caja As PosTerminalConfig = Nothing
+        Dim Log As String = ConAvisos(Sub() Caja = New PosTerminalConfig(Terminal, Date.Today, Terminal, True))
+        Assert.True(Log = "", Log)
+        Assert.False(Caja.HasPendingSync, Caja.TerminalName)
+        Dim Peticion As New PaymentRequest With {.Order = Pedido, .Total = Pedido.Cabecera.Total_Con_Propina, .Balance = Pedido.PaidAmount,
+            ._ticket = Caja, ._session = New TerminalSeriesCatalog(Terminal),
+            .PaymentMethods = Caja.rlf(New ReportTotals.ReportTotalsDetail With {._isPrinted = True})}
+        Dim Cobro As New PaymentDistributor(Peticion)
+
+        ' 5 on the card, then 10 handed over in cash for the 2.70 left: 7.30 change.
+        Dim Tarjeta = Cobro.CalculatePayments(2, 5D)
+        Assert.True(Tarjeta.Single().IsPaid, Tarjeta.Single().Code)
+        Assert.Equal(2.7D, Cobro.ImportePendiente())
+        Dim Efectivo = Cobro.CalculatePayments(1, 10D)
+        Assert.True(Efectivo.Single().IsPaid, Efectivo.Single().Code)
+        Assert.Equal(2.7D, Efectivo.Single().Discount)
+        Assert.Equal(7.3D, Efectivo.Single().Change)
+        Assert.Equal(0D, Cobro.ImportePendiente())
+
+        ' Paid: the two payments go into the order, and it counts as paid.
+        Assert.True(Cobro.ConfirmarPagos())
+        Dim Pagos = Pedido.Lin(Order2.Tabla.Pagos).Select("", "Linea").Cast(Of CapaDatos.DsComandas.Comandas_PagosRow)().ToList()
+        Assert.Equal({2D, 1D}, Pagos.Select(Function(p) p.Forma_Pago).ToArray())
+        Assert.Equal({5D, 2.7D}, Pagos.Select(Function(p) p.Importe).ToArray())
+        Assert.Equal(10D, Pagos(1).Entregado)
+        Assert.Equal(7.7D, Pedido.PaidAmount)
+    End Sub
+
+    <Fact>
+    Public Sub ElListadoDeFormasDePagoSumaLosCobrosDeCadaDia()
+        Dim Ta = Conectar()
+        FormasDePago(Ta)
+        Ejecutar(Ta, "DELETE FROM Terminales WHERE Codigo IN ('57', '58')", "DELETE FROM Documentos_Pagos WHERE Serie = 'L1'", "DELETE FROM Documentos_Cabecera WHERE Serie = 'L1'")
+        ' Three sales of terminal 57 over two days, and one of another terminal the listing leaves out.
+        For Each v In {(1, 57, "2026-03-05 00:00:00.000"), (2, 57, "2026-03-05 00:00:00.000"), (3, 57, "2026-03-06 00:00:00.000"), (4, 58, "2026-03-05 00:00:00.000")}
+            Ejecutar(Ta, $"INSERT INTO Documentos_Cabecera (Serie, Numero, Tipo, Terminal, Fecha, Turno) VALUES ('L1', {v.Item1}, 1, {v.Item2}, '{v.Item3}', 1)")
+        Next
+        For Each p In {(1, 1, 1, 10.5D, "2026-03-05 00:00:00.000"), (2, 1, 1, 4D, "2026-03-05 00:00:00.000"), (2, 2, 2, 20D, "2026-03-05 00:00:00.000"), (3, 1, 2, 7.25D, "2026-03-06 00:00:00.000"), (4, 1, 1, 99D, "2026-03-05 00:00:00.000")}
+            Ejecutar(Ta, $"INSERT INTO Documentos_Pagos (Serie, Numero, Linea, Forma_Pago, Importe_Pago, Fecha_Pago, Pago_Aplazado, Estado) VALUES ('L1', {p.Item1}, {p.Item2}, {p.Item3}, {p.Item4.ToString(Globalization.CultureInfo.InvariantCulture)}, '{p.Item5}', 0, 0)")
+        Next
+
+        ' The listing as the listings screen makes it, for terminal 57 in March, every shift.
+        Using Listado = ReportFactory.CreateReport(ReportFactory.ReportKind.Kind1065)
+            Listado.AsignarParametro("TerminalInicial", 57D)
+            Listado.AsignarParametro("TerminalFinal", 57D)
+            Listado.AsignarParametro("FechaInicial", #3/1/2026#)
+            Listado.AsignarParametro("FechaFinal", #3/31/2026#)
+            Listado.AsignarParametro("Turno", "T")
+            Dim Log As String = ConAvisos(Sub() Listado.ImprimirSinVisualizar())
+            Assert.True(Log = "", Log)
+
+            ' One row a day; the methods are its columns (cash first, then card) with their names.
+            Dim Filas = Listado.DatosListado(0).Datos.Select("", "Fecha")
+            Assert.Equal(2, Filas.Length)
+            Assert.Equal("EFECTIVO", Listado.Parametro("v1"))
+            Assert.Equal("TARJETA", Listado.Parametro("v2"))
+            Assert.Equal({#3/5/2026#, 14.5D, 20D}, {Filas(0)("Fecha"), Filas(0)("Numerico1"), Filas(0)("Numerico2")})
+            Assert.Equal({#3/6/2026#, 0D, 7.25D}, {Filas(1)("Fecha"), Filas(1)("Numerico1"), Filas(1)("Numerico2")})
+        End Using
+    End Sub
+
+    ''' <summary>The import settings of the articles file (short layout, ";"), as its screen keeps them.</summary>
+    Private Shared Function Importacion(Fichero As String, Rapport As String) As CapaDatos.DsImportaciones.DTImportRow
+        Dim Ds As New CapaDatos.DsImportaciones
+        Dim R = Ds.DTImport.NewDTImportRow()
+        Rellenar(R)
+        R.Codigo = 1
+        R.FicheroArticulos = Fichero
+        R.FicheroRapport = Rapport
+        R.Rapport = True
+        R.TipoArticulos = 1
+        R.Separador = ";"
+        R.ArtCrearIVAC = False
+        R.ArtCrearIVAV = False
+        R.ArtCrearProveedor = False
+        R.ArtCrearFamilia = False
+        R.ArtCrearSubfamilia = False
+        R.ArtCrearDepartamento = False
+        R.ArtCrearDescrAbrev = True
+        R.ArtCrearDescrGraf = False
+        R.ArtInventariable = True
+        R.ArtArticuloTPV = True
+        R.ArtPrecioModif = False
+        R.ArtVendible = True
+        Ds.DTImport.AddDTImportRow(R)
+        Return R
+    End Function
+
+    ''' <summary>Every field of a new row at its empty value (0, "", False, the minimum date).</summary>
+    Private Shared Sub Rellenar(R As DataRow)
+        For Each c As DataColumn In R.Table.Columns
+            If c.DataType Is GetType(String) Then
+                R(c) = ""
+            ElseIf c.DataType Is GetType(Boolean) Then
+                R(c) = False
+            ElseIf c.DataType Is GetType(Date) Then
+                R(c) = zSQL.FechaMinima
+            ElseIf c.DataType.IsValueType Then
+                R(c) = Convert.ChangeType(0, c.DataType)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>The back office's general parameters (Codigo 1), no traceability or serial numbers.</summary>
+    Private Shared Sub ParametrosGenerales(Ta As zTableAdapter)
+        Ejecutar(Ta, "DELETE FROM ParamGenerales")
+        Dim Tabla As New CapaDatos.DsParamGenerales.ParamGeneralesDataTable
+        Dim R = Tabla.NewParamGeneralesRow()
+        Rellenar(R)
+        R.Codigo = 1
+        Tabla.AddParamGeneralesRow(R)
+        Assert.Equal(1, New CapaDatos.DsParamGeneralesTableAdapters.ParamGeneralesTableAdapter().Update(Tabla))
+    End Sub
+
+    Private Shared Sub IvaYDepartamento(Ta As zTableAdapter)
+        ParametrosGenerales(Ta)
+        Ejecutar(Ta, "DELETE FROM Iva WHERE Codigo = 2", "INSERT INTO Iva (Codigo, Iva, Recargo) VALUES (2, 10, 0)",
+                 "DELETE FROM Departamentos WHERE Codigo = 1", "INSERT INTO Departamentos (Codigo, Descripcion) VALUES (1, 'BEBIDAS')")
+    End Sub
+
+    <Fact>
+    Public Sub UnFicheroDeArticulosDaDeAltaSusArticulosYSoloSobrescribeLosMarcados()
+        Dim Ta = Conectar()
+        IvaYDepartamento(Ta)
+        Ejecutar(Ta, "DELETE FROM Articulos_Coeficientes WHERE Codigo IN (90001, 90002)", "DELETE FROM Articulos WHERE Codigo IN (90001, 90002)",
+                 "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (90002, 'ZUMO', 2)")
+        Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "imp_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Carpeta)
+        Dim Fichero = IO.Path.Combine(Carpeta, "articulos.txt")
+        ' A new water; the juice already there, whose line does not ask to overwrite it.
+        IO.File.WriteAllText(Fichero, "90001;AGUA MINERAL;1;1;1,50;10;N" & vbCrLf & "90002;ZUMO NARANJA;1;1;3,20;10;N" & vbCrLf)
+
+        Dim Log As String = ConAvisos(Sub() ArticleImporter2.ImportArticles(Importacion(Fichero, IO.Path.Combine(Carpeta, "rapport.txt")), False))
+        Assert.True(Log = "", Log)
+
+        Dim Articulos As New DataTable
+        Ta.Fill(Articulos, "Codigo, Descripcion, PVP1, Codigo_IVA_Venta, Cod_Depto_Venta", "Articulos", "Codigo IN (90001, 90002)", "Codigo")
+        Assert.Equal(2, Articulos.Rows.Count)
+        Assert.Equal({"AGUA MINERAL", "1.5", "2", "1"}, {CStr(Articulos.Rows(0)("Descripcion")).Trim(), CDec(Articulos.Rows(0)("PVP1")).ToString("0.##", Globalization.CultureInfo.InvariantCulture),
+                     CDec(Articulos.Rows(0)("Codigo_IVA_Venta")).ToString(), CDec(Articulos.Rows(0)("Cod_Depto_Venta")).ToString()})
+        Assert.Equal("ZUMO", CStr(Articulos.Rows(1)("Descripcion")).Trim())
+        Assert.Equal(2D, CDec(Articulos.Rows(1)("PVP1")))
+        IO.Directory.Delete(Carpeta, True)
+    End Sub
+
+    <Fact>
+    Public Sub UnaLineaConLetrasEnElCodigoSeRechazaYSeAnotaSinDarNadaDeAlta()
+        Dim Ta = Conectar()
+        IvaYDepartamento(Ta)
+        Ejecutar(Ta, "DELETE FROM Articulos WHERE Codigo = 90003")
+        Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "imp_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Carpeta)
+        Dim Fichero = IO.Path.Combine(Carpeta, "articulos.txt")
+        Dim Rapport = IO.Path.Combine(Carpeta, "rapport.txt")
+        IO.File.WriteAllText(Fichero, "9O003;CAFE;1;1;1,20;10;N" & vbCrLf)
+
+        Dim Log As String = ConAvisos(Sub() ArticleImporter2.ImportArticles(Importacion(Fichero, Rapport), False))
+        Assert.True(Log = "", Log)
+
+        Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Articulos WHERE Descripcion = 'CAFE'"))
+        ' The report of the import names the refusal: one line, for the one line of the file.
+        Assert.Single(IO.File.ReadAllLines(Rapport).Where(Function(l) l.Trim() <> ""))
+        IO.Directory.Delete(Carpeta, True)
+    End Sub
+
+End Class
