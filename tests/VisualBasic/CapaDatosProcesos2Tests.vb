@@ -19,7 +19,7 @@ Public Class CapaDatosProcesos2Tests
         Dim conexion As New zClsAplicacion.ConexBdp(fila)
         conexion.BaseDatosConexion = "TpvNet"
         GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
-        Return New zTableAdapter
+        Return New zTableAdapter With {.MostrarMensajesError = False}
     End Function
 
     ''' <summary>
@@ -269,28 +269,47 @@ Public Class CapaDatosProcesos2Tests
                  "DELETE FROM Departamentos WHERE Codigo = 1", "INSERT INTO Departamentos (Codigo, Descripcion) VALUES (1, 'BEBIDAS')")
     End Sub
 
+    ''' <summary>An article already in the catalogue, with its base unit (coefficient 1).</summary>
+    Private Shared Sub Articulo(Ta As zTableAdapter, Codigo As Decimal, Descripcion As String, Pvp As Decimal)
+        Dim Tabla As New CapaDatos.DsArticulos.ArticulosDataTable
+        Dim R = Tabla.NewArticulosRow()
+        Rellenar(R)
+        R.Codigo = Codigo
+        R.Descripcion = Descripcion
+        R.PVP1 = Pvp
+        R.Codigo_IVA_Venta = 2
+        R.Cod_IVA_Compra = 2
+        R.Cod_Depto_Venta = 1
+        Tabla.AddArticulosRow(R)
+        Assert.True(Ta.Update(Tabla, "*", "Articulos") = 1, Ta.ErrorDescripcion)
+        Ejecutar(Ta, $"INSERT INTO Articulos_Coeficientes (Codigo, Numero, Descripcion, Coeficiente, UPC, UDto) VALUES ({Codigo}, 1, 'UNIDAD', 1, 0, 0)")
+    End Sub
+
     <Fact>
-    Public Sub UnFicheroDeArticulosDaDeAltaSusArticulosYSoloSobrescribeLosMarcados()
+    Public Sub UnFicheroDeArticulosActualizaLosMarcadosParaSobrescribirYRespetaLosDemas()
         Dim Ta = Conectar()
         IvaYDepartamento(Ta)
-        Ejecutar(Ta, "DELETE FROM Articulos_Coeficientes WHERE Codigo IN (90001, 90002)", "DELETE FROM Articulos WHERE Codigo IN (90001, 90002)",
-                 "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (90002, 'ZUMO', 2)")
+        Ejecutar(Ta, "DELETE FROM Articulos_Coeficientes WHERE Codigo IN (90001, 90002)", "DELETE FROM Articulos WHERE Codigo IN (90001, 90002)")
+        Articulo(Ta, 90001, "AGUA", 1D)
+        Articulo(Ta, 90002, "ZUMO", 2D)
         Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "imp_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(Carpeta)
         Dim Fichero = IO.Path.Combine(Carpeta, "articulos.txt")
-        ' A new water; the juice already there, whose line does not ask to overwrite it.
-        IO.File.WriteAllText(Fichero, "90001;AGUA MINERAL;1;1;1,50;10;N" & vbCrLf & "90002;ZUMO NARANJA;1;1;3,20;10;N" & vbCrLf)
+        ' The water's line asks to overwrite it (S), the juice's does not (N).
+        IO.File.WriteAllText(Fichero, "90001;AGUA MINERAL;0,40;1;1,50;10;S" & vbCrLf & "90002;ZUMO NARANJA;0,90;1;3,20;10;N" & vbCrLf)
 
         Dim Log As String = ConAvisos(Sub() ArticleImporter2.ImportArticles(Importacion(Fichero, IO.Path.Combine(Carpeta, "rapport.txt")), False))
         Assert.True(Log = "", Log)
+        ' Only the juice's line is reported (not to be overwritten).
+        Dim Rapport = IO.File.ReadAllLines(IO.Path.Combine(Carpeta, "rapport.txt")).Where(Function(l) l.Trim() <> "").ToArray()
+        Assert.True(Rapport.Length = 1, String.Join(" | ", Rapport))
 
         Dim Articulos As New DataTable
-        Ta.Fill(Articulos, "Codigo, Descripcion, PVP1, Codigo_IVA_Venta, Cod_Depto_Venta", "Articulos", "Codigo IN (90001, 90002)", "Codigo")
-        Assert.Equal(2, Articulos.Rows.Count)
-        Assert.Equal({"AGUA MINERAL", "1.5", "2", "1"}, {CStr(Articulos.Rows(0)("Descripcion")).Trim(), CDec(Articulos.Rows(0)("PVP1")).ToString("0.##", Globalization.CultureInfo.InvariantCulture),
-                     CDec(Articulos.Rows(0)("Codigo_IVA_Venta")).ToString(), CDec(Articulos.Rows(0)("Cod_Depto_Venta")).ToString()})
-        Assert.Equal("ZUMO", CStr(Articulos.Rows(1)("Descripcion")).Trim())
-        Assert.Equal(2D, CDec(Articulos.Rows(1)("PVP1")))
+        Ta.Fill(Articulos, "Codigo, Descripcion, PVP1", "Articulos", "Codigo IN (90001, 90002)", "Codigo")
+        Assert.Equal({"AGUA MINERAL", "ZUMO"}, Articulos.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Descripcion")).Trim()).ToArray())
+        Assert.Equal({1.5D, 2D}, Articulos.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("PVP1"))).ToArray())
+        ' Its cost goes to the base unit too.
+        Assert.Equal(0.4D, CDec(Ta.EjecutarEscalar("SELECT UPC FROM Articulos_Coeficientes WHERE Codigo = 90001 AND Numero = 1")))
         IO.Directory.Delete(Carpeta, True)
     End Sub
 
