@@ -498,7 +498,7 @@ CREATE TABLE [dbo].[Arreglos_Lineas] (
 GO
 
 CREATE TABLE [dbo].[Articulos] (
-    [Codigo] decimal(18, 4) NULL,
+    [Codigo] decimal(13, 0) NOT NULL,
     [Descripcion] nvarchar(255) NULL,
     [CodFamilia] decimal(18, 4) NULL,
     [CodSubfamilia] decimal(18, 4) NULL,
@@ -817,7 +817,8 @@ CREATE TABLE [dbo].[Articulos] (
     [NO_VenderComoInvitacion] bit NULL,
     [Oferta2_TipoPrecio_Primeras] decimal(18, 4) NULL,
     [RegimenIvaForzado] int NULL,
-    [FechaUltimaModificacion] datetime NULL
+    [FechaUltimaModificacion] datetime NULL,
+    CONSTRAINT [PK_Articulos] PRIMARY KEY ([Codigo])
 )
 GO
 

@@ -4,8 +4,8 @@ Imports Xunit
 
 ' 008 CapaDatosProcesos: the jobs its screens call on the database (the SQL Server stand-in that
 ' .ci/run starts): a sale totalled and collected in two tenders, the day's cash summed from its
-' sales, a listing filled from the database, and an articles file whose mistaken line the
-' importer's own check refuses.
+' sales, a listing filled from the database, an articles file imported, and a mistaken line of
+' one that the importer's own check refuses.
 Public Class CapaDatosProcesos2Tests
 
     Private Const Terminal As Integer = 57
@@ -257,6 +257,50 @@ Public Class CapaDatosProcesos2Tests
     Private Shared Sub IvaYDepartamento(Ta As zTableAdapter)
         Ejecutar(Ta, "DELETE FROM Iva WHERE Codigo = 2", "INSERT INTO Iva (Codigo, Iva, Recargo) VALUES (2, 10, 0)",
                  "DELETE FROM Departamentos WHERE Codigo = 1", "INSERT INTO Departamentos (Codigo, Descripcion) VALUES (1, 'BEBIDAS')")
+    End Sub
+
+    ''' <summary>An article already in the catalogue, with its base unit (coefficient 1).</summary>
+    Private Shared Sub Articulo(Ta As zTableAdapter, Codigo As Decimal, Descripcion As String, Pvp As Decimal)
+        Dim Tabla As New CapaDatos.DsArticulos.ArticulosDataTable
+        Dim R = Tabla.NewArticulosRow()
+        Rellenar(R)
+        R.Codigo = Codigo
+        R.Descripcion = Descripcion
+        R.PVP1 = Pvp
+        R.Codigo_IVA_Venta = 2
+        R.Cod_IVA_Compra = 2
+        R.Cod_Depto_Venta = 1
+        Tabla.AddArticulosRow(R)
+        Assert.True(Ta.Update(Tabla, "*", "Articulos") = 1, Ta.ErrorDescripcion)
+        Ejecutar(Ta, $"INSERT INTO Articulos_Coeficientes (Codigo, Numero, Descripcion, Coeficiente, UPC, UDto) VALUES ({Codigo}, 1, 'UNIDAD', 1, 0, 0)")
+    End Sub
+
+    <Fact>
+    Public Sub UnFicheroDeArticulosActualizaLosMarcadosParaSobrescribirYRespetaLosDemas()
+        Dim Ta = Conectar()
+        IvaYDepartamento(Ta)
+        Ejecutar(Ta, "DELETE FROM Articulos_Coeficientes WHERE Codigo IN (90001, 90002)", "DELETE FROM Articulos WHERE Codigo IN (90001, 90002)")
+        Articulo(Ta, 90001, "AGUA", 1D)
+        Articulo(Ta, 90002, "ZUMO", 2D)
+        Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "imp_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Carpeta)
+        Dim Fichero = IO.Path.Combine(Carpeta, "articulos.txt")
+        ' The water's line asks to overwrite it (S), the juice's does not (N).
+        IO.File.WriteAllText(Fichero, "90001;AGUA MINERAL;0,40;1;1,50;10;S" & vbCrLf & "90002;ZUMO NARANJA;0,90;1;3,20;10;N" & vbCrLf)
+
+        Dim Log As String = ConAvisos(Sub() ArticleImporter2.ImportArticles(Importacion(Fichero, IO.Path.Combine(Carpeta, "rapport.txt")), False))
+        Assert.True(Log = "", Log)
+        ' Only the juice's line is reported (not to be overwritten).
+        Dim Rapport = IO.File.ReadAllLines(IO.Path.Combine(Carpeta, "rapport.txt")).Where(Function(l) l.Trim() <> "").ToArray()
+        Assert.True(Rapport.Length = 1, String.Join(" | ", Rapport))
+
+        Dim Articulos As New DataTable
+        Ta.Fill(Articulos, "Codigo, Descripcion, PVP1", "Articulos", "Codigo IN (90001, 90002)", "Codigo")
+        Assert.Equal({"AGUA MINERAL", "ZUMO"}, Articulos.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Descripcion")).Trim()).ToArray())
+        Assert.Equal({1.5D, 2D}, Articulos.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("PVP1"))).ToArray())
+        ' Its cost goes to the base unit too.
+        Assert.Equal(0.4D, CDec(Ta.EjecutarEscalar("SELECT UPC FROM Articulos_Coeficientes WHERE Codigo = 90001 AND Numero = 1")))
+        IO.Directory.Delete(Carpeta, True)
     End Sub
 
     <Fact>
