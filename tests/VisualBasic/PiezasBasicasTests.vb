@@ -43,6 +43,8 @@ Public Class PiezasBasicasTests
                         Dim Desde As New IPEndPoint(IPAddress.Any, 0)
                         Dim Pregunta = Encoding.Unicode.GetString(Balanza.Receive(Desde))
                         Dim Respuesta = Encoding.Unicode.GetBytes(Pregunta.Split(";"c)(0) & ";5")
+                        ' A scale takes a moment to answer; the library waits for its answer only once the question is out.
+                        Threading.Thread.Sleep(100)
                         Balanza.Send(Respuesta, Respuesta.Length, New IPEndPoint(IPAddress.Loopback, 7777))
                     End Sub)
                 Assert.Equal("5", Funciones.Send_Message("33;", "33", 300))
