@@ -5,7 +5,7 @@ Partial Public Class ClearPointsForm
 #Region "Eventos del foco"
     Private Sub ClearPointsForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Hides the clear-all option when WebPuntosCabecera holds no rows.
-        If ParamAppSelectAsInt(1, "SELECT COUNT(*) FROM WebPuntosCabecera ") = 0 Then
+        If New CapaUtil.zTableAdapter().EjecutarEscalarInt("SELECT COUNT(*) FROM WebPuntosCabecera ") = 0 Then
             Me.ClearAllCheck.Visible = False
         End If
     End Sub
