@@ -4,7 +4,7 @@ Partial Class ImportSettingsForm
     ''' <summary>
     ''' Shared click handler for the browse buttons. The sender must be a Button, or the cast
     ''' throws. The button's Name picks both the editor whose text seeds the start folder and the
-    ''' ImportFiles property that receives the chosen file.
+    ''' DTImport row that receives the chosen file.
     ''' </summary>
     Private Sub OnFileBrowseClick(x As Object, [as] As EventArgs)
 
@@ -74,49 +74,49 @@ Partial Class ImportSettingsForm
                 End If
             End If
         End If
-        ' Cancel leaves ImportFiles unchanged. Only the ImportFiles property is assigned here.
+        ' Cancel leaves ImportFiles unchanged. Only the DTImport row is assigned here.
         ' This Select must list the same names as the first one, or a button opens the dialog and
         ' stores nothing.
         If FileOpenDialog.ShowDialog = DialogResult.OK Then
             Select Case miBtn.Name
                 Case "btn1"
-                    ImportData.ImportFiles.FicheroRapport = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroRapport = FileOpenDialog.FileName
                 Case "btn2"
-                    ImportData.ImportFiles.FicheroFamilias = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroFamilias = FileOpenDialog.FileName
                 Case "btn3"
-                    ImportData.ImportFiles.FicheroSubfamilias = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroSubfamilias = FileOpenDialog.FileName
                 Case "btn4"
-                    ImportData.ImportFiles.FicheroDepartamentos = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroDepartamentos = FileOpenDialog.FileName
                 Case "btn5"
-                    ImportData.ImportFiles.FicheroAlternativos = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroAlternativos = FileOpenDialog.FileName
                 Case "btn6"
-                    ImportData.ImportFiles.FicheroArticulos = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroArticulos = FileOpenDialog.FileName
                 Case "btn7"
-                    ImportData.ImportFiles.FicheroAlbaC = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroAlbaC = FileOpenDialog.FileName
                 Case "btn8"
-                    ImportData.ImportFiles.FicheroClientes = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroClientes = FileOpenDialog.FileName
                 Case "btn9"
-                    ImportData.ImportFiles.FicheroProveedores = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroProveedores = FileOpenDialog.FileName
                 Case "btn10"
-                    ImportData.ImportFiles.FicheroCamareros = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroCamareros = FileOpenDialog.FileName
                 Case "btn11"
                     ' btn8 and btn11 both store into FicheroClientes, so whichever is picked last
                     ' wins.
-                    ImportData.ImportFiles.FicheroClientes = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroClientes = FileOpenDialog.FileName
                 Case "btn12"
-                    ImportData.ImportFiles.FicheroPuntos = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroPuntos = FileOpenDialog.FileName
                 Case "btn13"
-                    ImportData.ImportFiles.FicheroPoblaciones = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroPoblaciones = FileOpenDialog.FileName
                 Case "btn14"
-                    ImportData.ImportFiles.FicheroArticulosTyC = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroArticulosTyC = FileOpenDialog.FileName
                 Case "btn15"
-                    ImportData.ImportFiles.FicheroSITyC = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroSITyC = FileOpenDialog.FileName
                 Case "btn16"
-                    ImportData.ImportFiles.FicheroMinMax = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroMinMax = FileOpenDialog.FileName
                 Case "btn17"
-                    ImportData.ImportFiles.FicheroZonas = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroZonas = FileOpenDialog.FileName
                 Case "btn18"
-                    ImportData.ImportFiles.FicheroCalles = FileOpenDialog.FileName
+                    DsImportaciones.DTImport(0).FicheroCalles = FileOpenDialog.FileName
             End Select
         End If
 

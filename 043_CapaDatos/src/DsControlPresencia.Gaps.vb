@@ -12,6 +12,8 @@ Partial Public Class DsControlPresencia
 
     Private tableHistorico_Control_Presencia As Historico_Control_PresenciaDataTable
 
+    Private tableModificar_controlPresencia As Modificar_controlPresenciaDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -89,6 +91,10 @@ Partial Public Class DsControlPresencia
                 Me.tableHistorico_Control_Presencia.InitVars
             End If
         End If
+        Me.tableModificar_controlPresencia = CType(MyBase.Tables("Modificar_controlPresencia"),Modificar_controlPresenciaDataTable)
+        If (initTable = true) AndAlso (Not (Me.tableModificar_controlPresencia) Is Nothing) Then
+            Me.tableModificar_controlPresencia.InitVars
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -101,6 +107,8 @@ Partial Public Class DsControlPresencia
         MyBase.Tables.Add(Me.tableControl_Presencia)
         Me.tableHistorico_Control_Presencia = New Historico_Control_PresenciaDataTable()
         MyBase.Tables.Add(Me.tableHistorico_Control_Presencia)
+        Me.tableModificar_controlPresencia = New Modificar_controlPresenciaDataTable()
+        MyBase.Tables.Add(Me.tableModificar_controlPresencia)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -1162,6 +1170,534 @@ Partial Public Class DsControlPresencia
         End Sub
 
         Public ReadOnly Property Row() As Historico_Control_PresenciaRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    ' The presence records the modify screen (the point of sale's ModificarControlPresenciaForm) edits: entry
+    ' and exit date, hour, type and concept apart, and whether the line was changed.
+    <Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property Modificar_controlPresencia() As Modificar_controlPresenciaDataTable
+        Get
+            Return Me.tableModificar_controlPresencia
+        End Get
+    End Property
+
+    Public Delegate Sub Modificar_controlPresenciaRowChangeEventHandler(ByVal sender As Object, ByVal e As Modificar_controlPresenciaRowChangeEvent)
+
+    Partial Public Class Modificar_controlPresenciaDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Modificar_controlPresenciaRow)
+        Private columnEmpleado As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnNombre_Empleado As Global.System.Data.DataColumn
+        Private columnFecha_Entrada As Global.System.Data.DataColumn
+        Private columnHora_Entrada As Global.System.Data.DataColumn
+        Private columnTipo_Entrada As Global.System.Data.DataColumn
+        Private columnConcepto_Entrada As Global.System.Data.DataColumn
+        Private columnFecha_Salida As Global.System.Data.DataColumn
+        Private columnHora_Salida As Global.System.Data.DataColumn
+        Private columnTipo_Salida As Global.System.Data.DataColumn
+        Private columnConcepto_Salida As Global.System.Data.DataColumn
+        Private columnModificado As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Modificar_controlPresencia"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property EmpleadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmpleado
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_EmpleadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_Empleado
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_EntradaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Entrada
+            End Get
+        End Property
+
+        Public ReadOnly Property Hora_EntradaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHora_Entrada
+            End Get
+        End Property
+
+        Public ReadOnly Property Tipo_EntradaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo_Entrada
+            End Get
+        End Property
+
+        Public ReadOnly Property Concepto_EntradaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConcepto_Entrada
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_SalidaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Salida
+            End Get
+        End Property
+
+        Public ReadOnly Property Hora_SalidaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHora_Salida
+            End Get
+        End Property
+
+        Public ReadOnly Property Tipo_SalidaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo_Salida
+            End Get
+        End Property
+
+        Public ReadOnly Property Concepto_SalidaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConcepto_Salida
+            End Get
+        End Property
+
+        Public ReadOnly Property ModificadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModificado
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Modificar_controlPresenciaRow
+            Get
+                Return CType(Me.Rows(index),Modificar_controlPresenciaRow)
+            End Get
+        End Property
+
+        Public Event Modificar_controlPresenciaRowChanging As Modificar_controlPresenciaRowChangeEventHandler
+
+        Public Event Modificar_controlPresenciaRowChanged As Modificar_controlPresenciaRowChangeEventHandler
+
+        Public Event Modificar_controlPresenciaRowDeleting As Modificar_controlPresenciaRowChangeEventHandler
+
+        Public Event Modificar_controlPresenciaRowDeleted As Modificar_controlPresenciaRowChangeEventHandler
+
+        Public Overloads Sub AddModificar_controlPresenciaRow(ByVal row As Modificar_controlPresenciaRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddModificar_controlPresenciaRow(ByVal Empleado As Decimal, ByVal Linea As Decimal, ByVal Nombre_Empleado As String, ByVal Fecha_Entrada As Date, ByVal Hora_Entrada As Date, ByVal Tipo_Entrada As String, ByVal Concepto_Entrada As String, ByVal Fecha_Salida As Date, ByVal Hora_Salida As Date, ByVal Tipo_Salida As String, ByVal Concepto_Salida As String, ByVal Modificado As Boolean) As Modificar_controlPresenciaRow
+            Dim rowModificar_controlPresenciaRow As Modificar_controlPresenciaRow = CType(Me.NewRow,Modificar_controlPresenciaRow)
+            Dim columnValuesArray() As Object = New Object() {Empleado, Linea, Nombre_Empleado, Fecha_Entrada, Hora_Entrada, Tipo_Entrada, Concepto_Entrada, Fecha_Salida, Hora_Salida, Tipo_Salida, Concepto_Salida, Modificado}
+            rowModificar_controlPresenciaRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowModificar_controlPresenciaRow)
+            Return rowModificar_controlPresenciaRow
+        End Function
+
+        Public Function FindByEmpleadoLinea(ByVal Empleado As Decimal, ByVal Linea As Decimal) As Modificar_controlPresenciaRow
+            Return CType(Me.Rows.Find(New Object() {Empleado, Linea}),Modificar_controlPresenciaRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Modificar_controlPresenciaDataTable = CType(MyBase.Clone,Modificar_controlPresenciaDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Modificar_controlPresenciaDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnEmpleado = MyBase.Columns("Empleado")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnNombre_Empleado = MyBase.Columns("Nombre_Empleado")
+            Me.columnFecha_Entrada = MyBase.Columns("Fecha_Entrada")
+            Me.columnHora_Entrada = MyBase.Columns("Hora_Entrada")
+            Me.columnTipo_Entrada = MyBase.Columns("Tipo_Entrada")
+            Me.columnConcepto_Entrada = MyBase.Columns("Concepto_Entrada")
+            Me.columnFecha_Salida = MyBase.Columns("Fecha_Salida")
+            Me.columnHora_Salida = MyBase.Columns("Hora_Salida")
+            Me.columnTipo_Salida = MyBase.Columns("Tipo_Salida")
+            Me.columnConcepto_Salida = MyBase.Columns("Concepto_Salida")
+            Me.columnModificado = MyBase.Columns("Modificado")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnEmpleado = New Global.System.Data.DataColumn("Empleado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmpleado)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnNombre_Empleado = New Global.System.Data.DataColumn("Nombre_Empleado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_Empleado)
+            Me.columnFecha_Entrada = New Global.System.Data.DataColumn("Fecha_Entrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Entrada)
+            Me.columnHora_Entrada = New Global.System.Data.DataColumn("Hora_Entrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHora_Entrada)
+            Me.columnTipo_Entrada = New Global.System.Data.DataColumn("Tipo_Entrada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo_Entrada)
+            Me.columnConcepto_Entrada = New Global.System.Data.DataColumn("Concepto_Entrada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConcepto_Entrada)
+            Me.columnFecha_Salida = New Global.System.Data.DataColumn("Fecha_Salida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Salida)
+            Me.columnHora_Salida = New Global.System.Data.DataColumn("Hora_Salida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHora_Salida)
+            Me.columnTipo_Salida = New Global.System.Data.DataColumn("Tipo_Salida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo_Salida)
+            Me.columnConcepto_Salida = New Global.System.Data.DataColumn("Concepto_Salida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConcepto_Salida)
+            Me.columnModificado = New Global.System.Data.DataColumn("Modificado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnModificado)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnEmpleado, Me.columnLinea}, true))
+            Me.columnEmpleado.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewModificar_controlPresenciaRow() As Modificar_controlPresenciaRow
+            Return CType(Me.NewRow,Modificar_controlPresenciaRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Modificar_controlPresenciaRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Modificar_controlPresenciaRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Modificar_controlPresenciaRowChanged(Me, New Modificar_controlPresenciaRowChangeEvent(CType(e.Row,Modificar_controlPresenciaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Modificar_controlPresenciaRowChanging(Me, New Modificar_controlPresenciaRowChangeEvent(CType(e.Row,Modificar_controlPresenciaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Modificar_controlPresenciaRowDeleted(Me, New Modificar_controlPresenciaRowChangeEvent(CType(e.Row,Modificar_controlPresenciaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Modificar_controlPresenciaRowDeleting(Me, New Modificar_controlPresenciaRowChangeEvent(CType(e.Row,Modificar_controlPresenciaRow), e.Action))
+        End Sub
+
+        Public Sub RemoveModificar_controlPresenciaRow(ByVal row As Modificar_controlPresenciaRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Modificar_controlPresenciaRow
+        Inherits Global.System.Data.DataRow
+        Private tableModificar_controlPresencia As Modificar_controlPresenciaDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableModificar_controlPresencia = CType(Me.Table,Modificar_controlPresenciaDataTable)
+        End Sub
+
+        Public Property Empleado() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.EmpleadoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.EmpleadoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsEmpleadoNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.EmpleadoColumn)
+        End Function
+
+        Public Sub SetEmpleadoNull()
+            Me(Me.tableModificar_controlPresencia.EmpleadoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableModificar_controlPresencia.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Nombre_Empleado() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Nombre_EmpleadoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Empleado' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Nombre_EmpleadoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNombre_EmpleadoNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Nombre_EmpleadoColumn)
+        End Function
+
+        Public Sub SetNombre_EmpleadoNull()
+            Me(Me.tableModificar_controlPresencia.Nombre_EmpleadoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha_Entrada() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Fecha_EntradaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Entrada' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Fecha_EntradaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFecha_EntradaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Fecha_EntradaColumn)
+        End Function
+
+        Public Sub SetFecha_EntradaNull()
+            Me(Me.tableModificar_controlPresencia.Fecha_EntradaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Hora_Entrada() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Hora_EntradaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Entrada' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Hora_EntradaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsHora_EntradaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Hora_EntradaColumn)
+        End Function
+
+        Public Sub SetHora_EntradaNull()
+            Me(Me.tableModificar_controlPresencia.Hora_EntradaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Tipo_Entrada() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Tipo_EntradaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Entrada' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Tipo_EntradaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTipo_EntradaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Tipo_EntradaColumn)
+        End Function
+
+        Public Sub SetTipo_EntradaNull()
+            Me(Me.tableModificar_controlPresencia.Tipo_EntradaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Concepto_Entrada() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Concepto_EntradaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Concepto_Entrada' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Concepto_EntradaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsConcepto_EntradaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Concepto_EntradaColumn)
+        End Function
+
+        Public Sub SetConcepto_EntradaNull()
+            Me(Me.tableModificar_controlPresencia.Concepto_EntradaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha_Salida() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Fecha_SalidaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Salida' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Fecha_SalidaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFecha_SalidaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Fecha_SalidaColumn)
+        End Function
+
+        Public Sub SetFecha_SalidaNull()
+            Me(Me.tableModificar_controlPresencia.Fecha_SalidaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Hora_Salida() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Hora_SalidaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Salida' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Hora_SalidaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsHora_SalidaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Hora_SalidaColumn)
+        End Function
+
+        Public Sub SetHora_SalidaNull()
+            Me(Me.tableModificar_controlPresencia.Hora_SalidaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Tipo_Salida() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Tipo_SalidaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Salida' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Tipo_SalidaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTipo_SalidaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Tipo_SalidaColumn)
+        End Function
+
+        Public Sub SetTipo_SalidaNull()
+            Me(Me.tableModificar_controlPresencia.Tipo_SalidaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Concepto_Salida() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.Concepto_SalidaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Concepto_Salida' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.Concepto_SalidaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsConcepto_SalidaNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.Concepto_SalidaColumn)
+        End Function
+
+        Public Sub SetConcepto_SalidaNull()
+            Me(Me.tableModificar_controlPresencia.Concepto_SalidaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Modificado() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableModificar_controlPresencia.ModificadoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Modificado' in table 'Modificar_controlPresencia' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableModificar_controlPresencia.ModificadoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsModificadoNull() As Boolean
+            Return Me.IsNull(Me.tableModificar_controlPresencia.ModificadoColumn)
+        End Function
+
+        Public Sub SetModificadoNull()
+            Me(Me.tableModificar_controlPresencia.ModificadoColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class Modificar_controlPresenciaRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Modificar_controlPresenciaRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Modificar_controlPresenciaRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Modificar_controlPresenciaRow
             Get
                 Return Me.eventRow
             End Get
