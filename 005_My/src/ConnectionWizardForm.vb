@@ -13,7 +13,7 @@ Public Class ConnectionWizardForm
     ''' <summary>
     ''' WithEvents: reassigning this rewires any handlers declared with Handles CurrentStep.
     ''' </summary>
-    Public WithEvents CurrentStep As WizardStep
+    Public WithEvents CurrentStep As IControlHost
 
 #End Region
 

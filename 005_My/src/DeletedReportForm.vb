@@ -19,8 +19,8 @@ Public Class DeletedReportForm
 	End Sub
 
 	Private Sub Cargar() Handles LoadButton.Click
-		' Loading is left to the grid's own search routine.
-		ResultGrid.btnBuscar_Master_Click()
+		' Loads the deleted records (RapportBD) into the grid's table.
+		Call New CapaUtil.zTableAdapter().Fill(ReportData.RapportBD, "*", "RapportBD")
 	End Sub
 
 	Private Sub Salir() Handles ExitButton.Click

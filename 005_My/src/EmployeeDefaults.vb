@@ -1,11 +1,16 @@
 Public Class EmployeeDefaults
 
     ''' <summary>
-    ''' Resets the employee held in x to defaults. The With block writes into x.Config itself, so
+    ''' The number of employees the first-run wizard's employee page lists (0 when none).
+    ''' </summary>
+    Public IEmpleados As Integer
+
+    ''' <summary>
+    ''' Resets the employee held in x to defaults. The With block writes into x.EmployeeRow itself, so
     ''' the caller sees every change. Nombre is not reset and is kept.
     ''' </summary>
-    Private Sub SetEmployeeDefaults(ByRef x As EmployeeContainer)
-        With x.Config
+    Private Sub SetEmployeeDefaults(ByRef x As CapaDatosProcesos.EmployeeMaintenance)
+        With x.EmployeeRow
             .Direccion = ""
             .Codigo_Postal = "" : .Poblacion = "" : .Nif = "" : .Tel_Fijo = "" : .Tel_Movil = "" : .E_Mail = "" : .Tipo_Comision = 0
             .Tipo_Empleado = 1

@@ -55,8 +55,8 @@ Public Class EmployeeSetupPage
 
     Private Sub InicializarPagina() Implements IControlHost.Initialize
 
-        AddEmployeeButton.VisibleBtn = Visibilidad.Permisos
-        RemoveEmployeeButton.VisibleBtn = Visibilidad.Permisos
+        AddEmployeeButton.Visible = True
+        RemoveEmployeeButton.Visible = True
 
         Label1.Visible = False
     End Sub
@@ -71,10 +71,10 @@ Public Class EmployeeSetupPage
 
         ' Comprobamos que el Usuario ha insertado el nombre de al menos un Empleado
 
-        If EmployeeGrid.DataSource IsNot Nothing AndAlso EmployeeGrid.DataRowCount > 0 Then
+        If EmployeeGrid.DataSource IsNot Nothing AndAlso EmployeeGrid.Rows.Count > 0 Then
             ' The wizard's settings receive the grid row count as the employee count, or 0 when
             ' the list is empty.
-            ptPresentador.IEmpleados = EmployeeGrid.DataRowCount
+            ptPresentador.IEmpleados = EmployeeGrid.Rows.Count
             ptProcesadoCorrecto = True
         Else
             ptPresentador.IEmpleados = 0

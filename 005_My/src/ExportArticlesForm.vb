@@ -97,7 +97,7 @@ Public Class ExportArticlesForm
             lLinea = lLinea & oW.CodSubfamilia & Carc_Separar
 
             'UPC
-            lLinea = lLinea & bDec(oW.UPC, 3) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(oW.UPC, 3) & Carc_Separar
 
             'IVA COMPRA
             Dim fi_IVAC As Decimal
@@ -111,7 +111,7 @@ Public Class ExportArticlesForm
                 fi_IVAC = 0
             End If
 
-            lLinea = lLinea & bDec(fi_IVAC, 2) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(fi_IVAC, 2) & Carc_Separar
 
             'ES INVENTARIABLE
             If oW.Es_Inventariable Then
@@ -155,19 +155,19 @@ Public Class ExportArticlesForm
             If oW.Dto5 > 0 Then fi_PVP5 = fi_PVP5 * (1 - (oW.Dto5 / 100))
 
             'PVP1
-            lLinea = lLinea & bDec(fi_PVP1, 3) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(fi_PVP1, 3) & Carc_Separar
 
             'PVP2
-            lLinea = lLinea & bDec(fi_PVP2, 3) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(fi_PVP2, 3) & Carc_Separar
 
             'PVP3
-            lLinea = lLinea & bDec(fi_PVP3, 3) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(fi_PVP3, 3) & Carc_Separar
 
             'PVP4
-            lLinea = lLinea & bDec(fi_PVP4, 3) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(fi_PVP4, 3) & Carc_Separar
 
             'PVP5
-            lLinea = lLinea & bDec(fi_PVP5, 3) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(fi_PVP5, 3) & Carc_Separar
 
             'IVA VENTA
             Dim fi_IVAV As Decimal
@@ -179,7 +179,7 @@ Public Class ExportArticlesForm
             Else
                 fi_IVAV = 0
             End If
-            lLinea = lLinea & bDec(fi_IVAV, 2) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(fi_IVAV, 2) & Carc_Separar
 
             'ES PESABLE
             If oW.Es_Peso Then
@@ -221,7 +221,7 @@ Public Class ExportArticlesForm
             lLinea = lLinea & oW.Descripcion_Graf_Lin_3 & Carc_Separar
 
             'PROPORCION UD SUPERIOR
-            lLinea = lLinea & bDec(oW.Proporcion_Ud_Superior, 5) & Carc_Separar
+            lLinea = lLinea & CapaUtil.zDecimales.bDec(oW.Proporcion_Ud_Superior, 5) & Carc_Separar
 
             'TIPO ENVASE UNIDAD
             lLinea = lLinea & oW.Tipo_Envase_Unidad & Carc_Separar

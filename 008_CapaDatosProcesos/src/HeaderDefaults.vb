@@ -1,20 +1,39 @@
 Imports CapaUtil
 
 ''' <summary>
-''' Supplies the starting values for a new service-pricing settings record in the maintenance screen
+''' Supplies the starting values for a new VAT change settings record in the maintenance screen
 ''' inherited from zMantenimiento.
 ''' </summary>
 Public Class HeaderDefaults
     Inherits zMantenimiento
 
+    ''' <summary>
+    ''' The settings row (DsCambioIVA.CambiosIVA_Cabecera) the screen edits.
+    ''' </summary>
+    Public SELECTOR As CapaDatos.DsCambioIVA.CambiosIVA_CabeceraRow
+
+    ''' <summary>
+    ''' The VAT change settings with their change lines (1), CambiosIVA_Lineas.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsCambioIVA.CambiosIVA_CabeceraDataTable)
+        EnlaceLineas(1, New CapaDatos.DsCambioIVA.CambiosIVA_LineasDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        SELECTOR = dr
+    End Sub
+
+
 #Region "Default values"
 
     ''' <summary>
-    ''' Fills the header defaults on afnw: code 1, no password, and every service, cost-update,
+    ''' Fills the header defaults on SELECTOR: code 1, no password, and every service, cost-update,
     ''' supplement and price-change flag cleared.
     ''' </summary>
     Protected Overrides Sub ValoresInicialesCabecera(ByRef r As DataRow)
-        With afnw
+        With SELECTOR
             .Codigo = 1
             ' A new record starts with zSQL.FechaMaxima as its modification date, the latest
             ' date available, not the current time.
