@@ -10,11 +10,11 @@ Partial Public Class ConfigWebServiceForm
     Private PreviousRow As UltraGridRow
 
     ''' <summary>
-    ''' Runs on FormCargado, when the designer bands already exist, so every grid can be set up by
+    ''' Runs on cfg_ConfigurarControles, when the designer bands already exist, so every grid can be set up by
     ''' band index and column key. All six grids share ServersBindingSource, so each one shows the
     ''' same server rows and relies on its TipoServicio filter to keep only its own service type.
     ''' </summary>
-    Private Sub ConfigFormConfigWebService() Handles Me.FormCargado
+    Private Sub ConfigFormConfigWebService() Handles Me.cfg_ConfigurarControles
 
         ' The search button writes the chosen value into the Terminal editor and looks it up in
         ' Config_WebService.Terminal. So it offers only terminals that already have a web service
@@ -64,7 +64,7 @@ Partial Public Class ConfigWebServiceForm
             ' Without this filter the grid would list the server rows of every service type, since
             ' the binding source is shared. Clear first so the condition is never added twice.
             .ColumnFilters("TipoServicio").ClearFilterConditions()
-            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, TipoSrcWebService.PedidosBackOffice)
+            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, CapaDatosProcesos.ServerConfigValidator.ServiceType.Sockets)
 
             'Posiciones por defecto de las columnas
             .Columns("Activo").Header.VisiblePosition = 0
@@ -98,7 +98,7 @@ Partial Public Class ConfigWebServiceForm
 
         ' Tabs are addressed by their index in Tabs.AddRange in the designer. Reordering the tabs
         ' there changes which tab each of these lines shows or hides.
-        If DatosRegistro.bdDemo Then
+        If FeatureFlags.EsVersion_Demo() Then
             Me.ServicesTabs.Tabs(1).Visible = True
         End If
 
@@ -128,7 +128,7 @@ Partial Public Class ConfigWebServiceForm
 
             ' Same shared-source filtering as the first grid, restricted to PedidosSinqro rows.
             .ColumnFilters("TipoServicio").ClearFilterConditions()
-            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, TipoSrcWebService.PedidosSinqro)
+            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, CapaDatosProcesos.ServerConfigValidator.ServiceType.PedidosSinqro)
 
         End With
 
@@ -145,7 +145,7 @@ Partial Public Class ConfigWebServiceForm
 
         Me.ServicesTabs.Tabs(2).Visible = False
 
-        If DatosRegistro.bdDemo Then
+        If FeatureFlags.EsVersion_Demo() Then
             Me.ServicesTabs.Tabs(2).Visible = True
         End If
 
@@ -193,7 +193,7 @@ Partial Public Class ConfigWebServiceForm
             .Columns("MensajeComandaAceptada").Header.VisiblePosition = 6
 
             .ColumnFilters("TipoServicio").ClearFilterConditions()
-            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, TipoSrcWebService.PedidosWordpress)
+            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, CapaDatosProcesos.ServerConfigValidator.ServiceType.Wordpress)
 
         End With
 
@@ -210,7 +210,7 @@ Partial Public Class ConfigWebServiceForm
 
         ' The tab is hidden by default and shown if any one of these holds: a demo database or
         ' either of the two modules.
-        If DatosRegistro.bdDemo OrElse Modulos.ModuloWordpress OrElse Modulos.ModuloCustomerAndFood Then
+        If FeatureFlags.EsVersion_Demo() OrElse AppConfiguration.OnlineShopEnabled() OrElse AppConfiguration.CustomerAndFoodEnabled() Then
             Me.ServicesTabs.Tabs(3).Visible = True
         End If
 
@@ -266,9 +266,9 @@ Partial Public Class ConfigWebServiceForm
             ' never equal three different constants, and the grid would show no rows. Set the
             ' operator before adding the conditions so the intent is clear.
             .ColumnFilters("TipoServicio").LogicalOperator = FilterLogicalOperator.Or
-            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, TipoSrcWebService.PedidosWebLinkRestApi)
-            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, TipoSrcWebService.MensajesPedidosWebLinkRestApi)
-            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, TipoSrcWebService.MensajesWebLinkRestApi)
+            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, CapaDatosProcesos.ServerConfigValidator.ServiceType.WeblinkRestAPI)
+            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, CapaDatosProcesos.ServerConfigValidator.ServiceType.WeblinkRestAPIAux)
+            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, CapaDatosProcesos.ServerConfigValidator.ServiceType.WeblinkRestAPIGratuito)
         End With
 
         With Me.RestApiGrid.DisplayLayout.Bands(1)
@@ -311,7 +311,7 @@ Partial Public Class ConfigWebServiceForm
 
         Me.ServicesTabs.Tabs(4).Visible = False
 
-        If DatosRegistro.bdDemo OrElse Modulos.ModuloWebLinkRestApi Then
+        If FeatureFlags.EsVersion_Demo() OrElse AppConfiguration.RestApiEnabled() Then
             Me.ServicesTabs.Tabs(4).Visible = True
         End If
 
@@ -359,7 +359,7 @@ Partial Public Class ConfigWebServiceForm
             .Columns("MensajeComandaAceptada").Header.VisiblePosition = 6
 
             .ColumnFilters("TipoServicio").ClearFilterConditions()
-            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, TipoSrcWebService.PedidosSyleNex)
+            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, CapaDatosProcesos.ServerConfigValidator.ServiceType.PedidosSyleNex)
 
         End With
 
@@ -400,7 +400,7 @@ Partial Public Class ConfigWebServiceForm
             .Columns("UsarPassword").Width = 100
 
             .ColumnFilters("TipoServicio").ClearFilterConditions()
-            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, TipoSrcWebService.AvisosMonitorCocina)
+            .ColumnFilters("TipoServicio").FilterConditions.Add(FilterComparisionOperator.Equals, CapaDatosProcesos.ServerConfigValidator.ServiceType.EstadoEntrega)
 
         End With
     End Sub
@@ -410,7 +410,7 @@ Partial Public Class ConfigWebServiceForm
     ''' validation helper, x. Band-less AddGridR calls apply to band 0, the servers. The numeric
     ''' first argument selects band 1 (users) or band 2 (commands).
     ''' </summary>
-    Private Sub ConfigurarComponentes(ByVal x As CapaUtil.zClsFoco) Handles Me.createCD
+    Private Sub ConfigurarComponentes(ByVal x As CapaUtil.zClsFoco) Handles Me.cfg_OrdenControles
 
         ' Rules for the order-service grids: cells are text and users can add new rows.
         Dim clr1 As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Texto)

@@ -88,11 +88,11 @@ Public Class DeliveryNoteTransferForm
 #End Region
 #Region "Validaciones"
 
-    Private Sub SeriesSearch1Button_AlPulsarBuscadorPersonalizado(sender As Object, e As EventArgs) Handles SeriesSearch1Button.AlPulsarBuscadorPersonalizado
+    Private Sub SeriesSearch1Button_AlPulsarBuscadorPersonalizado(sender As Object, e As EventArgs) Handles SeriesSearch1Button.Click
 
     End Sub
 
-    Private Sub SeriesSearch2Button_AlPulsarBuscadorPersonalizado(sender As Object, e As EventArgs) Handles SeriesSearch2Button.AlPulsarBuscadorPersonalizado
+    Private Sub SeriesSearch2Button_AlPulsarBuscadorPersonalizado(sender As Object, e As EventArgs) Handles SeriesSearch2Button.Click
 
     End Sub
 

@@ -70,18 +70,19 @@ Public Class EmployeeDefaults
             : .TotalHorasParciales = 0
 
             ' 20110511: Los permisos de las Utilidades Externas.
-            .NuevosPermisos(0) = False
-            ' Indices 0 to 9 need NuevosPermisos to hold at least ten elements. A shorter or
-            ' Nothing array throws here, after the fields above are already reset.
-            .NuevosPermisos(1) = False
-            .NuevosPermisos(2) = False
-            .NuevosPermisos(3) = False
-            .NuevosPermisos(4) = False
-            .NuevosPermisos(5) = False
-            .NuevosPermisos(6) = False
-            .NuevosPermisos(7) = False
-            .NuevosPermisos(8) = False
-            .NuevosPermisos(9) = False
+            Dim NuevosPermisos As New CapaDatosProcesos.SyncOptionsC
+            NuevosPermisos.SetOption(0, False)
+            ' The ten external utility permissions are slots 0 to 9 of the permissions label, all off.
+            NuevosPermisos.SetOption(1, False)
+            NuevosPermisos.SetOption(2, False)
+            NuevosPermisos.SetOption(3, False)
+            NuevosPermisos.SetOption(4, False)
+            NuevosPermisos.SetOption(5, False)
+            NuevosPermisos.SetOption(6, False)
+            NuevosPermisos.SetOption(7, False)
+            NuevosPermisos.SetOption(8, False)
+            NuevosPermisos.SetOption(9, False)
+            .NuevosPermisos = NuevosPermisos.Label
 
             .PerfilInformes = 0
             .SoloInformesDelPerfil = False

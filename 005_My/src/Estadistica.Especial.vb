@@ -16,11 +16,11 @@ Partial Public Class SpecialStatisticsForm
         Dim wMasDinero, wMenosDinero As Decimal
         Dim wUPCMarca, wPMCMarca As Decimal
 
-        Me.bch()
+        Me.IniProceso()
 
         ' When the check fails, the warning is shown and nothing is queried or added to the
         ' tables.
-        If Not Me.bce() Then
+        If Not Me.RellenaTablas() Then
             zInterCU.MessageBoxOk(Traduc(4124), MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
@@ -241,7 +241,7 @@ Partial Public Class SpecialStatisticsForm
         SpecialStatisticsDataSet.DtArticulosTres.AcceptChanges()
 
         'Se pasa a lo que el grid necesita
-        Me.bdg()
+        Me.FinProceso()
     End Sub
     ''' <summary>
     ''' Every key listed here is exported with two decimals. Columns whose key is not listed keep

@@ -225,8 +225,21 @@ Partial Public Class IssuedInvoicesForm
         ObjFoco.AsignarFiltrosEdicion(Me)
 
         ' The form opens in display mode.
-        ObjFoco.AsignarModoEdicion(CapaUtil.zModTipos.TipoModoMto.Mostrar, True)
+        ObjFoco.AsignarModoEdicion(CapaUtil.zModTipos.TipoModoMto.xLibre, True)
 
+    End Sub
+
+    ''' <summary>
+    ''' Shows a band 0 column's coded values through a drop-down list of the given keys and texts.
+    ''' </summary>
+    Private Sub AnyadirColumnasCombo(ByVal Columna As String, ByVal Lista As List(Of KeyValuePair(Of Integer, String)))
+        With InvoiceGrid.DisplayLayout
+            Dim Valores As Infragistics.Win.ValueList = .ValueLists.Add(Columna)
+            For Each Elemento As KeyValuePair(Of Integer, String) In Lista
+                Valores.ValueListItems.Add(Elemento.Key, Elemento.Value)
+            Next
+            .Bands(0).Columns(Columna).ValueList = Valores
+        End With
     End Sub
 
 End Class

@@ -21,6 +21,10 @@ Partial Public Class ServerConfigValidator
         EstadoEntrega = 7
         WeblinkRestAPIAux = 8
         WeblinkRestAPIGratuito = 9
+        ' The two order services the configuration screen lists that start nothing here: 1, which
+        ' is switched off on conversion (its tab shows only on demo data), and the SyleNex orders.
+        PedidosSinqro = 1
+        PedidosSyleNex = 10
     End Enum
 
     ''' <summary>

@@ -267,6 +267,35 @@ Public Class SII_Convertir
         _AddItemLista(lst, 16, "16 Primer Semestre 2017")
         Return lst
     End Function
+    ''' <summary>
+    ''' Keys equal the numeric values of TipoDocumento; the texts carry the service's codes.
+    ''' </summary>
+    Public Shared Function DameListaTipoDocumento() As List(Of KeyValuePair(Of Integer, String))
+        Dim lst As New List(Of KeyValuePair(Of Integer, String))
+        _AddItemLista(lst, TipoDocumento.F1_Factura, "F1 Factura")
+        _AddItemLista(lst, TipoDocumento.F2_FacturaSimplificada, "F2 Factura Simplificada")
+        _AddItemLista(lst, TipoDocumento.F3_SubsFraSimplificadaFacturadasYDeclaradas, "F3 Sustitutiva de Simplificadas")
+        _AddItemLista(lst, TipoDocumento.F4_AsientoResumenFacturas, "F4 Asiento Resumen de Facturas")
+        _AddItemLista(lst, TipoDocumento.R1_FacturaRectificativaArt80_1_2, "R1 Rectificativa Art. 80.1 y 80.2")
+        _AddItemLista(lst, TipoDocumento.R2_FacturaRectificativaArt80_3, "R2 Rectificativa Art. 80.3")
+        _AddItemLista(lst, TipoDocumento.R3_FacturaRectificativaArt80_4, "R3 Rectificativa Art. 80.4")
+        _AddItemLista(lst, TipoDocumento.R4_FacturaRectificativaResto, "R4 Rectificativa Resto")
+        _AddItemLista(lst, TipoDocumento.R5_FacturaRectificativaFrasSimplificadas, "R5 Rectificativa de Simplificadas")
+        _AddItemLista(lst, TipoDocumento.F1_FacturaSimplificadaCUALIFICADA, "F1 Factura Simplificada Cualificada")
+        Return lst
+    End Function
+
+    ''' <summary>
+    ''' Keys equal the numeric values of TipoEstadoRegistro; the texts are ModoEstadoRegistroTexto's.
+    ''' </summary>
+    Public Shared Function DameListaEstadoRegistro() As List(Of KeyValuePair(Of Integer, String))
+        Dim lst As New List(Of KeyValuePair(Of Integer, String))
+        For Each valor As TipoEstadoRegistro In [Enum].GetValues(GetType(TipoEstadoRegistro))
+            _AddItemLista(lst, valor, ModoEstadoRegistroTexto(valor))
+        Next
+        Return lst
+    End Function
+
     Private Shared Sub _AddItemLista(Lista As List(Of KeyValuePair(Of Integer, String)), Valor As Integer, Texto As String)
         ' Entries keep insertion order, which is the order the lists above are shown in.
         Lista.Add(New KeyValuePair(Of Integer, String)(Valor, Texto))

@@ -567,4 +567,12 @@ namespace Infragistics.Win.UltraWinGrid.ExcelExport
             }
         }
     }
+
+    /// <summary>A column about to be exported: its grid column and the spreadsheet number format it takes.</summary>
+    public class InitializeColumnEventArgs : EventArgs
+    {
+        public InitializeColumnEventArgs(UltraGridColumn column) { Column = column; }
+        public UltraGridColumn Column { get; }
+        public string ExcelFormatStr { get; set; }
+    }
 }

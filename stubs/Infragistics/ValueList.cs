@@ -100,6 +100,7 @@ namespace Infragistics.Win
         public string Key { get; set; }
         public ValueListItemsCollection ValueListItems { get { return items; } }
         public ValueListDisplayStyle DisplayStyle { get; set; }
+        public DropDownListAlignment DropDownListAlignment { get; set; }
         public object Tag { get; set; }
         private Appearance appearance;
         public AppearanceBase Appearance { get { return appearance ?? (appearance = new Appearance()); } set { appearance = value as Appearance; } }
