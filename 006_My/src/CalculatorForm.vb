@@ -8,9 +8,17 @@ Public Class CalculatorForm
     Private Sub Calculadora_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         redimensionar()
     End Sub
+
+    ''' <summary>
+    ''' The calculator keeps the width of the form inside its left margin on both sides.
+    ''' </summary>
+    Private Sub redimensionar()
+        If Calculator Is Nothing Then Exit Sub
+        Calculator.Width = Me.ClientSize.Width - 2 * Calculator.Left
+    End Sub
     Private Sub Calculadora_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If Not Me.DesignMode Then
-            Calculator.txtIntro.Focus()
+            Calculator.Focus()
         End If
     End Sub
 
@@ -18,7 +26,8 @@ Public Class CalculatorForm
 
 
     Private Sub Calculadora_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
-        totalEnValor = Calculator.CalcularTotal
+        Calculator.PulsarIgual()
+        totalEnValor = Calculator.LabCal
     End Sub
 
 End Class

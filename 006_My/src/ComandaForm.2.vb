@@ -53,13 +53,13 @@ Partial Public Class ComandaForm
 
         _preciosSeparados = New Order2(True, True, True, True, True, True, True, True, True)
         Call zDatos.CopiaMtoParaEditar(_preciosSeparados, _comandaEditada)
-        _preciosSeparados.PonRecargo(0, True) 'Reseteamos Recargo y Descuento para que se inicie el cálculo de su peso sobre las líneas.
+        _preciosSeparados.AsignarRecargo(0, True) 'Reseteamos Recargo y Descuento para que se inicie el cálculo de su peso sobre las líneas.
         ' The rate is reassigned after PonRecargo and PonDescuento, so the amounts start at zero
         ' while the rate from the working copy stays in place.
         _preciosSeparados.Cabecera.Recargo_Pct = _comandaEditada.Cabecera.Recargo_Pct
-        _preciosSeparados.PonDescuento(0, True)
+        _preciosSeparados.AsignarDescuento(0, True)
         _preciosSeparados.Cabecera.Dto_Pct = _comandaEditada.Cabecera.Dto_Pct
-        _preciosSeparados.PonPropina(0) 'Reseteamos la Propina ya que debido a que salimos con el cambio en Euros en vez de Pesetas se pierde precisión y cuando volvemos a INSERTAR nos lo reclama
+        _preciosSeparados.[mod](0) 'Reseteamos la Propina ya que debido a que salimos con el cambio en Euros en vez de Pesetas se pierde precisión y cuando volvemos a INSERTAR nos lo reclama
 
         If _notifier.EsCatering Then
             TitleLabel.Text = $"{_comandaEditada.Cabecera.Numero_Referencia} - {_notifier.NombreCatering}"
@@ -555,13 +555,13 @@ Partial Public Class ComandaForm
             comanda.Cabecera.Dto_Total = _comandaEditada.Cabecera.Dto_Total
 
             comanda.Cabecera.Propina = _comandaEditada.Cabecera.Propina
-            comanda.Recalcula()
+            comanda.TotalizarComanda_Ajustes()
 
-            comandaSeparada.Recalcula()
+            comandaSeparada.TotalizarComanda_Ajustes()
 
             'Nos aseguramos que en caso que la factura no tenga comensales la ponemos a cero.
 
-            If comanda.SinComensales = False Then
+            If comanda.Cabecera.Comensales <> 0 Then
                 comandaSeparada.Cabecera.Comensales = comanda.Cabecera.Comensales
             Else
                 comandaSeparada.Cabecera.Comensales = 0
@@ -575,6 +575,21 @@ Partial Public Class ComandaForm
         End If
         isLoading = _isLoading
 
+    End Sub
+
+    ''' <summary>
+    ''' The supplements of a line follow the units its bill keeps: units, proportion, kitchen units and
+    ''' amount are scaled by uds over udsBase (2 of 5 units keep two fifths of each supplement).
+    ''' </summary>
+    Private Sub CalculaImporteLineasSegunProporcion(ByVal comanda As Order2, ByVal Linea As Decimal,
+                                                    ByVal uds As Decimal, ByVal udsBase As Decimal)
+        If udsBase = 0 Then Exit Sub
+        For Each filaSup As Comandas_SuplementosRow In comanda.Lin(4).Select("Linea_Comandas = " & Linea)
+            filaSup.Unidades = filaSup.Unidades * (uds / udsBase)
+            filaSup.Uds_Proporcion = filaSup.Uds_Proporcion * (uds / udsBase)
+            filaSup.Uds_Impre_Cocina = filaSup.Uds_Impre_Cocina * (uds / udsBase)
+            filaSup.Total_Linea = CapaUtil.zDecimales.FPrecioParaTotal(filaSup.Total_Linea * (uds / udsBase))
+        Next
     End Sub
 
 End Class

@@ -68,4 +68,6 @@ Partial Class ComandaForm
     Friend WithEvents DatePanel As System.Windows.Forms.Panel
     Friend WithEvents DateLabel As System.Windows.Forms.Label
     Friend WithEvents ExitButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents GridOriginal As CapaUtil.TellaNoGrid
+    Friend WithEvents GridSeparado As CapaUtil.TellaNoGrid
 End Class

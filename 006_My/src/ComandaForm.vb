@@ -87,6 +87,8 @@ Partial Public Class ComandaForm
     ''' the lines moved to the separate bill.
     ''' </summary>
     Private _comandaEditada As Order2, _preciosSeparados As Order2
+    Private _notifier As NetworkStatusNotifier
+    Private _orderPart As OrderPart
 
     ''' <summary>
     ''' Until assigned, both colours hold the structure default, Color.Empty, not a visible colour.

@@ -25,24 +25,24 @@ Partial Public Class ComandaForm2
         ' AndAlso skips Leer when the row is past the end of the table. A failed read also leads
         ' to the cleared slot.
         If rowIndex < _dataTable.Rows.Count AndAlso CType(_ticketReader1, zMantenimiento).Leer("0", "0", CStr(_dataTable.Rows(rowIndex)("Numero_Referencia")), CStr(_dataTable.Rows(rowIndex)("Terminal"))) Then
-            Dim clientName As String = _ticketReader1.Header.Nombre_Cliente.Trim
-            Dim subClient As Decimal = _ticketReader1.Header.SubCliente
+            Dim clientName As String = _ticketReader1.Cabecera.Nombre_Cliente.Trim
+            Dim subClient As Decimal = _ticketReader1.Cabecera.SubCliente
             ' Only the first slot adds the sub-client name, and only when there is a client name
             ' and a sub-client above zero.
             If clientName <> "" AndAlso subClient > 0 Then
-                Dim subClientName As String = CardRepository.GetSubClientName(_ticketReader1.Header.Codigo_Cliente, subClient)
+                Dim subClientName As String = _ticketReader1.Cabecera.Nombre_SubCliente.Trim
                 If subClientName <> "" Then clientName = clientName & " - " & subClientName
             End If
             ' When editing, a ticket with no client shows its parked comment.
-            If _isEditing AndAlso clientName = "" Then clientName = _ticketReader1.Header.Comentario_Ticket_Aparcado.Trim
+            If _isEditing AndAlso clientName = "" Then clientName = _ticketReader1.Cabecera.Comentario_Ticket_Aparcado.Trim
 
             RowLabel30.Text = clientName
-            RowLabel28.Text = EmployeeNameFormatter.GetEmployeeName(_ticketReader1.Header.Empleado_Ultimo)
-            RowLabel24.Text = _ticketReader1.Header.Numero_Ticket_Aparcado.ToString
-            RowLabel25.Text = _ticketReader1.Header.Nota_Cabecera1.TrimEnd
+            RowLabel28.Text = EmployeeMaintenance.ObtenerNombreEmpleado(_ticketReader1.Cabecera.Empleado_Ultimo)
+            RowLabel24.Text = _ticketReader1.Cabecera.Numero_Ticket_Aparcado.ToString
+            RowLabel25.Text = _ticketReader1.Cabecera.Nota_Cabecera1.TrimEnd
 
-            If _ticketReader1.Header.Taburete > 0 Then
-                RowLabel27.Text = String.Format("T {0}", _ticketReader1.Header.Taburete.ToString)
+            If _ticketReader1.Cabecera.Taburete > 0 Then
+                RowLabel27.Text = String.Format("T {0}", _ticketReader1.Cabecera.Taburete.ToString)
                 RowLabel27.Visible = True
                 ' The client label shrinks to leave room for the stool tag plus a 3 unit gap. With
                 ' an employee label of 200, a tag of 30 and a ratio of 1, it becomes 167.
@@ -73,7 +73,7 @@ Partial Public Class ComandaForm2
 
             ' Only the raw header note and the order panel set above decide the tall layout. The
             ' label text, which the order note may have replaced, is not checked.
-            If _ticketReader1.Header.Nota_Cabecera1.Trim <> "" OrElse RowPanel3.Visible Then
+            If _ticketReader1.Cabecera.Nota_Cabecera1.Trim <> "" OrElse RowPanel3.Visible Then
                 ' The header and detail heights always add up to 260 scaled units (74+186 or
                 ' 54+206), so the slot keeps its size. At a ratio of 1.5 that is 111+279 or
                 ' 81+309, both 390.
@@ -110,16 +110,16 @@ Partial Public Class ComandaForm2
         rowIndex += 1
         ' The second slot follows the first but never appends a sub-client name.
         If rowIndex < _dataTable.Rows.Count AndAlso CType(_ticketReader2, zMantenimiento).Leer("0", "0", CStr(_dataTable.Rows(rowIndex)("Numero_Referencia")), CStr(_dataTable.Rows(rowIndex)("Terminal"))) Then
-            Dim clientName As String = _ticketReader2.Header.Nombre_Cliente.Trim
-            If _isEditing AndAlso clientName = "" Then clientName = _ticketReader2.Header.Comentario_Ticket_Aparcado.Trim
+            Dim clientName As String = _ticketReader2.Cabecera.Nombre_Cliente.Trim
+            If _isEditing AndAlso clientName = "" Then clientName = _ticketReader2.Cabecera.Comentario_Ticket_Aparcado.Trim
 
             RowLabel23.Text = clientName
-            RowLabel21.Text = EmployeeNameFormatter.GetEmployeeName(_ticketReader2.Header.Empleado_Ultimo)
-            RowLabel17.Text = _ticketReader2.Header.Numero_Ticket_Aparcado.ToString
-            RowLabel18.Text = _ticketReader2.Header.Nota_Cabecera1.TrimEnd
+            RowLabel21.Text = EmployeeMaintenance.ObtenerNombreEmpleado(_ticketReader2.Cabecera.Empleado_Ultimo)
+            RowLabel17.Text = _ticketReader2.Cabecera.Numero_Ticket_Aparcado.ToString
+            RowLabel18.Text = _ticketReader2.Cabecera.Nota_Cabecera1.TrimEnd
 
-            If _ticketReader2.Header.Taburete > 0 Then
-                RowLabel20.Text = String.Format("T {0}", _ticketReader2.Header.Taburete.ToString)
+            If _ticketReader2.Cabecera.Taburete > 0 Then
+                RowLabel20.Text = String.Format("T {0}", _ticketReader2.Cabecera.Taburete.ToString)
                 RowLabel20.Visible = True
                 RowLabel23.Width = RowLabel21.Width - (RowLabel20.Width + CInt(3 * ClsAutoScale.ProporcionWidth()))
             Else
@@ -142,7 +142,7 @@ Partial Public Class ComandaForm2
                 RowPanel9.Width = RowPanel4.Width
             End If
 
-            If _ticketReader2.Header.Nota_Cabecera1.Trim <> "" OrElse RowPanel5.Visible Then
+            If _ticketReader2.Cabecera.Nota_Cabecera1.Trim <> "" OrElse RowPanel5.Visible Then
                 RowPanel4.Height = CInt(74 * ClsAutoScale.ProporcionHeight())
                 CType(TicketDetail2, Control).Height = CInt(186 * ClsAutoScale.ProporcionHeight())
             Else
@@ -172,16 +172,16 @@ Partial Public Class ComandaForm2
         rowIndex += 1
         ' The third slot uses the same rules as the second.
         If rowIndex < _dataTable.Rows.Count AndAlso CType(_ticketReader3, zMantenimiento).Leer("0", "0", CStr(_dataTable.Rows(rowIndex)("Numero_Referencia")), CStr(_dataTable.Rows(rowIndex)("Terminal"))) Then
-            Dim clientName As String = _ticketReader3.Header.Nombre_Cliente.Trim
-            If _isEditing AndAlso clientName = "" Then clientName = _ticketReader3.Header.Comentario_Ticket_Aparcado.Trim
+            Dim clientName As String = _ticketReader3.Cabecera.Nombre_Cliente.Trim
+            If _isEditing AndAlso clientName = "" Then clientName = _ticketReader3.Cabecera.Comentario_Ticket_Aparcado.Trim
 
             RowLabel16.Text = clientName
-            RowLabel14.Text = EmployeeNameFormatter.GetEmployeeName(_ticketReader3.Header.Empleado_Ultimo)
-            RowLabel10.Text = _ticketReader3.Header.Numero_Ticket_Aparcado.ToString
-            RowLabel11.Text = _ticketReader3.Header.Nota_Cabecera1.TrimEnd
+            RowLabel14.Text = EmployeeMaintenance.ObtenerNombreEmpleado(_ticketReader3.Cabecera.Empleado_Ultimo)
+            RowLabel10.Text = _ticketReader3.Cabecera.Numero_Ticket_Aparcado.ToString
+            RowLabel11.Text = _ticketReader3.Cabecera.Nota_Cabecera1.TrimEnd
 
-            If _ticketReader3.Header.Taburete > 0 Then
-                RowLabel13.Text = String.Format("T {0}", _ticketReader3.Header.Taburete.ToString)
+            If _ticketReader3.Cabecera.Taburete > 0 Then
+                RowLabel13.Text = String.Format("T {0}", _ticketReader3.Cabecera.Taburete.ToString)
                 RowLabel13.Visible = True
                 RowLabel16.Width = RowLabel14.Width - (RowLabel13.Width + CInt(3 * ClsAutoScale.ProporcionWidth()))
             Else
@@ -203,7 +203,7 @@ Partial Public Class ComandaForm2
                 RowPanel8.Width = RowPanel6.Width
             End If
 
-            If _ticketReader3.Header.Nota_Cabecera1.Trim <> "" OrElse RowPanel7.Visible Then
+            If _ticketReader3.Cabecera.Nota_Cabecera1.Trim <> "" OrElse RowPanel7.Visible Then
                 RowPanel6.Height = CInt(74 * ClsAutoScale.ProporcionHeight())
                 CType(TicketDetail3, Control).Height = CInt(186 * ClsAutoScale.ProporcionHeight())
             Else

@@ -57,4 +57,7 @@ Partial Class ComandaForm2
     Friend WithEvents RowLabel28 As System.Windows.Forms.Label
     Friend WithEvents RowLabel29 As System.Windows.Forms.Label
     Friend WithEvents RowLabel30 As System.Windows.Forms.Label
+    Friend WithEvents TicketDetail1 As CapaUtil.TellaNoGrid
+    Friend WithEvents TicketDetail2 As CapaUtil.TellaNoGrid
+    Friend WithEvents TicketDetail3 As CapaUtil.TellaNoGrid
 End Class

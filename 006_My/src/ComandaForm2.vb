@@ -100,6 +100,12 @@ Partial Public Class ComandaForm2
     ''' </summary>
     Private _currentIndex As Integer
     Private _groupCount As Integer
+    ''' <summary>
+    ''' The parked tickets shown in the three slots of a page.
+    ''' </summary>
+    Private _ticketReader1 As New Order2(True, True, True, True, True, True, True, True, True)
+    Private _ticketReader2 As New Order2(True, True, True, True, True, True, True, True, True)
+    Private _ticketReader3 As New Order2(True, True, True, True, True, True, True, True, True)
 
     Private _isClosing As Boolean
 

@@ -11,7 +11,7 @@ Partial Class ComandaForm
 
         ' Columnas Lineas:
         band = grid.DisplayLayout.Bands(0)
-        If grid Is SourceGrid Then
+        If grid Is GridOriginal Then
             If Not band.Columns.Exists("UdsRestantes") Then band.Columns.Add("UdsRestantes")
             If Not band.Columns.Exists("SuplementoRestante") Then band.Columns.Add("SuplementoRestante")
             If Not band.Columns.Exists("SuplementosSeparadosAutomaticamente_Falso") Then band.Columns.Add("SuplementosSeparadosAutomaticamente_Falso")
@@ -55,10 +55,10 @@ Partial Class ComandaForm
         If band.Columns.Exists("UdsRestantes") Then band.Columns("UdsRestantes").Hidden = False
         If band.Columns.Exists("UdsTraspasadas") Then band.Columns("UdsTraspasadas").Hidden = False
         band.Columns("PrecioAlfa").Hidden = False
-        band.Columns("SupleAlfa").Hidden = Not AppSettingsHolder.Settings.Options.Con_Suplementos
-        band.Columns("DtoAlfa").Hidden = Not AppSettingsHolder.Settings.Options.Con_Dto_Linea
+        band.Columns("SupleAlfa").Hidden = Not AppSettings.Config.Con_Suplementos
+        band.Columns("DtoAlfa").Hidden = Not AppSettings.Config.Con_Dto_Linea
         band.Columns("TotalAlfa").Hidden = False
-        band.Columns("Submesa").Hidden = Not AppSettingsHolder.UseSubtables
+        band.Columns("Submesa").Hidden = Not _comandaEditada.bcfm
         If band.Columns.Exists("UdsRestantes") Then band.Columns("UdsRestantes").Header.VisiblePosition = 0
         If band.Columns.Exists("UdsTraspasadas") Then band.Columns("UdsTraspasadas").Header.VisiblePosition = 1
         band.Columns("Descripcion").Header.VisiblePosition = 2
@@ -80,7 +80,7 @@ Partial Class ComandaForm
         If band.Columns.Exists("UdsRestantes") Then band.Columns("UdsRestantes").MaskInput = "{LOC}{double:-10." & CapaUtil.zDecimales.Uds & "}"
         If band.Columns.Exists("UdsTraspasadas") Then band.Columns("UdsTraspasadas").MaskInput = "{LOC}{double:-10." & CapaUtil.zDecimales.Uds & "}"
         band.Columns("Precio").MaskInput = "{LOC}{double:-10." & CapaUtil.zDecimales.Precio & "}"
-        If grid Is SourceGrid Then
+        If grid Is GridOriginal Then
             band.Columns("SuplementoRestante").MaskInput = "{LOC}{double:-10." & CapaUtil.zDecimales.PrecioParaTotal & "}"
             ' The discount and line total reuse the supplement column's mask, so all money columns
             ' on a side share PrecioParaTotal decimals.
@@ -111,9 +111,9 @@ Partial Class ComandaForm
         band.Columns("Submesa").Header.Appearance.TextHAlign = band.Columns("Submesa").CellAppearance.TextHAlign
         band.Columns("TotalAlfa").CellAppearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.True
 
-        If AppSettingsHolder.Settings.Options.Con_Suplementos Then supleWidth = 61 Else supleWidth = 0
-        If AppSettingsHolder.Settings.Options.Con_Dto_Linea Then dtoWidth = 61 Else dtoWidth = 0
-        If AppSettingsHolder.UseSubtables Then submesaWidth = 17 Else submesaWidth = 0
+        If AppSettings.Config.Con_Suplementos Then supleWidth = 61 Else supleWidth = 0
+        If AppSettings.Config.Con_Dto_Linea Then dtoWidth = 61 Else dtoWidth = 0
+        If _comandaEditada.bcfm Then submesaWidth = 17 Else submesaWidth = 0
         band.Columns("SupleAlfa").Width = supleWidth
         band.Columns("DtoAlfa").Width = dtoWidth
         band.Columns("Submesa").Width = submesaWidth
@@ -134,7 +134,7 @@ Partial Class ComandaForm
         ' This needs the layout to have at least seven bands. Only unit and amount columns are
         ' added to this band.
         band = grid.DisplayLayout.Bands(6)
-        If grid Is SourceGrid Then
+        If grid Is GridOriginal Then
             If Not band.Columns.Exists("UdsRestantes") Then band.Columns.Add("UdsRestantes")
             If Not band.Columns.Exists("ImporteRestantes") Then band.Columns.Add("ImporteRestantes")
         Else
@@ -160,14 +160,14 @@ Partial Class ComandaForm
     ''' </summary>
     Private Sub RecalculateTotals(ByVal grid As CapaUtil.TellaNoGrid)
         Dim bill As Order2
-        If grid.Name = "GridComanda" Then bill = SourceBill Else bill = TargetBill
+        If grid.Name = "GridComanda" Then bill = _comandaEditada Else bill = _preciosSeparados
 
         ' An empty grid clears only the total, surcharge and discount displays, and the tip
         ' display keeps its value. The bill's stored fields are not recalculated here.
-        If Not GridHasRows(grid) Then
+        If grid.Rows.FilteredInRowCount = 0 Then
             Dim adjustments As Decimal
-            adjustments = CapaUtil.zDecimales.FPrecioParaTotal(bill.DC.Recargo_Total - bill.DC.Dto_Total + bill.DC.Propina)
-            If grid Is SourceGrid Then
+            adjustments = CapaUtil.zDecimales.FPrecioParaTotal(bill.Cabecera.Recargo_Total - bill.Cabecera.Dto_Total + bill.Cabecera.Propina)
+            If grid Is GridOriginal Then
                 ValueFormatter2.Value = 0D
                 ValueFormatter4.Value = 0D
                 ValueFormatter1.Value = 0D
@@ -189,9 +189,9 @@ Partial Class ComandaForm
         ' Captures the user's input before the fields are overwritten below. In percentage mode
         ' the percentage is the input and the amount is derived; otherwise the amount is the
         ' input. Reading these after the writes would replace the input with the previous result.
-        If bill.DC.Recargo_De_Pct Then recargoInput = bill.DC.Recargo_Pct Else recargoInput = bill.DC.Recargo_Total
+        If bill.Cabecera.Recargo_De_Pct Then recargoInput = bill.Cabecera.Recargo_Pct Else recargoInput = bill.Cabecera.Recargo_Total
         Dim dtoInput, recargoPct, recargoTotal, dtoPct, dtoBase, dtoTotal As Decimal
-        If bill.DC.Dto_De_Pct Then dtoInput = bill.DC.Dto_Pct Else dtoInput = bill.DC.Dto_Total
+        If bill.Cabecera.Dto_De_Pct Then dtoInput = bill.Cabecera.Dto_Pct Else dtoInput = bill.Cabecera.Dto_Total
 
         Dim rowEnumerator As Infragistics.Win.UltraWinGrid.RowEnumerator = grid.Rows.GetEnumerator
         Dim row As Infragistics.Win.UltraWinGrid.UltraGridRow
@@ -202,22 +202,22 @@ Partial Class ComandaForm
             Dim lineIva As Decimal = CType(row.Cells("IVA").Value, Decimal)
             Dim lineIvaCode As Decimal = CType(row.Cells("Codigo_IVA").Value, Decimal)
 
-            lineMoney.Asignar(lineTotal, lineIvaCode, lineIva, bill.DC.IVA_Incluido, 0D)
+            lineMoney.Asignar(lineTotal, lineIvaCode, lineIva, bill.Cabecera.IVA_Incluido, 0D)
             totalMoney = totalMoney + lineMoney
 
             linesSum = linesSum + lineTotal
         End While
-        bill.DC.Total_Lineas = CapaUtil.zDecimales.FPrecioParaTotal(linesSum)
+        bill.Cabecera.Total_Lineas = CapaUtil.zDecimales.FPrecioParaTotal(linesSum)
 
         ' Recargos / Descuentos:
         recargoBase = 0
         recargoPct = 0
         recargoTotal = 0
-        recargoBase = bill.DC.Total_Lineas
+        recargoBase = bill.Cabecera.Total_Lineas
         ' When the input is zero, the percentage and amount stay 0, so any earlier surcharge is
         ' cleared from the bill.
         If recargoInput <> 0 Then
-            If bill.DC.Recargo_De_Pct Then
+            If bill.Cabecera.Recargo_De_Pct Then
                 recargoPct = CapaUtil.zDecimales.FPorcentaje(recargoInput)
                 ' Multiplying by the sign makes the amount base times |pct| / 100, for example 10%
                 ' of 40.00 gives 4.00. The VAT breakdown is scaled by the factor (100 + |pct|) /
@@ -238,10 +238,10 @@ Partial Class ComandaForm
                 totalMoney.SumarDinero(recargoTotal)
             End If
         End If
-        bill.DC.Recargo_Pct = CapaUtil.zDecimales.FPorcentaje(recargoPct)
-        bill.DC.Recargo_Base = CapaUtil.zDecimales.FPrecioParaTotal(recargoBase)
-        bill.DC.Recargo_Total = CapaUtil.zDecimales.FPrecioParaTotal(recargoTotal)
-        bill.DC.Recargo_De_Pct = bill.DC.Recargo_De_Pct
+        bill.Cabecera.Recargo_Pct = CapaUtil.zDecimales.FPorcentaje(recargoPct)
+        bill.Cabecera.Recargo_Base = CapaUtil.zDecimales.FPrecioParaTotal(recargoBase)
+        bill.Cabecera.Recargo_Total = CapaUtil.zDecimales.FPrecioParaTotal(recargoTotal)
+        bill.Cabecera.Recargo_De_Pct = bill.Cabecera.Recargo_De_Pct
 
         dtoBase = 0
         dtoPct = 0
@@ -249,10 +249,10 @@ Partial Class ComandaForm
         ' The discount is applied after the surcharge, so its base includes the surcharge. With
         ' lines at 100 and a surcharge of 10, a 5% discount is 5% of 110, which is 5.50. The
         ' surcharge block must therefore run first.
-        dtoBase = bill.DC.Total_Lineas + bill.DC.Recargo_Total
+        dtoBase = bill.Cabecera.Total_Lineas + bill.Cabecera.Recargo_Total
         ' A zero input leaves the percentage and amount at 0, which clears any earlier discount.
         If dtoInput <> 0 Then
-            If bill.DC.Dto_De_Pct Then
+            If bill.Cabecera.Dto_De_Pct Then
                 dtoPct = CapaUtil.zDecimales.FPorcentaje(dtoInput)
                 dtoTotal = Math.Sign(dtoPct) * CapaUtil.zDecimales.FPrecioParaTotal(dtoBase * dtoPct / 100)
                 ' Unlike a percentage surcharge, a percentage discount is subtracted from the
@@ -268,87 +268,87 @@ Partial Class ComandaForm
                 totalMoney.RestarDinero(dtoTotal)
             End If
         End If
-        bill.DC.Dto_Pct = CapaUtil.zDecimales.FPorcentaje(dtoPct)
-        bill.DC.Dto_Base = CapaUtil.zDecimales.FPrecioParaTotal(dtoBase)
-        bill.DC.Dto_Total = CapaUtil.zDecimales.FPrecioParaTotal(dtoTotal)
-        bill.DC.Dto_De_Pct = bill.DC.Dto_De_Pct
+        bill.Cabecera.Dto_Pct = CapaUtil.zDecimales.FPorcentaje(dtoPct)
+        bill.Cabecera.Dto_Base = CapaUtil.zDecimales.FPrecioParaTotal(dtoBase)
+        bill.Cabecera.Dto_Total = CapaUtil.zDecimales.FPrecioParaTotal(dtoTotal)
+        bill.Cabecera.Dto_De_Pct = bill.Cabecera.Dto_De_Pct
 
         ' Obtenemos los IVAS y luego el total.
         If totalMoney.NumeroIvas > 0 Then totalMoney.OrdenarPorIva()
         If totalMoney.NumeroIvas >= 1 Then
-            bill.DC.Base1 = totalMoney.Desglose(0).ValorBase
-            bill.DC.Codigo_IVA1 = 0
-            bill.DC.IVA1 = totalMoney.Desglose(0).Iva
-            bill.DC.Importe_IVA1 = totalMoney.Desglose(0).ValorIva
+            bill.Cabecera.Base1 = totalMoney.Desglose(0).ValorBase
+            bill.Cabecera.Codigo_IVA1 = 0
+            bill.Cabecera.IVA1 = totalMoney.Desglose(0).Iva
+            bill.Cabecera.Importe_IVA1 = totalMoney.Desglose(0).ValorIva
         End If
         If totalMoney.NumeroIvas >= 2 Then
-            bill.DC.Base2 = totalMoney.Desglose(1).ValorBase
-            bill.DC.Codigo_IVA2 = 0
-            bill.DC.IVA2 = totalMoney.Desglose(1).Iva
-            bill.DC.Importe_IVA2 = totalMoney.Desglose(1).ValorIva
+            bill.Cabecera.Base2 = totalMoney.Desglose(1).ValorBase
+            bill.Cabecera.Codigo_IVA2 = 0
+            bill.Cabecera.IVA2 = totalMoney.Desglose(1).Iva
+            bill.Cabecera.Importe_IVA2 = totalMoney.Desglose(1).ValorIva
         End If
         If totalMoney.NumeroIvas >= 3 Then
-            bill.DC.Base3 = totalMoney.Desglose(2).ValorBase
-            bill.DC.Codigo_IVA3 = 0
-            bill.DC.IVA3 = totalMoney.Desglose(2).Iva
-            bill.DC.Importe_IVA3 = totalMoney.Desglose(2).ValorIva
+            bill.Cabecera.Base3 = totalMoney.Desglose(2).ValorBase
+            bill.Cabecera.Codigo_IVA3 = 0
+            bill.Cabecera.IVA3 = totalMoney.Desglose(2).Iva
+            bill.Cabecera.Importe_IVA3 = totalMoney.Desglose(2).ValorIva
         End If
         If totalMoney.NumeroIvas >= 4 Then
-            bill.DC.Base4 = totalMoney.Desglose(3).ValorBase
-            bill.DC.Codigo_IVA4 = 0
-            bill.DC.IVA4 = totalMoney.Desglose(3).Iva
-            bill.DC.Importe_IVA4 = totalMoney.Desglose(3).ValorIva
+            bill.Cabecera.Base4 = totalMoney.Desglose(3).ValorBase
+            bill.Cabecera.Codigo_IVA4 = 0
+            bill.Cabecera.IVA4 = totalMoney.Desglose(3).Iva
+            bill.Cabecera.Importe_IVA4 = totalMoney.Desglose(3).ValorIva
         End If
         If totalMoney.NumeroIvas >= 5 Then
-            bill.DC.Base5 = totalMoney.Desglose(4).ValorBase
-            bill.DC.Codigo_IVA5 = 0
-            bill.DC.IVA5 = totalMoney.Desglose(4).Iva
-            bill.DC.Importe_IVA5 = totalMoney.Desglose(4).ValorIva
+            bill.Cabecera.Base5 = totalMoney.Desglose(4).ValorBase
+            bill.Cabecera.Codigo_IVA5 = 0
+            bill.Cabecera.IVA5 = totalMoney.Desglose(4).Iva
+            bill.Cabecera.Importe_IVA5 = totalMoney.Desglose(4).ValorIva
         End If
-        bill.DC.Total_Comanda = CapaUtil.zDecimales.FPrecioParaTotal(totalMoney.ValorConIva())
+        bill.Cabecera.Total_Comanda = CapaUtil.zDecimales.FPrecioParaTotal(totalMoney.ValorConIva())
 
         ' Propina:
-        bill.DC.Propina = CapaUtil.zDecimales.FPrecioParaTotal(bill.DC.Propina)
+        bill.Cabecera.Propina = CapaUtil.zDecimales.FPrecioParaTotal(bill.Cabecera.Propina)
         ' The tip is added after the VAT breakdown is built, so it never enters any VAT bucket.
-        bill.DC.Total_Con_Propina = CapaUtil.zDecimales.FPrecioParaTotal(bill.DC.Total_Comanda + bill.DC.Propina)
+        bill.Cabecera.Total_Con_Propina = CapaUtil.zDecimales.FPrecioParaTotal(bill.Cabecera.Total_Comanda + bill.Cabecera.Propina)
 
-        If grid Is SourceGrid Then
+        If grid Is GridOriginal Then
             ' The percentage appears in the caption only for a positive amount. A zero or negative
             ' surcharge shows the plain caption.
-            If bill.DC.Recargo_Total > 0 Then
-                ItemNameLabel.Text = String.Format(Traducs.Traducs.Traduc(4922) & " {0}%", bill.DC.Recargo_Pct)
+            If bill.Cabecera.Recargo_Total > 0 Then
+                ItemNameLabel.Text = String.Format(Traducs.Traducs.Traduc(4922) & " {0}%", bill.Cabecera.Recargo_Pct)
             Else
                 ItemNameLabel.Text = Traducs.Traducs.Traduc(1554)
             End If
-            ValueFormatter4.Value = bill.DC.Recargo_Total
+            ValueFormatter4.Value = bill.Cabecera.Recargo_Total
 
             ' As with the surcharge, only a positive discount shows its percentage in the caption.
-            If bill.DC.Dto_Total > 0 Then
-                QuantityLabel.Text = String.Format(Traducs.Traducs.Traduc(4921) & " {0}%", bill.DC.Dto_Pct)
+            If bill.Cabecera.Dto_Total > 0 Then
+                QuantityLabel.Text = String.Format(Traducs.Traducs.Traduc(4921) & " {0}%", bill.Cabecera.Dto_Pct)
             Else
                 QuantityLabel.Text = Traducs.Traducs.Traduc(1552)
             End If
-            ValueFormatter1.Value = bill.DC.Dto_Total
-            ValueFormatter3.Value = bill.DC.Propina
+            ValueFormatter1.Value = bill.Cabecera.Dto_Total
+            ValueFormatter3.Value = bill.Cabecera.Propina
 
-            ValueFormatter2.Value = bill.DC.Total_Con_Propina
+            ValueFormatter2.Value = bill.Cabecera.Total_Con_Propina
         Else
-            If bill.DC.Recargo_Total > 0 Then
-                PaymentLabel.Text = String.Format(Traducs.Traducs.Traduc(4922) & " {0}%", bill.DC.Recargo_Pct)
+            If bill.Cabecera.Recargo_Total > 0 Then
+                PaymentLabel.Text = String.Format(Traducs.Traducs.Traduc(4922) & " {0}%", bill.Cabecera.Recargo_Pct)
             Else
                 PaymentLabel.Text = Traducs.Traducs.Traduc(1554)
             End If
-            ValueFormatter8.Value = bill.DC.Recargo_Total
+            ValueFormatter8.Value = bill.Cabecera.Recargo_Total
 
-            If bill.DC.Dto_Total > 0 Then
-                NotesLabel.Text = String.Format(Traducs.Traducs.Traduc(4921) & " {0}%", bill.DC.Dto_Pct)
+            If bill.Cabecera.Dto_Total > 0 Then
+                NotesLabel.Text = String.Format(Traducs.Traducs.Traduc(4921) & " {0}%", bill.Cabecera.Dto_Pct)
             Else
                 NotesLabel.Text = Traducs.Traducs.Traduc(1552)
             End If
-            ValueFormatter7.Value = bill.DC.Dto_Total
-            ValueFormatter6.Value = bill.DC.Propina
+            ValueFormatter7.Value = bill.Cabecera.Dto_Total
+            ValueFormatter6.Value = bill.Cabecera.Propina
 
-            ValueFormatter5.Value = bill.DC.Total_Con_Propina
+            ValueFormatter5.Value = bill.Cabecera.Total_Con_Propina
         End If
     End Sub
 

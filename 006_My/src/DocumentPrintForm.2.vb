@@ -28,7 +28,12 @@ Partial Public Class DocumentPrintForm
             Exit Sub
         End If
 
-        Dim Impresion As New zClsImpresionGeneral(oPROVEED.Row)
+        ' The supplier's address heads the receipt.
+        Dim oPROVEED As New CapaDatosProcesos.SupplierReader
+        If Not oPROVEED.Leer(cod_proveedor) Then Exit Sub
+        Dim fprov As CapaDatos_Stocks.DsProveedores.ProveedoresRow = oPROVEED.Cabecera
+
+        Dim Impresion As New zClsImpresionGeneral(_printerRow)
         '-----------------------------------------
         ' IMPRESIÓN DEL DOCUMENTO
         '
@@ -352,6 +357,28 @@ Partial Public Class DocumentPrintForm
         Impresion.FinalizarDocumento(10)
 
 
+    End Sub
+
+    ''' <summary>
+    ''' "P" keeps in DocumentData only the documents with an amount still pending: a document whose
+    ''' payments cover its total leaves the list, with its payments.
+    ''' </summary>
+    Private Sub Generar_Pendiente_Conveni(ByVal Tipo As String)
+        If Tipo <> "P" Then Exit Sub
+        For Each oRow As DsDocumentos.Documentos_CabeceraRow In DocumentData.Documentos_Cabecera.Select
+            Dim Pagos As DataRow() = DocumentData.Documentos_Pagos.Select("Serie = " & CapaUtil.zSQL.Cadena(oRow.Serie) & " AND Numero = " & oRow.Numero)
+            Dim Pagado As Decimal = 0
+            For Each drPago As DsDocumentos.Documentos_PagosRow In Pagos
+                Pagado += drPago.Importe_Pago
+            Next
+            If Pagado = oRow.Total_Con_Propina Then
+                For Each drPago As DataRow In Pagos
+                    drPago.Delete()
+                Next
+                oRow.Delete()
+            End If
+        Next
+        DocumentData.AcceptChanges()
     End Sub
 
 

@@ -16,7 +16,7 @@ Partial Public Class DocumentPrintForm
         ' Button2 makes No the default, so pressing Enter by accident prints nothing.
         If zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(4137), zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.No Then Exit Sub
 
-        Dim oImp As New zClsImpresionGeneral(tlb.Grupo("Caja").Actual("Impresora"))
+        Dim oImp As New zClsImpresionGeneral(_printerRow)
 
         Dim cDataRowsPagos() As DataRow
 

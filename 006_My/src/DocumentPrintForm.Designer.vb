@@ -54,6 +54,10 @@ Partial Class DocumentPrintForm
     Friend WithEvents buttonBack As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents buttonNext As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents paymentsBindingSource As BindingSource
+    Friend WithEvents ogcClien As Label
+    Friend WithEvents ogdCP As Label
+    Friend WithEvents ogdLoc As Label
+    Friend WithEvents ogdProv As Label
 
     Private _currentHeaderRow As CapaDatos.DsDocumentos.Documentos_CabeceraRow
     Private _paymentsTable As CapaDatos.DsDocumentos.Documentos_PagosDataTable

@@ -36,6 +36,16 @@ End Enum
 ''' </summary>
 Public Class AppSettings
 
+    ''' <summary>
+    ''' The parameters of the terminal whose session is open; Nothing before a session starts.
+    ''' </summary>
+    Public Shared ReadOnly Property Config As CapaDatos.DsParametrosTpv.ParametrosDelTerminalRow
+        Get
+            If OrderEntry.ConfiguracionActiva Is Nothing Then Return Nothing
+            Return OrderEntry.ConfiguracionActiva.TerminalSettings
+        End Get
+    End Property
+
 #Region "Variables de config.ini"
     Private Shared _fiscalProvider As FiscalProviderBase
 

@@ -3729,6 +3729,31 @@ Partial Public Class Order2
       End Get
    End Property
 
+   ''' <summary>
+   ''' The web or marketplace order a ticket comes from: its market, its order id there, the time
+   ''' it is due and its comments (kept in the three header notes, as they are sent back).
+   ''' </summary>
+   Public Function HasOrderInfo() As Boolean
+      Return Cabecera.IdWeblink <> 0
+   End Function
+
+   Public Function GetOrderInfoTitle() As String
+      Return Cabecera.MarketName.Trim()
+   End Function
+
+   Public Function GetOrderInfoDetail() As String
+      If Cabecera.IdMarketplace.Trim() <> "" Then Return Cabecera.IdMarketplace.Trim()
+      Return Cabecera.IdWeblink.ToString()
+   End Function
+
+   Public Function GetOrderDate() As Date
+      Return Cabecera.HoraEjecucion
+   End Function
+
+   Public Function GetOrderNote() As String
+      Return (Cabecera.Nota_Cabecera1 & " " & Cabecera.Nota_Cabecera2 & " " & Cabecera.Nota_Cabecera3).Trim()
+   End Function
+
    Public ReadOnly Property TieneCupones As Boolean
       Get
          Return Cabecera.LoyaltyDiscountsIds.Trim() <> ""

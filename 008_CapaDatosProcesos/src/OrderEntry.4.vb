@@ -244,6 +244,15 @@ Partial Public Class OrderEntry
     End Property
 
     ''' <summary>
+    ''' The configuration of the session open in this process (Nothing before one starts).
+    ''' </summary>
+    Friend Shared ReadOnly Property ConfiguracionActiva As PosTerminalConfig
+        Get
+            Return _configuration
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Builds a terminal session. Shared state (terminal number, session date, TerminalId,
     ''' configuration, cash notices, ledger, local register) is set by the first instance and reused
     ''' by later ones. Each failure sets HasError and ErrorMessage and returns early, leaving the

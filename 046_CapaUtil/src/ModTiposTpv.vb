@@ -97,6 +97,10 @@ Public Class ModTiposTpv
         UltimoMomento = 16
         Devolucion = 17
         TicketARectificar = 18
+        ' Invoice kinds the split-bill dialog titles as an invoice.
+        Factura_En_Borrador = 19
+        Factura_Esperando_Cobro_Nule = 20
+        Factura_Proforma_Nule = 21
     End Enum
     ''' <summary>
     ''' Codes are not contiguous. The payment-method diversions follow 100 + n, so DesvioFormaPago7
