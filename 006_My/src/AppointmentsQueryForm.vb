@@ -8,6 +8,7 @@ Partial Public Class AppointmentsQueryForm
 #Region "PROPIEDADES/VARIABLES/ATRIBUTOS PRIVADAS"
 
     Private primeravez As Boolean = True
+    Private PuedoIniciar As Boolean
 
 #End Region
 
@@ -39,7 +40,7 @@ Partial Public Class AppointmentsQueryForm
         EndDateEditor.Value = Today
         '**********
         PuedoIniciar = True
-        ControlActivoForm = PlanningCitasTellaNoGrid
+        Me.ActiveControl = PlanningCitasTellaNoGrid
     End Sub
 
 #End Region

@@ -104,7 +104,7 @@ Public Class CardMovementsForm
                     tarjetaCaducada = True
                 End If
             Else
-                Dim mCliente As CapaDatos.DsClientes.ClientesRow = CardRepository.GetClient(mvarDatos.Cab.Numero)
+                Dim mCliente As CapaDatos.DsClientes.ClientesRow = CustomerMaintenance.ObtenerCliente(mvarDatos.Cab.Numero)
                 ' If no client is found, the card is never treated as expired.
                 If Not mCliente Is Nothing AndAlso (mCliente.Fecha_CaducidadTarjeta < DiaCaduca) AndAlso (mCliente.Fecha_CaducidadTarjeta <> CapaUtil.zSQL.FechaMinima()) Then
                     tarjetaCaducada = True

@@ -21,6 +21,11 @@ Partial Public Class ChequeRegaloSelectionForm
     ''' Payment amount that the sum of the cheques is compared against.
     ''' </summary>
     Private dTotalImporte As Decimal
+    Private NuncaNumerosNegativos As Boolean
+    ''' <summary>
+    ''' The cheques in the three slots (Nothing while a slot is empty).
+    ''' </summary>
+    Private oCheque1 As ChequeRegaloRecord, oCheque2 As ChequeRegaloRecord, oCheque3 As ChequeRegaloRecord
 
     Private Sub BtnNumero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Const NO_PUEDE_LA_CAP_DEC As Integer = 4213
@@ -229,5 +234,37 @@ Partial Public Class ChequeRegaloSelectionForm
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The cheque of that number, Nothing when ChequesRegalo has none.
+    ''' </summary>
+    Private Function dameoCheque(ByVal Numero As Integer) As ChequeRegaloRecord
+        Dim Cheque As New ChequeRegaloRecord(Numero)
+        If Not Cheque.Existe Then Return Nothing
+        Return Cheque
+    End Function
+
+    ''' <summary>
+    ''' Empties slot nCh: no cheque, no number and no amount shown.
+    ''' </summary>
+    Private Sub VaciarNum(ByVal nCh As Integer)
+        Select Case nCh
+            Case 1
+                oCheque1 = Nothing
+                ChequeNumberValue1.Text = ""
+                AmountValue1.Value = 0D
+                AmountValue1.VerCeros = False
+            Case 2
+                oCheque2 = Nothing
+                ChequeNumberValue2.Text = ""
+                AmountValue2.Value = 0D
+                AmountValue2.VerCeros = False
+            Case 3
+                oCheque3 = Nothing
+                ChequeNumberValue3.Text = ""
+                AmountValue3.Value = 0D
+                AmountValue3.VerCeros = False
+        End Select
     End Sub
 End Class

@@ -16,4 +16,30 @@ Public Class GiftChequeHistoryForm
     Private spentColor As Color
     Private blockedColor As Color
 
+    ''' <summary>
+    ''' Selection mode: the unspent cheques are listed read-only and the one chosen comes back in
+    ''' Cheque; Cancelado stays True when none is chosen.
+    ''' </summary>
+    Public Sub Fill_ByNumero_Im_Solo_Activos_Lectura(ByVal Fecha As Date, ByVal Impresion As CapaUtil.zClsImpresion,
+                                                    ByRef Cheque As CapaDatos.DsChequesRegalo.ChequesRegaloRow, ByRef Cancelado As Boolean)
+        referenceDate = Fecha
+        printer = Impresion
+        selectionMode = True
+        currentRow = Nothing
+        Using ta As New CapaUtil.zTableAdapter
+            ta.FillConParametros(ChequesDataSet.ChequesRegalo, "*", "ChequesRegalo", "Gastado = 0 OR Gastado IS NULL",
+                                 New List(Of SqlClient.SqlParameter), "Numero", True)
+        End Using
+        ShowDialog()
+        If currentRow IsNot Nothing Then
+            Cheque = currentRow
+            Cancelado = False
+        End If
+    End Sub
+
+    Private Sub SelectButton_Click(sender As Object, e As EventArgs) Handles SelectButton.Click
+        currentRow = CType(Grid.DataRowActivo(), CapaDatos.DsChequesRegalo.ChequesRegaloRow)
+        If currentRow IsNot Nothing Then Close()
+    End Sub
+
 End Class

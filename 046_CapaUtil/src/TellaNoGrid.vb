@@ -168,6 +168,25 @@ Public Class TellaNoGrid
     End Sub
 
     ''' <summary>
+    ''' Colours of the basic read-only grid model.
+    ''' </summary>
+    Public Enum ColorLayoutGrid
+        Amarillo
+    End Enum
+
+    ''' <summary>
+    ''' The basic read-only model: rows are not added, deleted or edited, a click selects the row and
+    ''' the active row shows in the colour given.
+    ''' </summary>
+    Public Sub ConfigurarModeloBasico(ByVal Color As ColorLayoutGrid)
+        DisplayLayout.Override.AllowAddNew = AllowAddNew.No
+        DisplayLayout.Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
+        DisplayLayout.Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.False
+        DisplayLayout.Override.CellClickAction = CellClickAction.RowSelect
+        If Color = ColorLayoutGrid.Amarillo Then DisplayLayout.Override.ActiveRowAppearance.BackColor = System.Drawing.Color.LightYellow
+    End Sub
+
+    ''' <summary>
     ''' Mostrar grid para que se vean empezando por la primera fila
     ''' </summary>
     Public Sub MostrarPrimeraLinea()
