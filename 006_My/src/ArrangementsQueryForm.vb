@@ -21,9 +21,9 @@ Public Class ArrangementsQueryForm
     ''' <summary>
     ''' This always wraps the selection of Grid, whatever grid a caller passes.
     ''' </summary>
-    Private Function ObtenerSelecionActual() As TellaNoLineaGrid
-        Dim rc As TellaNoLineaGrid
-        rc = New TellaNoLineaGrid(Grid)
+    Private Function ObtenerSelecionActual() As Infragistics.Win.UltraWinGrid.UltraGridRow
+        Dim rc As Infragistics.Win.UltraWinGrid.UltraGridRow
+        rc = Grid.ActiveRow
         Return rc
     End Function
 
@@ -32,20 +32,20 @@ Public Class ArrangementsQueryForm
     ''' row, the first or last row is activated instead. On an empty grid no row becomes active.
     ''' </summary>
     Private Sub SeleccionarLineaActiva(ByVal rejilla As TellaNoGrid, ByVal primera As Boolean)
-        Dim linea As TellaNoLineaGrid
+        Dim linea As Infragistics.Win.UltraWinGrid.UltraGridRow
         linea = ObtenerSelecionActual()
-        If Not linea.EstaSeleccionada Then
+        If linea Is Nothing Then
             If primera Then
-                If rejilla.PrimeraLinea IsNot Nothing Then
-                    rejilla.PrimeraLinea.Activa = True
+                If rejilla.Rows.Count > 0 Then
+                    rejilla.SeleccionarFilaInicio()
                 End If
             Else
-                If rejilla.UltimaLinea IsNot Nothing Then
-                    rejilla.UltimaLinea.Activa = True
+                If rejilla.Rows.Count > 0 Then
+                    rejilla.SeleccionarFilaFinal()
                 End If
             End If
         Else
-            linea.Activa = True
+            linea.Activate()
         End If
         CargarInformacion()
     End Sub
@@ -56,8 +56,8 @@ Public Class ArrangementsQueryForm
 
     Private Sub CargarTodosArreglos()
         Dim dsArreglosCargados As CapaDatos.DsArreglos
-        Dim dsLineas As DsLineasArreglos
-        Dim dtLineas As DsLineasArreglos.LineasDataTable
+        Dim dsLineas As CapaDatos.DsArreglos
+        Dim dtLineas As CapaDatos.DsArreglos.Arreglos_LineasDataTable
         Dim dtTodosArreglos As CapaDatos.DsArreglos.ArreglosDataTable
         Dim menor As Date
         Dim mayor As Date
@@ -75,12 +75,12 @@ Public Class ArrangementsQueryForm
         dtTodosArreglos = dsArreglosCargados.Arreglos
 
         CargarDatasource(Grid, dtTodosArreglos)
-        dtLineas = dsLineas.Lineas
+        dtLineas = dsLineas.Arreglos_Lineas
         ' Codigo is hidden again after rebinding the grid. Column sizing is freed here, which
         ' overrides the designer setting of None.
         Grid.DisplayLayout.Bands(0).Columns("Codigo").Hidden = True
         Grid.DisplayLayout.Override.AllowColSizing = Infragistics.Win.UltraWinGrid.AllowColSizing.Free
-        Grid.PulsarPRIMERO()
+        Grid.SeleccionarFilaInicio()
         ' Estado is compared as text. Rows with "0" are tinted light yellow and rows with "1"
         ' light green.
         FormatearCeldasPorTipoControl(4, dtTodosArreglos, "Estado", "0", Grid, Color.LightYellow)
@@ -100,10 +100,10 @@ Public Class ArrangementsQueryForm
 
     Private Sub CargarDatosArreglo(ByVal Estado As String)
 
-        Dim linea As TellaNoLineaGrid
+        Dim linea As Infragistics.Win.UltraWinGrid.UltraGridRow
 
         linea = ObtenerSelecionActual()
-        If Not linea.Bien Then
+        If linea Is Nothing Then
             Exit Sub
         End If
 
@@ -116,18 +116,18 @@ Public Class ArrangementsQueryForm
 #End Region
 
     Private Sub BtnCargar_TellaNoClick() Handles LoadButton.Click
-        MarcaBotonCargar(Me, LoadButton)
+        LoadButton.Focus()
         ' Equal dates are accepted, so a single day can be queried. Only an inverted range is
         ' rejected, and then the grid keeps its previous contents.
         If StartDateLabel.Value <= EndDateLabel.Value Then
             CargarTodos()
         Else
-            MensajeError(Translate(ERR_RNG_FECHAS_MSG))
+            CapaUtil.zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(3899), CapaUtil.zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
         End If
         'Error en el Rango de Fechas: Recuerde que la Fecha Inicial debe ser menor o igual a la Fecha Final.
     End Sub
 
-    Private Sub FormTPVArreglosModificar_FormActivado() Handles MyBase.FormActivado
+    Private Sub FormTPVArreglosModificar_FormActivado() Handles Me.Activated
 
     End Sub
 
@@ -204,34 +204,102 @@ Public Class ArrangementsQueryForm
     Private Sub BtnSalirCM_TellaNoClick() Handles ExitButton.Click
         ' The form closes first, then the background form is brought back.
         Close()
-        VolverFormFondo()
+        If Me.Owner IsNot Nothing Then Me.Owner.Activate()
     End Sub
 
 #Region "Botones de Navegacion en el Grid"
 
     Private Sub BtnInicio_TellaNoClick_1() Handles FirstButton.Click
-        LineaAnteriorGrid(Grid)
+        Grid.SeleccionarFilaAnterior()
     End Sub
 
     Private Sub BtnUp_TellaNoClick_1() Handles UpButton.Click
-        PageUpGrid(Grid)
+        Grid.SeleccionarFilaInicio()
     End Sub
 
     Private Sub BtnFin_TellaNoClick_1() Handles LastButton.Click
-        LineaSiguienteGrid(Grid)
+        Grid.SeleccionarFilaSiguiente()
     End Sub
 
     Private Sub BtnDown_TellaNoClick_1() Handles DownButton.Click
-        PageDownGrid(Grid)
+        Grid.SeleccionarFilaFinal()
     End Sub
 
 #End Region
 
-    Private Sub FormTPVPedidosModificar_MeCerrando() Handles MyBase.MeCerrando
+    Private Sub FormTPVPedidosModificar_MeCerrando() Handles Me.FormClosing
 
     End Sub
 
     Private Sub BtnCargar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadButton.Load
 
     End Sub
+
+#Region "Consultas"
+
+    ''' <summary>
+    ''' The date of a filter label is picked in the data selector (one date shown).
+    ''' </summary>
+    Private Sub SacarCalendario(ByVal Panel As Control, ByVal Boton As Control, ByVal Etiqueta As CapaUtil.TellaNoLabelFormat)
+        Dim Selector As New CapaUtil.zModTipos.SelectorDeDatos
+        Selector.Title = Me.Text
+        Selector.Caption1 = ""
+        Using Dialogo As New CapaUtil.zFormSelecDatos
+            Dialogo.FormatearFormulario(Selector)
+            Dialogo.ShowDialog()
+        End Using
+        If Selector.Aceptar Then Etiqueta.Value = Selector.Date1
+    End Sub
+
+    ''' <summary>
+    ''' The state filter of the arrangements: the state chosen on the pad (none when Todos is False).
+    ''' </summary>
+    Private Function ObtenerFiltroDeGrupos(ByVal PorEstado As Boolean) As List(Of String)
+        Dim filtros As New List(Of String)
+        If PorEstado Then filtros.Add("Arreglos.Estado = " & CapaUtil.zSQL.Cadena(TellaNoBotones1.ObtenerSeleccion(TiposDeBoton.E)))
+        Return filtros
+    End Function
+
+    ''' <summary>
+    ''' The arrangements taken in from desde to hasta (whole days) that pass the filters.
+    ''' </summary>
+    Private Function ObtenerTodosArreglos(ByVal filtros As List(Of String), ByVal hasta As Date, ByVal desde As Date) As CapaDatos.DsArreglos
+        Dim ds As New CapaDatos.DsArreglos
+        Dim filtro As String = "Fecha >= @Desde AND Fecha < @Hasta"
+        For Each f As String In filtros
+            filtro &= " AND " & f
+        Next
+        Using ta As New CapaUtil.zTableAdapter
+            ta.FillConParametros(ds.Arreglos, "*", "Arreglos", filtro,
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Desde", desde.Date), New SqlClient.SqlParameter("@Hasta", hasta.Date.AddDays(1))}, "Fecha", True)
+        End Using
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' The lines of every arrangement.
+    ''' </summary>
+    Private Function ObtenerTodasLineasArreglos(ByVal SoloPendientes As Boolean, ByVal SoloPasadas As Boolean) As CapaDatos.DsArreglos
+        Dim ds As New CapaDatos.DsArreglos
+        Using ta As New CapaUtil.zTableAdapter
+            ta.FillConParametros(ds.Arreglos_Lineas, "*", "Arreglos_Lineas", "1 = 1", New List(Of SqlClient.SqlParameter), "Codigo, Linea", True)
+        End Using
+        Return ds
+    End Function
+
+    Private Sub CargarDatasource(ByVal rejilla As TellaNoGrid, ByVal tabla As DataTable)
+        rejilla.DataSource = tabla
+    End Sub
+
+    ''' <summary>
+    ''' Rows whose column holds the value are tinted in the colour given.
+    ''' </summary>
+    Private Sub FormatearCeldasPorTipoControl(ByVal Tipo As Integer, ByVal tabla As DataTable, ByVal Columna As String, ByVal Valor As String,
+                                              ByVal rejilla As TellaNoGrid, ByVal Color As Color)
+        For Each fila As Infragistics.Win.UltraWinGrid.UltraGridRow In rejilla.Rows
+            If CStr(fila.Cells(Columna).Value) = Valor Then fila.Appearance.BackColor = Color
+        Next
+    End Sub
+
+#End Region
 End Class

@@ -57,7 +57,7 @@ Partial Public Class ControlPresenciaForm
 
     Private Sub HabilitarMostrarEmpleados(ByVal Habilitado As Boolean)
 
-        Call MostrarEmpleadosButton.zPrHabilitado(Habilitado)
+        MostrarEmpleadosButton.Enabled = Habilitado
 
     End Sub
 

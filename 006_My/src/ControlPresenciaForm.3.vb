@@ -62,7 +62,7 @@ Partial Public Class ControlPresenciaForm
             Call zPrLeerxlsPresencia(empleados, vacio, vacio)
 
             ''# --- Comprobar si existe Id_empleado en archivo
-            Dim empleado As DsControlPresencia.Control_PresenciaRow = (From row In empleados.ToList() Where row.ID_Empleado = li_c_empleado Select row).FirstOrDefault()
+            Dim empleado As DsControlPresencia.Control_PresenciaRow = (From row In empleados.ToList() Where row.Empleado = li_c_empleado Select row).FirstOrDefault()
 
             ' Only the first row with this ID is used; Nothing means the employee has no row in
             ' the file.
@@ -78,8 +78,8 @@ Partial Public Class ControlPresenciaForm
                     ' date and time become the comment and are written with type 2, and the method
                     ' returns before the production export. For example, 09:15 against a stored
                     ' 10:00 with equal date parts writes "entrada posterior en xls: ... 10:00:00".
-                    If lo_hora < empleado.Hora Then
-                        Dim entrada As String = "entrada posterior en xls: " + empleado.Fecha.ToString("dd/MM/yyyy") + " " + empleado.Hora.ToString("HH:mm:ss")
+                    If lo_hora < empleado.FechaHora_Entrada Then
+                        Dim entrada As String = "entrada posterior en xls: " + empleado.FechaHora_Entrada.ToString("dd/MM/yyyy") + " " + empleado.FechaHora_Entrada.ToString("HH:mm:ss")
                         Me.ComentarioBox.Text = entrada
                         Call zPrEscribirxlsPresenciaAccesos(lo_fecha, lo_hora, li_p_empleado_origen, li_p_empleado_destino, 2, entrada, 2)
                         Return
@@ -111,9 +111,9 @@ Partial Public Class ControlPresenciaForm
                 If existe_en_archivo = True Then
                     ' Same earlier-time rule as for entries: the stored time is written as a type
                     ' 2 comment and the export is skipped.
-                    If lo_hora < empleado.Hora Then
+                    If lo_hora < empleado.FechaHora_Entrada Then
 
-                        Dim entrada As String = "entrada posterior en xls: " + empleado.Fecha.ToString("dd/MM/yyyy") + " " + empleado.Hora.ToString("HH:mm:ss")
+                        Dim entrada As String = "entrada posterior en xls: " + empleado.FechaHora_Entrada.ToString("dd/MM/yyyy") + " " + empleado.FechaHora_Entrada.ToString("HH:mm:ss")
                         Me.ComentarioBox.Text = entrada
                         Call zPrEscribirxlsPresenciaAccesos(lo_fecha, lo_hora, li_p_empleado_origen, li_p_empleado_destino, 2, entrada, 2)
                         Return
@@ -198,7 +198,7 @@ Partial Public Class ControlPresenciaForm
             Call zPrLeerxlsPresencia(empleados, vacio, vacio)
 
             ''# --- Comprobar si existe Id_empleado en archivo
-            Dim empleado As DsControlPresencia.Control_PresenciaRow = (From row In empleados.ToList() Where row.ID_Empleado = li_c_empleado Select row).FirstOrDefault()
+            Dim empleado As DsControlPresencia.Control_PresenciaRow = (From row In empleados.ToList() Where row.Empleado = li_c_empleado Select row).FirstOrDefault()
 
             Dim existe_en_archivo = (empleado IsNot Nothing)
 
@@ -215,8 +215,8 @@ Partial Public Class ControlPresenciaForm
                 ''# ---- Entrada existente en xls
                 If existe_en_archivo = True Then
 
-                    If lo_hora < empleado.Hora Then
-                        Dim entrada As String = "entrada posterior en xls: " + empleado.Fecha.ToString("dd/MM/yyyy") + " " + empleado.Hora.ToString("HH:mm:ss")
+                    If lo_hora < empleado.FechaHora_Entrada Then
+                        Dim entrada As String = "entrada posterior en xls: " + empleado.FechaHora_Entrada.ToString("dd/MM/yyyy") + " " + empleado.FechaHora_Entrada.ToString("HH:mm:ss")
 
                         Me.ComentarioBox.Text = entrada
 
@@ -261,8 +261,8 @@ Partial Public Class ControlPresenciaForm
                 'EL CASO DE QUE EXISTA EL EMPLEADO EN EL XLS, LOS DATOS SE SOBRESCRIBIRAN CON EL ID_EMPLEADO, SINO SE MODIFICARA EL COMENTARIO DE SALIDA(0) O SUPERVISADO(3).
                 If existe_en_archivo = True Then
 
-                    If lo_hora < empleado.Hora Then
-                        Dim entrada As String = "entrada posterior en xls: " + empleado.Fecha.ToString("dd/MM/yyyy") + " " + empleado.Hora.ToString("HH:mm:ss")
+                    If lo_hora < empleado.FechaHora_Entrada Then
+                        Dim entrada As String = "entrada posterior en xls: " + empleado.FechaHora_Entrada.ToString("dd/MM/yyyy") + " " + empleado.FechaHora_Entrada.ToString("HH:mm:ss")
 
                         Me.ComentarioBox.Text = entrada
                         ' Here the earlier-time case is recorded as supervised with final argument
@@ -341,7 +341,7 @@ Partial Public Class ControlPresenciaForm
             Call zPrLeerxlsPresencia(empleados, vacio, vacio)
 
             ''# --- Comprobar si existe Id_empleado en archivo
-            Dim empleado As DsControlPresencia.Control_PresenciaRow = (From row In empleados.ToList() Where row.ID_Empleado = li_c_empleado Select row).FirstOrDefault()
+            Dim empleado As DsControlPresencia.Control_PresenciaRow = (From row In empleados.ToList() Where row.Empleado = li_c_empleado Select row).FirstOrDefault()
 
             Dim existe_en_archivo = (empleado IsNot Nothing)
 
@@ -349,9 +349,9 @@ Partial Public Class ControlPresenciaForm
                 ''# ---- Entrada existente en xls
                 If existe_en_archivo = True Then
 
-                    If lo_hora < empleado.Hora Then
+                    If lo_hora < empleado.FechaHora_Entrada Then
 
-                        Dim entrada As String = "entrada posterior en xls: " + empleado.Fecha.ToString("dd/MM/yyyy") + " " + empleado.Hora.ToString("HH:mm:ss")
+                        Dim entrada As String = "entrada posterior en xls: " + empleado.FechaHora_Entrada.ToString("dd/MM/yyyy") + " " + empleado.FechaHora_Entrada.ToString("HH:mm:ss")
 
                         Me.ComentarioBox.Text = entrada
                         Call zPrEscribirxlsPresenciaAccesos(lo_fecha, lo_hora, li_p_empleado_origen, li_p_empleado_destino, 2, entrada, 2)
@@ -380,9 +380,9 @@ Partial Public Class ControlPresenciaForm
                 ''# ---- Salida
                 'EL CASO DE QUE EXISTA EL EMPLEADO EN EL XLS, LOS DATOS SE SOBRESCRIBIRAN CON EL ID_EMPLEADO, SINO SE MODIFICARA EL COMENTARIO DE SALIDA(0) O SUPERVISADO(3).
                 If existe_en_archivo = True Then
-                    If lo_hora < empleado.Hora Then
+                    If lo_hora < empleado.FechaHora_Entrada Then
 
-                        Dim entrada As String = "entrada posterior en xls: " + empleado.Fecha.ToString("dd/MM/yyyy") + " " + empleado.Hora.ToString("HH:mm:ss")
+                        Dim entrada As String = "entrada posterior en xls: " + empleado.FechaHora_Entrada.ToString("dd/MM/yyyy") + " " + empleado.FechaHora_Entrada.ToString("HH:mm:ss")
 
                         Me.ComentarioBox.Text = entrada
                         Call zPrEscribirxlsPresenciaAccesos(lo_fecha, lo_hora, li_p_empleado_origen, li_p_empleado_destino, 2, entrada, 2)
@@ -430,6 +430,17 @@ Partial Public Class ControlPresenciaForm
                 .Enabled = True
                 .Start()
             End With
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Empties a field: a formatted label loses its value, any other control its text.
+    ''' </summary>
+    Private Sub zPrClearText(ByVal Campo As Control)
+        If TypeOf Campo Is CapaUtil.TellaNoLabelFormat Then
+            CType(Campo, CapaUtil.TellaNoLabelFormat).Value = Nothing
+        Else
+            Campo.Text = ""
         End If
     End Sub
 
@@ -554,14 +565,14 @@ Partial Public Class ControlPresenciaForm
     ''' but leaves the display as it was.
     ''' </summary>
     Private Sub OcultarPantallaCalculadora()
-        Calculadora.zPrLimpiar()
-        Calculadora.zPrFocus()
+        Calculadora.PulsarC()
+        Calculadora.Focus()
         Calculadora.PantallaVisible = False
     End Sub
 
     Private Sub ReiniciarCalculadora()
-        Me.Calculadora.zPrLimpiar()
-        Me.Calculadora.zPrFocus()
+        Me.Calculadora.PulsarC()
+        Me.Calculadora.Focus()
     End Sub
 
 #End Region
@@ -625,13 +636,13 @@ Partial Public Class ControlPresenciaForm
 
     Private Sub UpGridButton_Click(sender As Object, e As EventArgs) Handles UpGridButton.Click
 
-        Call EmpleadosPresentesGrid.zPrPriorFila()
+        Call EmpleadosPresentesGrid.SeleccionarFilaAnterior()
 
     End Sub
 
     Private Sub DownGridButton_Click(sender As Object, e As EventArgs) Handles DownGridButton.Click
 
-        Call EmpleadosPresentesGrid.zPrProxFila()
+        Call EmpleadosPresentesGrid.SeleccionarFilaSiguiente()
 
     End Sub
 
@@ -728,7 +739,7 @@ Partial Public Class ControlPresenciaForm
 
 #Region " Botones personalizados "
 
-    Private Sub LimpiarPantallaButton_ItemClick(ByVal sender As CapaRecursos.BotonNaranja) Handles LimpiarPantallaButton.zevItemClick
+    Private Sub LimpiarPantallaButton_ItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles LimpiarPantallaButton.Click
         Call RefrescarPantalla()
         Call LimpiarEtiquetas()
     End Sub
@@ -745,15 +756,15 @@ Partial Public Class ControlPresenciaForm
     ''' Both accept buttons, in the footer and in the confirmation panel, write through
     ''' fc_Escribir_CSV.
     ''' </summary>
-    Private Sub AceptarButton_ItemClick(sender As CapaRecursos.BotonNaranja) Handles AceptarButton.zevItemClick
+    Private Sub AceptarButton_ItemClick(sender As Object, e As EventArgs) Handles AceptarButton.Click
         Call fc_Escribir_CSV()
     End Sub
 
-    Private Sub AceptarDosButton_ItemClick(sender As CapaRecursos.BotonNaranja) Handles AceptarDosButton.zevItemClick
+    Private Sub AceptarDosButton_ItemClick(sender As Object, e As EventArgs) Handles AceptarDosButton.Click
         Call fc_Escribir_CSV()
     End Sub
 
-    Private Sub CancelarButton_ItemClick(sender As CapaRecursos.BotonNaranja) Handles CancelarButton.zevItemClick
+    Private Sub CancelarButton_ItemClick(sender As Object, e As EventArgs) Handles CancelarButton.Click
         Call fc_Cancelar_CSV()
     End Sub
 
