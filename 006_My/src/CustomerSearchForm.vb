@@ -26,6 +26,24 @@ Public Class CustomerSearchForm
     Private _hayCuponesCaducados As Boolean
     Private _hayCuponesAplicados As Boolean
     Private _hayCuponesActivos As Boolean
+    Private Tpv As CapaDatos.DsParametrosTpv.ParametrosDelTerminalRow
+    Private ReadOnly toolTipLoyalty As New ToolTip
+
+    ''' <summary>
+    ''' How the customer was found: its card read, or its number typed.
+    ''' </summary>
+    Private Class Lectores
+        Public Enum TipoLectura
+            TARJETA
+            MANUAL
+        End Enum
+    End Class
+    Private _TipoLector As Lectores.TipoLectura
+
+    ''' <summary>
+    ''' In view mode the dialog shows what it is given and looks nothing up.
+    ''' </summary>
+    Public Property ModoView As Boolean
 
     Public ReadOnly Property BeneficiosActivos As List(Of Cupon)
         Get
@@ -40,7 +58,7 @@ Public Class CustomerSearchForm
     ''' </summary>
     Public Sub Inicializar(ByVal idTerminal As Decimal, ByVal tipo As String, numero As String, Optional clienteCargado As Cliente = Nothing)
 
-        Me.Text = Traduccion.Traducir(Me.Text)
+        Me.Text = Me.Text
 
         '  Inicializar tooltips
         ControlTooltips()
@@ -49,7 +67,7 @@ Public Class CustomerSearchForm
         MyBase.Inicializar()
 
         '  Obtener y almacenar variables globales
-        Tpv = CapaDatos.DatosTerminal.LeerTerminal(idTerminal)
+        Tpv = AppSettings.Config
         Me.Terminal = idTerminal
         Me.TipoBusqueda = tipo
         Me.IdNumber = numero
@@ -73,7 +91,7 @@ Public Class CustomerSearchForm
 
     Private Sub ControlTooltips()
 
-        toolTipLoyalty.Animation = 1000 ' Ajustar animaciones
+        toolTipLoyalty.UseAnimation = True ' Ajustar animaciones
         ' AutomaticDelay also resets the other delays (AutoPopDelay 20000, InitialDelay 2000,
         ' ReshowDelay 400), so it must stay above the lines that override them.
         toolTipLoyalty.AutomaticDelay = 2000 ' Tiempo que tarda en mostrar el tooltip
@@ -83,7 +101,7 @@ Public Class CustomerSearchForm
         toolTipLoyalty.ShowAlways = True ' Mostrar siempre los tooltips
         toolTipLoyalty.ToolTipIcon = ToolTipIcon.Info 'Icono de información a la izquierda del mensaje
         ' The last argument is the display time in milliseconds, so the hint shows for 0.6 s.
-        toolTipLoyalty.Show(Traduccion.Traducir("Click para ver balance puntos."), PhoneButton, 600)
+        toolTipLoyalty.Show("Click para ver balance puntos.", PhoneButton, 600)
 
     End Sub
 
@@ -93,13 +111,13 @@ Public Class CustomerSearchForm
     ''' </summary>
     Private Function ComprobarCliente() As Cliente
 
-        If LoyaltyApi.IsActive Then
+        If LoyaltyService.GetProvider().ProviderKind = LoyaltyProviderBase.ProviderMode.Externo Then
 
             ' With the loyalty API active, only card lookups are supported. A phone search returns
             ' Nothing without querying.
-            If _tipoBusqueda = Constantes.EnumTipoBusquedaPromociones.NUM_CARD.ToString Then
+            If _tipoBusqueda = "NUM_CARD" Then
 
-                Dim clienteEncontrado As Cliente = ClienteService.GetByNumeroTarjeta(_idNumber)
+                Dim clienteEncontrado As Cliente = LoyaltyService.GetProvider().ValidateCustomer(CInt(_terminal), _idNumber, "").Item2
 
                 If clienteEncontrado IsNot Nothing Then
 
@@ -128,13 +146,13 @@ Public Class CustomerSearchForm
             ' PHONE_NUMBER exactly. Any other value returns Nothing and loads nothing.
             Select Case _tipoBusqueda
 
-                Case Constantes.EnumTipoBusquedaPromociones.NUM_CARD.ToString
+                Case "NUM_CARD"
 
-                    clienteEncontrado = ClienteService.GetByNumeroTarjeta(_idNumber)
+                    clienteEncontrado = LoyaltyService.GetProvider().ValidateCustomer(CInt(_terminal), _idNumber, "").Item2
 
-                Case Constantes.EnumTipoBusquedaPromociones.PHONE_NUMBER.ToString
+                Case "PHONE_NUMBER"
 
-                    clienteEncontrado = ClienteService.GetByTelefono(_idNumber)
+                    clienteEncontrado = LoyaltyService.GetProvider().ValidateCustomer(CInt(_terminal), "", _idNumber).Item2
 
                 Case Else
                     Return Nothing
@@ -143,7 +161,7 @@ Public Class CustomerSearchForm
 
             If clienteEncontrado IsNot Nothing Then
 
-                If _tipoBusqueda = Constantes.EnumTipoBusquedaPromociones.NUM_CARD.ToString Then
+                If _tipoBusqueda = "NUM_CARD" Then
                     '  Se ha LEIDO el número de tarjeta y se ha encontrado un usuario. Cargar información.
                     _TipoLector = Lectores.TipoLectura.TARJETA
                 Else
@@ -176,8 +194,8 @@ Public Class CustomerSearchForm
         With clienteActual
 
             ' A customer with no level is shown as STANDARD.
-            StatusLabel.Text = Traduccion.Traducir("Estado inicial del cliente") + ": " + Traduccion.Traducir(If(.Level, "STANDARD").ToString)
-            CustomerDataListBox.Items.Add($"{ .FirstName } { .LastName }")
+            StatusLabel.Text = "Estado inicial del cliente" + ": " + "STANDARD"
+            CustomerDataListBox.Items.Add($"{ .NombreCliente }")
 
             ' Without a phone, the phone label keeps whatever text it already had.
             If .Phone IsNot Nothing Then
@@ -213,9 +231,9 @@ Public Class CustomerSearchForm
 
     Private Sub CargarCuponesCliente(clienteActual As Cliente)
 
-        If LoyaltyApi.IsActive Then
+        If LoyaltyService.GetProvider().ProviderKind = LoyaltyProviderBase.ProviderMode.Externo Then
 
-            Dim infoPromociones = ClienteService.GetPromociones(clienteActual)
+            Dim infoPromociones = clienteActual.CuponesDisponibles
 
             ' Nothing means the request timed out, so the customer may have coupons that cannot be
             ' shown. The warning tells the cashier this.
@@ -243,6 +261,53 @@ Public Class CustomerSearchForm
 
     End Sub
 
+    ''' <summary>
+    ''' The customer's data as list lines: name, points balance and their value, details.
+    ''' </summary>
+    Private Function InfoBasicaCliente(ByVal clienteActual As Cliente) As List(Of String)
+        Dim lineas As New List(Of String)
+        lineas.Add(clienteActual.NombreCliente)
+        lineas.Add(String.Format("{0} ({1})", clienteActual.SaldoPuntos, CapaUtil.zDecimales.bDecPrecioParaTotal(clienteActual.ImportePuntos)))
+        If Not String.IsNullOrEmpty(clienteActual.Detalles) Then lineas.Add(clienteActual.Detalles)
+        Return lineas
+    End Function
+
+    ''' <summary>
+    ''' The coupons given become the usable ones (Nothing: none could be read); expired ones apart.
+    ''' </summary>
+    Private Sub CargarInfoPlanResultante(ByVal cupones As List(Of Cupon))
+        _beneficiosActivos = New List(Of Cupon)
+        _beneficiosCaducados = New List(Of Cupon)
+        If cupones IsNot Nothing Then
+            For Each c As Cupon In cupones
+                If c.FechaCaducidad <> Date.MinValue AndAlso c.FechaCaducidad < Today Then _beneficiosCaducados.Add(c) Else _beneficiosActivos.Add(c)
+            Next
+        End If
+        _hayCuponesActivos = _beneficiosActivos.Count > 0
+        _hayCuponesCaducados = _beneficiosCaducados.Count > 0
+    End Sub
+
+    ''' <summary>
+    ''' The usable coupons as list lines: description and value.
+    ''' </summary>
+    Private Function ObtenerInfoCuponesCliente(ByVal cupones As List(Of Cupon)) As List(Of String)
+        Dim lineas As New List(Of String)
+        For Each c As Cupon In cupones
+            If _beneficiosActivos.Contains(c) Then lineas.Add(String.Format("{0} {1}", c.Descripcion, CapaUtil.zDecimales.bDecPrecioParaTotal(c.Valor)))
+        Next
+        Return lineas
+    End Function
+
+    Private Function InfoCuponesCliente(ByVal clienteActual As Cliente) As List(Of String)
+        CargarInfoPlanResultante(clienteActual.CuponesDisponibles)
+        If clienteActual.CuponesDisponibles Is Nothing Then Return New List(Of String)
+        Return ObtenerInfoCuponesCliente(clienteActual.CuponesDisponibles)
+    End Function
+
+    Private Sub MuestraScroll(ByVal lista As ListBox, ByVal lineas As String())
+        lista.Items.AddRange(lineas)
+    End Sub
+
 #Region "HandleEvents"
 
     Private Sub HandlerFormKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
@@ -268,7 +333,7 @@ Public Class CustomerSearchForm
     ''' Shared by both list boxes, so sender must always be a ListBox.
     ''' </summary>
     Private Sub MaintainFocusListScroll(sender As Object, e As EventArgs) Handles CouponsListBox.SelectedIndexChanged, CustomerDataListBox.SelectedIndexChanged
-        gestor.MtoeListBoxSelectedIndexChanged(CType(sender, ListBox), e)
+        CType(sender, ListBox).TopIndex = Math.Max(0, CType(sender, ListBox).SelectedIndex)
     End Sub
 
 #End Region

@@ -20,4 +20,11 @@ Public Class FormBaseVisualConPie
             Me.PanelPie.Height = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' Initialisation of a screen on this base: the footer takes the caption bar's height again.
+    ''' </summary>
+    Public Sub Inicializar()
+        Me.PanelPie.Height = Me.CaptionBarHeight
+    End Sub
 End Class
