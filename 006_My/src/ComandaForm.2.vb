@@ -11,11 +11,11 @@ Partial Public Class ComandaForm
     ''' bills are then recalculated.
     ''' </summary>
     Public Sub EditAndSplit(ByRef comanda As Order2, _
-                   ByVal notifier As NetworkStatusNotifier, _
+                   ByVal notifier As OrderEntry, _
                    ByRef comandaSeparada As Order2, _
                    ByRef isDirty As Boolean, _
                    ByRef isSearching As Boolean, _
-                   ByRef parteComanda As OrderPart, _
+                   ByRef parteComanda As Order2, _
                    ByRef isLoading As Boolean, _
                    Optional ByVal tipoDocumento As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.Indistinto, _
                    Optional ByVal productAmount As Decimal = 0, _
@@ -104,7 +104,7 @@ Partial Public Class ComandaForm
 
         ' A TipoComanda equal to Nothing, its default value, disables printing and hides the table
         ' and guest labels.
-        If notifier.TipoComanda = Nothing Then
+        If comanda.Cabecera.Tipo = Nothing Then
             PrintButton.Enabled = False
             ClientLabel.Text = Traducs.Traducs.Traduc(21678)
             SubtotalLabel.Text = Traducs.Traducs.Traduc(4398)
@@ -144,7 +144,7 @@ Partial Public Class ComandaForm
         End If
 
         ' The second argument to TienePermiso is False here.
-        ConfirmButton.Enabled = _notifier.Permisos.TienePermiso(ModTiposTpv.FuncionesTpv.TpvComentarios, False)
+        ConfirmButton.Enabled = _notifier.Device.ppr(ModTiposTpv.FuncionesTpv.TpvComentarios, False)
 
         RemoveButton.Visible = False
 

@@ -87,8 +87,8 @@ Partial Public Class ComandaForm
     ''' the lines moved to the separate bill.
     ''' </summary>
     Private _comandaEditada As Order2, _preciosSeparados As Order2
-    Private _notifier As NetworkStatusNotifier
-    Private _orderPart As OrderPart
+    Private _notifier As OrderEntry
+    Private _orderPart As Order2
 
     ''' <summary>
     ''' Until assigned, both colours hold the structure default, Color.Empty, not a visible colour.
