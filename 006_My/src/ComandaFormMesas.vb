@@ -155,7 +155,7 @@ Partial Class ComandaForm
 
     ''' <summary>
     ''' Picks the bill by the grid's Name, while the display fields further down are picked by
-    ''' comparing the grid with SourceGrid. Both tests must select the same side, or one bill's
+    ''' comparing the grid with GridOriginal. Both tests must select the same side, or one bill's
     ''' totals appear on the other panel.
     ''' </summary>
     Private Sub RecalculateTotals(ByVal grid As CapaUtil.TellaNoGrid)
