@@ -154,13 +154,12 @@ Partial Class ComandaForm
     End Sub
 
     ''' <summary>
-    ''' Picks the bill by the grid's Name, while the display fields further down are picked by
-    ''' comparing the grid with GridOriginal. Both tests must select the same side, or one bill's
-    ''' totals appear on the other panel.
+    ''' Picks the bill, and the display fields further down, by comparing the grid with GridOriginal,
+    ''' so one bill's totals never appear on the other panel.
     ''' </summary>
     Private Sub RecalculateTotals(ByVal grid As CapaUtil.TellaNoGrid)
         Dim bill As Order2
-        If grid.Name = "GridComanda" Then bill = _comandaEditada Else bill = _preciosSeparados
+        If grid Is GridOriginal Then bill = _comandaEditada Else bill = _preciosSeparados
 
         ' An empty grid clears only the total, surcharge and discount displays, and the tip
         ' display keeps its value. The bill's stored fields are not recalculated here.
