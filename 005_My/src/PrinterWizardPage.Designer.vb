@@ -27,7 +27,7 @@ Partial Class PrinterWizardPage
         Me.KitchenPrinter2NameText = New CapaUtil.TellaNoEditorTexto()
         Me.TicketPrinterNameText = New CapaUtil.TellaNoEditorTexto()
         Me.KitchenPrinter1NameText = New CapaUtil.TellaNoEditorTexto()
-        Me.ResourcesDataSet = New CapaDatosProcesos.DSRecursosRed()
+        Me.ResourcesDataSet = New CapaDatosCocina.DSRecursosRed()
         Me.ResourcesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         CType(Me.TicketPrinterCombo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.KitchenPrinterCombo1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -237,6 +237,6 @@ Partial Class PrinterWizardPage
     Friend WithEvents TicketPrinterNameText As CapaUtil.TellaNoEditorTexto
     Friend WithEvents KitchenPrinter1NameText As CapaUtil.TellaNoEditorTexto
     Friend WithEvents ResourcesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ResourcesDataSet As CapaDatosProcesos.DSRecursosRed
+    Friend WithEvents ResourcesDataSet As CapaDatosCocina.DSRecursosRed
 
 End Class
