@@ -255,7 +255,7 @@ Public Class PresenceMovementForm
                         .TipoJornada = employee.TipoJornada_CP
                         ' The hours are worked out from the entry time. When the calculation
                         ' fails, both values are stored as 0.
-                        If EmployeeContainer.CalculateScheduledHours(employee, .FechaHora_Entrada, scheduledHours, agreedHours) Then
+                        If EmployeeMaintenance.CalculateScheduledHours(employee, .FechaHora_Entrada, scheduledHours, agreedHours) Then
                             .HorasProgramadas = scheduledHours
                             .HorasPactadas = agreedHours
                         Else
@@ -277,6 +277,36 @@ Public Class PresenceMovementForm
             End If
         Next
     End Sub
+
+#End Region
+
+#Region "Comprobaciones"
+
+    Private ReadOnly randomGenerator As New Random()
+
+    ''' <summary>
+    ''' A random index from 0 to LastIndex, both included.
+    ''' </summary>
+    Private Function GetRandomIndex(ByVal LastIndex As Integer) As Integer
+        Return randomGenerator.Next(0, LastIndex + 1)
+    End Function
+
+    ''' <summary>
+    ''' True when the employee already has a presence entry on that day in the database.
+    ''' </summary>
+    Private Function RecordExists(ByVal Fecha As Date, ByVal Empleado As Decimal) As Boolean
+        Using ta As New CapaUtil.zTableAdapter
+            Return CInt(ta.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Control_Presencia WHERE Empleado = @Empleado AND FechaHora_Entrada >= @Desde AND FechaHora_Entrada < @Hasta",
+                        New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Empleado", Empleado), New SqlClient.SqlParameter("@Desde", Fecha.Date), New SqlClient.SqlParameter("@Hasta", Fecha.Date.AddDays(1))})) > 0
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' No file or table holds a calendar of holidays, so no day is one.
+    ''' </summary>
+    Private Function IsHoliday(ByVal Fecha As Date) As Boolean
+        Return False
+    End Function
 
 #End Region
 

@@ -21,7 +21,7 @@ Public Class ReceiveCommSalesForm
 	''' </summary>
 	''' <param name="pCadena">Texto a insertar en el LOG</param>
 	''' <remarks></remarks>
-	Public Overloads Sub Log(pCadena As String) Implements CapaUtil.ILog.Log
+	Public Overloads Sub Log(pCadena As String) Implements CapaUtil.ILog.AnyadirMensaje
 		Dim TextoFinal As String
 
 		' pCadena must not be Nothing, or Clone throws.
@@ -38,6 +38,29 @@ Public Class ReceiveCommSalesForm
 		Else
 			ProcessingLabel.Text = TextoFinal
 		End If
+	End Sub
+
+	Public Sub AnyadirMensaje(format As String, ParamArray args() As Object) Implements CapaUtil.ILog.AnyadirMensaje
+		Log(String.Format(format, args))
+	End Sub
+
+	''' <summary>
+	''' The label holds one message: Borrar empties it.
+	''' </summary>
+	Public Sub Borrar() Implements CapaUtil.ILog.Borrar
+		Log("")
+	End Sub
+
+	Public Property MaxMensajes As Integer = 1 Implements CapaUtil.ILog.MaxMensajes
+
+	Public ReadOnly Property Activo As Boolean = True Implements CapaUtil.ILog.Activo
+
+	Public Sub Activar() Implements CapaUtil.ILog.Activar
+		_Activo = True
+	End Sub
+
+	Public Sub Desactivar() Implements CapaUtil.ILog.Desactivar
+		_Activo = False
 	End Sub
 
 #End Region

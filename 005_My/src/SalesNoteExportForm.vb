@@ -11,8 +11,8 @@ Partial Public Class SalesNoteExportForm
     ''' </summary>
     Public Sub New()
 
-        'Deshabilitamos el botón de Salir, impedir Cursor Ocupado y definimos la descripción del Formulario
-        MyBase.New(True, False, EnumModosDeTrabajoBasicos.MantenimientoSinPK, "FormExportAlbaVentas", "EXPORTACIÓN DE ALBARANES DE VENTA")
+        'El nombre (FormExportAlbaVentas) y la descripción del Formulario los da InitializeComponent
+        MyBase.New()
 
 #Region " El código de Inicialización es de DISEÑO "
         ' El Diseñador de Windows Forms requiere la siguiente llamada

@@ -131,7 +131,7 @@ Partial Public Class ScaleSettingsForm
         Me.Label28.Text = Traduc(726)
         Me.Label30.Text = Traduc(20436)
 
-        Me.DibalOptionsGroup.Text = Traduc(21065)
+        Me.GroupBox_BalanzaPCIpesa.Text = Traduc(21065)
         Me.Label31.Text = Traduc(21066)
         Me.Label32.Text = Traduc(21067)
         Me.Label33.Text = Traduc(21068)

@@ -227,7 +227,7 @@ Partial Public Class SpecialStatisticsForm
         FocusController.AsignarFiltrosEdicion(Me, Nothing, Nothing)
 
         'ASIGNAMOS MODO DE EDICION
-        FocusController.AsignarModoEdicion(zModTipos.TipoModoMto.Visualizacion, True)
+        FocusController.AsignarModoEdicion(zModTipos.TipoModoMto.xLibre, True)
 
     End Sub
 

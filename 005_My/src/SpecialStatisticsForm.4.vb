@@ -229,4 +229,34 @@ Partial Public Class SpecialStatisticsForm
     End Sub
 #End Region
 
+#Region "Pasos del listado"
+    ''' <summary>
+    ''' Start of a listing: wait cursor while its queries run.
+    ''' </summary>
+    Private Sub IniProceso()
+        Me.Cursor = Cursors.WaitCursor
+    End Sub
+
+    ''' <summary>
+    ''' Empties the listing tables before they are filled again; False when they cannot be emptied.
+    ''' </summary>
+    Private Function RellenaTablas() As Boolean
+        Try
+            SpecialStatisticsDataSet.Clear()
+            Return True
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' End of a listing: the grids take their bands' layout back; normal cursor.
+    ''' </summary>
+    Private Sub FinProceso()
+        ConfigureGridLayouts()
+        Me.Cursor = Cursors.Default
+    End Sub
+#End Region
+
 End Class

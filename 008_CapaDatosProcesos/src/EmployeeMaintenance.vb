@@ -410,6 +410,23 @@ Partial Public Class EmployeeMaintenance
         Return Tabla(0).Codigo
     End Function
 
+    ''' <summary>
+    ''' The hours the employee is scheduled (Horas_*CP) and agreed (HorasPactadas_*CP) to work on the
+    ''' weekday of Fecha; False when the employee's schedule for that day cannot be read.
+    ''' </summary>
+    Public Shared Function CalculateScheduledHours(ByVal Empleado As CapaDatos.DsCamareros.CamarerosRow, ByVal Fecha As Date,
+                                                   ByRef Programadas As Decimal, ByRef Pactadas As Decimal) As Boolean
+        Dim Dia As String = {"Domingo", "Lunes", "Martes", "Miercoles", "Jueves", "Viernes", "Sabado"}(Fecha.DayOfWeek)
+        Try
+            Programadas = CDec(Empleado("Horas_" & Dia & "CP"))
+            ' The Monday agreed-hours column is spelt HorasPactadas_LuneasCP.
+            Pactadas = CDec(Empleado("HorasPactadas_" & If(Dia = "Lunes", "Luneas", Dia) & "CP"))
+            Return True
+        Catch ex As InvalidCastException
+            Return False
+        End Try
+    End Function
+
 #End Region
 
 End Class
