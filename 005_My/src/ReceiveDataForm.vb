@@ -98,7 +98,7 @@ Public Class ReceiveDataForm
 
         Catch ex As Exception
             ' Exceptions rethrown from ProcesarUnidades end up here as a warning.
-            CapaUtil.Utilidades.MensajeAdvertencia(ex.Message)
+            CapaUtil.zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
         End Try
     End Sub
 
@@ -144,20 +144,20 @@ Public Class ReceiveDataForm
             ' Trim turns Nothing into "", and "" equals Nothing in VB, so a null, empty or blank
             ' path all stop here.
             If Trim(vsRuta) = Nothing Then
-                CapaUtil.Utilidades.MensajeAdvertencia("No ha indicado ninguna ruta para recuperar los datos de las comunicaciones.")
+                CapaUtil.zInterCU.MessageBoxOk("No ha indicado ninguna ruta para recuperar los datos de las comunicaciones.", MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 resultado = False
             End If
 
             If resultado = True Then
                 Dim oDir As DirectoryInfo = New DirectoryInfo(vsRuta)
                 If oDir.Exists = False Then
-                    CapaUtil.Utilidades.MensajeAdvertencia("La ruta indicada para recuperar los datos de las comunicaciones No ha sido localizada.")
+                    CapaUtil.zInterCU.MessageBoxOk("La ruta indicada para recuperar los datos de las comunicaciones No ha sido localizada.", MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                     resultado = False
                 End If
             End If
 
         Catch ex As Exception
-            CapaUtil.Utilidades.MensajeAdvertencia("Error al validar la ruta de recuperación de datos de las comunicaciones:" & vbCrLf & ex.Message)
+            CapaUtil.zInterCU.MessageBoxOk("Error al validar la ruta de recuperación de datos de las comunicaciones:" & vbCrLf & ex.Message, MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Return False
         End Try
 
@@ -169,13 +169,13 @@ Public Class ReceiveDataForm
 
 #Region "Log"
 
-    Public Sub InicializarLog() Implements CapaUtil.ILog.InicializarLog
+    Public Sub InicializarLog() Implements CapaUtil.ILog.Activar
         log = New List(Of String)
         Me.ProcessingLabel.Text = ""
     End Sub
 
 
-    Public Sub ActualizarLog(mensaje As String, tipo As enuLog) Implements CapaUtil.ILog.ActualizarLog
+    Public Sub ActualizarLog(mensaje As String, tipo As enuLog)
         Select Case tipo
             Case enuLog.INFO
                 log.Add(mensaje)
@@ -186,10 +186,35 @@ Public Class ReceiveDataForm
         End Select
 
         ' The label keeps adding text, and clearing the log list does not reset it.
-        Me.ProcessingLabel.Text = Utilidades.RemplazarEnters(Me.ProcessingLabel.Text & vbCrLf & mensaje)
+        Me.ProcessingLabel.Text = Me.ProcessingLabel.Text & vbCrLf & mensaje
     End Sub
 
 
+    ''' <summary>
+    ''' The ILog the communications handler writes to: a plain note of this screen's log.
+    ''' </summary>
+    Public Sub AnyadirMensaje(Mensaje As String) Implements CapaUtil.ILog.AnyadirMensaje
+        ActualizarLog(Mensaje, enuLog.INFO)
+    End Sub
+
+    Public Sub AnyadirMensaje(format As String, ParamArray args() As Object) Implements CapaUtil.ILog.AnyadirMensaje
+        ActualizarLog(String.Format(format, args), enuLog.INFO)
+    End Sub
+
+    Public Sub Borrar() Implements CapaUtil.ILog.Borrar
+        log.Clear()
+    End Sub
+
+    Public Property MaxMensajes As Integer = -1 Implements CapaUtil.ILog.MaxMensajes
+
+    Public ReadOnly Property Activo As Boolean Implements CapaUtil.ILog.Activo
+        Get
+            Return log IsNot Nothing
+        End Get
+    End Property
+
+    Public Sub Desactivar() Implements CapaUtil.ILog.Desactivar
+    End Sub
 #End Region
 
 End Class

@@ -200,7 +200,7 @@ Partial Public Class ShipmentDataForm
                     Salon = "salon"
                     ' Only files whose names start with "salon" in the top level of the design
                     ' folder are queued. Subfolders are not searched.
-                    Files = SharedContexts.VbFileSystem.FileSystem.GetFiles(zClsAplicacion.Rutas.Disenyos, FileIO.SearchOption.SearchTopLevelOnly, Salon & "*.dis")
+                    Files = My.Computer.FileSystem.GetFiles(zClsAplicacion.Rutas.Disenyos, FileIO.SearchOption.SearchTopLevelOnly, Salon & "*.dis")
                     For total = 0 To Files.Count - 1
                         fila = dtfiles.NewRow
                         fila("Ruta") = Files(total)
@@ -354,19 +354,19 @@ Partial Public Class ShipmentDataForm
                 valor = chk(i)
                 Select Case valor
                     Case 0
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketMatriz)
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eFacturaMatriz)
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eNotaEntregaMatriz)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBMAT)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.FRAMAT)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ALBMAT)
                     Case 1
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eActivosMatriz)
                     Case 2
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eInventarioMatriz)
                     Case 3
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eCocinaMatriz)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.COCMAT)
                     Case 4
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ePeticionStockMatriz)
                     Case 5
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketRegaloMatriz)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.CHRMAT)
                 End Select
             Next
             chk = DriverDesignsList.CheckedIndices
@@ -374,19 +374,19 @@ Partial Public Class ShipmentDataForm
                 valor = chk(i)
                 Select Case valor
                     Case 0
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketTermico)
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eFacturaTermico)
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eNotaEntregaTermico)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBDRV)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.FRADRV)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ALBDRV)
                     Case 1
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eActivosTermico)
                     Case 2
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eInventarioTermico)
                     Case 3
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eCocinaTermico)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.COCDRV)
                     Case 4
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ePeticionStockTermico)
                     Case 5
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketRegaloTermico)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.CHRDRV)
                 End Select
             Next
         Else
@@ -396,9 +396,9 @@ Partial Public Class ShipmentDataForm
                 valor = chk(i)
                 Select Case valor
                     Case 0
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketMatriz)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBMAT)
                     Case 1
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eCocinaMatriz)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.COCMAT)
                 End Select
             Next
         End If
@@ -409,19 +409,19 @@ Partial Public Class ShipmentDataForm
                 valor = chk(i)
                 Select Case valor
                     Case 0
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketTermico)
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eFacturaTermico)
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eNotaEntregaTermico)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBDRV)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.FRADRV)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ALBDRV)
                     Case 1
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eActivosTermico)
                     Case 2
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eInventarioTermico)
                     Case 3
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eCocinaTermico)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.COCDRV)
                     Case 4
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ePeticionStockTermico)
                     Case 5
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketRegaloTermico)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.CHRDRV)
                 End Select
             Next
         Else
@@ -431,9 +431,9 @@ Partial Public Class ShipmentDataForm
                 valor = chk(i)
                 Select Case valor
                     Case 0
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketTermico)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBDRV)
                     Case 3
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eCocinaTermico)
+                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.COCDRV)
                 End Select
             Next
         End If
@@ -443,7 +443,7 @@ Partial Public Class ShipmentDataForm
             valor = chk(i)
             Select Case valor
                 Case 0 'Vales
-                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eValesMatriz)
+                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.VALMAT)
             End Select
         Next
 
@@ -451,19 +451,19 @@ Partial Public Class ShipmentDataForm
         For i = 0 To chk.Count - 1
             Select Case chk(i)
                 Case 0
-                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ePedidoTermico)
+                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.PEDDRV)
                 Case 1
-                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eAlbaranTermico)
+                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ALVDRV)
                 Case 2
-                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eFacturaGestionTermico)
+                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.FRVDRV)
                 Case 3
-                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ePresupuestoTermico)
+                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.PREDRV)
                 Case 4
-                    ' Tick 4 adds two masks, eReciboTermico and eTicketModifTermico.
-                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eReciboTermico)
-                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eTicketModifTermico)
+                    ' Tick 4 adds two masks, RECDRV (receipts) and RESDRV (modification tickets).
+                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.RECDRV)
+                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.RESDRV)
                 Case 5
-                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eValesTermico)
+                    ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.VALDRV)
 
             End Select
         Next
@@ -478,7 +478,7 @@ Partial Public Class ShipmentDataForm
         ' adds no row.
         For Each tipo As zModImpresionDeclaracions.enumMascaraNombreDisenyo In ListaTipos
             Str = zModImpresionDeclaracions.StrMascaraNombreDisenyo(tipo)
-            listaF = SharedContexts.VbFileSystem.FileSystem.GetFiles(zClsAplicacion.Rutas.Disenyos, FileIO.SearchOption.SearchTopLevelOnly, Str + "*.dis")
+            listaF = My.Computer.FileSystem.GetFiles(zClsAplicacion.Rutas.Disenyos, FileIO.SearchOption.SearchTopLevelOnly, Str + "*.dis")
 
             For Each file In listaF
                 fila = dtfiles.NewRow

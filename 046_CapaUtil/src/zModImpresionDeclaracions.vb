@@ -261,6 +261,13 @@ Public Module zModImpresionDeclaracions
         disenyoEstrategyColFormat = 738
         disenyoRuleta = 739
         disenyoPresupuestosTPV = 740
+        ' Design kinds the shipment screen (ShipmentDataForm) sends; no selector holds their masks:
+        eActivosMatriz = 741
+        eActivosTermico = 742
+        eInventarioMatriz = 743
+        eInventarioTermico = 744
+        ePeticionStockMatriz = 745
+        ePeticionStockTermico = 746
     End Enum
 
     Public Enum enumTipoCondicion As Short
