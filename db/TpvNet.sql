@@ -3135,6 +3135,24 @@ CREATE TABLE [dbo].[Config_PGC_Compras] (
 )
 GO
 
+CREATE TABLE [dbo].[Config_PGC_FormaPagos_Compras] (
+    [Num_Serie_Compras] varchar(255) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Forma_Pago] decimal(2, 0) NULL,
+    [Cuenta_PGC] varchar(255) NULL,
+    CONSTRAINT [PK_Config_PGC_FormaPagos_Compras] PRIMARY KEY ([Num_Serie_Compras], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Config_PGC_Ivas_Compra] (
+    [Num_Serie_Compras] varchar(255) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Iva] decimal(4, 2) NULL,
+    [Cuenta_PGC_Compras] varchar(255) NULL,
+    CONSTRAINT [PK_Config_PGC_Ivas_Compra] PRIMARY KEY ([Num_Serie_Compras], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Config_PGC_FormasPago] (
     [Terminal] decimal(5, 0) NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
