@@ -122,7 +122,7 @@ Partial Public Class PurchaseTransferForm
                     End If
 
                     account = lineRow.Cuenta_PGC_Compras.Trim
-                    If account = "" Then account = configuration.Settings.Cta_Compras.Trim
+                    If account = "" Then account = configuration.Configuracion.Cta_Compras.Trim
                     accountCodes(lastLineIndex) = account
                     lineVatRates(lastLineIndex) = lineRow.Por_IVA
                     lineAmounts(lastLineIndex) = lineRow.Total
@@ -156,7 +156,7 @@ Partial Public Class PurchaseTransferForm
                     End If
 
                     account = lineRow.Cuenta_PGC_Compras.Trim
-                    If account = "" Then account = configuration.Settings.Cta_Compras.Trim
+                    If account = "" Then account = configuration.Configuracion.Cta_Compras.Trim
                     accountCodes(lastLineIndex) = account
                     lineVatRates(lastLineIndex) = lineRow.Por_IVA
                     lineAmounts(lastLineIndex) = lineRow.Total

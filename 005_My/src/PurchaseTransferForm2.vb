@@ -77,7 +77,7 @@ Partial Public Class PurchaseTransferForm2
         Cdpto = DatosCab.Configuracion.Cod_Departametno.Trim
         Obra = DatosCab.Configuracion.Proyecto
 
-        Dim mantParaLeerEmpresa As New SupplierMaintenance
+        Dim mantParaLeerEmpresa As New SupplierReader
         ' Only rows marked Pagado count. Ordering by Fecha_Pago keeps the dates collected below in
         ' ascending order.
         filtro = "Serie = '" & SeriesEditor.Text.Trim.Replace("'", "''") & "' AND Pagado = 'True' AND " & CapaUtil.zSQL.FechaEntre("Fecha_Pago", FI, FF)
@@ -90,13 +90,13 @@ Partial Public Class PurchaseTransferForm2
             Dim ClienteAux As String
 
             If mantParaLeerEmpresa.Leer(FilaFra.Cod_Proveedor) Then
-                buf = mantParaLeerEmpresa._RowEmpresa.Cuenta_PGC
-                situacion = mantParaLeerEmpresa._RowEmpresa.Nombre
-                TARGS(1) = mantParaLeerEmpresa._RowEmpresa.Nif.Trim
-                TARGS(2) = mantParaLeerEmpresa._RowEmpresa.Direccion.Trim
-                TARGS(3) = mantParaLeerEmpresa._RowEmpresa.Poblacion.Trim
-                TARGS(4) = mantParaLeerEmpresa._RowEmpresa.Provincia.Trim
-                TARGS(5) = mantParaLeerEmpresa._RowEmpresa.Codigo_Postal
+                buf = mantParaLeerEmpresa.Cabecera.Cuenta_PGC
+                situacion = mantParaLeerEmpresa.Cabecera.Nombre
+                TARGS(1) = mantParaLeerEmpresa.Cabecera.Nif.Trim
+                TARGS(2) = mantParaLeerEmpresa.Cabecera.Direccion.Trim
+                TARGS(3) = mantParaLeerEmpresa.Cabecera.Poblacion.Trim
+                TARGS(4) = mantParaLeerEmpresa.Cabecera.Provincia.Trim
+                TARGS(5) = mantParaLeerEmpresa.Cabecera.Codigo_Postal
             Else
                 buf = ""
                 situacion = "Proveedores Varios"
@@ -166,7 +166,7 @@ Partial Public Class PurchaseTransferForm2
             Else
                 NC = TPC.Cuenta_PGC
                 If NC.Trim <> "" Then
-                    situacion = PaymentFormCodeMapper.DevCadena_FormaPagoContaplus6_7_Para_Clientes(TPC.Forma_Pago)
+                    situacion = CapaDatosProcesos.PaymentFormNames.FindPaymentMethod(TPC.Forma_Pago)
                 Else
                     NC = "          "
                     situacion = ""
@@ -271,7 +271,7 @@ Partial Public Class PurchaseTransferForm2
         Dim CADCC, buf, CUENTAGASTO As String
 
         'COMPRAS
-        Dim Proveedor As New SupplierMaintenance
+        Dim Proveedor As New SupplierReader
         Dim situacion, ImportedeTotal, C3, CT2, Buf2, ncta, CT3, CC1, ImportedeBase As String
         Dim SerieCompras As String = ""
         Dim BuffIVas As String
@@ -404,14 +404,14 @@ Partial Public Class PurchaseTransferForm2
 
             ' Lee Datos del Proveedor
             If Proveedor.Leer(FilaFra.Cod_Proveedor) Then
-                buf = Proveedor._RowEmpresa.Cuenta_PGC
-                CUENTAGASTO = Proveedor._RowEmpresa.Cuenta_PGC_Gastos
-                situacion = Proveedor._RowEmpresa.Nombre
-                TARGS(1) = Proveedor._RowEmpresa.Nif.Trim
-                TARGS(2) = Proveedor._RowEmpresa.Direccion.Trim
-                TARGS(3) = Proveedor._RowEmpresa.Poblacion.Trim
-                TARGS(4) = Proveedor._RowEmpresa.Provincia.Trim
-                TARGS(5) = Proveedor._RowEmpresa.Codigo_Postal.Trim
+                buf = Proveedor.Cabecera.Cuenta_PGC
+                CUENTAGASTO = Proveedor.Cabecera.Cuenta_PGC_Gastos
+                situacion = Proveedor.Cabecera.Nombre
+                TARGS(1) = Proveedor.Cabecera.Nif.Trim
+                TARGS(2) = Proveedor.Cabecera.Direccion.Trim
+                TARGS(3) = Proveedor.Cabecera.Poblacion.Trim
+                TARGS(4) = Proveedor.Cabecera.Provincia.Trim
+                TARGS(5) = Proveedor.Cabecera.Codigo_Postal.Trim
             Else
                 buf = ""
                 CUENTAGASTO = ""
