@@ -137,12 +137,12 @@ Partial Public Class PurchaseTransferForm2
                     lineaD_NP.Concepto = C3
                     lineaD_NP.ImporteDebe = FilaFra.Importe
                     lineaD_NP.Nif = TARGS(1)
-                    lineaD_NP.NombreProveedor = situacion
+                    lineaD_NP.NombreFactura = situacion
                     GrabarLineaAsiento(lineaD_NP)
 
                     Dim lineaAS_PR As New EntrySummary()
                     lineaAS_PR.Cuenta = buf
-                    lineaAS_PR.Descripcion = situacion
+                    lineaAS_PR.Nombre = situacion
                     lineaAS_PR.CodigoPostal = TARGS(5)
                     lineaAS_PR.Direccion = TARGS(2)
                     lineaAS_PR.Nif = TARGS(1)
@@ -201,7 +201,7 @@ Partial Public Class PurchaseTransferForm2
 
                     Dim lineaPG As New EntrySummary()
                     lineaPG.Cuenta = NC
-                    lineaPG.Descripcion = situacion
+                    lineaPG.Nombre = situacion
                     GrabarCuenta(lineaPG)
 
                 End If
@@ -454,7 +454,7 @@ Partial Public Class PurchaseTransferForm2
 
                     Dim lineaAS_PR As New EntrySummary()
                     lineaAS_PR.Cuenta = buf
-                    lineaAS_PR.Descripcion = situacion
+                    lineaAS_PR.Nombre = situacion
                     lineaAS_PR.CodigoPostal = TARGS(5)
                     lineaAS_PR.Direccion = TARGS(2)
                     lineaAS_PR.Nif = TARGS(1)
@@ -509,7 +509,7 @@ Partial Public Class PurchaseTransferForm2
 
                         Dim lineaPG As New EntrySummary()
                         lineaPG.Cuenta = CT2
-                        lineaPG.Descripcion = PARACOMPRAS
+                        lineaPG.Nombre = PARACOMPRAS
                         GrabarCuenta(lineaPG)
                     End If
                 Else
@@ -566,7 +566,7 @@ Partial Public Class PurchaseTransferForm2
 
                                     Dim lineaPG As New EntrySummary()
                                     lineaPG.Cuenta = CT2
-                                    lineaPG.Descripcion = PARACOMPRAS
+                                    lineaPG.Nombre = PARACOMPRAS
                                     GrabarCuenta(lineaPG)
                                 End If
                             Else
@@ -610,7 +610,7 @@ Partial Public Class PurchaseTransferForm2
 
                                     Dim lineaPG As New EntrySummary()
                                     lineaPG.Cuenta = CT2
-                                    lineaPG.Descripcion = PARACOMPRAS
+                                    lineaPG.Nombre = PARACOMPRAS
                                     GrabarCuenta(lineaPG)
                                 End If
                             Else
@@ -702,16 +702,16 @@ Partial Public Class PurchaseTransferForm2
                                 lineaD_NP.EsApunteIva = True
                                 lineaD_NP.TipoFactura = NPROV
                                 lineaD_NP.Nif = Cuenta_Proveedor
-                                lineaD_NP.NombreProveedor = NombreParaProveedor
+                                lineaD_NP.NombreFactura = NombreParaProveedor
                                 lineaD_NP.SerieFactura = SerieCompras
                                 lineaD_NP.EsFacturaRecibida = True
                                 GrabarLineaAsiento(lineaD_NP)
 
                                 Dim lineaPG As New EntrySummary()
                                 lineaPG.Cuenta = ncta
-                                lineaPG.Descripcion = situacion
+                                lineaPG.Nombre = situacion
                                 lineaPG.PorcentajeIva = D22(K)
-                                lineaPG.EsCuentaIva = True
+                                lineaPG.EsIva = True
                                 lineaPG.EsIvaSoportado = True
                                 GrabarCuenta(lineaPG)
                             End If
