@@ -437,8 +437,8 @@ Partial Public Class DsGenericoCheckedListbox
             Return rowOpcionesRow
         End Function
 
-        Public Function FindByCodigo(ByVal Codigo As Integer) As OpcionesRow
-            Return CType(Me.Rows.Find(New Object() {Codigo}),OpcionesRow)
+        Public Function FindByTipoCodigo(ByVal Tipo As Integer, ByVal Codigo As Integer) As OpcionesRow
+            Return CType(Me.Rows.Find(New Object() {Tipo, Codigo}),OpcionesRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -467,9 +467,9 @@ Partial Public Class DsGenericoCheckedListbox
             MyBase.Columns.Add(Me.columnDescripcion)
             Me.columnSeleccionado = New Global.System.Data.DataColumn("Seleccionado", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSeleccionado)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTipo, Me.columnCodigo}, true))
+            Me.columnTipo.AllowDBNull = false
             Me.columnCodigo.AllowDBNull = false
-            Me.columnCodigo.Unique = true
         End Sub
 
         Public Function NewOpcionesRow() As OpcionesRow
@@ -530,11 +530,7 @@ Partial Public Class DsGenericoCheckedListbox
 
         Public Property Tipo() As Integer
             Get
-                Try 
-                    Return CType(Me(Me.tableOpciones.TipoColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo' in table 'Opciones' is DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableOpciones.TipoColumn),Integer)
             End Get
             Set
                 Me(Me.tableOpciones.TipoColumn) = value
@@ -566,14 +562,6 @@ Partial Public Class DsGenericoCheckedListbox
                 Me(Me.tableOpciones.SeleccionadoColumn) = value
             End Set
         End Property
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableOpciones.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableOpciones.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableOpciones.DescripcionColumn)

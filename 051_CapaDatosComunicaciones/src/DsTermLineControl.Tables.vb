@@ -4,6 +4,7 @@ Option Explicit On
 ' Typed DataSet DsTermLineControl, written in the designer's own shape: no file of the first commit holds it;
 ' its tables and columns are those the POS's terminal grids (SendTerminalSalesForm, TerminalSelectionForm,
 ' InstantSalesReceptionForm, ButtonPanelForm, ConfigurationForm) bind and read.
+' One row a terminal; Codigo is the line (head office destination) it sends through, shared by terminals.
 
 Partial Public Class DsTermLineControl
     Inherits Global.System.Data.DataSet
@@ -202,8 +203,8 @@ Partial Public Class DsTermLineControl
             Return rowTermLineControlRow
         End Function
 
-        Public Function FindByCodigo(ByVal Codigo As Decimal) As TermLineControlRow
-            Return CType(Me.Rows.Find(New Object() {Codigo}),TermLineControlRow)
+        Public Function FindByTerminal(ByVal Terminal As Decimal) As TermLineControlRow
+            Return CType(Me.Rows.Find(New Object() {Terminal}),TermLineControlRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -238,9 +239,9 @@ Partial Public Class DsTermLineControl
             MyBase.Columns.Add(Me.columnConexion)
             Me.columnIp = New Global.System.Data.DataColumn("Ip", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIp)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
-            Me.columnCodigo.AllowDBNull = false
-            Me.columnCodigo.Unique = true
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTerminal}, true))
+            Me.columnTerminal.AllowDBNull = false
+            Me.columnTerminal.Unique = true
         End Sub
 
         Public Function NewTermLineControlRow() As TermLineControlRow
@@ -292,7 +293,11 @@ Partial Public Class DsTermLineControl
 
         Public Property Codigo() As Decimal
             Get
-                Return CType(Me(Me.tableTermLineControl.CodigoColumn),Decimal)
+                Try 
+                    Return CType(Me(Me.tableTermLineControl.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'TermLineControl' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableTermLineControl.CodigoColumn) = value
@@ -314,11 +319,7 @@ Partial Public Class DsTermLineControl
 
         Public Property Terminal() As Decimal
             Get
-                Try 
-                    Return CType(Me(Me.tableTermLineControl.TerminalColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal' in table 'TermLineControl' is DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableTermLineControl.TerminalColumn),Decimal)
             End Get
             Set
                 Me(Me.tableTermLineControl.TerminalColumn) = value
@@ -364,20 +365,20 @@ Partial Public Class DsTermLineControl
             End Set
         End Property
 
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableTermLineControl.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableTermLineControl.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
         Public Function IsLocalNull() As Boolean
             Return Me.IsNull(Me.tableTermLineControl.LocalColumn)
         End Function
 
         Public Sub SetLocalNull()
             Me(Me.tableTermLineControl.LocalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTerminalNull() As Boolean
-            Return Me.IsNull(Me.tableTermLineControl.TerminalColumn)
-        End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableTermLineControl.TerminalColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function IsDescripcionNull() As Boolean
