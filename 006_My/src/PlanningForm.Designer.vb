@@ -468,7 +468,7 @@ Partial Class PlanningForm
         Me.PlanningControl.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.PlanningControl.Size = New System.Drawing.Size(887, 723)
         Me.PlanningControl.TabIndex = 0
-        Me.PlanningControl.TipoSeleccion = CapaUtil.TableLayoutPlanning.enumTipoSeleccion.UNICO
+        Me.PlanningControl.TipoSeleccion = CapaUtil.TableLayoutPlanning.enumTipoSeleccion.LinealPorRecurso
         '
         'ToolStrip1
         '

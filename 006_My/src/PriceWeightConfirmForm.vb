@@ -96,7 +96,7 @@ Public Class PriceWeightConfirmForm
         layoutGrid.ColumnFilters.Item("Entrada").FilterConditions.Add(Infragistics.Win.UltraWinGrid.FilterComparisionOperator.NotEquals, True)
         layoutGrid.ColumnFilters.Item("Tipo_Desglose").FilterConditions.Add(Infragistics.Win.UltraWinGrid.FilterComparisionOperator.LessThanOrEqualTo, 0)
         layoutGrid.ColumnFilters.Item("PLU_Aux_Combinado").FilterConditions.Add(Infragistics.Win.UltraWinGrid.FilterComparisionOperator.LessThanOrEqualTo, 0)
-        layoutGrid.ColumnFilters.Item("Tipo_Bono").FilterConditions.Add(Infragistics.Win.UltraWinGrid.FilterComparisionOperator.NotEquals, CapaUtil.ModTiposTpv.TiposBono.Cantidad)
+        layoutGrid.ColumnFilters.Item("Tipo_Bono").FilterConditions.Add(Infragistics.Win.UltraWinGrid.FilterComparisionOperator.NotEquals, CapaUtil.ModTiposTpv.TiposBono.Bono)
         layoutGrid.ColumnFilters.Item("Tipo_Recarga").FilterConditions.Add(Infragistics.Win.UltraWinGrid.FilterComparisionOperator.LessThanOrEqualTo, 0)
         '
         layoutGrid = Nothing

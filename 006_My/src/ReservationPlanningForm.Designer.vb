@@ -355,7 +355,7 @@ Partial Class ReservationPlanningForm
         Me.Salon.zDetalleTextura = 1
         Me.Salon.zIntensidadColor = CType(0, Short)
         Me.Salon.zModoEdicion = False
-        Me.Salon.zRecursoFondoSalon = CapaUtil.Salon.EnumRecursosFondoSalon.Area
+        Me.Salon.zRecursoFondoSalon = CapaUtil.Salon.EnumRecursosFondoSalon.Ninguno
         Me.Salon.zRutaImagenFondo = ""
         '
         'LabelSeleccionada

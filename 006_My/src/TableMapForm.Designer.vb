@@ -268,7 +268,7 @@ Partial Class TableMapForm
         Me.SalonPanel.zDetalleTextura = 1.0R
         Me.SalonPanel.zIntensidadColor = CType(0, Short)
         Me.SalonPanel.zModoEdicion = False
-        Me.SalonPanel.zRecursoFondoSalon = CapaUtil.Salon.EnumRecursosFondoSalon.SinImagen
+        Me.SalonPanel.zRecursoFondoSalon = CapaUtil.Salon.EnumRecursosFondoSalon.Ninguno
         Me.SalonPanel.zRutaImagenFondo = ""
         '
         'JoinTablesPanel

@@ -14,4 +14,8 @@ Partial Class ProcessRunner
         End Get
     End Property
 #End Region
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If p IsNot Nothing Then p.Dispose()
+    End Sub
 End Class

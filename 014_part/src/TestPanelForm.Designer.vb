@@ -731,7 +731,7 @@ Partial Class TestPanelForm
         Appearance2.BackColorDisabled = System.Drawing.Color.Transparent
         Me.CurvedEffectCheck.Appearance = Appearance2
         Me.CurvedEffectCheck.BackColor = System.Drawing.Color.Transparent
-        Me.CurvedEffectCheck.BitAsociado = CapaUtil.TellaNoEditorCheck.bitasociado.ninguno
+        Me.CurvedEffectCheck.BitAsociado = 0
         Me.CurvedEffectCheck.BloquearEdicion = False
         Me.CurvedEffectCheck.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.CurvedEffectCheck.Location = New System.Drawing.Point(45, 448)
