@@ -85,7 +85,7 @@ Partial Public Class NetworkStateForm
     Friend WithEvents PaidFormatLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents NoticeView As CapaUtil.zAvisoTpv
     Friend WithEvents DocumentTotalView As CapaUtil.zTotalDocumentoTpv
-    Friend WithEvents MessageView As TpvMessage
+    Friend WithEvents MessageView As CapaUtil.zMsgTpv
     Friend WithEvents KeyPrint As CapaUtil.zLaTecla
     Friend WithEvents SummaryPanel As System.Windows.Forms.Panel
     Friend WithEvents WarningBlinkLabel As CapaUtil.TellaNoLabelParpadeo

@@ -34,4 +34,32 @@ Partial Public Class NetworkStateForm
         Code10 = 10
     End Enum
 
+    ''' <summary>
+    ''' The network is back: the lock screen shown when it dropped closes.
+    ''' </summary>
+    Public Sub onRedReactivada() Implements zClsPowerResume.IEstadoRedListener.onRedReactivada
+        If InvokeRequired Then
+            BeginInvoke(New MethodInvoker(AddressOf onRedReactivada))
+            Return
+        End If
+        If BlockingForm IsNot Nothing Then BlockingForm.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The network dropped: 046's lock screen covers the sales screen until it is back; the screen
+    ''' closes when the user answers there that it is to end.
+    ''' </summary>
+    Public Sub onRedDesactivada() Implements zClsPowerResume.IEstadoRedListener.onRedDesactivada
+        If InvokeRequired Then
+            BeginInvoke(New MethodInvoker(AddressOf onRedDesactivada))
+            Return
+        End If
+        If BlockingForm IsNot Nothing Then Return
+        BlockingForm = New FormBloqueoPorRed
+        Dim Salir As Boolean = (BlockingForm.ShowDialog(Me) = DialogResult.Yes)
+        BlockingForm.Dispose()
+        BlockingForm = Nothing
+        If Salir Then Close()
+    End Sub
+
 End Class

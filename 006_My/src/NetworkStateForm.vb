@@ -67,7 +67,7 @@ Partial Public Class NetworkStateForm
     Friend WithEvents _formattedLabelG As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _noticeBanner As CapaUtil.zAvisoTpv
     Friend WithEvents _documentTotal As CapaUtil.zTotalDocumentoTpv
-    Friend WithEvents _messageBar As CapaUtil.TpvMessage
+    Friend WithEvents _messageBar As CapaUtil.zMsgTpv
     Friend WithEvents _bottomPanel As System.Windows.Forms.Panel
     Friend WithEvents _blinkingStatusLabel As CapaUtil.TellaNoLabelParpadeo
     Friend WithEvents _statusLabel As System.Windows.Forms.Label
@@ -121,7 +121,7 @@ Partial Public Class NetworkStateForm
     Private _fontScale As Single
 
     Private _tableOrderState As ContentPanelForm
-    Private _paymentState As MenuEditorForm
+    Private _paymentState As FormsBasicos.MenuDefinitionForm
     Private _receiptState As PackEditorForm
     ''' <summary>
     ''' Declared WithEvents so methods in this class can use Handles clauses on the lock form.

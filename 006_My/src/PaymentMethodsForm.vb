@@ -171,7 +171,7 @@ Partial Public Class PaymentMethodsForm
                 numFilas = 1
                 numColumnas = 3
             End If
-        ElseIf Configuracion.Venta.ModoTienda Then
+        ElseIf FeatureFlags.EsVersion_Tienda() Then
             If VerBotonTicketRegaloconVentas Then
                 botones.Add(New Point(columnas4(0), filas(0)), CancelButton)
                 botones.Add(New Point(columnas4(1), filas(0)), DeleteButton)
