@@ -771,3 +771,16 @@ Partial Public Class DsSegundaPantalla
         End Property
     End Class
 End Class
+
+Namespace DsSegundaPantallaTableAdapters
+
+    ''' <summary>
+    ''' The marquee texts' table adapter, as a screen drops it on its form (014 ZalleroTestForm sets
+    ''' only ClearBeforeFill).
+    ''' </summary>
+    Partial Public Class SegundaPantallaMarquesinaTextosTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Public Property ClearBeforeFill() As Boolean = True
+    End Class
+End Namespace

@@ -306,3 +306,16 @@ Partial Public Class DsZonasFacturacion
     End Class
 
 End Class
+
+Namespace DsZonasFacturacionTableAdapters
+
+    ''' <summary>
+    ''' The billing zones' table adapter, as a screen drops it on its form (014 CommandTestForm sets
+    ''' only ClearBeforeFill).
+    ''' </summary>
+    Partial Public Class Zonas_FacturacionTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Public Property ClearBeforeFill() As Boolean = True
+    End Class
+End Namespace
