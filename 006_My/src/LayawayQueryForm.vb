@@ -158,4 +158,17 @@ Partial Public Class LayawayQueryForm
         Me.PaidAmountLabel.VerCeros = False
     End Sub
 
+    ''' <summary>
+    ''' Loads the orders booked between the requested dates, and their lines.
+    ''' </summary>
+    Private Sub LoadOrders()
+        Dim Desde As New System.Data.SqlClient.SqlParameter("@Desde", Me.vFechaIniSolicitada.Date)
+        Dim Hasta As New System.Data.SqlClient.SqlParameter("@Hasta", Me.vFechaFinSolicitada.Date)
+        Me.LayawayDataSet.LibretaEncargos_Lineas.Clear()
+        Using Adaptador As New CapaUtil.zTableAdapter
+            Adaptador.FillRawconParametros(Me.LayawayDataSet.LibretaEncargos_Cabecera, "SELECT * FROM LibretaEncargos_Cabecera WHERE Fecha_Encargo BETWEEN @Desde AND @Hasta", False, True, New List(Of System.Data.SqlClient.SqlParameter) From {Desde, Hasta})
+            Adaptador.FillRawconParametros(Me.LayawayDataSet.LibretaEncargos_Lineas, "SELECT L.* FROM LibretaEncargos_Lineas L INNER JOIN LibretaEncargos_Cabecera C ON C.Numero = L.Numero WHERE C.Fecha_Encargo BETWEEN @Desde AND @Hasta", False, False, New List(Of System.Data.SqlClient.SqlParameter) From {Desde, Hasta})
+        End Using
+    End Sub
+
 End Class
