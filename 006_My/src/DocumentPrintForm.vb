@@ -58,10 +58,10 @@ Partial Public Class DocumentPrintForm
             rayitas = New String("-"c, x)
             CrCabecera.IniciarDocumento()
 
-            CrCabecera.EscribirTexto(sString(Empresa.Direccion.Trim, x, TipoAlineado.Justificado))
-            CrCabecera.EscribirTexto(sString(Empresa.Telefono.Trim, x, TipoAlineado.Justificado))
-            CrCabecera.EscribirTexto(sString(Empresa.Fax.Trim, x, TipoAlineado.Justificado))
-            CrCabecera.EscribirTexto(sString(Empresa.NIF.Trim, x, TipoAlineado.Justificado))
+            CrCabecera.EscribirTexto(sString(Empresa.Direccion.Trim, x, TipoAlineado.Centro))
+            CrCabecera.EscribirTexto(sString(Empresa.Telefono.Trim, x, TipoAlineado.Centro))
+            CrCabecera.EscribirTexto(sString(Empresa.Fax.Trim, x, TipoAlineado.Centro))
+            CrCabecera.EscribirTexto(sString(Empresa.NIF.Trim, x, TipoAlineado.Centro))
 
             CrCabecera.EscribirTexto(" ")
 
@@ -320,7 +320,7 @@ Partial Public Class DocumentPrintForm
                     CrCabecera.EscribirTexto(part1 & part2)
                 End If
                 CrCabecera.EscribirTexto(rayitas)
-                CrCabecera.EscribirTexto(sString(Traduc(5900), x, TipoAlineado.Justificado))
+                CrCabecera.EscribirTexto(sString(Traduc(5900), x, TipoAlineado.Centro))
 
             End If
             ' Reached whatever the answer to the second prompt, so the slip is always closed once

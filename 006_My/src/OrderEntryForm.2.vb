@@ -15,9 +15,9 @@ Partial Public Class OrderEntryForm
 
         ' Band 0 of the order list never shows the expand sign, so rows cannot be expanded from
         ' this grid.
-        OrderHeadersGrid.DisplayLayout.Bands(0).Override.ExpansionIndicator = ShowExpansionIndicator.Never
-        StockSummaryGrid.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Default
-        With StockSummaryGrid.DisplayLayout.Bands(0)
+        GridCabeceras.DisplayLayout.Bands(0).Override.ExpansionIndicator = ShowExpansionIndicator.Never
+        GridControl.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Default
+        With GridControl.DisplayLayout.Bands(0)
             .Override.AllowAddNew = UltraWinGrid.AllowAddNew.No
             .Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
             .Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.False
@@ -79,15 +79,15 @@ Partial Public Class OrderEntryForm
         End With
 
         ' A layout-level Override applies to every band of the grid, not just band 0.
-        With StockSummaryGrid.DisplayLayout.Override
+        With GridControl.DisplayLayout.Override
             .CellAppearance.FontData.Name = "Arial"
             .CellAppearance.FontData.SizeInPoints = 9
             .CellAppearance.FontData.Bold = DefaultableBoolean.True
         End With
 
 
-        ProductUnitsGrid.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Default
-        With ProductUnitsGrid.DisplayLayout.Bands(0)
+        GridCantidad.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Default
+        With GridCantidad.DisplayLayout.Bands(0)
 
             .Override.AllowAddNew = UltraWinGrid.AllowAddNew.No
             .Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
@@ -114,15 +114,15 @@ Partial Public Class OrderEntryForm
             .Columns("Uni").Width = 100
         End With
 
-        With ProductUnitsGrid.DisplayLayout.Override
+        With GridCantidad.DisplayLayout.Override
             .CellAppearance.FontData.Name = "Arial"
             .CellAppearance.FontData.SizeInPoints = 9
             .CellAppearance.FontData.Bold = DefaultableBoolean.True
         End With
 
 
-        OrderHeadersGrid.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Default
-        With OrderHeadersGrid.DisplayLayout.Bands(0)
+        GridCabeceras.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Default
+        With GridCabeceras.DisplayLayout.Bands(0)
             .Override.AllowAddNew = UltraWinGrid.AllowAddNew.No
             .Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
             .Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.False
@@ -169,15 +169,15 @@ Partial Public Class OrderEntryForm
 
         End With
 
-        With OrderHeadersGrid.DisplayLayout.Override
+        With GridCabeceras.DisplayLayout.Override
             .CellAppearance.FontData.Name = "Arial"
             .CellAppearance.FontData.SizeInPoints = 9
             .CellAppearance.FontData.Bold = DefaultableBoolean.True
         End With
 
 
-        OrderLinesGrid.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Default
-        With OrderLinesGrid.DisplayLayout.Bands(0)
+        GridLineas.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Default
+        With GridLineas.DisplayLayout.Bands(0)
 
             .Override.AllowAddNew = UltraWinGrid.AllowAddNew.No
             .Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
@@ -213,27 +213,27 @@ Partial Public Class OrderEntryForm
 
         End With
 
-        With OrderLinesGrid.DisplayLayout.Override
+        With GridLineas.DisplayLayout.Override
             .CellAppearance.FontData.Name = "Arial"
             .CellAppearance.FontData.SizeInPoints = 9
             .CellAppearance.FontData.Bold = DefaultableBoolean.True
         End With
 
-        OrderLinesGrid.AsignarFormatoUnidades("Unidades", 0)
-        OrderLinesGrid.AsignarFormatoPrecio("Precio", 0)
-        ProductUnitsGrid.AsignarFormatoUnidades("Uni", 0)
+        GridLineas.AsignarFormatoUnidades("Unidades", 0)
+        GridLineas.AsignarFormatoPrecio("Precio", 0)
+        GridCantidad.AsignarFormatoUnidades("Uni", 0)
         ' With ResizeAllColumns, the widths set above act as proportions of the visible grid
         ' width. The stock summary columns sum to 100 + 300 + 5 × 90 = 850, so in a 425-pixel grid
         ' each column gets about half its set width.
-        ProductUnitsGrid.DisplayLayout.AutoFitStyle = UltraWinGrid.AutoFitStyle.ResizeAllColumns
-        StockSummaryGrid.DisplayLayout.AutoFitStyle = UltraWinGrid.AutoFitStyle.ResizeAllColumns
-        OrderHeadersGrid.DisplayLayout.AutoFitStyle = UltraWinGrid.AutoFitStyle.ResizeAllColumns
-        OrderLinesGrid.DisplayLayout.AutoFitStyle = UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        GridCantidad.DisplayLayout.AutoFitStyle = UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        GridControl.DisplayLayout.AutoFitStyle = UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        GridCabeceras.DisplayLayout.AutoFitStyle = UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        GridLineas.DisplayLayout.AutoFitStyle = UltraWinGrid.AutoFitStyle.ResizeAllColumns
 
         ' The list of orders and the lines of the chosen order are bound to two tables of the same
         ' dataset.
-        OrderHeadersGrid.DataSource = ChargesDataSet.EncargosRapidos_Cabecera
-        OrderLinesGrid.DataSource = ChargesDataSet.EncargosRapidos_Lineas
+        GridCabeceras.DataSource = ChargesDataSet.EncargosRapidos_Cabecera
+        GridLineas.DataSource = ChargesDataSet.EncargosRapidos_Lineas
 
         ' Resets the entry fields to the starting date and time. If _initialDate or _initialTime
         ' has not been set, these show the Date default of 1/1/0001 00:00.
