@@ -4,6 +4,6 @@ Partial Public Class NetworkStateForm
     ''' <summary>
     ''' Assigning this rewires every Handles clause here; while Nothing, no notifications arrive.
     ''' </summary>
-    Private WithEvents EventSource As NetworkStatusNotifier
+    Private WithEvents EventSource As CapaDatosProcesos.OrderEntry
 
 End Class

@@ -259,4 +259,16 @@ Partial Public Class OrderEntryForm
         FocuslessButtonTwentySixth.Visible = ModeFlags.Current.ShowExtraButton
 
     End Sub
+
+    ''' <summary>
+    ''' Reloads the quick orders and their lines into the DataSet the order list and its lines
+    ''' grid are bound to.
+    ''' </summary>
+    Private Sub RefreshOrderList()
+        ChargesDataSet.EncargosRapidos_Lineas.Clear()
+        Using Adaptador As New zTableAdapter
+            Adaptador.FillRawconParametros(ChargesDataSet.EncargosRapidos_Cabecera, "SELECT * FROM EncargosRapidos_Cabecera", False, True, New List(Of System.Data.SqlClient.SqlParameter))
+            Adaptador.FillRawconParametros(ChargesDataSet.EncargosRapidos_Lineas, "SELECT * FROM EncargosRapidos_Lineas", False, False, New List(Of System.Data.SqlClient.SqlParameter))
+        End Using
+    End Sub
 End Class

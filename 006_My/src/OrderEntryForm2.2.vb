@@ -3,7 +3,7 @@ Imports Infragistics.Win.UltraWinGrid
 Partial Public Class OrderEntryForm2
     Inherits System.Windows.Forms.Form
 
-    Public Sub SplitOrderIntoParts(ByRef pr_zmComanda As Order2, ByVal pr_Notificador As NetworkStatusNotifier, ByRef pr_Codigo_Nueva_Comanda() As Order2, ByRef pr_Modificado As Boolean, ByRef pr_Calculando As Boolean, ByRef pr_Partes() As OrderPart, ByRef pr_Importes() As Decimal, ByRef pr_Cancelado As Boolean)
+    Public Sub SplitOrderIntoParts(ByRef pr_zmComanda As Order2, ByVal pr_Notificador As CapaDatosProcesos.OrderEntry, ByRef pr_Codigo_Nueva_Comanda() As Order2, ByRef pr_Modificado As Boolean, ByRef pr_Calculando As Boolean, ByRef pr_Partes() As OrderPart, ByRef pr_Importes() As Decimal, ByRef pr_Cancelado As Boolean)
         ' Stays False unless the dialog sets it. After ShowDialog, True skips building the new
         ' bills and is returned as pr_Cancelado.
         _isLoaded = False
@@ -27,7 +27,7 @@ Partial Public Class OrderEntryForm2
         End If
 
         If _notifier.ShowTerminal Then
-            SectionLabel48.Text = String.Format("{0} - {1}", _workingOrder.Cabecera.Numero_Referencia, _notifier.TerminalName)
+            SectionLabel48.Text = String.Format("{0} - {1}", _workingOrder.Cabecera.Numero_Referencia, _notifier.CurrentSession.TerminalName)
         Else
             SectionLabel48.Text = _workingOrder.Cabecera.Numero_Referencia.ToString()
         End If
@@ -150,7 +150,7 @@ Partial Public Class OrderEntryForm2
 
         ' When this function is not allowed, the button is disabled and one column is hidden. Each
         ' neighbouring panel is widened to fill the space.
-        If Not _notifier.Permissions.IsAllowed(CType(1011, CapaUtil.ModTiposTpv.FuncionesTpv), False) Then
+        If Not _notifier.Device.ppr(CType(1011, CapaUtil.ModTiposTpv.FuncionesTpv), False) Then
             SectionButton32.Enabled = False
             ItemPanel15.Visible = False
             ' ItemPanel15.Right is read while it still holds the hidden panel's edge. ItemPanel12
