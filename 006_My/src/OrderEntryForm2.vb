@@ -196,10 +196,6 @@ Partial Public Class OrderEntryForm2
     ''' The order being split (a copy of the caller's) and the orders of its parts, one a part.
     ''' </summary>
     Private _workingOrder As Order2
-    ''' <summary>
-    ''' The sales engine the split was asked from: the waiter's permissions and the terminal.
-    ''' </summary>
-    Private _notifier As CapaDatosProcesos.OrderEntry
     Private _sourceOrders() As Order2
     ''' <summary>
     ''' Both colours start as Color.Empty rather than any visible colour. Assigning Color.Empty to a
