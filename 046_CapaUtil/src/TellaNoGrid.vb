@@ -30,6 +30,16 @@ Public Class TellaNoGrid
 
     End Sub
 
+    ''' <summary>
+    ''' The columns of the grid's first band.
+    ''' </summary>
+    <System.ComponentModel.Browsable(False)>
+    Public ReadOnly Property Columns() As ColumnsCollection
+        Get
+            Return Me.DisplayLayout.Bands(0).Columns
+        End Get
+    End Property
+
     <System.ComponentModel.Category("Mireto")>
     <System.ComponentModel.Description("Establece el layout de edicion por defecto de restyling al grid. El Layout se encuentra en C:\mireto-net\ProyectosBase\RecursosRestyling")>
     Public Property AsignarLayoutEdicion() As Boolean
