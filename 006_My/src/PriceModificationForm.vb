@@ -56,7 +56,7 @@ Partial Public Class PriceModificationForm
         'Se pasan las labels de los precios a un array
         Dim labelsPrecios() As Label = New Label() {PriceValueLabel1, PriceValueLabel2, PriceValueLabel3, PriceValueLabel4, PriceValueLabel5}
         'dar formato a los labels que contienen los precios
-        For Each Etiquetas In labelsPrecios
+        For Each Etiquetas As Label In labelsPrecios
             Etiquetas.Font = New Font("Arial", 12, FontStyle.Bold)
             Etiquetas.ForeColor = Color.DarkBlue
             ' The designer leaves these Tags as "", so all five labels get styled unless a Tag is
@@ -103,14 +103,14 @@ Partial Public Class PriceModificationForm
         End With
 
         'Se cargan los datos del artículo en las etiquetas
-        Me.CodeValueLabel.Text = vDtrArtConf.Código
-        Me.DescriptionValueLabel.Text = vDtrArtConf.Descripció
+        Me.CodeValueLabel.Text = _dtrArtConf.Codigo
+        Me.DescriptionValueLabel.Text = _dtrArtConf.Descripcion
         ' With "##,##0.00", 1234.5 shows as 1,234.50. The separators follow the current culture.
-        Me.PriceValueLabel1.Text = Format(vDtrArtConf.Precio1, "##,##0.00")
-        Me.PriceValueLabel2.Text = Format(vDtrArtConf.Precio2, "##,##0.00")
-        Me.PriceValueLabel3.Text = Format(vDtrArtConf.Precio3, "##,##0.00")
-        Me.PriceValueLabel4.Text = Format(vDtrArtConf.Precio4, "##,##0.00")
-        Me.PriceValueLabel5.Text = Format(vDtrArtConf.Precio5, "##,##0.00")
+        Me.PriceValueLabel1.Text = Format(_dtrArtConf.PVP1, "##,##0.00")
+        Me.PriceValueLabel2.Text = Format(_dtrArtConf.PVP2, "##,##0.00")
+        Me.PriceValueLabel3.Text = Format(_dtrArtConf.PVP3, "##,##0.00")
+        Me.PriceValueLabel4.Text = Format(_dtrArtConf.PVP4, "##,##0.00")
+        Me.PriceValueLabel5.Text = Format(_dtrArtConf.PVP5, "##,##0.00")
 
         'Colocar botones tambien con la lista de precios segun las diferentes tarifas
         BotonesPrecio()
@@ -120,7 +120,7 @@ Partial Public Class PriceModificationForm
         vPrecioSeleccionadoTpv = 0
 
         'Se cogen los precios originales
-        _dtPreciosRespaldo = GetPreciosTablaArticulo(vDtrArtConf.Código, cAlmacen)
+        _dtPreciosRespaldo = GetPreciosTablaArticulo(_dtrArtConf.Codigo, cAlmacen)
 
         ':::::: Configurar GRID ::::::::
 
@@ -167,49 +167,49 @@ Partial Public Class PriceModificationForm
                     ' The setting is trimmed and compared case-sensitively. Only an exact "TOTAL"
                     ' gives the button the "TOTAL" Tag, which cambiarValorBotonSegunPrecio checks
                     ' later.
-                    Select Case vDtrArtConf.EstablecerPrecio1.Trim
+                    Select Case _dtrArtConf.EstablecerPrecio1.Trim
                         Case "TOTAL"
                             Me.ChangePrice1Button.Tag = "TOTAL"
                             Me.ChangePrice1Button.Text = "VARIOS"
                         Case Else
                             Me.ChangePrice1Button.Tag = "1"
-                            Me.ChangePrice1Button.Text = vDtrArtConf.NombrePrecio1
+                            Me.ChangePrice1Button.Text = _dtrArtConf.NombrePrecio1
                     End Select
                 Case 2
-                    Select Case vDtrArtConf.EstablecerPrecio2.Trim
+                    Select Case _dtrArtConf.EstablecerPrecio2.Trim
                         Case "TOTAL"
                             Me.ChangePrice2Button.Tag = "TOTAL"
                             Me.ChangePrice2Button.Text = "VARIOS"
                         Case Else
                             Me.ChangePrice2Button.Tag = "2"
-                            Me.ChangePrice2Button.Text = vDtrArtConf.NombrePrecio2
+                            Me.ChangePrice2Button.Text = _dtrArtConf.NombrePrecio2
                     End Select
                 Case 3
-                    Select Case vDtrArtConf.EstablecerPrecio3.Trim
+                    Select Case _dtrArtConf.EstablecerPrecio3.Trim
                         Case "TOTAL"
                             Me.ChangePrice3Button.Tag = "TOTAL"
                             Me.ChangePrice3Button.Text = "VARIOS"
                         Case Else
                             Me.ChangePrice3Button.Tag = "3"
-                            Me.ChangePrice3Button.Text = vDtrArtConf.NombrePrecio3
+                            Me.ChangePrice3Button.Text = _dtrArtConf.NombrePrecio3
                     End Select
                 Case 4
-                    Select Case vDtrArtConf.EstablecerPrecio4.Trim
+                    Select Case _dtrArtConf.EstablecerPrecio4.Trim
                         Case "TOTAL"
                             Me.ChangePrice4Button.Tag = "TOTAL"
                             Me.ChangePrice4Button.Text = "VARIOS"
                         Case Else
                             Me.ChangePrice4Button.Tag = "4"
-                            Me.ChangePrice4Button.Text = vDtrArtConf.NombrePrecio4
+                            Me.ChangePrice4Button.Text = _dtrArtConf.NombrePrecio4
                     End Select
                 Case 5
-                    Select Case vDtrArtConf.EstablecerPrecio5.Trim
+                    Select Case _dtrArtConf.EstablecerPrecio5.Trim
                         Case "TOTAL"
                             Me.ChangePrice5Button.Tag = "TOTAL"
                             Me.ChangePrice5Button.Text = "VARIOS"
                         Case Else
                             Me.ChangePrice5Button.Tag = "5"
-                            Me.ChangePrice5Button.Text = vDtrArtConf.NombrePrecio5
+                            Me.ChangePrice5Button.Text = _dtrArtConf.NombrePrecio5
 
                     End Select
             End Select
@@ -245,28 +245,28 @@ Partial Public Class PriceModificationForm
         ' error.
         _vpresionado(0) = True
         'SOLO CONTEMPLA PRECIOS SIMPLES SIN % 
-        AddRowGrid(Math.Round(CDec(vDtrArtConf.Precio1), 2))
+        AddRowGrid(Math.Round(CDec(_dtrArtConf.PVP1), 2))
 
     End Sub
     Private Sub BtnCambioPrecio2_Click(sender As Object, e As EventArgs) Handles ChangePrice2Button.Click
         If _vpresionado(1) = True Then Exit Sub
         _vpresionado(1) = True
-        AddRowGrid(CType(Math.Round(CDec(vDtrArtConf.Precio2), 2), Double))
+        AddRowGrid(CType(Math.Round(CDec(_dtrArtConf.PVP2), 2), Double))
     End Sub
     Private Sub BtnCambioPrecio3_Click(sender As Object, e As EventArgs) Handles ChangePrice3Button.Click
         If _vpresionado(2) = True Then Exit Sub
         _vpresionado(2) = True
-        AddRowGrid(CType(Math.Round(CDec(vDtrArtConf.Precio3), 2), Double))
+        AddRowGrid(CType(Math.Round(CDec(_dtrArtConf.PVP3), 2), Double))
     End Sub
     Private Sub BtnCambioPrecio4_Click(sender As Object, e As EventArgs) Handles ChangePrice4Button.Click
         If _vpresionado(3) = True Then Exit Sub
         _vpresionado(3) = True
-        AddRowGrid(CType(Math.Round(CDec(vDtrArtConf.Precio4), 2), Double))
+        AddRowGrid(CType(Math.Round(CDec(_dtrArtConf.PVP4), 2), Double))
     End Sub
     Private Sub BtnCambioPrecio5_Click(sender As Object, e As EventArgs) Handles ChangePrice5Button.Click
         If _vpresionado(4) = True Then Exit Sub
         _vpresionado(4) = True
-        AddRowGrid(CType(Math.Round(CDec(vDtrArtConf.Precio5), 2), Double))
+        AddRowGrid(CType(Math.Round(CDec(_dtrArtConf.PVP5), 2), Double))
     End Sub
 
 
@@ -275,11 +275,11 @@ Partial Public Class PriceModificationForm
         Try
             ' Unlike the single-tariff buttons, these calls neither round nor check or set the
             ' _vpresionado flags. Price 5 ends up as the selected price.
-            AddRowGrid(CDec(vDtrArtConf.Precio1))
-            AddRowGrid(CDec(vDtrArtConf.Precio2))
-            AddRowGrid(CDec(vDtrArtConf.Precio3))
-            AddRowGrid(CDec(vDtrArtConf.Precio4))
-            AddRowGrid(CDec(vDtrArtConf.Precio5))
+            AddRowGrid(CDec(_dtrArtConf.PVP1))
+            AddRowGrid(CDec(_dtrArtConf.PVP2))
+            AddRowGrid(CDec(_dtrArtConf.PVP3))
+            AddRowGrid(CDec(_dtrArtConf.PVP4))
+            AddRowGrid(CDec(_dtrArtConf.PVP5))
         Catch ex As Exception
             ' Only the CDec conversions can land here, because AddRowGrid handles its own errors.
             ' InicializarPrecio is then skipped.
