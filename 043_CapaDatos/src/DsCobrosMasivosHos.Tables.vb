@@ -1,8 +1,9 @@
 Option Strict Off
 Option Explicit On
 
-' DataSet DsCobrosMasivosHos: the documents of a mass collection (006 MassPaymentForm binds its grid
-' to the table DsDocumentos by name), with the columns of that grid's band.
+' DataSet DsCobrosMasivosHos: the documents and the invoices of a mass collection (006 MassPaymentForm
+' binds its grid to the table DsDocumentos, BulkChargesForm to DsFacturas, by name), with the
+' columns of those grids' bands.
 
 Partial Public Class DsCobrosMasivosHos
     Inherits Global.System.Data.DataSet
@@ -23,5 +24,19 @@ Partial Public Class DsCobrosMasivosHos
         Documentos.Columns.Add("Mesa", GetType(Decimal))
         Documentos.Columns.Add("Comensales", GetType(Decimal))
         Me.Tables.Add(Documentos)
+        Dim Facturas As New Global.System.Data.DataTable("DsFacturas")
+        Facturas.Columns.Add("Tipo", GetType(Decimal))
+        Facturas.Columns.Add("Numero", GetType(Decimal))
+        Facturas.Columns.Add("Terminal", GetType(Decimal))
+        Facturas.Columns.Add("Fecha", GetType(Date))
+        Facturas.Columns.Add("Numero_Documento", GetType(Decimal))
+        Facturas.Columns.Add("Codigo_Cliente", GetType(Decimal))
+        Facturas.Columns.Add("Nombre_Cliente", GetType(String))
+        Facturas.Columns.Add("Total_Con_Propina", GetType(Decimal))
+        Facturas.Columns.Add("FormaPago", GetType(Decimal))
+        Facturas.Columns.Add("DescFormaPago", GetType(String))
+        Facturas.Columns.Add("FechaPago", GetType(Date))
+        Facturas.Columns.Add("Seleccion", GetType(Boolean))
+        Me.Tables.Add(Facturas)
     End Sub
 End Class
