@@ -9,13 +9,6 @@ Imports CapaDatos_Gestion
 Partial Public Class OrderEntryForm2
     Inherits System.Windows.Forms.Form
 
-    Private Enum DisplayMode
-        First = 0
-        Second = 1
-        Third = 2
-        Fourth = 3
-    End Enum
-
     ''' <summary>
     ''' Recomputes the header totals of the bill behind the given grid (the main bill or one of six
     ''' split bills) and shows them in that bill's labels.

@@ -208,6 +208,14 @@ Partial Public Class OrderEntryForm2
     ''' before then sees that default.
     ''' </summary>
     Private _currentState As OrderEntryForm2.DisplayMode
+
+    Private Enum DisplayMode
+        First = 0
+        Second = 1
+        Third = 2
+        Fourth = 3
+    End Enum
+
     ''' <summary>
     ''' Like every Integer field, this starts at 0, which is also a valid first index. This field
     ''' alone cannot tell "nothing selected" apart from "first item selected".
