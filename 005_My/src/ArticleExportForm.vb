@@ -17,7 +17,7 @@ Public Class ArticleExportForm
         End If
 
 
-        If Not SharedContexts.VbFileSystem.FileSystem.DirectoryExists(Me.ExportPathValue.Text) Then
+        If Not My.Computer.FileSystem.DirectoryExists(Me.ExportPathValue.Text) Then
             zInterCU.MessageBoxOk(Traduc(5667), CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Return
         End If
@@ -123,7 +123,7 @@ Public Class ArticleExportForm
             Linea(5) = Fila.Cod_Depto_Venta.ToString.Trim.PadLeft(3, "0")
             Linea(5) = Linea(5).Substring(0, 3)
 
-            Dim CodigoTipoIva As Decimal = CapaUtil.zFunc.Digitos(Fila.Codigo_IVA_Venta)
+            Dim CodigoTipoIva As Decimal = Decimal.Truncate(Fila.Codigo_IVA_Venta)
 
             Linea(6) = " "
 
@@ -202,7 +202,7 @@ Public Class ArticleExportForm
             Linea(12) = Linea(12).Substring(0, 7)
 
             Linea(13) = CapaUtil.zClsGraf.RutaGrafico_Desrelativiza(Fila.Ruta_Grafico)
-            Linea(13) = SharedContexts.VbFileSystem.FileSystem.GetName(Linea(13))
+            Linea(13) = My.Computer.FileSystem.GetName(Linea(13))
 
             ExportDatos()
 
@@ -223,6 +223,43 @@ Public Class ArticleExportForm
         Me.ExportButton.Visible = True
         Me.ExitButton.Visible = True
 
+    End Sub
+
+    ''' <summary>
+    ''' The export needs a folder and a price tier 1 to 5; the article and department limits are optional.
+    ''' </summary>
+    Private Function ValidarOts() As Boolean
+        If Me.ExportPathValue.Text.Trim = "" Then Return False
+        If Not IsNumeric(Me.TipoPrecio.Text) OrElse CInt(Me.TipoPrecio.Text) < 1 OrElse CInt(Me.TipoPrecio.Text) > 5 Then Return False
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Reads the articles between the chosen article and department limits, and their alternative codes.
+    ''' </summary>
+    Private Sub RecuperarDatos()
+        Dim Filtro As String = "1 = 1"
+        Dim Params As New List(Of SqlClient.SqlParameter)
+        If IsNumeric(Me.StartArticleValue.Text) Then Filtro &= " AND Codigo >= @ArtDesde" : Params.Add(New SqlClient.SqlParameter("@ArtDesde", CDec(Me.StartArticleValue.Text)))
+        If IsNumeric(Me.EndArticleValue.Text) Then Filtro &= " AND Codigo <= @ArtHasta" : Params.Add(New SqlClient.SqlParameter("@ArtHasta", CDec(Me.EndArticleValue.Text)))
+        If IsNumeric(Me.StartDepartmentValue.Text) Then Filtro &= " AND Cod_Depto_Venta >= @DepDesde" : Params.Add(New SqlClient.SqlParameter("@DepDesde", CDec(Me.StartDepartmentValue.Text)))
+        If IsNumeric(Me.EndDepartmentValue.Text) Then Filtro &= " AND Cod_Depto_Venta <= @DepHasta" : Params.Add(New SqlClient.SqlParameter("@DepHasta", CDec(Me.EndDepartmentValue.Text)))
+        mArticulos = New DsArticulos.ArticulosDataTable
+        mIvas = New DataTable
+        Using Ta As New zTableAdapter
+            Ta.FillConParametros(mArticulos, "*", "Articulos", Filtro, Params, "Codigo", True)
+            Ta.Fill(mIvas, "Codigo, Codigo_Alternativo", "Articulos_Alternativos", "", "Codigo, Linea", True)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Appends the current article's fields, one record per line.
+    ''' </summary>
+    Private Sub ExportDatos()
+        For nc As Integer = 1 To 13
+            Cadena_Exp &= Linea(nc)
+        Next
+        Cadena_Exp &= vbCrLf
     End Sub
 
 End Class

@@ -14,7 +14,7 @@ Imports CapaUtil.ZGlobalVars
 Public Class AutoFacturaConfigForm
     Public IsInitialized As Boolean
 
-    Private Sub FormConfig_AutoFactura_ActivatedFirstTime() Handles Me.ActivatedFirstTime
+    Private Sub FormConfig_AutoFactura_ActivatedFirstTime() Handles Me.Shown
         ' Commits pending edits of the current row into ConfigDataSet.
         ConfigBindingSource.EndEdit()
 
