@@ -3135,6 +3135,16 @@ CREATE TABLE [dbo].[Config_PGC_Compras] (
 )
 GO
 
+CREATE TABLE [dbo].[Config_PGC_ConceptosCaja] (
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Concepto] decimal(3, 0) NULL,
+    [Cuenta_PGC_Debe] varchar(255) NULL,
+    [Cuenta_PGC_Haber] varchar(255) NULL,
+    CONSTRAINT [PK_Config_PGC_ConceptosCaja] PRIMARY KEY ([Terminal], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Config_PGC_FormasPago] (
     [Terminal] decimal(5, 0) NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,

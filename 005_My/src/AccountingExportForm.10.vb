@@ -15,7 +15,7 @@ Partial Public Class AccountingExportForm
     ''' gets one entry number that ties together the customer credit, the payment-form debit and any
     ''' commission pair, so that each entry balances. Totals per distinct due date follow.
     ''' </summary>
-    Private Sub WriteRemittanceLines(ByVal terminal As Decimal, ByVal dateFrom As Date, ByVal dateTo As Date, ByVal context As ExportContext)
+    Private Sub WriteRemittanceLines(ByVal terminal As Decimal, ByVal dateFrom As Date, ByVal dateTo As Date, ByVal context As JournalEntryMaintenance)
         'Lee todas la líneas del terminal recibido
         Dim dt_Remesas_Lineas_SEPA As New Remesas_Lineas_SEPADataTable
         Dim row As Remesas_Lineas_SEPARow
@@ -55,12 +55,12 @@ Partial Public Class AccountingExportForm
         entryNumber = 98000
         ' Department and project come from the context customer, not from each line's customer, so
         ' every entry in this run shares them.
-        department = context.Cliente_ClienteRow.Cod_Departamento.Trim
-        project = context.Cliente_ClienteRow.Proyecto
+        department = context.Cabecera.Cod_Departamento.Trim
+        project = context.Cabecera.Proyecto
         '
         Dim rc As Remesas_Cabecera_SEPARow
         Dim rm As Config_RemesasHosRow
-        Dim cliV As New CustomerLookup(False, False, False, False, False)
+        Dim cliV As New CustomerMaintenance(False, False, False, False, False)
         '
         filter = "Terminal = " & terminal & " AND " & CapaUtil.zSQL.FechaEntre("Fecha_Vto", dateFrom, dateTo)
         ' Rows are ordered by Fecha_Vto, so distinct due dates enter the array in ascending order
@@ -73,13 +73,13 @@ Partial Public Class AccountingExportForm
             ' reflects the last customer read.
             Dim clientFound As Boolean = DirectCast(cliV, zMantenimiento).Leer(row.Codigo_Cliente)
             If clientFound Then 'Existe el cliente
-                account = cliV.Cliente_ClienteRow.Cuenta_PGC
-                customerName = cliV.Cliente_ClienteRow.Nombre_Fiscal
-                customerData(1) = cliV.Cliente_ClienteRow.Nif.Trim
-                customerData(2) = CustomerLookup.JoinAddress(cliV.Cliente_ClienteRow.Direccion, cliV.Cliente_ClienteRow.Numero_SDO)
-                customerData(3) = cliV.Cliente_ClienteRow.Poblacion.Trim
-                customerData(4) = cliV.Cliente_ClienteRow.Provincia.Trim
-                customerData(5) = cliV.Cliente_ClienteRow.Codigo_Postal
+                account = cliV.CustomerRow.Cuenta_PGC
+                customerName = cliV.CustomerRow.Nombre_Fiscal
+                customerData(1) = cliV.CustomerRow.Nif.Trim
+                customerData(2) = CustomerMaintenance.DireccionAComponer(cliV.CustomerRow.Direccion, cliV.CustomerRow.Numero_SDO)
+                customerData(3) = cliV.CustomerRow.Poblacion.Trim
+                customerData(4) = cliV.CustomerRow.Provincia.Trim
+                customerData(5) = cliV.CustomerRow.Codigo_Postal
             Else
                 ' An unknown customer still gets posted, with a blank account (12 spaces after
                 ' padding) and a generic name.
@@ -106,7 +106,7 @@ Partial Public Class AccountingExportForm
                 If WriteLinesEnabled Then  'también se cuenta
                     ' Debit is "0" and credit is the amount: the customer is credited. The bank
                     ' line further down swaps the two columns under the same entry number.
-                    WriteRecord(row.Fecha_Vto.ToString, "0", department, project, entryNumberText, row.Fecha_Vto.ToString, account, concept, "0", amountText, "", "", "", "", "", "", " ", False, False, " ", "1", " ", " ", customerData(1), customerName)
+                    AddAccountingLine(row.Fecha_Vto.ToString, "0", department, project, entryNumberText, row.Fecha_Vto.ToString, account, concept, "0", amountText, "", "", "", "", "", "", " ", False, False, " ", "1", " ", " ", customerData(1), customerName)
                     '
                     'PARTE CONTABLE: el cliente pasa a HABER por el total de la factura
                     WriteAccountRecord(account, customerName, customerData(1), customerData(2), customerData(3), customerData(4), customerData(5), "", "", "", False, True, False)
@@ -115,39 +115,39 @@ Partial Public Class AccountingExportForm
                 '=========== FICHERO Y APUNTES ============
                 If WriteRecordsEnabled Then 'también se apunta
                     Dim reg As New EntryLine
-                    reg.RecordType = "0"
-                    reg.Department = department
-                    reg.Project = project
-                    reg.EntryNumber = entryNumberText
-                    reg.EntryDate = row.Fecha_Vto
-                    reg.ValueDate = row.Fecha_Vto
-                    reg.DueDate = row.Fecha_Vto
-                    reg.Account = account
-                    reg.Concept = shortConcept
-                    reg.CreditAmount = row.Importe
-                    reg.TaxId = customerData(1)
-                    reg.AccountName = customerName
+                    reg.TipoRegistro = "0"
+                    reg.Departamento = department
+                    reg.Proyecto = project
+                    reg.NumeroAsiento = entryNumberText
+                    reg.Fecha = row.Fecha_Vto
+                    reg.FechaOperacion = row.Fecha_Vto
+                    reg.FechaDocumento = row.Fecha_Vto
+                    reg.Cuenta = account
+                    reg.Concepto = shortConcept
+                    reg.ImporteHaber = row.Importe
+                    reg.Nif = customerData(1)
+                    reg.NombreFactura = customerName
                     AddEntryLine(reg)
                     'PARTE CONTABLE
                     Dim reg2 As New EntrySummary
-                    reg2.Account = account
-                    reg2.Name = customerName
-                    reg2.TaxId = customerData(1)
-                    reg2.Address = customerData(2)
-                    reg2.City = customerData(3)
-                    reg2.Province = customerData(4)
-                    reg2.PostalCode = customerData(5)
-                    reg2.IsCustomer = True
+                    reg2.Cuenta = account
+                    reg2.Nombre = customerName
+                    reg2.Nif = customerData(1)
+                    reg2.Direccion = customerData(2)
+                    reg2.Poblacion = customerData(3)
+                    reg2.Provincia = customerData(4)
+                    reg2.CodigoPostal = customerData(5)
+                    reg2.EsCliente = True
                     AddEntrySummary(reg2)
                     'Fin Parte Cont
                 End If
                 '=========== APUNTES ============
             Else 'no se ha elegido fichero, se apunta
                 'PARTE CONTABLE: el cliente pasa a HABER por el total de la factura
-                AddJournalLine(row.Fecha_Vto.ToString, row.Fecha_Vto.ToString, account, concept, "H", amountText)
+                WriteJournalEntry(row.Fecha_Vto.ToString, row.Fecha_Vto.ToString, account, concept, "H", amountText)
                 ' In journal mode "H" is credit and "D" is debit. The customer account is also
                 ' created or checked here, so the journal entry has a valid account.
-                EnsureCustomerAccount(account, customerName, customerData(2), customerData(5), customerData(3), customerData(4), customerData(1))
+                WriteCustomerAccount(account, customerName, customerData(2), customerData(5), customerData(3), customerData(4), customerData(1))
                 'Fin Parte Contable
             End If
 
@@ -156,11 +156,11 @@ Partial Public Class AccountingExportForm
             ' The payment form is reached through the remittance header, then the payment method,
             ' then the form for this terminal. If any link is missing, cf stays Nothing, the debit
             ' goes to a blank account and no commission is posted.
-            rc = RemittanceHeaderLookup.Find(row.Num_Remesa)
+            rc = FindRemittanceHeader(row.Num_Remesa)
             If Not rc Is Nothing Then
-                rm = PaymentMethodLookup.Find(rc.Medio_Cobro)
+                rm = FindRemittancePaymentMethod(rc.Medio_Cobro)
                 If Not rm Is Nothing Then
-                    cf = ExportContext.FindPaymentForm(row.Terminal.ToString, rm.Forma_De_Pago.ToString)
+                    cf = JournalEntryMaintenance.FindPaymentForm(row.Terminal.ToString, rm.Forma_De_Pago.ToString)
                 End If
             End If
             '
@@ -181,7 +181,7 @@ Partial Public Class AccountingExportForm
                 ' A payment form with a blank account counts as no form at all, so no commission
                 ' is posted even if a percentage is set.
                 If terFP.Trim <> "" Then
-                    Cod_Forma = PaymentFormCodeMapper.GetCode(cf.Forma_Pago)
+                    Cod_Forma = PaymentFormNames.FindPaymentMethod(cf.Forma_Pago)
                     FormaP = cf.Cuenta_PGC_Comision
                     If cf.Dto_Comision_Bancaria <> 0.0 Then
                         SiHayComision = True
@@ -209,7 +209,7 @@ Partial Public Class AccountingExportForm
                 If WriteLinesEnabled Then
                     ' The bank account is debited for the full invoice amount. The commission, if
                     ' any, is moved separately below and is not netted here.
-                    WriteRecord(row.Fecha_Vto.ToString, "0", department, project, entryNumberText, row.Fecha_Vto.ToString, terFP, concept, amountText, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                    AddAccountingLine(row.Fecha_Vto.ToString, "0", department, project, entryNumberText, row.Fecha_Vto.ToString, terFP, concept, amountText, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
                     'PARTE CONTABLE: 1ª línea: la cta de contrapartida, pasta a debe por el total de la factura
                     WriteAccountRecord(terFP, Cod_Forma, "", "", "", "", "", "", "", "", False, False, False)
                     'Fin Parte Cont
@@ -217,26 +217,26 @@ Partial Public Class AccountingExportForm
                 '=========== FICHERO Y APUNTES ============
                 If WriteRecordsEnabled Then
                     Dim reg As New EntryLine
-                    reg.RecordType = "0"
-                    reg.Department = department
-                    reg.Project = project
-                    reg.EntryNumber = entryNumberText
-                    reg.EntryDate = row.Fecha_Vto
-                    reg.ValueDate = row.Fecha_Vto
-                    reg.DueDate = row.Fecha_Vto
-                    reg.Account = terFP
-                    reg.Concept = shortConcept
-                    reg.DebitAmount = row.Importe
+                    reg.TipoRegistro = "0"
+                    reg.Departamento = department
+                    reg.Proyecto = project
+                    reg.NumeroAsiento = entryNumberText
+                    reg.Fecha = row.Fecha_Vto
+                    reg.FechaOperacion = row.Fecha_Vto
+                    reg.FechaDocumento = row.Fecha_Vto
+                    reg.Cuenta = terFP
+                    reg.Concepto = shortConcept
+                    reg.ImporteDebe = row.Importe
                     AddEntryLine(reg)
                     'PARTE CONTABLE: 1ª línea
                     Dim reg2 As New EntrySummary
-                    reg2.Account = terFP
-                    reg2.Name = Cod_Forma
+                    reg2.Cuenta = terFP
+                    reg2.Nombre = Cod_Forma
                     AddEntrySummary(reg2)
                 End If
                 '=========== APUNTES ============
             Else
-                AddJournalLine(row.Fecha_Vto.ToString, row.Fecha_Vto.ToString, terFP, concept, "D", amountText)
+                WriteJournalEntry(row.Fecha_Vto.ToString, row.Fecha_Vto.ToString, terFP, concept, "D", amountText)
             End If
 
             '=========== COMISIÓN BANCARIA ============
@@ -255,13 +255,13 @@ Partial Public Class AccountingExportForm
                     '=========== FICHERO ============
                     If WriteLinesEnabled Then
                         '=========== FICHERO Y CUENTAS ============
-                        WriteRecord(row.Fecha_Vto.ToString, "0", department, project, entryNumberText, row.Fecha_Vto.ToString, FormaP, shortConcept, amountText, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(row.Fecha_Vto.ToString, "0", department, project, entryNumberText, row.Fecha_Vto.ToString, FormaP, shortConcept, amountText, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
                         'PARTE CONTABLE: 1ª línea: la cta de contrapartida, pasta a debe por el total de la factura
                         WriteAccountRecord(FormaP, shortConcept, "", "", "", "", "", "", "", "", False, False, False)
                         'Fin Parte Cont
                         '
                         'LINEA DE LA CTA DE CONTRAPARTIDA (CTA.CONTABLE)
-                        WriteRecord(row.Fecha_Vto.ToString, "0", department, project, entryNumberText, row.Fecha_Vto.ToString, terFP, shortConcept, "0", amountText, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(row.Fecha_Vto.ToString, "0", department, project, entryNumberText, row.Fecha_Vto.ToString, terFP, shortConcept, "0", amountText, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
                         ' The commission pair debits the commission account and credits the bank
                         ' account for the same amount. The bank therefore ends up holding the
                         ' invoice amount minus the commission.
@@ -270,40 +270,40 @@ Partial Public Class AccountingExportForm
                     If WriteRecordsEnabled Then
                         '=========== FICHERO Y APUNTES ============
                         Dim reg As New EntryLine
-                        reg.RecordType = "0"
-                        reg.Department = department
-                        reg.Project = project
-                        reg.EntryNumber = entryNumberText
-                        reg.EntryDate = row.Fecha_Vto
-                        reg.ValueDate = row.Fecha_Vto
-                        reg.DueDate = row.Fecha_Vto
-                        reg.Account = FormaP
-                        reg.Concept = shortConcept
-                        reg.DebitAmount = ImporteComisionD
+                        reg.TipoRegistro = "0"
+                        reg.Departamento = department
+                        reg.Proyecto = project
+                        reg.NumeroAsiento = entryNumberText
+                        reg.Fecha = row.Fecha_Vto
+                        reg.FechaOperacion = row.Fecha_Vto
+                        reg.FechaDocumento = row.Fecha_Vto
+                        reg.Cuenta = FormaP
+                        reg.Concepto = shortConcept
+                        reg.ImporteDebe = ImporteComisionD
                         AddEntryLine(reg)
                         'PARTE CONTABLE
                         'LINEA DE LA CTA DE CONTRAPARTIDA (CTA.CONTABLE)
                         '
                         Dim reg2a As New EntryLine
-                        reg2a.RecordType = "0"
-                        reg2a.Department = department
-                        reg2a.Project = project
-                        reg2a.EntryNumber = entryNumberText
-                        reg2a.EntryDate = row.Fecha_Vto
-                        reg2a.ValueDate = row.Fecha_Vto
-                        reg2a.DueDate = row.Fecha_Vto
-                        reg2a.Account = terFP
-                        reg2a.Concept = shortConcept
-                        reg2a.CreditAmount = ImporteComisionD
+                        reg2a.TipoRegistro = "0"
+                        reg2a.Departamento = department
+                        reg2a.Proyecto = project
+                        reg2a.NumeroAsiento = entryNumberText
+                        reg2a.Fecha = row.Fecha_Vto
+                        reg2a.FechaOperacion = row.Fecha_Vto
+                        reg2a.FechaDocumento = row.Fecha_Vto
+                        reg2a.Cuenta = terFP
+                        reg2a.Concepto = shortConcept
+                        reg2a.ImporteHaber = ImporteComisionD
                         AddEntryLine(reg2a)
                         'PARTE CONTABLE
                         Dim reg2b As New EntrySummary
-                        reg2b.Account = FormaP
-                        reg2b.Name = shortConcept
+                        reg2b.Cuenta = FormaP
+                        reg2b.Nombre = shortConcept
                         AddEntrySummary(reg2b)
                         Dim reg2aa As New EntrySummary
-                        reg2aa.Account = terFP
-                        reg2aa.Name = shortConcept
+                        reg2aa.Cuenta = terFP
+                        reg2aa.Nombre = shortConcept
                         AddEntrySummary(reg2aa)
                         'Fin Parte Cont
                         '
@@ -312,9 +312,9 @@ Partial Public Class AccountingExportForm
                 Else
                     '
                     'algoritmo genérico de la Parte Cont
-                    AddJournalLine(row.Fecha_Vto.ToString, row.Fecha_Vto.ToString, FormaP, shortConcept, "D", amountText) 'cargo por la cta.Contable_comisión
+                    WriteJournalEntry(row.Fecha_Vto.ToString, row.Fecha_Vto.ToString, FormaP, shortConcept, "D", amountText) 'cargo por la cta.Contable_comisión
                     ' Same debit/credit pair as in file mode, written as journal lines.
-                    AddJournalLine(row.Fecha_Vto.ToString, row.Fecha_Vto.ToString, terFP, shortConcept, "H", amountText) 'abono en la de departamento por la cta_contable
+                    WriteJournalEntry(row.Fecha_Vto.ToString, row.Fecha_Vto.ToString, terFP, shortConcept, "H", amountText) 'abono en la de departamento por la cta_contable
                 End If
             End If 'si hay comisión
 
@@ -348,8 +348,8 @@ Partial Public Class AccountingExportForm
 
         'PRIMERA ENTRADA POR CADA FECHA DE VTO DIFERENTE: Los realizamos a partir de la posición 1
         For IndFecD = 1 To NumFechasD
-            ' One totals entry per distinct due date, written after all lines of the range.
-            WriteDueDateTotal(terminal, ArrayFechasD(IndFecD), "Re")
+            ' Each distinct due date is marked as exported (Re), after all lines of the range.
+            JournalEntryMaintenance.MarcarExportado(terminal, ArrayFechasD(IndFecD), "Re")
         Next
         If Not SuppressBoundaryNotes Then
             ' The closing note is written only in journal mode, after the totals, to mirror the

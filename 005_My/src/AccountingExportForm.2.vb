@@ -46,7 +46,7 @@ Partial Class AccountingExportForm
     Private WithEvents FocusHandler As CapaUtil.zClsFoco
 
     ''' <summary>
-    ''' Builds one fixed-width record and appends it to ExportText. Most fields are trimmed, padded
+    ''' Builds one fixed-width record and appends it to PendingMainRecord. Most fields are trimmed, padded
     ''' to their width and then cut with Substring, so an over-long value loses its trailing
     ''' characters and does not shift later columns.
     ''' </summary>
@@ -396,7 +396,7 @@ Partial Class AccountingExportForm
         line &= "1"
         line &= invoiceDate
         line &= New String(" "c, 40)
-        ' Records accumulate in ExportText, and each one ends with CRLF.
-        ExportText = ExportText & line & vbCrLf
+        ' Records accumulate in PendingMainRecord (the entries file), and each one ends with CRLF.
+        PendingMainRecord = PendingMainRecord & line & vbCrLf
     End Sub
 End Class

@@ -18,7 +18,7 @@ Partial Public Class AccountingExportForm
     ''' delivery note sublines; any other value reads document lines of that type. The arrays start
     ''' empty on each call.
     ''' </summary>
-    Private Sub GroupLinesByAccountAndVat(ByVal seriesRow As DsSeriesTpv.SeriesTpvRow, ByVal terminal As Decimal, ByVal documentDate As Date, ByVal documentNumber As Decimal, ByVal series As String, ByVal exportMode As AccountingExportMode, ByVal documentType As Decimal)
+    Private Sub GroupLinesByAccountAndVat(ByVal seriesRow As DsSeriesTpv.SeriesTpvRow, ByVal terminal As Decimal, ByVal documentDate As Date, ByVal documentNumber As Decimal, ByVal series As String, ByVal exportMode As JournalEntryMaintenance, ByVal documentType As Decimal)
 
 
         ' BUSCARÉ TODAS LAS LINEAS QUE TENGA EN LA TABLA ARTICULOS INFORMADO EL CAMPO CUENTA_PGC_VENTAS
@@ -233,7 +233,7 @@ Partial Public Class AccountingExportForm
     ''' cleared here, so matching entries already present are increased rather than replaced.
     ''' documentType 0 takes types 1 and 6 together. No base adjustment is done.
     ''' </summary>
-    Private Sub GroupDocumentLinesByAccount(ByVal seriesRow As DsSeriesTpv.SeriesTpvRow, ByVal terminal As Decimal, ByVal documentDate As Date, ByVal documentNumber As Decimal, ByVal exportMode As AccountingExportMode, ByVal documentType As Decimal)
+    Private Sub GroupDocumentLinesByAccount(ByVal seriesRow As DsSeriesTpv.SeriesTpvRow, ByVal terminal As Decimal, ByVal documentDate As Date, ByVal documentNumber As Decimal, ByVal exportMode As JournalEntryMaintenance, ByVal documentType As Decimal)
 
         ' BUSCARÉ TODAS LAS LINEAS QUE TENGA EN LA TABLA ARTICULOS INFORMADO EL CAMPO CUENTA_PGC_VENTAS
         Dim linesTable As New CapaDatos.DsConfigPGC.DtLineasArticuloDataTable

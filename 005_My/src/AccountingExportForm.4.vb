@@ -17,21 +17,21 @@ Partial Public Class AccountingExportForm
     ''' Exports every terminal in the chosen range. Each terminal that JournalEntryMaintenance can
     ''' read gets its own APUNT and SCTA file.
     ''' </summary>
-    Private Sub ExportAccountingEntries(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExportAccountingEntries(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButton.Click
         Dim bApuntesExtra1 As Boolean
         Dim bApuntesExtra2 As Boolean
         Dim respuesta As DialogResult
         Dim nexasiento As New JournalEntryMaintenance(False, False)
-        Dim M As New ExportFilter(False, False, False, False, False)
+        Dim M As New TerminalMaintenanceValidator(False, False, False, False, False)
 
         ' Every check and question below runs before any file is created or deleted.
-        If Not ValidarUsuarioConexionExtraLlavePuerto() Then
-            zInterCU.MessageBoxOk(Traduc(4124), 1, 0, False)
+        If Not AppConfiguration.ModuloContabilidad() Then
+            zInterCU.MessageBoxOk(Traduc(4124), CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 
-        If Not SharedContexts.VbFileSystem.FileSystem.DirectoryExists(NoteLabelFormat.Text) Then
-            zInterCU.MessageBoxOk(Traduc(5667), 1, 0, False)
+        If Not My.Computer.FileSystem.DirectoryExists(NoteLabelFormat.Text) Then
+            zInterCU.MessageBoxOk(Traduc(5667), CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 
@@ -58,7 +58,7 @@ Partial Public Class AccountingExportForm
         fdesde = CDate(FechaInicial.Text)
         fhasta = CDate(AmountEditor.Text)
         If ((Not (bApuntesEmitidas)) And (Not (bApuntesDevolucionesprdif)) And (Not (bApuntesAnuladas)) And (Not (bApuntesBloqueados)) And (Not (bApuntesDevoluciones)) And (Not (bApuntesFPInteractivas)) And (Not (bApuntesExtra2)) And (Not (bApuntesExtra1)) And (Not (bApuntesPropinas))) Then
-            zInterCU.MessageBoxOk(Traduc(4124), 1, 0, False)
+            zInterCU.MessageBoxOk(Traduc(4124), CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 
@@ -75,7 +75,7 @@ Partial Public Class AccountingExportForm
             End If
         Next i
         If Not NoHayAperturas Then
-            zInterCU.MessageBoxOk(Traduc(5668), 1, 0, False)
+            zInterCU.MessageBoxOk(Traduc(5668), CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 
@@ -147,8 +147,8 @@ Partial Public Class AccountingExportForm
                 End If
 
                 ' Earlier files with the same names are removed before the new ones are created.
-                If SharedContexts.VbFileSystem.FileSystem.FileExists(_apuntPath) Then SharedContexts.VbFileSystem.FileSystem.DeleteFile(_apuntPath)
-                If SharedContexts.VbFileSystem.FileSystem.FileExists(_codeText) Then SharedContexts.VbFileSystem.FileSystem.DeleteFile(_codeText)
+                If My.Computer.FileSystem.FileExists(_apuntPath) Then My.Computer.FileSystem.DeleteFile(_apuntPath)
+                If My.Computer.FileSystem.FileExists(_codeText) Then My.Computer.FileSystem.DeleteFile(_codeText)
 
                 _apuntStream = New FileStream(_apuntPath, FileMode.Create)
                 MainWriter = New BinaryWriter(_apuntStream)
@@ -173,7 +173,7 @@ Partial Public Class AccountingExportForm
                         If CInt(Row("Terminal")) = i Then
 
                             cSerie = CStr(Row("Serie"))
-                            Serie = BuscarSerie(cSerie)
+                            Serie = FiscalRegistry.LeerSerieFiltrada(cSerie)
 
                             If Not (Serie Is Nothing) Then
                                 ' A Separado_Agrupado value of 2 goes to the grouped writers, and
@@ -364,7 +364,7 @@ Partial Public Class AccountingExportForm
         If tf.Rows.Count > 0 AndAlso Not SuppressBoundaryNotes Then
             Dim detallepago As String
             detallepago = "**INICIO APUNTES DOCUMENTOS DE LA SERIE " & LaSerie.Serie & " DEL " & fdes & " AL " & fhas & "**"
-            GrabarTexto(detallepago)
+            WriteBoundaryNote(detallepago)
         End If
 
         ' Builds the distinct Fecha_Sistema values in order. The sort is required so equal dates
@@ -422,7 +422,7 @@ Partial Public Class AccountingExportForm
                 If tope AndAlso Pagos1 >= Agrupado Then
 
                     'GRABAR EL PAGO 
-                    If grabarLinearmalfp Then GrabarPagoArreglarPagopdtepunteable()
+                    If grabarLinearmalfp Then CloseArticleAccountEntries()
 
                     PostSalesEntries(faentesdeDescuadresCaja, LaSerie, grabarLinearmalfp, Tipo, OldNumero, terminal, fechaCambioDeOrden, Importpropina, mnex, 2, True, False, 0)
                     OldNumero += 1
@@ -496,7 +496,7 @@ Partial Public Class AccountingExportForm
             ' every document of the date has a customer.
             If fechaCambioDeOrden <> CapaUtil.zSQL.FechaMinima() Then
 
-                If grabarLinearmalfp Then GrabarPagoArreglarPagopdtepunteable()
+                If grabarLinearmalfp Then CloseArticleAccountEntries()
 
                 PostSalesEntries(faentesdeDescuadresCaja, LaSerie, grabarLinearmalfp, Tipo, OldNumero, terminal, fechaCambioDeOrden, Importpropina, mnex, 2, True, False, 0)
 
@@ -510,12 +510,12 @@ Partial Public Class AccountingExportForm
 
                 Grabar()
 
-                ' Only types 1 and 6 call GrabarFraDIAPRECEDENTE, with "TB" and "TM" respectively.
+                ' Only types 1 and 6 mark the day as exported, with "TB" and "TM" respectively.
                 If Tipo = 1 Then
-                    GrabarFraDIAPRECEDENTE(terminal, fechaCambioDeOrden, "TB")
+                    JournalEntryMaintenance.MarcarExportado(terminal, fechaCambioDeOrden, "TB")
                 End If
                 If Tipo = 6 Then
-                    GrabarFraDIAPRECEDENTE(terminal, fechaCambioDeOrden, "TM")
+                    JournalEntryMaintenance.MarcarExportado(terminal, fechaCambioDeOrden, "TM")
                 End If
                 Pagos1 = 0
                 SalesAccountCodes = Nothing
@@ -587,7 +587,7 @@ Partial Public Class AccountingExportForm
                     Importpropina = varcabecera.Propina
                     _lastNumber = varcabecera.Numero.ToString
 
-                    If grabarLinearmalfp Then GrabarPagoArreglarPagopdtepunteable()
+                    If grabarLinearmalfp Then CloseArticleAccountEntries()
 
                     ' The customer flag and the customer code are passed so the entry is posted
                     ' for that customer.
@@ -616,7 +616,7 @@ Partial Public Class AccountingExportForm
         If tf.Rows.Count > 0 AndAlso Not SuppressBoundaryNotes Then
             Dim detallepago As String
             detallepago = "**FINAL APUNTES DOCUMENTOS DE LA SERIE " & LaSerie.Serie & " DEL " & fdes & " AL " & fhas & "**"
-            GrabarTexto(detallepago)
+            WriteBoundaryNote(detallepago)
         End If
 
         ' Writes whatever is still pending, then clears the per-account arrays so the next series

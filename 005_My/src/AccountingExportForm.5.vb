@@ -4,7 +4,7 @@ Imports CapaDatosProcesos
 Partial Public Class AccountingExportForm
     Inherits CapaUtil.FormBaseVisualConPie
 
-    Private Sub WriteSeriesJournal(ByVal rserie As DsSeriesTpv.SeriesTpvRow, ByVal IDTerminal As Decimal, ByVal fecha_desde As Date, ByVal fecha_hasta As Date, ByVal instrucciones_configuracion As structConfiguraciones)
+    Private Sub WriteSeriesJournal(ByVal rserie As DsSeriesTpv.SeriesTpvRow, ByVal IDTerminal As Decimal, ByVal fecha_desde As Date, ByVal fecha_hasta As Date, ByVal instrucciones_configuracion As JournalEntryMaintenance)
         Dim Filtro As String
         Dim Dq_Documentos_Cabecera As New DsDocumentos.Documentos_CabeceraDataTable
         Dim Mfecha_Realpago As Date = CapaUtil.zSQL.FechaMinima
@@ -55,7 +55,7 @@ Partial Public Class AccountingExportForm
         Filtro = "(Documentos_Cabecera.Tipo = 1 OR Documentos_Cabecera.Tipo = 6) AND Documentos_Cabecera.Serie = " & CapaUtil.zSQL.Cadena(rserie.Serie)
         Filtro = Filtro & " AND Documentos_Cabecera.Terminal = " & IDTerminal.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Documentos_Cabecera.Fecha_Sistema", fecha_desde, fecha_hasta)
 
-        dqpagosaplazados = LoadPaymentRecords(Filtro)
+        dqpagosaplazados = EstablecerFopaPdif(Filtro)
 
         If Dq_Documentos_Cabecera.Rows.Count > 0 AndAlso Not SuppressBoundaryNotes Then
             Encabezado_Fecha = "**INICIO APUNTES DOCUMENTOS DE LA SERIE " & rserie.Serie & " DEL " & Textfecha_desde & " AL " & Textfecha_hasta & "**"
@@ -218,7 +218,7 @@ Partial Public Class AccountingExportForm
 
                 ' Only the day batch records posted documents, using the date of the day's last
                 ' ticket.
-                RecordPostedDocuments(IDTerminal, Mfecha_Realpago, "TB/TM")
+                JournalEntryMaintenance.MarcarExportado(IDTerminal, Mfecha_Realpago, "TB/TM")
 
                 ' The running total is reset each day, so amount batches never span two days.
                 total_venta_agrupada = 0

@@ -13,7 +13,7 @@ Partial Public Class AccountingExportForm
     ''' lines. With it True, WriteLinesEnabled and WriteRecordsEnabled independently add text
     ''' records and structured records, so both, one or neither may be produced.
     ''' </summary>
-    Private Sub ExportCashBook(ByVal Terminal_Caja As Decimal, ByVal FechaDesde As Date, ByVal Fechahasta As Date, ByVal Exportacion As ExportContext)
+    Private Sub ExportCashBook(ByVal Terminal_Caja As Decimal, ByVal FechaDesde As Date, ByVal Fechahasta As Date, ByVal Exportacion As JournalEntryMaintenance)
         Dim DtLineas As New DsCaja.Caja_LineasDataTable
         Dim DtSubLineas As New DsCaja.Caja_SubLineasDataTable
         Dim Linea As DsCaja.Caja_LineasRow
@@ -74,7 +74,7 @@ Partial Public Class AccountingExportForm
 
         If Not SuppressBoundaryNotes Then
             Fecha_Desc = Traduc(5678) & Fecha_Desd & Traduc(5672) & Fecha_Hast & "**"
-            Mostrar_Info_Proceso(Fecha_Desc)
+            WriteBoundaryNote(Fecha_Desc)
         End If
 
 
@@ -85,8 +85,8 @@ Partial Public Class AccountingExportForm
 
         ' The department code is trimmed and the project passed as is. Both go on every leg of
         ' every entry.
-        Departamento = Exportacion.Departamento.Cod_Departamento.Trim
-        Proyecto = Exportacion.Departamento.Proyecto
+        Departamento = Exportacion.Cabecera.Cod_Departamento.Trim
+        Proyecto = Exportacion.Cabecera.Proyecto
 
         Dim Condicion_Apuntes As String
         ' This pass covers only concepts below 100. Tips are read separately below with
@@ -114,7 +114,7 @@ Partial Public Class AccountingExportForm
                 ' A formatted amount "12.50" becomes six spaces followed by "12.50".
                 Importe = Importe.Trim.PadLeft(11, " ")
 
-                ConceptoCaja = ExportContext.FindCashConcept(Terminal_Caja.ToString, Linea.Num_Concepto)
+                ConceptoCaja = JournalEntryMaintenance.FindCashConcept(Terminal_Caja.ToString, Linea.Num_Concepto)
 
                 ' With no cash concept for this terminal and Num_Concepto, the debit leg goes to a
                 ' one-space account described as "Gastos Generales". This account is used as
@@ -124,7 +124,7 @@ Partial Public Class AccountingExportForm
                     Concepto_PGC_Desc = "Gastos Generales"
                 Else
                     Concepto_PGC = ConceptoCaja.Cuenta_PGC_Debe
-                    Concepto_PGC_Desc = AccountNames.GetName(ConceptoCaja.Concepto)
+                    Concepto_PGC_Desc = CashConceptName(ConceptoCaja.Concepto)
                 End If
 
                 ' Padded to five digits, so 70001 stays "70001". PadLeft never truncates, so from
@@ -137,26 +137,26 @@ Partial Public Class AccountingExportForm
                 ' side.
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = Linea.Fecha, _
-                        .ValueDate = Linea.Fecha, _
-                        .DocumentDate = Linea.Fecha, _
-                        .Account = Concepto_PGC, _
-                        .Concept = Concepto, _
-                        .Debit = Linea.Importe_Salida})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = Linea.Fecha, _
+                        .FechaOperacion = Linea.Fecha, _
+                        .FechaDocumento = Linea.Fecha, _
+                        .Cuenta = Concepto_PGC, _
+                        .Concepto = Concepto, _
+                        .ImporteDebe = Linea.Importe_Salida})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
                 Else
                     WriteJournalEntry(Linea.Fecha.ToString, Linea.Fecha.ToString, Concepto_PGC, Concepto, "D", Importe)
@@ -164,7 +164,7 @@ Partial Public Class AccountingExportForm
 
                 'Seguidamente, generamos las lineas de posibles cobros y/o pagos:
 
-                FPC = ExportContext.FindPaymentForm(Terminal_Caja.ToString, Linea.FormaPago.ToString)
+                FPC = JournalEntryMaintenance.FindPaymentForm(Terminal_Caja.ToString, Linea.FormaPago.ToString)
 
                 ' A missing payment form, or one with a blank Cuenta_PGC, gives the credit leg a
                 ' blank account and an empty description. The leg is still written.
@@ -174,7 +174,7 @@ Partial Public Class AccountingExportForm
                 Else
                     Concepto_PGC_SerieTpv = FPC.Cuenta_PGC
                     If Not Concepto_PGC_SerieTpv.Trim = "" Then
-                        Concepto_PGC_Desc = PaymentFormCodeMapper.GetDescription(FPC.Forma_Pago)
+                        Concepto_PGC_Desc = PaymentFormNames.FindPaymentMethod(FPC.Forma_Pago)
                     Else
                         Concepto_PGC_SerieTpv = "          "
                         Concepto_PGC_Desc = ""
@@ -188,26 +188,26 @@ Partial Public Class AccountingExportForm
 
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC_SerieTpv, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = Linea.Fecha, _
-                        .ValueDate = Linea.Fecha, _
-                        .DocumentDate = Linea.Fecha, _
-                        .Account = Concepto_PGC_SerieTpv, _
-                        .Concept = Concepto, _
-                        .Credit = Linea.Importe_Salida})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = Linea.Fecha, _
+                        .FechaOperacion = Linea.Fecha, _
+                        .FechaDocumento = Linea.Fecha, _
+                        .Cuenta = Concepto_PGC_SerieTpv, _
+                        .Concepto = Concepto, _
+                        .ImporteHaber = Linea.Importe_Salida})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC_SerieTpv, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC_SerieTpv, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
 
                 Else
@@ -247,7 +247,7 @@ Partial Public Class AccountingExportForm
                 Importe = zDecimales.bDecPrecioParaTotal(Linea.Importe_Entrada).ToString
                 Importe = Importe.Trim.PadLeft(11, " ")
 
-                ConceptoCaja = ExportContext.FindCashConcept(Terminal_Caja.ToString, Linea.Num_Concepto)
+                ConceptoCaja = JournalEntryMaintenance.FindCashConcept(Terminal_Caja.ToString, Linea.Num_Concepto)
                 ' With no cash concept, the credit leg goes to a one-space account described as
                 ' "Ingresos Generales".
                 If ConceptoCaja Is Nothing Then
@@ -255,33 +255,33 @@ Partial Public Class AccountingExportForm
                     Concepto_PGC_Desc = "Ingresos Generales"
                 Else
                     Concepto_PGC_Cobros = ConceptoCaja.Cuenta_PGC_Haber
-                    Concepto_PGC_Desc = AccountNames.GetName(ConceptoCaja.Concepto).Trim
+                    Concepto_PGC_Desc = CashConceptName(ConceptoCaja.Concepto).Trim
                 End If
 
                 Num_Apunte_Str = Num_Apunte.ToString.Trim.PadLeft(5, "0")
 
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_Cobros, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_Cobros, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC_Cobros, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = Linea.Fecha, _
-                        .ValueDate = Linea.Fecha, _
-                        .DocumentDate = Linea.Fecha, _
-                        .Account = Concepto_PGC_Cobros, _
-                        .Concept = Concepto, _
-                        .Credit = Linea.Importe_Entrada})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = Linea.Fecha, _
+                        .FechaOperacion = Linea.Fecha, _
+                        .FechaDocumento = Linea.Fecha, _
+                        .Cuenta = Concepto_PGC_Cobros, _
+                        .Concepto = Concepto, _
+                        .ImporteHaber = Linea.Importe_Entrada})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC_Cobros, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC_Cobros, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
                 Else
                     WriteJournalEntry(Linea.Fecha.ToString, Linea.Fecha.ToString, Concepto_PGC_Cobros, Concepto, "H", Importe)
@@ -290,7 +290,7 @@ Partial Public Class AccountingExportForm
 
                 'Ahora, incluyo las formas de pago:
 
-                FPC = ExportContext.FindPaymentForm(Terminal_Caja.ToString, Linea.FormaPago.ToString)
+                FPC = JournalEntryMaintenance.FindPaymentForm(Terminal_Caja.ToString, Linea.FormaPago.ToString)
                 If FPC Is Nothing Then
                     Concepto_PGC_SerieTpv = "          "
                     Concepto_PGC_Desc = ""
@@ -304,7 +304,7 @@ Partial Public Class AccountingExportForm
                 Else
                     Concepto_PGC_SerieTpv = FPC.Cuenta_PGC
                     If Not Concepto_PGC_SerieTpv.Trim = "" Then
-                        Concepto_PGC_Desc = PaymentFormCodeMapper.GetDescription(FPC.Forma_Pago)
+                        Concepto_PGC_Desc = PaymentFormNames.FindPaymentMethod(FPC.Forma_Pago)
 
                         'Comisión Bancaria:
                         Concepto_Comision = FPC.Cuenta_PGC_Comision
@@ -332,26 +332,26 @@ Partial Public Class AccountingExportForm
 
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC_SerieTpv, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = Linea.Fecha, _
-                        .ValueDate = Linea.Fecha, _
-                        .DocumentDate = Linea.Fecha, _
-                        .Account = Concepto_PGC_SerieTpv, _
-                        .Concept = Concepto, _
-                        .Debit = Linea.Importe_Entrada})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = Linea.Fecha, _
+                        .FechaOperacion = Linea.Fecha, _
+                        .FechaDocumento = Linea.Fecha, _
+                        .Cuenta = Concepto_PGC_SerieTpv, _
+                        .Concepto = Concepto, _
+                        .ImporteDebe = Linea.Importe_Entrada})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC_SerieTpv, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC_SerieTpv, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
                 Else
                     WriteJournalEntry(Linea.Fecha.ToString, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "D", Importe)
@@ -378,46 +378,46 @@ Partial Public Class AccountingExportForm
 
                     If SuppressBoundaryNotes Then
                         If WriteLinesEnabled Then
-                            WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_Comision, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                            AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_Comision, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                             WriteAccountRecord(Concepto_Comision, Concepto, "", "", "", "", "", "", "", "", False, False, False)
 
-                            WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                            AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                             WriteAccountRecord(Concepto_PGC_SerieTpv, Concepto, "", "", "", "", "", "", "", "", False, False, False)
                         End If
                         If WriteRecordsEnabled Then
-                            AddEntryLine(New ExportContext.EntryLine() With _
-                            {.EntryType = "0", _
-                            .Department = Departamento, _
-                            .Project = Proyecto, _
-                            .EntryNumber = Num_Apunte_Str, _
-                            .EntryDate = Linea.Fecha, _
-                            .ValueDate = Linea.Fecha, _
-                            .DocumentDate = Linea.Fecha, _
-                            .Account = Concepto_Comision, _
-                            .Concept = Concepto, _
-                            .Debit = Importe_Comision_Bancaria})
+                            AddEntryLine(New EntryLine() With _
+                            {.TipoRegistro = "0", _
+                            .Departamento = Departamento, _
+                            .Proyecto = Proyecto, _
+                            .NumeroAsiento = Num_Apunte_Str, _
+                            .Fecha = Linea.Fecha, _
+                            .FechaOperacion = Linea.Fecha, _
+                            .FechaDocumento = Linea.Fecha, _
+                            .Cuenta = Concepto_Comision, _
+                            .Concepto = Concepto, _
+                            .ImporteDebe = Importe_Comision_Bancaria})
 
-                            AddEntryLine(New ExportContext.EntryLine() With _
-                            {.EntryType = "0", _
-                            .Department = Departamento, _
-                            .Project = Proyecto, _
-                            .EntryNumber = Num_Apunte_Str, _
-                            .EntryDate = Linea.Fecha, _
-                            .ValueDate = Linea.Fecha, _
-                            .DocumentDate = Linea.Fecha, _
-                            .Account = Concepto_PGC_SerieTpv, _
-                            .Concept = Concepto, _
-                            .Credit = Importe_Comision_Bancaria})
+                            AddEntryLine(New EntryLine() With _
+                            {.TipoRegistro = "0", _
+                            .Departamento = Departamento, _
+                            .Proyecto = Proyecto, _
+                            .NumeroAsiento = Num_Apunte_Str, _
+                            .Fecha = Linea.Fecha, _
+                            .FechaOperacion = Linea.Fecha, _
+                            .FechaDocumento = Linea.Fecha, _
+                            .Cuenta = Concepto_PGC_SerieTpv, _
+                            .Concepto = Concepto, _
+                            .ImporteHaber = Importe_Comision_Bancaria})
 
-                            AddEntrySummary(New ExportContext.EntrySummary() With _
-                            {.Account = Concepto_Comision, _
-                            .Description = Concepto})
+                            AddEntrySummary(New EntrySummary() With _
+                            {.Cuenta = Concepto_Comision, _
+                            .Nombre = Concepto})
 
-                            AddEntrySummary(New ExportContext.EntrySummary() With _
-                            {.Account = Concepto_PGC_SerieTpv, _
-                            .Description = Concepto})
+                            AddEntrySummary(New EntrySummary() With _
+                            {.Cuenta = Concepto_PGC_SerieTpv, _
+                            .Nombre = Concepto})
                         End If
                     Else
                         WriteJournalEntry(Linea.Fecha.ToString, Linea.Fecha.ToString, Concepto_Comision, Concepto, "D", Importe)
@@ -481,26 +481,26 @@ Partial Public Class AccountingExportForm
 
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = Linea.Fecha, _
-                        .ValueDate = Linea.Fecha, _
-                        .DocumentDate = Linea.Fecha, _
-                        .Account = Concepto_PGC, _
-                        .Concept = Concepto, _
-                        .Debit = Linea.Importe_Salida})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = Linea.Fecha, _
+                        .FechaOperacion = Linea.Fecha, _
+                        .FechaDocumento = Linea.Fecha, _
+                        .Cuenta = Concepto_PGC, _
+                        .Concepto = Concepto, _
+                        .ImporteDebe = Linea.Importe_Salida})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
                 Else
                     WriteJournalEntry(Linea.Fecha.ToString, Linea.Fecha.ToString, Concepto_PGC, Concepto, "D", Importe)
@@ -508,7 +508,7 @@ Partial Public Class AccountingExportForm
                 End If
                 'Seguidamente, generamos las lineas de posibles cobros y/o pagos:
 
-                FPC = ExportContext.FindPaymentForm(Terminal_Caja.ToString, Linea.FormaPago.ToString)
+                FPC = JournalEntryMaintenance.FindPaymentForm(Terminal_Caja.ToString, Linea.FormaPago.ToString)
 
                 If FPC Is Nothing Then
                     Concepto_PGC_SerieTpv = "          "
@@ -516,7 +516,7 @@ Partial Public Class AccountingExportForm
                 Else
                     Concepto_PGC_SerieTpv = FPC.Cuenta_PGC
                     If Not Concepto_PGC_SerieTpv.Trim = "" Then
-                        Concepto_PGC_Desc = PaymentFormCodeMapper.GetDescription(FPC.Forma_Pago)
+                        Concepto_PGC_Desc = PaymentFormNames.FindPaymentMethod(FPC.Forma_Pago)
                     Else
                         Concepto_PGC_SerieTpv = "          "
                         Concepto_PGC_Desc = ""
@@ -527,26 +527,26 @@ Partial Public Class AccountingExportForm
 
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC_SerieTpv, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = Linea.Fecha, _
-                        .ValueDate = Linea.Fecha, _
-                        .DocumentDate = Linea.Fecha, _
-                        .Account = Concepto_PGC_SerieTpv, _
-                        .Concept = Concepto, _
-                        .Credit = Linea.Importe_Salida})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = Linea.Fecha, _
+                        .FechaOperacion = Linea.Fecha, _
+                        .FechaDocumento = Linea.Fecha, _
+                        .Cuenta = Concepto_PGC_SerieTpv, _
+                        .Concepto = Concepto, _
+                        .ImporteHaber = Linea.Importe_Salida})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC_SerieTpv, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC_SerieTpv, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
 
                 Else
@@ -588,26 +588,26 @@ Partial Public Class AccountingExportForm
 
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_Cobros, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_Cobros, Concepto, "0", Importe, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC_Cobros, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = Linea.Fecha, _
-                        .ValueDate = Linea.Fecha, _
-                        .DocumentDate = Linea.Fecha, _
-                        .Account = Concepto_PGC_Cobros, _
-                        .Concept = Concepto, _
-                        .Credit = Linea.Importe_Entrada})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = Linea.Fecha, _
+                        .FechaOperacion = Linea.Fecha, _
+                        .FechaDocumento = Linea.Fecha, _
+                        .Cuenta = Concepto_PGC_Cobros, _
+                        .Concepto = Concepto, _
+                        .ImporteHaber = Linea.Importe_Entrada})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC_Cobros, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC_Cobros, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
                 Else
                     WriteJournalEntry(Linea.Fecha.ToString, Linea.Fecha.ToString, Concepto_PGC_Cobros, Concepto, "H", Importe)
@@ -615,7 +615,7 @@ Partial Public Class AccountingExportForm
                 End If
                 'Ahora, incluyo las formas de pago:
 
-                FPC = ExportContext.FindPaymentForm(Terminal_Caja.ToString, Linea.FormaPago.ToString)
+                FPC = JournalEntryMaintenance.FindPaymentForm(Terminal_Caja.ToString, Linea.FormaPago.ToString)
 
                 ' Same reset as for cash inflows, so no earlier row's commission settings carry
                 ' over.
@@ -630,7 +630,7 @@ Partial Public Class AccountingExportForm
                 Else
                     Concepto_PGC_SerieTpv = FPC.Cuenta_PGC
                     If Not Concepto_PGC_SerieTpv.Trim = "" Then
-                        Concepto_PGC_Desc = PaymentFormCodeMapper.GetDescription(FPC.Forma_Pago)
+                        Concepto_PGC_Desc = PaymentFormNames.FindPaymentMethod(FPC.Forma_Pago)
 
                         'Comisión Bancaria:
                         Concepto_Comision = FPC.Cuenta_PGC_Comision
@@ -656,26 +656,26 @@ Partial Public Class AccountingExportForm
 
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(Linea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, Importe, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC_SerieTpv, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = Linea.Fecha, _
-                        .ValueDate = Linea.Fecha, _
-                        .DocumentDate = Linea.Fecha, _
-                        .Account = Concepto_PGC_SerieTpv, _
-                        .Concept = Concepto, _
-                        .Debit = Linea.Importe_Entrada})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = Linea.Fecha, _
+                        .FechaOperacion = Linea.Fecha, _
+                        .FechaDocumento = Linea.Fecha, _
+                        .Cuenta = Concepto_PGC_SerieTpv, _
+                        .Concepto = Concepto, _
+                        .ImporteDebe = Linea.Importe_Entrada})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC_SerieTpv, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC_SerieTpv, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
                 Else
                     WriteJournalEntry(Linea.Fecha.ToString, Linea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "D", Importe)
@@ -708,7 +708,7 @@ Partial Public Class AccountingExportForm
         Next
 
         'Ahora, vamos a sacar todas las facturas hechas a clientes y lo que cobramos (crédito) por la terminal seleccionada.
-        Dim zCte As New CustomerLookup(False, False, False, False, False)
+        Dim zCte As New CustomerMaintenance(False, False, False, False, False)
 
         Condicion_Apuntes = "Terminal = " & Terminal_Caja.ToString & " AND " & CapaUtil.zSQL.FechaEntre("Fecha", FechaDesde, Fechahasta)
 
@@ -728,7 +728,7 @@ Partial Public Class AccountingExportForm
                 ' Cuenta_PGC and details are used if Leer finds the customer, falling back to the
                 ' series' Cta_Clientes. Other types use the customer's account if found, else a
                 ' blank account.
-                PrCliente = TpvSeriesLookup.Find(SubLinea.SerieTpv)
+                PrCliente = FiscalRegistry.LeerSerieFiltrada(SubLinea.SerieTpv)
 
                 If SubLinea.Tipo_Documento = 1 OrElse SubLinea.Tipo_Documento = 6 Then 'Si es una factura de Cliente...
                     If PrCliente Is Nothing Then
@@ -753,15 +753,15 @@ Partial Public Class AccountingExportForm
                     Else
                         If zCte.Leer(SubLinea.Cod_Cliente) Then
 
-                            CuentaGeneralClientes = zCte.Customer.Cuenta_PGC
+                            CuentaGeneralClientes = zCte.CustomerRow.Cuenta_PGC
 
-                            TextoAsiento = zCte.Customer.Nombre_Fiscal
+                            TextoAsiento = zCte.CustomerRow.Nombre_Fiscal
 
-                            DatosCliente(1) = zCte.Customer.Nif.Trim
-                            DatosCliente(2) = CustomerLookup.FormatAddress(zCte.Customer.Direccion, zCte.Customer.Numero_SDO)
-                            DatosCliente(3) = zCte.Customer.Poblacion.Trim
-                            DatosCliente(4) = zCte.Customer.Provincia.Trim
-                            DatosCliente(5) = zCte.Customer.Codigo_Postal
+                            DatosCliente(1) = zCte.CustomerRow.Nif.Trim
+                            DatosCliente(2) = CustomerMaintenance.DireccionAComponer(zCte.CustomerRow.Direccion, zCte.CustomerRow.Numero_SDO)
+                            DatosCliente(3) = zCte.CustomerRow.Poblacion.Trim
+                            DatosCliente(4) = zCte.CustomerRow.Provincia.Trim
+                            DatosCliente(5) = zCte.CustomerRow.Codigo_Postal
                         Else
                             CuentaGeneralClientes = PrCliente.Cta_Clientes
                             TextoAsiento = "Clientes Varios"
@@ -775,15 +775,15 @@ Partial Public Class AccountingExportForm
                 Else
                     If zCte.Leer(SubLinea.Cod_Cliente) Then
 
-                        CuentaGeneralClientes = zCte.Customer.Cuenta_PGC
+                        CuentaGeneralClientes = zCte.CustomerRow.Cuenta_PGC
 
-                        TextoAsiento = zCte.Customer.Nombre_Fiscal
+                        TextoAsiento = zCte.CustomerRow.Nombre_Fiscal
 
-                        DatosCliente(1) = zCte.Customer.Nif.Trim
-                        DatosCliente(2) = CustomerLookup.FormatAddress(zCte.Customer.Direccion, zCte.Customer.Numero_SDO)
-                        DatosCliente(3) = zCte.Customer.Poblacion.Trim
-                        DatosCliente(4) = zCte.Customer.Provincia.Trim
-                        DatosCliente(5) = zCte.Customer.Codigo_Postal
+                        DatosCliente(1) = zCte.CustomerRow.Nif.Trim
+                        DatosCliente(2) = CustomerMaintenance.DireccionAComponer(zCte.CustomerRow.Direccion, zCte.CustomerRow.Numero_SDO)
+                        DatosCliente(3) = zCte.CustomerRow.Poblacion.Trim
+                        DatosCliente(4) = zCte.CustomerRow.Provincia.Trim
+                        DatosCliente(5) = zCte.CustomerRow.Codigo_Postal
 
                     Else
                         CuentaGeneralClientes = ""
@@ -824,34 +824,34 @@ Partial Public Class AccountingExportForm
                 ' the customer account is also written through WriteCustomerAccount.
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(SubLinea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, SubLinea.Fecha.ToString, CuentaGeneralClientes, NumDocDesc_SubCuenta, "0", Importe_Str, "", "", "", "", "", "", " ", False, False, " ", "1", " ", " ", DatosCliente(1), TextoAsiento)
+                        AddAccountingLine(SubLinea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, SubLinea.Fecha.ToString, CuentaGeneralClientes, NumDocDesc_SubCuenta, "0", Importe_Str, "", "", "", "", "", "", " ", False, False, " ", "1", " ", " ", DatosCliente(1), TextoAsiento)
 
                         WriteAccountRecord(CuentaGeneralClientes, TextoAsiento, DatosCliente(1), DatosCliente(2), DatosCliente(3), DatosCliente(4), DatosCliente(5), "", "", "", False, True, False)
                     End If
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = SubLinea.Fecha, _
-                        .ValueDate = SubLinea.Fecha, _
-                        .DocumentDate = SubLinea.Fecha, _
-                        .Account = CuentaGeneralClientes, _
-                        .Concept = TextoDocumento, _
-                        .Credit = SubLinea.Importe, _
-                        .TaxId = DatosCliente(1), _
-                        .CounterpartName = TextoAsiento})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = SubLinea.Fecha, _
+                        .FechaOperacion = SubLinea.Fecha, _
+                        .FechaDocumento = SubLinea.Fecha, _
+                        .Cuenta = CuentaGeneralClientes, _
+                        .Concepto = TextoDocumento, _
+                        .ImporteHaber = SubLinea.Importe, _
+                        .Nif = DatosCliente(1), _
+                        .NombreFactura = TextoAsiento})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = CuentaGeneralClientes, _
-                        .Description = TextoAsiento, _
-                        .PostalCode = DatosCliente(5), _
-                        .Address = DatosCliente(2), _
-                        .TaxId = DatosCliente(1), _
-                        .City = DatosCliente(3), _
-                        .Province = DatosCliente(4), _
-                        .IsCustomer = True})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = CuentaGeneralClientes, _
+                        .Nombre = TextoAsiento, _
+                        .CodigoPostal = DatosCliente(5), _
+                        .Direccion = DatosCliente(2), _
+                        .Nif = DatosCliente(1), _
+                        .Poblacion = DatosCliente(3), _
+                        .Provincia = DatosCliente(4), _
+                        .EsCliente = True})
                     End If
                 Else
                     WriteJournalEntry(SubLinea.Fecha.ToString, SubLinea.Fecha.ToString, CuentaGeneralClientes, NumDocDesc_SubCuenta, "H", Importe_Str)
@@ -861,7 +861,7 @@ Partial Public Class AccountingExportForm
 
                 FormaPago_SubLinea = GetSubLinePaymentForm(SubLinea)
 
-                FPC = ExportContext.FindPaymentForm(Terminal_Caja.ToString, FormaPago_SubLinea.ToString)
+                FPC = JournalEntryMaintenance.FindPaymentForm(Terminal_Caja.ToString, FormaPago_SubLinea.ToString)
 
                 ' Same reset, so a sub-line with no payment form never inherits the commission of
                 ' an earlier row.
@@ -876,7 +876,7 @@ Partial Public Class AccountingExportForm
                 Else
                     Concepto_PGC_SerieTpv = FPC.Cuenta_PGC
                     If Not Concepto_PGC_SerieTpv.Trim = "" Then
-                        Concepto_PGC_Desc = PaymentFormCodeMapper.GetDescription(FPC.Forma_Pago)
+                        Concepto_PGC_Desc = PaymentFormNames.FindPaymentMethod(FPC.Forma_Pago)
 
                         'Comisión Bancaria:
                         Concepto_Comision = FPC.Cuenta_PGC_Comision
@@ -904,27 +904,27 @@ Partial Public Class AccountingExportForm
 
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(SubLinea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, SubLinea.Fecha.ToString, Concepto_PGC_SerieTpv, NumDocDesc_SubCuenta, Importe_Str, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                        AddAccountingLine(SubLinea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, SubLinea.Fecha.ToString, Concepto_PGC_SerieTpv, NumDocDesc_SubCuenta, Importe_Str, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                         WriteAccountRecord(Concepto_PGC_SerieTpv, Concepto_PGC_Desc, "", "", "", "", "", "", "", "", False, False, False)
                     End If
 
                     If WriteRecordsEnabled Then
-                        AddEntryLine(New ExportContext.EntryLine() With _
-                        {.EntryType = "0", _
-                        .Department = Departamento, _
-                        .Project = Proyecto, _
-                        .EntryNumber = Num_Apunte_Str, _
-                        .EntryDate = SubLinea.Fecha, _
-                        .ValueDate = SubLinea.Fecha, _
-                        .DocumentDate = SubLinea.Fecha, _
-                        .Account = Concepto_PGC_SerieTpv, _
-                        .Concept = TextoDocumento, _
-                        .Debit = SubLinea.Importe})
+                        AddEntryLine(New EntryLine() With _
+                        {.TipoRegistro = "0", _
+                        .Departamento = Departamento, _
+                        .Proyecto = Proyecto, _
+                        .NumeroAsiento = Num_Apunte_Str, _
+                        .Fecha = SubLinea.Fecha, _
+                        .FechaOperacion = SubLinea.Fecha, _
+                        .FechaDocumento = SubLinea.Fecha, _
+                        .Cuenta = Concepto_PGC_SerieTpv, _
+                        .Concepto = TextoDocumento, _
+                        .ImporteDebe = SubLinea.Importe})
 
-                        AddEntrySummary(New ExportContext.EntrySummary() With _
-                        {.Account = Concepto_PGC_SerieTpv, _
-                        .Description = Concepto_PGC_Desc})
+                        AddEntrySummary(New EntrySummary() With _
+                        {.Cuenta = Concepto_PGC_SerieTpv, _
+                        .Nombre = Concepto_PGC_Desc})
                     End If
 
                 Else
@@ -945,47 +945,47 @@ Partial Public Class AccountingExportForm
 
                     If SuppressBoundaryNotes Then
                         If WriteLinesEnabled Then
-                            WriteRecord(SubLinea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, SubLinea.Fecha.ToString, Concepto_Comision, Concepto, Importe_Str, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                            AddAccountingLine(SubLinea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, SubLinea.Fecha.ToString, Concepto_Comision, Concepto, Importe_Str, "0", "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                             WriteAccountRecord(Concepto_Comision, Concepto, "", "", "", "", "", "", "", "", False, False, False)
 
-                            WriteRecord(SubLinea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, SubLinea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "0", Importe_Str, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
+                            AddAccountingLine(SubLinea.Fecha.ToString, "0", Departamento, Proyecto, Num_Apunte_Str, SubLinea.Fecha.ToString, Concepto_PGC_SerieTpv, Concepto, "0", Importe_Str, "", "", "", "", "", "", "", False, False, " ", "1", " ", " ", "", "")
 
                             WriteAccountRecord(Concepto_PGC_SerieTpv, Concepto, "", "", "", "", "", "", "", "", False, False, False)
                         End If
 
                         If WriteRecordsEnabled Then
-                            AddEntryLine(New ExportContext.EntryLine() With _
-                            {.EntryType = "0", _
-                            .Department = Departamento, _
-                            .Project = Proyecto, _
-                            .EntryNumber = Num_Apunte_Str, _
-                            .EntryDate = SubLinea.Fecha, _
-                            .ValueDate = SubLinea.Fecha, _
-                            .DocumentDate = SubLinea.Fecha, _
-                            .Account = Concepto_Comision, _
-                            .Concept = Concepto, _
-                            .Debit = Importe_Comision_Bancaria})
+                            AddEntryLine(New EntryLine() With _
+                            {.TipoRegistro = "0", _
+                            .Departamento = Departamento, _
+                            .Proyecto = Proyecto, _
+                            .NumeroAsiento = Num_Apunte_Str, _
+                            .Fecha = SubLinea.Fecha, _
+                            .FechaOperacion = SubLinea.Fecha, _
+                            .FechaDocumento = SubLinea.Fecha, _
+                            .Cuenta = Concepto_Comision, _
+                            .Concepto = Concepto, _
+                            .ImporteDebe = Importe_Comision_Bancaria})
 
-                            AddEntryLine(New ExportContext.EntryLine() With _
-                            {.EntryType = "0", _
-                            .Department = Departamento, _
-                            .Project = Proyecto, _
-                            .EntryNumber = Num_Apunte_Str, _
-                            .EntryDate = SubLinea.Fecha, _
-                            .ValueDate = SubLinea.Fecha, _
-                            .DocumentDate = SubLinea.Fecha, _
-                            .Account = Concepto_PGC_SerieTpv, _
-                            .Concept = Concepto, _
-                            .Credit = Importe_Comision_Bancaria})
+                            AddEntryLine(New EntryLine() With _
+                            {.TipoRegistro = "0", _
+                            .Departamento = Departamento, _
+                            .Proyecto = Proyecto, _
+                            .NumeroAsiento = Num_Apunte_Str, _
+                            .Fecha = SubLinea.Fecha, _
+                            .FechaOperacion = SubLinea.Fecha, _
+                            .FechaDocumento = SubLinea.Fecha, _
+                            .Cuenta = Concepto_PGC_SerieTpv, _
+                            .Concepto = Concepto, _
+                            .ImporteHaber = Importe_Comision_Bancaria})
 
-                            AddEntrySummary(New ExportContext.EntrySummary() With _
-                            {.Account = Concepto_Comision, _
-                            .Description = Concepto})
+                            AddEntrySummary(New EntrySummary() With _
+                            {.Cuenta = Concepto_Comision, _
+                            .Nombre = Concepto})
 
-                            AddEntrySummary(New ExportContext.EntrySummary() With _
-                            {.Account = Concepto_PGC_SerieTpv, _
-                            .Description = Concepto})
+                            AddEntrySummary(New EntrySummary() With _
+                            {.Cuenta = Concepto_PGC_SerieTpv, _
+                            .Nombre = Concepto})
                         End If
                     Else
                         WriteJournalEntry(SubLinea.Fecha.ToString, SubLinea.Fecha.ToString, Concepto_Comision, Concepto, "D", Importe_Str)
@@ -1022,15 +1022,15 @@ Partial Public Class AccountingExportForm
 
         If Not SuppressBoundaryNotes Then
             Fecha_Desc = Traduc(5679) & Fecha_Desd & Traduc(5672) & Fecha_Hast & "**"
-            Mostrar_Info_Proceso(Fecha_Desc)
+            WriteBoundaryNote(Fecha_Desc)
         End If
 
-        ' Cash entries are deleted only here, after every cash line, tip and customer sub-line has
+        ' The days are marked as exported (Caja) only here, after every cash line, tip and customer sub-line has
         ' been written. An exception thrown earlier in the method means this loop is never
         ' reached. Each collected date is passed once, with the terminal. Dates are collected only
         ' from rows that produced entries.
         For SegundoContador = 1 To Contador_Alerta
-            Borrar_Apuntes_Caja(Terminal_Caja, Arr_Fechas(SegundoContador), "Caja")
+            JournalEntryMaintenance.MarcarExportado(Terminal_Caja, Arr_Fechas(SegundoContador), "Caja")
         Next
 
         ' This last flush runs after the deletions. It writes anything still pending and leaves

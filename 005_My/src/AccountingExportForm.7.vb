@@ -21,7 +21,7 @@ Partial Public Class AccountingExportForm
     '******************************************************
     Private Sub WriteDocumentEntries(ByVal x As SeriesTpvRow,
                  ByVal iTerminal As Decimal, ByVal Fecha_Desde As Date, ByVal Fecha_Hasta As Date,
-                  ByVal oExport As LedgerExport, ByVal iTipoDocu As Integer)
+                  ByVal oExport As JournalEntryMaintenance, ByVal iTipoDocu As Integer)
         Dim sFiltro As String
         Dim dtDocus As Documentos_CabeceraDataTable
         Dim FechaApunte As Date
@@ -70,14 +70,14 @@ Partial Public Class AccountingExportForm
 
         ' All payments for the same type, series, terminal and date range are loaded in one query.
         ' They are then matched to each document in memory by series and number.
-        dtPagos = Me.ObtenerPagosDocumentos(sFiltroSerie)
+        dtPagos = EstablecerFopaPdif(sFiltroSerie)
         'areaSerieContabilidad
         If SuppressBoundaryNotes = False Then
             ' Start and end notes are written only when the series has documents in the range.
             If dtDocus.Rows.Count > 0 Then
                 sTextoInicio = "**INICIO APUNTES DOCUMENTOS DE LA SERIE " & x.Serie & " DEL " _
                 & sDesde & " AL " & sHasta & "**"
-                subGenerarNotaAreaSerie(sTextoInicio)
+                WriteBoundaryNote(sTextoInicio)
             End If
         End If
         'Recorro la cabecera de las Facturas
@@ -166,9 +166,9 @@ Partial Public Class AccountingExportForm
             End If
             ' Types 2 and 4 share the same posting and differ only in their numbering block and
             ' counter code.
-            If iTipoDocu = 2 Then PostInvoiceEntries(FechaFactura, x, bAplicarCtaArticulo, iTipoDocu,
+            If iTipoDocu = 2 Then WriteInvoiceEntry(FechaFactura, x, bAplicarCtaArticulo, iTipoDocu,
                                     dNumeroApunte, iTerminal, FechaApunte, dImporteTotalPropinas, oExport, oDoc.Codigo_Cliente, oDoc.Total_Documento)
-            If iTipoDocu = 4 Then PostInvoiceEntries(FechaFactura, x, bAplicarCtaArticulo, iTipoDocu,
+            If iTipoDocu = 4 Then WriteInvoiceEntry(FechaFactura, x, bAplicarCtaArticulo, iTipoDocu,
                                     dNumeroApunte, iTerminal, FechaApunte, dImporteTotalPropinas, oExport, oDoc.Codigo_Cliente, oDoc.Total_Documento)
             If iTipoDocu = 5 Then WriteVatEntries(FechaFactura, x, bAplicarCtaArticulo, iTipoDocu,
                                     dNumeroApunte, iTerminal, FechaApunte, dImporteTotalPropinas, oExport, oDoc.Codigo_Cliente, oDoc.Total_Documento, oDoc.Numero_Fra_Rectificada, oDoc.Tipo_Fra_Rectificada, oDoc.Fecha_Fra_Rectificada)
@@ -182,16 +182,16 @@ Partial Public Class AccountingExportForm
                                     dNumeroApunte, iTerminal, FechaApunte, dImporteTotalPropinas, oExport, 1, False, False, 0D)
                 End If
             End If
-            ' Each document type adds 1 to its own counter code.
-            If iTipoDocu = 1 Then subSumar1ContadorBuclePRINCIPALMOTOR(iTerminal, FechaFactura, "TB")
-            If iTipoDocu = 2 Then subSumar1ContadorBuclePRINCIPALMOTOR(iTerminal, FechaFactura, "FM")
-            If iTipoDocu = 4 Then subSumar1ContadorBuclePRINCIPALMOTOR(iTerminal, FechaFactura, "FA")
-            If iTipoDocu = 5 Then subSumar1ContadorBuclePRINCIPALMOTOR(iTerminal, FechaFactura, "FR")
-            If iTipoDocu = 6 Then subSumar1ContadorBuclePRINCIPALMOTOR(iTerminal, FechaFactura, "TM")
+            ' Each document type marks the day as exported under its own code.
+            If iTipoDocu = 1 Then JournalEntryMaintenance.MarcarExportado(iTerminal, FechaFactura, "TB")
+            If iTipoDocu = 2 Then JournalEntryMaintenance.MarcarExportado(iTerminal, FechaFactura, "FM")
+            If iTipoDocu = 4 Then JournalEntryMaintenance.MarcarExportado(iTerminal, FechaFactura, "FA")
+            If iTipoDocu = 5 Then JournalEntryMaintenance.MarcarExportado(iTerminal, FechaFactura, "FR")
+            If iTipoDocu = 6 Then JournalEntryMaintenance.MarcarExportado(iTerminal, FechaFactura, "TM")
 
             ' This call stays after the posting calls and before the next document, so the posting
             ' reads the totals before anything is cleared.
-            Me.subResetTiposIvaFacturacionSubFamiliaTipos()
+            ClearEntryTotals()
             'Limpio el Total de Propinas
             dImporteTotalPropinas = 0D
             'Sumo 1 al contador de la factura
@@ -210,7 +210,7 @@ Partial Public Class AccountingExportForm
             If dtDocus.Rows.Count > 0 Then
                 sTextoInicio = "**FINAL APUNTES DOCUMENTOS DE LA SERIE " & x.Serie & " DEL " _
                 & sDesde & " AL " & sHasta & "**"
-                subGenerarNotaAreaSerie(sTextoInicio)
+                WriteBoundaryNote(sTextoInicio)
             End If
         End If
 
@@ -229,7 +229,7 @@ Partial Public Class AccountingExportForm
                                 ByVal bAplicarCtaArticulo As Boolean, ByVal iTipoDocu As Integer,
                                 ByVal dNumeroApunte As Decimal, ByVal iTerminal As Decimal,
                                 ByVal FechaApunte As Date, ByVal dTotalPropinas As Decimal,
-                                ByVal oExport As LedgerExport, ByVal dCodigoCliente As Decimal,
+                                ByVal oExport As JournalEntryMaintenance, ByVal dCodigoCliente As Decimal,
                                 ByVal dTotalDocumento As Decimal, ByVal dNumeroRectificada As Decimal,
                                 ByVal dTipoRectificada As Decimal, ByVal FechaRectificada As Date)
         Dim sImporte As String
@@ -238,7 +238,7 @@ Partial Public Class AccountingExportForm
         Dim sNumeroApunte As String
         Dim sCuentaCliente As String = ""
         Dim sSerie As String = ""
-        Dim oCliente As New CustomerLookup(False, False, False, False, False)
+        Dim oCliente As New CustomerMaintenance(False, False, False, False, False)
         Dim sNombreCliente As String
         Dim VarCliente(5) As String
         Dim sNifCliente As String = ""
@@ -263,8 +263,8 @@ Partial Public Class AccountingExportForm
         Dim iLinea As Integer
         Dim iNumCta As Integer
         Dim iCampo As Integer
-        Dim oApunte As LedgerExport.EntryLine
-        Dim oCuenta As LedgerExport.EntrySummary
+        Dim oApunte As EntryLine
+        Dim oCuenta As EntrySummary
 
         ' This adds 1 to a ByVal copy, so the caller's counter does not change. For type 5, the
         ' first document is numbered 99001 and the second 99002. PadLeft(5) only pads and never
@@ -273,11 +273,11 @@ Partial Public Class AccountingExportForm
         sNumeroApunte = dNumeroApunte.ToString().Trim.PadLeft(5, "0"c)
         sSerie = oSerie.Serie
         sSerieContaplus = oSerie.SerieContaplus
-        sDepartamento = oExport.Settings.Cod_Departamento.Trim()
-        sProyecto = oExport.Settings.Proyecto.Trim()
+        sDepartamento = oExport.Cabecera.Cod_Departamento.Trim()
+        sProyecto = oExport.Cabecera.Proyecto.Trim()
         'La factura rectificada y su serie
         oDocRectificado = GetRectifiedDocument(dTipoRectificada, FechaRectificada, dNumeroRectificada)
-        oSerieRectificada = GetSeriesRow(oDocRectificado.Serie)
+        oSerieRectificada = FiscalRegistry.LeerSerieFiltrada(oDocRectificado.Serie)
 
         ' If the customer is not found, the series' customer account is used with a generic name
         ' and blank tax fields. Index 0 of VarCliente is never used.
@@ -285,7 +285,7 @@ Partial Public Class AccountingExportForm
             sCuentaCliente = oCliente.CustomerRow.Cuenta_PGC
             sNombreCliente = oCliente.CustomerRow.Nombre_Fiscal
             VarCliente(1) = oCliente.CustomerRow.Nif.Trim() 'CIF/NIF
-            VarCliente(2) = CustomerLookup.FormatAddress(oCliente.CustomerRow.Direccion, oCliente.CustomerRow.Numero_SDO) 'Dirección Fiscal
+            VarCliente(2) = CustomerMaintenance.DireccionAComponer(oCliente.CustomerRow.Direccion, oCliente.CustomerRow.Numero_SDO) 'Dirección Fiscal
             VarCliente(3) = oCliente.CustomerRow.Poblacion.Trim() 'Población
             VarCliente(4) = oCliente.CustomerRow.Provincia.Trim() 'Provincia
             VarCliente(5) = oCliente.CustomerRow.Codigo_Postal.Trim() 'Código Postal
@@ -313,53 +313,53 @@ Partial Public Class AccountingExportForm
         ' False, only simple entries are written.
         If SuppressBoundaryNotes Then
             If WriteLinesEnabled Then
-                WriteRecord(FechaFactura.ToString(), "0", sDepartamento, sProyecto, sNumeroApunte, FechaApunte.ToString(),
+                AddAccountingLine(FechaFactura.ToString(), "0", sDepartamento, sProyecto, sNumeroApunte, FechaApunte.ToString(),
                             sCuentaCliente, sDescApunte, sImporte, "0", "", "", "", "", "", sSerie, " ",
                             False, False, " ", "1", " ", " ", "", "")
                 WriteAccountRecord(sCuentaCliente, sNombreCliente, VarCliente(1), VarCliente(2), VarCliente(3),
                                    VarCliente(4), VarCliente(5), "", "", "", False, True, False)
             End If
             If WriteRecordsEnabled Then
-                oApunte = LedgerExport.NewEntryLine()
-                oApunte.EntryNumber = "0"
-                oApunte.Department = sDepartamento
-                oApunte.Project = sProyecto
-                oApunte.DocumentNumber = sNumeroApunte
+                oApunte = New EntryLine()
+                oApunte.NumeroAsiento = "0"
+                oApunte.Departamento = sDepartamento
+                oApunte.Proyecto = sProyecto
+                oApunte.NumeroDocumento = sNumeroApunte
                 ' With range dates, both entry date and value date take the document's Fecha.
                 ' Otherwise the entry date is the system date, and the value date is the minimum
                 ' date.
                 If UseRangeDates Then
-                    oApunte.EntryDate = FechaApunte
+                    oApunte.Fecha = FechaApunte
                 Else
-                    oApunte.EntryDate = FechaFactura
+                    oApunte.Fecha = FechaFactura
                 End If
                 If UseRangeDates Then
-                    oApunte.ValueDate = FechaApunte
+                    oApunte.FechaOperacion = FechaApunte
                 Else
-                    oApunte.ValueDate = CapaUtil.zSQL.FechaMinima()
+                    oApunte.FechaOperacion = CapaUtil.zSQL.FechaMinima()
                 End If
-                oApunte.InvoiceDate = FechaFactura
-                oApunte.Account = sCuentaCliente
-                oApunte.Concept = sConcepto
+                oApunte.FechaFactura = FechaFactura
+                oApunte.Cuenta = sCuentaCliente
+                oApunte.Concepto = sConcepto
                 ' The customer line is debited with the whole document total. The sales lines
                 ' credit the bases and the VAT lines credit the VAT amounts.
-                oApunte.Debit = dTotalDocumento
-                oApunte.LedgerSeries = sSerieContaplus
+                oApunte.ImporteDebe = dTotalDocumento
+                oApunte.SerieContaplus = sSerieContaplus
                 AddEntryLine(oApunte)
-                oCuenta = LedgerExport.NewEntrySummary()
-                oCuenta.Account = sCuentaCliente
-                oCuenta.Name = sNombreCliente
-                oCuenta.PostalCode = VarCliente(5)
-                oCuenta.Address = VarCliente(2)
-                oCuenta.TaxId = VarCliente(1)
-                oCuenta.Town = VarCliente(3)
-                oCuenta.Province = VarCliente(4)
-                oCuenta.IsCustomer = True
+                oCuenta = New EntrySummary()
+                oCuenta.Cuenta = sCuentaCliente
+                oCuenta.Nombre = sNombreCliente
+                oCuenta.CodigoPostal = VarCliente(5)
+                oCuenta.Direccion = VarCliente(2)
+                oCuenta.Nif = VarCliente(1)
+                oCuenta.Poblacion = VarCliente(3)
+                oCuenta.Provincia = VarCliente(4)
+                oCuenta.EsCliente = True
                 AddEntrySummary(oCuenta)
             End If
         Else
-            WriteSimpleEntry(FechaFactura.ToString(), FechaApunte.ToString(), sCuentaCliente, sDescApunte, "D", sImporte)
-            WriteSimpleAccount(sCuentaCliente, sNombreCliente, VarCliente(2), VarCliente(5), VarCliente(3), VarCliente(4), VarCliente(1))
+            WriteJournalEntry(FechaFactura.ToString(), FechaApunte.ToString(), sCuentaCliente, sDescApunte, "D", sImporte)
+            WriteCustomerAccount(sCuentaCliente, sNombreCliente, VarCliente(2), VarCliente(5), VarCliente(3), VarCliente(4), VarCliente(1))
         End If
 
         'Apuntes de Ventas
@@ -375,40 +375,40 @@ Partial Public Class AccountingExportForm
                     sCuentaVentas = oSerie.Cta_Ventas.PadLeft(12, " "c)
                     If SuppressBoundaryNotes Then
                         If WriteLinesEnabled Then
-                            WriteRecord(FechaFactura.ToString(), "0", sDepartamento, sProyecto, sNumeroApunte, FechaApunte.ToString(),
+                            AddAccountingLine(FechaFactura.ToString(), "0", sDepartamento, sProyecto, sNumeroApunte, FechaApunte.ToString(),
                                         sCuentaVentas, sDescApunte, "0", sImporte, "", "", "", "", "", sSerie, "",
                                         False, False, " ", "1", " ", " ", "", "")
                             WriteAccountRecord(sCuentaVentas, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
                         End If
                         If WriteRecordsEnabled Then
-                            oApunte = LedgerExport.NewEntryLine()
-                            oApunte.EntryNumber = "0"
-                            oApunte.Department = sDepartamento
-                            oApunte.Project = sProyecto
-                            oApunte.DocumentNumber = sNumeroApunte
+                            oApunte = New EntryLine()
+                            oApunte.NumeroAsiento = "0"
+                            oApunte.Departamento = sDepartamento
+                            oApunte.Proyecto = sProyecto
+                            oApunte.NumeroDocumento = sNumeroApunte
                             If UseRangeDates Then
-                                oApunte.EntryDate = FechaApunte
+                                oApunte.Fecha = FechaApunte
                             Else
-                                oApunte.EntryDate = FechaFactura
+                                oApunte.Fecha = FechaFactura
                             End If
                             If UseRangeDates Then
-                                oApunte.ValueDate = FechaApunte
+                                oApunte.FechaOperacion = FechaApunte
                             Else
-                                oApunte.ValueDate = CapaUtil.zSQL.FechaMinima()
+                                oApunte.FechaOperacion = CapaUtil.zSQL.FechaMinima()
                             End If
-                            oApunte.InvoiceDate = FechaFactura
-                            oApunte.Account = sCuentaVentas
-                            oApunte.Concept = sConcepto
-                            oApunte.Credit = VatBases(iIva)
-                            oApunte.LedgerSeries = sSerieContaplus
+                            oApunte.FechaFactura = FechaFactura
+                            oApunte.Cuenta = sCuentaVentas
+                            oApunte.Concepto = sConcepto
+                            oApunte.ImporteHaber = VatBases(iIva)
+                            oApunte.SerieContaplus = sSerieContaplus
                             AddEntryLine(oApunte)
-                            oCuenta = LedgerExport.NewEntrySummary()
-                            oCuenta.Account = sCuentaVentas
-                            oCuenta.Name = "Ventas"
+                            oCuenta = New EntrySummary()
+                            oCuenta.Cuenta = sCuentaVentas
+                            oCuenta.Nombre = "Ventas"
                             AddEntrySummary(oCuenta)
                         End If
                     Else
-                        WriteSimpleEntry(FechaFactura.ToString(), FechaApunte.ToString(), sCuentaVentas, sDescApunte, "H", sImporte)
+                        WriteJournalEntry(FechaFactura.ToString(), FechaApunte.ToString(), sCuentaVentas, sDescApunte, "H", sImporte)
                     End If
                 End If
             Next
@@ -426,40 +426,40 @@ Partial Public Class AccountingExportForm
                     sCuentaVentas = SalesAccountCodes(iLinea).PadLeft(12, " "c)
                     If SuppressBoundaryNotes Then
                         If WriteLinesEnabled Then
-                            WriteRecord(FechaFactura.ToString(), "0", sDepartamento, sProyecto, sNumeroApunte, FechaApunte.ToString(),
+                            AddAccountingLine(FechaFactura.ToString(), "0", sDepartamento, sProyecto, sNumeroApunte, FechaApunte.ToString(),
                                         sCuentaVentas, sDescApunte, "0", sImporte, "", "", "", "", "", sSerie, "",
                                         False, False, " ", "1", " ", " ", "", "")
                             WriteAccountRecord(sCuentaVentas, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
                         End If
                         If WriteRecordsEnabled Then
-                            oApunte = LedgerExport.NewEntryLine()
-                            oApunte.EntryNumber = "0"
-                            oApunte.Department = sDepartamento
-                            oApunte.Project = sProyecto
-                            oApunte.DocumentNumber = sNumeroApunte
+                            oApunte = New EntryLine()
+                            oApunte.NumeroAsiento = "0"
+                            oApunte.Departamento = sDepartamento
+                            oApunte.Proyecto = sProyecto
+                            oApunte.NumeroDocumento = sNumeroApunte
                             If UseRangeDates Then
-                                oApunte.EntryDate = FechaApunte
+                                oApunte.Fecha = FechaApunte
                             Else
-                                oApunte.EntryDate = FechaFactura
+                                oApunte.Fecha = FechaFactura
                             End If
                             If UseRangeDates Then
-                                oApunte.ValueDate = FechaApunte
+                                oApunte.FechaOperacion = FechaApunte
                             Else
-                                oApunte.ValueDate = CapaUtil.zSQL.FechaMinima()
+                                oApunte.FechaOperacion = CapaUtil.zSQL.FechaMinima()
                             End If
-                            oApunte.InvoiceDate = FechaFactura
-                            oApunte.Account = sCuentaVentas
-                            oApunte.Concept = sConcepto
-                            oApunte.Credit = SalesAccountBases(iLinea)
-                            oApunte.LedgerSeries = sSerieContaplus
+                            oApunte.FechaFactura = FechaFactura
+                            oApunte.Cuenta = sCuentaVentas
+                            oApunte.Concepto = sConcepto
+                            oApunte.ImporteHaber = SalesAccountBases(iLinea)
+                            oApunte.SerieContaplus = sSerieContaplus
                             AddEntryLine(oApunte)
-                            oCuenta = LedgerExport.NewEntrySummary()
-                            oCuenta.Account = sCuentaVentas
-                            oCuenta.Name = "Ventas"
+                            oCuenta = New EntrySummary()
+                            oCuenta.Cuenta = sCuentaVentas
+                            oCuenta.Nombre = "Ventas"
                             AddEntrySummary(oCuenta)
                         End If
                     Else
-                        WriteSimpleEntry(FechaFactura.ToString(), FechaApunte.ToString(), sCuentaVentas, sDescApunte, "H", sImporte)
+                        WriteJournalEntry(FechaFactura.ToString(), FechaApunte.ToString(), sCuentaVentas, sDescApunte, "H", sImporte)
                     End If
                 End If
             Next
@@ -470,7 +470,7 @@ Partial Public Class AccountingExportForm
         For iNumCta = 0 To 99
             If VatBases(iNumCta) <> 0D OrElse VatRates(iNumCta) <> 0D Then
                 sPorcentaje = "0.00"
-                oCtaIva = SeriesVatAccounts.Find(oSerie.Serie, VatRates(iNumCta))
+                oCtaIva = FindSeriesVatAccounts(oSerie.Serie, VatRates(iNumCta))
                 ' A rate with no VAT account in the series gets a blank account and the 0.00
                 ' description.
                 If oCtaIva Is Nothing Then
@@ -541,7 +541,7 @@ Partial Public Class AccountingExportForm
                 IsFirstVatLine = True
                 If SuppressBoundaryNotes Then
                     If WriteLinesEnabled Then
-                        WriteRecord(FechaFactura.ToString(), "8", sDepartamento, sProyecto, sNumeroApunte, FechaApunte.ToString(),
+                        AddAccountingLine(FechaFactura.ToString(), "8", sDepartamento, sProyecto, sNumeroApunte, FechaApunte.ToString(),
                                     sCuentaIva, sDescApunte, "0", sImporte, sCuentaCliente, sBase, VatRates(iNumCta).ToString(),
                                     sPorcentaje, sPrimerNumero, sSerie, sSerieIva,
                                     True, False, "D", "1", " ", " ", sNifCliente, sNombreFiscal)
@@ -550,57 +550,57 @@ Partial Public Class AccountingExportForm
                         IsFirstVatLine = False
                     End If
                     If WriteRecordsEnabled Then
-                        oApunte = LedgerExport.NewEntryLine()
-                        oApunte.EntryNumber = "0"
-                        oApunte.Department = sDepartamento
-                        oApunte.Project = sProyecto
-                        oApunte.DocumentNumber = sNumeroApunte
+                        oApunte = New EntryLine()
+                        oApunte.NumeroAsiento = "0"
+                        oApunte.Departamento = sDepartamento
+                        oApunte.Proyecto = sProyecto
+                        oApunte.NumeroDocumento = sNumeroApunte
                         If UseRangeDates Then
-                            oApunte.EntryDate = FechaApunte
+                            oApunte.Fecha = FechaApunte
                         Else
-                            oApunte.EntryDate = FechaFactura
+                            oApunte.Fecha = FechaFactura
                         End If
                         If UseRangeDates Then
-                            oApunte.ValueDate = FechaApunte
+                            oApunte.FechaOperacion = FechaApunte
                         Else
-                            oApunte.ValueDate = CapaUtil.zSQL.FechaMinima()
+                            oApunte.FechaOperacion = CapaUtil.zSQL.FechaMinima()
                         End If
-                        oApunte.InvoiceDate = FechaFactura
-                        oApunte.Account = sCuentaIva
-                        oApunte.Concept = sConcepto
-                        oApunte.Credit = VatAmounts(iNumCta)
-                        oApunte.CounterAccount = sCuentaCliente
-                        oApunte.TaxBase = VatBases(iNumCta)
-                        oApunte.VatRate = VatRates(iNumCta)
+                        oApunte.FechaFactura = FechaFactura
+                        oApunte.Cuenta = sCuentaIva
+                        oApunte.Concepto = sConcepto
+                        oApunte.ImporteHaber = VatAmounts(iNumCta)
+                        oApunte.Contrapartida = sCuentaCliente
+                        oApunte.BaseImponible = VatBases(iNumCta)
+                        oApunte.PorcentajeIva = VatRates(iNumCta)
                         ' The invoice number is the document's numeric Numero, while the
                         ' descriptions use Numero_Documento.
-                        oApunte.InvoiceNumber = sPrimerNumero
-                        oApunte.LedgerSeries = sSerieContaplus
-                        oApunte.IsVatLine = True
-                        oApunte.BookType = "D"
-                        oApunte.TaxId = sNifCliente
-                        oApunte.CustomerName = sNombreFiscal
-                        oApunte.InvoiceSeries = sSerieContaplusIva
-                        oApunte.RectifiedSeries = oSerieRectificada.SerieContaplus
+                        oApunte.NumeroFactura = sPrimerNumero
+                        oApunte.SerieContaplus = sSerieContaplus
+                        oApunte.EsApunteIva = True
+                        oApunte.TipoLibro = "D"
+                        oApunte.Nif = sNifCliente
+                        oApunte.NombreFactura = sNombreFiscal
+                        oApunte.SerieIva = sSerieContaplusIva
+                        oApunte.SerieRectificada = oSerieRectificada.SerieContaplus
                         ' CInt rounds the rectified number and throws OverflowException above
                         ' Int32.MaxValue.
-                        oApunte.RectifiedNumber = CInt(dNumeroRectificada)
+                        oApunte.NumeroRectificada = CInt(dNumeroRectificada)
                         ' This relies on field 3 being numeric, which the IsNumeric check above
                         ' guarantees.
-                        oApunte.RectifiedBase = CDec(LineFields(3))
-                        oApunte.RectifyingBase = VatBases(iNumCta)
-                        oApunte.IsRectifying = True
-                        oApunte.RectifiedDate = FechaRectificada
+                        oApunte.BaseRectificada = CDec(LineFields(3))
+                        oApunte.BaseRectificativa = VatBases(iNumCta)
+                        oApunte.EsRectificativa = True
+                        oApunte.FechaRectificada = FechaRectificada
                         AddEntryLine(oApunte)
-                        oCuenta = LedgerExport.NewEntrySummary()
-                        oCuenta.Account = sCuentaIva
-                        oCuenta.Name = sDescripcionIva
-                        oCuenta.VatRate = VatRates(iNumCta)
-                        oCuenta.IsVat = True
+                        oCuenta = New EntrySummary()
+                        oCuenta.Cuenta = sCuentaIva
+                        oCuenta.Nombre = sDescripcionIva
+                        oCuenta.PorcentajeIva = VatRates(iNumCta)
+                        oCuenta.EsIva = True
                         AddEntrySummary(oCuenta)
                     End If
                 Else
-                    WriteSimpleEntry(FechaFactura.ToString(), FechaApunte.ToString(), sCuentaIva, sDescApunte, "H", sImporte)
+                    WriteJournalEntry(FechaFactura.ToString(), FechaApunte.ToString(), sCuentaIva, sDescApunte, "H", sImporte)
                 End If
             End If
         Next

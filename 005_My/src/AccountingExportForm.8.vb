@@ -13,7 +13,7 @@ Partial Public Class AccountingExportForm
     Private Sub WriteInvoiceEntry(ByVal dFecha As Date, ByVal rSerie As CapaDatos.DsSeriesTpv.SeriesTpvRow,
                                   ByVal bAgrupado As Boolean, ByVal nLineas As Integer,
                                   ByVal nAsiento As Decimal, ByVal nLinea As Decimal, ByVal dFechaAsiento As Date, ByVal nPropinas As Decimal,
-                                  ByVal oAsiento As AsientoContable, ByVal nCliente As Decimal, ByVal nTotal As Decimal)
+                                  ByVal oAsiento As JournalEntryMaintenance, ByVal nCliente As Decimal, ByVal nTotal As Decimal)
         '---------------------------------------------------------------------------------------------
         'Apuntes de un asiento contable
         '---------------------------------------------------------------------------------------------
@@ -24,7 +24,7 @@ Partial Public Class AccountingExportForm
         Dim sAsiento As String
         Dim sCliente As String = ""
         Dim sSerieFactura As String = ""
-        Dim wCliente As New CustomerLookup(False, False, False, False, False)
+        Dim wCliente As New CustomerMaintenance(False, False, False, False, False)
         Dim sNomCliente As String
         ' Only indexes 1 to 5 are used: 1 NIF, 2 address, 3 town, 4 province, 5 postcode. Index 0
         ' stays Nothing.
@@ -61,13 +61,13 @@ Partial Public Class AccountingExportForm
         ' When the customer cannot be read, the entry goes to a blank account named "Clientes
         ' Varios" and every address field is empty.
         If wCliente.Leer(nCliente) Then
-            sCliente = wCliente.Actual.Cuenta_PGC
-            sNomCliente = wCliente.Actual.Nombre_Fiscal
-            sTcli(1) = wCliente.Actual.Nif.Trim
-            sTcli(2) = CustomerLookup.FormatAddress(wCliente.Actual.Direccion, wCliente.Actual.Numero_SDO)
-            sTcli(3) = wCliente.Actual.Poblacion.Trim
-            sTcli(4) = wCliente.Actual.Provincia.Trim
-            sTcli(5) = wCliente.Actual.Codigo_Postal.Trim
+            sCliente = wCliente.CustomerRow.Cuenta_PGC
+            sNomCliente = wCliente.CustomerRow.Nombre_Fiscal
+            sTcli(1) = wCliente.CustomerRow.Nif.Trim
+            sTcli(2) = CustomerMaintenance.DireccionAComponer(wCliente.CustomerRow.Direccion, wCliente.CustomerRow.Numero_SDO)
+            sTcli(3) = wCliente.CustomerRow.Poblacion.Trim
+            sTcli(4) = wCliente.CustomerRow.Provincia.Trim
+            sTcli(5) = wCliente.CustomerRow.Codigo_Postal.Trim
         Else
             sCliente = ""
             sNomCliente = "Clientes Varios"
@@ -101,16 +101,16 @@ Partial Public Class AccountingExportForm
         If Me.SuppressBoundaryNotes Then
             'Cargo del total de la factura al cliente
             If Me.WriteLinesEnabled Then
-                WriteRecord(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, sCliente, sDn, sImporte, "0", "", "", "", "", "", sSerieFactura, " ", False, False, " ", "1", " ", " ", "", "")
-                WriteAccount(sCliente, sNomCliente, sTcli(1), sTcli(2), sTcli(3), sTcli(4), sTcli(5), "", "", "", False, True, False)
+                AddAccountingLine(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, sCliente, sDn, sImporte, "0", "", "", "", "", "", sSerieFactura, " ", False, False, " ", "1", " ", " ", "", "")
+                WriteAccountRecord(sCliente, sNomCliente, sTcli(1), sTcli(2), sTcli(3), sTcli(4), sTcli(5), "", "", "", False, True, False)
             End If
 
             If Me.WriteRecordsEnabled Then
-                Dim oX As New AsientoContable.EntryLine
+                Dim oX As New EntryLine
                 oX.Empresa = "0"
                 oX.Departamento = sDepartamento
                 oX.Proyecto = sProyecto
-                oX.Asiento = sAsiento
+                oX.NumeroAsiento = sAsiento
 
                 ' With UseRangeDates set, both the operation date and the entry date take
                 ' dFechaAsiento. Otherwise the operation date is dFecha and the entry date is the
@@ -130,11 +130,11 @@ Partial Public Class AccountingExportForm
                 oX.Fecha = dFecha
                 oX.Cuenta = sCliente
                 oX.Concepto = sConcepto
-                oX.Debe = nTotal
+                oX.ImporteDebe = nTotal
                 oX.SerieContaplus = sSerieContaplus
                 AddEntryLine(oX)
 
-                Dim oX1 As New AsientoContable.EntrySummary
+                Dim oX1 As New EntrySummary
                 oX1.Cuenta = sCliente
                 oX1.Nombre = sNomCliente
                 oX1.CodigoPostal = sTcli(5)
@@ -143,14 +143,14 @@ Partial Public Class AccountingExportForm
                 oX1.Poblacion = sTcli(3)
                 oX1.Provincia = sTcli(4)
                 oX1.EsCliente = True
-                AddEntryAccount(oX1)
+                AddEntrySummary(oX1)
             End If
 
         Else
             ' In simple mode only the customer gets an account line. Sales, VAT and tips accounts
             ' are written as amounts only.
-            WriteSimpleRecord(dFecha.ToString, dFechaAsiento.ToString, sCliente, sDn, "D", sImporte)
-            WriteSimpleAccount(sCliente, sNomCliente, sTcli(2), sTcli(5), sTcli(3), sTcli(4), sTcli(1))
+            WriteJournalEntry(dFecha.ToString, dFechaAsiento.ToString, sCliente, sDn, "D", sImporte)
+            WriteCustomerAccount(sCliente, sNomCliente, sTcli(2), sTcli(5), sTcli(3), sTcli(4), sTcli(1))
         End If
 
         'Controlar si hay propinas
@@ -171,16 +171,16 @@ Partial Public Class AccountingExportForm
 
             If Me.SuppressBoundaryNotes Then
                 If Me.WriteLinesEnabled Then
-                    WriteRecord(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, sCliente, sDn, sImporte, "0", "", "", "", "", "", sSerieFactura, " ", False, False, " ", "1", " ", " ", "", "")
-                    WriteAccount(sCliente, sNomCliente, sTcli(1), sTcli(2), sTcli(3), sTcli(4), sTcli(5), "", "", "", False, True, False)
+                    AddAccountingLine(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, sCliente, sDn, sImporte, "0", "", "", "", "", "", sSerieFactura, " ", False, False, " ", "1", " ", " ", "", "")
+                    WriteAccountRecord(sCliente, sNomCliente, sTcli(1), sTcli(2), sTcli(3), sTcli(4), sTcli(5), "", "", "", False, True, False)
                 End If
 
                 If Me.WriteRecordsEnabled Then
-                    Dim oX As New AsientoContable.EntryLine
+                    Dim oX As New EntryLine
                     oX.Empresa = "0"
                     oX.Departamento = sDepartamento
                     oX.Proyecto = sProyecto
-                    oX.Asiento = sAsiento
+                    oX.NumeroAsiento = sAsiento
 
                     If Me.UseRangeDates Then
                         oX.FechaOperacion = dFechaAsiento
@@ -197,11 +197,11 @@ Partial Public Class AccountingExportForm
                     oX.Fecha = dFecha
                     oX.Cuenta = sCliente
                     oX.Concepto = sConcepto
-                    oX.Debe = nPropinas
+                    oX.ImporteDebe = nPropinas
                     oX.SerieContaplus = sSerieContaplus
                     AddEntryLine(oX)
 
-                    Dim oX1 As New AsientoContable.EntrySummary
+                    Dim oX1 As New EntrySummary
                     oX1.Cuenta = sCliente
                     oX1.Nombre = sNomCliente
                     oX1.CodigoPostal = sTcli(5)
@@ -210,12 +210,12 @@ Partial Public Class AccountingExportForm
                     oX1.Poblacion = sTcli(3)
                     oX1.Provincia = sTcli(4)
                     oX1.EsCliente = True
-                    AddEntryAccount(oX1)
+                    AddEntrySummary(oX1)
                 End If
 
             Else
                 ' Unlike the invoice debit, this simple-mode tip debit writes no account line.
-                WriteSimpleRecord(dFecha.ToString, dFechaAsiento.ToString, sCliente, sDn, "D", sImporte)
+                WriteJournalEntry(dFecha.ToString, dFechaAsiento.ToString, sCliente, sDn, "D", sImporte)
             End If
         End If
 
@@ -242,16 +242,16 @@ Partial Public Class AccountingExportForm
                     If Me.SuppressBoundaryNotes Then
                         If Me.WriteLinesEnabled Then
                             ' The amount goes in the credit position: debit "0", credit sImporte.
-                            WriteRecord(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, mVentas, sDn, "0", sImporte, "", "", "", "", "", sSerieFactura, "", False, False, " ", "1", " ", " ", "", "")
-                            WriteAccount(mVentas, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
+                            AddAccountingLine(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, mVentas, sDn, "0", sImporte, "", "", "", "", "", sSerieFactura, "", False, False, " ", "1", " ", " ", "", "")
+                            WriteAccountRecord(mVentas, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
                         End If
 
                         If Me.WriteRecordsEnabled Then
-                            Dim oX As New AsientoContable.EntryLine
+                            Dim oX As New EntryLine
                             oX.Empresa = "0"
                             oX.Departamento = sDepartamento
                             oX.Proyecto = sProyecto
-                            oX.Asiento = sAsiento
+                            oX.NumeroAsiento = sAsiento
 
                             If Me.UseRangeDates Then
                                 oX.FechaOperacion = dFechaAsiento
@@ -268,17 +268,17 @@ Partial Public Class AccountingExportForm
                             oX.Fecha = dFecha
                             oX.Cuenta = mVentas
                             oX.Concepto = sConcepto
-                            oX.Haber = Me.VatBases(i)
+                            oX.ImporteHaber = Me.VatBases(i)
                             oX.SerieContaplus = sSerieContaplus
                             AddEntryLine(oX)
 
-                            Dim oX1 As New AsientoContable.EntrySummary
+                            Dim oX1 As New EntrySummary
                             oX1.Cuenta = mVentas
                             oX1.Nombre = "Ventas"
-                            AddEntryAccount(oX1)
+                            AddEntrySummary(oX1)
                         End If
                     Else
-                        WriteSimpleRecord(dFecha.ToString, dFechaAsiento.ToString, mVentas, sDn, "H", sImporte)
+                        WriteJournalEntry(dFecha.ToString, dFechaAsiento.ToString, mVentas, sDn, "H", sImporte)
                     End If
                 End If
             Next
@@ -303,16 +303,16 @@ Partial Public Class AccountingExportForm
 
                     If Me.SuppressBoundaryNotes Then
                         If Me.WriteLinesEnabled Then
-                            WriteRecord(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, mVentas, sDn, "0", sImporte, "", "", "", "", "", sSerieFactura, "", False, False, " ", "1", " ", " ", "", "")
-                            WriteAccount(mVentas, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
+                            AddAccountingLine(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, mVentas, sDn, "0", sImporte, "", "", "", "", "", sSerieFactura, "", False, False, " ", "1", " ", " ", "", "")
+                            WriteAccountRecord(mVentas, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
                         End If
 
                         If Me.WriteRecordsEnabled Then
-                            Dim oX As New AsientoContable.EntryLine
+                            Dim oX As New EntryLine
                             oX.Empresa = "0"
                             oX.Departamento = sDepartamento
                             oX.Proyecto = sProyecto
-                            oX.Asiento = sAsiento
+                            oX.NumeroAsiento = sAsiento
 
                             If Me.UseRangeDates Then
                                 oX.FechaOperacion = dFechaAsiento
@@ -329,17 +329,17 @@ Partial Public Class AccountingExportForm
                             oX.Fecha = dFecha
                             oX.Cuenta = mVentas
                             oX.Concepto = sConcepto
-                            oX.Haber = Me.SalesAccountBases(i)
+                            oX.ImporteHaber = Me.SalesAccountBases(i)
                             oX.SerieContaplus = sSerieContaplus
                             AddEntryLine(oX)
 
-                            Dim oX1 As New AsientoContable.EntrySummary
+                            Dim oX1 As New EntrySummary
                             oX1.Cuenta = mVentas
                             oX1.Nombre = "Ventas"
-                            AddEntryAccount(oX1)
+                            AddEntrySummary(oX1)
                         End If
                     Else
-                        WriteSimpleRecord(dFecha.ToString, dFechaAsiento.ToString, mVentas, sDn, "H", sImporte)
+                        WriteJournalEntry(dFecha.ToString, dFechaAsiento.ToString, mVentas, sDn, "H", sImporte)
                     End If
                 End If
             Next
@@ -371,7 +371,7 @@ Partial Public Class AccountingExportForm
 
                 ' The equivalence surcharge is always written as "0.00".
                 sRecargo = "0.00"
-                rIva = SeriesVatLookup.Find(rSerie.Serie, Me.VatRates(h))
+                rIva = FindSeriesVatAccounts(rSerie.Serie, Me.VatRates(h))
 
                 ' Without a VAT row for this series and rate, the account is blank and becomes
                 ' twelve spaces once padded below.
@@ -414,16 +414,16 @@ Partial Public Class AccountingExportForm
                         ' The "1" marks a VAT line, and the customer is passed as counterpart. The
                         ' base, rate, surcharge, document number, VAT series, period mark, NIF and
                         ' name fill the VAT-specific fields that non-VAT lines leave empty.
-                        WriteRecord(dFecha.ToString, "1", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, sIva, sDn, "0", sImporte, sCliente, sBaseImponible, Me.VatRates(h).ToString, sRecargo, sNumeroDocumento, sSerieFactura, sSerieIva, True, False, sPeriodoIvas, "1", " ", " ", sNifFactura, sFacturasECC)
-                        WriteAccount(sIva, sDescIva, "", "", "", "", "", Me.VatRates(h).ToString, sRecargo, "", True, False, False)
+                        AddAccountingLine(dFecha.ToString, "1", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, sIva, sDn, "0", sImporte, sCliente, sBaseImponible, Me.VatRates(h).ToString, sRecargo, sNumeroDocumento, sSerieFactura, sSerieIva, True, False, sPeriodoIvas, "1", " ", " ", sNifFactura, sFacturasECC)
+                        WriteAccountRecord(sIva, sDescIva, "", "", "", "", "", Me.VatRates(h).ToString, sRecargo, "", True, False, False)
                     End If
 
                     If Me.WriteRecordsEnabled Then
-                        Dim oX As New AsientoContable.EntryLine
+                        Dim oX As New EntryLine
                         oX.Empresa = "0"
                         oX.Departamento = sDepartamento
                         oX.Proyecto = sProyecto
-                        oX.Asiento = sAsiento
+                        oX.NumeroAsiento = sAsiento
 
                         If Me.UseRangeDates Then
                             oX.FechaOperacion = dFechaAsiento
@@ -440,31 +440,31 @@ Partial Public Class AccountingExportForm
                         oX.Fecha = dFecha
                         oX.Cuenta = sIva
                         oX.Concepto = sConcepto
-                        oX.Haber = Me.VatAmounts(h)
+                        oX.ImporteHaber = Me.VatAmounts(h)
                         ' Only VAT lines carry the customer as counterpart, plus the taxable base
                         ' and rate. Other lines leave these unset.
                         oX.Contrapartida = sCliente
                         oX.BaseImponible = Me.VatBases(h)
-                        oX.TipoIva = Me.VatRates(h)
+                        oX.PorcentajeIva = Me.VatRates(h)
                         oX.NumeroDocumento = sNumeroDocumento
                         oX.SerieContaplus = sSerieContaplus
-                        oX.EsIva = True
+                        oX.EsApunteIva = True
                         oX.IndicadorIvas = sPeriodoIvas
-                        oX.NifFactura = sNifFactura
+                        oX.Nif = sNifFactura
                         oX.NombreFactura = sFacturasECC
                         ' SerieIva receives the padded SerieContaplus value, not sSerieIva.
                         oX.SerieIva = sAsiento1
                         AddEntryLine(oX)
 
-                        Dim oX1 As New AsientoContable.EntrySummary
+                        Dim oX1 As New EntrySummary
                         oX1.Cuenta = sIva
                         oX1.Nombre = sDescIva
-                        oX1.TipoIva = Me.VatRates(h)
+                        oX1.PorcentajeIva = Me.VatRates(h)
                         oX1.EsIva = True
-                        AddEntryAccount(oX1)
+                        AddEntrySummary(oX1)
                     End If
                 Else
-                    WriteSimpleRecord(dFecha.ToString, dFechaAsiento.ToString, sIva, sDn, "H", sImporte)
+                    WriteJournalEntry(dFecha.ToString, dFechaAsiento.ToString, sIva, sDn, "H", sImporte)
                 End If
             End If
 
@@ -484,16 +484,16 @@ Partial Public Class AccountingExportForm
 
             If Me.SuppressBoundaryNotes Then
                 If Me.WriteLinesEnabled Then
-                    WriteRecord(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, sPropinaAContabilizar, sDn, "0", sImporte, "", "", "", "", "", sSerieFactura, "", False, False, " ", "1", " ", " ", "", "")
-                    WriteAccount(sPropinaAContabilizar, "Propinas", "", "", "", "", "", "", "", "", False, False, False)
+                    AddAccountingLine(dFecha.ToString, "0", sDepartamento, sProyecto, sAsiento, dFechaAsiento.ToString, sPropinaAContabilizar, sDn, "0", sImporte, "", "", "", "", "", sSerieFactura, "", False, False, " ", "1", " ", " ", "", "")
+                    WriteAccountRecord(sPropinaAContabilizar, "Propinas", "", "", "", "", "", "", "", "", False, False, False)
                 End If
 
                 If Me.WriteRecordsEnabled Then
-                    Dim oX As New AsientoContable.EntryLine
+                    Dim oX As New EntryLine
                     oX.Empresa = "0"
                     oX.Departamento = sDepartamento
                     oX.Proyecto = sProyecto
-                    oX.Asiento = sAsiento
+                    oX.NumeroAsiento = sAsiento
 
                     If Me.UseRangeDates Then
                         oX.FechaOperacion = dFechaAsiento
@@ -510,18 +510,18 @@ Partial Public Class AccountingExportForm
                     oX.Fecha = dFecha
                     oX.Cuenta = sPropinaAContabilizar
                     oX.Concepto = sConcepto
-                    oX.Haber = nPropinas
+                    oX.ImporteHaber = nPropinas
                     oX.SerieContaplus = sSerieContaplus
                     AddEntryLine(oX)
 
-                    Dim oX1 As New AsientoContable.EntrySummary
+                    Dim oX1 As New EntrySummary
                     oX1.Cuenta = sPropinaAContabilizar
                     oX1.Nombre = "Propinas"
-                    AddEntryAccount(oX1)
+                    AddEntrySummary(oX1)
                 End If
 
             Else
-                WriteSimpleRecord(dFecha.ToString, dFechaAsiento.ToString, sPropinaAContabilizar, sDn, "H", sImporte)
+                WriteJournalEntry(dFecha.ToString, dFechaAsiento.ToString, sPropinaAContabilizar, sDn, "H", sImporte)
             End If
         End If
 

@@ -11,7 +11,7 @@ Partial Public Class AccountingExportForm
     ''' commission account. Every block goes to text lines, to entry records, or to simple
     ''' debit/credit lines.
     ''' </summary>
-    Private Sub PostSalesEntries(ByVal documentDate As Date, ByVal series As DsSeriesTpv.SeriesTpvRow, ByVal byAccount As Boolean, ByVal mode As Integer, ByVal entryNumber As Decimal, ByVal terminal As Decimal, ByVal invoiceDate As Date, ByVal tips As Decimal, ByVal cashData As DsCaj, ByVal rangeMode As Integer, ByVal useSeriesActivity As Boolean, Optional ByVal useCustomerAccount As Boolean = False, Optional ByVal customerId As Decimal = 0)
+    Private Sub PostSalesEntries(ByVal documentDate As Date, ByVal series As DsSeriesTpv.SeriesTpvRow, ByVal byAccount As Boolean, ByVal mode As Integer, ByVal entryNumber As Decimal, ByVal terminal As Decimal, ByVal invoiceDate As Date, ByVal tips As Decimal, ByVal cashData As JournalEntryMaintenance, ByVal rangeMode As Integer, ByVal useSeriesActivity As Boolean, Optional ByVal useCustomerAccount As Boolean = False, Optional ByVal customerId As Decimal = 0)
 
         Dim amountText As String
         Dim rateText As String
@@ -52,15 +52,15 @@ Partial Public Class AccountingExportForm
             ' allows it (value 2). If Leer fails, the series bridge account and the "Cuenta Puente
             ' Clientes" name stay in place with empty details.
             If useCustomerAccount And series.CtaClienteGeneral_Propia = 2 Then
-                Dim customer As New CustomerLookup(False, False, False, False, False)
+                Dim customer As New CustomerMaintenance(False, False, False, False, False)
                 If customer.Leer(customerId) Then
-                    customerAccount = customer.Datos.Cuenta_PGC
-                    customerName = customer.Datos.Nombre_Fiscal
-                    customerData(1) = customer.Datos.Nif.Trim
-                    customerData(2) = CustomerLookup.ComposeAddress(customer.Datos.Direccion, customer.Datos.Numero_SDO)
-                    customerData(3) = customer.Datos.Poblacion.Trim
-                    customerData(4) = customer.Datos.Provincia.Trim
-                    customerData(5) = customer.Datos.Codigo_Postal.Trim
+                    customerAccount = customer.CustomerRow.Cuenta_PGC
+                    customerName = customer.CustomerRow.Nombre_Fiscal
+                    customerData(1) = customer.CustomerRow.Nif.Trim
+                    customerData(2) = CustomerMaintenance.DireccionAComponer(customer.CustomerRow.Direccion, customer.CustomerRow.Numero_SDO)
+                    customerData(3) = customer.CustomerRow.Poblacion.Trim
+                    customerData(4) = customer.CustomerRow.Provincia.Trim
+                    customerData(5) = customer.CustomerRow.Codigo_Postal.Trim
                 End If
                 ' Re-padded because the looked-up Cuenta_PGC is taken as stored. This also re-pads
                 ' the series account when the lookup fails.
@@ -80,8 +80,8 @@ Partial Public Class AccountingExportForm
             ActividadCorrecta = Me._firstNumber
         End If
 
-        department = cashData.Catalogo.Cod_Departamento.Trim
-        project = cashData.Catalogo.Proyecto.Trim
+        department = cashData.Cabecera.Cod_Departamento.Trim
+        project = cashData.Cabecera.Proyecto.Trim
 
         ' A slot is skipped only when both base and rate are zero. A 0% rate with a base is
         ' posted, and so is a rate with a zero base, as a zero line.
@@ -125,44 +125,44 @@ Partial Public Class AccountingExportForm
                         If Me.WriteLinesEnabled = True Then
                             ' The ninth and tenth arguments carry the debit and credit amounts;
                             ' here debit is "0". Debit lines further down swap them.
-                            WriteRecord(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, salesAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
-                            WriteAccount(salesAccount, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
+                            AddAccountingLine(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, salesAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                            WriteAccountRecord(salesAccount, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
                         End If
                         If Me.WriteRecordsEnabled = True Then
-                            Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                            lineRow.Tipo_Asiento = "0"
-                            lineRow.Cod_Departamento = department
+                            Dim lineRow As EntryLine = New EntryLine()
+                            lineRow.TipoRegistro = "0"
+                            lineRow.Departamento = department
                             lineRow.Proyecto = project
-                            lineRow.Num_Asiento_Texto = entryNumberText
+                            lineRow.NumeroAsiento = entryNumberText
                             ' With UseRangeDates, both the posting date and Fecha_FraFac take
                             ' invoiceDate. Otherwise the posting date is documentDate and
                             ' Fecha_FraFac gets FechaMinima.
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_Asiento = invoiceDate
+                                lineRow.FechaAsiento = invoiceDate
                             Else
-                                lineRow.Fecha_Asiento = documentDate
+                                lineRow.FechaAsiento = documentDate
                             End If
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_FraFac = invoiceDate
+                                lineRow.FechaFactura = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                                lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                             End If
-                            lineRow.Fecha_Documento = documentDate
-                            lineRow.Cod_Cta = salesAccount
-                            lineRow.Texto = description
+                            lineRow.FechaDocumento = documentDate
+                            lineRow.Cuenta = salesAccount
+                            lineRow.Concepto = description
                             ' Records take the raw decimal, while the text path uses the value
                             ' passed through bDecPrecioParaTotal.
-                            lineRow.Importe_Haber = Me.VatBases(a)
-                            lineRow.Cta_Padre_Auxiliar = parentAccount
+                            lineRow.ImporteHaber = Me.VatBases(a)
+                            lineRow.CuentaPadreAuxiliar = parentAccount
                             lineRow.Actividad = ActividadCorrecta
-                            Me.AddEntryLine(lineRow)
-                            Dim summaryRow As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                            summaryRow.Cod_Cta = salesAccount
-                            summaryRow.Global1 = "Ventas"
-                            Me.AddEntrySummary(summaryRow)
+                            AddEntryLine(lineRow)
+                            Dim summaryRow As EntrySummary = New EntrySummary()
+                            summaryRow.Cuenta = salesAccount
+                            summaryRow.Nombre = "Ventas"
+                            AddEntrySummary(summaryRow)
                         End If
                     Else
-                        Me.WriteSimpleLine(documentDate.ToString, invoiceDate.ToString, salesAccount, description, "H", amountText)
+                        WriteJournalEntry(documentDate.ToString, invoiceDate.ToString, salesAccount, description, "H", amountText)
                     End If
                 End If
             Next
@@ -190,39 +190,39 @@ Partial Public Class AccountingExportForm
 
                     If Me.SuppressBoundaryNotes = True Then
                         If Me.WriteLinesEnabled = True Then
-                            WriteRecord(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, salesAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
-                            WriteAccount(salesAccount, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
+                            AddAccountingLine(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, salesAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                            WriteAccountRecord(salesAccount, "Ventas", "", "", "", "", "", "", "", "", False, False, False)
                         End If
                         If Me.WriteRecordsEnabled = True Then
-                            Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                            lineRow.Tipo_Asiento = "0"
-                            lineRow.Cod_Departamento = department
+                            Dim lineRow As EntryLine = New EntryLine()
+                            lineRow.TipoRegistro = "0"
+                            lineRow.Departamento = department
                             lineRow.Proyecto = project
-                            lineRow.Num_Asiento_Texto = entryNumberText
+                            lineRow.NumeroAsiento = entryNumberText
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_Asiento = invoiceDate
+                                lineRow.FechaAsiento = invoiceDate
                             Else
-                                lineRow.Fecha_Asiento = documentDate
+                                lineRow.FechaAsiento = documentDate
                             End If
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_FraFac = invoiceDate
+                                lineRow.FechaFactura = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                                lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                             End If
-                            lineRow.Fecha_Documento = documentDate
-                            lineRow.Cod_Cta = salesAccount
-                            lineRow.Texto = description
-                            lineRow.Importe_Haber = Me.SalesAccountBases(a)
-                            lineRow.Cta_Padre_Auxiliar = parentAccount
+                            lineRow.FechaDocumento = documentDate
+                            lineRow.Cuenta = salesAccount
+                            lineRow.Concepto = description
+                            lineRow.ImporteHaber = Me.SalesAccountBases(a)
+                            lineRow.CuentaPadreAuxiliar = parentAccount
                             lineRow.Actividad = ActividadCorrecta
-                            Me.AddEntryLine(lineRow)
-                            Dim summaryRow As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                            summaryRow.Cod_Cta = salesAccount
-                            summaryRow.Global1 = "Ventas"
-                            Me.AddEntrySummary(summaryRow)
+                            AddEntryLine(lineRow)
+                            Dim summaryRow As EntrySummary = New EntrySummary()
+                            summaryRow.Cuenta = salesAccount
+                            summaryRow.Nombre = "Ventas"
+                            AddEntrySummary(summaryRow)
                         End If
                     Else
-                        Me.WriteSimpleLine(documentDate.ToString, invoiceDate.ToString, salesAccount, description, "H", amountText)
+                        WriteJournalEntry(documentDate.ToString, invoiceDate.ToString, salesAccount, description, "H", amountText)
                     End If
                 End If
             Next
@@ -260,7 +260,7 @@ Partial Public Class AccountingExportForm
                 vatTypeText = "0.00"
                 ' No configuration for this series and rate leaves the VAT account blank. After
                 ' padding, that is 12 spaces.
-                Dim vatConfig As DsSeriesTpv.SeriesTpv_IvasPGCRow = SeriesTpvLookup.GetVatAccounts(series.Serie, Me.VatRates(a))
+                Dim vatConfig As DsSeriesTpv.SeriesTpv_IvasPGCRow = FindSeriesVatAccounts(series.Serie, Me.VatRates(a))
                 If vatConfig Is Nothing Then
                     vatAccount = " "
                     accountDescription = "IVA AL 0.00 %"
@@ -316,40 +316,40 @@ Partial Public Class AccountingExportForm
                         ' count and the range. Otherwise it is type "2" with multiVat and a fixed
                         ' count of "1".
                         If useSeriesActivity Then
-                            WriteRecord(documentDate.ToString, "4", department, project, entryNumberText, invoiceDate.ToString, vatAccount, description, "0", amountText, customerAccount, vatBaseText, Me.VatRates(a).ToString, vatTypeText, partialSeries, seriesReference, seriesText, True, True, "B", invoiceCount.ToString, Me._firstNumber, Me._lastNumber, "", bridgeText)
-                            WriteAccount(vatAccount, accountDescription, "", "", "", "", "", Me.VatRates(a).ToString, vatTypeText, "", True, False, True)
+                            AddAccountingLine(documentDate.ToString, "4", department, project, entryNumberText, invoiceDate.ToString, vatAccount, description, "0", amountText, customerAccount, vatBaseText, Me.VatRates(a).ToString, vatTypeText, partialSeries, seriesReference, seriesText, True, True, "B", invoiceCount.ToString, Me._firstNumber, Me._lastNumber, "", bridgeText)
+                            WriteAccountRecord(vatAccount, accountDescription, "", "", "", "", "", Me.VatRates(a).ToString, vatTypeText, "", True, False, True)
                         Else
-                            WriteRecord(documentDate.ToString, "2", department, project, entryNumberText, invoiceDate.ToString, vatAccount, description, "0", amountText, customerAccount, vatBaseText, Me.VatRates(a).ToString, vatTypeText, partialSeries, seriesReference, seriesText, True, False, multiVat, "1", " ", " ", "", "")
-                            WriteAccount(vatAccount, accountDescription, "", "", "", "", "", Me.VatRates(a).ToString, vatTypeText, "", True, False, False)
+                            AddAccountingLine(documentDate.ToString, "2", department, project, entryNumberText, invoiceDate.ToString, vatAccount, description, "0", amountText, customerAccount, vatBaseText, Me.VatRates(a).ToString, vatTypeText, partialSeries, seriesReference, seriesText, True, False, multiVat, "1", " ", " ", "", "")
+                            WriteAccountRecord(vatAccount, accountDescription, "", "", "", "", "", Me.VatRates(a).ToString, vatTypeText, "", True, False, False)
                         End If
                     End If
                     If Me.WriteRecordsEnabled = True Then
                         If useSeriesActivity Then
-                            Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                            lineRow.Tipo_Asiento = "4"
-                            lineRow.Cod_Departamento = department
+                            Dim lineRow As EntryLine = New EntryLine()
+                            lineRow.TipoRegistro = "4"
+                            lineRow.Departamento = department
                             lineRow.Proyecto = project
-                            lineRow.Num_Asiento_Texto = entryNumberText
+                            lineRow.NumeroAsiento = entryNumberText
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_Asiento = invoiceDate
+                                lineRow.FechaAsiento = invoiceDate
                             Else
-                                lineRow.Fecha_Asiento = documentDate
+                                lineRow.FechaAsiento = documentDate
                             End If
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_FraFac = invoiceDate
+                                lineRow.FechaFactura = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                                lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                             End If
-                            lineRow.Fecha_Documento = documentDate
-                            lineRow.Cod_Cta = vatAccount
-                            lineRow.Texto = description
-                            lineRow.Importe_Haber = Me.VatAmounts(a)
+                            lineRow.FechaDocumento = documentDate
+                            lineRow.Cuenta = vatAccount
+                            lineRow.Concepto = description
+                            lineRow.ImporteHaber = Me.VatAmounts(a)
                             ' Num_Fra_Ticket carries the customer account, and Base_Imp the
                             ' taxable base behind this VAT amount.
-                            lineRow.Num_Fra_Ticket = customerAccount
-                            lineRow.Base_Imp = Me.VatBases(a)
-                            lineRow.Tipo_IVA = Me.VatRates(a)
-                            lineRow.Cta_Padre_Auxiliar = parentAccount
+                            lineRow.NumeroFactura = customerAccount
+                            lineRow.BaseImponible = Me.VatBases(a)
+                            lineRow.PorcentajeIva = Me.VatRates(a)
+                            lineRow.CuentaPadreAuxiliar = parentAccount
                             lineRow.Actividad = ActividadCorrecta
                             lineRow.TipoActividad_IDP = True
                             lineRow.AplicarIVA_A_VentaResto = True
@@ -361,50 +361,50 @@ Partial Public Class AccountingExportForm
                             lineRow.FacHASTA = Me._lastNumber
                             lineRow.Global2 = bridgeText
                             lineRow.SerieContaplus = contaplusSeries
-                            Me.AddEntryLine(lineRow)
+                            AddEntryLine(lineRow)
                         Else
-                            Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                            lineRow.Tipo_Asiento = "2"
-                            lineRow.Cod_Departamento = department
+                            Dim lineRow As EntryLine = New EntryLine()
+                            lineRow.TipoRegistro = "2"
+                            lineRow.Departamento = department
                             lineRow.Proyecto = project
-                            lineRow.Num_Asiento_Texto = entryNumberText
+                            lineRow.NumeroAsiento = entryNumberText
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_Asiento = invoiceDate
+                                lineRow.FechaAsiento = invoiceDate
                             Else
-                                lineRow.Fecha_Asiento = documentDate
+                                lineRow.FechaAsiento = documentDate
                             End If
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_FraFac = invoiceDate
+                                lineRow.FechaFactura = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                                lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                             End If
-                            lineRow.Fecha_Documento = documentDate
-                            lineRow.Cod_Cta = vatAccount
-                            lineRow.Texto = description
-                            lineRow.Importe_Haber = Me.VatAmounts(a)
-                            lineRow.Num_Fra_Ticket = customerAccount
-                            lineRow.Base_Imp = Me.VatBases(a)
-                            lineRow.Tipo_IVA = Me.VatRates(a)
+                            lineRow.FechaDocumento = documentDate
+                            lineRow.Cuenta = vatAccount
+                            lineRow.Concepto = description
+                            lineRow.ImporteHaber = Me.VatAmounts(a)
+                            lineRow.NumeroFactura = customerAccount
+                            lineRow.BaseImponible = Me.VatBases(a)
+                            lineRow.PorcentajeIva = Me.VatRates(a)
                             lineRow.Actividad = ActividadCorrecta
-                            lineRow.Cta_Padre_Auxiliar = parentAccount
+                            lineRow.CuentaPadreAuxiliar = parentAccount
                             lineRow.TipoActividad_IDP = True
                             lineRow.PSS = multiVat
                             lineRow.SerieContaplus = contaplusSeries
-                            Me.AddEntryLine(lineRow)
+                            AddEntryLine(lineRow)
                         End If
 
-                        Dim summaryRow As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                        summaryRow.Cod_Cta = vatAccount
-                        summaryRow.Global1 = accountDescription
-                        summaryRow.Global2 = Me.VatRates(a)
+                        Dim summaryRow As EntrySummary = New EntrySummary()
+                        summaryRow.Cuenta = vatAccount
+                        summaryRow.Nombre = accountDescription
+                        summaryRow.PorcentajeIva = Me.VatRates(a)
                         ' The summary keeps the rate, marks the account as VAT, and mirrors the
                         ' activity choice.
                         summaryRow.Aplicar_A_VentaResto = useSeriesActivity
-                        summaryRow.IVA = True
-                        Me.AddEntrySummary(summaryRow)
+                        summaryRow.PorcentajeIva = True
+                        AddEntrySummary(summaryRow)
                     End If
                 Else
-                    Me.WriteSimpleLine(documentDate.ToString, invoiceDate.ToString, vatAccount, description, "H", amountText)
+                    WriteJournalEntry(documentDate.ToString, invoiceDate.ToString, vatAccount, description, "H", amountText)
                 End If
             End If
         Next
@@ -422,81 +422,81 @@ Partial Public Class AccountingExportForm
             tipsAccount = series.Cta_Propinas.Trim.PadLeft(12, " "c)
             If Me.SuppressBoundaryNotes = True Then
                 If Me.WriteLinesEnabled = True Then
-                    WriteRecord(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, tipsAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
-                    WriteAccount(tipsAccount, "Propinas", "", "", "", "", "", "", "", "", False, False, False)
+                    AddAccountingLine(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, tipsAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                    WriteAccountRecord(tipsAccount, "Propinas", "", "", "", "", "", "", "", "", False, False, False)
                 End If
                 If Me.WriteRecordsEnabled = True Then
-                    Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                    lineRow.Tipo_Asiento = "0"
-                    lineRow.Cod_Departamento = department
+                    Dim lineRow As EntryLine = New EntryLine()
+                    lineRow.TipoRegistro = "0"
+                    lineRow.Departamento = department
                     lineRow.Proyecto = project
-                    lineRow.Num_Asiento_Texto = entryNumberText
+                    lineRow.NumeroAsiento = entryNumberText
                     If Me.UseRangeDates Then
-                        lineRow.Fecha_Asiento = invoiceDate
+                        lineRow.FechaAsiento = invoiceDate
                     Else
-                        lineRow.Fecha_Asiento = documentDate
+                        lineRow.FechaAsiento = documentDate
                     End If
                     If Me.UseRangeDates Then
-                        lineRow.Fecha_FraFac = invoiceDate
+                        lineRow.FechaFactura = invoiceDate
                     Else
-                        lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                        lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                     End If
-                    lineRow.Fecha_Documento = documentDate
-                    lineRow.Cod_Cta = tipsAccount
-                    lineRow.Texto = description
-                    lineRow.Importe_Haber = tips
-                    lineRow.Cta_Padre_Auxiliar = parentAccount
-                    Me.AddEntryLine(lineRow)
-                    Dim summaryRow As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                    summaryRow.Cod_Cta = tipsAccount
-                    summaryRow.Global1 = "Propinas"
-                    Me.AddEntrySummary(summaryRow)
+                    lineRow.FechaDocumento = documentDate
+                    lineRow.Cuenta = tipsAccount
+                    lineRow.Concepto = description
+                    lineRow.ImporteHaber = tips
+                    lineRow.CuentaPadreAuxiliar = parentAccount
+                    AddEntryLine(lineRow)
+                    Dim summaryRow As EntrySummary = New EntrySummary()
+                    summaryRow.Cuenta = tipsAccount
+                    summaryRow.Nombre = "Propinas"
+                    AddEntrySummary(summaryRow)
                 End If
             Else
-                Me.WriteSimpleLine(documentDate.ToString, invoiceDate.ToString, tipsAccount, description, "H", amountText)
+                WriteJournalEntry(documentDate.ToString, invoiceDate.ToString, tipsAccount, description, "H", amountText)
             End If
             description = "T. PROPINAS Term. " & terminal
             If Me.SuppressBoundaryNotes = True Then
                 If Me.WriteLinesEnabled = True Then
-                    WriteRecord(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, customerAccount, description, amountText, "0", "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
-                    WriteAccount(customerAccount, customerName, customerData(1), customerData(2), customerData(3), customerData(4), customerData(5), "", "", "", False, True, False)
+                    AddAccountingLine(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, customerAccount, description, amountText, "0", "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                    WriteAccountRecord(customerAccount, customerName, customerData(1), customerData(2), customerData(3), customerData(4), customerData(5), "", "", "", False, True, False)
                 End If
                 If Me.WriteRecordsEnabled = True Then
-                    Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                    lineRow.Tipo_Asiento = "0"
-                    lineRow.Cod_Departamento = department
+                    Dim lineRow As EntryLine = New EntryLine()
+                    lineRow.TipoRegistro = "0"
+                    lineRow.Departamento = department
                     lineRow.Proyecto = project
-                    lineRow.Num_Asiento_Texto = entryNumberText
+                    lineRow.NumeroAsiento = entryNumberText
                     If Me.UseRangeDates Then
-                        lineRow.Fecha_Asiento = invoiceDate
+                        lineRow.FechaAsiento = invoiceDate
                     Else
-                        lineRow.Fecha_Asiento = documentDate
+                        lineRow.FechaAsiento = documentDate
                     End If
                     If Me.UseRangeDates Then
-                        lineRow.Fecha_FraFac = invoiceDate
+                        lineRow.FechaFactura = invoiceDate
                     Else
-                        lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                        lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                     End If
-                    lineRow.Fecha_Documento = documentDate
-                    lineRow.Cod_Cta = customerAccount
-                    lineRow.Texto = description
-                    lineRow.Importe_Debe = tips
-                    lineRow.Cta_Padre_Auxiliar = parentAccount
-                    Me.AddEntryLine(lineRow)
-                    Dim summaryRow As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                    summaryRow.Cod_Cta = customerAccount
-                    summaryRow.Global1 = customerName
-                    summaryRow.Global3 = customerData(5)
-                    summaryRow.Global4 = customerData(2)
-                    summaryRow.Global5 = customerData(1)
-                    summaryRow.Global6 = customerData(3)
-                    summaryRow.Global7 = customerData(4)
-                    summaryRow.Es_Cliente = True
-                    Me.AddEntrySummary(summaryRow)
+                    lineRow.FechaDocumento = documentDate
+                    lineRow.Cuenta = customerAccount
+                    lineRow.Concepto = description
+                    lineRow.ImporteDebe = tips
+                    lineRow.CuentaPadreAuxiliar = parentAccount
+                    AddEntryLine(lineRow)
+                    Dim summaryRow As EntrySummary = New EntrySummary()
+                    summaryRow.Cuenta = customerAccount
+                    summaryRow.Nombre = customerName
+                    summaryRow.CodigoPostal = customerData(5)
+                    summaryRow.Direccion = customerData(2)
+                    summaryRow.Nif = customerData(1)
+                    summaryRow.Poblacion = customerData(3)
+                    summaryRow.Provincia = customerData(4)
+                    summaryRow.EsCliente = True
+                    AddEntrySummary(summaryRow)
                 End If
             Else
-                Me.WriteSimpleLine(documentDate.ToString, invoiceDate.ToString, customerAccount, description, "D", amountText)
-                Me.WriteAccountData(customerAccount, customerName, customerData(2), customerData(5), customerData(3), customerData(4), customerData(1))
+                WriteJournalEntry(documentDate.ToString, invoiceDate.ToString, customerAccount, description, "D", amountText)
+                WriteCustomerAccount(customerAccount, customerName, customerData(2), customerData(5), customerData(3), customerData(4), customerData(1))
             End If
         End If
 
@@ -532,7 +532,7 @@ Partial Public Class AccountingExportForm
         ' the document date. Otherwise collection uses the invoice date.
         Dim collectionDate As Date
         collectionDate = invoiceDate
-        If cashData.Catalogo.FechaCobro_ComoFechaFra = True Then
+        If cashData.Cabecera.FechaCobro_ComoFechaFra = True Then
             If invoiceDate < documentDate Then
                 collectionDate = documentDate
             End If
@@ -540,8 +540,8 @@ Partial Public Class AccountingExportForm
 
         If Me.SuppressBoundaryNotes = True Then
             If Me.WriteLinesEnabled = True Then
-                WriteRecord(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, customerAccount, description, salesTotalText, "0", "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
-                WriteAccount(customerAccount, customerName, customerData(1), customerData(2), customerData(3), customerData(4), customerData(5), "", "", "", False, True, False)
+                AddAccountingLine(documentDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, customerAccount, description, salesTotalText, "0", "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                WriteAccountRecord(customerAccount, customerName, customerData(1), customerData(2), customerData(3), customerData(4), customerData(5), "", "", "", False, True, False)
                 ' Only the text-line path resets description here. Because it runs before the
                 ' records are built, the customer rows below then read "VENTAS DEL Term." rather
                 ' than the "F.S … AL F.S …" range text. Moving this line changes what the records
@@ -550,87 +550,87 @@ Partial Public Class AccountingExportForm
                 ' Parses the formatted, padded text back. A payment total that formats to zero
                 ' gets no collection line.
                 If CDec(amountText) <> 0 Then
-                    WriteRecord(collectionDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, customerAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
-                    WriteAccount(customerAccount, customerName, customerData(1), customerData(2), customerData(3), customerData(4), customerData(5), "", "", "", False, True, False)
+                    AddAccountingLine(collectionDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, customerAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                    WriteAccountRecord(customerAccount, customerName, customerData(1), customerData(2), customerData(3), customerData(4), customerData(5), "", "", "", False, True, False)
                 End If
             End If
             If Me.WriteRecordsEnabled = True Then
-                Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                lineRow.Tipo_Asiento = "0"
-                lineRow.Cod_Departamento = department
+                Dim lineRow As EntryLine = New EntryLine()
+                lineRow.TipoRegistro = "0"
+                lineRow.Departamento = department
                 lineRow.Proyecto = project
-                lineRow.Num_Asiento_Texto = entryNumberText
+                lineRow.NumeroAsiento = entryNumberText
                 If Me.UseRangeDates Then
-                    lineRow.Fecha_Asiento = invoiceDate
+                    lineRow.FechaAsiento = invoiceDate
                 Else
-                    lineRow.Fecha_Asiento = documentDate
+                    lineRow.FechaAsiento = documentDate
                 End If
                 If Me.UseRangeDates Then
-                    lineRow.Fecha_FraFac = invoiceDate
+                    lineRow.FechaFactura = invoiceDate
                 Else
-                    lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                    lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                 End If
-                lineRow.Fecha_Documento = documentDate
-                lineRow.Cod_Cta = customerAccount
-                lineRow.Texto = description
-                lineRow.Importe_Debe = salesTotal
-                lineRow.Cta_Padre_Auxiliar = parentAccount
+                lineRow.FechaDocumento = documentDate
+                lineRow.Cuenta = customerAccount
+                lineRow.Concepto = description
+                lineRow.ImporteDebe = salesTotal
+                lineRow.CuentaPadreAuxiliar = parentAccount
                 lineRow.Actividad = ActividadCorrecta
-                Me.AddEntryLine(lineRow)
-                Dim summaryRow As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                summaryRow.Cod_Cta = customerAccount
-                summaryRow.Global1 = customerName
-                summaryRow.Global3 = customerData(5)
-                summaryRow.Global4 = customerData(2)
-                summaryRow.Global5 = customerData(1)
-                summaryRow.Global6 = customerData(3)
-                summaryRow.Global7 = customerData(4)
-                summaryRow.Es_Cliente = True
-                Me.AddEntrySummary(summaryRow)
+                AddEntryLine(lineRow)
+                Dim summaryRow As EntrySummary = New EntrySummary()
+                summaryRow.Cuenta = customerAccount
+                summaryRow.Nombre = customerName
+                summaryRow.CodigoPostal = customerData(5)
+                summaryRow.Direccion = customerData(2)
+                summaryRow.Nif = customerData(1)
+                summaryRow.Poblacion = customerData(3)
+                summaryRow.Provincia = customerData(4)
+                summaryRow.EsCliente = True
+                AddEntrySummary(summaryRow)
                 If CDec(amountText) <> 0 Then
-                    Dim lineRow2 As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                    lineRow2.Tipo_Asiento = "0"
-                    lineRow2.Cod_Departamento = department
+                    Dim lineRow2 As EntryLine = New EntryLine()
+                    lineRow2.TipoRegistro = "0"
+                    lineRow2.Departamento = department
                     lineRow2.Proyecto = project
-                    lineRow2.Num_Asiento_Texto = entryNumberText
+                    lineRow2.NumeroAsiento = entryNumberText
                     If Me.UseRangeDates Then
-                        lineRow2.Fecha_Asiento = invoiceDate
+                        lineRow2.FechaAsiento = invoiceDate
                     Else
-                        lineRow2.Fecha_Asiento = collectionDate
+                        lineRow2.FechaAsiento = collectionDate
                     End If
                     If Me.UseRangeDates Then
-                        lineRow2.Fecha_FraFac = invoiceDate
+                        lineRow2.FechaFactura = invoiceDate
                     Else
-                        lineRow2.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                        lineRow2.FechaFactura = CapaUtil.zSQL.FechaMinima()
                     End If
-                    lineRow2.Fecha_Documento = collectionDate
-                    lineRow2.Cod_Cta = customerAccount
-                    lineRow2.Texto = description
-                    lineRow2.Importe_Haber = paymentTotal
-                    lineRow2.Cta_Padre_Auxiliar = parentAccount
+                    lineRow2.FechaDocumento = collectionDate
+                    lineRow2.Cuenta = customerAccount
+                    lineRow2.Concepto = description
+                    lineRow2.ImporteHaber = paymentTotal
+                    lineRow2.CuentaPadreAuxiliar = parentAccount
                     lineRow2.Actividad = ActividadCorrecta
-                    Me.AddEntryLine(lineRow2)
-                    Dim summaryRow2 As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                    summaryRow2.Cod_Cta = customerAccount
-                    summaryRow2.Global1 = customerName
-                    summaryRow2.Global3 = customerData(5)
-                    summaryRow2.Global4 = customerData(2)
-                    summaryRow2.Global5 = customerData(1)
-                    summaryRow2.Global6 = customerData(3)
-                    summaryRow2.Global7 = customerData(4)
-                    summaryRow2.Es_Cliente = True
-                    Me.AddEntrySummary(summaryRow2)
+                    AddEntryLine(lineRow2)
+                    Dim summaryRow2 As EntrySummary = New EntrySummary()
+                    summaryRow2.Cuenta = customerAccount
+                    summaryRow2.Nombre = customerName
+                    summaryRow2.CodigoPostal = customerData(5)
+                    summaryRow2.Direccion = customerData(2)
+                    summaryRow2.Nif = customerData(1)
+                    summaryRow2.Poblacion = customerData(3)
+                    summaryRow2.Provincia = customerData(4)
+                    summaryRow2.EsCliente = True
+                    AddEntrySummary(summaryRow2)
                 End If
             End If
         Else
-            Me.WriteSimpleLine(documentDate.ToString, invoiceDate.ToString, customerAccount, description, "D", salesTotalText)
+            WriteJournalEntry(documentDate.ToString, invoiceDate.ToString, customerAccount, description, "D", salesTotalText)
             If CDec(amountText) <> 0 Then
-                Me.WriteSimpleLine(collectionDate.ToString, invoiceDate.ToString, customerAccount, description, "H", amountText)
+                WriteJournalEntry(collectionDate.ToString, invoiceDate.ToString, customerAccount, description, "H", amountText)
             End If
-            Me.WriteAccountData(customerAccount, customerName, customerData(2), customerData(5), customerData(3), customerData(4), customerData(1))
+            WriteCustomerAccount(customerAccount, customerName, customerData(2), customerData(5), customerData(3), customerData(4), customerData(1))
         End If
 
-        Dim paymentMapper As New PaymentFormCodeMapper
+        Dim paymentMapper As New PaymentFormNames
 
         ' The array index is the payment code looked up for this terminal. A missing configuration
         ' or a blank account gives a blank account, an empty name and no commission.
@@ -638,7 +638,7 @@ Partial Public Class AccountingExportForm
             If Me._paymentTotals(a) <> 0 Then
                 Dim paymentCode As String
                 paymentCode = a.ToString
-                Dim paymentConfig As DsConfigPGC.Config_PGC_FormasPagoRow = DsCaj.FindPaymentFormConfig(terminal.ToString, paymentCode)
+                Dim paymentConfig As DsConfigPGC.Config_PGC_FormasPagoRow = JournalEntryMaintenance.FindPaymentForm(terminal.ToString, paymentCode)
                 Dim paymentAccount As String
                 Dim commissionAccount As String
                 Dim hasCommission As Boolean
@@ -652,7 +652,7 @@ Partial Public Class AccountingExportForm
                 Else
                     paymentAccount = paymentConfig.Cuenta_PGC
                     If paymentAccount.Trim <> "" Then
-                        accountDescription = PaymentFormCodeMapper.PagoTPV(paymentConfig.Forma_Pago)
+                        accountDescription = PaymentFormNames.FindPaymentMethod(paymentConfig.Forma_Pago)
                         commissionAccount = paymentConfig.Cuenta_PGC_Comision
                         If paymentConfig.Dto_Comision_Bancaria <> 0 Then
                             hasCommission = True
@@ -680,7 +680,7 @@ Partial Public Class AccountingExportForm
                 ' Recomputed per payment with the same rule as the collection line, so all
                 ' payments share that date.
                 collectionDate = invoiceDate
-                If cashData.Catalogo.FechaCobro_ComoFechaFra = True Then
+                If cashData.Cabecera.FechaCobro_ComoFechaFra = True Then
                     If invoiceDate < documentDate Then
                         collectionDate = documentDate
                     End If
@@ -688,38 +688,38 @@ Partial Public Class AccountingExportForm
 
                 If Me.SuppressBoundaryNotes = True Then
                     If Me.WriteLinesEnabled = True Then
-                        WriteRecord(collectionDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, paymentAccount, description, amountText, "0", "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
-                        WriteAccount(paymentAccount, accountDescription, "", "", "", "", "", "", "", "", False, False, False)
+                        AddAccountingLine(collectionDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, paymentAccount, description, amountText, "0", "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                        WriteAccountRecord(paymentAccount, accountDescription, "", "", "", "", "", "", "", "", False, False, False)
                     End If
                     If Me.WriteRecordsEnabled = True Then
-                        Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                        lineRow.Tipo_Asiento = "0"
-                        lineRow.Cod_Departamento = department
+                        Dim lineRow As EntryLine = New EntryLine()
+                        lineRow.TipoRegistro = "0"
+                        lineRow.Departamento = department
                         lineRow.Proyecto = project
-                        lineRow.Num_Asiento_Texto = entryNumberText
+                        lineRow.NumeroAsiento = entryNumberText
                         If Me.UseRangeDates Then
-                            lineRow.Fecha_Asiento = invoiceDate
+                            lineRow.FechaAsiento = invoiceDate
                         Else
-                            lineRow.Fecha_Asiento = collectionDate
+                            lineRow.FechaAsiento = collectionDate
                         End If
                         If Me.UseRangeDates Then
-                            lineRow.Fecha_FraFac = invoiceDate
+                            lineRow.FechaFactura = invoiceDate
                         Else
-                            lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                            lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                         End If
-                        lineRow.Fecha_Documento = collectionDate
-                        lineRow.Cod_Cta = paymentAccount
-                        lineRow.Texto = description
-                        lineRow.Importe_Debe = Me._paymentTotals(a)
-                        lineRow.Cta_Padre_Auxiliar = parentAccount
-                        Me.AddEntryLine(lineRow)
-                        Dim summaryRow As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                        summaryRow.Cod_Cta = paymentAccount
-                        summaryRow.Global1 = accountDescription
-                        Me.AddEntrySummary(summaryRow)
+                        lineRow.FechaDocumento = collectionDate
+                        lineRow.Cuenta = paymentAccount
+                        lineRow.Concepto = description
+                        lineRow.ImporteDebe = Me._paymentTotals(a)
+                        lineRow.CuentaPadreAuxiliar = parentAccount
+                        AddEntryLine(lineRow)
+                        Dim summaryRow As EntrySummary = New EntrySummary()
+                        summaryRow.Cuenta = paymentAccount
+                        summaryRow.Nombre = accountDescription
+                        AddEntrySummary(summaryRow)
                     End If
                 Else
-                    Me.WriteSimpleLine(collectionDate.ToString, invoiceDate.ToString, paymentAccount, description, "D", amountText)
+                    WriteJournalEntry(collectionDate.ToString, invoiceDate.ToString, paymentAccount, description, "D", amountText)
                 End If
 
                 If hasCommission = True Then
@@ -734,68 +734,68 @@ Partial Public Class AccountingExportForm
                     description = "COMISIÓN BANCARIA " & terminal
                     If Me.SuppressBoundaryNotes = True Then
                         If Me.WriteLinesEnabled = True Then
-                            WriteRecord(collectionDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, commissionAccount, description, amountText, "0", "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                            AddAccountingLine(collectionDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, commissionAccount, description, amountText, "0", "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
                             ' The commission account is registered under the commission text, and
                             ' the payment account is registered again under that same text.
-                            WriteAccount(commissionAccount, description, "", "", "", "", "", "", "", "", False, False, False)
-                            WriteRecord(collectionDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, paymentAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
-                            WriteAccount(paymentAccount, description, "", "", "", "", "", "", "", "", False, False, False)
+                            WriteAccountRecord(commissionAccount, description, "", "", "", "", "", "", "", "", False, False, False)
+                            AddAccountingLine(collectionDate.ToString, "0", department, project, entryNumberText, invoiceDate.ToString, paymentAccount, description, "0", amountText, "", "", "", "", "", seriesReference, " ", False, False, " ", "1", " ", " ", "", "")
+                            WriteAccountRecord(paymentAccount, description, "", "", "", "", "", "", "", "", False, False, False)
                         End If
                         If Me.WriteRecordsEnabled = True Then
-                            Dim lineRow As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                            lineRow.Tipo_Asiento = "0"
-                            lineRow.Cod_Departamento = department
+                            Dim lineRow As EntryLine = New EntryLine()
+                            lineRow.TipoRegistro = "0"
+                            lineRow.Departamento = department
                             lineRow.Proyecto = project
-                            lineRow.Num_Asiento_Texto = entryNumberText
+                            lineRow.NumeroAsiento = entryNumberText
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_Asiento = invoiceDate
+                                lineRow.FechaAsiento = invoiceDate
                             Else
-                                lineRow.Fecha_Asiento = collectionDate
+                                lineRow.FechaAsiento = collectionDate
                             End If
                             If Me.UseRangeDates Then
-                                lineRow.Fecha_FraFac = invoiceDate
+                                lineRow.FechaFactura = invoiceDate
                             Else
-                                lineRow.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                                lineRow.FechaFactura = CapaUtil.zSQL.FechaMinima()
                             End If
-                            lineRow.Fecha_Documento = collectionDate
-                            lineRow.Cod_Cta = commissionAccount
-                            lineRow.Texto = description
-                            lineRow.Importe_Debe = commissionAmount
-                            lineRow.Cta_Padre_Auxiliar = parentAccount
-                            Me.AddEntryLine(lineRow)
-                            Dim lineRow2 As DsCaj.EntryLine = DsCaj.NewEntryLine()
-                            lineRow2.Tipo_Asiento = "0"
-                            lineRow2.Cod_Departamento = department
+                            lineRow.FechaDocumento = collectionDate
+                            lineRow.Cuenta = commissionAccount
+                            lineRow.Concepto = description
+                            lineRow.ImporteDebe = commissionAmount
+                            lineRow.CuentaPadreAuxiliar = parentAccount
+                            AddEntryLine(lineRow)
+                            Dim lineRow2 As EntryLine = New EntryLine()
+                            lineRow2.TipoRegistro = "0"
+                            lineRow2.Departamento = department
                             lineRow2.Proyecto = project
-                            lineRow2.Num_Asiento_Texto = entryNumberText
+                            lineRow2.NumeroAsiento = entryNumberText
                             If Me.UseRangeDates Then
-                                lineRow2.Fecha_Asiento = invoiceDate
+                                lineRow2.FechaAsiento = invoiceDate
                             Else
-                                lineRow2.Fecha_Asiento = collectionDate
+                                lineRow2.FechaAsiento = collectionDate
                             End If
                             If Me.UseRangeDates Then
-                                lineRow2.Fecha_FraFac = invoiceDate
+                                lineRow2.FechaFactura = invoiceDate
                             Else
-                                lineRow2.Fecha_FraFac = CapaUtil.zSQL.FechaMinima()
+                                lineRow2.FechaFactura = CapaUtil.zSQL.FechaMinima()
                             End If
-                            lineRow2.Fecha_Documento = collectionDate
-                            lineRow2.Cod_Cta = paymentAccount
-                            lineRow2.Texto = description
-                            lineRow2.Importe_Haber = commissionAmount
-                            lineRow2.Cta_Padre_Auxiliar = parentAccount
-                            Me.AddEntryLine(lineRow2)
-                            Dim summaryRow As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                            summaryRow.Cod_Cta = commissionAccount
-                            summaryRow.Global1 = description
-                            Me.AddEntrySummary(summaryRow)
-                            Dim summaryRow2 As DsCaj.EntrySummary = DsCaj.NewEntrySummary()
-                            summaryRow2.Cod_Cta = paymentAccount
-                            summaryRow2.Global1 = description
-                            Me.AddEntrySummary(summaryRow2)
+                            lineRow2.FechaDocumento = collectionDate
+                            lineRow2.Cuenta = paymentAccount
+                            lineRow2.Concepto = description
+                            lineRow2.ImporteHaber = commissionAmount
+                            lineRow2.CuentaPadreAuxiliar = parentAccount
+                            AddEntryLine(lineRow2)
+                            Dim summaryRow As EntrySummary = New EntrySummary()
+                            summaryRow.Cuenta = commissionAccount
+                            summaryRow.Nombre = description
+                            AddEntrySummary(summaryRow)
+                            Dim summaryRow2 As EntrySummary = New EntrySummary()
+                            summaryRow2.Cuenta = paymentAccount
+                            summaryRow2.Nombre = description
+                            AddEntrySummary(summaryRow2)
                         End If
                     Else
-                        Me.WriteSimpleLine(collectionDate.ToString, invoiceDate.ToString, commissionAccount, description, "D", amountText)
-                        Me.WriteSimpleLine(collectionDate.ToString, invoiceDate.ToString, paymentAccount, description, "H", amountText)
+                        WriteJournalEntry(collectionDate.ToString, invoiceDate.ToString, commissionAccount, description, "D", amountText)
+                        WriteJournalEntry(collectionDate.ToString, invoiceDate.ToString, paymentAccount, description, "H", amountText)
                     End If
                 End If
             End If

@@ -256,6 +256,23 @@ Public Class AppConfig
                 Return Boolean.Parse(Valor)
             End Get
         End Property
+        ''' <summary>
+        ''' Issued invoices of the accounting export carry NoteText in their note field.
+        ''' </summary>
+        Public Shared ReadOnly Property IncludeNote As Boolean
+            Get
+                Dim Valor As String = Texto("Settings.IncludeNote")
+                If Valor Is Nothing Then Return False
+                Return Boolean.Parse(Valor)
+            End Get
+        End Property
+        Public Shared ReadOnly Property NoteText As String
+            Get
+                Dim Valor As String = Texto("Settings.NoteText")
+                If Valor Is Nothing Then Return ""
+                Return Valor
+            End Get
+        End Property
     End Class
 
     ''' <summary>
