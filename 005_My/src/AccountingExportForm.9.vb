@@ -74,7 +74,7 @@ Partial Public Class AccountingExportForm
         Dim ActividadCorrecta As String
         If useSeriesActivity Then
             Dim activity As Integer
-            activity = SeriesTpvLookup.GetActivity(series.Serie)
+            activity = SeriesGroupedTicketsCounter(series.Serie)
             ActividadCorrecta = activity.ToString
         Else
             ActividadCorrecta = Me._firstNumber

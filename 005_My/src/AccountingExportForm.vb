@@ -312,6 +312,16 @@ Partial Public Class AccountingExportForm
     End Function
 
     ''' <summary>
+    ''' The last grouped-ticket number of a series (its Contador_TicketsAgrupados), which the
+    ''' grouped entries carry as their activity; 0 when the series or its counter is missing.
+    ''' </summary>
+    Private Function SeriesGroupedTicketsCounter(ByVal Serie As String) As Integer
+        Dim Fila As DsSeriesTpv.SeriesTpvRow = FiscalRegistry.LeerSerieFiltrada(Serie)
+        If Fila Is Nothing OrElse Fila.IsNull("Contador_TicketsAgrupados") Then Return 0
+        Return CInt(Fila.Contador_TicketsAgrupados)
+    End Function
+
+    ''' <summary>
     ''' The name of a cash concept; "" when it does not exist.
     ''' </summary>
     Private Function CashConceptName(ByVal Codigo As Decimal) As String
