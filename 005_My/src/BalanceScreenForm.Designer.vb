@@ -69,8 +69,8 @@ Partial Class BalanceScreenForm
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.TeclaSalir = False
         Me.PlusContainer.Text = "ZContenedorPLUs1"
-        Me.PlusContainer.TipoVisualizacion = CapaUtil.zPLUBalanza.enumTipoVisualizacion.VisualizarAutoventaConvodigos
-        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUsBalanza.enumSeleccion.PLUs_Individual
+        Me.PlusContainer.TipoVisualizacion = CapaUtil.zPLUBalanza.enumTipoVisualizacion.BalanzaNumCentro
+        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUsBalanza.enumSeleccion.Nada
         '
         'LargeButton
         '
