@@ -56,18 +56,23 @@ Public Class EntryLine
     ''' </summary>
     Public Function ToRecord() As String
         Return String.Join(";", New String() {
-            TipoRegistro.Trim, Empresa.Trim, Departamento.Trim, Proyecto.Trim, NumeroAsiento.Trim,
+            Texto(TipoRegistro), Texto(Empresa), Texto(Departamento), Texto(Proyecto), Texto(NumeroAsiento),
             RecordDate(Fecha), RecordDate(FechaAsiento), RecordDate(FechaDocumento),
-            RecordDate(FechaOperacion), RecordDate(FechaFactura), Cuenta.Trim, Contrapartida.Trim,
-            Concepto.Trim, RecordAmount(ImporteDebe), RecordAmount(ImporteHaber), RecordAmount(BaseImponible),
+            RecordDate(FechaOperacion), RecordDate(FechaFactura), Texto(Cuenta), Texto(Contrapartida),
+            Texto(Concepto), RecordAmount(ImporteDebe), RecordAmount(ImporteHaber), RecordAmount(BaseImponible),
             RecordAmount(PorcentajeIva), If(EsApunteIva, "1", "0"), If(EsFacturaRecibida, "1", "0"),
-            If(TipoActividad_IDP, "1", "0"), If(AplicarIVA_A_VentaResto, "1", "0"), IndicadorIvas.Trim,
-            NumeroDocumento.Trim, NumeroFactura.Trim, SerieContaplus.Trim, SerieIva.Trim, SerieFactura.Trim,
-            SerieCompras.Trim, TipoFactura.Trim, TipoLibro.Trim, Nif.Trim, NombreFactura.Trim,
-            CuentaPadreAuxiliar.Trim, Actividad.Trim, PSS.Trim, FacDESDE.Trim, FacHASTA.Trim, Global2.Trim,
-            If(EsRectificativa, "1", "0"), SerieRectificada.Trim, NumeroRectificada.ToString,
+            If(TipoActividad_IDP, "1", "0"), If(AplicarIVA_A_VentaResto, "1", "0"), Texto(IndicadorIvas),
+            Texto(NumeroDocumento), Texto(NumeroFactura), Texto(SerieContaplus), Texto(SerieIva), Texto(SerieFactura),
+            Texto(SerieCompras), Texto(TipoFactura), Texto(TipoLibro), Texto(Nif), Texto(NombreFactura),
+            Texto(CuentaPadreAuxiliar), Texto(Actividad), Texto(PSS), Texto(FacDESDE), Texto(FacHASTA), Texto(Global2),
+            If(EsRectificativa, "1", "0"), Texto(SerieRectificada), NumeroRectificada.ToString,
             RecordDate(FechaRectificada), RecordAmount(BaseRectificada), RecordAmount(BaseRectificativa),
             FraDesde.ToString}) & vbCrLf
+    End Function
+
+    Friend Shared Function Texto(ByVal Valor As String) As String
+        If Valor Is Nothing Then Return ""
+        Return Valor.Trim()
     End Function
 
     Friend Shared Function RecordDate(ByVal Valor As Date) As String
@@ -105,8 +110,8 @@ Public Class EntrySummary
     ''' </summary>
     Public Function ToRecord() As String
         Return String.Join(";", New String() {
-            Cuenta.Trim, Nombre.Trim, Direccion.Trim, CodigoPostal.Trim, Poblacion.Trim, Provincia.Trim,
-            Nif.Trim, If(EsCliente, "1", "0"), If(EsProveedor, "1", "0"), If(EsIva, "1", "0"),
+            EntryLine.Texto(Cuenta), EntryLine.Texto(Nombre), EntryLine.Texto(Direccion), EntryLine.Texto(CodigoPostal), EntryLine.Texto(Poblacion), EntryLine.Texto(Provincia),
+            EntryLine.Texto(Nif), If(EsCliente, "1", "0"), If(EsProveedor, "1", "0"), If(EsIva, "1", "0"),
             If(EsIvaSoportado, "1", "0"), If(Aplicar_A_VentaResto, "1", "0"),
             EntryLine.RecordAmount(PorcentajeIva)}) & vbCrLf
     End Function
