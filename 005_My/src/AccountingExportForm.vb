@@ -111,6 +111,29 @@ Partial Public Class AccountingExportForm
     Private _isDirty As Boolean
     Private UseRangeDates As Boolean
 
+#Region "Botones"
+
+    ''' <summary>
+    ''' The folder button picks the folder the APUNT and SCTA files are written to.
+    ''' </summary>
+    Private Sub FolderButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FolderButton.Click
+        If FolderBrowser.ShowDialog() = DialogResult.OK Then NoteLabelFormat.Text = FolderBrowser.SelectedPath
+    End Sub
+
+    ''' <summary>
+    ''' Histórico opens the history of the transfers.
+    ''' </summary>
+    Private Sub HistoryButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+        Dim Historico As New TransferHistoryForm
+        Historico.ShowDialog()
+    End Sub
+
+    Private Sub ExitButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearButton.Click
+        Me.Close()
+    End Sub
+
+#End Region
+
 #Region "Registros del fichero"
 
     ''' <summary>
