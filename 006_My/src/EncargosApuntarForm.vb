@@ -20,6 +20,10 @@ Partial Public Class EncargosApuntarForm
     Private mEntregaCta As Decimal
     Private mAcuenta As Decimal
     Private mConArticulos As Boolean
+    ''' <summary>
+    ''' The order (LibretaEncargos_Cabecera.Numero) whose lines are shown; the opener sets it first.
+    ''' </summary>
+    Friend NumeroLibretaEnc As Decimal
 
 #Region "Load"
 #End Region
@@ -37,13 +41,15 @@ Partial Public Class EncargosApuntarForm
         LineasBindingSource.DataSource = DatosLibretaEncargos.LibretaEncargos_Lineas
         ' Only the lines of order NumeroLibretaEnc are loaded. This runs after the grid is bound
         ' to this table, so the grid tracks the rows as they arrive.
-        DatosLibretaEncargos.LibretaEncargos_Lineas.Fill(RN.Datos.Programa.Conexion, NumeroLiteral:=NumeroLibretaEnc)
+        Using Adaptador As New CapaUtil.zTableAdapter
+            Adaptador.FillRawconParametros(DatosLibretaEncargos.LibretaEncargos_Lineas, "SELECT * FROM LibretaEncargos_Lineas WHERE Numero = @Numero", False, True, New List(Of System.Data.SqlClient.SqlParameter) From {New System.Data.SqlClient.SqlParameter("@Numero", NumeroLibretaEnc)})
+        End Using
     End Sub
 
     Private Sub ConfigurarPantalla()
-        ' The title reads lblDescTabla and pcCodigo when this runs, so both must already hold
-        ' their values before VisualizarDatos is called.
-        Me.Text = "Apuntar " & lblDescTabla.Text & " Nº " & pcCodigo.Text
+        ' The title reads NumeroLibretaEnc when this runs, so it must already hold the order's
+        ' number before VisualizarDatos is called.
+        Me.Text = "Apuntar Encargo Nº " & NumeroLibretaEnc.ToString
     End Sub
 #End Region
 
