@@ -7,5 +7,8 @@ Public Module ConstantesVGApp
 
     Public ReadOnly gAlbOAlb As Boolean = False
     Public ReadOnly gAlbAFac As Boolean = False
+    ' A new payment form's early-payment discount: off, as no file holds the installation's.
+    Public ReadOnly gDtoProntoPago As Boolean = False
+    Public ReadOnly gImportePP As Decimal = 0
 
 End Module

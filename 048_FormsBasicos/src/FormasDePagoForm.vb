@@ -1,4 +1,4 @@
-Imports CapaDatos.BDP_FormasDePago.FormasDePago
+﻿Imports CapaDatos.BDP_FormasDePago.FormasDePago
 Imports CapaDatos.BDP_FormasDePago
 Imports CapaDatos
 Imports CapaDatos_Gestion
@@ -28,13 +28,14 @@ Public Class FormasDePagoForm
         c.AddBs(FormasDePagoBinding)
     End Sub
 
-    Private Sub FormasDePagoForm_DataBase_Nuevo() Handles Me.DataBase_Nuevo
-        ' Needs a row at index 0 before this runs; an empty table throws.
+    Protected Overrides Sub Nuevo()
+        Call MyBase.Nuevo()
+        ' The new record's defaults; the code is the one typed in the key editor.
+        If ModoMantenimiento <> zModTipos.TipoModoMto.Edicion Then Exit Sub
         With FormasDePagoDataSet.FormasDePago(0)
-            .Codigo = 0
             .Descripcion = ""
             .Financiacion = 0
-            If gDtoProntoPago Then .Dto_Pronto_Pago = gImportePP Else .Dto_Pronto_Pago = 0
+            If CapaRecursos.ConstantesVGApp.gDtoProntoPago Then .Dto_Pronto_Pago = CapaRecursos.ConstantesVGApp.gImportePP Else .Dto_Pronto_Pago = 0
             .Dias_Entre_Vencimientos = 0
             .Dias_Hasta_Primer_Vencimiento = 0
             .Num_Vencimientos = 0
