@@ -1,0 +1,85 @@
+Imports System.Windows.Forms
+Imports CapaUtil
+Imports FormsBasicos
+Imports Xunit
+
+' 048: the warehouses screen as the settings screens' maintenance button opens it (a zFormBase form
+' on 008's WarehouseLookup), against the SQL Server stand-in with db/TpvNet.sql.
+Public Class FormsBasicosTests
+
+    Public Sub New()
+        Dim ds As New DsConexionesRemotas()
+        Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+        Dim conexion As New zClsAplicacion.ConexBdp(fila)
+        conexion.BaseDatosConexion = "TpvNet"
+        GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
+        ' As the back office and the point of sale start: record locks are kept in the process.
+        zClsAplicacion.WCF_Cliente.ForzadoSinWCF = True
+        Dim n As Integer
+        Dim Ta As New zTableAdapter()
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Almacenes WHERE Codigo IN (0, 71)"))
+        Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Almacenes (Codigo, Descripcion) VALUES (71, 'CENTRAL')"))
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a button of the form's toolbar, answering Yes to the messages it shows; gives their texts.
+    ''' </summary>
+    Private Shared Function Pulsar(frm As Form, boton As String) As List(Of String)
+        Dim textos As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.OfType(Of zMsgBox)().FirstOrDefault()
+                                   If m IsNot Nothing AndAlso m.Visible Then
+                                       textos.Add(m.Controls.Find("lblAviso", True).Single().Text)
+                                       CType(m.Controls.Find("Boton1", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                                   End If
+                               End Sub
+            t.Start()
+            CType(frm.Controls.Find("tsPrincipal", True).Single(), ToolStrip).Items(boton).PerformClick()
+            Application.DoEvents()
+            t.Stop()
+        End Using
+        Return textos
+    End Function
+
+    Private Shared Function Descripcion(codigo As Integer) As Object
+        Dim Dt As New DataTable
+        Using Ta As New zTableAdapter
+            Ta.FillConParametros(Dt, "Descripcion", "Almacenes", "Codigo = @Codigo", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", codigo)}, "", True)
+        End Using
+        Return If(Dt.Rows.Count = 0, Nothing, Dt.Rows(0)(0))
+    End Function
+
+    <Fact>
+    Public Sub ElAlmacenAbiertoParaEditarSeGuardaConLaDescripcionNueva()
+        Dim frm As New WarehouseMaintenanceForm With {.EditarDirectamente = "71"}
+        frm.Show()
+        Application.DoEvents()
+        Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
+        Dim Editor = CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto)
+        Assert.Equal("CENTRAL", CStr(Editor.Value))
+        Editor.Value = "NORTE"
+        Editor.DataBindings("Value").WriteValue()
+
+        ' Saving asks for confirmation, once.
+        Assert.Single(Pulsar(frm, "tsbGrabar"))
+        frm.Close()
+        Assert.Equal("NORTE", Descripcion(71))
+    End Sub
+
+    <Fact>
+    Public Sub SinCodigoElAlmacenNuevoSeRechazaConElAvisoDelFormulario()
+        Dim frm As New WarehouseMaintenanceForm()
+        frm.Show()
+        Application.DoEvents()
+        Try
+            Dim textos = Pulsar(frm, "tsbNuevo")
+            Assert.Equal({Traducs.Traducs.Traduc(7854)}, textos.ToArray())
+            Assert.Equal(zModTipos.TipoModoMto.Inicial, frm.ModoMantenimiento)
+            Assert.Null(Descripcion(0))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+End Class
