@@ -15,6 +15,9 @@ Partial Public Class MassPriceForm
     Dim namesSur() As String
     Dim namesFs() As String
     Dim namesCha() As String
+    ' The tariff columns of the articles and of the families, changed in bulk.
+    Private articleTariffs As New TariffColumnUpdater("Articulos", "Codigo")
+    Private familyTariffs As New TariffColumnUpdater("Familias", "Codigo")
 
 
 #End Region
