@@ -28,6 +28,30 @@ Public Class FormasDePagoForm
         c.AddBs(FormasDePagoBinding)
     End Sub
 
+    Private Sub OrdenControles(ByVal f As zClsFoco) Handles Me.cfg_OrdenControles
+        ' The record's fields in the order the tabs show them; the code first, as the key.
+        f.Add(Codigo)
+        f.Add(Descripcion)
+        f.Add(Tipo_FP)
+        f.Add(Num_Vencimientos)
+        f.Add(Dias_Hasta_Primer_Vencimiento)
+        f.Add(Dias_Entre_Vencimientos)
+        f.Add(Dto_Pronto_Pago)
+        f.Add(Financiacion)
+        f.Add(Sumar_Importe_Aviso_Caja)
+        f.Add(Recibo_Bancario)
+        f.Add(EmitirVencimientos_SinRecibos)
+        f.Add(Transferencia_Bancaria)
+        f.Add(FormaPago_Destino)
+        f.Add(Pagos_No_Acumulables)
+        f.Add(Tipo_Pasarela)
+        f.Add(FP_SinCambio)
+        f.Add(Tipo_Pasarela_Web)
+        f.Add(NoAbrirCajon)
+        f.Add(Activar_Divisa_Gibraltar)
+        f.Add(UnaLibra_x_Euros_Gibraltar)
+    End Sub
+
     Protected Overrides Sub Nuevo()
         Call MyBase.Nuevo()
         ' The new record's defaults; the code is the one typed in the key editor.

@@ -4,7 +4,8 @@ Imports FormsBasicos
 Imports Xunit
 
 ' 048: the warehouses screen as the settings screens' maintenance button opens it (a zFormBase form
-' on 008's WarehouseLookup), against the SQL Server stand-in with db/TpvNet.sql.
+' on 008's WarehouseLookup) and the payment methods screen, against the SQL Server stand-in with
+' db/TpvNet.sql.
 Public Class FormsBasicosTests
 
     Public Sub New()
@@ -19,6 +20,7 @@ Public Class FormsBasicosTests
         Dim Ta As New zTableAdapter()
         Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Almacenes WHERE Codigo IN (0, 71)"))
         Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Almacenes (Codigo, Descripcion) VALUES (71, 'CENTRAL')"))
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM FormasDePago WHERE Codigo = 93"))
     End Sub
 
     ''' <summary>
@@ -42,13 +44,24 @@ Public Class FormsBasicosTests
         Return textos
     End Function
 
-    Private Shared Function Descripcion(codigo As Integer) As Object
+    Private Shared Function Leer(tabla As String, columnas As String, codigo As Integer) As DataRow
         Dim Dt As New DataTable
         Using Ta As New zTableAdapter
-            Ta.FillConParametros(Dt, "Descripcion", "Almacenes", "Codigo = @Codigo", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", codigo)}, "", True)
+            Ta.FillConParametros(Dt, columnas, tabla, "Codigo = @Codigo", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", codigo)}, "", True)
         End Using
-        Return If(Dt.Rows.Count = 0, Nothing, Dt.Rows(0)(0))
+        Return If(Dt.Rows.Count = 0, Nothing, Dt.Rows(0))
     End Function
+
+    Private Shared Function Descripcion(codigo As Integer) As Object
+        Dim Fila = Leer("Almacenes", "Descripcion", codigo)
+        Return If(Fila Is Nothing, Nothing, Fila(0))
+    End Function
+
+    Private Shared Sub Escribir(frm As Form, campo As String, valor As Object)
+        Dim Editor = frm.Controls.Find(campo, True).Single()
+        CallByName(Editor, "Value", CallType.Let, valor)
+        Editor.DataBindings("Value").WriteValue()
+    End Sub
 
     <Fact>
     Public Sub ElAlmacenAbiertoParaEditarSeGuardaConLaDescripcionNueva()
@@ -56,15 +69,35 @@ Public Class FormsBasicosTests
         frm.Show()
         Application.DoEvents()
         Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
-        Dim Editor = CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto)
-        Assert.Equal("CENTRAL", CStr(Editor.Value))
-        Editor.Value = "NORTE"
-        Editor.DataBindings("Value").WriteValue()
+        Assert.Equal("CENTRAL", CStr(CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto).Value))
+        Escribir(frm, "Descripcion", "NORTE")
 
         ' Saving asks for confirmation, once.
         Assert.Single(Pulsar(frm, "tsbGrabar"))
         frm.Close()
         Assert.Equal("NORTE", Descripcion(71))
+    End Sub
+
+    <Fact>
+    Public Sub LaFormaDePagoNuevaSeGuardaConSusValoresIniciales()
+        Dim frm As New FormasDePagoForm()
+        frm.Show()
+        Application.DoEvents()
+        Try
+            CType(frm.Controls.Find("Codigo", True).Single(), TellaNoEditorNumerico).Value = 93
+            Assert.Empty(Pulsar(frm, "tsbNuevo"))
+            Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
+            Escribir(frm, "Descripcion", "CHEQUE")
+            Assert.Single(Pulsar(frm, "tsbGrabar"))
+        Finally
+            frm.Close()
+        End Try
+        ' The new record starts as "Sin Especificar" (Tipo_FP 1) with no early-payment discount.
+        Dim Fila = Leer("FormasDePago", "Descripcion, Tipo_FP, Dto_Pronto_Pago", 93)
+        Assert.NotNull(Fila)
+        Assert.Equal("CHEQUE", Fila("Descripcion"))
+        Assert.Equal(1D, CDec(Fila("Tipo_FP")))
+        Assert.Equal(0D, CDec(Fila("Dto_Pronto_Pago")))
     End Sub
 
     <Fact>
