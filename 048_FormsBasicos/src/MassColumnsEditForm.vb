@@ -24,6 +24,8 @@ Public Class MassColumnsEditForm
     Dim _EditaEnlace As Boolean
     Dim miFoco As zClsFoco
     Dim fTeclado As zFormTeclado
+    ' The rows the value goes to, handed in by the mass-edit screen: its grid, all of them, their links.
+    Friend zClss, zClss_TodosConTodas, zClss_ArticulosEnlace As MassColumnsEditTarget
 #End Region
 
 #Region "Load"
