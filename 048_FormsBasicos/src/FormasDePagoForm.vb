@@ -1,4 +1,4 @@
-Imports CapaDatos.BDP_FormasDePago.FormasDePago
+﻿Imports CapaDatos.BDP_FormasDePago.FormasDePago
 Imports CapaDatos.BDP_FormasDePago
 Imports CapaDatos
 Imports CapaDatos_Gestion
@@ -28,13 +28,38 @@ Public Class FormasDePagoForm
         c.AddBs(FormasDePagoBinding)
     End Sub
 
-    Private Sub FormasDePagoForm_DataBase_Nuevo() Handles Me.DataBase_Nuevo
-        ' Needs a row at index 0 before this runs; an empty table throws.
+    Private Sub OrdenControles(ByVal f As zClsFoco) Handles Me.cfg_OrdenControles
+        ' The record's fields in the order the tabs show them; the code first, as the key.
+        f.Add(Codigo)
+        f.Add(Descripcion)
+        f.Add(Tipo_FP)
+        f.Add(Num_Vencimientos)
+        f.Add(Dias_Hasta_Primer_Vencimiento)
+        f.Add(Dias_Entre_Vencimientos)
+        f.Add(Dto_Pronto_Pago)
+        f.Add(Financiacion)
+        f.Add(Sumar_Importe_Aviso_Caja)
+        f.Add(Recibo_Bancario)
+        f.Add(EmitirVencimientos_SinRecibos)
+        f.Add(Transferencia_Bancaria)
+        f.Add(FormaPago_Destino)
+        f.Add(Pagos_No_Acumulables)
+        f.Add(Tipo_Pasarela)
+        f.Add(FP_SinCambio)
+        f.Add(Tipo_Pasarela_Web)
+        f.Add(NoAbrirCajon)
+        f.Add(Activar_Divisa_Gibraltar)
+        f.Add(UnaLibra_x_Euros_Gibraltar)
+    End Sub
+
+    Protected Overrides Sub Nuevo()
+        Call MyBase.Nuevo()
+        ' The new record's defaults; the code is the one typed in the key editor.
+        If ModoMantenimiento <> zModTipos.TipoModoMto.Edicion Then Exit Sub
         With FormasDePagoDataSet.FormasDePago(0)
-            .Codigo = 0
             .Descripcion = ""
             .Financiacion = 0
-            If gDtoProntoPago Then .Dto_Pronto_Pago = gImportePP Else .Dto_Pronto_Pago = 0
+            If CapaRecursos.ConstantesVGApp.gDtoProntoPago Then .Dto_Pronto_Pago = CapaRecursos.ConstantesVGApp.gImportePP Else .Dto_Pronto_Pago = 0
             .Dias_Entre_Vencimientos = 0
             .Dias_Hasta_Primer_Vencimiento = 0
             .Num_Vencimientos = 0
