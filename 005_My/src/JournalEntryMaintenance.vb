@@ -52,7 +52,8 @@ Public Class JournalEntryMaintenance
     ''' <summary>
     ''' The Control_PGC mark column of a kind of posted documents: TB bar tickets, TM table
     ''' tickets, FM table invoices, FA delivery-note invoices, FR rectifying invoices, Re
-    ''' remittances, Caja cash entries; "" for any other code.
+    ''' remittances, Caja cash entries, FC purchase invoices, Pagos purchase payments; "" for any
+    ''' other code.
     ''' </summary>
     Public Shared Function ColumnaControl(ByVal Clase As String) As String
         Select Case Clase.Trim.ToUpper
@@ -63,6 +64,8 @@ Public Class JournalEntryMaintenance
             Case "FR" : Return "Fac_Rec"
             Case "RE" : Return "Remesas_Hos"
             Case "CAJA" : Return "Caja"
+            Case "FC" : Return "Fac_Compras"
+            Case "PAGOS" : Return "Pagos_Compras"
         End Select
         Return ""
     End Function
@@ -101,19 +104,19 @@ Public Class JournalEntryMaintenance
 
     ''' <summary>
     ''' Marks in Control_PGC the day of a terminal as exported for each kind of Clases (codes as
-    ''' ColumnaControl, separated by "/").
+    ''' ColumnaControl, separated by "/"); purchases mark the day of their Serie (terminal 0).
     ''' </summary>
-    Public Shared Sub MarcarExportado(ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Clases As String)
+    Public Shared Sub MarcarExportado(ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Clases As String, Optional ByVal Serie As String = "")
         Dim Tabla As New DataTable
         Using Ta As New zTableAdapter
             Ta.FillConParametros(Tabla, "*", "Control_PGC", "Terminal = @Terminal AND Fecha = @Fecha AND Serie = @Serie",
-                                 New List(Of SqlParameter) From {New SqlParameter("@Terminal", Terminal), New SqlParameter("@Fecha", Fecha.Date), New SqlParameter("@Serie", "")}, "", True)
+                                 New List(Of SqlParameter) From {New SqlParameter("@Terminal", Terminal), New SqlParameter("@Fecha", Fecha.Date), New SqlParameter("@Serie", Serie)}, "", True)
             Dim Fila As DataRow
             If Tabla.Rows.Count = 0 Then
                 Fila = Tabla.NewRow
                 Fila("Terminal") = Terminal
                 Fila("Fecha") = Fecha.Date
-                Fila("Serie") = ""
+                Fila("Serie") = Serie
                 Tabla.Rows.Add(Fila)
             Else
                 Fila = Tabla.Rows(0)

@@ -251,7 +251,7 @@ Partial Public Class PurchaseTransferForm2
 
         ' Starts at 1 because index 0 is the sentinel, not a real payment date.
         For I = 1 To indiceControl
-            GuardarFecha_Pas_Excel(SeriesEditor.Text.Trim, ArrayFechasControl(I), "Pagos")
+            JournalEntryMaintenance.MarcarExportado(0, ArrayFechasControl(I), "Pagos", SeriesEditor.Text.Trim)
         Next
 
     End Sub
@@ -765,7 +765,7 @@ Partial Public Class PurchaseTransferForm2
         BWPAGOS.Write(encodingUTF8.GetBytes(NOMBREFICHEROPAGO))
 
         For I = 1 To indiceControl
-            GuardarFecha_Pas_Excel(SeriesEditor.Text.Trim, ArrayFechasControl(I), "FC")
+            JournalEntryMaintenance.MarcarExportado(0, ArrayFechasControl(I), "FC", SeriesEditor.Text.Trim)
         Next
 
         PARASYSTEM = ""
@@ -1023,6 +1023,79 @@ Partial Public Class PurchaseTransferForm2
         buf += fecha
         buf += Space(40)
         PARASYSTEM += buf + Chr(13) + Chr(10)
+    End Sub
+
+    ''' <summary>
+    ''' One journal line of the simple layout (NFAC False) in PARASYSTEM: date yyyyMMdd, account
+    ''' 12, concept 25, D (debit) or H (credit) and the amount right-aligned in 16 with a dot.
+    ''' </summary>
+    Private Sub EscribirDatPGC4(ByVal fecha As String, ByVal cuenta As String, ByVal concepto As String, ByVal debeHaber As String, ByVal importe As String)
+        If Not IsNumeric(importe) Then importe = "0"
+        PARASYSTEM += CDate(fecha).ToString("yyyyMMdd") & Campo(cuenta, 12) & Campo(concepto, 25) & Campo(debeHaber, 1) &
+            CDec(importe).ToString("0.00", Globalization.CultureInfo.InvariantCulture).PadLeft(16, " "c) & vbCrLf
+    End Sub
+
+    ''' <summary>
+    ''' The supplier account of the simple layout: the same record as EscribirDatPGC7, without rates.
+    ''' </summary>
+    Private Sub EscribirDatPGC5(ByVal cuenta As String, ByVal nombre As String, ByVal direccion As String, ByVal codigoPostal As String,
+                                ByVal poblacion As String, ByVal provincia As String, ByVal nif As String)
+        EscribirDatPGC7(cuenta, nombre, nif, direccion, poblacion, provincia, codigoPostal, "", "", "", False, True)
+    End Sub
+
+    ''' <summary>
+    ''' One account record in NOMBREFICHEROPAGO, fixed width: account 12, name 40, tax id 15,
+    ''' address 40, town 30, province 30, postal code 5, VAT and surcharge rates 5 each, reserved
+    ''' 10, then the flags VAT account and supplier (T/F).
+    ''' </summary>
+    Private Sub EscribirDatPGC7(ByVal cuenta As String, ByVal nombre As String, ByVal nif As String, ByVal direccion As String, ByVal poblacion As String,
+                                ByVal provincia As String, ByVal codigoPostal As String, ByVal porcentajeIva As String, ByVal porcentajeRecargo As String,
+                                ByVal reservado As String, ByVal esIva As Boolean, ByVal esProveedor As Boolean)
+        If Not IsNumeric(porcentajeIva) Then porcentajeIva = "0"
+        If Not IsNumeric(porcentajeRecargo) Then porcentajeRecargo = "0"
+        NOMBREFICHEROPAGO += Campo(cuenta, 12) & Campo(nombre, 40) & Campo(nif, 15) & Campo(direccion, 40) & Campo(poblacion, 30) &
+            Campo(provincia, 30) & Campo(codigoPostal, 5) &
+            CDec(porcentajeIva).ToString("0.00", Globalization.CultureInfo.InvariantCulture).PadLeft(5, " "c).Substring(0, 5) &
+            CDec(porcentajeRecargo).ToString("0.00", Globalization.CultureInfo.InvariantCulture).PadLeft(5, " "c).Substring(0, 5) &
+            Campo(reservado, 10) & If(esIva, "T", "F") & If(esProveedor, "T", "F") & vbCrLf
+    End Sub
+
+    Private Shared Function Campo(ByVal valor As String, ByVal ancho As Integer) As String
+        If valor Is Nothing Then valor = ""
+        Return valor.Trim.PadRight(ancho, " "c).Substring(0, ancho)
+    End Function
+
+    ''' <summary>
+    ''' A journal line in the records layout, with the entries.
+    ''' </summary>
+    Private Sub GrabarLineaAsiento(ByVal linea As EntryLine)
+        PARASYSTEM += linea.ToRecord()
+    End Sub
+
+    ''' <summary>
+    ''' An account in the records layout, with the accounts.
+    ''' </summary>
+    Private Sub GrabarCuenta(ByVal cuenta As EntrySummary)
+        NOMBREFICHEROPAGO += cuenta.ToRecord()
+    End Sub
+
+    ''' <summary>
+    ''' One line of the text report (NFAC False), kept in PARAWORD.
+    ''' </summary>
+    Private Sub EscribirAxquivoInforme(ByVal texto As String)
+        PARAWORD += texto & vbCrLf
+    End Sub
+
+    ''' <summary>
+    ''' Empties the per-invoice totals by VAT percentage (0 to 99) and the per-article split, so
+    ''' the next invoice starts from zero.
+    ''' </summary>
+    Private Sub LimpiarArraysTotalpasoCuentasArticulo()
+        ReDim D22(99), EE2(99), F22(99), AR2(99), II2(99), CI2(99)
+        ctasArticulo = Nothing
+        importesCtasArticulo = Nothing
+        ivasCtasArticulo = Nothing
+        indiceCtasArticulo = -1
     End Sub
 
     ''' <summary>
