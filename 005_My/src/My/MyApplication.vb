@@ -57,7 +57,6 @@ Namespace My
             End If
 
             CapaUtil.zClsAplicacion.InicializarVariables(Version, SubVersion, Revision, IdDatos, FechaCompilacion)
-            CapaUtil.zClsAplicacion.ObjetoConversion = New CapaDatosProcesos.TableConverter
 
             Dim Falta As String = CapaUtil.zClsAplicacion.Rutas.Inicializar_ConEmpresaYVersion
             If Falta <> "" Then Return Falta
