@@ -49,7 +49,7 @@ Partial Public Class SecondScreenManager
         Public Sub New(ByVal datosSegundaPantalla As DsSegundaPantalla,
                        ByVal picturePresentacion As PictureBox,
                        ByVal axReproductor As AxWMPLib.AxWindowsMediaPlayer,
-                       ByVal marquesinaTitular As LabelMarquesina)
+                       ByVal marquesinaTitular As Marquesina)
 
             Me.PictureBox = picturePresentacion
             Me.Marquesina = New Marquesina(Me.PictureBox, marquesinaTitular)
