@@ -29,6 +29,12 @@ namespace AxWMPLib
 
         public WMPLib.IWMPControls Ctlcontrols { get { return controls; } }
 
+        /// <summary>The player's own controls shown ("full", "none", ...), kept for the callers.</summary>
+        public string uiMode { get; set; } = "full";
+
+        /// <summary>Closes the current media: the player holds none after it.</summary>
+        public void close() { URL = ""; }
+
         /// <summary>The player's settings (volume), kept for the callers to read back.</summary>
         public WMPLib.IWMPSettings settings { get; } = new WMPLib.IWMPSettings();
 
