@@ -254,9 +254,9 @@ Partial Public Class OrderEntryForm
         ' Runs last, after the grids are bound and the entry fields are cleared.
         RefreshOrderList()
 
-        ' The button's visibility follows ModeFlags.Current.ShowExtraButton each time this method
+        ' The button's visibility follows the AppConfig.Current.ShowExtraButton option each time this method
         ' runs.
-        FocuslessButtonTwentySixth.Visible = ModeFlags.Current.ShowExtraButton
+        FocuslessButtonTwentySixth.Visible = AppConfig.Current.ShowExtraButton
 
     End Sub
 

@@ -80,6 +80,16 @@ Public Class AppConfig
                 Return Boolean.Parse(Valor)
             End Get
         End Property
+        ''' <summary>
+        ''' The quick orders screen shows its print button when this option is on.
+        ''' </summary>
+        Public Shared ReadOnly Property ShowExtraButton As Boolean
+            Get
+                Dim Valor As String = Texto("Current.ShowExtraButton")
+                If Valor Is Nothing Then Return False
+                Return Boolean.Parse(Valor)
+            End Get
+        End Property
     End Class
 
     Public Class Pickings

@@ -232,6 +232,8 @@ Partial Public Class OrderEntry
     Public ReadOnly Property OrderLines As DsComandas.Comandas_LineasDataTable
     Public ReadOnly Property HasPendingOrders As Boolean
     Public ReadOnly Property IsTakeaway As Boolean
+    Public ReadOnly Property EsCatering As Boolean
+    Public ReadOnly Property NombreCatering As String
     Public ReadOnly Property IsLocked As Boolean
     Public ReadOnly Property AllowsDiscount As Boolean
     Public ReadOnly Property IsCustomerLocked As Boolean
