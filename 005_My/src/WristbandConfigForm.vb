@@ -21,4 +21,20 @@ Public Class WristbandConfigForm
         Return
     End Sub
 
+    ''' <summary>
+    ''' Reads the reader settings into the given table, every terminal's row when the filter is
+    ''' empty (Config_PulserasProximidad holds one row per terminal).
+    ''' </summary>
+    Private Sub d_DatatableOrigen_ConTablasIniciada(ByVal tabla As DataTable, ByVal filtro As String)
+        Call New CapaUtil.zTableAdapter().Fill(tabla, "*", tabla.TableName, filtro)
+    End Sub
+
+    ''' <summary>
+    ''' Points ConfigBindingSource at the loaded table so every editor shows the rows just read.
+    ''' </summary>
+    Private Sub ConfigData(ByVal tabla As DataTable)
+        ConfigBindingSource.DataMember = tabla.TableName
+        ConfigBindingSource.ResetBindings(False)
+    End Sub
+
 End Class

@@ -241,6 +241,12 @@ Partial Public Class zContenedorPLUsBalanza
         End Set
     End Property
 
+    ''' <summary>
+    ''' Margen de los botones de opciones del contenedor, tal como lo fija el diseñador.
+    ''' </summary>
+    <System.ComponentModel.Category("Mireto")> _
+    Public Property MarginBotonesOpciones As Integer
+
     Private mMultipagina As Boolean
     ''' <summary>
     ''' Devuelve y establece si el contenedor tendrá una sóla pantalla de elementos o más de una con los 
