@@ -112,12 +112,12 @@ Partial Public Class SecondScreenManager
 #Region "Métodos privados"
 
         ''' <summary>
-        ''' Only rows with Activa = 1 enter the queue, in the order Select returns them. With none,
-        ''' MostrarSiguienteImagen finds the queue empty and shows nothing.
+        ''' Every slide of the second screen's settings enters the queue, in their Orden (the settings
+        ''' hold no active flag). With none, MostrarSiguienteImagen finds the queue empty and shows nothing.
         ''' </summary>
         Private Sub LlenarPresentacion()
-            'Leemos aquellos registros que cumplen la condición de estar activos.
-            Dim filasPresentacion = Me.DsDatosSegundaPantalla.SegundaPantallaPresentacion.Select("Activa = 1")
+            'Leemos los registros de la presentación en su orden.
+            Dim filasPresentacion = Me.DsDatosSegundaPantalla.SegundaPantallaPresentacion.Select("", "Orden")
 
             'Recorremos cada uno de esos registros, añadiéndolos a la cola de imágenes a mostrar.
             For Each current As DsSegundaPantalla.SegundaPantallaPresentacionRow In filasPresentacion
@@ -133,7 +133,7 @@ Partial Public Class SecondScreenManager
         ''' </summary>
         Private Sub MostrarSiguienteImagen()
 
-            ' Position used when a slide has no Posicion of its own.
+            ' Position used when a slide has no Orden of its own.
             Dim posicionStandBy = CapaUtil.ParametrosInformes.Instancia.PosicionImagenSegundaPantallaStandBy
             Dim totalImagenes = Me.QueueImagenesAMostrar.Count()
 
@@ -151,9 +151,9 @@ Partial Public Class SecondScreenManager
 
                     'La ubicación en la que se encontraba, podrá ser la primera de stand by o aquella que tenga marcado.  
                     posicionActual = If(
-                        siguienteSlide.IsPosicionNull,
+                        siguienteSlide.IsOrdenNull,
                         posicionStandBy,
-                        siguienteSlide.Posicion
+                        siguienteSlide.Orden
                     )
 
                     Me.EstablecerImagenesEnPosiciones(siguienteSlide, posicionActual)
@@ -181,10 +181,9 @@ Partial Public Class SecondScreenManager
             ByVal modoReproduccion As DsSegundaPantalla.SegundaPantallaPresentacionModoReproduccionEnum
             )
 
-            ' Intervalo is in milliseconds. 0 means "not set" and falls back to 3000 ms. A
-            ' negative value throws when assigned to Timer.Interval and ends in the caller's
-            ' Catch.
-            Dim milisegundos = slide.Intervalo
+            ' TiempoMostrado is in seconds. Not set or 0 falls back to 3000 ms. A negative value
+            ' throws when assigned to Timer.Interval and ends in the caller's Catch.
+            Dim milisegundos = If(slide.IsTiempoMostradoNull, 0, CInt(slide.TiempoMostrado * 1000))
             Dim existeTiempoMuestraDefinida = milisegundos <> 0
 
             'Definimos el tiempo que esta imagen se tiene que mostrar
@@ -259,14 +258,14 @@ Partial Public Class SecondScreenManager
         End Sub
 
         ''' <summary>
-        ''' The filter compares the Id column to slide.Id as a quoted string. Each matching row is
+        ''' The filter compares the Id column to slide.Linea as a quoted string. Each matching row is
         ''' drawn in its own position.
         ''' </summary>
         Private Sub EstablecerImagenesEnPosiciones(ByVal slide As DsSegundaPantalla.SegundaPantallaPresentacionRow, ByVal posicionActual As Integer)
 
             'Si el slide que se está tratando tiene definidas imágenes para las posiciones restantes, las inserta
             Dim filasImagenesPosicion = Me.DsDatosSegundaPantalla.SegundaPantallaPresentacionImagenesPosicion.Select(
-                Me.DsDatosSegundaPantalla.SegundaPantallaPresentacionImagenesPosicion.IdColumn.ColumnName & " = '" & slide.Id & "'"
+                Me.DsDatosSegundaPantalla.SegundaPantallaPresentacionImagenesPosicion.IdColumn.ColumnName & " = '" & slide.Linea & "'"
             )
 
             'Inicialmente, escribimos las imágenes que corresponden a posiciones distintas que tengan 
@@ -284,14 +283,14 @@ Partial Public Class SecondScreenManager
         Private Function EstablecerModoReproduccionSlide(ByVal slide As DsSegundaPantalla.SegundaPantallaPresentacionRow) As DsSegundaPantalla.SegundaPantallaPresentacionModoReproduccionEnum
 
             Dim modoReproduccionImagen = DsSegundaPantalla.SegundaPantallaPresentacionModoReproduccionEnum.Imagen
-            Dim modoReproduccion = slide.ModoReproduccion
+            Dim modoReproduccion = CType(slide.TipoElemento, DsSegundaPantalla.SegundaPantallaPresentacionModoReproduccionEnum)
 
             'Si el slide tiene definido que se debe de reproducir secuencialmente, cambiamos el modo reproducción
             Dim isSecuencial = EsModoReproduccion(modoReproduccion,
                                                   DsSegundaPantalla.SegundaPantallaPresentacionModoReproduccionEnum.Secuencial)
 
             modoReproduccion = If(
-                isSecuencial Or slide.IsModoReproduccionNull,
+                isSecuencial Or slide.IsTipoElementoNull,
                 modoReproduccionImagen,
                 modoReproduccion
             )
@@ -374,11 +373,11 @@ Partial Public Class SecondScreenManager
 
                 'Mostraba un slide normal, por lo que la imagen que ha de mostrar
                 'es en la que ha definido su ubicación.
-                Dim slide = Me.DsDatosSegundaPantalla.SegundaPantallaPresentacion.FindById(idImagen)
+                Dim slide = CType(Me.DsDatosSegundaPantalla.SegundaPantallaPresentacion.Select("Linea = " & idImagen).FirstOrDefault(), DsSegundaPantalla.SegundaPantallaPresentacionRow)
 
                 'Si tenía alguna imagen, la mostramos.
                 If Not slide Is Nothing Then
-                    posicionActual = slide.Posicion
+                    posicionActual = slide.Orden
                     Dim imagen = Me.PrepararImagen(slide)
 
                     Me.CambiarImagenPictureBox(imagen, posicionActual)
@@ -421,6 +420,77 @@ Partial Public Class SecondScreenManager
             End If
 
         End Sub
+
+        ''' <summary>
+        ''' Shows the slide's image in the player's PictureBox and tags it "Linea_Orden", the form
+        ''' CambiarVisibilidadImagen reads back to find the slide again.
+        ''' </summary>
+        Private Sub Mostrar(ByVal slide As DsSegundaPantalla.SegundaPantallaPresentacionRow)
+            Dim posicion = If(slide.IsOrdenNull, 0, CInt(slide.Orden))
+
+            Me.CambiarImagenPictureBox(Me.PrepararImagen(slide), posicion)
+            Me.PictureBox.Tag = slide.Linea & "_" & posicion
+        End Sub
+
+        ''' <summary>
+        ''' The slide's file as an image, turned by its Orientacion (0, 90, 180 or 270 degrees as the
+        ''' settings grid offers them). Nothing when the file is missing. The file is read into a copy
+        ''' so it stays free to be replaced from the settings screen.
+        ''' </summary>
+        Private Function PrepararImagen(ByVal slide As DsSegundaPantalla.SegundaPantallaPresentacionRow) As Image
+            Dim ruta = PresentationPlayer.devolverRutaImagen(slide)
+            If ruta = "" OrElse Not IO.File.Exists(ruta) Then Return Nothing
+
+            Dim imagen As Image
+            Using original = Image.FromFile(ruta)
+                imagen = New Bitmap(original)
+            End Using
+
+            Select Case If(slide.IsNull(slide.Table.Columns("Orientacion")), 0, slide.Orientacion)
+                Case 1
+                    imagen.RotateFlip(RotateFlipType.Rotate90FlipNone)
+                Case 2
+                    imagen.RotateFlip(RotateFlipType.Rotate180FlipNone)
+                Case 3
+                    imagen.RotateFlip(RotateFlipType.Rotate270FlipNone)
+            End Select
+
+            Return imagen
+        End Function
+
+        ''' <summary>
+        ''' Puts the image in the player's one PictureBox (Nothing clears it) and releases the image it
+        ''' replaces. The position only names the slot: the tag set by Mostrar carries it.
+        ''' </summary>
+        Private Sub CambiarImagenPictureBox(ByVal imagen As Image, ByVal posicion As Integer)
+            Dim anterior = Me.PictureBox.Image
+
+            Me.PictureBox.Image = imagen
+
+            If Not anterior Is Nothing AndAlso Not anterior Is imagen Then anterior.Dispose()
+        End Sub
+
+        ''' <summary>
+        ''' The slide's file path (Ruta), or "" when it has none.
+        ''' </summary>
+        Private Shared Function devolverRutaImagen(ByVal slide As DsSegundaPantalla.SegundaPantallaPresentacionRow) As String
+            Return If(slide.IsNull(slide.Table.Columns("Ruta")), "", slide.Ruta)
+        End Function
+
+        ''' <summary>
+        ''' How long a video slide plays before the next one: its TiempoMostrado in milliseconds, or the
+        ''' same 3000 ms an image without a time gets.
+        ''' </summary>
+        Private Function devolverMilisegundosParaFinalizarSiguienteImagen(ByVal slide As DsSegundaPantalla.SegundaPantallaPresentacionRow) As Integer
+            Dim milisegundos = If(slide.IsTiempoMostradoNull, 0, CInt(slide.TiempoMostrado * 1000))
+
+            Return If(milisegundos <> 0, milisegundos, 3000)
+        End Function
+
+        Private Shared Function EsModoReproduccion(ByVal modo As DsSegundaPantalla.SegundaPantallaPresentacionModoReproduccionEnum,
+                                                   ByVal modoBuscado As DsSegundaPantalla.SegundaPantallaPresentacionModoReproduccionEnum) As Boolean
+            Return modo = modoBuscado
+        End Function
 
 #End Region
 

@@ -14,6 +14,17 @@ Partial Public Class DsSegundaPantalla
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
+    ''' <summary>
+    ''' How a presentation slide plays: SegundaPantallaPresentacion.TipoElemento holds 0 (Imagen) or 1
+    ''' (Video), as the second screen settings grid stores them; Secuencial is never stored and the
+    ''' presentation player shows it as an image.
+    ''' </summary>
+    Public Enum SegundaPantallaPresentacionModoReproduccionEnum
+        Imagen = 0
+        Video = 1
+        Secuencial = 2
+    End Enum
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -743,6 +754,31 @@ Partial Public Class DsSegundaPantalla
                 Me(Me.tableSegundaPantallaPresentacion.OrientacionColumn) = value
             End Set
         End Property
+
+        Public Property TiempoMostrado() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableSegundaPantallaPresentacion.TiempoMostradoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TiempoMostrado' in table 'SegundaPantallaPresentacion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSegundaPantallaPresentacion.TiempoMostradoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsOrdenNull() As Boolean
+            Return Me.IsNull(Me.tableSegundaPantallaPresentacion.OrdenColumn)
+        End Function
+
+        Public Function IsTipoElementoNull() As Boolean
+            Return Me.IsNull(Me.tableSegundaPantallaPresentacion.TipoElementoColumn)
+        End Function
+
+        Public Function IsTiempoMostradoNull() As Boolean
+            Return Me.IsNull(Me.tableSegundaPantallaPresentacion.TiempoMostradoColumn)
+        End Function
     End Class
 
     Public Class SegundaPantallaPresentacionRowChangeEvent
