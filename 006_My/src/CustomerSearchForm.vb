@@ -308,6 +308,23 @@ Public Class CustomerSearchForm
         lista.Items.AddRange(lineas)
     End Sub
 
+    ''' <summary>
+    ''' The checked phone as the dialog shows it: its digits in groups of three, an international
+    ''' number keeping its + in front. The terminal's settings hold no phone format of their own, so
+    ''' every terminal shows the same grouping.
+    ''' </summary>
+    Private Function AplicarFormato(ByVal telefono As String, ByVal terminal As CapaDatos.DsParametrosTpv.ParametrosDelTerminalRow) As String
+        Dim prefijo = If(telefono.StartsWith("+"), "+", "")
+        Dim digitos = telefono.Substring(prefijo.Length)
+        Dim grupos As New List(Of String)
+
+        For i = 0 To digitos.Length - 1 Step 3
+            grupos.Add(digitos.Substring(i, Math.Min(3, digitos.Length - i)))
+        Next
+
+        Return prefijo & String.Join(" ", grupos)
+    End Function
+
 #Region "HandleEvents"
 
     Private Sub HandlerFormKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown

@@ -28,6 +28,10 @@ Public Class Cliente
     ''' </summary>
     Public Property NombreCliente As String
     ''' <summary>
+    ''' Teléfono del cliente, Nothing si no lo tiene
+    ''' </summary>
+    Public Property Phone As String
+    ''' <summary>
     ''' Saldo de puntos si el cliente tuviera
     ''' </summary>
     Public Property SaldoPuntos As Integer
