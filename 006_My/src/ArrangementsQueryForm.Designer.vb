@@ -53,6 +53,7 @@ Partial Class ArrangementsQueryForm
         Me.ExitButton = New CapaUtil.TellaNoBotonSinFoco
         Me.MainPanel = New System.Windows.Forms.Panel
         Me.Grid = New CapaUtil.TellaNoGrid
+        Me.TellaNoBotones1 = New TellaNoBotones
         Me.GridBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DsArreglos = New CapaDatos.DsArreglos
         Me.DownButton = New CapaUtil.TellaNoBotonSinFoco
@@ -331,10 +332,18 @@ Partial Class ArrangementsQueryForm
         Me.FilterPanel.Controls.Add(Me.StartDateLabel)
         Me.FilterPanel.Controls.Add(Me.StartDateCaption)
         Me.FilterPanel.Controls.Add(Me.LoadButton)
+        Me.FilterPanel.Controls.Add(Me.TellaNoBotones1)
         Me.FilterPanel.Location = New System.Drawing.Point(13, 12)
         Me.FilterPanel.Name = "Panel7"
         Me.FilterPanel.Size = New System.Drawing.Size(872, 54)
         Me.FilterPanel.TabIndex = 71
+        '
+        'TellaNoBotones1
+        '
+        Me.TellaNoBotones1.Location = New System.Drawing.Point(590, 12)
+        Me.TellaNoBotones1.Name = "TellaNoBotones1"
+        Me.TellaNoBotones1.Size = New System.Drawing.Size(105, 32)
+        Me.TellaNoBotones1.TabIndex = 69
         '
         'EndDateButton
         '
@@ -470,4 +479,5 @@ Partial Class ArrangementsQueryForm
     Friend WithEvents GridBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DsArreglos As CapaDatos.DsArreglos
     Friend WithEvents Grid As CapaUtil.TellaNoGrid
+    Friend WithEvents TellaNoBotones1 As TellaNoBotones
 End Class

@@ -127,6 +127,14 @@ Public Class ArrangementsQueryForm
         'Error en el Rango de Fechas: Recuerde que la Fecha Inicial debe ser menor o igual a la Fecha Final.
     End Sub
 
+    ''' <summary>
+    ''' The state pad offers the two states the grid tints, 0 and 1; 0 is the starting choice.
+    ''' </summary>
+    Private Sub ArrangementsQueryForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TellaNoBotones1.AgregarBoton(TiposDeBoton.E, "0", "0")
+        TellaNoBotones1.AgregarBoton(TiposDeBoton.E, "1", "1")
+    End Sub
+
     Private Sub FormTPVArreglosModificar_FormActivado() Handles Me.Activated
 
     End Sub
