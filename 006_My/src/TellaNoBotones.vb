@@ -41,9 +41,8 @@ Public Class TellaNoBotones
     ''' The group's chosen value, "" while the group has no buttons.
     ''' </summary>
     Public Function ObtenerSeleccion(ByVal tipo As TiposDeBoton) As String
-        Dim valor As String = ""
-        Seleccion.TryGetValue(tipo, valor)
-        Return valor
+        Dim valor As String = Nothing
+        Return If(Seleccion.TryGetValue(tipo, valor), valor, "")
     End Function
 
 End Class
