@@ -223,7 +223,7 @@ Public Class CustomerSearchForm
         _cliente = clienteActual
 
         Dim infoCliente = InfoBasicaCliente(clienteActual)
-        _Recursos.Instanciar()
+        My.Resources.Resources.Manager.GetResourceSet(Globalization.CultureInfo.CurrentUICulture, True, True)
         MuestraScroll(CustomerDataListBox, infoCliente.ToArray)
 
 

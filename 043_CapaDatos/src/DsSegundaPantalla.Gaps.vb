@@ -49,6 +49,17 @@ Partial Public Class DsSegundaPantalla
         End Get
     End Property
 
+    ''' <summary>
+    ''' Images a slide shows in the screen's other positions, by the slide's line (Id). No database
+    ''' table holds them, so it stays empty and the player shows only the slide itself.
+    ''' </summary>
+    Public ReadOnly SegundaPantallaPresentacionImagenesPosicion As New SegundaPantallaPresentacionImagenesPosicionDataTable
+
+    Public Class SegundaPantallaPresentacionImagenesPosicionDataTable
+        Inherits Global.System.Data.DataTable
+        Public ReadOnly IdColumn As Global.System.Data.DataColumn = Columns.Add("Id", GetType(Decimal))
+    End Class
+
     Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
         Get
             Return Me._schemaSerializationMode

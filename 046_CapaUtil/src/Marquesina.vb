@@ -47,6 +47,17 @@ Public Class Marquesina
         mColaCircular = New Queue(Of String)
         Me.MinimumSize = New Size(100, 10)
     End Sub
+    ''' <summary>
+    ''' A marquee placed at the foot of a container, with the look of a model marquee.
+    ''' </summary>
+    Public Sub New(ByVal pContenedor As Control, ByVal pModelo As Marquesina)
+        Me.New()
+        If pModelo IsNot Nothing Then
+            Font = pModelo.Font : ForeColor = pModelo.ForeColor : BackColor = pModelo.BackColor
+        End If
+        Dock = DockStyle.Bottom
+        pContenedor.Controls.Add(Me)
+    End Sub
     Public Sub Iniciar()
         mIniciado = True
         Invalidate()
