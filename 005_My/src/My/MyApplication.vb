@@ -35,7 +35,7 @@ Namespace My
 
         ''' <summary>
         ''' What the program's classes expect before the first screen, as 058's data layer starts the
-        ''' kitchen: the language, the paths, the version, 008's table converter, the company's paths,
+        ''' kitchen: the language, the paths, the version, the company's paths,
         ''' the searches' default selector, then the connection to the server, login and database of
         ''' the TpvNetConnectionString setting (this machine by default), without WCF. A failure is
         ''' told and the run ends.
@@ -57,7 +57,6 @@ Namespace My
             End If
 
             CapaUtil.zClsAplicacion.InicializarVariables(Version, SubVersion, Revision, IdDatos, FechaCompilacion)
-            CapaUtil.zClsAplicacion.ObjetoConversion = New CapaDatosProcesos.TableConverter
 
             Dim Falta As String = CapaUtil.zClsAplicacion.Rutas.Inicializar_ConEmpresaYVersion
             If Falta <> "" Then Return Falta
