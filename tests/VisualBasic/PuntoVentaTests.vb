@@ -47,4 +47,56 @@ Public Class PuntoVentaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaVentaDeDosArticulosSeCobraEnEfectivoConCambioYUnaFormaDePagoAjenaSeRechaza()
+        Const Terminal As Integer = 59
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        For Each s In {"DELETE FROM Articulos WHERE Codigo IN (5901, 5902)", "DELETE FROM FormasDePago WHERE Codigo = 1", $"DELETE FROM Terminales WHERE Codigo = '{Terminal}'",
+                       "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (5901, 'CAFE', 1.2)", "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (5902, 'BOCADILLO', 4.35)",
+                       "INSERT INTO FormasDePago (Codigo, Descripcion, Tipo_FP, FormaPago_Destino, Tipo_Pasarela, FP_SinCambio, NoAbrirCajon, Sumar_Importe_Aviso_Caja, Pagos_No_Acumulables, Recibo_Bancario, EmitirVencimientos_SinRecibos, Activar_Divisa_Gibraltar, UnaLibra_x_Euros_Gibraltar, Tipo_Pasarela_Web) VALUES (1, 'EFECTIVO', 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)",
+                       $"INSERT INTO Terminales (Codigo, Descripcion, Forma_Pago1) VALUES ('{Terminal}', 'CAJA', '1')"}
+            Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
+        Next
+
+        ' The order: two coffees and a sandwich at the articles' prices (VAT 10% included).
+        Dim Articulos As New DataTable
+        Ta.FillConParametros(Articulos, "Codigo, PVP1", "Articulos", "Codigo IN (5901, 5902)", New List(Of SqlClient.SqlParameter))
+        Dim Pedido As New CapaDatosProcesos.Order2(True, False, False, False, False, False, False, False, True)
+        Pedido.mqf()
+        Pedido.Cabecera.Terminal = Terminal
+        Pedido.Cabecera.IVA_Incluido = True
+        For Each a As DataRow In Articulos.Select("", "Codigo")
+            Dim L = CType(Pedido.Lin(CapaDatosProcesos.Order2.Tabla.Lineas).NewRow, CapaDatos.DsComandas.Comandas_LineasRow)
+            L.Terminal = Terminal
+            L.Linea = CDec(a("Codigo")) - 5900
+            CapaDatosProcesos.Order2.InitializeLineRow(L)
+            L.PLU = CDec(a("Codigo"))
+            L.Unidades = If(L.PLU = 5901, 2, 1)
+            L.Precio = CDec(a("PVP1"))
+            L.Codigo_IVA = 2
+            L.IVA = 10
+            Pedido.RegisterLine(L)
+        Next
+        Assert.Equal(6.75D, Pedido.Cabecera.Total_Con_Propina)
+
+        Dim Caja As New CapaDatosProcesos.PosTerminalConfig(Terminal, Date.Today, Terminal, True)
+        Dim Cobro As New CapaDatosProcesos.PaymentDistributor(New CapaDatosProcesos.PaymentRequest With {.Order = Pedido, .Total = Pedido.Cabecera.Total_Con_Propina, .Balance = Pedido.PaidAmount,
+            ._ticket = Caja, ._session = New CapaDatosProcesos.TerminalSeriesCatalog(Terminal),
+            .PaymentMethods = Caja.rlf(New CapaDatosProcesos.ReportTotals.ReportTotalsDetail With {._isPrinted = True})})
+
+        ' A payment method the till doesn't have is refused with its message, and nothing is paid.
+        Dim Ajena = Cobro.CalculatePayments(7, 5D).Single()
+        Assert.False(Ajena.IsPaid)
+        Assert.Equal(Traducs.Traducs.Traduc(22126), Ajena.Code)
+        Assert.Equal(6.75D, Cobro.ImportePendiente())
+
+        ' 10 handed over in cash: 6.75 paid, 3.25 change.
+        Dim Efectivo = Cobro.CalculatePayments(1, 10D).Single()
+        Assert.True(Efectivo.IsPaid, Efectivo.Code)
+        Assert.Equal(3.25D, Efectivo.Change)
+        Assert.True(Cobro.ConfirmarPagos())
+        Assert.Equal(6.75D, Pedido.PaidAmount)
+    End Sub
+
 End Class
