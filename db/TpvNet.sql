@@ -8236,6 +8236,20 @@ CREATE TABLE [dbo].[TarjetasPrepago_Movimientos] (
 )
 GO
 
+-- The table QR label lines kept when they are printed (022 JalsavelndaLabelsForm): room, table, labels,
+-- the descriptions printed and the self-ordering address of the QR code.
+CREATE TABLE [dbo].[TblParaEtiJalsaVelnda] (
+    [Id] int IDENTITY(1,1) NOT NULL,
+    [Salon] decimal(3, 0) NULL,
+    [Mesa] decimal(5, 0) NULL,
+    [NumEti] decimal(5, 0) NULL,
+    [SalonDescripcion] varchar(255) NULL,
+    [MesaDescripcion] varchar(255) NULL,
+    [URLComanda] varchar(1000) NULL,
+    CONSTRAINT [PK_TblParaEtiJalsaVelnda] PRIMARY KEY ([Id])
+)
+GO
+
 CREATE TABLE [dbo].[Terminales] (
     [Codigo] nvarchar(255) NULL,
     [Descripcion] nvarchar(255) NULL,
@@ -10770,6 +10784,16 @@ GO
 
 -- Size and colour stock per warehouse with the article's limits, family, department and barcode,
 -- read by the TyC replenishment listing (StockSummaryBuilder.BuildReplenishmentTable).
+-- The self-ordering profiles with the address their table QR codes lead to (022 JalsavelndaLabelsForm):
+-- the profile's web server IP and port, its terminal and that terminal's premises.
+CREATE VIEW [dbo].[VistaJalsavelndaInfoURL] AS
+SELECT C.Perfil, C.Descripcion, C.IP_Entrada AS Ip, C.Puerto_Servidor_Web AS Puerto, C.Terminal_Asociado AS Terminal,
+    L.Codigo AS Local, L.Identificacion_Local_Jalsavelnda
+FROM Config_Jalsavelnda C
+    LEFT OUTER JOIN Terminales T ON T.Codigo = C.Terminal_Asociado
+    LEFT OUTER JOIN Locales L ON L.Codigo = T.Codigo_Local
+GO
+
 CREATE VIEW [dbo].[VistaReposicionTyC] AS
 SELECT Articulos_TyC_Stock.Almacen, Articulos_TyC_Stock.Articulo, Articulos.Descripcion,
     Articulos_TyC_Stock.D1, Articulos_TyC_Stock.D2, Articulos_TyC_Stock.D3,

@@ -482,4 +482,62 @@ Partial Public Class DsTyC
         End Property
     End Class
 
+    ' The manual TyC labels screen's grid (022 ManualLabelSelectionForm): article code, description and units.
+    Private tableEtiquetasManualTYCAux As EtiquetasManualTYCAuxDataTable
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property EtiquetasManualTYCAux() As EtiquetasManualTYCAuxDataTable
+        Get
+            Return Me.tableEtiquetasManualTYCAux
+        End Get
+    End Property
+
+    Partial Public Class EtiquetasManualTYCAuxDataTable
+        Inherits Global.System.Data.TypedTableBase(Of EtiquetasManualTYCAuxRow)
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "EtiquetasManualTYCAux"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As EtiquetasManualTYCAuxDataTable = CType(MyBase.Clone,EtiquetasManualTYCAuxDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New EtiquetasManualTYCAuxDataTable()
+        End Function
+
+        Friend Sub InitVars()
+        End Sub
+
+        Private Sub InitClass()
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Codigo", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Uds", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New EtiquetasManualTYCAuxRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(EtiquetasManualTYCAuxRow)
+        End Function
+    End Class
+
+    Partial Public Class EtiquetasManualTYCAuxRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+
 End Class

@@ -101,6 +101,10 @@ Partial Public Class DsTyC
             End If
         End If
         Me.relationDTD1_D2_DTD2_D3 = Me.Relations("DTD1_D2_DTD2_D3")
+        Me.tableEtiquetasManualTYCAux = CType(MyBase.Tables("EtiquetasManualTYCAux"),EtiquetasManualTYCAuxDataTable)
+        If (initTable = true) AndAlso (Not (Me.tableEtiquetasManualTYCAux) Is Nothing) Then
+            Me.tableEtiquetasManualTYCAux.InitVars
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -119,6 +123,8 @@ Partial Public Class DsTyC
         MyBase.Tables.Add(Me.tableDTD2_D3)
         Me.relationDTD1_D2_DTD2_D3 = New Global.System.Data.DataRelation("DTD1_D2_DTD2_D3", New Global.System.Data.DataColumn() {Me.tableDTD1_D2.D2Column}, New Global.System.Data.DataColumn() {Me.tableDTD2_D3.D2Column}, false)
         Me.Relations.Add(Me.relationDTD1_D2_DTD2_D3)
+        Me.tableEtiquetasManualTYCAux = New EtiquetasManualTYCAuxDataTable()
+        MyBase.Tables.Add(Me.tableEtiquetasManualTYCAux)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)

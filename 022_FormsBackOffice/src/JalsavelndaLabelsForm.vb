@@ -27,7 +27,7 @@ Public Class JalsavelndaLabelsForm
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
 
-        zfoco = New zClsFoco(Me)
+        zfoco = New zClsFoco
 
     End Sub
 
@@ -67,7 +67,7 @@ Public Class JalsavelndaLabelsForm
         ' never offered in the combo.
         Me.LabelDesignBindingSource.RemoveAt(0)
 
-        CapaDatos.UtilDatos.CargarSalonesMesasEnMemoria(Me.RoomsDataSet.Salones, Me.RoomsDataSet.Mesas)
+        CapaDatos.UtilDatos.CargarSalonesMesasEnMemoria(Me.RoomsDataSet.Salones)
     End Sub
 
     Private Sub CargarComboConfiguracionesJalsavelnda()
@@ -159,7 +159,7 @@ Public Class JalsavelndaLabelsForm
                 xRow.SituacionDescripcion = CapaDatos.UtilDatos.SituacionNombreSalon(xRow.Situacion)
                 xRow.MesaDescripcion = CapaDatos.UtilDatos.ObtenerDescripcionMesaPersonalizadoJalsavelnda(xRow.Salon, xNumMesa)
 
-                xDescripcionMesa = CapaDatos.UtilDatos.ObtenerIdMesaPersonalizadoJalsavelnda(xRow.Salon, xRow.Mesa)
+                xIdMesaCod = CapaDatos.UtilDatos.ObtenerIdMesaPersonalizadoJalsavelnda(xRow.Salon, xRow.Mesa)
 
                 '// Asignamos la IP, Puerto y identificador de local de la jalsavelnda seleccionada,
                 '// porque se añadirá a la URL del QR
@@ -175,7 +175,7 @@ Public Class JalsavelndaLabelsForm
 
 
             '// Generaremos los QR por cada mesa con el enlace y montaremos la ruta de cada imagen
-            FicherosQR = UtilDatos.GenerarFicherosQRdeMesasJalsavelnda(xFolderXMLVistasInformes, LabelDataSet, xIdConfigInfoURL)
+            FicherosQR = CapaDatos.UtilDatos.GenerarFicherosQRdeMesasJalsavelnda(xFolderXMLVistasInformes, LabelDataSet, xIdConfigInfoURL)
 
             ' The transaction is opened only after the QR files exist, so generating them is not
             ' part of it. TransaccionOK is reached only after the insert succeeds and the labels
@@ -206,7 +206,7 @@ Public Class JalsavelndaLabelsForm
 
             ' xProcesadas is the count reported by the insert step. It stays 0 when the grid has
             ' no lines.
-            UtilDatos.ImprimirEtiquetasJalsaVelndaQR(Me.LabelDataSet, xProcesadas, 0, xFicheroPlantilla, FicherosQR)
+            CapaDatos.UtilDatos.ImprimirEtiquetasJalsaVelndaQR(Me.LabelDataSet, xProcesadas, 0, xFicheroPlantilla, FicherosQR)
 
 
             '// Si todo ha ido bien confirmamos transacción
@@ -215,7 +215,7 @@ Public Class JalsavelndaLabelsForm
             MsgBox("Emisión de etiquetas finalizada", MsgBoxStyle.Information, "Atención")
 
             '// Llamamos a vaciar el directorio para eliminar los temporales
-            UtilDatos.VaciarDirectorio(xFolderXMLVistasInformes)
+            CapaDatos.UtilDatos.VaciarDirectorio(xFolderXMLVistasInformes)
         End Using
 
         Me.EmitLabelsButton.Enabled = True
@@ -225,7 +225,7 @@ Public Class JalsavelndaLabelsForm
     Private Sub BuscarSalon_Click(sender As Object, e As EventArgs) Handles RoomSearchButton.Click
         Dim xNumMesa As Integer
 
-        If Me.CodeEditor.NumericBox.Value Is Nothing Then
+        If Me.CodeEditor.Value Is Nothing Then
             MsgBox("Debe indicar el nombre del salón", MsgBoxStyle.Exclamation, "Atención")
             Exit Sub
         End If
@@ -233,14 +233,16 @@ Public Class JalsavelndaLabelsForm
 
         ' The value holds the room code, which is looked up in Salones.Codigo. Its Descripcion is
         ' shown in RoomLinkedLabel.
-        xNumMesa = CInt(Me.CodeEditor.NumericBox.Value)
+        xNumMesa = CInt(Me.CodeEditor.Value)
 
         Me.RoomLinkedLabel.Cfg02_TablaLectura = "Salones"
         Me.RoomLinkedLabel.Cfg03_ColumnaLectura = "Codigo"
         Me.RoomLinkedLabel.Cfg04_ColumnaMostrar = "Descripcion"
 
-        ' When the lookup returns False, focus moves to the start table editor.
-        If CapaUtil.UtilUI.ZBuscarDatosEnLabel_ActualizarControles(Me.RoomLinkedLabel, xNumMesa) = False Then
+        ' When the room is found, focus moves to the start table editor.
+        If Me.RoomLinkedLabel.Cfg01_ControlEnlace Is Nothing Then Me.RoomLinkedLabel.Cfg01_ControlEnlace = Me.CodeEditor
+        Me.RoomLinkedLabel.RealizarLectura()
+        If Me.RoomLinkedLabel.Text <> "" Then
             Me.StartTableEditor.Focus()
         End If
     End Sub
@@ -252,19 +254,19 @@ Public Class JalsavelndaLabelsForm
         Dim xNumMesaInicial As Integer
         Dim xDescripMesa, xIdMesaCod As String
 
-        If Me.CodeEditor.NumericBox.Value Is Nothing Then
+        If Me.CodeEditor.Value Is Nothing Then
             MsgBox("Debe indicar el nombre del salón", MsgBoxStyle.Exclamation, "Atención")
             Exit Sub
         End If
 
-        xCodigoSalon = CInt(Me.CodeEditor.NumericBox.Value)
+        xCodigoSalon = CInt(Me.CodeEditor.Value)
 
-        If Me.StartTableEditor.NumericBox.Value Is Nothing Then
+        If Me.StartTableEditor.Value Is Nothing Then
             MsgBox("Debe indicar el número de la primera mesa", MsgBoxStyle.Exclamation, "Atención")
             Exit Sub
         End If
 
-        xNumMesaInicial = CInt(Me.StartTableEditor.NumericBox.Value)
+        xNumMesaInicial = CInt(Me.StartTableEditor.Value)
 
         '// Obtenemos primero el código de la mesa
         xCodMesaInicial = RecuperarMesaCodigo(xCodigoSalon, xNumMesaInicial)
@@ -298,26 +300,26 @@ Public Class JalsavelndaLabelsForm
         Dim ContMesas As Integer
         Dim xDescripMesa, xIdMesaCod As String
 
-        If Me.CodeEditor.NumericBox.Value Is Nothing Then
+        If Me.CodeEditor.Value Is Nothing Then
             MsgBox("Debe indicar el nombre del salón", MsgBoxStyle.Exclamation, "Atención")
             Exit Sub
         End If
 
-        xCodigoSalon = CInt(Me.CodeEditor.NumericBox.Value)
+        xCodigoSalon = CInt(Me.CodeEditor.Value)
 
-        If Me.StartTableEditor.NumericBox.Value Is Nothing Then
+        If Me.StartTableEditor.Value Is Nothing Then
             MsgBox("Debe indicar el número de la primera mesa", MsgBoxStyle.Exclamation, "Atención")
             Exit Sub
         End If
 
-        xNumMesaInicial = CInt(Me.StartTableEditor.NumericBox.Value)
+        xNumMesaInicial = CInt(Me.StartTableEditor.Value)
 
         ' A blank end table makes the range a single table.
-        If Me.EndTableEditor.NumericBox.Value Is Nothing Then
+        If Me.EndTableEditor.Value Is Nothing Then
             '// Si la mesa final está en blanco, tomamos la inicial como fin
-            xNumMesaFinal = CInt(Me.StartTableEditor.NumericBox.Value)
+            xNumMesaFinal = CInt(Me.StartTableEditor.Value)
         Else
-            xNumMesaFinal = CInt(Me.EndTableEditor.NumericBox.Value)
+            xNumMesaFinal = CInt(Me.EndTableEditor.Value)
         End If
 
         '// Obtenemos primero el código de la mesa
@@ -336,11 +338,11 @@ Public Class JalsavelndaLabelsForm
 
         ' A blank count means one label per table. Zero is accepted by the editor's MinValue and
         ' gives a line with 0 labels.
-        If Me.LabelCountEditor.NumericBox.Value Is Nothing Then
+        If Me.LabelCountEditor.Value Is Nothing Then
             '// Si no se entra cantidad, entendemos que sólo es una etiqueta
             xCantidadEtiquetas = 1
         Else
-            xCantidadEtiquetas = CInt(Me.LabelCountEditor.NumericBox.Value)
+            xCantidadEtiquetas = CInt(Me.LabelCountEditor.Value)
         End If
 
         '// Hay que empezar a generar las etiquetas de las mesas

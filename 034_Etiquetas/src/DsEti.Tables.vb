@@ -4551,7 +4551,29 @@ Partial Public Class DsEti
         Friend Sub InitVars()
         End Sub
 
+        ' The table QR labels screen's lines (022 JalsavelndaLabelsForm): room and table, labels to print, the
+        ' descriptions printed, and the self-ordering address (IP, port, premises, table id) its QR code holds.
+        ' Linea numbers the lines; a line with no section or situation has 0.
         Private Sub InitClass()
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Salon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Mesa", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("NumEti", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("SalonDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Seccion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("SeccionDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Situacion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("SituacionDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("MesaDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("URLComanda", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Ip", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Puerto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Local", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IdMesaJalsavelnda", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns("Linea").AutoIncrement = True
+            MyBase.Columns("Linea").AutoIncrementSeed = 1
+            MyBase.Columns("Seccion").DefaultValue = 0D
+            MyBase.Columns("Situacion").DefaultValue = 0D
         End Sub
 
         Public Function NewJalsaVelndaRow() As JalsaVelndaRow
@@ -4599,6 +4621,132 @@ Partial Public Class DsEti
             MyBase.New(rb)
             Me.tableJalsaVelnda = CType(Me.Table,JalsaVelndaDataTable)
         End Sub
+
+        Public Property Salon() As Decimal
+            Get
+                Return CType(Me("Salon"),Decimal)
+            End Get
+            Set
+                Me("Salon") = value
+            End Set
+        End Property
+
+        Public Property Mesa() As Decimal
+            Get
+                Return CType(Me("Mesa"),Decimal)
+            End Get
+            Set
+                Me("Mesa") = value
+            End Set
+        End Property
+
+        Public Property NumEti() As Decimal
+            Get
+                Return CType(Me("NumEti"),Decimal)
+            End Get
+            Set
+                Me("NumEti") = value
+            End Set
+        End Property
+
+        Public Property SalonDescripcion() As String
+            Get
+                Return CType(Me("SalonDescripcion"),String)
+            End Get
+            Set
+                Me("SalonDescripcion") = value
+            End Set
+        End Property
+
+        Public Property Seccion() As Decimal
+            Get
+                Return CType(Me("Seccion"),Decimal)
+            End Get
+            Set
+                Me("Seccion") = value
+            End Set
+        End Property
+
+        Public Property SeccionDescripcion() As String
+            Get
+                Return CType(Me("SeccionDescripcion"),String)
+            End Get
+            Set
+                Me("SeccionDescripcion") = value
+            End Set
+        End Property
+
+        Public Property Situacion() As Decimal
+            Get
+                Return CType(Me("Situacion"),Decimal)
+            End Get
+            Set
+                Me("Situacion") = value
+            End Set
+        End Property
+
+        Public Property SituacionDescripcion() As String
+            Get
+                Return CType(Me("SituacionDescripcion"),String)
+            End Get
+            Set
+                Me("SituacionDescripcion") = value
+            End Set
+        End Property
+
+        Public Property MesaDescripcion() As String
+            Get
+                Return CType(Me("MesaDescripcion"),String)
+            End Get
+            Set
+                Me("MesaDescripcion") = value
+            End Set
+        End Property
+
+        Public Property URLComanda() As String
+            Get
+                Return CType(Me("URLComanda"),String)
+            End Get
+            Set
+                Me("URLComanda") = value
+            End Set
+        End Property
+
+        Public Property Ip() As String
+            Get
+                Return CType(Me("Ip"),String)
+            End Get
+            Set
+                Me("Ip") = value
+            End Set
+        End Property
+
+        Public Property Puerto() As Decimal
+            Get
+                Return CType(Me("Puerto"),Decimal)
+            End Get
+            Set
+                Me("Puerto") = value
+            End Set
+        End Property
+
+        Public Property Local() As Decimal
+            Get
+                Return CType(Me("Local"),Decimal)
+            End Get
+            Set
+                Me("Local") = value
+            End Set
+        End Property
+
+        Public Property IdMesaJalsavelnda() As String
+            Get
+                Return CType(Me("IdMesaJalsavelnda"),String)
+            End Get
+            Set
+                Me("IdMesaJalsavelnda") = value
+            End Set
+        End Property
     End Class
 
     Public Class JalsaVelndaRowChangeEvent

@@ -1,3 +1,3 @@
-Partial Class TradeAccountForm
+Partial Public Class TradeAccountForm
 
 End Class

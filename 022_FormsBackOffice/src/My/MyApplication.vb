@@ -6,7 +6,7 @@ Namespace My
 
         ''' <summary>
         ''' The back office starts as the other programs do: translations, paths, version, the
-        ''' TpvNet converter, search and design selectors, then the connection. A failed start shows
+        ''' search and design selectors, then the connection. A failed start shows
         ''' its reason and ends the program before the menu opens.
         ''' </summary>
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
@@ -31,7 +31,6 @@ Namespace My
 
             ' The suite's version (39.3, as 030's InfoVersion); the build date is not kept.
             zClsAplicacion.InicializarVariables(39, 3, "", 2, zSQL.FechaMinima())
-            zClsAplicacion.ObjetoConversion = New CapaDatosProcesos.TableConverter
 
             Dim Falta As String = zClsAplicacion.Rutas.Inicializar_ConEmpresaYVersion
             If Falta <> "" Then
