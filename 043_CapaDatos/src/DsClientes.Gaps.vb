@@ -205,7 +205,6 @@ Partial Public Class DsClientes
 
     Partial Public Class ClientesDataTable
 
-        Private column_Alias As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -1463,7 +1462,7 @@ Partial Public Class DsClientes
 
         Public ReadOnly Property _AliasColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.column_Alias
+                Return Me.columnAlias
             End Get
         End Property
 
@@ -4233,7 +4232,6 @@ Partial Public Class DsClientes
 
     Partial Public Class Tpv_ClientesDataTable
 
-        Private column_Alias As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -5509,7 +5507,7 @@ Partial Public Class DsClientes
 
         Public ReadOnly Property _AliasColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.column_Alias
+                Return Me.columnAlias
             End Get
         End Property
 

@@ -107,7 +107,7 @@ namespace Infragistics.Win.UltraWinTabControl
         {
             tabs = new UltraTabsCollection(this);
             appearance = new AppearanceHolder(this);
-            SetStyle(ControlStyles.ResizeRedraw | ControlStyles.UserPaint | ControlStyles.AllPaintingInWmPaint | ControlStyles.OptimizedDoubleBuffer, true);
+            SetStyle(ControlStyles.SupportsTransparentBackColor | ControlStyles.ResizeRedraw | ControlStyles.UserPaint | ControlStyles.AllPaintingInWmPaint | ControlStyles.OptimizedDoubleBuffer, true);
         }
 
         public event SelectedTabChangingEventHandler SelectedTabChanging;
