@@ -16,12 +16,19 @@ Public Class BackOfficeTests
         ' The installation's general parameters, which the screens read (008 AppState.GeneralParams).
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
-        If Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM ParamGenerales WHERE Codigo = 1") = 0 Then
-            ' Every value the typed row requires, at its type's empty value.
-            Dim Columnas = New CapaDatos.DsParamGenerales.ParamGeneralesDataTable().Columns.Cast(Of DataColumn)().Where(Function(c) Not c.AllowDBNull).ToList()
-            Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = "Codigo", "1", If(c.ColumnName = "Nombre_Impuesto_Corto", "'IVA'", If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'", "0")))))
-            Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO ParamGenerales ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Valores)})"), Ta.ErrorDescripcion)
-        End If
+        Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
+    End Sub
+
+    ''' <summary>
+    ''' A row of the table with the code, unless one stands: every value its typed row requires at its type's empty value.
+    ''' </summary>
+    Private Shared Sub Registro(Tabla As DataTable, Codigo As Integer)
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        If Ta.EjecutarEscalarInt($"SELECT COUNT(*) FROM {Tabla.TableName} WHERE Codigo = {Codigo}") > 0 Then Exit Sub
+        Dim Columnas = Tabla.Columns.Cast(Of DataColumn)().Where(Function(c) Not c.AllowDBNull OrElse c.ColumnName = "Codigo").ToList()
+        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = "Codigo", CStr(Codigo), If(c.DataType Is GetType(String), "'X'", If(c.DataType Is GetType(Date), "'2000-01-01'", "0"))))
+        Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO {Tabla.TableName} ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Valores)})"), Ta.ErrorDescripcion)
     End Sub
 
     ''' <summary>
@@ -66,7 +73,7 @@ Public Class BackOfficeTests
     End Sub
 
     <Fact>
-    Public Sub UnClienteSinFormaDePagoSeRechazaConElMensajeDeLaPantalla()
+    Public Sub UnClienteSinFormaDePagoSeRechazaYConEllaSeCreaYSeEncuentra()
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Clientes WHERE Codigo = 9022"))
@@ -74,17 +81,37 @@ Public Class BackOfficeTests
 
         ' A new customer typed in with its required payment method left empty: the screen refuses the save with
         ' its own message naming the field, and the customer is not saved.
+        ' (The screen's own message boxes are answered from a timer: no dialog stays open.)
         Using frm As New FormsBackOffice.CustomerEditForm2 With {.EditarDirectamente = "9022"}
             Ventanas(Sub() frm.Show())
             Dim Nombre = CType(frm.Controls.Find("Nombre_Fiscal", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Nombre)
             Nombre.Value = "CLIENTE 9022"
-            Nombre.DataBindings("Value").WriteValue()
             Ventanas(Sub() Grabar(frm), Mensajes)
+            Dim Mensaje As String = Assert.Single(Mensajes)
+            Assert.StartsWith(Traducs.Traducs.Traduc(7910), Mensaje)
+            Assert.Contains("Forma_Pago", Mensaje)
+            Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Clientes WHERE Codigo = 9022"))
+
+            ' With its payment method, representative, zone, tax and rate (each of them on file) it is saved.
+            Registro(New CapaDatos.DsFormasDePago.FormasDePagoDataTable, 1)
+            Registro(New CapaDatos_Gestion.DsRepresentantes.RepresentantesDataTable, 1)
+            Registro(New CapaDatos_Gestion.DsZonasFacturacion.Zonas_FacturacionDataTable, 1)
+            Registro(New CapaDatos.DsIva.IvaDataTable, 1)
+            For Each Campo In {"Forma_Pago", "Representante", "Zona", "Codigo_Iva", "Tarifa_Cliente"}
+                Dim Editor = CType(frm.Controls.Find(Campo, True).Single(), TellaNoEditorNumerico)
+                frm.Enfocar(Editor)
+                Editor.Value = 1
+            Next
+            frm.Enfocar(Nombre)
+            ' Saved, the screen opened for this customer closes; shown here without a dialog, Close disposes it
+            ' while its Save is still running.
+            Try
+                Ventanas(Sub() Grabar(frm))
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
         End Using
-        Dim Mensaje As String = Assert.Single(Mensajes)
-        Assert.StartsWith(Traducs.Traducs.Traduc(7910), Mensaje)
-        Assert.Contains("Forma_Pago", Mensaje)
-        Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Clientes WHERE Codigo = 9022"))
+        Assert.Equal("CLIENTE 9022", Ta.EjecutarEscalarString("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 9022"))
     End Sub
 
     ' The screen's Save button (F5) on its tool bar, once the screen has opened.
