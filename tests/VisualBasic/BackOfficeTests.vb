@@ -20,14 +20,16 @@ Public Class BackOfficeTests
     End Sub
 
     ''' <summary>
-    ''' A row of the table with the code, unless one stands: every value its typed row requires at its type's empty value.
+    ''' A row of the table with the code, unless one stands: its other values (those the database holds) at their type's empty value.
     ''' </summary>
     Private Shared Sub Registro(Tabla As DataTable, Codigo As Integer)
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         If Ta.EjecutarEscalarInt($"SELECT COUNT(*) FROM {Tabla.TableName} WHERE Codigo = {Codigo}") > 0 Then Exit Sub
-        Dim Columnas = Tabla.Columns.Cast(Of DataColumn)().Where(Function(c) Not c.AllowDBNull OrElse c.ColumnName = "Codigo").ToList()
-        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = "Codigo", CStr(Codigo), If(c.DataType Is GetType(String), "'X'", If(c.DataType Is GetType(Date), "'2000-01-01'", "0"))))
+        Dim Bd As New DataTable
+        Ta.FillRaw(Bd, $"SELECT * FROM {Tabla.TableName} WHERE 1 = 0", True, True)
+        Dim Columnas = Tabla.Columns.Cast(Of DataColumn)().Where(Function(c) Bd.Columns.Contains(c.ColumnName)).ToList()
+        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = "Codigo", CStr(Codigo), If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'", "0"))))
         Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO {Tabla.TableName} ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Valores)})"), Ta.ErrorDescripcion)
     End Sub
 
@@ -58,9 +60,12 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub LosBotonesDelMenuAbrenSusPantallasYSalirLoCierra()
-        ' The screens whose code stands; the menu's other screens lack their maintenance code (README).
+        ' The screens that open with their record; the menu's others lack their maintenance code or fail their load (README).
         Dim Pantallas As New Dictionary(Of String, String) From {
-            {"Clientes", "FormsBackOffice.CustomerEditForm2"}, {"Clientes Comercio", "FormsBasicos.TradeAccountForm"}}
+            {"Clientes", "FormsBackOffice.CustomerEditForm2"}, {"Clientes Comercio", "FormsBasicos.TradeAccountForm"},
+            {"Albaranes", "FormsBackOffice.DeliveryNoteForm"},
+            {"Facturacion x Fechas", "FormsBackOffice.BillingManagementForm"}, {"Facturacion x Seleccion", "FormsBackOffice.DeliveryNoteInvoicingForm"},
+            {"Cobros", "FormsBackOffice.CollectionsManagementForm"}, {"CCC", "FormsBackOffice.CustomerAccountForm"}}
         Dim Menu As New FormsBackOffice.MainMenuForm
         Menu.Show()
         Dim Botones = Menu.Controls.OfType(Of Button)().ToList()
@@ -94,14 +99,14 @@ Public Class BackOfficeTests
             Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Clientes WHERE Codigo = 9022"))
 
             ' With its payment method, representative, zone, tax and rate (each of them on file) it is saved.
-            Registro(New CapaDatos.DsFormasDePago.FormasDePagoDataTable, 1)
-            Registro(New CapaDatos_Gestion.DsRepresentantes.RepresentantesDataTable, 1)
-            Registro(New CapaDatos_Gestion.DsZonasFacturacion.Zonas_FacturacionDataTable, 1)
-            Registro(New CapaDatos.DsIva.IvaDataTable, 1)
+            Registro(New CapaDatos.DsFormasDePago.FormasDePagoDataTable, 90)
+            Registro(New CapaDatos_Gestion.DsRepresentantes.RepresentantesDataTable, 90)
+            Registro(New CapaDatos_Gestion.DsZonasFacturacion.Zonas_FacturacionDataTable, 90)
+            Registro(New CapaDatos.DsIva.IvaDataTable, 90)
             For Each Campo In {"Forma_Pago", "Representante", "Zona", "Codigo_Iva", "Tarifa_Cliente"}
                 Dim Editor = CType(frm.Controls.Find(Campo, True).Single(), TellaNoEditorNumerico)
                 frm.Enfocar(Editor)
-                Editor.Value = 1
+                Editor.Value = If(Campo = "Tarifa_Cliente", 1, 90)
             Next
             frm.Enfocar(Nombre)
             ' Saved, the screen opened for this customer closes; shown here without a dialog, Close disposes it
