@@ -63,7 +63,7 @@ Public Class BackOfficeTests
         ' The screens that open with their record; the menu's others lack their maintenance code or fail their load (README).
         Dim Pantallas As New Dictionary(Of String, String) From {
             {"Clientes", "FormsBackOffice.CustomerEditForm2"}, {"Clientes Comercio", "FormsBasicos.TradeAccountForm"},
-            {"Albaranes", "FormsBackOffice.DeliveryNoteForm"},
+            {"Albaranes", "FormsBackOffice.DeliveryNoteForm"}, {"Representantes", "FormsBackOffice.RepresentativeEditForm"},
             {"Facturacion x Fechas", "FormsBackOffice.BillingManagementForm"}, {"Facturacion x Seleccion", "FormsBackOffice.DeliveryNoteInvoicingForm"},
             {"Cobros", "FormsBackOffice.CollectionsManagementForm"}, {"CCC", "FormsBackOffice.CustomerAccountForm"}}
         Dim Menu As New FormsBackOffice.MainMenuForm
