@@ -64,6 +64,9 @@ Public Class BackOfficeTests
         Dim Pantallas As New Dictionary(Of String, String) From {
             {"Clientes", "FormsBackOffice.CustomerEditForm2"}, {"Clientes Comercio", "FormsBasicos.TradeAccountForm"},
             {"Albaranes", "FormsBackOffice.DeliveryNoteForm"}, {"Representantes", "FormsBackOffice.RepresentativeEditForm"},
+            {"Agencias de Transporte", "FormsBackOffice.AgenciasTransporteForm"}, {"Tarifas", "FormsBackOffice.TariffForm"},
+            {"Zonas", "FormsBasicos.FormZonas"}, {"Marcas", "FormsBasicos.MarcasForm"},
+            {"Tipos de Clientes", "FormsBasicos.TiposClientesForm"}, {"Tipos de Artículos", "FormsBasicos.ArticleTypesForm"},
             {"Facturacion x Fechas", "FormsBackOffice.BillingManagementForm"}, {"Facturacion x Seleccion", "FormsBackOffice.DeliveryNoteInvoicingForm"},
             {"Cobros", "FormsBackOffice.CollectionsManagementForm"}, {"CCC", "FormsBackOffice.CustomerAccountForm"}}
         Dim Menu As New FormsBackOffice.MainMenuForm
