@@ -43,23 +43,23 @@ Public Class CreateCustomerCommand
 
         'Check 1-0
         If oEntrada.Code < 0 Then
-            ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidCode, String.Format(Traducs.Traducs.Traduc(19639), oEntrada.Code))
+            ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidCode, String.Format(Traducs.Traducs.Traduc(19639), oEntrada.Code))
             Return
         End If
         nCodigoCliente = oEntrada.Code
         If oEntrada.Code = 0 Then
             ' Code 0 means allocate a code: the code read here plus one, e.g. 1204 gives 1205.
             ' With no rows the first code is 1.
-            oRsClientes.LeerNavegacion(zTableAdapter.CmdNaveg.CodigoSiguiente, "Codigo", "")
+            oRsClientes.LeerNavegacion(zTableAdapter.CmdNaveg.Ultimo, "Codigo", "")
             If oRsClientes.HayDatos() Then
-                nCodigoCliente = Convert.ToInt64(oRsClientes.aghr.Codigo) + 1
+                nCodigoCliente = Convert.ToInt64(oRsClientes.CustomerRow.Codigo) + 1
             Else
                 nCodigoCliente = 1
             End If
 
             ' Codes above six digits are refused, so a read of 999999 gives 1000000 and ends here.
             If nCodigoCliente > 999999 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerCodeLimit, String.Format(Traducs.Traducs.Traduc(19640)))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerCodeLimit, String.Format(Traducs.Traducs.Traduc(19640)))
                 Return
             End If
 
@@ -68,7 +68,7 @@ Public Class CreateCustomerCommand
             If oEntrada.Overwrite = False AndAlso oRsClientes.Leer(nCodigoCliente) = True Then
                 ' Without Overwrite, an existing code is refused here before any other check. The
                 ' same rule is applied again once the lock is held.
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerAlreadyExists, String.Format(Traducs.Traducs.Traduc(19641), oEntrada.Code))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerAlreadyExists, String.Format(Traducs.Traducs.Traduc(19641), oEntrada.Code))
                 Return
             End If
         End If
@@ -76,7 +76,7 @@ Public Class CreateCustomerCommand
         'Check 2
         If oEntrada.FiscalName = "" Then
             ' In VB a Nothing string equals "", so a missing name also ends here.
-            ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerFiscalNameEmpty, Traducs.Traducs.Traduc(19642))
+            ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerFiscalNameEmpty, Traducs.Traducs.Traduc(19642))
             Return
         End If
         ' Names longer than 40 characters are cut rather than rejected. The empty check runs
@@ -86,7 +86,7 @@ Public Class CreateCustomerCommand
         End If
 
         If oEntrada.CommercialName = "" Then
-            ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerCommercialNameEmpty, Traducs.Traducs.Traduc(19643))
+            ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerCommercialNameEmpty, Traducs.Traducs.Traduc(19643))
             Return
         End If
         If oEntrada.CommercialName.Length > 40 Then
@@ -110,7 +110,7 @@ Public Class CreateCustomerCommand
         ' The range applies to the value returned by FPorcentaje, with both ends included: 99.99
         ' passes, while 100 and -0.01 fail.
         If Descuento < 0 OrElse Descuento > 99.99 Then
-            ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidDiscount, String.Format(Traducs.Traducs.Traduc(19644), oEntrada.PerDiscount))
+            ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidDiscount, String.Format(Traducs.Traducs.Traduc(19644), oEntrada.PerDiscount))
             Return
         End If
 
@@ -124,7 +124,7 @@ Public Class CreateCustomerCommand
         Else
             'Check 3       --------------------------------------------------------------------
             If oEntrada.PaymentMode <= 0 OrElse oEntrada.PaymentMode > 99 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidPaymentMode, String.Format(Traducs.Traducs.Traduc(19645), oEntrada.PaymentMode))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidPaymentMode, String.Format(Traducs.Traducs.Traduc(19645), oEntrada.PaymentMode))
                 Return
             End If
             ' Each code must lie in its range (payment 1-99, representative 1-9999, area 1-999,
@@ -135,13 +135,13 @@ Public Class CreateCustomerCommand
             sWhere = "Codigo=" & oEntrada.PaymentMode
             DtCli2.Fill(FormasPago, Campos, tabla, sWhere, "", False, True, "")
             If FormasPago.Rows.Count <= 0 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerPaymentModeNotFound, String.Format(Traducs.Traducs.Traduc(19646), oEntrada.PaymentMode))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerPaymentModeNotFound, String.Format(Traducs.Traducs.Traduc(19646), oEntrada.PaymentMode))
                 Return
             End If
 
             'Check 4       ---------------------------------------------------------------------
             If oEntrada.Representative <= 0 OrElse oEntrada.Representative > 9999 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerPaymentModeNotFound, String.Format(Traducs.Traducs.Traduc(19647), oEntrada.Representative))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerPaymentModeNotFound, String.Format(Traducs.Traducs.Traduc(19647), oEntrada.Representative))
                 Return
             End If
 
@@ -150,13 +150,13 @@ Public Class CreateCustomerCommand
             sWhere = "Codigo=" & oEntrada.Representative
             DtCli2.Fill(Rep, Campos, tabla, sWhere, "", False, True, "")
             If Rep.Rows.Count <= 0 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerRepresentativeNotFound, String.Format(Traducs.Traducs.Traduc(19648), oEntrada.Representative))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerRepresentativeNotFound, String.Format(Traducs.Traducs.Traduc(19648), oEntrada.Representative))
                 Return
             End If
 
             'Check 5       ----------------------------------------------------------------------
             If oEntrada.AreaCode <= 0 OrElse oEntrada.AreaCode > 999 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidArea, String.Format(Traducs.Traducs.Traduc(19649), oEntrada.AreaCode))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidArea, String.Format(Traducs.Traducs.Traduc(19649), oEntrada.AreaCode))
                 Return
             End If
 
@@ -165,13 +165,13 @@ Public Class CreateCustomerCommand
             sWhere = "Codigo=" & oEntrada.AreaCode
             DtCli2.Fill(Zonas, Campos, tabla, sWhere, "", False, True, "")
             If Zonas.Rows.Count <= 0 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerAreaNotFound, String.Format(Traducs.Traducs.Traduc(19650), oEntrada.AreaCode))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerAreaNotFound, String.Format(Traducs.Traducs.Traduc(19650), oEntrada.AreaCode))
                 Return
             End If
 
             'Check 6       -----------------------------------------------------------------------
             If oEntrada.TAVCode <= 0 OrElse oEntrada.TAVCode > 99 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidVatCode, String.Format(Traducs.Traducs.Traduc(19651), oEntrada.TAVCode))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidVatCode, String.Format(Traducs.Traducs.Traduc(19651), oEntrada.TAVCode))
                 Return
             End If
 
@@ -181,13 +181,13 @@ Public Class CreateCustomerCommand
             sWhere = "Codigo=" & oEntrada.TAVCode
             DtCli2.Fill(Iva, Campos, tabla, sWhere, "", False, True, "")
             If Iva.Rows.Count <= 0 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerVatCodeNotFound, String.Format(Traducs.Traducs.Traduc(19652), oEntrada.TAVCode))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerVatCodeNotFound, String.Format(Traducs.Traducs.Traduc(19652), oEntrada.TAVCode))
                 Return
             End If
 
             'Check 7       ------------------------------------------------------------------------
             If oEntrada.RateCode <= 0 OrElse oEntrada.RateCode > 99 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidRate, String.Format(Traducs.Traducs.Traduc(19653), oEntrada.RateCode))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerInvalidRate, String.Format(Traducs.Traducs.Traduc(19653), oEntrada.RateCode))
                 Return
             End If
 
@@ -196,7 +196,7 @@ Public Class CreateCustomerCommand
             sWhere = "Codigo=" & oEntrada.RateCode
             DtCli2.Fill(Tarifa, Campos, tabla, sWhere, "", False, True, "")
             If Tarifa.Rows.Count <= 0 Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerRateNotFound, String.Format(Traducs.Traducs.Traduc(19654), oEntrada.RateCode))
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerRateNotFound, String.Format(Traducs.Traducs.Traduc(19654), oEntrada.RateCode))
                 Return
             End If
         End If
@@ -213,8 +213,8 @@ Public Class CreateCustomerCommand
         Using bloqueo As New zClsBloqueo(zClsBloqueo.TBlo.Edicion)
             ' The lock covers this table and customer code. If another session holds it, the
             ' request ends with CreateCustomerLocked and nothing is written.
-            If Not bloqueo.BloquearEdicion(tabla, nCodigoCliente) Then
-                ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerLocked, String.Format(Traducs.Traducs.Traduc(16270), nCodigoCliente, tabla.ToUpper))
+            If Not bloqueo.BloquearEdicion(tabla, New Object() {nCodigoCliente}) Then
+                ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerLocked, String.Format(Traducs.Traducs.Traduc(16270), nCodigoCliente, tabla.ToUpper))
                 Return
             End If
 
@@ -227,56 +227,56 @@ Public Class CreateCustomerCommand
                     oRsClientes.Leer(nCodigoCliente)
 
 
-                    oRsClientes.aghr.Nombre_Fiscal = oEntrada.FiscalName
+                    oRsClientes.CustomerRow.Nombre_Fiscal = oEntrada.FiscalName
                     ' Nombre_Fiscal_Largo is always set to empty, on overwrite and on create
                     ' alike.
-                    oRsClientes.aghr.Nombre_Fiscal_Largo = ""
-                    oRsClientes.aghr.Nombre_Comercial = oEntrada.CommercialName
-                    oRsClientes.aghr.Direccion = oEntrada.Address
-                    oRsClientes.aghr.Codigo_Postal = oEntrada.PostCode
-                    oRsClientes.aghr.Poblacion = oEntrada.Town
-                    oRsClientes.aghr.Provincia = oEntrada.Province
-                    oRsClientes.aghr.Tel_Fijo = oEntrada.LandLine
-                    oRsClientes.aghr.Tel_Movil = oEntrada.MobilePhone
+                    oRsClientes.CustomerRow.Nombre_Fiscal_Largo = ""
+                    oRsClientes.CustomerRow.Nombre_Comercial = oEntrada.CommercialName
+                    oRsClientes.CustomerRow.Direccion = oEntrada.Address
+                    oRsClientes.CustomerRow.Codigo_Postal = oEntrada.PostCode
+                    oRsClientes.CustomerRow.Poblacion = oEntrada.Town
+                    oRsClientes.CustomerRow.Provincia = oEntrada.Province
+                    oRsClientes.CustomerRow.Tel_Fijo = oEntrada.LandLine
+                    oRsClientes.CustomerRow.Tel_Movil = oEntrada.MobilePhone
                     ' A FINType of 0 is stored as document type 1. Any other value is stored as
                     ' sent.
                     If oEntrada.FINType = 0 Then
-                        oRsClientes.aghr.TipoDocumento_Cliente = 1
+                        oRsClientes.CustomerRow.TipoDocumento_Cliente = 1
                     Else
-                        oRsClientes.aghr.TipoDocumento_Cliente = oEntrada.FINType
+                        oRsClientes.CustomerRow.TipoDocumento_Cliente = oEntrada.FINType
                     End If
-                    oRsClientes.aghr.CodigoPaisResidencia_Cliente = oEntrada.CountryCode
-                    oRsClientes.aghr.Nif = oEntrada.FIN
-                    oRsClientes.aghr.E_Mail = oEntrada.Email
-                    oRsClientes.aghr.Descuento = oEntrada.PerDiscount
-                    oRsClientes.aghr.Forma_Pago = oEntrada.PaymentMode
-                    oRsClientes.aghr.Representante = oEntrada.Representative
-                    oRsClientes.aghr.Zona = oEntrada.AreaCode
+                    oRsClientes.CustomerRow.CodigoPaisResidencia_Cliente = oEntrada.CountryCode
+                    oRsClientes.CustomerRow.Nif = oEntrada.FIN
+                    oRsClientes.CustomerRow.E_Mail = oEntrada.Email
+                    oRsClientes.CustomerRow.Descuento = oEntrada.PerDiscount
+                    oRsClientes.CustomerRow.Forma_Pago = oEntrada.PaymentMode
+                    oRsClientes.CustomerRow.Representante = oEntrada.Representative
+                    oRsClientes.CustomerRow.Zona = oEntrada.AreaCode
 
-                    oRsClientes.aghr.Codigo_Iva = oEntrada.TAVCode
-                    oRsClientes.aghr.Tarifa_Cliente = oEntrada.RateCode
+                    oRsClientes.CustomerRow.Codigo_Iva = oEntrada.TAVCode
+                    oRsClientes.CustomerRow.Tarifa_Cliente = oEntrada.RateCode
                     ' Tipo_Precio is fixed at 1 whatever the request holds.
-                    oRsClientes.aghr.Tipo_Precio = 1
+                    oRsClientes.CustomerRow.Tipo_Precio = 1
 
                     'Grabar
                     sError = oRsClientes.ListaErroresValidacion()
                     ' A non-empty validation list stops the save and is returned upper-cased
                     ' inside one message.
                     If sError.Length > 0 Then
-                        ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerValidationErrors, String.Format(Traducs.Traducs.Traduc(16271), sError.ToUpper))
+                        ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerValidationErrors, String.Format(Traducs.Traducs.Traduc(16271), sError.ToUpper))
                         Return
                     Else
                         ' A failed Grabar returns CreateCustomerSaveFailed, and the Using block
                         ' still releases the lock.
                         If Not oRsClientes.Grabar(False, True, True, True) Then
-                            ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerSaveFailed, String.Format(Traducs.Traducs.Traduc(19655), nCodigoCliente))
+                            ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerSaveFailed, String.Format(Traducs.Traducs.Traduc(19655), nCodigoCliente))
                             Return
                         End If
                     End If
                 Else
                     ' Reached when the row exists and Overwrite is False, e.g. a customer added
                     ' between the early check and the lock.
-                    ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerOverwriteNotAllowed, String.Format(Traducs.Traducs.Traduc(19656), nCodigoCliente))
+                    ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerOverwriteNotAllowed, String.Format(Traducs.Traducs.Traduc(19656), nCodigoCliente))
                     Return
                 End If
             Else
@@ -285,32 +285,32 @@ Public Class CreateCustomerCommand
 
                 ' A new customer takes the allocated or requested code and the same field mapping
                 ' as the overwrite branch.
-                oRsClientes.aghr.Nombre_Fiscal = oEntrada.FiscalName
-                oRsClientes.aghr.Nombre_Fiscal_Largo = ""
-                oRsClientes.aghr.Nombre_Comercial = oEntrada.CommercialName
-                oRsClientes.aghr.Direccion = oEntrada.Address
-                oRsClientes.aghr.Codigo_Postal = oEntrada.PostCode
-                oRsClientes.aghr.Poblacion = oEntrada.Town
-                oRsClientes.aghr.Provincia = oEntrada.Province
-                oRsClientes.aghr.Tel_Fijo = oEntrada.LandLine
-                oRsClientes.aghr.Tel_Movil = oEntrada.MobilePhone
+                oRsClientes.CustomerRow.Nombre_Fiscal = oEntrada.FiscalName
+                oRsClientes.CustomerRow.Nombre_Fiscal_Largo = ""
+                oRsClientes.CustomerRow.Nombre_Comercial = oEntrada.CommercialName
+                oRsClientes.CustomerRow.Direccion = oEntrada.Address
+                oRsClientes.CustomerRow.Codigo_Postal = oEntrada.PostCode
+                oRsClientes.CustomerRow.Poblacion = oEntrada.Town
+                oRsClientes.CustomerRow.Provincia = oEntrada.Province
+                oRsClientes.CustomerRow.Tel_Fijo = oEntrada.LandLine
+                oRsClientes.CustomerRow.Tel_Movil = oEntrada.MobilePhone
 
                 If oEntrada.FINType = 0 Then
-                    oRsClientes.aghr.TipoDocumento_Cliente = 1
+                    oRsClientes.CustomerRow.TipoDocumento_Cliente = 1
                 Else
-                    oRsClientes.aghr.TipoDocumento_Cliente = oEntrada.FINType
+                    oRsClientes.CustomerRow.TipoDocumento_Cliente = oEntrada.FINType
                 End If
-                oRsClientes.aghr.CodigoPaisResidencia_Cliente = oEntrada.CountryCode
-                oRsClientes.aghr.Nif = oEntrada.FIN
-                oRsClientes.aghr.E_Mail = oEntrada.Email
-                oRsClientes.aghr.Descuento = oEntrada.PerDiscount
-                oRsClientes.aghr.Forma_Pago = oEntrada.PaymentMode
-                oRsClientes.aghr.Representante = oEntrada.Representative
-                oRsClientes.aghr.Zona = oEntrada.AreaCode
+                oRsClientes.CustomerRow.CodigoPaisResidencia_Cliente = oEntrada.CountryCode
+                oRsClientes.CustomerRow.Nif = oEntrada.FIN
+                oRsClientes.CustomerRow.E_Mail = oEntrada.Email
+                oRsClientes.CustomerRow.Descuento = oEntrada.PerDiscount
+                oRsClientes.CustomerRow.Forma_Pago = oEntrada.PaymentMode
+                oRsClientes.CustomerRow.Representante = oEntrada.Representative
+                oRsClientes.CustomerRow.Zona = oEntrada.AreaCode
 
-                oRsClientes.aghr.Codigo_Iva = oEntrada.TAVCode
-                oRsClientes.aghr.Tarifa_Cliente = oEntrada.RateCode
-                oRsClientes.aghr.Tipo_Precio = 1
+                oRsClientes.CustomerRow.Codigo_Iva = oEntrada.TAVCode
+                oRsClientes.CustomerRow.Tarifa_Cliente = oEntrada.RateCode
+                oRsClientes.CustomerRow.Tipo_Precio = 1
 
                 'Grabar
                 oRsClientes.RellenaNulosCabecera()
@@ -318,13 +318,13 @@ Public Class CreateCustomerCommand
                 ' RellenaNulosCabecera runs only on this new-record path, before validation.
                 sError = oRsClientes.ListaErroresValidacion()
                 If sError.Length > 0 Then
-                    ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerNewValidationErrors, String.Format(Traducs.Traducs.Traduc(16271), sError.ToUpper))
+                    ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerNewValidationErrors, String.Format(Traducs.Traducs.Traduc(16271), sError.ToUpper))
                     Return
                 Else
                     ' CreateCustomerNewSaveFailed lets callers tell a failed create from a failed
                     ' overwrite.
                     If Not oRsClientes.Grabar(False, True, True, True) Then
-                        ErrorMessages.acli(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerNewSaveFailed, String.Format(Traducs.Traducs.Traduc(19655), nCodigoCliente))
+                        ErrorMessages.AddError(oSalida.ErrorMessage, ErrorMessages.ErrorCode.CreateCustomerNewSaveFailed, String.Format(Traducs.Traducs.Traduc(19655), nCodigoCliente))
                         Return
                     End If
                 End If

@@ -286,6 +286,62 @@ Public Module ErrorMessages
     ' Personal Pagos Parcial
     PagosParciales_202200 = 202200
     PagosParciales_202201 = 202201
+    ' WebLink - Crear Cliente
+    CreateCustomerInvalidCode = 202300
+    CreateCustomerCodeLimit = 202301
+    CreateCustomerAlreadyExists = 202302
+    CreateCustomerFiscalNameEmpty = 202303
+    CreateCustomerCommercialNameEmpty = 202304
+    CreateCustomerInvalidDiscount = 202305
+    CreateCustomerInvalidPaymentMode = 202306
+    CreateCustomerPaymentModeNotFound = 202307
+    CreateCustomerRepresentativeNotFound = 202308
+    CreateCustomerInvalidArea = 202309
+    CreateCustomerAreaNotFound = 202310
+    CreateCustomerInvalidVatCode = 202311
+    CreateCustomerVatCodeNotFound = 202312
+    CreateCustomerInvalidRate = 202313
+    CreateCustomerRateNotFound = 202314
+    CreateCustomerLocked = 202315
+    CreateCustomerValidationErrors = 202316
+    CreateCustomerSaveFailed = 202317
+    CreateCustomerOverwriteNotAllowed = 202318
+    CreateCustomerNewValidationErrors = 202319
+    CreateCustomerNewSaveFailed = 202320
+    ' WebLink - Modificar Artículo de Perfil
+    PerfilFueraDeRango = 202400
+    PerfilNoExiste = 202401
+    CodigoArticuloFueraDeRango = 202402
+    ArticuloNoExiste = 202403
+    TextoGraficoLongitudIncorrecta = 202404
+    FichaArticuloTavIncorrectaNoExiste = 202405
+    FichaArticuloTavIncorrectaTavNoCorresponde = 202406
+    DescrGrafLinea1LongitudIncorrecta = 202407
+    DescrGrafLinea2LongitudIncorrecta = 202408
+    DescrGrafLinea3LongitudIncorrecta = 202409
+    ImpresorasAuxLongitudIncorrecta = 202410
+    Dto1Sup = 202411
+    Dto2Sup = 202412
+    Dto3Sup = 202413
+    Dto4Sup = 202414
+    Dto5Sup = 202415
+    ErrorLecturaArticulo = 202416
+    ErrorControlado = 202417
+    ErrorSistema = 202418
+    ' WebLink - Precios de Artículos o Perfiles
+    ErroCode_PRICES_CHANGE_FORMAT_INIT_ART_RANGE = 202500
+    ErroCode_PRICES_CHANGE_FORMAT_END_ART_RANGE = 202501
+    ErroCode_PRICES_CHANGE_FORMAT_INIT_DEPT_RANGE = 202502
+    ERRORCODE_PRICES_CHANGE_FORMAT_END_DEPT_RANGE = 202503
+    ErroCode_PRICES_CHANGE_FORMAT_MISSORDERED_RANGES = 202504
+    ErroCode_PRICES_CHANGFE_FORMAT_DESCRIPTION_SEARCH_TYPE = 202505
+    ERRORCODE_PRICES_CHANGE_FORMAT_PROFILE_RANGE = 202506
+    ErroCode_PRICES_CHANGE_FORMAT_PROFILE_NOT_EXIST = 202507
+    ErroCode_PRICES_CHANGE_FORMAT_PROFILE_READ_ERROR = 202508
+    ErroCode_PRICES_CHANGE_FORMAT_PROFILE_COUNT_ERROR = 202509
+    ErroCode_PRICES_CHANGE_FORMAT_PROFILE_LIST_ERROR = 202510
+    ErroCode_PRICES_CHANGE_FORMAT_ARTICLE_COUNT_ERROR = 202511
+    ErroCode_PRICES_CHANGE_FORMAT_ARTICLE_LIST_ERROR = 202512
     ' Impresoras Virtuales
     ImpresorasVirtuales_300000 = 300000
     ''' <summary>

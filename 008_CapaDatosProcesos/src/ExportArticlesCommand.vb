@@ -45,19 +45,19 @@ Partial Public Class ExportArticlesCommand
 		dept1 = request.Dept1
 		' Departments must be 1 to 999 inclusive.
 		If dept1 <= 0 OrElse dept1 > 999 Then
-			ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200100_WS_ImportArticleInvalidDept1, Traduc(16252))
+			ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200100, Traduc(16252))
 			Exit Sub
 		End If
 
 		dept2 = request.Dept2
 		If dept2 <= 0 OrElse dept2 > 999 Then
-			ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200101_WS_ImportArticleInvalidDept2, Traduc(16253))
+			ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200101, Traduc(16253))
 			Exit Sub
 		End If
 
 		' Equal bounds are allowed and select a single department.
 		If dept2 < dept1 Then
-			ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200102_WS_ImportArticleInvalidDeptOrder, Traduc(3846))
+			ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200102, Traduc(3846))
 			Exit Sub
 		End If
 
@@ -65,24 +65,24 @@ Partial Public Class ExportArticlesCommand
 		art2 = request.Art2
 		' Article codes must be 1 to 9999999999999, thirteen digits at most.
 		If art1 <= 0 OrElse art1 > 9999999999999 Then
-			ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200103_WS_ImportArticleInvalidArt1, Traduc(16254))
+			ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200103, Traduc(16254))
 			Exit Sub
 		End If
 
 		If art2 <= 0 OrElse art2 > 9999999999999 Then
-			ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200104_WS_ImportArticleInvalidArt2, Traduc(16255))
+			ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200104, Traduc(16255))
 			Exit Sub
 		End If
 
 		If art2 < art1 Then
-			ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200105_WS_ImportArticleInvalidArtOrder, Traduc(3652))
+			ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200105, Traduc(3652))
 			Exit Sub
 		End If
 
 		priceType = request.TypePrice
 		' Price tier 1 to 5 picks the matching PVPn and Dton columns.
 		If priceType < 1 OrElse priceType > 5 Then
-			ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200106_WS_ImportArticleInvalidTPric, Traduc(6330))
+			ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200106, Traduc(6330))
 			Exit Sub
 		End If
 
@@ -90,7 +90,7 @@ Partial Public Class ExportArticlesCommand
 		' 0 passes validation but matches no Disc case below, so PriceDisc and PerDisc are never
 		' set.
 		If discountType < 0 Or discountType > 3 Then
-			ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200107_WS_ImportArticleInvalidDescDef, Traduc(16256))
+			ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200107, Traduc(16256))
 			Exit Sub
 		End If
 
@@ -185,7 +185,7 @@ Partial Public Class ExportArticlesCommand
 						salesVat = vatRow.Iva
 					Else
 						salesVat = 0
-						ErrorMessages.acli(.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200108_WS_ImportArticleInvalidIVACode, String.Format(Traduc(16257), salesVatCode, articleRow.Codigo))
+						ErrorMessages.AddError(.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200108, String.Format(Traduc(16257), salesVatCode, articleRow.Codigo))
 						hasErrors = True
 					End If
 					.SalesVAT = salesVat
@@ -198,7 +198,7 @@ Partial Public Class ExportArticlesCommand
 						purchaseVat = vatRow.Iva
 					Else
 						purchaseVat = 0
-						ErrorMessages.acli(.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200110_WS_ImportArticleInvalidBuyVATCode, String.Format(Traduc(22104), purchaseVatCode, articleRow.Codigo))
+						ErrorMessages.AddError(.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200110, String.Format(Traduc(22104), purchaseVatCode, articleRow.Codigo))
 						hasErrors = True
 					End If
 					.Is_Invontariable = isInventoriable
@@ -286,7 +286,7 @@ Partial Public Class ExportArticlesCommand
 			' One summary error is added on top of the per-article errors; the collected articles
 			' are still returned.
 			If hasErrors Then
-				ErrorMessages.acli(response.ErrorMessage, ErrorMessages.ErrorCode.en_WebLink200109_WS_ImportArticleInvalid, Traduc(16258))
+				ErrorMessages.AddError(response.ErrorMessage, ErrorMessages.ErrorCode.RepertorioClientes_200109, Traduc(16258))
 			End If
 		End With
 	End Sub

@@ -40,42 +40,42 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
         ' Article codes from 0 up to thirteen nines are accepted, so any code of at most 13 digits
         ' passes.
         If artInicial < 0 OrElse artInicial > 9999999999999 Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_INIT_ART_RANGE, String.Format("EL ARTÍCULO INICIAL {0} ESTÁ FUERA DE RANGO", artInicial))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_INIT_ART_RANGE, String.Format("EL ARTÍCULO INICIAL {0} ESTÁ FUERA DE RANGO", artInicial))
             Exit Sub
         End If
         If artFinal < 0 OrElse artFinal > 9999999999999 Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_END_ART_RANGE, String.Format("EL ARTÍCULO FINAL {0} ESTÁ FUERA DE RANGO", artFinal))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_END_ART_RANGE, String.Format("EL ARTÍCULO FINAL {0} ESTÁ FUERA DE RANGO", artFinal))
             Exit Sub
         End If
 
         ' Departments must lie in 0..999. Both ends are range-checked before their order is
         ' compared.
         If deptoInicial < 0 OrElse deptoInicial > 999 Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_INIT_DEPT_RANGE, String.Format("EL DEPARTAMENTO INICIAL {0} ESTÁ FUERA DE RANGO", deptoInicial))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_INIT_DEPT_RANGE, String.Format("EL DEPARTAMENTO INICIAL {0} ESTÁ FUERA DE RANGO", deptoInicial))
             Exit Sub
         End If
         If deptoFinal < 0 OrElse deptoFinal > 999 Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ERRORCODE_PRICES_CHANGE_FORMAT_END_DEPT_RANGE, String.Format("EL DEPARTAMENTO FINAL {0} ESTÁ FUERA DE RANGO", deptoFinal))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ERRORCODE_PRICES_CHANGE_FORMAT_END_DEPT_RANGE, String.Format("EL DEPARTAMENTO FINAL {0} ESTÁ FUERA DE RANGO", deptoFinal))
             Exit Sub
         End If
 
         ' Ranges must be ascending, and equal ends select a single department or article. Every
         ' check exits on its first failure, so one call reports at most one validation error.
         If deptoFinal < deptoInicial OrElse artFinal < artInicial Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_MISSORDERED_RANGES, Traducs.Traducs.Traduc(20597))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_MISSORDERED_RANGES, Traducs.Traducs.Traduc(20597))
             Exit Sub
         End If
 
-        ' This relies on the enum values from NONE to MaskEndingWith being contiguous. Any value
+        ' This relies on the enum values from None to Ends being contiguous. Any value
         ' outside that span is rejected.
-        If tipoBusqueda < StringSearchType.NONE OrElse tipoBusqueda > StringSearchType.MaskEndingWith Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGFE_FORMAT_DESCRIPTION_SEARCH_TYPE, Traducs.Traducs.Traduc(20760))
+        If tipoBusqueda < StringSearchType.NONE OrElse tipoBusqueda > StringSearchType.Ends Then
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGFE_FORMAT_DESCRIPTION_SEARCH_TYPE, Traducs.Traducs.Traduc(20760))
             Exit Sub
         End If
 
         ' Profile 0 means no profile and selects the base article branch further down.
         If perfilSolicitado < 0 OrElse perfilSolicitado > 999 Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ERRORCODE_PRICES_CHANGE_FORMAT_PROFILE_RANGE, String.Format("EL PERFIL {0} ESTÁ FUERA DE RANGO", perfilSolicitado))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ERRORCODE_PRICES_CHANGE_FORMAT_PROFILE_RANGE, String.Format("EL PERFIL {0} ESTÁ FUERA DE RANGO", perfilSolicitado))
             Exit Sub
         End If
 
@@ -83,11 +83,11 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
             Dim opcionesPerfil As OrderOptions = registro.bejm.lnh(perfilSolicitado)
             If opcionesPerfil.AllowDelivery = False Then
                 If opcionesPerfil.AllowOrders = False Then
-                    ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_NOT_EXIST, String.Format("EL PERFIL {0} NO EXISTE", perfilSolicitado))
+                    ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_NOT_EXIST, String.Format("EL PERFIL {0} NO EXISTE", perfilSolicitado))
                     Exit Sub
                 End If
             Else
-                ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_READ_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
+                ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_READ_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
                 Exit Sub
             End If
         End If
@@ -165,13 +165,13 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
             ' A value inside the accepted range that matches none of these cases adds no
             ' description clause, even though @Desc was added.
             Select Case tipoBusqueda
-                Case StringSearchType.MaskBeginningWith
+                Case StringSearchType.Starts
                     ' With @Desc = "caf" this matches descriptions starting with caf. The next two
                     ' cases match it anywhere, or at the end.
                     filtroDescripcion = " AND LOWER(Descripcion) LIKE @Desc+'%'"
-                Case StringSearchType.MaskContained
+                Case StringSearchType.Contains
                     filtroDescripcion = " AND LOWER(Descripcion) LIKE '%'+@Desc+'%'"
-                Case StringSearchType.MaskEndingWith
+                Case StringSearchType.Ends
                     filtroDescripcion = " AND LOWER(Descripcion) LIKE '%'+@Desc"
             End Select
             filtro += filtroDescripcion
@@ -181,18 +181,18 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
 
             'Obtiene el total de registros que se van a mostrar
             Dim totalPerfil As FlagData = registro.bejm.lnh(filtro, parametros)
-            ' A True beni is treated as a failed count, and benh becomes the item total.
-            If totalPerfil.beni = True Then
-                ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_COUNT_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
+            ' A True ConError is treated as a failed count, and NumRegistros becomes the item total.
+            If totalPerfil.ConError = True Then
+                ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_COUNT_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
                 Exit Sub
             Else
-                salida.NumberItems = totalPerfil.benh
+                salida.NumberItems = totalPerfil.NumRegistros
             End If
 
             ' A False return is treated as a failed read. NumberItems is already set by then, but
             ' no rows are added.
             If registro.bejm.lnh(tablaArticulosPerfil, filtro, parametros, ordenacion) = False Then
-                ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_LIST_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
+                ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_LIST_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
                 Exit Sub
             End If
             ' Rows are re-sorted locally by article code ascending, so the output order does not
@@ -276,15 +276,15 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
 
         ' Same count-then-list sequence as the profile branch, run against the base article data.
         Dim totalArticulos As FlagData = registro.beji.lkz(filtro, parametros)
-        If totalArticulos.beni = True Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_ARTICLE_COUNT_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
+        If totalArticulos.ConError = True Then
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_ARTICLE_COUNT_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
             Exit Sub
         Else
-            salida.NumberItems = totalArticulos.benh
+            salida.NumberItems = totalArticulos.NumRegistros
         End If
 
         If registro.beji.lkz(tablaArticulos, filtro, parametros, ordenacion) = False Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_ARTICLE_LIST_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_ARTICLE_LIST_ERROR, "ERROR REALIZANDO LA CONSULTA EN ORIGEN")
             Exit Sub
         End If
         ' Also re-sorted locally by code ascending, matching the order of the profile branch.

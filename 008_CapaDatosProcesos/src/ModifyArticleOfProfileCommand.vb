@@ -38,7 +38,7 @@ Public Class ModifyArticleOfProfileCommand
         ' Validación del código de perfil.
         If codigoperfil < 0 OrElse codigoperfil > 999 Then
             ' Key errors stop at the first failure and report a single coded message.
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.PerfilFueraDeRango, String.Format("EL PERFIL {0} ESTÁ FUERA DE RANGO", codigoperfil))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.PerfilFueraDeRango, String.Format("EL PERFIL {0} ESTÁ FUERA DE RANGO", codigoperfil))
             Exit Sub
         End If
 
@@ -49,13 +49,13 @@ Public Class ModifyArticleOfProfileCommand
         art.FillConParametros(dperfiles, "*", "Perfiles_Terminal", "Codigo=@Codigo", prm, "", False, True, "")
         ' No row means the profile code is unknown, so the method stops before the article lookup.
         If dperfiles.Rows.Count <= 0 Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.PerfilNoExiste, String.Format("EL PERFIL {0} NO EXISTE", codigoperfil))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.PerfilNoExiste, String.Format("EL PERFIL {0} NO EXISTE", codigoperfil))
             Exit Sub
         End If
 
         ' Validación del código de artículo.
         If codigoarticulo < 0 OrElse codigoarticulo > 9999999999999 Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.CodigoArticuloFueraDeRango, String.Format("EL ARTÍCULO {0} ESTÁ FUERA DE RANGO", codigoarticulo))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.CodigoArticuloFueraDeRango, String.Format("EL ARTÍCULO {0} ESTÁ FUERA DE RANGO", codigoarticulo))
             Exit Sub
         End If
 
@@ -66,7 +66,7 @@ Public Class ModifyArticleOfProfileCommand
         ' an article that exists only under another profile.
         bin.FillConParametros(darticulos, "*", "Articulos_Perfil", "Perfil=@Perfil and Cod_Articulo = @Cod_Articulo", prm, "", False, True, "")
         If darticulos.Rows.Count <= 0 Then
-            ErrorMessages.acli(salida.ErrorMessage, ErrorMessages.ErrorCode.ArticuloNoExiste, String.Format("EL ARTÍCULO {0} NO SE ENCUENTRA EN EL PERFIL {1}.", codigoarticulo, codigoperfil))
+            ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ArticuloNoExiste, String.Format("EL ARTÍCULO {0} NO SE ENCUENTRA EN EL PERFIL {1}.", codigoarticulo, codigoperfil))
             Exit Sub
         End If
         ' Linea, not the article code, is what the record read below is keyed on, together with

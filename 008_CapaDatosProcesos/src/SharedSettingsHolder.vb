@@ -55,6 +55,8 @@ Public Class SharedSettingsHolder
 			Server.AddCommand(New CreateSubfamilyCommand())
 			Server.AddCommand(New AddPointsCommand())
 			Server.AddCommand(New CreateDepartmentAndUpdateProfilesCommand())
+			Server.AddCommand(New CreateCustomerCommand())
+			Server.AddCommand(New ModifyArticleOfProfileCommand())
 		End If
 	End Sub
 End Class

@@ -107,4 +107,24 @@ Public Class ServiciosSocketTests
         End Using
     End Sub
 
+    ' CreateCustomerCommand's socket id comes from the string table no file holds, so no client can name it:
+    ' it is run as the server runs a command, through its socket entry, with the web link's own request.
+    <Fact>
+    Public Sub ElComandoCrearClienteGrabaElClienteYNoPisaUnoExistenteSinPermiso()
+        Dim Ta As New zTableAdapter()
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Clientes WHERE Codigo = 33"))
+        Dim Comando As IBdpSocketCommand = New CreateCustomerCommand()
+        Dim Entrada = BrabeRo.DatosPruebas.CreateCustomer()
+        Entrada.Overwrite = False
+        Dim Salida = BdpSocketTransactionProcessor.Deserialize(Of wsOutputCreateCustomer)(Comando.Execute(BdpSocketTransactionProcessor.Serialize(Entrada), Nothing))
+        Assert.Equal("", Salida.ErrorMessage)
+        Assert.Equal("CLIENTE DE GESTIÓN", CStr(Ta.EjecutarEscalar("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 33")))
+
+        Entrada.FiscalName = "OTRO CLIENTE"
+        Salida = BdpSocketTransactionProcessor.Deserialize(Of wsOutputCreateCustomer)(Comando.Execute(BdpSocketTransactionProcessor.Serialize(Entrada), Nothing))
+        Assert.StartsWith(CInt(ErrorMessages.ErrorCode.CreateCustomerAlreadyExists) & ":", Salida.ErrorMessage)
+        Assert.Equal("CLIENTE DE GESTIÓN", CStr(Ta.EjecutarEscalar("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 33")))
+    End Sub
+
 End Class
