@@ -46,8 +46,8 @@ Partial Public Class ExternalServiceHost
         Try
             ' netsh http urlacl changes need an elevated process, so without admin rights no
             ' reservation is touched. The host then relies on whatever reservations already exist
-            ' for the port.
-            If AppState.IsAdmin() Then
+            ' for the port. The reservations (and netsh) are Windows' own: elsewhere none is needed.
+            If AppState.IsAdmin() AndAlso Environment.OSVersion.Platform = PlatformID.Win32NT Then
                 Using proceso As New Process()
                     proceso.StartInfo.FileName = "netsh.exe"
                     proceso.StartInfo.Arguments = String.Format("http delete urlacl url=http://+:{0}/", configServidor.Puerto)

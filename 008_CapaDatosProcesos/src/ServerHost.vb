@@ -44,4 +44,21 @@ Public Class ServerHost
     _plugin = plugin
   End Sub
 
+  ''' <summary>
+  ''' The host's pipeline: each request's user is what the plugin's token check gives for the token after
+  ''' BearerPrefix in its Authorization header (no user without a plugin); a host that forces the login
+  ''' answers 401 to a request without one.
+  ''' </summary>
+  Protected Overrides Sub ApplicationStartup(ByVal container As Nancy.TinyIoc.TinyIoCContainer, ByVal pipelines As Nancy.Bootstrapper.IPipelines)
+    container.Register(_configuracion)
+    Nancy.Authentication.Stateless.StatelessAuthentication.Enable(pipelines, New Nancy.Authentication.Stateless.StatelessAuthenticationConfiguration(AddressOf UsuarioDeLaPeticion))
+    pipelines.BeforeRequest.AddItemToEndOfPipeline(Function(contexto) If(_configuracion.ForzarLogin AndAlso contexto.CurrentUser Is Nothing, New Nancy.Response With {.StatusCode = Net.HttpStatusCode.Unauthorized}, Nothing))
+  End Sub
+
+  Private Function UsuarioDeLaPeticion(ByVal contexto As Nancy.NancyContext) As Security.Claims.ClaimsPrincipal
+    Dim cabecera As String = contexto.Request.Headers.Authorization
+    If _plugin Is Nothing OrElse Not cabecera.StartsWith(BearerPrefix) Then Return Nothing
+    Return _plugin.ValidarToken(cabecera.Substring(BearerPrefix.Length))
+  End Function
+
 End Class

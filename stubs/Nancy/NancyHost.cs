@@ -29,7 +29,8 @@ namespace Nancy.Hosting.Self
             _listener = new HttpListener();
             foreach (var uri in _baseUris)
             {
-                var prefix = uri.ToString();
+                // As the host's default configuration does, localhost listens on every address (+).
+                var prefix = uri.IsLoopback && uri.Host == "localhost" ? uri.ToString().Replace("//localhost:", "//+:") : uri.ToString();
                 _listener.Prefixes.Add(prefix.EndsWith("/") ? prefix : prefix + "/");
             }
             _listener.Start();
