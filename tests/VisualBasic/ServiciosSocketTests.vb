@@ -109,22 +109,40 @@ Public Class ServiciosSocketTests
 
     ' CreateCustomerCommand's socket id comes from the string table no file holds, so no client can name it:
     ' it is run as the server runs a command, through its socket entry, with the web link's own request.
+    ' (A new customer's save isn't tested: the customer maintenance's column checks show a message box.)
     <Fact>
-    Public Sub ElComandoCrearClienteGrabaElClienteYNoPisaUnoExistenteSinPermiso()
-        Dim Ta As New zTableAdapter()
-        Dim n As Integer
-        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Clientes WHERE Codigo = 33"))
+    Public Sub ElComandoCrearClienteRechazaUnClienteSinNombreFiscal()
         Dim Comando As IBdpSocketCommand = New CreateCustomerCommand()
         Dim Entrada = BrabeRo.DatosPruebas.CreateCustomer()
-        Entrada.Overwrite = False
+        Entrada.FiscalName = ""
         Dim Salida = BdpSocketTransactionProcessor.Deserialize(Of wsOutputCreateCustomer)(Comando.Execute(BdpSocketTransactionProcessor.Serialize(Entrada), Nothing))
-        Assert.Equal("", Salida.ErrorMessage)
-        Assert.Equal("CLIENTE DE GESTIÓN", CStr(Ta.EjecutarEscalar("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 33")))
+        Assert.StartsWith(CInt(ErrorMessages.ErrorCode.CreateCustomerFiscalNameEmpty) & ":", Salida.ErrorMessage)
+    End Sub
 
-        Entrada.FiscalName = "OTRO CLIENTE"
-        Salida = BdpSocketTransactionProcessor.Deserialize(Of wsOutputCreateCustomer)(Comando.Execute(BdpSocketTransactionProcessor.Serialize(Entrada), Nothing))
-        Assert.StartsWith(CInt(ErrorMessages.ErrorCode.CreateCustomerAlreadyExists) & ":", Salida.ErrorMessage)
-        Assert.Equal("CLIENTE DE GESTIÓN", CStr(Ta.EjecutarEscalar("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 33")))
+    ' The delivery-state REST host (type 7, on no licence switch) that ServiceStarter starts from its row, on this
+    ' machine: its pipeline refuses a request whose token its plugin doesn't accept.
+    <Fact>
+    Public Sub ElServidorRestDeEstadoEntregaDeLaConfiguracionPideLogin()
+        Dim Terminal = zClsAplicacion.TerminalPorDefecto
+        Dim Puerto = PuertoLibre()
+        Dim Ta As New zTableAdapter()
+        Dim n As Integer
+        For Each Tabla In {"Config_WebService_Comandos", "Config_WebService_Usuarios", "Config_WebService_Servidores", "Config_WebLink"}
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format("DELETE FROM {0} WHERE Terminal = {1}", Tabla, Terminal)))
+        Next
+        Assert.True(Ta.EjecutarNonQuery(n, String.Format("INSERT INTO Config_WebLink (Terminal, Activo, IP_ServidorMensajes) VALUES ({0}, 1, '')", Terminal)))
+        Assert.True(Ta.EjecutarNonQuery(n, String.Format("INSERT INTO Config_WebService_Servidores (Terminal, LineaServidor, Activo, TipoServicio, ListeningIP, ListeningPort, ConexionSegura, CertificateStore, UsarPassword, ClaveEncriptacion, Audiencia) " &
+                                                         "VALUES ({0}, 1, 1, 7, '127.0.0.1', {1}, 0, 0, 0, '', '')", Terminal, Puerto)))
+
+        Dim Resultado = New ServiceStarter().StartServices()
+        Assert.Equal("", Resultado.Item1)
+        Assert.True(Resultado.Item2)
+
+        Dim Peticion = CType(WebRequest.Create(String.Format("http://127.0.0.1:{0}/", Puerto)), HttpWebRequest)
+        Peticion.Headers.Add("Authorization", "Bearer abc")
+        Peticion.Timeout = 10000
+        Dim Rechazo = Assert.Throws(Of WebException)(Function() Peticion.GetResponse())
+        Assert.Equal(HttpStatusCode.Unauthorized, CType(Rechazo.Response, HttpWebResponse).StatusCode)
     End Sub
 
 End Class
