@@ -4193,13 +4193,13 @@ Partial Public Class DsClientes
         Public Property _Alias() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableClientes.AliasColumn),String)
+                    Return CType(Me(Me.tableClientes._AliasColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column '_Alias' in table 'Clientes' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableClientes.AliasColumn) = value
+                Me(Me.tableClientes._AliasColumn) = value
             End Set
         End Property
     End Class
@@ -8160,13 +8160,13 @@ Partial Public Class DsClientes
         Public Property _Alias() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTpv_Clientes.AliasColumn),String)
+                    Return CType(Me(Me.tableTpv_Clientes._AliasColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column '_Alias' in table 'Tpv_Clientes' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTpv_Clientes.AliasColumn) = value
+                Me(Me.tableTpv_Clientes._AliasColumn) = value
             End Set
         End Property
     End Class
