@@ -279,14 +279,16 @@ Public Class CapaDatosProcesos2Tests
     Public Sub UnFicheroDeArticulosActualizaLosMarcadosParaSobrescribirYRespetaLosDemas()
         Dim Ta = Conectar()
         IvaYDepartamento(Ta)
-        Ejecutar(Ta, "DELETE FROM Articulos_Coeficientes WHERE Codigo IN (90001, 90002)", "DELETE FROM Articulos WHERE Codigo IN (90001, 90002)")
+        ' A new article's defaults read the installation's general parameters.
+        BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
+        Ejecutar(Ta, "DELETE FROM Articulos_Coeficientes WHERE Codigo IN (90001, 90002, 90004)", "DELETE FROM Articulos WHERE Codigo IN (90001, 90002, 90004)")
         Articulo(Ta, 90001, "AGUA", 1D)
         Articulo(Ta, 90002, "ZUMO", 2D)
         Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "imp_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(Carpeta)
         Dim Fichero = IO.Path.Combine(Carpeta, "articulos.txt")
-        ' The water's line asks to overwrite it (S), the juice's does not (N).
-        IO.File.WriteAllText(Fichero, "90001;AGUA MINERAL;0,40;1;1,50;10;S" & vbCrLf & "90002;ZUMO NARANJA;0,90;1;3,20;10;N" & vbCrLf)
+        ' The water's line asks to overwrite it (S), the juice's does not (N); the tea is new.
+        IO.File.WriteAllText(Fichero, "90001;AGUA MINERAL;0,40;1;1,50;10;S" & vbCrLf & "90002;ZUMO NARANJA;0,90;1;3,20;10;N" & vbCrLf & "90004;TE VERDE;0,30;1;1,80;10;N" & vbCrLf)
 
         Dim Log As String = ConAvisos(Sub() ArticleImporter2.ImportArticles(Importacion(Fichero, IO.Path.Combine(Carpeta, "rapport.txt")), False))
         Assert.True(Log = "", Log)
@@ -295,11 +297,13 @@ Public Class CapaDatosProcesos2Tests
         Assert.True(Rapport.Length = 1, String.Join(" | ", Rapport))
 
         Dim Articulos As New DataTable
-        Ta.Fill(Articulos, "Codigo, Descripcion, PVP1", "Articulos", "Codigo IN (90001, 90002)", "Codigo")
-        Assert.Equal({"AGUA MINERAL", "ZUMO"}, Articulos.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Descripcion")).Trim()).ToArray())
-        Assert.Equal({1.5D, 2D}, Articulos.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("PVP1"))).ToArray())
-        ' Its cost goes to the base unit too.
+        Ta.Fill(Articulos, "Codigo, Descripcion, PVP1", "Articulos", "Codigo IN (90001, 90002, 90004)", "Codigo")
+        Assert.Equal({"AGUA MINERAL", "ZUMO", "TE VERDE"}, Articulos.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Descripcion")).Trim()).ToArray())
+        Assert.Equal({1.5D, 2D, 1.8D}, Articulos.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("PVP1"))).ToArray())
+        ' Its cost goes to the base unit too; the new tea gets its base unit (coefficient 1) with its cost.
         Assert.Equal(0.4D, CDec(Ta.EjecutarEscalar("SELECT UPC FROM Articulos_Coeficientes WHERE Codigo = 90001 AND Numero = 1")))
+        Assert.Equal(1D, CDec(Ta.EjecutarEscalar("SELECT Coeficiente FROM Articulos_Coeficientes WHERE Codigo = 90004 AND Numero = 1")))
+        Assert.Equal(0.3D, CDec(Ta.EjecutarEscalar("SELECT UPC FROM Articulos_Coeficientes WHERE Codigo = 90004 AND Numero = 1")))
         IO.Directory.Delete(Carpeta, True)
     End Sub
 
