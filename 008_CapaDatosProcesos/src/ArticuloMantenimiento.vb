@@ -590,10 +590,10 @@ Partial Public Class ArticuloMantenimiento
     ''' <summary>
     ''' Once Nuevo has keyed a new product's header (the key is written after
     ''' ValoresInicialesCabecera), its base unit becomes coefficient line 1 with Coeficiente 1. The
-    ''' importers set its UPC right after Nuevo. A read product keeps the lines it has on disk.
+    ''' importers set its UPC right after Nuevo. A read product, or one not keyed yet, is left as it is.
     ''' </summary>
     Protected Overrides Sub DespuesCambioCabecera(ByVal muTabla As String, ByVal muCampo As String, ByVal muValor As String)
-        If muCampo = "" AndAlso Lin(3) IsNot Nothing AndAlso Lin(3).Rows.Count = 0 AndAlso Article.RowState = DataRowState.Added Then
+        If muCampo = "" AndAlso Lin(3) IsNot Nothing AndAlso Lin(3).Rows.Count = 0 AndAlso Article IsNot Nothing AndAlso Article.RowState = DataRowState.Added AndAlso Not Article.IsNull("Codigo") Then
             CType(Lin(3), CapaDatos.DsArticulos.Articulos_CoeficientesDataTable).AddArticulos_CoeficientesRow(Article.Codigo, 1, "", 1, 0, 0, CapaUtil.zSQL.FechaMinima)
         End If
     End Sub
