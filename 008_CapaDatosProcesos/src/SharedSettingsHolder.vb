@@ -50,6 +50,7 @@ Public Class SharedSettingsHolder
 			Server.AddCommand(New TransfersCommand())
 			Server.AddCommand(New RegularizationsCommand())
 			Server.AddCommand(New UpdateStockCommand())
+			Server.AddCommand(New UpdateMassiveStockCommand())
 			Server.AddCommand(New ImportAlternativeCodesCommand())
 			Server.AddCommand(New CreateFamilyCommand())
 			Server.AddCommand(New CreateSubfamilyCommand())

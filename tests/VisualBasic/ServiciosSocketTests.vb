@@ -43,6 +43,18 @@ Public Class ServiciosSocketTests
         Return Peticion.OutputData
     End Function
 
+    ' The article's other columns hold their empty values, as the article screen saves them.
+    Private Shared Sub ArticuloCompleto(Ta As zTableAdapter, Codigo As Long)
+        Dim n As Integer
+        Dim Columnas As New DataTable("Articulos")
+        Ta.FillConParametros(Columnas, "*", "Articulos", "1 = 0", New List(Of SqlClient.SqlParameter))
+        For Each Columna As DataColumn In New CapaDatos.DsArticulos.ArticulosDataTable().Columns
+            If Not Columnas.Columns.Contains(Columna.ColumnName) Then Continue For
+            Dim Vacio As String = If(Columna.DataType Is GetType(String), "''", If(Columna.DataType Is GetType(Date), "'2000-01-01'", If(Columna.DataType Is GetType(Boolean), "'False'", "0")))
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format("UPDATE Articulos SET [{0}] = {1} WHERE Codigo = {2} AND [{0}] IS NULL", Columna.ColumnName, Vacio, Codigo)))
+        Next
+    End Sub
+
     <Fact>
     Public Sub ElServidorDeLaConfiguracionPideLoginYPasaLosComandosALosDe008()
         Dim Terminal = zClsAplicacion.TerminalPorDefecto
@@ -60,14 +72,7 @@ Public Class ServiciosSocketTests
         Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Articulos WHERE Codigo = 4712"))
         Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Familias WHERE Codigo = 4713"))
         Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (4712, 'PERA CONFERENCIA', 1.85)"))
-        ' The article's other columns hold their empty values, as the article screen saves them.
-        Dim Columnas As New DataTable("Articulos")
-        Ta.FillConParametros(Columnas, "*", "Articulos", "1 = 0", New List(Of SqlClient.SqlParameter))
-        For Each Columna As DataColumn In New CapaDatos.DsArticulos.ArticulosDataTable().Columns
-            If Not Columnas.Columns.Contains(Columna.ColumnName) Then Continue For
-            Dim Vacio As String = If(Columna.DataType Is GetType(String), "''", If(Columna.DataType Is GetType(Date), "'2000-01-01'", If(Columna.DataType Is GetType(Boolean), "'False'", "0")))
-            Assert.True(Ta.EjecutarNonQuery(n, String.Format("UPDATE Articulos SET [{0}] = {1} WHERE Codigo = 4712 AND [{0}] IS NULL", Columna.ColumnName, Vacio)))
-        Next
+        ArticuloCompleto(Ta, 4712)
 
         Dim Resultado = New ServiceStarter().StartServices()
         Assert.Equal("", Resultado.Item1)
@@ -104,6 +109,44 @@ Public Class ServiciosSocketTests
             Familia = Pedir(Of wsInputCreateFamily, wsOutputCreateFamily)(Cliente, sFamilia, New wsInputCreateFamily With {.Code = 4713, .Description = "VERDURA"})
             Assert.Equal("LA FAMILIA 4713 YA EXISTE", Familia.ErrorMessage)
             Assert.Equal("FRUTA", CStr(Ta.EjecutarEscalar("SELECT Descripcion FROM Familias WHERE Codigo = 4713")))
+        End Using
+    End Sub
+
+    ' The massive stock update, through the socket after the login: each article of the list is saved as a
+    ' regularization of the store with the request's reason and date; an article no table holds comes back in the list.
+    <Fact>
+    Public Sub LaActualizacionMasivaDeStockGrabaUnaRegularizacionPorArticulo()
+        Dim Terminal = zClsAplicacion.TerminalPorDefecto
+        Dim Puerto = PuertoLibre()
+        Dim Ta As New zTableAdapter()
+        Dim n As Integer
+        For Each Orden In {"DELETE FROM Config_WebService_Comandos WHERE Terminal = {0}", "DELETE FROM Config_WebService_Usuarios WHERE Terminal = {0}",
+                         "DELETE FROM Config_WebService_Servidores WHERE Terminal = {0}", "DELETE FROM Config_WebLink WHERE Terminal = {0}",
+                         "INSERT INTO Config_WebLink (Terminal, Activo, IP_ServidorMensajes) VALUES ({0}, 1, '')",
+                         "INSERT INTO Config_WebService_Servidores (Terminal, LineaServidor, Activo, TipoServicio, ListeningIP, ListeningPort, ConexionSegura, CertificateStore, UsarPassword, ClaveEncriptacion, Audiencia) VALUES ({0}, 1, 1, 3, '127.0.0.1', {1}, 0, 0, 1, '', '')",
+                         "INSERT INTO Config_WebService_Usuarios (Terminal, LineaServidor, LineaUsuario, Login, Password) VALUES ({0}, 1, 1, 'tienda', 'secreta12')",
+                         "DELETE FROM Articulos WHERE Codigo IN (4714, 4715)", "DELETE FROM Almacenes WHERE Codigo = 47", "DELETE FROM MotivosDeTraspaso WHERE Codigo = 47",
+                         "DELETE FROM Regularizaciones_Lineas WHERE Fecha = '2031-03-14'", "DELETE FROM Regularizaciones_Cabecera WHERE Fecha = '2031-03-14'",
+                         "INSERT INTO Articulos (Codigo, Descripcion) VALUES (4714, 'MANZANA')",
+                         "INSERT INTO Almacenes (Codigo, Descripcion) VALUES (47, 'TIENDA')", "INSERT INTO MotivosDeTraspaso (Codigo, Descripcion) VALUES (47, 'RECUENTO')"}
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format(Orden, Terminal, Puerto)), Orden)
+        Next
+        ArticuloCompleto(Ta, 4714)
+
+        Dim Resultado = New ServiceStarter().StartServices()
+        Assert.Equal("", Resultado.Item1)
+
+        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 5000})
+            Assert.Equal("", Cliente.Open())
+            Dim Login = Pedir(Of wsInputLogin, wsOutputLogin)(Cliente, New LoginCommand(Nothing).sID, New wsInputLogin With {.Login = "tienda", .Password = "secreta12"})
+            Assert.Equal("", Login.ErrorMessage)
+
+            Dim Entrada As New wsInputUpdateMassiveStock With {.CodReg = 47, .Store = 47, .DateReg = New Date(2031, 3, 14)}
+            Entrada.ArticlesList.Add(New InfoStock With {.Article = 4714, .Units = 12.5D})
+            Entrada.ArticlesList.Add(New InfoStock With {.Article = 4715, .Units = 3})
+            Dim Salida = Pedir(Of wsInputUpdateMassiveStock, wsOutputUpdateMassiveStock)(Cliente, New UpdateMassiveStockCommand().sID, Entrada)
+            Assert.Equal(4715L, Assert.Single(Salida.ErrorList).Article)
+            Assert.Equal(12.5D, CDec(Ta.EjecutarEscalar("SELECT Uds FROM Regularizaciones_Lineas WHERE Fecha = '2031-03-14' AND Cod_Articulo = 4714 AND Almacen = 47 AND Motivo = 47")))
         End Using
     End Sub
 
