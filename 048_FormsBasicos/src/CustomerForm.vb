@@ -13,11 +13,21 @@ Partial Public Class CustomerForm
     Friend WithEvents Nombre_Fiscal_Largo As TellaNoEditorTexto
 
     ''' <summary>
+    ''' The screen edits the customers (008's CustomerMaintenance) with their employees' lines (the grid).
+    ''' </summary>
+    Private Sub ActivarTabla(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = New CapaDatosProcesos.CustomerMaintenance(True, False, False, False, False)
+        c.Ref_DataSet = CustomerDataSet
+        c.AddBs(CustomerBindingSource)
+        c.AddBs(PaymentBindingSource)
+    End Sub
+
+    ''' <summary>
     ''' Registers each editable control with the optional rule and value passed. The third argument
     ''' is the value the field starts with. For example, 1 for the document type matches the first
     ''' entry "N.I.F." added in TraducirFormulario.
     ''' </summary>
-    Private Sub RegisterFields(ByVal foco As zClsFoco)
+    Private Sub RegisterFields(ByVal foco As zClsFoco) Handles Me.cfg_OrdenControles
         foco.Add(Codigo)
         foco.Add(Nombre_Fiscal)
         foco.Add(Codigo_Calle_SDO)

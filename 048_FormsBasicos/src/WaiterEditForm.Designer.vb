@@ -1,4 +1,5 @@
 Imports CapaUtil.ToolStripRENVEREL
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class WaiterEditForm
     Inherits CapaUtil.zFormBase
 
