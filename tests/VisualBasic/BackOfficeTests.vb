@@ -22,7 +22,7 @@ Public Class BackOfficeTests
     ''' <summary>
     ''' A row of the table with the code, unless one stands: its other values (those the database holds) at their type's empty value.
     ''' </summary>
-    Private Shared Sub Registro(Tabla As DataTable, Codigo As Integer)
+    Friend Shared Sub Registro(Tabla As DataTable, Codigo As Integer)
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         If Ta.EjecutarEscalarInt($"SELECT COUNT(*) FROM {Tabla.TableName} WHERE Codigo = {Codigo}") > 0 Then Exit Sub

@@ -3,7 +3,7 @@ Imports CapaUtil
 Imports Xunit
 
 ' The point of sale (005_My + 006_My + 014_part, one program): its main menu as the program builds
-' it, and an option of it opening its screen.
+' it, and its options opening their screens.
 Public Class PuntoVentaTests
 
     Public Sub New()
@@ -23,7 +23,9 @@ Public Class PuntoVentaTests
     End Function
 
     <Fact>
-    Public Sub ElMenuPrincipalMuestraSusOpcionesYListadosAbreSuPantalla()
+    Public Sub ElMenuPrincipalMuestraSusOpcionesYCadaUnaAbreSuPantalla()
+        ' The installation's general parameters, which the screens read.
+        BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
         ' The program's main form (My.MyApplication's MainForm), by its name in the program.
         Using Menu = CType(Activator.CreateInstance(GetType(MenuGeneralForm).Assembly.GetType("MainMenuForm", True)), MenuGeneralForm)
             Menu.Show()
@@ -31,19 +33,26 @@ Public Class PuntoVentaTests
             Assert.Equal({"TPV", "Caja", "Listados", "Artículos", "Clientes", "Empleados", "Configuración", "Utilidades", "Comunicaciones", "Copias de seguridad", "Salir"},
                          Botones(Menu).Select(Function(b) b.Text).ToArray())
 
-            ' Listados opens the listings screen as a dialog, closed here once it is up.
-            Dim Abierta As Form = Nothing
-            Using t As New System.Windows.Forms.Timer With {.Interval = 300}
-                AddHandler t.Tick, Sub()
-                                       For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If f.Modal Then Abierta = f : f.Close()
-                                       Next
-                                   End Sub
-                t.Start()
-                ' The button pressed with Enter (its Click, as a tap raises it).
-                GetType(CapaRecursos.BotonGris).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Botones(Menu).First(Function(b) b.Text = "Listados"), {New KeyEventArgs(Keys.Enter)})
-            End Using
-            Assert.IsType(Of ReportListForm)(Abierta)
+            ' Each option opens its screen as a dialog, closed here once it is up (with any message it shows).
+            ' Artículos and Configuración are left out: their screens lack their layout (README).
+            Dim Pantallas As New Dictionary(Of String, Type) From {
+                {"TPV", GetType(NetworkStateForm)}, {"Caja", GetType(CashDrawerForm)}, {"Listados", GetType(ReportListForm)},
+                {"Clientes", GetType(FormsBasicos.CustomerForm)}, {"Empleados", GetType(FormsBasicos.WaiterEditForm)}, {"Utilidades", GetType(UtilitiesForm)},
+                {"Comunicaciones", GetType(CapaDatosProcesos.CommunicationsForm)}, {"Copias de seguridad", GetType(BackupForm)}}
+            For Each Opcion In Pantallas
+                Dim Abiertas As New List(Of Type)
+                Using t As New System.Windows.Forms.Timer With {.Interval = 300}
+                    AddHandler t.Tick, Sub()
+                                           For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                               Abiertas.Add(f.GetType()) : f.Close()
+                                           Next
+                                       End Sub
+                    t.Start()
+                    ' The button pressed with Enter (its Click, as a tap raises it).
+                    GetType(CapaRecursos.BotonGris).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Botones(Menu).First(Function(b) b.Text = Opcion.Key), {New KeyEventArgs(Keys.Enter)})
+                End Using
+                Assert.Contains(Opcion.Value, Abiertas)
+            Next
         End Using
     End Sub
 
