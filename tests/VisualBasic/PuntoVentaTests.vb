@@ -62,7 +62,7 @@ Public Class PuntoVentaTests
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         For Each s In {"DELETE FROM Articulos WHERE Codigo IN (5901, 5902)", "DELETE FROM FormasDePago WHERE Codigo = 1", $"DELETE FROM Terminales WHERE Codigo = '{Terminal}'",
-                       "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (5901, 'CAFE', 1.2)", "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (5902, 'BOCADILLO', 4.35)",
+                       "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (5901, 'CORTADO', 1.2)", "INSERT INTO Articulos (Codigo, Descripcion, PVP1) VALUES (5902, 'BOCADILLO', 4.35)",
                        "INSERT INTO FormasDePago (Codigo, Descripcion, Tipo_FP, FormaPago_Destino, Tipo_Pasarela, FP_SinCambio, NoAbrirCajon, Sumar_Importe_Aviso_Caja, Pagos_No_Acumulables, Recibo_Bancario, EmitirVencimientos_SinRecibos, Activar_Divisa_Gibraltar, UnaLibra_x_Euros_Gibraltar, Tipo_Pasarela_Web) VALUES (1, 'EFECTIVO', 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)",
                        $"INSERT INTO Terminales (Codigo, Descripcion, Forma_Pago1) VALUES ('{Terminal}', 'CAJA', '1')"}
             Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
