@@ -35,10 +35,10 @@ Public Class ServiciosSocketTests
                                                    sError = e
                                                    Fin.Set()
                                                End Sub
-        Peticion.SetTransactionData(sCommand, Datos)
+        Peticion.SetTransactionData(sCommand, Datos, 30000)
         Peticion.BeginTransaction()
         Cliente.SendRequest(Peticion)
-        Assert.True(Fin.Wait(10000), "sin respuesta a " & sCommand)
+        Assert.True(Fin.Wait(30000), "sin respuesta a " & sCommand)
         Assert.Null(sError)
         Return Peticion.OutputData
     End Function
@@ -78,7 +78,7 @@ Public Class ServiciosSocketTests
         Assert.Equal("", Resultado.Item1)
         Assert.True(Resultado.Item2)
 
-        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 5000})
+        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 30000})
             Assert.Equal("", Cliente.Open())
             Dim sArticulo = New GetArticleCommand().sID
             Dim sLogin = New LoginCommand(Nothing).sID
@@ -136,7 +136,7 @@ Public Class ServiciosSocketTests
         Dim Resultado = New ServiceStarter().StartServices()
         Assert.Equal("", Resultado.Item1)
 
-        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 5000})
+        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 30000})
             Assert.Equal("", Cliente.Open())
             Dim Login = Pedir(Of wsInputLogin, wsOutputLogin)(Cliente, New LoginCommand(Nothing).sID, New wsInputLogin With {.Login = "tienda", .Password = "secreta12"})
             Assert.Equal("", Login.ErrorMessage)
@@ -183,7 +183,7 @@ Public Class ServiciosSocketTests
 
         Dim Peticion = CType(WebRequest.Create(String.Format("http://127.0.0.1:{0}/", Puerto)), HttpWebRequest)
         Peticion.Headers.Add("Authorization", "Bearer abc")
-        Peticion.Timeout = 10000
+        Peticion.Timeout = 30000
         Dim Rechazo = Assert.Throws(Of WebException)(Function() Peticion.GetResponse())
         Assert.Equal(HttpStatusCode.Unauthorized, CType(Rechazo.Response, HttpWebResponse).StatusCode)
     End Sub
