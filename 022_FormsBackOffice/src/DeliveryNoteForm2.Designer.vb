@@ -158,7 +158,8 @@ Partial Class DeliveryNoteForm2
         Me.UltraTabPageControl2.SuspendLayout()
         CType(Me.Grid_Busq_Albaranes, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Grid_Resumen_Forma_Pago, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.InvoiceBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        ' InvoiceBindingSource is not initialised in two steps: Mono builds a source's list only outside
+        ' BeginInit/EndInit, and Bindings and ReceiptBindingSource need its relations at once.
         CType(Me.Bindings, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ReceiptBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.InvoiceDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1362,7 +1363,6 @@ Partial Class DeliveryNoteForm2
         Me.UltraTabPageControl7.ResumeLayout(False)
         Me.UltraTabPageControl2.ResumeLayout(False)
         CType(Me.InvoiceDataSet, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.InvoiceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Bindings, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ReceiptBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Grid_Busq_Albaranes, System.ComponentModel.ISupportInitialize).EndInit()

@@ -139,11 +139,22 @@ namespace Infragistics.Win.UltraWinGrid
             string name = ListBindingHelper.GetListName(list, null);
             UltraGridBand root = DisplayLayout.Bands.Count > 0 ? DisplayLayout.Bands[0] : null;
             if (root == null) { root = new UltraGridBand(name, -1); DisplayLayout.Bands.Add(root); }
-            BindBand(root, ListBindingHelper.GetListItemProperties(list));
+            // A BindingSource over a relation of a source without a current row has, under Mono, no
+            // child list to show its shape: the relation's columns are read through the source it relates to.
+            object shape = list;
+            var path = new PropertyDescriptor[0];
+            var bs = list as BindingSource;
+            if (bs != null && !string.IsNullOrEmpty(bs.DataMember) && bs.DataSource != null)
+            {
+                object parent = ListBindingHelper.GetList(bs.DataSource);
+                PropertyDescriptor relation = ListBindingHelper.GetListItemProperties(parent).Find(bs.DataMember, true);
+                if (relation != null) { shape = parent; path = new[] { relation }; }
+            }
+            BindBand(root, ListBindingHelper.GetListItemProperties(shape, path), shape, path);
             return root;
         }
 
-        private void BindBand(UltraGridBand band, PropertyDescriptorCollection props)
+        private void BindBand(UltraGridBand band, PropertyDescriptorCollection props, object shape, PropertyDescriptor[] path)
         {
             foreach (UltraGridColumn c in band.Columns) c.Descriptor = null;
             foreach (PropertyDescriptor p in props)
@@ -168,8 +179,9 @@ namespace Infragistics.Win.UltraWinGrid
                     }
                     else child.ParentIndex = band.Index;
                     PropertyDescriptorCollection childProps = null;
-                    try { childProps = ListBindingHelper.GetListItemProperties(list, new[] { p }); } catch { }
-                    if (childProps != null && child.Index > band.Index) BindBand(child, childProps);
+                    var childPath = new List<PropertyDescriptor>(path) { p }.ToArray();
+                    try { childProps = ListBindingHelper.GetListItemProperties(shape, childPath); } catch { }
+                    if (childProps != null && child.Index > band.Index) BindBand(child, childProps, shape, childPath);
                 }
             }
         }

@@ -68,7 +68,8 @@ Public Class BackOfficeTests
             {"Zonas", "FormsBasicos.FormZonas"}, {"Marcas", "FormsBasicos.MarcasForm"},
             {"Tipos de Clientes", "FormsBasicos.TiposClientesForm"}, {"Tipos de Artículos", "FormsBasicos.ArticleTypesForm"},
             {"Facturacion x Fechas", "FormsBackOffice.BillingManagementForm"}, {"Facturacion x Seleccion", "FormsBackOffice.DeliveryNoteInvoicingForm"},
-            {"Cobros", "FormsBackOffice.CollectionsManagementForm"}, {"CCC", "FormsBackOffice.CustomerAccountForm"}}
+            {"Cobros", "FormsBackOffice.CollectionsManagementForm"}, {"CCC", "FormsBackOffice.CustomerAccountForm"},
+            {"Facturas", "FormsBackOffice.DeliveryNoteForm2"}}
         Dim Menu As New FormsBackOffice.MainMenuForm
         Menu.Show()
         Dim Botones = Menu.Controls.OfType(Of Button)().ToList()
