@@ -242,9 +242,9 @@ Partial Public Class SalesNoteMaintenance
             CabeceraActual.Poblacion_Cliente = Fila("Poblacion").ToString()
             CabeceraActual.Provincia_Cliente = Fila("Provincia").ToString()
         End If
-        If FormaPago AndAlso Not Fila.IsNull("Forma_Pago") AndAlso CabeceraActual.Forma_Pago = 0 Then CabeceraActual.Forma_Pago = Fila.Forma_Pago
-        If Representante AndAlso Not Fila.IsNull("Representante") AndAlso CabeceraActual.Representante = 0 Then CabeceraActual.Representante = Fila.Representante
-        If Tarifa AndAlso Not Fila.IsNull("Tarifa_Cliente") AndAlso CabeceraActual.Tarifa_Venta = 0 Then CabeceraActual.Tarifa_Venta = Fila.Tarifa_Cliente
+        If FormaPago AndAlso Not Fila.IsNull("Forma_Pago") AndAlso (CabeceraActual.IsNull("Forma_Pago") OrElse CabeceraActual.Forma_Pago = 0) Then CabeceraActual.Forma_Pago = Fila.Forma_Pago
+        If Representante AndAlso Not Fila.IsNull("Representante") AndAlso (CabeceraActual.IsNull("Representante") OrElse CabeceraActual.Representante = 0) Then CabeceraActual.Representante = Fila.Representante
+        If Tarifa AndAlso Not Fila.IsNull("Tarifa_Cliente") AndAlso (CabeceraActual.IsNull("Tarifa_Venta") OrElse CabeceraActual.Tarifa_Venta = 0) Then CabeceraActual.Tarifa_Venta = Fila.Tarifa_Cliente
     End Sub
 
     ''' <summary>
