@@ -9,6 +9,16 @@ Partial Public Class SepaBatchForm
     Private sr As StreamReader
     Private Const NumeroLineasPorPagina As Int32 = 45
 
+    ''' <summary>
+    ''' The screen edits the SEPA remittances with their lines (008's SepaBatchRecord) over its DataSet.
+    ''' </summary>
+    Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = New CapaDatosProcesos.SepaBatchRecord
+        c.Ref_DataSet = DsRemesasSEPA
+        c.AddBs(HeaderBindingSource)
+        c.AddBs(LinesBindingSource)
+    End Sub
+
     Private Sub Definir_Propiedades() Handles Me.cfg_ConfigurarControles
         '-------------------------------------------------------
         'Botones de busqueda
