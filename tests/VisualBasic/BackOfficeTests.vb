@@ -69,7 +69,9 @@ Public Class BackOfficeTests
             {"Tipos de Clientes", "FormsBasicos.TiposClientesForm"}, {"Tipos de Artículos", "FormsBasicos.ArticleTypesForm"},
             {"Facturacion x Fechas", "FormsBackOffice.BillingManagementForm"}, {"Facturacion x Seleccion", "FormsBackOffice.DeliveryNoteInvoicingForm"},
             {"Cobros", "FormsBackOffice.CollectionsManagementForm"}, {"CCC", "FormsBackOffice.CustomerAccountForm"},
-            {"Facturas", "FormsBackOffice.DeliveryNoteForm2"}}
+            {"Facturas", "FormsBackOffice.DeliveryNoteForm2"}, {"Medios de Cobros", "FormsBackOffice.MedioDeCobrosForm"},
+            {"Tipos de Remesas", "FormsBasicos.RemittanceConfigForm"}, {"Remesas", "FormsBackOffice.SepaBatchForm"},
+            {"Pedidos Programados", "FormsBackOffice.PedidosProgramadosForm"}}
         Dim Menu As New FormsBackOffice.MainMenuForm
         Menu.Show()
         Dim Botones = Menu.Controls.OfType(Of Button)().ToList()
