@@ -9,6 +9,7 @@ Partial Public Class DsPedidosGestion
     Private tablePedidosVenta_Cabecera As PedidosVenta_CabeceraDataTable
     Private tablePedidosVenta_Lineas As PedidosVenta_LineasDataTable
     Private tablePedidosVenta_SubLineas_TyC As PedidosVenta_SubLineas_TyCDataTable
+    Private relationFK_PedidosVenta_Lineas_PedidosVenta_Cabecera As Global.System.Data.DataRelation
 
     Public Sub New()
         MyBase.New
@@ -71,6 +72,7 @@ Partial Public Class DsPedidosGestion
                 Me.tablePedidosVenta_SubLineas_TyC.InitVars
             End If
         End If
+        Me.relationFK_PedidosVenta_Lineas_PedidosVenta_Cabecera = Me.Relations("FK_PedidosVenta_Lineas_PedidosVenta_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -85,6 +87,8 @@ Partial Public Class DsPedidosGestion
         MyBase.Tables.Add(Me.tablePedidosVenta_Lineas)
         Me.tablePedidosVenta_SubLineas_TyC = New PedidosVenta_SubLineas_TyCDataTable()
         MyBase.Tables.Add(Me.tablePedidosVenta_SubLineas_TyC)
+        Me.relationFK_PedidosVenta_Lineas_PedidosVenta_Cabecera = New Global.System.Data.DataRelation("FK_PedidosVenta_Lineas_PedidosVenta_Cabecera", New Global.System.Data.DataColumn() {Me.tablePedidosVenta_Cabecera.SerieColumn, Me.tablePedidosVenta_Cabecera.Num_PedidoColumn}, New Global.System.Data.DataColumn() {Me.tablePedidosVenta_Lineas.SerieColumn, Me.tablePedidosVenta_Lineas.Num_PedidoColumn}, false)
+        Me.Relations.Add(Me.relationFK_PedidosVenta_Lineas_PedidosVenta_Cabecera)
     End Sub
 
     Public Delegate Sub PedidosVenta_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As PedidosVenta_CabeceraRowChangeEvent)
