@@ -60,7 +60,7 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub LosBotonesDelMenuAbrenSusPantallasYSalirLoCierra()
-        ' The screens that open with their record; the menu's others lack their maintenance code or fail their load (README).
+        ' The screens that open with their record; the menu's others fail their load (README).
         Dim Pantallas As New Dictionary(Of String, String) From {
             {"Clientes", "FormsBackOffice.CustomerEditForm2"}, {"Clientes Comercio", "FormsBasicos.TradeAccountForm"},
             {"Albaranes", "FormsBackOffice.DeliveryNoteForm"}, {"Representantes", "FormsBackOffice.RepresentativeEditForm"},
@@ -71,7 +71,8 @@ Public Class BackOfficeTests
             {"Cobros", "FormsBackOffice.CollectionsManagementForm"}, {"CCC", "FormsBackOffice.CustomerAccountForm"},
             {"Facturas", "FormsBackOffice.DeliveryNoteForm2"}, {"Medios de Cobros", "FormsBackOffice.MedioDeCobrosForm"},
             {"Tipos de Remesas", "FormsBasicos.RemittanceConfigForm"}, {"Remesas", "FormsBackOffice.SepaBatchForm"},
-            {"Pedidos Programados", "FormsBackOffice.PedidosProgramadosForm"}}
+            {"Pedidos Programados", "FormsBackOffice.PedidosProgramadosForm"},
+            {"Pedidos", "FormsBackOffice.DeliveryNoteForm3"}, {"Presupuestos", "FormsBackOffice.BudgetForm"}}
         Dim Menu As New FormsBackOffice.MainMenuForm
         Menu.Show()
         Dim Botones = Menu.Controls.OfType(Of Button)().ToList()

@@ -1,0 +1,28 @@
+''' <summary>
+''' Maintenance of one sales quote (table PresupuestosVenta_Cabecera), read by series and number, with its
+''' lines (Lin(1), PresupuestosVenta_Lineas).
+''' </summary>
+Public Class SalesQuoteRecord
+    Inherits CapaUtil.zMantenimiento
+
+    Public Cabecera As CapaDatos_Gestion.DsPresupuestosGestion.PresupuestosVenta_CabeceraRow
+    Public Linea As CapaDatos_Gestion.DsPresupuestosGestion.PresupuestosVenta_LineasRow
+
+    Public Sub New()
+        MyBase.New(0)
+        Dim Ds As New CapaDatos_Gestion.DsPresupuestosGestion
+        Ds.PresupuestosVenta_Cabecera.PrimaryKey = {Ds.PresupuestosVenta_Cabecera.SerieColumn, Ds.PresupuestosVenta_Cabecera.Num_PresupuestoColumn}
+        Ds.PresupuestosVenta_Lineas.PrimaryKey = {Ds.PresupuestosVenta_Lineas.SerieColumn, Ds.PresupuestosVenta_Lineas.Num_PresupuestoColumn, Ds.PresupuestosVenta_Lineas.LineaColumn}
+        EnlaceCabecera(Ds.PresupuestosVenta_Cabecera)
+        EnlaceLineas(1, Ds.PresupuestosVenta_Lineas)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Cabecera = dr
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoLineas(nTabla As Integer, ByRef dr As DataRow)
+        If nTabla = 1 Then Linea = dr
+    End Sub
+
+End Class

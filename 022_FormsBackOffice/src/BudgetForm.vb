@@ -1,0 +1,21 @@
+Partial Public Class BudgetForm
+
+    ''' <summary>
+    ''' The screen edits the sales quotes with their lines (008's SalesQuoteRecord) over its DataSet.
+    ''' </summary>
+    Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        c.Ref_Mto = New CapaDatosProcesos.SalesQuoteRecord
+        c.Ref_DataSet = PresupuestosDataSet
+        c.AddBs(PresupuestosBindingSource)
+        c.AddBs(LineasBindingSource)
+    End Sub
+
+    ' The key (Serie, Num_Presupuesto) first, then the header's editable fields in the screen's order.
+    Private Sub OrdenControles(ByVal x As CapaUtil.zClsFoco) Handles Me.cfg_OrdenControles
+        For Each c As Control In {Serie, Num_Presupuesto, Fecha_Presupuesto, Referencia, Codigo_Cliente, Delegacion, Forma_Pago, Tarifa_Venta, Representante,
+                                  Agencia_Transporte, Forma_Envio, Num_Bultos, Notas_Presupuesto1, Notas_Presupuesto2, Notas_Presupuesto3, Notas_Presupuesto4, Notas_Presupuesto5}
+            x.Add(c)
+        Next
+    End Sub
+
+End Class
