@@ -709,7 +709,7 @@ Partial Public Class NativeInvoiceDocument
     Private Sub AsignarIva(ByVal Total As zClsDinero)
         Dim TotalBases, TotalIvas, TotalRec As Decimal
         For n As Integer = 0 To 4
-            Dim Base, Iva, Rec, PIva, PRec As Decimal
+            Dim Base As Decimal = 0, Iva As Decimal = 0, Rec As Decimal = 0, PIva As Decimal = 0, PRec As Decimal = 0
             If n < Total.NumeroIvas Then
                 Dim D As zClsDineroUnitario = Total.Desglose(n)
                 Base = zDecimales.FPrecioParaTotal(D.ValorBase)

@@ -123,6 +123,63 @@ Public Class BackOfficeTests
         Assert.Equal("CLIENTE 9022", Ta.EjecutarEscalarString("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 9022"))
     End Sub
 
+    <Fact>
+    Public Sub UnAlbaranSeFacturaYLaFacturaLlevaSusTotales()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        For Each Tabla In {"AlbaranesVenta_Cabecera", "AlbaranesVenta_Lineas", "FacturasVenta_Cabecera", "FacturasVenta_Lineas", "FacturasVenta_Vto"}
+            Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla} WHERE Serie = 'F22'"), Ta.ErrorDescripcion)
+        Next
+        ' The customer, its payment method, representative and rate, the warehouse and a 0 % tax, each on file.
+        Registro(New CapaDatos.DsIva.IvaDataTable, 90)
+        Registro(New CapaDatos.DsFormasDePago.FormasDePagoDataTable, 90)
+        Registro(New CapaDatos_Gestion.DsRepresentantes.RepresentantesDataTable, 90)
+        Registro(New CapaDatos_Gestion.DsTarifas.TarifasDataTable, 90)
+        Registro(New CapaDatos_Stocks.DsAlmacenes.AlmacenesDataTable, 90)
+        Registro(New CapaDatos.DsClientes.ClientesDataTable, 9023)
+        Assert.True(Ta.EjecutarNonQuery(n, "UPDATE Clientes SET Forma_Pago = 90, Representante = 90, Tarifa_Cliente = 90 WHERE Codigo = 9023"), Ta.ErrorDescripcion)
+        If Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Series WHERE Serie = 'F22'") = 0 Then Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Series (Serie, Descripcion) VALUES ('F22', 'F22')"), Ta.ErrorDescripcion)
+
+        ' A delivery note of two lines (2 x 10.00 at 10 % off, 1 x 5.00) made and saved by the delivery
+        ' note screen's maintenance, then invoiced.
+        Dim Mensajes As New List(Of String)
+        Dim Errores As String = "", Importe As Decimal
+        Ventanas(Sub()
+                     Dim Albaran As New CapaDatosProcesos.SalesNoteMaintenance(True, True)
+                     Albaran.Nuevo()
+                     Albaran.CabeceraActual.Serie = "F22"
+                     Albaran.CabeceraActual.Num_Albaran = 0 ' as the point of sale's CopyCommandLines: GrabarAlbaran numbers it
+                     Albaran.CabeceraActual.Codigo_Cliente = 9023
+                     Albaran.CabeceraActual.Fecha_Albaran = Date.Today
+                     Albaran.CabeceraActual.Almacen = 90
+                     For Each Valores In {({2D, 10D, 10D}), ({1D, 5D, 0D})}
+                         Dim Linea = CType(Albaran.Lin(1).NewRow(), CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_LineasRow)
+                         Linea.Serie = "F22"
+                         Linea.Linea = Albaran.Lin(1).Rows.Count + 1
+                         Linea.Descripcion = "LINEA"
+                         Linea.Unidades = Valores(0)
+                         Linea.Precio = Valores(1)
+                         Linea.Dto1 = Valores(2)
+                         Linea.Dto2 = 0
+                         Linea.Iva = 90
+                         Linea.Porcen_Iva = 0
+                         Linea.Porcen_Recargo = 0
+                         Albaran.Lin(1).Rows.Add(Linea)
+                     Next
+                     Errores = Albaran.GrabarAlbaran(1, False)
+                     Dim Factura As CapaDatosProcesos.NativeInvoiceDocument = Nothing
+                     If Errores = "" Then Errores = Albaran.Facturar(Date.Today, Factura, 1, Importe)
+                 End Sub, Mensajes)
+        Assert.True(Errores = "" AndAlso Mensajes.Count = 0, Errores & String.Join(" | ", Mensajes))
+        Assert.Equal(23D, Ta.EjecutarEscalarDec("SELECT Total_Albaran FROM AlbaranesVenta_Cabecera WHERE Serie = 'F22' AND Num_Albaran = 1"))
+
+        ' The invoice holds the note as its line, with its totals; the note is marked invoiced.
+        Assert.Equal(23D, Importe)
+        Assert.Equal(23D, Ta.EjecutarEscalarDec("SELECT Total_Factura FROM FacturasVenta_Cabecera WHERE Serie = 'F22' AND Num_Factura = 1"))
+        Assert.Equal(23D, Ta.EjecutarEscalarDec("SELECT Total FROM FacturasVenta_Lineas WHERE Serie = 'F22' AND Num_Factura = 1 AND Num_Albaran = 1"))
+        Assert.Equal(1, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM AlbaranesVenta_Cabecera WHERE Serie = 'F22' AND Num_Albaran = 1 AND Facturado = 1"))
+    End Sub
+
     ' The screen's Save button (F5) on its tool bar, once the screen has opened.
     Private Shared Sub Grabar(frm As zFormBase)
         For i = 1 To 10
