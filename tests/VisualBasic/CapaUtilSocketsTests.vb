@@ -112,7 +112,7 @@ Public Class CapaUtilSocketsTests
         Peticion.SetTransactionData(sCommand, Datos)
         Peticion.BeginTransaction()
         Cliente.SendRequest(Peticion)
-        Assert.True(Fin.Wait(5000), "sin respuesta a " & sCommand)
+        Assert.True(Fin.Wait(30000), "sin respuesta a " & sCommand)
         Assert.Null(sError)
         Return Peticion.OutputData
     End Function

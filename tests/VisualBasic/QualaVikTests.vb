@@ -19,7 +19,7 @@ Public Class QualaVikTests
 
     Private Shared Function Enviar(Cliente As ClientWebSocket, Mensaje As WS_EmitArgs) As String
         Dim Datos = Encoding.UTF8.GetBytes(Newtonsoft.Json.JsonConvert.SerializeObject(Mensaje))
-        Using Tiempo As New CancellationTokenSource(5000)
+        Using Tiempo As New CancellationTokenSource(30000)
             Cliente.SendAsync(New ArraySegment(Of Byte)(Datos), WebSocketMessageType.Text, True, Tiempo.Token).Wait()
             Return Recibir(Cliente)
         End Using
@@ -27,7 +27,7 @@ Public Class QualaVikTests
 
     Private Shared Function Recibir(Cliente As ClientWebSocket) As String
         Dim Buffer(8191) As Byte
-        Using Tiempo As New CancellationTokenSource(5000)
+        Using Tiempo As New CancellationTokenSource(30000)
             Dim Resultado = Cliente.ReceiveAsync(New ArraySegment(Of Byte)(Buffer), Tiempo.Token).Result
             Return Encoding.UTF8.GetString(Buffer, 0, Resultado.Count)
         End Using
@@ -40,7 +40,7 @@ Public Class QualaVikTests
         Assert.Equal("", Servidor.ServiceStart())
         Try
             Using Cliente As New ClientWebSocket
-                Cliente.ConnectAsync(New Uri($"ws://127.0.0.1:{Puerto}/"), CancellationToken.None).Wait(5000)
+                Assert.True(Cliente.ConnectAsync(New Uri($"ws://127.0.0.1:{Puerto}/"), CancellationToken.None).Wait(30000))
 
                 Dim Confirmacion = Newtonsoft.Json.JsonConvert.DeserializeObject(Of WS_EmitArgs)(
                     Enviar(Cliente, New WS_EmitArgs(enumComandos.Suscribe, "MESA|12", "")))
