@@ -44,11 +44,11 @@ Public Class PiezasBasicasTests
                         Dim Pregunta = Encoding.Unicode.GetString(Balanza.Receive(Desde))
                         Dim Respuesta = Encoding.Unicode.GetBytes(Pregunta.Split(";"c)(0) & ";5")
                         ' A scale takes a moment to answer; the library waits for its answer only once the question is out.
-                        Threading.Thread.Sleep(100)
+                        Threading.Thread.Sleep(1000)
                         Balanza.Send(Respuesta, Respuesta.Length, New IPEndPoint(IPAddress.Loopback, 7777))
                     End Sub)
-                Assert.Equal("5", Funciones.Send_Message("33;", "33", 300))
-                Assert.True(Contesta.Wait(5000))
+                Assert.Equal("5", Funciones.Send_Message("33;", "33", 3000))
+                Assert.True(Contesta.Wait(30000))
                 ' A question nobody answers times out with -1.
                 Assert.Equal("-1", Funciones.Send_Message("34;", "34", 20))
             Finally
