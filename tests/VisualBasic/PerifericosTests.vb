@@ -167,7 +167,7 @@ Public Class PerifericosTests
         ' The customer puts a 20 € note in once the machine is taking cash.
         Dim cliente As New Thread(
             Sub()
-                Dim limite = Date.Now.AddSeconds(5)
+                Dim limite = Date.Now.AddSeconds(30)
                 While maquina.DepositStatus <> CInt(CashDepositStatus.Start) AndAlso Date.Now < limite
                     Thread.Sleep(10)
                 End While

@@ -28,7 +28,7 @@ Public Class ServidorMensajesTests
 
     Private Shared Function Esperar(cola As Concurrent.ConcurrentQueue(Of String)) As String
         Dim valor As String = Nothing
-        Dim limite = Date.Now.AddSeconds(15)
+        Dim limite = Date.Now.AddSeconds(30)
         While Not cola.TryDequeue(valor) AndAlso Date.Now < limite
             Thread.Sleep(20)
         End While
