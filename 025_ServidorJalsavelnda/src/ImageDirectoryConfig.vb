@@ -32,3 +32,9 @@ Public Class ImageDirectoryConfig
 	End Property
 
 End Class
+
+''' <summary>
+''' The main button panel the image settings keep (a private property no code reads); no file gives its members.
+''' </summary>
+Public Class BotoneraPrincipal
+End Class
