@@ -64,4 +64,11 @@ Partial Class OrderEntryForm2
     Friend WithEvents ItemLabel20 As Label
     Friend WithEvents NoFocusButton8 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents Label4 As Label
+    Friend WithEvents SourceGrid As CapaUtil.TellaNoGrid
+    Friend WithEvents TargetGrid1 As CapaUtil.TellaNoGrid
+    Friend WithEvents TargetGrid2 As CapaUtil.TellaNoGrid
+    Friend WithEvents TargetGrid3 As CapaUtil.TellaNoGrid
+    Friend WithEvents TargetGrid4 As CapaUtil.TellaNoGrid
+    Friend WithEvents TargetGrid5 As CapaUtil.TellaNoGrid
+    Friend WithEvents TargetGrid6 As CapaUtil.TellaNoGrid
 End Class

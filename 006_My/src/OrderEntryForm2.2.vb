@@ -182,9 +182,9 @@ Partial Public Class OrderEntryForm2
             ' Se trata de crear nuevas comandas con las líneas seleccionadas
             ReDim pr_Codigo_Nueva_Comanda(UBound(_sourceOrders))
 
-            ' Up to six means each part has its own grid, PartGrid1 to PartGrid6. Higher values
-            ' take the other branch, where the last bill is built from PartGrid1 and the rest from
-            ' PartGrid2.
+            ' Up to six means each part has its own grid, TargetGrid1 to TargetGrid6. Higher values
+            ' take the other branch, where the last bill is built from TargetGrid1 and the rest from
+            ' TargetGrid2.
             If _selectedIndex <= 6 Then
                 Dim PartesUsadas As Integer
                 Dim ComensalesPorParte As Integer
@@ -212,17 +212,17 @@ Partial Public Class OrderEntryForm2
                 For i As Integer = UBound(_sourceOrders) To 0 Step -1
                     Select Case i
                         Case 0
-                            Grid = PartGrid1
+                            Grid = TargetGrid1
                         Case 1
-                            Grid = PartGrid2
+                            Grid = TargetGrid2
                         Case 2
-                            Grid = PartGrid3
+                            Grid = TargetGrid3
                         Case 3
-                            Grid = PartGrid4
+                            Grid = TargetGrid4
                         Case 4
-                            Grid = PartGrid5
+                            Grid = TargetGrid5
                         Case 5
-                            Grid = PartGrid6
+                            Grid = TargetGrid6
                         ' Indices above 5 have no grid, so their slots stay Nothing.
                         Case Else
                             Continue For
@@ -415,12 +415,12 @@ Partial Public Class OrderEntryForm2
                 Dim NumLinea As Decimal
                 Dim Lineas_Originales() As DataRow
 
-                ' The last source is built from PartGrid1. It is also the only one whose lines
+                ' The last source is built from TargetGrid1. It is also the only one whose lines
                 ' trigger deletions in pr_zmComanda and in the lower sources.
                 pr_Codigo_Nueva_Comanda(Indice) = New Order2(True, True, True, True, True, True, True, True, True)
                 CapaUtil.zDatos.CopiaMtoParaEditar(pr_Codigo_Nueva_Comanda(Indice), _sourceOrders(Indice))
 
-                For Each FilaClase_Gr As UltraGridRow In PartGrid1.Rows
+                For Each FilaClase_Gr As UltraGridRow In TargetGrid1.Rows
                     Unidades = CDec(FilaClase_Gr.Cells("Unidades").Value)
                     UdsTraspasadas = CDec(FilaClase_Gr.Cells("UdsTraspasadas").Value)
                     UdsCocina = CDec(FilaClase_Gr.Cells("Uds_Impre_Cocina").Value)
@@ -431,7 +431,7 @@ Partial Public Class OrderEntryForm2
                     Else
                         UdsCocinaNuevas = UdsCocina - UdsTraspasadas
                     End If
-                    ' No hidden-row check in this branch: every row of PartGrid1 is kept with its
+                    ' No hidden-row check in this branch: every row of TargetGrid1 is kept with its
                     ' transferred units.
                     Completa = (Unidades = UdsTraspasadas)
                     NumLinea = CDec(FilaClase_Gr.Cells("Linea").Value)
@@ -441,10 +441,10 @@ Partial Public Class OrderEntryForm2
                         Dim Linea_Original As CapaDatos.DsComandas.Comandas_LineasRow = Lineas_Originales(k)
                         Linea_Original.Unidades = UdsTraspasadas
                         Linea_Original.Uds_Proporcion = Linea_Original.Uds_Proporcion * (UdsTraspasadas / Unidades)
-                        Linea_Original.Suplemento = CDec(PartGrid1.Rows(FilaClase_Gr.Index).Cells("SuplementoTraspasado").Value)
-                        Linea_Original.Total_Sin_Dto_Linea = CDec(PartGrid1.Rows(FilaClase_Gr.Index).Cells("Total_Sin_Dto_Falso").Value)
-                        Linea_Original.Dto1_Importe = CDec(PartGrid1.Rows(FilaClase_Gr.Index).Cells("DescuentoTraspasado").Value)
-                        Linea_Original.Total_Linea = CDec(PartGrid1.Rows(FilaClase_Gr.Index).Cells("Total_Linea_Falso").Value)
+                        Linea_Original.Suplemento = CDec(TargetGrid1.Rows(FilaClase_Gr.Index).Cells("SuplementoTraspasado").Value)
+                        Linea_Original.Total_Sin_Dto_Linea = CDec(TargetGrid1.Rows(FilaClase_Gr.Index).Cells("Total_Sin_Dto_Falso").Value)
+                        Linea_Original.Dto1_Importe = CDec(TargetGrid1.Rows(FilaClase_Gr.Index).Cells("DescuentoTraspasado").Value)
+                        Linea_Original.Total_Linea = CDec(TargetGrid1.Rows(FilaClase_Gr.Index).Cells("Total_Linea_Falso").Value)
                         Linea_Original.Uds_Impre_Cocina = UdsCocinaNuevas
                         Linea_Original.Puntos_PLU = Linea_Original.Puntos_PLU * (UdsTraspasadas / Unidades)
                         Linea_Original.Total_Puntos_Linea = Linea_Original.Total_Puntos_Linea * (UdsTraspasadas / Unidades)
@@ -532,12 +532,12 @@ Partial Public Class OrderEntryForm2
                 ' gives 10 - 7 * 1 = 3.
                 pr_Codigo_Nueva_Comanda(Indice).Cabecera.Comensales = _workingOrder.Cabecera.Comensales - (_selectedIndex - 1) * ComensalesPorParte
 
-                ' Bill 0 comes from PartGrid2 and deletes nothing from other bills.
+                ' Bill 0 comes from TargetGrid2 and deletes nothing from other bills.
                 Indice = 0
                 pr_Codigo_Nueva_Comanda(Indice) = New Order2(True, True, True, True, True, True, True, True, True)
                 CapaUtil.zDatos.CopiaMtoParaEditar(pr_Codigo_Nueva_Comanda(Indice), _sourceOrders(Indice))
 
-                For Each FilaClase_Gr As UltraGridRow In PartGrid2.Rows
+                For Each FilaClase_Gr As UltraGridRow In TargetGrid2.Rows
                     Unidades = CDec(FilaClase_Gr.Cells("Unidades").Value)
                     UdsTraspasadas = CDec(FilaClase_Gr.Cells("UdsTraspasadas").Value)
                     UdsCocina = CDec(FilaClase_Gr.Cells("Uds_Impre_Cocina").Value)
@@ -556,10 +556,10 @@ Partial Public Class OrderEntryForm2
                         Dim Linea_Original As CapaDatos.DsComandas.Comandas_LineasRow = Lineas_Originales(k)
                         Linea_Original.Unidades = UdsTraspasadas
                         Linea_Original.Uds_Proporcion = Linea_Original.Uds_Proporcion * (UdsTraspasadas / Unidades)
-                        Linea_Original.Suplemento = CDec(PartGrid2.Rows(FilaClase_Gr.Index).Cells("SuplementoTraspasado").Value)
-                        Linea_Original.Dto1_Importe = CDec(PartGrid2.Rows(FilaClase_Gr.Index).Cells("DescuentoTraspasado").Value)
-                        Linea_Original.Total_Sin_Dto_Linea = CDec(PartGrid2.Rows(FilaClase_Gr.Index).Cells("Total_Sin_Dto_Falso").Value)
-                        Linea_Original.Total_Linea = CDec(PartGrid2.Rows(FilaClase_Gr.Index).Cells("Total_Linea_Falso").Value)
+                        Linea_Original.Suplemento = CDec(TargetGrid2.Rows(FilaClase_Gr.Index).Cells("SuplementoTraspasado").Value)
+                        Linea_Original.Dto1_Importe = CDec(TargetGrid2.Rows(FilaClase_Gr.Index).Cells("DescuentoTraspasado").Value)
+                        Linea_Original.Total_Sin_Dto_Linea = CDec(TargetGrid2.Rows(FilaClase_Gr.Index).Cells("Total_Sin_Dto_Falso").Value)
+                        Linea_Original.Total_Linea = CDec(TargetGrid2.Rows(FilaClase_Gr.Index).Cells("Total_Linea_Falso").Value)
                         Linea_Original.Uds_Impre_Cocina = UdsCocinaNuevas
                         Linea_Original.Puntos_PLU = Linea_Original.Puntos_PLU * (UdsTraspasadas / Unidades)
                         Linea_Original.Total_Puntos_Linea = Linea_Original.Total_Puntos_Linea * (UdsTraspasadas / Unidades)

@@ -21,48 +21,48 @@ Partial Public Class OrderEntryForm2
         Dim lblDto As CapaUtil.TellaNoLabelFormat
         Dim lblPropina As CapaUtil.TellaNoLabelFormat
         Dim lblTotal As CapaUtil.TellaNoLabelFormat
-        If p Is MainGrid Then
-            fila = MainBill
+        If p Is SourceGrid Then
+            fila = _workingOrder
             lblRecargo = SectionFormat13
             lblDto = SectionFormat10
             lblPropina = SectionFormat07
             lblTotal = SectionFormat04
         Else
-            ' A split grid is used only if SplitBills reaches its index; otherwise nothing is
+            ' A split grid is used only if _sourceOrders reaches its index; otherwise nothing is
             ' recalculated or shown.
-            If SplitBills Is Nothing Then Exit Sub
-            If p Is SplitGrid1 AndAlso SplitBills.GetUpperBound(0) >= 0 Then
-                fila = SplitBills(0)
+            If _sourceOrders Is Nothing Then Exit Sub
+            If p Is TargetGrid1 AndAlso _sourceOrders.GetUpperBound(0) >= 0 Then
+                fila = _sourceOrders(0)
                 lblRecargo = SectionFormat29
                 lblDto = SectionFormat26
                 lblPropina = SectionFormat23
                 lblTotal = SectionFormat20
-            ElseIf p Is SplitGrid2 AndAlso SplitBills.GetUpperBound(0) >= 1 Then
-                fila = SplitBills(1)
+            ElseIf p Is TargetGrid2 AndAlso _sourceOrders.GetUpperBound(0) >= 1 Then
+                fila = _sourceOrders(1)
                 lblRecargo = SectionFormat61
                 lblDto = SectionFormat58
                 lblPropina = SectionFormat55
                 lblTotal = SectionFormat52
-            ElseIf p Is SplitGrid3 AndAlso SplitBills.GetUpperBound(0) >= 2 Then
-                fila = SplitBills(2)
+            ElseIf p Is TargetGrid3 AndAlso _sourceOrders.GetUpperBound(0) >= 2 Then
+                fila = _sourceOrders(2)
                 lblRecargo = SectionFormat91
                 lblDto = SectionFormat88
                 lblPropina = SectionFormat85
                 lblTotal = SectionFormat82
-            ElseIf p Is SplitGrid4 AndAlso SplitBills.GetUpperBound(0) >= 3 Then
-                fila = SplitBills(3)
+            ElseIf p Is TargetGrid4 AndAlso _sourceOrders.GetUpperBound(0) >= 3 Then
+                fila = _sourceOrders(3)
                 lblRecargo = SectionFormat76
                 lblDto = SectionFormat73
                 lblPropina = SectionFormat70
                 lblTotal = SectionFormat67
-            ElseIf p Is SplitGrid5 AndAlso SplitBills.GetUpperBound(0) >= 4 Then
-                fila = SplitBills(4)
+            ElseIf p Is TargetGrid5 AndAlso _sourceOrders.GetUpperBound(0) >= 4 Then
+                fila = _sourceOrders(4)
                 lblRecargo = LabelFormat8
                 lblDto = LabelFormat7
                 lblPropina = LabelFormat6
                 lblTotal = LabelFormat5
-            ElseIf p Is SplitGrid6 AndAlso SplitBills.GetUpperBound(0) >= 5 Then
-                fila = SplitBills(5)
+            ElseIf p Is TargetGrid6 AndAlso _sourceOrders.GetUpperBound(0) >= 5 Then
+                fila = _sourceOrders(5)
                 lblRecargo = LabelFormat4
                 lblDto = LabelFormat3
                 lblPropina = LabelFormat2
@@ -72,7 +72,7 @@ Partial Public Class OrderEntryForm2
             End If
         End If
 
-        If GridHasLines(p) = False Then
+        If p.Rows.FilteredInRowCount = 0 Then
             ' With no lines, the stored surcharge, discount and tip are shown as they are, and the
             ' header is not recomputed.
             lblTotal.Value = CapaUtil.zDecimales.FPrecioParaTotal(fila.Cabecera.Recargo_Total - fila.Cabecera.Dto_Total + fila.Cabecera.Propina)
