@@ -183,6 +183,44 @@ Public Class BackOfficeTests
         Assert.Equal(1, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM AlbaranesVenta_Cabecera WHERE Serie = 'F22' AND Num_Albaran = 1 AND Facturado = 1"))
     End Sub
 
+    <Fact>
+    Public Sub UnaRemesaSeGrabaEnSuPantallaYSeLee()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        For Each Tabla In {"Remesas_Cabecera_SEPA", "Remesas_Lineas_SEPA"}
+            Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla} WHERE Num_Remesa = 9024"), Ta.ErrorDescripcion)
+        Next
+        Registro(New CapaDatos_Gestion.DsMedioDeCobros.MedioDeCobrosDataTable, 90)
+        Dim Mensajes As New List(Of String)
+
+        ' A new remittance typed in on the remittances screen (its collection medium on file) and saved
+        ' after the screen's confirmation (answered from a timer). No file gathers due dates into its
+        ' lines: the screen's Generate, Manual selection, Group and Manual due date buttons have no
+        ' handler (README).
+        Using frm As New FormsBackOffice.SepaBatchForm With {.EditarDirectamente = "9024"}
+            Ventanas(Sub() frm.Show())
+            Dim Fichero = CType(frm.Controls.Find("Nombre_Fichero", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Fichero)
+            Fichero.Value = "REMESA9024"
+            Dim Medio = CType(frm.Controls.Find("Medio_Cobro", True).Single(), TellaNoEditorNumerico)
+            frm.Enfocar(Medio)
+            Medio.Value = 90
+            Dim Cargo = CType(frm.Controls.Find("Fecha_Cargo", True).Single(), TellaNoEditorFecha)
+            frm.Enfocar(Cargo)
+            Cargo.Value = Date.Today
+            frm.Enfocar(Fichero)
+            ' Saved, the screen opened for this remittance closes while its Save is still running (as the customer's).
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("REMESA9024", Ta.EjecutarEscalarString("SELECT Nombre_Fichero FROM Remesas_Cabecera_SEPA WHERE Num_Remesa = 9024"))
+        Assert.Equal(90D, Ta.EjecutarEscalarDec("SELECT Medio_Cobro FROM Remesas_Cabecera_SEPA WHERE Num_Remesa = 9024"))
+        Assert.Equal(Date.Today, Ta.EjecutarEscalarFecha("SELECT Fecha_Cargo FROM Remesas_Cabecera_SEPA WHERE Num_Remesa = 9024", Date.MinValue))
+    End Sub
+
     ' The screen's Save button (F5) on its tool bar, once the screen has opened.
     Private Shared Sub Grabar(frm As zFormBase)
         For i = 1 To 10
