@@ -188,7 +188,7 @@ Public Class BackOfficeTests
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         For Each Tabla In {"Remesas_Cabecera_SEPA", "Remesas_Lineas_SEPA"}
-            Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla} WHERE Num_Remesa = 9024"), Ta.ErrorDescripcion)
+            Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla} WHERE Num_Remesa IN (9024, 9025)"), Ta.ErrorDescripcion)
         Next
         Registro(New CapaDatos_Gestion.DsMedioDeCobros.MedioDeCobrosDataTable, 90)
         Dim Mensajes As New List(Of String)
@@ -219,6 +219,24 @@ Public Class BackOfficeTests
         Assert.Equal("REMESA9024", Ta.EjecutarEscalarString("SELECT Nombre_Fichero FROM Remesas_Cabecera_SEPA WHERE Num_Remesa = 9024"))
         Assert.Equal(90D, Ta.EjecutarEscalarDec("SELECT Medio_Cobro FROM Remesas_Cabecera_SEPA WHERE Num_Remesa = 9024"))
         Assert.Equal(Date.Today, Ta.EjecutarEscalarFecha("SELECT Fecha_Cargo FROM Remesas_Cabecera_SEPA WHERE Num_Remesa = 9024", Date.MinValue))
+
+        ' A remittance with the receipt of an invoice's due date as its line (inserted here, as no file
+        ' gathers it), opened on the screen: the line's account changed in its grid is saved with it.
+        Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Remesas_Cabecera_SEPA (Num_Remesa, Medio_Cobro, Fecha_Cargo, Nombre_Fichero, Total_Remesa, Remesa_Emitida) VALUES (9025, 90, '2026-01-31 00:00:00.000', 'REMESA9025', 23, 0)"), Ta.ErrorDescripcion)
+        Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Remesas_Lineas_SEPA (Num_Remesa, Linea, Num_Serie, Num_Factura, Num_Recibo, Codigo_Cliente, Nombre_Cliente, Importe, Fecha_Vto, Estado_Recibo, Cta_Cliente, Apunte_Agrupado, Recibo_Impreso, Apunte_Manual) VALUES (9025, 1, 'F24', 1, 1, 9024, 'CLIENTE 9024', 23, '2026-01-31 00:00:00.000', 1, '', 0, 0, 0)"), Ta.ErrorDescripcion)
+        Mensajes.Clear()
+        Using frm As New FormsBackOffice.SepaBatchForm With {.EditarDirectamente = "9025"}
+            Ventanas(Sub() frm.Show())
+            Dim Grid = CType(frm.Controls.Find("GridRemesas_Lineas", True).Single(), TellaNoGrid)
+            Assert.Equal(23D, CDec(Grid.Rows(0).Cells("Importe").Value))
+            Grid.Rows(0).Cells("Cta_Cliente").Value = "ES7620770024003102575766"
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("ES7620770024003102575766", Ta.EjecutarEscalarString("SELECT Cta_Cliente FROM Remesas_Lineas_SEPA WHERE Num_Remesa = 9025 AND Linea = 1"))
     End Sub
 
     ' The screen's Save button (F5) on its tool bar, once the screen has opened.
