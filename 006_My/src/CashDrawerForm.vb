@@ -36,6 +36,10 @@ Partial Public Class CashDrawerForm
 
 #Region "Inicio pantalla"
 
+    Private Sub FormTpvCaja_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ConfigureGrid()
+    End Sub
+
     ''' <summary>
     ''' Lays out the cash lines (band 0) and their detail lines (band 1). Each call adds the unbound
     ''' columns again, so it belongs in one-time setup.
