@@ -77,9 +77,9 @@ Partial Public Class OrderEntry
     ''' Shared fields hold one value per process, seen by every OrderEntry instance, including those
     ''' kept in Terminals.
     ''' </summary>
-    Private Shared TerminalNumber As Integer
+    Private Shared TerminalNumber As Integer = -1
     Private Shared _sessionDate As DateTime
-    Private Shared TerminalId As Integer
+    Private Shared TerminalId As Integer = -1
     Private Shared _configuration As PosTerminalConfig
     Private Shared SessionStarted As Boolean
     Public Shared Verificar_SHA1 As Boolean
@@ -144,7 +144,7 @@ Partial Public Class OrderEntry
     ''' Shared by all instances and keyed by string. Dictionary throws on Add with a duplicate key
     ''' and does no locking of its own.
     ''' </summary>
-    Public Shared Terminals As Dictionary(Of String, OrderEntry)
+    Public Shared Terminals As New Dictionary(Of String, OrderEntry)
     Private WorkGroup As CapaDatos.DsParametrosHandyTPV.GruposTrabajoRow
     Private _tpvSession As New MessageDispatcher
     Private SplitSource As SalesTotals

@@ -108,4 +108,55 @@ Public Class PuntoVentaTests
         Assert.Equal(6.75D, Pedido.PaidAmount)
     End Sub
 
+    ''' <summary>
+    ''' A row of Tabla under Codigo with every column the typed table knows given a value (the
+    ''' stand-in's schema keeps many flags as text, which must read as a Boolean).
+    ''' </summary>
+    Private Shared Sub FilaCompleta(Tabla As DataTable, Codigo As Integer)
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Dim Bd As New DataTable
+        Ta.FillRaw(Bd, $"SELECT * FROM {Tabla.TableName} WHERE 1 = 0", True, True)
+        Dim Columnas = Tabla.Columns.Cast(Of DataColumn)().Where(Function(c) Bd.Columns.Contains(c.ColumnName)).ToList()
+        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = "Codigo", CStr(Codigo), If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'",
+                                          If(c.DataType Is GetType(Boolean) AndAlso Bd.Columns(c.ColumnName).DataType Is GetType(String), "'False'", "0")))))
+        Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla.TableName} WHERE Codigo = {Codigo}"), Ta.ErrorDescripcion)
+        Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO {Tabla.TableName} ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Valores)})"), Ta.ErrorDescripcion)
+    End Sub
+
+    <Fact>
+    Public Sub ElMotorDeVentaArrancaEnSuTerminalYRechazaUnCodigoDeArticuloQueNoExiste()
+        ' The sales engine the TPV screen is to drive (008 OrderEntry; no screen creates it yet, README):
+        ' a bar terminal of its own, its shop and its ticket series.
+        Const Terminal As Integer = 5913
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
+        FilaCompleta(New CapaDatos.DsTerminales.TerminalesDataTable, Terminal)
+        FilaCompleta(New CapaDatos.DsLocales.LocalesDataTable, Terminal)
+        For Each s In {$"UPDATE Terminales SET Sistema_Acsesos = '2', Codigo_Local = {Terminal} WHERE Codigo = {Terminal}",
+                       "DELETE FROM SeriesTpv WHERE Serie = 'T5913'", "INSERT INTO SeriesTpv (Serie, Descripcion, Iva_Incluido, Tipo_Documento) VALUES ('T5913', 'TICKETS', 1, 0)",
+                       $"DELETE FROM TerminalesSeries WHERE Terminal = {Terminal}", $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 0, 'T5913', 0)",
+                       "DELETE FROM Tpv_Articulos WHERE Codigo = 5999"}
+            Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
+        Next
+
+        ' The code typed on the PLU function (TpvPLU) names no article: the engine's message, nothing on the order.
+        Dim Mensajes As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of zMsgBox)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                       Mensajes.Add(f.Controls.Find("lblAviso", True).Single().Text) : f.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            Using Venta As New CapaDatosProcesos.OrderEntry(Terminal, Date.Today, 1, Nothing, 0D, Nothing)
+                Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPLU, Nothing, "2*5999")
+                Assert.Equal(0, Venta.CurrentOrder.Lin(CapaDatosProcesos.Order2.Tabla.Lineas).Rows.Count)
+            End Using
+            t.Stop()
+        End Using
+        Assert.Equal({String.Format(Traducs.Traducs.Traduc(9123), 5999D)}, Mensajes.ToArray())
+    End Sub
+
 End Class
