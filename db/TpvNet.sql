@@ -4142,7 +4142,6 @@ CREATE TABLE [dbo].[Documentos_Lineas] (
     [LoyaltyId] nvarchar(256) NULL,
     [ExencionIVA] int NULL,
     [RegimenIvaForzado] int NULL,
-    [Autocomanda] nvarchar(255) NULL,
     CONSTRAINT [PK_Documentos_Lineas] PRIMARY KEY ([Linea], [Numero], [Serie])
 )
 GO

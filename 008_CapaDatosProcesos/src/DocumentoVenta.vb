@@ -1906,6 +1906,8 @@ Partial Public Class DocumentoVenta
         Comanda = Pedido
         DatosCliente = If(Cliente, New AnonymousLoyaltyAccount)
         CargarDesdeComandas(Documento, Terminal, Serie, Numero, Fecha, Turno, DesdeHandy, Empleado)
+        ' The lines and payments take the document's key.
+        CambiarClavePrincipal(Serie, Numero)
 
         Importe1 = ImporteCobrado
         Importe2 = Cabecera.Importe_Entregado

@@ -139,11 +139,12 @@ Partial Public Class OrderEntry
     End Property
 
     ''' <summary>
-    ''' Take-away order types (bar, delivery, pick-up), whose lines are sold one sub-table only.
+    ''' The order's lines are spread over sub-tables (a line beyond the first one): a new line then
+    ''' goes to a chosen sub-table; an order sold as one (a bar ticket) takes its lines on the first.
     ''' </summary>
     Private ReadOnly Property IsTakeaway2 As Boolean
         Get
-            Return _orderType = TiposComanda.Barra OrElse _orderType = TiposComanda.Domicilio OrElse _orderType = TiposComanda.Recoger
+            Return CurrentOrder IsNot Nothing AndAlso CurrentOrder.HayDatos() AndAlso CurrentOrder.Lin(1).Select("Submesa > 1").Length > 0
         End Get
     End Property
 

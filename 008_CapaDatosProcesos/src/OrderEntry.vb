@@ -126,7 +126,7 @@ Partial Public Class OrderEntry
     Friend WithEvents Cloakroom As CloakroomSettings
     Private TicketPrinter As CashDrawerJournal
     Private CardReader As Perifericos.HAL_LectorTarjetas
-    Private _fiscalState As PrinterOptions
+    Private _fiscalState As New PrinterOptions
     Private _scaleBarcodeSender As BalanceImporter
     Friend WithEvents InactivityWatcher As InactivityMonitor
     Private _cardResponse As CardResponse

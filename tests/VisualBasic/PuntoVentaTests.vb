@@ -125,23 +125,33 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
-    Public Sub ElMotorDeVentaArrancaEnSuTerminalYRechazaUnCodigoDeArticuloQueNoExiste()
+    Public Sub UnaVentaTecleadaEnElMotorDeVentaSeCobraEnEfectivoConCambioYUnCodigoQueNoExisteSeRechaza()
         ' The sales engine the TPV screen is to drive (008 OrderEntry; no screen creates it yet, README):
-        ' a bar terminal of its own, its shop and its ticket series.
-        Const Terminal As Integer = 5913
+        ' a bar terminal of its own that collects in cash directly, its shop, its ticket series, a
+        ' waiter and two articles.
+        Const Terminal As Integer = 8
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
         FilaCompleta(New CapaDatos.DsTerminales.TerminalesDataTable, Terminal)
-        FilaCompleta(New CapaDatos.DsLocales.LocalesDataTable, Terminal)
-        For Each s In {$"UPDATE Terminales SET Sistema_Acsesos = '2', Codigo_Local = {Terminal} WHERE Codigo = {Terminal}",
-                       "DELETE FROM SeriesTpv WHERE Serie = 'T5913'", "INSERT INTO SeriesTpv (Serie, Descripcion, Iva_Incluido, Tipo_Documento) VALUES ('T5913', 'TICKETS', 1, 0)",
-                       $"DELETE FROM TerminalesSeries WHERE Terminal = {Terminal}", $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 0, 'T5913', 0)",
-                       "DELETE FROM Tpv_Articulos WHERE Codigo = 5999"}
+        FilaCompleta(New CapaDatos.DsLocales.LocalesDataTable, 5910)
+        FilaCompleta(New CapaDatos.DsCamareros.CamarerosDataTable, 9)
+        FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 5911)
+        FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 5912)
+        For Each s In {$"UPDATE Terminales SET Sistema_Acsesos = '2', Codigo_Local = 5910, Forma_Pago1 = '1', Pago_Directo = '{CInt(ModTiposTpv.PagosDirectos.Activado)}' WHERE Codigo = {Terminal}",
+                       "UPDATE Tpv_Articulos SET Descripcion = 'CORTADO', PVP1 = 1.2, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 5911",
+                       "UPDATE Tpv_Articulos SET Descripcion = 'BOCADILLO', PVP1 = 4.35, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 5912",
+                       "DELETE FROM Tpv_Articulos WHERE Codigo = 5999",
+                       "DELETE FROM FormasDePago WHERE Codigo = 1",
+                       "INSERT INTO FormasDePago (Codigo, Descripcion, Tipo_FP, FormaPago_Destino, Tipo_Pasarela, FP_SinCambio, NoAbrirCajon, Sumar_Importe_Aviso_Caja, Pagos_No_Acumulables, Recibo_Bancario, EmitirVencimientos_SinRecibos, Activar_Divisa_Gibraltar, UnaLibra_x_Euros_Gibraltar, Tipo_Pasarela_Web) VALUES (1, 'EFECTIVO', 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)",
+                       "DELETE FROM SeriesTpv WHERE Serie = 'TK8'", "INSERT INTO SeriesTpv (Serie, Descripcion, Iva_Incluido, Tipo_Documento) VALUES ('TK8', 'TICKETS', 1, 0)",
+                       $"DELETE FROM TerminalesSeries WHERE Terminal = {Terminal}", $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 0, 'TK8', 0)",
+                       "DELETE FROM Documentos_Cabecera WHERE Serie = 'TK8'", "DELETE FROM Documentos_Lineas WHERE Serie = 'TK8'", "DELETE FROM Documentos_Pagos WHERE Serie = 'TK8'",
+                       $"DELETE FROM Caja_Arqueo WHERE Terminal = {Terminal}", $"DELETE FROM Caja_Lineas WHERE Terminal = {Terminal}"}
             Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
         Next
 
-        ' The code typed on the PLU function (TpvPLU) names no article: the engine's message, nothing on the order.
+        ' The functions the screen's keys run: the waiter, the codes typed (units*code), the amount handed over.
         Dim Mensajes As New List(Of String)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -151,12 +161,32 @@ Public Class PuntoVentaTests
                                End Sub
             t.Start()
             Using Venta As New CapaDatosProcesos.OrderEntry(Terminal, Date.Today, 1, Nothing, 0D, Nothing)
-                Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPLU, Nothing, "2*5999")
+                Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvEmpleado, Nothing, "9")
+                Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPLU, Nothing, "2*5911")
+                Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPLU, Nothing, "5912")
+                ' A code that names no article: the engine's message, nothing added.
+                Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPLU, Nothing, "5999")
+                Assert.Equal({String.Format(Traducs.Traducs.Traduc(9123), 5999D)}, Mensajes.ToArray())
+                Assert.Equal(2, Venta.CurrentOrder.Lin(CapaDatosProcesos.Order2.Tabla.Lineas).Rows.Count)
+                Assert.Equal(6.75D, Venta.CurrentOrder.Cabecera.Total_Con_Propina)
+
+                ' 10 handed over in cash: the ticket is saved and the order left empty for the next sale.
+                Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvImporteEntregado, Nothing, "10")
                 Assert.Equal(0, Venta.CurrentOrder.Lin(CapaDatosProcesos.Order2.Tabla.Lineas).Rows.Count)
             End Using
             t.Stop()
         End Using
-        Assert.Equal({String.Format(Traducs.Traducs.Traduc(9123), 5999D)}, Mensajes.ToArray())
+        Assert.Single(Mensajes)
+
+        ' The ticket, its lines and its cash payment with the change, in the database.
+        Dim Ticket As New DataTable
+        Ta.FillRaw(Ticket, "SELECT Total_Documento, (SELECT SUM(Total_Linea) FROM Documentos_Lineas WHERE Serie = 'TK8') AS Lineas, " &
+                           "(SELECT Importe_Pago FROM Documentos_Pagos WHERE Serie = 'TK8' AND Forma_Pago = 1) AS Pagado, " &
+                           "(SELECT Entregado FROM Documentos_Pagos WHERE Serie = 'TK8' AND Forma_Pago = 1) AS Entregado, " &
+                           "(SELECT Cambio FROM Documentos_Pagos WHERE Serie = 'TK8' AND Forma_Pago = 1) AS Cambio FROM Documentos_Cabecera WHERE Serie = 'TK8'", True, True)
+        Assert.Equal({6.75D, 6.75D, 6.75D, 10D, 3.25D}, Ticket.Rows.Cast(Of DataRow).Single().ItemArray.Select(Function(v) CDec(v)).ToArray())
+        ' The day's cash of the terminal took the cash collected.
+        Assert.Equal(6.75D, CDec(Ta.EjecutarEscalar($"SELECT SUM(Importe_Entrada) FROM Caja_Lineas WHERE Terminal = {Terminal} AND FormaPago = 1")))
     End Sub
 
 End Class
