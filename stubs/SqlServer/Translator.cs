@@ -64,9 +64,9 @@ namespace SqlServerStandIn
                         : u == "@@ERROR" ? new Tok(TK.Num, "0") : u == "@@VERSION" ? new Tok(TK.Str, "Microsoft SQL Server (stand-in on SQLite)") : new Tok(TK.Num, "0");
                     continue;
                 }
-                // A date literal compared with a column ('20260305', '2026-03-05 13:30') takes the
-                // form the stand-in stores dates in, as SQL Server converts it to datetime.
-                if (x.K == TK.Str && k > 0 && (t[k - 1].K == TK.Op && t[k - 1].T != "+" && t[k - 1].T != "-" || t[k - 1].Is("BETWEEN") || t[k - 1].Is("AND")))
+                // A date literal compared with a column or given as a value ('20260305', '2026-03-05 13:30')
+                // takes the form the stand-in stores dates in, as SQL Server converts it to datetime.
+                if (x.K == TK.Str && k > 0 && (t[k - 1].K == TK.Op && t[k - 1].T != "+" && t[k - 1].T != "-" || t[k - 1].Is("BETWEEN") || t[k - 1].Is("AND") || t[k - 1].K == TK.Comma || t[k - 1].K == TK.LParen))
                 {
                     DateTime d;
                     if (DateTime.TryParseExact(x.T.Trim(), DateLiterals, CultureInfo.InvariantCulture, DateTimeStyles.None, out d) && d.Year >= 1753)
