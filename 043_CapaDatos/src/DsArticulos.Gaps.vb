@@ -12314,6 +12314,15 @@ Partial Public Class DsArticulos
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
+            MyBase.Columns.Add("Numero", GetType(Decimal))
+            MyBase.Columns.Add("Linea", GetType(Decimal))
+            MyBase.Columns.Add("Codigo_Proveedor", GetType(Decimal))
+            MyBase.Columns.Add("Precio", GetType(Decimal))
+            MyBase.Columns.Add("Dto", GetType(Decimal))
+            MyBase.Columns.Add("Precio_Final", GetType(Decimal))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("Uds", GetType(Decimal))
+            MyBase.Columns.Add("UdsRegalo", GetType(Decimal))
         End Sub
 
         Public Function NewArticulos_UltimosPreciosRow() As Articulos_UltimosPreciosRow

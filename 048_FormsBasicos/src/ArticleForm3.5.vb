@@ -361,7 +361,7 @@ Partial Public Class ArticleForm3
         If Not FeatureFlags.IsReducedVersion() Then
 
             'setas lista de tipos del grid de codigos alternativos
-            With IGGridCodigosAlternativos.DisplayLayout
+            With CodPvs.DisplayLayout
                 ' The values 1, 2 and 3 are what the Tipo column stores. Because of the
                 ' DisplayText style the user sees only the text. The key "Lista1" is repeated on
                 ' every access and must stay identical.
@@ -385,7 +385,7 @@ Partial Public Class ArticleForm3
             If Not FeatureFlags.EsCanada() Then
                 ' The pending orders, promotion tariff lines and purchase tariff grids are
                 ' captioned only outside Canada. In Canada they keep their default headers.
-                With IGPedidosPendientes.DisplayLayout.Bands(0)
+                With CodProveedor.DisplayLayout.Bands(0)
                     .Columns("Articulo").Header.Caption = Traduc(407)
                     .Columns("Descripcion").Header.Caption = Traduc(51)
                     .Columns("Unidades").Header.Caption = Traduc(2663)
@@ -399,7 +399,7 @@ Partial Public Class ArticleForm3
                     .Columns("Descripcion").Width = 300
                 End With
                 'setas dgCapaLineasTarifasPromociones
-                With IGLineasTarifasPromociones.DisplayLayout.Bands(0)
+                With CodAux.DisplayLayout.Bands(0)
                     .Columns("Numero").Header.Caption = Traduc(1462)
                     .Columns("Descripcion").Header.Caption = Traduc(51)
                     .Columns("Coeficiente").Header.Caption = Traduc(3259)
@@ -408,7 +408,7 @@ Partial Public Class ArticleForm3
                     .Columns("Descripcion").Width = 225
                 End With
                 'setas datagridLineasTarifaComprasOfertas
-                With IGtarifaComprasOfertas.DisplayLayout.Bands(0)
+                With CodTrf.DisplayLayout.Bands(0)
                     ' The caption lines below index columns by key, so Nombre_Proveedor is added
                     ' as an unbound column when the data source does not supply it. Without it,
                     ' those key lookups would fail.
@@ -424,7 +424,7 @@ Partial Public Class ArticleForm3
                     .Columns("Fecha_Final").Header.Caption = Traduc(3283)
                 End With
                 'setas DataGridLineasTarifasProveedor
-                With IGTarifaCompras.DisplayLayout.Bands(0)
+                With CodSubTrf.DisplayLayout.Bands(0)
                     If .Columns.Exists("Nombre_Proveedor") = False Then .Columns.Add("Nombre_Proveedor")
 
                     .Columns("Codigo_Proveedor").Header.Caption = Traduc(1036)
@@ -438,7 +438,7 @@ Partial Public Class ArticleForm3
                 End With
             End If
             'setas DataGridStockAlmacenes
-            With IGGridStockAlmacenes.DisplayLayout.Bands(0)
+            With CodAlm.DisplayLayout.Bands(0)
                 If .Columns.Exists("Nombre_Almacen") = False Then .Columns.Add("Nombre_Almacen")
 
                 .Columns("Codigo_Almacen").Header.Caption = Traduc(3289)
@@ -460,7 +460,7 @@ Partial Public Class ArticleForm3
 
 
             'setas grid de codigos alternativos
-            With IGGridCodigosAlternativos.DisplayLayout.Bands(0)
+            With CodPvs.DisplayLayout.Bands(0)
                 If .Columns.Exists("Nombre_Proveedor") = False Then .Columns.Add("Nombre_Proveedor")
 
                 .Columns("Codigo_Alternativo").Header.Caption = Traduc(3314)
@@ -477,7 +477,7 @@ Partial Public Class ArticleForm3
         ' The sales tariff grid is captioned and sized only when sales tariffs are in use.
         If FeatureFlags.UsaTarifasVenta() Then
             'gridLineasTarifasVenta
-            With DataGridLineasTarifasVenta.DisplayLayout.Bands(0)
+            With CodTrfValLin.DisplayLayout.Bands(0)
                 If .Columns.Exists("Nombre_Tarifa") = False Then .Columns.Add("Nombre_Tarifa")
 
                 .Columns("Codigo_Tarifa").Header.Caption = Traduc(2561)
@@ -513,7 +513,7 @@ Partial Public Class ArticleForm3
         End If
 
         'setas gr capa alergenos.
-        With GridControlAlergenos.DisplayLayout.Bands(0)
+        With CodAlergias.DisplayLayout.Bands(0)
             If Not (.Columns.Exists("Descripcion")) Then
                 .Columns.Add("Descripcion")
             End If
@@ -537,7 +537,7 @@ Partial Public Class ArticleForm3
         End With
 
         'setas de formato del grid de perfil de suplementos
-        With GridControlPerfilSuplementos.DisplayLayout.Bands(0)
+        With CodPerfilSuplementos.DisplayLayout.Bands(0)
             If Not (.Columns.Exists("Descripcion")) Then
                 .Columns.Add("Descripcion")
             End If
@@ -652,7 +652,7 @@ Partial Public Class ArticleForm3
             ' in the cms array show only rows with NumD 1, 2 and 3, in that order. Reordering the
             ' array swaps which set of variations each grid edits.
             Dim Contador As Decimal
-            Dim cms() As CapaUtil.TellaNoGrid = {tellanoVariacionesGrid, tellanoVariaciones2Grid, tellanoVariaciones3Grid}
+            Dim cms() As CapaUtil.TellaNoGrid = {CodDefinicionTyC_1, CodDefinicionTyC_2, CodDefinicionTyC_3}
 
             For Each cm As CapaUtil.TellaNoGrid In cms
                 With cm.DisplayLayout.Bands(0)
@@ -672,7 +672,7 @@ Partial Public Class ArticleForm3
             Next
 
             'Material por Alternativos
-            With IGGridAlternativos.DisplayLayout.Bands(0)
+            With CodCombinacionesTyC.DisplayLayout.Bands(0)
                 ' Price captions put a space before the number. The PReb and DtoReb captions below
                 ' append it without one.
                 .Columns("PVP1").Header.Caption = Traduc(2837) + " 1"
@@ -695,10 +695,10 @@ Partial Public Class ArticleForm3
 
             ' This is set only in Canada mode. Outside it, these grids keep whatever default this
             ' property has.
-            tellanoVariacionesGrid.IgnorarDescartadoLineas = True
-            tellanoVariaciones2Grid.IgnorarDescartadoLineas = True
-            tellanoVariaciones3Grid.IgnorarDescartadoLineas = True
-            IGGridAlternativos.IgnorarDescartadoLineas = True
+            CodDefinicionTyC_1.IgnorarDescartadoLineas = True
+            CodDefinicionTyC_2.IgnorarDescartadoLineas = True
+            CodDefinicionTyC_3.IgnorarDescartadoLineas = True
+            CodCombinacionesTyC.IgnorarDescartadoLineas = True
 
         End If
 

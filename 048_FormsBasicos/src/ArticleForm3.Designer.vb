@@ -2422,6 +2422,7 @@ Partial Class ArticleForm3
         'Adulto_Menos
         '
         Me.Adulto_Menos.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Adulto_Menos", True))
+        Me.Adulto_Menos.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem1, ValueListItem2})
         Me.Adulto_Menos.Location = New System.Drawing.Point(252, 208)
         Me.Adulto_Menos.Name = "Adulto_Menos"
         Me.Adulto_Menos.Size = New System.Drawing.Size(230, 22)
@@ -5253,6 +5254,7 @@ Partial Class ArticleForm3
         '
         'ModoOptionSet
         '
+        Me.ModoOptionSet.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem3, ValueListItem4, ValueListItem5})
         Me.ModoOptionSet.Location = New System.Drawing.Point(12, 2784)
         Me.ModoOptionSet.Name = "ModoOptionSet"
         Me.ModoOptionSet.Size = New System.Drawing.Size(230, 22)
@@ -5473,6 +5475,7 @@ Partial Class ArticleForm3
         'Obligatoriedad_CombinadoUltraOptionSet
         '
         Me.Obligatoriedad_CombinadoUltraOptionSet.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Obligatoriedad_Combinado", True))
+        Me.Obligatoriedad_CombinadoUltraOptionSet.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem6, ValueListItem7, ValueListItem8})
         Me.Obligatoriedad_CombinadoUltraOptionSet.Location = New System.Drawing.Point(492, 2980)
         Me.Obligatoriedad_CombinadoUltraOptionSet.Name = "Obligatoriedad_CombinadoUltraOptionSet"
         Me.Obligatoriedad_CombinadoUltraOptionSet.Size = New System.Drawing.Size(230, 22)
@@ -5709,6 +5712,7 @@ Partial Class ArticleForm3
         'Oferta3_TipoPrecio_Primeras
         '
         Me.Oferta3_TipoPrecio_Primeras.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Oferta3_TipoPrecio_Primeras", True))
+        Me.Oferta3_TipoPrecio_Primeras.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem9, ValueListItem10})
         Me.Oferta3_TipoPrecio_Primeras.Location = New System.Drawing.Point(492, 3204)
         Me.Oferta3_TipoPrecio_Primeras.Name = "Oferta3_TipoPrecio_Primeras"
         Me.Oferta3_TipoPrecio_Primeras.Size = New System.Drawing.Size(230, 22)
@@ -5987,6 +5991,7 @@ Partial Class ArticleForm3
         'Opcion_Impresion_Consumiciones
         '
         Me.Opcion_Impresion_Consumiciones.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Opcion_Impresion_Consumiciones", True))
+        Me.Opcion_Impresion_Consumiciones.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem11, ValueListItem12, ValueListItem13})
         Me.Opcion_Impresion_Consumiciones.Location = New System.Drawing.Point(732, 3456)
         Me.Opcion_Impresion_Consumiciones.Name = "Opcion_Impresion_Consumiciones"
         Me.Opcion_Impresion_Consumiciones.Size = New System.Drawing.Size(230, 22)
@@ -5995,6 +6000,7 @@ Partial Class ArticleForm3
         'Opcion_Impresion_Entradas
         '
         Me.Opcion_Impresion_Entradas.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Opcion_Impresion_Entradas", True))
+        Me.Opcion_Impresion_Entradas.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem14, ValueListItem15, ValueListItem16})
         Me.Opcion_Impresion_Entradas.Location = New System.Drawing.Point(12, 3484)
         Me.Opcion_Impresion_Entradas.Name = "Opcion_Impresion_Entradas"
         Me.Opcion_Impresion_Entradas.Size = New System.Drawing.Size(230, 22)
@@ -6044,6 +6050,7 @@ Partial Class ArticleForm3
         '
         'PantallaOptionSet
         '
+        Me.PantallaOptionSet.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem17, ValueListItem18, ValueListItem19, ValueListItem20})
         Me.PantallaOptionSet.Location = New System.Drawing.Point(732, 3512)
         Me.PantallaOptionSet.Name = "PantallaOptionSet"
         Me.PantallaOptionSet.Size = New System.Drawing.Size(230, 22)
@@ -6606,6 +6613,7 @@ Partial Class ArticleForm3
         'Producto_Servicio
         '
         Me.Producto_Servicio.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Producto_Servicio", True))
+        Me.Producto_Servicio.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem21, ValueListItem22, ValueListItem23, ValueListItem24})
         Me.Producto_Servicio.Location = New System.Drawing.Point(732, 4044)
         Me.Producto_Servicio.Name = "Producto_Servicio"
         Me.Producto_Servicio.Size = New System.Drawing.Size(230, 22)
@@ -6613,6 +6621,7 @@ Partial Class ArticleForm3
         '
         'Producto_Servicio2
         '
+        Me.Producto_Servicio2.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem25, ValueListItem26, ValueListItem27, ValueListItem28})
         Me.Producto_Servicio2.Location = New System.Drawing.Point(12, 4072)
         Me.Producto_Servicio2.Name = "Producto_Servicio2"
         Me.Producto_Servicio2.Size = New System.Drawing.Size(230, 22)
@@ -6765,6 +6774,7 @@ Partial Class ArticleForm3
         'PuntoVerde_Por_Importe_Porcentaje
         '
         Me.PuntoVerde_Por_Importe_Porcentaje.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "PuntoVerde_Por_Importe_Porcentaje", True))
+        Me.PuntoVerde_Por_Importe_Porcentaje.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem29, ValueListItem30})
         Me.PuntoVerde_Por_Importe_Porcentaje.Location = New System.Drawing.Point(252, 4212)
         Me.PuntoVerde_Por_Importe_Porcentaje.Name = "PuntoVerde_Por_Importe_Porcentaje"
         Me.PuntoVerde_Por_Importe_Porcentaje.Size = New System.Drawing.Size(230, 22)
@@ -7398,6 +7408,7 @@ Partial Class ArticleForm3
         'SDO_Tipo_Aplicar
         '
         Me.SDO_Tipo_Aplicar.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "SDO_Tipo_Aplicar", True))
+        Me.SDO_Tipo_Aplicar.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem31, ValueListItem32})
         Me.SDO_Tipo_Aplicar.Location = New System.Drawing.Point(12, 4800)
         Me.SDO_Tipo_Aplicar.Name = "SDO_Tipo_Aplicar"
         Me.SDO_Tipo_Aplicar.Size = New System.Drawing.Size(230, 22)
@@ -7591,6 +7602,7 @@ Partial Class ArticleForm3
         'Tipo_Asociacion_CombinadoUltraOptionSet
         '
         Me.Tipo_Asociacion_CombinadoUltraOptionSet.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Tipo_Asociacion_Combinado", True))
+        Me.Tipo_Asociacion_CombinadoUltraOptionSet.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem33, ValueListItem34, ValueListItem35})
         Me.Tipo_Asociacion_CombinadoUltraOptionSet.Location = New System.Drawing.Point(12, 4968)
         Me.Tipo_Asociacion_CombinadoUltraOptionSet.Name = "Tipo_Asociacion_CombinadoUltraOptionSet"
         Me.Tipo_Asociacion_CombinadoUltraOptionSet.Size = New System.Drawing.Size(230, 22)
@@ -7621,6 +7633,7 @@ Partial Class ArticleForm3
         'Tipo_Oferta_Activa
         '
         Me.Tipo_Oferta_Activa.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Tipo_Oferta_Activa", True))
+        Me.Tipo_Oferta_Activa.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem36, ValueListItem37, ValueListItem38, ValueListItem39, ValueListItem40})
         Me.Tipo_Oferta_Activa.Location = New System.Drawing.Point(12, 4996)
         Me.Tipo_Oferta_Activa.Name = "Tipo_Oferta_Activa"
         Me.Tipo_Oferta_Activa.Size = New System.Drawing.Size(230, 22)
@@ -7628,6 +7641,7 @@ Partial Class ArticleForm3
         '
         'Tipo_Oferta_ActivaHOS
         '
+        Me.Tipo_Oferta_ActivaHOS.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem41, ValueListItem42})
         Me.Tipo_Oferta_ActivaHOS.Location = New System.Drawing.Point(252, 4996)
         Me.Tipo_Oferta_ActivaHOS.Name = "Tipo_Oferta_ActivaHOS"
         Me.Tipo_Oferta_ActivaHOS.Size = New System.Drawing.Size(230, 22)
@@ -7651,6 +7665,7 @@ Partial Class ArticleForm3
         'Tipo_RedondeoUltraOptionSet
         '
         Me.Tipo_RedondeoUltraOptionSet.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ArticulosBindingSource, "Tipo_Redondeo", True))
+        Me.Tipo_RedondeoUltraOptionSet.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem43, ValueListItem44, ValueListItem45})
         Me.Tipo_RedondeoUltraOptionSet.Location = New System.Drawing.Point(12, 5024)
         Me.Tipo_RedondeoUltraOptionSet.Name = "Tipo_RedondeoUltraOptionSet"
         Me.Tipo_RedondeoUltraOptionSet.Size = New System.Drawing.Size(230, 22)
@@ -7958,6 +7973,19 @@ Partial Class ArticleForm3
         CType(Me.tellanoVariacionesGrid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ArticulosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsArticulos, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CodAlergias.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_Alergias_Articulos")
+        Me.CodAlm.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_Stock_Articulos")
+        Me.CodAux.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_Coeficientes_Articulos")
+        Me.CodCombinacionesTyC.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_TyC_Articulos")
+        Me.CodDefinicionTyC_1.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_TyC_Definicion_Articulos")
+        Me.CodDefinicionTyC_2.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_TyC_Definicion_Articulos")
+        Me.CodDefinicionTyC_3.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_TyC_Definicion_Articulos")
+        Me.CodPerfilSuplementos.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_PerfilSuplementos_Articulos")
+        Me.CodProveedor.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_Escandallos_Articulos")
+        Me.CodPvs.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_Alternativos_Articulos")
+        Me.CodSubTrf.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "Articulos_Articulos_UltimosPrecios")
+        Me.CodTrf.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_PreciosPactados_Articulos")
+        Me.CodTrfValLin.DataSource = New System.Windows.Forms.BindingSource(Me.ArticulosBindingSource, "FK_Articulos_TarifasFactur_Articulos")
         Me.ResumeLayout(False)
 
     End Sub
