@@ -1051,35 +1051,35 @@ Partial Public Class ArticuloMantenimiento
 
         ' An active proportion cannot discount from the product itself. An inactive one holding
         ' its own code passes.
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_2", "PLU_Descontar_Proporcion_2"}) AndAlso (Article.Es_Activar_Proporcion_2 And Article.PLU_Descontar_Proporcion_2 = Article.Codigo) Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_2", "PLU_Descontar_Proporcion_2"}) AndAlso (Article.Es_Activar_Proporcion_2 AndAlso Article.PLU_Descontar_Proporcion_2 = Article.Codigo) Then
             ActivaError("")
         End If
 
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_3", "PLU_Descontar_Proporcion_3"}) AndAlso (Article.Es_Activar_Proporcion_3 And Article.PLU_Descontar_Proporcion_3 = Article.Codigo) Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_3", "PLU_Descontar_Proporcion_3"}) AndAlso (Article.Es_Activar_Proporcion_3 AndAlso Article.PLU_Descontar_Proporcion_3 = Article.Codigo) Then
             ActivaError("")
         End If
 
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_4", "PLU_Descontar_Proporcion_4"}) AndAlso (Article.Es_Activar_Proporcion_4 And Article.PLU_Descontar_Proporcion_4 = Article.Codigo) Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_4", "PLU_Descontar_Proporcion_4"}) AndAlso (Article.Es_Activar_Proporcion_4 AndAlso Article.PLU_Descontar_Proporcion_4 = Article.Codigo) Then
             ActivaError("")
         End If
 
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_5", "PLU_Descontar_Proporcion_5"}) AndAlso (Article.Es_Activar_Proporcion_5 And Article.PLU_Descontar_Proporcion_5 = Article.Codigo) Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_5", "PLU_Descontar_Proporcion_5"}) AndAlso (Article.Es_Activar_Proporcion_5 AndAlso Article.PLU_Descontar_Proporcion_5 = Article.Codigo) Then
             ActivaError("")
         End If
 
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_6", "PLU_Descontar_Proporcion_6"}) AndAlso (Article.Es_Activar_Proporcion_6 And Article.PLU_Descontar_Proporcion_6 = Article.Codigo) Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_6", "PLU_Descontar_Proporcion_6"}) AndAlso (Article.Es_Activar_Proporcion_6 AndAlso Article.PLU_Descontar_Proporcion_6 = Article.Codigo) Then
             ActivaError("")
         End If
 
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_7", "PLU_Descontar_Proporcion_7"}) AndAlso (Article.Es_Activar_Proporcion_7 And Article.PLU_Descontar_Proporcion_7 = Article.Codigo) Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_7", "PLU_Descontar_Proporcion_7"}) AndAlso (Article.Es_Activar_Proporcion_7 AndAlso Article.PLU_Descontar_Proporcion_7 = Article.Codigo) Then
             ActivaError("")
         End If
 
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_8", "PLU_Descontar_Proporcion_8"}) AndAlso (Article.Es_Activar_Proporcion_8 And Article.PLU_Descontar_Proporcion_8 = Article.Codigo) Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_8", "PLU_Descontar_Proporcion_8"}) AndAlso (Article.Es_Activar_Proporcion_8 AndAlso Article.PLU_Descontar_Proporcion_8 = Article.Codigo) Then
             ActivaError("")
         End If
 
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_9", "PLU_Descontar_Proporcion_9"}) AndAlso (Article.Es_Activar_Proporcion_9 And Article.PLU_Descontar_Proporcion_9 = Article.Codigo) Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5789), New String() {"Es_Activar_Proporcion_9", "PLU_Descontar_Proporcion_9"}) AndAlso (Article.Es_Activar_Proporcion_9 AndAlso Article.PLU_Descontar_Proporcion_9 = Article.Codigo) Then
             ActivaError("")
         End If
 
