@@ -115,4 +115,40 @@ Public Class FormsBasicosTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ElArticuloAbiertoDesdeElMenuSeGuardaConSuPrecioNuevo()
+        ' The installation's general parameters, which the screen reads.
+        BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
+        ' An article as the program keeps it: each column of the screen's table with a value.
+        Dim n As Integer
+        Dim Ta As New zTableAdapter()
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Articulos WHERE Codigo = 5921"))
+        Dim Bd As New DataTable
+        Ta.FillRaw(Bd, "SELECT * FROM Articulos WHERE 1 = 0", True, True)
+        Dim Columnas = New CapaDatos.DsArticulos.ArticulosDataTable().Columns.Cast(Of DataColumn)().Where(Function(c) Bd.Columns.Contains(c.ColumnName)).ToList()
+        Using Cmd As New SqlClient.SqlCommand($"INSERT INTO Articulos ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Columnas.Select(Function(c) "@" & c.ColumnName))})", Ta.Conexion())
+            For Each c In Columnas
+                Cmd.Parameters.AddWithValue("@" & c.ColumnName, If(c.ColumnName = "Codigo", 5921D, If(c.ColumnName = "Descripcion", "TARTA DE QUESO", If(c.ColumnName = "PVP1", CObj(3.5D),
+                    If(c.DataType Is GetType(String), "", If(c.DataType Is GetType(Date), New Date(2000, 1, 1), If(c.DataType Is GetType(Boolean), CObj(False), CObj(0D))))))))
+            Next
+            If Cmd.Connection.State <> ConnectionState.Open Then Cmd.Connection.Open()
+            Assert.Equal(1, Cmd.ExecuteNonQuery())
+        End Using
+
+        ' The screen as the point of sale's menu option "Artículos" creates it, on that article.
+        Dim frm = CType(Activator.CreateInstance(GetType(ArticleForm3)), ArticleForm3)
+        frm.EditarDirectamente = "5921"
+        frm.Show()
+        Application.DoEvents()
+        Try
+            Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
+            Escribir(frm, "PVP1UltraMaskedEdit", 4.25D)
+            ' Saving asks for confirmation, once.
+            Assert.Single(Pulsar(frm, "tsbGrabar"))
+        Finally
+            frm.Close()
+        End Try
+        Assert.Equal(4.25D, CDec(Leer("Articulos", "PVP1", 5921)(0)))
+    End Sub
+
 End Class

@@ -34,9 +34,9 @@ Public Class PuntoVentaTests
                          Botones(Menu).Select(Function(b) b.Text).ToArray())
 
             ' Each option opens its screen as a dialog, closed here once it is up (with any message it shows).
-            ' Artículos and Configuración are left out: their screens lack their layout (README).
+            ' Configuración is left out: its screen lacks its layout (README).
             Dim Pantallas As New Dictionary(Of String, Type) From {
-                {"TPV", GetType(NetworkStateForm)}, {"Caja", GetType(CashDrawerForm)}, {"Listados", GetType(ReportListForm)},
+                {"TPV", GetType(NetworkStateForm)}, {"Caja", GetType(CashDrawerForm)}, {"Listados", GetType(ReportListForm)}, {"Artículos", GetType(FormsBasicos.ArticleForm3)},
                 {"Clientes", GetType(FormsBasicos.CustomerForm)}, {"Empleados", GetType(FormsBasicos.WaiterEditForm)}, {"Utilidades", GetType(UtilitiesForm)},
                 {"Comunicaciones", GetType(CapaDatosProcesos.CommunicationsForm)}, {"Copias de seguridad", GetType(BackupForm)}}
             For Each Opcion In Pantallas
