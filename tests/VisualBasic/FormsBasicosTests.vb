@@ -116,7 +116,7 @@ Public Class FormsBasicosTests
     End Sub
 
     <Fact>
-    Public Sub ElArticuloAbiertoDesdeElMenuSeGuardaConSuPrecioNuevo()
+    Public Sub ElArticuloAbiertoDesdeElMenuGuardaSuPrecioNuevoYSinDepartamentoSeRechaza()
         ' The installation's general parameters, which the screen reads.
         BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
         ' An article as the program keeps it: each column of the screen's table with a value.
@@ -135,20 +135,34 @@ Public Class FormsBasicosTests
             Assert.Equal(1, Cmd.ExecuteNonQuery())
         End Using
 
-        ' The screen as the point of sale's menu option "Artículos" creates it, on that article.
-        Dim frm = CType(Activator.CreateInstance(GetType(ArticleForm3)), ArticleForm3)
-        frm.EditarDirectamente = "5921"
-        frm.Show()
-        Application.DoEvents()
-        Try
-            Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
-            Escribir(frm, "PVP1UltraMaskedEdit", 4.25D)
-            ' Saving asks for confirmation, once.
-            Assert.Single(Pulsar(frm, "tsbGrabar"))
-        Finally
-            frm.Close()
-        End Try
-        Assert.Equal(4.25D, CDec(Leer("Articulos", "PVP1", 5921)(0)))
+        ' The screen as the point of sale's menu option "Artículos" creates it, on that article:
+        ' first the price is edited and saved, then, sold at the till, it is left without its
+        ' sales department.
+        For Each Departamento In {7D, 0D}
+            Dim frm = CType(Activator.CreateInstance(GetType(ArticleForm3)), ArticleForm3)
+            frm.EditarDirectamente = "5921"
+            frm.Show()
+            Application.DoEvents()
+            Try
+                Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
+                Escribir(frm, If(Departamento = 0D, "Cod_Depto_Venta", "PVP1UltraMaskedEdit"), If(Departamento = 0D, 0D, 4.25D))
+                Dim Textos = Pulsar(frm, "tsbGrabar")
+                Assert.Single(Textos)
+                If Departamento = 0D Then
+                    ' Refused with the screen's list of errors; nothing is saved.
+                    Assert.StartsWith(Traducs.Traducs.Traduc(7910), Textos(0))
+                    Assert.Contains(Traducs.Traducs.Traduc(5820), Textos(0))
+                    Assert.Equal(7D, CDec(Leer("Articulos", "Cod_Depto_Venta", 5921)(0)))
+                Else
+                    ' Saving asks for confirmation once and keeps the new price.
+                    Assert.Equal(Traducs.Traducs.Traduc(7849), Textos(0))
+                    Assert.Equal(4.25D, CDec(Leer("Articulos", "PVP1", 5921)(0)))
+                    Assert.True(Ta.EjecutarNonQuery(n, "UPDATE Articulos SET Es_Articulo_Vendible_TPV = 1, Cod_Depto_Venta = 7 WHERE Codigo = 5921"))
+                End If
+            Finally
+                frm.Close()
+            End Try
+        Next
     End Sub
 
 End Class
