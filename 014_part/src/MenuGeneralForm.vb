@@ -17,7 +17,7 @@ Partial Public Class MenuGeneralForm
     Protected ReadOnly MenuOption4 As zClsOpcionMenu = Opcion("Artículos", GetType(FormsBasicos.ArticleForm3))
     Protected ReadOnly MenuOption5 As zClsOpcionMenu = Opcion("Clientes", GetType(FormsBasicos.CustomerForm))
     Protected ReadOnly MenuOption6 As zClsOpcionMenu = Opcion("Empleados", GetType(FormsBasicos.WaiterEditForm))
-    Protected ReadOnly MenuOption7 As zClsOpcionMenu = Opcion("Configuración", GetType(FormsBasicos.PosSettingsForm))
+    Protected ReadOnly MenuOption7 As zClsOpcionMenu = Opcion("Configuración", GetType(FormsBasicos.TerminalConfigForm))
     Protected ReadOnly MenuOption8 As zClsOpcionMenu = Opcion("Utilidades", GetType(UtilitiesForm))
     Protected ReadOnly MenuOption9 As zClsOpcionMenu = Opcion("Comunicaciones", GetType(CapaDatosProcesos.CommunicationsForm))
     Protected ReadOnly MenuOption10 As zClsOpcionMenu = Opcion("Copias de seguridad", GetType(BackupForm))

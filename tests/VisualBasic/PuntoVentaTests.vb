@@ -34,10 +34,10 @@ Public Class PuntoVentaTests
                          Botones(Menu).Select(Function(b) b.Text).ToArray())
 
             ' Each option opens its screen as a dialog, closed here once it is up (with any message it shows).
-            ' Artículos and Configuración are left out: their screens lack their layout (README).
+            ' Artículos is left out: its screen lacks its layout (README).
             Dim Pantallas As New Dictionary(Of String, Type) From {
                 {"TPV", GetType(NetworkStateForm)}, {"Caja", GetType(CashDrawerForm)}, {"Listados", GetType(ReportListForm)},
-                {"Clientes", GetType(FormsBasicos.CustomerForm)}, {"Empleados", GetType(FormsBasicos.WaiterEditForm)}, {"Utilidades", GetType(UtilitiesForm)},
+                {"Clientes", GetType(FormsBasicos.CustomerForm)}, {"Empleados", GetType(FormsBasicos.WaiterEditForm)}, {"Configuración", GetType(FormsBasicos.TerminalConfigForm)}, {"Utilidades", GetType(UtilitiesForm)},
                 {"Comunicaciones", GetType(CapaDatosProcesos.CommunicationsForm)}, {"Copias de seguridad", GetType(BackupForm)}}
             For Each Opcion In Pantallas
                 Dim Abiertas As New List(Of Type)
