@@ -4,8 +4,8 @@ Imports FormsBasicos
 Imports Xunit
 
 ' 048: the warehouses screen as the settings screens' maintenance button opens it (a zFormBase form
-' on 008's WarehouseLookup) and the payment methods screen, against the SQL Server stand-in with
-' db/TpvNet.sql.
+' on 008's WarehouseLookup), the payment methods screen, the article screen and the terminal settings
+' screen, against the SQL Server stand-in with db/TpvNet.sql.
 Public Class FormsBasicosTests
 
     Public Sub New()
@@ -163,6 +163,71 @@ Public Class FormsBasicosTests
                 frm.Close()
             End Try
         Next
+    End Sub
+
+    <Fact>
+    Public Sub LaConfiguracionDelTerminalGuardaSuCamareroYRechazaUnoQueNoExiste()
+        ' The terminal settings the point of sale's Configuracion option opens, on terminal 63.
+        Dim n As Integer
+        Dim Ta As New zTableAdapter()
+        ' The terminal's payment method for errors must be a payment on account (Tipo_FP 25).
+        For Each s In {"DELETE FROM Terminales WHERE Codigo = 63", "DELETE FROM Camareros WHERE Codigo IN (6301, 6302)", "DELETE FROM FormasDePago WHERE Codigo = 63",
+                       "INSERT INTO FormasDePago (Codigo, Descripcion, Tipo_FP, FormaPago_Destino, Tipo_Pasarela, FP_SinCambio, NoAbrirCajon, Sumar_Importe_Aviso_Caja, Pagos_No_Acumulables, Recibo_Bancario, EmitirVencimientos_SinRecibos, Activar_Divisa_Gibraltar, UnaLibra_x_Euros_Gibraltar, Tipo_Pasarela_Web) VALUES (63, 'A CUENTA', 25, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)",
+                       "INSERT INTO Camareros (Codigo, Nombre) VALUES (6301, 'ANA')"}
+            Assert.True(Ta.EjecutarNonQuery(n, s))
+        Next
+        ' The terminal as the program keeps it: each column of the screen's table with a value.
+        Dim Bd As New DataTable
+        Ta.FillRaw(Bd, "SELECT * FROM Terminales WHERE 1 = 0", True, True)
+        Dim Columnas = New CapaDatos.DsTerminales.TerminalesDataTable().Columns.Cast(Of DataColumn)().Where(Function(c) Bd.Columns.Contains(c.ColumnName)).ToList()
+        Using Cmd As New SqlClient.SqlCommand($"INSERT INTO Terminales ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Columnas.Select(Function(c) "@" & c.ColumnName))})", Ta.Conexion())
+            For Each c In Columnas
+                Cmd.Parameters.AddWithValue("@" & c.ColumnName, If(c.ColumnName = "Codigo", 63D, If(c.ColumnName = "Descripcion", "BARRA", If(c.ColumnName = "FormaPago_ParaErrores", CObj(63D),
+                    If(c.DataType Is GetType(String), "", If(c.DataType Is GetType(Date), New Date(2000, 1, 1), If(c.DataType Is GetType(Boolean), CObj(False), CObj(0D))))))))
+            Next
+            If Cmd.Connection.State <> ConnectionState.Open Then Cmd.Connection.Open()
+            Assert.Equal(1, Cmd.ExecuteNonQuery())
+        End Using
+        ' Its messages answered with their first button, their texts kept.
+        Dim Textos As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each m In Application.OpenForms.OfType(Of zMsgBox)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                       Textos.Add(m.Controls.Find("lblAviso", True).Single().Text)
+                                       CType(m.Controls.Find("Boton1", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            ' The default waiter written and saved with the screen's Save button (once it has taken the value).
+            Dim Guardar = Sub(camarero As Decimal)
+                              Using frm As New TerminalConfigForm With {.EditarDirectamente = "63"}
+                                  frm.Show()
+                                  Application.DoEvents()
+                                  Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
+                                  Escribir(frm, "Camarero_Defecto", camarero)
+                                  For i = 1 To 10
+                                      Application.DoEvents()
+                                      Threading.Thread.Sleep(50)
+                                  Next
+                                  CType(frm.Controls.Find("tsPrincipal", True).Single(), ToolStrip).Items("tsbGrabar").PerformClick()
+                                  For i = 1 To 10
+                                      Application.DoEvents()
+                                      Threading.Thread.Sleep(50)
+                                  Next
+                              End Using
+                          End Sub
+            ' An employee's code: saving asks for confirmation, once.
+            Guardar(6301D)
+            Assert.Equal(Traducs.Traducs.Traduc(7849), Assert.Single(Textos))
+            Assert.Equal(6301D, Ta.EjecutarEscalarDec("SELECT Camarero_Defecto FROM Terminales WHERE Codigo = 63", -1))
+            ' A code the employees don't hold: the save is refused with the screen's message.
+            Textos.Clear()
+            Guardar(6302D)
+            Dim Aviso = Assert.Single(Textos)
+            Assert.StartsWith(Traducs.Traducs.Traduc(7910), Aviso)
+            Assert.Contains(Traducs.Traducs.Traduc(9010), Aviso)
+        End Using
+        Assert.Equal(6301D, Ta.EjecutarEscalarDec("SELECT Camarero_Defecto FROM Terminales WHERE Codigo = 63"))
     End Sub
 
 End Class
