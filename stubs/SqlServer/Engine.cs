@@ -111,7 +111,8 @@ namespace SqlServerStandIn
         {
             if (_tranCount == 0)
             {
-                Exec("BEGIN IMMEDIATE");
+                // Deferred, as SQL Server's BEGIN TRANSACTION takes no lock until a statement needs one.
+                Exec("BEGIN");
                 _tranId = System.Threading.Interlocked.Increment(ref _tranSeq);
                 w.EnvChangeBytes(8, Descriptor(_tranId), new byte[0]);
             }
