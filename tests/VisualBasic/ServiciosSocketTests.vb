@@ -112,6 +112,47 @@ Public Class ServiciosSocketTests
         End Using
     End Sub
 
+    ' The massive stock update, through the socket after the login: each article of the list is saved as a
+    ' regularization of the store with the request's reason and date; an article no table holds comes back in the list.
+    ' (The line's checks read the general parameters, so they are on file; its article is inventoriable, as the
+    ' regularization's line asks.)
+    <Fact>
+    Public Sub LaActualizacionMasivaDeStockGrabaUnaRegularizacionPorArticulo()
+        Dim Terminal = zClsAplicacion.TerminalPorDefecto
+        Dim Puerto = PuertoLibre()
+        Dim Ta As New zTableAdapter()
+        Dim n As Integer
+        For Each Orden In {"DELETE FROM Config_WebService_Comandos WHERE Terminal = {0}", "DELETE FROM Config_WebService_Usuarios WHERE Terminal = {0}",
+                         "DELETE FROM Config_WebService_Servidores WHERE Terminal = {0}", "DELETE FROM Config_WebLink WHERE Terminal = {0}",
+                         "INSERT INTO Config_WebLink (Terminal, Activo, IP_ServidorMensajes) VALUES ({0}, 1, '')",
+                         "INSERT INTO Config_WebService_Servidores (Terminal, LineaServidor, Activo, TipoServicio, ListeningIP, ListeningPort, ConexionSegura, CertificateStore, UsarPassword, ClaveEncriptacion, Audiencia) VALUES ({0}, 1, 1, 3, '127.0.0.1', {1}, 0, 0, 1, '', '')",
+                         "INSERT INTO Config_WebService_Usuarios (Terminal, LineaServidor, LineaUsuario, Login, Password) VALUES ({0}, 1, 1, 'tienda', 'secreta12')",
+                         "DELETE FROM Articulos WHERE Codigo IN (4714, 4715)", "DELETE FROM Almacenes WHERE Codigo = 47", "DELETE FROM MotivosDeTraspaso WHERE Codigo = 47",
+                         "DELETE FROM Regularizaciones_Lineas WHERE Fecha = '2031-03-14'", "DELETE FROM Regularizaciones_Cabecera WHERE Fecha = '2031-03-14'",
+                         "INSERT INTO Articulos (Codigo, Descripcion, Es_Inventariable) VALUES (4714, 'MANZANA', 1)",
+                         "INSERT INTO Almacenes (Codigo, Descripcion) VALUES (47, 'TIENDA')", "INSERT INTO MotivosDeTraspaso (Codigo, Descripcion) VALUES (47, 'RECUENTO')"}
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format(Orden, Terminal, Puerto)), Orden)
+        Next
+        ArticuloCompleto(Ta, 4714)
+        BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
+
+        Dim Resultado = New ServiceStarter().StartServices()
+        Assert.Equal("", Resultado.Item1)
+
+        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 30000})
+            Assert.Equal("", Cliente.Open())
+            Dim Login = Pedir(Of wsInputLogin, wsOutputLogin)(Cliente, New LoginCommand(Nothing).sID, New wsInputLogin With {.Login = "tienda", .Password = "secreta12"})
+            Assert.Equal("", Login.ErrorMessage)
+
+            Dim Entrada As New wsInputUpdateMassiveStock With {.CodReg = 47, .Store = 47, .DateReg = New Date(2031, 3, 14)}
+            Entrada.ArticlesList.Add(New InfoStock With {.Article = 4714, .Units = 12.5D})
+            Entrada.ArticlesList.Add(New InfoStock With {.Article = 4715, .Units = 3})
+            Dim Salida = Pedir(Of wsInputUpdateMassiveStock, wsOutputUpdateMassiveStock)(Cliente, New UpdateMassiveStockCommand().sID, Entrada)
+            Assert.Equal(4715L, Assert.Single(Salida.ErrorList).Article)
+            Assert.Equal(12.5D, CDec(Ta.EjecutarEscalar("SELECT Uds FROM Regularizaciones_Lineas WHERE Fecha = '2031-03-14' AND Cod_Articulo = 4714 AND Almacen = 47 AND Motivo = 47")))
+        End Using
+    End Sub
+
     ' CreateCustomerCommand's socket id comes from the string table no file holds, so no client can name it:
     ' it is run as the server runs a command, through its socket entry, with the web link's own request.
     ' (A new customer's save isn't tested: the customer maintenance's column checks show a message box.)
