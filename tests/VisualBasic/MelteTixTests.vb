@@ -20,6 +20,10 @@ Public Class MelteTixTests
         Dim puerto = PuertoLibre()
         Dim ds As New MelteTix.DsSegundaPantalla
         ds.SegundaPantallaCabecera.AddSegundaPantallaCabeceraRow(1, "127.0.0.1", puerto, 1, False, -1, -1, False, 0, 20, 1, 0, -1)
+        ' The screen's thread as in the program: a Windows Forms one, whose context the service host
+        ' takes when it opens (not the test runner's, whose threads earlier tests may hold).
+        Dim Contexto = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Using pantalla As New MelteTix.FormSegundaPantalla
             Assert.Equal("", pantalla.Seleccionar(ds))
             Dim envio = Task.Run(Sub() Call New MelteTix.SuTurnoFactory("127.0.0.1", puerto).GetClient().SuTurno("042", ""))
@@ -32,6 +36,7 @@ Public Class MelteTixTests
             Assert.Equal("042", pantalla.Controls.Cast(Of Control)().First(Function(c) c.Name = "LabelSuTurno").Text)
             pantalla.Close()
         End Using
+        Threading.SynchronizationContext.SetSynchronizationContext(Contexto)
     End Sub
 
     <Fact>
