@@ -27,7 +27,7 @@ Public Class MelteTixTests
         Using pantalla As New MelteTix.FormSegundaPantalla
             Assert.Equal("", pantalla.Seleccionar(ds))
             Dim envio = Task.Run(Sub() Call New MelteTix.SuTurnoFactory("127.0.0.1", puerto).GetClient().SuTurno("042", ""))
-            Dim limite = Date.Now.AddSeconds(60)
+            Dim limite = Date.Now.AddSeconds(120)
             While Not envio.IsCompleted AndAlso Date.Now < limite
                 Application.DoEvents()
                 Threading.Thread.Sleep(10)

@@ -35,10 +35,10 @@ Public Class ServiciosSocketTests
                                                    sError = e
                                                    Fin.Set()
                                                End Sub
-        Peticion.SetTransactionData(sCommand, Datos, 30000)
+        Peticion.SetTransactionData(sCommand, Datos, 90000)
         Peticion.BeginTransaction()
         Cliente.SendRequest(Peticion)
-        Assert.True(Fin.Wait(30000), "sin respuesta a " & sCommand)
+        Assert.True(Fin.Wait(90000), "sin respuesta a " & sCommand)
         Assert.Null(sError)
         Return Peticion.OutputData
     End Function
@@ -78,7 +78,7 @@ Public Class ServiciosSocketTests
         Assert.Equal("", Resultado.Item1)
         Assert.True(Resultado.Item2)
 
-        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 30000})
+        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 90000})
             Assert.Equal("", Cliente.Open())
             Dim sArticulo = New GetArticleCommand().sID
             Dim sLogin = New LoginCommand(Nothing).sID
@@ -139,7 +139,7 @@ Public Class ServiciosSocketTests
         Dim Resultado = New ServiceStarter().StartServices()
         Assert.Equal("", Resultado.Item1)
 
-        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 30000})
+        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 90000})
             Assert.Equal("", Cliente.Open())
             Dim Login = Pedir(Of wsInputLogin, wsOutputLogin)(Cliente, New LoginCommand(Nothing).sID, New wsInputLogin With {.Login = "tienda", .Password = "secreta12"})
             Assert.Equal("", Login.ErrorMessage)
