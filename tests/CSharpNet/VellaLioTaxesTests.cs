@@ -16,11 +16,11 @@ namespace Backend.Tests.Net
         internal const string NIF = "12345678Z";
 
         // A signing certificate of the kind the tax model accepts for a person (policy OID, NIE attribute).
-        internal static X509Certificate2 Certificate()
+        internal static X509Certificate2 Certificate(string nif = NIF)
         {
             var name = new X500DistinguishedNameBuilder();
             name.AddCommonName("PRUEBA");
-            name.Add("1.3.6.1.4.1.11601.1", NIF, System.Formats.Asn1.UniversalTagNumber.UTF8String);
+            name.Add("1.3.6.1.4.1.11601.1", nif, System.Formats.Asn1.UniversalTagNumber.UTF8String);
             using var key = RSA.Create(2048);
             var req = new CertificateRequest(name.Build(), key, HashAlgorithmName.SHA256, RSASignaturePadding.Pkcs1);
             var policies = new System.Formats.Asn1.AsnWriter(System.Formats.Asn1.AsnEncodingRules.DER);
@@ -130,6 +130,20 @@ namespace Backend.Tests.Net
             var refused = noId.RegistroAlta(Invoice(noId, 1, 1.50m));
             Assert.True(refused.HasErrors);
             Assert.Equal("VFY-30", refused.Messages[0].Id);
+        }
+
+        // 054: a company (its NIF's letter and check digit) is taken as seller; a company NIF with a wrong check digit isn't.
+        [Fact]
+        public void CompanySellerIsAcceptedAndWrongCompanyNifRefused()
+        {
+            var tsm = NewManager();
+            var company = Seller(Certificate("B76543214"), TaxRegionID.AEAT_PENINSULA_BALEARES);
+            company.SellerNIF = "B76543214";
+            var added = tsm.AddSeller(company);
+            Assert.True(added.IsOK, Errors(added));
+
+            company.SellerNIF = "B76543215";
+            Assert.Equal("HV.1.1.6.R", Assert.Single(tsm.AddSeller(company).Messages).Id);
         }
 
         internal static int FreePort()

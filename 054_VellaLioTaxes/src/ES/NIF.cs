@@ -56,7 +56,7 @@ namespace VellaLio.Taxes.ES
         private static bool EsComienzoConLetra(string c)
         {
             if (string.IsNullOrWhiteSpace(c)) return false;
-            if ("KLMQPRTXYZN".Contains(c[0])) return true;
+            if ("ABCDEFGHJKLMNPQRSTUVW".Contains(c[0])) return true;
             else return false;
         }
 
