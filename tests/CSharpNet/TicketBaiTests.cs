@@ -49,6 +49,24 @@ namespace Backend.Tests.Net
             Assert.Equal(("4.00", "0.40"), (iva.BaseImponible, iva.CuotaImpuesto));
         }
 
+        // 054: a TicketBAI invoice's QR: its identifier, series, number and total as a query where the version's
+        // address places them, then the CRC-8 of the address before it.
+        [Fact]
+        public void GipuzkoaInvoiceQrHoldsItsValuesAndCrc()
+        {
+            var tsm = Manager(Certificate(), region: TaxRegionID.FORAL_GIPUZKOA);
+            var r = tsm.RegistroAlta(Invoice(tsm, 7, 1.50m));
+            Assert.True(r.IsOK, Errors(r));
+
+            var qr = new Uri(r.Value.QR);
+            Assert.Equal("/Etiketaketatxartela/END530TicketProd.aspx", qr.AbsolutePath);
+            var query = System.Web.HttpUtility.ParseQueryString(qr.Query);
+            Assert.Equal(new[] { "tbai-identificador", "tbai-serie-factura", "tbai-numero-factura", "tbai-importe-total", "tbai-crc" }, query.AllKeys);
+            Assert.Equal((r.Value.DocumentIdentifier, "T", "7", "3.00"), (query[0], query[1], query[2], query[3]));
+            var parts = r.Value.QR.Split("&tbai-crc=");
+            Assert.Equal(Crc8(parts[0]).ToString("000"), parts[1]);
+        }
+
         // 054: an invoice registered under TicketBAI Bizkaia (the factory's Bizkaia engine): signed and identified,
         // without the line detail that Bizkaia's version leaves out, its QR on Bizkaia's address.
         [Fact]
