@@ -1,5 +1,7 @@
+using System.Security.Cryptography.Xml;
 using System.Text;
 using System.Text.RegularExpressions;
+using System.Xml;
 using VellaLio.Documents.TicketBAI.v1_2_2;
 using VellaLio.Taxes;
 using Xunit;
@@ -65,6 +67,29 @@ namespace Backend.Tests.Net
             Assert.Equal((r.Value.DocumentIdentifier, "T", "7", "3.00"), (query[0], query[1], query[2], query[3]));
             var parts = r.Value.QR.Split("&tbai-crc=");
             Assert.Equal(Crc8(parts[0]).ToString("000"), parts[1]);
+        }
+
+        // 054: a TicketBAI invoice's signature (its prefixed SignedInfo, the invoice, KeyInfo and the signed properties)
+        // verifies with .NET's SignedXml, and fails once a byte of the invoice changes.
+        [Fact]
+        public void GipuzkoaInvoiceSignatureVerifies()
+        {
+            var cert = Certificate();
+            var tsm = Manager(cert, region: TaxRegionID.FORAL_GIPUZKOA);
+            var r = tsm.RegistroAlta(Invoice(tsm, 1, 1.50m));
+            Assert.True(r.IsOK, Errors(r));
+            var xml = ZipUtils.UnzipBytes(r.Value.XmlZipRegistry);
+
+            bool Verifies(string text)
+            {
+                var doc = new XmlDocument { PreserveWhitespace = true };
+                doc.LoadXml(text);
+                var signed = new SignedXml(doc);
+                signed.LoadXml((XmlElement)doc.GetElementsByTagName("Signature", SignedXml.XmlDsigNamespaceUrl)[0]);
+                return signed.CheckSignature(cert, true);
+            }
+            Assert.True(Verifies(xml));
+            Assert.False(Verifies(xml.Replace("<ImporteTotalFactura>3.00<", "<ImporteTotalFactura>3.01<")));
         }
 
         // 054: an invoice registered under TicketBAI Bizkaia (the factory's Bizkaia engine): signed and identified,

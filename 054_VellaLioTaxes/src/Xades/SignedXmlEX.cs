@@ -163,7 +163,7 @@ public class SignedXmlEX : SignedXml
             XadesUtils.AssignPrefixToXmlElementTree(elem, SignaturePrefix);
             SetNsPrefixSignature(elem!, "xmlns", "xmlns");
 
-            Set(elem!, "xmlns:" + SignaturePrefix, "http://www.w3.org/2001/XMLSchema-instance");
+            Set(elem!, "xmlns:" + SignaturePrefix, XmlDsigNamespaceUrl);
         }
 
         AssignSignatureNamespaces(elem: elem!);

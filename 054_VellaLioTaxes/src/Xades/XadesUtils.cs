@@ -74,14 +74,14 @@ public static class XadesUtils
         }
 
         /// <summary>
-        /// Reemplaza el contenido en el nodo Signature.
+        /// Reemplaza el contenido en el nodo SignatureValue.
         /// </summary>
         /// <param name="prefix">Prefijo a replazar.</param>
         /// <param name="signature">Firma.</param>
         /// <param name="newValue">Nuevo contenido.</param>
         public static void ReplaceSignature(string? prefix, XmlElement signature, string? newValue)
         {
-            string prefixSignatureNode = prefix + "Signature";
+            string prefixSignatureNode = prefix + ":SignatureValue";
             XmlNodeList elementsByTagName = signature.GetElementsByTagName(prefixSignatureNode);
 
             if (elementsByTagName == null || elementsByTagName.Count == 0)
