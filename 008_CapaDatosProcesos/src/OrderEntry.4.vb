@@ -8,7 +8,6 @@ Imports CapaUtil.ModTiposTpv
 Partial Public Class OrderEntry
     Implements IDisposable, IEmisorMensajes, IProveedorDisenyosImpresion
 
-    Private PendingAmount As Decimal = 0
     Private IsBusy As Boolean = False
     Private OfferManager As OrderStatusInfo = New OrderStatusInfo()
     Private HasSelectedLine As Boolean
@@ -230,6 +229,10 @@ Partial Public Class OrderEntry
     Public ReadOnly Property IsRetailMode As Boolean
     Public ReadOnly Property OrderData As DsComandas
     Public ReadOnly Property OrderLines As DsComandas.Comandas_LineasDataTable
+        Get
+            Return DirectCast(CurrentOrder.Lin(Order2.Tabla.Lineas), DsComandas.Comandas_LineasDataTable)
+        End Get
+    End Property
     Public ReadOnly Property HasPendingOrders As Boolean
     Public ReadOnly Property IsTakeaway As Boolean
     Public ReadOnly Property EsCatering As Boolean

@@ -297,7 +297,7 @@ Partial Public Class PaymentDistributor
         Return Context._session.GetGateway(Context._ticket.GetSerializedPayment(FormaPago))
     End Function
 
-    Private Function HasOtherPayments() As Boolean
+    Public Function HasOtherPayments() As Boolean
         Return _lineas.Count > 0
     End Function
 

@@ -59,4 +59,21 @@ Public Class TransactionHistory
         If tabla.Rows.Count > 0 Then ta.Update(tabla)
     End Sub
 
+    ''' <summary>
+    ''' The operation of this terminal kept under the reference (a payment's IdPago), Nothing when
+    ''' none is kept.
+    ''' </summary>
+    Public Shared Function bGetMovimientoTefId(ByVal referencia As String) As DsVisaHistorico.Visa_HistoricoRow
+        If String.IsNullOrEmpty(referencia) Then Return Nothing
+        Dim ta As New CapaUtil.zTableAdapter
+        ta.MostrarMensajesError = False
+        Dim tabla As New DsVisaHistorico.Visa_HistoricoDataTable
+        ta.FillConParametros(tabla, "*", "Visa_Historico", "Terminal = @Terminal AND Referencia = @Referencia",
+                             New List(Of SqlClient.SqlParameter) From {
+                                 New SqlClient.SqlParameter("@Terminal", CapaUtil.zClsAplicacion.TerminalPorDefecto),
+                                 New SqlClient.SqlParameter("@Referencia", referencia)})
+        If tabla.Rows.Count = 0 Then Return Nothing
+        Return tabla(0)
+    End Function
+
 End Class

@@ -21,7 +21,7 @@ Partial Public Class ComandaCommandHandler
         ' A Detached order row means no order is open. A payment command then gets a message and a
         ' single flag that is true when no table is open. Every other command drops to the home
         ' screen. Exceptions in this branch are swallowed.
-        If CMD <> enumComandos.CmdVolverAEstadoInicialCambioEstado AndAlso Client.TPV.CurrentOrder.RowState = DataRowState.Detached AndAlso CMD <> enumComandos.CmdComandaAceptarCambioEstado Then
+        If CMD <> enumComandos.CmdVolverAEstadoInicialCambioEstado AndAlso Client.TPV.CurrentOrder.Cabecera.RowState = DataRowState.Detached AndAlso CMD <> enumComandos.CmdComandaAceptarCambioEstado Then
             Try
                 If CMD = enumComandos.CmdComandaPagoCambioEstado Then
                     ShowMessage(MessageBoxButtons.OK, Traduc(22659))
@@ -38,7 +38,7 @@ Partial Public Class ComandaCommandHandler
                     If Client.TPV IsNot Nothing Then
                         ' Pending payments are cancelled only at an open table with a positive
                         ' payment total, and before Salir runs.
-                        If Client.TPV.TableNumber > 0 AndAlso Client.TPV.PaymentSummary.Total > 0 Then
+                        If Client.TPV.TableNumber > 0 AndAlso Client.TPV.CurrentOrder.PaidAmount > 0 Then
                             Client.TPV.CancelPendingPayments()
                         End If
 
@@ -150,7 +150,7 @@ Partial Public Class ComandaCommandHandler
 
                     Dim Filas() As DataRow = MyDt.Select()
 
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.SelecionarComensales, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvCubiertos, "", Nothing, False, False)
                     Dim Param_(0) As String
 
                     Param_(0) = GetTotalText()
@@ -160,7 +160,7 @@ Partial Public Class ComandaCommandHandler
                 Case enumComandos.CmdComandaOpcionesPago
                     ' A negative total including tip stops payment. The first flag uses the same
                     ' "cancelled" meaning as nOpcion = -1 below.
-                    If Client.TPV.CurrentOrder.Total_Con_Propina < 0 Then
+                    If Client.TPV.CurrentOrder.Cabecera.Total_Con_Propina < 0 Then
                         ShowMessage(MessageBoxButtons.OK, Traduc(22660))
 
                         Dim aBoolean() As Boolean = {True, False, False}
@@ -174,27 +174,27 @@ Partial Public Class ComandaCommandHandler
 
                     ' bNoBorrar is set when division is allowed with direct payment, or when
                     ' nothing is pending and coupons exist.
-                    bNoBorrar = Client.TPV.Permissions.HasPermission(ModTiposTpv.FuncionesTpv.RealizarDivision, False) AndAlso Client.DirectPayment
+                    bNoBorrar = Client.TPV.Permissions.ppr(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) AndAlso Client.DirectPayment
 
-                    If Client.TPV.PendingAmount = 0 AndAlso Client.TPV.HasCoupons Then bNoBorrar = True
+                    If Client.TPV.PendingAmount = 0 AndAlso Client.TPV.CurrentOrder.TieneCupones Then bNoBorrar = True
 
                     ' In these cases no menu is shown. Division (2) is chosen if permitted,
                     ' otherwise -1.
                     If bNoBorrar OrElse Client.IsDirectSale Then
-                        If Client.TPV.Permissions.HasPermission(ModTiposTpv.FuncionesTpv.RealizarDivision, False) Then
+                        If Client.TPV.Permissions.ppr(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) Then
                             nOpcion = 2
                         Else
                             nOpcion = -1
                         End If
                     Else
                         ' Option codes 1, 2 and 4 must match the Select Case below.
-                        biMenu.AddOption(1, Traduc(11566))
+                        biMenu.AddDtCoDescRow(1, Traduc(11566))
 
-                        If Client.TPV.Permissions.HasPermission(ModTiposTpv.FuncionesTpv.RealizarDivision, False) Then
-                            biMenu.AddOption(2, Traduc(387).ToUpper)
+                        If Client.TPV.Permissions.ppr(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) Then
+                            biMenu.AddDtCoDescRow(2, Traduc(387).ToUpper)
                         End If
-                        If Client.TPV.Permissions.HasPermission(ModTiposTpv.FuncionesTpv.SepararComandas, False) Then
-                            biMenu.AddOption(4, Traduc(2872))
+                        If Client.TPV.Permissions.ppr(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False) Then
+                            biMenu.AddDtCoDescRow(4, Traduc(2872))
                         End If
 
                         Dim sImporteTotal As String = zDecimales.bDecPrecioParaTotal(Client.TPV.PendingAmount)
@@ -203,7 +203,7 @@ Partial Public Class ComandaCommandHandler
                     End If
                     Select Case nOpcion
                         Case 1
-                            Client.TPV.CollectOrder(Client.TPV.TableNumber, Client.TPV.RoomCode)
+                            Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvCobros, "", Nothing, False, False)
                         Case 2
                             If Client.TPV.PrepareDivision() = False Then nOpcion = -1
                             Client.TPV.ApplyDivision()
@@ -212,7 +212,7 @@ Partial Public Class ComandaCommandHandler
                             ' A division that leaves nothing pending also sets bNoBorrar.
                             If Client.TPV.PendingAmount = 0 Then bNoBorrar = True
                         Case 4
-                            Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.SepararComandas, "", Nothing, False, False)
+                            Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvSepararFactura, "", Nothing, False, False)
                     End Select
 
                     ' Flags: cancelled, not a division, skip cash entry, bNoBorrar.
@@ -252,21 +252,21 @@ Partial Public Class ComandaCommandHandler
 
                         ' Validation and payment registration run only for a non-negative amount.
                         If nCreditoYPropina >= 0 Then
-                            Dim Evento As IValidationListener = New PaymentValidationListener(Me)
+                            Dim Evento As IPosDialogs = New PaymentValidationListener(Me)
 
-                            Dim LngEvento As PaymentValidator = Client.TPV.CreatePaymentValidator(Evento)
+                            Dim LngEvento As PaymentDistributor = Client.TPV.CreatePaymentValidator(Evento)
 
-                            Dim Resultados As List(Of ValidationResult) = LngEvento.Validate(nCodigoFormaPago, nCreditoYPropina)
+                            Dim Resultados As List(Of PaymentLine) = LngEvento.CalculatePayments(nCodigoFormaPago, nCreditoYPropina)
 
                             ' Only the first validation result is used. Its message is shown
                             ' whenever it has text.
                             If Resultados.Count > 0 Then
-                                If Resultados.Item(0).Message.Length > 0 Then ShowMessage(MessageBoxButtons.OK, Resultados.Item(0).Message)
+                                If Resultados.Item(0).Code.Length > 0 Then ShowMessage(MessageBoxButtons.OK, Resultados.Item(0).Code)
 
                                 ' A rejected payment cancels pending payments and answers with
                                 ' three false flags and an empty string, skipping the closing
                                 ' response below.
-                                If Resultados.Item(0).IsValid = False Then
+                                If Resultados.Item(0).IsPaid = False Then
                                     Client.TPV.CancelPendingPayments()
                                     Dim bEsperado(2) As Boolean
                                     Dim Param_(0) As String
@@ -275,7 +275,7 @@ Partial Public Class ComandaCommandHandler
 
                                     Exit Sub
                                 Else
-                                    If LngEvento.HasPendingPayment() Then
+                                    If LngEvento.HasOtherPayments() Then
                                         ' A failed registration only shows a message. The closing
                                         ' response is still sent.
                                         If Client.TPV.RegisterPayment(LngEvento) = False Then ShowMessage(MessageBoxButtons.OK, Traduc(22661))
@@ -302,7 +302,7 @@ Partial Public Class ComandaCommandHandler
 
                     SendResponse(Esperado, Respuesta)
                 Case enumComandos.CmdComandaCombinado
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Combinados, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvCombinado, "", Nothing, False, False)
                     ' Clears any stored keyboard prefix so it does not carry over to the next PLU.
                     PendingPLU = ""
 
@@ -311,7 +311,7 @@ Partial Public Class ComandaCommandHandler
                     bEsperados(0) = Client.TPV.AwaitingCombo
                     SendResponse(bEsperados, Nothing)
                 Case enumComandos.CmdComandaPorcionFastFood
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.PorcionFastFood, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvFracciones, "", Nothing, False, False)
                     PendingPLU = ""
 
                     Dim bEsperados(0) As Boolean
@@ -319,20 +319,20 @@ Partial Public Class ComandaCommandHandler
                     bEsperados(0) = Client.TPV.AwaitingPortion
                     SendResponse(bEsperados, Nothing)
                 Case enumComandos.CmdComandaInvita
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Invita, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvInvitacion, "", Nothing, False, False)
 
                     Dim Esperado(0) As Boolean
                     Esperado(0) = Client.TPV.AwaitingInvitation
                     SendResponse(Esperado, Nothing)
                 Case enumComandos.CmdComandaLineaCocina ' loquesea|1234
                     Dim qLinea = GetLine(Param)
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.LineaCocina, "", qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvMarcharCocina, "", qLinea, False, False)
                     SendResponse()
                 Case enumComandos.CmdComandaAvisoCocina
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Comentarios, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvComentarios, "", Nothing, False, False)
                     SendResponse()
                 Case enumComandos.CmdComandaTraspaso
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Traspasar, Param, Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvTraspasoMesa, Param, Nothing, False, False)
 
                     Dim Param_(0) As String
                     Dim Esperado(1) As Boolean
@@ -348,14 +348,14 @@ Partial Public Class ComandaCommandHandler
 
                     SendResponse(Esperado, Param_)
                 Case enumComandos.CmdComandaPrecio
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.CambiarPrecio, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPrecio, "", Nothing, False, False)
                     Dim Param_(0) As String
                     Param_(0) = GetTotalText()
                     SendResponse(New Boolean() {}, Param_)
                 Case enumComandos.CmdComandaNivel
                     Dim Param_(0) As String
                     Dim Esperado(0) As Boolean
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.CambiarDeNivel, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvNivelPlatos, "", Nothing, False, False)
                     Param_(0) = Client.TPV.GetLevelDescription(Client.TPV.CurrentLevel)
                     ' Falls back to "Nivel n" when the level has no description.
                     If String.IsNullOrEmpty(Param_(0)) Then
@@ -365,12 +365,12 @@ Partial Public Class ComandaCommandHandler
                     SendResponse(Esperado, Param_)
                 Case enumComandos.CmdComandaSeparacionCambioEstado
 
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.CambiarEstadoSeparacion, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvSepararFactura, "", Nothing, False, False)
                     Dim Esperado(0) As Boolean
                     Esperado(0) = Client.SeparationActive
                     SendResponse(Esperado)
                 Case enumComandos.CmdComandaSubMesa
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.EntrarEnSubMesa, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvSubmesas, "", Nothing, False, False)
                     Dim Esperado(1) As Boolean
                     Dim Param_(1) As String
 
@@ -379,12 +379,12 @@ Partial Public Class ComandaCommandHandler
                     Param_(1) = GetTotalText()
                     SendResponse(Esperado, Param_)
                 Case enumComandos.CmdComandaCliente
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.CambiarCliente, "", Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvCliente, "", Nothing, False, False)
                     Dim Param_(0) As String
                     Param_(0) = GetTotalText()
                     SendResponse(New Boolean() {}, Param_)
                 Case enumComandos.CmdComandaPropina
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Propina, Param, Nothing, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPropina, Param, Nothing, False, False)
                     Dim Param_(0) As String
                     Param_(0) = GetTotalText()
 
@@ -398,7 +398,7 @@ Partial Public Class ComandaCommandHandler
                     ElseIf aParams(1).Length > 64 Then
                         SendResponse(New Boolean(0) {}, New String(0) {"Identificador incorrecto"})
                     Else
-                        Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.LeerTarjetaMifareManual, aParams(1), Nothing, False, False)
+                        Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvFidelizacionExterna, aParams(1), Nothing, False, False)
 
                         ' Success and rejection both send a false flag, so the handheld can only
                         ' tell them apart by the text.
@@ -449,7 +449,7 @@ Partial Public Class ComandaCommandHandler
 
                         SendResponse(New Boolean() {Client.TPV.InLinkedOrder}, {""})
                     Else
-                        Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.AsignarLineaAConsumicion, "", qLinea, False, False)
+                        Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvConsumicion, "", qLinea, False, False)
 
                         SendResponse(New Boolean() {Client.TPV.InLinkedOrder}, {""})
                     End If
@@ -460,7 +460,7 @@ Partial Public Class ComandaCommandHandler
 
                     Dim qLinea = GetLine(aParams(1))
 
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.CambiarUnidades, aParams(0), qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvUnidades, aParams(0), qLinea, False, False)
 
                     Dim Param_(2) As String
                     Dim Esperado(0) As Boolean
@@ -479,7 +479,7 @@ Partial Public Class ComandaCommandHandler
                 Case enumComandos.CmdComandaLineaIncrementarUnidades
                     Dim qLinea = GetLine(Param)
 
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.IncrementarUnidades, "", qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvUnidadesIncrementar, "", qLinea, False, False)
 
                     Dim Param_(2) As String
                     Dim Esperado(0) As Boolean
@@ -495,7 +495,7 @@ Partial Public Class ComandaCommandHandler
                 Case enumComandos.CmdComandaLineaDecrementarUnidades
                     Dim qLinea = GetLine(Param)
 
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.DecrementarUnidades, "", qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvUnidadesDecrementar, "", qLinea, False, False)
 
                     Dim Param_(2) As String
                     Dim Esperado(0) As Boolean
@@ -511,7 +511,7 @@ Partial Public Class ComandaCommandHandler
                 Case enumComandos.CmdComandaLineaInvita
                     Dim qLinea = GetLine(Param)
 
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Invita, "", qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvInvitacion, "", qLinea, False, False)
 
                     Dim Param_(0) As String
 
@@ -523,7 +523,7 @@ Partial Public Class ComandaCommandHandler
 
                     Dim qLinea = GetLine(aParams(0))
 
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.CambiarPrecio, aParams(1), qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPrecio, aParams(1), qLinea, False, False)
 
                     Dim Param_(0) As String
 
@@ -531,7 +531,7 @@ Partial Public Class ComandaCommandHandler
                     SendResponse(New Boolean() {}, Param_)
                 Case enumComandos.CmdComandaLineaBorrar
                     Dim qLinea = GetLine(Param)
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.AnularLinea, "", qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvAnularLinea, "", qLinea, False, False)
                     Dim Esperado(0) As Boolean
                     ' True when cancelling removed or deleted the row rather than only changing
                     ' it.
@@ -548,7 +548,7 @@ Partial Public Class ComandaCommandHandler
                     ' The line count is taken before the transfer so a change can be detected
                     ' afterwards. For example, 5 lines before and 4 after reports a change.
                     Dim T As Integer = Client.TPV.OrderLines.Select().Length
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Traspasar, aParams(1), qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvTraspasoMesa, aParams(1), qLinea, False, False)
                     Dim Param_(2) As String
                     Dim Esperado(2) As Boolean
                     Param_(0) = ""
@@ -579,7 +579,7 @@ Partial Public Class ComandaCommandHandler
 
                     Dim qLinea = GetLine(aParams(0))
 
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.CambiarDeNivel, aParams(1), qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvNivelPlatos, aParams(1), qLinea, False, False)
 
                     Dim Esperado(0) As Boolean
                     Esperado(0) = True
@@ -592,18 +592,18 @@ Partial Public Class ComandaCommandHandler
                     ' The line's breakdown type picks the edit function. Flag 0 marks a menu and
                     ' flag 2 marks a kit.
                     Select Case CType(qL.Tipo_Desglose, ModTiposTpv.TiposDesgloseComandas)
-                        Case ModTiposTpv.TiposDesgloseComandas.MenuRestaurante
-                            F = ModTiposTpv.FuncionesTpv.EditarMenu
+                        Case ModTiposTpv.TiposDesgloseComandas.Menu
+                            F = ModTiposTpv.FuncionesTpv.TpvMenu
 
                             Esperado(0) = True
                             Esperado(2) = False
-                        Case ModTiposTpv.TiposDesgloseComandas.Kits
-                            F = ModTiposTpv.FuncionesTpv.EditarKits
+                        Case ModTiposTpv.TiposDesgloseComandas.Pack
+                            F = ModTiposTpv.FuncionesTpv.TpvPack
 
                             Esperado(0) = False
                             Esperado(2) = True
                         Case Else
-                            F = ModTiposTpv.FuncionesTpv.Editar
+                            F = ModTiposTpv.FuncionesTpv.TpvDesglose
                             Esperado(0) = False
                             Esperado(2) = False
                     End Select
@@ -612,11 +612,11 @@ Partial Public Class ComandaCommandHandler
 
                     ' Editing is refused for lines from separation or division, and when
                     ' ComandaFacturada_Weblink is set on the order.
-                    Esperado(1) = Not (qL.VieneDeLaSeparacion Or qL.VieneDeLaDivision Or Client.TPV.CurrentOrder.ComandaFacturada_Weblink)
+                    Esperado(1) = Not (qL.VieneDeLaSeparacion Or qL.VieneDeLaDivision Or Client.TPV.CurrentOrder.Cabecera.ComandaFacturada_Weblink)
                     SendResponse(Esperado)
                 Case enumComandos.CmdComandaLineaComentariosCambioEstado
                     Dim ql = GetLine(Param)
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Comentarios, "", ql, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvComentarios, "", ql, False, False)
                     Dim Param_(0) As Boolean
 
                     Param_(0) = Client.IsAwaitingInput()
@@ -624,7 +624,7 @@ Partial Public Class ComandaCommandHandler
                     SendResponse(Param_)
                 Case enumComandos.CmdComandaLineaSuplementoCambioEstado
                     Dim qLinea = GetLine(Param)
-                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.Suplemento, "", qLinea, False, False)
+                    Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvSuplementos, "", qLinea, False, False)
 
                     Dim Param_(0) As Boolean
                     Param_(0) = Client.IsAwaitingSupplement()
@@ -658,7 +658,7 @@ Partial Public Class ComandaCommandHandler
                 Dim qPermisos = Client.TPV.Permissions
 
                 ' Any non-zero LinesWithConsumption counts as a line having a consumption.
-                Dim bHayConsumicionesEnAlgunaLinea As Boolean = CType(Client.TPV.ConsumptionStatus.LinesWithConsumption, Integer) <> 0
+                Dim bHayConsumicionesEnAlgunaLinea As Boolean = Client.TPV.OrderLines.Select("Consumicion = True").Length <> 0
 
                 Dim S As New StringBuilder
 
@@ -667,19 +667,19 @@ Partial Public Class ComandaCommandHandler
                 ' AppendFormat throw.
                 S.AppendFormat(GetTableLabel())
                 S.AppendFormat("|{0}", GetTotalText())
-                S.AppendFormat("|{0}", If(qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.Invita, False), "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.AnularLinea, False), "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.Traspasar, False), "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.IsAuthorized(PermissionChecker.enumPermisos.CambiarImporte), "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.CambiarPrecio, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvInvitacion, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvAnularLinea, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvTraspasoMesa, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.pps(WaiterTableMap.Seat.ModificarPrecio), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvPrecio, False), "1", "0"))
                 S.AppendFormat("|{0}", If(Client.TPV.ShowSupplements, "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.CambiarEstadoSeparacion, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False), "1", "0"))
                 S.AppendFormat("|{0}", If(Client.TPV.ShowLineDiscount, "1", "0")) ' 9
                 S.AppendFormat("|{0}", "1") ' <- crearComandaPasabocas
-                S.AppendFormat("|{0}", If(qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.Propina, False), "1", "0"))
-                S.AppendFormat("|{0}", If(Client.TPV.Settings.ShowOrderDetail(Client.TPV.CurrentOrder.Salon_Barra, True), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvPropina, False), "1", "0"))
+                S.AppendFormat("|{0}", If(Client.TPV.CurrentSession.ShowOrderDetail(Client.TPV.CurrentOrder.Cabecera.Salon_Barra, True), "1", "0"))
                 S.AppendFormat("|{0}", If(bHayConsumicionesEnAlgunaLinea, "1", "0"))
-                S.AppendFormat("|{0}", If(Client.TPV.HasCoupons, "1", "0")) 'hay cupones Asignados? 
+                S.AppendFormat("|{0}", If(Client.TPV.CurrentOrder.TieneCupones, "1", "0")) 'hay cupones Asignados? 
 
                 ' si ya estoy en venta directa, no mostramos opciones de control de mesa
                 S.AppendFormat("|{0}", If(Client.IsDirectSale, "1", "0"))
@@ -688,33 +688,33 @@ Partial Public Class ComandaCommandHandler
             Case enumComandos.CmdComandaConsultaCabeceraProto
                 Dim qPermisos = Client.TPV.Permissions
 
-                Dim bHayConsumicionesEnAlgunaLinea As Boolean = CType(Client.TPV.ConsumptionStatus.LinesWithConsumption, Integer) <> 0
+                Dim bHayConsumicionesEnAlgunaLinea As Boolean = Client.TPV.OrderLines.Select("Consumicion = True").Length <> 0
 
                 ' The protobuf header lists permissions instead of positional flags. Table-control
                 ' permissions are left out in direct sale. CLIENTE is always present.
                 Dim CmCa As New ProtoComandaInfoCabecera With {
                     .NumeroMesaYSubmesa = GetTableLabel(),
                     .TotalComanda = GetTotalText(),
-                    .HayCuponesAsignados = Client.TPV.HasCoupons,
+                    .HayCuponesAsignados = Client.TPV.CurrentOrder.TieneCupones,
                     .EsVentaDirecta = Client.IsDirectSale}
 
-                If qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.Invita, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.INVITACION)
-                If qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.AnularLinea, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.ANULAR_LINEA)
-                If qPermisos.IsAuthorized(PermissionChecker.enumPermisos.CambiarImporte) Then CmCa.PermisosEnComanda.Add(PermisosComanda.MODIFICAR_PRECIO_LINEA)
-                If qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.CambiarPrecio, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.P1P5)
+                If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvInvitacion, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.INVITACION)
+                If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvAnularLinea, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.ANULAR_LINEA)
+                If qPermisos.pps(WaiterTableMap.Seat.ModificarPrecio) Then CmCa.PermisosEnComanda.Add(PermisosComanda.MODIFICAR_PRECIO_LINEA)
+                If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvPrecio, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.P1P5)
                 If Client.TPV.ShowSupplements Then CmCa.PermisosEnComanda.Add(PermisosComanda.VISUALIZAR_SUPLEMENTOS)
                 If Client.TPV.ShowLineDiscount Then CmCa.PermisosEnComanda.Add(PermisosComanda.VISUALIZAR_DESCUENTO_LINEA)
                 CmCa.PermisosEnComanda.Add(PermisosComanda.CLIENTE)
 
-                If qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.Propina, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.PROPINA)
-                If Client.TPV.Settings.ShowOrderDetail(Client.TPV.CurrentOrder.Salon_Barra, True) Then CmCa.PermisosEnComanda.Add(PermisosComanda.DETALLE_COMANDA)
+                If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvPropina, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.PROPINA)
+                If Client.TPV.CurrentSession.ShowOrderDetail(Client.TPV.CurrentOrder.Cabecera.Salon_Barra, True) Then CmCa.PermisosEnComanda.Add(PermisosComanda.DETALLE_COMANDA)
 
                 If bHayConsumicionesEnAlgunaLinea Then CmCa.PermisosEnComanda.Add(PermisosComanda.FIDELIZACION_EXTERNA)
 
                 If (Client.IsDirectSale) Then
                 Else
-                    If qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.CambiarEstadoSeparacion, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.SEPARAR_COMANDA)
-                    If qPermisos.HasPermission(ModTiposTpv.FuncionesTpv.Traspasar, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.TRASPASO_MESA)
+                    If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.SEPARAR_COMANDA)
+                    If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvTraspasoMesa, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.TRASPASO_MESA)
                     CmCa.PermisosEnComanda.Add(PermisosComanda.COCINA)
                     CmCa.PermisosEnComanda.Add(PermisosComanda.APARCAR_MESA)
                     CmCa.PermisosEnComanda.Add(PermisosComanda.SUBMESAS)
@@ -723,8 +723,8 @@ Partial Public Class ComandaCommandHandler
 
                 ' Consumption permissions are sent only when the feature is enabled. The QR
                 ' variant applies when restaurant consumption control is active.
-                If ConsumptionFeatures.IsEnabled() Then
-                    If Client.TPV.Settings.RestaurantParameters.Activar_Control_Consumiciones Then
+                If AppConfiguration.HayControlEntradas() Then
+                    If Client.TPV.CurrentSession.TerminalSettings.Activar_Control_Consumiciones Then
                         CmCa.PermisosEnComanda.Add(PermisosComanda.CONSUMICIONES_QR)
                     Else
                         CmCa.PermisosEnComanda.Add(PermisosComanda.CONSUMICIONES)
@@ -868,9 +868,9 @@ Partial Public Class ComandaCommandHandler
                 Dim qDtSBLretorno = New Handys.DsAndroid.sublineas_comandaDataTable
 
                 ' Levels are sent ordered by the Nivel column.
-                Dim rqNiveles() = Client.TPV.Settings.GetLevels(Client.TPV.RoomCode, False).Select("", "Nivel")
+                Dim rqNiveles() = Client.TPV.CurrentSession.GetLevels(Client.TPV.RoomCode, False).Select("", "Nivel")
                 For Each qNivel In rqNiveles
-                    qDtSBLretorno.AddSubline(qNivel("Nivel"), "1", qNivel("Descripcion").ToString, 0)
+                    qDtSBLretorno.Addsublineas_comandaRow(qNivel("Nivel"), "1", qNivel("Descripcion").ToString, 0)
                 Next
 
                 Return MyBase.ResponseWriter.FromTable(qDtSBLretorno)

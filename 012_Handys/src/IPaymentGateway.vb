@@ -14,4 +14,8 @@ Public Interface IPaymentGateway
   ReadOnly Property Logger() As CapaUtil.ILog
   ReadOnly Property ActivationInfo() As Handys.ProtoInfoActivacionPasarelaEnAndroid
   ReadOnly Property PrinterInfoValues() As Dictionary(Of Perifericos.PrinterObserverInfo.InfoPrintKeys, String)
+  ''' <summary>The request of the sale (or refund) of the amount the handheld's gateway is to make.</summary>
+  Function GetPeticionTransaccionEnAndroid(ByVal Importe As Decimal, ByVal Operacion As CapaDatosProcesos.PaymentGatewayManager.Operacion, ByVal Referencia As String) As Handys.ProtoGetTransaccionVentaPasarelaEnAndroid
+  ''' <summary>The operation the handheld's gateway made, read from its answer (Nothing when unreadable).</summary>
+  Function bCreateTransaccionDeRespuestaFromPasarelaEnAndroid(ByVal Respuesta As String) As CapaDatosProcesos.PaymentGatewayManager.PaymentData
 End Interface

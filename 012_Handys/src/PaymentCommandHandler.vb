@@ -8,17 +8,17 @@ Partial Public Class PaymentCommandHandler
         Select Case comando
             Case enumComandos.CmdPagosConsultaTodo
 
-                DatosPagos.InfoCabecera.Descripcion = "Mesa " & bGetIdentificadorMesaSeleccionada()
-                DatosPagos.InfoCabecera.Mesa = Client.TPV.bGet_MesaCodigo.ToString
+                DatosPagos.InfoCabecera.Descripcion = "Mesa " & GetTableLabel()
+                DatosPagos.InfoCabecera.Mesa = Client.TPV.TableNumber.ToString
                 ' SubMesa carries the diner count, and it is empty when none is set.
-                DatosPagos.InfoCabecera.SubMesa = If(Client.TPV.bTieneNumComensales, Client.TPV.bGetNumComensales.ToString, "")
+                DatosPagos.InfoCabecera.SubMesa = If(Client.TPV.CurrentOrder.Cabecera.Comensales > 0, Client.TPV.CurrentOrder.Cabecera.Comensales.ToString, "")
                 DatosPagos.InfoCabecera.Total = CapaUtil.zDecimales.bDecPrecioParaTotal(GestorPagos.bGetTotalPedido()) & " " & Perifericos.zMetrologia.Moneda
-                DatosPagos.InfoCabecera.Propina = Client.TPV.InfoTemporal.Propina.ToString("0.00")
+                DatosPagos.InfoCabecera.Propina = Client.TPV.CurrentOrder.Cabecera.Propina.ToString("0.00")
                 DatosPagos.InfoCabecera.ImportePendiente = CapaUtil.zDecimales.bDecPrecioParaTotal(GestorPagos.bGetTotalPendiente()) & " " & Perifericos.zMetrologia.Moneda
                 ' Finalizado only when fully paid. A partly paid order still reports NoIniciado.
                 DatosPagos.InfoCabecera.EstadoPagoDocumento = If(GestorPagos.bEsPedidoPagado(), ProtoPagos.enumEstadoProgreso.Finalizado, ProtoPagos.enumEstadoProgreso.NoIniciado)
 
-                Dim fp = Client.TPV.bGetTablaFormasPago
+                Dim fp = Client.TPV.PaymentMethods
                 DatosPagos.FormasDePago.Lineas.Clear()
 
                 Dim tp As ProtoPagos.enumTipoPago
@@ -73,7 +73,7 @@ Partial Public Class PaymentCommandHandler
                 Dim tpPago As ProtoPagos.enumTipoPago
                 For Each rw As DataRow In GestorPagos.bGetTablaPagos().Select()
                     Dim ft = CType(rw, CapaDatos.DsComandas.Comandas_PagosRow)
-                    Dim f = Client.TPV.ParametrosTpv.bgetFormaDePago(ft.Forma_Pago, True)
+                    Dim f = Client.TPV.CurrentSession.ObtenerFormaPago(ft.Forma_Pago, True)
                     ' A payment can be edited only while its method is still in the current
                     ' methods table and it is not a refund. And evaluates both operands.
                     Dim per As New ProtoPermisos With {
@@ -163,7 +163,7 @@ Partial Public Class PaymentCommandHandler
                     If import <= 0 Or import > GestorPagos.bGetTotalPendiente() Then
                         import = GestorPagos.bGetTotalPendiente()
                     End If
-                    pet = infoPasarelaEnAndroid.GetPeticionTransaccionEnAndroid(import, PaymentOperations.Operacion.Cargo, Client.TPV.bGet_MesaCodigo.ToString("0"))
+                    pet = infoPasarelaEnAndroid.GetPeticionTransaccionEnAndroid(import, CapaDatosProcesos.PaymentGatewayManager.Operacion.Venta, Client.TPV.TableNumber.ToString("0"))
                 Else
                     ' With no activation info, the reply still carries a request object, and its
                     ' CadError tells the handheld it failed.
@@ -195,7 +195,7 @@ Partial Public Class PaymentCommandHandler
                 Dim r = parametros.Split({"|"c}, 4)
                 Dim idFP As Integer = -1
                 If Not Integer.TryParse(r(0), idFP) Then
-                    Return Conversor.TextoAStream(Traducs.Traducs.Traduc(22657))
+                    Return ResponseWriter.FromText(Traducs.Traducs.Traduc(22657))
                 Else
                     ' Method id 0 means the type-14 method remembered by the last full query.
                     If idFP = 0 Then
@@ -203,16 +203,16 @@ Partial Public Class PaymentCommandHandler
                     End If
 
                     Dim infoPasarelaEnAndroid = Client.GetInfoActivacionPasarela(idFP)
-                    Dim fpRow = Client.TPV.ParametrosTpv.bgetFormaDePago(idFP, True)
+                    Dim fpRow = Client.TPV.CurrentSession.ObtenerFormaPago(idFP, True)
                     Dim AnadirPagos As Boolean
                     Dim AnadirDevolucion As Boolean
-                    Dim Trx As PaymentOperations.StrucTransaccion
+                    Dim Trx As CapaDatosProcesos.PaymentGatewayManager.PaymentData
                     If infoPasarelaEnAndroid IsNot Nothing Then
 
                         Dim rq = parametros.Split({"|"c}, 4)
                         If rq.Length <> 4 Then
                             Client.Log.AnyadirMensaje("Error en parametros CmdPagosAnyadirPagoODevolucionGestionadoAndroid => '{0}'", parametros)
-                            Return Conversor.TextoAStream(Traducs.Traducs.Traduc(22657))
+                            Return ResponseWriter.FromText(Traducs.Traducs.Traduc(22657))
                         End If
                         AnadirPagos = rq(1) = "1"
                         AnadirDevolucion = rq(2) = "1"
@@ -222,48 +222,48 @@ Partial Public Class PaymentCommandHandler
                         ' none.
                         If Trx Is Nothing Then
                             Client.Log.AnyadirMensaje("No se ha podido procesar la transacción")
-                            Return Conversor.TextoAStream("No se ha podido procesar la transacción" & "|0")
+                            Return ResponseWriter.FromText("No se ha podido procesar la transacción" & "|0")
                         Else
-                            If Not Trx.TransaccionCorrecta Then
-                                Client.Log.AnyadirMensaje("Transacción procesada como Incorrecta " & If(String.IsNullOrEmpty(Trx.Msg), "error", Trx.Msg))
-                                Return Conversor.TextoAStream(If(String.IsNullOrEmpty(Trx.Msg), "error", Trx.Msg))
+                            If Not Trx.Completed Then
+                                Client.Log.AnyadirMensaje("Transacción procesada como Incorrecta " & If(String.IsNullOrEmpty(Trx.ErrorText), "error", Trx.ErrorText))
+                                Return ResponseWriter.FromText(If(String.IsNullOrEmpty(Trx.ErrorText), "error", Trx.ErrorText))
                             End If
                         End If
 
                     Else
                         Client.Log.AnyadirMensaje("Error en parametros CmdPagosAnyadirPagoODevolucionGestionadoAndroid  Vivawallet => '{0}'", parametros)
-                        Return Conversor.TextoAStream(Traducs.Traducs.Traduc(22657))
+                        Return ResponseWriter.FromText(Traducs.Traducs.Traduc(22657))
                     End If
                     ' A transaction whose idPago is already in the payments table is rejected, so
                     ' a repeated submission is not recorded twice.
-                    Dim drw = GestorPagos.bGetTablaPagos().Select(String.Format("idPago = {0}", CapaUtil.zSQL.Cadena(Trx.idPago)))
+                    Dim drw = GestorPagos.bGetTablaPagos().Select(String.Format("idPago = {0}", CapaUtil.zSQL.Cadena(Trx.Reference)))
                     If drw.Length > 0 Then
-                        Client.Log.AnyadirMensaje(String.Format("Pago '{0}' ya existente linea id = '{1}'", CapaUtil.zSQL.Cadena(Trx.idPago), drw(0)("Linea")))
-                        Return Conversor.TextoAStream(Traducs.Traducs.Traduc(22656))
+                        Client.Log.AnyadirMensaje(String.Format("Pago '{0}' ya existente linea id = '{1}'", CapaUtil.zSQL.Cadena(Trx.Reference), drw(0)("Linea")))
+                        Return ResponseWriter.FromText(Traducs.Traducs.Traduc(22656))
                     Else
-                        If Trx.TipoOperacion = PaymentOperations.Operacion.Devolucion Then
+                        If Trx.Operation = CapaDatosProcesos.PaymentGatewayManager.Operacion.Devolucion Then
                             ' A refund is recorded only when a preceding refund query has stored
                             ' the original payment. Otherwise control reaches the generic error
                             ' below.
                             If Me.pagodevolucionEnAndroid IsNot Nothing Then
                                 Client.TPV.bCrearDevolucion(Me.pagodevolucionEnAndroid, Trx, GestorPagos)
-                                Client.Log.AnyadirMensaje(String.Format("Realizando Devolucion '{0}'", CapaUtil.zSQL.Cadena(Trx.idPago)))
-                                Return Conversor.TextoAStream(" |0")
+                                Client.Log.AnyadirMensaje(String.Format("Realizando Devolucion '{0}'", CapaUtil.zSQL.Cadena(Trx.Reference)))
+                                Return ResponseWriter.FromText(" |0")
                             End If
                         Else
                             Client.TPV.bAnyadirPagoConTarjetaExterna(Trx, fpRow, AnadirPagos, AnadirDevolucion, GestorPagos)
                             ' The reply is "message|flag", and flag 1 means the order is now fully
                             ' paid.
-                            If GestorPagos.bPedidoPagado() Then
-                                Return Conversor.TextoAStream(" |1")
+                            If GestorPagos.bEsPedidoPagado() Then
+                                Return ResponseWriter.FromText(" |1")
                             Else
-                                Return Conversor.TextoAStream(" |0")
+                                Return ResponseWriter.FromText(" |0")
                             End If
                         End If
                     End If
 
 
-                    Return Conversor.TextoAStream(Traducs.Traducs.Traduc(22657))
+                    Return ResponseWriter.FromText(Traducs.Traducs.Traduc(22657))
 
                 End If
 
@@ -290,7 +290,7 @@ Partial Public Class PaymentCommandHandler
                             Client.Log.AnyadirMensaje($"Pago seleccionado incorrecto tipo de devolución del pago => '{pago.Devolucion}'")
                             err = Traducs.Traducs.Traduc(22653)
                         Else
-                            idVenta = TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.Autorizacion
+                            idVenta = CapaDatosProcesos.TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.Autorizacion
                             If String.IsNullOrEmpty(idVenta) Then
                                 Client.Log.AnyadirMensaje("Movimiento a devolver no encontrado en historial")
                                 err = Traducs.Traducs.Traduc(22658)
@@ -306,7 +306,7 @@ Partial Public Class PaymentCommandHandler
                     Client.Log.AnyadirMensaje($"PARÁMETROS INCORRECTOS '{parametros}'")
                 End If
                 ' The reply is "saleId|error". Exactly one side is non-empty.
-                Return Conversor.TextoAStream(String.Join("|", idVenta, err))
+                Return ResponseWriter.FromText(String.Join("|", idVenta, err))
 
             Case enumComandos.CmdPagosConsultaDevolucionPasarelaEnAndroidProto
                 Client.Log.AnyadirMensaje($"Recibida petición de devolución Proto con parametros {parametros}")
@@ -335,14 +335,14 @@ Partial Public Class PaymentCommandHandler
                                 ' field of the stored card movement. An empty value means the
                                 ' movement can't be refunded.
                                 If OtPasarelaEnAndroid.PaymentType = ProtoInfoActivacionPasarelaEnAndroid.enumTipoPasarelaEnAndroid.Vivawallet Then
-                                    idVenta = TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.Autorizacion
+                                    idVenta = CapaDatosProcesos.TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.Autorizacion
                                 ElseIf OtPasarelaEnAndroid.PaymentType = ProtoInfoActivacionPasarelaEnAndroid.enumTipoPasarelaEnAndroid.DojoPocket Then
-                                    idVenta = TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.ReferenciaDOC
+                                    idVenta = CapaDatosProcesos.TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.ReferenciaDOC
                                 ElseIf OtPasarelaEnAndroid.PaymentType = ProtoInfoActivacionPasarelaEnAndroid.enumTipoPasarelaEnAndroid.Honei Then
-                                    idVenta = TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.RTSId
+                                    idVenta = CapaDatosProcesos.TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.RTSId
 
                                 Else
-                                    idVenta = TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.Operacion
+                                    idVenta = CapaDatosProcesos.TransactionHistory.bGetMovimientoTefId(pago.IdPago)?.Operacion
                                 End If
                                 If String.IsNullOrEmpty(idVenta) Then
                                     Client.Log.AnyadirMensaje("Movimiento a devolver no encontrado en historial")
@@ -351,7 +351,7 @@ Partial Public Class PaymentCommandHandler
                                     pagodevolucionEnAndroid = pago
                                     ' The refund request covers the full amount of the original
                                     ' payment.
-                                    OtPetDev = OtPasarelaEnAndroid.BuildRefundRequest(pago.Importe, Client.TPV.bGet_MesaCodigo.ToString("0"), idVenta, pago.Forma_Pago)
+                                    OtPetDev = OtPasarelaEnAndroid.BuildRefundRequest(pago.Importe, Client.TPV.TableNumber.ToString("0"), idVenta, pago.Forma_Pago)
                                     Client.Log.AnyadirMensaje($"obtenidoPago para devolver => '{idVenta}'")
                                 End If
                             Else

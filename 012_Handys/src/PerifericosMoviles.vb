@@ -59,9 +59,9 @@ Partial Public Class TicketPrinter
             For Each sugerenciaArticulo As CapaDatos.DsSugerencias.Sugerencias_ArticulosRow In dsSugerencias.Sugerencias_Articulos.Select(String.Format("Codigo = {0:0}", sugerencia.Codigo))
                 ' Suggestion items not found among the profile's articles are skipped and do not
                 ' consume an item Id.
-                Dim articulo As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = perfiles.GetArticle(sugerenciaArticulo.CodPLU)
+                Dim articulo As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = perfiles.GetArticle(sugerenciaArticulo.Articulo)
                 If articulo IsNot Nothing Then
-                    departamentoSugerencias.Articulos.Add(New Handys.ProtoBDAndroid.ProtoPerfil.ProtoArticulo() With {.Id = articuloId, .Codigo = CLng(sugerenciaArticulo.CodPLU), .Descripcion = articulo.Descripcion, .IdDepartamento = departamentoSugerencias.Id})
+                    departamentoSugerencias.Articulos.Add(New Handys.ProtoBDAndroid.ProtoPerfil.ProtoArticulo() With {.Id = articuloId, .Codigo = CLng(sugerenciaArticulo.Articulo), .Descripcion = articulo.Descripcion, .IdDepartamento = departamentoSugerencias.Id})
                     articuloId += 1
                 End If
             Next

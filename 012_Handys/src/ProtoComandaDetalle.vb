@@ -84,4 +84,20 @@ Public Class ProtoComandaDetalle
     <ProtoBuf.ProtoMember(6, name:="suTurno", IsRequired:=True)> Public Property SuTurno As String
 
 
+    Public Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' The detail of the order as the handheld shows it: its kitchen number, who opened it and its
+    ''' covers. The kitchen monitors' state of its lines is not read here (MostrarEstadoCocina off).
+    ''' </summary>
+    Public Sub New(ByVal Cabecera As CapaDatos.DsComandas.Comandas_CabeceraRow)
+        MostrarEstadoCocina = False
+        MonitoresCocina = New List(Of ProtoMonitorCocinaComandaDetalle)
+        NumComandaCocina = CInt(Cabecera.Num_Comanda_Cocina)
+        NombreEmpleadoApertura = Cabecera.Empleado_Apertura.ToString()
+        Comensales = CInt(Cabecera.Comensales)
+        SuTurno = ""
+    End Sub
+
     End Class

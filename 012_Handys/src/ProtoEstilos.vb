@@ -175,6 +175,26 @@ Partial Public Class ProtoBDAndroid
         End Property
 
 
+
+        Public Sub New()
+        End Sub
+
+        ''' <summary>
+        ''' The colour styles of the profiles: one style a profile (Codigo, Descripcion) with one
+        ''' element a line of it (IdElemento, its Color as background).
+        ''' </summary>
+        Public Sub New(ByVal colores As CapaDatos.DsConfigAndroidPerfilesColores.Android_Perfiles_ColoresDataTable, ByVal lineas As CapaDatos.DsConfigAndroidPerfilesColores.Android_Perfiles_Colores_LineasDataTable)
+            _listaEstilos = New List(Of ProtoEstilo)
+            For Each perfil As DataRow In colores.Rows
+                Dim estilo As New ProtoEstilo With {.Id = CInt(perfil("Codigo")), .Descripcion = perfil("Descripcion").ToString(), .lineas = New List(Of ProtoEstilo.ProtoColorEstiloElementos)}
+                For Each linea As DataRow In lineas.Select("Codigo = " & CInt(perfil("Codigo")).ToString())
+                    Dim color As Integer = CInt(linea("Color"))
+                    estilo.lineas.Add(New ProtoEstilo.ProtoColorEstiloElementos With {.Id = CType(CInt(linea("IdElemento")), TipoEstilo),
+                        .protoEstiloFondo = New ProtoEstilo.ProtoColorEstiloElementos.ProtoColorEstilo With {.colorNormal = color, .colorPulsado = color}})
+                Next
+                _listaEstilos.Add(estilo)
+            Next
+        End Sub
     End Class
 
 End Class

@@ -522,3 +522,50 @@ Partial Public Class DsParametrosHandyTPV
     End Class
     
 End Class
+
+' The supplement articles of the supplement profiles (Perfil_Suplementos_Lineas joined to
+' Tpv_Articulos) the handhelds' catalogue reads: profile code, line, article and its description.
+Partial Public Class DsParametrosHandyTPV
+
+    Public Class PefilSuplementosArticulosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PefilSuplementosArticulosRow)
+
+        Public Sub New()
+            MyBase.New()
+            Me.TableName = "PefilSuplementosArticulos"
+            Me.Columns.Add("Codigo", GetType(Decimal))
+            Me.Columns.Add("Linea", GetType(Decimal))
+            Me.Columns.Add("Cod_Articulo", GetType(Decimal))
+            Me.Columns.Add("Descripcion", GetType(String))
+        End Sub
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PefilSuplementosArticulosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PefilSuplementosArticulosRow)
+        End Function
+    End Class
+
+    Public Class PefilSuplementosArticulosRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public ReadOnly Property Cod_Articulo() As Decimal
+            Get
+                Return CType(Me("Cod_Articulo"), Decimal)
+            End Get
+        End Property
+
+        Public ReadOnly Property Descripcion() As String
+            Get
+                Return If(IsDBNull(Me("Descripcion")), "", CType(Me("Descripcion"), String))
+            End Get
+        End Property
+    End Class
+
+End Class

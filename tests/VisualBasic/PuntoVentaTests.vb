@@ -111,7 +111,7 @@ Public Class PuntoVentaTests
     ''' A row of Tabla under Codigo with every column the typed table knows given a value (the
     ''' stand-in's schema keeps many flags as text, which must read as a Boolean).
     ''' </summary>
-    Private Shared Sub FilaCompleta(Tabla As DataTable, Codigo As Integer)
+    Friend Shared Sub FilaCompleta(Tabla As DataTable, Codigo As Integer)
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         Dim Bd As New DataTable
