@@ -17,20 +17,24 @@ Public Class HandysComandaTests
 
     <Fact>
     Public Sub UnPLUPulsadoEnElHandyAnyadeLaLineaDelArticuloALaComandaDeLaMesa()
-        ' A terminal of its own with its shop, a ticket series, a waiter and an article.
-        Const Terminal As Integer = 31
+        ' The point of sale's terminal, shop, waiter, articles and series as PuntoVentaTests has them (the
+        ' engine keeps the first terminal's configuration and articles for the whole process).
+        Const Terminal As Integer = 8
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
         PuntoVentaTests.FilaCompleta(New CapaDatos.DsTerminales.TerminalesDataTable, Terminal)
-        PuntoVentaTests.FilaCompleta(New CapaDatos.DsLocales.LocalesDataTable, 3110)
+        PuntoVentaTests.FilaCompleta(New CapaDatos.DsLocales.LocalesDataTable, 5910)
         PuntoVentaTests.FilaCompleta(New CapaDatos.DsCamareros.CamarerosDataTable, 9)
-        PuntoVentaTests.FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 3111)
-        For Each s In {$"UPDATE Terminales SET Sistema_Acsesos = '2', Codigo_Local = 3110 WHERE Codigo = {Terminal}",
-                       "UPDATE Tpv_Articulos SET Descripcion = 'CAÑA', PVP1 = 1.8, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 3111",
-                       "DELETE FROM SeriesTpv WHERE Serie = 'TK31'", "INSERT INTO SeriesTpv (Serie, Descripcion, Iva_Incluido, Tipo_Documento) VALUES ('TK31', 'TICKETS', 1, 0)",
-                       $"DELETE FROM TerminalesSeries WHERE Terminal = {Terminal}", $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 0, 'TK31', 0)",
-                       $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 1, 'TK31', 0)",
+        PuntoVentaTests.FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 5911)
+        PuntoVentaTests.FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 5912)
+        For Each s In {$"UPDATE Terminales SET Sistema_Acsesos = '2', Codigo_Local = 5910, Forma_Pago1 = '1', Pago_Directo = '{CInt(ModTiposTpv.PagosDirectos.Activado)}' WHERE Codigo = {Terminal}",
+                       "UPDATE Tpv_Articulos SET Descripcion = 'CORTADO', PVP1 = 1.2, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 5911",
+                       "UPDATE Tpv_Articulos SET Descripcion = 'BOCADILLO', PVP1 = 4.35, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 5912",
+                       "DELETE FROM FormasDePago WHERE Codigo = 1",
+                       "INSERT INTO FormasDePago (Codigo, Descripcion, Tipo_FP, FormaPago_Destino, Tipo_Pasarela, FP_SinCambio, NoAbrirCajon, Sumar_Importe_Aviso_Caja, Pagos_No_Acumulables, Recibo_Bancario, EmitirVencimientos_SinRecibos, Activar_Divisa_Gibraltar, UnaLibra_x_Euros_Gibraltar, Tipo_Pasarela_Web) VALUES (1, 'EFECTIVO', 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)",
+                       "DELETE FROM SeriesTpv WHERE Serie = 'TK8'", "INSERT INTO SeriesTpv (Serie, Descripcion, Iva_Incluido, Tipo_Documento) VALUES ('TK8', 'TICKETS', 1, 0)",
+                       $"DELETE FROM TerminalesSeries WHERE Terminal = {Terminal}", $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 0, 'TK8', 0)",
                        $"DELETE FROM Comandas_Cabecera WHERE Terminal = {Terminal}", $"DELETE FROM Comandas_Lineas WHERE Terminal = {Terminal}"}
             Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
         Next
@@ -53,13 +57,13 @@ Public Class HandysComandaTests
                 Dim Comanda As New Handys.ComandaCommandHandler(Handy)
                 Handy.SetState(Comanda)
 
-                Comanda.Process(Handys.CommandTransport.enumComandos.CmdComandaPulsarPLU, "2*3111")
+                Comanda.Process(Handys.CommandTransport.enumComandos.CmdComandaPulsarPLU, "2*5911")
 
                 Dim Linea = DirectCast(Assert.Single(Venta.OrderLines.Select()), CapaDatos.DsComandas.Comandas_LineasRow)
-                Assert.Equal({3111D, 2D, 3.6D}, {Linea.PLU, Linea.Unidades, Linea.Total_Linea})
+                Assert.Equal({5911D, 2D, 2.4D}, {Linea.PLU, Linea.Unidades, Linea.Total_Linea})
                 ' The answer: eleven flags (nothing awaited) and the order's total.
                 Assert.Equal(11, Comanda.ResponseFlags.Length)
-                Assert.Equal(zDecimales.bDecPrecioParaTotal(3.6D), Comanda.ResponseData(0))
+                Assert.Equal(zDecimales.bDecPrecioParaTotal(2.4D), Comanda.ResponseData(0))
             End Using
             t.Stop()
         End Using
