@@ -19,8 +19,8 @@ Partial Public Class TicketPrinter
         _gateways = New Dictionary(Of Decimal, IPaymentGateway)
         _log = New FileLogger("Handy")
         AddHandler Tpv.FunctionSelect, AddressOf OnFunctionSelect
-        AddHandler Tpv.Comment, Sub(comentarios, fila, linea) OnLineFunction(FuncionesTpv.TpvComentarios, TryCast(fila, CapaDatos.DsComandas.Comandas_LineasRow))
-        AddHandler Tpv.Supplement, Sub(suplementos, linea) OnLineFunction(FuncionesTpv.TpvSuplementos, linea)
+        AddHandler Tpv.Comment, AddressOf OnComment
+        AddHandler Tpv.Supplement, AddressOf OnSupplement
     End Sub
 
     Public ReadOnly Property TPV As CapaDatosProcesos.OrderEntry
@@ -41,8 +41,13 @@ Partial Public Class TicketPrinter
         _pendingFunction = Funcion
     End Sub
 
-    Private Sub OnLineFunction(ByVal Funcion As FuncionesTpv, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
-        _pendingFunction = Funcion
+    Private Sub OnComment(ByVal Comentarios As CapaDatos.DsComandas.Comandas_ComentariosDataTable, ByVal Fila As DataRow, ByVal Linea As Decimal)
+        _pendingFunction = FuncionesTpv.TpvComentarios
+        _pendingLine = TryCast(Fila, CapaDatos.DsComandas.Comandas_LineasRow)
+    End Sub
+
+    Private Sub OnSupplement(ByVal Suplementos As CapaDatos.DsComandas.Comandas_SuplementosDataTable, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+        _pendingFunction = FuncionesTpv.TpvSuplementos
         _pendingLine = Linea
     End Sub
 
@@ -197,6 +202,8 @@ Partial Public Class TicketPrinter
 
     Protected Overrides Sub LiberarRecursosEDT()
         RemoveHandler TPV.FunctionSelect, AddressOf OnFunctionSelect
+        RemoveHandler TPV.Comment, AddressOf OnComment
+        RemoveHandler TPV.Supplement, AddressOf OnSupplement
     End Sub
 
 #End Region
@@ -239,48 +246,58 @@ Public Class PosTerminalProfile
     End Sub
 End Class
 
-''' <summary>The rows of the terminals' profiles (departments, articles, comments), read when asked.</summary>
+''' <summary>
+''' The rows of the terminals' profiles (departments, sub-departments, articles, comments), read
+''' from their tables when asked.
+''' </summary>
 Public Class ProfileRepository
 
-    Private Shared Function Leer(Of T As DataTable)(ByVal Tabla As T, ByVal Where As String, ParamArray Valores() As Object) As T
+    Private Shared Function Leer(Of T As DataTable)(ByVal Tabla As T, ByVal Consulta As String, ParamArray Valores() As Object) As T
         Dim Parametros As New List(Of SqlClient.SqlParameter)
         For n As Integer = 0 To Valores.Length - 1
             Parametros.Add(New SqlClient.SqlParameter("@p" & n.ToString(), Valores(n)))
         Next
         Using ta As New CapaUtil.zTableAdapter
-            ta.FillRawconParametros(Tabla, "SELECT * FROM " & Tabla.TableName & If(Where = "", "", " WHERE " & Where), True, True, Parametros)
+            ta.FillRawconParametros(Tabla, Consulta, True, True, Parametros)
         End Using
         Return Tabla
     End Function
 
     Public Function GetArticle(ByVal Codigo As Decimal) As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow
-        Dim Tabla = Leer(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, "Codigo = @p0", Codigo)
+        Dim Tabla = Leer(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, "SELECT * FROM Tpv_Articulos WHERE Codigo = @p0", Codigo)
         Return If(Tabla.Rows.Count = 0, Nothing, Tabla(0))
     End Function
 
     Public Function GetDepartments(ByVal Perfil As Decimal, ByVal Filtro As String, ByVal Orden As String) As CapaDatos.DsPerfilesTpv.Departamentos_PerfilesRow()
-        Return DirectCast(Leer(New CapaDatos.DsPerfilesTpv.Departamentos_PerfilesDataTable, "Perfil = @p0", Perfil).Select(Filtro, Orden), CapaDatos.DsPerfilesTpv.Departamentos_PerfilesRow())
+        Return DirectCast(Leer(New CapaDatos.DsPerfilesTpv.Departamentos_PerfilesDataTable, "SELECT * FROM Departamentos_Perfiles WHERE Perfil = @p0", Perfil).Select(Filtro, Orden), CapaDatos.DsPerfilesTpv.Departamentos_PerfilesRow())
     End Function
 
     Public Function GetSubdepartments(ByVal Departamento As Decimal, ByVal Perfil As Decimal, ByVal Orden As String) As CapaDatos.DsPerfilesTpv.Tpv_DepartamentosAsociadosPerfilRow()
-        Return DirectCast(Leer(New CapaDatos.DsPerfilesTpv.Tpv_DepartamentosAsociadosPerfilDataTable, "Departamento = @p0 AND Perfil = @p1", Departamento, Perfil).Select("", Orden), CapaDatos.DsPerfilesTpv.Tpv_DepartamentosAsociadosPerfilRow())
+        Return DirectCast(Leer(New CapaDatos.DsPerfilesTpv.Tpv_DepartamentosAsociadosPerfilDataTable, "SELECT * FROM DepartamentosAsociados_Perfiles WHERE Departamento = @p0 AND Perfil = @p1", Departamento, Perfil).Select("", Orden), CapaDatos.DsPerfilesTpv.Tpv_DepartamentosAsociadosPerfilRow())
     End Function
 
     Public Function GetDepartmentArticles(ByVal Departamento As Decimal, ByVal Perfil As Decimal, ByVal Orden As String) As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow()
-        Return DirectCast(Leer(New CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilDataTable, "Cod_Depto_Venta = @p0 AND Perfil = @p1", Departamento, Perfil).Select("", Orden), CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow())
+        Return DirectCast(Leer(New CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilDataTable, "SELECT * FROM Tpv_ArticulosPerfil WHERE Cod_Depto_Venta = @p0 AND Perfil = @p1", Departamento, Perfil).Select("", Orden), CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow())
     End Function
 
+    ''' <summary>The comments of each comment profile: those of the groups the profile lists.</summary>
     Public Function GetComments(ByVal SoloVisibles As Boolean) As CapaDatos.DsPerfilesComentariosTpv.Tpv_ComentariosPerfilDataTable
-        Return Leer(New CapaDatos.DsPerfilesComentariosTpv.Tpv_ComentariosPerfilDataTable, "")
+        Return Leer(New CapaDatos.DsPerfilesComentariosTpv.Tpv_ComentariosPerfilDataTable,
+                    "SELECT P.Codigo AS Perfil, C.Grupo, C.Codigo, C.Descripcion, C.Codigo AS Posicion FROM PerfilesGrupoComentarios P INNER JOIN Comentarios C ON C.Grupo = P.Grupo")
     End Function
 
+    ''' <summary>The comment groups of each comment profile, in its order (Linea).</summary>
     Public Function GetCommentGroups() As CapaDatos.DsPerfilesComentariosTpv.Tpv_GruposComentariosPerfilDataTable
-        Return Leer(New CapaDatos.DsPerfilesComentariosTpv.Tpv_GruposComentariosPerfilDataTable, "")
+        Return Leer(New CapaDatos.DsPerfilesComentariosTpv.Tpv_GruposComentariosPerfilDataTable,
+                    "SELECT P.Codigo AS Perfil, P.Grupo AS Codigo, G.Descripcion, P.Linea AS Posicion FROM PerfilesGrupoComentarios P INNER JOIN GrupoComentarios G ON G.Codigo = P.Grupo")
     End Function
 
 End Class
 
-''' <summary>The menus of a profile and their dishes (nine courses a menu).</summary>
+''' <summary>
+''' The menus the articles of a profile open (their CodigoAsocMenu) and their dishes, nine courses
+''' a menu (DefinicionMenu, DefinicionMenu_Platos).
+''' </summary>
 Public Class MenuProfileLoader
     Private ReadOnly _perfil As Decimal
     Public ReadOnly Property Menus As New CapaDatos.DsParametrosHandyTPV.MenusDePerfilDataTable
@@ -291,12 +308,14 @@ Public Class MenuProfileLoader
     End Sub
 
     Public Sub Load()
-        Dim Parametros = New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Perfil", _perfil)}
+        Const MenusDelPerfil As String = "(SELECT CodigoAsocMenu FROM Tpv_ArticulosPerfil WHERE Perfil = @Perfil)"
         Using ta As New CapaUtil.zTableAdapter
-            ta.FillRawconParametros(Menus, "SELECT * FROM MenusDePerfil WHERE Perfil = @Perfil", True, True, Parametros)
+            ta.FillRawconParametros(Menus, "SELECT * FROM DefinicionMenu WHERE Codigo IN " & MenusDelPerfil, True, True,
+                                    New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Perfil", _perfil)})
         End Using
         Using ta As New CapaUtil.zTableAdapter
-            ta.FillRawconParametros(MenuDishes, "SELECT * FROM PlatosMenuDelPerfil WHERE Perfil = @Perfil", True, True, New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Perfil", _perfil)})
+            ta.FillRawconParametros(MenuDishes, "SELECT * FROM DefinicionMenu_Platos WHERE Codigo IN " & MenusDelPerfil, True, True,
+                                    New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Perfil", _perfil)})
         End Using
     End Sub
 
