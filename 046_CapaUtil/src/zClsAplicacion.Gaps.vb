@@ -274,8 +274,9 @@ Partial Public Class zClsAplicacion
         End Function
 
         ''' <summary>
-        ''' The database answers and its name carries this application's data version (its last
-        ''' "_" part, as Ultima_VersionDatos reads the names).
+        ''' The database answers and, where its name carries a data version (its last "_" part, as
+        ''' Ultima_VersionDatos reads the names), it is this application's. A name without "_" (the
+        ''' database a connection setting names, e.g. TpvNet) carries no version to compare.
         ''' </summary>
         Public Function ComprobarSiBaseDatosCompatible() As Boolean
             Try
@@ -283,7 +284,7 @@ Partial Public Class zClsAplicacion
                     cn.Open()
                 End Using
                 Dim partes() As String = BaseDatosConexion.Split("_"c)
-                Return partes(partes.Length - 1) = mVersion.ToString
+                Return partes.Length = 1 OrElse partes(partes.Length - 1) = mVersion.ToString
             Catch ex As Exception
                 Return False
             End Try
