@@ -1534,6 +1534,11 @@ CREATE TABLE [dbo].[Calles] (
 )
 GO
 
+CREATE TABLE [dbo].[Camareros_AccesoInformes] (
+    [Camarero] decimal(18, 4) NOT NULL
+)
+GO
+
 CREATE TABLE [dbo].[Camareros_ExtrasControlPresencia] (
     [Camarero] decimal(6, 0) NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -5750,6 +5755,81 @@ CREATE TABLE [dbo].[ParamGenerales] (
     [TipoActualizacionDocumentosComu] int NULL,
     [ControlFiscalTipo] int NULL,
     [NIF_EmisorPorDefecto] nvarchar(255) NULL
+)
+GO
+
+-- The installation's general parameters (row 1), which the screens read: a new installation's plainest values.
+INSERT INTO [dbo].[ParamGenerales] (
+    [Codigo], [Tipo_Precio_Desglose_Almacen], [Abc_Plus], [Plus_Dtos], [Plus_Empleados],
+    [Departamento_Ventas], [Departamentos_Personal], [Departamentos_General],
+    [Departamentos_Desglosado], [Plus_Venta], [Plus_Personal], [Plus_General], [Plus_Depar_Venta],
+    [Plus_Depar_Personal], [Plus_Depar_General], [Plus_Desglosado], [Nombre_Impuesto_Largo],
+    [Nombre_Impuesto_Corto], [Apuntes_Caja], [Tickets_Barra], [Tickets_Mesas], [Facturas_Albaranes],
+    [Resumen_Total], [InfDepar_Ventas], [InfDepar_Personal], [InfDepar_General], [InfPlus_Venta],
+    [InfPlus_Personal], [InfPlus_General], [InfPlus_Depar_Ventas], [InfPlus_Depar_Personal],
+    [InfPlus_Depar_General], [Horas], [Detalle_Horas], [Articulos_Horas], [Seguimiento_Articulo],
+    [Anulaciones], [Empleados], [Resumen_Diario], [Total_Ventas], [Arqueo_Caja], [Abonos],
+    [Comisiones], [Comisiones_Plus], [Traspaso_Hotel], [Mesas], [Facturas_Pendientes],
+    [Invitaciones], [Personal], [Propinas], [Invitaciones_Mesas], [Menus], [FastFood],
+    [Tickedts_Agrupados], [Descuentos], [Resumen_Iva], [InfPlus_Empleados], [Plus_Descuentos],
+    [Tickets_Empleados], [InfAbc_Plus], [Combinados], [Agrupacion_Plus], [Packs],
+    [InfDepar_Desglosado], [InfPlus_Desglosados], [Dias_Semana], [Anulaciones_Mesas],
+    [Caja_Por_Conceptos], [Albaranes], [Caja_Fra_Detallado], [Tiempo_Apertura_Mesas_Anterior],
+    [Tiempo_Cierre_Mesas], [Impresora_Informes], [Impresora_Cajon], [Informes_Codigo_Desc],
+    [Hora_Informes], [Impresora_CintaControl], [Usar_ParamGeneral_ParamTerminal], [Numero_Cocina],
+    [Digitos_Numero_Cocina], [Agrupacion1], [Agrupacion2], [Agrupacion3], [Omitir_Unid_Act_Almacen],
+    [Tipo_Control_Stock], [Act_Stock_Recibir_Comunicaciones], [Activar_Fidelizacion],
+    [Facturas_Rectificativas], [Num_Comanda_SDO], [Tipo_Oferta_SDO], [Tipo_Precio_Oferta],
+    [Dto_Oferta], [Aplicar_OfertaSDO_En_Tickets], [Usar_DirecTel_En_Comandas_SDO],
+    [Al_Cerrar_Dia_Con_Turno], [Al_Cerrar_Dia_Sin_Turno], [Precio_Mitades_Fastfood],
+    [Inicio_Cta_Clientes], [Digitos_Cta_Clientes], [Inicio_Cta_Proveedores],
+    [Digitos_Cta_Proveedores], [Abonos_Documentos], [Activar_Trazabilidad],
+    [Punto_Verde_En_Compras], [Punto_Verde_En_Ventas],
+    [PrecioCosteBeneficio_PorArticulo_PorAlmacen], [PrecioCosteAlbaCompra_PorArticulo_PorAlmacen],
+    [Num_Decimales_Precio_Venta], [Num_Decimales_Unidades_Venta], [Control_Numeracion_Vales],
+    [SerieFacturacion_Por_Defecto], [SerieCompras_Por_Defecto], [Plu_Entregas_Cta_Encargos],
+    [Activar_NumerosDeSerie], [Numero_Consumiciones], [Tipo_Impresion_Informes],
+    [CierreCentralizado_ImpresionDINA4], [CierreCentralizado_ImpresoraInformes],
+    [CierreCentralizado_HoraInformes], [CierreCentralizado_ListarInformesPor],
+    [Entradas_RelacionesPublicas], [Consumiciones], [Suplementos], [Aperturas_Cajon],
+    [Proporciones], [Margenes], [Doc_Empleado_Resumido], [Opc_Consumiciones],
+    [Visualizar_Coste_EnVenta], [Visualizar_Beneficio_EnVenta],
+    [Visualizar_Unidades_EnComprobacionStock], [Avisar_Salida_Handy], [Control_Acceso_Clientes],
+    [Plus_Productos_Servicios], [Exportar_ComprobacionStock], [Detalle_PlusTyC], [Plus_Por_Salones],
+    [Num_Plus_por_Salon], [Num_AperturasCajon_Detallado], [Num_DiasSemana], [TotalVentas],
+    [IvaAbonos], [Activar_Idioma_Venta_Carta], [Descripcion_Idioma1], [Descripcion_Idioma2],
+    [Descripcion_Idioma3], [Descripcion_Idioma4], [Idioma1_Activo], [Idioma2_Activo],
+    [Idioma3_Activo], [Idioma4_Activo], [Ruta_Bandera_Idioma1], [Ruta_Bandera_Idioma2],
+    [Ruta_Bandera_Idioma3], [Ruta_Bandera_Idioma4], [CajaTerminales], [InvitacionesMotivos],
+    [Activar_Idiomas_EnDocumentos], [AvisarEnTpv_StockNegativo], [InvitacionesMotivosAgrupado],
+    [Productos_Servicios_Empleados], [NoSumarImporteEnCaja_ValesRecibidos],
+    [Departamentos_Empleados], [InfDepartamentos_Empleados], [DiferenciaPrecios], [Opcion_Buscador],
+    [Comisiones_Repartidores], [Comisiones_Plus_Repartidores], [Activar_Demo_Vending], [MultiCajon],
+    [NoVerderBonos_SinClienteAsignado], [EntradaCiegaAlbaC], [PedirFechaEncargosPan],
+    [UnificarClientesSDO], [Activar_Demo_Jalsavelnda], [Diseno_Reservas_Hosteleria],
+    [EnPlus_HeredarColorDepar], [Traspasos], [Traspasos_Mesas], [Descripcion_ACuenta],
+    [LineasDetalle_CajonAutom], [Color_Tecla_Base], [Color_Tecla_Texto],
+    [NoAbrirCaja_SiFechaSiatemaDiferente], [EmpleadosCierres],
+    [PreguntarEnviarEmail_AlCrearCliente_Pel], [DocumentosConComprobante],
+    [EnSeparacionDeMesas_Tpv], [EnDivisionDeMesas_Tpv], [ActivarReservas],
+    [Opciones_NumeracionInformes], [NumeroReferenciaAnulaciones],
+    [Sincronizacion_NombreMaquinaAgente], [Sincronizacion_IPAgenteRemoto],
+    [Sincronizacion_PuertoAgenteRemoto], [Sincronizacion_IDBaseDatos], [Sincronizacion_Activar],
+    [Sincronizacion_TokenAcceso], [Sincronizacion_IntervaloEnvio],
+    [Sincronizacion_IntervaloRecepcion], [Sincronizacion_DescripcionBD], [NumComandaWeblink],
+    [ControlFiscalActivo], [NuevaNumeracionInformes], [ABC_PlusDepartamentos],
+    [NuevaConfigInformes], [ImporteMaximoFacturarComanda],
+    [NoHacerFacturasGestion_SiFechaSistemaDiferente], [TipoActualizacionAutomaticaDatosRed],
+    [TipoActualizacionDocumentosComu], [ControlFiscalTipo], [NIF_EmisorPorDefecto]
+) VALUES (
+    1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, '', '', 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0,
+    0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0,
+    0, 0, 0, 0, 0, 0, 0, '1900-01-01', '1900-01-01', 0, 0, 0, 0, 0, 0, 0, 0, '', '', '', 0, 0, 0, 0,
+    0, 0, 0, 0, 0, 0, 0, 0, 0, 0, '', 0, '', 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, '', '', 0, 0, 0, 0, 0, 0,
+    0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, '', '', '', '', 0, 0,
+    0, 0, '', '', '', '', 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, '', 0, 0, 0,
+    '', 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, '', '', 0, '', 0, '', 0, 0, '', 0, 0, '', 0, '', 0, 0,
+    0, 0, 0, ''
 )
 GO
 
