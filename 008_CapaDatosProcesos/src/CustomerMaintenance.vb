@@ -132,8 +132,9 @@ Partial Public Class CustomerMaintenance
 
         ' A payer code below 1 is replaced with the customer's own code, so the field never stays
         ' at zero or below after this check. The customer's own code is accepted without a lookup,
-        ' and any other code must be found by Leer.
-        If column.ColumnName = "ClienteDePago_EnTicketsPendientes" Then
+        ' and any other code must be found by Leer. A new record's initial values run before its
+        ' code is set: they leave the payer as they write it.
+        If column.ColumnName = "ClienteDePago_EnTicketsPendientes" AndAlso Not CustomerRow.IsNull("Codigo") Then
             If CustomerRow.ClienteDePago_EnTicketsPendientes < 1 Then
                 CustomerRow.ClienteDePago_EnTicketsPendientes = CustomerRow.Codigo
             Else

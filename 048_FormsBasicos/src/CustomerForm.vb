@@ -13,10 +13,11 @@ Partial Public Class CustomerForm
     Friend WithEvents Nombre_Fiscal_Largo As TellaNoEditorTexto
 
     ''' <summary>
-    ''' The screen edits the customers (008's CustomerMaintenance) with their employees' lines (the grid).
+    ''' The screen edits the customers (008's CustomerMaintenance, as a simplified entry: it has no
+    ''' payment, rate or tax fields to check) with their employees' lines (the grid).
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
-        c.Ref_Mto = New CapaDatosProcesos.CustomerMaintenance(True, False, False, False, False)
+        c.Ref_Mto = New CapaDatosProcesos.CustomerMaintenance(True, False, False, False, True)
         c.Ref_DataSet = CustomerDataSet
         c.AddBs(CustomerBindingSource)
         c.AddBs(PaymentBindingSource)
