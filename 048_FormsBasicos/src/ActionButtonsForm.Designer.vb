@@ -25,6 +25,7 @@ Partial Class ActionButtonsForm
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(396, 40)
         Me.Label1.TabIndex = 0
+        Me.Label1.Text = "¿Aplicar los cambios a los perfiles de terminal?"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'FirstButton
@@ -32,6 +33,7 @@ Partial Class ActionButtonsForm
         Me.FirstButton.Location = New System.Drawing.Point(12, 64)
         Me.FirstButton.Name = "FirstButton"
         Me.FirstButton.Size = New System.Drawing.Size(124, 48)
+        Me.FirstButton.Text = "NO"
         Me.FirstButton.TabIndex = 1
         '
         'SecondButton
@@ -39,6 +41,7 @@ Partial Class ActionButtonsForm
         Me.SecondButton.Location = New System.Drawing.Point(148, 64)
         Me.SecondButton.Name = "SecondButton"
         Me.SecondButton.Size = New System.Drawing.Size(124, 48)
+        Me.SecondButton.Text = "SELECCIONAR"
         Me.SecondButton.TabIndex = 2
         '
         'ThirdButton
@@ -46,6 +49,7 @@ Partial Class ActionButtonsForm
         Me.ThirdButton.Location = New System.Drawing.Point(284, 64)
         Me.ThirdButton.Name = "ThirdButton"
         Me.ThirdButton.Size = New System.Drawing.Size(124, 48)
+        Me.ThirdButton.Text = "TODOS"
         Me.ThirdButton.TabIndex = 3
         '
         'Panel1
@@ -65,11 +69,12 @@ Partial Class ActionButtonsForm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(420, 124)
-        Me.Controls.Add(Me.Panel1)
+        Me.PanelPpal.Controls.Add(Me.Panel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "ActionButtonsForm"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Perfiles de Terminal"
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
