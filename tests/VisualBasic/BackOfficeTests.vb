@@ -37,7 +37,7 @@ Public Class BackOfficeTests
     ''' Runs the click, answering each window it opens: a message is accepted (its first button) and its
     ''' text kept, any other window closed. Gives the windows' types and the messages' texts.
     ''' </summary>
-    Private Shared Function Ventanas(Clic As Action, Optional Mensajes As List(Of String) = Nothing) As List(Of Type)
+    Friend Shared Function Ventanas(Clic As Action, Optional Mensajes As List(Of String) = Nothing) As List(Of Type)
         Dim Tipos As New List(Of Type)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()

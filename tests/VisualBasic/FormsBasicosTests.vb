@@ -26,7 +26,7 @@ Public Class FormsBasicosTests
     ''' <summary>
     ''' Clicks a button of the form's toolbar, answering Yes to the messages it shows; gives their texts.
     ''' </summary>
-    Private Shared Function Pulsar(frm As Form, boton As String) As List(Of String)
+    Friend Shared Function Pulsar(frm As Form, boton As String) As List(Of String)
         Dim textos As New List(Of String)
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -57,7 +57,7 @@ Public Class FormsBasicosTests
         Return If(Fila Is Nothing, Nothing, Fila(0))
     End Function
 
-    Private Shared Sub Escribir(frm As Form, campo As String, valor As Object)
+    Friend Shared Sub Escribir(frm As Form, campo As String, valor As Object)
         Dim Editor = frm.Controls.Find(campo, True).Single()
         CallByName(Editor, "Value", CallType.Let, valor)
         Editor.DataBindings("Value").WriteValue()
