@@ -62,6 +62,29 @@ Public Class MantenimientosTpvTests
     End Sub
 
     <Fact>
+    Public Sub LaPreguntaTrasGrabarUnArticuloMuestraSusBotonesYDevuelveLaEleccion()
+        ' As Artículos asks after a save (UpdateArticleProfiles): the button "all profiles" is the control
+        ' seen at its place on the window, and pressing it gives 3.
+        Dim Opcion As Integer = 0
+        Using frm As New FormsBasicos.ActionButtonsForm, t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   If Not frm.Visible Then Return
+                                   t.Stop()
+                                   Dim Todos = frm.Controls.Find("ThirdButton", True).Single()
+                                   Dim Visto As Control = frm
+                                   Do While Visto IsNot Todos AndAlso Visto.GetChildAtPoint(Visto.PointToClient(Todos.PointToScreen(New Drawing.Point(5, 5)))) IsNot Nothing
+                                       Visto = Visto.GetChildAtPoint(Visto.PointToClient(Todos.PointToScreen(New Drawing.Point(5, 5))))
+                                   Loop
+                                   ' Its Click, as a tap raises it (the button takes no focus, so PerformClick does nothing).
+                                   If Visto Is Todos AndAlso Todos.Text <> "" Then GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Todos, {EventArgs.Empty}) Else frm.Close()
+                               End Sub
+            t.Start()
+            frm.SeleccionarAsignacionPerfil(Opcion, False, True, False, True, False)
+        End Using
+        Assert.Equal(3, Opcion)
+    End Sub
+
+    <Fact>
     Public Sub ElNuevoDeUnEmpleadoNoDaError()
         Dim Ta = Conectar()
         Dim n As Integer
