@@ -326,7 +326,7 @@ Public Class zMsgBox
         ' Clicks on hidden buttons, or on buttons still locked, leave Resultado unchanged.
         If b.Visible AndAlso b.Enabled Then
             Resultado = b.Tag
-            Me.Hide()
+            Me.Close()
         End If
     End Sub
 
@@ -377,7 +377,7 @@ Public Class zMsgBox
         Dim R = FocoBotonera.ProcesaTecla(e.KeyCode, SalirConEscape)
         If Not R Is Nothing Then
             Resultado = R
-            Me.Hide()
+            Me.Close()
         End If
         If SalirConEscape Then
             e.Handled = True

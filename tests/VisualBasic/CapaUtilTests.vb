@@ -121,4 +121,21 @@ Public Class CapaUtilTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UnMensajeRespondidoDejaSuVentanaHabilitada()
+        Using frm As New Form
+            frm.Show()
+            ' The box is answered with its OK button, as a click does.
+            Using t As New Windows.Forms.Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       Dim m = Application.OpenForms.OfType(Of zMsgBox)().FirstOrDefault()
+                                       If m IsNot Nothing AndAlso m.Visible Then CType(m.Controls.Find("Boton1", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                                   End Sub
+                t.Start()
+                Assert.Equal(DialogResult.OK, zMsgBox.MostrarMensaje("Copia realizada", "", MessageBoxButtons.OK, MessageBoxIcon.Information))
+            End Using
+            Assert.True(frm.Enabled)
+        End Using
+    End Sub
+
 End Class
