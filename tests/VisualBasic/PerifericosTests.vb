@@ -209,6 +209,17 @@ Public Class PerifericosTests
     End Sub
 
     <Fact>
+    Public Sub UnPagoPorEncimaDelLimiteAntirroboSeRechazaConSuMensaje()
+        Dim t As New DataTable()
+        t.Columns.Add("ModoCobro", GetType(Integer))
+        t.Columns.Add("LimiteAntirroboPago", GetType(Decimal))
+        Dim cajon As New HAL_CajonAutomaticoPosForNet(2, t.Rows.Add(0, 5D), Nothing, New CashChanger({New CashCount(CashCountType.Bill, 1000, 5)}))
+        Dim pagado, restante, quebranto, anyadidos As Decimal
+        Assert.Equal("T17500", cajon.PagoDirectoControlado(10D, pagado, restante, quebranto, anyadidos))
+        Assert.Equal(0D, pagado)
+    End Sub
+
+    <Fact>
     Public Sub ElVisorDelClienteMuestraElArticuloYElSubtotal()
         Dim visor As New LineDisplay(2, 20)
         PosExplorer.Register("PRUEBA VISOR", Function() visor)
