@@ -1453,7 +1453,8 @@ Partial Public Class CtrlComandaCocina
     End Sub
 
     Private Function NivelEnUltimoEstado(rowNivel As UltraWinGrid.UltraGridRow) As Boolean
-        If rowNivel Is Nothing OrElse rowNivel.Band.Index <> BandaNiveles Then
+        ' A tile bound before its first order (the monitor's load) has no salon to read.
+        If rowNivel Is Nothing OrElse rowNivel.Band.Index <> BandaNiveles OrElse ComandaMostrada Is Nothing Then
             Return False
         End If
 

@@ -4502,7 +4502,7 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of VistaResumenPlatosDetalleRow)
 
         Private columnDescripcion As Global.System.Data.DataColumn
-        Private columnUnidades As Global.System.Data.DataColumn
+        Private columnSumUnidades As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -4534,9 +4534,9 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property SumUnidadesColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnUnidades
+                Return Me.columnSumUnidades
             End Get
         End Property
 
@@ -4565,16 +4565,16 @@ Partial Public Class DsMonitorCocina
 
         Friend Sub InitVars()
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnSumUnidades = MyBase.Columns("SumUnidades")
         End Sub
 
         Private Sub InitClass()
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnSumUnidades = New Global.System.Data.DataColumn("SumUnidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSumUnidades)
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnUnidades.AllowDBNull = False
+            Me.columnSumUnidades.AllowDBNull = False
         End Sub
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -5840,12 +5840,12 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Property Unidades() As Decimal
+        Public Property SumUnidades() As Decimal
             Get
-                Return CType(Me(Me.tableVistaResumenPlatosDetalle.UnidadesColumn),Decimal)
+                Return CType(Me(Me.tableVistaResumenPlatosDetalle.SumUnidadesColumn),Decimal)
             End Get
             Set
-                Me(Me.tableVistaResumenPlatosDetalle.UnidadesColumn) = value
+                Me(Me.tableVistaResumenPlatosDetalle.SumUnidadesColumn) = value
             End Set
         End Property
 

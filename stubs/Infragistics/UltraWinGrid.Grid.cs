@@ -1,5 +1,5 @@
-// Stand-in for the Infragistics WinForms controls: UltraGrid. The rows of its data source are
-// shown in a DataGridView (virtual mode) whose cells read and write the grid's own cells;
+// Stand-in for the Infragistics WinForms controls: UltraGrid. The rows of its data source (and under
+// each expanded row its child bands' rows) are shown in a DataGridView (virtual mode) whose cells read and write the grid's own cells;
 // clicks, keys, activation, edits and selection raise the grid's events with its rows and cells.
 using System;
 using System.Collections.Generic;
@@ -222,10 +222,24 @@ namespace Infragistics.Win.UltraWinGrid
         {
             UltraGridRow r = ViewRow(row);
             if (r == null || column < 0 || column >= shownColumns.Count) return null;
-            return r.Cells[shownColumns[column]];
+            if (r.Band == Rows.Band) return r.Cells[shownColumns[column]];
+            // A child band's row shows its own visible columns in header order, one in each visible column.
+            var own = r.Band.Columns.InDisplayOrder().FindAll(c => !c.IsChaptered && !c.Hidden);
+            int k = shownColumns.GetRange(0, column).FindAll(c => !c.Hidden).Count;
+            return shownColumns[column].Hidden || k >= own.Count ? null : r.Cells[own[k]];
         }
 
-        /// <summary>Shows the visible rows of the root band, with its visible columns in header order.</summary>
+        /// <summary>The rows given and, under each expanded one, the visible rows of its shown child bands.</summary>
+        private static void AddShown(List<UltraGridRow> list, List<UltraGridRow> rows)
+        {
+            foreach (UltraGridRow r in rows)
+            {
+                list.Add(r);
+                if (r.Expanded) foreach (UltraGridChildBand b in r.ChildBands) if (!b.Band.Hidden) AddShown(list, b.Rows.Visible);
+            }
+        }
+
+        /// <summary>Shows the visible rows of the root band (with their expanded child rows), with its visible columns in header order.</summary>
         internal override void OnRowsChanged()
         {
             UltraGridBand band = Rows.Band;
@@ -266,7 +280,8 @@ namespace Infragistics.Win.UltraWinGrid
                 view.MultiSelect = DisplayLayout.Override.SelectTypeRow != SelectType.Single && DisplayLayout.Override.SelectTypeRow != SelectType.SingleAutoDrag;
                 Color back = DisplayLayout.Appearance.BackColor;
                 if (!back.IsEmpty) view.BackgroundColor = back;
-                shown = band == null || band.Hidden ? new List<UltraGridRow>() : Rows.Visible;
+                shown = new List<UltraGridRow>();
+                if (band != null && !band.Hidden) AddShown(shown, Rows.Visible);
                 view.RowCount = 0;
                 view.RowCount = shown.Count;
                 foreach (UltraGridRow r in Selected.Rows) { int i = shown.IndexOf(r); if (i >= 0) view.Rows[i].Selected = true; }
@@ -285,13 +300,13 @@ namespace Infragistics.Win.UltraWinGrid
         private void OnCellFormatting(object sender, DataGridViewCellFormattingEventArgs e)
         {
             UltraGridRow r = ViewRow(e.RowIndex);
-            if (r == null || e.ColumnIndex >= shownColumns.Count) return;
+            UltraGridCell c = ViewCell(e.RowIndex, e.ColumnIndex);
+            if (c == null) return;
             UltraGridOverride o = DisplayLayout.Override;
             AppearanceBase rowLook = e.RowIndex % 2 == 1 && !o.RowAlternateAppearance.BackColor.IsEmpty ? o.RowAlternateAppearance : o.RowAppearance;
             ApplyStyle(e.CellStyle, rowLook);
-            ApplyStyle(e.CellStyle, shownColumns[e.ColumnIndex].CellAppearance);
+            ApplyStyle(e.CellStyle, c.Column.CellAppearance);
             if (r.HasAppearance) ApplyStyle(e.CellStyle, r.Appearance);
-            UltraGridCell c = r.Cells[shownColumns[e.ColumnIndex]];
             if (c.HasAppearance) ApplyStyle(e.CellStyle, c.Appearance);
             if (r == ActiveRow && !o.ActiveRowAppearance.BackColor.IsEmpty) { e.CellStyle.SelectionBackColor = o.ActiveRowAppearance.BackColor; }
             if (r == ActiveRow && !o.ActiveRowAppearance.ForeColor.IsEmpty) { e.CellStyle.SelectionForeColor = o.ActiveRowAppearance.ForeColor; }
@@ -488,7 +503,7 @@ namespace Infragistics.Win.UltraWinGrid
         private bool MoveTo(int row, int col)
         {
             if (row < 0 || row >= shown.Count || col < 0) return false;
-            ActiveCell = shown[row].Cells[shownColumns[col]];
+            ActiveCell = ViewCell(row, col);
             return true;
         }
 

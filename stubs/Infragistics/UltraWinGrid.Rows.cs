@@ -154,7 +154,7 @@ namespace Infragistics.Win.UltraWinGrid
         private CellsCollection cells;
         private ChildBandsCollection childBands;
         private AppearanceBase appearance;
-        private bool hidden;
+        private bool hidden, expanded;
 
         internal UltraGridRow(UltraGridBase grid, UltraGridBand band, object listObject, RowsCollection parentCollection)
         {
@@ -164,7 +164,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal UltraGridBase Grid { get; }
         internal RowsCollection ParentCollection { get; }
         public UltraGridBand Band { get; }
-        public object ListObject { get; }
+        public object ListObject { get; internal set; }
         public CellsCollection Cells { get { return cells ?? (cells = new CellsCollection(this)); } }
         public UltraGridRow ParentRow { get { return ParentCollection?.ParentRow; } }
         /// <summary>A row holds nothing to release: its data stays in the grid's source.</summary>
@@ -208,13 +208,15 @@ namespace Infragistics.Win.UltraWinGrid
         public bool IsDataRow { get { return true; } }
         public bool IsAddRow { get; internal set; }
         public bool IsTemplateAddRow { get { return false; } }
-        public bool Expanded { get; set; }
+        public bool Expanded { get { return expanded; } set { if (expanded == value) return; expanded = value; Grid?.OnRowsChanged(); } }
         public bool HasChild() { return ChildBands.Count > 0; }
         public int Height { get; set; }
         public string Description { get; set; }
         public object Tag { get; set; }
 
         public ChildBandsCollection ChildBands { get { return childBands ?? (childBands = new ChildBandsCollection(this)); } }
+        /// <summary>The row's data was read again: its child rows are read again when next asked for.</summary>
+        internal void ChildListsChanged() { if (childBands != null) childBands.Stale = true; }
 
         public object GetCellValue(UltraGridColumn column) { return Cells[column].Value; }
         public object GetCellValue(string key) { return Cells[key].Value; }
@@ -268,10 +270,10 @@ namespace Infragistics.Win.UltraWinGrid
         internal UltraGridChildBand(UltraGridRow parentRow, UltraGridBand band)
         {
             ParentRow = parentRow; Band = band;
-            object list = band.ParentColumn?.Descriptor?.GetValue(parentRow.ListObject);
             Rows = new RowsCollection(parentRow.Grid, band, parentRow);
-            Rows.Load(list as IList);
+            Load();
         }
+        internal void Load() { Rows.Load(Band.ParentColumn?.Descriptor?.GetValue(ParentRow.ListObject) as IList); }
         public UltraGridRow ParentRow { get; }
         public UltraGridBand Band { get; }
         public RowsCollection Rows { get; }
@@ -282,11 +284,13 @@ namespace Infragistics.Win.UltraWinGrid
     {
         private readonly UltraGridRow row;
         private List<UltraGridChildBand> list;
+        internal bool Stale;
         internal ChildBandsCollection(UltraGridRow row) { this.row = row; }
         private List<UltraGridChildBand> List
         {
             get
             {
+                if (list != null && Stale) { Stale = false; foreach (var c in list) c.Load(); }
                 if (list == null)
                 {
                     list = new List<UltraGridChildBand>();
@@ -499,28 +503,32 @@ namespace Infragistics.Win.UltraWinGrid
             return true;
         }
 
-        /// <summary>Makes one row per item of the list, keeping the rows of items already shown.</summary>
+        /// <summary>Makes one row per item of the list, keeping the rows of items already shown (of the same
+        /// data row, for a view's rows); their child rows are read again.</summary>
         internal List<UltraGridRow> Load(IList list)
         {
             var old = new Dictionary<object, UltraGridRow>();
-            foreach (var r in rows) if (r.ListObject != null && !old.ContainsKey(r.ListObject)) old[r.ListObject] = r;
+            foreach (var r in rows) if (r.ListObject != null && !old.ContainsKey(Key(r.ListObject))) old[Key(r.ListObject)] = r;
             var fresh = new List<UltraGridRow>();
             var added = new List<UltraGridRow>();
             if (list != null)
                 foreach (object item in list)
                 {
                     UltraGridRow r;
-                    if (item == null || !old.TryGetValue(item, out r))
+                    if (item == null || !old.TryGetValue(Key(item), out r))
                     {
                         r = new UltraGridRow(Grid, Band, item, this);
                         added.Add(r);
                     }
+                    else { r.ListObject = item; r.ChildListsChanged(); }
                     fresh.Add(r);
                 }
             rows = fresh;
             Sort();
             return added;
         }
+
+        private static object Key(object item) { var v = item as System.Data.DataRowView; return v != null ? v.Row : item; }
 
         internal void Sort()
         {

@@ -22,12 +22,24 @@ Public Class CocinaTests
     End Sub
 
     ''' <summary>The tiles of a screen that show an order.</summary>
-    Private Shared Function ComandasMostradas(c As Control) As List(Of DsMonitorCocina.CabeceraComandaRow)
-        Dim r As New List(Of DsMonitorCocina.CabeceraComandaRow)
+    Private Shared Function ComandasMostradas(c As Control) As List(Of CtrlComandaCocina)
+        Dim r As New List(Of CtrlComandaCocina)
         For Each hijo As Control In c.Controls
             Dim ficha = TryCast(hijo, CtrlComandaCocina)
-            If ficha IsNot Nothing AndAlso ficha.Visible AndAlso ficha.ComandaMostrada IsNot Nothing Then r.Add(ficha.ComandaMostrada)
+            If ficha IsNot Nothing AndAlso ficha.Visible AndAlso ficha.ComandaMostrada IsNot Nothing Then r.Add(ficha)
             r.AddRange(ComandasMostradas(hijo))
+        Next
+        Return r
+    End Function
+
+    ''' <summary>The texts a tile's grid draws, row by row.</summary>
+    Private Shared Function TextosDeLaFicha(ficha As CtrlComandaCocina) As List(Of String)
+        Dim vista = ficha.Controls.Find("GridComanda", True).Single().Controls.OfType(Of DataGridView)().Single()
+        Dim r As New List(Of String)
+        For i = 0 To vista.RowCount - 1
+            For j = 0 To vista.ColumnCount - 1
+                r.Add(Convert.ToString(vista.Rows(i).Cells(j).Value))
+            Next
         Next
         Return r
     End Function
@@ -59,12 +71,27 @@ Public Class CocinaTests
                 "Tipo_Comanda, HoraAlta, SuTurno, HoraModificacion, CodEmpleadoApertura, CodEmpleadoUltimoEnvio, NombreEmpleadoUltimoEnvio, IdVending) " &
                 $"VALUES (3, {numero}, 4, {numero - 45}, 'TERRAZA', 'ANA', 2, 1, '2026-03-05 13:30:00', 1, '2026-03-05 13:35:00', 7, 7, 'ANA', 0)"))
         Next
+        ' Their dishes, first course: two for order 57, one for 58.
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM ComandaNiveles"))
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM ComandasLineas"))
+        For Each linea In {(57, 1, "CAFE"), (57, 2, "TOSTADA"), (58, 1, "AGUA")}
+            If linea.Item2 = 1 Then Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO ComandaNiveles (Terminal, NumComanda, Nivel) VALUES (3, {linea.Item1}, 1)"))
+            Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO ComandasLineas (Terminal, Num_Comanda, Linea, LineaMenu, NumCambio, Nivel, Unidades, Descripcion, Pasado, Anulado, HoraAlta, " &
+                "MinutosDesdeAltaHastaPasado, IdLineaSubstituta, NumImpresion, EstadoLinea, Nivel_LineaSustituta) " &
+                $"VALUES (3, {linea.Item1}, {linea.Item2}, 0, 0, 1, 2, '{linea.Item3}', 0, 0, '2026-03-05 13:30:00', 0, 0, 1, 0, 0)"))
+        Next
 
         Using monitor As New Cocina.FormMonitorCocina
             monitor.Show()
             Application.DoEvents()
             Dim mostradas = ComandasMostradas(monitor)
-            Assert.Equal({57D, 58D}, mostradas.Select(Function(m) m.Num_Comanda).OrderBy(Function(x) x).ToArray())
+            Assert.Equal({57D, 58D}, mostradas.Select(Function(m) m.ComandaMostrada.Num_Comanda).OrderBy(Function(x) x).ToArray())
+            ' Each tile draws its order's dishes under its level row.
+            Dim textos57 = TextosDeLaFicha(mostradas.Single(Function(m) m.ComandaMostrada.Num_Comanda = 57))
+            Assert.Contains("CAFE", textos57)
+            Assert.Contains("TOSTADA", textos57)
+            Assert.DoesNotContain("AGUA", textos57)
+            Assert.Contains("AGUA", TextosDeLaFicha(mostradas.Single(Function(m) m.ComandaMostrada.Num_Comanda = 58)))
             monitor.Close()
         End Using
     End Sub
