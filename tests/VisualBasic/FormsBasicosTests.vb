@@ -44,6 +44,24 @@ Public Class FormsBasicosTests
         Return textos
     End Function
 
+    ''' <summary>
+    ''' Opens the screen on its record as the menus do (EditarDirectamente: a dialog, which a save
+    ''' closes) and runs the steps on it once shown; a screen still open is then cancelled.
+    ''' </summary>
+    Private Shared Sub Editar(frm As zFormBase, pasos As Action)
+        Dim fallo As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        AddHandler frm.Shown, Sub() frm.BeginInvoke(New Action(Sub()
+                                                                    Try
+                                                                        pasos()
+                                                                    Catch ex As Exception
+                                                                        fallo = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                                                                    End Try
+                                                                    If frm.Visible Then Pulsar(frm, "tsbCancelar")
+                                                                End Sub))
+        frm.LanzarFormulario()
+        fallo?.Throw()
+    End Sub
+
     Private Shared Function Leer(tabla As String, columnas As String, codigo As Integer) As DataRow
         Dim Dt As New DataTable
         Using Ta As New zTableAdapter
@@ -66,15 +84,14 @@ Public Class FormsBasicosTests
     <Fact>
     Public Sub ElAlmacenAbiertoParaEditarSeGuardaConLaDescripcionNueva()
         Dim frm As New WarehouseMaintenanceForm With {.EditarDirectamente = "71"}
-        frm.Show()
-        Application.DoEvents()
-        Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
-        Assert.Equal("CENTRAL", CStr(CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto).Value))
-        Escribir(frm, "Descripcion", "NORTE")
+        Editar(frm, Sub()
+                        Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
+                        Assert.Equal("CENTRAL", CStr(CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto).Value))
+                        Escribir(frm, "Descripcion", "NORTE")
 
-        ' Saving asks for confirmation, once.
-        Assert.Single(Pulsar(frm, "tsbGrabar"))
-        frm.Close()
+                        ' Saving asks for confirmation, once.
+                        Assert.Single(Pulsar(frm, "tsbGrabar"))
+                    End Sub)
         Assert.Equal("NORTE", Descripcion(71))
     End Sub
 
@@ -141,9 +158,7 @@ Public Class FormsBasicosTests
         For Each Departamento In {7D, 0D}
             Dim frm = CType(Activator.CreateInstance(GetType(ArticleForm3)), ArticleForm3)
             frm.EditarDirectamente = "5921"
-            frm.Show()
-            Application.DoEvents()
-            Try
+            Editar(frm, Sub()
                 Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
                 Escribir(frm, If(Departamento = 0D, "Cod_Depto_Venta", "PVP1UltraMaskedEdit"), If(Departamento = 0D, 0D, 4.25D))
                 Dim Textos = Pulsar(frm, "tsbGrabar")
@@ -159,9 +174,7 @@ Public Class FormsBasicosTests
                     Assert.Equal(4.25D, CDec(Leer("Articulos", "PVP1", 5921)(0)))
                     Assert.True(Ta.EjecutarNonQuery(n, "UPDATE Articulos SET Es_Articulo_Vendible_TPV = 1, Cod_Depto_Venta = 7 WHERE Codigo = 5921"))
                 End If
-            Finally
-                frm.Close()
-            End Try
+            End Sub)
         Next
     End Sub
 
@@ -199,31 +212,33 @@ Public Class FormsBasicosTests
                                End Sub
             t.Start()
             ' The default waiter written and saved with the screen's Save button (once it has taken the value).
-            Dim Guardar = Sub(camarero As Decimal)
+            ' The texts until the save is done (a screen left open is then cancelled).
+            Dim Guardar = Function(camarero As Decimal)
+                              Dim Vistos As List(Of String) = Nothing
                               Using frm As New TerminalConfigForm With {.EditarDirectamente = "63"}
-                                  frm.Show()
-                                  Application.DoEvents()
-                                  Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
-                                  Escribir(frm, "Camarero_Defecto", camarero)
-                                  For i = 1 To 10
-                                      Application.DoEvents()
-                                      Threading.Thread.Sleep(50)
-                                  Next
-                                  CType(frm.Controls.Find("tsPrincipal", True).Single(), ToolStrip).Items("tsbGrabar").PerformClick()
-                                  For i = 1 To 10
-                                      Application.DoEvents()
-                                      Threading.Thread.Sleep(50)
-                                  Next
+                                  Editar(frm, Sub()
+                                                  Assert.Equal(zModTipos.TipoModoMto.Edicion, frm.ModoMantenimiento)
+                                                  Escribir(frm, "Camarero_Defecto", camarero)
+                                                  For i = 1 To 10
+                                                      Application.DoEvents()
+                                                      Threading.Thread.Sleep(50)
+                                                  Next
+                                                  CType(frm.Controls.Find("tsPrincipal", True).Single(), ToolStrip).Items("tsbGrabar").PerformClick()
+                                                  For i = 1 To 10
+                                                      Application.DoEvents()
+                                                      Threading.Thread.Sleep(50)
+                                                  Next
+                                                  Vistos = New List(Of String)(Textos)
+                                              End Sub)
                               End Using
-                          End Sub
+                              Textos.Clear()
+                              Return Vistos
+                          End Function
             ' An employee's code: saving asks for confirmation, once.
-            Guardar(6301D)
-            Assert.Equal(Traducs.Traducs.Traduc(7849), Assert.Single(Textos))
+            Assert.Equal(Traducs.Traducs.Traduc(7849), Assert.Single(Guardar(6301D)))
             Assert.Equal(6301D, Ta.EjecutarEscalarDec("SELECT Camarero_Defecto FROM Terminales WHERE Codigo = 63", -1))
             ' A code the employees don't hold: the save is refused with the screen's message.
-            Textos.Clear()
-            Guardar(6302D)
-            Dim Aviso = Assert.Single(Textos)
+            Dim Aviso = Assert.Single(Guardar(6302D))
             Assert.StartsWith(Traducs.Traducs.Traduc(7910), Aviso)
             Assert.Contains(Traducs.Traducs.Traduc(9010), Aviso)
         End Using
