@@ -1,6 +1,7 @@
 // Stand-in for the Infragistics WinForms controls: UltraGrid. The rows of its data source (and under
-// each expanded row its child bands' rows) are shown in a DataGridView (virtual mode) whose cells read and write the grid's own cells;
-// clicks, keys, activation, edits and selection raise the grid's events with its rows and cells.
+// each expanded row its child bands' rows) are shown in a DataGridView (virtual mode) whose cells
+// read and write the grid's own cells; clicks, keys, activation, edits and selection raise the
+// grid's events with its rows and cells.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
