@@ -3,10 +3,51 @@ Imports System.Net.Sockets
 Imports System.Text
 Imports System.Windows.Forms
 Imports CapaUtil
+Imports CapaDatosProcesos
+Imports BrabeRo.WebLink_Comandos_InOut
 Imports Xunit
 
-' The programs' starts that start services: the price server's start (its main form) starts its UDP server.
+' The programs' starts that start services: the point of sale's start starts its terminal's socket
+' server; the price server's start (its main form) starts its UDP server.
 Public Class ArranquesTests
+
+    Public Sub New()
+        Dim ds As New DsConexionesRemotas()
+        Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+        Dim conexion As New zClsAplicacion.ConexBdp(fila)
+        conexion.BaseDatosConexion = "TpvNet"
+        GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
+    End Sub
+
+    <Fact>
+    Public Sub ElArranqueDelPuntoDeVentaAbreElServidorDeSocketsDeSuTerminal()
+        Dim Terminal = zClsAplicacion.TerminalPorDefecto
+        Dim Puerto = ServiciosSocketTests.PuertoLibre()
+        Dim Ta As New zTableAdapter()
+        Dim n As Integer
+        For Each Orden In {"DELETE FROM Config_WebService_Comandos WHERE Terminal = {0}", "DELETE FROM Config_WebService_Usuarios WHERE Terminal = {0}",
+                           "DELETE FROM Config_WebService_Servidores WHERE Terminal = {0}", "DELETE FROM Config_WebLink WHERE Terminal = {0}",
+                           "INSERT INTO Config_WebLink (Terminal, Activo, IP_ServidorMensajes) VALUES ({0}, 1, '')",
+                           "INSERT INTO Config_WebService_Servidores (Terminal, LineaServidor, Activo, TipoServicio, ListeningIP, ListeningPort, ConexionSegura, CertificateStore, UsarPassword, ClaveEncriptacion, Audiencia) VALUES ({0}, 1, 1, 3, '127.0.0.1', {1}, 0, 0, 1, '', '')",
+                           "INSERT INTO Config_WebService_Usuarios (Terminal, LineaServidor, LineaUsuario, Login, Password) VALUES ({0}, 1, 1, 'tienda', 'secreta12')"}
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format(Orden, Terminal, Puerto)), Orden)
+        Next
+
+        ' The start (My.MyApplication) stops at its install-path check on this machine's folder; the test
+        ' runs the step behind it, which connects and starts the terminal's services.
+        Traducs.Traducs.Inicializar()
+        zClsAplicacion.Rutas.Inicializar()
+        Assert.Contains("T6300", zClsAplicacion.Rutas.ErroresInicializacion())
+        Dim Arranque = GetType(MenuGeneralForm).Assembly.GetType("My.MyApplication", True)
+        Dim Fallo = Arranque.GetMethod("Conectar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Activator.CreateInstance(Arranque), Nothing)
+        Assert.Equal("", If(CStr(Fallo), ""))
+
+        Using Cliente As New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 90000})
+            Assert.Equal("", Cliente.Open())
+            Dim Respuesta = ServiciosSocketTests.Pedir(Of wsInputGetArticle, wsOutputGetArticle)(Cliente, New GetArticleCommand().sID, New wsInputGetArticle With {.ArtCode = 1})
+            Assert.Equal("DEBE HACER LOGIN PARA EJECUTAR ESTE COMANDO.", Respuesta.ErrorMessage)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub ElServidorDePreciosArrancadoComoProgramaContestaAUnLector()

@@ -18,7 +18,7 @@ Public Class ServiciosSocketTests
         GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
     End Sub
 
-    Private Shared Function PuertoLibre() As Integer
+    Friend Shared Function PuertoLibre() As Integer
         Dim Escucha As New TcpListener(IPAddress.Loopback, 0)
         Escucha.Start()
         Dim Puerto = CType(Escucha.LocalEndpoint, IPEndPoint).Port
@@ -26,7 +26,7 @@ Public Class ServiciosSocketTests
         Return Puerto
     End Function
 
-    Private Shared Function Pedir(Of TIn, TOut)(Cliente As BdpSocketClient, sCommand As String, Datos As TIn) As TOut
+    Friend Shared Function Pedir(Of TIn, TOut)(Cliente As BdpSocketClient, sCommand As String, Datos As TIn) As TOut
         Dim Peticion As New RenverelSocketRequest(Of TIn, TOut)
         Dim Fin As New ManualResetEventSlim
         Dim sError As String = Nothing

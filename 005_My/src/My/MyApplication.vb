@@ -37,8 +37,8 @@ Namespace My
         ''' What the program's classes expect before the first screen, as 058's data layer starts the
         ''' kitchen: the language, the paths, the version, the company's paths,
         ''' the searches' default selector, then the connection to the server, login and database of
-        ''' the TpvNetConnectionString setting (this machine by default), without WCF. A failure is
-        ''' told and the run ends.
+        ''' the TpvNetConnectionString setting (this machine by default), without WCF, and the
+        ''' terminal's services. A failure is told and the run ends.
         ''' </summary>
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Global.Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
             Traducs.Traducs.Inicializar()
@@ -55,7 +55,16 @@ Namespace My
             If CapaUtil.zClsAplicacion.Rutas.ErroresInicializacion() <> "" Then
                 Return CapaUtil.zClsAplicacion.Rutas.ErroresInicializacion()
             End If
+            Return Conectar()
+        End Function
 
+        ''' <summary>
+        ''' The start behind the paths' check: version, company paths, selector and connection, then
+        ''' the terminal's socket and REST services (008 ServiceStarter, from its Config_WebLink and
+        ''' Config_WebService_Servidores rows). Their errors are told and the start goes on, so the
+        ''' terminal's settings screen can mend them.
+        ''' </summary>
+        Private Function Conectar() As String
             CapaUtil.zClsAplicacion.InicializarVariables(Version, SubVersion, Revision, IdDatos, FechaCompilacion)
 
             Dim Falta As String = CapaUtil.zClsAplicacion.Rutas.Inicializar_ConEmpresaYVersion
@@ -74,7 +83,12 @@ Namespace My
             ConexLocal.CopiarParametros(Conex)
             CapaUtil.zClsAplicacion.WCF_Cliente.ForzadoSinWCF = True
 
-            Return CapaUtil.zClsAplicacion.InicializarConexion(ConexLocal, Conex, False, False, False, CapaUtil.zClsAplicacion.TipoDispositivo.Completo, New CapaUtil.GestorReconexionTPV)
+            Dim Fallo As String = CapaUtil.zClsAplicacion.InicializarConexion(ConexLocal, Conex, False, False, False, CapaUtil.zClsAplicacion.TipoDispositivo.Completo, New CapaUtil.GestorReconexionTPV)
+            If String.IsNullOrEmpty(Fallo) Then
+                Dim Servicios As String = New CapaDatosProcesos.ServiceStarter().StartServices().Item1
+                If Servicios <> "" Then CapaUtil.zClsAplicacion.MessageBoxSinSplash(Servicios, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            End If
+            Return Fallo
         End Function
 
     End Class
