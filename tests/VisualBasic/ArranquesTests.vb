@@ -67,12 +67,14 @@ Public Class ArranquesTests
             Assert.True(Ta.EjecutarNonQuery(n, Orden), Orden)
         Next
 
-        ' The program's main form as its start (My.MyApplication) creates it; its load reads the file and starts the server.
+        ' The program's main form as its start (My.MyApplication) creates it; its Load, which showing it raises,
+        ' reads the file and starts the server. The Load is raised without a paint: under Mono the form's first
+        ' paint at 1x1 throws in GDI+, which another program's My.Application handler (047's) would show modally.
         Dim Arranque = GetType(ServidorDePrecios.FormConfiguracion).Assembly.GetType("ServidorDePrecios.My.MyApplication", True)
         Dim App = Activator.CreateInstance(Arranque)
         Arranque.GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(App, Nothing)
         Dim Ventana = CType(Arranque.GetProperty("MainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(App), ServidorDePrecios.FormConfiguracion)
-        Ventana.Show()
+        GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ventana, {EventArgs.Empty})
         Try
             Using Lector As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
                 Lector.Client.ReceiveTimeout = 30000
