@@ -38,6 +38,8 @@ Public Class ArranquesTests
         Traducs.Traducs.Inicializar()
         zClsAplicacion.Rutas.Inicializar()
         Assert.Contains("T6300", zClsAplicacion.Rutas.ErroresInicializacion())
+        ' Its connection check takes its setting's database (TpvNet), or its disconnection dialog waits for an answer.
+        Assert.True(zClsAplicacion.ConexionActiva.ComprobarSiBaseDatosCompatible())
         Dim Arranque = GetType(MenuGeneralForm).Assembly.GetType("My.MyApplication", True)
         Dim Fallo = Arranque.GetMethod("Conectar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Activator.CreateInstance(Arranque), Nothing)
         Assert.Equal("", If(CStr(Fallo), ""))
