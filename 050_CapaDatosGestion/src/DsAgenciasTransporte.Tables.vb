@@ -250,6 +250,8 @@ Partial Public Class DsAgenciasTransporte
             MyBase.Columns.Add(Me.columnResponsable)
             Me.columnObservaciones = New Global.System.Data.DataColumn("Observaciones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnObservaciones)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
         End Sub
 
         Public Function NewAgencias_TransporteRow() As Agencias_TransporteRow
