@@ -459,6 +459,13 @@ Public Class zClsFoco
 
         zControlaValorPorDefecto(C)
 
+        ' VisualizarCambios writes the control's value to the header, as ValidarControlClave does for the key.
+        If VisualizarCambios Then
+            For Each B As Binding In C.DataBindings
+                B.WriteValue()
+            Next
+        End If
+
     End Sub
 
     Public Sub CancelarControl(Optional C As Control = Nothing)

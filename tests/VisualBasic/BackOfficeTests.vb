@@ -239,6 +239,52 @@ Public Class BackOfficeTests
         Assert.Equal("ES7620770024003102575766", Ta.EjecutarEscalarString("SELECT Cta_Cliente FROM Remesas_Lineas_SEPA WHERE Num_Remesa = 9025 AND Linea = 1"))
     End Sub
 
+    <Fact>
+    Public Sub UnaAgenciaDeTransporteSeGrabaConSuCodigoYSeLee()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Agencias_Transporte WHERE Codigo IN (0, 31)"))
+        Dim Mensajes As New List(Of String)
+
+        ' A new carrier opened on its screen under code 31, its name typed in and saved.
+        Using frm As New FormsBackOffice.AgenciasTransporteForm With {.EditarDirectamente = "31"}
+            Ventanas(Sub() frm.Show())
+            Dim Nombre = CType(frm.Controls.Find("Nombre", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Nombre)
+            Nombre.Value = "AGENCIA 31"
+            frm.Enfocar(frm.Controls.Find("Direccion", True).Single())
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("AGENCIA 31", Ta.EjecutarEscalarString("SELECT Nombre FROM Agencias_Transporte WHERE Codigo = 31"))
+        Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Agencias_Transporte WHERE Codigo = 0"))
+    End Sub
+
+    <Fact>
+    Public Sub UnaZonaSeGrabaConLaDescripcionTecleada()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Zonas WHERE Codigo IN (0, 31)"))
+        Dim Mensajes As New List(Of String)
+
+        ' A new zone under code 31, its description typed in and saved at once (the focus still on it).
+        Using frm As New FormsBasicos.FormZonas With {.EditarDirectamente = "31"}
+            Ventanas(Sub() frm.Show())
+            Dim Descripcion = CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Descripcion)
+            Descripcion.Value = "ZONA 31"
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("ZONA 31", Ta.EjecutarEscalarString("SELECT Descripcion FROM Zonas WHERE Codigo = 31"))
+    End Sub
+
     ' The screen's Save button (F5) on its tool bar, once the screen has opened.
     Private Shared Sub Grabar(frm As zFormBase)
         For i = 1 To 10
