@@ -10194,6 +10194,12 @@ CREATE TABLE [dbo].[Config_Vending] (
 )
 GO
 
+-- The vending terminal's background pictures (VendingTerminal.LoadTerminalSetup reads them by terminal).
+CREATE TABLE [dbo].[Config_Vending_FondoPantalla] (
+    [Terminal] decimal(18, 4) NOT NULL
+)
+GO
+
 CREATE TABLE [dbo].[Documentos_Cabecera] (
     [Serie] varchar(255) NOT NULL,
     [Numero] decimal(18, 4) NOT NULL,
@@ -10808,6 +10814,135 @@ FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
 UNION ALL
 SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 3, TS.ImpresoraComprobante, S.Diseno_Comprobantes
 FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
+GO
+
+-- 024 TPVVending: what its profile loader (VendingProfileLoader) reads. The articles of the POS side
+-- (Tpv_Articulos) with their vending picture and colours (Articulos_Idiomas_Cabecera); a profile's articles
+-- (Tpv_ArticulosPerfil) and departments (Departamentos_Perfiles over Departamentos), its sub-departments,
+-- its articles with portions (no column null) and the menu groups of its menu articles (DefinicionMenu).
+CREATE VIEW [dbo].[VistaVendingArticulos] AS
+SELECT T.Codigo AS Cod_Articulo, T.Descripcion, T.Cod_Depto_Venta, T.Entrada, T.PVP1, T.PVP2, T.PVP3, T.PVP4, T.PVP5,
+    I.Desc_Grafico_Lin1_Vending, I.Desc_Grafico_Lin2_Vending, I.Desc_Grafico_Lin3_Vending, I.Ruta_Grafico_Vending,
+    I.Color_Fondo_Vending, I.Color_Letra1_Vending, I.Color_Precio_Vending, I.Color_Borde_Vending
+FROM Tpv_Articulos T LEFT OUTER JOIN Articulos_Idiomas_Cabecera I ON I.Articulo = T.Codigo
+GO
+
+CREATE VIEW [dbo].[VistaVendingArticulosPerfil] AS
+SELECT P.Perfil, P.Posicion_Pantalla, P.Cod_Articulo, P.Descripcion, P.Cod_Depto_Venta, P.Entrada, P.PVP1, P.PVP2, P.PVP3, P.PVP4, P.PVP5,
+    I.Desc_Grafico_Lin1_Vending, I.Desc_Grafico_Lin2_Vending, I.Desc_Grafico_Lin3_Vending, I.Ruta_Grafico_Vending,
+    I.Color_Fondo_Vending, I.Color_Letra1_Vending, I.Color_Precio_Vending, I.Color_Borde_Vending
+FROM Tpv_ArticulosPerfil P LEFT OUTER JOIN Articulos_Idiomas_Cabecera I ON I.Articulo = P.Cod_Articulo
+GO
+
+CREATE VIEW [dbo].[VistaVendingDepartamentosPerfil] AS
+SELECT P.Perfil, P.Posicion, P.Cod_Departamento, P.Descripcion, P.Nivel_Impresion, P.Tipo_Agrupacion_General, P.Con_Subdepartamentos,
+    D.Desc_Grafico_Lin1_Vending, D.Desc_Grafico_Lin2_Vending, D.Desc_Grafico_Lin3_Vending, D.Ruta_Grafico_Vending,
+    D.Color_Fondo_Vending, D.Color_Letra1_Vending, D.Tamanyo_PLUS_Vending, D.Color_Fondo_Vending_Packs,
+    D.Color_Letra1_Vending_Packs, D.Color_Borde_Vending, D.Color_Borde_Vending_Packs
+FROM Departamentos_Perfiles P INNER JOIN Departamentos D ON D.Codigo = P.Cod_Departamento
+GO
+
+CREATE VIEW [dbo].[VistaVendingDepartamentosAsociadosPerfil] AS
+SELECT Perfil, Departamento AS Cod_Departamento, SubDepartamento
+FROM DepartamentosAsociados_Perfiles
+GO
+
+CREATE VIEW [dbo].[VistaVendingProporciones] AS
+SELECT P.Perfil, P.Cod_Articulo,
+    ISNULL(P.[Descripcion], '') AS [Descripcion],
+    ISNULL(P.[PVP1], 0) AS [PVP1],
+    ISNULL(P.[PVP2], 0) AS [PVP2],
+    ISNULL(P.[PVP3], 0) AS [PVP3],
+    ISNULL(P.[PVP4], 0) AS [PVP4],
+    ISNULL(P.[PVP5], 0) AS [PVP5],
+    ISNULL(P.[Descripcion_Proporcion_1], '') AS [Descripcion_Proporcion_1],
+    ISNULL(P.[Activar_Proporcion_2], 0) AS [Activar_Proporcion_2],
+    ISNULL(P.[Activar_Proporcion_3], 0) AS [Activar_Proporcion_3],
+    ISNULL(P.[Activar_Proporcion_4], 0) AS [Activar_Proporcion_4],
+    ISNULL(P.[Activar_Proporcion_5], 0) AS [Activar_Proporcion_5],
+    ISNULL(P.[Activar_Proporcion_6], 0) AS [Activar_Proporcion_6],
+    ISNULL(P.[Activar_Proporcion_7], 0) AS [Activar_Proporcion_7],
+    ISNULL(P.[Activar_Proporcion_8], 0) AS [Activar_Proporcion_8],
+    ISNULL(P.[Activar_Proporcion_9], 0) AS [Activar_Proporcion_9],
+    ISNULL(P.[Descripcion_Proporcion_2], '') AS [Descripcion_Proporcion_2],
+    ISNULL(P.[Descripcion_Proporcion_3], '') AS [Descripcion_Proporcion_3],
+    ISNULL(P.[Descripcion_Proporcion_4], '') AS [Descripcion_Proporcion_4],
+    ISNULL(P.[Descripcion_Proporcion_5], '') AS [Descripcion_Proporcion_5],
+    ISNULL(P.[Descripcion_Proporcion_6], '') AS [Descripcion_Proporcion_6],
+    ISNULL(P.[Descripcion_Proporcion_7], '') AS [Descripcion_Proporcion_7],
+    ISNULL(P.[Descripcion_Proporcion_8], '') AS [Descripcion_Proporcion_8],
+    ISNULL(P.[Descripcion_Proporcion_9], '') AS [Descripcion_Proporcion_9],
+    ISNULL(P.[PVP1_Proporcion_2], 0) AS [PVP1_Proporcion_2],
+    ISNULL(P.[PVP1_Proporcion_3], 0) AS [PVP1_Proporcion_3],
+    ISNULL(P.[PVP1_Proporcion_4], 0) AS [PVP1_Proporcion_4],
+    ISNULL(P.[PVP1_Proporcion_5], 0) AS [PVP1_Proporcion_5],
+    ISNULL(P.[PVP1_Proporcion_6], 0) AS [PVP1_Proporcion_6],
+    ISNULL(P.[PVP1_Proporcion_7], 0) AS [PVP1_Proporcion_7],
+    ISNULL(P.[PVP1_Proporcion_8], 0) AS [PVP1_Proporcion_8],
+    ISNULL(P.[PVP1_Proporcion_9], 0) AS [PVP1_Proporcion_9],
+    ISNULL(P.[PVP2_Proporcion_2], 0) AS [PVP2_Proporcion_2],
+    ISNULL(P.[PVP2_Proporcion_3], 0) AS [PVP2_Proporcion_3],
+    ISNULL(P.[PVP2_Proporcion_4], 0) AS [PVP2_Proporcion_4],
+    ISNULL(P.[PVP2_Proporcion_5], 0) AS [PVP2_Proporcion_5],
+    ISNULL(P.[PVP2_Proporcion_6], 0) AS [PVP2_Proporcion_6],
+    ISNULL(P.[PVP2_Proporcion_7], 0) AS [PVP2_Proporcion_7],
+    ISNULL(P.[PVP2_Proporcion_8], 0) AS [PVP2_Proporcion_8],
+    ISNULL(P.[PVP2_Proporcion_9], 0) AS [PVP2_Proporcion_9],
+    ISNULL(P.[PVP3_Proporcion_2], 0) AS [PVP3_Proporcion_2],
+    ISNULL(P.[PVP3_Proporcion_3], 0) AS [PVP3_Proporcion_3],
+    ISNULL(P.[PVP3_Proporcion_4], 0) AS [PVP3_Proporcion_4],
+    ISNULL(P.[PVP3_Proporcion_5], 0) AS [PVP3_Proporcion_5],
+    ISNULL(P.[PVP3_Proporcion_6], 0) AS [PVP3_Proporcion_6],
+    ISNULL(P.[PVP3_Proporcion_7], 0) AS [PVP3_Proporcion_7],
+    ISNULL(P.[PVP3_Proporcion_8], 0) AS [PVP3_Proporcion_8],
+    ISNULL(P.[PVP3_Proporcion_9], 0) AS [PVP3_Proporcion_9],
+    ISNULL(P.[PVP4_Proporcion_2], 0) AS [PVP4_Proporcion_2],
+    ISNULL(P.[PVP4_Proporcion_3], 0) AS [PVP4_Proporcion_3],
+    ISNULL(P.[PVP4_Proporcion_4], 0) AS [PVP4_Proporcion_4],
+    ISNULL(P.[PVP4_Proporcion_5], 0) AS [PVP4_Proporcion_5],
+    ISNULL(P.[PVP4_Proporcion_6], 0) AS [PVP4_Proporcion_6],
+    ISNULL(P.[PVP4_Proporcion_7], 0) AS [PVP4_Proporcion_7],
+    ISNULL(P.[PVP4_Proporcion_8], 0) AS [PVP4_Proporcion_8],
+    ISNULL(P.[PVP4_Proporcion_9], 0) AS [PVP4_Proporcion_9],
+    ISNULL(P.[PVP5_Proporcion_2], 0) AS [PVP5_Proporcion_2],
+    ISNULL(P.[PVP5_Proporcion_3], 0) AS [PVP5_Proporcion_3],
+    ISNULL(P.[PVP5_Proporcion_4], 0) AS [PVP5_Proporcion_4],
+    ISNULL(P.[PVP5_Proporcion_5], 0) AS [PVP5_Proporcion_5],
+    ISNULL(P.[PVP5_Proporcion_6], 0) AS [PVP5_Proporcion_6],
+    ISNULL(P.[PVP5_Proporcion_7], 0) AS [PVP5_Proporcion_7],
+    ISNULL(P.[PVP5_Proporcion_8], 0) AS [PVP5_Proporcion_8],
+    ISNULL(P.[PVP5_Proporcion_9], 0) AS [PVP5_Proporcion_9]
+FROM Tpv_ArticulosPerfil P
+WHERE P.[Activar_Proporcion_2] = 1 OR P.[Activar_Proporcion_3] = 1 OR P.[Activar_Proporcion_4] = 1 OR P.[Activar_Proporcion_5] = 1 OR P.[Activar_Proporcion_6] = 1 OR P.[Activar_Proporcion_7] = 1 OR P.[Activar_Proporcion_8] = 1 OR P.[Activar_Proporcion_9] = 1
+GO
+
+CREATE VIEW [dbo].[VistaJalsavelndaGruposDeMenuPerfil] AS
+SELECT P.Perfil, P.CodigoAsocMenu, '1' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato1 AS NivelPlato, G.Grafico, M.CodGrupo1 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo1
+UNION ALL
+SELECT P.Perfil, P.CodigoAsocMenu, '2' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato2 AS NivelPlato, G.Grafico, M.CodGrupo2 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo2
+UNION ALL
+SELECT P.Perfil, P.CodigoAsocMenu, '3' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato3 AS NivelPlato, G.Grafico, M.CodGrupo3 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo3
+UNION ALL
+SELECT P.Perfil, P.CodigoAsocMenu, '4' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato4 AS NivelPlato, G.Grafico, M.CodGrupo4 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo4
+UNION ALL
+SELECT P.Perfil, P.CodigoAsocMenu, '5' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato5 AS NivelPlato, G.Grafico, M.CodGrupo5 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo5
+UNION ALL
+SELECT P.Perfil, P.CodigoAsocMenu, '6' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato6 AS NivelPlato, G.Grafico, M.CodGrupo6 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo6
+UNION ALL
+SELECT P.Perfil, P.CodigoAsocMenu, '7' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato7 AS NivelPlato, G.Grafico, M.CodGrupo7 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo7
+UNION ALL
+SELECT P.Perfil, P.CodigoAsocMenu, '8' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato8 AS NivelPlato, G.Grafico, M.CodGrupo8 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo8
+UNION ALL
+SELECT P.Perfil, P.CodigoAsocMenu, '9' AS IndiceGrupo, G.Descripcion AS DescripcionDelGrupo, M.NivelPlato9 AS NivelPlato, G.Grafico, M.CodGrupo9 AS CodGrupo
+FROM Tpv_ArticulosPerfil P INNER JOIN DefinicionMenu M ON M.Codigo = P.CodigoAsocMenu INNER JOIN GruposMenu G ON G.Codigo = M.CodGrupo9
 GO
 
 -- Size and colour stock per warehouse with the article's limits, family, department and barcode,

@@ -436,6 +436,8 @@ Partial Public Class DsArticulosTPVVending
             MyBase.Columns.Add(Me.columnColor_Borde_Vending)
             Me.columnColor_Borde_Vending_Packs = New Global.System.Data.DataColumn("Color_Borde_Vending_Packs", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnColor_Borde_Vending_Packs)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCod_Departamento}, true))
+            Me.columnCod_Departamento.AllowDBNull = false
         End Sub
 
         Public Function NewVistaVendingDepartamentosPerfilRow() As VistaVendingDepartamentosPerfilRow
@@ -1253,6 +1255,8 @@ Partial Public Class DsArticulosTPVVending
             MyBase.Columns.Add(Me.columnColor_Precio_Vending)
             Me.columnColor_Borde_Vending = New Global.System.Data.DataColumn("Color_Borde_Vending", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnColor_Borde_Vending)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCod_Articulo}, true))
+            Me.columnCod_Articulo.AllowDBNull = false
         End Sub
 
         Public Function NewVistaVendingArticulosPerfilRow() As VistaVendingArticulosPerfilRow

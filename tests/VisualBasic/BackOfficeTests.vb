@@ -20,16 +20,17 @@ Public Class BackOfficeTests
     End Sub
 
     ''' <summary>
-    ''' A row of the table with the code, unless one stands: its other values (those the database holds) at their type's empty value.
+    ''' A row of the table with the code (in its key column Clave), unless one stands: its other values (those the database holds) at their type's empty value.
     ''' </summary>
-    Friend Shared Sub Registro(Tabla As DataTable, Codigo As Integer)
+    Friend Shared Sub Registro(Tabla As DataTable, Codigo As Object, Optional Clave As String = "Codigo")
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
-        If Ta.EjecutarEscalarInt($"SELECT COUNT(*) FROM {Tabla.TableName} WHERE Codigo = {Codigo}") > 0 Then Exit Sub
+        Dim Valor As String = If(TypeOf Codigo Is String, $"'{Codigo}'", CStr(Codigo))
+        If Ta.EjecutarEscalarInt($"SELECT COUNT(*) FROM {Tabla.TableName} WHERE {Clave} = {Valor}") > 0 Then Exit Sub
         Dim Bd As New DataTable
         Ta.FillRaw(Bd, $"SELECT * FROM {Tabla.TableName} WHERE 1 = 0", True, True)
         Dim Columnas = Tabla.Columns.Cast(Of DataColumn)().Where(Function(c) Bd.Columns.Contains(c.ColumnName)).ToList()
-        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = "Codigo", CStr(Codigo), If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'", "0"))))
+        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = Clave, Valor, If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'", "0"))))
         Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO {Tabla.TableName} ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Valores)})"), Ta.ErrorDescripcion)
     End Sub
 

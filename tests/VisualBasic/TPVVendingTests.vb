@@ -1,4 +1,5 @@
 Imports CapaDatos
+Imports System.Windows.Forms
 Imports TPVVending
 Imports Xunit
 
@@ -78,6 +79,67 @@ Public Class TPVVendingTests
             Assert.Equal(z.ActionStatus.Cancel, Pagos.Establecer_FormasPago2("T24-2", Pedido.Cabecera.Total_Con_Propina).Status)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub LaPantallaDePedidoListaLosArticulosDelPerfilYTotalizaUnPedidoDeAmbos()
+        Dim Ta As New CapaUtil.zTableAdapter
+        Dim n As Integer
+        ' Terminal 25: its vending set-up on profile 25 at price 1, its sales series with a ticket and a
+        ' receipt printer, and two articles of department 25 placed on the profile.
+        For Each Orden In {"DELETE FROM Config_Vending WHERE Terminal = 25", "DELETE FROM TerminalesSeries WHERE Terminal = 25",
+                         "DELETE FROM Tpv_Articulos WHERE Cod_Depto_Venta = 25", "DELETE FROM Tpv_ArticulosPerfil WHERE Perfil = 25"}
+            Assert.True(Ta.EjecutarNonQuery(n, Orden), Ta.ErrorDescripcion)
+        Next
+        BackOfficeTests.Registro(New DsTerminales.TerminalesDataTable, 25)
+        BackOfficeTests.Registro(New DsConfig_Vending.Config_VendingDataTable, 25, "Terminal")
+        BackOfficeTests.Registro(New DsSeriesTpv.SeriesTpvDataTable, "V25", "Serie")
+        BackOfficeTests.Registro(New DsImpresoras.ImpresorasDataTable, 25)
+        BackOfficeTests.Registro(New DsDepartamentos.DepartamentosDataTable, 25)
+        For Each Orden In {"UPDATE Config_Vending SET Num_Perfil = 25, Tipo_Precio = 1 WHERE Terminal = 25",
+                         "UPDATE Departamentos SET Descripcion = 'BEBIDAS' WHERE Codigo = 25",
+                         "INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora, ImpresoraComprobante, ImpresoraOpcional) VALUES (25, 0, 'V25', 25, 25, 0)",
+                         "INSERT INTO Tpv_Articulos (Codigo, Descripcion, Cod_Depto_Venta, PVP1) VALUES (2501, 'AGUA', 25, 1.5)",
+                         "INSERT INTO Tpv_Articulos (Codigo, Descripcion, Cod_Depto_Venta, PVP1) VALUES (2502, 'CAFE', 25, 1.2)",
+                         "INSERT INTO Tpv_ArticulosPerfil (Perfil, Cod_Articulo, Posicion_Pantalla, Descripcion, Cod_Depto_Venta, PVP1) VALUES (25, 2501, 1, 'AGUA', 25, 1.5)",
+                         "INSERT INTO Tpv_ArticulosPerfil (Perfil, Cod_Articulo, Posicion_Pantalla, Descripcion, Cod_Depto_Venta, PVP1) VALUES (25, 2502, 2, 'CAFE', 25, 1.2)"}
+            Assert.True(Ta.EjecutarNonQuery(n, Orden), Ta.ErrorDescripcion)
+        Next
+        Dim Terminal As New VendingTerminal(25)
+        Assert.Equal("", Terminal.LoadTerminalSetup())
+        GetType(RuntimeState).GetField("terminal", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, Terminal)
+
+        ' The waiting screen's button opens the order screen: its department lists both articles, and
+        ' touching each puts it on the order, totalled (answered from a timer while the screen is open).
+        Dim Clic = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim Articulos As New List(Of String), Total As Decimal = -1
+        Using Espera As New MediaPlayerForm, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   Dim Pedido = Application.OpenForms.OfType(Of VendingOrderForm)().FirstOrDefault()
+                                   If Pedido Is Nothing OrElse Not Pedido.Visible Then Return
+                                   t.Stop()
+                                   Dim Botones = Function(Nombre As String) Descendientes(Pedido.Controls.Find(Nombre, True).Single()).Where(Function(c) c.Visible)
+                                   Clic.Invoke(Botones("ContenedorDepartamentosVending1").OfType(Of CapaUtil.DepartamentoVendingVer34)().Single(Function(d) d.Descripcion = "BEBIDAS"), {EventArgs.Empty})
+                                   Dim Plus = Botones("ContenedorPlusVending1").OfType(Of CapaUtil.PLUVendingVer34)().ToList()
+                                   Articulos.AddRange(Plus.Select(Function(p) p.Descripcion))
+                                   For Each Plu In Plus
+                                       Clic.Invoke(Plu, {EventArgs.Empty})
+                                   Next
+                                   ' The order the screen shows (under Mono its total label shows a changed total only once re-read: README).
+                                   Dim Comanda = CType(Pedido.GetType().GetProperty("OrdersDataSet", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Pedido), DsComandas)
+                                   Total = Comanda.Comandas_Cabecera(0).Total_Con_Propina
+                                   Pedido.Close()
+                               End Sub
+            Espera.Show()
+            t.Start()
+            Clic.Invoke(Espera.Controls.Find("TextImageButton", True).Single(), {EventArgs.Empty})
+        End Using
+        Assert.Equal({"AGUA", "CAFE"}, Articulos)
+        Assert.Equal(2.7D, Total)
+    End Sub
+
+    Private Shared Function Descendientes(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(h) {h}.Concat(Descendientes(h)))
+    End Function
 
     Private Shared Function PuertoLibre() As Integer
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
