@@ -215,8 +215,9 @@ Partial Public Class zClsAplicacion
 
             If EsLocal Then
                 Dim i As Integer
-                ' The process is looked up by name without the .exe extension.
-                If Process.GetProcessesByName("SvrWCF").Length < 1 Then
+                ' The process is looked up by name without the .exe extension; a server already answering on
+                ' its port is not started again (under Mono a .NET program's process bears mono's name).
+                If Process.GetProcessesByName("SvrWCF").Length < 1 AndAlso Not PuertoAbierto(C.WCF_IPconexion, C.WCF_PuertoConexion) Then
                     Dim Proceso As New Process
                     Proceso.StartInfo.UseShellExecute = False
                     Proceso.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
