@@ -20,16 +20,17 @@ Public Class BackOfficeTests
     End Sub
 
     ''' <summary>
-    ''' A row of the table with the code, unless one stands: its other values (those the database holds) at their type's empty value.
+    ''' A row of the table with the code (in its key column Clave), unless one stands: its other values (those the database holds) at their type's empty value.
     ''' </summary>
-    Friend Shared Sub Registro(Tabla As DataTable, Codigo As Integer)
+    Friend Shared Sub Registro(Tabla As DataTable, Codigo As Object, Optional Clave As String = "Codigo")
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
-        If Ta.EjecutarEscalarInt($"SELECT COUNT(*) FROM {Tabla.TableName} WHERE Codigo = {Codigo}") > 0 Then Exit Sub
+        Dim Valor As String = If(TypeOf Codigo Is String, $"'{Codigo}'", CStr(Codigo))
+        If Ta.EjecutarEscalarInt($"SELECT COUNT(*) FROM {Tabla.TableName} WHERE {Clave} = {Valor}") > 0 Then Exit Sub
         Dim Bd As New DataTable
         Ta.FillRaw(Bd, $"SELECT * FROM {Tabla.TableName} WHERE 1 = 0", True, True)
         Dim Columnas = Tabla.Columns.Cast(Of DataColumn)().Where(Function(c) Bd.Columns.Contains(c.ColumnName)).ToList()
-        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = "Codigo", CStr(Codigo), If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'", "0"))))
+        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = Clave, Valor, If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'", "0"))))
         Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO {Tabla.TableName} ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Valores)})"), Ta.ErrorDescripcion)
     End Sub
 
@@ -237,6 +238,52 @@ Public Class BackOfficeTests
         End Using
         Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
         Assert.Equal("ES7620770024003102575766", Ta.EjecutarEscalarString("SELECT Cta_Cliente FROM Remesas_Lineas_SEPA WHERE Num_Remesa = 9025 AND Linea = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub UnaAgenciaDeTransporteSeGrabaConSuCodigoYSeLee()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Agencias_Transporte WHERE Codigo IN (0, 31)"))
+        Dim Mensajes As New List(Of String)
+
+        ' A new carrier opened on its screen under code 31, its name typed in and saved.
+        Using frm As New FormsBackOffice.AgenciasTransporteForm With {.EditarDirectamente = "31"}
+            Ventanas(Sub() frm.Show())
+            Dim Nombre = CType(frm.Controls.Find("Nombre", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Nombre)
+            Nombre.Value = "AGENCIA 31"
+            frm.Enfocar(frm.Controls.Find("Direccion", True).Single())
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("AGENCIA 31", Ta.EjecutarEscalarString("SELECT Nombre FROM Agencias_Transporte WHERE Codigo = 31"))
+        Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Agencias_Transporte WHERE Codigo = 0"))
+    End Sub
+
+    <Fact>
+    Public Sub UnaZonaSeGrabaConLaDescripcionTecleada()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Zonas WHERE Codigo IN (0, 31)"))
+        Dim Mensajes As New List(Of String)
+
+        ' A new zone under code 31, its description typed in and saved at once (the focus still on it).
+        Using frm As New FormsBasicos.FormZonas With {.EditarDirectamente = "31"}
+            Ventanas(Sub() frm.Show())
+            Dim Descripcion = CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Descripcion)
+            Descripcion.Value = "ZONA 31"
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("ZONA 31", Ta.EjecutarEscalarString("SELECT Descripcion FROM Zonas WHERE Codigo = 31"))
     End Sub
 
     ' The screen's Save button (F5) on its tool bar, once the screen has opened.
