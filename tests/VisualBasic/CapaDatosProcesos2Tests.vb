@@ -256,7 +256,7 @@ Public Class CapaDatosProcesos2Tests
     ''' <summary>The tax rate (10%) and the department an articles file names.</summary>
     Private Shared Sub IvaYDepartamento(Ta As zTableAdapter)
         Ejecutar(Ta, "DELETE FROM Iva WHERE Codigo = 2", "INSERT INTO Iva (Codigo, Iva, Recargo) VALUES (2, 10, 0)",
-                 "DELETE FROM Departamentos WHERE Codigo = 1", "INSERT INTO Departamentos (Codigo, Descripcion) VALUES (1, 'BEBIDAS')")
+                 "DELETE FROM Departamentos WHERE Codigo = 1", "INSERT INTO Departamentos (Codigo, Descripcion, Con_SubDepartamentos) VALUES (1, 'BEBIDAS', 0)")
     End Sub
 
     ''' <summary>An article already in the catalogue, with its base unit (coefficient 1).</summary>
