@@ -140,4 +140,98 @@ Partial Public Class NetworkStateForm
     ''' itself mean that no line is selected.
     ''' </summary>
     Private _selectedLineIndex As Integer
+
+    ''' <summary>
+    ''' The sale's layout: on the left the PLUs over the TPV key bar, on the right the document's total
+    ''' (handed over and change), the calculator and the ticket's lines.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me._leftPanel = New System.Windows.Forms.Panel()
+        Me._pluContainer = New CapaUtil.zContenedorPLUs()
+        Me._tpvButtonBar = New CapaUtil.zBotoneraTPV()
+        Me._rightPanel = New System.Windows.Forms.Panel()
+        Me._linePanel = New System.Windows.Forms.Panel()
+        Me._lineLabel = New System.Windows.Forms.Label()
+        Me._calculator = New CapaUtil.zCalculadora()
+        Me._documentTotal = New CapaUtil.zTotalDocumentoTpv()
+        Me._leftPanel.SuspendLayout()
+        Me._rightPanel.SuspendLayout()
+        Me._linePanel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        '_pluContainer
+        '
+        Me._pluContainer.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._pluContainer.Name = "_pluContainer"
+        '
+        '_tpvButtonBar
+        '
+        Me._tpvButtonBar.Columnas = 6
+        Me._tpvButtonBar.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me._tpvButtonBar.Height = 200
+        Me._tpvButtonBar.Name = "_tpvButtonBar"
+        '
+        '_leftPanel
+        '
+        Me._leftPanel.Controls.Add(Me._pluContainer)
+        Me._leftPanel.Controls.Add(Me._tpvButtonBar)
+        Me._leftPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._leftPanel.Name = "_leftPanel"
+        '
+        '_lineLabel
+        '
+        Me._lineLabel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._lineLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!)
+        Me._lineLabel.Name = "_lineLabel"
+        '
+        '_linePanel
+        '
+        Me._linePanel.BackColor = System.Drawing.Color.White
+        Me._linePanel.Controls.Add(Me._lineLabel)
+        Me._linePanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._linePanel.Name = "_linePanel"
+        '
+        '_calculator
+        '
+        Me._calculator.Dock = System.Windows.Forms.DockStyle.Top
+        Me._calculator.Height = 320
+        Me._calculator.Name = "_calculator"
+        '
+        '_documentTotal
+        '
+        Me._documentTotal.Dock = System.Windows.Forms.DockStyle.Top
+        Me._documentTotal.Height = 110
+        Me._documentTotal.Name = "_documentTotal"
+        '
+        '_rightPanel
+        '
+        Me._rightPanel.Controls.Add(Me._linePanel)
+        Me._rightPanel.Controls.Add(Me._calculator)
+        Me._rightPanel.Controls.Add(Me._documentTotal)
+        Me._rightPanel.Dock = System.Windows.Forms.DockStyle.Right
+        Me._rightPanel.Name = "_rightPanel"
+        Me._rightPanel.Width = 340
+        '
+        'NetworkStateForm
+        '
+        Me.ClientSize = New System.Drawing.Size(1024, 768)
+        Me.Controls.Add(Me._leftPanel)
+        Me.Controls.Add(Me._rightPanel)
+        Me.Name = "NetworkStateForm"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "TPV"
+        Me._leftPanel.ResumeLayout(False)
+        Me._rightPanel.ResumeLayout(False)
+        Me._linePanel.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso _components IsNot Nothing Then _components.Dispose()
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
 End Class

@@ -505,10 +505,7 @@ Partial Public Class OrderEntry
                                     CashierNotices.RegistrarPagos(CType(creditNote.Lin(8), CapaDatos.DsDocumentos.Documentos_PagosDataTable), _configuration, False)
                                 End If
                                 RefreshScreen()
-                                Dim totalsHandler As DocumentTotalsHandler = _saleCompleted
-                                If totalsHandler IsNot Nothing Then
-                                    totalsHandler.Invoke(CType(CInt(creditNote.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento), creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Importe_Entregado, creditNote.Cabecera.Cambio, creditNote.Cabecera.Numero_Articulos)
-                                End If
+                                RaiseEvent KitchenTicketCanceled(CType(CInt(creditNote.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento), creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Importe_Entregado, creditNote.Cabecera.Cambio, creditNote.Cabecera.Numero_Articulos)
                                 ' This is reached only on the success path. Every earlier Return
                                 ' leaves the scale lock and nwb untouched.
                                 ScaleLock.BalanzaPC_Desbloquear(False)

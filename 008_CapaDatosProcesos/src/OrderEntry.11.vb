@@ -601,10 +601,10 @@ Partial Public Class OrderEntry
                     Exit Sub
                 End If
 
-                ' A single-line move calls _completedHandler. Otherwise _linesHandler receives the
+                ' A single-line move raises QuantityChanged. Otherwise _linesHandler receives the
                 ' rejected lines, which may be Nothing.
                 If bdUnaSolaLinea Then
-                    If _completedHandler IsNot Nothing Then _completedHandler.Invoke()
+                    RaiseEvent QuantityChanged()
                 Else
                     If _linesHandler IsNot Nothing Then _linesHandler.Invoke(DgVentasNoAdmitidas)
                 End If

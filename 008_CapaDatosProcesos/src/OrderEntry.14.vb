@@ -534,6 +534,7 @@ Partial Public Class OrderEntry
             .PendingCharge = PagoPendiente
             .Notes = If(Empleado Is Nothing, "", Empleado.Codigo.ToString())
         End With
+        RaiseEvent PendingItem(Peticion._dialogs)
         Return Peticion
     End Function
 
@@ -559,6 +560,7 @@ Partial Public Class OrderEntry
             ._terminal = CashDrawer
             .Notes = If(Empleado Is Nothing, "", Empleado.Codigo.ToString())
         End With
+        RaiseEvent PendingItem(Peticion._dialogs)
         Return Peticion
     End Function
 
@@ -719,7 +721,7 @@ Partial Public Class OrderEntry
     ''' Shows the order again after closing: the handlers that redraw the screen are told.
     ''' </summary>
     Private Sub RefrescarPantalla(ByVal Pedido As Order2, ByVal Texto As String, ByVal Lineas As Boolean, ByVal Totales As Boolean)
-        _completedHandler?.Invoke()
+        RaiseEvent QuantityChanged()
     End Sub
 
 #End Region
@@ -1158,7 +1160,7 @@ Partial Public Class OrderEntry
     ''' The screen shows the order again.
     ''' </summary>
     Private Sub RefreshScreen()
-        _completedHandler?.Invoke()
+        RaiseEvent QuantityChanged()
     End Sub
 
     ''' <summary>

@@ -1547,10 +1547,7 @@ Partial Public Class OrderEntry
                     End If
                     pBultos = pDocVenta.Item1.Cabecera.Total_Bultos
                 End If
-                Dim pAvisoTotales As DocumentTotalsHandler = _saleCompleted
-                If pAvisoTotales IsNot Nothing Then
-                    pAvisoTotales.Invoke(eTipoDocumento, pTotalVenta, pEntregado, pCambio, pBultos)
-                End If
+                RaiseEvent KitchenTicketCanceled(eTipoDocumento, pTotalVenta, pEntregado, pCambio, pBultos)
             End If
 
             If pMensajesAuxiliaresCruzado.IsInvoiced Then

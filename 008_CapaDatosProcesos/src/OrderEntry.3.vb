@@ -6,7 +6,6 @@ Imports Traducs.Traducs
 
 Partial Public Class OrderEntry
 
-    Private _saleCompleted As DocumentTotalsHandler
     Private _saleLineAdded As DocumentNumberedHandler
 
 #Region " PAGO "
@@ -416,10 +415,7 @@ Partial Public Class OrderEntry
 
         RefreshScreen()
 
-        Dim ventaTerminada As DocumentTotalsHandler = _saleCompleted
-        If ventaTerminada IsNot Nothing Then
-            ventaTerminada.Invoke(CType(abono.Cabecera.Tipo, TiposDocumento), abono.Cabecera.Total_Con_Propina, abono.Cabecera.Importe_Entregado, abono.Cabecera.Cambio, abono.Cabecera.Numero_Articulos)
-        End If
+        RaiseEvent KitchenTicketCanceled(CType(abono.Cabecera.Tipo, TiposDocumento), abono.Cabecera.Total_Con_Propina, abono.Cabecera.Importe_Entregado, abono.Cabecera.Cambio, abono.Cabecera.Numero_Articulos)
 
         ScaleLock.BalanzaPC_Desbloquear(False)
 

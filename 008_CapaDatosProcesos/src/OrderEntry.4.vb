@@ -246,6 +246,15 @@ Partial Public Class OrderEntry
     End Property
 
     ''' <summary>
+    ''' Why the session could not be built (the constructor's error), "" when it was.
+    ''' </summary>
+    Public ReadOnly Property ErrorAlCrear As String
+        Get
+            Return If(HasError, ErrorMessage, "")
+        End Get
+    End Property
+
+    ''' <summary>
     ''' The configuration of the session open in this process (Nothing before one starts).
     ''' </summary>
     Friend Shared ReadOnly Property ConfiguracionActiva As PosTerminalConfig

@@ -12,7 +12,6 @@ Partial Public Class OrderEntry
 	Implements IEmisorMensajes
 	Implements IProveedorDisenyosImpresion
 
-	Private _lineAddedHandler As ItemAddedHandler2
 	Private _confirmationRepeat As ConfirmationRepeatHandler
 
 	Private Sub AddArticleLine(ByVal articleCode As Decimal, ByVal units As Decimal, ByVal groupLine As Boolean, ByVal price As Decimal, ByVal manualPrice As Boolean, ByVal sizeColorPriceRow As CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow, Optional ByVal keepSeparate As Boolean = False)
@@ -564,13 +563,7 @@ Partial Public Class OrderEntry
 														Me.nwr(newLine, articleRow, profileRow, calculator, lineContext, splitSourceTotals, mergeSourceTotals)
 
 
-														' The handler is copied to a local first, so
-														' clearing the field between the test and the call
-														' cannot cause a null call.
-														Dim lineHandler As ItemAddedHandler2 = Me._lineAddedHandler
-														If lineHandler IsNot Nothing Then
-															lineHandler.Invoke(newLine)
-														End If
+														RaiseEvent ItemAdded(newLine)
 													End If
 												End If
 											End If

@@ -9,7 +9,6 @@ Partial Public Class OrderEntry
 
 #Region "Declaraciones"
     Private _cancelHandler As CancelHandler
-    Private _completedHandler As CompletedHandler2
     Private _linesHandler As DrawerOpenedHandler
     ''' <summary>
     ''' Called with the offer's department code, its description and the offer units still unsold.
@@ -583,7 +582,7 @@ Partial Public Class OrderEntry
                         End If
                     End If
                     If UnaLinea Then
-                        _completedHandler?.Invoke()
+                        RaiseEvent QuantityChanged()
                     Else
                         ' NoAnulables is Nothing here when every selected line was cancelled.
                         _linesHandler?.Invoke(NoAnulables)
