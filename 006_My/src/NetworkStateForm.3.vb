@@ -27,11 +27,15 @@ Partial Public Class NetworkStateForm
     End Sub
 
     ''' <summary>
-    ''' A terminal the engine could not start on: its message, and the screen closes.
+    ''' A terminal the engine could not start on: its message, and the screen closes (once its
+    ''' window runs, as a dialog closed while it is being shown is lost under Mono).
     ''' </summary>
     Protected Overrides Sub OnShown(ByVal e As EventArgs)
         MyBase.OnShown(e)
-        If EventSource.ErrorAlCrear = "" Then Return
+        If EventSource IsNot Nothing AndAlso EventSource.ErrorAlCrear <> "" Then BeginInvoke(New MethodInvoker(AddressOf NoArranca))
+    End Sub
+
+    Private Sub NoArranca()
         EventSource.MessageBoxError(EventSource.ErrorAlCrear)
         Close()
     End Sub

@@ -125,7 +125,7 @@ Partial Public Class DsBotonera
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddBotoneraRow(ByVal Pagina As Integer, ByVal Fila As Integer, ByVal Columna As Integer, ByVal TamanyoW As Integer, ByVal TamanyoH As Integer, ByVal Texto1 As String, ByVal Texto2 As String, ByVal Funcion As Integer, ByVal CodTeclaProgramada As Decimal, ByVal ColorFiltro As Integer, ByVal Disabled As Boolean, ByVal Intermitente As Boolean) As BotoneraRow
+        Public Overloads Function AddBotoneraRow(ByVal Pagina As Integer, ByVal Fila As Integer, ByVal Columna As Integer, ByVal TamanyoH As Integer, ByVal TamanyoW As Integer, ByVal Funcion As Integer, ByVal ColorFiltro As Integer, ByVal Texto1 As String, ByVal Texto2 As String, ByVal Disabled As Boolean, ByVal Intermitente As Boolean, ByVal CodTeclaProgramada As Decimal) As BotoneraRow
             Dim row As BotoneraRow = CType(Me.NewRow, BotoneraRow)
             row("Pagina") = Pagina
             row("Fila") = Fila

@@ -26,6 +26,8 @@ Public Class PuntoVentaTests
     Public Sub ElMenuPrincipalMuestraSusOpcionesYCadaUnaAbreSuPantalla()
         ' The installation's general parameters, which the screens read.
         BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
+        ' The TPV option's screen starts the sale of this machine's terminal.
+        TerminalDeBarra()
         ' The program's main form (My.MyApplication's MainForm), by its name in the program.
         Using Menu = CType(Activator.CreateInstance(GetType(MenuGeneralForm).Assembly.GetType("MainMenuForm", True)), MenuGeneralForm)
             Menu.Show()
@@ -33,7 +35,8 @@ Public Class PuntoVentaTests
             Assert.Equal({"TPV", "Caja", "Listados", "Artículos", "Clientes", "Empleados", "Configuración", "Utilidades", "Comunicaciones", "Copias de seguridad", "Salir"},
                          Botones(Menu).Select(Function(b) b.Text).ToArray())
 
-            ' Each option opens its screen as a dialog, closed here once it is up (with any message it shows).
+            ' Each option opens its screen as a dialog, closed here once it is up (with any message it shows),
+            ' once its window runs: a dialog closed while it is being shown is lost under Mono.
             Dim Pantallas As New Dictionary(Of String, Type) From {
                 {"TPV", GetType(NetworkStateForm)}, {"Caja", GetType(CashDrawerForm)}, {"Listados", GetType(ReportListForm)}, {"Artículos", GetType(FormsBasicos.ArticleForm3)},
                 {"Clientes", GetType(FormsBasicos.CustomerForm)}, {"Empleados", GetType(FormsBasicos.WaiterEditForm)}, {"Configuración", GetType(FormsBasicos.TerminalConfigForm)}, {"Utilidades", GetType(UtilitiesForm)},
@@ -43,7 +46,7 @@ Public Class PuntoVentaTests
                 Using t As New System.Windows.Forms.Timer With {.Interval = 300}
                     AddHandler t.Tick, Sub()
                                            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                                               Abiertas.Add(f.GetType()) : f.Close()
+                                               Abiertas.Add(f.GetType()) : f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
                                            Next
                                        End Sub
                     t.Start()
@@ -108,35 +111,40 @@ Public Class PuntoVentaTests
     End Sub
 
     ''' <summary>
-    ''' A row of Tabla under Codigo with every column the typed table knows given a value (the
-    ''' stand-in's schema keeps many flags as text, which must read as a Boolean).
+    ''' A row of Tabla under Codigo (in its key column Clave) with every column the typed table knows
+    ''' given a value (the stand-in's schema keeps many flags as text, which must read as a Boolean).
     ''' </summary>
-    Private Shared Sub FilaCompleta(Tabla As DataTable, Codigo As Integer)
+    Private Shared Sub FilaCompleta(Tabla As DataTable, Codigo As Integer, Optional Clave As String = "Codigo")
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         Dim Bd As New DataTable
         Ta.FillRaw(Bd, $"SELECT * FROM {Tabla.TableName} WHERE 1 = 0", True, True)
         Dim Columnas = Tabla.Columns.Cast(Of DataColumn)().Where(Function(c) Bd.Columns.Contains(c.ColumnName)).ToList()
-        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = "Codigo", CStr(Codigo), If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'",
+        Dim Valores = Columnas.Select(Function(c) If(c.ColumnName = Clave, CStr(Codigo), If(c.DataType Is GetType(String), "''", If(c.DataType Is GetType(Date), "'2000-01-01'",
                                           If(c.DataType Is GetType(Boolean) AndAlso Bd.Columns(c.ColumnName).DataType Is GetType(String), "'False'", "0")))))
-        Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla.TableName} WHERE Codigo = {Codigo}"), Ta.ErrorDescripcion)
+        Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla.TableName} WHERE {Clave} = {Codigo}"), Ta.ErrorDescripcion)
         Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO {Tabla.TableName} ({String.Join(", ", Columnas.Select(Function(c) c.ColumnName))}) VALUES ({String.Join(", ", Valores)})"), Ta.ErrorDescripcion)
     End Sub
 
-    <Fact>
-    Public Sub UnaVentaTecleadaEnElMotorDeVentaSeCobraEnEfectivoConCambioYUnCodigoQueNoExisteSeRechaza()
-        ' The sales engine the TPV screen is to drive (008 OrderEntry; no screen creates it yet, README):
-        ' a bar terminal of its own that collects in cash directly, its shop, its ticket series, a
-        ' waiter and two articles.
+    ''' <summary>
+    ''' This machine's terminal as the sales engine (008 OrderEntry) and the TPV screen take it: a bar
+    ''' terminal that collects in cash directly, its shop, its ticket series, a waiter, two articles
+    ''' on its PLU profile and its key bar (waiter, code typed, amount handed over). The engine keeps
+    ''' one terminal and its configuration a process, so every test that starts it sets up this one.
+    ''' </summary>
+    Friend Shared Sub TerminalDeBarra()
         Const Terminal As Integer = 8
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
+        zClsAplicacion.TerminalPorDefecto_Establecer(Terminal)
         BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
         FilaCompleta(New CapaDatos.DsTerminales.TerminalesDataTable, Terminal)
         FilaCompleta(New CapaDatos.DsLocales.LocalesDataTable, 5910)
         FilaCompleta(New CapaDatos.DsCamareros.CamarerosDataTable, 9)
         FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 5911)
         FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 5912)
+        FilaCompleta(New CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilDataTable, 5911, "Cod_Articulo")
+        FilaCompleta(New CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilDataTable, 5912, "Cod_Articulo")
         For Each s In {$"UPDATE Terminales SET Sistema_Acsesos = '2', Codigo_Local = 5910, Forma_Pago1 = '1', Pago_Directo = '{CInt(ModTiposTpv.PagosDirectos.Activado)}' WHERE Codigo = {Terminal}",
                        "UPDATE Tpv_Articulos SET Descripcion = 'CORTADO', PVP1 = 1.2, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 5911",
                        "UPDATE Tpv_Articulos SET Descripcion = 'BOCADILLO', PVP1 = 4.35, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 5912",
@@ -146,9 +154,23 @@ Public Class PuntoVentaTests
                        "DELETE FROM SeriesTpv WHERE Serie = 'TK8'", "INSERT INTO SeriesTpv (Serie, Descripcion, Iva_Incluido, Tipo_Documento) VALUES ('TK8', 'TICKETS', 1, 0)",
                        $"DELETE FROM TerminalesSeries WHERE Terminal = {Terminal}", $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 0, 'TK8', 0)",
                        "DELETE FROM Documentos_Cabecera WHERE Serie = 'TK8'", "DELETE FROM Documentos_Lineas WHERE Serie = 'TK8'", "DELETE FROM Documentos_Pagos WHERE Serie = 'TK8'",
-                       $"DELETE FROM Caja_Arqueo WHERE Terminal = {Terminal}", $"DELETE FROM Caja_Lineas WHERE Terminal = {Terminal}"}
+                       $"DELETE FROM Caja_Arqueo WHERE Terminal = {Terminal}", $"DELETE FROM Caja_Lineas WHERE Terminal = {Terminal}", $"DELETE FROM Caja_SubLineas WHERE Terminal = {Terminal}",
+                       "UPDATE Tpv_ArticulosPerfil SET Descripcion = 'CORTADO', PVP1 = 1.2, Cod_Iva_Venta = 2, Vendible = 1, Es_Articulo_Vendible_TPV = 1, Posicion_Pantalla = 1 WHERE Cod_Articulo = 5911",
+                       "UPDATE Tpv_ArticulosPerfil SET Descripcion = 'BOCADILLO', PVP1 = 4.35, Cod_Iva_Venta = 2, Vendible = 1, Es_Articulo_Vendible_TPV = 1, Posicion_Pantalla = 2 WHERE Cod_Articulo = 5912",
+                       $"DELETE FROM BotoneraTPV WHERE CodigoTerminal = {Terminal}",
+                       $"INSERT INTO BotoneraTPV (CodigoTerminal, Tipo, Pagina, Fila, Columna, TamanyoH, TamanyoW, Funcion, Texto1) VALUES ({Terminal}, 0, 0, 0, 0, 1, 1, {CInt(ModTiposTpv.FuncionesTpv.TpvEmpleado)}, 'EMPLEADO')",
+                       $"INSERT INTO BotoneraTPV (CodigoTerminal, Tipo, Pagina, Fila, Columna, TamanyoH, TamanyoW, Funcion, Texto1) VALUES ({Terminal}, 0, 0, 0, 1, 1, 1, {CInt(ModTiposTpv.FuncionesTpv.TpvPLU)}, 'PLU')",
+                       $"INSERT INTO BotoneraTPV (CodigoTerminal, Tipo, Pagina, Fila, Columna, TamanyoH, TamanyoW, Funcion, Texto1) VALUES ({Terminal}, 0, 0, 0, 2, 1, 1, {CInt(ModTiposTpv.FuncionesTpv.TpvImporteEntregado)}, 'EFECTIVO')"}
             Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub UnaVentaTecleadaEnElMotorDeVentaSeCobraEnEfectivoConCambioYUnCodigoQueNoExisteSeRechaza()
+        ' The sales engine the TPV screen drives (008 OrderEntry) on the terminal above.
+        Const Terminal As Integer = 8
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        TerminalDeBarra()
 
         ' The functions the screen's keys run: the waiter, the codes typed (units*code), the amount handed over.
         Dim Mensajes As New List(Of String)
