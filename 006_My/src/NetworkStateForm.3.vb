@@ -210,7 +210,8 @@ Partial Public Class NetworkStateForm
     End Sub
 
     ''' <summary>
-    ''' The card's details and the gateway's dialog have no screen that takes them (README): cancelled.
+    ''' The card's details and the gateway's dialog (008 CardPaymentForm, VisaCyteviaPayForm) hold
+    ''' fields only (README): cancelled.
     ''' </summary>
     Public Sub PromptPaymentDetails(ByRef datosReparto As CardPayments.CardRequest, ByRef punteosSeleccionados As CardResponse, ByRef Cancelar As Boolean, MotivoDelCambio As CardPayments.CardOptions) Implements IPosDialogs.PromptPaymentDetails
         Cancelar = True
