@@ -5,6 +5,14 @@ Imports Xunit
 ' The point of sale's TPV screen (006 NetworkStateForm), opened from the main menu: a sale taken
 ' with its PLUs, its calculator and its key bar.
 Public Class PantallaTpvTests
+    Implements IDisposable
+
+    ' The default terminal as the test found it, given back at its end (TerminalDeBarra makes it the sale's).
+    Private ReadOnly TerminalAnterior As Decimal = zClsAplicacion.TerminalPorDefecto
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        PuntoVentaTests.TerminalDeLaMaquina(TerminalAnterior)
+    End Sub
 
     Public Sub New()
         Dim ds As New DsConexionesRemotas()

@@ -5,6 +5,21 @@ Imports Xunit
 ' The point of sale (005_My + 006_My + 014_part, one program): its main menu as the program builds
 ' it, and its options opening their screens.
 Public Class PuntoVentaTests
+    Implements IDisposable
+
+    ' The default terminal as the test found it, given back at its end (TerminalDeBarra makes it the sale's).
+    Private ReadOnly TerminalAnterior As Decimal = zClsAplicacion.TerminalPorDefecto
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        TerminalDeLaMaquina(TerminalAnterior)
+    End Sub
+
+    ''' <summary>
+    ''' This machine's terminal (what its Codterm.ini file gives, unread here), set in memory only.
+    ''' </summary>
+    Friend Shared Sub TerminalDeLaMaquina(Terminal As Decimal)
+        GetType(zClsAplicacion).GetField("mTerminalDefecto", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, Terminal)
+    End Sub
 
     Public Sub New()
         Dim ds As New DsConexionesRemotas()
@@ -136,7 +151,7 @@ Public Class PuntoVentaTests
         Const Terminal As Integer = 8
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
-        zClsAplicacion.TerminalPorDefecto_Establecer(Terminal)
+        TerminalDeLaMaquina(Terminal)
         BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
         FilaCompleta(New CapaDatos.DsTerminales.TerminalesDataTable, Terminal)
         FilaCompleta(New CapaDatos.DsLocales.LocalesDataTable, 5910)
