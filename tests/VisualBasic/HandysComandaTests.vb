@@ -17,25 +17,15 @@ Public Class HandysComandaTests
 
     <Fact>
     Public Sub UnPLUPulsadoEnElHandyAnyadeLaLineaDelArticuloALaComandaDeLaMesa()
-        ' The point of sale's terminal, shop, waiter, articles and series as PuntoVentaTests has them (the
-        ' engine keeps the first terminal's configuration and articles for the whole process).
+        ' The point of sale's terminal as PuntoVentaTests sets it up (the engine keeps the first terminal's
+        ' configuration and articles for the whole process), its orders cleared.
         Const Terminal As Integer = 8
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
-        BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
-        PuntoVentaTests.FilaCompleta(New CapaDatos.DsTerminales.TerminalesDataTable, Terminal)
-        PuntoVentaTests.FilaCompleta(New CapaDatos.DsLocales.LocalesDataTable, 5910)
-        PuntoVentaTests.FilaCompleta(New CapaDatos.DsCamareros.CamarerosDataTable, 9)
-        PuntoVentaTests.FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 5911)
-        PuntoVentaTests.FilaCompleta(New CapaDatos.DsParametrosTpv.Tpv_ArticulosDataTable, 5912)
-        For Each s In {$"UPDATE Terminales SET Sistema_Acsesos = '2', Codigo_Local = 5910, Forma_Pago1 = '1', Pago_Directo = '{CInt(ModTiposTpv.PagosDirectos.Activado)}' WHERE Codigo = {Terminal}",
-                       "UPDATE Tpv_Articulos SET Descripcion = 'CORTADO', PVP1 = 1.2, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 5911",
-                       "UPDATE Tpv_Articulos SET Descripcion = 'BOCADILLO', PVP1 = 4.35, Es_Vendible = 1, Codigo_IVA_Venta = 2 WHERE Codigo = 5912",
-                       "DELETE FROM FormasDePago WHERE Codigo = 1",
-                       "INSERT INTO FormasDePago (Codigo, Descripcion, Tipo_FP, FormaPago_Destino, Tipo_Pasarela, FP_SinCambio, NoAbrirCajon, Sumar_Importe_Aviso_Caja, Pagos_No_Acumulables, Recibo_Bancario, EmitirVencimientos_SinRecibos, Activar_Divisa_Gibraltar, UnaLibra_x_Euros_Gibraltar, Tipo_Pasarela_Web) VALUES (1, 'EFECTIVO', 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 0)",
-                       "DELETE FROM SeriesTpv WHERE Serie = 'TK8'", "INSERT INTO SeriesTpv (Serie, Descripcion, Iva_Incluido, Tipo_Documento) VALUES ('TK8', 'TICKETS', 1, 0)",
-                       $"DELETE FROM TerminalesSeries WHERE Terminal = {Terminal}", $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 0, 'TK8', 0)",
-                       $"DELETE FROM Comandas_Cabecera WHERE Terminal = {Terminal}", $"DELETE FROM Comandas_Lineas WHERE Terminal = {Terminal}"}
+        Dim TerminalAnterior As Decimal = zClsAplicacion.TerminalPorDefecto
+        PuntoVentaTests.TerminalDeBarra()
+        PuntoVentaTests.TerminalDeLaMaquina(TerminalAnterior)
+        For Each s In {$"DELETE FROM Comandas_Cabecera WHERE Terminal = {Terminal}", $"DELETE FROM Comandas_Lineas WHERE Terminal = {Terminal}"}
             Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
         Next
 
