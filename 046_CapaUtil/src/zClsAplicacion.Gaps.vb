@@ -48,9 +48,11 @@ Partial Public Class zClsAplicacion
             End Sub
 
             ''' <summary>
-            ''' The SQL part of a row of the connection files (clsFicherosConexion).
+            ''' The SQL part of a row of the connection files (clsFicherosConexion); the files name no
+            ''' database, so it is the application's (Sql.CadenaNombreBD), as the start's checks read it.
             ''' </summary>
             Public Sub New(dr As DsConexionesRemotas.ConexionesRemotasRow)
+                BaseDatosConexion = Sql.CadenaNombreBD()
                 If Not dr.IsIpDatosNull Then Maquina = dr.IpDatos
                 If Not dr.IsPuertoDatosNull Then PuertoConexion = dr.PuertoDatos
                 If Not dr.IsInstanciaSQLNull Then Instancia = dr.InstanciaSQL
