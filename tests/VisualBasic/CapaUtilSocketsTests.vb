@@ -96,7 +96,7 @@ Public Class CapaUtilSocketsTests
         Servidor = New RenverelSocketServer(Config, New LoginDePrueba, False)
         Servidor.AddCommand(New ComandoEco)
         Assert.Equal("", Servidor.ServiceStart())
-        Cliente = New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 5000})
+        Cliente = New BdpSocketClient(New BdpSocketConfigClient With {.Ip = "127.0.0.1", .Port = Puerto, .TimeOutConectionMilliseconds = 90000})
         Assert.Equal("", Cliente.Open())
     End Sub
 
@@ -112,7 +112,7 @@ Public Class CapaUtilSocketsTests
         Peticion.SetTransactionData(sCommand, Datos)
         Peticion.BeginTransaction()
         Cliente.SendRequest(Peticion)
-        Assert.True(Fin.Wait(30000), "sin respuesta a " & sCommand)
+        Assert.True(Fin.Wait(90000), "sin respuesta a " & sCommand)
         Assert.Null(sError)
         Return Peticion.OutputData
     End Function

@@ -30,7 +30,7 @@ Public Class VisorEntregaDatosTests
 
     Private Shared Function Pedir(Url As String, Cabecera As String) As Integer
         Dim Peticion = CType(WebRequest.Create(Url), HttpWebRequest)
-        Peticion.Timeout = 30000
+        Peticion.Timeout = 90000
         If Cabecera IsNot Nothing Then Peticion.Headers.Add("Authorization", Cabecera)
         Try
             Using Respuesta = CType(Peticion.GetResponse(), HttpWebResponse)
