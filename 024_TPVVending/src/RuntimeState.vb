@@ -19,6 +19,13 @@ Public Module RuntimeState
     Public Function Iniciar() As String
         CapaUtil.zClsAplicacion.Rutas.Inicializar()
         If CapaUtil.zClsAplicacion.Rutas.ErroresInicializacion() <> "" Then Return CapaUtil.zClsAplicacion.Rutas.ErroresInicializacion()
+        Return Arrancar()
+    End Function
+
+    ''' <summary>
+    ''' The start behind the install-path check: the version, the active connection and the terminal.
+    ''' </summary>
+    Public Function Arrancar() As String
         Dim Version As Version = GetType(RuntimeState).Assembly.GetName().Version
         CapaUtil.zClsAplicacion.InicializarVariables(Version.Major, Version.Minor, "", 2, Date.Today)
         Dim Falta As String = CapaUtil.zClsAplicacion.Rutas.Inicializar_ConEmpresaYVersion()

@@ -154,6 +154,9 @@ Public Class ClsWCF_Cliente
 		Try
 			EstoyCerrandoComunicacion = False
 			ClienteBloqueo.Open()
+			' Under Mono a net.tcp channel factory opens inside a transaction scope it leaves as this thread's
+			' ambient transaction, which every later SQL connection of the thread would try to enlist in.
+			System.Transactions.Transaction.Current = Nothing
 			Icom = ClienteBloqueo
 			_Tipo_usuario = Login(id_maquina, id_aplicacion, id_licencia, desc_licencia)
 			If _Tipo_usuario = Iusuario.NoExiste Then

@@ -86,18 +86,12 @@ Public Class TPVVendingTests
         Dim n As Integer
         ' Terminal 25: its vending set-up on profile 25 at price 1, its sales series with a ticket and a
         ' receipt printer, and two articles of department 25 placed on the profile.
-        For Each Orden In {"DELETE FROM Config_Vending WHERE Terminal = 25", "DELETE FROM TerminalesSeries WHERE Terminal = 25",
-                         "DELETE FROM Tpv_Articulos WHERE Cod_Depto_Venta = 25", "DELETE FROM Tpv_ArticulosPerfil WHERE Perfil = 25"}
+        TerminalVending(25)
+        For Each Orden In {"DELETE FROM Tpv_Articulos WHERE Cod_Depto_Venta = 25", "DELETE FROM Tpv_ArticulosPerfil WHERE Perfil = 25"}
             Assert.True(Ta.EjecutarNonQuery(n, Orden), Ta.ErrorDescripcion)
         Next
-        BackOfficeTests.Registro(New DsTerminales.TerminalesDataTable, 25)
-        BackOfficeTests.Registro(New DsConfig_Vending.Config_VendingDataTable, 25, "Terminal")
-        BackOfficeTests.Registro(New DsSeriesTpv.SeriesTpvDataTable, "V25", "Serie")
-        BackOfficeTests.Registro(New DsImpresoras.ImpresorasDataTable, 25)
         BackOfficeTests.Registro(New DsDepartamentos.DepartamentosDataTable, 25)
-        For Each Orden In {"UPDATE Config_Vending SET Num_Perfil = 25, Tipo_Precio = 1 WHERE Terminal = 25",
-                         "UPDATE Departamentos SET Descripcion = 'BEBIDAS' WHERE Codigo = 25",
-                         "INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora, ImpresoraComprobante, ImpresoraOpcional) VALUES (25, 0, 'V25', 25, 25, 0)",
+        For Each Orden In {"UPDATE Departamentos SET Descripcion = 'BEBIDAS' WHERE Codigo = 25",
                          "INSERT INTO Tpv_Articulos (Codigo, Descripcion, Cod_Depto_Venta, PVP1) VALUES (2501, 'AGUA', 25, 1.5)",
                          "INSERT INTO Tpv_Articulos (Codigo, Descripcion, Cod_Depto_Venta, PVP1) VALUES (2502, 'CAFE', 25, 1.2)",
                          "INSERT INTO Tpv_ArticulosPerfil (Perfil, Cod_Articulo, Posicion_Pantalla, Descripcion, Cod_Depto_Venta, PVP1) VALUES (25, 2501, 1, 'AGUA', 25, 1.5)",
@@ -135,6 +129,93 @@ Public Class TPVVendingTests
         End Using
         Assert.Equal({"AGUA", "CAFE"}, Articulos)
         Assert.Equal(2.7D, Total)
+    End Sub
+
+    <Fact>
+    Public Sub ElArranqueConElServidorDeBloqueosAlLadoLlegaALaPantallaDeEspera()
+        ' The lock server (047) beside it: its main form run as its start runs it, on a thread of its own
+        ' (its Load opens the lock service on 9011 and the broadcast on 9021, its first show hides it).
+        Dim Servidor As SvrWCF.FormServidorBloqueos = Nothing
+        Dim Abierto As New Threading.ManualResetEvent(False)
+        Dim Hilo As New Threading.Thread(Sub()
+                                             Servidor = New SvrWCF.FormServidorBloqueos
+                                             AddHandler Servidor.Shown, Sub() Abierto.Set()
+                                             Application.Run(Servidor)
+                                         End Sub) With {.IsBackground = True}
+        Hilo.SetApartmentState(Threading.ApartmentState.STA)
+        Hilo.Start()
+        ' The application's database (024's assembly has no version: __0), served by a stand-in started as
+        ' the test runner starts its own, with that one database.
+        Dim Raiz = IO.Path.GetFullPath(IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "..", ".."))
+        Dim Datos = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), $"vending-{Guid.NewGuid():N}"))
+        Dim Puerto = PuertoLibre()
+        Dim Sql = Process.Start(New ProcessStartInfo("dotnet", $"stubs/SqlServer/bin/Release/net10.0/SqlServer.dll --port {Puerto} --user usuario --password ""<password>"" --database __0 --schema db/TpvNet.sql --file ""{Datos.FullName}/data.db"" --quiet") With {
+                                .WorkingDirectory = Raiz, .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim Activa = GetType(CapaUtil.zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
+        Dim Anterior = Activa.GetValue(Nothing), SinWCF = CapaUtil.zClsAplicacion.WCF_Cliente.ForzadoSinWCF
+        Dim Ficheros As New CapaUtil.clsFicherosConexion(True, False)
+        Try
+            Assert.Contains("listening", Sql.StandardOutput.ReadLine())
+            Assert.True(Abierto.WaitOne(60000))
+
+            ' The start stops at its install-path check on this machine's folder; the test runs the step behind it
+            ' (with WCF, which no start of this program turns off; the point of sale's start, run before, does).
+            CapaUtil.zClsAplicacion.WCF_Cliente.ForzadoSinWCF = False
+            Traducs.Traducs.Inicializar()
+            CapaUtil.zClsAplicacion.Rutas.Inicializar()
+            Assert.Contains("T6300", CapaUtil.zClsAplicacion.Rutas.ErroresInicializacion())
+            ' The connection file's active connection: the stand-in, and the lock server on this machine.
+            Dim ds As New CapaUtil.DsConexionesRemotas()
+            Dim Fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", Puerto, "127.0.0.1", 9011, "", "usuario", "<password>", 9021, CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+            Ficheros.ConexionActivaGrabar(Fila)
+            ' This machine's terminal (1, no Codterm.ini) set up in that database.
+            Dim Conexion As New CapaUtil.zClsAplicacion.ConexBdp(Fila) With {.BaseDatosConexion = "__0"}
+            Activa.SetValue(Nothing, Conexion)
+            TerminalVending(1)
+
+            ' Its WCF login and database checks pass (a message they show is answered and kept); then the
+            ' waiting screen its start shows (My.MyApplication's main form).
+            Dim Fallo As String = Nothing
+            Dim Mensajes As New List(Of String)
+            BackOfficeTests.Ventanas(Sub() Fallo = RuntimeState.Arrancar(), Mensajes)
+            Assert.Empty(Mensajes)
+            Assert.Equal("", Fallo)
+            Assert.True(CapaUtil.zClsAplicacion.WCF_Cliente.TengoWCF())
+            Dim Arranque = GetType(RuntimeState).Assembly.GetType("TPVVending.My.MyApplication", True)
+            Dim App = Activator.CreateInstance(Arranque, True)
+            Arranque.GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(App, Nothing)
+            Using Espera = CType(Arranque.GetProperty("MainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(App), MediaPlayerForm)
+                Espera.Show()
+                Assert.True(Espera.Visible)
+            End Using
+            CapaUtil.zClsAplicacion.WCF_Cliente.Finalizar()
+        Finally
+            Ficheros.ConexionActivaBorrar()
+            CapaUtil.zClsAplicacion.WCF_Cliente.ForzadoSinWCF = SinWCF
+            Activa.SetValue(Nothing, Anterior)
+            Servidor?.Invoke(Sub() Servidor.Close())
+            Sql.Kill()
+            Sql.WaitForExit()
+            Datos.Delete(True)
+        End Try
+    End Sub
+
+    ' A vending terminal's set-up as its start reads it: its Terminales row, its Config_Vending row (the profile
+    ' numbered as the terminal, price 1) and its sales series with a ticket and a receipt printer.
+    Private Shared Sub TerminalVending(Terminal As Integer)
+        Dim Ta As New CapaUtil.zTableAdapter
+        Dim n As Integer
+        For Each Orden In {"DELETE FROM Config_Vending WHERE Terminal = {0}", "DELETE FROM TerminalesSeries WHERE Terminal = {0}"}
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format(Orden, Terminal)), Ta.ErrorDescripcion)
+        Next
+        BackOfficeTests.Registro(New DsTerminales.TerminalesDataTable, Terminal)
+        BackOfficeTests.Registro(New DsConfig_Vending.Config_VendingDataTable, Terminal, "Terminal")
+        BackOfficeTests.Registro(New DsSeriesTpv.SeriesTpvDataTable, $"V{Terminal}", "Serie")
+        BackOfficeTests.Registro(New DsImpresoras.ImpresorasDataTable, Terminal)
+        For Each Orden In {"UPDATE Config_Vending SET Num_Perfil = {0}, Tipo_Precio = 1 WHERE Terminal = {0}",
+                         "INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora, ImpresoraComprobante, ImpresoraOpcional) VALUES ({0}, 0, 'V{0}', {0}, {0}, 0)"}
+            Assert.True(Ta.EjecutarNonQuery(n, String.Format(Orden, Terminal)), Ta.ErrorDescripcion)
+        Next
     End Sub
 
     Private Shared Function Descendientes(c As Control) As IEnumerable(Of Control)
