@@ -104,6 +104,7 @@ namespace Backend.Tests.Net
             Assert.Equal(second.Value.InvoiceSeriesNumber, alta.IDFactura.NumSerieFactura);
             Assert.Equal(NIF, alta.IDFactura.IDEmisorFactura);
             Assert.Equal("4.40", alta.ImporteTotal);
+            Assert.Equal("0.40", alta.CuotaTotal);
             Assert.Equal(second.Value.Hash, alta.Huella);
             var anterior = Assert.IsType<EncadenamientoFacturaAnteriorType>(alta.Encadenamiento.Item);
             Assert.Equal(first.Value.Hash, anterior.Huella);

@@ -53,6 +53,6 @@ public static class VeriFactuExtensiones
 
     public static string ToVeriFactuString2D(this decimal number)
     {
-        return number.ToString("#.00", CultureInfo.InvariantCulture);
+        return number.ToString("0.00", CultureInfo.InvariantCulture);
     }
 }
