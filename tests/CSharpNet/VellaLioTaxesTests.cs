@@ -15,18 +15,19 @@ namespace Backend.Tests.Net
     {
         internal const string NIF = "12345678Z";
 
-        // A signing certificate of the kind the tax model accepts for a person (policy OID, NIE attribute).
-        internal static X509Certificate2 Certificate(string nif = NIF)
+        // A signing certificate of the kind the tax model accepts for a person (policy OID, NIE attribute),
+        // or with a company seal's policy and organizationIdentifier attribute.
+        internal static X509Certificate2 Certificate(string nif = NIF, string policy = "1.3.6.1.4.1.18332.56.1.1", string attribute = "1.3.6.1.4.1.11601.1")
         {
             var name = new X500DistinguishedNameBuilder();
             name.AddCommonName("PRUEBA");
-            name.Add("1.3.6.1.4.1.11601.1", nif, System.Formats.Asn1.UniversalTagNumber.UTF8String);
+            name.Add(attribute, nif, System.Formats.Asn1.UniversalTagNumber.UTF8String);
             using var key = RSA.Create(2048);
             var req = new CertificateRequest(name.Build(), key, HashAlgorithmName.SHA256, RSASignaturePadding.Pkcs1);
             var policies = new System.Formats.Asn1.AsnWriter(System.Formats.Asn1.AsnEncodingRules.DER);
             using (policies.PushSequence())
             using (policies.PushSequence())
-                policies.WriteObjectIdentifier("1.3.6.1.4.1.18332.56.1.1");
+                policies.WriteObjectIdentifier(policy);
             req.CertificateExtensions.Add(new X509Extension("2.5.29.32", policies.Encode(), false));
             return req.CreateSelfSigned(DateTimeOffset.Now.AddDays(-1), DateTimeOffset.Now.AddYears(1));
         }
@@ -133,18 +134,21 @@ namespace Backend.Tests.Net
             Assert.Equal("VFY-30", refused.Messages[0].Id);
         }
 
-        // 054: a company (its NIF's letter and check digit) is taken as seller; a company NIF with a wrong check digit isn't.
+        // 054: a company (its NIF's letter and check digit) with its company seal certificate is taken as seller; a company
+        // NIF with a wrong check digit isn't, nor one the certificate doesn't hold.
         [Fact]
         public void CompanySellerIsAcceptedAndWrongCompanyNifRefused()
         {
             var tsm = NewManager();
-            var company = Seller(Certificate("B76543214"), TaxRegionID.AEAT_PENINSULA_BALEARES);
+            var company = Seller(Certificate("VATES-B76543214", "1.3.6.1.4.1.18332.55.1.1.2.14", "2.5.4.97"), TaxRegionID.AEAT_PENINSULA_BALEARES);
             company.SellerNIF = "B76543214";
             var added = tsm.AddSeller(company);
             Assert.True(added.IsOK, Errors(added));
 
             company.SellerNIF = "B76543215";
             Assert.Equal("HV.1.1.6.R", Assert.Single(tsm.AddSeller(company).Messages).Id);
+            company.SellerNIF = "B84213578";
+            Assert.Equal("Seller.Ns_Cert", Assert.Single(tsm.AddSeller(company).Messages).Id);
         }
 
         internal static int FreePort()
