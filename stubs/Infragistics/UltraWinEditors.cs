@@ -222,9 +222,12 @@ namespace Infragistics.Win.UltraWinEditors
     /// <summary>A numeric editor: Value is a Decimal (or DBNull when empty and Nullable).</summary>
     public class UltraNumericEditorBase : TextEditorControlBase
     {
-        public string MaskInput { get; set; }
+        private string maskInput;
+        private char promptChar = '_';
+        // An empty editor shows its mask, so a new mask or prompt is shown at once.
+        public string MaskInput { get { return maskInput; } set { maskInput = value; ShowValue(); } }
         public string FormatString { get; set; }
-        public char PromptChar { get; set; } = '_';
+        public char PromptChar { get { return promptChar; } set { promptChar = value; ShowValue(); } }
         public Infragistics.Win.UltraWinMaskedEdit.MaskMode MaskDisplayMode { get; set; }
         public Infragistics.Win.UltraWinMaskedEdit.MaskMode MaskClipMode { get; set; }
         public object MinValue { get; set; }
@@ -235,9 +238,23 @@ namespace Infragistics.Win.UltraWinEditors
 
         protected override string FormatValue(object v)
         {
-            if (v == null || v is DBNull) return string.Empty;
+            if (v == null || v is DBNull) return EmptyMask();
             if (!string.IsNullOrEmpty(FormatString) && v is IFormattable) return ((IFormattable)v).ToString(FormatString, FormatProvider ?? CultureInfo.CurrentCulture);
             return base.FormatValue(v);
+        }
+
+        /// <summary>The mask as the control shows it with no value: its input positions as prompts, its literals
+        /// ({LOC}: the culture's decimal separator); {double:-I.F} stands for a sign, I digits and F decimals.</summary>
+        private string EmptyMask()
+        {
+            string mask = System.Text.RegularExpressions.Regex.Replace(MaskInput ?? string.Empty, @"\{(?:double|currency):(-?)(\d+)(?:\.(\d+))?\}", m =>
+                (m.Groups[1].Length > 0 ? "#" : "") + new string('n', int.Parse(m.Groups[2].Value)) + (m.Groups[3].Success && m.Groups[3].Value != "0" ? "." + new string('n', int.Parse(m.Groups[3].Value)) : ""));
+            bool loc = mask.StartsWith("{LOC}");
+            string separator = loc ? NumberFormatInfo.GetInstance(FormatProvider ?? CultureInfo.CurrentCulture).NumberDecimalSeparator : ".";
+            var shown = new System.Text.StringBuilder();
+            foreach (char c in loc ? mask.Substring(5) : mask)
+                shown.Append("n#9".IndexOf(c) >= 0 ? PromptChar.ToString() : c == '.' ? separator : c.ToString());
+            return shown.ToString();
         }
 
         protected override object ParseText(string text)

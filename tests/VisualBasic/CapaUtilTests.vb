@@ -122,6 +122,27 @@ Public Class CapaUtilTests
     End Sub
 
     <Fact>
+    Public Sub UnCampoNumericoVacioPulsadoTomaElDigitoEscrito()
+        ' An empty discount field as the screens set it up (zClsFoco: a right-aligned decimal mask), beside a description.
+        Using frm As New Form
+            Dim Descripcion As New TextBox
+            Dim Dto As New TellaNoEditorNumerico With {.MaskInput = "{LOC}{double:-3.2}", .Top = 30}
+            Dto.Appearance.TextHAlign = Infragistics.Win.HAlign.Right
+            frm.Controls.AddRange({Descripcion, Dto})
+            frm.Show()
+            Descripcion.Focus()
+            ' The click into the empty field.
+            Dto.Focus()
+            ' The digit typed: its key press (WM_CHAR) to the control that has the focus.
+            Dim Tecla = Message.Create(frm.ActiveControl.Handle, &H102, New IntPtr(AscW("5"c)), IntPtr.Zero)
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.ActiveControl, {Tecla})
+            Application.DoEvents()
+            Assert.Equal(Of Object)(5D, Dto.Value)
+            Assert.Equal("", Descripcion.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnMensajeRespondidoDejaSuVentanaHabilitada()
         Using frm As New Form
             frm.Show()
