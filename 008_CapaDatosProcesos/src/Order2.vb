@@ -3024,6 +3024,8 @@ Partial Public Class Order2
    End Sub
 
    Protected Overrides Sub ValoresInicialesLineas(nTabla As Integer, ByRef dr As DataRow)
+      ' A new line takes the order's key (Tipo, Salon_Barra, Numero_Referencia, Terminal).
+      If Cab.Rows.Count > 0 Then ClavePrimariaLineas_AsignarValoresCabecera(dr)
       If nTabla = Tabla.Lineas Then
          InitializeLineRow(DirectCast(dr, CapaDatos.DsComandas.Comandas_LineasRow))
       Else

@@ -2608,8 +2608,18 @@ Partial Public Class OrderEntry
         RaiseEvent Lock(True)
     End Sub
 
-    ''' <summary>Function 599: the terminal's session closes.</summary>
+    ''' <summary>
+    ''' Function 599: at a table the table is left with its order kept (saved and released, as a
+    ''' parked ticket is); elsewhere the terminal's session closes.
+    ''' </summary>
     Private Sub ohk()
+        If TableNumber > 0 Then
+            If CurrentOrder.HayDatos() Then CurrentOrder.mof()
+            CurrentOrder.mss()
+            SelectTable(0)
+            nwb(False, False, False, False, Nothing)
+            Return
+        End If
         RaiseEvent CloseRequested()
     End Sub
 

@@ -3,9 +3,11 @@ Imports CapaUtil
 Partial Public Class OrderEntry
 
     ''' <summary>
-    ''' Shows an error the user acknowledges; BloqueoTeclado keeps the keyboard from closing it.
+    ''' Shows an error the user acknowledges; BloqueoTeclado keeps the keyboard from closing it. An
+    ''' engine working for a handheld (its client listens to TextNotify) gives it to the handheld.
     ''' </summary>
     Public Sub MessageBoxError(text As String, Optional BloqueoTeclado As Boolean = False, Optional BloqueanteEnHandy As Boolean = False) Implements IEmisorMensajes.MessageBoxError
+        If TextNotifyEvent IsNot Nothing Then RaiseEvent TextNotify(text) : Return
         zInterCU.MessageBoxOk(text, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, BloqueoTeclado)
     End Sub
 

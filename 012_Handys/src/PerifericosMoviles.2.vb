@@ -21,6 +21,7 @@ Partial Public Class TicketPrinter
         AddHandler Tpv.FunctionSelect, AddressOf OnFunctionSelect
         AddHandler Tpv.Comment, AddressOf OnComment
         AddHandler Tpv.Supplement, AddressOf OnSupplement
+        AddHandler Tpv.TextNotify, AddressOf OnMessage
     End Sub
 
     Public ReadOnly Property TPV As CapaDatosProcesos.OrderEntry
@@ -49,6 +50,11 @@ Partial Public Class TicketPrinter
     Private Sub OnSupplement(ByVal Suplementos As CapaDatos.DsComandas.Comandas_SuplementosDataTable, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
         _pendingFunction = FuncionesTpv.TpvSuplementos
         _pendingLine = Linea
+    End Sub
+
+    ''' <summary>A message of the engine (a refusal) goes to the handheld, in its state's Messages.</summary>
+    Private Sub OnMessage(ByVal Texto As String)
+        _transport.Messages.Add(Texto)
     End Sub
 
     Public Function IsAwaitingInput() As Boolean
@@ -204,6 +210,7 @@ Partial Public Class TicketPrinter
         RemoveHandler TPV.FunctionSelect, AddressOf OnFunctionSelect
         RemoveHandler TPV.Comment, AddressOf OnComment
         RemoveHandler TPV.Supplement, AddressOf OnSupplement
+        RemoveHandler TPV.TextNotify, AddressOf OnMessage
     End Sub
 
 #End Region

@@ -22,18 +22,22 @@ Partial Public MustInherit Class CommandTransport
   Public ReadOnly Property ResponseData As String()
   Public ReadOnly Property Reset As Boolean
 
+  ''' <summary>A query's answer (the stream SerializeCommand gives), Nothing for a command.</summary>
+  Public ReadOnly Property ResponseStream As MemoryStream
+
   ''' <summary>The messages shown on the handheld since it was created.</summary>
   Public ReadOnly Property Messages As New List(Of String)
 
   ''' <summary>
   ''' Runs one command of the handheld in this state and gives its answer (ResponseFlags,
-  ''' ResponseData, Reset).
+  ''' ResponseData, Reset); a query (one SerializeCommand answers) gives ResponseStream.
   ''' </summary>
   Public Sub Process(ByVal comando As enumComandos, ByVal datos As String)
     _ResponseFlags = Nothing
     _ResponseData = Nothing
     _Reset = False
-    SendCommand(comando, If(datos, ""))
+    _ResponseStream = SerializeCommand(comando, If(datos, ""))
+    If _ResponseStream Is Nothing Then SendCommand(comando, If(datos, ""))
   End Sub
 
   Protected Sub SendResponse(Optional ByVal flags As Boolean() = Nothing, Optional ByVal datos As String() = Nothing)
