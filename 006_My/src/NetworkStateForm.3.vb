@@ -9,8 +9,13 @@ Partial Public Class NetworkStateForm
     ''' </summary>
     Private WithEvents EventSource As CapaDatosProcesos.OrderEntry
 
+    ''' <summary>
+    ''' The layout, its right panel as wide as the total's figures need: the total lays them out on
+    ''' its font, which may measure wider than its designer's (Mono's).
+    ''' </summary>
     Public Sub New()
         InitializeComponent()
+        _rightPanel.Width = Math.Max(_rightPanel.Width, _documentTotal.PreferredSize.Width)
     End Sub
 
     ''' <summary>
@@ -74,8 +79,8 @@ Partial Public Class NetworkStateForm
         _pluContainer.PLUs = Sesion.GetPriceListTable(Sesion.TerminalSettings.Perfil_Plus).Select("", "Posicion_Pantalla").
             Cast(Of CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow)().Select(Function(a) New ModTiposTpv.EstructuraPLU With {
                 .Codigo = a.Cod_Articulo.ToString("0"), .Descripcion = If(a.IsNull("Descripcion"), "", a.Descripcion.Trim()), .TextoLinea1 = If(a.IsNull("Descripcion"), "", a.Descripcion.Trim()),
-                .ColorFondo = If(a.IsNull("Color_Fondo"), Drawing.Color.White, Drawing.Color.FromArgb(CInt(a("Color_Fondo")))),
-                .ColorLetra = If(a.IsNull("Color_Letra"), Drawing.Color.Black, Drawing.Color.FromArgb(CInt(a("Color_Letra")))),
+                .ColorFondo = If(a.IsNull("Color_Fondo"), Drawing.Color.White, Drawing.ColorTranslator.FromOle(CInt(a("Color_Fondo")))),
+                .ColorLetra = If(a.IsNull("Color_Letra"), Drawing.Color.Black, Drawing.ColorTranslator.FromOle(CInt(a("Color_Letra")))),
                 .AnchoImagen = 110, .AltoImagen = 70}).ToArray()
     End Sub
 

@@ -163,7 +163,7 @@ Partial Public Class NetworkStateForm
         '_pluContainer
         '
         Me._pluContainer.Dock = System.Windows.Forms.DockStyle.Fill
-        Me._pluContainer.Size = New System.Drawing.Size(684, 568)
+        Me._pluContainer.Size = New System.Drawing.Size(614, 568)
         Me._pluContainer.Name = "_pluContainer"
         '
         '_tpvButtonBar
@@ -171,7 +171,7 @@ Partial Public Class NetworkStateForm
         Me._tpvButtonBar.Columnas = 6
         Me._tpvButtonBar.Dock = System.Windows.Forms.DockStyle.Bottom
         Me._tpvButtonBar.Location = New System.Drawing.Point(0, 568)
-        Me._tpvButtonBar.Size = New System.Drawing.Size(684, 200)
+        Me._tpvButtonBar.Size = New System.Drawing.Size(614, 200)
         Me._tpvButtonBar.Name = "_tpvButtonBar"
         '
         '_leftPanel
@@ -179,7 +179,7 @@ Partial Public Class NetworkStateForm
         Me._leftPanel.Controls.Add(Me._pluContainer)
         Me._leftPanel.Controls.Add(Me._tpvButtonBar)
         Me._leftPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me._leftPanel.Size = New System.Drawing.Size(684, 768)
+        Me._leftPanel.Size = New System.Drawing.Size(614, 768)
         Me._leftPanel.Name = "_leftPanel"
         '
         '_lineLabel
@@ -187,28 +187,31 @@ Partial Public Class NetworkStateForm
         Me._lineLabel.Dock = System.Windows.Forms.DockStyle.Fill
         Me._lineLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!)
         Me._lineLabel.Name = "_lineLabel"
-        Me._lineLabel.Size = New System.Drawing.Size(340, 338)
+        Me._lineLabel.Size = New System.Drawing.Size(410, 252)
         '
         '_linePanel
         '
         Me._linePanel.BackColor = System.Drawing.Color.White
         Me._linePanel.Controls.Add(Me._lineLabel)
         Me._linePanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me._linePanel.Location = New System.Drawing.Point(0, 430)
+        Me._linePanel.Location = New System.Drawing.Point(0, 516)
         Me._linePanel.Name = "_linePanel"
-        Me._linePanel.Size = New System.Drawing.Size(340, 338)
+        Me._linePanel.Size = New System.Drawing.Size(410, 252)
         '
         '_calculator
         '
         Me._calculator.Dock = System.Windows.Forms.DockStyle.Top
-        Me._calculator.Location = New System.Drawing.Point(0, 110)
-        Me._calculator.Size = New System.Drawing.Size(340, 320)
+        Me._calculator.Location = New System.Drawing.Point(0, 196)
+        Me._calculator.Size = New System.Drawing.Size(410, 320)
         Me._calculator.Name = "_calculator"
         '
         '_documentTotal
         '
         Me._documentTotal.Dock = System.Windows.Forms.DockStyle.Top
-        Me._documentTotal.Size = New System.Drawing.Size(340, 110)
+        Me._documentTotal.Size = New System.Drawing.Size(410, 196)
+        Me._documentTotal.Total = 0D
+        Me._documentTotal.Entregado = 0D
+        Me._documentTotal.Cambio = 0D
         Me._documentTotal.Name = "_documentTotal"
         '
         '_rightPanel
@@ -217,9 +220,9 @@ Partial Public Class NetworkStateForm
         Me._rightPanel.Controls.Add(Me._calculator)
         Me._rightPanel.Controls.Add(Me._documentTotal)
         Me._rightPanel.Dock = System.Windows.Forms.DockStyle.Right
-        Me._rightPanel.Location = New System.Drawing.Point(684, 0)
+        Me._rightPanel.Location = New System.Drawing.Point(614, 0)
         Me._rightPanel.Name = "_rightPanel"
-        Me._rightPanel.Size = New System.Drawing.Size(340, 768)
+        Me._rightPanel.Size = New System.Drawing.Size(410, 768)
         '
         'NetworkStateForm
         '

@@ -27,6 +27,14 @@ Public Class PantallaTpvTests
     End Function
 
     ''' <summary>
+    ''' Whether a control lies within what each of its containers shows, up to its window.
+    ''' </summary>
+    Private Shared Function Dentro(c As Control, Optional Contenedor As Control = Nothing) As Boolean
+        Contenedor = If(Contenedor, c).Parent
+        Return Contenedor Is Nothing OrElse Contenedor.RectangleToScreen(Contenedor.ClientRectangle).Contains(c.RectangleToScreen(c.ClientRectangle)) AndAlso Dentro(c, Contenedor)
+    End Function
+
+    ''' <summary>
     ''' A tap on a key or a PLU (they act on the press).
     ''' </summary>
     Private Shared Sub Pulsar(c As Control)
@@ -39,6 +47,7 @@ Public Class PantallaTpvTests
         Dim Mensajes As New List(Of String)
         Dim Lineas As String() = Nothing
         Dim Total, Cambio As Decimal
+        Dim Abierto As Decimal() = Nothing, Colores As Integer() = Nothing, Fuera As String() = Nothing
         Dim Abierta As Boolean
         Dim Fallo As Exception = Nothing
         Using Menu = CType(Activator.CreateInstance(GetType(MenuGeneralForm).Assembly.GetType("MainMenuForm", True)), MenuGeneralForm)
@@ -58,17 +67,22 @@ Public Class PantallaTpvTests
                                                Dim Calculadora = CType(Pantalla.Controls.Find("_calculator", True).Single(), zCalculadora)
                                                Dim Tecla = Sub(Funcion As ModTiposTpv.FuncionesTpv) Pulsar(Hijos(Pantalla.Controls.Find("_tpvButtonBar", True).Single()).OfType(Of zLaTecla)().First(Function(k) k.Funcion = Funcion))
                                                Dim PLU = Sub(Codigo As String) Pulsar(Hijos(Pantalla.Controls.Find("_pluContainer", True).Single()).OfType(Of zPLU)().First(Function(p) p.Codigo = Codigo))
+                                               Dim Totales = CType(Pantalla.Controls.Find("_documentTotal", True).Single(), zTotalDocumentoTpv)
+                                               Dim Cortado = Hijos(Pantalla.Controls.Find("_pluContainer", True).Single()).OfType(Of zPLU)().First(Function(p) p.Codigo = "5911")
+                                               Abierto = {Totales.Total, Totales.Entregado, Totales.Cambio}
+                                               Colores = {Cortado.ColorFondo.ToArgb(), Cortado.ColorLetra.ToArgb()}
                                                ' The waiter, then two coffees (units typed) and a sandwich.
                                                Calculadora.Pulsar9() : Tecla(ModTiposTpv.FuncionesTpv.TpvEmpleado)
                                                Calculadora.Pulsar2() : PLU("5911")
                                                PLU("5912")
                                                Lineas = Pantalla.Controls.Find("_lineLabel", True).Single().Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
-                                               Total = CType(Pantalla.Controls.Find("_documentTotal", True).Single(), zTotalDocumentoTpv).Total
+                                               Total = Totales.Total
                                                ' A code that names no article, typed and sent with the PLU key.
                                                Calculadora.AnyadirLabCal("5999") : Tecla(ModTiposTpv.FuncionesTpv.TpvPLU)
                                                ' 10 handed over in cash.
                                                Calculadora.Pulsar1() : Calculadora.Pulsar0() : Tecla(ModTiposTpv.FuncionesTpv.TpvImporteEntregado)
-                                               Cambio = CType(Pantalla.Controls.Find("_documentTotal", True).Single(), zTotalDocumentoTpv).Cambio
+                                               Cambio = Totales.Cambio
+                                               Fuera = {"LblDocTotal", "LblDocEntregado", "LblDocCambio"}.Where(Function(n) Not Dentro(Totales.Controls.Find(n, True).Single())).ToArray()
                                            Catch ex As Exception
                                                Fallo = ex
                                            Finally
@@ -83,6 +97,11 @@ Public Class PantallaTpvTests
         End Using
 
         Assert.Null(Fallo)
+        ' Before the first line the total, handed over and change are zero; the coffee's PLU is in its
+        ' profile's colours (green, white caption); after the sale the figures lie within the screen.
+        Assert.Equal({0D, 0D, 0D}, Abierto)
+        Assert.Equal({Drawing.Color.FromArgb(0, 170, 0).ToArgb(), Drawing.Color.White.ToArgb()}, Colores)
+        Assert.Empty(Fuera)
         Assert.Equal({"2 x CORTADO  2,40", "1 x BOCADILLO  4,35"}.Select(Function(l) l.Replace(",", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)), Lineas)
         Assert.Equal(6.75D, Total)
         Assert.Equal({String.Format(Traducs.Traducs.Traduc(9123), 5999D)}, Mensajes.ToArray())

@@ -144,8 +144,9 @@ Public Class PuntoVentaTests
     ''' <summary>
     ''' This machine's terminal as the sales engine (008 OrderEntry) and the TPV screen take it: a bar
     ''' terminal that collects in cash directly, its shop, its ticket series, a waiter, two articles
-    ''' on its PLU profile and its key bar (waiter, code typed, amount handed over). The engine keeps
-    ''' one terminal and its configuration a process, so every test that starts it sets up this one.
+    ''' on its PLU profile (the first in OLE colours, as the profile's editor saves them) and its key
+    ''' bar (waiter, code typed, amount handed over). The engine keeps one terminal and its
+    ''' configuration a process, so every test that starts it sets up this one.
     ''' </summary>
     Friend Shared Sub TerminalDeBarra()
         Const Terminal As Integer = 8
@@ -170,7 +171,7 @@ Public Class PuntoVentaTests
                        $"DELETE FROM TerminalesSeries WHERE Terminal = {Terminal}", $"INSERT INTO TerminalesSeries (Terminal, TipoMovimiento, Serie, Impresora) VALUES ({Terminal}, 0, 'TK8', 0)",
                        "DELETE FROM Documentos_Cabecera WHERE Serie = 'TK8'", "DELETE FROM Documentos_Lineas WHERE Serie = 'TK8'", "DELETE FROM Documentos_Pagos WHERE Serie = 'TK8'",
                        $"DELETE FROM Caja_Arqueo WHERE Terminal = {Terminal}", $"DELETE FROM Caja_Lineas WHERE Terminal = {Terminal}", $"DELETE FROM Caja_SubLineas WHERE Terminal = {Terminal}",
-                       "UPDATE Tpv_ArticulosPerfil SET Descripcion = 'CORTADO', PVP1 = 1.2, Cod_Iva_Venta = 2, Vendible = 1, Es_Articulo_Vendible_TPV = 1, Posicion_Pantalla = 1 WHERE Cod_Articulo = 5911",
+                       "UPDATE Tpv_ArticulosPerfil SET Descripcion = 'CORTADO', PVP1 = 1.2, Cod_Iva_Venta = 2, Vendible = 1, Es_Articulo_Vendible_TPV = 1, Posicion_Pantalla = 1, Color_Fondo = 43520, Color_Letra = 16777215 WHERE Cod_Articulo = 5911",
                        "UPDATE Tpv_ArticulosPerfil SET Descripcion = 'BOCADILLO', PVP1 = 4.35, Cod_Iva_Venta = 2, Vendible = 1, Es_Articulo_Vendible_TPV = 1, Posicion_Pantalla = 2 WHERE Cod_Articulo = 5912",
                        $"DELETE FROM BotoneraTPV WHERE CodigoTerminal = {Terminal}",
                        $"INSERT INTO BotoneraTPV (CodigoTerminal, Tipo, Pagina, Fila, Columna, TamanyoH, TamanyoW, Funcion, Texto1) VALUES ({Terminal}, 0, 0, 0, 0, 1, 1, {CInt(ModTiposTpv.FuncionesTpv.TpvEmpleado)}, 'EMPLEADO')",
