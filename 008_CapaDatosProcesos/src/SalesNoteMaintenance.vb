@@ -63,6 +63,13 @@ Partial Public Class SalesNoteMaintenance
     End Sub
 
     ''' <summary>
+    ''' A new note takes the configuration's sales series (ParamGenerales.SerieFacturacion_Por_Defecto).
+    ''' </summary>
+    Protected Overrides Sub ValoresInicialesCabecera(ByRef dr As DataRow)
+        CabeceraActual.Serie = AppState.GeneralParams.SerieFacturacion_Por_Defecto
+    End Sub
+
+    ''' <summary>
     ''' The series row of the header's Serie, read again whenever the header's series changes.
     ''' </summary>
     Private ReadOnly Property SerieActual As DsSeries.SeriesRow
@@ -1396,8 +1403,9 @@ Partial Public Class SalesNoteMaintenance
                     End If
 
                     ' Description, lot, cost, green-point, price and VAT are only filled in for
-                    ' lines whose Albaran_Tpv is 0. Other lines keep the values they arrived with.
-                    If LineaActual.Albaran_Tpv = 0 Then
+                    ' lines whose Albaran_Tpv is 0 or empty (a line typed in). Other lines keep the
+                    ' values they arrived with.
+                    If Not ValoresValidos(LineaActual, "Albaran_Tpv") OrElse LineaActual.Albaran_Tpv = 0 Then
 
                         If Not Art.Article.Es_Articulo_Vendible_Gestion Then
                             gerror = Traducs.Traducs.Traduc(5920)

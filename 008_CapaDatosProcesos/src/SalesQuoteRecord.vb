@@ -25,4 +25,21 @@ Public Class SalesQuoteRecord
         If nTabla = 1 Then Linea = dr
     End Sub
 
+    ' A new quote takes the configuration's sales series (ParamGenerales.SerieFacturacion_Por_Defecto).
+    Protected Overrides Sub ValoresInicialesCabecera(ByRef dr As DataRow)
+        Cabecera.Serie = AppState.GeneralParams.SerieFacturacion_Por_Defecto
+    End Sub
+
+    ' A new line starts with no amounts (the totals read each of them).
+    Protected Overrides Sub ValoresInicialesLineas(nTabla As Integer, ByRef dr As DataRow)
+        For Each Campo In {"Unidades", "Precio", "Dto1", "Dto2", "Iva", "Porcen_Iva", "Porcen_Recargo", "Total"}
+            dr(Campo) = 0D
+        Next
+    End Sub
+
+    ' The quote is saved with its amounts, worked out from its lines as a delivery note's are.
+    Protected Overrides Sub AntesDeGrabarEnDiscoOMemoria(EsDeDisco As Boolean, ByRef Cancel As Boolean, ByRef MsgError As String)
+        SalesNoteMaintenance.Totalizar(Lin(1), Cabecera, "Total_Presupuesto")
+    End Sub
+
 End Class

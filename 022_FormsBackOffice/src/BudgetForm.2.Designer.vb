@@ -226,7 +226,8 @@ Partial Class BudgetForm
         Me.Agencia_Transporte = New CapaUtil.TellaNoEditorNumerico()
         Me.PanelPpal.SuspendLayout()
         Me.UltraTabPageControl3.SuspendLayout()
-        CType(Me.PresupuestosBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        ' PresupuestosBindingSource is not initialised in two steps: Mono builds a source's list only outside
+        ' BeginInit/EndInit, and LineasBindingSource needs its relation at once.
         CType(Me.PresupuestosDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Codigo_Cliente, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Referencia, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -2550,7 +2551,6 @@ Partial Class BudgetForm
         Me.PanelPpal.PerformLayout()
         Me.UltraTabPageControl3.ResumeLayout(False)
         Me.UltraTabPageControl3.PerformLayout()
-        CType(Me.PresupuestosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PresupuestosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Codigo_Cliente, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Referencia, System.ComponentModel.ISupportInitialize).EndInit()

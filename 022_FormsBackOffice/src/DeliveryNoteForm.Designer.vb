@@ -106,7 +106,8 @@ Partial Class DeliveryNoteForm
         Me.TabPageNotes.SuspendLayout()
         Me.UltraTabPageControl4.SuspendLayout()
         CType(Me.GridAlbaranesVenta_Lineas, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DeliveryBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        ' DeliveryBindingSource is not initialised in two steps: Mono builds a source's list only outside
+        ' BeginInit/EndInit, and ArticleBindingSource needs its relation at once.
         CType(Me.ArticleBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DsAlbaranesGestion, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -883,7 +884,6 @@ Partial Class DeliveryNoteForm
         Me.TabPageNotes.ResumeLayout(False)
         Me.UltraTabPageControl4.ResumeLayout(False)
         CType(Me.DsAlbaranesGestion, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DeliveryBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ArticleBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridAlbaranesVenta_Lineas, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PrimaryTabs, System.ComponentModel.ISupportInitialize).EndInit()

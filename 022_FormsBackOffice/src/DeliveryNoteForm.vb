@@ -236,10 +236,26 @@ Partial Public Class DeliveryNoteForm
     ''' header and, in Lin(1), its lines.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
-        c.Ref_Mto = New CapaDatosProcesos.SalesNoteMaintenance(True, False)
+        _albaran = New CapaDatosProcesos.SalesNoteMaintenance(True, False)
+        c.Ref_Mto = _albaran
         c.Ref_DataSet = DsAlbaranesGestion
         c.AddBs(DeliveryBindingSource)
         c.AddBs(ArticleBindingSource)
+    End Sub
+
+    ' Under Mono the lines' source takes its relation's list from the header's current row only when the header's
+    ' list is reset, not when a header row is added (a document read or new): it is reset then.
+    Private Sub CabeceraActual(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles DeliveryBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then DeliveryBindingSource.ResetBindings(False)
+    End Sub
+
+    Private _albaran As CapaDatosProcesos.SalesNoteMaintenance
+
+    ''' <summary>
+    ''' The note is saved with its amounts: 008's totals step, which GrabarAlbaran runs before saving.
+    ''' </summary>
+    Private Sub Totalizar(ByRef Cancel As Boolean) Handles Me.cfg_AntesDeGrabarRegistro
+        _albaran.Procesar()
     End Sub
 
     ''' <summary>

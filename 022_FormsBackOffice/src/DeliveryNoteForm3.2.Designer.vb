@@ -250,7 +250,8 @@ Partial Class DeliveryNoteForm3
         Me.BuscarTarifa = New CapaUtil.TellaNoBotonBuscador
         Me.PanelPpal.SuspendLayout()
         Me.UltraTabPageControl3.SuspendLayout()
-        CType(Me.PedidoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        ' PedidoBindingSource is not initialised in two steps: Mono builds a source's list only outside
+        ' BeginInit/EndInit, and DeliveryNoteBindingSource needs its relation at once.
         CType(Me.DsPedidosGestion, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Estado_Pedido, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Codigo_Cliente, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -2637,7 +2638,6 @@ Partial Class DeliveryNoteForm3
         Me.PanelPpal.PerformLayout()
         Me.UltraTabPageControl3.ResumeLayout(False)
         Me.UltraTabPageControl3.PerformLayout()
-        CType(Me.PedidoBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsPedidosGestion, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Estado_Pedido, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Codigo_Cliente, System.ComponentModel.ISupportInitialize).EndInit()

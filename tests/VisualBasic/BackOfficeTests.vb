@@ -286,6 +286,100 @@ Public Class BackOfficeTests
         Assert.Equal("ZONA 31", Ta.EjecutarEscalarString("SELECT Descripcion FROM Zonas WHERE Codigo = 31"))
     End Sub
 
+    ' Issue 41's sales documents: customer 9041 (payment method, representative, rate and warehouse 41),
+    ' articles 90411 (14.50, VAT 41 at 10 %) and 90412 (6.20, VAT 42 at 21 %), series V41 (the article's VAT) as
+    ' the configuration's sales series, and no document of that series.
+    Private Shared Sub DatosDocumentos()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        For Each Tabla In {"PresupuestosVenta_Cabecera", "PresupuestosVenta_Lineas", "PedidosVenta_Cabecera", "PedidosVenta_Lineas", "AlbaranesVenta_Cabecera", "AlbaranesVenta_Lineas"}
+            Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla} WHERE Serie = 'V41'"), Ta.ErrorDescripcion)
+        Next
+        Registro(New CapaDatos.DsFormasDePago.FormasDePagoDataTable, 41)
+        Registro(New CapaDatos_Gestion.DsRepresentantes.RepresentantesDataTable, 41)
+        Registro(New CapaDatos_Gestion.DsTarifas.TarifasDataTable, 41)
+        Registro(New CapaDatos_Stocks.DsAlmacenes.AlmacenesDataTable, 41)
+        Registro(New CapaDatos.DsClientes.ClientesDataTable, 9041)
+        Registro(New CapaDatos.DsSeries.SeriesDataTable, "V41", "Serie")
+        For Each Orden In {"UPDATE Clientes SET Nombre_Fiscal = 'CLIENTE 9041', Forma_Pago = 41, Representante = 41, Tarifa_Cliente = 41 WHERE Codigo = 9041",
+                         "UPDATE Series SET Iva_Articulo_o_Iva_Cliente_Ventas = 1 WHERE Serie = 'V41'"}
+            Assert.True(Ta.EjecutarNonQuery(n, Orden), Ta.ErrorDescripcion)
+        Next
+        For Each Valores In {({90411D, 41D, 14.5D, 10D}), ({90412D, 42D, 6.2D, 21D})}
+            Registro(New CapaDatos.DsIva.IvaDataTable, Valores(1))
+            Registro(New CapaDatos.DsArticulos.ArticulosDataTable, Valores(0))
+            Assert.True(Ta.EjecutarNonQuery(n, $"UPDATE Iva SET Iva = {Valores(3)} WHERE Codigo = {Valores(1)}"), Ta.ErrorDescripcion)
+            Assert.True(Ta.EjecutarNonQuery(n, $"UPDATE Articulos SET Descripcion = 'ARTICULO {Valores(0)}', PVP1 = {Valores(2).ToString(Globalization.CultureInfo.InvariantCulture)}, Codigo_IVA_Venta = {Valores(1)}, Es_Articulo_Vendible_Gestion = 1 WHERE Codigo = {Valores(0)}"), Ta.ErrorDescripcion)
+        Next
+        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "V41"
+    End Sub
+
+    ''' <summary>
+    ''' A new document made on its screen as the menu opens it: the series shown, its number typed and F7, the
+    ''' customer typed, two lines typed in its grid (Linea fills a line's cells: 3 x 90411, 4 x 90412), F5.
+    ''' </summary>
+    Private Shared Sub NuevoDocumento(frm As zFormBase, Numero As String, Grid As String, Linea As Action(Of Infragistics.Win.UltraWinGrid.UltraGridRow, Integer))
+        Dim Mensajes As New List(Of String)
+        Try
+            Ventanas(Sub() frm.Show())
+            Assert.Equal("V41", CStr(CType(frm.Controls.Find("Serie", True).Single(), TellaNoLabelFormat).Value))
+            For Each Campo In {Numero, "Codigo_Cliente"}
+                Dim Editor = CType(frm.Controls.Find(Campo, True).Single(), TellaNoEditorNumerico)
+                frm.Enfocar(Editor)
+                Editor.Value = If(Campo = Numero, 1, 9041)
+                If Campo = Numero Then Ventanas(Sub() Boton(frm, "tsbNuevo"), Mensajes)
+            Next
+            Dim Lineas = CType(frm.Controls.Find(Grid, True).Single(), TellaNoGrid)
+            For i = 0 To 1
+                Linea(Lineas.DisplayLayout.Bands(0).AddNew(), i)
+                Lineas.UpdateData()
+            Next
+            Ventanas(Sub() Boton(frm, "tsbGrabar"), Mensajes)
+        Finally
+            frm.Close()
+        End Try
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub UnPresupuestoSeHaceEnSuPantallaConDosLineasYSusTotales()
+        DatosDocumentos()
+        NuevoDocumento(New FormsBackOffice.BudgetForm, "Num_Presupuesto", "GridPresupuestosVenta_Lineas", AddressOf LineaTecleada)
+        Dim Presupuesto As New CapaDatosProcesos.SalesQuoteRecord
+        Assert.True(Presupuesto.Leer("V41", 1D))
+        Assert.Equal(2, Presupuesto.Lin(1).Rows.Count)
+        Assert.Equal({68.3D, 9.56D, 77.86D}, {Presupuesto.Cabecera.Total_Bases, Presupuesto.Cabecera.Total_Ivas, Presupuesto.Cabecera.Total_Presupuesto})
+    End Sub
+
+    <Fact>
+    Public Sub UnPedidoSeHaceEnSuPantallaConDosLineasYSusTotales()
+        DatosDocumentos()
+        NuevoDocumento(New FormsBackOffice.DeliveryNoteForm3, "Num_Pedido", "GridPedidosVenta_Lineas", AddressOf LineaTecleada)
+        Dim Pedido As New CapaDatosProcesos.SalesOrderRecord
+        Assert.True(Pedido.Leer("V41", 1D))
+        Assert.Equal(2, Pedido.Lin(1).Rows.Count)
+        Assert.Equal({68.3D, 9.56D, 77.86D}, {Pedido.Cabecera.Total_Bases, Pedido.Cabecera.Total_Ivas, Pedido.Cabecera.Total_Pedido})
+    End Sub
+
+    ' A quote's or order's line as typed: article, units, price and VAT (those screens look up no article).
+    Private Shared Sub LineaTecleada(Fila As Infragistics.Win.UltraWinGrid.UltraGridRow, i As Integer)
+        Fila.Cells("Articulo").Value = {90411D, 90412D}(i)
+        Fila.Cells("Descripcion").Value = $"ARTICULO {Fila.Cells("Articulo").Value}"
+        Fila.Cells("Unidades").Value = {3D, 4D}(i)
+        Fila.Cells("Precio").Value = {14.5D, 6.2D}(i)
+        Fila.Cells("Iva").Value = {41D, 42D}(i)
+        Fila.Cells("Porcen_Iva").Value = {10D, 21D}(i)
+    End Sub
+
+    ' The screen's tool bar button (tsbNuevo F7, tsbGrabar F5), once the screen has opened.
+    Private Shared Sub Boton(frm As zFormBase, Nombre As String)
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+        CType(GetType(zFormBase).GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), ToolStripButton).PerformClick()
+    End Sub
+
     ' The screen's Save button (F5) on its tool bar, once the screen has opened.
     Private Shared Sub Grabar(frm As zFormBase)
         For i = 1 To 10
