@@ -286,9 +286,9 @@ Public Class BackOfficeTests
         Assert.Equal("ZONA 31", Ta.EjecutarEscalarString("SELECT Descripcion FROM Zonas WHERE Codigo = 31"))
     End Sub
 
-    ' Issue 41's sales documents: customer 9041 (payment method, representative, rate and warehouse 41),
-    ' articles 90411 (14.50, VAT 41 at 10 %) and 90412 (6.20, VAT 42 at 21 %), series V41 (the article's VAT) as
-    ' the configuration's sales series, and no document of that series.
+    ' The sales documents' tests: customer 9041 (payment method, representative, rate and warehouse 41),
+    ' articles 90411 (14.50, VAT 41 at 10 %) and 90412 (6.20, VAT 42 at 21 %), series V41 (the article's VAT) and
+    ' no document of that series.
     Private Shared Sub DatosDocumentos()
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
@@ -311,25 +311,30 @@ Public Class BackOfficeTests
             Assert.True(Ta.EjecutarNonQuery(n, $"UPDATE Iva SET Iva = {Valores(3)} WHERE Codigo = {Valores(1)}"), Ta.ErrorDescripcion)
             Assert.True(Ta.EjecutarNonQuery(n, $"UPDATE Articulos SET Descripcion = 'ARTICULO {Valores(0)}', PVP1 = {Valores(2).ToString(Globalization.CultureInfo.InvariantCulture)}, Codigo_IVA_Venta = {Valores(1)}, Es_Articulo_Vendible_Gestion = 1 WHERE Codigo = {Valores(0)}"), Ta.ErrorDescripcion)
         Next
-        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "V41"
     End Sub
 
     ''' <summary>
     ''' A new document made on its screen as the menu opens it: the series shown, its number typed and F7, the
-    ''' customer typed, two lines typed in its grid (Linea fills a line's cells: 3 x 90411, 4 x 90412), F5.
+    ''' customer (and the note's warehouse) typed, two lines typed in its grid (Linea fills a line's cells:
+    ''' 3 x 90411, 4 x 90412), F5.
     ''' </summary>
     Private Shared Sub NuevoDocumento(frm As zFormBase, Numero As String, Grid As String, Linea As Action(Of Infragistics.Win.UltraWinGrid.UltraGridRow, Integer))
         Dim Mensajes As New List(Of String)
+        ' V41 is the configuration's sales series in memory only for the test.
+        Dim Serie = CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto
+        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "V41"
         Try
             Ventanas(Sub() frm.Show())
             Assert.Equal("V41", CStr(CType(frm.Controls.Find("Serie", True).Single(), TellaNoLabelFormat).Value))
-            For Each Campo In {Numero, "Codigo_Cliente"}
-                Dim Editor = CType(frm.Controls.Find(Campo, True).Single(), TellaNoEditorNumerico)
-                frm.Enfocar(Editor)
-                Editor.Value = If(Campo = Numero, 1, 9041)
-                If Campo = Numero Then Ventanas(Sub() Boton(frm, "tsbNuevo"), Mensajes)
+            For Each Campo In {Numero, "Codigo_Cliente", "Almacen"}
+                For Each Editor In frm.Controls.Find(Campo, True).OfType(Of TellaNoEditorNumerico)()
+                    frm.Enfocar(Editor)
+                    Editor.Value = If(Campo = Numero, 1, If(Campo = "Almacen", 41, 9041))
+                    If Campo = Numero Then Ventanas(Sub() Boton(frm, "tsbNuevo"), Mensajes)
+                Next
             Next
             Dim Lineas = CType(frm.Controls.Find(Grid, True).Single(), TellaNoGrid)
+            frm.Enfocar(Lineas)
             For i = 0 To 1
                 Linea(Lineas.DisplayLayout.Bands(0).AddNew(), i)
                 Lineas.UpdateData()
@@ -337,6 +342,7 @@ Public Class BackOfficeTests
             Ventanas(Sub() Boton(frm, "tsbGrabar"), Mensajes)
         Finally
             frm.Close()
+            CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = Serie
         End Try
         Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
     End Sub
@@ -361,6 +367,21 @@ Public Class BackOfficeTests
         Assert.Equal({68.3D, 9.56D, 77.86D}, {Pedido.Cabecera.Total_Bases, Pedido.Cabecera.Total_Ivas, Pedido.Cabecera.Total_Pedido})
     End Sub
 
+    <Fact>
+    Public Sub UnAlbaranSeHaceEnSuPantallaConDosLineasYSusTotales()
+        DatosDocumentos()
+        ' The note's lines take their price and VAT from the article typed.
+        NuevoDocumento(New FormsBackOffice.DeliveryNoteForm, "Num_Albaran", "GridAlbaranesVenta_Lineas",
+                       Sub(Fila, i)
+                           Fila.Cells("Articulo").Value = {90411D, 90412D}(i)
+                           Fila.Cells("Unidades").Value = {3D, 4D}(i)
+                       End Sub)
+        Dim Albaran As New CapaDatosProcesos.SalesNoteMaintenance(True, False)
+        Assert.True(Albaran.Leer("V41", 1D))
+        Assert.Equal(2, Albaran.Lin(1).Rows.Count)
+        Assert.Equal({68.3D, 9.56D, 77.86D}, {Albaran.CabeceraActual.Total_Bases, Albaran.CabeceraActual.Total_Ivas, Albaran.CabeceraActual.Total_Albaran})
+    End Sub
+
     ' A quote's or order's line as typed: article, units, price and VAT (those screens look up no article).
     Private Shared Sub LineaTecleada(Fila As Infragistics.Win.UltraWinGrid.UltraGridRow, i As Integer)
         Fila.Cells("Articulo").Value = {90411D, 90412D}(i)
@@ -382,11 +403,7 @@ Public Class BackOfficeTests
 
     ' The screen's Save button (F5) on its tool bar, once the screen has opened.
     Private Shared Sub Grabar(frm As zFormBase)
-        For i = 1 To 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Next
-        CType(GetType(zFormBase).GetProperty("tsbGrabar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), ToolStripButton).PerformClick()
+        Boton(frm, "tsbGrabar")
     End Sub
 
 End Class
