@@ -58,38 +58,47 @@ Partial Public Class SalesNoteMaintenance
     ''' </summary>
     Public Sub Procesar()
         If Not HayDatos() OrElse Lin(1) Is Nothing Then Return
+        Totalizar(Lin(1), CabeceraActual, "Total_Albaran")
+    End Sub
+
+    ''' <summary>
+    ''' The amounts of a sales document (note, order or quote: their lines and headers share these
+    ''' columns): each line's total and the header's bases, VAT and total by VAT code (up to five);
+    ''' ColumnaTotal is the header's total column.
+    ''' </summary>
+    Public Shared Sub Totalizar(ByVal Lineas As DataTable, ByVal Cabecera As DataRow, ByVal ColumnaTotal As String)
         Dim Codigos As New List(Of Decimal)
         Dim Bases(4), Ivas(4), Recargos(4), PorcenIva(4), PorcenRec(4) As Decimal
-        For Each Linea As DsAlbaranesGestion.AlbaranesVenta_LineasRow In Lin(1).Select()
-            Dim Bruto As Decimal = Linea.Unidades * Linea.Precio
-            Linea.Total = zDecimales.FPrecioParaTotal(Bruto * (1 - Linea.Dto1 / 100) * (1 - Linea.Dto2 / 100))
-            If Linea.Unidades = 0 AndAlso Linea.Precio = 0 Then Continue For
-            Dim Indice As Integer = Codigos.IndexOf(Linea.Iva)
+        For Each Linea As DataRow In Lineas.Select()
+            Dim Bruto As Decimal = CDec(Linea("Unidades")) * CDec(Linea("Precio"))
+            Linea("Total") = zDecimales.FPrecioParaTotal(Bruto * (1 - CDec(Linea("Dto1")) / 100) * (1 - CDec(Linea("Dto2")) / 100))
+            If CDec(Linea("Unidades")) = 0 AndAlso CDec(Linea("Precio")) = 0 Then Continue For
+            Dim Indice As Integer = Codigos.IndexOf(CDec(Linea("Iva")))
             If Indice < 0 Then
-                If Codigos.Count = 5 Then Indice = 4 Else Codigos.Add(Linea.Iva) : Indice = Codigos.Count - 1
+                If Codigos.Count = 5 Then Indice = 4 Else Codigos.Add(CDec(Linea("Iva"))) : Indice = Codigos.Count - 1
             End If
-            Bases(Indice) += Linea.Total
-            PorcenIva(Indice) = Linea.Porcen_Iva
-            PorcenRec(Indice) = Linea.Porcen_Recargo
+            Bases(Indice) += CDec(Linea("Total"))
+            PorcenIva(Indice) = CDec(Linea("Porcen_Iva"))
+            PorcenRec(Indice) = CDec(Linea("Porcen_Recargo"))
         Next
         Dim TotalBases, TotalIvas, TotalRec As Decimal
         For n As Integer = 0 To 4
             Ivas(n) = zDecimales.FPrecioParaTotal(Bases(n) * PorcenIva(n) / 100)
             Recargos(n) = zDecimales.FPrecioParaTotal(Bases(n) * PorcenRec(n) / 100)
-            CabeceraActual("Cod_Iva" & (n + 1)) = If(n < Codigos.Count, Codigos(n), 0D)
-            CabeceraActual("Porcen_Iva" & (n + 1)) = PorcenIva(n)
-            CabeceraActual("Porcen_Rec" & (n + 1)) = PorcenRec(n)
-            CabeceraActual("Base" & (n + 1)) = Bases(n)
-            CabeceraActual("Impor_Iva" & (n + 1)) = Ivas(n)
-            CabeceraActual("Impor_Rec" & (n + 1)) = Recargos(n)
+            Cabecera("Cod_Iva" & (n + 1)) = If(n < Codigos.Count, Codigos(n), 0D)
+            Cabecera("Porcen_Iva" & (n + 1)) = PorcenIva(n)
+            Cabecera("Porcen_Rec" & (n + 1)) = PorcenRec(n)
+            Cabecera("Base" & (n + 1)) = Bases(n)
+            Cabecera("Impor_Iva" & (n + 1)) = Ivas(n)
+            Cabecera("Impor_Rec" & (n + 1)) = Recargos(n)
             TotalBases += Bases(n)
             TotalIvas += Ivas(n)
             TotalRec += Recargos(n)
         Next
-        CabeceraActual.Total_Bases = TotalBases
-        CabeceraActual.Total_Ivas = TotalIvas
-        CabeceraActual.Total_Rec = TotalRec
-        CabeceraActual.Total_Albaran = TotalBases + TotalIvas + TotalRec
+        Cabecera("Total_Bases") = TotalBases
+        Cabecera("Total_Ivas") = TotalIvas
+        Cabecera("Total_Rec") = TotalRec
+        Cabecera(ColumnaTotal) = TotalBases + TotalIvas + TotalRec
     End Sub
 
     ''' <summary>
