@@ -25,4 +25,19 @@ Public Class ScheduledOrderRecord
         If nTabla = 1 Then Linea = dr
     End Sub
 
+    ' A new scheduled order takes the configuration's sales series (ParamGenerales.SerieFacturacion_Por_Defecto).
+    Protected Overrides Sub ValoresInicialesCabecera(ByRef dr As DataRow)
+        Cabecera.Serie = AppState.GeneralParams.SerieFacturacion_Por_Defecto
+    End Sub
+
+    ' A new line has no discounts and no surcharge until they are typed (its amounts are worked out from them).
+    Protected Overrides Sub ValoresInicialesLineas(nTabla As Integer, ByRef dr As DataRow)
+        If nTabla = 1 Then Linea.Dto1 = 0 : Linea.Dto2 = 0 : Linea.Porcen_Recargo = 0
+    End Sub
+
+    ' The scheduled order is saved with its amounts, worked out from its lines as a delivery note's are.
+    Protected Overrides Sub AntesDeGrabarEnDiscoOMemoria(EsDeDisco As Boolean, ByRef Cancel As Boolean, ByRef MsgError As String)
+        SalesNoteMaintenance.Totalizar(Lin(1), Cabecera, "Total_Pedido")
+    End Sub
+
 End Class

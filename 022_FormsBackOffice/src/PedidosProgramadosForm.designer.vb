@@ -176,7 +176,8 @@ Partial Class PedidosProgramadosForm
         Me.PaymentMethodSearchButton = New CapaUtil.TellaNoBotonBuscador()
         Me.PanelPpal.SuspendLayout()
         Me.UltraTabPageControl3.SuspendLayout()
-        CType(Me.OrderHeaderBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        ' OrderHeaderBindingSource is not initialised in two steps: Mono builds a source's list only outside
+        ' BeginInit/EndInit, and OrderLinesBindingSource needs its relation at once.
         CType(Me.ProgrammedOrdersDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Codigo_Cliente, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Num_Pedido, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1929,7 +1930,6 @@ Partial Class PedidosProgramadosForm
         Me.PanelPpal.PerformLayout()
         Me.UltraTabPageControl3.ResumeLayout(False)
         Me.UltraTabPageControl3.PerformLayout()
-        CType(Me.OrderHeaderBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProgrammedOrdersDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Codigo_Cliente, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Num_Pedido, System.ComponentModel.ISupportInitialize).EndInit()

@@ -846,6 +846,7 @@ Partial Public Class DsPedidosProgramados
             MyBase.Columns.Add(Me.columnRepresentante)
             Me.columnNombre_Representante = New Global.System.Data.DataColumn("Nombre_Representante", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNombre_Representante)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie, Me.columnNum_Pedido}, true))
         End Sub
 
         Public Function NewPedidosProgramadosVenta_CabeceraRow() As PedidosProgramadosVenta_CabeceraRow
@@ -2483,6 +2484,7 @@ Partial Public Class DsPedidosProgramados
             MyBase.Columns.Add(Me.columnNombre_Representante)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie, Me.columnNum_Pedido, Me.columnLinea}, true))
         End Sub
 
         Public Function NewPedidosProgramadosVenta_LineasRow() As PedidosProgramadosVenta_LineasRow

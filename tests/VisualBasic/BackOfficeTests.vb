@@ -295,4 +295,47 @@ Public Class BackOfficeTests
         CType(GetType(zFormBase).GetProperty("tsbGrabar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), ToolStripButton).PerformClick()
     End Sub
 
+    <Fact>
+    Public Sub UnPedidoProgramadoSeHaceEnSuPantallaConDosLineasYSusTotales()
+        ' Customer 9044, the configuration's sales series P41 with no scheduled order; the screen as the menu opens it:
+        ' the series shown, number 1 typed and F7, the customer typed, two lines typed in its grid (3 x 14.50 at
+        ' VAT 41 of 10 %, 4 x 6.20 at VAT 42 of 21 %), F5.
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        For Each Tabla In {"PedidosProgramadosVenta_Cabecera", "PedidosProgramadosVenta_Lineas"}
+            Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla} WHERE Serie = 'P41'"), Ta.ErrorDescripcion)
+        Next
+        Registro(New CapaDatos.DsClientes.ClientesDataTable, 9044)
+        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "P41"
+        Dim Pulsar = Sub(frm As zFormBase, Nombre As String) CType(GetType(zFormBase).GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), ToolStripButton).PerformClick()
+        Dim Mensajes As New List(Of String)
+        Using frm As New FormsBackOffice.PedidosProgramadosForm
+            Ventanas(Sub() frm.Show())
+            Assert.Equal("P41", CStr(CType(frm.Controls.Find("Serie", True).Single(), TellaNoLabelFormat).Value))
+            For Each Campo In {"Num_Pedido", "Codigo_Cliente"}
+                Dim Editor = CType(frm.Controls.Find(Campo, True).Single(), TellaNoEditorNumerico)
+                frm.Enfocar(Editor)
+                Editor.Value = If(Campo = "Num_Pedido", 1, 9044)
+                If Campo = "Num_Pedido" Then Ventanas(Sub() Pulsar(frm, "tsbNuevo"), Mensajes)
+            Next
+            Dim Grid = CType(frm.Controls.Find("Grid", True).Single(), TellaNoGrid)
+            For Each Valores In {({3D, 14.5D, 41D, 10D}), ({4D, 6.2D, 42D, 21D})}
+                Dim Fila = Grid.DisplayLayout.Bands(0).AddNew()
+                For Each Campo In {"Unidades", "Precio", "Iva", "Porcen_Iva"}.Select(Function(c, i) (c, i))
+                    Fila.Cells(Campo.c).Value = Valores(Campo.i)
+                Next
+                Grid.UpdateData()
+            Next
+            Ventanas(Sub() Grabar(frm), Mensajes)
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+
+        ' Read back with its lines and totals.
+        Dim Pedido As New CapaDatosProcesos.ScheduledOrderRecord
+        Assert.True(Pedido.Leer("P41", 1D))
+        Assert.Equal(9044D, Pedido.Cabecera.Codigo_Cliente)
+        Assert.Equal(2, Pedido.Lin(1).Rows.Count)
+        Assert.Equal({68.3D, 9.56D, 77.86D}, {Pedido.Cabecera.Total_Bases, Pedido.Cabecera.Total_Ivas, Pedido.Cabecera.Total_Pedido})
+    End Sub
+
 End Class
