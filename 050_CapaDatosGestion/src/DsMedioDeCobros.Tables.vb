@@ -294,6 +294,8 @@ Partial Public Class DsMedioDeCobros
             MyBase.Columns.Add(Me.columnCodigo_Pais)
             Me.columnPersona_Juridica_Fisica = New Global.System.Data.DataColumn("Persona_Juridica_Fisica", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPersona_Juridica_Fisica)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
         End Sub
 
         Public Function NewMedioDeCobrosRow() As MedioDeCobrosRow

@@ -286,13 +286,36 @@ Public Class BackOfficeTests
         Assert.Equal("ZONA 31", Ta.EjecutarEscalarString("SELECT Descripcion FROM Zonas WHERE Codigo = 31"))
     End Sub
 
-    ' The screen's Save button (F5) on its tool bar, once the screen has opened.
-    Private Shared Sub Grabar(frm As zFormBase)
+    <Fact>
+    Public Sub UnMedioDeCobroSeGrabaConSuCodigo()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM MedioDeCobros WHERE Codigo IN (0, 746)"))
+        Dim Mensajes As New List(Of String)
+
+        ' A new collection medium under code 746, its description typed in and saved.
+        Using frm As New FormsBackOffice.MedioDeCobrosForm With {.EditarDirectamente = "746"}
+            Ventanas(Sub() frm.Show())
+            Dim Descripcion = CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Descripcion)
+            Descripcion.Value = "MEDIO 746"
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("MEDIO 746", Ta.EjecutarEscalarString("SELECT Descripcion FROM MedioDeCobros WHERE Codigo = 746"))
+        Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM MedioDeCobros WHERE Codigo = 0"))
+    End Sub
+
+    ' The screen's Save button (F5), or another of its tool bar, once the screen has opened.
+    Private Shared Sub Grabar(frm As zFormBase, Optional Boton As String = "tsbGrabar")
         For i = 1 To 10
             Application.DoEvents()
             Threading.Thread.Sleep(50)
         Next
-        CType(GetType(zFormBase).GetProperty("tsbGrabar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), ToolStripButton).PerformClick()
+        CType(GetType(zFormBase).GetProperty(Boton, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), ToolStripButton).PerformClick()
     End Sub
 
 End Class
