@@ -1,11 +1,12 @@
 Partial Public Class TradeAccountForm
 
     ''' <summary>
-    ''' The commercial customers screen edits the customers (008's CustomerMaintenance, without line tables)
+    ''' The commercial customers screen edits the customers (008's CustomerMaintenance, without line tables,
+    ''' as a simplified entry like the point of sale's Clientes: no payment, rate or tax fields to check)
     ''' over its DataSet, as the back office's customer screen does.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
-        c.Ref_Mto = New CustomerMaintenance(False, False, False, False, False)
+        c.Ref_Mto = New CustomerMaintenance(False, False, False, False, True)
         c.Ref_DataSet = ClientDataSet
         c.AddBs(ClientBindingSource)
     End Sub

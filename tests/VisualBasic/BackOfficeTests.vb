@@ -309,6 +309,28 @@ Public Class BackOfficeTests
         Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM MedioDeCobros WHERE Codigo = 0"))
     End Sub
 
+    <Fact>
+    Public Sub UnClienteDeComercioSeGraba()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Clientes WHERE Codigo = 9461"))
+        Dim Mensajes As New List(Of String)
+
+        ' A new customer under code 9461 on the commercial customers screen, its name typed in and saved.
+        Using frm As New FormsBasicos.TradeAccountForm With {.EditarDirectamente = "9461"}
+            Ventanas(Sub() frm.Show())
+            Dim Nombre = CType(frm.Controls.Find("Nombre_Fiscal", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Nombre)
+            Nombre.Value = "CLIENTE 9461"
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("CLIENTE 9461", Ta.EjecutarEscalarString("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 9461"))
+    End Sub
+
     ' The screen's Save button (F5), or another of its tool bar, once the screen has opened.
     Private Shared Sub Grabar(frm As zFormBase, Optional Boton As String = "tsbGrabar")
         For i = 1 To 10
