@@ -2892,6 +2892,10 @@ Partial Public Class DsFacturasGestion
             MyBase.Columns.Add(Me.columnCuenta_Bancaria)
             Me.columnReferencia = New Global.System.Data.DataColumn("Referencia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnReferencia)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie, Me.columnNum_Factura, Me.columnLinea}, true))
+            Me.columnSerie.AllowDBNull = false
+            Me.columnNum_Factura.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
         End Sub
 
         Public Function NewFacturasVenta_VtoRow() As FacturasVenta_VtoRow

@@ -1959,6 +1959,9 @@ Partial Public Class DsRemesasSEPA
             MyBase.Columns.Add(Me.columnApunte_Manual)
             Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerminal)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNum_Remesa, Me.columnLinea}, true))
+            Me.columnNum_Remesa.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
         End Sub
 
         Public Function NewRemesas_Lineas_SEPARow() As Remesas_Lineas_SEPARow

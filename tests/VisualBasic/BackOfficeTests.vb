@@ -331,6 +331,29 @@ Public Class BackOfficeTests
         Assert.Equal("CLIENTE 9461", Ta.EjecutarEscalarString("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 9461"))
     End Sub
 
+    <Fact>
+    Public Sub FinEnFacturasMuestraLaUltimaConSusVencimientos()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM FacturasVenta_Vto WHERE Serie = 'ZZ42'"), Ta.ErrorDescripcion)
+        ' The last invoice (number 999042, series ZZ42) with its two due dates.
+        Registro(New CapaDatos_Gestion.DsFacturasGestion.FacturasVenta_CabeceraDataTable, "ZZ42", "Serie")
+        Assert.True(Ta.EjecutarNonQuery(n, "UPDATE FacturasVenta_Cabecera SET Num_Factura = 999042 WHERE Serie = 'ZZ42'"), Ta.ErrorDescripcion)
+        For Each Linea In {1, 2}
+            Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO FacturasVenta_Vto (Serie, Num_Factura, Linea, Fecha, Importe) VALUES ('ZZ42', 999042, {Linea}, '2026-12-1{Linea}', 10)"), Ta.ErrorDescripcion)
+        Next
+        Dim Mensajes As New List(Of String)
+
+        ' The invoices screen's End button shows it with its due dates.
+        Using frm As New FormsBackOffice.DeliveryNoteForm2
+            Ventanas(Sub() frm.Show())
+            Ventanas(Sub() Grabar(frm, "tsbUltimo"), Mensajes)
+            Assert.Empty(Mensajes)
+            Assert.Equal(999042D, CDec(CType(frm.Controls.Find("Num_Factura", True).Single(), TellaNoEditorNumerico).Value))
+            Assert.Equal(2, CType(frm.Controls.Find("Grid_Resumen_Forma_Pago", True).Single(), TellaNoGrid).Rows.Count)
+        End Using
+    End Sub
+
     ' The screen's Save button (F5), or another of its tool bar, once the screen has opened.
     Private Shared Sub Grabar(frm As zFormBase, Optional Boton As String = "tsbGrabar")
         For i = 1 To 10
