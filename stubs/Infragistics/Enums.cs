@@ -50,7 +50,7 @@ namespace Infragistics.Win.UltraWinGrid
     public enum CellClickAction { CellSelect, Edit, EditAndSelectText, RowSelect }
     public enum ColumnAutoSizeMode { AllRowsInBand, None, VisibleRows }
     public enum ColumnSizingArea { EntireColumn }
-    public enum ColumnStyle { Button, DropDownList, DropDownValidate, Image }
+    public enum ColumnStyle { Default, Button, DropDownList, DropDownValidate, Image }
     public enum EmptyRowStyle { AlignWithDataRows, ExtendFirstCell, ExtendRowSelector, PrefixWithEmptyCell }
     public enum FilterComparisionOperator { Contains, DoesNotContain, DoesNotEndWith, DoesNotStartWith, EndsWith, Equals, GreaterThan, GreaterThanOrEqualTo, LessThan, LessThanOrEqualTo, Like, Match, NotEquals, NotLike, StartsWith }
     public enum FilterOperatorDefaultValue { Equals }

@@ -74,7 +74,7 @@ namespace Infragistics.Win.UltraWinGrid
             Controls.Add(view);
             scrollRegion = new RowScrollRegion(this);
             RowScrollRegions = new RowScrollRegionsCollection(scrollRegion);
-            view.CellValueNeeded += (s, e) => { var c = ViewCell(e.RowIndex, e.ColumnIndex); if (c != null) e.Value = c.Column.Style == ColumnStyle.Image || c.Column.DataType == typeof(bool) ? c.Value : c.Text; };
+            view.CellValueNeeded += (s, e) => { var c = ViewCell(e.RowIndex, e.ColumnIndex); if (c != null) e.Value = view.Columns[e.ColumnIndex] is DataGridViewImageColumn ? c.Value as Image : c.Column.DataType == typeof(bool) ? c.Value : c.Text; };
             view.CellValuePushed += OnCellValuePushed;
             view.CellFormatting += OnCellFormatting;
             view.CurrentCellChanged += OnCurrentCellChanged;
@@ -277,7 +277,6 @@ namespace Infragistics.Win.UltraWinGrid
                 }
                 view.ColumnHeadersVisible = band == null || band.ColHeadersVisible;
                 view.RowHeadersVisible = DisplayLayout.Override.RowSelectors != DefaultableBoolean.False;
-                view.ReadOnly = band != null && band.Setting(o => o.AllowUpdate, DefaultableBoolean.Default) == DefaultableBoolean.False;
                 view.MultiSelect = DisplayLayout.Override.SelectTypeRow != SelectType.Single && DisplayLayout.Override.SelectTypeRow != SelectType.SingleAutoDrag;
                 Color back = DisplayLayout.Appearance.BackColor;
                 if (!back.IsEmpty) view.BackgroundColor = back;
