@@ -286,6 +286,74 @@ Public Class BackOfficeTests
         Assert.Equal("ZONA 31", Ta.EjecutarEscalarString("SELECT Descripcion FROM Zonas WHERE Codigo = 31"))
     End Sub
 
+    <Fact>
+    Public Sub UnMedioDeCobroSeGrabaConSuCodigo()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM MedioDeCobros WHERE Codigo IN (0, 746)"))
+        Dim Mensajes As New List(Of String)
+
+        ' A new collection medium under code 746, its description typed in and saved.
+        Using frm As New FormsBackOffice.MedioDeCobrosForm With {.EditarDirectamente = "746"}
+            Ventanas(Sub() frm.Show())
+            Dim Descripcion = CType(frm.Controls.Find("Descripcion", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Descripcion)
+            Descripcion.Value = "MEDIO 746"
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("MEDIO 746", Ta.EjecutarEscalarString("SELECT Descripcion FROM MedioDeCobros WHERE Codigo = 746"))
+        Assert.Equal(0, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM MedioDeCobros WHERE Codigo = 0"))
+    End Sub
+
+    <Fact>
+    Public Sub UnClienteDeComercioSeGraba()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Clientes WHERE Codigo = 9461"))
+        Dim Mensajes As New List(Of String)
+
+        ' A new customer under code 9461 on the commercial customers screen, its name typed in and saved.
+        Using frm As New FormsBasicos.TradeAccountForm With {.EditarDirectamente = "9461"}
+            Ventanas(Sub() frm.Show())
+            Dim Nombre = CType(frm.Controls.Find("Nombre_Fiscal", True).Single(), TellaNoEditorTexto)
+            frm.Enfocar(Nombre)
+            Nombre.Value = "CLIENTE 9461"
+            Try
+                Ventanas(Sub() Grabar(frm), Mensajes)
+            Catch ex As NullReferenceException When frm.IsDisposed
+            End Try
+        End Using
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal("CLIENTE 9461", Ta.EjecutarEscalarString("SELECT Nombre_Fiscal FROM Clientes WHERE Codigo = 9461"))
+    End Sub
+
+    <Fact>
+    Public Sub FinEnFacturasMuestraLaUltimaConSusVencimientos()
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM FacturasVenta_Vto WHERE Serie = 'ZZ42'"), Ta.ErrorDescripcion)
+        ' The last invoice (number 999042, series ZZ42) with its two due dates.
+        Registro(New CapaDatos_Gestion.DsFacturasGestion.FacturasVenta_CabeceraDataTable, "ZZ42", "Serie")
+        Assert.True(Ta.EjecutarNonQuery(n, "UPDATE FacturasVenta_Cabecera SET Num_Factura = 999042 WHERE Serie = 'ZZ42'"), Ta.ErrorDescripcion)
+        For Each Linea In {1, 2}
+            Assert.True(Ta.EjecutarNonQuery(n, $"INSERT INTO FacturasVenta_Vto (Serie, Num_Factura, Linea, Fecha, Importe) VALUES ('ZZ42', 999042, {Linea}, '2026-12-1{Linea}', 10)"), Ta.ErrorDescripcion)
+        Next
+        Dim Mensajes As New List(Of String)
+
+        ' The invoices screen's End button shows it with its due dates.
+        Using frm As New FormsBackOffice.DeliveryNoteForm2
+            Ventanas(Sub() frm.Show())
+            Ventanas(Sub() Boton(frm, "tsbUltimo"), Mensajes)
+            Assert.Empty(Mensajes)
+            Assert.Equal(999042D, CDec(CType(frm.Controls.Find("Num_Factura", True).Single(), TellaNoEditorNumerico).Value))
+            Assert.Equal(2, CType(frm.Controls.Find("Grid_Resumen_Forma_Pago", True).Single(), TellaNoGrid).Rows.Count)
+        End Using
+    End Sub
+
     ' The sales documents' tests: customer 9041 (payment method, representative, rate and warehouse 41),
     ' articles 90411 (14.50, VAT 41 at 10 %) and 90412 (6.20, VAT 42 at 21 %), series V41 (the article's VAT) and
     ' no document of that series.
@@ -417,8 +485,8 @@ Public Class BackOfficeTests
             Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla} WHERE Serie = 'P41'"), Ta.ErrorDescripcion)
         Next
         Registro(New CapaDatos.DsClientes.ClientesDataTable, 9044)
+        Dim Serie = CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto
         CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "P41"
-        Dim Pulsar = Sub(frm As zFormBase, Nombre As String) CType(GetType(zFormBase).GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), ToolStripButton).PerformClick()
         Dim Mensajes As New List(Of String)
         Using frm As New FormsBackOffice.PedidosProgramadosForm
             Ventanas(Sub() frm.Show())
@@ -427,7 +495,7 @@ Public Class BackOfficeTests
                 Dim Editor = CType(frm.Controls.Find(Campo, True).Single(), TellaNoEditorNumerico)
                 frm.Enfocar(Editor)
                 Editor.Value = If(Campo = "Num_Pedido", 1, 9044)
-                If Campo = "Num_Pedido" Then Ventanas(Sub() Pulsar(frm, "tsbNuevo"), Mensajes)
+                If Campo = "Num_Pedido" Then Ventanas(Sub() Boton(frm, "tsbNuevo"), Mensajes)
             Next
             Dim Grid = CType(frm.Controls.Find("Grid", True).Single(), TellaNoGrid)
             For Each Valores In {({3D, 14.5D, 41D, 10D}), ({4D, 6.2D, 42D, 21D})}
@@ -439,6 +507,7 @@ Public Class BackOfficeTests
             Next
             Ventanas(Sub() Grabar(frm), Mensajes)
         End Using
+        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = Serie
         Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
 
         ' Read back with its lines and totals.
