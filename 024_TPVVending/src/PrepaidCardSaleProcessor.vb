@@ -9,9 +9,10 @@ Partial Public Class PrepaidCardSaleProcessor
 
     ''' <summary>
     ''' Returns an empty string on success, otherwise a message starting with "ERROR n". Early
-    ''' returns skip Terminar and the screen refresh.
+    ''' returns skip Terminar and the screen refresh. documentNumber is the number the order screen
+    ''' reserved (the card was charged under it), 0 to reserve the next one here.
     ''' </summary>
-    Public Function IssuePrepaidCardDocument(ByVal amount As Decimal, ByVal cardReference As String, ByVal context As CapaDatosProcesos.PosTerminalConfig, ByVal mode As PaymentRoute.OperationMode, ByVal cardRow As DsTarjetasPrepago.TarjetasPrepagoRow) As String
+    Public Function IssuePrepaidCardDocument(ByVal paymentMethod As Decimal, ByVal cardReference As String, ByVal context As CapaDatosProcesos.PosTerminalConfig, ByVal mode As PaymentRoute.OperationMode, ByVal cardRow As DsTarjetasPrepago.TarjetasPrepagoRow, ByVal documentNumber As Decimal) As String
         Dim request As New CapaDatosProcesos.DocumentHeader
         request.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Cerrar
         request.DocumentType = ModTiposTpv.TiposDocumento.FacturaMesa
@@ -20,7 +21,6 @@ Partial Public Class PrepaidCardSaleProcessor
         If validationError.Length > 0 Then Return "ERROR 7: " & validationError
 
         Dim documentCode As String = ""
-        Dim documentNumber As Decimal = 0
         Dim series As String = TerminalVenta.Serie
         Dim seriesStart As Decimal = 0
         Dim seriesDate As Date = Date.Today
@@ -46,7 +46,7 @@ Partial Public Class PrepaidCardSaleProcessor
         End If
 
         Dim result As String = ""
-        AddPayment(amount, Cabecera.Total_Con_Propina, cardReference, EstadosCobros.Realizado, TerminalVenta.Cliente.Empleado, Cabecera.Total_Con_Propina, 0D, paymentInfo, PaymentKind.Standard)
+        AddPayment(paymentMethod, Cabecera.Total_Con_Propina, cardReference, EstadosCobros.Realizado, TerminalVenta.Cliente.Empleado, Cabecera.Total_Con_Propina, 0D, paymentInfo, PaymentKind.Standard)
 
         Dim document As New CapaDatosProcesos.DocumentoVenta(True, True, True, True, True, True, True, True)
         Dim msg As String = document.CreateDocument(request, Me, TerminalVenta.Cliente.Terminal, series, documentNumber, TerminalVenta.WorkDate, TerminalVenta.Turno, Nothing, False, Nothing, TerminalVenta.Cliente.Empleado, 0D, 0D, 0D)
@@ -62,6 +62,7 @@ Partial Public Class PrepaidCardSaleProcessor
         End If
 
         document.Cabecera.Referencia_Visa = cardReference
+        document.Grabar(False, True, True, True)
         Dim bi As String = CompleteDocument(document, Nothing, 0D, 0D, 0D)
         If bi.Length > 0 Then Return bi
 
@@ -147,6 +148,7 @@ Partial Public Class PrepaidCardSaleProcessor
         Pago.Linea = Lineas_MaximoValorEntero(Tabla.Pagos) + 1
         Pago.Hora = Date.Now
         Pago.Forma_Pago = FormaPago
+        Pago.Forma_Pago_Destino = FormaPago
         Pago.Importe = Importe
         Pago.IdPago = IdPago
         Pago.Estado = Estado
@@ -162,10 +164,11 @@ Partial Public Class PrepaidCardSaleProcessor
 
     ''' <summary>
     ''' The order of the vending terminal, kept in the order screen's DataSet (header, lines,
-    ''' supplements, packs and payments), so the screen's grid shows the lines it holds.
+    ''' supplements, packs and payments), so the screen's grid shows the lines it holds; its menus,
+    ''' fast-food, treatments and lots tables, which the document reads, stay empty.
     ''' </summary>
     Public Sub New(ByVal Terminal As VendingTerminal, ByVal Datos As DsComandas)
-        MyBase.New(True, False, False, True, False, False, False, True, True)
+        MyBase.New(True, False, True, True, True, True, True, True, True)
         TerminalVenta = Terminal
         EnlaceCabecera(Datos.Comandas_Cabecera)
         EnlaceLineas(Tabla.Lineas, Datos.Comandas_Lineas)

@@ -28,11 +28,11 @@ Public Class TimedMessageForm
     End Sub
 
     ''' <summary>
-    ''' The message shown.
+    ''' The message shown (Nothing while Mono's Form constructor reads it, before the label exists).
     ''' </summary>
     Public Overrides Property Text As String
         Get
-            Return MessageLabel.Text
+            Return MessageLabel?.Text
         End Get
         Set(value As String)
             MessageLabel.Text = value

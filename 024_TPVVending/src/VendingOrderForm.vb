@@ -472,7 +472,7 @@ Public Class VendingOrderForm
 
                 Me.ManagerClsApp.ManejarEventoGestoraEventosControlExtension(Me.GestorEventos, ModTiposTpv.TiposComanda.Venta, Decimal.Zero, False)
 
-                ResultadoGuardar = Me.GestorEventos.IssuePrepaidCardDocument(CerrarYPagar_AlMostrarPagos, XmlPagosTarjeta, Me.clsGestorPrincipalDLL.Configuracion, FormaPagoElegida, Tarjeta)
+                ResultadoGuardar = Me.GestorEventos.IssuePrepaidCardDocument(CerrarYPagar_AlMostrarPagos, XmlPagosTarjeta, Me.clsGestorPrincipalDLL.Configuracion, FormaPagoElegida, Tarjeta, Docu_ID)
             Else
                 ResultadoGuardar = Me.GestorEventos.SaveForCounterPayment()
             End If

@@ -81,32 +81,49 @@ Public Class TPVVendingTests
     End Sub
 
     <Fact>
-    Public Sub LaPantallaDePedidoListaLosArticulosDelPerfilYTotalizaUnPedidoDeAmbos()
+    Public Sub LaPantallaDePedidoListaLosArticulosDelPerfilTotalizaUnPedidoDeAmbosYLoGuardaPagadoConTarjeta()
         Dim Ta As New CapaUtil.zTableAdapter
         Dim n As Integer
-        ' Terminal 25: its vending set-up on profile 25 at price 1, its sales series with a ticket and a
-        ' receipt printer, and two articles of department 25 placed on the profile.
-        TerminalVending(25)
-        For Each Orden In {"DELETE FROM Tpv_Articulos WHERE Cod_Depto_Venta = 25", "DELETE FROM Tpv_ArticulosPerfil WHERE Perfil = 25"}
+        ' Terminal 6: its vending set-up on profile 6 at price 1, its sales series with a ticket and a
+        ' receipt printer, and two articles of department 25 placed on the profile (a one-digit terminal: under Mono
+        ' the client refuses a two-digit one read from Config_Vending, 25.0000, for Documentos_Pagos' decimal(5,0)).
+        TerminalVending(6)
+        For Each Orden In {"DELETE FROM Tpv_Articulos WHERE Cod_Depto_Venta = 25", "DELETE FROM Tpv_ArticulosPerfil WHERE Perfil = 6"}
             Assert.True(Ta.EjecutarNonQuery(n, Orden), Ta.ErrorDescripcion)
         Next
         BackOfficeTests.Registro(New DsDepartamentos.DepartamentosDataTable, 25)
         For Each Orden In {"UPDATE Departamentos SET Descripcion = 'BEBIDAS' WHERE Codigo = 25",
                          "INSERT INTO Tpv_Articulos (Codigo, Descripcion, Cod_Depto_Venta, PVP1) VALUES (2501, 'AGUA', 25, 1.5)",
                          "INSERT INTO Tpv_Articulos (Codigo, Descripcion, Cod_Depto_Venta, PVP1) VALUES (2502, 'CAFE', 25, 1.2)",
-                         "INSERT INTO Tpv_ArticulosPerfil (Perfil, Cod_Articulo, Posicion_Pantalla, Descripcion, Cod_Depto_Venta, PVP1) VALUES (25, 2501, 1, 'AGUA', 25, 1.5)",
-                         "INSERT INTO Tpv_ArticulosPerfil (Perfil, Cod_Articulo, Posicion_Pantalla, Descripcion, Cod_Depto_Venta, PVP1) VALUES (25, 2502, 2, 'CAFE', 25, 1.2)"}
+                         "INSERT INTO Tpv_ArticulosPerfil (Perfil, Cod_Articulo, Posicion_Pantalla, Descripcion, Cod_Depto_Venta, PVP1) VALUES (6, 2501, 1, 'AGUA', 25, 1.5)",
+                         "INSERT INTO Tpv_ArticulosPerfil (Perfil, Cod_Articulo, Posicion_Pantalla, Descripcion, Cod_Depto_Venta, PVP1) VALUES (6, 2502, 2, 'CAFE', 25, 1.2)"}
             Assert.True(Ta.EjecutarNonQuery(n, Orden), Ta.ErrorDescripcion)
         Next
-        Dim Terminal As New VendingTerminal(25)
+        ' It closes documents by card only (payment method 2), through its gateway line: the card reader's
+        ' payment app, its stand-in.
+        Dim App As New GlobalPaymentsAppStandIn.GlobalPaymentsApp(PuertoLibre())
+        For Each Orden In {"UPDATE Config_Vending SET CerrarDoc_ConTarjeta = 1, FormaPago_Tarjeta = 2 WHERE Terminal = 6",
+                         "DELETE FROM Config_VisaPaylink WHERE Terminal = 6", "INSERT INTO Config_VisaPaylink (Terminal) VALUES (6)",
+                         "DELETE FROM Config_VisaPayLink_HTTP_Lineas WHERE Terminal = 6",
+                         $"INSERT INTO Config_VisaPayLink_HTTP_Lineas (Terminal, Linea, Tipo, Servidor, Descripcion, Activo, ReciboClienteTipoImp, ReciboEstablecimientoTipoImp) VALUES (6, 1, 28, '{App.Server}', 'DATAFONO', 1, 0, 0)"}
+            Assert.True(Ta.EjecutarNonQuery(n, Orden), Ta.ErrorDescripcion)
+        Next
+        Dim Terminal As New VendingTerminal(6)
         Assert.Equal("", Terminal.LoadTerminalSetup())
         GetType(RuntimeState).GetField("terminal", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, Terminal)
 
         ' The waiting screen's button opens the order screen: its department lists both articles, and
-        ' touching each puts it on the order, totalled (answered from a timer while the screen is open).
+        ' touching each puts it on the order, totalled; paying, the card is chosen and each message closed
+        ' (answered from timers while the screens are open).
         Dim Clic = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Dim Articulos As New List(Of String), Total As Decimal = -1
-        Using Espera As New MediaPlayerForm, t As New Timer With {.Interval = 200}
+        Using Espera As New MediaPlayerForm, t As New Timer With {.Interval = 200}, Respuestas As New Timer With {.Interval = 200}
+            AddHandler Respuestas.Tick, Sub()
+                                            For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                                If TypeOf f Is PaymentMethodForm Then Clic.Invoke(f.Controls.Find("Pago1", True).Single(), {EventArgs.Empty})
+                                                If TypeOf f Is TimedMessageForm Then f.Close()
+                                            Next
+                                        End Sub
             AddHandler t.Tick, Sub()
                                    Dim Pedido = Application.OpenForms.OfType(Of VendingOrderForm)().FirstOrDefault()
                                    If Pedido Is Nothing OrElse Not Pedido.Visible Then Return
@@ -121,14 +138,27 @@ Public Class TPVVendingTests
                                    ' The order the screen shows (under Mono its total label shows a changed total only once re-read: README).
                                    Dim Comanda = CType(Pedido.GetType().GetProperty("OrdersDataSet", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Pedido), DsComandas)
                                    Total = Comanda.Comandas_Cabecera(0).Total_Con_Propina
-                                   Pedido.Close()
+                                   Clic.Invoke(Pedido.Controls.Find("BotonPagar", True).Single(), {EventArgs.Empty})
                                End Sub
             Espera.Show()
             t.Start()
+            Respuestas.Start()
             Clic.Invoke(Espera.Controls.Find("TextImageButton", True).Single(), {EventArgs.Empty})
         End Using
+        App.Dispose()
         Assert.Equal({"AGUA", "CAFE"}, Articulos)
         Assert.Equal(2.7D, Total)
+
+        ' Charged once, under the number of the series' first document (V600000001), which is the one
+        ' saved, with the card's payment: its method and the payment app's reference (its transaction number).
+        Assert.Single(App.Requests.Where(Function(r) r.StartsWith("POST /v1/payment")))
+        Dim Referencia = Date.Today.ToString("yyMMdd") & "000001"
+        Dim Documento = CapaDatosProcesos.DocumentoVenta.gyg("V6", 1)
+        Assert.Equal(2.7D, Documento.Cabecera.Total_Con_Propina)
+        Assert.Equal(Referencia, Documento.Cabecera.Referencia_Visa)
+        Dim Cobro = CType(Documento.Lin(8).Select().Single(), DsDocumentos.Documentos_PagosRow)
+        Assert.Equal({2D, 2.7D}, {Cobro.Forma_Pago, Cobro.Importe_Pago})
+        Assert.Equal(Referencia, Cobro.IdPago)
     End Sub
 
     <Fact>
