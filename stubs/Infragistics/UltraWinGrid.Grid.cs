@@ -283,6 +283,9 @@ namespace Infragistics.Win.UltraWinGrid
                 if (!back.IsEmpty) view.BackgroundColor = back;
                 shown = new List<UltraGridRow>();
                 if (band != null && !band.Hidden) AddShown(shown, Rows.Visible);
+                // A row is as tall as the largest font of its shown cells needs (22 px fit the grid's own font).
+                Font rowFont = DisplayLayout.Override.RowAppearance.GetFont(view.Font);
+                foreach (UltraGridColumn c in shownColumns) if (!c.Hidden) view.RowTemplate.Height = Math.Max(view.RowTemplate.Height, c.CellAppearance.GetFont(rowFont).Height + 9);
                 view.RowCount = 0;
                 view.RowCount = shown.Count;
                 foreach (UltraGridRow r in Selected.Rows) { int i = shown.IndexOf(r); if (i >= 0) view.Rows[i].Selected = true; }
