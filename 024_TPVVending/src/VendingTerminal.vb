@@ -578,6 +578,7 @@ Public Class ClsEstiloVending
     ''' buttons) from the terminal's vending configuration.
     ''' </summary>
     Public Shared Sub CargarDatos(ByVal Config As DsConfig_Vending.Config_VendingRow)
+        ConfigEstilo = Config
         DefaultImageFPEfectivo = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Pago_Efectivo)
         DefaultImageFPTarjeta = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Pago_Tarjeta)
         DefaultImageFPTarjetaPrepago = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Pago_TarjetaPrepago)
@@ -590,13 +591,18 @@ Public Class ClsEstiloVending
         DefaultImageDepSiguiente = zClsGraf.bCargarImagen(Config.Ruta_Grafico_Siguiente_Dep)
     End Sub
     Private perfilEstilo As Decimal
+    Private Shared ConfigEstilo As DsConfig_Vending.Config_VendingRow
 
     ''' <summary>
-    ''' The style of profile Perfil: its departments and articles carry their own colours, so the
-    ''' style keeps the configuration's defaults and only notes the profile in use.
+    ''' The style of profile Perfil: its departments and articles carry their own colours; the
+    ''' defaults are the configuration's where it holds one (the previous/next department buttons'
+    ''' colour) and the currency the order's total shows. No column holds the articles' or the
+    ''' departments' own default colours (README).
     ''' </summary>
     Public Sub LoadProfileStyle(ByVal Perfil As Decimal, ByVal Releer As Boolean)
         perfilEstilo = Perfil
+        DepartamentoSigAntColor = CInt(ConfigEstilo("Color_Fondo_Boton_Siguiente_Dep"))
+        Moneda = Globalization.CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol
     End Sub
     Private mBotonPluSiguiente As CapaUtil.IPluTPVVisualizacion
     Private mBotonPluAnterior As CapaUtil.IPluTPVVisualizacion
