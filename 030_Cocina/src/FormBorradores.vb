@@ -120,6 +120,8 @@ Public Class FormBorradores
             If _Mens = "" Then CapaUtil.zInterCU.MessageBoxOk(("PROCESO CONCLUÍDO"), MessageBoxIcon.Information) Else CapaUtil.zInterCU.MessageBoxOk(_Mens, MessageBoxIcon.Error)
             ' This is set after any confirmed run, even one that reported an error.
             HeBorrado = True
+            ' Enabled again first: Mono doesn't close a disabled form.
+            Me.Enabled = True
             Me.Close()
         End If
     End Sub

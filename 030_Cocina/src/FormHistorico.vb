@@ -87,8 +87,8 @@ Public Class FormHistorico
   End Sub
 
   Private Sub BtnSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSalir.Click
-    ' Hide ends ShowDialog without closing the form.
-    Me.Hide()
+    ' Close ends ShowDialog (a modal form is not disposed by it).
+    Me.Close()
   End Sub
 
   Private Sub FormHistorico_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

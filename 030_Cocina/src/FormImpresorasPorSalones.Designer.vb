@@ -47,7 +47,8 @@ Partial Class FormImpresorasPorSalones
         Me.PanelPpal.SuspendLayout()
         CType(Me.Grid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FKImpresorasPorSalonesLineasImpresorasPorSalonesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BsImpresorasPorSalones, System.ComponentModel.ISupportInitialize).BeginInit()
+        ' BsImpresorasPorSalones is not initialised in two steps and is set first: Mono drops a source's
+        ' DataMember that its DataSource doesn't list yet, and the lines' source names its relation.
         CType(Me.DsImpresorasPorSalones, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Codigo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -111,15 +112,15 @@ Partial Class FormImpresorasPorSalones
         Me.Grid.Size = New System.Drawing.Size(527, 432)
         Me.Grid.TabIndex = 30
         '
-        'FKImpresorasPorSalonesLineasImpresorasPorSalonesBindingSource
-        '
-        Me.FKImpresorasPorSalonesLineasImpresorasPorSalonesBindingSource.DataMember = "FK_ImpresorasPorSalones_Lineas_ImpresorasPorSalones"
-        Me.FKImpresorasPorSalonesLineasImpresorasPorSalonesBindingSource.DataSource = Me.BsImpresorasPorSalones
-        '
         'BsImpresorasPorSalones
         '
         Me.BsImpresorasPorSalones.DataMember = "ImpresorasPorSalones"
         Me.BsImpresorasPorSalones.DataSource = Me.DsImpresorasPorSalones
+        '
+        'FKImpresorasPorSalonesLineasImpresorasPorSalonesBindingSource
+        '
+        Me.FKImpresorasPorSalonesLineasImpresorasPorSalonesBindingSource.DataMember = "FK_ImpresorasPorSalones_Lineas_ImpresorasPorSalones"
+        Me.FKImpresorasPorSalonesLineasImpresorasPorSalonesBindingSource.DataSource = Me.BsImpresorasPorSalones
         '
         'DsImpresorasPorSalones
         '
@@ -155,7 +156,6 @@ Partial Class FormImpresorasPorSalones
         Me.PanelPpal.PerformLayout()
         CType(Me.Grid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FKImpresorasPorSalonesLineasImpresorasPorSalonesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BsImpresorasPorSalones, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsImpresorasPorSalones, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Codigo, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -19,6 +19,12 @@ Public Class FormImpresorasPorSalones
         PermitirSiguienteCodigo = False
     End Sub
 
+    Private Sub BsImpresorasPorSalones_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles BsImpresorasPorSalones.ListChanged
+        ' Under Mono the header row of a new record, added to the empty table, changes no current
+        ' item, so the lines' source reads its relation only once the header's source is reset.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso BsImpresorasPorSalones.Count = 1 Then BsImpresorasPorSalones.ResetBindings(False)
+    End Sub
+
 
     ''' <summary>
     ''' Opens the design picker; Valor changes only when the picker is not cancelled, so cancelling

@@ -3974,6 +3974,12 @@ Partial Public Class DsMonitorCocina
             Return CType(Me.Rows.Find(New Object() {Terminal, Num_Comanda}),CabeceraComandaRow)
         End Function
 
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As CabeceraComandaDataTable = CType(MyBase.Clone,CabeceraComandaDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New CabeceraComandaDataTable()
         End Function
@@ -7804,6 +7810,7 @@ Partial Public Class DsImpresorasPorSalones
         MyBase.Tables.Add(Me.tableImpresorasPorSalones)
         Me.tableImpresorasPorSalones_Lineas = New ImpresorasPorSalones_LineasDataTable()
         MyBase.Tables.Add(Me.tableImpresorasPorSalones_Lineas)
+        MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_ImpresorasPorSalones_Lineas_ImpresorasPorSalones", New Global.System.Data.DataColumn() {Me.tableImpresorasPorSalones.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableImpresorasPorSalones_Lineas.CodigoColumn}, False))
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -8176,7 +8183,7 @@ Partial Public Class DsHistorico
         If (initTable = True) AndAlso (Not (Me.tableHistoricoSubLineas) Is Nothing) Then
             Me.tableHistoricoSubLineas.InitVars
         End If
-        Me.relationHistoricoComandas_HistoricoLineas = Me.Relations("HistoricoComandas_HistoricoLineas")
+        Me.relationHistoricoComandas_HistoricoLineas = Me.Relations("FK_HistoricoLineas_HistoricoComandas")
     End Sub
 
     Private Sub InitClass()
@@ -8191,8 +8198,9 @@ Partial Public Class DsHistorico
         MyBase.Tables.Add(Me.tableHistoricoLineas)
         Me.tableHistoricoSubLineas = New HistoricoSubLineasDataTable()
         MyBase.Tables.Add(Me.tableHistoricoSubLineas)
-        Me.relationHistoricoComandas_HistoricoLineas = New Global.System.Data.DataRelation("HistoricoComandas_HistoricoLineas", New Global.System.Data.DataColumn() {Me.tableHistoricoComandas.NumComandaHistoricoColumn}, New Global.System.Data.DataColumn() {Me.tableHistoricoLineas.NumComandaHistoricoColumn}, False)
+        Me.relationHistoricoComandas_HistoricoLineas = New Global.System.Data.DataRelation("FK_HistoricoLineas_HistoricoComandas", New Global.System.Data.DataColumn() {Me.tableHistoricoComandas.NumComandaHistoricoColumn}, New Global.System.Data.DataColumn() {Me.tableHistoricoLineas.NumComandaHistoricoColumn}, False)
         Me.Relations.Add(Me.relationHistoricoComandas_HistoricoLineas)
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_HistoricoSubLineas_HistoricoLineas", New Global.System.Data.DataColumn() {Me.tableHistoricoLineas.NumComandaHistoricoColumn, Me.tableHistoricoLineas.LineaColumn}, New Global.System.Data.DataColumn() {Me.tableHistoricoSubLineas.NumComandaHistoricoColumn, Me.tableHistoricoSubLineas.LineaColumn}, False))
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -8788,10 +8796,10 @@ Partial Public Class DsHistorico
 
         Public Property HistoricoComandasRow() As HistoricoComandasRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("HistoricoComandas_HistoricoLineas")),HistoricoComandasRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_HistoricoLineas_HistoricoComandas")),HistoricoComandasRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("HistoricoComandas_HistoricoLineas"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_HistoricoLineas_HistoricoComandas"))
             End Set
         End Property
 

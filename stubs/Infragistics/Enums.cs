@@ -65,7 +65,7 @@ namespace Infragistics.Win.UltraWinGrid
     public enum HeaderClickAction { Select, SortMulti, SortSingle }
     public enum HeaderPlacement { FixedOnTop, OncePerGroupedRowIsland }
     public enum LabelPosition { Left }
-    public enum NewBandLoadStyle { Hide, Show }
+    public enum NewBandLoadStyle { Show, Hide }
     public enum NewColumnLoadStyle { Hide, Show }
     public enum RefreshRow { FireInitializeRow, RefreshDisplay, ReloadData }
     public enum RowConnectorStyle { None, Solid }

@@ -92,6 +92,8 @@ namespace Infragistics.Win.UltraWinGrid
             view.KeyPress += (s, e) => OnKeyPress(e);
             view.KeyUp += (s, e) => OnKeyUp(e);
             view.MouseDown += (s, e) => OnMouseDown(e);
+            // A touch on the current cell changes no cell of the view: it activates its row again when that row isn't the active one.
+            view.MouseDown += (s, e) => { var h = view.HitTest(e.X, e.Y); if (view.CurrentCell != null && h.RowIndex == view.CurrentCell.RowIndex && h.ColumnIndex == view.CurrentCell.ColumnIndex && ActiveRow != ViewRow(h.RowIndex)) OnCurrentCellChanged(s, e); };
             view.MouseUp += (s, e) => OnMouseUp(e);
             view.MouseClick += (s, e) => OnMouseClick(e);
             view.MouseDoubleClick += (s, e) => OnMouseDoubleClick(e);

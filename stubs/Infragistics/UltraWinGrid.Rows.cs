@@ -555,7 +555,7 @@ namespace Infragistics.Win.UltraWinGrid
             foreach (var r in rows) r.Refresh(action);
         }
         public void Refresh(RefreshRow action, bool recursive) { Refresh(action); }
-        public void ExpandAll(bool recursive) { foreach (var r in rows) r.Expanded = true; }
+        public void ExpandAll(bool recursive) { foreach (var r in rows) { r.Expanded = true; if (recursive) foreach (UltraGridChildBand c in r.ChildBands) c.Rows.ExpandAll(true); } }
         public void CollapseAll(bool recursive) { foreach (var r in rows) r.Expanded = false; }
     }
 }

@@ -33,8 +33,8 @@ Public Class CocinaTests
     End Function
 
     ''' <summary>The texts a tile's grid draws, row by row.</summary>
-    Private Shared Function TextosDeLaFicha(ficha As CtrlComandaCocina) As List(Of String)
-        Dim vista = ficha.Controls.Find("GridComanda", True).Single().Controls.OfType(Of DataGridView)().Single()
+    Private Shared Function TextosDeLaFicha(ficha As Control, Optional rejilla As String = "GridComanda") As List(Of String)
+        Dim vista = ficha.Controls.Find(rejilla, True).Single().Controls.OfType(Of DataGridView)().Single()
         Dim r As New List(Of String)
         For i = 0 To vista.RowCount - 1
             For j = 0 To vista.ColumnCount - 1
@@ -44,8 +44,8 @@ Public Class CocinaTests
         Return r
     End Function
 
-    <Fact>
-    Public Sub LaPantallaDelMonitorMuestraLasComandasDeSuBaseDeDatos()
+    ''' <summary>The kitchen's start and its orders 57 and 58 with their dishes.</summary>
+    Private Shared Function Arrancar() As zTableAdapter
         ' The kitchen's start, as its main menu makes it (version 39.3, data id 2). Its install-path
         ' check refuses a folder that is no brand\application one, as this machine's is, so the test
         ' begins behind it with the rest of that start: its database on the stand-in, then its minimum data.
@@ -80,7 +80,12 @@ Public Class CocinaTests
                 "MinutosDesdeAltaHastaPasado, IdLineaSubstituta, NumImpresion, EstadoLinea, Nivel_LineaSustituta) " &
                 $"VALUES (3, {linea.Item1}, {linea.Item2}, 0, 0, 1, 2, '{linea.Item3}', 0, 0, '2026-03-05 13:30:00', 0, 0, 1, 0, 0)"))
         Next
+        Return Ta
+    End Function
 
+    <Fact>
+    Public Sub LaPantallaDelMonitorMuestraLasComandasDeSuBaseDeDatos()
+        Arrancar()
         Using monitor As New Cocina.FormMonitorCocina
             monitor.Show()
             Application.DoEvents()
@@ -94,6 +99,118 @@ Public Class CocinaTests
             Assert.Contains("AGUA", TextosDeLaFicha(mostradas.Single(Function(m) m.ComandaMostrada.Num_Comanda = 58)))
             monitor.Close()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Touches a button of the monitor's tool bar; the screen it opens as a dialog is handed to
+    ''' <paramref name="enPantalla"/> once shown, then closed if still open.
+    ''' </summary>
+    Private Shared Function Pulsar(Of T As Form)(monitor As Form, boton As String, Optional enPantalla As Action(Of T) = Nothing) As Boolean
+        Dim Abierta = False
+        Dim Mensajes As New List(Of String)
+        Dim fallo As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        Using tm As New Timer With {.Interval = 100}
+            AddHandler tm.Tick, Sub()
+                                    Dim m = Application.OpenForms.OfType(Of zMsgBox)().FirstOrDefault(Function(x) x.Visible)
+                                    If m IsNot Nothing Then
+                                        Mensajes.Add(m.Controls.Find("lblAviso", True).Single().Text)
+                                        CType(m.Controls.Find("Boton1", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                                    End If
+                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                    If f Is Nothing Then Return
+                                    tm.Stop()
+                                    Abierta = True
+                                    Try
+                                        enPantalla?.Invoke(f)
+                                    Catch ex As Exception
+                                        fallo = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                                    End Try
+                                    If f.Visible Then f.Close()
+                                End Sub
+            tm.Start()
+            monitor.Controls.OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Find(boton, True)).Single().PerformClick()
+        End Using
+        fallo?.Throw()
+        Assert.Empty(Mensajes)
+        Return Abierta
+    End Function
+
+    <Fact>
+    Public Sub ElMensajeAlPersonalSeAbreDesdeElMonitor()
+        Arrancar()
+        Using monitor As New Cocina.FormMonitorCocina
+            monitor.Show()
+            Application.DoEvents()
+            ' Its orders' staff (ANA, 7) are the ones a message can go to.
+            Assert.True(Pulsar(Of Cocina.FormMensajesEmpleadosEnvio)(monitor, "AvisoTPVToolStripButton"))
+            monitor.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElHistoricoMuestraLosPlatosDeUnaComanda()
+        Dim Ta = Arrancar()
+        Dim n As Integer
+        For Each s In {"DELETE FROM HistoricoComandas", "DELETE FROM HistoricoLineas", "DELETE FROM HistoricoSubLineas",
+                         "INSERT INTO HistoricoComandas (NumComandaHistorico, Terminal, Num_Comanda, Salon_Barra, NumeroReferencia, NombreSalon, NombreEmpleadoApertura, Comensales, FechaYHoraPrimeraLinea, FechaYHoraSalida, Tipo_Comanda) " &
+                         $"VALUES (1, 3, 57, 4, 12, 'TERRAZA', 'ANA', 2, '{Date.Today:yyyy-MM-dd} 13:30:00', '{Date.Today:yyyy-MM-dd} 13:50:00', 1)",
+                         "INSERT INTO HistoricoLineas (NumComandaHistorico, Linea, Nivel, Unidades, Descripcion, Pasado, Anulado, MinutosDesdeAltaHastaPasado) VALUES (1, 1, 1, 2, 'CAFE', 1, 0, 5)",
+                         "INSERT INTO HistoricoSubLineas (NumComandaHistorico, Linea, Sublinea, Unidades, Descripcion, TipoSubLinea) VALUES (1, 1, 1, 1, 'SIN AZUCAR', 0)"}
+            Assert.True(Ta.EjecutarNonQuery(n, s))
+        Next
+        Using monitor As New Cocina.FormMonitorCocina
+            monitor.Show()
+            Application.DoEvents()
+            Dim Textos As List(Of String) = Nothing
+            Assert.True(Pulsar(Of Cocina.FormHistorico)(monitor, "ToolStripButtonHistorico",
+                Sub(f)
+                    Textos = TextosDeLaFicha(f, "GridHistorico")
+                    CallByName(f.Controls.Find("BtnSalir", True).Single(), "PerformClick", CallType.Method)
+                End Sub))
+            Assert.Contains("CAFE", Textos)
+            Assert.Contains("SIN AZUCAR", Textos)
+            ' Its Salir leaves the monitor taking touches.
+            Assert.True(monitor.Enabled)
+            monitor.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaImpresoraPorSalonSeGuardaYSeLee()
+        Dim Ta = Arrancar()
+        Dim n As Integer
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM ImpresorasPorSalones"))
+        BackOfficeTests.Registro(New DsImpresoras.ImpresorasDataTable, 5)
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM ImpresorasPorSalones_Lineas"))
+        ' As the main menu opens it: a line for room 2 on printer 5 saved, then the screen opened again.
+        Dim Lineas As List(Of String) = Nothing
+        For Each paso In {"grabar", "leer"}
+            Using frm As New Cocina.FormImpresorasPorSalones
+                Dim Grabado As List(Of String) = Nothing
+                Dim fallo As Exception = Nothing
+                AddHandler frm.Shown, Sub() frm.BeginInvoke(New Action(
+                    Sub()
+                        Try
+                            If paso = "leer" Then
+                                Lineas = TextosDeLaFicha(frm, "Grid")
+                            Else
+                                Dim Fila = CType(frm.Controls.Find("Grid", True).Single(), Infragistics.Win.UltraWinGrid.UltraGrid).DisplayLayout.Bands(0).AddNew()
+                                Fila.Cells("Salon").Value = 2D
+                                Fila.Cells("Impresora").Value = 5D
+                                Fila.Cells("Disenyo").Value = "MONDRV.DIS"
+                                Grabado = FormsBasicosTests.Pulsar(frm, "tsbGrabar")
+                            End If
+                        Catch ex As Exception
+                            fallo = ex
+                        End Try
+                        If frm.Visible Then FormsBasicosTests.Pulsar(frm, "tsbCancelar")
+                    End Sub))
+                frm.ShowDialog()
+                Assert.Null(fallo)
+                If paso = "grabar" Then Assert.Equal({Traducs.Traducs.Traduc(7849)}, Grabado.ToArray())
+            End Using
+        Next
+        Assert.Contains("MONDRV.DIS", Lineas)
     End Sub
 
 End Class
