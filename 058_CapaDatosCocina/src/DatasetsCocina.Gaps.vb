@@ -8991,6 +8991,8 @@ Partial Public Class DsEmisionCocina
         MyBase.Tables.Add(Me.tableSubLineas)
         Me.tableSubSubLineas = New SubSubLineasDataTable()
         MyBase.Tables.Add(Me.tableSubSubLineas)
+        Me.Relations.Add(New Global.System.Data.DataRelation("Cabecera_Niveles", New Global.System.Data.DataColumn() {Me.tableCabecera.IdEmisorColumn, Me.tableCabecera.Num_ComandaColumn}, New Global.System.Data.DataColumn() {Me.tableNiveles.IdEmisorColumn, Me.tableNiveles.NumComandaColumn}, False))
+        Me.Relations.Add(New Global.System.Data.DataRelation("Niveles_Lineas", New Global.System.Data.DataColumn() {Me.tableNiveles.IdEmisorColumn, Me.tableNiveles.NivelColumn}, New Global.System.Data.DataColumn() {Me.tableLineas.IdEmisorColumn, Me.tableLineas.NivelColumn}, False))
         Me.relationLineas_SubLineas = New Global.System.Data.DataRelation("Lineas_SubLineas", New Global.System.Data.DataColumn() {Me.tableLineas.IdEmisorColumn, Me.tableLineas.IdLineaColumn}, New Global.System.Data.DataColumn() {Me.tableSubLineas.IdEmisorColumn, Me.tableSubLineas.IdLineaColumn}, False)
         Me.Relations.Add(Me.relationLineas_SubLineas)
         Me.relationSubLineas_SubSubLineas = New Global.System.Data.DataRelation("SubLineas_SubSubLineas", New Global.System.Data.DataColumn() {Me.tableSubLineas.IdEmisorColumn, Me.tableSubLineas.SubLineaColumn}, New Global.System.Data.DataColumn() {Me.tableSubSubLineas.IdEmisorColumn, Me.tableSubSubLineas.SubLineaColumn}, False)

@@ -213,4 +213,66 @@ Public Class CocinaTests
         Assert.Contains("MONDRV.DIS", Lineas)
     End Sub
 
+    <Fact>
+    Public Sub LaSalidaDePlatosImprimeLaMesaYSusPlatos()
+        Dim Ta = Arrancar()
+        Dim n As Integer
+        ' Order 64/9401, room 3, table 47: its two dishes served.
+        For Each s In {"INSERT INTO CabeceraComanda (Terminal, Num_Comanda, Salon_Barra, NumeroReferencia, NombreSalon, NombreEmpleadoApertura, Comensales, Tipo_Comanda, HoraAlta, SuTurno, " &
+                       "HoraModificacion, CodEmpleadoApertura, CodEmpleadoUltimoEnvio, NombreEmpleadoUltimoEnvio, IdVending) VALUES (64, 9401, 3, 47, 'K9-SALA', 'ANA', 2, 1, '2026-03-05 13:30:00', 1, '2026-03-05 13:35:00', 7, 7, 'ANA', 0)",
+                       "INSERT INTO ComandaNiveles (Terminal, NumComanda, Nivel) VALUES (64, 9401, 1)"}
+            Assert.True(Ta.EjecutarNonQuery(n, s))
+        Next
+        For Each linea In {(1, 2, "K9 ENSALADA"), (2, 1, "K9 LUBINA")}
+            Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO ComandasLineas (Terminal, Num_Comanda, Linea, LineaMenu, NumCambio, Nivel, Unidades, Descripcion, Pasado, Anulado, HoraAlta, " &
+                "MinutosDesdeAltaHastaPasado, IdLineaSubstituta, NumImpresion, EstadoLinea, Nivel_LineaSustituta) " &
+                $"VALUES (64, 9401, {linea.Item1}, 0, 0, 1, {linea.Item2}, '{linea.Item3}', 1, 0, '2026-03-05 13:30:00', 5, 0, 0, {CInt(ClsMonitorCocina.EstadoLinea.Servida)}, 0)"))
+        Next
+        ' Printer 7, a POS for .NET printer of the stand-in, and room 3's line: printer 7 with design MONMAT01.dis.
+        BackOfficeTests.Registro(New DsImpresoras.ImpresorasDataTable, 7)
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM ImpresorasPorSalones_Lineas"))
+        For Each Orden In {"UPDATE Impresoras SET Nombre = @Nombre, PFN_Tipo = @Tipo, PFN_Identificador = @Nombre WHERE Codigo = 7",
+                           "INSERT INTO ImpresorasPorSalones_Lineas (Codigo, Linea, Salon, Impresora, Descripcion, Disenyo) VALUES (1, 1, 3, 7, @Nombre, 'MONMAT01.dis')"}
+            Using Cmd As New SqlClient.SqlCommand(Orden, Ta.Conexion())
+                Cmd.Parameters.AddWithValue("@Nombre", "K9 COCINA")
+                Cmd.Parameters.AddWithValue("@Tipo", CInt(Perifericos.PosForNet.TipoDispositivo.Impresora))
+                If Cmd.Connection.State <> ConnectionState.Open Then Cmd.Connection.Open()
+                Assert.Equal(1, Cmd.ExecuteNonQuery())
+            End Using
+        Next
+        ' The design as the ticket designer saves it: its sections (header, level, lines, footer), the
+        ' header's text with the table and the room, each line's units and description.
+        Dim Secciones = New zDsConfiguracionDisenyo().Seccion
+        For Each sec In {(1, 3, "Cabecera"), (31, 7, "Niveles"), (11, 5, "Lineas"), (21, 2, "Cabecera")}
+            Secciones.AddSeccionRow(sec.Item1, sec.Item3, sec.Item2, sec.Item3, 0, 0, 0, 0, 0, 1, 0, "", "", "", True)
+        Next
+        Dim Elementos As New List(Of zIImpresionElementos)
+        For Each e In {(1, 0, "MESA", "", "", ""), (1, 5, "@NumeroReferencia", "Cabecera", "NumeroReferencia", ",3:0"), (1, 8, "@NombreSalon", "Cabecera", "NombreSalon", ",10"),
+                       (11, 0, "@Unidades", "Lineas", "Unidades", ",2:0"), (11, 2, "@Descripcion", "Lineas", "Descripcion", ",20"), (21, 0, "FIN", "", "", "")}
+            Elementos.Add(New ElementoDisenyo With {.zCodSeccion = e.Item1, .zTexto = e.Item3, .zKeyTablaAsociada = e.Item4, .zKeyCampoAsociado = e.Item5,
+                          .zFormatoTextoAsociado = e.Item6, .zBordes = New Drawing.Rectangle(e.Item2, 0, e.Item3.Length, 0)})
+        Next
+        Dim Disenyo = zClsImpresion.DisenyoDesdeListaElementos(Elementos, Secciones, New zModImpresionDeclaracions.PapelesDefinidos.Papel("PapelSerie", New Drawing.Size(40, 0)))
+        Disenyo.OpSerie = New zClsImpresion.OpcionesSerie
+        zClsImpresion.GuardarDisenyo(zClsAplicacion.Rutas.Disenyos & "\MONMAT01.dis", Disenyo)
+        Dim impresora As New Microsoft.PointOfService.PosPrinter()
+        Microsoft.PointOfService.PosExplorer.Register("K9 COCINA", Function() impresora)
+        Try
+            ' Salida Platos on the order's tile, from the kitchen's screen.
+            Using monitor As New Cocina.FormMonitorCocina
+                monitor.Show()
+                Application.DoEvents()
+                ComandasMostradas(monitor).Single(Function(m) m.ComandaMostrada.Num_Comanda = 9401).SeleccionarComanda()
+                CType(monitor.Controls.Find("TellaNoBotonEnviarPasado", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                monitor.Close()
+            End Using
+            ' The printer gets the header with the table, each dish with its units, and the footer.
+            Dim Impreso = Text.Encoding.ASCII.GetString(impresora.Received).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Trim()).Where(Function(l) l <> "")
+            Assert.Equal({"MESA 47 K9-SALA", "2 K9 ENSALADA", "1 K9 LUBINA", "FIN"}, Impreso.ToArray())
+        Finally
+            Microsoft.PointOfService.PosExplorer.Unregister("K9 COCINA")
+            Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM ImpresorasPorSalones_Lineas"))
+        End Try
+    End Sub
+
 End Class

@@ -222,6 +222,8 @@ Public Class TPVVendingTests
         Finally
             Ficheros.ConexionActivaBorrar()
             CapaUtil.zClsAplicacion.WCF_Cliente.ForzadoSinWCF = SinWCF
+            ' Its closed client goes too, so the files of later starts without WCF stay on this machine.
+            GetType(CapaUtil.zClsAplicacion).GetField("mWCF_Cliente", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, Nothing)
             Activa.SetValue(Nothing, Anterior)
             Servidor?.Invoke(Sub() Servidor.Close())
             Sql.Kill()
