@@ -36,7 +36,7 @@ namespace Infragistics.Win.Layout
 namespace Infragistics.Win.UltraWinGrid
 {
     public enum Activation { AllowEdit, ActivateOnly, Disabled, NoEdit }
-    public enum AllowAddNew { Yes, No, TemplateOnBottom }
+    public enum AllowAddNew { Default, Yes, No, TemplateOnBottom }
     public enum AllowColMoving { NotAllowed, WithinBand }
     public enum AllowColSizing { Free, None, Synchronized }
     public enum AllowColSwapping { NotAllowed }
@@ -47,7 +47,7 @@ namespace Infragistics.Win.UltraWinGrid
     public enum AutoFitStyle { ExtendLastColumn, None, ResizeAllColumns }
     public enum ButtonDisplayStyle { Always, Never, OnMouseEnter }
     public enum CardStyle { VariableHeight }
-    public enum CellClickAction { CellSelect, Edit, EditAndSelectText, RowSelect }
+    public enum CellClickAction { Default, CellSelect, Edit, EditAndSelectText, RowSelect }
     public enum ColumnAutoSizeMode { AllRowsInBand, None, VisibleRows }
     public enum ColumnSizingArea { EntireColumn }
     public enum ColumnStyle { Default, Button, DropDownList, DropDownValidate, Image }
@@ -66,7 +66,7 @@ namespace Infragistics.Win.UltraWinGrid
     public enum HeaderPlacement { FixedOnTop, OncePerGroupedRowIsland }
     public enum LabelPosition { Left }
     public enum NewBandLoadStyle { Show, Hide }
-    public enum NewColumnLoadStyle { Hide, Show }
+    public enum NewColumnLoadStyle { Show, Hide }
     public enum RefreshRow { FireInitializeRow, RefreshDisplay, ReloadData }
     public enum RowConnectorStyle { None, Solid }
     public enum RowFilterAction { AppearanceAndRowHiding, HideFilteredOutRows }

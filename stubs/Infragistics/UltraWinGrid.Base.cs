@@ -226,6 +226,13 @@ namespace Infragistics.Win.UltraWinGrid
                     if (activeRow.DataChanged) activeRow.Update();
                 }
                 activeRow = value;
+                // The source's current item follows the active row of the grid's own list.
+                if (SyncWithCurrencyManager && activeRow != null && activeRow.ParentCollection == Rows && list != null && BindingContext != null)
+                {
+                    CurrencyManager cm = BindingContext[dataSource, dataMember] as CurrencyManager;
+                    int i = list.IndexOf(activeRow.ListObject);
+                    if (cm != null && i >= 0 && i < cm.Count && cm.Position != i) cm.Position = i;
+                }
                 OnActiveRowChanged();
                 if (activeRow != null) OnAfterRowActivate();
             }

@@ -55,7 +55,7 @@ namespace Infragistics.Win.UltraWinGrid
         private List<UltraGridRow> shown = new List<UltraGridRow>();
         private List<UltraGridColumn> shownColumns = new List<UltraGridColumn>();
         private UltraGridCell activeCell;
-        private bool syncing;
+        private bool syncing, keyDown, gridKey;
         private readonly RowScrollRegion scrollRegion;
 
         public UltraGrid()
@@ -88,7 +88,13 @@ namespace Infragistics.Win.UltraWinGrid
             view.SelectionChanged += OnViewSelectionChanged;
             view.ColumnHeaderMouseClick += OnHeaderClick;
             view.DataError += (s, e) => { e.ThrowException = false; };
-            view.KeyDown += (s, e) => OnKeyDown(e);
+            // A key whose KeyDown puts a cell into edit mode (Space adding a line) is the grid's: its character isn't typed into the cell.
+            view.KeyDown += (s, e) => { keyDown = true; try { OnKeyDown(e); } finally { keyDown = false; } };
+            view.EditingControlShowing += (s, e) =>
+            {
+                e.Control.KeyDown -= OnEditingKeyDown; e.Control.KeyDown += OnEditingKeyDown;
+                e.Control.KeyPress -= OnEditingKeyPress; e.Control.KeyPress += OnEditingKeyPress;
+            };
             view.KeyPress += (s, e) => OnKeyPress(e);
             view.KeyUp += (s, e) => OnKeyUp(e);
             view.MouseDown += (s, e) => OnMouseDown(e);
@@ -362,6 +368,9 @@ namespace Infragistics.Win.UltraWinGrid
             if (c != activeCell) { activeCell = c; if (c != null) OnAfterCellActivate(); }
         }
 
+        private void OnEditingKeyDown(object sender, KeyEventArgs e) { gridKey = false; }
+        private void OnEditingKeyPress(object sender, KeyPressEventArgs e) { if (gridKey) e.Handled = true; gridKey = false; }
+
         private void OnCellBeginEdit(object sender, DataGridViewCellCancelEventArgs e)
         {
             UltraGridCell c = ViewCell(e.RowIndex, e.ColumnIndex);
@@ -369,6 +378,7 @@ namespace Infragistics.Win.UltraWinGrid
             var args = new CancelEventArgs();
             OnBeforeEnterEditMode(args);
             if (args.Cancel) { e.Cancel = true; return; }
+            gridKey = keyDown;
             BeginInvokeIfCreated(OnAfterEnterEditMode);
         }
 

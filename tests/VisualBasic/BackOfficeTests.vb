@@ -59,6 +59,62 @@ Public Class BackOfficeTests
         Return Tipos
     End Function
 
+    ''' <summary>
+    ''' A person's click in the control (WM_LBUTTONDOWN and UP at the point) and the keys then pressed.
+    ''' </summary>
+    Friend Shared Sub Clic(c As Control, x As Integer, y As Integer, ParamArray Teclas() As Object)
+        For Each Msg In {&H201, &H202}
+            Mensaje(c, Msg, 1, (y << 16) Or x)
+        Next
+        Teclear(c.FindForm(), Teclas)
+    End Sub
+
+    ''' <summary>
+    ''' Keys pressed (a text is typed character by character), each to the control that holds the focus as the message
+    ''' loop hands it on: WM_KEYDOWN unless the control takes it first as a command or dialog key, with its WM_CHAR, then WM_KEYUP.
+    ''' </summary>
+    Friend Shared Sub Teclear(frm As Form, ParamArray Teclas() As Object)
+        For Each Tecla In Teclas
+            If TypeOf Tecla Is String Then
+                For Each Caracter In CStr(Tecla)
+                    Pulsar(frm, If(Caracter = "."c, Keys.OemPeriod, CType(AscW(Char.ToUpper(Caracter)), Keys)), Caracter)
+                Next
+            Else
+                Pulsar(frm, Tecla, If(Tecla = Keys.Space, " "c, Nothing))
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub Pulsar(frm As Form, Tecla As Keys, Caracter As Char)
+        Dim Foco = Enfocado(frm)
+        If Not Foco.PreProcessMessage(Message.Create(Foco.Handle, &H100, New IntPtr(Tecla), IntPtr.Zero)) Then
+            Mensaje(Foco, &H100, Tecla, 0)
+            If Caracter <> Nothing Then Mensaje(Foco, &H102, AscW(Caracter), 0)
+        End If
+        Mensaje(Enfocado(frm), &H101, Tecla, 0)
+    End Sub
+
+    Private Shared Sub Mensaje(c As Control, Msg As Integer, w As Integer, l As Integer)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {Message.Create(c.Handle, Msg, New IntPtr(w), New IntPtr(l))})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Enfocado(c As Control) As Control
+        If c.Focused Then Return c
+        Return c.Controls.Cast(Of Control)().Select(Function(h) Enfocado(h)).FirstOrDefault(Function(h) h IsNot Nothing)
+    End Function
+
+    ''' <summary>Runs the steps once the screen has shown (zFormBase takes no key before its Shown ends), as a person waits for it.</summary>
+    Friend Shared Sub AlMostrarse(frm As zFormBase, Pasos As Action)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If Not CBool(GetType(zFormBase).GetField("mOnShownFinalizado", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm)) Then Return
+                               t.Dispose()
+                               Pasos()
+                           End Sub
+        t.Start()
+    End Sub
+
     <Fact>
     Public Sub LosBotonesDelMenuAbrenSusPantallasYSalirLoCierra()
         ' The screens that open with their record; the menu's others fail their load (README).
@@ -477,8 +533,8 @@ Public Class BackOfficeTests
     <Fact>
     Public Sub UnPedidoProgramadoSeHaceEnSuPantallaConDosLineasYSusTotales()
         ' Customer 9044, the configuration's sales series P41 with no scheduled order; the screen as the menu opens it:
-        ' the series shown, number 1 typed and F7, the customer typed, two lines typed in its grid (3 x 14.50 at
-        ' VAT 41 of 10 %, 4 x 6.20 at VAT 42 of 21 %), F5.
+        ' the series shown, number 1 typed and F7, the customer typed, a line typed in its grid (3 x 14.50 at VAT 41
+        ' of 10 %) and F5, then F4 and a second line (4 x 6.20 at VAT 42 of 21 %) and F5.
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         For Each Tabla In {"PedidosProgramadosVenta_Cabecera", "PedidosProgramadosVenta_Lineas"}
@@ -497,18 +553,26 @@ Public Class BackOfficeTests
                 Editor.Value = If(Campo = "Num_Pedido", 1, 9044)
                 If Campo = "Num_Pedido" Then Ventanas(Sub() Boton(frm, "tsbNuevo"), Mensajes)
             Next
+            ' Each line as a person adds it: a click into the lines grid and Space give a new line; a click on its units, which
+            ' are typed with its price, VAT % and VAT (Tab from cell to cell, Enter); F5 with that line active. The second
+            ' line is added once the order is read again (its number and Enter) and edited (F4).
             Dim Grid = CType(frm.Controls.Find("Grid", True).Single(), TellaNoGrid)
-            For Each Valores In {({3D, 14.5D, 41D, 10D}), ({4D, 6.2D, 42D, 21D})}
-                Dim Fila = Grid.DisplayLayout.Bands(0).AddNew()
-                For Each Campo In {"Unidades", "Precio", "Iva", "Porcen_Iva"}.Select(Function(c, i) (c, i))
-                    Fila.Cells(Campo.c).Value = Valores(Campo.i)
-                Next
-                Grid.UpdateData()
+            Dim Vista = Grid.Controls.OfType(Of DataGridView)().Single()
+            For Each Linea In {({"3", "14.5", "10", "41"}), ({"4", "6.2", "21", "42"})}.Select(Function(v, i) (v, i))
+                If Linea.i = 1 Then
+                    Dim Numero = CType(frm.Controls.Find("Num_Pedido", True).Single(), TellaNoEditorNumerico)
+                    frm.Enfocar(Numero)
+                    Numero.Value = 1
+                    Ventanas(Sub() Teclear(frm, Keys.Enter, Keys.F4), Mensajes)
+                End If
+                Clic(Vista, 50, 100, Keys.Space)
+                Dim Celda = Vista.GetCellDisplayRectangle(Vista.Columns("Unidades").Index, Linea.i, False)
+                Clic(Vista, Celda.X + 5, Celda.Y + 5, Linea.v(0), Keys.Tab, Linea.v(1), Keys.Tab, Keys.Tab, Keys.Tab, Keys.Tab, Linea.v(2), Keys.Tab, Linea.v(3), Keys.Enter)
+                Ventanas(Sub() Teclear(frm, Keys.F5), Mensajes)
             Next
-            Ventanas(Sub() Grabar(frm), Mensajes)
         End Using
         CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = Serie
-        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Assert.Equal({Traducs.Traducs.Traduc(7849), Traducs.Traducs.Traduc(7849)}, Mensajes)
 
         ' Read back with its lines and totals.
         Dim Pedido As New CapaDatosProcesos.ScheduledOrderRecord

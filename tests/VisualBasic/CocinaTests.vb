@@ -181,35 +181,36 @@ Public Class CocinaTests
         Dim n As Integer
         Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM ImpresorasPorSalones"))
         BackOfficeTests.Registro(New DsImpresoras.ImpresorasDataTable, 5)
+        Assert.True(Ta.EjecutarNonQuery(n, "UPDATE Impresoras SET Nombre = 'BARRA' WHERE Codigo = 5"))
         Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM ImpresorasPorSalones_Lineas"))
-        ' As the main menu opens it: a line for room 2 on printer 5 saved, then the screen opened again.
+        ' As the main menu opens it: a line for room 2 on printer 5 (BARRA) saved, then the screen opened again.
         Dim Lineas As List(Of String) = Nothing
         For Each paso In {"grabar", "leer"}
             Using frm As New Cocina.FormImpresorasPorSalones
                 Dim Grabado As List(Of String) = Nothing
                 Dim fallo As Exception = Nothing
-                AddHandler frm.Shown, Sub() frm.BeginInvoke(New Action(
+                BackOfficeTests.AlMostrarse(frm,
                     Sub()
                         Try
                             If paso = "leer" Then
                                 Lineas = TextosDeLaFicha(frm, "Grid")
                             Else
-                                Dim Fila = CType(frm.Controls.Find("Grid", True).Single(), Infragistics.Win.UltraWinGrid.UltraGrid).DisplayLayout.Bands(0).AddNew()
-                                Fila.Cells("Salon").Value = 2D
-                                Fila.Cells("Impresora").Value = 5D
-                                Fila.Cells("Disenyo").Value = "MONDRV.DIS"
+                                ' A click into the empty lines grid and Space give a line: its room, printer (its name looked up) and design typed.
+                                Dim Vista = frm.Controls.Find("Grid", True).Single().Controls.OfType(Of DataGridView)().Single()
+                                BackOfficeTests.Clic(Vista, 50, 100, Keys.Space, "2", Keys.Tab, "5", Keys.Tab, Keys.Tab, "MONDRV.DIS")
                                 Grabado = FormsBasicosTests.Pulsar(frm, "tsbGrabar")
                             End If
                         Catch ex As Exception
                             fallo = ex
                         End Try
                         If frm.Visible Then FormsBasicosTests.Pulsar(frm, "tsbCancelar")
-                    End Sub))
+                    End Sub)
                 frm.ShowDialog()
                 Assert.Null(fallo)
                 If paso = "grabar" Then Assert.Equal({Traducs.Traducs.Traduc(7849)}, Grabado.ToArray())
             End Using
         Next
+        Assert.Contains("BARRA", Lineas)
         Assert.Contains("MONDRV.DIS", Lineas)
     End Sub
 
