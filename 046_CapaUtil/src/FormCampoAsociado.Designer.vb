@@ -62,7 +62,8 @@ Partial Class FormCampoAsociado
         Me.PanelPie.SuspendLayout()
         Me.PanelPpal.SuspendLayout()
         CType(Me.ZDsConfiguracionDisenyo, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SeccionBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        ' SeccionBindingSource is not initialised in two steps: Mono builds a source's list only outside
+        ' BeginInit/EndInit, and CamposAsociadosBindingSource needs its relation at once.
         CType(Me.CamposAsociadosBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CamposAsociadosUltraGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
@@ -286,7 +287,6 @@ Partial Class FormCampoAsociado
         Me.PanelPie.ResumeLayout(False)
         Me.PanelPpal.ResumeLayout(False)
         CType(Me.ZDsConfiguracionDisenyo, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SeccionBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CamposAsociadosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CamposAsociadosUltraGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)

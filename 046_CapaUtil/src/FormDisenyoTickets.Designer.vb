@@ -600,7 +600,7 @@ Partial Class FormDisenyoTickets
         'ImprimirLogoCheckBox
         '
         Me.ImprimirLogoCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.ImprimirLogoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpcionesSerieBindingSource, "ImprimirLogo", True))
+        Me.ImprimirLogoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OpcionesSerieBindingSource, "ImprimirLogo", True))
         Me.ImprimirLogoCheckBox.Location = New System.Drawing.Point(6, 4)
         Me.ImprimirLogoCheckBox.Name = "ImprimirLogoCheckBox"
         Me.ImprimirLogoCheckBox.Size = New System.Drawing.Size(215, 22)
@@ -611,7 +611,7 @@ Partial Class FormDisenyoTickets
         'NoImprimirLineasEnBlancoCheckBox
         '
         Me.NoImprimirLineasEnBlancoCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.NoImprimirLineasEnBlancoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpcionesSerieBindingSource, "NoImprimirLineasEnBlanco", True))
+        Me.NoImprimirLineasEnBlancoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OpcionesSerieBindingSource, "NoImprimirLineasEnBlanco", True))
         Me.NoImprimirLineasEnBlancoCheckBox.Location = New System.Drawing.Point(6, 28)
         Me.NoImprimirLineasEnBlancoCheckBox.Name = "NoImprimirLineasEnBlancoCheckBox"
         Me.NoImprimirLineasEnBlancoCheckBox.Size = New System.Drawing.Size(215, 21)
@@ -622,7 +622,7 @@ Partial Class FormDisenyoTickets
         'SubstituirCerosXBlancosCheckBox
         '
         Me.SubstituirCerosXBlancosCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.SubstituirCerosXBlancosCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpcionesSerieBindingSource, "SubstituirCerosXBlancos", True))
+        Me.SubstituirCerosXBlancosCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OpcionesSerieBindingSource, "SubstituirCerosXBlancos", True))
         Me.SubstituirCerosXBlancosCheckBox.Location = New System.Drawing.Point(6, 48)
         Me.SubstituirCerosXBlancosCheckBox.Name = "SubstituirCerosXBlancosCheckBox"
         Me.SubstituirCerosXBlancosCheckBox.Size = New System.Drawing.Size(215, 24)
@@ -649,7 +649,7 @@ Partial Class FormDisenyoTickets
         'SlipPrinterCheckBox
         '
         Me.SlipPrinterCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.SlipPrinterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpcionesSerieBindingSource, "SlipPrinter", True))
+        Me.SlipPrinterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OpcionesSerieBindingSource, "SlipPrinter", True))
         Me.SlipPrinterCheckBox.Location = New System.Drawing.Point(3, 28)
         Me.SlipPrinterCheckBox.Name = "SlipPrinterCheckBox"
         Me.SlipPrinterCheckBox.Size = New System.Drawing.Size(133, 24)

@@ -52,6 +52,7 @@ Public Class CocinaTests
         Assert.Equal("T6300", zsCapaDatos.Inicializar(39, 3, "", 2, #10/21/2026#, New Cocina.GestorReconexionCocina))
         zClsAplicacion.InicializarVariables(39, 3, "", 2, #10/21/2026#)
         zClsAplicacion.ObjetoConversion = New zConversorTPV
+        Assert.Equal("", zClsAplicacion.Rutas.Inicializar_ConEmpresaYVersion())
         Dim Datos As New zClsAplicacion.ConexBdp.ConexionSQL(zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQLBrowser, "ConexCocina", "127.0.0.1,1433", zClsAplicacion.Sql.CadenaNombreBD)
         Datos.Usuario = "usuario"
         Datos.Password = "<password>"
@@ -211,6 +212,98 @@ Public Class CocinaTests
             End Using
         Next
         Assert.Contains("MONDRV.DIS", Lineas)
+    End Sub
+
+    <Fact>
+    Public Sub ElDisenyadorDeImpresionGuardaUnDisenyo()
+        Arrancar()
+        ' The rest of the main menu's start, and the design configuration the kitchen ships, in its data folder.
+        zModImpresionDeclaracions.SetDisenyosdelaAplicacion = New ClsSelectorDisenyosCocina
+        IO.File.Copy(IO.Path.Combine(AppContext.BaseDirectory, "DatosGen", "MONDRV.cds"),
+                     zModImpresionDeclaracions.RutaFicheroCDS(zModImpresionDeclaracions.enumMascaraNombreDisenyo.MONDRV), True)
+        Dim Fichero = zModImpresionDeclaracions.PathDeNombreDisenyo("MONDRV47")
+        IO.File.Delete(Fichero)
+        Dim Mensajes As New List(Of String)
+        Dim Campos As New Queue(Of String)
+        Dim Copias = ""
+        Dim fallo As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        Dim Abierto = False
+        Dim Eligiendo = False
+        Using tm As New Timer With {.Interval = 100}, menu As New Cocina.FormMenuGeneral
+            AddHandler tm.Tick,
+                Sub()
+                    Dim m = Application.OpenForms.OfType(Of zMsgBox)().FirstOrDefault(Function(x) x.Visible)
+                    If m IsNot Nothing Then
+                        Mensajes.Add(m.Controls.Find("lblAviso", True).Single().Text)
+                        CType(m.Controls.Find("Boton1", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                    End If
+                    ' The field chooser: the field asked for, chosen and inserted (a message it shows is answered at the next tick;
+                    ' a chooser left open then is closed).
+                    Dim c = Application.OpenForms.OfType(Of FormCampoAsociado)().FirstOrDefault(Function(x) x.Visible)
+                    If c IsNot Nothing AndAlso Campos.Count = 0 AndAlso Not Eligiendo Then c.Close()
+                    If c IsNot Nothing AndAlso Campos.Count > 0 Then
+                        Dim Campo = Campos.Dequeue()
+                        Eligiendo = True
+                        c.BeginInvoke(New Action(
+                            Sub()
+                                Dim Rejilla = CType(c.Controls.Find("CamposAsociadosUltraGrid", True).Single(), Infragistics.Win.UltraWinGrid.UltraGrid)
+                                Dim Fila = Rejilla.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow)().Single(Function(r) CStr(r.Cells("KeyCampo").Value) = Campo)
+                                ' A touch on its row: that row alone is selected and active, and its list's position follows (as
+                                ' the grid keeps it with its currency manager, which the stand-in leaves alone).
+                                Rejilla.ActiveRow = Fila
+                                Rejilla.Selected.Rows.Clear()
+                                Fila.Selected = True
+                                c.BindingContext(Rejilla.DataSource, Rejilla.DataMember).Position = Fila.Index
+                                CType(c.Controls.Find("ButtonInsertar", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                                Eligiendo = False
+                            End Sub))
+                    End If
+                    ' Saving it: its name's suffix.
+                    Dim g = Application.OpenForms.OfType(Of FormGuardarCargarDisenyoImpresion)().FirstOrDefault(Function(x) x.Visible)
+                    If g IsNot Nothing Then
+                        CallByName(g.Controls.Find("TellaNoEditorTextoSufijo", True).Single(), "Value", CallType.Let, "47")
+                        CallByName(g.Controls.Find("ZBotonAceptar", True).Single(), "PerformClick", CallType.Method)
+                    End If
+                    Dim d = Application.OpenForms.OfType(Of FormDisenyoTickets)().FirstOrDefault(Function(x) x.Visible)
+                    If d Is Nothing OrElse Abierto Then Return
+                    Abierto = True
+                    d.BeginInvoke(New Action(
+                        Sub()
+                            Try
+                                Copias = d.Controls.Find("CopiasTextBox", True).Single().Text
+                                ' A header text, then the lines' units and description.
+                                Dim Cabecera = d.Controls.Find("PanelTextoCabecera", True).Single().Controls.Find("Filas", True).Single().Controls(0)
+                                For i = 0 To 3
+                                    Cabecera.Controls(i).Text = "MESA"(i)
+                                Next
+                                Dim Lineas = d.Controls.Find("PanelTextoLineas", True).Single().Controls.Find("Filas", True).Single().Controls(0)
+                                For Each x In {(0, "Unidades"), (6, "Descripcion")}
+                                    ' A touch on its cell.
+                                    GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Lineas.Controls(x.Item1), {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                                    Campos.Enqueue(x.Item2)
+                                    Lineas.Controls(x.Item1).ContextMenuStrip.Items("AsignarCampo").PerformClick()
+                                Next
+                                CType(d.Controls.Find("ZBotonGuardar", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                            Catch ex As Exception
+                                fallo = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                            End Try
+                            CType(d.Controls.Find("ZBotonSalir", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                        End Sub))
+                End Sub
+            tm.Start()
+            ' Its menu's item (Mono's Find looks into no submenu).
+            Dim Items As Func(Of ToolStripItemCollection, IEnumerable(Of ToolStripItem)) =
+                Function(c) c.Cast(Of ToolStripItem)().SelectMany(Function(x) If(TypeOf x Is ToolStripMenuItem, {x}.Concat(Items(CType(x, ToolStripMenuItem).DropDownItems)), {x}))
+            Items(CType(menu.Controls.Find("MenuLateral", True).Single(), MenuStrip).Items).Single(Function(x) x.Name = "DiseñoDeImpresiónDriverToolStripMenuItem").PerformClick()
+        End Using
+        fallo?.Throw()
+        Assert.True(Abierto)
+        Assert.Equal("1", Copias)
+        ' Read back: the header's text, the lines' fields.
+        Dim Disenyo = zClsImpresion.CargarDisenyoDesdeXML(Fichero)
+        Assert.Equal({"MESA"}, Disenyo.ListaElementos()(1).Select(Function(e) e.zTexto).ToArray())
+        Assert.Equal({"Lineas.Unidades", "Lineas.Descripcion"}, Disenyo.ListaElementos()(11).Select(Function(e) e.zKeyTablaAsociada & "." & e.zKeyCampoAsociado).ToArray())
+        Assert.Equal({Traducs.Traducs.Traduc(11503)}, Mensajes)
     End Sub
 
 End Class
