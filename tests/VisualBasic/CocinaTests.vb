@@ -237,10 +237,10 @@ Public Class CocinaTests
                         Mensajes.Add(m.Controls.Find("lblAviso", True).Single().Text)
                         CType(m.Controls.Find("Boton1", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
                     End If
-                    ' The field chooser: the field asked for, chosen and inserted (a message it shows is answered at the next tick;
-                    ' a chooser left open then is closed).
+                    ' The field chooser: the field asked for, chosen and inserted (a message it shows is answered at the next tick,
+                    ' and a chooser left open after it is closed).
                     Dim c = Application.OpenForms.OfType(Of FormCampoAsociado)().FirstOrDefault(Function(x) x.Visible)
-                    If c IsNot Nothing AndAlso Campos.Count = 0 AndAlso Not Eligiendo Then c.Close()
+                    If c IsNot Nothing AndAlso Campos.Count = 0 AndAlso Not Eligiendo AndAlso Mensajes.Count > 0 Then c.Close()
                     If c IsNot Nothing AndAlso Campos.Count > 0 Then
                         Dim Campo = Campos.Dequeue()
                         Eligiendo = True

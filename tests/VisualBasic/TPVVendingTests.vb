@@ -223,6 +223,8 @@ Public Class TPVVendingTests
             Ficheros.ConexionActivaBorrar()
             CapaUtil.zClsAplicacion.WCF_Cliente.ForzadoSinWCF = SinWCF
             Activa.SetValue(Nothing, Anterior)
+            ' Its closed lock-server client goes too: later tests' files are this machine's again (RemoteFileSystem).
+            GetType(CapaUtil.zClsAplicacion).GetField("mWCF_Cliente", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, Nothing)
             Servidor?.Invoke(Sub() Servidor.Close())
             Sql.Kill()
             Sql.WaitForExit()
