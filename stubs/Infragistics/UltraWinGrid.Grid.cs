@@ -60,8 +60,9 @@ namespace Infragistics.Win.UltraWinGrid
 
         public UltraGrid()
         {
-            view = new DataGridView
+            view = new GridView
             {
+                EditingKey = OnEditingKey,
                 Dock = DockStyle.Fill,
                 VirtualMode = true,
                 AllowUserToAddRows = false,
@@ -366,6 +367,25 @@ namespace Infragistics.Win.UltraWinGrid
             if (ActiveRow != r) { SyncCurrentCell(); return; }
             UltraGridCell c = ViewCell(view.CurrentCell.RowIndex, view.CurrentCell.ColumnIndex);
             if (c != activeCell) { activeCell = c; if (c != null) OnAfterCellActivate(); }
+        }
+
+        /// <summary>A key typed in a cell being edited raises the grid's KeyDown, as on the control; true when the grid took it.</summary>
+        private bool OnEditingKey(Keys keyData)
+        {
+            var e = new KeyEventArgs(keyData);
+            OnKeyDown(e);
+            return e.Handled;
+        }
+
+        /// <summary>The view: a key typed in its editing control goes to the grid's KeyDown before the view's own keys (Enter, Tab, Escape, arrows) take it.</summary>
+        private sealed class GridView : DataGridView
+        {
+            internal Func<Keys, bool> EditingKey;
+            protected override bool ProcessCmdKey(ref Message msg, Keys keyData)
+            {
+                if ((msg.Msg == 0x100 || msg.Msg == 0x104) && EditingControl != null && EditingControl.ContainsFocus && EditingKey(keyData)) return true;
+                return base.ProcessCmdKey(ref msg, keyData);
+            }
         }
 
         private void OnEditingKeyDown(object sender, KeyEventArgs e) { gridKey = false; }

@@ -297,6 +297,34 @@ Public Class BackOfficeTests
     End Sub
 
     <Fact>
+    Public Sub EnUnaLineaDeRemesaUnValorTecleadoYEnterPasanALaSiguienteColumnaEditable()
+        ' Remittance 9026 with one line (inserted here, as no file gathers it), on the screen as the menu opens it: its number
+        ' typed and Enter read it, F4 edits it; a click on the line's IBAN, the IBAN typed and Enter.
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        For Each Tabla In {"Remesas_Cabecera_SEPA", "Remesas_Lineas_SEPA"}
+            Assert.True(Ta.EjecutarNonQuery(n, $"DELETE FROM {Tabla} WHERE Num_Remesa = 9026"), Ta.ErrorDescripcion)
+        Next
+        Registro(New CapaDatos_Gestion.DsMedioDeCobros.MedioDeCobrosDataTable, 90)
+        Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Remesas_Cabecera_SEPA (Num_Remesa, Medio_Cobro, Fecha_Cargo, Nombre_Fichero, Total_Remesa, Remesa_Emitida) VALUES (9026, 90, '2026-01-31 00:00:00.000', 'REMESA9026', 23, 0)"), Ta.ErrorDescripcion)
+        Assert.True(Ta.EjecutarNonQuery(n, "INSERT INTO Remesas_Lineas_SEPA (Num_Remesa, Linea, Num_Serie, Num_Factura, Num_Recibo, Codigo_Cliente, Nombre_Cliente, Importe, Fecha_Vto, Estado_Recibo, Cta_Cliente, Apunte_Agrupado, Recibo_Impreso, Apunte_Manual) VALUES (9026, 1, 'F24', 1, 1, 9024, 'CLIENTE 9024', 23, '2026-01-31 00:00:00.000', 1, '', 0, 0, 0)"), Ta.ErrorDescripcion)
+        Using frm As New FormsBackOffice.SepaBatchForm
+            Ventanas(Sub() frm.Show())
+            Dim Numero = CType(frm.Controls.Find("Num_Remesa", True).Single(), TellaNoEditorNumerico)
+            frm.Enfocar(Numero)
+            Numero.Value = 9026
+            Ventanas(Sub() Teclear(frm, Keys.Enter, Keys.F4))
+            Dim Grid = CType(frm.Controls.Find("GridRemesas_Lineas", True).Single(), TellaNoGrid)
+            Dim Vista = Grid.Controls.OfType(Of DataGridView)().Single()
+            Dim Celda = Vista.GetCellDisplayRectangle(Vista.Columns("Cta_IBAN").Index, 0, False)
+            Clic(Vista, Celda.X + 5, Celda.Y + 5, "ES7620770024003102575766", Keys.Enter)
+            Assert.Equal("ES7620770024003102575766", CStr(Grid.Rows(0).Cells("Cta_IBAN").Value))
+            Assert.Equal("Cta_Cliente", Grid.ActiveCell.Column.Key)
+            Assert.True(Grid.ActiveCell.IsInEditMode)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnaAgenciaDeTransporteSeGrabaConSuCodigoYSeLee()
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer

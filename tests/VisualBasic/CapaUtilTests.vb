@@ -159,4 +159,27 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EnUnGridSobreSusDatosEnterPasaDeLaCeldaTecleadaALaSiguiente()
+        ' A grid bound to a table, its columns as the data brings them, registered as the screens register theirs; a click on
+        ' the first line's description, a text typed and Enter.
+        Dim dt As New DataTable("Articulos")
+        dt.Columns.Add("Descripcion", GetType(String))
+        dt.Columns.Add("Precio", GetType(Decimal))
+        dt.Rows.Add("TE", 1.5D)
+        Using frm As New Form With {.Width = 400, .Height = 300}
+            Dim Grid As New TellaNoGrid With {.Dock = DockStyle.Fill, .DataSource = dt}
+            frm.Controls.Add(Grid)
+            frm.Show()
+            Grid.RestricIni(Drawing.Color.Yellow)
+            Application.DoEvents()
+            Dim Vista = Grid.Controls.OfType(Of DataGridView)().Single()
+            Dim Celda = Vista.GetCellDisplayRectangle(0, 0, False)
+            BackOfficeTests.Clic(Vista, Celda.X + 5, Celda.Y + 5, "CAFE", Keys.Enter)
+            Assert.Equal("CAFE", CStr(dt.Rows(0)("Descripcion")))
+            Assert.Equal("Precio", Grid.ActiveCell.Column.Key)
+            Assert.True(Grid.ActiveCell.IsInEditMode)
+        End Using
+    End Sub
+
 End Class
