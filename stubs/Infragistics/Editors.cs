@@ -41,8 +41,8 @@ namespace Infragistics.Win
     }
 
     /// <summary>
-    /// The editor a control or grid column edits through. Owned by an editor control it hands
-    /// its calls to that control; a free one (given to a grid column) only carries its DataFilter.
+    /// The editor a control or grid column edits through. Owned by an editor control, or by the grid
+    /// whose cell of its column edits, it hands its calls to that owner; a free one only carries its DataFilter.
     /// </summary>
     public class EmbeddableEditorBase
     {
@@ -69,13 +69,14 @@ namespace Infragistics.Win
                 return t.Substring(s, Math.Min(Math.Max(0, SelectionLength), t.Length - s));
             }
         }
-        /// <summary>The element being edited: the owning control's bounds while it edits, else null.</summary>
+        /// <summary>The element being edited, while it edits: the owning control's bounds, or in a grid the cell's.</summary>
         public UIElement ElementBeingEdited
         {
             get
             {
                 var c = Owner as System.Windows.Forms.Control;
-                return c != null && IsInEditMode ? new UIElement { Rect = c.Bounds } : null;
+                var g = Owner as UltraWinGrid.UltraGrid;
+                return c != null && IsInEditMode ? new UIElement { Rect = g != null ? g.EditingCellBounds : c.Bounds } : null;
             }
         }
         public void Dispose() { Owner = null; }

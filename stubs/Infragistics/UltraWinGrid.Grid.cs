@@ -49,7 +49,7 @@ namespace Infragistics.Win.UltraWinGrid
         public RowScrollRegion this[int index] { get { return region; } }
     }
 
-    public class UltraGrid : UltraGridBase
+    public class UltraGrid : UltraGridBase, IEditorOwnerControl
     {
         private readonly DataGridView view;
         private List<UltraGridRow> shown = new List<UltraGridRow>();
@@ -215,6 +215,27 @@ namespace Infragistics.Win.UltraWinGrid
         }
         /// <summary>The text box of the cell being edited, if the view shows one.</summary>
         internal TextBoxBase EditingTextBox { get { return view.EditingControl as TextBoxBase; } }
+        /// <summary>The bounds of the cell being edited, in the grid.</summary>
+        internal Rectangle EditingCellBounds
+        {
+            get { var c = view.CurrentCell; var r = c == null ? Rectangle.Empty : view.GetCellDisplayRectangle(c.ColumnIndex, c.RowIndex, false); r.Offset(view.Location); return r; }
+        }
+
+        // What the editor of the column whose cell edits does for that cell: its text box's text and selection.
+        bool IEditorOwnerControl.SupportsDropDown { get { return false; } }
+        bool IEditorOwnerControl.IsDroppedDown { get { return false; } }
+        void IEditorOwnerControl.ShowDropDown(bool show) { }
+        bool IEditorOwnerControl.IsInEditMode { get { return IsInEditMode; } }
+        object IEditorOwnerControl.Value
+        {
+            get { var b = EditingTextBox; return b == null ? activeCell?.Value : b.Text.Length == 0 ? DBNull.Value : (object)b.Text; }
+            set { var b = EditingTextBox; if (b != null) b.Text = Convert.ToString(value); else if (activeCell != null) activeCell.Value = value; }
+        }
+        string IEditorOwnerControl.EditText { get { return EditingTextBox?.Text ?? activeCell?.Text; } }
+        int IEditorOwnerControl.SelectionStart { get { return EditingTextBox?.SelectionStart ?? 0; } set { var b = EditingTextBox; if (b != null) b.SelectionStart = Math.Min(value, b.TextLength); } }
+        int IEditorOwnerControl.SelectionLength { get { return EditingTextBox?.SelectionLength ?? 0; } set { var b = EditingTextBox; if (b != null) b.SelectionLength = Math.Min(value, b.TextLength - b.SelectionStart); } }
+        void IEditorOwnerControl.SelectAll() { EditingTextBox?.SelectAll(); }
+        bool IEditorOwnerControl.ExitEditMode(bool forceExit, bool applyChanges) { return !IsInEditMode || view.EndEdit(); }
         internal UltraGridRow ViewRow(int index) { return index >= 0 && index < shown.Count ? shown[index] : null; }
         internal int ViewIndexOf(UltraGridRow row) { return row == null ? -1 : shown.IndexOf(row); }
         /// <summary>The cell shown at a point of the grid, if any.</summary>
@@ -377,13 +398,16 @@ namespace Infragistics.Win.UltraWinGrid
             return e.Handled;
         }
 
-        /// <summary>The view: a key typed in its editing control goes to the grid's KeyDown before the view's own keys (Enter, Tab, Escape, arrows) take it.</summary>
+        /// <summary>
+        /// The view: a key typed in its editing control is previewed by the form (the view keeps it from its parents'
+        /// key preview), then goes to the grid's KeyDown, before the view's own keys (Enter, Tab, Escape, arrows) take it.
+        /// </summary>
         private sealed class GridView : DataGridView
         {
             internal Func<Keys, bool> EditingKey;
             protected override bool ProcessCmdKey(ref Message msg, Keys keyData)
             {
-                if ((msg.Msg == 0x100 || msg.Msg == 0x104) && EditingControl != null && EditingControl.ContainsFocus && EditingKey(keyData)) return true;
+                if ((msg.Msg == 0x100 || msg.Msg == 0x104) && EditingControl != null && EditingControl.ContainsFocus && (((UltraGrid)Parent).ProcessKeyPreview(ref msg) || EditingKey(keyData))) return true;
                 return base.ProcessCmdKey(ref msg, keyData);
             }
         }
@@ -399,6 +423,7 @@ namespace Infragistics.Win.UltraWinGrid
             OnBeforeEnterEditMode(args);
             if (args.Cancel) { e.Cancel = true; return; }
             gridKey = keyDown;
+            if (!(c.Column.Editor.Owner is Control) || c.Column.Editor.Owner is UltraGrid) c.Column.Editor.Owner = this;
             BeginInvokeIfCreated(OnAfterEnterEditMode);
         }
 

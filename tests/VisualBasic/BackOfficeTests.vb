@@ -95,6 +95,7 @@ Public Class BackOfficeTests
     End Sub
 
     Private Shared Sub Mensaje(c As Control, Msg As Integer, w As Integer, l As Integer)
+        If c Is Nothing OrElse c.IsDisposed Then Return ' A window gone (an editing cell's, once its row is saved) takes no message.
         GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {Message.Create(c.Handle, Msg, New IntPtr(w), New IntPtr(l))})
         Application.DoEvents()
     End Sub
@@ -532,6 +533,38 @@ Public Class BackOfficeTests
         Assert.True(Albaran.Leer("V41", 1D))
         Assert.Equal(2, Albaran.Lin(1).Rows.Count)
         Assert.Equal({68.3D, 9.56D, 77.86D}, {Albaran.CabeceraActual.Total_Bases, Albaran.CabeceraActual.Total_Ivas, Albaran.CabeceraActual.Total_Albaran})
+    End Sub
+
+    <Fact>
+    Public Sub UnaLineaDeAlbaranTecleadaConEnterSeGrabaConLaTeclaF5()
+        ' The screen as the menu opens it: number 1 typed and F7, the customer and warehouse typed; a click into the lines grid and Space give
+        ' a line, whose article and units are typed with Enter (which leaves the next column editing); then the F5 key.
+        DatosDocumentos()
+        Dim Serie = CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto
+        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "V41"
+        Dim Mensajes As New List(Of String)
+        Using frm As New FormsBackOffice.DeliveryNoteForm
+            Ventanas(Sub() frm.Show())
+            For Each Campo In {"Num_Albaran", "Codigo_Cliente", "Almacen"}
+                Dim Editor = CType(frm.Controls.Find(Campo, True).Single(), TellaNoEditorNumerico)
+                frm.Enfocar(Editor)
+                Editor.Value = If(Campo = "Num_Albaran", 1, If(Campo = "Almacen", 41, 9041))
+                If Campo = "Num_Albaran" Then Ventanas(Sub() Boton(frm, "tsbNuevo"), Mensajes)
+            Next
+            Dim Grid = CType(frm.Controls.Find("GridAlbaranesVenta_Lineas", True).Single(), TellaNoGrid)
+            frm.Enfocar(Grid)
+            Dim Vista = Grid.Controls.OfType(Of DataGridView)().Single()
+            Clic(Vista, 50, 100, Keys.Space)
+            Dim Celda = Vista.GetCellDisplayRectangle(Vista.Columns("Articulo").Index, 0, False)
+            Clic(Vista, Celda.X + 5, Celda.Y + 5, "90411", Keys.Enter, "3", Keys.Enter)
+            Assert.True(Grid.IsInEditMode)
+            Ventanas(Sub() Teclear(frm, Keys.F5), Mensajes)
+        End Using
+        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = Serie
+        Assert.Equal({Traducs.Traducs.Traduc(7849)}, Mensajes)
+        Dim Albaran As New CapaDatosProcesos.SalesNoteMaintenance(True, False)
+        Assert.True(Albaran.Leer("V41", 1D))
+        Assert.Equal({90411D, 3D}, {Albaran.Lin(1).Rows(0)("Articulo"), Albaran.Lin(1).Rows(0)("Unidades")})
     End Sub
 
     ' A quote's or order's line as typed: article, units, price and VAT (those screens look up no article).
