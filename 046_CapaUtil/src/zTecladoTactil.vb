@@ -61,8 +61,8 @@ Public Class zTecladoTactil
 
         Select Case tecla.Funcion
             ' Funcion values in this range are character codes sent through Chr, so 65 sends
-            ' "{A}". The braces make SendKeys type characters such as + ^ % ~ ( ) literally
-            ' instead of reading them as modifiers.
+            ' "A". Only + ^ % ~ ( ) { } [ ] go in braces, so that SendKeys types them literally
+            ' instead of reading them as modifiers or groups (Mono refuses others in braces).
             Case 33 To 122
                 Dim Caracter As zModTiposTPV.FuncionesTecla = 0
                 'Tenemos 2 posibles caracteres por tecla.
@@ -75,7 +75,7 @@ Public Class zTecladoTactil
                 Else
                     Caracter = tecla.FuncionEnMayusculas(bMayusculas)
                 End If
-                System.Windows.Forms.SendKeys.SendWait("{" & Chr(Caracter).ToString & "}")
+                System.Windows.Forms.SendKeys.SendWait(If("+^%~(){}[]".Contains(Chr(Caracter)), "{" & Chr(Caracter) & "}", Chr(Caracter).ToString))
             ' This letter and the next are sent as literal text, with their case chosen here.
             Case zModTiposTPV.FuncionesTecla.TeclaEnyeMay
                 If bMayusculas Then
