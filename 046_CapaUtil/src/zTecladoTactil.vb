@@ -42,9 +42,16 @@ Public Class zTecladoTactil
             mControlTexto = UltraTextEditorTexto
         End If
         ' The owner form is selected first so the keystrokes sent below go to it and not to the
-        ' keyboard's own form.
+        ' keyboard's own form. Under X the window manager activates it a moment later: the keys
+        ' wait for that (a second at most) and go to the control the owner had focused.
         If mEnviarPulsacionToParentOwner AndAlso (Me.ParentForm.Owner IsNot Nothing) Then
             Me.ParentForm.Owner.Select()
+            For i As Integer = 1 To 100
+                If Form.ActiveForm Is Me.ParentForm.Owner Then Exit For
+                Threading.Thread.Sleep(10)
+                Application.DoEvents()
+            Next
+            If Not Me.ParentForm.Owner.ContainsFocus Then Me.ParentForm.Owner.ActiveControl?.Focus()
         End If
         ' A grid is not focused here. Its keys go to whatever already has focus, and its text is
         ' written through the active cell in the Text setter.
