@@ -91,7 +91,7 @@ Public Class BackOfficeTests
             Mensaje(Foco, &H100, Tecla, 0)
             If Caracter <> Nothing Then Mensaje(Foco, &H102, AscW(Caracter), 0)
         End If
-        Mensaje(Enfocado(frm), &H101, Tecla, 0)
+        Mensaje(If(Enfocado(frm), Foco), &H101, Tecla, 0)
     End Sub
 
     Private Shared Sub Mensaje(c As Control, Msg As Integer, w As Integer, l As Integer)
@@ -532,6 +532,39 @@ Public Class BackOfficeTests
         Assert.True(Albaran.Leer("V41", 1D))
         Assert.Equal(2, Albaran.Lin(1).Rows.Count)
         Assert.Equal({68.3D, 9.56D, 77.86D}, {Albaran.CabeceraActual.Total_Bases, Albaran.CabeceraActual.Total_Ivas, Albaran.CabeceraActual.Total_Albaran})
+    End Sub
+
+    <Fact>
+    Public Sub ConF9EnUnCampoLasTeclasDelTecladoTactilSeEscribenEnElYNoSeSolapan()
+        ' A new note on Albaranes as the menu opens it (number 1 and F7), F9 in Referencia and the touch keyboard's keys
+        ' A, 1, Space and B clicked (no shift: lower case). Under X, SendKeys types into the active window, which takes a
+        ' window manager.
+        Dim Wm = If(IO.File.Exists("/usr/bin/openbox"), Process.Start("openbox"), Nothing)
+        DatosDocumentos()
+        Dim Serie = CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto
+        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "V41"
+        Try
+            Using frm As New FormsBackOffice.DeliveryNoteForm
+                Ventanas(Sub() frm.Show())
+                Dim Numero = frm.Controls.Find("Num_Albaran", True).OfType(Of TellaNoEditorNumerico)().First()
+                frm.Enfocar(Numero)
+                Numero.Value = 1
+                Ventanas(Sub() Boton(frm, "tsbNuevo"))
+                Dim Referencia = frm.Controls.Find("Referencia", True).Single()
+                frm.Enfocar(Referencia)
+                Teclear(frm, Keys.F9)
+                Dim Teclado = Application.OpenForms.OfType(Of zFormTeclado)().Single()
+                For Each Tecla In {"ZLaTecla30", "ZLaTecla2", "ZLaTecla58", "ZLaTecla47"}
+                    Clic(Teclado.Controls.Find(Tecla, True).Single(), 5, 5)
+                Next
+                Assert.Equal("a1 b", Referencia.Text)
+                Dim Teclas = Teclado.Controls.Find("TableLayoutTeclado", True).Single().Controls.Cast(Of Control)().ToList()
+                Assert.Empty(Teclas.Where(Function(t) Teclas.Any(Function(o) o IsNot t AndAlso o.Bounds.IntersectsWith(t.Bounds))).Select(Function(t) t.Name))
+            End Using
+        Finally
+            CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = Serie
+            Wm?.Kill()
+        End Try
     End Sub
 
     ' A quote's or order's line as typed: article, units, price and VAT (those screens look up no article).
