@@ -42,9 +42,16 @@ Public Class zTecladoTactil
             mControlTexto = UltraTextEditorTexto
         End If
         ' The owner form is selected first so the keystrokes sent below go to it and not to the
-        ' keyboard's own form.
+        ' keyboard's own form. Under X the window manager activates it a moment later: the keys
+        ' wait for that (a second at most) and go to the control the owner had focused.
         If mEnviarPulsacionToParentOwner AndAlso (Me.ParentForm.Owner IsNot Nothing) Then
             Me.ParentForm.Owner.Select()
+            For i As Integer = 1 To 100
+                If Form.ActiveForm Is Me.ParentForm.Owner Then Exit For
+                Threading.Thread.Sleep(10)
+                Application.DoEvents()
+            Next
+            If Not Me.ParentForm.Owner.ContainsFocus Then Me.ParentForm.Owner.ActiveControl?.Focus()
         End If
         ' A grid is not focused here. Its keys go to whatever already has focus, and its text is
         ' written through the active cell in the Text setter.
@@ -61,8 +68,8 @@ Public Class zTecladoTactil
 
         Select Case tecla.Funcion
             ' Funcion values in this range are character codes sent through Chr, so 65 sends
-            ' "{A}". The braces make SendKeys type characters such as + ^ % ~ ( ) literally
-            ' instead of reading them as modifiers.
+            ' "A". Only + ^ % ~ ( ) { } [ ] go in braces, so that SendKeys types them literally
+            ' instead of reading them as modifiers or groups (Mono refuses others in braces).
             Case 33 To 122
                 Dim Caracter As zModTiposTPV.FuncionesTecla = 0
                 'Tenemos 2 posibles caracteres por tecla.
@@ -75,7 +82,7 @@ Public Class zTecladoTactil
                 Else
                     Caracter = tecla.FuncionEnMayusculas(bMayusculas)
                 End If
-                System.Windows.Forms.SendKeys.SendWait("{" & Chr(Caracter).ToString & "}")
+                System.Windows.Forms.SendKeys.SendWait(If("+^%~(){}[]".Contains(Chr(Caracter)), "{" & Chr(Caracter) & "}", Chr(Caracter).ToString))
             ' This letter and the next are sent as literal text, with their case chosen here.
             Case zModTiposTPV.FuncionesTecla.TeclaEnyeMay
                 If bMayusculas Then
