@@ -46,6 +46,8 @@ Public Class zFormTeclado
             If Me.Visible AndAlso Not Owner Is Nothing Then
                 Me.zEstablecerControlActivo(Owner.ActiveControl)
                 Me.Owner.Select()
+                ' Mono's Show leaves the focus on this window: the owner's focused field takes it back.
+                If Not Me.Owner.ContainsFocus Then Me.Owner.ActiveControl?.Focus()
             End If
         End Set
         Get

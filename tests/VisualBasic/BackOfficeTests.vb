@@ -569,8 +569,8 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub ConF9EnUnCampoLasTeclasDelTecladoTactilSeEscribenEnElYNoSeSolapan()
-        ' A new note on Albaranes as the menu opens it (number 1 and F7), F9 in Referencia and the touch keyboard's keys
-        ' A, 1, Space and B clicked (no shift: lower case). Under X, SendKeys types into the active window, which takes a
+        ' A new note on Albaranes as the menu opens it (number 1 and F7), F9 and x typed in Referencia, and the touch keyboard's
+        ' keys A, 1, Space and B clicked (no shift: lower case). Under X, SendKeys types into the active window, which takes a
         ' window manager.
         Dim Wm = If(IO.File.Exists("/usr/bin/openbox"), Process.Start("openbox"), Nothing)
         DatosDocumentos()
@@ -585,14 +585,51 @@ Public Class BackOfficeTests
                 Ventanas(Sub() Boton(frm, "tsbNuevo"))
                 Dim Referencia = frm.Controls.Find("Referencia", True).Single()
                 frm.Enfocar(Referencia)
-                Teclear(frm, Keys.F9)
+                Teclear(frm, Keys.F9, "x")
                 Dim Teclado = Application.OpenForms.OfType(Of zFormTeclado)().Single()
                 For Each Tecla In {"ZLaTecla30", "ZLaTecla2", "ZLaTecla58", "ZLaTecla47"}
                     Clic(Teclado.Controls.Find(Tecla, True).Single(), 5, 5)
                 Next
-                Assert.Equal("a1 b", Referencia.Text)
+                Assert.Equal("xa1 b", Referencia.Text)
                 Dim Teclas = Teclado.Controls.Find("TableLayoutTeclado", True).Single().Controls.Cast(Of Control)().ToList()
                 Assert.Empty(Teclas.Where(Function(t) Teclas.Any(Function(o) o IsNot t AndAlso o.Bounds.IntersectsWith(t.Bounds))).Select(Function(t) t.Name))
+            End Using
+        Finally
+            CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = Serie
+            Wm?.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConF9EnUnaCeldaDelGridElTecladoTactilEscribeEnEllaYLaSigue()
+        ' A new note on Albaranes as the menu opens it, a line added in its grid (a click and Space) and 9 typed in its article;
+        ' the F9 button, the keyboard's key 1 clicked, then Enter: the article is 91, and the keyboard stands just below the
+        ' next cell being edited.
+        Dim Wm = If(IO.File.Exists("/usr/bin/openbox"), Process.Start("openbox"), Nothing)
+        DatosDocumentos()
+        Dim Serie = CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto
+        CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "V41"
+        Try
+            Using frm As New FormsBackOffice.DeliveryNoteForm
+                Ventanas(Sub() frm.Show())
+                Dim Numero = frm.Controls.Find("Num_Albaran", True).OfType(Of TellaNoEditorNumerico)().First()
+                frm.Enfocar(Numero)
+                Numero.Value = 1
+                Ventanas(Sub() Boton(frm, "tsbNuevo"))
+                Dim Grid = CType(frm.Controls.Find("GridAlbaranesVenta_Lineas", True).Single(), TellaNoGrid)
+                frm.Enfocar(Grid)
+                Dim Vista = Grid.Controls.OfType(Of DataGridView)().Single()
+                Clic(Vista, 50, 100, Keys.Space)
+                Dim Celda = Vista.GetCellDisplayRectangle(Vista.Columns("Articulo").Index, 0, False)
+                Clic(Vista, Celda.X + 5, Celda.Y + 5, "9")
+                Boton(frm, "tsbTecladoTactil")
+                Dim Teclado = Application.OpenForms.OfType(Of zFormTeclado)().Single()
+                Clic(Teclado.Controls.Find("ZLaTecla2", True).Single(), 5, 5)
+                Teclear(frm, Keys.Enter)
+                Assert.Equal(91D, Grid.Rows(0).Cells("Articulo").Value)
+                Dim Siguiente = Vista.GetCellDisplayRectangle(Vista.CurrentCell.ColumnIndex, 0, False)
+                Assert.True(Grid.IsInEditMode AndAlso Teclado.Visible)
+                Assert.Equal(Vista.PointToScreen(New Drawing.Point(0, Siguiente.Bottom)).Y + 1, Teclado.Top)
             End Using
         Finally
             CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = Serie
