@@ -55,7 +55,7 @@ namespace Infragistics.Win.UltraWinGrid
         private List<UltraGridRow> shown = new List<UltraGridRow>();
         private List<UltraGridColumn> shownColumns = new List<UltraGridColumn>();
         private UltraGridCell activeCell;
-        private bool syncing, keyDown, gridKey;
+        private bool syncing, keyDown, gridKey, enteringEdit;
         private readonly RowScrollRegion scrollRegion;
 
         public UltraGrid()
@@ -63,6 +63,7 @@ namespace Infragistics.Win.UltraWinGrid
             view = new GridView
             {
                 EditingKey = OnEditingKey,
+                EditBegun = () => { if (enteringEdit && view.IsCurrentCellInEditMode) OnAfterEnterEditMode(); enteringEdit = false; },
                 Dock = DockStyle.Fill,
                 VirtualMode = true,
                 AllowUserToAddRows = false,
@@ -405,6 +406,14 @@ namespace Infragistics.Win.UltraWinGrid
         private sealed class GridView : DataGridView
         {
             internal Func<Keys, bool> EditingKey;
+            internal Action EditBegun;
+            /// <summary>A cell that enters edit mode raises AfterEnterEditMode once its editing control holds its text, before a key that began the edit types into it.</summary>
+            public override bool BeginEdit(bool selectAll)
+            {
+                bool ok = base.BeginEdit(selectAll);
+                EditBegun();
+                return ok;
+            }
             protected override bool ProcessCmdKey(ref Message msg, Keys keyData)
             {
                 if ((msg.Msg == 0x100 || msg.Msg == 0x104) && EditingControl != null && EditingControl.ContainsFocus && (((UltraGrid)Parent).ProcessKeyPreview(ref msg) || EditingKey(keyData))) return true;
@@ -424,12 +433,7 @@ namespace Infragistics.Win.UltraWinGrid
             if (args.Cancel) { e.Cancel = true; return; }
             gridKey = keyDown;
             if (!(c.Column.Editor.Owner is Control) || c.Column.Editor.Owner is UltraGrid) c.Column.Editor.Owner = this;
-            BeginInvokeIfCreated(OnAfterEnterEditMode);
-        }
-
-        private void BeginInvokeIfCreated(Action action)
-        {
-            if (IsHandleCreated) BeginInvoke(action); else action();
+            enteringEdit = true;
         }
 
         private void OnCellValidating(object sender, DataGridViewCellValidatingEventArgs e)

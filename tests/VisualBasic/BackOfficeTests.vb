@@ -602,9 +602,9 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub ConF9EnUnaCeldaDelGridElTecladoTactilEscribeEnEllaYLaSigue()
-        ' A new note on Albaranes as the menu opens it, a line added in its grid (a click and Space) and 9 typed in its article;
-        ' the F9 button, the keyboard's key 1 clicked, then Enter: the article is 91, and the keyboard stands just below the
-        ' next cell being edited.
+        ' A new note on Albaranes as the menu opens it, a line added in its grid (a click and Space), a click on its article and
+        ' 9 typed (as the window system hands a key on); the F9 button, the keyboard's key 1 clicked, then Enter: the article
+        ' is 91, and the keyboard stands just below the next cell being edited.
         Dim Wm = If(IO.File.Exists("/usr/bin/openbox"), Process.Start("openbox"), Nothing)
         DatosDocumentos()
         Dim Serie = CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto
@@ -621,7 +621,8 @@ Public Class BackOfficeTests
                 Dim Vista = Grid.Controls.OfType(Of DataGridView)().Single()
                 Clic(Vista, 50, 100, Keys.Space)
                 Dim Celda = Vista.GetCellDisplayRectangle(Vista.Columns("Articulo").Index, 0, False)
-                Clic(Vista, Celda.X + 5, Celda.Y + 5, "9")
+                Clic(Vista, Celda.X + 5, Celda.Y + 5)
+                SendKeys.SendWait("9")
                 Boton(frm, "tsbTecladoTactil")
                 Dim Teclado = Application.OpenForms.OfType(Of zFormTeclado)().Single()
                 Clic(Teclado.Controls.Find("ZLaTecla2", True).Single(), 5, 5)
