@@ -44,6 +44,7 @@ Public Class FormProgresoInstalacion
     End Sub
 
     Private Sub _Instalador_MensajeFinalInstalacion(ByVal Mensaje As String, ByVal icono As MessageBoxIcon) Handles _Instalador.MensajeFinalInstalacion
+        Me.DialogResult = DialogResult.OK
         Me.Hide()
         MessageBox.Show(Mensaje, InstaladorConfig.KdiAtencion, MessageBoxButtons.OK, icono)
     End Sub

@@ -110,13 +110,14 @@ Public Class ClsClienteMensajes
                 Array.Clear(buffer, 0, buffer.Length)
 
                 ' Preguntamos si recibimos datos, sino recibio nada cerramos la conexión 
-                If Stm.Read(buffer, 0, buffer.Length) = 0 Then Stm.Close() : Exit While
+                Dim Leidos As Integer = Stm.Read(buffer, 0, buffer.Length)
+                If Leidos = 0 Then Stm.Close() : Exit While
 
                 ' Leemos los datos y los enviamos al usuario 
                 If mEventosHabilitados = True Then
                     ' One event is raised per read, and a read can hold part of a message or
                     ' several of them.
-                    RaiseEvent DatosRecibidos(Encoding.UTF8.GetString(buffer))
+                    RaiseEvent DatosRecibidos(Encoding.UTF8.GetString(buffer, 0, Leidos))
 
                 End If
             Catch ex As Exception

@@ -191,6 +191,7 @@ Public Class zMsgBoxAS
         ' Ignores clicks on a button that is hidden or still locked.
         If MiBoton.Visible AndAlso MiBoton.Enabled Then
             Resultado = MiBoton.Tag
+            Me.DialogResult = Resultado
             Me.Hide()
         End If
     End Sub
@@ -227,6 +228,7 @@ Public Class zMsgBoxAS
             Dim Res = FocoBotonera.ProcesaTecla(e.KeyCode, Enter)
             If Res IsNot Nothing Then
                 Resultado = Res
+                Me.DialogResult = Resultado
                 Me.Hide()
             End If
             If Enter Then

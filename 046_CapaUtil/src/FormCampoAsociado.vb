@@ -330,6 +330,7 @@ Public Class FormCampoAsociado
     ''' Hide keeps the instance and its loaded dataset, so showing it again does not reload.
     ''' </summary>
     Private Sub ButtonSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSalir.Click
+        Me.DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
 

@@ -40,6 +40,8 @@ Public Class zInterCU
             Frm.BringToFront()
 
             'Mostrar Formulario
+            ' A dialog hidden with Hide() ends with a result, so the other windows take clicks again (as on .NET; Mono enables them only for a result).
+            AddHandler Frm.VisibleChanged, Sub() If Not Frm.Visible AndAlso Frm.Modal AndAlso Frm.DialogResult = DialogResult.None Then Frm.DialogResult = DialogResult.Cancel
             If FrmPadre Is Nothing Then
                 Frm.ShowDialog()
             Else

@@ -351,6 +351,7 @@ Partial Public Class FormMensaje
     End If
     Resultado = BotonPulsado.Tag
     ' OK a todo, podemos ocultar la ventana.
+    DialogResult = Resultado
     Hide()
   End Sub
   ''' <summary>

@@ -1,6 +1,7 @@
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
+Imports System.Windows.Forms
 Imports Xunit
 
 ' ServidorMensajes: a branch's client announces itself to the message server, which relays
@@ -23,7 +24,7 @@ Public Class ServidorMensajesTests
     End Sub
 
     Private Sub Cliente_DatosRecibidos(datos As String) Handles Cliente.DatosRecibidos
-        EnCliente.Enqueue(datos.TrimEnd(ChrW(0)))
+        EnCliente.Enqueue(datos)
     End Sub
 
     Private Shared Function Esperar(cola As Concurrent.ConcurrentQueue(Of String)) As String
@@ -64,6 +65,58 @@ Public Class ServidorMensajesTests
             If Servidor IsNot Nothing Then Servidor.Cerrar()
             config.BorrarConfiguracion()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElServidorSeConfiguraDesdeSuMenuYEscuchaEnElPuertoDado()
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim puerto = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Dim Config As New ServidorMensajes.ClsConfiguracionSM(ServidorMensajes.ClsConfiguracionSM.enumTipoMensajeria.Servidor)
+        Config.BorrarConfiguracion()
+        Dim Frm As New ServidorMensajes.FormServidor
+        Dim Menu = Function(Nombre As String) CType(Frm.GetType().GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Frm), ToolStripMenuItem)
+        Dim Limite = Date.Now.AddSeconds(30)
+        Dim CodigoDado As Boolean
+        ' A person answers each window as it takes clicks: the configuration code on the keypad's keys, then the
+        ' IP and port typed and Aceptar, then Yes to the question.
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible AndAlso (x.Enabled OrElse Date.Now > Limite)).ToList()
+                                       If Date.Now > Limite Then
+                                           f.DialogResult = DialogResult.Abort ' Ends it also where it takes no click.
+                                       ElseIf TypeOf f Is CapaUtil.FormTecladoNumerico Then
+                                           For Each Tecla In "17520"
+                                               BackOfficeTests.Clic(f.Controls.Find("Tecla" & Tecla, True).Single(), 5, 5)
+                                           Next
+                                           CType(f.Controls.Find("BtnAceptar", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                                           CodigoDado = True
+                                       ElseIf TypeOf f Is ServidorMensajes.FormConfiguracionServidor AndAlso CodigoDado Then
+                                           BackOfficeTests.Clic(f.Controls.Find("txt_ip", True).Single(), 5, 5, "127.0.0.1")
+                                           BackOfficeTests.Clic(f.Controls.Find("txt_puerto", True).Single(), 5, 5, puerto.ToString)
+                                           CodigoDado = False
+                                           f.BeginInvoke(New Action(AddressOf CType(f.Controls.Find("btn_grabar", True).Single(), CapaRecursos.BotonNaranja).PerformClick))
+                                       ElseIf TypeOf f Is CapaUtil.zMsgBox Then
+                                           CType(f, CapaUtil.zMsgBox).Resultado = DialogResult.Yes
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+            Try
+                Frm.Show()
+                t.Start()
+                Menu("ConfigurarToolStripMenuItem").PerformClick()
+                t.Stop()
+                Assert.Equal("Admin|127.0.0.1|" & puerto, IO.File.ReadAllText(IO.Path.GetDirectoryName(Frm.GetType().Assembly.Location) & "\configSMServidor.bdp"))
+                Using c As New TcpClient
+                    c.Connect(IPAddress.Loopback, puerto)
+                End Using
+            Finally
+                Menu("SalirToolStripMenuItem").PerformClick()
+                Config.BorrarConfiguracion()
+            End Try
+        End Using
     End Sub
 
 End Class
