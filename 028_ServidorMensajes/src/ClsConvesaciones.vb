@@ -6,7 +6,7 @@ Public Class ClsConvesaciones
     Dim listaFicherosLeidos As List(Of FileInfo)
 
     Public Sub New()
-        Di = New DirectoryInfo(My.Application.Info.DirectoryPath & "\ConversacionesSM")
+        Di = New DirectoryInfo(Path.Combine(My.Application.Info.DirectoryPath, "ConversacionesSM"))
         If Not Di.Exists Then Di.Create()
         listaFicherosLeidos = New List(Of FileInfo)
     End Sub
@@ -29,7 +29,7 @@ Public Class ClsConvesaciones
         dt.AcceptChanges()
         Try
             If dt.Select.Length > 0 Then
-                Dim ficheroMensaje As New FileInfo(Di.FullName & "\" & Descripcion & "-" & Date.Now.ToFileTime & ".CSM")
+                Dim ficheroMensaje As New FileInfo(Path.Combine(Di.FullName, Descripcion & "-" & Date.Now.ToFileTime & ".CSM"))
                 dt.WriteXml(ficheroMensaje.FullName)
             Else
                 Return Traduc(14427) 'No hay mensajes ¡

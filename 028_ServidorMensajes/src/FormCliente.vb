@@ -173,10 +173,10 @@ Public Class FormCliente
 
     Private Sub MensajesGrid_InitializeRow(sender As Object, e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles MensajesGrid.InitializeRow
         If Not e.ReInitialize AndAlso Me.IsHandleCreated Then
-            ' BeginInvoke needs a created handle, so rows added before then are skipped. EndInvoke
-            ' holds the caller until the row has been sized and activated on the UI thread.
+            ' Invoke needs a created handle, so rows added before then are skipped. Invoke holds
+            ' the caller until the row has been sized and activated on the UI thread.
             ' Re-initialized rows are left alone, so each row is handled once.
-            Me.EndInvoke(Me.BeginInvoke(DelegadoDatosRecibidos, {e.Row}))
+            Me.Invoke(DelegadoDatosRecibidos, {e.Row})
         End If
 
     End Sub

@@ -1,6 +1,8 @@
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
+Imports System.Windows.Forms
+Imports Infragistics.Win.UltraWinGrid
 Imports Xunit
 
 ' ServidorMensajes: a branch's client announces itself to the message server, which relays
@@ -62,6 +64,102 @@ Public Class ServidorMensajesTests
         Finally
             If Cliente IsNot Nothing Then Cliente.cerrarConexion()
             If Servidor IsNot Nothing Then Servidor.Cerrar()
+            config.BorrarConfiguracion()
+        End Try
+    End Sub
+
+    ''' <summary>Runs the steps on the window of the type once it shows (a modal window's caller waits there).</summary>
+    Private Shared Sub AlAbrirse(Of T As Form)(Pasos As Action(Of T))
+        Dim r As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler r.Tick, Sub()
+                               Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                               If f Is Nothing Then Return
+                               r.Dispose()
+                               Pasos(f)
+                           End Sub
+        r.Start()
+    End Sub
+
+    Private Shared Function Mensajes(f As Form, Grid As String) As Object()
+        Return CType(f.Controls.Find(Grid, True).Single(), UltraGrid).Rows.Cast(Of UltraGridRow)().Select(Function(r) r.Cells("Mensaje").Value).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub EnviarEnLaVentanaDelClienteMuestraElMensajeYLoRecibeElServidor()
+        ' The client's window as its messaging opens it, on a thread of its own (so a frozen window is seen), a message
+        ' typed and Enviar clicked: the message is the grid's active row, and the listening server has it.
+        Dim Puerto = ServiciosSocketTests.PuertoLibre()
+        Dim config As New ServidorMensajes.ClsConfiguracionSM(ServidorMensajes.ClsConfiguracionSM.enumTipoMensajeria.Cliente)
+        Assert.True(config.GuardarConfiguracion("Tienda1", "127.0.0.1", Puerto.ToString))
+        Dim Comprobar = Control.CheckForIllegalCrossThreadCalls
+        Try
+            Servidor = New ServidorMensajes.ClsServidor
+            Servidor.Escuchar(New IPEndPoint(IPAddress.Loopback, Puerto))
+            Dim Mensajeria As New ServidorMensajes.ClsMensajesEnCliente(ServidorMensajes.ClsConfiguracionSM.ObtenerConfiguracionExistente(ServidorMensajes.ClsConfiguracionSM.enumTipoMensajeria.Cliente))
+            Mensajeria.Iniciar()
+            Assert.Equal("Tienda1", Esperar(Conectados))
+            Dim Mostrado As Object = Nothing
+            Dim Hilo As New Thread(Sub()
+                                       AlAbrirse(Of ServidorMensajes.FormCliente)(
+                                           Sub(f)
+                                               f.Controls.Find("TextBoxMensaje", True).Single().Text = "falta cambio en caja 2"
+                                               BackOfficeTests.Clic(f.Controls.Find("ButtonEnviar", True).Single(), 5, 5)
+                                               Mostrado = CType(f.Controls.Find("MensajesGrid", True).Single(), UltraGrid).ActiveRow?.Cells("Mensaje").Value
+                                               f.Close()
+                                           End Sub)
+                                       Mensajeria.Mostrar()
+                                   End Sub) With {.IsBackground = True}
+            Hilo.SetApartmentState(ApartmentState.STA)
+            Hilo.Start()
+            Assert.True(Hilo.Join(30000), "the client's window stopped answering")
+            Assert.Equal("falta cambio en caja 2", Mostrado)
+            Assert.Equal("7:falta cambio en caja 2", Esperar(EnServidor))
+            Mensajeria.apagarMensajeria()
+        Finally
+            If Servidor IsNot Nothing Then Servidor.Cerrar()
+            config.BorrarConfiguracion()
+            Control.CheckForIllegalCrossThreadCalls = Comprobar
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnaConversacionGuardadaSeVeSeCargaYSeBorra()
+        ' The server's window listening (its start notice is a message); Guardar, with a name accepted on the touch keyboard;
+        ' then Ver: the conversation listed, Cargar, and Borrar answered Yes (the list read again from the folder is empty).
+        Dim Puerto = ServiciosSocketTests.PuertoLibre()
+        Dim config As New ServidorMensajes.ClsConfiguracionSM(ServidorMensajes.ClsConfiguracionSM.enumTipoMensajeria.Servidor)
+        Assert.True(config.GuardarConfiguracion("Admin", "127.0.0.1", Puerto.ToString))
+        Dim frm As New ServidorMensajes.FormServidor
+        Dim Opciones = frm.Controls.Find("ButtonOpciones", True).Single().ContextMenuStrip
+        Dim Listadas As String() = Nothing, Cargados As Object() = Nothing, Quedan As Integer = -1
+        Try
+            frm.Show()
+            AlAbrirse(Of CapaUtil.FormTecladoTactil)(
+                Sub(f)
+                    f.Controls.Find("Teclado", True).Single().Text = "Turno 2"
+                    BackOfficeTests.Clic(f.Controls.Find("ZLaTeclaAceptar", True).Single(), 5, 5)
+                End Sub)
+            Opciones.Items("GuardarConversacionToolStripMenuItem").PerformClick()
+            AlAbrirse(Of ServidorMensajes.FormConversaciones)(
+                Sub(f)
+                    Dim Lista = CType(f.Controls.Find("ListBoxConvesaciones", True).Single(), ListBox)
+                    Dim Pulsar = Sub(Boton As String) BackOfficeTests.Clic(f.Controls.Find(Boton, True).Single().Controls.Find("LabelTexto", True).Single(), 5, 5)
+                    Listadas = Lista.Items.Cast(Of String)().Select(Function(x) x.Split("-"c)(0)).ToArray()
+                    If Listadas.Length = 1 Then
+                        Lista.SelectedIndex = 0
+                        Pulsar("ButtonCargar")
+                        Cargados = Mensajes(f, "MensajeGrid")
+                        BackOfficeTests.Ventanas(Sub() Pulsar("ButtonBorrar"))
+                        Quedan = Lista.Items.Count
+                    End If
+                    f.Close()
+                End Sub)
+            Opciones.Items("CargarConversacionToolStripMenuItem").PerformClick()
+            Assert.Equal({"Turno 2"}, Listadas)
+            Assert.Equal(Mensajes(frm, "MensajesGrid"), Cargados)
+            Assert.Equal(0, Quedan)
+        Finally
+            Opciones.Items("SalirToolStripMenuItem1").PerformClick()
             config.BorrarConfiguracion()
         End Try
     End Sub
