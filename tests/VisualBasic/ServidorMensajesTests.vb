@@ -73,6 +73,8 @@ Public Class ServidorMensajesTests
         Dim puerto = ServiciosSocketTests.PuertoLibre()
         Dim Config As New ServidorMensajes.ClsConfiguracionSM(ServidorMensajes.ClsConfiguracionSM.enumTipoMensajeria.Servidor)
         Config.BorrarConfiguracion()
+        ' The registry key the form reads for its start with the system, which Windows always has (Mono's registry starts empty).
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run").Close()
         Dim Frm As New ServidorMensajes.FormServidor
         Dim Menu = Function(Nombre As String) CType(Frm.GetType().GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Frm), ToolStripMenuItem)
         Dim Limite = Date.Now.AddSeconds(30)
