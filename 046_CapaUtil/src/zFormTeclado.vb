@@ -281,6 +281,15 @@ Public Class zFormTeclado
     End Sub
 
     ''' <summary>
+    ''' Each time it shows, the keyboard is set above other windows again: under X the window manager keeps a modal owner
+    ''' above it otherwise, and drops the keyboard's TopMost when it hides.
+    ''' </summary>
+    Protected Overrides Sub OnVisibleChanged(ByVal e As System.EventArgs)
+        MyBase.OnVisibleChanged(e)
+        If Me.Visible Then Me.TopMost = False : Me.TopMost = True
+    End Sub
+
+    ''' <summary>
     ''' Asocia un formulario con el teclado, de tal forma que cuando se entra en un control de 
     ''' texto del formulario asociado, se muestra el teclado
     ''' <para>Un formulario se puede asociar con un teclado, o un teclado con un formulario, pero NO es posible

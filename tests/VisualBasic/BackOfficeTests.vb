@@ -569,30 +569,46 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub ConF9EnUnCampoLasTeclasDelTecladoTactilSeEscribenEnElYNoSeSolapan()
-        ' A new note on Albaranes as the menu opens it (number 1 and F7), F9 and x typed in Referencia, and the touch keyboard's
-        ' keys A, 1, Space and B clicked (no shift: lower case). Under X, SendKeys types into the active window, which takes a
-        ' window manager.
+        ' A new note on Albaranes opened as the menu opens it (ShowDialog; number 1 and F7), F9 (the keyboard shown, hidden and
+        ' shown again) and x typed in Referencia, and the touch keyboard's keys A, 1, Space and B clicked through the window system
+        ' (no shift: lower case; A and 1 lie over the screen's window). Under X, SendKeys types into the active window, which
+        ' takes a window manager.
         Dim Wm = If(IO.File.Exists("/usr/bin/openbox"), Process.Start("openbox"), Nothing)
         DatosDocumentos()
         Dim Serie = CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto
         CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = "V41"
         Try
-            Using frm As New FormsBackOffice.DeliveryNoteForm
-                Ventanas(Sub() frm.Show())
-                Dim Numero = frm.Controls.Find("Num_Albaran", True).OfType(Of TellaNoEditorNumerico)().First()
-                frm.Enfocar(Numero)
-                Numero.Value = 1
-                Ventanas(Sub() Boton(frm, "tsbNuevo"))
-                Dim Referencia = frm.Controls.Find("Referencia", True).Single()
-                frm.Enfocar(Referencia)
-                Teclear(frm, Keys.F9, "x")
-                Dim Teclado = Application.OpenForms.OfType(Of zFormTeclado)().Single()
-                For Each Tecla In {"ZLaTecla30", "ZLaTecla2", "ZLaTecla58", "ZLaTecla47"}
-                    Clic(Teclado.Controls.Find(Tecla, True).Single(), 5, 5)
-                Next
-                Assert.Equal("xa1 b", Referencia.Text)
-                Dim Teclas = Teclado.Controls.Find("TableLayoutTeclado", True).Single().Controls.Cast(Of Control)().ToList()
-                Assert.Empty(Teclas.Where(Function(t) Teclas.Any(Function(o) o IsNot t AndAlso o.Bounds.IntersectsWith(t.Bounds))).Select(Function(t) t.Name))
+            Using Menu As New FormsBackOffice.MainMenuForm, frm As New FormsBackOffice.DeliveryNoteForm
+                Menu.Show()
+                Dim Texto As String = Nothing, Solapadas As List(Of String) = Nothing, fallo As Exception = Nothing
+                AlMostrarse(frm,
+                    Sub()
+                        Try
+                            Dim Numero = frm.Controls.Find("Num_Albaran", True).OfType(Of TellaNoEditorNumerico)().First()
+                            frm.Enfocar(Numero)
+                            Numero.Value = 1
+                            Boton(frm, "tsbNuevo")
+                            Dim Referencia = frm.Controls.Find("Referencia", True).Single()
+                            frm.Enfocar(Referencia)
+                            Teclear(frm, Keys.F9, Keys.F9, Keys.F9, "x")
+                            Dim Teclado = Application.OpenForms.OfType(Of zFormTeclado)().Single()
+                            For Each Tecla In {"ZLaTecla30", "ZLaTecla2", "ZLaTecla58", "ZLaTecla47"}
+                                Dim c = Teclado.Controls.Find(Tecla, True).Single(), p = c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2))
+                                Process.Start("xdotool", $"mousemove {p.X} {p.Y} click 1").WaitForExit()
+                                For i = 1 To 20 : Application.DoEvents() : Threading.Thread.Sleep(50) : Next
+                            Next
+                            Texto = Referencia.Text
+                            Dim Teclas = Teclado.Controls.Find("TableLayoutTeclado", True).Single().Controls.Cast(Of Control)().ToList()
+                            Solapadas = Teclas.Where(Function(t) Teclas.Any(Function(o) o IsNot t AndAlso o.Bounds.IntersectsWith(t.Bounds))).Select(Function(t) t.Name).ToList()
+                        Catch ex As Exception
+                            fallo = ex
+                        End Try
+                        FormsBasicosTests.Pulsar(frm, "tsbCancelar") : frm.Close()
+                    End Sub)
+                frm.ShowDialog(Menu)
+                Assert.Null(fallo)
+                Assert.Equal("xa1 b", Texto)
+                Assert.Empty(Solapadas)
             End Using
         Finally
             CapaDatosProcesos.AppState.GeneralParams.SerieFacturacion_Por_Defecto = Serie
