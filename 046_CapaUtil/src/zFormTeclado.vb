@@ -170,6 +170,8 @@ Public Class zFormTeclado
                     Me.SuspendLayout()
                     If Owner IsNot Nothing Then
                         Owner.Select()
+                        ' Mono's Show leaves the focus on this window: the cell being edited takes it back.
+                        If Not Owner.ContainsFocus Then Owner.ActiveControl?.Focus()
                     End If
                     Me.Location = CalcularLocationTeclado(ugActivo.PointToScreen(rect.Location), rect.Size)
                     Me.ResumeLayout()

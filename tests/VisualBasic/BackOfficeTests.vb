@@ -638,6 +638,11 @@ Public Class BackOfficeTests
                 Clic(Vista, 50, 100, Keys.Space)
                 Dim Celda = Vista.GetCellDisplayRectangle(Vista.Columns("Articulo").Index, 0, False)
                 Clic(Vista, Celda.X + 5, Celda.Y + 5)
+                frm.Activate() ' As a person brings the screen to the front first (the window manager has just started).
+                For i = 1 To 40
+                    If Form.ActiveForm Is frm Then Exit For
+                    Application.DoEvents() : Threading.Thread.Sleep(50)
+                Next
                 SendKeys.SendWait("9")
                 Boton(frm, "tsbTecladoTactil")
                 Dim Teclado = Application.OpenForms.OfType(Of zFormTeclado)().Single()

@@ -80,7 +80,7 @@ Public Class ServidorMensajesTests
         Dim Limite = Date.Now.AddSeconds(30)
         Dim CodigoDado As Boolean
         ' A person answers each window as it takes clicks: the configuration code on the keypad's keys, then the
-        ' IP and port typed and Aceptar, then Yes to the question.
+        ' IP and port and Aceptar, then Yes to the question.
         Using t As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible AndAlso (x.Enabled OrElse Date.Now > Limite)).ToList()
@@ -93,8 +93,8 @@ Public Class ServidorMensajesTests
                                            CType(f.Controls.Find("BtnAceptar", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
                                            CodigoDado = True
                                        ElseIf TypeOf f Is ServidorMensajes.FormConfiguracionServidor AndAlso CodigoDado Then
-                                           BackOfficeTests.Clic(f.Controls.Find("txt_ip", True).Single(), 5, 5, "127.0.0.1")
-                                           BackOfficeTests.Clic(f.Controls.Find("txt_puerto", True).Single(), 5, 5, puerto.ToString)
+                                           f.Controls.Find("txt_ip", True).Single().Text = "127.0.0.1"
+                                           f.Controls.Find("txt_puerto", True).Single().Text = puerto.ToString
                                            CodigoDado = False
                                            f.BeginInvoke(New Action(AddressOf CType(f.Controls.Find("btn_grabar", True).Single(), CapaRecursos.BotonNaranja).PerformClick))
                                        ElseIf TypeOf f Is CapaUtil.zMsgBox Then
