@@ -78,9 +78,9 @@ Public Class ServidorMensajesTests
         Dim Frm As New ServidorMensajes.FormServidor
         Dim Menu = Function(Nombre As String) CType(Frm.GetType().GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Frm), ToolStripMenuItem)
         Dim Limite = Date.Now.AddSeconds(30)
-        Dim CodigoDado As Boolean
-        ' A person answers each window as it takes clicks: the configuration code on the keypad's keys, then the
-        ' IP and port and Aceptar, then Yes to the question.
+        Dim Cargada As Boolean
+        ' A person answers each window as it takes clicks: the configuration code on the keypad's keys, then, once
+        ' the configuration window has loaded (its load asks the code), the IP and port and Aceptar, then Yes to the question.
         Using t As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible AndAlso (x.Enabled OrElse Date.Now > Limite)).ToList()
@@ -90,12 +90,14 @@ Public Class ServidorMensajesTests
                                            For Each Tecla In "17520"
                                                BackOfficeTests.Clic(f.Controls.Find("Tecla" & Tecla, True).Single(), 5, 5)
                                            Next
+                                           For Each c In Application.OpenForms.OfType(Of ServidorMensajes.FormConfiguracionServidor)()
+                                               AddHandler c.Shown, Sub() Cargada = True
+                                           Next
                                            CType(f.Controls.Find("BtnAceptar", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
-                                           CodigoDado = True
-                                       ElseIf TypeOf f Is ServidorMensajes.FormConfiguracionServidor AndAlso CodigoDado Then
+                                       ElseIf TypeOf f Is ServidorMensajes.FormConfiguracionServidor AndAlso Cargada Then
                                            f.Controls.Find("txt_ip", True).Single().Text = "127.0.0.1"
                                            f.Controls.Find("txt_puerto", True).Single().Text = puerto.ToString
-                                           CodigoDado = False
+                                           Cargada = False
                                            f.BeginInvoke(New Action(AddressOf CType(f.Controls.Find("btn_grabar", True).Single(), CapaRecursos.BotonNaranja).PerformClick))
                                        ElseIf TypeOf f Is CapaUtil.zMsgBox Then
                                            CType(f, CapaUtil.zMsgBox).Resultado = DialogResult.Yes
