@@ -73,7 +73,11 @@ namespace BDPAgent.Connectivity
             {
                 using (var errorResponse2 = ex.Response)
                 {
-                    var httpResponse = (HttpWebResponse)errorResponse2;
+                    var httpResponse = errorResponse2 as HttpWebResponse;
+                    if (httpResponse == null)
+                    {
+                        return string.Empty;
+                    }
                     HttpResult.Code = (int)httpResponse.StatusCode;
 
                     using (var errorResponse = errorResponse2.GetResponseStream())
