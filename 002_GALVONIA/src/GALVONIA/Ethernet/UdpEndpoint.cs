@@ -53,7 +53,7 @@ namespace GALVONIA.Ethernet
                         value = String.Empty;
                     }
 
-                    _options.Add(name, value);
+                    _options[name] = value;
                 }
 
                 _headerSize = curPos;
@@ -148,7 +148,18 @@ namespace GALVONIA.Ethernet
                 int recSize = _socket.EndReceiveFrom(result, ref sender);
                 _logger.Info("Received {0} bytes", recSize);
                 
-                ProtocolHeader header = new ProtocolHeader(_receiveBuffer, recSize);
+                ProtocolHeader header;
+                try
+                {
+                    header = new ProtocolHeader(_receiveBuffer, recSize);
+                }
+                catch (InvalidOperationException e)
+                {
+                    _logger.Warn("Discarding packet from {0}: {1}", sender, e.Message);
+                    _socket.BeginReceiveFrom(_receiveBuffer, 0, _receiveBuffer.Length, SocketFlags.None,
+                        ref sender, new AsyncCallback(ReceivedPacket), null);
+                    return;
+                }
                 IPEndPoint senderIP = (IPEndPoint)sender;
                 Client receiver;
 
