@@ -168,7 +168,16 @@ namespace GALVONIA.WelraNor.CMC.HTTPd
 				}
 				
 				// Wait for a client to connect
-		        TcpClient client = _listener.AcceptTcpClient();
+		        TcpClient client;
+				try {
+					client = _listener.AcceptTcpClient();
+				} catch(SocketException) {
+					// Keep accepting future connections after a failed accept
+					if (!_terminating) {
+						StartNewThread();
+					}
+					throw;
+				}
 				
 				// Create a new thread to accept a future connection
 				StartNewThread();
