@@ -71,7 +71,11 @@ namespace GALVONIA.WelraNor.CMC.MIME
 				if(ArrayMatch(stream, hDashDashPos, bboundary))
 				{
 					if (spos != 0) {
-						ProcessPart(stream, spos, hDashDashPos-spos);
+						int partLength = hDashDashPos-spos;
+						if (partLength >= 2 && ArrayMatch(stream, hDashDashPos-2, bcrlf)) {
+							partLength -= 2;
+						}
+						ProcessPart(stream, spos, partLength);
 					}
 					// Check if followed by crlf
 					if(ArrayMatch(stream, hDashDashPos + bboundary.Length, bcrlf))
