@@ -6,6 +6,13 @@ using GALVONIA.WelraNor.CMC.REST.Attributes;
 
 namespace GALVONIA.WelraNor.CMC.Service
 {
+    [XmlRootAttribute("version")]
+    public class VersionInfo
+    {
+        [XmlElement("driver-version")]
+        public string driverVersion;
+    }
+
     internal class CMCDemoService : RESTService
     {
         private XmlDocument _dummyData;
@@ -14,13 +21,6 @@ namespace GALVONIA.WelraNor.CMC.Service
         {
             _dummyData = new XmlDocument();
             _dummyData.Load(dummyDataPath);
-        }
-
-        [XmlRootAttribute("version")]
-        private class VersionInfo
-        {
-            [XmlElement("driver-version")]
-            public string driverVersion;
         }
 
         [Handler("^/version$")]
