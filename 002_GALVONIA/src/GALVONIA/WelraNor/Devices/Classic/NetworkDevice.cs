@@ -329,6 +329,12 @@ namespace GALVONIA.WelraNor.Devices.Classic
 					{
 						cb();
 					}
+
+					lock (((ICollection)_routerCmdInstrQueue).SyncRoot)
+					{
+						_currentRouterInstruction = null;
+					}
+					DequeueInstr();
 					break;
 			}
 		}
