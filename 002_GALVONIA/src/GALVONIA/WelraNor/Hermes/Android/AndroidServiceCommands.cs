@@ -64,7 +64,8 @@ namespace GALVONIA.WelraNor.Hermes.Android
 					case EventID.EXTRA_FLOAT: return new List<float>();
 					case EventID.EXTRA_INT: return new List<int>();
 					case EventID.EXTRA_LONG: return new List<long>();
-					case EventID.EXTRA_LONG_BYTEARRAY: case EventID.EXTRA_LONG_STRING: return new List<string>();
+					case EventID.EXTRA_LONG_BYTEARRAY: return new List<RemoteLargeByteArray>();
+					case EventID.EXTRA_LONG_STRING: return new List<RemoteLargeString>();
 					case EventID.EXTRA_SHORT: return new List<short>();
 					case EventID.EXTRA_STRING: return new List<string>();
 
