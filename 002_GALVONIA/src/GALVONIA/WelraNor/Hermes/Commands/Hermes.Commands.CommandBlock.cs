@@ -229,6 +229,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
                 else
                 {
                     _serviceID = value[0];
+                    _cmdList = ProtocolFactory.CreateCommandList();
                     ParseServiceData(new DataPackageView(value, 2, len));
                 }
             }
