@@ -235,7 +235,7 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
             AddRubiconMSRTrack(logData, track2);
             AddRubiconMSRTrack(logData, track3);
 
-            OnReadMSRFinished(this._cryptography.Device, new ReadMSRFinishedEventArgs(ReadMSRResult.Successfull, new SecureMSRData(logData), new DateTime(this._rubiconMsrSession.SessionStartTime)));
+            OnReadMSRFinished(this._cryptography.Device, new ReadMSRFinishedEventArgs(ReadMSRResult.Successfull, new SecureMSRData(logData), new DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc).AddSeconds(this._rubiconMsrSession.SessionStartTime).ToLocalTime()));
 
             logData.Dispose();
         }
