@@ -55,6 +55,11 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
                     }
                 }
 
+                else
+                {
+                    maximumIndex++;
+                }
+
                 _track2 = new SecureMSRData(new SecureByteArray(buffer, j));
 
                 i++;
