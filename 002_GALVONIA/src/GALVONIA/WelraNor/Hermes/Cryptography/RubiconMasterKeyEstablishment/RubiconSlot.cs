@@ -61,7 +61,8 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography.RubiconMasterKeyEstablishment
             request.RequestFormat = DataFormat.Json;
 
             IRestResponse<PMSExchangeParameters> response = client.Execute<PMSExchangeParameters>(request);
-            if (response.ResponseStatus != ResponseStatus.Completed)
+            if (response.ResponseStatus != ResponseStatus.Completed || response.Data == null
+                || ((int)response.StatusCode >= 300 && response.Data.error == null))
             {
                 if (response.Data == null)
                 {
@@ -90,7 +91,8 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography.RubiconMasterKeyEstablishment
             request.AddBody(new PMS(pms));
 
             IRestResponse<PutPmsResult> response = client.Execute<PutPmsResult>(request);
-            if (response.ResponseStatus != ResponseStatus.Completed)
+            if (response.ResponseStatus != ResponseStatus.Completed
+                || ((int)response.StatusCode >= 300 && (response.Data == null || response.Data.error == null)))
             {
                 if (response.Data == null)
                 {
