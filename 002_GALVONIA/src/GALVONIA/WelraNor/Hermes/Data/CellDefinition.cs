@@ -648,6 +648,8 @@ namespace GALVONIA.WelraNor.Hermes.Data
                                 Dictionary<GestureType, GestureAction> gestureActions)
         {
             _type = type;
+            _zeroValueState = zeroValueState;
+            _hideZeroValues = hideZeroValues;
             _gestureActions = gestureActions;
         }
 
