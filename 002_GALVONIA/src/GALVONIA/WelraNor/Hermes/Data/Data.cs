@@ -84,7 +84,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
 
 						output.Write(data);
 					}
-				} while (readCount == buffer.Length);
+				} while (readCount > 0);
 			}
 		}
 
