@@ -207,6 +207,7 @@ namespace GALVONIA.WelraNor.Hermes.Data {
 
         private void Uncommit() {
             Group.Uncommit();
+            _addedRecords.Clear();
             _addedRecords.AddRange(Items);
             _removedRecords.Clear();
             _changedRecords.Clear();
@@ -229,6 +230,7 @@ namespace GALVONIA.WelraNor.Hermes.Data {
             RemoveItemInternal(index);
             InsertItemInternal(item);
             base.SetItem(index, item);
+            OnRecordsChanged();
         }
 
         internal IList<ListItem> AddedRecords {
