@@ -239,6 +239,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
             }
 
             string documentPath = Path.Combine(pathDir, FileName);
+            bool fileTouched = false;
             try
             {
                 XmlDocument xDoc = new XmlDocument();
@@ -279,6 +280,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
                 XmlDeclaration xmldecl = xDoc.CreateXmlDeclaration("1.0", "utf-8", string.Empty);
 
                 xDoc.InsertBefore(xmldecl, recordDef);
+                fileTouched = true;
 
                 if (File.Exists(documentPath))
                 {
@@ -289,7 +291,8 @@ namespace GALVONIA.WelraNor.Hermes.Data
             catch (Exception ex)
             {
                 MessageBox.Show(ex.Message);
-                File.Delete(documentPath);
+                if (fileTouched)
+                    File.Delete(documentPath);
             }
 
         }
