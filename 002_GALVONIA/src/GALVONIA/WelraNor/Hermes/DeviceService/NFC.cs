@@ -74,7 +74,7 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
                 case 0xb1: // Read NFC Result
                     if (!_readIsPending)
                     {
-                        Reset();
+                        _sentData = null;
                         throw new InvalidOperationException("Did not expect Read Result now!");
                     }
 
