@@ -535,7 +535,10 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
 			if (e.Data[0] < 100)
 				ProgressWrite();
 			else
+			{
 				((HermesDevice)_fileIO.Device).Diagnostics.EchoReplyReceived -= new EventHandler<EchoReplyReceivedEventArgs>(Diagnostics_EchoReplyReceived);
+				progressCallback = null;
+			}
 		}
 
 		public int CompareTo(object obj)
