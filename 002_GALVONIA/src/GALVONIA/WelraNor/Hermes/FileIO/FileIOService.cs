@@ -354,6 +354,12 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
         internal void AbortCopyFileFromDevice()
         {
             oldProgress = -1;
+            progressCallback = null;
+            progressCallbackArg = null;
+            receivedProgress = 0;
+            maxProgress = 1;   // To eliminate DIV/0!
+            firstTelegramOfALogFilesDownload = false;
+            screenshotsDownload = false;
             if (copyFile != null)
             {
                 ((File)copyFile).Abort();
@@ -633,8 +639,10 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
                 throw new ArgumentException("Image-numbers may be only 1 or 2!", "imageNo");
             }
 
-            Image img = Image.FromFile(localFile);
-            CheckBeltprinterImage(img);
+            using (Image img = Image.FromFile(localFile))
+            {
+                CheckBeltprinterImage(img);
+            }
 
             string remoteFile = GetRemoteFileForBeltprinterImageIndex(imageNo - 1);
 
