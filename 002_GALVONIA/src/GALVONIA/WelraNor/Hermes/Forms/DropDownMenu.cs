@@ -171,6 +171,8 @@ namespace GALVONIA.WelraNor.Hermes.Forms
                 case HermesFrontendCommand.SET_ICON:
                 case HermesFrontendCommand.CLEAR_ICON:
                 case HermesFrontendCommand.SET_VALUE:
+                case HermesFrontendCommand.SET_TEXT:
+                case HermesFrontendCommand.SET_TEXT_BY_ID:
                 case HermesFrontendCommand.LOAD_MENU_FROM_RECORDSET:
                     return true;
                 default:
