@@ -32,7 +32,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         }
         public void Clear()
         {
-            _isModfied = (_events.Count > 0);
+            _isModfied |= (_events.Count > 0);
             _events.Clear();
         }
         /// <summary>
