@@ -446,7 +446,12 @@ namespace GALVONIA.WelraNor.Hermes
 
             foreach (int id in _lastFormIds)
             {
-                ICommand formCmd = _childs[id].GetCommands(clear);
+                Widget lastForm = this[id];
+                if (lastForm == null)
+                {
+                    continue;
+                }
+                ICommand formCmd = lastForm.GetCommands(clear);
                 if (formCmd != null)
                 {
                     list.Add(formCmd);
