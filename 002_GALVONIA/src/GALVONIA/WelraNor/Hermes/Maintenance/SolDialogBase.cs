@@ -70,7 +70,7 @@ namespace GALVONIA.WelraNor.Hermes.Maintenance
     NormalSetupTouchTest = 1 << 8 | 15,
     NormalSetupTouchInfo = 1 << 8 | 16,
     NormalSetupTiltSensorTest = 1 << 8 | 17,
-    NormalSetupBeltPrinterTest = 1 << 8 | 8,
+    NormalSetupBeltPrinterTest = 1 << 8 | 18,
     NormalSetupOrdercardTest = 1 << 8 | 19,
     NormalSetupMSRTest = 1 << 8 | 20,
     NormalSetupMessages = 1 << 8 | 21,
