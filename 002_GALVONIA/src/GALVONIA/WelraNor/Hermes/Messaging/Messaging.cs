@@ -308,7 +308,7 @@ namespace GALVONIA.WelraNor.Hermes.Messaging
         private void Maintenance_MessageConfirmedByDevice(object sender, GALVONIA.WelraNor.Hermes.Maintenance.MessageConfirmedByDeviceEventArgs e)
         {
             Message message;
-            if ( _messageMap.TryGetValue(e.Id, out message) && MessageAcknowledged != null )
+            if ( _messageMap.TryGetValue(e.Id, out message) && _messageMap.Remove(e.Id) && MessageAcknowledged != null )
             {
                 message.Detach();
                 using (EventLogger.EventScope( "Messaging", "MessageAcknowledge"))
