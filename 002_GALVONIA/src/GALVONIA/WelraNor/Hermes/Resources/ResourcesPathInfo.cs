@@ -160,6 +160,10 @@ namespace GALVONIA.WelraNor.Hermes.Resources
         private IList<FileInfo> GetFilesRecursive(DirectoryInfo dir, bool recurse)
         {
             List<FileInfo> files = new List<FileInfo>();
+            if (!dir.Exists)
+            {
+                return files;
+            }
             foreach (FileSystemInfo entry in dir.GetFileSystemInfos())
             {
                 if (entry is DirectoryInfo && recurse)
