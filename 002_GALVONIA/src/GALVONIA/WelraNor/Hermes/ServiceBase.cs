@@ -95,7 +95,7 @@ namespace GALVONIA.WelraNor.Hermes
             if (commandBlock.ServiceId == (int)ServiceType)
             {
                 ICommandBlock block = new CommandBlock(commandBlock);
-                ReceivedCommandBlock(this, new ReceivedCommandBlockEventArgs(block));
+                ReceivedCommandBlock?.Invoke(this, new ReceivedCommandBlockEventArgs(block));
                 return true; //Command block is a answer.
             }
             return false;
