@@ -94,6 +94,8 @@ namespace GALVONIA.WelraNor.Hermes {
          internal static Form GetForm(IWidget w) {
             IWidgetContainer c = w.Parent;
             if (c != null) {
+               if (c is Form)
+                  return (Form)c;
                while (c.Parent != null) {
                   c = c.Parent;
                   if (c is Form)
