@@ -138,7 +138,14 @@ namespace GALVONIA.WelraNor.ProtocolLayer
                                     }
                                     else
                                     {
-                                        ProcessReceivedTelegram(completeData);
+                                        try
+                                        {
+                                            ProcessReceivedTelegram(completeData);
+                                        }
+                                        catch (Exception ex)
+                                        {
+                                            _logger.Error("ProcessReceivedData telegram ex=" + ex.ToString());
+                                        }
                                     }
                                     _receivedBuffer.RemoveRange(0, receivedEndTele + 4);
                                     receivedStartTele = 0;
