@@ -119,6 +119,10 @@ namespace GALVONIA.WelraNor.ProtocolLayer
             set
             {
                 _logger.Info("TeleLogWriter.set: Set new IZalmetroTeleLogfileWriter");
+                if (_protocolFramer != null)
+                {
+                    _protocolFramer.TeleLogWriter = value;
+                }
                 DisableTeleLog();
                 _teleLogWriter = value;
             }
@@ -141,6 +145,10 @@ namespace GALVONIA.WelraNor.ProtocolLayer
             set
             {
                 _logger.Info("SerialTeleLogWriter.set: Set new IZalmetroTeleLogfileWriter for serial logging");
+                if (_protocolFramer != null)
+                {
+                    _protocolFramer.SerialTeleLogWriter = value;
+                }
                 DisableSerialTeleLog();
                 _serialTeleLogWriter = value;
             }
