@@ -226,7 +226,10 @@ namespace GALVONIA.WelraNor.ProtocolLayer
                 }
             }
 
-            ReceivedTelegram(this, new ReceivedTelegramEventArgs(telegram));
+            if (ReceivedTelegram != null)
+            {
+                ReceivedTelegram(this, new ReceivedTelegramEventArgs(telegram));
+            }
         }
 
         private void OnClientConnected(int serialNumber)
