@@ -104,7 +104,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.BeltPrinter
 
         public ICommand PrintOutJob(string infoText, string buttonText, Encoding encoding)
         {
-            int dataLength = infoText.Length + buttonText.Length + 2;
+            int dataLength = encoding.GetByteCount(infoText) + encoding.GetByteCount(buttonText) + 2;
             byte[] cmd = new byte[dataLength + 4];
             cmd[0]= 0x1B;
             cmd[1]= 0xAF;
@@ -140,11 +140,11 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.BeltPrinter
 
         public ICommand PrintText(string text, Encoding encoding)
         {
-            byte[] cmd = new byte[text.Length + 4];
+            byte[] cmd = new byte[encoding.GetByteCount(text) + 4];
             cmd[0]= 0x1B;
             cmd[1]= 0xAF;
             cmd[2]= 0x03;
-            cmd[3]= (byte)text.Length;
+            cmd[3]= (byte)(cmd.Length - 4);
 
             encoding.GetBytes(text).CopyTo(cmd, 4);
 
