@@ -86,7 +86,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic
             }
 
             //[attribute] [busy_row] caption + CHR(0) + text + CHR(0)
-            byte[] sequence = new byte[caption.Length + text.Length + 3 + 2]; //3 header, 1+1 zero terminator
+            byte[] sequence = new byte[Encoding.Default.GetByteCount(caption) + Encoding.Default.GetByteCount(text) + 3 + 2]; //3 header, 1+1 zero terminator
 
             byte[] captionBytes = Encoding.Default.GetBytes(caption);
             byte[] textBytes = Encoding.Default.GetBytes(text);
@@ -122,7 +122,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic
 
             //[60] + [keycode] + [attribut] + text + 0
             //position 4 bit 3 - Enter-key
-            byte[] sequence = new byte[5 + text.Length + 1];
+            byte[] sequence = new byte[5 + Encoding.Default.GetByteCount(text) + 1];
 
             byte[] textBytes = Encoding.Default.GetBytes(text);
 
