@@ -252,6 +252,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.Drawing
             byte[] seq = new byte[tmpPointsSequence.Length + 4];
             seq[0] = (byte) 0x1b;
             seq[1] = (byte) 0x59;
+            seq[2] = (byte) (setPixel == false ? 0 : 1);
 
             System.Buffer.BlockCopy(tmpPointsSequence, 0, seq, 3, 
                 tmpPointsSequence.Length);
