@@ -52,6 +52,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.Legic
             ILegicCommand res = new LegicDeReValuateCashImpl(false, value);
             SearchSegmentProperties properties = res.SearchProperties;
             properties.SearchUID = searchUID;
+            properties.SearchIndex = index;
             res.SearchProperties = properties;
             CommandCreated(res);
             return res;
@@ -62,6 +63,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.Legic
             ILegicCommand res = new LegicDeReValuateCashImpl(true, value);
             SearchSegmentProperties properties = res.SearchProperties;
             properties.SearchUID = searchUID;
+            properties.SearchIndex = index;
             res.SearchProperties = properties;
             CommandCreated(res);
             return res;
