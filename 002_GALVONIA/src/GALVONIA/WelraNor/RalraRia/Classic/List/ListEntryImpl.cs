@@ -44,7 +44,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.List
                 Encoding textEncoding = List.TextEncoding;
 
                 byte[] data = new byte[RawDataLength];
-                int idx = Text.Length;
+                int idx = textEncoding.GetByteCount(Text);
                 Buffer.BlockCopy(textEncoding.GetBytes(Text), 0, data, 0, idx);
                 if (IsListLinked || IsMacroLinked)
                 {
@@ -81,7 +81,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.List
             {
                 Encoding textEncoding = List.TextEncoding;
 
-                int length = Text.Length + 1;
+                int length = textEncoding.GetByteCount(Text) + 1;
                 if (IsListLinked || IsMacroLinked)
                     length += 2;
                 if (IsListLinked)
