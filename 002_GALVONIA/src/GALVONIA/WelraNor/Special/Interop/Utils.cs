@@ -210,6 +210,10 @@ namespace GALVONIA.WelraNor.Special.Interop
                         throw new Exception("Utils.GetAccountName: Win32 API Error " + err + " occured");
                     }
                 }
+                else
+                {
+                    throw new Exception("Utils.GetAccountName: Win32 API Error " + err + " occured");
+                }
             }
 
             return name.ToString();
