@@ -66,9 +66,9 @@ namespace GALVONIA.WelraNor.Utils.Hermes
             switch (tele.Instruction)
             {
                 case Type0_Instruction.HERMES_DATA_INSTR:
-                    return GetCommandBlocks(tele.Data.RawData, 1, tele.Data.RawDataLength - 1, (tele.TelegramData[0] & 0x01) == 1);
+                    return GetCommandBlocks(tele.Data.RawData, 1, tele.Data.RawDataLength, (tele.TelegramData[0] & 0x01) == 1);
                 case Type0_Instruction.GALVONIA_POWER_ON_INSTR:
-                    return GetCommandBlocks(tele.Data.RawData, 3, tele.Data.RawDataLength - 3, false);
+                    return GetCommandBlocks(tele.Data.RawData, 3, tele.Data.RawDataLength, false);
                 default:
                     return new List<RawCommandBlock>();
             }    
