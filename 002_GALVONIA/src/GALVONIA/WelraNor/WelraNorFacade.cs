@@ -165,6 +165,11 @@ namespace GALVONIA.WelraNor
             }
             catch (Exception e)
             {
+                if (ErrorProvider == null)
+                {
+                    Close();
+                    throw;
+                }
                 OnErrorProvider(new ErrorProviderEventArgs(e));
             }
         }
