@@ -12,7 +12,7 @@ namespace ZenraTor.DirectComm
 		private IHermesComm _hermesComm;
 		private IInputDataSynchronizationContext _inputContext;
 
-		private string _logDirectory;
+		private string _logDirectory = string.Empty;
 
 
 		public void Open(string rs232Port, string baudRate, int hermesPort, bool enableNet175, int omb4Port)
