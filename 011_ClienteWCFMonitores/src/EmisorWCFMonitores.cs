@@ -128,6 +128,10 @@ namespace ClienteWCFMonitores
                 {
                     dsResult.Cabecera.AddCabeceraRow(drConexion.Descripcion + " -> #Error Conexión#", numComanda, codTerminal, 0, 0, "", "", 0, 0, zSQL.FechaMinima(), 0, zSQL.FechaMinima(), zSQL.FechaMinima());
                 }
+                finally
+                {
+                    try { cli.Close(); } catch { try { cli.Abort(); } catch { } }
+                }
 
 
             }
@@ -146,12 +150,13 @@ namespace ClienteWCFMonitores
                     if (cli == null)
                         continue;
 
-                    cli.SetEstadoLineaAsync(Convert.ToInt32(drlineaEstado.Num_Comanda),
+                    var tarea = cli.SetEstadoLineaAsync(Convert.ToInt32(drlineaEstado.Num_Comanda),
                                             Convert.ToInt32(drlineaEstado.Terminal),
                                             Convert.ToInt32(drlineaEstado.Linea),
                                             Convert.ToInt32(drlineaEstado.LineaMenu),
                                             (EstadosLineaComandaMonitorCocina)drlineaEstado.EstadoLinea,
                                             drlineaEstado.MinutosDesdeAltaHastaPasado);
+                    tarea.ContinueWith(_ => { try { cli.Close(); } catch { try { cli.Abort(); } catch { } } });
                 }
                 catch (Exception ex)
                 {
