@@ -277,9 +277,11 @@ namespace DominioCustomerAndFood.Conexion
 
         #endregion TPV
 
+        private readonly HttpClientHandler _manejadorHttp = new HttpClientHandler();
+
         private HttpClient FactoryClienteHttp()
         {
-            var clienteHttp = new HttpClient()
+            var clienteHttp = new HttpClient(_manejadorHttp, false)
             {
                 BaseAddress = _UriBase,
                 Timeout = TimeSpan.FromSeconds(20)
