@@ -36,7 +36,7 @@ namespace DominioCustomerAndFood.Configuraciones.Traducciones
                 return null;
             }
 
-            return new ConfiguracionTraduccion(codigo, codigoIdioma, codigoTraduccion, traduccion);
+            return new ConfiguracionTraduccion(codigo, codigoTraduccion, codigoIdioma, traduccion);
         }
 
         public static ConfiguracionTraduccion NewFromData(DatosConfiguracionTraduccion datos)
@@ -46,7 +46,7 @@ namespace DominioCustomerAndFood.Configuraciones.Traducciones
                 return null;
             }
 
-            return New(datos.Codigo, datos.CodigoIdioma, datos.CodigoTraduccion, datos.Traduccion);
+            return New(datos.Codigo, datos.CodigoTraduccion, datos.CodigoIdioma, datos.Traduccion);
         }
     }
 }
