@@ -540,7 +540,7 @@ public class ComandaBuilder
                             if (flag21)
                             {
                                 string text8 = "";
-                                DataRow[] array5 = comanda.Lin[3].Select("Imp_Aux <> ''");
+                                DataRow[] array5 = comanda.Lin[3].Select("Imp_Aux <> '' AND Linea_Comanda = " + Conversions.ToString(lINEAS.Linea));
                                 for (int k = 0; k < array5.Length; k++)
                                 {
                                     DsComandas.Comandas_MenusRow comandas_MenusRow = (DsComandas.Comandas_MenusRow)array5[k];
