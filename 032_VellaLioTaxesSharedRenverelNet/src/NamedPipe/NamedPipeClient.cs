@@ -2,6 +2,7 @@ using System;
 using System.Collections.Concurrent;
 using System.IO;
 using System.IO.Pipes;
+using System.Threading.Tasks;
 using VellaLio.Taxes.SharedRenverelNet.Log;
 using VellaLio.Taxes.SharedRenverelNet.LogUtils;
 
@@ -51,7 +52,12 @@ namespace VellaLio.Taxes.SharedRenverelNet.NamedPipe
                 if (mensajeError != "")
                     return (null, mensajeError);
 
-                var par = LeerRespuesta(this.PipeClient);
+                var pipe = this.PipeClient;
+                var tarea = Task.Run(() => LeerRespuesta(pipe));
+                if (Task.WaitAny(new Task[] { tarea }, timeoutEsperaRespuesta) < 0)
+                    return (null, ErrorTimeoutRespuesta);
+
+                var par = tarea.GetAwaiter().GetResult();
                 if (par.Item2 != "")
                     return (null, par.Item2);
 
