@@ -136,6 +136,9 @@ namespace VellaLio.Taxes.SharedRenverelNet.NamedPipe
                     this.MensajeError = ex.Message;
                     this.Log.Add("NamedPipeServer/BackgroundWorkerSub_A/" + this.MensajeError);
 
+                    // Pausa antes de reintentar; se interrumpe al cancelar.
+                    this.BackgroundWorkerCancelator?.Token.WaitHandle.WaitOne(1000);
+
                     continue;
                 }
                 finally
