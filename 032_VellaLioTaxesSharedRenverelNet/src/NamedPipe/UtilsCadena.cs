@@ -57,7 +57,7 @@ namespace VellaLio.Taxes.SharedRenverelNet.NamedPipe
                     {
                         int n = canal.Read(bloque, 0, Math.Min(bloque.Length, restantes));
                         if (n <= 0)
-                            break;
+                            return ("", "FIN CANAL INESPERADO");
                         cadenaAsciiBytes.Write(bloque, 0, n);
                         restantes -= n;
                     }
