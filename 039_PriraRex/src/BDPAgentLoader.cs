@@ -98,6 +98,7 @@ namespace PriraRex
                     _agentAppDomain = null;
 
                     InnerUploader = null;
+                    AgentManager = null;
                 }
 
                 var setup = AppDomain.CurrentDomain.SetupInformation;
@@ -133,6 +134,11 @@ namespace PriraRex
                 }
 
                 InitInternalUploader();
+            }
+            catch
+            {
+                _lastLib = null;
+                throw;
             }
             finally
             {
