@@ -7,7 +7,7 @@ public static class DateTimeOffsetUtils
 	/// </summary> 
 	public static DateTimeOffset FromDateTimeHourOffset(DateTime dateTime, int hourOffset)
 	{
-		DateTimeOffset result = new DateTimeOffset(dateTime, new TimeSpan(hourOffset, 0, 0));
+		DateTimeOffset result = new DateTimeOffset(DateTime.SpecifyKind(dateTime, DateTimeKind.Unspecified), new TimeSpan(hourOffset, 0, 0));
 
 		return result;
 	}
