@@ -179,7 +179,7 @@ public class FiscalControlVersion_Set
 				URL_LROE_CorreccionPruebas = "",
 				URL_LROE_CorreccionProduccion = "",
 				QR_TicketBaiPruebas = "https://pruesarrerak.bizkaia.eus/N3B4000M/aunthenticService/TicketBAIService/tbai-qr_es.jsp?{ValoresQR}",
-				QR_TicketBaiProduccion = "https://pruesarrerak.bizkaia.eus/N3B4000M/aunthenticService/TicketBAIService/tbai-qr_es.jsp?{ValoresQR}",
+				QR_TicketBaiProduccion = "https://sarrerak.bizkaia.eus/N3B4000M/aunthenticService/TicketBAIService/tbai-qr_es.jsp?{ValoresQR}",
 				SignaturePolicyHash = "qkWx1/ZqnSX0VDbqdSSuK8KBOSE=",
 				SignaturePolicyHashAlgorithm = "http://www.w3.org/2000/09/xmldsig#sha1",
 				SignaturePolicyIdentifier = "http://www.tbai.bizkaia.eus/politica_de_firma/politica_de_firma_formato_facturae_v3_1.pdf",
