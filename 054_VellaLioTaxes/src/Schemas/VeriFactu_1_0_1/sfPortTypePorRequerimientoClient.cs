@@ -103,8 +103,7 @@ namespace VellaLio.Taxes.Schemas.VeriFactu_1_0_1 {
                 return new System.ServiceModel.EndpointAddress("https://prewww10.aeat.es/wlpl/TIKE-CONT/ws/SistemaFacturacion/VerifactuSOAP");
             }
             if ((endpointConfiguration == EndpointConfiguration.SistemaRequerimientoSelloPruebas)) {
-                return new System.ServiceModel.EndpointAddress("https://www9.agenciatributaria.gob.es/wlpl/TIKE-CONT/ws/SistemaFacturacion/Veri" +
-                        "factuSOAP");
+                return new System.ServiceModel.EndpointAddress("https://prewww10.aeat.es/wlpl/TIKE-CONT/ws/SistemaFacturacion/VerifactuSOAP");
             }
             throw new System.InvalidOperationException(string.Format("No se pudo encontrar un punto de conexión con el nombre \'{0}\'.", endpointConfiguration));
         }
