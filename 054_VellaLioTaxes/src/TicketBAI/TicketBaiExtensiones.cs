@@ -21,7 +21,7 @@ public static class TicketBaiExtensiones
     public static string ToTicketBaiString2D(this decimal number) => number.ToString("F2", CultureInfo.InvariantCulture);
 
     /// <summary> Expected: 2024-09-05T18:59:34Z </summary>
-    public static string ToTicketBaiDatetimeStringISO8601(this DateTimeOffset dto) => dto.ToString("yyyy-MM-ddTHH:mm:ssZ", CultureInfo.InvariantCulture);
+    public static string ToTicketBaiDatetimeStringISO8601(this DateTimeOffset dto) => dto.ToUniversalTime().ToString("yyyy-MM-ddTHH:mm:ssZ", CultureInfo.InvariantCulture);
 
     public static List<TaxBreakdownItem> FiltroNoExenta(this IReadOnlyList<TaxBreakdownItem> listaInicial, TipoOperacionIvaID tipoOperacion, bool operacionEnRecargoDeEquivalenciaORegimenSimplificado, ProductOrServiceOrAny psa)
     {
