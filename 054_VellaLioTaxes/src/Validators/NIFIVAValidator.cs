@@ -15,7 +15,7 @@ namespace VellaLio.Taxes.Validators
             if (taxIdentificator.Length < 2) return new ResultBuilder().Add(Resources.Error_LongitudIncorrectaNIF);
 
             //Los dos primeros caracteres son el codigo del pais
-            if (Country.FromAlpha2ISO(taxIdentificator.Substring(0, 2)).Alpha2ISO == Country_Set.NONE.Alpha2ISO) return new ResultBuilder().Add(Resources.Error_PaisNoCoincide);
+            if (Country.FromAlpha2ISO(taxIdentificator.Substring(0, 2)).Alpha2ISO == Country_Set.NONE.Alpha2ISO || Country.FromAlpha2ISO(taxIdentificator.Substring(0, 2)).Alpha2ISO != residenceCountry.Alpha2ISO) return new ResultBuilder().Add(Resources.Error_PaisNoCoincide);
 
             return NIFValidator.Validate(taxIdentificator.Substring(2), residenceCountry);
         }
