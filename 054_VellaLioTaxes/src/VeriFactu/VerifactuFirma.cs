@@ -363,7 +363,7 @@ public static class VerifactuFirma
         
         xadesCommitmentTypeIndication.AppendChild(xadesAllSignedDataObjects);
 
-            var list = xadesQualifyingProperties.SelectNodes("//*[@Id]");
+            var list = xadesQualifyingProperties.SelectNodes("self::*");
             if (list != null)
             {
                 var objectSignature = new DataObject
