@@ -227,7 +227,7 @@ public static class X509Certificate2Extensions
         string[] components = c.Subject.Split(new[] { ',' }, StringSplitOptions.RemoveEmptyEntries);
         foreach (string component in components)
         {
-            string trimmed = component.Trim().Replace("organizationIdentifier=VATES-", "2.5.4.97="); // 2.5.4.97 como lo nombra .NET en Linux
+            string trimmed = component.Trim().Replace("organizationIdentifier=VATES-", "2.5.4.97=").Replace("OID.2.5.4.97=VATES-", "2.5.4.97="); // 2.5.4.97 como lo nombra .NET en Linux y en Windows
             if (trimmed.StartsWith(prefix))
             {
                 if (!string.IsNullOrEmpty(result))
@@ -383,7 +383,7 @@ public static class X509Certificate2Extensions
     {
         var tags = new List<string>(3);
         tags.Add("OID.1.3.6.1.4.1.11601.2.2.2.1="); // Dispositivo Flotante
-        tags.Add("2.5.4.5="); // Nif propiamente dicho
+        tags.Add("SERIALNUMBER="); // Nif propiamente dicho
         tags.Add("OID.1.3.6.1.4.1.11601.1=");  // Certificado NIE 
         foreach (string? item in tags)
         {
