@@ -252,7 +252,7 @@ internal class BridgeHost
             string s = line.Trim();
 
             if (!s.StartsWith("Log=", StringComparison.CurrentCultureIgnoreCase)) return CommandInfo.LogPath(AppDomain.CurrentDomain.BaseDirectory);
-            return s.Substring(5).Replace("<-->", "").Trim();
+            return s.Substring(4).Replace("<-->", "").Trim();
         }
         catch (Exception e)
         {
