@@ -29,9 +29,9 @@ public class EnumUtil<TEnum> where TEnum : struct, Enum {
     static EnumUtil() {
         TEnum[] x = (TEnum[])Enum.GetValues(typeof(TEnum));
         allEnumValues = x;
-        Dictionary<int, TEnum> y = allEnumValues.ToDictionary(v => Convert.ToInt32(v));
+        Dictionary<int, TEnum> y = allEnumValues.Distinct().ToDictionary(v => Convert.ToInt32(v));
         openHashSet = new HashSet<TEnum>(allEnumValues);
-        dictionaryFromString = allEnumValues.ToDictionary(v => v.ToString());
+        dictionaryFromString = Enum.GetNames(typeof(TEnum)).ToDictionary(n => n, n => (TEnum)Enum.Parse(typeof(TEnum), n));
         List<int> allIntValues = allEnumValues.Select(v => Convert.ChangeType(v, Enum.GetUnderlyingType(typeof(TEnum)))).Select(v => Convert.ToInt32(v)).ToList();
         dictionaryFromInt = y;
         if (allIntValues.Count <= 0) {
