@@ -20,7 +20,7 @@ public class NodeClass<TParent, TClass> : NodeBase, IValidator<TParent>, IValida
     public NodeClass(string name, NodeBase parent, Func<TParent, TClass> func, bool isClassValidator = false) 
         : base(name, parent, isClassValidator)
     {
-        HasParent = typeof(TParent) != typeof(TClass);
+        HasParent = typeof(TParent) != typeof(TClass) || (func != null && !isClassValidator);
         if (HasParent)
         {
             if (func == null)
