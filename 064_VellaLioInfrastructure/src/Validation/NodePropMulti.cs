@@ -80,6 +80,16 @@ public class NodePropMulti<TClass> : NodeBase, IValidator<TClass>
                 yield return CheckRuleAsync(ruleSimpleAsync);
                 if (validationResult.LasResult.StopsValidation()) { break; }
             }
+            else if (ruleBase is IValidationRuleComplex<TClass> ruleComplex)
+            {
+                ruleComplex.Validate(x, this, validationResult);
+                if (validationResult.LasResult.StopsValidation()) { break; }
+            }
+            else if (ruleBase is IValidationRuleComplexAsync<TClass> ruleComplexAsync)
+            {
+                yield return ruleComplexAsync.ValidateAsync(x, this, validationResult);
+                if (validationResult.LasResult.StopsValidation()) { break; }
+            }
             async Task CheckRuleAsync(IValidationRuleSimpleAsync<TClass> ruleAsync)
             {
                 Result resultItem = await ruleAsync.ValidateAsync(x);
