@@ -92,6 +92,22 @@ namespace Backend.Tests.Net
             Assert.False(Verifies(xml.Replace("<ImporteTotalFactura>3.00<", "<ImporteTotalFactura>3.01<")));
         }
 
+        // 054: a TicketBAI invoice made on a clock two hours ahead of UTC is signed at its moment written in UTC,
+        // as the signing time's 'Z' says.
+        [Fact]
+        public void GipuzkoaInvoiceSigningTimeIsUtc()
+        {
+            var tsm = Manager(Certificate(), region: TaxRegionID.FORAL_GIPUZKOA);
+            var created = DateTimeOffset.Now.ToOffset(TimeSpan.FromHours(2));
+            var r = tsm.RegistroAlta(Invoice(tsm, 1, 1.50m, created));
+            Assert.True(r.IsOK, Errors(r));
+
+            var doc = new XmlDocument();
+            doc.LoadXml(ZipUtils.UnzipBytes(r.Value.XmlZipRegistry));
+            var signingTime = doc.GetElementsByTagName("SigningTime", "http://uri.etsi.org/01903/v1.3.2#")[0].InnerText;
+            Assert.Equal(created.UtcDateTime.ToString("yyyy-MM-dd'T'HH:mm:ss'Z'"), signingTime);
+        }
+
         // 054: an invoice registered under TicketBAI Bizkaia (the factory's Bizkaia engine): signed and identified,
         // without the line detail that Bizkaia's version leaves out, its QR on Bizkaia's address.
         [Fact]

@@ -67,9 +67,9 @@ namespace Backend.Tests.Net
             SigningCertificate = cert,
         };
 
-        internal static FiscalDocument Invoice(TaxSystemManager tsm, int number, decimal price)
+        internal static FiscalDocument Invoice(TaxSystemManager tsm, int number, decimal price, DateTimeOffset? created = null)
         {
-            var fd = tsm.FiscalDocumentFactory(NIF, FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada, "T", number, DateTimeOffset.Now);
+            var fd = tsm.FiscalDocumentFactory(NIF, FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada, "T", number, created ?? DateTimeOffset.Now);
             Assert.True(fd.IsOK);
             fd.Value.Add(new FiscalDocumentLine
             {
@@ -149,6 +149,42 @@ namespace Backend.Tests.Net
             Assert.Equal("HV.1.1.6.R", Assert.Single(tsm.AddSeller(company).Messages).Id);
             company.SellerNIF = "B84213578";
             Assert.Equal("Seller.Ns_Cert", Assert.Single(tsm.AddSeller(company).Messages).Id);
+        }
+
+        // 054: a person whose certificate holds the NIF in the subject's serial number attribute is taken as seller.
+        [Fact]
+        public void PersonWithNifInCertificateSerialNumberIsAccepted()
+        {
+            var tsm = NewManager();
+            var added = tsm.AddSeller(Seller(Certificate(attribute: "2.5.4.5"), TaxRegionID.AEAT_PENINSULA_BALEARES));
+            Assert.True(added.IsOK, Errors(added));
+        }
+
+        // 054: a record signed as the NO VERI*FACTU mode signs it (XAdES, enveloped, the version's policy): the
+        // signature verifies with .NET's SignedXml and fails once a byte of the record changes.
+        [Fact]
+        public void NoVerifactuRecordSignatureVerifies()
+        {
+            var cert = Certificate();
+            var tsm = Manager(cert);
+            var r = tsm.RegistroAlta(Invoice(tsm, 1, 1.50m));
+            Assert.True(r.IsOK, Errors(r));
+            var alta = XmlUtils.XmlDocumentZipToObject<RegistroFacturacionAltaType>(r.Value.XmlZipRegistry);
+            var config = FiscalControlVersion_Set.VERIFACTU_1_0.VeriFactuVersionConfig;
+            var signed = VellaLio.Taxes.VeriFactu.VerifactuFirma.Firmar(alta, cert, DateTimeOffset.Now, config.SignaturePolicyHash,
+                config.SignaturePolicyHashAlgorithm, config.SignaturePolicyIdentifier, config.SignaturePolicyURLQualifier);
+            Assert.True(signed.IsOK, Errors(signed));
+
+            bool Verifies(string text)
+            {
+                var doc = new System.Xml.XmlDocument { PreserveWhitespace = true };
+                doc.LoadXml(text);
+                var xml = new System.Security.Cryptography.Xml.SignedXml(doc);
+                xml.LoadXml((System.Xml.XmlElement)doc.GetElementsByTagName("Signature", System.Security.Cryptography.Xml.SignedXml.XmlDsigNamespaceUrl)[0]);
+                return xml.CheckSignature(cert, true);
+            }
+            Assert.True(Verifies(signed.Value.OuterXml));
+            Assert.False(Verifies(signed.Value.OuterXml.Replace("ImporteTotal>3.00<", "ImporteTotal>3.01<")));
         }
 
         internal static int FreePort()
