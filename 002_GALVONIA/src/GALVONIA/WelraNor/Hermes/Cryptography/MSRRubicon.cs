@@ -139,7 +139,7 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
         private void ReadMSRFailed(ReadMSRResult result)
         {
             this.Reset();
-            OnReadMSRFinished(this._cryptography.Device, new ReadMSRFinishedEventArgs(result, null, new DateTime(_rubiconMsrSession.SessionStartTime)));
+            OnReadMSRFinished(this._cryptography.Device, new ReadMSRFinishedEventArgs(result, null, new DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc).AddSeconds(_rubiconMsrSession.SessionStartTime).ToLocalTime()));
         }
 
         private void SetReadRequest(ReadRequest request)
