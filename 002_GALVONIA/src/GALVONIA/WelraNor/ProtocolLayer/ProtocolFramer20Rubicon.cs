@@ -98,7 +98,17 @@ namespace GALVONIA.WelraNor.ProtocolLayer
 						continue;
 					}
 
-                    TcpClient tcpClient = listener.AcceptTcpClient();
+                    TcpClient tcpClient;
+                    try
+                    {
+                        tcpClient = listener.AcceptTcpClient();
+                    }
+                    catch (SocketException ex)
+                    {
+                        // A client failing while it connects must not stop the server
+                        logger.Warn("ProtocolFramer20Rubicon: Accepting a client failed: " + ex.Message);
+                        continue;
+                    }
                     iTcpClientCount++;
 
                     logger.Debug("ProtocolFramer20Rubicon: TcpClient{0} connected", iTcpClientCount);
