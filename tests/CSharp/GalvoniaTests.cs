@@ -211,5 +211,101 @@ namespace Backend.Tests
             }
             return buf.Take(read).ToArray();
         }
+
+        // --- issue 65: mends of the CMC upload, card reader, Android and router-queue jobs ---
+
+        // A firmware upload: the archive part is binary; its bytes reach the updater as sent, without the CRLF
+        // that belongs to the boundary after it.
+        [Fact]
+        public void MultipartUploadKeepsTheBinaryPartAsSent()
+        {
+            byte[] body = Encoding.ASCII.GetBytes("--XyZ\r\nContent-Disposition: form-data; name=\"archive\"\r\n"
+                + "Content-Type: application/octet-stream\r\n\r\n\u0001\u0002\r\n\u0003\r\n"
+                + "--XyZ\r\nContent-Type: text/xml\r\n\r\n<command type=\"firmware-update\"/>\r\n--XyZ--\r\n");
+            var mime = new GALVONIA.WelraNor.CMC.MIME.MimeMultipart();
+            mime.Parse("XyZ", body);
+
+            Assert.Equal(new byte[] { 1, 2, 13, 10, 3 }, mime.PartsByName["archive"].GetDecoded().ToArray());
+        }
+
+        // A card swipe with tracks 1 and 3 and an empty track 2: every track keeps all its bytes.
+        [Fact]
+        public void CardSwipeWithEmptyTrack2KeepsTrack3Whole()
+        {
+            byte[] swipe = { 2, (byte)'A', (byte)'B', 0, 3, (byte)'1', (byte)'2', (byte)'3' };
+            var data = new GALVONIA.WelraNor.Hermes.Cryptography.SecureMSRData(new GALVONIA.WelraNor.Hermes.Cryptography.SecureByteArray(swipe, swipe.Length));
+            var args = new GALVONIA.WelraNor.Hermes.Cryptography.ReadMSRFinishedEventArgs(GALVONIA.WelraNor.Hermes.Cryptography.ReadMSRResult.Successfull, data, DateTime.Now);
+
+            Assert.Equal("AB", Encoding.ASCII.GetString(args.Track1.ToArray()));
+            Assert.Equal(0, args.Track2.Length);
+            Assert.Equal("123", Encoding.ASCII.GetString(args.Track3.ToArray()));
+        }
+
+        // An Android activity answers with an array of two large strings (files on the handheld): the finished
+        // handler gets both.
+        [Fact]
+        public void AndroidResultWithAnArrayOfLargeStringsReachesTheHandler()
+        {
+            var android = new GALVONIA.WelraNor.Hermes.Android.AndroidServiceCommands();
+            System.Collections.Generic.IDictionary<string, object> extras = null;
+            android.StartActivityForResult((code, e) => extras = e, null);
+
+            var answer = new System.Collections.Generic.List<byte> { 15, 5, (byte)'f', (byte)'i', (byte)'l', (byte)'e', (byte)'s', 12 };
+            answer.AddRange(new byte[] { 12, 5, (byte)'f', (byte)'i', (byte)'l', (byte)'e', (byte)'s', 7, 0 });
+            answer.AddRange(new byte[] { 12, 5, (byte)'f', (byte)'i', (byte)'l', (byte)'e', (byte)'s', 8, 0 });
+            answer.AddRange(new byte[] { 13, 0, 0, 0, 0 });
+            var commands = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateCommandList();
+            commands.Add(GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateCommand(answer));
+            android.DecodeCommandBlock(new GALVONIA.WelraNor.Hermes.Commands.CommandBlock(GALVONIA.WelraNor.Hermes.Commands.HermesService.ANDROID, 0, commands));
+
+            Assert.NotNull(extras);
+            var files = ((System.Collections.IList)extras["files"]).Cast<GALVONIA.WelraNor.Hermes.Android.RemoteLargeString>().ToArray();
+            Assert.Equal(new[] { 7, 8 }, files.Select(f => f.FileID).ToArray());
+        }
+
+        // A base station's serial number request that no router answers times out; the router commands queued
+        // behind it are sent then.
+        [Fact]
+        public void RouterQueueGoesOnAfterABaseStationRequestTimesOut()
+        {
+            var output = new SentTelegrams();
+            var timer = new ManualTimer();
+            var station = new TestNetworkDevice(output, timer);
+            station.DevRepo = new GALVONIA.WelraNor.Devices.DeviceRepository(null, null, null, null);
+            int timedOut = 0;
+
+            Assert.True(station.RequestOMBSNR(() => timedOut++));
+            station.GetVersion(null);
+            Assert.Equal(new byte[] { 0x81 }, output.Sent.Select(t => t.TelegramData[0]).ToArray());
+
+            timer.Fire();
+
+            Assert.Equal(1, timedOut);
+            Assert.Equal(new byte[] { 0x81, 0x82 }, output.Sent.Select(t => t.TelegramData[0]).ToArray());
+        }
+
+        private class SentTelegrams : GALVONIA.WelraNor.Utils.IOMCommOut
+        {
+            public readonly System.Collections.Generic.List<GALVONIA.WelraNor.Utils.ITelegramType0> Sent = new System.Collections.Generic.List<GALVONIA.WelraNor.Utils.ITelegramType0>();
+            public void Send(GALVONIA.WelraNor.Utils.ITelegram tele) { Sent.Add((GALVONIA.WelraNor.Utils.ITelegramType0)tele); }
+        }
+
+        private class ManualTimer : GALVONIA.WelraNor.Utils.ITimer
+        {
+            public event EventHandler Elapsed;
+            public void Start(int dueTime, int period) { }
+            public void Stop() { }
+            public void Dispose() { }
+            public void Fire() { Elapsed(this, EventArgs.Empty); }
+        }
+
+        private class TestNetworkDevice : GALVONIA.WelraNor.Devices.Classic.NetworkDevice
+        {
+            public TestNetworkDevice(GALVONIA.WelraNor.Utils.IOMCommOut output, GALVONIA.WelraNor.Utils.ITimer timer)
+                : base(GALVONIA.WelraNor.Devices.GALVONIADeviceType.OMB, 0x1234, output, null, timer)
+            {
+                _hostLoginReceived = true;
+            }
+        }
     }
 }
