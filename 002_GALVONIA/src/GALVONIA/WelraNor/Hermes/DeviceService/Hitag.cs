@@ -85,7 +85,6 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
             {
                 if (!_readIsPending)
                 {
-                    Reset();
                     throw new InvalidOperationException("Did not expect Read Result now!");
                 }
 
