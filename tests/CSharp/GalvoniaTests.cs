@@ -212,8 +212,6 @@ namespace Backend.Tests
             return buf.Take(read).ToArray();
         }
 
-        // --- issue 65: mends of the CMC upload, card reader, Android and router-queue jobs ---
-
         // A firmware upload: the archive part is binary; its bytes reach the updater as sent, without the CRLF
         // that belongs to the boundary after it.
         [Fact]
@@ -305,6 +303,33 @@ namespace Backend.Tests
                 : base(GALVONIA.WelraNor.Devices.GALVONIADeviceType.OMB, 0x1234, output, null, timer)
             {
                 _hostLoginReceived = true;
+            }
+        }
+
+        // A block the device sends for the macro service, which has no handler of its own, is taken as decoded.
+        [Fact]
+        public void MacroServiceDecodesABlockWithNoHandler()
+        {
+            var macros = new GALVONIA.WelraNor.Hermes.Macros(null);
+            var block = new GALVONIA.WelraNor.Utils.Hermes.RawCommandBlock((int)GALVONIA.WelraNor.Hermes.Commands.HermesService.MACROS, 0, false, new byte[] { 0x01 });
+            Assert.True(macros.DecodeReceivedComandBlock(block));
+        }
+
+        // Resources load from a root that holds only forms: no keyboards or themes directory is needed.
+        [Fact]
+        public void ResourcesInitFromARootWithoutKeyboards()
+        {
+            string root = Path.Combine(Path.GetTempPath(), "galvonia-res-" + Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(Path.Combine(root, "forms", "en"));
+            try
+            {
+                var resources = new GALVONIA.WelraNor.Hermes.Resources.ResourcesImpl();
+                resources.Init(root);
+                Assert.Equal(new[] { "en" }, resources.FromsPerLanguage.Keys.ToArray());
+            }
+            finally
+            {
+                Directory.Delete(root, true);
             }
         }
     }
