@@ -332,5 +332,72 @@ namespace Backend.Tests
                 Directory.Delete(root, true);
             }
         }
+
+        // A Hermes data telegram without its data byte makes the serial framer's processing throw; the frame is
+        // dropped all the same, so the next telegram on the line still comes through.
+        [Fact]
+        public void FramerDropsATelegramWhoseProcessingThrowsAndReadsTheNext()
+        {
+            var bad = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateTelegramType0(0x1234, GALVONIA.WelraNor.Utils.Type0_Instruction.HERMES_DATA_INSTR);
+            bad.TelegramNumber = 1;
+            bad.TelegramData = new byte[0];
+            var good = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateTelegramType0(0x1234, GALVONIA.WelraNor.Utils.Type0_Instruction.HOST_LOGIN_INSTR);
+            good.TelegramNumber = 2;
+            good.TelegramData = new byte[] { 0x01, 0x02 };
+
+            var framer = new GALVONIA.WelraNor.ProtocolLayer.ProtocolFramer20("ttyNONE", 115200);
+            GALVONIA.WelraNor.Utils.ITelegramType0 back = null;
+            framer.ReceivedData += (sender, e) => back = e.Telegram;
+            byte[] frame = bad.BuildTelegram();
+            framer.ProcessReceivedData(frame, 0, frame.Length);
+            frame = good.BuildTelegram();
+            framer.ProcessReceivedData(frame, 0, frame.Length);
+
+            Assert.NotNull(back);
+            Assert.Equal(2, back.TelegramNumber);
+            Assert.Equal(new byte[] { 0x01, 0x02 }, back.TelegramData);
+        }
+
+        // A Hermes data telegram from a radio handheld: a flags byte, then command blocks (service id, length,
+        // address, data); the last block ends on the telegram's last byte.
+        [Fact]
+        public void HermesDataTelegramYieldsItsLastCommandBlock()
+        {
+            var tele = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateTelegramType0(0x1234, GALVONIA.WelraNor.Utils.Type0_Instruction.HERMES_DATA_INSTR);
+            tele.TelegramData = new byte[] { 0x00, 0x21, 0x03, 0x01, 0x00, 0x41, 0x22, 0x04, 0x34, 0x12, 0xAA, 0xBB };
+
+#pragma warning disable 618
+            var blocks = GALVONIA.WelraNor.Utils.Hermes.RawCommandBlock.GetCommandBlocks(tele);
+#pragma warning restore 618
+
+            Assert.Equal(2, blocks.Count);
+            Assert.Equal(0x21, blocks[0].ServiceId);
+            Assert.Equal(new byte[] { 0x41 }, blocks[0].Data.ToArray());
+            Assert.Equal(0x22, blocks[1].ServiceId);
+            Assert.Equal(0x1234, blocks[1].Address);
+            Assert.Equal(new byte[] { 0xAA, 0xBB }, blocks[1].Data.ToArray());
+        }
+
+        // A card terminal revalues cash on the card's second matching segment: the command names that index.
+        [Fact]
+        public void LegicRevaluateCashSearchesTheGivenSegment()
+        {
+            var legic = new GALVONIA.WelraNor.RalraRia.Classic.Legic.LegicCommandBuilder(new GALVONIA.WelraNor.RalraRia.Classic.CommandBuilder());
+            byte[] raw = legic.RevaluateCash("0A 0B 0C 0D", 2, 250).RawData;
+
+            Assert.Equal(new byte[] { 0x0A, 0x0B, 0x0C, 0x0D }, raw.Skip(14).Take(4).ToArray());
+            Assert.Equal(2, raw[18]);
+        }
+
+        // The belt printer's job text in UTF-8 with accented letters: length byte and both texts as encoded bytes,
+        // each ended by a zero.
+        [Fact]
+        public void BeltPrinterOutJobCarriesEncodedTexts()
+        {
+            var printer = new GALVONIA.WelraNor.RalraRia.Classic.BeltPrinter.BeltPrinterCommandBuilder(new GALVONIA.WelraNor.RalraRia.Classic.CommandBuilder());
+            byte[] raw = printer.PrintOutJob("Caf\u00e9", "S\u00ed", Encoding.UTF8).RawData;
+
+            Assert.Equal(new byte[] { 0x1B, 0xAF, 0x02, 10, (byte)'C', (byte)'a', (byte)'f', 0xC3, 0xA9, 0x00, (byte)'S', 0xC3, 0xAD, 0x00 }, raw);
+        }
     }
 }
