@@ -532,7 +532,7 @@ Public Class ComandaService
 
                     If bCogerImpresoraAuxiliarDelMenu Then
                         Dim sImpAux = ""
-                        Dim rs = oCom.Lin(eTab_Comanda.Menus).Select("Imp_Aux <> ''")
+                        Dim rs = oCom.Lin(eTab_Comanda.Menus).Select("Imp_Aux <> '' AND Linea_Comanda = " & drLin.Linea)
 
                         For iMen = 0 To rs.Length - 1
                             Dim oRw = CType(rs(iMen), DsComandas.Comandas_MenusRow)
