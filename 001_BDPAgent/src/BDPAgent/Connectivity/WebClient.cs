@@ -37,22 +37,22 @@ namespace BDPAgent.Connectivity
 
             request.Method = GetHttpMethodString();
 
-            if (_requestType != RequestType.Get)
-            {
-                request.ContentType = "application/json";
-                request.ContentLength = Encoding.UTF8.GetByteCount(_postData);
-
-                using (var stream = request.GetRequestStream())
-                {
-                    var encoding = new UTF8Encoding();
-                    var bytes = encoding.GetBytes(_postData);
-
-                    stream.Write(bytes, 0, bytes.Length);
-                }
-            }
-
             try
             {
+                if (_requestType != RequestType.Get)
+                {
+                    request.ContentType = "application/json";
+                    request.ContentLength = Encoding.UTF8.GetByteCount(_postData);
+
+                    using (var stream = request.GetRequestStream())
+                    {
+                        var encoding = new UTF8Encoding();
+                        var bytes = encoding.GetBytes(_postData);
+
+                        stream.Write(bytes, 0, bytes.Length);
+                    }
+                }
+
                 using (var response = (HttpWebResponse)request.GetResponse())
                 {
                     HttpResult.Code = (int)response.StatusCode;
