@@ -57,7 +57,37 @@ namespace Backend.Tests
                 Assert.Equal((int)BDPAgent.TransactionModel.TransType.AddUpdateItems, Convert.ToInt32(items["Type"]));
                 Assert.Equal("Caña", ((Dictionary<string, object>)((object[])items["Items"])[0])["ItemName"]);
                 Assert.Equal(200, uploader.GetLastServerOpStatus().Code);
+
+                // A newer library met while it is still being copied in fails to load; once it is whole, the
+                // next check loads it and the uploader sends again.
+                var library = File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BDPAgent.dll"));
+                using (var copying = new FileStream("BDPAgent_2.dll", FileMode.Create, FileAccess.Write, FileShare.None))
+                {
+                    watch.Restart();
+                    while (!ReadLog().Contains("BDPAgent: BDPAgent_2.dll") && watch.Elapsed < TimeSpan.FromSeconds(20))
+                        Thread.Sleep(200);
+                    Assert.NotEqual(200, uploader.PostTestRequest().Code);
+                    copying.Write(library, 0, library.Length);
+                }
+                watch.Restart();
+                while (uploader.PostTestRequest().Code != 200 && watch.Elapsed < TimeSpan.FromSeconds(20))
+                    Thread.Sleep(200);
+                Assert.Equal(200, uploader.PostTestRequest().Code);
+
+                var nextCheckId = Guid.NewGuid();
+                uploader.OpenTableCheck("room-1", "T5", nextCheckId, emp, "POS1");
+                while ((received = server.Received("store-1")).Count < 3 && watch.Elapsed < TimeSpan.FromSeconds(40))
+                    Thread.Sleep(200);
+                Assert.Equal(3, received.Count);
+                Assert.Equal(nextCheckId.ToString(), ((Dictionary<string, object>)received[2])["CheckId"]);
             }
+        }
+
+        static string ReadLog()
+        {
+            using (var stream = new FileStream("PriraRexLog.txt", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            using (var reader = new StreamReader(stream))
+                return reader.ReadToEnd();
         }
     }
 }
