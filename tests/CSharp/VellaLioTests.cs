@@ -55,6 +55,42 @@ namespace Backend.Tests
                 Assert.NotEqual("", unknown);
             }
         }
+
+        // 032: a command whose answer doesn't come within the caller's time ends with the response-timeout error.
+        [Fact]
+        public void NamedPipeCommandNotAnsweredInTimeTimesOut()
+        {
+            var key = PipeKey();
+            var a = CommandInfo.PipeNetToOne(key);
+            var b = CommandInfo.PipeOneToNet(key);
+            var log = new VellaLio.Taxes.SharedRenverelNet.LogUtils.LogNeutro();
+            using (var answering = new System.Threading.ManualResetEventSlim())
+            using (var server = new NamedPipeDuplexCMD(a, b, new JsonSerialization(), log))
+            using (var client = new NamedPipeDuplexCMD(b, a, new JsonSerialization(), log))
+            {
+                server.AddProcesadorComandoRemoto(new SlowEchoFunction(answering));
+                Assert.True(server.ServerEnFuncionamiento, server.ServerMensajeError);
+
+                var (answer, error) = client.EjecutaComandoRemoto<CmdEcho_OUT, CmdEcho_IN>(
+                    new CmdEcho_IN { EchoIn = "hola" }, CommandInfo.ID_ComandoEcho, 1000);
+                answering.Set();
+
+                Assert.Null(answer);
+                Assert.Equal(NamedPipeClient.ErrorTimeoutRespuesta, error);
+            }
+        }
+
+        // An echo that answers only when let (at most after 10 s).
+        class SlowEchoFunction : EchoFunction
+        {
+            readonly System.Threading.ManualResetEventSlim answering;
+            public SlowEchoFunction(System.Threading.ManualResetEventSlim answering) { this.answering = answering; }
+            public override CmdEcho_OUT Execute(CmdEcho_IN cmd)
+            {
+                answering.Wait(10000);
+                return base.Execute(cmd);
+            }
+        }
         // 064: a result gathers the messages of several steps; warnings are no errors, an exception stops validation.
         [Fact]
         public void ResultGathersMessagesAndTellsErrors()
