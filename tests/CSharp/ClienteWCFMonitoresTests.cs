@@ -80,6 +80,21 @@ namespace Backend.Tests
             }
         }
 
+        // Each query opens its own channel to the other monitor; the monitor keeps answering query after query.
+        [Fact]
+        public void ElOtroMonitorSigueRespondiendoConsultaTrasConsulta()
+        {
+            using (var emisor = new EmisorWCFMonitores(conexiones, null))
+            {
+                for (int i = 1; i <= 40; i++)
+                {
+                    var consulta = emisor.DameEstadoDeLacomandaAsync(COMANDA, TERMINAL);
+                    Assert.True(consulta.Wait(TimeSpan.FromSeconds(20)), "query " + i + " got no answer");
+                    Assert.Equal("Cocina barra", consulta.Result.Cabecera.Single().IdEmisor);
+                }
+            }
+        }
+
         [Fact]
         public void UnCambioDeEstadoLlegaAlOtroMonitor()
         {
