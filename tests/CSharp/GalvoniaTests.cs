@@ -211,5 +211,193 @@ namespace Backend.Tests
             }
             return buf.Take(read).ToArray();
         }
+
+        // A firmware upload: the archive part is binary; its bytes reach the updater as sent, without the CRLF
+        // that belongs to the boundary after it.
+        [Fact]
+        public void MultipartUploadKeepsTheBinaryPartAsSent()
+        {
+            byte[] body = Encoding.ASCII.GetBytes("--XyZ\r\nContent-Disposition: form-data; name=\"archive\"\r\n"
+                + "Content-Type: application/octet-stream\r\n\r\n\u0001\u0002\r\n\u0003\r\n"
+                + "--XyZ\r\nContent-Type: text/xml\r\n\r\n<command type=\"firmware-update\"/>\r\n--XyZ--\r\n");
+            var mime = new GALVONIA.WelraNor.CMC.MIME.MimeMultipart();
+            mime.Parse("XyZ", body);
+
+            Assert.Equal(new byte[] { 1, 2, 13, 10, 3 }, mime.PartsByName["archive"].GetDecoded().ToArray());
+        }
+
+        // A card swipe with tracks 1 and 3 and an empty track 2: every track keeps all its bytes.
+        [Fact]
+        public void CardSwipeWithEmptyTrack2KeepsTrack3Whole()
+        {
+            byte[] swipe = { 2, (byte)'A', (byte)'B', 0, 3, (byte)'1', (byte)'2', (byte)'3' };
+            var data = new GALVONIA.WelraNor.Hermes.Cryptography.SecureMSRData(new GALVONIA.WelraNor.Hermes.Cryptography.SecureByteArray(swipe, swipe.Length));
+            var args = new GALVONIA.WelraNor.Hermes.Cryptography.ReadMSRFinishedEventArgs(GALVONIA.WelraNor.Hermes.Cryptography.ReadMSRResult.Successfull, data, DateTime.Now);
+
+            Assert.Equal("AB", Encoding.ASCII.GetString(args.Track1.ToArray()));
+            Assert.Equal(0, args.Track2.Length);
+            Assert.Equal("123", Encoding.ASCII.GetString(args.Track3.ToArray()));
+        }
+
+        // An Android activity answers with an array of two large strings (files on the handheld): the finished
+        // handler gets both.
+        [Fact]
+        public void AndroidResultWithAnArrayOfLargeStringsReachesTheHandler()
+        {
+            var android = new GALVONIA.WelraNor.Hermes.Android.AndroidServiceCommands();
+            System.Collections.Generic.IDictionary<string, object> extras = null;
+            android.StartActivityForResult((code, e) => extras = e, null);
+
+            var answer = new System.Collections.Generic.List<byte> { 15, 5, (byte)'f', (byte)'i', (byte)'l', (byte)'e', (byte)'s', 12 };
+            answer.AddRange(new byte[] { 12, 5, (byte)'f', (byte)'i', (byte)'l', (byte)'e', (byte)'s', 7, 0 });
+            answer.AddRange(new byte[] { 12, 5, (byte)'f', (byte)'i', (byte)'l', (byte)'e', (byte)'s', 8, 0 });
+            answer.AddRange(new byte[] { 13, 0, 0, 0, 0 });
+            var commands = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateCommandList();
+            commands.Add(GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateCommand(answer));
+            android.DecodeCommandBlock(new GALVONIA.WelraNor.Hermes.Commands.CommandBlock(GALVONIA.WelraNor.Hermes.Commands.HermesService.ANDROID, 0, commands));
+
+            Assert.NotNull(extras);
+            var files = ((System.Collections.IList)extras["files"]).Cast<GALVONIA.WelraNor.Hermes.Android.RemoteLargeString>().ToArray();
+            Assert.Equal(new[] { 7, 8 }, files.Select(f => f.FileID).ToArray());
+        }
+
+        // A base station's serial number request that no router answers times out; the router commands queued
+        // behind it are sent then.
+        [Fact]
+        public void RouterQueueGoesOnAfterABaseStationRequestTimesOut()
+        {
+            var output = new SentTelegrams();
+            var timer = new ManualTimer();
+            var station = new TestNetworkDevice(output, timer);
+            station.DevRepo = new GALVONIA.WelraNor.Devices.DeviceRepository(null, null, null, null);
+            int timedOut = 0;
+
+            Assert.True(station.RequestOMBSNR(() => timedOut++));
+            station.GetVersion(null);
+            Assert.Equal(new byte[] { 0x81 }, output.Sent.Select(t => t.TelegramData[0]).ToArray());
+
+            timer.Fire();
+
+            Assert.Equal(1, timedOut);
+            Assert.Equal(new byte[] { 0x81, 0x82 }, output.Sent.Select(t => t.TelegramData[0]).ToArray());
+        }
+
+        private class SentTelegrams : GALVONIA.WelraNor.Utils.IOMCommOut
+        {
+            public readonly System.Collections.Generic.List<GALVONIA.WelraNor.Utils.ITelegramType0> Sent = new System.Collections.Generic.List<GALVONIA.WelraNor.Utils.ITelegramType0>();
+            public void Send(GALVONIA.WelraNor.Utils.ITelegram tele) { Sent.Add((GALVONIA.WelraNor.Utils.ITelegramType0)tele); }
+        }
+
+        private class ManualTimer : GALVONIA.WelraNor.Utils.ITimer
+        {
+            public event EventHandler Elapsed;
+            public void Start(int dueTime, int period) { }
+            public void Stop() { }
+            public void Dispose() { }
+            public void Fire() { Elapsed(this, EventArgs.Empty); }
+        }
+
+        private class TestNetworkDevice : GALVONIA.WelraNor.Devices.Classic.NetworkDevice
+        {
+            public TestNetworkDevice(GALVONIA.WelraNor.Utils.IOMCommOut output, GALVONIA.WelraNor.Utils.ITimer timer)
+                : base(GALVONIA.WelraNor.Devices.GALVONIADeviceType.OMB, 0x1234, output, null, timer)
+            {
+                _hostLoginReceived = true;
+            }
+        }
+
+        // A block the device sends for the macro service, which has no handler of its own, is taken as decoded.
+        [Fact]
+        public void MacroServiceDecodesABlockWithNoHandler()
+        {
+            var macros = new GALVONIA.WelraNor.Hermes.Macros(null);
+            var block = new GALVONIA.WelraNor.Utils.Hermes.RawCommandBlock((int)GALVONIA.WelraNor.Hermes.Commands.HermesService.MACROS, 0, false, new byte[] { 0x01 });
+            Assert.True(macros.DecodeReceivedComandBlock(block));
+        }
+
+        // Resources load from a root that holds only forms: no keyboards or themes directory is needed.
+        [Fact]
+        public void ResourcesInitFromARootWithoutKeyboards()
+        {
+            string root = Path.Combine(Path.GetTempPath(), "galvonia-res-" + Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(Path.Combine(root, "forms", "en"));
+            try
+            {
+                var resources = new GALVONIA.WelraNor.Hermes.Resources.ResourcesImpl();
+                resources.Init(root);
+                Assert.Equal(new[] { "en" }, resources.FromsPerLanguage.Keys.ToArray());
+            }
+            finally
+            {
+                Directory.Delete(root, true);
+            }
+        }
+
+        // A Hermes data telegram without its data byte makes the serial framer's processing throw; the frame is
+        // dropped all the same, so the next telegram on the line still comes through.
+        [Fact]
+        public void FramerDropsATelegramWhoseProcessingThrowsAndReadsTheNext()
+        {
+            var bad = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateTelegramType0(0x1234, GALVONIA.WelraNor.Utils.Type0_Instruction.HERMES_DATA_INSTR);
+            bad.TelegramNumber = 1;
+            bad.TelegramData = new byte[0];
+            var good = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateTelegramType0(0x1234, GALVONIA.WelraNor.Utils.Type0_Instruction.HOST_LOGIN_INSTR);
+            good.TelegramNumber = 2;
+            good.TelegramData = new byte[] { 0x01, 0x02 };
+
+            var framer = new GALVONIA.WelraNor.ProtocolLayer.ProtocolFramer20("ttyNONE", 115200);
+            GALVONIA.WelraNor.Utils.ITelegramType0 back = null;
+            framer.ReceivedData += (sender, e) => back = e.Telegram;
+            byte[] frame = bad.BuildTelegram();
+            framer.ProcessReceivedData(frame, 0, frame.Length);
+            frame = good.BuildTelegram();
+            framer.ProcessReceivedData(frame, 0, frame.Length);
+
+            Assert.NotNull(back);
+            Assert.Equal(2, back.TelegramNumber);
+            Assert.Equal(new byte[] { 0x01, 0x02 }, back.TelegramData);
+        }
+
+        // A Hermes data telegram from a radio handheld: a flags byte, then command blocks (service id, length,
+        // address, data); the last block ends on the telegram's last byte.
+        [Fact]
+        public void HermesDataTelegramYieldsItsLastCommandBlock()
+        {
+            var tele = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateTelegramType0(0x1234, GALVONIA.WelraNor.Utils.Type0_Instruction.HERMES_DATA_INSTR);
+            tele.TelegramData = new byte[] { 0x00, 0x21, 0x03, 0x01, 0x00, 0x41, 0x22, 0x04, 0x34, 0x12, 0xAA, 0xBB };
+
+#pragma warning disable 618
+            var blocks = GALVONIA.WelraNor.Utils.Hermes.RawCommandBlock.GetCommandBlocks(tele);
+#pragma warning restore 618
+
+            Assert.Equal(2, blocks.Count);
+            Assert.Equal(0x21, blocks[0].ServiceId);
+            Assert.Equal(new byte[] { 0x41 }, blocks[0].Data.ToArray());
+            Assert.Equal(0x22, blocks[1].ServiceId);
+            Assert.Equal(0x1234, blocks[1].Address);
+            Assert.Equal(new byte[] { 0xAA, 0xBB }, blocks[1].Data.ToArray());
+        }
+
+        // A card terminal revalues cash on the card's second matching segment: the command names that index.
+        [Fact]
+        public void LegicRevaluateCashSearchesTheGivenSegment()
+        {
+            var legic = new GALVONIA.WelraNor.RalraRia.Classic.Legic.LegicCommandBuilder(new GALVONIA.WelraNor.RalraRia.Classic.CommandBuilder());
+            byte[] raw = legic.RevaluateCash("0A 0B 0C 0D", 2, 250).RawData;
+
+            Assert.Equal(new byte[] { 0x0A, 0x0B, 0x0C, 0x0D }, raw.Skip(14).Take(4).ToArray());
+            Assert.Equal(2, raw[18]);
+        }
+
+        // The belt printer's job text in UTF-8 with accented letters: length byte and both texts as encoded bytes,
+        // each ended by a zero.
+        [Fact]
+        public void BeltPrinterOutJobCarriesEncodedTexts()
+        {
+            var printer = new GALVONIA.WelraNor.RalraRia.Classic.BeltPrinter.BeltPrinterCommandBuilder(new GALVONIA.WelraNor.RalraRia.Classic.CommandBuilder());
+            byte[] raw = printer.PrintOutJob("Caf\u00e9", "S\u00ed", Encoding.UTF8).RawData;
+
+            Assert.Equal(new byte[] { 0x1B, 0xAF, 0x02, 10, (byte)'C', (byte)'a', (byte)'f', 0xC3, 0xA9, 0x00, (byte)'S', 0xC3, 0xAD, 0x00 }, raw);
+        }
     }
 }

@@ -37,22 +37,22 @@ namespace BDPAgent.Connectivity
 
             request.Method = GetHttpMethodString();
 
-            if (_requestType != RequestType.Get)
-            {
-                request.ContentType = "application/json";
-                request.ContentLength = Encoding.UTF8.GetByteCount(_postData);
-
-                using (var stream = request.GetRequestStream())
-                {
-                    var encoding = new UTF8Encoding();
-                    var bytes = encoding.GetBytes(_postData);
-
-                    stream.Write(bytes, 0, bytes.Length);
-                }
-            }
-
             try
             {
+                if (_requestType != RequestType.Get)
+                {
+                    request.ContentType = "application/json";
+                    request.ContentLength = Encoding.UTF8.GetByteCount(_postData);
+
+                    using (var stream = request.GetRequestStream())
+                    {
+                        var encoding = new UTF8Encoding();
+                        var bytes = encoding.GetBytes(_postData);
+
+                        stream.Write(bytes, 0, bytes.Length);
+                    }
+                }
+
                 using (var response = (HttpWebResponse)request.GetResponse())
                 {
                     HttpResult.Code = (int)response.StatusCode;
@@ -73,7 +73,11 @@ namespace BDPAgent.Connectivity
             {
                 using (var errorResponse2 = ex.Response)
                 {
-                    var httpResponse = (HttpWebResponse)errorResponse2;
+                    var httpResponse = errorResponse2 as HttpWebResponse;
+                    if (httpResponse == null)
+                    {
+                        return string.Empty;
+                    }
                     HttpResult.Code = (int)httpResponse.StatusCode;
 
                     using (var errorResponse = errorResponse2.GetResponseStream())

@@ -139,7 +139,7 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
         private void ReadMSRFailed(ReadMSRResult result)
         {
             this.Reset();
-            OnReadMSRFinished(this._cryptography.Device, new ReadMSRFinishedEventArgs(result, null, new DateTime(_rubiconMsrSession.SessionStartTime)));
+            OnReadMSRFinished(this._cryptography.Device, new ReadMSRFinishedEventArgs(result, null, new DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc).AddSeconds(_rubiconMsrSession.SessionStartTime).ToLocalTime()));
         }
 
         private void SetReadRequest(ReadRequest request)
@@ -235,7 +235,7 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
             AddRubiconMSRTrack(logData, track2);
             AddRubiconMSRTrack(logData, track3);
 
-            OnReadMSRFinished(this._cryptography.Device, new ReadMSRFinishedEventArgs(ReadMSRResult.Successfull, new SecureMSRData(logData), new DateTime(this._rubiconMsrSession.SessionStartTime)));
+            OnReadMSRFinished(this._cryptography.Device, new ReadMSRFinishedEventArgs(ReadMSRResult.Successfull, new SecureMSRData(logData), new DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc).AddSeconds(this._rubiconMsrSession.SessionStartTime).ToLocalTime()));
 
             logData.Dispose();
         }
