@@ -1,6 +1,6 @@
-// Types of the tax agency's public event-record schema (EventosSIF.xsd, VERI*FACTU) that RegistroEventos*.cs
-// name but no file of Back end holds. Written from the published schema's element names and from the callers;
-// only the types and members the callers use.
+// Types of the tax agency's public event-record schema (EventosSIF.xsd, VERI*FACTU) that RegistroEventos.cs and
+// EventosSIF.cs name but no file of Back end holds. Written from the published schema's element names and from
+// the callers; only the types and members the callers use.
 using System.Xml.Serialization;
 
 namespace VellaLio.Taxes.Verifactu.RegistroEventos
