@@ -13,8 +13,8 @@ Partial Public Class SalesReports3
         Protected Overrides Sub ImprimirListado(ByVal work As CapaUtil.zClsListado.VarTrabajo, ByVal settings As PrintSettings, ByVal printer As CapaUtil.zClsImpresionGeneral)
 
             Dim row As CapaDatosProcesos.DsInformes.GeneralRow
-            Dim text1 As String
-            Dim text2 As String
+            Dim firstColumnText As String
+            Dim secondColumnText As String
             Dim quantityText As String
             Dim amountText As String
             Dim percentText As String
@@ -36,17 +36,17 @@ Partial Public Class SalesReports3
             ' The company block, including its trailing blank line, is printed only when a company
             ' name is set.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                text1 = CapaUtil.zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
-                printer.EscribirTexto(text1)
+                firstColumnText = CapaUtil.zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+                printer.EscribirTexto(firstColumnText)
 
-                text1 = CapaUtil.zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
-                printer.EscribirTexto(text1)
+                firstColumnText = CapaUtil.zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+                printer.EscribirTexto(firstColumnText)
 
-                text1 = CapaUtil.zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
-                printer.EscribirTexto(text1)
+                firstColumnText = CapaUtil.zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+                printer.EscribirTexto(firstColumnText)
 
-                text1 = CapaUtil.zFormatStr.sString(CStr(Parametro("ParamNifEmp")), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
-                printer.EscribirTexto(text1)
+                firstColumnText = CapaUtil.zFormatStr.sString(CStr(Parametro("ParamNifEmp")), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+                printer.EscribirTexto(firstColumnText)
                 printer.EscribirTexto(" ")
             End If
             printer.EscribirTexto(TituloListado)
@@ -104,18 +104,18 @@ Partial Public Class SalesReports3
             Dim totalInvitation As Decimal = Decimal.Zero
 
             For Each row In TablaGeneral
-                text1 = CapaUtil.zFormatStr.sDecimal(row.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                text2 = CapaUtil.zFormatStr.sString(row.Cadena1, descWidth, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                firstColumnText = CapaUtil.zFormatStr.sDecimal(row.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                secondColumnText = CapaUtil.zFormatStr.sString(row.Cadena1, descWidth, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 quantityText = CapaUtil.zFormatStr.sDecimal(row.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 3, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 amountText = CapaUtil.zFormatStr.sDecimal(row.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 percentText = CapaUtil.zFormatStr.sDecimal(row.Numerico4, CapaUtil.zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                printer.EscribirTexto(text1 & " " & text2 & " " & quantityText & " " & amountText & " " & percentText)
+                printer.EscribirTexto(firstColumnText & " " & secondColumnText & " " & quantityText & " " & amountText & " " & percentText)
                 ' The label and name fill descWidth+8 characters, and eight spaces follow, so
                 ' Numerico5 starts at column descWidth+16. That is where the amount column starts
                 ' on the line above (6+1+descWidth+1+7+1).
-                text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6107) & NombreImpuesto & " - " & row.Cadena1, descWidth + 8, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                text2 = CapaUtil.zFormatStr.sDecimal(row.Numerico5, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                printer.EscribirTexto(text1 & "        " & text2)
+                firstColumnText = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6107) & NombreImpuesto & " - " & row.Cadena1, descWidth + 8, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                secondColumnText = CapaUtil.zFormatStr.sDecimal(row.Numerico5, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                printer.EscribirTexto(firstColumnText & "        " & secondColumnText)
 
                 ' Totals add the raw decimals, not the rounded printed values.
                 totalQuantity = totalQuantity + row.Numerico2
@@ -127,32 +127,32 @@ Partial Public Class SalesReports3
 
             ' Total lines use a fixed 25-character label and a left-aligned 10-character value,
             ' independent of the width.
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6108), 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            text2 = CapaUtil.zFormatStr.sDecimal(totalQuantity, CapaUtil.zFormatStr.TipoDecimales.Basico, 3, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            printer.EscribirTexto(text1 & text2)
+            firstColumnText = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6108), 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            secondColumnText = CapaUtil.zFormatStr.sDecimal(totalQuantity, CapaUtil.zFormatStr.TipoDecimales.Basico, 3, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            printer.EscribirTexto(firstColumnText & secondColumnText)
 
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6109), 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            text2 = CapaUtil.zFormatStr.sDecimal(totalAmount, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            printer.EscribirTexto(text1 & text2)
+            firstColumnText = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6109), 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            secondColumnText = CapaUtil.zFormatStr.sDecimal(totalAmount, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            printer.EscribirTexto(firstColumnText & secondColumnText)
 
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6110) & NombreImpuesto & ": ", 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            text2 = CapaUtil.zFormatStr.sDecimal(totalInvitation, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            printer.EscribirTexto(text1 & text2)
+            firstColumnText = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6110) & NombreImpuesto & ": ", 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            secondColumnText = CapaUtil.zFormatStr.sDecimal(totalInvitation, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            printer.EscribirTexto(firstColumnText & secondColumnText)
 
             printer.EscribirTexto(work.Ralla)
 
             printer.EscribirTexto(" ")
 
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5987), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
-            printer.EscribirTexto(text1)
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5988), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
-            printer.EscribirTexto(text1)
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
-            printer.EscribirTexto(text1)
+            firstColumnText = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5987), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+            printer.EscribirTexto(firstColumnText)
+            firstColumnText = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5988), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+            printer.EscribirTexto(firstColumnText)
+            firstColumnText = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+            printer.EscribirTexto(firstColumnText)
 
             printer.EscribirTexto(" ")
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5900), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
-            printer.EscribirTexto(text1)
+            firstColumnText = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5900), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+            printer.EscribirTexto(firstColumnText)
 
         End Sub
 
