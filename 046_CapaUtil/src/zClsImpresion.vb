@@ -555,24 +555,24 @@ Public Class zClsImpresion
             ' parse as a number makes the condition fail.
             If TypeOf valor1 Is Decimal Then
 
-                Dim num1 As Decimal = CDec(valor1)
-                Dim num2 As Decimal = -1
-                If Not Decimal.TryParse(valor2.ToString, num2) Then Return False
-                If Not CondicionNumericaCumplida(tcondi, num1, num2) Then Return False
+                Dim numero1 As Decimal = CDec(valor1)
+                Dim numero2 As Decimal = -1
+                If Not Decimal.TryParse(valor2.ToString, numero2) Then Return False
+                If Not CondicionNumericaCumplida(tcondi, numero1, numero2) Then Return False
             ElseIf TypeOf valor1 Is String Then
 
-                Dim num1 As String = valor1.ToString
-                Dim num2 As String = valor2.ToString
-                If Not CondicionCadenaCumplida(tcondi, num1, num2) Then Return False
+                Dim cadena1 As String = valor1.ToString
+                Dim cadena2 As String = valor2.ToString
+                If Not CondicionCadenaCumplida(tcondi, cadena1, cadena2) Then Return False
             ElseIf TypeOf valor1 Is Integer OrElse
                   TypeOf valor1 Is Int16 OrElse
                   TypeOf valor1 Is Int32 OrElse
                   TypeOf valor1 Is Int64 Then
 
-                Dim num1 As Decimal = CDec(valor1)
-                Dim num2 As Decimal = -1
-                If Not Decimal.TryParse(valor2.ToString, num2) Then Return False
-                If Not CondicionNumericaCumplida(tcondi, num1, num2) Then Return False
+                Dim numero1 As Decimal = CDec(valor1)
+                Dim numero2 As Decimal = -1
+                If Not Decimal.TryParse(valor2.ToString, numero2) Then Return False
+                If Not CondicionNumericaCumplida(tcondi, numero1, numero2) Then Return False
             ElseIf TypeOf valor1 Is DateTime Then
 
                 ' Both dates are formatted with Operador1StrFormato and parsed back in the current
@@ -580,13 +580,13 @@ Public Class zClsImpresion
                 ' ":dd/MM/yyyy", two times on the same day compare as Igual. The format is spliced
                 ' into "{0...}", so it must be empty or start with ':'.
                 Dim cadenaFecha1 As String = String.Format("{0" & c.Operador1StrFormato & "}", valor1)
-                Dim num1 As DateTime = DateTime.Parse(cadenaFecha1)
-                Dim num2 As DateTime
-                If DateTime.TryParse(valor2.ToString, num2) Then
+                Dim fecha1 As DateTime = DateTime.Parse(cadenaFecha1)
+                Dim fecha2 As DateTime
+                If DateTime.TryParse(valor2.ToString, fecha2) Then
 
                     Dim cadenaFecha2 As String = String.Format("{0" & c.Operador1StrFormato & "}", valor2)
-                    num2 = DateTime.Parse(cadenaFecha2)
-                    If Not CondicionFechaCumplida(tcondi, num1, num2, cadenaFecha1, cadenaFecha2) Then Return False
+                    fecha2 = DateTime.Parse(cadenaFecha2)
+                    If Not CondicionFechaCumplida(tcondi, fecha1, fecha2, cadenaFecha1, cadenaFecha2) Then Return False
                 ElseIf Not CondicionCadenaCumplida(tcondi, cadenaFecha1, valor2.ToString) Then
                     Return False
                 End If
