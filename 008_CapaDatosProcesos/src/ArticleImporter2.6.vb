@@ -611,7 +611,7 @@ Partial Public Class ArticleImporter2
             Dim drPuntos_Manuales As DsPuntosManuales.Puntos_ManualesRow
 
             Dim numu As Integer = -1
-            Dim num1 As Integer = -1
+            Dim maxNlinea As Integer = -1
             Dim sl As String
             Dim cod As Decimal
             Dim ta_Puntos_Clientes As zTableAdapter
@@ -823,9 +823,9 @@ Partial Public Class ArticleImporter2
                             sl = String.Format("Select max(Puntos_Historico.Nlinea) from Puntos_Historico where Terminal={0} AND Cod_Cliente ={1}", zClsAplicacion.TerminalPorDefecto, cod)
                             u = ta_Puntero2.EjecutarEscalar(sl)
                             If IsDBNull(u) Then
-                                num1 = 0
+                                maxNlinea = 0
                             Else
-                                num1 = u
+                                maxNlinea = u
                             End If
                             drPuntos_Historico = dTPuntos_Historico.NewPuntos_HistoricoRow
                             drPuntos_Historico.Cod_Cliente = cod
@@ -833,7 +833,7 @@ Partial Public Class ArticleImporter2
                             drPuntos_Historico.Fecha = Date.Today
                             drPuntos_Historico.Terminal = zClsAplicacion.TerminalPorDefecto
                             drPuntos_Historico.Puntos = s
-                            drPuntos_Historico.Nlinea = num1 + 1
+                            drPuntos_Historico.Nlinea = maxNlinea + 1
 
                             Try
                                 ' The three rows are added in this order inside one Try. If a
@@ -890,9 +890,9 @@ Partial Public Class ArticleImporter2
                                 sl = String.Format("Select max(Puntos_Historico.Nlinea) from Puntos_Historico where Terminal={0} AND Cod_Cliente ={1}", zClsAplicacion.TerminalPorDefecto, cod)
                                 u = ta_Puntero2.EjecutarEscalar(sl)
                                 If IsDBNull(u) Then
-                                    num1 = 0
+                                    maxNlinea = 0
                                 Else
-                                    num1 = u
+                                    maxNlinea = u
                                 End If
                                 drPuntos_Historico = dTPuntos_Historico.NewPuntos_HistoricoRow
                                 drPuntos_Historico.Cod_Cliente = cod
@@ -900,7 +900,7 @@ Partial Public Class ArticleImporter2
                                 drPuntos_Historico.Fecha = Date.Today
                                 drPuntos_Historico.Terminal = zClsAplicacion.TerminalPorDefecto
                                 drPuntos_Historico.Puntos = s
-                                drPuntos_Historico.Nlinea = num1 + 1
+                                drPuntos_Historico.Nlinea = maxNlinea + 1
 
                                 Try
                                     dTPuntos_Manuales.AddPuntos_ManualesRow(drPuntos_Manuales)
