@@ -165,7 +165,7 @@ namespace Infragistics.Win.UltraWinEditors
             base.OnTextChanged(e);
             if (syncing || base.DropDownStyle == ComboBoxStyle.DropDownList || base.SelectedIndex >= 0) return;
             int i = items.IndexOfText(base.Text);
-            SetValue(i >= 0 ? items[i].DataValue : (object)base.Text);
+            SetValue(i >= 0 ? items[i].DataValue : base.Text);
         }
 
         protected override void OnKeyPress(KeyPressEventArgs e)

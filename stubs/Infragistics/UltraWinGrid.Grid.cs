@@ -615,7 +615,7 @@ namespace Infragistics.Win.UltraWinGrid
         {
             if (grid == null || !Rect.Contains(point)) return null;
             var cell = grid.CellAt(point);
-            return cell == null ? (Infragistics.Win.UIElement)this : new Infragistics.Win.UIElement { Rect = Rect, Context = cell };
+            return cell == null ? this : new Infragistics.Win.UIElement { Rect = Rect, Context = cell };
         }
         /// <summary>The element at a point carries the row shown there as its context.</summary>
         public override Infragistics.Win.UIElement ElementFromPoint(System.Drawing.Point point, Infragistics.Win.UIElementInputType inputType)
