@@ -92,7 +92,7 @@ Public Class HandysTests
     <Fact>
     Public Sub LaComandaSeEnviaConPrefijoDeLongitudYSeLeeMensajeAMensaje()
         Dim Comanda As New ProtoComanda With {.MesaYSubmesa = "12/1", .Total = "18,00", .MostrarTodasLasSubmesas = False, .PaxPendientesDeAsignar = True}
-        Comanda.Lineas.Add(New ProtoComanda.LineaComanda With {.Id = 1, .Unidades = "2,00", .Descripcion = "Caña", .Nivel = 1, .CodigoPLU = "101", .TipoDesglose = CType(0, ProtoComanda.LineaComanda.enumTipoDesglose), .TipoEnvioCocina = CType(0, ProtoComanda.LineaComanda.enumModificadorCocina), .Submesa = 1, .MostrarSubmesa = False, .ConsumicionAsignada = True})
+        Comanda.Lineas.Add(New ProtoComanda.LineaComanda With {.Id = 1, .Unidades = "2,00", .Descripcion = "Caña", .Nivel = 1, .CodigoPLU = "101", .TipoDesglose = ProtoComanda.LineaComanda.enumTipoDesglose.SinDesglose, .TipoEnvioCocina = ProtoComanda.LineaComanda.enumModificadorCocina.SinCocina, .Submesa = 1, .MostrarSubmesa = False, .ConsumicionAsignada = True})
         Dim Cabecera As New ProtoComandaInfoCabecera With {.NumeroMesaYSubmesa = "12/1", .TotalComanda = "18,00", .EsVentaDirecta = False, .HayCuponesAsignados = False}
         Cabecera.PermisosEnComanda.Add(PermisosComanda.INVITACION)
         Cabecera.PermisosEnComanda.Add(PermisosComanda.COCINA)
