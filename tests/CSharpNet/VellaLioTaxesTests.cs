@@ -151,12 +151,13 @@ namespace Backend.Tests.Net
             Assert.Equal("Seller.Ns_Cert", Assert.Single(tsm.AddSeller(company).Messages).Id);
         }
 
-        // 054: a person whose certificate holds the NIF in the subject's serial number attribute is taken as seller.
+        // 054: a person whose certificate holds the NIF in the subject's serial number attribute (after IDCES-, as 057
+        // reads it) is taken as seller.
         [Fact]
         public void PersonWithNifInCertificateSerialNumberIsAccepted()
         {
             var tsm = NewManager();
-            var added = tsm.AddSeller(Seller(Certificate(attribute: "2.5.4.5"), TaxRegionID.AEAT_PENINSULA_BALEARES));
+            var added = tsm.AddSeller(Seller(Certificate(nif: "IDCES-" + NIF, attribute: "2.5.4.5"), TaxRegionID.AEAT_PENINSULA_BALEARES));
             Assert.True(added.IsOK, Errors(added));
         }
 

@@ -227,7 +227,7 @@ public static class X509Certificate2Extensions
         string[] components = c.Subject.Split(new[] { ',' }, StringSplitOptions.RemoveEmptyEntries);
         foreach (string component in components)
         {
-            string trimmed = component.Trim().Replace("organizationIdentifier=VATES-", "2.5.4.97=").Replace("OID.2.5.4.97=VATES-", "2.5.4.97="); // 2.5.4.97 como lo nombra .NET en Linux y en Windows
+            string trimmed = component.Trim().Replace("organizationIdentifier=VATES-", "2.5.4.97=").Replace("OID.2.5.4.97=VATES-", "2.5.4.97=").Replace("SERIALNUMBER=IDCES-", "SERIALNUMBER="); // 2.5.4.97 como lo nombra .NET en Linux y en Windows
             if (trimmed.StartsWith(prefix))
             {
                 if (!string.IsNullOrEmpty(result))
