@@ -196,8 +196,7 @@ public class ComandaBuilder
     {
         bool _existente = false;
         ComandaRecord comanda = ComandaRecord.Recuperar(tipoComanda, ItemCount, TicketCount);
-        bool flag = comanda != null;
-        if (flag)
+        if (comanda != null)
         {
             _existente = true;
         }
@@ -210,23 +209,19 @@ public class ComandaBuilder
             foreach (object objColumna in comanda.Cabecera.Table.Columns)
             {
                 DataColumn dataColumn = (DataColumn)objColumna;
-                bool flag2 = Information.IsDBNull(RuntimeHelpers.GetObjectValue(comanda.Cabecera[dataColumn]));
-                if (flag2)
+                if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(comanda.Cabecera[dataColumn])))
                 {
-                    bool flag3 = dataColumn.DataType == typeof(string);
-                    if (flag3)
+                    if (dataColumn.DataType == typeof(string))
                     {
                         comanda.Cabecera[dataColumn] = "";
                     }
 
-                    bool flag4 = dataColumn.DataType == typeof(decimal);
-                    if (flag4)
+                    if (dataColumn.DataType == typeof(decimal))
                     {
                         comanda.Cabecera[dataColumn] = 0;
                     }
 
-                    bool flag5 = dataColumn.DataType == typeof(bool);
-                    if (flag5)
+                    if (dataColumn.DataType == typeof(bool))
                     {
                         comanda.Cabecera[dataColumn] = false;
                     }
@@ -279,23 +274,19 @@ public class ComandaBuilder
                         foreach (object objColumna in lINEAS.Table.Columns)
                         {
                             DataColumn dataColumn2 = (DataColumn)objColumna;
-                            bool flag6 = Information.IsDBNull(RuntimeHelpers.GetObjectValue(lINEAS[dataColumn2]));
-                            if (flag6)
+                            if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(lINEAS[dataColumn2])))
                             {
-                                bool flag7 = dataColumn2.DataType == typeof(string);
-                                if (flag7)
+                                if (dataColumn2.DataType == typeof(string))
                                 {
                                     lINEAS[dataColumn2] = "";
                                 }
 
-                                bool flag8 = dataColumn2.DataType == typeof(decimal);
-                                if (flag8)
+                                if (dataColumn2.DataType == typeof(decimal))
                                 {
                                     lINEAS[dataColumn2] = 0;
                                 }
 
-                                bool flag9 = dataColumn2.DataType == typeof(bool);
-                                if (flag9)
+                                if (dataColumn2.DataType == typeof(bool))
                                 {
                                     lINEAS[dataColumn2] = false;
                                 }
@@ -308,8 +299,7 @@ public class ComandaBuilder
                         lINEAS.Terminal = comanda.Cabecera.Terminal;
                         lINEAS.Linea = comanda.Lineas_MaximoValorEntero(1, "") + 1;
                         lINEAS.Es_Proporcion = Conversions.ToBoolean(dataRow2["EsProporcion"]);
-                        bool es_Proporcion = lINEAS.Es_Proporcion;
-                        if (es_Proporcion)
+                        if (lINEAS.Es_Proporcion)
                         {
                             lINEAS.Numero_Proporcion = Conversions.ToDecimal(dataRow2["NumProporcion"]);
                         }
@@ -330,8 +320,7 @@ public class ComandaBuilder
                         if (despot != null)
                         {
                             lINEAS.Departamento = despot.Cod_Depto_Venta;
-                            bool es_Proporcion2 = lINEAS.Es_Proporcion;
-                            if (es_Proporcion2)
+                            if (lINEAS.Es_Proporcion)
                             {
                                 string text2;
                                 if (num4 == 1)
@@ -352,8 +341,7 @@ public class ComandaBuilder
                                 {
                                     string text3 = num4.ToString();
                                     text2 = Conversions.ToString(RuntimeHelpers.GetObjectValue(despot["Descripcion_Proporcion_" + text3]));
-                                    bool flag11 = text2.Length == 0;
-                                    if (flag11)
+                                    if (text2.Length == 0)
                                     {
                                         text2 = despot.Descripcion;
                                     }
@@ -375,8 +363,7 @@ public class ComandaBuilder
                                 lINEAS.Descripcion_Display = ((despot.Descripcion_Display.Length == 0) ? despot.Descripcion : despot.Descripcion_Display);
                             }
 
-                            bool b_Iva_Incluido = ledger.IvaIncluido;
-                            if (b_Iva_Incluido)
+                            if (ledger.IvaIncluido)
                             {
                                 lINEAS.Codigo_IVA = despot.Cod_Iva_Venta;
                                 lINEAS.IVA = despot.Iva;
@@ -396,8 +383,7 @@ public class ComandaBuilder
                         }
                         else
                         {
-                            bool es_Proporcion3 = lINEAS.Es_Proporcion;
-                            if (es_Proporcion3)
+                            if (lINEAS.Es_Proporcion)
                             {
                                 string text5;
                                 if (num4 == 1)
@@ -418,8 +404,7 @@ public class ComandaBuilder
                                 {
                                     string text6 = num4.ToString();
                                     text5 = Conversions.ToString(RuntimeHelpers.GetObjectValue(ths["Descripcion_Proporcion_" + text6]));
-                                    bool flag13 = text5.Length == 0;
-                                    if (flag13)
+                                    if (text5.Length == 0)
                                     {
                                         text5 = ths.Descripcion;
                                     }
@@ -442,8 +427,7 @@ public class ComandaBuilder
                             }
 
                             lINEAS.Departamento = ths.Cod_Depto_Venta;
-                            bool b_Iva_Incluido2 = ledger.IvaIncluido;
-                            if (b_Iva_Incluido2)
+                            if (ledger.IvaIncluido)
                             {
                                 lINEAS.Codigo_IVA = ths.Codigo_IVA_Venta;
                                 lINEAS.IVA = ths.Iva;
@@ -463,8 +447,7 @@ public class ComandaBuilder
                         }
 
                         lINEAS.Empleado = id_Empleado;
-                        bool b_Iva_Incluido3 = ledger.IvaIncluido;
-                        if (!b_Iva_Incluido3)
+                        if (!ledger.IvaIncluido)
                         {
                             lINEAS.Codigo_IVA = ledger.Total;
                             lINEAS.IVA = ledger.TaxAmount;
@@ -479,38 +462,32 @@ public class ComandaBuilder
                         lINEAS.Uds_Impre_Cocina = 0m;
                         lINEAS.GUID_Item = zGUID.VALOR_NULO;
                         lINEAS.GUID_Descuento = zGUID.VALOR_NULO;
-                        bool flag14 = StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Cocina), "", false) == 0;
-                        if (flag14)
+                        if (StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Cocina), "", false) == 0)
                         {
                             lINEAS.Descripcion_Cocina = lINEAS.Descripcion;
                         }
 
-                        bool flag15 = StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Ticket), "", false) == 0;
-                        if (flag15)
+                        if (StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Ticket), "", false) == 0)
                         {
                             lINEAS.Descripcion_Ticket = lINEAS.Descripcion;
                         }
 
-                        bool flag16 = StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Display), "", false) == 0;
-                        if (flag16)
+                        if (StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Display), "", false) == 0)
                         {
                             lINEAS.Descripcion_Display = lINEAS.Descripcion;
                         }
 
                         lINEAS.EmpleadoQueEfectuaLaInvitacion = 0m;
-                        DsComandas.Comandas_LineasRow value = lINEAS;
-                        comanda.Lin[1].Rows.Add(value);
+                        comanda.Lin[1].Rows.Add(lINEAS);
                         /*
                         * Cuando son comandas MENUS regenerar desglose en menus.
                         */
                         ModTiposTpv.TiposDesgloseComandas lDesglose = 0;
-                        bool flag17 = ls_Plus_Concat_szCod_MenusAsociado_DesglosadoTabletv2.ContainsKey(dataRow2);
-                        if (flag17)
+                        if (ls_Plus_Concat_szCod_MenusAsociado_DesglosadoTabletv2.ContainsKey(dataRow2))
                         {
                             decimal cod_Menu_Asociado = Conversions.ToDecimal(dataRow2["CodMenuAsociado"]);
                             MenuRecord menu = new MenuRecord(true, false);
-                            bool flag18 = menu.Leer(new object[] { cod_Menu_Asociado });
-                            if (flag18)
+                            if (menu.Leer(new object[] { cod_Menu_Asociado }))
                             {
                                 modoCocinaSeleccionados = decimal.Compare(menu.Registro.ModoEnvioCocina, 2m) == 0;
                             }
@@ -519,8 +496,7 @@ public class ComandaBuilder
                             {
                                 DsPerfilesTpv.Tpv_ArticulosPerfilRow despot2 = ledger.Parametros.BuscarArticuloPerfil(comandasMenusDataTemplate.PLU, id_PerfilDeArticulos);
                                 DsParametrosTpv.Tpv_ArticulosRow ths2 = ledger.Parametros.BuscarArticulo(comandasMenusDataTemplate.PLU);
-                                bool flag19 = despot2 == null && ths2 == null;
-                                if (!flag19)
+                                if (!(despot2 == null && ths2 == null))
                                 {
                                     string text7 = modoCocinaSeleccionados ? ((despot2 != null) ? despot2.Impresoras_Aux : ths2.Impresora_Aux) : lINEAS.Imp_Aux;
                                     decimal valor = ledger.Parametros.dec_GetAndConfigureObviableEnCocinaID(codigoTerminal, comandasMenusDataTemplate.PLU, id_PerfilDeArticulos);
@@ -536,19 +512,16 @@ public class ComandaBuilder
                                 }
                             }
 
-                            bool flag21 = modoCocinaSeleccionados;
-                            if (flag21)
+                            if (modoCocinaSeleccionados)
                             {
                                 string text8 = "";
                                 DataRow[] array5 = comanda.Lin[3].Select("Imp_Aux <> '' AND Linea_Comanda = " + Conversions.ToString(lINEAS.Linea));
                                 for (int k = 0; k < array5.Length; k++)
                                 {
                                     DsComandas.Comandas_MenusRow comandas_MenusRow = (DsComandas.Comandas_MenusRow)array5[k];
-                                    char[] array6 = comandas_MenusRow.Imp_Aux.ToCharArray();
-                                    foreach (char c in array6)
+                                    foreach (char c in comandas_MenusRow.Imp_Aux.ToCharArray())
                                     {
-                                        bool flag22 = !text8.Contains(Conversions.ToString(c));
-                                        if (flag22)
+                                        if (!text8.Contains(Conversions.ToString(c)))
                                         {
                                             text8 += Conversions.ToString(c);
                                         }
@@ -571,23 +544,19 @@ public class ComandaBuilder
                             foreach (object objColumna in comentarios.Table.Columns)
                             {
                                 DataColumn dataColumn3 = (DataColumn)objColumna;
-                                bool flag23 = Information.IsDBNull(RuntimeHelpers.GetObjectValue(comentarios[dataColumn3]));
-                                if (flag23)
+                                if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(comentarios[dataColumn3])))
                                 {
-                                    bool flag24 = dataColumn3.DataType == typeof(string);
-                                    if (flag24)
+                                    if (dataColumn3.DataType == typeof(string))
                                     {
                                         comentarios[dataColumn3] = "";
                                     }
 
-                                    bool flag25 = dataColumn3.DataType == typeof(decimal);
-                                    if (flag25)
+                                    if (dataColumn3.DataType == typeof(decimal))
                                     {
                                         comentarios[dataColumn3] = 0;
                                     }
 
-                                    bool flag26 = dataColumn3.DataType == typeof(bool);
-                                    if (flag26)
+                                    if (dataColumn3.DataType == typeof(bool))
                                     {
                                         comentarios[dataColumn3] = false;
                                     }
@@ -603,8 +572,7 @@ public class ComandaBuilder
                             comentarios.Linea_Desglose = 0m;
                             comentarios.Linea = comanda.Lineas_MaximoValorEntero(2, "Linea") + 1;
                             comentarios.Codigo = Conversions.ToDecimal(dataRow3["Codigo"]);
-                            bool flag27 = comentarios.Codigo > 0m;
-                            if (flag27)
+                            if (comentarios.Codigo > 0m)
                             {
                                 comentarios.Descripcion = CommentLookup.Obtener(comentarios.Codigo);
                             }
@@ -616,10 +584,8 @@ public class ComandaBuilder
                             comentarios.Unidades = lINEAS.Unidades;
                             comentarios.GUID_Item = zGUID.VALOR_NULO;
                             /* Añadimos comentario */
-                            DsComandas.Comandas_ComentariosRow item = comentarios;
-                            comanda.Lin[2].Rows.Add(item);
-                            bool flag28 = lDesglose != ModTiposTpv.TiposDesgloseComandas.Menu;
-                            if (flag28)
+                            comanda.Lin[2].Rows.Add(comentarios);
+                            if (lDesglose != ModTiposTpv.TiposDesgloseComandas.Menu)
                             {
                                 lDesglose = ModTiposTpv.TiposDesgloseComandas.Modificadores;
                             }
@@ -633,8 +599,7 @@ public class ComandaBuilder
                             d = Conversions.ToDecimal(dataRow4["PLU"]);
                             DsPerfilesTpv.Tpv_ArticulosPerfilRow despot3 = ledger.Parametros.BuscarArticuloPerfil(d, id_PerfilDeArticulos);
                             DsParametrosTpv.Tpv_ArticulosRow ths3 = ledger.Parametros.BuscarArticulo(d);
-                            bool flag29 = despot3 == null && ths3 == null;
-                            if (!flag29)
+                            if (!(despot3 == null && ths3 == null))
                             {
                                 /*
                                  * Cada linea de suplemento
@@ -643,23 +608,19 @@ public class ComandaBuilder
                                 foreach (object objColumna in suplementos.Table.Columns)
                                 {
                                     DataColumn dataColumn4 = (DataColumn)objColumna;
-                                    bool flag30 = Information.IsDBNull(RuntimeHelpers.GetObjectValue(suplementos[dataColumn4]));
-                                    if (flag30)
+                                    if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(suplementos[dataColumn4])))
                                     {
-                                        bool flag31 = dataColumn4.DataType == typeof(string);
-                                        if (flag31)
+                                        if (dataColumn4.DataType == typeof(string))
                                         {
                                             suplementos[dataColumn4] = "";
                                         }
 
-                                        bool flag32 = dataColumn4.DataType == typeof(decimal);
-                                        if (flag32)
+                                        if (dataColumn4.DataType == typeof(decimal))
                                         {
                                             suplementos[dataColumn4] = 0;
                                         }
 
-                                        bool flag33 = dataColumn4.DataType == typeof(bool);
-                                        if (flag33)
+                                        if (dataColumn4.DataType == typeof(bool))
                                         {
                                             suplementos[dataColumn4] = false;
                                         }
@@ -679,8 +640,7 @@ public class ComandaBuilder
                                 suplementos.Unidades = lINEAS.Unidades;
                                 suplementos.Precio = Conversions.ToDecimal(dataRow4["Precio"]);
                                 suplementos.Total_Linea = suplementos.Unidades * suplementos.Precio;
-                                bool flag34 = despot3 != null;
-                                if (flag34)
+                                if (despot3 != null)
                                 {
                                     suplementos.Departamento = despot3.Cod_Depto_Venta;
                                     suplementos.Departamento_Principal = despot3.Cod_Depto_Venta;
@@ -688,8 +648,7 @@ public class ComandaBuilder
                                     suplementos.Descripcion_Display = despot3.Descripcion_Display;
                                     suplementos.Descripcion_Cocina = despot3.Descripcion_Cocina;
                                     suplementos.Descripcion_Display = despot3.Descripcion_Display;
-                                    bool b_Iva_Incluido4 = ledger.IvaIncluido;
-                                    if (b_Iva_Incluido4)
+                                    if (ledger.IvaIncluido)
                                     {
                                         suplementos.Codigo_IVA = despot3.Cod_Iva_Venta;
                                         suplementos.IVA = despot3.Iva;
@@ -708,8 +667,7 @@ public class ComandaBuilder
                                     suplementos.Descripcion_Display = ths3.Descripcion_Display;
                                     suplementos.Descripcion_Cocina = ths3.Descripcion_Cocina;
                                     suplementos.Descripcion_Display = ths3.Descripcion_Display;
-                                    bool b_Iva_Incluido5 = ledger.IvaIncluido;
-                                    if (b_Iva_Incluido5)
+                                    if (ledger.IvaIncluido)
                                     {
                                         suplementos.Codigo_IVA = ths3.Codigo_IVA_Venta;
                                         suplementos.IVA = ths3.Iva;
@@ -721,8 +679,7 @@ public class ComandaBuilder
                                     suplementos.Nivel_Impresion = ths3.Nivel_Impresion;
                                 }
 
-                                bool flag35 = !ledger.IvaIncluido;
-                                if (flag35)
+                                if (!ledger.IvaIncluido)
                                 {
                                     suplementos.Codigo_IVA = ledger.Total;
                                     suplementos.IVA = ledger.TaxAmount;
@@ -736,30 +693,25 @@ public class ComandaBuilder
                                 suplementos.Uds_Impre_Cocina = 0m;
                                 suplementos.GUID_Item = zGUID.VALOR_NULO;
                                 suplementos.Es_Proporcion = false;
-                                bool flag36 = StringType.StrCmp(Strings.Trim(suplementos.Descripcion_Cocina), "", false) == 0;
-                                if (flag36)
+                                if (StringType.StrCmp(Strings.Trim(suplementos.Descripcion_Cocina), "", false) == 0)
                                 {
                                     suplementos.Descripcion_Cocina = suplementos.Descripcion;
                                 }
 
-                                bool flag37 = StringType.StrCmp(Strings.Trim(suplementos.Descripcion_Ticket), "", false) == 0;
-                                if (flag37)
+                                if (StringType.StrCmp(Strings.Trim(suplementos.Descripcion_Ticket), "", false) == 0)
                                 {
                                     suplementos.Descripcion_Ticket = suplementos.Descripcion;
                                 }
 
-                                bool flag38 = StringType.StrCmp(Strings.Trim(suplementos.Descripcion_Display), "", false) == 0;
-                                if (flag38)
+                                if (StringType.StrCmp(Strings.Trim(suplementos.Descripcion_Display), "", false) == 0)
                                 {
                                     suplementos.Descripcion_Display = suplementos.Descripcion;
                                 }
 
                                 suplementos.Suplemento_De_Menu = (lDesglose == ModTiposTpv.TiposDesgloseComandas.Menu);
                                 comanda.PrepararSuplemento(suplementos);
-                                DsComandas.Comandas_SuplementosRow item2 = suplementos;
-                                comanda.Lin[4].Rows.Add(item2);
-                                bool flag39 = lDesglose != ModTiposTpv.TiposDesgloseComandas.Menu;
-                                if (flag39)
+                                comanda.Lin[4].Rows.Add(suplementos);
+                                if (lDesglose != ModTiposTpv.TiposDesgloseComandas.Menu)
                                 {
                                     lDesglose = ModTiposTpv.TiposDesgloseComandas.Suplementos;
                                 }
@@ -780,8 +732,7 @@ public class ComandaBuilder
                 }
 
                 comanda.RecalcularTotales();
-                bool flag40 = tipoComanda == ModTiposTpv.TiposComanda.Ticket;
-                if (flag40)
+                if (tipoComanda == ModTiposTpv.TiposComanda.Ticket)
                 {
                     ledger.Datos.ProcesarTicket(comanda, ModTiposTpv.TiposComanda.Ticket, ItemCount, false);
                 }
