@@ -44,148 +44,148 @@ public class ComandaBuilder
         else
         {
             DataSet dataSet = new DataSet();
-            DataTable dataTable = new DataTable("Comandas_Cabecera");
-            dataTable.Columns.Add(new DataColumn("Total_Comanda", typeof(decimal)));
-            dataTable.Columns.Add(new DataColumn("Total_Bultos", typeof(decimal)));
-            DataTable dataTable2 = new DataTable("Comandas_Lineas");
-            dataTable2.Columns.Add(new DataColumn("Linea", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("PLU", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("Precio", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("Dto1_Pct", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("Suplemento", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("Total_Linea", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("Unidades", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("Submesa", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("CodMenuAsociado", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("NumProporcion", typeof(decimal)));
-            dataTable2.Columns.Add(new DataColumn("EsProporcion", typeof(bool)));
-            DataTable dataTable3 = new DataTable("Comandas_Comentarios");
-            dataTable3.Columns.Add(new DataColumn("Linea_Comandas", typeof(decimal)));
-            dataTable3.Columns.Add(new DataColumn("Linea", typeof(decimal)));
-            dataTable3.Columns.Add(new DataColumn("Codigo", typeof(decimal)));
-            dataTable3.Columns.Add(new DataColumn("Descripcion", typeof(string)));
-            DataTable dataTable4 = new DataTable("Comandas_Suplementos");
-            dataTable4.Columns.Add(new DataColumn("Linea_Comandas", typeof(decimal)));
-            dataTable4.Columns.Add(new DataColumn("Linea_Desglose", typeof(decimal)));
-            dataTable4.Columns.Add(new DataColumn("Linea", typeof(decimal)));
-            dataTable4.Columns.Add(new DataColumn("PLU", typeof(decimal)));
-            dataTable4.Columns.Add(new DataColumn("Descripcion", typeof(string)));
-            dataTable4.Columns.Add(new DataColumn("Precio", typeof(decimal)));
-            dataTable4.Columns.Add(new DataColumn("Unidades", typeof(decimal)));
-            DataRow dataRow = dataTable.NewRow();
-            dataRow["Total_Comanda"] = x.TotalComanda;
-            dataRow["Total_Bultos"] = x.ContadorDeArticulosEnComanda;
-            dataTable.Rows.Add(dataRow);
-            List<LineaComandaDataTemplate> list = new List<LineaComandaDataTemplate>();
+            DataTable tablaCabecera = new DataTable("Comandas_Cabecera");
+            tablaCabecera.Columns.Add(new DataColumn("Total_Comanda", typeof(decimal)));
+            tablaCabecera.Columns.Add(new DataColumn("Total_Bultos", typeof(decimal)));
+            DataTable tablaLineas = new DataTable("Comandas_Lineas");
+            tablaLineas.Columns.Add(new DataColumn("Linea", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("PLU", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("Precio", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("Dto1_Pct", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("Suplemento", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("Total_Linea", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("Unidades", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("Submesa", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("CodMenuAsociado", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("NumProporcion", typeof(decimal)));
+            tablaLineas.Columns.Add(new DataColumn("EsProporcion", typeof(bool)));
+            DataTable tablaComentarios = new DataTable("Comandas_Comentarios");
+            tablaComentarios.Columns.Add(new DataColumn("Linea_Comandas", typeof(decimal)));
+            tablaComentarios.Columns.Add(new DataColumn("Linea", typeof(decimal)));
+            tablaComentarios.Columns.Add(new DataColumn("Codigo", typeof(decimal)));
+            tablaComentarios.Columns.Add(new DataColumn("Descripcion", typeof(string)));
+            DataTable tablaSuplementos = new DataTable("Comandas_Suplementos");
+            tablaSuplementos.Columns.Add(new DataColumn("Linea_Comandas", typeof(decimal)));
+            tablaSuplementos.Columns.Add(new DataColumn("Linea_Desglose", typeof(decimal)));
+            tablaSuplementos.Columns.Add(new DataColumn("Linea", typeof(decimal)));
+            tablaSuplementos.Columns.Add(new DataColumn("PLU", typeof(decimal)));
+            tablaSuplementos.Columns.Add(new DataColumn("Descripcion", typeof(string)));
+            tablaSuplementos.Columns.Add(new DataColumn("Precio", typeof(decimal)));
+            tablaSuplementos.Columns.Add(new DataColumn("Unidades", typeof(decimal)));
+            DataRow filaCabecera = tablaCabecera.NewRow();
+            filaCabecera["Total_Comanda"] = x.TotalComanda;
+            filaCabecera["Total_Bultos"] = x.ContadorDeArticulosEnComanda;
+            tablaCabecera.Rows.Add(filaCabecera);
+            List<LineaComandaDataTemplate> lineas = new List<LineaComandaDataTemplate>();
             checked
             {
                 foreach (CapaDatosProcesos.WebSocketServer_API.WS_ControlButtonPanelItem panelItem in x.Items)
                 {
                     LineaComandaDataTemplate item = (LineaComandaDataTemplate)panelItem;
-                    list.Add(item);
+                    lineas.Add(item);
                 }
 
-                Dictionary<DataRow, List<AmountTotals>> dictionary = new Dictionary<DataRow, List<AmountTotals>>();
-                foreach (LineaComandaDataTemplate lineaComandaDataTemplate in list)
+                Dictionary<DataRow, List<AmountTotals>> desglosesPorLinea = new Dictionary<DataRow, List<AmountTotals>>();
+                foreach (LineaComandaDataTemplate lineaComandaDataTemplate in lineas)
                 {
                     if (lineaComandaDataTemplate.PrecioDeArticulo < 0M || lineaComandaDataTemplate.TotalLinia < 0M)
                     {
                         continue;
                     }
 
-                    DataRow dataRow2 = dataTable2.NewRow();
-                    dataRow2["Linea"] = lineaComandaDataTemplate.IdLinia;
-                    dataRow2["PLU"] = lineaComandaDataTemplate.CodigoArticulo;
-                    dataRow2["Precio"] = lineaComandaDataTemplate.PrecioDeArticulo;
-                    dataRow2["Dto1_Pct"] = lineaComandaDataTemplate.PorcentajeDescuentoDeLinea;
-                    dataRow2["Suplemento"] = lineaComandaDataTemplate.TotalSuplementos;
-                    dataRow2["Total_Linea"] = lineaComandaDataTemplate.TotalLinia;
-                    dataRow2["Unidades"] = lineaComandaDataTemplate.UnidadesLinia;
-                    dataRow2["Submesa"] = 1;
-                    dataRow2["CodMenuAsociado"] = lineaComandaDataTemplate.CodigoMenuAsociado;
-                    dataRow2["NumProporcion"] = lineaComandaDataTemplate.NumProporcion;
-                    dataRow2["EsProporcion"] = lineaComandaDataTemplate.EsProporcion;
-                    dataTable2.Rows.Add(dataRow2);
-                    int num = 1;
+                    DataRow filaLinea = tablaLineas.NewRow();
+                    filaLinea["Linea"] = lineaComandaDataTemplate.IdLinia;
+                    filaLinea["PLU"] = lineaComandaDataTemplate.CodigoArticulo;
+                    filaLinea["Precio"] = lineaComandaDataTemplate.PrecioDeArticulo;
+                    filaLinea["Dto1_Pct"] = lineaComandaDataTemplate.PorcentajeDescuentoDeLinea;
+                    filaLinea["Suplemento"] = lineaComandaDataTemplate.TotalSuplementos;
+                    filaLinea["Total_Linea"] = lineaComandaDataTemplate.TotalLinia;
+                    filaLinea["Unidades"] = lineaComandaDataTemplate.UnidadesLinia;
+                    filaLinea["Submesa"] = 1;
+                    filaLinea["CodMenuAsociado"] = lineaComandaDataTemplate.CodigoMenuAsociado;
+                    filaLinea["NumProporcion"] = lineaComandaDataTemplate.NumProporcion;
+                    filaLinea["EsProporcion"] = lineaComandaDataTemplate.EsProporcion;
+                    tablaLineas.Rows.Add(filaLinea);
+                    int lineaComentario = 1;
                     if (lineaComandaDataTemplate.CodigoMenuAsociado == 0M && lineaComandaDataTemplate.ComentarioLibre.Length > 0)
                     {
-                        DataRow dataRow3 = dataTable3.NewRow();
-                        dataRow3["Linea_Comandas"] = RuntimeHelpers.GetObjectValue(dataRow2["Linea"]);
-                        dataRow3["Linea"] = num;
-                        dataRow3["Codigo"] = 0;
-                        dataRow3["Descripcion"] = lineaComandaDataTemplate.ComentarioLibre;
-                        dataTable3.Rows.Add(dataRow3);
-                        num++;
+                        DataRow filaComentarioLibre = tablaComentarios.NewRow();
+                        filaComentarioLibre["Linea_Comandas"] = RuntimeHelpers.GetObjectValue(filaLinea["Linea"]);
+                        filaComentarioLibre["Linea"] = lineaComentario;
+                        filaComentarioLibre["Codigo"] = 0;
+                        filaComentarioLibre["Descripcion"] = lineaComandaDataTemplate.ComentarioLibre;
+                        tablaComentarios.Rows.Add(filaComentarioLibre);
+                        lineaComentario++;
                     }
 
                     if (lineaComandaDataTemplate.DiccionarioDeComentariosSeleccionadosPorGrupoDeComentarios != null)
                     {
-                        foreach (List<ComentarioDataTemplate> list2 in lineaComandaDataTemplate.DiccionarioDeComentariosSeleccionadosPorGrupoDeComentarios.Values)
+                        foreach (List<ComentarioDataTemplate> comentariosDelGrupo in lineaComandaDataTemplate.DiccionarioDeComentariosSeleccionadosPorGrupoDeComentarios.Values)
                         {
-                            foreach (ComentarioDataTemplate comentarioDataTemplate in list2)
+                            foreach (ComentarioDataTemplate comentarioDataTemplate in comentariosDelGrupo)
                             {
-                                DataRow dataRow4 = dataTable3.NewRow();
-                                dataRow4["Linea_Comandas"] = RuntimeHelpers.GetObjectValue(dataRow2["Linea"]);
-                                dataRow4["Linea"] = num;
-                                dataRow4["Codigo"] = comentarioDataTemplate.InternalId;
-                                dataRow4["Descripcion"] = comentarioDataTemplate.Descripcion;
-                                dataTable3.Rows.Add(dataRow4);
-                                num++;
+                                DataRow filaComentario = tablaComentarios.NewRow();
+                                filaComentario["Linea_Comandas"] = RuntimeHelpers.GetObjectValue(filaLinea["Linea"]);
+                                filaComentario["Linea"] = lineaComentario;
+                                filaComentario["Codigo"] = comentarioDataTemplate.InternalId;
+                                filaComentario["Descripcion"] = comentarioDataTemplate.Descripcion;
+                                tablaComentarios.Rows.Add(filaComentario);
+                                lineaComentario++;
                             }
                         }
                     }
 
-                    int num2 = 1;
+                    int lineaSuplemento = 1;
                     if (lineaComandaDataTemplate.CodigoMenuAsociado > 0M && lineaComandaDataTemplate.DesgloseDeMenu != null && lineaComandaDataTemplate.DesgloseDeMenu.Count > 0)
                     {
-                        List<AmountTotals> list3 = new List<AmountTotals>();
-                        int num3 = 1;
+                        List<AmountTotals> desgloseDeMenu = new List<AmountTotals>();
+                        int lineaDesglose = 1;
                         foreach (PlatoDeMenuEdicionDataTemplate platoDeMenu in lineaComandaDataTemplate.DesgloseDeMenu)
                         {
-                            AmountTotals desglose = new AmountTotals(num3, platoDeMenu.CodArticulo, platoDeMenu.GrupoId, platoDeMenu.Descripcion, lineaComandaDataTemplate.UnidadesLinia, platoDeMenu.PrecioSuplementoVisual, platoDeMenu.NivelImpresion);
-                            list3.Add(desglose);
-                            num3++;
+                            AmountTotals desglose = new AmountTotals(lineaDesglose, platoDeMenu.CodArticulo, platoDeMenu.GrupoId, platoDeMenu.Descripcion, lineaComandaDataTemplate.UnidadesLinia, platoDeMenu.PrecioSuplementoVisual, platoDeMenu.NivelImpresion);
+                            desgloseDeMenu.Add(desglose);
+                            lineaDesglose++;
                             if (platoDeMenu.PrecioSuplementoVisual != 0M)
                             {
-                                DataRow dataRow5 = dataTable4.NewRow();
-                                dataRow5["Linea_Comandas"] = RuntimeHelpers.GetObjectValue(dataRow2["Linea"]);
-                                dataRow5["Linea_Desglose"] = desglose.LineaDesglose;
-                                dataRow5["Linea"] = num2;
-                                dataRow5["PLU"] = desglose.PLU;
-                                dataRow5["Descripcion"] = desglose.Descripcion;
-                                dataRow5["Precio"] = platoDeMenu.PrecioSuplementoVisual;
-                                dataRow5["Unidades"] = desglose.Discount;
-                                dataTable4.Rows.Add(dataRow5);
-                                num2++;
+                                DataRow filaSuplementoDeMenu = tablaSuplementos.NewRow();
+                                filaSuplementoDeMenu["Linea_Comandas"] = RuntimeHelpers.GetObjectValue(filaLinea["Linea"]);
+                                filaSuplementoDeMenu["Linea_Desglose"] = desglose.LineaDesglose;
+                                filaSuplementoDeMenu["Linea"] = lineaSuplemento;
+                                filaSuplementoDeMenu["PLU"] = desglose.PLU;
+                                filaSuplementoDeMenu["Descripcion"] = desglose.Descripcion;
+                                filaSuplementoDeMenu["Precio"] = platoDeMenu.PrecioSuplementoVisual;
+                                filaSuplementoDeMenu["Unidades"] = desglose.Discount;
+                                tablaSuplementos.Rows.Add(filaSuplementoDeMenu);
+                                lineaSuplemento++;
                             }
                         }
 
-                        dictionary.Add(dataRow2, list3);
+                        desglosesPorLinea.Add(filaLinea, desgloseDeMenu);
                     }
 
                     if (lineaComandaDataTemplate.ListaDeSuplementos != null)
                     {
                         foreach (SuplementoDataTemplate suplementoDataTemplate in lineaComandaDataTemplate.ListaDeSuplementos)
                         {
-                            DataRow dataRow6 = dataTable4.NewRow();
-                            dataRow6["Linea_Comandas"] = RuntimeHelpers.GetObjectValue(dataRow2["Linea"]);
-                            dataRow6["Linea_Desglose"] = 0;
-                            dataRow6["Linea"] = num2;
-                            dataRow6["PLU"] = suplementoDataTemplate.InternalId;
-                            dataRow6["Descripcion"] = suplementoDataTemplate.Descripcion;
-                            dataRow6["Precio"] = suplementoDataTemplate.Precio;
-                            dataRow6["Unidades"] = 1;
-                            dataTable4.Rows.Add(dataRow6);
-                            num2++;
+                            DataRow filaSuplemento = tablaSuplementos.NewRow();
+                            filaSuplemento["Linea_Comandas"] = RuntimeHelpers.GetObjectValue(filaLinea["Linea"]);
+                            filaSuplemento["Linea_Desglose"] = 0;
+                            filaSuplemento["Linea"] = lineaSuplemento;
+                            filaSuplemento["PLU"] = suplementoDataTemplate.InternalId;
+                            filaSuplemento["Descripcion"] = suplementoDataTemplate.Descripcion;
+                            filaSuplemento["Precio"] = suplementoDataTemplate.Precio;
+                            filaSuplemento["Unidades"] = 1;
+                            tablaSuplementos.Rows.Add(filaSuplemento);
+                            lineaSuplemento++;
                         }
                     }
                 }
 
-                dataSet.Tables.Add(dataTable);
-                dataSet.Tables.Add(dataTable2);
-                dataSet.Tables.Add(dataTable3);
-                dataSet.Tables.Add(dataTable4);
-                return CrearComanda(dataSet, Conversions.ToDecimal(x.Empleado), x.PerfilDeArticulos, dictionary);
+                dataSet.Tables.Add(tablaCabecera);
+                dataSet.Tables.Add(tablaLineas);
+                dataSet.Tables.Add(tablaComentarios);
+                dataSet.Tables.Add(tablaSuplementos);
+                return CrearComanda(dataSet, Conversions.ToDecimal(x.Empleado), x.PerfilDeArticulos, desglosesPorLinea);
             }
         }
 
@@ -234,11 +234,11 @@ public class ComandaBuilder
             comanda.Cabecera.Empleado_Ultimo = id_Empleado;
             comanda.Cabecera.Mesa = TicketCount;
             comanda.Cabecera.IVA_Incluido = true;
-            DataRow[] array = dSAuxiliar.Tables["Comandas_Cabecera"].Select();
-            for (int i = 0; i < array.Length; i++)
+            DataRow[] filasCabecera = dSAuxiliar.Tables["Comandas_Cabecera"].Select();
+            for (int i = 0; i < filasCabecera.Length; i++)
             {
-                DataRow dataRow = array[i];
-                comanda.Cabecera.Total_Bultos = Conversions.ToDecimal(dataRow["Total_Bultos"]);
+                DataRow filaCabecera = filasCabecera[i];
+                comanda.Cabecera.Total_Bultos = Conversions.ToDecimal(filaCabecera["Total_Bultos"]);
                 break;
             }
 
@@ -259,306 +259,306 @@ public class ComandaBuilder
         lock (ledger.Datos)
         {
             ledger.Datos.AgregarComanda(comanda);
-            DataRow[] array2 = dSAuxiliar.Tables["Comandas_Lineas"].Select();
+            DataRow[] filasLineas = dSAuxiliar.Tables["Comandas_Lineas"].Select();
             checked
             {
-                for (int j = 0; j < array2.Length; j++)
+                for (int j = 0; j < filasLineas.Length; j++)
                 {
-                    DataRow dataRow2 = array2[j];
-                    decimal d = Conversions.ToDecimal(dataRow2["PLU"]);
-                    DsPerfilesTpv.Tpv_ArticulosPerfilRow despot = ledger.Parametros.BuscarArticuloPerfil(d, id_PerfilDeArticulos);
-                    DsParametrosTpv.Tpv_ArticulosRow ths = ledger.Parametros.BuscarArticulo(d);
-                    if (despot != null || ths != null)
+                    DataRow filaLinea = filasLineas[j];
+                    decimal plu = Conversions.ToDecimal(filaLinea["PLU"]);
+                    DsPerfilesTpv.Tpv_ArticulosPerfilRow articuloPerfil = ledger.Parametros.BuscarArticuloPerfil(plu, id_PerfilDeArticulos);
+                    DsParametrosTpv.Tpv_ArticulosRow articulo = ledger.Parametros.BuscarArticulo(plu);
+                    if (articuloPerfil != null || articulo != null)
                     {
-                        DsComandas.Comandas_LineasRow lINEAS = (DsComandas.Comandas_LineasRow)comanda.Lin[1].NewRow();
-                        foreach (object objColumna in lINEAS.Table.Columns)
+                        DsComandas.Comandas_LineasRow linea = (DsComandas.Comandas_LineasRow)comanda.Lin[1].NewRow();
+                        foreach (object objColumna in linea.Table.Columns)
                         {
-                            DataColumn dataColumn2 = (DataColumn)objColumna;
-                            if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(lINEAS[dataColumn2])))
+                            DataColumn dataColumn = (DataColumn)objColumna;
+                            if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(linea[dataColumn])))
                             {
-                                if (dataColumn2.DataType == typeof(string))
+                                if (dataColumn.DataType == typeof(string))
                                 {
-                                    lINEAS[dataColumn2] = "";
+                                    linea[dataColumn] = "";
                                 }
 
-                                if (dataColumn2.DataType == typeof(decimal))
+                                if (dataColumn.DataType == typeof(decimal))
                                 {
-                                    lINEAS[dataColumn2] = 0;
+                                    linea[dataColumn] = 0;
                                 }
 
-                                if (dataColumn2.DataType == typeof(bool))
+                                if (dataColumn.DataType == typeof(bool))
                                 {
-                                    lINEAS[dataColumn2] = false;
+                                    linea[dataColumn] = false;
                                 }
                             }
                         }
 
-                        lINEAS.Tipo = comanda.Cabecera.Tipo;
-                        lINEAS.Salon_Barra = comanda.Cabecera.Salon_Barra;
-                        lINEAS.Numero_Referencia = comanda.Cabecera.Numero_Referencia;
-                        lINEAS.Terminal = comanda.Cabecera.Terminal;
-                        lINEAS.Linea = comanda.Lineas_MaximoValorEntero(1, "") + 1;
-                        lINEAS.Es_Proporcion = Conversions.ToBoolean(dataRow2["EsProporcion"]);
-                        if (lINEAS.Es_Proporcion)
+                        linea.Tipo = comanda.Cabecera.Tipo;
+                        linea.Salon_Barra = comanda.Cabecera.Salon_Barra;
+                        linea.Numero_Referencia = comanda.Cabecera.Numero_Referencia;
+                        linea.Terminal = comanda.Cabecera.Terminal;
+                        linea.Linea = comanda.Lineas_MaximoValorEntero(1, "") + 1;
+                        linea.Es_Proporcion = Conversions.ToBoolean(filaLinea["EsProporcion"]);
+                        if (linea.Es_Proporcion)
                         {
-                            lINEAS.Numero_Proporcion = Conversions.ToDecimal(dataRow2["NumProporcion"]);
+                            linea.Numero_Proporcion = Conversions.ToDecimal(filaLinea["NumProporcion"]);
                         }
 
-                        lINEAS.PLU = d;
-                        lINEAS.Unidades = Conversions.ToDecimal(dataRow2["Unidades"]);
-                        lINEAS.Precio = Conversions.ToDecimal(dataRow2["Precio"]);
-                        lINEAS.Dto1_Pct = Conversions.ToDecimal(dataRow2["Dto1_Pct"]);
-                        lINEAS.Dto1_De_Pct = true;
-                        lINEAS.Suplemento = Conversions.ToDecimal(dataRow2["Suplemento"]);
-                        decimal num = lINEAS.Unidades * (lINEAS.Precio + lINEAS.Suplemento);
-                        lINEAS.Dto1_Importe = zDecimales.FPrecioParaTotal(num * lINEAS.Dto1_Pct / 100m);
-                        lINEAS.Total_Linea = Conversions.ToDecimal(dataRow2["Total_Linea"]);
-                        lINEAS.Submesa = Conversions.ToInteger(dataRow2["Submesa"]);
-                        decimal num2 = lINEAS.Unidades;
-                        decimal num3 = d;
-                        int num4 = Conversions.ToInteger(lINEAS.Numero_Proporcion);
-                        if (despot != null)
+                        linea.PLU = plu;
+                        linea.Unidades = Conversions.ToDecimal(filaLinea["Unidades"]);
+                        linea.Precio = Conversions.ToDecimal(filaLinea["Precio"]);
+                        linea.Dto1_Pct = Conversions.ToDecimal(filaLinea["Dto1_Pct"]);
+                        linea.Dto1_De_Pct = true;
+                        linea.Suplemento = Conversions.ToDecimal(filaLinea["Suplemento"]);
+                        decimal importeBruto = linea.Unidades * (linea.Precio + linea.Suplemento);
+                        linea.Dto1_Importe = zDecimales.FPrecioParaTotal(importeBruto * linea.Dto1_Pct / 100m);
+                        linea.Total_Linea = Conversions.ToDecimal(filaLinea["Total_Linea"]);
+                        linea.Submesa = Conversions.ToInteger(filaLinea["Submesa"]);
+                        decimal udsProporcion = linea.Unidades;
+                        decimal pluDescontarProporcion = plu;
+                        int numeroProporcion = Conversions.ToInteger(linea.Numero_Proporcion);
+                        if (articuloPerfil != null)
                         {
-                            lINEAS.Departamento = despot.Cod_Depto_Venta;
-                            if (lINEAS.Es_Proporcion)
+                            linea.Departamento = articuloPerfil.Cod_Depto_Venta;
+                            if (linea.Es_Proporcion)
                             {
-                                string text2;
-                                if (num4 == 1)
+                                string descripcionProporcion;
+                                if (numeroProporcion == 1)
                                 {
-                                    if (string.IsNullOrEmpty(despot.Descripcion_Proporcion_1))
+                                    if (string.IsNullOrEmpty(articuloPerfil.Descripcion_Proporcion_1))
                                     {
-                                        text2 = despot.Descripcion;
+                                        descripcionProporcion = articuloPerfil.Descripcion;
                                     }
                                     else
                                     {
-                                        text2 = despot.Descripcion_Proporcion_1;
+                                        descripcionProporcion = articuloPerfil.Descripcion_Proporcion_1;
                                     }
 
-                                    num2 = 1m;
-                                    num3 = despot.Cod_Articulo;
+                                    udsProporcion = 1m;
+                                    pluDescontarProporcion = articuloPerfil.Cod_Articulo;
                                 }
                                 else
                                 {
-                                    string text3 = num4.ToString();
-                                    text2 = Conversions.ToString(RuntimeHelpers.GetObjectValue(despot["Descripcion_Proporcion_" + text3]));
-                                    if (text2.Length == 0)
+                                    string idProporcion = numeroProporcion.ToString();
+                                    descripcionProporcion = Conversions.ToString(RuntimeHelpers.GetObjectValue(articuloPerfil["Descripcion_Proporcion_" + idProporcion]));
+                                    if (descripcionProporcion.Length == 0)
                                     {
-                                        text2 = despot.Descripcion;
+                                        descripcionProporcion = articuloPerfil.Descripcion;
                                     }
 
-                                    num2 = Conversions.ToDecimal(RuntimeHelpers.GetObjectValue(despot["Cantidad_Descontar_Proporcion_" + text3]));
-                                    num3 = Conversions.ToDecimal(RuntimeHelpers.GetObjectValue(despot["PLU_Descontar_Proporcion_" + text3]));
+                                    udsProporcion = Conversions.ToDecimal(RuntimeHelpers.GetObjectValue(articuloPerfil["Cantidad_Descontar_Proporcion_" + idProporcion]));
+                                    pluDescontarProporcion = Conversions.ToDecimal(RuntimeHelpers.GetObjectValue(articuloPerfil["PLU_Descontar_Proporcion_" + idProporcion]));
                                 }
 
-                                lINEAS.Descripcion = text2;
-                                lINEAS.Descripcion_Ticket = text2;
-                                lINEAS.Descripcion_Display = text2;
-                                lINEAS.Descripcion_Cocina = text2;
+                                linea.Descripcion = descripcionProporcion;
+                                linea.Descripcion_Ticket = descripcionProporcion;
+                                linea.Descripcion_Display = descripcionProporcion;
+                                linea.Descripcion_Cocina = descripcionProporcion;
                             }
                             else
                             {
-                                lINEAS.Descripcion = despot.Descripcion;
-                                lINEAS.Descripcion_Ticket = ((despot.Descripcion_Ticket.Length == 0) ? despot.Descripcion : despot.Descripcion_Ticket);
-                                lINEAS.Descripcion_Cocina = ((despot.Descripcion_Cocina.Length == 0) ? despot.Descripcion : despot.Descripcion_Cocina);
-                                lINEAS.Descripcion_Display = ((despot.Descripcion_Display.Length == 0) ? despot.Descripcion : despot.Descripcion_Display);
+                                linea.Descripcion = articuloPerfil.Descripcion;
+                                linea.Descripcion_Ticket = ((articuloPerfil.Descripcion_Ticket.Length == 0) ? articuloPerfil.Descripcion : articuloPerfil.Descripcion_Ticket);
+                                linea.Descripcion_Cocina = ((articuloPerfil.Descripcion_Cocina.Length == 0) ? articuloPerfil.Descripcion : articuloPerfil.Descripcion_Cocina);
+                                linea.Descripcion_Display = ((articuloPerfil.Descripcion_Display.Length == 0) ? articuloPerfil.Descripcion : articuloPerfil.Descripcion_Display);
                             }
 
                             if (ledger.IvaIncluido)
                             {
-                                lINEAS.Codigo_IVA = despot.Cod_Iva_Venta;
-                                lINEAS.IVA = despot.Iva;
+                                linea.Codigo_IVA = articuloPerfil.Cod_Iva_Venta;
+                                linea.IVA = articuloPerfil.Iva;
                             }
 
-                            lINEAS.No_Imprimir_Ticket_Si_Valor_Cero = despot.No_Imprimir_Ticket_Si_Valor_Cero;
-                            lINEAS.Precio_Modificable = despot.Precio_Modificable;
-                            lINEAS.Confir_Peso_Importe = despot.Confimacion_Precio;
-                            lINEAS.No_Avisar_Si_Precio_O_Unid_Cero = despot.Avisar_Modif_Precio_Peso;
-                            lINEAS.UPC = zDecimales.FPrecioAlmacen(despot.UPC * num2);
-                            lINEAS.PMC = zDecimales.FPrecioAlmacen(despot.PMC * num2);
-                            lINEAS.Tipo_Agrupacion_General = despot.Tipo_Agrupacion_General;
-                            lINEAS.Imp_Aux = despot.Impresoras_Aux;
-                            lINEAS.Nivel_Impresion = despot.Nivel_Impresion;
-                            lINEAS.Producto_Servicio = despot.Producto_Servicio;
-                            lINEAS.RegimenIvaForzado = despot.RegimenIvaForzado;
+                            linea.No_Imprimir_Ticket_Si_Valor_Cero = articuloPerfil.No_Imprimir_Ticket_Si_Valor_Cero;
+                            linea.Precio_Modificable = articuloPerfil.Precio_Modificable;
+                            linea.Confir_Peso_Importe = articuloPerfil.Confimacion_Precio;
+                            linea.No_Avisar_Si_Precio_O_Unid_Cero = articuloPerfil.Avisar_Modif_Precio_Peso;
+                            linea.UPC = zDecimales.FPrecioAlmacen(articuloPerfil.UPC * udsProporcion);
+                            linea.PMC = zDecimales.FPrecioAlmacen(articuloPerfil.PMC * udsProporcion);
+                            linea.Tipo_Agrupacion_General = articuloPerfil.Tipo_Agrupacion_General;
+                            linea.Imp_Aux = articuloPerfil.Impresoras_Aux;
+                            linea.Nivel_Impresion = articuloPerfil.Nivel_Impresion;
+                            linea.Producto_Servicio = articuloPerfil.Producto_Servicio;
+                            linea.RegimenIvaForzado = articuloPerfil.RegimenIvaForzado;
                         }
                         else
                         {
-                            if (lINEAS.Es_Proporcion)
+                            if (linea.Es_Proporcion)
                             {
-                                string text5;
-                                if (num4 == 1)
+                                string descripcionProporcion;
+                                if (numeroProporcion == 1)
                                 {
-                                    if (string.IsNullOrEmpty(ths.Descripcion_Proporcion_1))
+                                    if (string.IsNullOrEmpty(articulo.Descripcion_Proporcion_1))
                                     {
-                                        text5 = ths.Descripcion;
+                                        descripcionProporcion = articulo.Descripcion;
                                     }
                                     else
                                     {
-                                        text5 = ths.Descripcion_Proporcion_1;
+                                        descripcionProporcion = articulo.Descripcion_Proporcion_1;
                                     }
 
-                                    num2 = 1m;
-                                    num3 = ths.Codigo;
+                                    udsProporcion = 1m;
+                                    pluDescontarProporcion = articulo.Codigo;
                                 }
                                 else
                                 {
-                                    string text6 = num4.ToString();
-                                    text5 = Conversions.ToString(RuntimeHelpers.GetObjectValue(ths["Descripcion_Proporcion_" + text6]));
-                                    if (text5.Length == 0)
+                                    string idProporcion = numeroProporcion.ToString();
+                                    descripcionProporcion = Conversions.ToString(RuntimeHelpers.GetObjectValue(articulo["Descripcion_Proporcion_" + idProporcion]));
+                                    if (descripcionProporcion.Length == 0)
                                     {
-                                        text5 = ths.Descripcion;
+                                        descripcionProporcion = articulo.Descripcion;
                                     }
 
-                                    num2 = Conversions.ToDecimal(RuntimeHelpers.GetObjectValue(ths["Cantidad_Descontar_Proporcion_" + text6]));
-                                    num3 = Conversions.ToDecimal(RuntimeHelpers.GetObjectValue(ths["PLU_Descontar_Proporcion_" + text6]));
+                                    udsProporcion = Conversions.ToDecimal(RuntimeHelpers.GetObjectValue(articulo["Cantidad_Descontar_Proporcion_" + idProporcion]));
+                                    pluDescontarProporcion = Conversions.ToDecimal(RuntimeHelpers.GetObjectValue(articulo["PLU_Descontar_Proporcion_" + idProporcion]));
                                 }
 
-                                lINEAS.Descripcion = text5;
-                                lINEAS.Descripcion_Ticket = text5;
-                                lINEAS.Descripcion_Display = text5;
-                                lINEAS.Descripcion_Cocina = text5;
+                                linea.Descripcion = descripcionProporcion;
+                                linea.Descripcion_Ticket = descripcionProporcion;
+                                linea.Descripcion_Display = descripcionProporcion;
+                                linea.Descripcion_Cocina = descripcionProporcion;
                             }
                             else
                             {
-                                lINEAS.Descripcion = ths.Descripcion;
-                                lINEAS.Descripcion_Ticket = ((ths.Descripcion_Ticket.Length == 0) ? ths.Descripcion : ths.Descripcion_Ticket);
-                                lINEAS.Descripcion_Cocina = ((ths.Descripcion_Cocina.Length == 0) ? ths.Descripcion : ths.Descripcion_Cocina);
-                                lINEAS.Descripcion_Display = ((ths.Descripcion_Display.Length == 0) ? ths.Descripcion : ths.Descripcion_Display);
+                                linea.Descripcion = articulo.Descripcion;
+                                linea.Descripcion_Ticket = ((articulo.Descripcion_Ticket.Length == 0) ? articulo.Descripcion : articulo.Descripcion_Ticket);
+                                linea.Descripcion_Cocina = ((articulo.Descripcion_Cocina.Length == 0) ? articulo.Descripcion : articulo.Descripcion_Cocina);
+                                linea.Descripcion_Display = ((articulo.Descripcion_Display.Length == 0) ? articulo.Descripcion : articulo.Descripcion_Display);
                             }
 
-                            lINEAS.Departamento = ths.Cod_Depto_Venta;
+                            linea.Departamento = articulo.Cod_Depto_Venta;
                             if (ledger.IvaIncluido)
                             {
-                                lINEAS.Codigo_IVA = ths.Codigo_IVA_Venta;
-                                lINEAS.IVA = ths.Iva;
+                                linea.Codigo_IVA = articulo.Codigo_IVA_Venta;
+                                linea.IVA = articulo.Iva;
                             }
 
-                            lINEAS.No_Imprimir_Ticket_Si_Valor_Cero = ths.Es_No_Imprimir_Ticket_Si_Cero;
-                            lINEAS.Precio_Modificable = ths.Precio_Modificable;
-                            lINEAS.Confir_Peso_Importe = ths.Es_Confirmacion_Precio;
-                            lINEAS.No_Avisar_Si_Precio_O_Unid_Cero = ths.Es_Avisar_Modific_Precio_Peso;
-                            lINEAS.UPC = zDecimales.FPrecioAlmacen(ths.UPC * num2);
-                            lINEAS.PMC = zDecimales.FPrecioAlmacen(ths.PMC * num2);
-                            lINEAS.Tipo_Agrupacion_General = ths.Tipo_Agrupacion_General;
-                            lINEAS.Imp_Aux = ths.Impresora_Aux;
-                            lINEAS.Nivel_Impresion = ths.Nivel_Impresion;
-                            lINEAS.Producto_Servicio = ths.Producto_Servicio;
-                            lINEAS.RegimenIvaForzado = ths.RegimenIvaForzado;
+                            linea.No_Imprimir_Ticket_Si_Valor_Cero = articulo.Es_No_Imprimir_Ticket_Si_Cero;
+                            linea.Precio_Modificable = articulo.Precio_Modificable;
+                            linea.Confir_Peso_Importe = articulo.Es_Confirmacion_Precio;
+                            linea.No_Avisar_Si_Precio_O_Unid_Cero = articulo.Es_Avisar_Modific_Precio_Peso;
+                            linea.UPC = zDecimales.FPrecioAlmacen(articulo.UPC * udsProporcion);
+                            linea.PMC = zDecimales.FPrecioAlmacen(articulo.PMC * udsProporcion);
+                            linea.Tipo_Agrupacion_General = articulo.Tipo_Agrupacion_General;
+                            linea.Imp_Aux = articulo.Impresora_Aux;
+                            linea.Nivel_Impresion = articulo.Nivel_Impresion;
+                            linea.Producto_Servicio = articulo.Producto_Servicio;
+                            linea.RegimenIvaForzado = articulo.RegimenIvaForzado;
                         }
 
-                        lINEAS.Empleado = id_Empleado;
+                        linea.Empleado = id_Empleado;
                         if (!ledger.IvaIncluido)
                         {
-                            lINEAS.Codigo_IVA = ledger.Total;
-                            lINEAS.IVA = ledger.TaxAmount;
+                            linea.Codigo_IVA = ledger.Total;
+                            linea.IVA = ledger.TaxAmount;
                         }
 
                         DateTime now = DateTime.Now;
-                        lINEAS.Hora = new DateTime(comanda.Cabecera.Fecha.Year, comanda.Cabecera.Fecha.Month, comanda.Cabecera.Fecha.Day, now.Hour, now.Minute, now.Second);
-                        lINEAS.Precio_Teorico_Venta = lINEAS.Precio;
-                        lINEAS.Precio_Sin_Invita = lINEAS.Precio;
-                        lINEAS.PLU_Descontar_Proporcion = num3;
-                        lINEAS.Uds_Proporcion = num2;
-                        lINEAS.Uds_Impre_Cocina = 0m;
-                        lINEAS.GUID_Item = zGUID.VALOR_NULO;
-                        lINEAS.GUID_Descuento = zGUID.VALOR_NULO;
-                        if (StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Cocina), "", false) == 0)
+                        linea.Hora = new DateTime(comanda.Cabecera.Fecha.Year, comanda.Cabecera.Fecha.Month, comanda.Cabecera.Fecha.Day, now.Hour, now.Minute, now.Second);
+                        linea.Precio_Teorico_Venta = linea.Precio;
+                        linea.Precio_Sin_Invita = linea.Precio;
+                        linea.PLU_Descontar_Proporcion = pluDescontarProporcion;
+                        linea.Uds_Proporcion = udsProporcion;
+                        linea.Uds_Impre_Cocina = 0m;
+                        linea.GUID_Item = zGUID.VALOR_NULO;
+                        linea.GUID_Descuento = zGUID.VALOR_NULO;
+                        if (StringType.StrCmp(Strings.Trim(linea.Descripcion_Cocina), "", false) == 0)
                         {
-                            lINEAS.Descripcion_Cocina = lINEAS.Descripcion;
+                            linea.Descripcion_Cocina = linea.Descripcion;
                         }
 
-                        if (StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Ticket), "", false) == 0)
+                        if (StringType.StrCmp(Strings.Trim(linea.Descripcion_Ticket), "", false) == 0)
                         {
-                            lINEAS.Descripcion_Ticket = lINEAS.Descripcion;
+                            linea.Descripcion_Ticket = linea.Descripcion;
                         }
 
-                        if (StringType.StrCmp(Strings.Trim(lINEAS.Descripcion_Display), "", false) == 0)
+                        if (StringType.StrCmp(Strings.Trim(linea.Descripcion_Display), "", false) == 0)
                         {
-                            lINEAS.Descripcion_Display = lINEAS.Descripcion;
+                            linea.Descripcion_Display = linea.Descripcion;
                         }
 
-                        lINEAS.EmpleadoQueEfectuaLaInvitacion = 0m;
-                        comanda.Lin[1].Rows.Add(lINEAS);
+                        linea.EmpleadoQueEfectuaLaInvitacion = 0m;
+                        comanda.Lin[1].Rows.Add(linea);
                         /*
                         * Cuando son comandas MENUS regenerar desglose en menus.
                         */
                         ModTiposTpv.TiposDesgloseComandas lDesglose = 0;
-                        if (ls_Plus_Concat_szCod_MenusAsociado_DesglosadoTabletv2.ContainsKey(dataRow2))
+                        if (ls_Plus_Concat_szCod_MenusAsociado_DesglosadoTabletv2.ContainsKey(filaLinea))
                         {
-                            decimal cod_Menu_Asociado = Conversions.ToDecimal(dataRow2["CodMenuAsociado"]);
+                            decimal cod_Menu_Asociado = Conversions.ToDecimal(filaLinea["CodMenuAsociado"]);
                             MenuRecord menu = new MenuRecord(true, false);
                             if (menu.Leer(new object[] { cod_Menu_Asociado }))
                             {
                                 modoCocinaSeleccionados = decimal.Compare(menu.Registro.ModoEnvioCocina, 2m) == 0;
                             }
 
-                            foreach (AmountTotals comandasMenusDataTemplate in ls_Plus_Concat_szCod_MenusAsociado_DesglosadoTabletv2[dataRow2])
+                            foreach (AmountTotals comandasMenusDataTemplate in ls_Plus_Concat_szCod_MenusAsociado_DesglosadoTabletv2[filaLinea])
                             {
-                                DsPerfilesTpv.Tpv_ArticulosPerfilRow despot2 = ledger.Parametros.BuscarArticuloPerfil(comandasMenusDataTemplate.PLU, id_PerfilDeArticulos);
-                                DsParametrosTpv.Tpv_ArticulosRow ths2 = ledger.Parametros.BuscarArticulo(comandasMenusDataTemplate.PLU);
-                                if (!(despot2 == null && ths2 == null))
+                                DsPerfilesTpv.Tpv_ArticulosPerfilRow articuloPerfilPlato = ledger.Parametros.BuscarArticuloPerfil(comandasMenusDataTemplate.PLU, id_PerfilDeArticulos);
+                                DsParametrosTpv.Tpv_ArticulosRow articuloPlato = ledger.Parametros.BuscarArticulo(comandasMenusDataTemplate.PLU);
+                                if (!(articuloPerfilPlato == null && articuloPlato == null))
                                 {
-                                    string text7 = modoCocinaSeleccionados ? ((despot2 != null) ? despot2.Impresoras_Aux : ths2.Impresora_Aux) : lINEAS.Imp_Aux;
+                                    string impAuxPlato = modoCocinaSeleccionados ? ((articuloPerfilPlato != null) ? articuloPerfilPlato.Impresoras_Aux : articuloPlato.Impresora_Aux) : linea.Imp_Aux;
                                     decimal valor = ledger.Parametros.dec_GetAndConfigureObviableEnCocinaID(codigoTerminal, comandasMenusDataTemplate.PLU, id_PerfilDeArticulos);
 
                                     DsComandas.Comandas_MenusDataTable lin_comandas_menus = (DsComandas.Comandas_MenusDataTable)comanda.Lin[3];
-                                    lin_comandas_menus.AddComandas_MenusRow(lINEAS.Tipo, lINEAS.Salon_Barra,
-                                        lINEAS.Numero_Referencia, lINEAS.Terminal,
-                                            lINEAS.Linea, new decimal(comandasMenusDataTemplate.LineaDesglose), comandasMenusDataTemplate.Subtotal, comandasMenusDataTemplate.PLU,
+                                    lin_comandas_menus.AddComandas_MenusRow(linea.Tipo, linea.Salon_Barra,
+                                        linea.Numero_Referencia, linea.Terminal,
+                                            linea.Linea, new decimal(comandasMenusDataTemplate.LineaDesglose), comandasMenusDataTemplate.Subtotal, comandasMenusDataTemplate.PLU,
                                                 comandasMenusDataTemplate.Descripcion, comandasMenusDataTemplate.Discount, comandasMenusDataTemplate.Total,
-                                                    (despot2 != null) ? despot2.PMC : ths2.PMC, (despot2 != null) ? despot2.UPC : ths2.UPC,
-                                                        text7, comandasMenusDataTemplate.Tax, 0m,
+                                                    (articuloPerfilPlato != null) ? articuloPerfilPlato.PMC : articuloPlato.PMC, (articuloPerfilPlato != null) ? articuloPerfilPlato.UPC : articuloPlato.UPC,
+                                                        impAuxPlato, comandasMenusDataTemplate.Tax, 0m,
                                                             valor, zGUID.VALOR_NULO, false, false, comandasMenusDataTemplate.Descripcion);
                                 }
                             }
 
                             if (modoCocinaSeleccionados)
                             {
-                                string text8 = "";
-                                DataRow[] array5 = comanda.Lin[3].Select("Imp_Aux <> '' AND Linea_Comanda = " + Conversions.ToString(lINEAS.Linea));
-                                for (int k = 0; k < array5.Length; k++)
+                                string impAux = "";
+                                DataRow[] filasMenus = comanda.Lin[3].Select("Imp_Aux <> '' AND Linea_Comanda = " + Conversions.ToString(linea.Linea));
+                                for (int k = 0; k < filasMenus.Length; k++)
                                 {
-                                    DsComandas.Comandas_MenusRow comandas_MenusRow = (DsComandas.Comandas_MenusRow)array5[k];
+                                    DsComandas.Comandas_MenusRow comandas_MenusRow = (DsComandas.Comandas_MenusRow)filasMenus[k];
                                     foreach (char c in comandas_MenusRow.Imp_Aux.ToCharArray())
                                     {
-                                        if (!text8.Contains(Conversions.ToString(c)))
+                                        if (!impAux.Contains(Conversions.ToString(c)))
                                         {
-                                            text8 += Conversions.ToString(c);
+                                            impAux += Conversions.ToString(c);
                                         }
                                     }
                                 }
 
-                                lINEAS.Imp_Aux = text8;
+                                linea.Imp_Aux = impAux;
                             }
 
                             lDesglose = ModTiposTpv.TiposDesgloseComandas.Menu;
-                            lINEAS.Codigo_Desglose = Conversions.ToDecimal(dataRow2["CodMenuAsociado"]);
-                            lINEAS.Obligatoriedad_Menu = true;
+                            linea.Codigo_Desglose = Conversions.ToDecimal(filaLinea["CodMenuAsociado"]);
+                            linea.Obligatoriedad_Menu = true;
                         }
 
-                        DataRow[] array7 = dSAuxiliar.Tables["Comandas_Comentarios"].Select("Linea_Comandas = " + Conversions.ToString(dataRow2["Linea"]));
-                        for (int l = 0; l < array7.Length; l++)
+                        DataRow[] filasComentarios = dSAuxiliar.Tables["Comandas_Comentarios"].Select("Linea_Comandas = " + Conversions.ToString(filaLinea["Linea"]));
+                        for (int l = 0; l < filasComentarios.Length; l++)
                         {
-                            DataRow dataRow3 = array7[l];
+                            DataRow filaComentario = filasComentarios[l];
                             DsComandas.Comandas_ComentariosRow comentarios = (DsComandas.Comandas_ComentariosRow)comanda.Lin[2].NewRow();
                             foreach (object objColumna in comentarios.Table.Columns)
                             {
-                                DataColumn dataColumn3 = (DataColumn)objColumna;
-                                if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(comentarios[dataColumn3])))
+                                DataColumn dataColumn = (DataColumn)objColumna;
+                                if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(comentarios[dataColumn])))
                                 {
-                                    if (dataColumn3.DataType == typeof(string))
+                                    if (dataColumn.DataType == typeof(string))
                                     {
-                                        comentarios[dataColumn3] = "";
+                                        comentarios[dataColumn] = "";
                                     }
 
-                                    if (dataColumn3.DataType == typeof(decimal))
+                                    if (dataColumn.DataType == typeof(decimal))
                                     {
-                                        comentarios[dataColumn3] = 0;
+                                        comentarios[dataColumn] = 0;
                                     }
 
-                                    if (dataColumn3.DataType == typeof(bool))
+                                    if (dataColumn.DataType == typeof(bool))
                                     {
-                                        comentarios[dataColumn3] = false;
+                                        comentarios[dataColumn] = false;
                                     }
                                 }
                             }
@@ -567,21 +567,21 @@ public class ComandaBuilder
                             comentarios.Salon_Barra = comanda.Cabecera.Salon_Barra;
                             comentarios.Numero_Referencia = comanda.Cabecera.Numero_Referencia;
                             comentarios.Terminal = comanda.Cabecera.Terminal;
-                            comentarios.Linea_Comandas = lINEAS.Linea;
+                            comentarios.Linea_Comandas = linea.Linea;
                             comentarios.Tipo_Desglose = 0m;
                             comentarios.Linea_Desglose = 0m;
                             comentarios.Linea = comanda.Lineas_MaximoValorEntero(2, "Linea") + 1;
-                            comentarios.Codigo = Conversions.ToDecimal(dataRow3["Codigo"]);
+                            comentarios.Codigo = Conversions.ToDecimal(filaComentario["Codigo"]);
                             if (comentarios.Codigo > 0m)
                             {
                                 comentarios.Descripcion = CommentLookup.Obtener(comentarios.Codigo);
                             }
                             else
                             {
-                                comentarios.Descripcion = dataRow3["Descripcion"].ToString();
+                                comentarios.Descripcion = filaComentario["Descripcion"].ToString();
                             }
 
-                            comentarios.Unidades = lINEAS.Unidades;
+                            comentarios.Unidades = linea.Unidades;
                             comentarios.GUID_Item = zGUID.VALOR_NULO;
                             /* Añadimos comentario */
                             comanda.Lin[2].Rows.Add(comentarios);
@@ -592,14 +592,14 @@ public class ComandaBuilder
 
                         }
 
-                        DataRow[] array9 = dSAuxiliar.Tables["Comandas_Suplementos"].Select("Linea_Comandas = " + Conversions.ToString(dataRow2["Linea"]));
-                        for (int m = 0; m < array9.Length; m++)
+                        DataRow[] filasSuplementos = dSAuxiliar.Tables["Comandas_Suplementos"].Select("Linea_Comandas = " + Conversions.ToString(filaLinea["Linea"]));
+                        for (int m = 0; m < filasSuplementos.Length; m++)
                         {
-                            DataRow dataRow4 = array9[m];
-                            d = Conversions.ToDecimal(dataRow4["PLU"]);
-                            DsPerfilesTpv.Tpv_ArticulosPerfilRow despot3 = ledger.Parametros.BuscarArticuloPerfil(d, id_PerfilDeArticulos);
-                            DsParametrosTpv.Tpv_ArticulosRow ths3 = ledger.Parametros.BuscarArticulo(d);
-                            if (!(despot3 == null && ths3 == null))
+                            DataRow filaSuplemento = filasSuplementos[m];
+                            plu = Conversions.ToDecimal(filaSuplemento["PLU"]);
+                            DsPerfilesTpv.Tpv_ArticulosPerfilRow articuloPerfilSuplemento = ledger.Parametros.BuscarArticuloPerfil(plu, id_PerfilDeArticulos);
+                            DsParametrosTpv.Tpv_ArticulosRow articuloSuplemento = ledger.Parametros.BuscarArticulo(plu);
+                            if (!(articuloPerfilSuplemento == null && articuloSuplemento == null))
                             {
                                 /*
                                  * Cada linea de suplemento
@@ -607,22 +607,22 @@ public class ComandaBuilder
                                 DsComandas.Comandas_SuplementosRow suplementos = (DsComandas.Comandas_SuplementosRow)comanda.Lin[4].NewRow();
                                 foreach (object objColumna in suplementos.Table.Columns)
                                 {
-                                    DataColumn dataColumn4 = (DataColumn)objColumna;
-                                    if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(suplementos[dataColumn4])))
+                                    DataColumn dataColumn = (DataColumn)objColumna;
+                                    if (Information.IsDBNull(RuntimeHelpers.GetObjectValue(suplementos[dataColumn])))
                                     {
-                                        if (dataColumn4.DataType == typeof(string))
+                                        if (dataColumn.DataType == typeof(string))
                                         {
-                                            suplementos[dataColumn4] = "";
+                                            suplementos[dataColumn] = "";
                                         }
 
-                                        if (dataColumn4.DataType == typeof(decimal))
+                                        if (dataColumn.DataType == typeof(decimal))
                                         {
-                                            suplementos[dataColumn4] = 0;
+                                            suplementos[dataColumn] = 0;
                                         }
 
-                                        if (dataColumn4.DataType == typeof(bool))
+                                        if (dataColumn.DataType == typeof(bool))
                                         {
-                                            suplementos[dataColumn4] = false;
+                                            suplementos[dataColumn] = false;
                                         }
                                     }
                                 }
@@ -631,52 +631,52 @@ public class ComandaBuilder
                                 suplementos.Salon_Barra = comanda.Cabecera.Salon_Barra;
                                 suplementos.Numero_Referencia = comanda.Cabecera.Numero_Referencia;
                                 suplementos.Terminal = comanda.Cabecera.Terminal;
-                                suplementos.Linea_Comandas = lINEAS.Linea;
+                                suplementos.Linea_Comandas = linea.Linea;
                                 suplementos.Tipo_Desglose = 0m;
-                                suplementos.Linea_Desglose = Conversions.ToDecimal(dataRow4["Linea_Desglose"]);
+                                suplementos.Linea_Desglose = Conversions.ToDecimal(filaSuplemento["Linea_Desglose"]);
                                 suplementos.Linea = comanda.Lineas_MaximoValorEntero(4, "Linea") + 1;
-                                suplementos.PLU = d;
-                                suplementos.Descripcion = Conversions.ToString(dataRow4["Descripcion"]);
-                                suplementos.Unidades = lINEAS.Unidades;
-                                suplementos.Precio = Conversions.ToDecimal(dataRow4["Precio"]);
+                                suplementos.PLU = plu;
+                                suplementos.Descripcion = Conversions.ToString(filaSuplemento["Descripcion"]);
+                                suplementos.Unidades = linea.Unidades;
+                                suplementos.Precio = Conversions.ToDecimal(filaSuplemento["Precio"]);
                                 suplementos.Total_Linea = suplementos.Unidades * suplementos.Precio;
-                                if (despot3 != null)
+                                if (articuloPerfilSuplemento != null)
                                 {
-                                    suplementos.Departamento = despot3.Cod_Depto_Venta;
-                                    suplementos.Departamento_Principal = despot3.Cod_Depto_Venta;
-                                    suplementos.Descripcion_Ticket = despot3.Descripcion_Ticket;
-                                    suplementos.Descripcion_Display = despot3.Descripcion_Display;
-                                    suplementos.Descripcion_Cocina = despot3.Descripcion_Cocina;
-                                    suplementos.Descripcion_Display = despot3.Descripcion_Display;
+                                    suplementos.Departamento = articuloPerfilSuplemento.Cod_Depto_Venta;
+                                    suplementos.Departamento_Principal = articuloPerfilSuplemento.Cod_Depto_Venta;
+                                    suplementos.Descripcion_Ticket = articuloPerfilSuplemento.Descripcion_Ticket;
+                                    suplementos.Descripcion_Display = articuloPerfilSuplemento.Descripcion_Display;
+                                    suplementos.Descripcion_Cocina = articuloPerfilSuplemento.Descripcion_Cocina;
+                                    suplementos.Descripcion_Display = articuloPerfilSuplemento.Descripcion_Display;
                                     if (ledger.IvaIncluido)
                                     {
-                                        suplementos.Codigo_IVA = despot3.Cod_Iva_Venta;
-                                        suplementos.IVA = despot3.Iva;
+                                        suplementos.Codigo_IVA = articuloPerfilSuplemento.Cod_Iva_Venta;
+                                        suplementos.IVA = articuloPerfilSuplemento.Iva;
                                     }
 
-                                    suplementos.UPC = despot3.UPC;
-                                    suplementos.PMC = despot3.PMC;
-                                    suplementos.Imp_Aux = despot3.Impresoras_Aux;
-                                    suplementos.Nivel_Impresion = despot3.Nivel_Impresion;
+                                    suplementos.UPC = articuloPerfilSuplemento.UPC;
+                                    suplementos.PMC = articuloPerfilSuplemento.PMC;
+                                    suplementos.Imp_Aux = articuloPerfilSuplemento.Impresoras_Aux;
+                                    suplementos.Nivel_Impresion = articuloPerfilSuplemento.Nivel_Impresion;
                                 }
                                 else
                                 {
-                                    suplementos.Departamento = ths3.Cod_Depto_Venta;
-                                    suplementos.Departamento_Principal = ths3.Cod_Depto_Venta;
-                                    suplementos.Descripcion_Ticket = ths3.Descripcion_Ticket;
-                                    suplementos.Descripcion_Display = ths3.Descripcion_Display;
-                                    suplementos.Descripcion_Cocina = ths3.Descripcion_Cocina;
-                                    suplementos.Descripcion_Display = ths3.Descripcion_Display;
+                                    suplementos.Departamento = articuloSuplemento.Cod_Depto_Venta;
+                                    suplementos.Departamento_Principal = articuloSuplemento.Cod_Depto_Venta;
+                                    suplementos.Descripcion_Ticket = articuloSuplemento.Descripcion_Ticket;
+                                    suplementos.Descripcion_Display = articuloSuplemento.Descripcion_Display;
+                                    suplementos.Descripcion_Cocina = articuloSuplemento.Descripcion_Cocina;
+                                    suplementos.Descripcion_Display = articuloSuplemento.Descripcion_Display;
                                     if (ledger.IvaIncluido)
                                     {
-                                        suplementos.Codigo_IVA = ths3.Codigo_IVA_Venta;
-                                        suplementos.IVA = ths3.Iva;
+                                        suplementos.Codigo_IVA = articuloSuplemento.Codigo_IVA_Venta;
+                                        suplementos.IVA = articuloSuplemento.Iva;
                                     }
 
-                                    suplementos.UPC = ths3.UPC;
-                                    suplementos.PMC = ths3.PMC;
-                                    suplementos.Imp_Aux = ths3.Impresora_Aux;
-                                    suplementos.Nivel_Impresion = ths3.Nivel_Impresion;
+                                    suplementos.UPC = articuloSuplemento.UPC;
+                                    suplementos.PMC = articuloSuplemento.PMC;
+                                    suplementos.Imp_Aux = articuloSuplemento.Impresora_Aux;
+                                    suplementos.Nivel_Impresion = articuloSuplemento.Nivel_Impresion;
                                 }
 
                                 if (!ledger.IvaIncluido)
@@ -719,9 +719,9 @@ public class ComandaBuilder
 
                         }
 
-                        lINEAS.Tipo_Desglose = new decimal((int)lDesglose);
-                        comanda.RecalcularLinea(lINEAS);
-                        comanda.AplicarLinea(lINEAS);
+                        linea.Tipo_Desglose = new decimal((int)lDesglose);
+                        comanda.RecalcularLinea(linea);
+                        comanda.AplicarLinea(linea);
                     }
 
                 }
