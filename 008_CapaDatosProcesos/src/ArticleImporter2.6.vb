@@ -14,48 +14,48 @@ Partial Public Class ArticleImporter2
     ''' <summary>
     ''' Reads a delimited customer file. Each line has its customer code and street code checked and
     ''' its text fields cut to column size, and the town and street must exist or be created. The
-    ''' customer is then inserted or, when i is set, updated. Rejected lines are reported with their
-    ''' 1-based line number and text, and blank lines count toward that number.
+    ''' customer is then inserted or, when SobreClientesSDO is set, updated. Rejected lines are
+    ''' reported with their 1-based line number and text, and blank lines count toward that number.
     ''' </summary>
     Public Shared Sub ImportSdoCustomers(ByVal dr As DsImportaciones.DTImportRow,
                                          ByVal c As Boolean)
 
-        Dim d As Boolean
-        Dim e As String
-        Dim i As Boolean
-        Dim k As Boolean
-        Dim l As Boolean
-        Dim p As String
-        Dim s As String
-        Dim t As String
+        Dim conRapport As Boolean
+        Dim ficheroRapport As String
+        Dim actualizarExistentes As Boolean
+        Dim crearCalle As Boolean
+        Dim crearCP As Boolean
+        Dim ficheroClientes As String
+        Dim separador As String
+        Dim linea As String
 
-        Dim v As String
-        Dim x() As String
-        Dim y() As String
+        Dim contenido As String
+        Dim lineas() As String
+        Dim campos() As String
         Dim z As Integer
 
-        Dim dc As Boolean
+        Dim existe As Boolean
 
-        d = dr.Rapport
-        e = dr.FicheroRapport
+        conRapport = dr.Rapport
+        ficheroRapport = dr.FicheroRapport
 
-        i = dr.SobreClientesSDO
+        actualizarExistentes = dr.SobreClientesSDO
 
-        k = dr.ClientesSDOCrearCalle
-        l = dr.ClientesSDOCrearCP
+        crearCalle = dr.ClientesSDOCrearCalle
+        crearCP = dr.ClientesSDOCrearCP
 
-        p = dr.FicheroClientesSDO
-        s = ResolveSeparator(dr.Separador)
+        ficheroClientes = dr.FicheroClientesSDO
+        separador = ResolveSeparator(dr.Separador)
 
         ' A missing file ends the method with nothing written, before WriteLog is called.
-        If My.Computer.FileSystem.FileExists(p) Then
+        If My.Computer.FileSystem.FileExists(ficheroClientes) Then
 
-            Dim dp As Decimal
+            Dim codCalle As Decimal
             Dim codCliente As Decimal
-            Dim dz As Decimal
+            Dim codClienteLeido As Decimal
 
-            If d Then
-                EventLogger.WriteLog(e, c)
+            If conRapport Then
+                EventLogger.WriteLog(ficheroRapport, c)
             End If
 
             Dim dTClientes_SDO As New DsClientesSDO.Clientes_SDODataTable
@@ -66,7 +66,7 @@ Partial Public Class ArticleImporter2
 
             Dim drNew As DsClientesSDO.Clientes_SDORow
             Dim cliente As New ClientEditor
-            Dim cpoBlo As String
+            Dim erroresValidacion As String
 
             'Poblaciones
             Dim ta_Poblaciones As New zTableAdapter
@@ -95,12 +95,12 @@ Partial Public Class ArticleImporter2
             Try
                 ' The file is read with code page 1252. A read failure is reported and ends the
                 ' import.
-                v = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(p, 1252)
+                contenido = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(ficheroClientes, 1252)
 
             Catch ex As Exception
 
-                If d Then
-                    EventLogger.WriteRapportLine(String.Format(Traduc(7925), p))
+                If conRapport Then
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7925), ficheroClientes))
                 End If
 
                 Exit Sub
@@ -109,54 +109,54 @@ Partial Public Class ArticleImporter2
 
             ' Lines are split on CR LF only. A file with bare LF line ends is read as a single
             ' line.
-            x = Split(v, vbCrLf)
+            lineas = Split(contenido, vbCrLf)
 
-            For z = 0 To x.GetUpperBound(0)
+            For z = 0 To lineas.GetUpperBound(0)
 
                 ' DoEvents keeps the form responding while long files are processed.
                 Application.DoEvents()
 
-                ' The trimmed text is split, but reports quote the untrimmed line x(z).
-                t = x(z).Trim
+                ' The trimmed text is split, but reports quote the untrimmed line lineas(z).
+                linea = lineas(z).Trim
 
-                If t <> "" Then
+                If linea <> "" Then
 
-                    y = Split(t, s)
+                    campos = Split(linea, separador)
 
                     ' Fields 0 to 9 are needed. Extra fields are ignored.
-                    If y.GetUpperBound(0) < 9 Then
+                    If campos.GetUpperBound(0) < 9 Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7926), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7926), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     End If
-                    ' y(0)
+                    ' campos(0)
 
 
-                    If y(0).Length < 1 OrElse y(0).Length > 6 Then
+                    If campos(0).Length < 1 OrElse campos(0).Length > 6 Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7927), z + 1, x(z)))
-                        End If
-                        Continue For
-
-                    End If
-
-                    If Not IsNumericoPuro(y(0)) Then
-
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7928), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7927), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     End If
 
-                    If Not TryParseRenverel(y(0), dz) Then
+                    If Not IsNumericoPuro(campos(0)) Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(20090), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7928), z + 1, lineas(z)))
+                        End If
+                        Continue For
+
+                    End If
+
+                    If Not TryParseRenverel(campos(0), codClienteLeido) Then
+
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(20090), z + 1, lineas(z)))
                         End If
                         Continue For
 
@@ -164,42 +164,42 @@ Partial Public Class ArticleImporter2
 
                     ' With at most six digits the upper limit cannot be exceeded. This check stops
                     ' values such as "000000", which parse to 0.
-                    If dz < 1 Or dz > 999999 Then
+                    If codClienteLeido < 1 Or codClienteLeido > 999999 Then
                         'clientes entre 1 y 999999
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(20091), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(20091), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     End If
 
-                    ' y(1)
-                    If y(1).Length > 40 Then
+                    ' campos(1)
+                    If campos(1).Length > 40 Then
                         ' Over-long text fields are cut to their limits and the line is still
                         ' imported. The limits are 40, 40, 20, 10, 40, 15, 15 and 15 for fields 1
                         ' and 3 to 9, so a 45-character name keeps its first 40.
-                        y(1) = y(1).Substring(0, 40)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7929), z + 1, x(z)))
+                        campos(1) = campos(1).Substring(0, 40)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7929), z + 1, lineas(z)))
                         End If
 
                     End If
 
-                    ' y(2)
-                    If y(2).Length < 1 OrElse y(2).Length > 6 Then
+                    ' campos(2)
+                    If campos(2).Length < 1 OrElse campos(2).Length > 6 Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7930), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7930), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     End If
 
-                    If Not IsNumericoPuro(y(2)) Then
+                    If Not IsNumericoPuro(campos(2)) Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7931), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7931), z + 1, lineas(z)))
                         End If
                         Continue For
 
@@ -207,90 +207,90 @@ Partial Public Class ArticleImporter2
 
                     ' The street code gets no range check, so 0 is accepted. Its parse failure
                     ' reuses message 7931.
-                    If Not TryParseRenverel(y(2), dp) Then
+                    If Not TryParseRenverel(campos(2), codCalle) Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7931), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7931), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     End If
 
-                    ' y(3)
-                    If y(3).Length > 40 Then
-                        y(3) = y(3).Substring(0, 40)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7932), z + 1, x(z)))
+                    ' campos(3)
+                    If campos(3).Length > 40 Then
+                        campos(3) = campos(3).Substring(0, 40)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7932), z + 1, lineas(z)))
                         End If
                     End If
 
-                    ' y(4)
-                    If y(4).Length > 20 Then
-                        y(4) = y(4).Substring(0, 20)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7933), z + 1, x(z)))
+                    ' campos(4)
+                    If campos(4).Length > 20 Then
+                        campos(4) = campos(4).Substring(0, 20)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7933), z + 1, lineas(z)))
                         End If
                     End If
 
-                    ' y(5)
-                    If y(5).Length > 10 Then
+                    ' campos(5)
+                    If campos(5).Length > 10 Then
                         ' Field 5 is cut before it is used as the town code, so the lookup and any
                         ' new town use the 10-character value.
-                        y(5) = y(5).Substring(0, 10)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7934), z + 1, x(z)))
+                        campos(5) = campos(5).Substring(0, 10)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7934), z + 1, lineas(z)))
                         End If
                     End If
 
-                    ' y(6)
-                    If y(6).Length > 40 Then
-                        y(6) = y(6).Substring(0, 40)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7935), z + 1, x(z)))
+                    ' campos(6)
+                    If campos(6).Length > 40 Then
+                        campos(6) = campos(6).Substring(0, 40)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7935), z + 1, lineas(z)))
                         End If
                     End If
 
-                    ' y(7)
-                    If y(7).Length > 15 Then
-                        y(7) = y(7).Substring(0, 15)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7936), z + 1, x(z)))
+                    ' campos(7)
+                    If campos(7).Length > 15 Then
+                        campos(7) = campos(7).Substring(0, 15)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7936), z + 1, lineas(z)))
                         End If
                     End If
 
-                    ' y(8)
-                    If y(8).Length > 15 Then
-                        y(8) = y(8).Substring(0, 15)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7937), z + 1, x(z)))
+                    ' campos(8)
+                    If campos(8).Length > 15 Then
+                        campos(8) = campos(8).Substring(0, 15)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7937), z + 1, lineas(z)))
                         End If
                     End If
 
-                    ' y(9)
-                    If y(9).Length > 15 Then
-                        y(9) = y(9).Substring(0, 15)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7938), z + 1, x(z)))
+                    ' campos(9)
+                    If campos(9).Length > 15 Then
+                        campos(9) = campos(9).Substring(0, 15)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7938), z + 1, lineas(z)))
                         End If
                     End If
 
                     '#Poblacion
 
-                    drPoblacion = dtPoblaciones.FindByCodigo(y(5))
+                    drPoblacion = dtPoblaciones.FindByCodigo(campos(5))
 
                     ' When creation is allowed, a blank postal code lets the line go ahead with no
                     ' town row. When it is not, any code that finds no row rejects the line.
                     If drPoblacion Is Nothing Then
-                        If l Then
-                            If y(5).Trim <> "" Then
+                        If crearCP Then
+                            If campos(5).Trim <> "" Then
                                 'no existe poblacion, la creamos
-                                Poblacion.Nuevo(y(5))
-                                If y(6).Trim = "" Then 'poblacion
+                                Poblacion.Nuevo(campos(5))
+                                If campos(6).Trim = "" Then 'poblacion
                                     ' A blank town name is replaced by text from Traduc(7830)
                                     ' built with the postal code.
-                                    Poblacion.Cabecera.Poblacion = String.Format(Traduc(7830), y(5))
+                                    Poblacion.Cabecera.Poblacion = String.Format(Traduc(7830), campos(5))
                                 Else
-                                    Poblacion.Cabecera.Poblacion = y(6)
+                                    Poblacion.Cabecera.Poblacion = campos(6)
                                 End If
                                 Poblacion.RellenaNulosCabecera()
                                 ' The cached row is added only after a successful save. A code
@@ -300,19 +300,19 @@ Partial Public Class ArticleImporter2
                                     ' The cached row carries only Codigo. It exists only so
                                     ' FindByCodigo finds it.
                                     drPoblacion = dtPoblaciones.NewPoblacionesRow
-                                    drPoblacion.Codigo = y(5)
+                                    drPoblacion.Codigo = campos(5)
                                     dtPoblaciones.AddPoblacionesRow(drPoblacion)
                                 Else
-                                    If d Then
-                                        EventLogger.WriteRapportLine(String.Format(Traduc(7939), z + 1, x(z)))
+                                    If conRapport Then
+                                        EventLogger.WriteRapportLine(String.Format(Traduc(7939), z + 1, lineas(z)))
                                     End If
                                     Continue For
                                 End If
                             End If
                         Else
                             'falta la poblacion
-                            If d Then
-                                EventLogger.WriteRapportLine(String.Format(Traduc(7940), z + 1, x(z)))
+                            If conRapport Then
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7940), z + 1, lineas(z)))
                             End If
                             Continue For
                         End If
@@ -321,17 +321,17 @@ Partial Public Class ArticleImporter2
 
                     '#Calle 
 
-                    drCalle = dtCalles.FindByCodigo(dp)
+                    drCalle = dtCalles.FindByCodigo(codCalle)
 
                     ' A new street takes its postal code, town and name from the first line that
                     ' uses its code. Later lines with the same code reuse it unchanged.
                     If drCalle Is Nothing Then
-                        If k Then
+                        If crearCalle Then
                             'no existe, la creamos
-                            calle.Nuevo(dp)
-                            calle.Cabecera.Codigo_Postal = y(5)
-                            calle.Cabecera.Poblacion = y(6)
-                            calle.Cabecera.Nombre_Calle = y(3)
+                            calle.Nuevo(codCalle)
+                            calle.Cabecera.Codigo_Postal = campos(5)
+                            calle.Cabecera.Poblacion = campos(6)
+                            calle.Cabecera.Nombre_Calle = campos(3)
 
                             ' Every created street goes into zone 1, which is created first when
                             ' the zone table loaded at start lacks it.
@@ -351,18 +351,18 @@ Partial Public Class ArticleImporter2
 
                             If calle.Grabar(False, True, True, True) Then
                                 drCalle = dtCalles.NewCallesRow
-                                drCalle.Codigo = dp
+                                drCalle.Codigo = codCalle
                                 dtCalles.AddCallesRow(drCalle)
                             Else
-                                If d Then
-                                    EventLogger.WriteRapportLine(String.Format(Traduc(7942), z + 1, x(z)))
+                                If conRapport Then
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7942), z + 1, lineas(z)))
                                 End If
                                 Continue For
                             End If
                         Else
                             'falta la calle
-                            If d Then
-                                EventLogger.WriteRapportLine(String.Format(Traduc(7943), z + 1, x(z)))
+                            If conRapport Then
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7943), z + 1, lineas(z)))
                             End If
                             Continue For
                         End If
@@ -371,46 +371,46 @@ Partial Public Class ArticleImporter2
 
                     '#Clientes
 
-                    codCliente = y(0)
+                    codCliente = campos(0)
                     ' A code seen earlier in the same file is found here, because inserts are
                     ' added to dTClientes_SDO.
                     drNew = dTClientes_SDO.FindByCodigo(codCliente)
 
                     If Not drNew Is Nothing Then
-                        dc = True
+                        existe = True
                     Else
-                        dc = False
+                        existe = False
                     End If
 
-                    ' New codes are always inserted. Existing ones are updated only when i is set;
-                    ' otherwise they are reported and left as they are.
-                    If Not dc Or (dc And i) Then 'si existe ya y marcado sobre existentes actualizamos
+                    ' New codes are always inserted. Existing ones are updated only when
+                    ' actualizarExistentes is set; otherwise they are reported and left as they are.
+                    If Not existe Or (existe And actualizarExistentes) Then 'si existe ya y marcado sobre existentes actualizamos
 
                         'insert
-                        If Not dc Then
+                        If Not existe Then
                             ' nuevo
                             cliente.Nuevo(codCliente)
 
                             ' The delivery address copies the main address. Sales counters and
                             ' last-consumption fields start at zero or empty.
-                            cliente.Registro.Nombre = y(1)
+                            cliente.Registro.Nombre = campos(1)
                             cliente.Registro.Nombre_Fiscal_Largo = ""
-                            cliente.Registro.Codigo_Calle = dp
-                            cliente.Registro.Direccion = y(3)
-                            cliente.Registro.Numero = y(4)
-                            cliente.Registro.Codigo_Postal = y(5)
-                            cliente.Registro.Poblacion = y(6)
-                            cliente.Registro.Tel_Fijo = y(7)
-                            cliente.Registro.Tel_Movil = y(8)
-                            cliente.Registro.Nif = y(9)
+                            cliente.Registro.Codigo_Calle = codCalle
+                            cliente.Registro.Direccion = campos(3)
+                            cliente.Registro.Numero = campos(4)
+                            cliente.Registro.Codigo_Postal = campos(5)
+                            cliente.Registro.Poblacion = campos(6)
+                            cliente.Registro.Tel_Fijo = campos(7)
+                            cliente.Registro.Tel_Movil = campos(8)
+                            cliente.Registro.Nif = campos(9)
                             cliente.Registro.Notas = ""
-                            cliente.Registro.Codigo_Calle_Envio = dp
-                            cliente.Registro.Direccion_Envio = y(3)
-                            cliente.Registro.Numero_Envio = y(4)
-                            cliente.Registro.Codigo_Postal_Envio = y(5)
-                            cliente.Registro.Poblacion_Envio = y(6)
-                            cliente.Registro.Tel_Fijo_Envio = y(7)
-                            cliente.Registro.Tel_Movil_Envio = y(8)
+                            cliente.Registro.Codigo_Calle_Envio = codCalle
+                            cliente.Registro.Direccion_Envio = campos(3)
+                            cliente.Registro.Numero_Envio = campos(4)
+                            cliente.Registro.Codigo_Postal_Envio = campos(5)
+                            cliente.Registro.Poblacion_Envio = campos(6)
+                            cliente.Registro.Tel_Fijo_Envio = campos(7)
+                            cliente.Registro.Tel_Movil_Envio = campos(8)
                             cliente.Registro.Entrega_Cliente = 0
 
                             cliente.Registro.Nota_Ultimo_Pedido1 = ""
@@ -441,18 +441,18 @@ Partial Public Class ArticleImporter2
                             cliente.RellenaNulosCabecera()
 
                             'grabar
-                            cpoBlo = cliente.ListaErroresValidacion
+                            erroresValidacion = cliente.ListaErroresValidacion
                             ' The cached row is added before the save at the end of this block. A
                             ' later line with the same code takes the existing path even if that
                             ' save fails.
-                            If cpoBlo.Length = 0 Then
+                            If erroresValidacion.Length = 0 Then
                                 drNew = dTClientes_SDO.NewClientes_SDORow
                                 drNew.Codigo = codCliente
 
                                 dTClientes_SDO.AddClientes_SDORow(drNew)
                             Else
-                                If d Then
-                                    EventLogger.WriteRapportLine(String.Format(Traduc(7944), z + 1, y(0), cpoBlo, x(z)))
+                                If conRapport Then
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7944), z + 1, campos(0), erroresValidacion, lineas(z)))
                                 End If
                             End If
 
@@ -463,24 +463,24 @@ Partial Public Class ArticleImporter2
                             ' Leer loads the record, but every field below is overwritten. An
                             ' update therefore also resets the customer's sales counters,
                             ' last-consumption data, e-mail and notes.
-                            cliente.Registro.Nombre = y(1)
+                            cliente.Registro.Nombre = campos(1)
                             cliente.Registro.Nombre_Fiscal_Largo = ""
-                            cliente.Registro.Codigo_Calle = dp
-                            cliente.Registro.Direccion = y(3)
-                            cliente.Registro.Numero = y(4)
-                            cliente.Registro.Codigo_Postal = y(5)
-                            cliente.Registro.Poblacion = y(6)
-                            cliente.Registro.Tel_Fijo = y(7)
-                            cliente.Registro.Tel_Movil = y(8)
-                            cliente.Registro.Nif = y(9)
+                            cliente.Registro.Codigo_Calle = codCalle
+                            cliente.Registro.Direccion = campos(3)
+                            cliente.Registro.Numero = campos(4)
+                            cliente.Registro.Codigo_Postal = campos(5)
+                            cliente.Registro.Poblacion = campos(6)
+                            cliente.Registro.Tel_Fijo = campos(7)
+                            cliente.Registro.Tel_Movil = campos(8)
+                            cliente.Registro.Nif = campos(9)
                             cliente.Registro.Notas = ""
-                            cliente.Registro.Codigo_Calle_Envio = dp
-                            cliente.Registro.Direccion_Envio = y(3)
-                            cliente.Registro.Numero_Envio = y(4)
-                            cliente.Registro.Codigo_Postal_Envio = y(5)
-                            cliente.Registro.Poblacion_Envio = y(6)
-                            cliente.Registro.Tel_Fijo_Envio = y(7)
-                            cliente.Registro.Tel_Movil_Envio = y(8)
+                            cliente.Registro.Codigo_Calle_Envio = codCalle
+                            cliente.Registro.Direccion_Envio = campos(3)
+                            cliente.Registro.Numero_Envio = campos(4)
+                            cliente.Registro.Codigo_Postal_Envio = campos(5)
+                            cliente.Registro.Poblacion_Envio = campos(6)
+                            cliente.Registro.Tel_Fijo_Envio = campos(7)
+                            cliente.Registro.Tel_Movil_Envio = campos(8)
                             cliente.Registro.Entrega_Cliente = 0
 
                             cliente.Registro.Nota_Ultimo_Pedido1 = ""
@@ -508,10 +508,10 @@ Partial Public Class ArticleImporter2
                             cliente.Registro.CodigoPaisResidencia_Cliente = 0
 
                             'grabar
-                            cpoBlo = cliente.ListaErroresValidacion
-                            If cpoBlo.Length > 0 Then
-                                If d Then
-                                    EventLogger.WriteRapportLine(String.Format(Traduc(7944), z + 1, y(0), cpoBlo, x(z)))
+                            erroresValidacion = cliente.ListaErroresValidacion
+                            If erroresValidacion.Length > 0 Then
+                                If conRapport Then
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7944), z + 1, campos(0), erroresValidacion, lineas(z)))
                                 End If
 
                             End If
@@ -519,19 +519,19 @@ Partial Public Class ArticleImporter2
 
                         ' Only a record with an empty validation list is saved. Its errors were
                         ' reported above, so here only a failed save is reported.
-                        If cpoBlo = "" Then
+                        If erroresValidacion = "" Then
                             If Not cliente.Grabar(False, True, True, True) Then
 
-                                If d Then
-                                    EventLogger.WriteRapportLine(String.Format(Traduc(7946), z + 1, y(0), x(z)))
+                                If conRapport Then
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7946), z + 1, campos(0), lineas(z)))
                                 End If
                             End If
                         End If
 
                     Else
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7948), z + 1, y(0), x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7948), z + 1, campos(0), lineas(z)))
                         End If
 
                     End If
@@ -554,39 +554,39 @@ Partial Public Class ArticleImporter2
 
         Dim inst As New ImportSession
 
-        Dim d As Boolean
-        Dim e As String
-        Dim i As Boolean
-        Dim k As String
-        Dim l As String
-        Dim p As String
+        Dim conRapport As Boolean
+        Dim ficheroRapport As String
+        Dim sustituirPuntos As Boolean
+        Dim ficheroPuntos As String
+        Dim separador As String
+        Dim cadenaConexion As String
 
-        Dim s As Decimal
-        Dim t As String
+        Dim puntos As Decimal
+        Dim contenido As String
 
-        Dim v As String
-        Dim x() As String
-        Dim y() As String
+        Dim linea As String
+        Dim lineas() As String
+        Dim campos() As String
         Dim z As Integer
 
-        Dim dc As Boolean
+        Dim existe As Boolean
         Dim bloqueado As Boolean
 
-        d = dr.Rapport
-        e = dr.FicheroRapport
+        conRapport = dr.Rapport
+        ficheroRapport = dr.FicheroRapport
 
-        i = dr.SobrePuntos
+        sustituirPuntos = dr.SobrePuntos
 
-        k = dr.FicheroPuntos
+        ficheroPuntos = dr.FicheroPuntos
 
-        l = ResolveSeparator(dr.Separador)
+        separador = ResolveSeparator(dr.Separador)
 
-        If My.Computer.FileSystem.FileExists(k) Then
+        If My.Computer.FileSystem.FileExists(ficheroPuntos) Then
 
             ' Replacing totals is refused when the import lock is held or customer maintenance is
             ' in use. Adding points runs without this check. The message box appears even when
             ' reporting is off, and before the report is opened.
-            If i Then
+            If sustituirPuntos Then
                 If ImportLockChecker.IsLocked() Then
                     bloqueado = True
                 End If
@@ -599,8 +599,8 @@ Partial Public Class ArticleImporter2
                 End If
             End If
 
-            If d Then
-                EventLogger.WriteLog(e, c)
+            If conRapport Then
+                EventLogger.WriteLog(ficheroRapport, c)
             End If
 
             Dim dTPuntos_Clientes As New DsPuntos_Clientes.Puntos_ClientesDataTable
@@ -610,27 +610,27 @@ Partial Public Class ArticleImporter2
             Dim dTPuntos_Manuales As New DsPuntosManuales.Puntos_ManualesDataTable
             Dim drPuntos_Manuales As DsPuntosManuales.Puntos_ManualesRow
 
-            Dim numu As Integer = -1
+            Dim ultimoCodigoManual As Integer = -1
             Dim maxNlinea As Integer = -1
-            Dim sl As String
+            Dim sql As String
             Dim cod As Decimal
             Dim ta_Puntos_Clientes As zTableAdapter
             Dim ta_Puntos_Historico As zTableAdapter
             Dim ta_Puntos_Manuales As zTableAdapter
             Dim ta_Puntero1 As zTableAdapter
             Dim ta_Puntero2 As zTableAdapter
-            Dim u As Object = Nothing
+            Dim valorEscalar As Object = Nothing
 
             Try
                 ' The import only runs when the server path is empty. A non-empty path and any
                 ' exception here both end it with message 7955.
-                Dim dP As String = AppState.PointsServer.GetServerPath()
-                p = AppState.PointsServer.GetConnectionString()
-                If dP = "" Then
+                Dim rutaServidor As String = AppState.PointsServer.GetServerPath()
+                cadenaConexion = AppState.PointsServer.GetConnectionString()
+                If rutaServidor = "" Then
 
-                    ta_Puntos_Clientes = New zTableAdapter(p)
-                    ta_Puntos_Historico = New zTableAdapter(p)
-                    ta_Puntos_Manuales = New zTableAdapter(p)
+                    ta_Puntos_Clientes = New zTableAdapter(cadenaConexion)
+                    ta_Puntos_Historico = New zTableAdapter(cadenaConexion)
+                    ta_Puntos_Manuales = New zTableAdapter(cadenaConexion)
 
 
                     ta_Puntos_Clientes.Fill(dTPuntos_Clientes, "*", "Puntos_Clientes", "", "Cod_Cliente", True, True, "")
@@ -641,7 +641,7 @@ Partial Public Class ArticleImporter2
                     ' the file is read.
                     If ta_Puntos_Clientes.ErrorDescripcion <> "" OrElse dTPuntos_Clientes Is Nothing Then
 
-                        If d Then
+                        If conRapport Then
                             EventLogger.WriteRapportLine(String.Format(Traduc(7952)))
                         End If
                         Exit Sub
@@ -650,7 +650,7 @@ Partial Public Class ArticleImporter2
 
                     If ta_Puntos_Historico.ErrorDescripcion <> "" OrElse dTPuntos_Historico Is Nothing Then
 
-                        If d Then
+                        If conRapport Then
                             EventLogger.WriteRapportLine(String.Format(Traduc(7954)))
                         End If
                         Exit Sub
@@ -659,7 +659,7 @@ Partial Public Class ArticleImporter2
 
                     If ta_Puntos_Manuales.ErrorDescripcion <> "" OrElse dTPuntos_Manuales Is Nothing Then
 
-                        If d Then
+                        If conRapport Then
                             EventLogger.WriteRapportLine(String.Format(Traduc(21120)))
                         End If
                         Exit Sub
@@ -668,7 +668,7 @@ Partial Public Class ArticleImporter2
 
                 Else
 
-                    If d Then
+                    If conRapport Then
                         EventLogger.WriteRapportLine(String.Format(Traduc(7955)))
                     End If
                     Exit Sub
@@ -677,7 +677,7 @@ Partial Public Class ArticleImporter2
 
             Catch ex As Exception
 
-                If d Then
+                If conRapport Then
                     EventLogger.WriteRapportLine(String.Format(Traduc(7955)))
                 End If
                 Exit Sub
@@ -686,48 +686,48 @@ Partial Public Class ArticleImporter2
 
 
             Try
-                t = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(k, 1252)
+                contenido = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(ficheroPuntos, 1252)
 
             Catch ex As Exception
 
-                If d Then
-                    EventLogger.WriteRapportLine(String.Format(Traduc(7958), k))
+                If conRapport Then
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7958), ficheroPuntos))
                 End If
 
                 Exit Sub
 
             End Try
 
-            ta_Puntero1 = New zTableAdapter(p)
-            ta_Puntero2 = New zTableAdapter(p)
+            ta_Puntero1 = New zTableAdapter(cadenaConexion)
+            ta_Puntero2 = New zTableAdapter(cadenaConexion)
             ' Lines are split on CR LF only. A file with bare LF line ends is read as a single
             ' line.
-            x = Split(t, vbCrLf)
+            lineas = Split(contenido, vbCrLf)
 
-            For z = 0 To x.GetUpperBound(0)
+            For z = 0 To lineas.GetUpperBound(0)
 
                 Application.DoEvents()
 
-                v = x(z).Trim
+                linea = lineas(z).Trim
 
-                If v <> "" Then
-                    y = Split(v, l)
+                If linea <> "" Then
+                    campos = Split(linea, separador)
 
                     ' Three fields are needed: code, reason and points. Extra fields are ignored.
-                    If y.GetUpperBound(0) < 2 Then
+                    If campos.GetUpperBound(0) < 2 Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7961), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7961), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     End If
 
-                    ' y(0)
-                    If y(0).Length < 1 OrElse y(0).Length > 6 Then
+                    ' campos(0)
+                    If campos(0).Length < 1 OrElse campos(0).Length > 6 Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7963), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7963), z + 1, lineas(z)))
                         End If
                         Continue For
 
@@ -735,104 +735,104 @@ Partial Public Class ArticleImporter2
 
                     ' Unlike the customer import, this code gets no range check, so "000000"
                     ' passes and becomes 0.
-                    If Not IsNumericoPuro(y(0)) Then
+                    If Not IsNumericoPuro(campos(0)) Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7966), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7966), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     End If
 
-                    ' y(1) truncamos si longitud >  40 ' motivo
-                    If y(1).Length > 40 Then
+                    ' campos(1) truncamos si longitud >  40 ' motivo
+                    If campos(1).Length > 40 Then
                         ' The reason is cut to 40 characters and the line is still imported.
-                        y(1) = y(1).Substring(0, 40)
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(21121), z + 1, x(z)))
+                        campos(1) = campos(1).Substring(0, 40)
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21121), z + 1, lineas(z)))
                         End If
                     End If
 
-                    ' y(2) 
-                    If Not TryParseRenverel(y(2), s) Then
+                    ' campos(2) 
+                    If Not TryParseRenverel(campos(2), puntos) Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(7971), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7971), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     End If
-                    cod = y(0)
+                    cod = campos(0)
                     ' cod comes from a digits-only field, so the filter text is a plain number.
                     If dTPuntos_Clientes.Select("Cod_Cliente=" & cod).Length > 0 Then
-                        dc = True
+                        existe = True
                     Else
-                        dc = False
+                        existe = False
                     End If
                     ' comprobamos que existe el cliente
-                    Dim dli As DsClientes.ClientesRow
+                    Dim drCliente As DsClientes.ClientesRow
                     ' A code that has no row in the customer table is rejected, even when the
                     ' points table holds it.
-                    dli = CustomerMaintenance.ObtenerCliente(cod)
+                    drCliente = CustomerMaintenance.ObtenerCliente(cod)
 
-                    If dli Is Nothing Then
+                    If drCliente Is Nothing Then
 
-                        If d Then
-                            EventLogger.WriteRapportLine(String.Format(Traduc(21122), z + 1, x(z)))
+                        If conRapport Then
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21122), z + 1, lineas(z)))
                         End If
                         Continue For
 
                     Else
 
-                        ' dc comes from dTPuntos_Clientes, which gains this row. A second line
+                        ' existe comes from dTPuntos_Clientes, which gains this row. A second line
                         ' with the same code in one file therefore takes the existing branch
                         ' below.
-                        If Not dc Then
+                        If Not existe Then
                             drPuntos_Clientes = dTPuntos_Clientes.NewPuntos_ClientesRow
                             drPuntos_Clientes.Cod_Cliente = cod
-                            drPuntos_Clientes.Nombre = dli.Nombre_Comercial
-                            drPuntos_Clientes.Total_Puntos = s
+                            drPuntos_Clientes.Nombre = drCliente.Nombre_Comercial
+                            drPuntos_Clientes.Total_Puntos = puntos
                             drPuntos_Clientes.Ult_Fecha_Mov_Puntos = Date.Today
                             drPuntos_Clientes.Ult_Terminal = zClsAplicacion.TerminalPorDefecto
-                            ' numu stays -1 until the first row needs it. After that, max(Codigo)
-                            ' has been read once for the run and later codes are counted in
-                            ' memory. An empty table (DBNull) starts the count at 0.
-                            If numu = -1 Then
-                                sl = String.Format("Select max(Puntos_Manuales.Codigo) from Puntos_Manuales")
-                                u = ta_Puntero1.EjecutarEscalar(sl)
-                                If IsDBNull(u) Then
-                                    numu = 0
+                            ' ultimoCodigoManual stays -1 until the first row needs it. After that,
+                            ' max(Codigo) has been read once for the run and later codes are counted
+                            ' in memory. An empty table (DBNull) starts the count at 0.
+                            If ultimoCodigoManual = -1 Then
+                                sql = String.Format("Select max(Puntos_Manuales.Codigo) from Puntos_Manuales")
+                                valorEscalar = ta_Puntero1.EjecutarEscalar(sql)
+                                If IsDBNull(valorEscalar) Then
+                                    ultimoCodigoManual = 0
                                 Else
-                                    numu = u
+                                    ultimoCodigoManual = valorEscalar
                                 End If
                             End If
                             drPuntos_Manuales = dTPuntos_Manuales.NewPuntos_ManualesRow
-                            numu = numu + 1
-                            ' numu was already raised by one above, so codes start at the stored
-                            ' maximum plus two. With a stored maximum of 10 the first row gets 12
-                            ' and the next 13, and 11 is not used.
-                            drPuntos_Manuales.Codigo = numu + 1
+                            ultimoCodigoManual = ultimoCodigoManual + 1
+                            ' ultimoCodigoManual was already raised by one above, so codes start at
+                            ' the stored maximum plus two. With a stored maximum of 10 the first row
+                            ' gets 12 and the next 13, and 11 is not used.
+                            drPuntos_Manuales.Codigo = ultimoCodigoManual + 1
                             drPuntos_Manuales.Codigo_Cliente = cod
                             drPuntos_Manuales.Fecha = Date.Today
-                            drPuntos_Manuales.Motivo = y(1).Trim
-                            drPuntos_Manuales.Puntos = s
+                            drPuntos_Manuales.Motivo = campos(1).Trim
+                            drPuntos_Manuales.Puntos = puntos
 
                             ' The history line number is read from the database, per terminal and
                             ' customer, for every row, not from dTPuntos_Historico. It depends on
                             ' the save at the end of each loop pass.
-                            sl = String.Format("Select max(Puntos_Historico.Nlinea) from Puntos_Historico where Terminal={0} AND Cod_Cliente ={1}", zClsAplicacion.TerminalPorDefecto, cod)
-                            u = ta_Puntero2.EjecutarEscalar(sl)
-                            If IsDBNull(u) Then
+                            sql = String.Format("Select max(Puntos_Historico.Nlinea) from Puntos_Historico where Terminal={0} AND Cod_Cliente ={1}", zClsAplicacion.TerminalPorDefecto, cod)
+                            valorEscalar = ta_Puntero2.EjecutarEscalar(sql)
+                            If IsDBNull(valorEscalar) Then
                                 maxNlinea = 0
                             Else
-                                maxNlinea = u
+                                maxNlinea = valorEscalar
                             End If
                             drPuntos_Historico = dTPuntos_Historico.NewPuntos_HistoricoRow
                             drPuntos_Historico.Cod_Cliente = cod
-                            drPuntos_Historico.Nombre = dli.Nombre_Comercial
+                            drPuntos_Historico.Nombre = drCliente.Nombre_Comercial
                             drPuntos_Historico.Fecha = Date.Today
                             drPuntos_Historico.Terminal = zClsAplicacion.TerminalPorDefecto
-                            drPuntos_Historico.Puntos = s
+                            drPuntos_Historico.Puntos = puntos
                             drPuntos_Historico.Nlinea = maxNlinea + 1
 
                             Try
@@ -845,8 +845,8 @@ Partial Public Class ArticleImporter2
 
                             Catch ex As Exception
 
-                                If d Then
-                                    EventLogger.WriteRapportLine(String.Format(Traduc(7974), z + 1, x(z)))
+                                If conRapport Then
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7974), z + 1, lineas(z)))
                                 End If
 
                             End Try
@@ -858,56 +858,56 @@ Partial Public Class ArticleImporter2
                             For Each drPuntos_Clientes In dTPuntos_Clientes.Select("Cod_Cliente=" & cod)
 
                                 drPuntos_Clientes.Cod_Cliente = cod
-                                drPuntos_Clientes.Nombre = dli.Nombre_Comercial
-                                ' When i is set, the stored total is replaced by the file value;
-                                ' otherwise the file value is added. A stored 50 and a file value
-                                ' of 20 give 20 or 70. A new points row always starts at the file
-                                ' value.
-                                If i Then
-                                    drPuntos_Clientes.Total_Puntos = s
+                                drPuntos_Clientes.Nombre = drCliente.Nombre_Comercial
+                                ' When sustituirPuntos is set, the stored total is replaced by the
+                                ' file value; otherwise the file value is added. A stored 50 and a
+                                ' file value of 20 give 20 or 70. A new points row always starts at
+                                ' the file value.
+                                If sustituirPuntos Then
+                                    drPuntos_Clientes.Total_Puntos = puntos
                                 Else 'if sumamos
-                                    drPuntos_Clientes.Total_Puntos = drPuntos_Clientes.Total_Puntos + s
+                                    drPuntos_Clientes.Total_Puntos = drPuntos_Clientes.Total_Puntos + puntos
                                 End If
                                 drPuntos_Clientes.Ult_Fecha_Mov_Puntos = Date.Today
                                 drPuntos_Clientes.Ult_Terminal = zClsAplicacion.TerminalPorDefecto
-                                If numu = -1 Then
-                                    sl = String.Format("Select max(Puntos_Manuales.Codigo) from Puntos_Manuales")
-                                    u = ta_Puntero1.EjecutarEscalar(sl)
-                                    If IsDBNull(u) Then
-                                        numu = 0
+                                If ultimoCodigoManual = -1 Then
+                                    sql = String.Format("Select max(Puntos_Manuales.Codigo) from Puntos_Manuales")
+                                    valorEscalar = ta_Puntero1.EjecutarEscalar(sql)
+                                    If IsDBNull(valorEscalar) Then
+                                        ultimoCodigoManual = 0
                                     Else
-                                        numu = u
+                                        ultimoCodigoManual = valorEscalar
                                     End If
                                 End If
                                 drPuntos_Manuales = dTPuntos_Manuales.NewPuntos_ManualesRow
-                                numu = numu + 1
-                                drPuntos_Manuales.Codigo = numu + 1
+                                ultimoCodigoManual = ultimoCodigoManual + 1
+                                drPuntos_Manuales.Codigo = ultimoCodigoManual + 1
                                 drPuntos_Manuales.Codigo_Cliente = cod
                                 drPuntos_Manuales.Fecha = Date.Today
-                                drPuntos_Manuales.Motivo = y(1).Trim
-                                drPuntos_Manuales.Puntos = s
+                                drPuntos_Manuales.Motivo = campos(1).Trim
+                                drPuntos_Manuales.Puntos = puntos
 
-                                sl = String.Format("Select max(Puntos_Historico.Nlinea) from Puntos_Historico where Terminal={0} AND Cod_Cliente ={1}", zClsAplicacion.TerminalPorDefecto, cod)
-                                u = ta_Puntero2.EjecutarEscalar(sl)
-                                If IsDBNull(u) Then
+                                sql = String.Format("Select max(Puntos_Historico.Nlinea) from Puntos_Historico where Terminal={0} AND Cod_Cliente ={1}", zClsAplicacion.TerminalPorDefecto, cod)
+                                valorEscalar = ta_Puntero2.EjecutarEscalar(sql)
+                                If IsDBNull(valorEscalar) Then
                                     maxNlinea = 0
                                 Else
-                                    maxNlinea = u
+                                    maxNlinea = valorEscalar
                                 End If
                                 drPuntos_Historico = dTPuntos_Historico.NewPuntos_HistoricoRow
                                 drPuntos_Historico.Cod_Cliente = cod
-                                drPuntos_Historico.Nombre = dli.Nombre_Comercial
+                                drPuntos_Historico.Nombre = drCliente.Nombre_Comercial
                                 drPuntos_Historico.Fecha = Date.Today
                                 drPuntos_Historico.Terminal = zClsAplicacion.TerminalPorDefecto
-                                drPuntos_Historico.Puntos = s
+                                drPuntos_Historico.Puntos = puntos
                                 drPuntos_Historico.Nlinea = maxNlinea + 1
 
                                 Try
                                     dTPuntos_Manuales.AddPuntos_ManualesRow(drPuntos_Manuales)
                                     dTPuntos_Historico.AddPuntos_HistoricoRow(drPuntos_Historico)
                                 Catch ex As Exception
-                                    If d Then
-                                        EventLogger.WriteRapportLine(String.Format(Traduc(7974), z + 1, x(z)))
+                                    If conRapport Then
+                                        EventLogger.WriteRapportLine(String.Format(Traduc(7974), z + 1, lineas(z)))
                                     End If
                                 End Try
                             Next
@@ -929,16 +929,16 @@ Partial Public Class ArticleImporter2
 
                     If ta_Puntos_Clientes.ErrorDescripcion <> "" Then
 
-                        ' These two report lines are added without checking d, unlike the rest of
-                        ' the method.
-                        EventLogger.WriteRapportLine(String.Format(Traduc(7978), z + 1, x(z)))
+                        ' These two report lines are added without checking conRapport, unlike the
+                        ' rest of the method.
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7978), z + 1, lineas(z)))
 
                     End If
 
 
                 Catch ex As Exception
 
-                    EventLogger.WriteRapportLine(String.Format(Traduc(7978), z + 1, x(z)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7978), z + 1, lineas(z)))
 
                 End Try
             Next
