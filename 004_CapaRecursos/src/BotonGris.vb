@@ -230,6 +230,7 @@ Partial Public Class BotonGris
 
             Me.Invalidate()
         End If
+        MyBase.OnPaint(pe)
         Try
             Me.DibujarControl(pe)
         Catch ex As Exception
@@ -252,6 +253,7 @@ Partial Public Class BotonGris
 #End Region
 
     Protected Overrides Sub OnKeyDown(ByVal e As System.Windows.Forms.KeyEventArgs)
+        MyBase.OnKeyDown(e)
         ' Permito tratar la pulsación del Intro y la barra espaciadora como un click.
         If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Space Then
             ' The KeyEventArgs is passed on as the Click event's EventArgs.
