@@ -83,8 +83,9 @@ Public Class BotonMaximizarMinimizar
         RedibujarControl()
     End Sub
     Protected Overloads Overrides Sub OnMouseEnter(ByVal e As EventArgs)
+        MyBase.OnMouseEnter(e)
         If ConHover Then
-            ' xHover only changes while ConHover is True. With hover off, the normal image stays.
+            ' xHover only becomes True while ConHover is True. With hover off, the normal image stays.
             xHover = True
             RedibujarControl()
         End If
@@ -92,7 +93,8 @@ Public Class BotonMaximizarMinimizar
     End Sub
 
     Protected Overloads Overrides Sub OnMouseLeave(ByVal e As EventArgs)
-        If ConHover Then
+        MyBase.OnMouseLeave(e)
+        If xHover Then
             xHover = False
             RedibujarControl()
         End If
@@ -147,6 +149,7 @@ Public Class BotonMaximizarMinimizar
         Return
     End Sub
     Protected Overloads Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        MyBase.OnKeyDown(e)
         ' Key events only arrive when the control can take focus, i.e. ConFoco is True. The
         ' KeyEventArgs is passed on as the EventArgs of Click.
         If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Space Then
