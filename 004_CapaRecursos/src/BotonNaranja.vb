@@ -39,13 +39,14 @@ Public Class BotonNaranja : Inherits UserControl
         End Get
         Set(valor As TipoEstiloVisual)
             xEstiloVisual = valor
-            ' Only the centre image changes here; the edges follow in RecalcularApariencia.
+            ' The centre image and the icon change here; the edges follow in RecalcularApariencia.
             Select Case EstiloVisual
                 Case TipoEstiloVisual.Naranja
                     TableLayoutContenido.BackgroundImage = My.Resources.ResourcesBotonNaranja.zbtn_nrnj_centr
                 Case TipoEstiloVisual.Gris
                     TableLayoutContenido.BackgroundImage = My.Resources.ResourcesBotonGris.zbtn_gris_centr
             End Select
+            PonerIcono()
             RecalcularApariencia()
         End Set
     End Property
@@ -401,6 +402,7 @@ Public Class BotonNaranja : Inherits UserControl
             mRecalcularApariencia = False
             RecalcularApariencia()
         End If
+        MyBase.OnPaint(pe)
         Try
             DibujarControl(pe)
         Catch ex As Exception
@@ -459,8 +461,8 @@ Public Class BotonNaranja : Inherits UserControl
                     PictureInfDer.BackgroundImage = My.Resources.ResourcesBotonNaranja.zbtn_nrnj_inf_der
                 End If
             Case TipoEstiloVisual.Gris
-                If Not xConHover Then Exit Sub
-                If xHover Then
+                If Not xConHover AndAlso mUltimaVisual = 4 Then Exit Sub
+                If xHover AndAlso xConHover Then
                     If mUltimaVisual = 3 Then Exit Sub      ' optimización procesador
                     mUltimaVisual = 3
                     PictureSupIzq.BackgroundImage = My.Resources.ResourcesBotonGris.zbtn_gris_hov_sup_izq
@@ -629,7 +631,9 @@ Public Class BotonNaranja : Inherits UserControl
         If margenTextoHeight + textHeight > LabelTexto.Height Then
             ' Dibuja el texto en la posición calculada
             margenTextoHeight = margenTextoHeight - (margenTextoHeight + textHeight - LabelTexto.Height)
-            e.Graphics.DrawString(xText, LabelTexto.Font, New SolidBrush(MyBase.ForeColor), margenTextoWidth, margenTextoHeight)
+            Using pincel As New SolidBrush(MyBase.ForeColor)
+                e.Graphics.DrawString(xText, LabelTexto.Font, pincel, margenTextoWidth, margenTextoHeight)
+            End Using
             ' Clearing the label stops it drawing a second, clipped copy. The Else branch puts the
             ' text back once it fits again, for example after a resize or a font change.
             LabelTexto.Text = ""     'para que no lo pinte el label
