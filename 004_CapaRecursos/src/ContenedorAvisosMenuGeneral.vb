@@ -168,6 +168,7 @@ Public Class ContenedorAvisosMenuGeneral
         Dim wAviso As AvisoMenuGeneral = _buscarAviso(IdAviso)
         If wAviso IsNot Nothing Then
             Controls.Remove(wAviso)
+            wAviso.Dispose()
 
 
         End If
@@ -227,7 +228,13 @@ Public Class ContenedorAvisosMenuGeneral
 
     Public Sub OnError([error] As Exception) Implements IObserver(Of AvisoEnMenugGeneral).OnError
         ' With a fixed key, repeated errors keep updating one notice instead of adding more.
-        AgregarAviso("ExcepcionMsg", "Error", "Excepcion En Channel")
+        If InvokeRequired Then
+            BeginInvoke(Sub()
+                            AgregarAviso("ExcepcionMsg", "Error", "Excepcion En Channel")
+                        End Sub)
+        Else
+            AgregarAviso("ExcepcionMsg", "Error", "Excepcion En Channel")
+        End If
 
 
     End Sub
@@ -259,6 +266,9 @@ Public Class ContenedorAvisosMenuGeneral
                 Unsuscriber = Nothing
             End If
         Else
+            If Unsuscriber IsNot Nothing Then
+                Unsuscriber.Dispose()
+            End If
             Unsuscriber = avisador.Subscribe(Me)
         End If
 
