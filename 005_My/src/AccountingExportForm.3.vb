@@ -72,7 +72,7 @@ Partial Public Class AccountingExportForm
         ' enough to list each numeric account once. Blank or non-numeric accounts are only flagged
         ' here and are handled after the numeric ones.
         For Each lineRow In linesTable.Select("", "Cuenta_PGC_Ventas")
-            text = lineRow.Cuenta_PGC_Ventas.Trim
+            If lineRow.IsCuenta_PGC_VentasNull Then text = "" Else text = lineRow.Cuenta_PGC_Ventas.Trim
             If Not IsNumeric(text) Then
                 hasNonNumericAccount = True
             Else
@@ -123,10 +123,12 @@ Partial Public Class AccountingExportForm
 
         If hasNonNumericAccount Then
 
-            ' Lines with a blank account are grouped by rate under the series' sales account,
-            ' after all numeric accounts.
-            Dim accountRows As DataRow() = linesTable.Select("Cuenta_PGC_Ventas = ' '", "IVA")
+            ' Lines with a blank, null or non-numeric account are grouped by rate under the
+            ' series' sales account, after all numeric accounts.
+            Dim accountRows As DataRow() = linesTable.Select("", "IVA")
             For Each lineRow In accountRows
+                If lineRow.IsCuenta_PGC_VentasNull Then text = "" Else text = lineRow.Cuenta_PGC_Ventas.Trim
+                If IsNumeric(text) Then Continue For
                 If lineRow.IVA <> lastVat Then
                     lastVat = lineRow.IVA
                     _lastLineIndex += 1
@@ -136,8 +138,7 @@ Partial Public Class AccountingExportForm
                         ReDim Preserve SalesAccountCodes(_lastLineIndex) : ReDim Preserve SalesAccountBases(_lastLineIndex) : ReDim Preserve SalesAccountTaxes(_lastLineIndex)
                     End If
 
-                    text = lineRow.Cuenta_PGC_Ventas.Trim
-                    If text = "" Then text = seriesRow.Cta_Ventas
+                    text = seriesRow.Cta_Ventas
                     SalesAccountCodes(_lastLineIndex) = text
                     SalesAccountTaxes(_lastLineIndex) = lineRow.IVA
                     SalesAccountBases(_lastLineIndex) = lineRow.Total_Con_Rec_Dto
@@ -337,8 +338,11 @@ Partial Public Class AccountingExportForm
         defaultAccount = seriesRow.Cta_Ventas
         If hasNonNumericAccount Then
 
-            Dim accountRows As DataRow() = linesTable.Select("Cuenta_PGC_Ventas = ' '", "IVA")
+            ' Lines with a blank, null or non-numeric account go under the series' sales account.
+            Dim accountRows As DataRow() = linesTable.Select("", "IVA")
             For Each lineRow In accountRows
+                If lineRow.IsCuenta_PGC_VentasNull Then text = "" Else text = lineRow.Cuenta_PGC_Ventas.Trim
+                If IsNumeric(text) Then Continue For
                 found = False
                 For j As Integer = 0 To _lastLineIndex
                     ' Blank-account lines are compared with the series' sales account, so they
@@ -362,8 +366,7 @@ Partial Public Class AccountingExportForm
                     Else
                         ReDim Preserve SalesAccountCodes(_lastLineIndex) : ReDim Preserve SalesAccountBases(_lastLineIndex) : ReDim Preserve SalesAccountTaxes(_lastLineIndex)
                     End If
-                    text = lineRow.Cuenta_PGC_Ventas.Trim
-                    If text = "" Then text = defaultAccount
+                    text = defaultAccount
 
                     SalesAccountCodes(_lastLineIndex) = text
                     SalesAccountTaxes(_lastLineIndex) = lineRow.IVA
