@@ -115,7 +115,7 @@ Partial Public Class AccountingExportForm
 
                 ' When the chosen folder is a drive root, the path already ends in a backslash, so
                 ' none is added.
-                Dim DirBuscado As String = NoteLabelFormat.Text.Trim().PadLeft(1)
+                Dim DirBuscado As String = Microsoft.VisualBasic.Strings.Right(NoteLabelFormat.Text.Trim(), 1)
                 Dim ddia As Date = Date.Today()
                 Dim hhora As DateTime = DateTime.Now()
 
@@ -128,21 +128,21 @@ Partial Public Class AccountingExportForm
                 If DirBuscado = "\" Then 'error selecciona c raíz (es \)
                     ' EditorOptionB = 1 gives fixed names such as APUNT3.TXT and SCTA3.TXT for
                     ' terminal 3, replaced on every run. Any other value prefixes the names with a
-                    ' yyMMddhhmm stamp.
+                    ' yyMMddHHmm stamp.
                     If CInt(EditorOptionB.Value) = 1 Then
                         _apuntPath = NoteLabelFormat.Text.Trim() + "APUNT" + CStr(i) + ".TXT"
                         _codeText = NoteLabelFormat.Text.Trim() + "SCTA" + CStr(i) + ".TXT"
                     Else
-                        _apuntPath = String.Format("{0}{1:yyMMdd}{2:hhmm}-APUNT{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
-                        _codeText = String.Format("{0}{1:yyMMdd}{2:hhmm}-SCTA{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
+                        _apuntPath = String.Format("{0}{1:yyMMdd}{2:HHmm}-APUNT{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
+                        _codeText = String.Format("{0}{1:yyMMdd}{2:HHmm}-SCTA{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
                     End If
                 Else
                     If CInt(EditorOptionB.Value) = 1 Then
                         _apuntPath = NoteLabelFormat.Text.Trim() + "\APUNT" + CStr(i) + ".TXT"
                         _codeText = NoteLabelFormat.Text.Trim() + "\SCTA" + CStr(i) + ".TXT"
                     Else
-                        _apuntPath = String.Format("{0}\{1:yyMMdd}{2:hhmm}-APUNT{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
-                        _codeText = String.Format("{0}\{1:yyMMdd}{2:hhmm}-SCTA{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
+                        _apuntPath = String.Format("{0}\{1:yyMMdd}{2:HHmm}-APUNT{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
+                        _codeText = String.Format("{0}\{1:yyMMdd}{2:HHmm}-SCTA{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
                     End If
                 End If
 
@@ -434,6 +434,7 @@ Partial Public Class AccountingExportForm
 
                     Grabar()
                     Pagos1 = varcabecera.Total_Con_Propina
+                    Importpropina = 0
                     ' The per-account arrays are cleared so the next group starts empty; -1 marks
                     ' that no account line is held.
                     _lastLineIndex = -1
