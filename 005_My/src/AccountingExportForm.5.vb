@@ -22,6 +22,7 @@ Partial Public Class AccountingExportForm
         Dim BRelacionado As Boolean = False
         Dim SQLCliente As String = ""
         Dim aplicar_cta_articulo As Boolean = False
+        Dim lote_con_tickets As Boolean = False
 
         Dim dqpagosaplazados As New DsInformesPuente.DtFPContabilidadDataTable
 
@@ -88,6 +89,7 @@ Partial Public Class AccountingExportForm
             Mfecha_Realpago = CapaUtil.zSQL.FechaMinima
             Mfecha_Realpago_Agrupada = CapaUtil.zSQL.FechaMinima
             Mimporte_pagado = 0
+            lote_con_tickets = False
 
             'pagos aplazados tickets
             For Each rpagos As DsInformesPuente.DtFPContabilidadRow In dqpagosaplazados.Select("Fecha = " & CapaUtil.zSQL.FechaMem(array_de_fechas(index_fecha_general)) & SQLCliente)
@@ -113,7 +115,7 @@ Partial Public Class AccountingExportForm
                 Mfecha_Realpago = row_documentos.Fecha
                 Mfecha_Realpago_Agrupada = row_documentos.Fecha_Sistema
 
-                If BAgrupar AndAlso total_venta_agrupada >= importe_tope Then
+                If BAgrupar AndAlso lote_con_tickets AndAlso total_venta_agrupada >= importe_tope Then
                     ' At this point the flag still holds the value set for the previous ticket. It
                     ' is False before the first ticket of the run.
                     If aplicar_cta_articulo = True Then
@@ -135,6 +137,7 @@ Partial Public Class AccountingExportForm
                     ClearEntryTotals()
 
                     total_venta_agrupada = row_documentos.Total_Con_Propina
+                    Mimporte_pagado = 0
 
                     ' Clearing the per-article account arrays and setting the index to -1 leaves
                     ' no article lines for the next entry.
@@ -192,6 +195,7 @@ Partial Public Class AccountingExportForm
 
                 'aplicar cta que no incluye propina
                 Mimporte_pagado = Mimporte_pagado + row_documentos.Propina
+                lote_con_tickets = True
 
                 _lastNumber = row_documentos.Numero.ToString
 
