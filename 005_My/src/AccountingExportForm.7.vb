@@ -505,10 +505,10 @@ Partial Public Class AccountingExportForm
                 ' The ledger series is filled in only when the rectified document is of type 2 or
                 ' 4. Otherwise it stays blank.
                 If oDocRectificado.Tipo = 4D Then
-                    LineFields(1) = oSerie.SerieContaplus
+                    LineFields(1) = oSerieRectificada.SerieContaplus
                 End If
                 If oDocRectificado.Tipo = 2D Then
-                    LineFields(1) = oSerie.SerieContaplus
+                    LineFields(1) = oSerieRectificada.SerieContaplus
                 End If
                 LineFields(2) = dNumeroRectificada.ToString().Trim()
                 ' This compares the exact stored rate with each of the rectified document's five
