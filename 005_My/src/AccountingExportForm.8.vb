@@ -383,7 +383,7 @@ Partial Public Class AccountingExportForm
                     If sIva.Trim = "" Then
                         sDescIva = "IVA AL 0.00 %"
                     Else
-                        sDescIva = "IVA AL " & CStr(h) & "%"
+                        sDescIva = "IVA AL " & CStr(Me.VatRates(h)) & "%"
                     End If
                 End If
 
