@@ -269,7 +269,7 @@ Partial Public Class AccountingExportForm
                     If vatAccount.Trim = "" Then
                         accountDescription = "IVA AL 0.00 %"
                     Else
-                        accountDescription = "IVA AL " & a & "%"
+                        accountDescription = "IVA AL " & Me.VatRates(a).ToString & "%"
                     End If
                 End If
 
