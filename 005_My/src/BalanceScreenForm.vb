@@ -372,6 +372,7 @@ Public Class BalanceScreenForm
 
         Dim FormularioAMostrar As New Formsbasicos.FormHTML_SeleccionListView(dtEtiquetasExternas, CapaDatos_Comunicaciones.CBalanzasAutoservicio.enuEtiquetasExternas.Plu_codigo, CapaDatos_Comunicaciones.CBalanzasAutoservicio.enuEtiquetasExternas.Plu_codigo)
         FormularioAMostrar.ShowDialog()
+        FormularioAMostrar.Dispose()
     End Sub
 
     Private Sub BtnSuperiorIdentificador_Click(sender As Object, e As EventArgs) Handles TopMarginButton.Click
@@ -397,6 +398,7 @@ Public Class BalanceScreenForm
 
 
         End If
+        frm.Dispose()
 
         ' The grid is redrawn after the number is chosen, so the tiles show the new setting.
         Visualizar_PLUs_Sobre_Teclas_Autoventas(True)
@@ -424,6 +426,7 @@ Public Class BalanceScreenForm
 
 
         End If
+        frm.Dispose()
 
         Visualizar_PLUs_Sobre_Teclas_Autoventas(True)
 
