@@ -92,7 +92,7 @@ Partial Class CaptureConfigForm
   '
   Me.PortEditor.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ConfigBindingSource, "Puerto", True))
   Me.PortEditor.Location = New System.Drawing.Point(428, 54)
-  Me.PortEditor.MaxValue = New Decimal(New Integer() {65536, 0, 0, 0})
+  Me.PortEditor.MaxValue = New Decimal(New Integer() {65535, 0, 0, 0})
   Me.PortEditor.MinValue = New Decimal(New Integer() {1025, 0, 0, 0})
   Me.PortEditor.Name = "PuertoTellaNoEditorNumerico"
   Me.PortEditor.Size = New System.Drawing.Size(92, 22)
