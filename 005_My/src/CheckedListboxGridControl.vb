@@ -11,9 +11,10 @@ Public Class CheckedListboxGridControl
     Private WithEvents OpcionXTipoDt As DsGenericoCheckedListbox.OpcionesDataTable
     Private OpcionesPadreLst As Generic.Dictionary(Of Integer, UltraWinGrid.UltraGridRow)
     Private TipoActual As Integer
+    Private RecalculandoPadres As Boolean
     ''' <summary>
-    ''' Set this before the first Tipo, because the parent-row index is built only once and is never
-    ''' rebuilt for a new dataset.
+    ''' Set this before Tipo, because the parent-row index is built from the bound rows each time
+    ''' Tipo is set.
     ''' </summary>
     Public WriteOnly Property SourceData As DsGenericoCheckedListbox
         Set(value As DsGenericoCheckedListbox)
@@ -29,15 +30,15 @@ Public Class CheckedListboxGridControl
         End Get
         Set(value As Integer)
             Me.TipoActual = value
-            ' On the first set only, this indexes the top-level rows visible under this type's
-            ' filter, and later types reuse that index.
+            ' On the first set only, this applies the grid layout. Every set indexes the top-level
+            ' rows visible under this type's filter.
             If Me.OpcionesPadreLst Is Nothing Then
                 AsignarLayoutGrid()
-                Me.Bindings.Filter = "Tipo= " + value.ToString
-                OpcionesPadreLst = New Generic.Dictionary(Of Integer, UltraWinGrid.UltraGridRow)
-                ObtenerIndexRowOpciones()
-                Me.Bindings.Filter = ""
             End If
+            Me.Bindings.Filter = "Tipo= " + value.ToString
+            OpcionesPadreLst = New Generic.Dictionary(Of Integer, UltraWinGrid.UltraGridRow)
+            ObtenerIndexRowOpciones()
+            Me.Bindings.Filter = ""
             Bindings.Filter = "Tipo= " + value.ToString
         End Set
     End Property
@@ -133,19 +134,19 @@ Public Class CheckedListboxGridControl
     Private Sub MarcarCheckRow(ByVal row As UltraWinGrid.UltraGridRow)
         Dim cont As Integer
         cont = 0
-        ' An already ticked row is skipped together with its children, and only the first child
-        ' band is walked.
+        ' An already ticked row keeps its value but its children are still walked, and only the
+        ' first child band is walked.
         If Not CInt(row.Cells.Item("Seleccionado").Value) > 0 Then
             row.Cells.Item("Seleccionado").Value = 1
-            While row.ChildBands IsNot Nothing AndAlso row.ChildBands.Item(0).Rows.Count > cont
-                MarcarCheckRow(row.ChildBands.Item(0).Rows.Item(cont))
-                cont = cont + 1
-            End While
         End If
+        While row.ChildBands IsNot Nothing AndAlso row.ChildBands.Item(0).Rows.Count > cont
+            MarcarCheckRow(row.ChildBands.Item(0).Rows.Item(cont))
+            cont = cont + 1
+        End While
     End Sub
 
-    Private Sub OpcionXTipoDt_SubOpcionesXTipo_ColumnChanged(sender As Object, e As DataColumnChangeEventArgs) Handles OpcionXTipoDt.ColumnChanging
-        If e.Column.ColumnName = "Seleccionado" Then
+    Private Sub OpcionXTipoDt_SubOpcionesXTipo_ColumnChanged(sender As Object, e As DataColumnChangeEventArgs) Handles OpcionXTipoDt.ColumnChanged
+        If e.Column.ColumnName = "Seleccionado" AndAlso Not Me.RecalculandoPadres Then
             If Grid.GetCeldaActiva() IsNot Nothing Then
                 Grid.CheckGridPadre(New System.EventArgs)
 
@@ -160,9 +161,14 @@ Public Class CheckedListboxGridControl
                 End If
             End If
 
-            ' Runs on every proposed Seleccionado change and recomputes all top-level rows from
+            ' Runs on every committed Seleccionado change and recomputes all top-level rows from
             ' TieneHijosMarcados.
-            MarcarCompletoGridPadre()
+            Me.RecalculandoPadres = True
+            Try
+                MarcarCompletoGridPadre()
+            Finally
+                Me.RecalculandoPadres = False
+            End Try
         End If
     End Sub
 
@@ -173,13 +179,12 @@ Public Class CheckedListboxGridControl
         For index = 0 To Grid.Rows.Count - 1
             SubOpcionesRow = Grid.GetRow(TellaNoGrid.Objetos.Fila, index)
             SubOpcionesRow.Cells.Item("Seleccionado").Value = TieneHijosMarcados(SubOpcionesRow, 0)
-            SubOpcionesRow.Dispose()
         Next
     End Sub
 
     ''' <summary>
     ''' For an unticked row, returns the number of ticked children: 2 of 3 ticked gives 2, and none
-    ''' gives 0. For a ticked row, returns its value minus one, so 1 becomes 0 and 3 becomes 2.
+    ''' gives 0. For a ticked row, returns its current value, so 1 stays 1 and 3 stays 3.
     ''' </summary>
     Private Function TieneHijosMarcados(ByVal row As UltraWinGrid.UltraGridRow, ByVal pTipo As Integer) As Integer
         Dim successCount As New Integer
@@ -197,7 +202,7 @@ Public Class CheckedListboxGridControl
                 End While
             End If
         Else
-            successCount = CInt(row.Cells.Item("Seleccionado").Value) - 1
+            successCount = CInt(row.Cells.Item("Seleccionado").Value)
         End If
 
         Return successCount
