@@ -72,7 +72,7 @@ Public Class ConfigSiiForm
             Return True
         End If
 
-        Dim Perfil As Integer = pDT.Select(String.Format("ItemArray[0]='{0}'", "Perfil"))(1).Item("Valor")
+        Dim Perfil As Integer = pDT.Select(String.Format("ItemArray[0]='{0}'", "Perfil"))(0).Item("Valor")
         Me.Perfil.Value = Perfil
         Me.Perfil.DataBind()
         Dim Configuracion As CapaDatos.CD_SII.Configuracion = New CapaDatos.CD_SII.Configuracion(zs, GestionadorConfiguraciones)
