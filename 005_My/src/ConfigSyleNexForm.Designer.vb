@@ -377,6 +377,7 @@ Partial Class ConfigSyleNexForm
         Me.Longitud.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ConfigBindingSource, "Longitud", True))
         Me.Longitud.Font = New System.Drawing.Font("Arial", 8.25!)
         Me.Longitud.Location = New System.Drawing.Point(486, 97)
+        Me.Longitud.MaskInput = "{double:-3.7}"
         Me.Longitud.Name = "Longitud"
         Me.Longitud.Size = New System.Drawing.Size(123, 21)
         Me.Longitud.TabIndex = 442
@@ -397,7 +398,7 @@ Partial Class ConfigSyleNexForm
         Me.Latitud.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ConfigBindingSource, "Latitud", True))
         Me.Latitud.Font = New System.Drawing.Font("Arial", 8.25!)
         Me.Latitud.Location = New System.Drawing.Point(198, 97)
-        Me.Latitud.MaskInput = "nnnnn"
+        Me.Latitud.MaskInput = "{double:-3.7}"
         Me.Latitud.Name = "Latitud"
         Me.Latitud.Size = New System.Drawing.Size(123, 21)
         Me.Latitud.TabIndex = 440
