@@ -167,7 +167,7 @@ Partial Public Class ContaplusTransferForm3
         Linea += "          "
 
         ' When this flag is set, _datosComercioCertificado must have at least seven entries.
-        ' Indices 1 to 4 and 6 are read and overwritten with their formatted form. Index 1 is
+        ' Indices 1 to 4 are read and overwritten with their formatted form; index 6 is only read. Index 1 is
         ' padded but not cut, so it must be one character.
         If _comercioCertificado = True Then 'Comercio Certificado - Crear Documento
             _datosComercioCertificado(1) = _datosComercioCertificado(1).Trim.PadLeft(1, CChar(" "))
@@ -209,8 +209,7 @@ Partial Public Class ContaplusTransferForm3
 
             Linea += "T" 'Comercio certificado factura borrador
             REp = CDate(_datosComercioCertificado(6))
-            _datosComercioCertificado(6) = REp.ToString("yyyyMMdd")
-            Linea += _datosComercioCertificado(6)
+            Linea += REp.ToString("yyyyMMdd")
         Else
             ' These are blanks and zeros of the same widths as the certified branch, 50 characters
             ' in all.
