@@ -99,7 +99,7 @@ Public Class EmployeeSetupPage
     End Sub
 
     Private Sub RemoveEmployeeButton_Click(sender As Object, e As EventArgs) Handles RemoveEmployeeButton.Click
-        If EmployeeGrid.Rows.Count > 0 Then
+        If EmployeeGrid.Rows.Count > 0 AndAlso EmployeeGrid.ActiveRow IsNot Nothing Then
             ' Passing False deletes the row without the grid's confirmation prompt.
             EmployeeGrid.ActiveRow.Delete(False)
 
@@ -119,14 +119,27 @@ Public Class EmployeeSetupPage
 
             Dim nrowNuevo As Infragistics.Win.UltraWinGrid.UltraGridRow
 
+            Dim nCodigo As Integer = SiguienteCodigo()
+
             nrowNuevo = EmployeeGrid.DisplayLayout.Bands(0).AddNew()
-            ' Index is zero-based, so the third row added gets Codigo 3.
-            nrowNuevo.Cells("Codigo").Value = nrowNuevo.Index + 1
+            ' The new row gets one more than the highest Codigo already in the grid.
+            nrowNuevo.Cells("Codigo").Value = nCodigo
             nrowNuevo.Cells("Descripcion").Value = EmployeeNameEditor.Text
 
             ' Cleared so the next name can be typed straight away.
             EmployeeNameEditor.Text = ""
         End If
     End Sub
+
+    Private Function SiguienteCodigo() As Integer
+        Dim nMax As Integer = 0
+        For Each nrow As Infragistics.Win.UltraWinGrid.UltraGridRow In EmployeeGrid.Rows
+            Dim oValor As Object = nrow.Cells("Codigo").Value
+            If oValor IsNot Nothing AndAlso Not IsDBNull(oValor) Then
+                nMax = Math.Max(nMax, Convert.ToInt32(oValor))
+            End If
+        Next
+        Return nMax + 1
+    End Function
 
 End Class
