@@ -38,7 +38,7 @@ Partial Public Class SpecialStatisticsForm
         wtAdapVentas.Fill(wtVentas, wCampos, wFrom, wWhere, "", False, True, "")
 
         'Hay que recoger el array con todas las marcas sin repetirse.
-        Dim wMarcaActual As Decimal = 0
+        Dim wMarcaActual As Decimal = -1
         Dim wDescMarcaActual As String
         Dim wndexSubLinea As Decimal = 0
         'Consulta de marcas
@@ -178,8 +178,8 @@ Partial Public Class SpecialStatisticsForm
 
                 Dim wDiferenciaUPC As Decimal
                 Dim wDiferenciaPMC As Decimal
-                Dim wBeneficioUPC As Decimal
-                Dim wBeneficioPMC As Decimal
+                Dim wBeneficioUPC As Decimal = 0
+                Dim wBeneficioPMC As Decimal = 0
                 ' Margins use the sum of in-season and out-of-season sales, so both columns count
                 ' toward profit.
                 wImpVentaPorCompraPorMarca = wImpVenta + wImpCompra
