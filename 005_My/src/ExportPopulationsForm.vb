@@ -8,6 +8,7 @@ Imports CapaDatos
 Public Class ExportPopulationsForm
 
     Private ClsFoco As zClsFoco
+    Private ExportOk As Boolean
 
     ''' <summary>
     ''' Activated fires every time the form regains focus, not only the first time, so the label is
@@ -84,13 +85,14 @@ Public Class ExportPopulationsForm
         ExitButton.Visible = True
         HelpButton.Visible = True
         ExportButton.Visible = True
-        ShowInformation(Me, "PROCESO DE EXPORTACIÓN FINALIZADO. EL FICHERO SE HA CREADO EN LA RUTA INDICADA EN PARÁMETROS.")
+        If ExportOk Then ShowInformation(Me, "PROCESO DE EXPORTACIÓN FINALIZADO. EL FICHERO SE HA CREADO EN LA RUTA INDICADA EN PARÁMETROS.")
     End Sub
     Private Sub ExportardatosSql()
         Dim MyTransaction As New zClsTransaction
+        Dim MyReader As CapaUtilDB.zClsCnMSSQLServer.zDbDataReader = Nothing
+        ExportOk = False
         Try
             Dim SqlCad As String
-            Dim MyReader As CapaUtilDB.zClsCnMSSQLServer.zDbDataReader
             Dim MVListadoLinea As String
 
             SqlCad = "SELECT *"
@@ -99,9 +101,10 @@ Public Class ExportPopulationsForm
 
 
             MyReader = MyTransaction.DB.SqlSentenceExecuteReader(SqlCad)
-            ' If the query fails, nothing is written and the method returns without a message.
+            ' If the query fails, nothing is written and the method returns after telling the user.
             If MyTransaction.DB.Errores.Activado Then
                 MyTransaction.RollBack()
+                ShowInformation(Me, "NO SE HA PODIDO LEER LA TABLA DE CÓDIGOS POSTALES. NO SE HA CREADO EL FICHERO.")
                 Exit Sub
             End If
 
@@ -129,8 +132,10 @@ Public Class ExportPopulationsForm
 
             MyReader.Close()
             MyTransaction.EndTransaction()
+            ExportOk = True
 
         Catch ex As Exception
+            If MyReader IsNot Nothing Then MyReader.Close()
             MyTransaction.RollBack()
             ShowErrorException(Me, ex)
         End Try
