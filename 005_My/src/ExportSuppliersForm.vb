@@ -122,7 +122,7 @@ Public Class ExportSuppliersForm
 
     ''' <summary>
     ''' Wait blocks this handler until the export task ends, so the controls are re-enabled and the
-    ''' cursor restored only after both files have been written.
+    ''' cursor restored only after the export task has ended, whether or not it succeeded.
     ''' </summary>
     Private Sub ExportButton_Click(sender As Object, e As EventArgs) Handles ExportButton.Click
 
@@ -135,15 +135,17 @@ Public Class ExportSuppliersForm
             Call ControlarEjecucion(True)
             Me.Cursor = Cursors.WaitCursor
 
-            'lanzamos el proceso en background
+            'lanzamos el proceso en el hilo del formulario
             Dim k As New Task(AddressOf ExportarDatosGrid)
-            k.Start()
+            k.RunSynchronously()
 
             ' Esperamos a que se complete la tarea antes de continuar
-            k.Wait()
-
-            Call ControlarEjecucion(False)
-            Me.Cursor = Cursors.Arrow
+            Try
+                k.Wait()
+            Finally
+                Call ControlarEjecucion(False)
+                Me.Cursor = Cursors.Arrow
+            End Try
 
         Else
             Exit Sub
