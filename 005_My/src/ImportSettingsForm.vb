@@ -220,8 +220,11 @@ Partial Class ImportSettingsForm
         AlbaCCambioUPCLabel.Text = Traducs.Traducs.Traduc(14544)
 
         ' The browse handler reads this box's text as a path for btn14. A caption with no
-        ' backslash leaves the dialog at the default folder.
-        FicheroArticulosTyCTextBox.Text = Traducs.Traducs.Traduc(14622)
+        ' backslash leaves the dialog at the default folder. The caption is only set while the
+        ' box is empty, so a path already shown is kept.
+        If FicheroArticulosTyCTextBox.Text.Trim() = "" Then
+            FicheroArticulosTyCTextBox.Text = Traducs.Traducs.Traduc(14622)
+        End If
         VatCheckBox.Text = String.Format(Traducs.Traducs.Traduc(981), AppState.GeneralParams.Nombre_Impuesto_Corto)
         ArtTyCCrearIVAVCheckBox.Text = String.Format(Traducs.Traducs.Traduc(982), AppState.GeneralParams.Nombre_Impuesto_Corto)
         ArtTyCCrearProveedorCheckBox.Text = Traducs.Traducs.Traduc(984)
