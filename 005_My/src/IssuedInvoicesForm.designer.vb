@@ -65,8 +65,8 @@ Partial Class IssuedInvoicesForm
         '
         'PanelPpal
         '
-        Me.PanelPpal.Controls.Add(Me.Panel1)
         Me.PanelPpal.Controls.Add(Me.ToggleColumnsButton)
+        Me.PanelPpal.Controls.Add(Me.Panel1)
         Me.PanelPpal.Size = New System.Drawing.Size(1288, 732)
         '
         'SyncSiiButton
