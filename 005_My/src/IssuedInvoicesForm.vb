@@ -113,8 +113,8 @@ Partial Public Class IssuedInvoicesForm
                 .Columns("IVA4_TipoRE").Header.VisiblePosition = 35
                 .Columns("IVA4_CuotaRE").Header.VisiblePosition = 36
 
-                .Columns("IVA5_Tipo").Header.VisiblePosition = 36
-                .Columns("IVA5_Base").Header.VisiblePosition = 37
+                .Columns("IVA5_Tipo").Header.VisiblePosition = 37
+                .Columns("IVA5_Base").Header.VisiblePosition = 38
                 .Columns("IVA5_Cuota").Header.VisiblePosition = 39
                 .Columns("IVA5_TipoRE").Header.VisiblePosition = 40
                 .Columns("IVA5_CuotaRE").Header.VisiblePosition = 41
