@@ -370,6 +370,7 @@ Public Class OfflineTerminalSendForm
             ' This selects by position. Index 1 is the "gestion" retail tab, so reordering the
             ' Tabs collection changes which tab opens.
             DataTabs.ActiveTab = DataTabs.Tabs.Item(1)
+            DataTabs.SelectedTab = DataTabs.Tabs.Item(1)
         End If
             ' Default ticks are set by index in every list, whether or not its tab is visible. The
             ' tailoring lists get no defaults. Example: BakeryGeneralList ticks 0 to 9 of its 11
@@ -795,6 +796,7 @@ Public Class OfflineTerminalSendForm
             Application.DoEvents()
             NuevaCAPAEnviarDatosATerminalOffLine()
         Catch ex As Exception
+            msgbox(ex.Message)
         Finally
             ' This runs on every exit path: a normal end, the early return when no terminal is
             ' selected, and any exception, which the Catch above ends without rethrowing.
