@@ -76,13 +76,11 @@ Public Class PresenceMovementForm
                 Exit Sub
             End If
         End If
-        ' Entry and exit times are only compared against each other when neither random option is
-        ' on.
-        If RandomStartCheck.Checked = False And RandomEndCheck.Checked = False Then
-            If finalTime < initialTime Then
-                zInterCU.MessageBoxOk("HORAS INCORRECTAS", System.Windows.Forms.MessageBoxIcon.Error, EstiloBasico.Normal, 0, False)
-                Exit Sub
-            End If
+        ' Entry and exit times are compared using the latest possible entry and the earliest
+        ' possible exit.
+        If If(RandomEndCheck.Checked = True, randomFinalStart, finalTime) < If(RandomStartCheck.Checked = True, randomInitialEnd, initialTime) Then
+            zInterCU.MessageBoxOk("HORAS INCORRECTAS", System.Windows.Forms.MessageBoxIcon.Error, EstiloBasico.Normal, 0, False)
+            Exit Sub
         End If
         If Not anySelected Then
             zInterCU.MessageBoxOk("NO EXISTE NINGÚN EMPLEADO SELECCIONADO", System.Windows.Forms.MessageBoxIcon.Error, EstiloBasico.Normal, 0, False)
