@@ -214,9 +214,9 @@ Public Class PresenceMovementForm2
     End Sub
 
     Private Sub BuscarMotivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReasonSearchButton.Click
-        Dim dataRow As DsMotivosExtras.Motivos_ExtrasRow
+        Dim dataRow As DsMotivosPresencia.Motivos_PresenciaRow
 
-        dataRow = CType(BuscarEnMotivosPresencia(Motivo.Value), DsMotivosExtras.Motivos_ExtrasRow)
+        dataRow = CType(BuscarEnMotivosPresencia(Motivo.Value), DsMotivosPresencia.Motivos_PresenciaRow)
         If dataRow Is Nothing Then Exit Sub
 
         Motivo.Text = dataRow.Motivo
