@@ -292,7 +292,7 @@ Partial Class ProfileListingsConfigForm
         Me.InvoicesButton.Cfg06_Enlazado_A_Clave = False
         Me.InvoicesButton.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InvoicesButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.InvoicesButton.Location = New System.Drawing.Point(166, 88)
+        Me.InvoicesButton.Location = New System.Drawing.Point(306, 88)
         Me.InvoicesButton.Name = "BotonFacturacion"
         Me.InvoicesButton.Size = New System.Drawing.Size(134, 31)
         Me.InvoicesButton.TabIndex = 107
