@@ -586,6 +586,7 @@ Partial Public Class PurchaseTransferForm2
                             C3 = "PR." & FilaFra.Cod_Proveedor.ToString.Trim & " Fr." & NumFraProveedor
                             CT2 = ""
                             CT2 = ctasArticulo(J).PadLeft(12, " "c)
+                            PARACOMPRAS = "Compras"
                             If NFAC = True Then
                                 If PASOFACTURAS = True Then
                                     EscXOpcionParaPGC6(Cdpto2, Obra2, CADCC, FilaFra.Fecha_Recepcion.ToString, CT2, C3, ImportedeTotal, "0", "", "", "", "", "", NumFraProveedor, False, " ", "", "")
@@ -1230,11 +1231,11 @@ Partial Public Class PurchaseTransferForm2
                         totbase += importesCtasArticulo(x)
                     End If
                 Next
-                If totbase <> totalFraLocal Then
+                If totbase <> totalFraLocal AndAlso totbase <> 0 Then
                     ' Lines are scaled in proportion when their sum differs from the invoice base.
                     ' Example: base 90 with lines of 60 and 40 gives a ratio of 0.9, so pctAplicar
-                    ' is 10 and the lines become 54 and 36. If no line carries this rate while the
-                    ' base is nonzero, totbase is zero and the Decimal division throws.
+                    ' is 10 and the lines become 54 and 36. A rate whose lines sum to zero is not
+                    ' scaled.
                     pctAplicar = totalFraLocal / totbase
                     ' The ratio is cut to four decimals before use, so the scaled lines can still
                     ' miss the base by a few cents; the next loop absorbs that.
@@ -1268,7 +1269,7 @@ Partial Public Class PurchaseTransferForm2
                         totbase += importesCtasArticulo(x)
                     End If
                 Next
-                If totbase <> totalFraLocal Then
+                If totbase <> totalFraLocal AndAlso totbase <> 0 Then
                     diferencia = 0
                     diferencia = totbase - totalFraLocal
                     For x = 0 To indiceCtasArticulo
