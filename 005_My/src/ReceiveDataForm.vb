@@ -48,7 +48,7 @@ Public Class ReceiveDataForm
     Private Sub LeerDatos()
         Try
 
-            Dim todook As Boolean = True
+            Dim todook As Boolean = False
             Dim sRutaOrigen As String = ""
 
             If Me.DrivesCheckBox.Checked = True Then
@@ -92,12 +92,11 @@ Public Class ReceiveDataForm
                     ActualizarLog("NO SE HA PODIDO ACCEDER A LAS COMUNICACIONES.", enuLog.ERROR)
                 End If
 
-                LogPanel.Hide()
-
             End If
 
         Catch ex As Exception
             ' Exceptions rethrown from ProcesarUnidades end up here as a warning.
+            Me.Cursor = Cursors.Default
             CapaUtil.zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Warning, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
         End Try
     End Sub
@@ -171,7 +170,11 @@ Public Class ReceiveDataForm
 
     Public Sub InicializarLog() Implements CapaUtil.ILog.Activar
         log = New List(Of String)
-        Me.ProcessingLabel.Text = ""
+        If Me.ProcessingLabel.InvokeRequired Then
+            Me.ProcessingLabel.BeginInvoke(New Action(Sub() Me.ProcessingLabel.Text = ""))
+        Else
+            Me.ProcessingLabel.Text = ""
+        End If
     End Sub
 
 
