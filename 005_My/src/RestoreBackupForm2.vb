@@ -51,7 +51,6 @@ Public Class RestoreBackupForm2
             ProcessLabel.Text = pasos + azul + recuperado
 
 
-            Call CapaUtil.MensajesUsuario.InformarUsuario(Me, CapaRecursos.MensajesRecursos.InformeRestauraIniCorrecto)
             ' The counters are written before Close, so they are updated only while the form is
             ' still open after a successful restore.
             RestaurarcontadoresCopias(BrabeRo.VariablesGlobales.gBDPSecurity)
