@@ -152,7 +152,7 @@ Partial Public Class ScaleSettingsForm
         Me.EpelsaLabel.Text = Traduc(21076)
 
         Me.ConfirmButton.Text = Traduc(717)
-        Me.CancelButton2.Text = Traduc(717)
+        Me.CancelButton2.Text = Traduc(715)
         Me.ResetButton.Text = Traduc(13867)
 
 
