@@ -161,7 +161,13 @@ Partial Public Class SendTerminalSalesForm
                     Dim lte As New List(Of Decimal)
                     For Each psdf As Integer In lFT
                         If LocalSender.Enviar_PedidosAcentral(psdf, midir).Length = 0 Then
-                            SalesMarker.Marcar_Documentos_Como_Perdidos_De_Enviar_y_Enviados(ln.ToArray, tc, FechaInicial.Value, EndDateLabel.Value)
+                            Dim lnc As New List(Of Decimal)
+                            For Each t In ln
+                                If lFT.Count = 1 OrElse DirectCast(TerminalsDataSet.TermLineControl.Select($"Terminal= {t}")(0), DsTermLineControl.TermLineControlRow).Codigo = psdf Then
+                                    lnc.Add(t)
+                                End If
+                            Next
+                            SalesMarker.Marcar_Documentos_Como_Perdidos_De_Enviar_y_Enviados(lnc.ToArray, tc, FechaInicial.Value, EndDateLabel.Value)
                         Else
                             lte.Add(psdf)
                         End If
