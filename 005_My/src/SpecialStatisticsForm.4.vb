@@ -44,6 +44,7 @@ Partial Public Class SpecialStatisticsForm
 
         'Inicializar Variables
         NumLineaSF = 0
+        MarcaAnte = -1
 
         For Each FilaM In DtV.Select("", "Codigo_Marca")
             ' Rows are sorted by brand, so this skips repeats and creates one DtMarca1 row per
@@ -69,7 +70,7 @@ Partial Public Class SpecialStatisticsForm
                 FilaSF.Marca = FilaV.Codigo_Marca
                 FilaSF.Linea = NumLineaSF
                 FilaSF.SubFamilia = FilaV.CodSubfamilia
-                FilaSF.Descripcion = FilaV.DescSubFam
+                If FilaV.IsDescSubFamNull Then FilaSF.Descripcion = "SubFamilia Inexistente" Else FilaSF.Descripcion = FilaV.DescSubFam
                 FilaSF.UniVenta_SubFam = 0
                 FilaSF.ImpVenta_SubFam = 0
                 FilaSF.UPC_SubFam = 0
@@ -179,10 +180,10 @@ Partial Public Class SpecialStatisticsForm
                 ' Profit is the sales amount minus the cost. For example, sales 100 and cost 75
                 ' give a profit of 25, which is 25%.
                 BenEuroPMC_Art = ImpVentaArticulo - PMCArticulo
-                ' The percentage is skipped when sales are zero, which avoids division by zero.
-                If ImpVentaArticulo <> 0 Then PorcenBenefPMC_Art = (BenEuroPMC_Art / ImpVentaArticulo) * 100
+                ' The percentage is zero when sales are zero, which avoids division by zero.
+                If ImpVentaArticulo <> 0 Then PorcenBenefPMC_Art = (BenEuroPMC_Art / ImpVentaArticulo) * 100 Else PorcenBenefPMC_Art = 0
                 BenEuroUPC_Art = ImpVentaArticulo - UPCArticulo
-                If ImpVentaArticulo <> 0 Then PorcenBenefUPC_Art = (BenEuroUPC_Art / ImpVentaArticulo) * 100
+                If ImpVentaArticulo <> 0 Then PorcenBenefUPC_Art = (BenEuroUPC_Art / ImpVentaArticulo) * 100 Else PorcenBenefUPC_Art = 0
 
                 ' SubLineaArti is never reset, so article sublines are numbered across all
                 ' subfamilies.
