@@ -1571,7 +1571,7 @@ Partial Class SpecialStatisticsForm
         UltraGridColumn99.Header.VisiblePosition = 0
         UltraGridColumn100.Header.VisiblePosition = 1
         UltraGridColumn101.Header.VisiblePosition = 2
-        UltraGridColumn101.MaskInput = "{LOC}{double:-10.2"
+        UltraGridColumn101.MaskInput = "{LOC}{double:-10.2}"
         UltraGridColumn102.Header.VisiblePosition = 3
         UltraGridColumn103.Header.VisiblePosition = 4
         UltraGridColumn104.Header.VisiblePosition = 5
