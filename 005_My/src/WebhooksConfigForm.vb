@@ -20,7 +20,7 @@ Public Class WebhooksConfigForm
             Dim oDataGridView As CapaUtil.TellaNoGrid = Me.ObtenerControlMenu(Me, sender)
             If oDataGridView Is Nothing Then Exit Sub
             'Nombre del control que envía la solicitud
-            If oDataGridView.Name = GridUrl.Name Then
+            If oDataGridView.Name = GridEvents.Name Then
                 oRow = Me.EventsBindingSource.Current
                 CutPastCopyInsertRowParametros(GridEvents, GridParameters, If(oRow Is Nothing, -1, oRow("Linea")))
             End If
