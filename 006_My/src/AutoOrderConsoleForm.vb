@@ -292,7 +292,7 @@ Partial Public Class AutoOrderConsoleForm
             .Columns("Unidades").Width = 45
             .Columns("Descripcion").Width = 265 - supplementWidth - discountWidth
             .Columns("Precio").Width = 55
-            .Columns("Total").Width = 10 + supplementWidth + discountWidth
+            .Columns("Total").Width = 65 + supplementWidth + discountWidth
         End With
 
         ' The top band starts at the left edge. Every child band is indented 30 relative to its
