@@ -125,7 +125,7 @@ Public Class CardMovementsForm
         End If
 
         For Each fila As CapaDatos.DsTarjetasPrepago.TarjetasPrepago_MovimientosRow In mvarDatos.Lin(1).Select
-            fila("Nombre_Movimiento") = CardMovementsData.MovimientoNombre(CType(CShort(fila.Codigo_Movimiento), CardMovementsData.MovementType), CType(CInt(fila.Terminal_Documento), CapaUtil.ModTiposTpv.TiposDocumento))
+            fila("Nombre_Movimiento") = CardMovementsData.MovimientoNombre(CType(CShort(fila.Codigo_Movimiento), CardMovementsData.MovementType), CType(CInt(fila.Tipo_Documento), CapaUtil.ModTiposTpv.TiposDocumento))
 
             ' These movement codes show a blank amount instead of a zero.
             If fila.Codigo_Movimiento = 5 OrElse fila.Codigo_Movimiento = 3 OrElse fila.Codigo_Movimiento = 4 _
