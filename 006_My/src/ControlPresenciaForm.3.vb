@@ -139,7 +139,7 @@ Partial Public Class ControlPresenciaForm
 
             ' Export needs parameter 4 of this local to equal 1 and exactly one operator parameter
             ' row; zero or several rows skip it.
-            If (lb_valor_param.Valor = 1) Then
+            If lb_valor_param IsNot Nothing AndAlso (lb_valor_param.Valor = 1) Then
 
                 If lo_ParamOprtr.Count = 1 Then
                     ' Both lists are built locally: one holding only lo_fecha, and a new, empty
@@ -285,7 +285,7 @@ Partial Public Class ControlPresenciaForm
 
             lo_ParamOprtr = objFases.spi_cp_exp_prd_prsc_Param_Oprtr(gi_CODIGO_LOCAL)
 
-            If (lb_valor_param.Valor = 1) Then
+            If lb_valor_param IsNot Nothing AndAlso (lb_valor_param.Valor = 1) Then
 
                 If lo_ParamOprtr.Count = 1 Then
                     Call zPrEscribirxlsPresenciaOperarios(lo_fec_list, lo_oper_list, lo_fecha, lo_hora, li_p_empleado_origen, li_p_empleado_destino, gi_Tipo_Exportacion_Control_Marcaje_produccion)
@@ -405,7 +405,7 @@ Partial Public Class ControlPresenciaForm
             Dim lo_oper_list As New DsFases.operariosDataTable
             Dim lb_valor_param As Param_Santiamen = objParamsSantiamen.SELECT_BY_PK(gi_CODIGO_LOCAL, 4).FirstOrDefault
 
-            If (lb_valor_param.Valor = 1) Then
+            If lb_valor_param IsNot Nothing AndAlso (lb_valor_param.Valor = 1) Then
 
                 If lo_ParamOprtr.Count = 1 Then
                     Call zPrEscribirxlsPresenciaOperarios(lo_fec_list, lo_oper_list, lo_fecha, lo_hora, li_p_empleado_origen, li_p_empleado_destino, gi_Tipo_Exportacion_Control_Marcaje_produccion)
