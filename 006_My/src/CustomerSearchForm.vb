@@ -78,7 +78,7 @@ Public Class CustomerSearchForm
             '  Comprobar tarjeta de cliente existente. Los cupones se cargan aquí.
             Me.Cliente = If(clienteCargado Is Nothing, ComprobarCliente(), clienteCargado)
 
-            If Me.Cliente IsNot Nothing Then
+            If clienteCargado IsNot Nothing Then
                 'Se carga la info del cliente
                 CargarInformacionCliente(Me.Cliente)
                 'Se carga las promociones del cliente
