@@ -37,6 +37,7 @@ Public Class DeliveryOrdersForm
   Private canInvoice As Boolean
   Private canCollect As Boolean
   Private sinqroEnabled As Boolean
+  Private gridExpanded As Boolean 'El grid ya ocupa la fila de los botones de desplazamiento horizontal
 
 #End Region
 
@@ -153,8 +154,9 @@ Public Class DeliveryOrdersForm
 
     ' When all visible columns fit, no horizontal scrolling is needed. The grid grows 41 pixels
     ' into the row the horizontal scroll buttons would use, and those buttons are hidden.
-    If ancho <= OrdersGrid.Width Then
+    If ancho <= OrdersGrid.Width AndAlso Not gridExpanded Then
       ' tamaño del grid
+      gridExpanded = True
 
       OrdersGrid.Height = OrdersGrid.Height + 41
 
