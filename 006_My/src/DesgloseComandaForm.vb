@@ -283,11 +283,11 @@ Partial Public Class DesgloseComandaForm
             .Columns("Total").Header.Appearance.TextHAlign = .Columns("Total").CellAppearance.TextHAlign
             .Columns("Total").CellAppearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.[True]
             .Columns("Unidades").Width = 45
-            .Columns("Descripcion").Width = 265 - AnchoSuplemento - AnchoDescuento
+            ' Nested under the packs, this band sits 120 in, so Descripcion gives up the other 60:
+            ' 120 + 45 + (205 - S - D) + 55 + (65 + S + D) = 490.
+            .Columns("Descripcion").Width = 205 - AnchoSuplemento - AnchoDescuento
             .Columns("Precio").Width = 55
-            ' Unlike band 2, Total here grows from 10 rather than 65, because this band is nested
-            ' under the packs.
-            .Columns("Total").Width = 10 + AnchoSuplemento + AnchoDescuento
+            .Columns("Total").Width = 65 + AnchoSuplemento + AnchoDescuento
         End With
 
         ' Only child bands are indented. The 60 pixels is the offset the child width sums above
