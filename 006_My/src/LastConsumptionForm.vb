@@ -241,7 +241,7 @@ Public Class LastConsumptionForm
         band.Columns("TotalAlfa").Header.Appearance.TextHAlign = band.Columns("TotalAlfa").CellAppearance.TextHAlign
 
 
-        band.Columns("Total_Linea").CellAppearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.True
+        band.Columns("TotalAlfa").CellAppearance.FontData.Bold = Infragistics.Win.DefaultableBoolean.True
 
         ' 60+250+55+65 = 430, plus the 60 indentation = 490.
         band.Columns("Unidades").Width = 60
