@@ -28,8 +28,12 @@ Public Class MaxiScreenSelectionForm
     End Function
 
     Private Sub MaxiScreenSelectionForm_GotFocus(ByVal Sender As Object, ByVal e As System.EventArgs) Handles MyBase.GotFocus
-        ' Each focus gain creates and starts a new timer of TIEMPO_INACTIVIDAD milliseconds.
-        ' LostFocus stops only the latest one.
+        ' Each focus gain stops and disposes the previous timer, then creates and starts a new one
+        ' of TIEMPO_INACTIVIDAD milliseconds, which LostFocus stops.
+        If Me.Timer_Inactividad IsNot Nothing Then
+            Me.Timer_Inactividad.Stop()
+            Me.Timer_Inactividad.Dispose()
+        End If
         Me.Timer_Inactividad = New System.Timers.Timer(Me.TIEMPO_INACTIVIDAD)
         Me.Timer_Inactividad.Start()
 
