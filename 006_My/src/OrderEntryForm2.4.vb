@@ -174,36 +174,61 @@ Partial Public Class OrderEntryForm2
             If Dinero.NumeroIvas > 0 Then Dinero.OrdenarPorIva()
 
             ' Only five rate slots exist, and any further rates are not stored. Slots beyond
-            ' NumeroIvas are not written here, so they keep what the header already held.
+            ' NumeroIvas are cleared to zero.
             If Dinero.NumeroIvas >= 1 Then
                 fila.Cabecera.Base1 = Dinero.Desglose(0).ValorBase
                 fila.Cabecera.Codigo_IVA1 = 0
                 fila.Cabecera.IVA1 = Dinero.Desglose(0).Iva
                 fila.Cabecera.Importe_IVA1 = Dinero.Desglose(0).ValorIva
+            Else
+                fila.Cabecera.Base1 = 0
+                fila.Cabecera.Codigo_IVA1 = 0
+                fila.Cabecera.IVA1 = 0
+                fila.Cabecera.Importe_IVA1 = 0
             End If
             If Dinero.NumeroIvas >= 2 Then
                 fila.Cabecera.Base2 = Dinero.Desglose(1).ValorBase
                 fila.Cabecera.Codigo_IVA2 = 0
                 fila.Cabecera.IVA2 = Dinero.Desglose(1).Iva
                 fila.Cabecera.Importe_IVA2 = Dinero.Desglose(1).ValorIva
+            Else
+                fila.Cabecera.Base2 = 0
+                fila.Cabecera.Codigo_IVA2 = 0
+                fila.Cabecera.IVA2 = 0
+                fila.Cabecera.Importe_IVA2 = 0
             End If
             If Dinero.NumeroIvas >= 3 Then
                 fila.Cabecera.Base3 = Dinero.Desglose(2).ValorBase
                 fila.Cabecera.Codigo_IVA3 = 0
                 fila.Cabecera.IVA3 = Dinero.Desglose(2).Iva
                 fila.Cabecera.Importe_IVA3 = Dinero.Desglose(2).ValorIva
+            Else
+                fila.Cabecera.Base3 = 0
+                fila.Cabecera.Codigo_IVA3 = 0
+                fila.Cabecera.IVA3 = 0
+                fila.Cabecera.Importe_IVA3 = 0
             End If
             If Dinero.NumeroIvas >= 4 Then
                 fila.Cabecera.Base4 = Dinero.Desglose(3).ValorBase
                 fila.Cabecera.Codigo_IVA4 = 0
                 fila.Cabecera.IVA4 = Dinero.Desglose(3).Iva
                 fila.Cabecera.Importe_IVA4 = Dinero.Desglose(3).ValorIva
+            Else
+                fila.Cabecera.Base4 = 0
+                fila.Cabecera.Codigo_IVA4 = 0
+                fila.Cabecera.IVA4 = 0
+                fila.Cabecera.Importe_IVA4 = 0
             End If
             If Dinero.NumeroIvas >= 5 Then
                 fila.Cabecera.Base5 = Dinero.Desglose(4).ValorBase
                 fila.Cabecera.Codigo_IVA5 = 0
                 fila.Cabecera.IVA5 = Dinero.Desglose(4).Iva
                 fila.Cabecera.Importe_IVA5 = Dinero.Desglose(4).ValorIva
+            Else
+                fila.Cabecera.Base5 = 0
+                fila.Cabecera.Codigo_IVA5 = 0
+                fila.Cabecera.IVA5 = 0
+                fila.Cabecera.Importe_IVA5 = 0
             End If
 
             ' The bill total comes from the VAT breakdown, not from Total_Lineas plus surcharge
