@@ -149,7 +149,7 @@ Partial Public Class PackEditorForm
             .Columns("Unidades").Width = 60
             .Columns("Precio").Width = 100
             .Columns("Total_Linea").Width = 100
-            .Columns("Descripcion").Width = Me.CommandsGrid.Width - .Columns("Unidades").Width - .Columns("Precio").Width - .Columns("Total_Linea").Width
+            .Columns("Descripcion").Width = Me.SupplementsGrid.Width - .Columns("Unidades").Width - .Columns("Precio").Width - .Columns("Total_Linea").Width
             .Columns("Descripcion").Header.Caption = Traducs.Traducs.Traduc(51)
             .Columns("Unidades").Header.Caption = Traducs.Traducs.Traduc(3919)
             .Columns("Precio").Header.Caption = Traducs.Traducs.Traduc(1565)
