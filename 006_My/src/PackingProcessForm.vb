@@ -212,9 +212,8 @@ Public Class PackingProcessForm
 
     Public Sub MostrarPreguntas()
 
-        ' The culture name is built as "es" gives "es-ES". A code with no matching culture makes
-        ' the CultureInfo constructor throw.
-        AppCulture = New CultureInfo(drEmpleados.CodIdioma + "-" + UCase(drEmpleados.CodIdioma), True)
+        ' The specific culture for the employee's language code, as "es" gives "es-ES".
+        AppCulture = New CultureInfo(CultureInfo.CreateSpecificCulture(drEmpleados.CodIdioma).Name, True)
 
 
         'Comprobamos si en Parametros generales en el apartado Prod. Artesanales se ha pedido por teclado preguntar fechas , numero de pre´gunats ....
@@ -393,8 +392,8 @@ Public Class PackingProcessForm
         If Not dr_articulo Is Nothing Then
 
 
-            ' Same culture rule as in MostrarPreguntas.
-            AppCulture = New CultureInfo(drEmpleados.CodIdioma + "-" + UCase(drEmpleados.CodIdioma), True)
+            ' The specific culture for the employee's language code, as "es" gives "es-ES".
+            AppCulture = New CultureInfo(CultureInfo.CreateSpecificCulture(drEmpleados.CodIdioma).Name, True)
 
             ' Commits pending edits on the returned row before its fields are read.
             dr_articulo.EndEdit()
@@ -487,7 +486,7 @@ Public Class PackingProcessForm
 
     Private Sub ButtonRequestWeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRequestWeight.Click
 
-        If Me.LabelItemDescription.Text = "" Then Exit Sub
+        If Me.LabelItemDescription.Text = "" OrElse dr_articulo Is Nothing Then Exit Sub
 
         'Cogemos el Valor de la Tara del Articulo seleccionado.
         TaraActual = GetTaraArticulo(CInt(LabelItemCode.Text))
