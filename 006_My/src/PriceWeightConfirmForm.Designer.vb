@@ -428,7 +428,7 @@ Partial Class PriceWeightConfirmForm
         Me.DownButton.Appearance = Appearance2
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
-        Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
