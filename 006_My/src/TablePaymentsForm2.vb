@@ -51,6 +51,8 @@ Public Class TablePaymentsForm2
         CalculoImporteTotalPagado()
         CalculoImportePendiente()
 
+        Return True
+
     End Function
 
 #End Region
