@@ -5,6 +5,9 @@ Partial Class TpvBudgetSearchForm
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
         MyBase.Dispose(disposing)
     End Sub
 
