@@ -42,6 +42,17 @@ Partial Public Class TpvBudgetSearchForm
 #Region " Rutinas Privadas "
 
     Private Sub TpvBudgetSearchForm_Activated(sender As Object, e As EventArgs)
+        ' These bind each grid straight to its dataset table instead of through the designer's
+        ' binding sources. This happens once, before the band layout below is applied.
+        If Grid_cabeceras.DataSource IsNot DatosPresupuestos.PresupuestosTpv_Cabecera Then
+            Grid_cabeceras.DataSource = DatosPresupuestos.PresupuestosTpv_Cabecera
+            ' Print and Select start disabled. Nothing in this method turns them back on.
+            BotonImprimir.Enabled = False
+            BotonSeleccionar.Enabled = False
+        End If
+        If Grid_lineas.DataSource IsNot DatosPresupuestos.PresupuestosTpv_Lineas Then
+            Grid_lineas.DataSource = DatosPresupuestos.PresupuestosTpv_Lineas
+        End If
         Grid_cabeceras.DisplayLayout.Scrollbars = UltraWinGrid.Scrollbars.Automatic
         Dim Band As UltraWinGrid.UltraGridBand = Grid_cabeceras.DisplayLayout.Bands(0)
         With Band
@@ -186,16 +197,9 @@ Partial Public Class TpvBudgetSearchForm
         Grid_lineas.AsignarFormatoPrecio("Total_Linea", 0)
         Grid_cabeceras.AsignarFormatoPrecio("Importe", 0)
 
-        ' These bind each grid straight to its dataset table instead of through the designer's
-        ' binding sources. This happens after the band layout above is applied.
-        Grid_cabeceras.DataSource = DatosPresupuestos.PresupuestosTpv_Cabecera
-        Grid_lineas.DataSource = DatosPresupuestos.PresupuestosTpv_Lineas
         ' The labels show the range held in sFechaInicio and sFechaFin each time this runs.
         LabelFechaIni.Value = sFechaInicio
         LabelFechaFin.Value = sFechaFin
-        ' Print and Select start disabled. Nothing in this method turns them back on.
-        BotonImprimir.Enabled = False
-        BotonSeleccionar.Enabled = False
 
     End Sub
 
