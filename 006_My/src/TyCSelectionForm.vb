@@ -35,9 +35,8 @@ Public Class TyCSelectionForm
         ' Only the first row of each NumD group is read, and its flag and name stand for the whole
         ' group.
         For Each odrFila As Tpv_ArticulosTyCRow In mTablaLineas.Select("NumD = 1")
-            ' NumReg counts groups with at least one row, whether or not their Activar flag is
-            ' set.
-            NumReg = NumReg + 1
+            ' NumReg counts groups with at least one row whose Activar flag is set.
+            If odrFila.Activar_DefinicionTyC_1 Then NumReg = NumReg + 1
             ActivarTalla = odrFila.Activar_DefinicionTyC_1
             ComentarioTalla = odrFila.Nombre_DefinicionTyC_1
             Exit For
@@ -46,7 +45,7 @@ Public Class TyCSelectionForm
         ActivarColor = False
         ComentarioColor = ""
         For Each odrFila As Tpv_ArticulosTyCRow In mTablaLineas.Select("NumD = 2")
-            NumReg = NumReg + 1
+            If odrFila.Activar_DefinicionTyC_2 Then NumReg = NumReg + 1
             ActivarColor = odrFila.Activar_DefinicionTyC_2
             ComentarioColor = odrFila.Nombre_DefinicionTyC_2
             Exit For
@@ -55,7 +54,7 @@ Public Class TyCSelectionForm
         ActivarCopa = False
         ComentarioCopa = ""
         For Each odrFila As Tpv_ArticulosTyCRow In mTablaLineas.Select("NumD = 3")
-            NumReg = NumReg + 1
+            If odrFila.Activar_DefinicionTyC_3 Then NumReg = NumReg + 1
             ActivarCopa = odrFila.Activar_DefinicionTyC_3
             ComentarioCopa = odrFila.Nombre_DefinicionTyC_3
             Exit For
