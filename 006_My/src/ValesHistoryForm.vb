@@ -35,6 +35,7 @@ Public Class ValesHistoryForm
 
     Private Sub FormTpvValesHistorial_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            CargarEmpresa()
             Inicializar()
             'Cargar Datos
             InicializarIdentidad()
@@ -96,8 +97,10 @@ Public Class ValesHistoryForm
         Me.DetailPrintCountLabel.Text = row.Cells("Num_Impresiones").Text
         Me.DetailTerminalLabel.Text = row.Cells("Terminal").Text
         Me.DetailIssueDateLabel.Text = row.Cells("Fecha").Text
-        ' Val reads "." as the decimal point and stops at the first character it cannot parse.
-        Me.DetailAmountLabel.Value = CDec(Val(row.Cells("Importe").Text))
+        ' The amount text is read with the current culture. Text that cannot be parsed shows 0.
+        Dim importe As Decimal = 0
+        Decimal.TryParse(row.Cells("Importe").Text, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, importe)
+        Me.DetailAmountLabel.Value = importe
         ' Series, type and number are joined with no separator, as in the "888888FF888888" sample.
         Me.DetailIssueDocLabel.Text = row.Cells("SerieTpv_Documento").Text & row.Cells("Tipo_Documento").Text & row.Cells("Numero_Documento").Text
         Me.DetailReceiptDateLabel.Text = row.Cells("Fecha_Documento_Inicial").Text
@@ -184,7 +187,7 @@ Public Class ValesHistoryForm
                         ' The branch is picked by the control's designer Name ("TermIni" or
                         ' "TermFin"), not by the field name. Renaming either Name changes which
                         ' editor gets a terminal lookup.
-                        If Not .Name.Contains("Fin") Then
+                        If .Name.Contains("Ini") OrElse .Name.Contains("Fin") Then
                             Dim row As DataRow = Terminal.GetItem(.Text, SedeAc, "TPV")
                             If Not row Is Nothing Then
                                 If .Name.Contains("Ini") Then
@@ -219,6 +222,7 @@ Public Class ValesHistoryForm
         ' With no printer data for the current user, nothing happens and no message is shown.
         If dt Is Nothing Then Exit Sub
         Dim row As UltraGridRow = Me.Grid.ActiveRow
+        If row Is Nothing Then Exit Sub
         ' A vale printed zero times has never had its original printed. This screen only reprints,
         ' so the original must come from the Recepción Vales screen.
         If row.Cells("Num_Impresiones").Value = 0 Then
@@ -277,7 +281,7 @@ Public Class ValesHistoryForm
         If Me.CodCliente.Text.Trim <> "" Then
             Dim dt As DataTable = EntidadComercial.GetCliente(Me.CodCliente.Text.Trim)
             ' An unknown client clears the code and keeps focus in the field.
-            If dt Is Nothing Then
+            If dt Is Nothing OrElse dt.Rows.Count = 0 Then
                 Me.CodCliente.Text = ""
                 Me.CodCliente.Focus()
             Else
