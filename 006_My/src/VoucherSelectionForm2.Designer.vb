@@ -519,7 +519,7 @@ Partial Class VoucherSelectionForm2
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(416, 24)
         Me.AcceptButton.Name = "BtnAceptar"
