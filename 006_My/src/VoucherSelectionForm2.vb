@@ -143,43 +143,6 @@ Partial Public Class VoucherSelectionForm2
             End If
             vImporte = vImporte + oVale.Datos.Importe
 
-            Select Case vLinea
-                Case 1
-                    vVale1 = oVale
-                    Number1Value.Text = Numero.ToString
-                    Terminal1Value.Text = Terminal.ToString
-
-                    ' {0:C} formats the amount as currency using the current culture.
-                    LblEstado1.Text = String.Format(Traducs.Traducs.Traduc(5041) & "    {0:C}", vVale1.Datos.Importe)
-                    ' Loaded vouchers show their status with oColorVale2ConFocoEarly as the text
-                    ' colour and oColorVale1FocoEarly as the background.
-                    LblEstado1.ForeColor = oColorVale2ConFocoEarly
-                    LblEstado1.BackColor = oColorVale1FocoEarly
-                    LblEstado1.Visible = True
-
-
-                Case 2
-                    vVale2 = oVale
-                    Number2Value.Text = Numero.ToString
-                    Terminal2Value.Text = Terminal.ToString
-
-                    Status2Label.Text = String.Format(Traducs.Traducs.Traduc(5041) & "    {0:C}", vVale2.Datos.Importe)
-                    Status2Label.ForeColor = oColorVale2ConFocoEarly
-                    Status2Label.BackColor = oColorVale1FocoEarly
-                    Status2Label.Visible = True
-
-                Case 3
-                    vVale3 = oVale
-                    Number3Value.Text = Numero.ToString
-                    Terminal3Value.Text = Terminal.ToString
-
-                    Status3Label.Text = String.Format(Traducs.Traducs.Traduc(5041) & "    {0:C}", vVale3.Datos.Importe)
-                    Status3Label.ForeColor = oColorVale2ConFocoEarly
-                    Status3Label.BackColor = oColorVale1FocoEarly
-                    Status3Label.Visible = True
-
-
-            End Select
             ' The change display is reset on every read, so an excess from an earlier combination
             ' is not shown once the total no longer exceeds the order.
             DifferenceValue.Visible = False
@@ -191,9 +154,9 @@ Partial Public Class VoucherSelectionForm2
             ' Example: vouchers of 60 and 50 against an order of 100 give 10, which becomes the
             ' change voucher.
             OImporteDiferencia = vImporte - vImporteTotalPedido
+            ' vImporteActualVales stays zero unless the excess is accepted below.
+            vImporteActualVales = 0
             If (OImporteDiferencia > 0) Then
-                ' vImporteActualVales stays zero unless the excess is accepted below.
-                vImporteActualVales = 0
                 If (OImporteDiferencia > 0) Then
                     ' An excess is refused outright when vVale.UsoLimitadoParaFinal is set.
                     If (vVale.UsoLimitadoParaFinal) Then
@@ -234,6 +197,44 @@ Partial Public Class VoucherSelectionForm2
                     End If
                 End If
             End If
+
+            Select Case vLinea
+                Case 1
+                    vVale1 = oVale
+                    Number1Value.Text = Numero.ToString
+                    Terminal1Value.Text = Terminal.ToString
+
+                    ' {0:C} formats the amount as currency using the current culture.
+                    LblEstado1.Text = String.Format(Traducs.Traducs.Traduc(5041) & "    {0:C}", vVale1.Datos.Importe)
+                    ' Loaded vouchers show their status with oColorVale2ConFocoEarly as the text
+                    ' colour and oColorVale1FocoEarly as the background.
+                    LblEstado1.ForeColor = oColorVale2ConFocoEarly
+                    LblEstado1.BackColor = oColorVale1FocoEarly
+                    LblEstado1.Visible = True
+
+
+                Case 2
+                    vVale2 = oVale
+                    Number2Value.Text = Numero.ToString
+                    Terminal2Value.Text = Terminal.ToString
+
+                    Status2Label.Text = String.Format(Traducs.Traducs.Traduc(5041) & "    {0:C}", vVale2.Datos.Importe)
+                    Status2Label.ForeColor = oColorVale2ConFocoEarly
+                    Status2Label.BackColor = oColorVale1FocoEarly
+                    Status2Label.Visible = True
+
+                Case 3
+                    vVale3 = oVale
+                    Number3Value.Text = Numero.ToString
+                    Terminal3Value.Text = Terminal.ToString
+
+                    Status3Label.Text = String.Format(Traducs.Traducs.Traduc(5041) & "    {0:C}", vVale3.Datos.Importe)
+                    Status3Label.ForeColor = oColorVale2ConFocoEarly
+                    Status3Label.BackColor = oColorVale1FocoEarly
+                    Status3Label.Visible = True
+
+
+            End Select
 
 
         End If
