@@ -145,7 +145,7 @@ Partial Public Class ArticleImporter
 
                     ' Field 38 marks articles with a size/colour breakdown. Without it, only the
                     ' plain line is created.
-                    If rowArtFATS.CampoLogico(38) Then
+                    If rowArtFATS.CampoLogico(38) AndAlso Not Fila_StockLinea.HasErrors Then
                         For Each rowArtTy In dtStockTyCFATS.Select("Codigo=" & rowArtFATS.CampoCodigo(1, 0))
                             rowStockTyCFATS.Enlazar(rowArtTy)
                             ' Only the size/colour row of the same warehouse as the current stock
