@@ -106,7 +106,7 @@ Partial Public Class ArticleImporter2
             ' -------------------------------------------------------------------------
             ' Dividimos el archivo en un array
             ' ------------------------------------------------------------------------
-            Dim Lineas() As String = Split(FileContents, vbNewLine)
+            Dim Lineas() As String = Split(FileContents.Replace(vbCrLf, vbLf), vbLf)
             Dim CampoFecha As String
 
             ' -------------------------------------------------------------------------
@@ -423,6 +423,9 @@ Partial Public Class ArticleImporter2
                             ' The save runs only when validation produced no messages. A failed
                             ' save is logged and the import continues with the next line.
                             If Not NewArea.Grabar(False, True, True, True) Then
+                                If HayCalle = False Then
+                                    TablaCalles.Rows.Remove(Mycalle)
+                                End If
                                 If Rapport Then
                                     EventLogger.WriteRapportLine(String.Format(Traduc(21813), (n + 1), Campos(0), Lineas(n)))
                                 End If
