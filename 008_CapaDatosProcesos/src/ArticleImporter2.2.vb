@@ -118,7 +118,7 @@ Partial Public Class ArticleImporter2
             End If
             ' For every type, the same alternative code and supplier may not belong to another
             ' article.
-            Dim Condicion As String = "Codigo_Alternativo = '" & BwdL(1).Replace("'", "''") & "' AND Codigo_Proveedor = " & BwdL(2) & " AND Codigo <> '" & BwdL(0) & "'"
+            Dim Condicion As String = "Codigo_Alternativo = '" & BwdL(1).Replace("'", "''") & "' AND Codigo_Proveedor = " & CLng(nCodProveedor).ToString(System.Globalization.CultureInfo.InvariantCulture) & " AND Codigo <> '" & BwdL(0) & "'"
             oAdp.Fill(dtAlternativo, "Codigo,Linea", "Articulos_Alternativos", Condicion, "", True, True, "")
             If dtAlternativo.Rows.Count > 0 Then
                 If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7691), i + 1, lines(i)))
