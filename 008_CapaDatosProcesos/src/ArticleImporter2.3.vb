@@ -829,6 +829,8 @@ Partial Public Class ArticleImporter2
                                                             Else
                                                                 confirmAnswer = DialogResult.Yes
                                                             End If
+                                                        Else
+                                                            confirmAnswer = DialogResult.Yes
                                                         End If
                                                         If confirmAnswer = DialogResult.Yes Then
                                                             article.Article.PVP1 = newPvp
