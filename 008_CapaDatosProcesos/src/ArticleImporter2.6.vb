@@ -342,7 +342,16 @@ Partial Public Class ArticleImporter2
                                 zona.RellenaNulosCabecera()
 
                                 'grabar
-                                zona.Grabar(False, True, True, True)
+                                If zona.Grabar(False, True, True, True) Then
+                                    drZona = dtZonas.NewZonasRow
+                                    drZona.Codigo = 1
+                                    dtZonas.AddZonasRow(drZona)
+                                Else
+                                    If conRapport Then
+                                        EventLogger.WriteRapportLine(String.Format(Traduc(7942), z + 1, lineas(z)))
+                                    End If
+                                    Continue For
+                                End If
 
                             End If
 
