@@ -46,7 +46,7 @@ Partial Public Class ArticleImporter2
                 LineaFich &= De & "|"
                 ' If no VAT row has a code equal to CodIva1, the field falls back to "0,00".
                 Dim Iva1 As String = "0,00"
-                Dim CodIva1 As Decimal
+                Dim CodIva1 As Decimal = pArticulo.Article.Cod_IVA_Compra
                 ' The loop stops at the first VAT row with a matching code, so a duplicate code
                 ' adds nothing.
                 For Each qIva In dIVa.Select
@@ -80,7 +80,7 @@ Partial Public Class ArticleImporter2
 
                 ' This uses the same lookup and "0,00" fallback as Iva1, keyed on CodIva2.
                 Dim Iva2 As String = "0,00"
-                Dim CodIva2 As Decimal
+                Dim CodIva2 As Decimal = pArticulo.Article.Codigo_IVA_Venta
                 For Each qIva In dIVa.Select
                     If qIva.Codigo = CodIva2 Then
                         Iva2 = CapaUtil.zDecimales.bDec(qIva.Iva, 2)
