@@ -243,6 +243,9 @@ Partial Public Class ArticleImporter2
                 If tump.Article.Activar_DefinicionTyC_3 Then activoTyc = 3
 
                 solect = 0D
+                tyc1 = 0D
+                tyc2 = 0D
+                tyc3 = 0D
 
                 ' A C line directly followed by a line that is exactly "S" has no L lines. For a
                 ' size/colour article that is rejected, because it would have no breakdown. Only
@@ -315,7 +318,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         ittRow = Nothing
-                        For Each odnr As DataRow In tump.Lin(7).Select("Descripcion='" & v(1) & "'")
+                        For Each odnr As DataRow In tump.Lin(7).Select("Descripcion='" & v(1).Replace("'", "''") & "'")
                             ittRow = odnr
                             Exit For
                         Next
@@ -342,7 +345,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         ittRow = Nothing
-                        For Each odnr As DataRow In tump.Lin(7).Select("Descripcion='" & v(2) & "'")
+                        For Each odnr As DataRow In tump.Lin(7).Select("Descripcion='" & v(2).Replace("'", "''") & "'")
                             ittRow = odnr
                             Exit For
                         Next
@@ -370,7 +373,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         ittRow = Nothing
-                        For Each odnr As DataRow In tump.Lin(7).Select("Descripcion='" & v(3) & "'")
+                        For Each odnr As DataRow In tump.Lin(7).Select("Descripcion='" & v(3).Replace("'", "''") & "'")
                             ittRow = odnr
                             Exit For
                         Next
