@@ -868,6 +868,7 @@ Partial Public Class ArticleImporter2
                         Next
                         If Not encontrado Then
                             If crearIvaCompra Then
+                                If ultimoIvaVenta > ultimoIvaCompra Then ultimoIvaCompra = ultimoIvaVenta
                                 ultimoIvaCompra += 1
                                 If ultimoIvaCompra > 99 Then
                                     If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7656), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
