@@ -322,6 +322,7 @@ Partial Public Class ArticleImporter3
             ' Each failed save is retried after replacing the rejected reference columns. A
             ' rejected Nif or any unlisted column logs the customer as not generated and leaves
             ' the loop, so that customer is skipped and the import moves to the next source row.
+            Dim ColumnasSustituidas As New System.Collections.Generic.List(Of String)
             Do While Not kt.Grabar(False, True, True, True)
                 Dim ColumnasError() As DataColumn
                 ColumnasError = kt.CustomerRow.GetColumnsInError
@@ -334,6 +335,13 @@ Partial Public Class ArticleImporter3
                 ' All columns in error are handled before the next retry. An unlisted column still
                 ' skips the customer even if others in the same pass were already replaced.
                 For Each ColumnaError As DataColumn In ColumnasError
+                    ' A column still rejected after its replacement value skips the customer.
+                    If ColumnasSustituidas.Contains(ColumnaError.ColumnName) Then
+                        WriteLog("Cliente " & d.CampoCodigo(1, 0) & " no generado." & kt.CadenaExcepcion, 2)
+                        WriteLog("Cliente " & d.CampoCodigo(1, 0) & " no generado." & kt.CadenaExcepcion, 1)
+                        Exit Do
+                    End If
+                    ColumnasSustituidas.Add(ColumnaError.ColumnName)
                     Select Case ColumnaError.ColumnName
                         Case "Forma_Pago"
                             ' The original code and the customer are logged before the fallback
