@@ -236,8 +236,9 @@ Partial Public Class ArticleImporter3
                         ' Select returns a snapshot array, so deleting inside the loop is allowed.
                         ' Deleted rows are excluded from the later per-menu Select.
                         lin.Delete()
+                    Else
+                        Articulos_Lleidos.Add(CabeceraMEnu_linea.CampoCodigo(2, 0))
                     End If
-                    Articulos_Lleidos.Add(CabeceraMEnu_linea.CampoCodigo(2, 0))
                 Else
                     WriteLog("Articulo " & CabeceraMEnu_linea.CampoCodigo(2, 0) & " inexistente, no se importará", 1)
                     lin.Delete()
