@@ -446,6 +446,9 @@ Partial Public Class ArticleSynchronizer
         End If
 
         ' Each of the three label lines may hold at most 7 characters.
+        aux.ArticleData.GraphDescrip1 = If(aux.ArticleData.GraphDescrip1, "")
+        aux.ArticleData.GraphDescrip2 = If(aux.ArticleData.GraphDescrip2, "")
+        aux.ArticleData.GraphDescrip3 = If(aux.ArticleData.GraphDescrip3, "")
         If aux.ArticleData.GraphDescrip1.Length > 7 Then
             hayError_dto5 = 1
         Else
@@ -721,6 +724,7 @@ Partial Public Class ArticleSynchronizer
         'Comprobar existe articulo con:
         If val_art.Leer(codigo_art) = False Then
             res.ListaErroresArticulo = New Generic.List(Of String) From {String.Format(Traducs.Traducs.Traduc(20623), CType(400306, ErrorMessages.ErrorCode), codigo_art)}
+            Exit Sub
         End If
         ' The web data is copied onto the header that was just read, and the validation text read
         ' next reflects these mapped values.
@@ -1189,7 +1193,7 @@ Partial Public Class ArticleSynchronizer
         End If
 
         If PerIva = True Then
-            listaErrores1.Add(String.Format(Traducs.Traducs.Traduc(22103), CType(400727, ErrorMessages.ErrorCode), fIvaCompra.Iva, codigoIvaCompra))
+            listaErrores1.Add(String.Format(Traducs.Traducs.Traduc(22103), CType(400727, ErrorMessages.ErrorCode), fIvaCompra.Iva, aux.ArticleData.BuyTAVPer))
         End If
 
         If hayErrorDptoCombinadoDpto Then
@@ -1301,7 +1305,7 @@ Partial Public Class ArticleSynchronizer
     ''' </summary>
     Public Function ImportAlternativeCodes(alt As List(Of ImportExportAlternativeCode)) As ImportAlternativeCodesJob
         Dim decCodigo_Alternativo As Decimal
-        Dim line = 1
+        Dim line = 0
 
         ' clsTbla is used only to see whether a numeric alternative code is itself an article
         ' code. clsLin loads the article whose lines are added, and Lin(5) yields
@@ -1318,6 +1322,7 @@ Partial Public Class ArticleSynchronizer
 
         'Se hace un bucle que va hacer 1 iteración POR CADA ELEMENTO de la lista que pasamos
         For Each itm As ImportExportAlternativeCode In alt
+            line += 1
 
             'VALIDACIONES
 
@@ -1474,8 +1479,6 @@ Partial Public Class ArticleSynchronizer
             If Not clsLin.Grabar(False, True, True, True) Then
                 ' A save failure is reported, and the loop continues with the next row.
                 msg &= $"EN LA FILA {line}, SE HA PRODUCIDO UN ERROR AL GRABAR LA LÍNEA" & ControlChars.NewLine & ControlChars.NewLine
-            Else
-                line += 1
             End If
 
         Next
