@@ -251,8 +251,9 @@ Partial Public Class BalanceImporter
 
 
                     'HORA
-                    minutos = DateTime.Now.Minute
-                    horas = DateTime.Now.Hour
+                    hora = DateTime.Now
+                    minutos = hora.Minute
+                    horas = hora.Hour
                     hora = New DateTime(1900, 1, 1, horas, minutos, 0)
 
                     'EMPLEADO
