@@ -197,6 +197,7 @@ Partial Public Class ExportLineBuilder
         ' defaults.
         If REG_ES.HasOffer Then
             tVa = REG_ES.OfferActive.Trim.PadLeft(1, " ")
+            tVa = tVa.Substring(0, 1)
             taqY &= tVa
 
             tVa = REG_ES.OfferStartDate.ToString
