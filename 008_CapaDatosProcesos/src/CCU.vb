@@ -76,10 +76,10 @@ Partial Public Class HeaderFieldValidator
             End If
         End If
         If c.ColumnName = "PassWord" Then
-            ' IsNumeric is checked first so that CInt is not reached with non-numeric text.
+            ' IsNumeric is checked first so that CDbl is not reached with non-numeric text.
             If Not IsNumeric(TerminalConfig.PassWord) Then
                 mensaje = Traduc(6333)
-            ElseIf CInt(TerminalConfig.PassWord) < 0 Then
+            ElseIf CDbl(TerminalConfig.PassWord) < 0 Then
                 mensaje = Traduc(6334)
             Else
                 ' The stored value is rewritten in place, trimmed and left-padded with zeros to
