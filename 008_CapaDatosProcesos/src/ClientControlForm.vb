@@ -612,7 +612,7 @@ Partial Public Class ClientControlForm
         If Me.ClientsGrid.Rows.Count > 0 Then
             Me.ClientsGrid.Rows(0).Height = CInt(25 * ClsAutoScale.ProporcionHeight)
         End If
-        Me.ClientsGrid.DisplayLayout.Override.AllowAddNew = Infragistics.Win.UltraWinGrid.AllowAddNew.Yes
+        Me.ClientsGrid.DisplayLayout.Override.AllowAddNew = Infragistics.Win.UltraWinGrid.AllowAddNew.No
         ' Deletion is off here as well, matching GridPermitirBorrarLineas = False.
         Me.ClientsGrid.DisplayLayout.Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
         Me.ClientsGrid.ResumeLayout()
