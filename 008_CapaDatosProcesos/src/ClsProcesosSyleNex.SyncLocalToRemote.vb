@@ -313,7 +313,7 @@ Partial Public Class SyleNexPublisher
         Dim _groupSupplementRows As DsArticulosJalsavelnda.VistaJalsavelndaSuplementosRow() = _catalogRepository.bksq(_language.Codigo, _supplementProfileCode)
         Dim _supplements As New List(Of DatosSuplemento)()
 
-        For Each _supplementRow As DsArticulosJalsavelnda.VistaJalsavelndaSuplementosRow In _groupSupplementRows
+        For Each _supplementRow As DsArticulosJalsavelnda.VistaJalsavelndaSuplementosRow In If(_groupSupplementRows, New DsArticulosJalsavelnda.VistaJalsavelndaSuplementosRow() {})
             Dim _supplementPrice As Decimal = 0D
             ' Column values outside 1 to 5 leave the supplement price at 0.
             Select Case _priceColumn
