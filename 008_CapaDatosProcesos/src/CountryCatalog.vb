@@ -307,7 +307,7 @@ Public Class CountryCatalog
         Yield (403, "BAHRÉIN", "BH")
         Yield (404, "BANGLADESH", "BD")
         Yield (405, "MYANMAR", "MM")
-        Yield (407, "CHINA" & vbTab, "CN")
+        Yield (407, "CHINA", "CN")
         Yield (408, "EMIRATOS ÁRABES UNIDOS", "AE")
         Yield (409, "FILIPINAS", "PH")
         Yield (410, "INDIA", "IN")
