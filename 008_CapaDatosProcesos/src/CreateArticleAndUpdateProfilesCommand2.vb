@@ -8,7 +8,7 @@ Imports CapaUtil
 Public Class CreateArticleAndUpdateProfilesCommand2
     Inherits RenverelSocketCommand(Of WebLink_Comandos_InOut.wsInputCreateArticleAndUpdateProfiles, WebLink_Comandos_InOut.wsOutputCreateArticleAndUpdateProfiles)
 
-    Public Overrides ReadOnly Property CommandId As String
+    Public Overrides ReadOnly Property sID As String
         Get
             Return "cxfeCreateArticleAndUpdateProfiles"
         End Get
