@@ -123,6 +123,16 @@ Partial Public Class DeliveryNoteImporter
 
         ' Only files directly in the folder whose names match "Albaran_*.xml" are read.
         For Each ficheroimp As String In My.Computer.FileSystem.GetFiles(RutaArticulos, FileIO.SearchOption.SearchTopLevelOnly, "Albaran_*.xml")
+            ' The pattern can also return renamed files ending in "-S" or "-N". Those are not read.
+            If Not ficheroimp.EndsWith(".xml", StringComparison.OrdinalIgnoreCase) Then Continue For
+            ' Text left in the log by an earlier skipped file is written to the report, and a new
+            ' log is started for this file.
+            If l.Length > 0 Then
+                If reporta2 Then
+                    My.Computer.FileSystem.WriteAllText(ficherorapport, l.ToString.Trim & vbNewLine, True)
+                End If
+                l = New Text.StringBuilder
+            End If
 
             Dim nuevolistado As CapaDatosProcesos.Voxel.UniversalIxverentedTransactionERP
             Dim lector As New Xml.Serialization.XmlSerializer(GetType(CapaDatosProcesos.Voxel.UniversalIxverentedTransactionERP))
@@ -150,9 +160,8 @@ Partial Public Class DeliveryNoteImporter
                 My.Computer.FileSystem.MoveFile(ficheroimp, ficheroimp & "-N")
                 Continue For
             End Try
-            ' Any text already in the log sends this file to "-N" unread. That covers read errors
-            ' for this file and also text left from an earlier file, because the log is only
-            ' replaced after a note reaches the save step.
+            ' Any text already in the log sends this file to "-N" unread. The log is emptied at the
+            ' start of each file, so only text from this file counts.
             If l.Length > 0 Then
                 My.Computer.FileSystem.MoveFile(ficheroimp, ficheroimp & "-N")
                 Continue For
@@ -331,7 +340,7 @@ Partial Public Class DeliveryNoteImporter
                         End If
                         Continue For
                     End Try
-                    Dim descuentosaplicados As Decimal
+                    Dim descuentosaplicados As Decimal = Decimal.Zero
                     If Not registro.Discounts Is Nothing Then
                         ' Only the first discount entry is read. With no discount list the amount
                         ' is zero.
@@ -360,7 +369,7 @@ Partial Public Class DeliveryNoteImporter
                     Else
                         porcentajedto = Decimal.Zero
                     End If
-                    Dim tipoivaaplicado As Decimal
+                    Dim tipoivaaplicado As Decimal = Decimal.Zero
                     ' Only the first tax entry is read. With an empty list the rate stays 0, so it
                     ' must match an Iva row whose rate is 0.
                     For Each descuento As CapaDatosProcesos.Voxel.CTaxERP In registro.Taxes
@@ -506,12 +515,12 @@ Partial Public Class DeliveryNoteImporter
                     End If
                 End If
 
-                ' A failed save only adds a log entry. The lists and the "-S" rename below happen
-                ' either way.
+                ' A failed save is logged and the file is skipped without being renamed or listed.
                 If Not albaran.Grabar(False, True, True, True) Then
                     If reporta2 Then
                         l.AppendFormat("{0}-> En '{1}': El albarán {2}-{3} no ha podido ser grabado", Date.Now.ToString("dd/MM/yyyy hh:mm:ss"), ficheroimp, serieAlbaran, codigonuevoalba).AppendLine()
                     End If
+                    Continue For
                 End If
 
                 ' All three lists get one entry per note, so the same index refers to the same
@@ -526,12 +535,15 @@ Partial Public Class DeliveryNoteImporter
                     ' overwrite it instead.
                     My.Computer.FileSystem.WriteAllText(ficherorapport, l.ToString.Trim & vbNewLine, True)
                 End If
-                ' A new log is started only here. Skipped files keep their text in the log for the
-                ' next iteration.
+                ' A new log is started here and at the start of each file. Text from skipped files
+                ' is written to the report before the next file is read.
                 l = New Text.StringBuilder
             End If
 
         Next
+        If reporta2 AndAlso l.Length > 0 Then
+            My.Computer.FileSystem.WriteAllText(ficherorapport, l.ToString.Trim & vbNewLine, True)
+        End If
 
     End Sub
 
