@@ -369,6 +369,7 @@ Partial Public Class DeliveryNoteInvoicer2
                             If vMsgTmpError <> "" Then
                                 AgregarMensaje("CLIENTE " & vCli(i) & vbCrLf & String.Format("Error de control Fiscal:{0}{1}", vMsgTmpError, vbCrLf) & Traducs.Traducs.Traduc(7311) & vbCrLf & vMsgTmpError)
                                 vReutilizarNumFra = True
+                                vIndice -= 1
                             ElseIf vCFiscal.Grabar(False, True, True, True) Then
                                 ' Note rows are written back only after the invoice has been
                                 ' saved. When the save fails they are not written.
@@ -500,6 +501,7 @@ Partial Public Class DeliveryNoteInvoicer2
                                 If vMsgTmpError <> "" Then
                                     AgregarMensaje("CLIENTE " & vCli(i) & vbCrLf & String.Format("Error de control Fiscal:{0}{1}", vMsgTmpError, vbCrLf) & Traducs.Traducs.Traduc(7311) & vbCrLf & vMsgTmpError)
                                     vReutilizarNumFra = True
+                                    vIndice -= 1
                                 ElseIf vCFiscal.Grabar(False, True, True, True) Then
                                     ZAdapter.Update(vAdaptadorTempFormPago)
 
@@ -555,7 +557,7 @@ Partial Public Class DeliveryNoteInvoicer2
                         Else
                             Dim vMsgTmpError As String
 
-                            For Each row_Temp In vAdaptadorTempAlb.Select("", "Delegacion")
+                            For Each row_Temp In vAdaptadorTempAlbaran.Select("", "Delegacion")
                                 vCFiscal.DatosDelegacion(1) = row_Temp.Delegacion.ToString
                                 vCFiscal.DatosDelegacion(2) = row_Temp.Nombre_Delegacion
                                 vCFiscal.DatosDelegacion(3) = row_Temp.Direccion1_Delegacion
@@ -608,6 +610,7 @@ Partial Public Class DeliveryNoteInvoicer2
                             If vMsgTmpError <> "" Then
                                 AgregarMensaje(String.Format("CLIENTE " & vCli(i) & vbCrLf & "Error de control Fiscal:{0}{1}", vMsgTmpError, vbCrLf) & Traducs.Traducs.Traduc(7311) & vbCrLf & vMsgTmpError)
                                 vReutilizarNumFra = True
+                                vIndice -= 1
                             ElseIf vCFiscal.Grabar(False, True, True, True) Then
                                 ZAdapter.Update(vAdaptadorTempAlbaran)
 
