@@ -105,7 +105,35 @@ Partial Public Class SalesReports3
             For I = 0 To DtFilas.Length - 1
                 DtSerieVenta = CType(DtFilas(I), DsInformesDos.DtAlbaranesNuevoRow)
 
-                If Codigo_Cliente <> Dl Then
+                'Linea =====================================================
+                If wNum_Factura <> "" And wNum_Factura <> DtSerieVenta.Numero_Documento Then
+                    ' The printed note total comes from the last non-zero Total_Documento seen,
+                    ' and T is the sum of payments. For example, a total of 50.00 with payments of
+                    ' 30.00 and 15.00 gives a difference of 5.00.
+                    Total_Imp_Fac = Total_Pagos
+                    T = Total_Fac
+                    Dc = Total_Imp_Fac - T
+
+                    LineaL = zFormatStr.sString(wNum_Factura, 18, zFormatStr.TipoAlineado.Izquierda)
+                    LineaC = zFormatStr.sFecha(Fecha_Factura, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                    LineaB = zFormatStr.sDecimal(Total_Imp_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    Tit_L = zFormatStr.sDecimal(T, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    Tit_C = zFormatStr.sDecimal(Dc, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    InforImp.EscribirTexto(LineaL & " " & LineaC & " " & LineaB & " " & Tit_L & " " & Tit_C)
+
+                    Total_Fac_l = Total_Fac_l + Total_Imp_Fac
+                    Total_Fac_b = Total_Fac_b + T
+                    Total_Fac_c = Total_Fac_c + Dc
+                    ' The note whose line was just printed is finished, so the paid sum restarts
+                    ' from this row, which opens the next note.
+                    If Not DtSerieVenta.IsImporte_PagoNull() Then Total_Fac = DtSerieVenta.Importe_Pago Else Total_Fac = 0
+                Else
+                    ' Rows of one note accumulate their payment amounts here. Rows with no Importe_Pago
+                    ' add nothing to the paid amount.
+                    If Not DtSerieVenta.IsImporte_PagoNull() Then Total_Fac = Total_Fac + DtSerieVenta.Importe_Pago
+                End If
+
+                If DtSerieVenta.Codigo_Cliente <> Dl Then
                     ' Zero in Dl means no client block is open yet, so there is no earlier
                     ' subtotal to print.
                     If Dl <> 0 Then
@@ -130,7 +158,7 @@ Partial Public Class SalesReports3
                     End If
 
                     Nombre_Cliente = DtSerieVenta.Nombre_Cliente
-                    LineaL = zFormatStr.sString(Codigo_Cliente.ToString & " " & Nombre_Cliente, 47, zFormatStr.TipoAlineado.Izquierda)
+                    LineaL = zFormatStr.sString(DtSerieVenta.Codigo_Cliente.ToString & " " & Nombre_Cliente, 47, zFormatStr.TipoAlineado.Izquierda)
                     InforImp.EscribirTexto(LineaL)
                     InforImp.EscribirTexto(" ")
                     Dl = DtSerieVenta.Codigo_Cliente
@@ -139,34 +167,6 @@ Partial Public Class SalesReports3
                     Total_Fac_l = 0
                     Total_Fac_b = 0
                     Total_Fac_c = 0
-                End If
-
-                'Linea =====================================================
-                If wNum_Factura <> "" And wNum_Factura <> DtSerieVenta.Numero_Documento Then
-                    ' The printed note total comes from the last non-zero Total_Documento seen,
-                    ' and T is the sum of payments. For example, a total of 50.00 with payments of
-                    ' 30.00 and 15.00 gives a difference of 5.00.
-                    Total_Imp_Fac = Total_Pagos
-                    T = Total_Fac
-                    Dc = Total_Imp_Fac - T
-
-                    LineaL = zFormatStr.sString(wNum_Factura, 18, zFormatStr.TipoAlineado.Izquierda)
-                    LineaC = zFormatStr.sFecha(Fecha_Factura, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
-                    LineaB = zFormatStr.sDecimal(Total_Imp_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                    Tit_L = zFormatStr.sDecimal(T, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                    Tit_C = zFormatStr.sDecimal(Dc, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                    InforImp.EscribirTexto(LineaL & " " & LineaC & " " & LineaB & " " & Tit_L & " " & Tit_C)
-
-                    Total_Fac_l = Total_Fac_l + Total_Imp_Fac
-                    Total_Fac_b = Total_Fac_b + T
-                    Total_Fac_c = Total_Fac_c + Dc
-                    ' The note whose line was just printed is finished, so the paid sum restarts
-                    ' from this row, which opens the next note.
-                    Total_Fac = DtSerieVenta.Importe_Pago
-                Else
-                    ' Rows of one note accumulate their payment amounts here. Rows with no Importe_Pago
-                    ' add nothing to the paid amount.
-                    If Not DtSerieVenta.IsImporte_PagoNull() Then Total_Fac = Total_Fac + DtSerieVenta.Importe_Pago
                 End If
 
                 Codigo_Cliente = DtSerieVenta.Codigo_Cliente
