@@ -242,7 +242,11 @@ Partial Class SalesReports
             Next
 
 
-            Tabla.Select("", "Numerico3")
+            Dim TablaOrdenada As DsInformes.GeneralDataTable = CType(Tabla.Clone(), DsInformes.GeneralDataTable)
+            For Each FilaOrd As System.Data.DataRow In Tabla.Select("", "Numerico3")
+                TablaOrdenada.ImportRow(FilaOrd)
+            Next
+            Tabla = TablaOrdenada
 
             ' Company header data is read for the start terminal. A start terminal of 0 or less
             ' falls back to 1.
