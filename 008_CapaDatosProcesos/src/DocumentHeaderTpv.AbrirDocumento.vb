@@ -87,7 +87,7 @@ Public Class DocumentHeader
 
     Public ReadOnly Property CanRefund() As Boolean
         Get
-            Return GrossAmount
+            Return GrossAmount <> 0D AndAlso IsPaid AndAlso Not IsRefunded AndAlso Not IsVoided
         End Get
 
     End Property
