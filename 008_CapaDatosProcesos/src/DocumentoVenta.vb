@@ -1015,6 +1015,8 @@ Partial Public Class DocumentoVenta
         ' Linea_Documentos, or through Linea for lots.
         For Each C As DataRow In Comanda.Lin(1).Select()
             Dim LCom As DsComandas.Comandas_LineasRow = DirectCast(C, DsComandas.Comandas_LineasRow)
+            Sup_Necesario_PMC = 0
+            Sup_Necesario_UPC = 0
 
             Dim CDoc As DsDocumentos.Documentos_LineasRow = DirectCast(Lin(1).NewRow, DsDocumentos.Documentos_LineasRow)
 
@@ -1162,9 +1164,9 @@ Partial Public Class DocumentoVenta
                     .Oferta = LCom.Linea_Oferta > 0
                 Else
                     ' Oferta is True when an offer text is set and the description does not start
-                    ' with it. Substring throws when Descripcion is shorter than the trimmed offer
-                    ' text.
-                    If LCom.TextoOfertaEnDescripcion.Trim <> "" AndAlso LCom.Descripcion.Substring(0, LCom.TextoOfertaEnDescripcion.Trim.Length) <> LCom.TextoOfertaEnDescripcion.Trim Then
+                    ' with it. A Descripcion shorter than the trimmed offer text does not start
+                    ' with it.
+                    If LCom.TextoOfertaEnDescripcion.Trim <> "" AndAlso Not LCom.Descripcion.StartsWith(LCom.TextoOfertaEnDescripcion.Trim, StringComparison.Ordinal) Then
                         .Oferta = True
                     Else
                         .Oferta = False
@@ -1555,9 +1557,12 @@ Partial Public Class DocumentoVenta
         Dim Filtro As String = String.Format(" Serie = {0} AND Numero = {1} ", zSQL.Cadena(Cabecera.Serie), Cabecera.Numero)
         TaImpresion.Fill(Datos.DocImpresionAux, "*", "DocImpresionAux", Filtro, "", False, True, "")
 
-        ' Nothing is returned only when there is no print row in the database, none can be
-        ' generated, and the document is empty. In every other case the code below reads Rows(0).
+        ' Nothing is returned when there is no print row in the database and none can be
+        ' generated. In every other case the code below reads Rows(0).
         If Datos.DocImpresionAux.Rows.Count = 0 AndAlso Not GenerarImpresionAux(Datos.DocImpresionAux) AndAlso EsDocumentoVacio(Datos) Then
+            Return Nothing
+        End If
+        If Datos.DocImpresionAux.Rows.Count = 0 Then
             Return Nothing
         End If
 
