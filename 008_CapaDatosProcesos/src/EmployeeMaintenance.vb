@@ -305,7 +305,7 @@ Partial Public Class EmployeeMaintenance
             _employee.EmployeeRow.Handy_Anular_Linea_Comprobante = Me.EmployeeRow.Handy_Anular_Linea_Comprobante
             _employee.EmployeeRow.Handy_AnularLineaComandaAparcada = Me.EmployeeRow.Handy_AnularLineaComandaAparcada
             _employee.EmployeeRow.Handy_VariarUniComprobante = Me.EmployeeRow.Handy_VariarUniComprobante
-            _employee.EmployeeRow.Handy_VariarPrecioComprobante = Me.EmployeeRow.Opc_VariarPrecioComprobante
+            _employee.EmployeeRow.Handy_VariarPrecioComprobante = Me.EmployeeRow.Handy_VariarPrecioComprobante
             _employee.EmployeeRow.Handy_Anular_Linea_Envio_Cocina = Me.EmployeeRow.Handy_Anular_Linea_Envio_Cocina
             _employee.EmployeeRow.Handy_VariarUniEnviadasCocina = Me.EmployeeRow.Handy_VariarUniEnviadasCocina
             _employee.EmployeeRow.Handy_Emitir_Comprobante = Me.EmployeeRow.Handy_Emitir_Comprobante
