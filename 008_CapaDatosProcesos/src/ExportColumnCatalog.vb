@@ -3205,13 +3205,13 @@ Traduc(15849),
         OfferCaptions.CopyTo(captions, editCaptionCount + hospitalityCaptionCount)
       End If
 
-      ' Sizes and offsets come from the counts captured before any growth, so the minors entry
-      ' goes right after the hospitality block.
+      ' Sizes and offsets come from the current array lengths, so the minors entry goes after
+      ' the hospitality block and any offer names.
       If AppConfiguration.abnl = True Then
-        ReDim Preserve names(editCount + hospitalityCount + minorsCount - 1)
-        ReDim Preserve captions(editCaptionCount + hospitalityCaptionCount + minorsCaptionCount - 1)
-        MinorsColumns.CopyTo(names, editCount + hospitalityCount)
-        MinorsCaptions.CopyTo(captions, editCaptionCount + hospitalityCaptionCount)
+        ReDim Preserve names(names.Length + minorsCount - 1)
+        ReDim Preserve captions(captions.Length + minorsCaptionCount - 1)
+        MinorsColumns.CopyTo(names, names.Length - minorsCount)
+        MinorsCaptions.CopyTo(captions, captions.Length - minorsCaptionCount)
       End If
 
     End If
@@ -3309,9 +3309,9 @@ Partial Public Class ExportColumnCatalog
   ''' </summary>
   Public Sub BuildPriceColumns(ByRef names() As String, ByRef captions() As String, ByRef priceNames() As String, ByRef priceCaptions() As String)
 
-    If AppState.GeneralParams.Activar_Fidelizacion = True Then
+    If AppState.GeneralParams.Activar_Fidelizacion = True AndAlso Array.IndexOf(PriceEditColumns, "Articulo_Con_Puntos") < 0 Then
       ' PriceEditColumns is the field itself, not a copy. The six loyalty names stay appended for
-      ' the life of this instance, and each further call with loyalty enabled appends six more.
+      ' the life of this instance, and later calls find them already present and add nothing.
       ' For example, 28 entries grow to 34, and the new names land in slots 28 to 33.
       ReDim Preserve PriceEditColumns(PriceEditColumns.Length + 6 - 1)
       PriceEditColumns(PriceEditColumns.Length - 6) = "Articulo_Con_Puntos"
