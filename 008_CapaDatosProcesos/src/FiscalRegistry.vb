@@ -277,8 +277,8 @@ Partial Public Class FiscalRegistry
                     If disenoDoc.Length = 0 Then
                         ActivaError("")
 
-                    ElseIf disenoDoc.Substring(0, 3).ToUpper = "FRA" OrElse
-                            disenoDoc.Substring(0, 3).ToUpper = "FRE" Then
+                    ElseIf vb.Left(disenoDoc, 3).ToUpper = "FRA" OrElse
+                            vb.Left(disenoDoc, 3).ToUpper = "FRE" Then
                         ActivaError("")
 
                     End If
@@ -298,8 +298,8 @@ Partial Public Class FiscalRegistry
                 ' prefix rule.
                 Case DocumentKind.LIQ
                     If disenoDoc.Length > 0 AndAlso
-                        (disenoDoc.Substring(0, 3).ToUpper = "FRA" OrElse
-                            disenoDoc.Substring(0, 3).ToUpper = "FRE") Then
+                        (vb.Left(disenoDoc, 3).ToUpper = "FRA" OrElse
+                            vb.Left(disenoDoc, 3).ToUpper = "FRE") Then
                         ActivaError("")
 
                     End If
@@ -320,7 +320,7 @@ Partial Public Class FiscalRegistry
                     If disenoDoc.Length = 0 Then
                         ActivaError("")
 
-                    ElseIf disenoDoc.Substring(0, 3).ToUpper <> "FRE" Then
+                    ElseIf vb.Left(disenoDoc, 3).ToUpper <> "FRE" Then
                         ActivaError("")
 
                     End If
@@ -359,7 +359,7 @@ Partial Public Class FiscalRegistry
                     If disenoDoc.Length = 0 Then
                         ActivaError("")
 
-                    ElseIf disenoDoc.Substring(0, 3).ToUpper <> "FRA" Then
+                    ElseIf vb.Left(disenoDoc, 3).ToUpper <> "FRA" Then
                         ActivaError("")
 
                     End If
@@ -396,7 +396,7 @@ Partial Public Class FiscalRegistry
                 If disenoDoc.Length = 0 Then
                     ActivaError("")
 
-                ElseIf disenoDoc.Substring(0, 4).ToUpper <> "FSUS" Then
+                ElseIf vb.Left(disenoDoc, 4).ToUpper <> "FSUS" Then
                     ActivaError("")
 
                 End If
