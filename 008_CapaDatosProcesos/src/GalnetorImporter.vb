@@ -238,9 +238,9 @@ Partial Public Class GalnetorImporter
 
             For K = 0 To VectorPoco.GetUpperBound(0)
 
-                ' The minimum accepted length is FinCampo(IdCampoMaximo) - 1, here 105 - 1 = 104
+                ' The minimum accepted length is FinCampo(IdCampoMaximo), here 105
                 ' characters.
-                If VectorPoco(K).Length < FinCampo(IdCampoMaximo) - 1 Then
+                If VectorPoco(K).Length < FinCampo(IdCampoMaximo) Then
                     If Rapport Then
                         Detalle &= String.Format("EN EL FICHERO DE ARTÍCULOS: LA LÍNEA {0} ES MÁS PEQUEÑA DE LO NECESARIO >>> ", VectorPoco(K)) & Chr(13) + Chr(10)
                     End If
@@ -517,8 +517,8 @@ Partial Public Class GalnetorImporter
 
             End Try
 
-            ' Columns 22 to 30 take part only in the length check. Lines under 29 characters (30 -
-            ' 1) are rejected.
+            ' Columns 22 to 30 take part only in the length check. Lines under 30 characters are
+            ' rejected.
             IniCampo(1) = 1 : FinCampo(1) = 8    'Código
             IniCampo(2) = 9 : FinCampo(2) = 21   'Código alternativo
             IniCampo(3) = 22 : FinCampo(3) = 30
@@ -528,7 +528,7 @@ Partial Public Class GalnetorImporter
 
             For K = 0 To VectorPoco.GetUpperBound(0)
 
-                If VectorPoco(K).Length < FinCampo(IdCampoMaximo) - 1 Then
+                If VectorPoco(K).Length < FinCampo(IdCampoMaximo) Then
                     If Rapport Then
                         Detalle &= String.Format("EN EL FICHERO DE CÓDIGOS ALTERNATIVOS: LA LÍNEA {0} ES MÁS PEQUEÑA DE LO NECESARIO >>> ", VectorPoco(K)) & Chr(13) + Chr(10)
                     End If
@@ -589,7 +589,7 @@ Partial Public Class GalnetorImporter
                     Continue For
                 End If
 
-                If Codigo <= 0 Then
+                If CodigoAlternativo <= 0 Then
                     If Rapport Then
                         Detalle &= String.Format("EL CÓDIGO ALTERNATIVO {0} DEBE SER MAYOR QUE CERO >>> {1}", ValorAux, TextoLinea) & Chr(13) + Chr(10)
                     End If
@@ -692,7 +692,7 @@ Partial Public Class GalnetorImporter
     ''' <summary>
     ''' Sets one price offer per valid line on an existing article. Field 2 (columns 11 to 18) is
     ''' the article, fields 5 and 6 are the start and end dates as yyyyMMdd, and field 8 (columns 59
-    ''' to 66) is the price. The other fields take part only in the length check of at least 65
+    ''' to 66) is the price. The other fields take part only in the length check of at least 66
     ''' characters.
     ''' </summary>
     Public Sub ImportOffers(ByVal pRow As CapaDatos.DsImportaciones.DTGalnetor2Row)
@@ -763,7 +763,7 @@ Partial Public Class GalnetorImporter
 
             For K = 0 To VectorPoco.GetUpperBound(0)
 
-                If VectorPoco(K).Length < FinCampo(IdCampoMaximo) - 1 Then
+                If VectorPoco(K).Length < FinCampo(IdCampoMaximo) Then
                     If Rapport Then
                         Detalle &= String.Format("EN EL FICHERO DE OFERTAS: LA LÍNEA {0} ES MÁS PEQUEÑA DE LO NECESARIO >>> ", VectorPoco(K)) & Chr(13) + Chr(10)
                     End If
@@ -1037,9 +1037,9 @@ Partial Public Class GalnetorImporter
                 '----------------------------
                 For K = 0 To VectorPoco.GetUpperBound(0)
 
-                    ' A line of exactly 79 characters (80 - 1) is skipped with no report entry.
+                    ' A line shorter than 80 characters is skipped with no report entry.
                     ' Any other non-blank line is cut into fields.
-                    If VectorPoco(K).Length <> FinCampo(IdCampoMaximo) - 1 Then
+                    If VectorPoco(K).Length >= FinCampo(IdCampoMaximo) Then
 
                         'LÍNEA DE DETALLE DE ARTÍCULO
                         Dim TextoLinea As String = VectorPoco(K).Trim
@@ -1191,7 +1191,7 @@ Partial Public Class GalnetorImporter
                         Else
                             ValorAux = ValorCampo(5)
                             ValorAux = ValorAux.TrimStart("0"c)
-                            Cajas = CInt(ValorAux)
+                            Cajas = CInt("0" & ValorAux)
                         End If
 
 
@@ -1204,7 +1204,7 @@ Partial Public Class GalnetorImporter
                         Else
                             ValorAux = ValorCampo(6)
                             ValorAux = ValorAux.TrimStart("0"c)
-                            Uds_Caja = CInt(ValorAux)
+                            Uds_Caja = CInt("0" & ValorAux)
                         End If
 
 
