@@ -81,8 +81,8 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
 
         If perfilSolicitado > 0 Then
             Dim opcionesPerfil As OrderOptions = registro.bejm.lnh(perfilSolicitado)
-            If opcionesPerfil.AllowDelivery = False Then
-                If opcionesPerfil.AllowOrders = False Then
+            If opcionesPerfil IsNot Nothing Then
+                If opcionesPerfil.AllowDelivery = False AndAlso opcionesPerfil.AllowOrders = False Then
                     ErrorMessages.AddError(salida.ErrorMessage, ErrorMessages.ErrorCode.ErroCode_PRICES_CHANGE_FORMAT_PROFILE_NOT_EXIST, String.Format("EL PERFIL {0} NO EXISTE", perfilSolicitado))
                     Exit Sub
                 End If
