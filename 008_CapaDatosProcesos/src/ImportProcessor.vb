@@ -195,7 +195,7 @@ Partial Public Class ImportProcessor
         For l = 0 To slineas.GetUpperBound(0)
             ' Lines below this length are reported as too short. Lines of enough length that are
             ' all blanks are skipped without a report.
-            If slineas(l).Length >= ito(iindicedato) - 1 Then
+            If slineas(l).Length >= ito(iindicedato) Then
                 slinea = slineas(l).Trim
                 If slinea <> "" Then
                     For iindice = 1 To iindicedato
@@ -449,7 +449,7 @@ sigl:
         slineas = Split(sdato, vbCrLf)
         For l = 0 To slineas.GetUpperBound(0)
             ' The minimum length is derived from the end column of the last field.
-            If slineas(l).Length >= nto(iindicedato) - 1 Then
+            If slineas(l).Length >= nto(iindicedato) Then
                 slinea = slineas(l).Trim
                 If slinea = "" Then Continue For
                 For iindice = 1 To iindicedato
@@ -492,7 +492,7 @@ sigl:
                     End If
                     Continue For
                 End If
-                If dcodigo_articulo <= 0 Then
+                If dcodigo_alternativo <= 0 Then
                     If bimporta Then
                         sbrapport &= String.Format("EL CÓDIGO ALTERNATIVO {0} DEBE SER MAYOR QUE CERO >>> {1}", scodigo_articulo, slinea) & vbCrLf
                     End If
@@ -631,7 +631,7 @@ sigl:
         iindicedato = 8
         slineas = Split(sdato, vbCrLf)
         For l = 0 To slineas.GetUpperBound(0)
-            If slineas(l).Length >= nto(iindicedato) - 1 Then
+            If slineas(l).Length >= nto(iindicedato) Then
                 slinea = slineas(l).Trim
                 If slinea = "" Then Continue For
                 For iindice = 1 To iindicedato
@@ -841,13 +841,17 @@ sigl:
                 If bimporta Then
                     sbrapport &= String.Format("EL FICHERO DE ALBARANES DE COMPRA: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", sfichero) & vbCrLf
                     My.Computer.FileSystem.WriteAllText(sficherorapport, sbrapport, True)
+                    sbrapport = ""
                 End If
                 bgac = True
                 Continue For
             End Try
             slineas = Split(sdato, vbCrLf)
             For l = 0 To slineas.GetUpperBound(0)
-                If slineas(l).Length = nto(iindicedato) - 1 Then
+                If slineas(l).Length < nto(iindicedato) Then
+                    If bimporta AndAlso slineas(l).Trim <> "" Then
+                        sbrapport &= String.Format("EN EL FICHERO DE ALBARANES DE COMPRA: LA LÍNEA {0} ES MÁS PEQUEÑA DE LO NECESARIO >>> ", slineas(l)) & vbCrLf
+                    End If
                     Continue For
                 End If
                 slinea = slineas(l).Trim
@@ -904,7 +908,7 @@ sigl:
                     svalcr = dalbac.ListaErroresValidacion()
                     If svalcr <> "" Then
                         If bimporta Then
-                            sbrapport &= String.Format("EL ALBARÁN DE COMPRA {0} TIENE LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", slinidfac, slinea, svalcr) & vbCrLf
+                            sbrapport &= String.Format("EL ALBARÁN DE COMPRA {0} TIENE LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", slinidfac, svalcr, slinea) & vbCrLf
                         End If
                         bgac = True
                         Exit For
@@ -955,6 +959,7 @@ sigl:
                 End If
                 scodigo_articulo = sto(5)
                 scodigo_articulo = scodigo_articulo.TrimStart("0"c)
+                If scodigo_articulo = "" Then scodigo_articulo = "0"
                 dcajas = CInt(scodigo_articulo)
                 If Not CapaUtil.zRutinas.IsNumericoPuro(sto(6)) Then
                     If bimporta Then
@@ -964,6 +969,7 @@ sigl:
                 End If
                 scodigo_articulo = sto(6)
                 scodigo_articulo = scodigo_articulo.TrimStart("0"c)
+                If scodigo_articulo = "" Then scodigo_articulo = "0"
                 duds_caja = CInt(scodigo_articulo)
 
                 ' The sign field must be a blank or "-". Any other value drops the line.
