@@ -228,9 +228,9 @@ Partial Public Class ImportProcessor2
       ' length check runs before the blank check, such an element is reported as a short line.
       lines = Split(fileText, vbCrLf)
       For i As Integer = 0 To lines.GetUpperBound(0)
-        ' The minimum length is fieldEnd(14) - 1 = 104 characters. Lines of exactly 105 characters
+        ' The minimum length is fieldEnd(14) = 105 characters. Lines of exactly 105 characters
         ' have no family columns and take the default family below.
-        If lines(i).Length >= (fieldEnd(lastField - 1) - 1) Then
+        If lines(i).Length >= fieldEnd(lastField - 1) Then
           Dim trimmedLine As String = lines(i).Trim()
           If trimmedLine <> "" Then
 
@@ -244,7 +244,7 @@ Partial Public Class ImportProcessor2
             If lines(i).Length = 105 Then
               fields(lastField) = defaultFamily.ToString.PadLeft(3, "0"c)
             Else
-              fields(lastField) = lines(i).Substring(fieldStart(lastField) - 1, fieldEnd(lastField) - fieldStart(lastField) + 1)
+              fields(lastField) = lines(i).PadRight(fieldEnd(lastField)).Substring(fieldStart(lastField) - 1, fieldEnd(lastField) - fieldStart(lastField) + 1)
             End If
 
             If Not CapaUtil.zRutinas.IsNumericoPuro(fields(1)) Then
@@ -333,6 +333,7 @@ Partial Public Class ImportProcessor2
                               If writeReport Then
                                 report &= String.Format("LA FAMILIA {0} NO EXISTE >>> {1}", familyCode, trimmedLine) & vbCrLf
                                 My.Computer.FileSystem.WriteAllText(reportFile, report, True)
+                                report = ""
                               End If
 
                             Else
@@ -959,6 +960,7 @@ Partial Public Class ImportProcessor2
           If writeReport Then
             report &= String.Format("EL FICHERO DE ALBARANES DE COMPRA: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", noteFile) & vbCrLf
             My.Computer.FileSystem.WriteAllText(reportFile, report, True)
+            report = ""
           End If
           Continue For
         End Try
@@ -966,11 +968,11 @@ Partial Public Class ImportProcessor2
         Dim lines() As String
         lines = Split(fileText, vbCrLf)
         For i As Integer = 0 To lines.GetUpperBound(0)
-          If lines(i).Length <> (fieldEnd(lastField) - 1) Then
+          If lines(i).Length >= (fieldEnd(lastField) - 1) Then
             Dim trimmedLine As String = lines(i).Trim()
             If trimmedLine <> "" Then
               For j As Integer = 1 To lastField
-                fields(j) = lines(i).Substring(fieldStart(j) - 1, fieldEnd(j) - fieldStart(j) + 1)
+                fields(j) = lines(i).PadRight(fieldEnd(lastField)).Substring(fieldStart(j) - 1, fieldEnd(j) - fieldStart(j) + 1)
               Next
               ' Only the first line of a file defines the note header, through its supplier note
               ' code and date. The same fields on later lines are cut but not used for the header.
@@ -1027,7 +1029,7 @@ Partial Public Class ImportProcessor2
                   errors = note.ListaErroresValidacion()
                   If errors <> "" Then
                     If writeReport Then
-                      report &= String.Format("EL ALBARÁN DE COMPRA {0} TIENE LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", supplierNoteCode, trimmedLine, errors) & vbCrLf
+                      report &= String.Format("EL ALBARÁN DE COMPRA {0} TIENE LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", supplierNoteCode, errors, trimmedLine) & vbCrLf
                     End If
 
                     skipFile = True
@@ -1077,7 +1079,7 @@ Partial Public Class ImportProcessor2
                         text = fields(5)
                         text = text.TrimStart("0"c)
                         Dim boxes As Decimal
-                        boxes = CType(text, Integer)
+                        boxes = CType("0" & text, Integer)
 
                         If Not CapaUtil.zRutinas.IsNumericoPuro(fields(6)) Then
                           If writeReport Then
@@ -1087,7 +1089,7 @@ Partial Public Class ImportProcessor2
                         Else
                           text = fields(6)
                           text = text.TrimStart("0"c)
-                          Dim unitsPerBox As Decimal = CType(text, Integer)
+                          Dim unitsPerBox As Decimal = CType("0" & text, Integer)
 
                           If fields(12) <> " " AndAlso fields(12) <> "-" Then
                             If writeReport Then
