@@ -37,7 +37,7 @@ Partial Public Class ImportProcessor3
                 ' The upper bound must exceed 0, so the file needs at least two lines: the family
                 ' code first and the subfamily code second. Both must convert with CDec. With a
                 ' single line, no defaults apply.
-                If familyFileLines.GetUpperBound(0) > 0 Then
+                If familyFileLines.GetUpperBound(0) > 0 AndAlso familyFileLines(1).Trim <> "" Then
                     defaultFamily = CDec(familyFileLines(0))
                     defaultSubfamily = CDec(familyFileLines(1))
                 End If
@@ -180,8 +180,8 @@ Partial Public Class ImportProcessor3
             ' Field columns are 1-based and inclusive, and each one is cut with Substring(start -
             ' 1, end - start + 1). For example, field 4 is Substring(8, 35). The fields used below
             ' are: 2 for the article code, 4 for the description, 9 for the price, 11 for the VAT
-            ' letter, and 12 and 13 for family and subfamily. A trimmed L line must reach column
-            ' 94.
+            ' letter, and 12 and 13 for family and subfamily. A trimmed L line is padded with
+            ' blanks up to column 94.
             fieldStart(1) = 1 : fieldEnd(1) = 1
             fieldStart(2) = 2 : fieldEnd(2) = 7
             fieldStart(3) = 8 : fieldEnd(3) = 8
@@ -233,7 +233,7 @@ Partial Public Class ImportProcessor3
 
                     If recordType = "L" Then
                         For fieldIndex = 1 To fieldCount
-                            fields(fieldIndex) = line.Substring(fieldStart(fieldIndex) - 1, fieldEnd(fieldIndex) - fieldStart(fieldIndex) + 1)
+                            fields(fieldIndex) = line.PadRight(fieldEnd(fieldCount)).Substring(fieldStart(fieldIndex) - 1, fieldEnd(fieldIndex) - fieldStart(fieldIndex) + 1)
                         Next
                         ' When ZENSALIX-FAM.TXT supplied a positive family and subfamily, they
                         ' replace the file's columns 84-87 on every L line. The family and
@@ -783,6 +783,7 @@ Partial Public Class ImportProcessor3
             Dim noteLine As DsAlbaranesC.AlbaranesC_LineasRow
             Dim storeUnits As Decimal
             Dim noteFailed As Boolean
+            Dim headerFound As Boolean
             Dim filter As String
             Dim normalVatCode As Decimal, reducedVatCode As Decimal, superReducedVatCode As Decimal, exemptVatCode As Decimal
             Dim normalVatPct As Decimal, reducedVatPct As Decimal, superReducedVatPct As Decimal, exemptVatPct As Decimal
@@ -864,7 +865,7 @@ Partial Public Class ImportProcessor3
             '--------------------------------------------------------------------------------------------------------
             files = My.Computer.FileSystem.GetFiles(notesPath, FileIO.SearchOption.SearchTopLevelOnly, "v" & fileCode & "*.*")
             ' For header records, field 3 is the supplier's note number and field 5 is the note
-            ' date. A trimmed C line must reach column 26.
+            ' date. A trimmed C line is padded with blanks up to column 26.
             headerStart(1) = 1 : headerEnd(1) = 1          'clave
             headerStart(2) = 2 : headerEnd(2) = 7
             headerStart(3) = 8 : headerEnd(3) = 13
@@ -874,7 +875,7 @@ Partial Public Class ImportProcessor3
             headerFieldCount = 6
             ' For line records, the fields are: 2 for the article code, 4 for the signed units, 5
             ' for the description, 6 for the unit price and 8 for the VAT letter. A trimmed L line
-            ' must reach column 91.
+            ' is padded with blanks up to column 91.
             lineStart(1) = 1 : lineEnd(1) = 1
             lineStart(2) = 2 : lineEnd(2) = 7
             lineStart(3) = 8 : lineEnd(3) = 13
@@ -889,6 +890,7 @@ Partial Public Class ImportProcessor3
             For Each fileName In files
 
                 noteFailed = False
+                headerFound = False
 
                 Try
                     fileText = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(fileName, 1252)
@@ -920,7 +922,7 @@ Partial Public Class ImportProcessor3
 
                                 'CARGAMOS LOS DATOS DE LA CABECERA
                                 For fieldIndex = 1 To headerFieldCount
-                                    headerFields(fieldIndex) = line.Substring(headerStart(fieldIndex) - 1, headerEnd(fieldIndex) - headerStart(fieldIndex) + 1)
+                                    headerFields(fieldIndex) = line.PadRight(headerEnd(headerFieldCount)).Substring(headerStart(fieldIndex) - 1, headerEnd(fieldIndex) - headerStart(fieldIndex) + 1)
                                 Next
 
                                 'COMPROBAMOS LA FECHA DEL MOVIMIENTO
@@ -971,13 +973,14 @@ Partial Public Class ImportProcessor3
                                 ' Line numbers restart at 1 for each header, and lineNumber is
                                 ' incremented just before each row is added.
                                 lineNumber = 0
+                                headerFound = True
                             End If 'FIN SI ES UNA CABECERA
 
-                            If recordType = "L" Then
+                            If recordType = "L" AndAlso headerFound Then
 
                                 'CARGAMOS LOS DATOS DE LA LÍNEA
                                 For fieldIndex = 1 To lineFieldCount
-                                    lineFields(fieldIndex) = line.Substring(lineStart(fieldIndex) - 1, lineEnd(fieldIndex) - lineStart(fieldIndex) + 1)
+                                    lineFields(fieldIndex) = line.PadRight(lineEnd(lineFieldCount)).Substring(lineStart(fieldIndex) - 1, lineEnd(fieldIndex) - lineStart(fieldIndex) + 1)
                                 Next
 
                                 'COMPROBAMOS EL CODIGO DE ARTICULO
@@ -1094,13 +1097,13 @@ Partial Public Class ImportProcessor3
                 ' The note is validated again now that its lines are in place, and it is saved
                 ' only once per file. L lines rejected earlier are only reported and left out;
                 ' they do not stop the note.
-                If Not noteFailed Then
+                If Not noteFailed AndAlso headerFound Then
 
                     'PROCESAMOS EL ALBARÁN GENERADO
                     validationErrors = note.ListaErroresValidacion()
                     If validationErrors <> "" Then
                         If report Then
-                            reportText &= String.Format("INTENTANDO CREAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", supplierNoteNumber, validationErrors, lines(lineIndex)) & vbNewLine
+                            reportText &= String.Format("INTENTANDO CREAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", supplierNoteNumber, validationErrors, lines(Math.Min(lineIndex, lines.GetUpperBound(0)))) & vbNewLine
                         End If
                         ' Leaving here skips the rename below, so a file whose finished note fails
                         ' validation keeps its name and is picked up again on the next run. A
@@ -1111,7 +1114,7 @@ Partial Public Class ImportProcessor3
                     'GRABAMOS LOS DATOS
                     If Not note.Grabar(False, True, True, True) Then
                         If report Then
-                            reportText &= String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", supplierNoteNumber, validationErrors, lines(lineIndex)) & vbNewLine
+                            reportText &= String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", supplierNoteNumber, validationErrors, lines(Math.Min(lineIndex, lines.GetUpperBound(0)))) & vbNewLine
                         End If
                         noteFailed = True
                     End If
