@@ -50,6 +50,7 @@ Partial Public Class ImportRoutines
             Dim prices As New Dictionary(Of Decimal, Decimal)()
             Dim familiesTable As CapaDatos_Stocks.DsFamilias.FamiliasDataTable
             Dim familyCode As Decimal
+            Dim familyNumber As Decimal
             Dim priceFiles, articleFiles, alternativeFiles As ObjectModel.ReadOnlyCollection(Of String)
 
             If writeReport Then
@@ -301,10 +302,12 @@ Partial Public Class ImportRoutines
                                             familyCode = 0
                                             ' The first matching family wins. When none matches,
                                             ' familyCode stays 0 and the default family is used.
-                                            For Each row As DataRow In familiesTable.Select("Familia_ZensalixAlimentacio=" & fields(9))
-                                                familyCode = CType(row, CapaDatos_Stocks.DsFamilias.FamiliasRow).Codigo
-                                                Exit For
-                                            Next
+                                            If CapaUtil.zDecimales.TryParseRenverel(fields(9), familyNumber) Then
+                                                For Each row As DataRow In familiesTable.Select("Familia_ZensalixAlimentacio=" & CapaUtil.zSQL.Numero(familyNumber))
+                                                    familyCode = CType(row, CapaDatos_Stocks.DsFamilias.FamiliasRow).Codigo
+                                                    Exit For
+                                                Next
+                                            End If
                                             If familyCode > 0 Then
                                                 article.Article.CodFamilia = familyCode
                                             Else
@@ -404,10 +407,12 @@ Partial Public Class ImportRoutines
                                         ' and code checks above have passed.
                                         article.Nuevo(New Object() {articleCode})
                                         familyCode = 0
-                                        For Each row As DataRow In familiesTable.Select("Familia_ZensalixAlimentacio=" & fields(9))
-                                            familyCode = CType(row, CapaDatos_Stocks.DsFamilias.FamiliasRow).Codigo
-                                            Exit For
-                                        Next
+                                        If CapaUtil.zDecimales.TryParseRenverel(fields(9), familyNumber) Then
+                                            For Each row As DataRow In familiesTable.Select("Familia_ZensalixAlimentacio=" & CapaUtil.zSQL.Numero(familyNumber))
+                                                familyCode = CType(row, CapaDatos_Stocks.DsFamilias.FamiliasRow).Codigo
+                                                Exit For
+                                            Next
+                                        End If
                                         If familyCode > 0 Then
                                             article.Article.CodFamilia = familyCode
                                         Else
@@ -498,7 +503,7 @@ Partial Public Class ImportRoutines
                                 fields = Split(line, "|")
                                 ' Field 3 holds the main article code and field 2 the alternative
                                 ' barcode.
-                                If fields(0) = "DET" AndAlso (fields(1) = "A" Or fields(1) = "M" Or fields(3) = "S") Then
+                                If fields.GetUpperBound(0) >= 3 AndAlso fields(0) = "DET" AndAlso (fields(1) = "A" Or fields(1) = "M" Or fields(1) = "S") Then
                                     articleCode = CDec(fields(3))
                                     alternativeCode = CDec(fields(2))
                                     ' The checks run in this order and the first one that fails is
@@ -547,7 +552,7 @@ Partial Public Class ImportRoutines
                                             nextLine = mainArticle.Lineas_MaximoValorEntero(5, "Linea") + 1
                                             If nextLine > 99999 Then
                                                 If writeReport Then
-                                                    report.AppendFormat("NO ES POSIBLE CREAR MÁS LÍNEAS DE CÓDIGOS ALTERNATIVOS, YA QUE SE EXCEDE DEL MÁXIMO DE 99999 >>> {0}", vbCrLf, line)
+                                                    report.AppendFormat("NO ES POSIBLE CREAR MÁS LÍNEAS DE CÓDIGOS ALTERNATIVOS, YA QUE SE EXCEDE DEL MÁXIMO DE 99999 >>> {0}" & vbCrLf, line)
                                                 End If
                                             Else
                                                 newAlternative.Linea = nextLine
@@ -640,7 +645,7 @@ Partial Public Class ImportRoutines
                 Dim hasErrors As Boolean
                 ' Besides the code, each lookup keeps the Iva percent, which is copied onto every
                 ' line as Por_IVA.
-                Dim filter As String = "Iva=" & CStr(vatRateA)
+                Dim filter As String = "Iva=" & CapaUtil.zSQL.Numero(vatRateA)
                 vatRow = Nothing
                 Dim vatCodeA, vatCodeM, vatCodeB, vatCodeE, vatCodeX, vatCodeG, vatCodeH As Decimal
                 Dim vatPercentA, vatPercentM, vatPercentB, vatPercentE, vatPercentX, vatPercentG, vatPercentH As Decimal
@@ -662,7 +667,7 @@ Partial Public Class ImportRoutines
                     Exit Sub
                 End If
 
-                filter = "Iva=" & CStr(vatRateM)
+                filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateM)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
                     vatRow = CType(row, CapaDatos.DsIva.IvaRow)
@@ -679,7 +684,7 @@ Partial Public Class ImportRoutines
                     Exit Sub
                 End If
 
-                filter = "Iva=" & CStr(vatRateE)
+                filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateE)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
                     vatRow = CType(row, CapaDatos.DsIva.IvaRow)
@@ -696,7 +701,7 @@ Partial Public Class ImportRoutines
                     Exit Sub
                 End If
 
-                filter = "Iva=" & CStr(vatRateB)
+                filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateB)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
                     vatRow = CType(row, CapaDatos.DsIva.IvaRow)
@@ -713,7 +718,7 @@ Partial Public Class ImportRoutines
                     Exit Sub
                 End If
 
-                filter = "Iva=" & CStr(vatRateX)
+                filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateX)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
                     vatRow = CType(row, CapaDatos.DsIva.IvaRow)
@@ -730,7 +735,7 @@ Partial Public Class ImportRoutines
                     Exit Sub
                 End If
 
-                filter = "Iva=" & CStr(vatRateG)
+                filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateG)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
                     vatRow = CType(row, CapaDatos.DsIva.IvaRow)
@@ -967,7 +972,7 @@ Partial Public Class ImportRoutines
                             If writeReport Then
                                 ' lineIndex still points where the loop stopped, which is the CHK
                                 ' line when there is one.
-                                report &= String.Format("INTENTANDO CREAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", fileName, validationErrors, lines(lineIndex)) & vbCrLf
+                                report &= String.Format("INTENTANDO CREAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", fileName, validationErrors, lines(Math.Min(lineIndex, lines.GetUpperBound(0)))) & vbCrLf
                             End If
                             ' Continue For skips the rename below. A note that fails validation
                             ' therefore keeps its file name and is read again on the next run.
@@ -976,7 +981,7 @@ Partial Public Class ImportRoutines
                         ' A save failure is reported, and the file is still renamed below.
                         If Not deliveryNote.Grabar(False, True, True, True) Then
                             If writeReport Then
-                                report &= String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", fileName, validationErrors, lines(lineIndex)) & vbCrLf
+                                report &= String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", fileName, validationErrors, lines(Math.Min(lineIndex, lines.GetUpperBound(0)))) & vbCrLf
                             End If
                             hasErrors = True
                         End If
