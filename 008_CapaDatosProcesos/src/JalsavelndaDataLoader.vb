@@ -337,7 +337,7 @@ Articulos_Perfil.Perfil = VistaJalsavelndaArticulosPerfil.Perfil And Articulos_P
                 If _RutasIconosAlergenosOriginalServer.ContainsKey(alergRow.Ruta_Icono) Then
                     alergRow.Ruta_Icono = _RutasIconosAlergenosOriginalServer(alergRow.Ruta_Icono)
                 Else
-                    Dim rutaFichDest = CopiarAdjuntoPerfil(alergRow.Cod_Alergia, alergRow.Ruta_Icono, ctrlSyncImgs, DirInfoJalsavelndaAlergenos)
+                    Dim rutaFichDest = CopiarAdjuntoPerfil(alergRow.Cod_Alergia, alergRow.Ruta_Icono, ctrlSyncImgsIcons, DirInfoJalsavelndaAlergenos)
                     If rutaFichDest.Length > 0 Then
                         Dim rutaOriginal = alergRow.Ruta_Icono
                         alergRow.Ruta_Icono = $"{RutaIconosAlergenosServer}/{rutaFichDest}"
