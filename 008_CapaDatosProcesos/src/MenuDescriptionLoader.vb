@@ -14,9 +14,11 @@ Partial Public Class MenuDescriptionLoader
     ''' crea un diccionario que para cada plu tendra un diccionario con los códigos de los grupos y sus descriptores. 
     ''' </summary>
     Public Function GetDescriptionsByPlu(listaPLU As List(Of Decimal), idIdioma As Integer) As MenuPriceTable
-        If _CacheDiccPluMenus Is Nothing Then
-            _CacheDiccPluMenus = New Dictionary(Of Integer, Dictionary(Of Decimal, Dictionary(Of Integer, String)))
-        End If
+        SyncLock _lockCacheDiccPluMenus
+            If _CacheDiccPluMenus Is Nothing Then
+                _CacheDiccPluMenus = New Dictionary(Of Integer, Dictionary(Of Decimal, Dictionary(Of Integer, String)))
+            End If
+        End SyncLock
         ' An unknown language is treated as 0, so it takes the single-argument overload below
         ' instead of the translated path.
         If Not _config.ObtenerIdiomas(New Decimal() {idIdioma}).Datos.Any() Then idIdioma = 0
@@ -160,7 +162,9 @@ Partial Public Class MenuDescriptionLoader
             If CInt(rowPlu.Item("CodGrupo9")) > 0 Then diccGrupoDescr.Add(9, desc9)
 
             ' Adding here also updates the cache entry for this language.
-            diccFinal.Add(CInt(rowPlu.Item("Plu")), diccGrupoDescr)
+            SyncLock _lockCacheDiccPluMenus
+                diccFinal(CInt(rowPlu.Item("Plu"))) = diccGrupoDescr
+            End SyncLock
         Next
         Return New MenuPriceTable(diccFinal)
     End Function
