@@ -160,6 +160,7 @@ Public Class ModifyArticleOfProfileCommand
         ' this read must come first.
         If Not bcs.Leer(New Object() {codigoperfil, linea}) Then
             salida.ListaErroresArticulo = New List(Of String) From {String.Format("[{0}]-ArtCode: NO SE HA PODIDO LEER EL ARTÍCULO {1} PARA EL PERFIL {2}.", ErrorMessages.ErrorCode.ErrorLecturaArticulo, codigoarticulo, codigoperfil)}
+            Exit Sub
         End If
 
         ' Transformación de datos para la grabación.
