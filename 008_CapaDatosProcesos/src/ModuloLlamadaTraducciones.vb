@@ -372,7 +372,7 @@ Partial Public Class ArticleImporter3
             parametros.SystemSettings.NuevaConfigInformes = configInformes.Label
             parametros.SystemSettings.ImporteMaximoFacturarComanda = 0
 
-            ' The loop ends only when the save succeeds or the row reports a column in error. In
+            ' The loop ends when the save succeeds or after the first failed save. In
             ' the error case one failure line is logged for this record, and the import moves on
             ' to the next record instead of stopping.
             Do While Not parametros.Grabar(False, True, True, True)
@@ -381,6 +381,8 @@ Partial Public Class ArticleImporter3
                     WriteLog("Parametros Generales " & campos.CampoCodigo(1, 0L) & " no generados", 2)
                     Exit Do
                 Next
+                WriteLog("Parametros Generales " & campos.CampoCodigo(1, 0L) & " no generados", 2)
+                Exit Do
             Loop
         Next
 
@@ -423,6 +425,8 @@ Partial Public Class ArticleImporter3
                     WriteLog("Parametros de Fidelización " & campos.CampoCodigo(1, 0L) & " no generados", 2)
                     Exit Do
                 Next
+                WriteLog("Parametros de Fidelización " & campos.CampoCodigo(1, 0L) & " no generados", 2)
+                Exit Do
             Loop
         Next
 
