@@ -53,6 +53,7 @@ Public Class MultiSafePay_ResultadoObtenerDatosTransaccion
         Public Property var2 As String
         Public Property var3 As String
 
+        <Serializable()>
         Public Class ResponseData_Customer
             Public Property address1 As String
             Public Property address2 As String
@@ -77,6 +78,7 @@ Public Class MultiSafePay_ResultadoObtenerDatosTransaccion
             Public Property referrer As String
             Public Property reference As String
         End Class
+        <Serializable()>
         Public Class ResponseData_Payment_Details
             Public Property account_bic As String
             Public Property account_holder_name As String
@@ -104,6 +106,7 @@ Public Class MultiSafePay_ResultadoObtenerDatosTransaccion
             ''' </summary>
             Public Property [type] As String
         End Class
+        <Serializable()>
         Public Class ResponseData_Cost
             Public Property amount As Integer?
             Public Property currency As String
@@ -117,6 +120,7 @@ Public Class MultiSafePay_ResultadoObtenerDatosTransaccion
             Public Property modified As Date?
             Public Property status As String
         End Class
+        <Serializable()>
         Public Class ResponseData_Payment_Methods
             Public Property account_bic As String
             Public Property account_holder_name As String
@@ -136,6 +140,7 @@ Public Class MultiSafePay_ResultadoObtenerDatosTransaccion
             Public Property status As String
             Public Property [type] As String
         End Class
+        <Serializable()>
         Public Class ResponseData_Related_Transaction
             Public Property amount As Integer?
             ''' <summary>
