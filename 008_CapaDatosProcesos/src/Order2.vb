@@ -886,7 +886,7 @@ Partial Public Class Order2
 
             Lin(Tabla.Suplementos).Rows.Add(supNuevo)
 
-            For Each comOrigen As CapaDatos.DsComandas.Comandas_ComentariosRow In ComandaOrigen.Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '{1}' AND Linea_Desglose = '{2}'", LineaComanda.Linea, 3, supNuevo.Linea))
+            For Each comOrigen As CapaDatos.DsComandas.Comandas_ComentariosRow In ComandaOrigen.Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '{1}' AND Linea_Desglose = '{2}'", LineaComanda.Linea, 3, supOrigen.Linea))
                Dim comNuevo As CapaDatos.DsComandas.Comandas_ComentariosRow = DirectCast(Lin(Tabla.Comentarios).NewRow(), CapaDatos.DsComandas.Comandas_ComentariosRow)
                zDatos.CopiaDataRow(comNuevo, comOrigen)
                comNuevo.Tipo = Cabecera.Tipo
@@ -2257,7 +2257,7 @@ Partial Public Class Order2
             loteNuevo.Numero_Referencia = lineaNueva.Numero_Referencia
             loteNuevo.Terminal = lineaNueva.Terminal
             loteNuevo.Linea = lineaNueva.Linea
-            loteNuevo.Sublinea = comanda.Lineas_MaximoValorEntero(Tabla.LotesNSerie, "Linea") + 1
+            loteNuevo.Sublinea = comanda.Lineas_MaximoValorEntero(Tabla.LotesNSerie, "Sublinea") + 1
             loteNuevo.PLU = loteDoc.PLU
             loteNuevo.Unidades = -1 * loteDoc.Unidades
             loteNuevo.Lote = loteDoc.Lote
