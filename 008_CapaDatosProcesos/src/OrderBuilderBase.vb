@@ -62,9 +62,9 @@ Public MustInherit Class OrderBuilderBase
                     TESC = Dictionary_ecin_IVA(linea.Codigo_IVA)
                 End If
             End If
-            ' Unit text is "2" for weighed items and "1" otherwise. IIf evaluates both branches,
-            ' so Total_Sin_Dto_Linea / Unidades runs even when Suplemento is zero.
-            Dim nol As New Ordered_Items With {.identifier = TESC, .description = linea.Descripcion_Ticket, .order_item_number = linea.Linea.ToString, .order_quantity = New Quantity_Value With {.unit_text = IIf(linea.Articulo_De_Peso, "2", "1").ToString, .value = linea.Unidades}, .price_specification = New Price_Specification With {.price = linea.Total_Sin_Dto_Linea}, .ordered_item = New Item_Offer With {.external_id = linea.PLU.ToString, .price_specification = New Unit_Price With {.price = IIf(linea.Suplemento = 0, linea.Precio, linea.Total_Sin_Dto_Linea / linea.Unidades)}}}
+            ' Unit text is "2" for weighed items and "1" otherwise. Total_Sin_Dto_Linea / Unidades
+            ' runs only when Suplemento is not zero.
+            Dim nol As New Ordered_Items With {.identifier = TESC, .description = linea.Descripcion_Ticket, .order_item_number = linea.Linea.ToString, .order_quantity = New Quantity_Value With {.unit_text = IIf(linea.Articulo_De_Peso, "2", "1").ToString, .value = linea.Unidades}, .price_specification = New Price_Specification With {.price = linea.Total_Sin_Dto_Linea}, .ordered_item = New Item_Offer With {.external_id = linea.PLU.ToString, .price_specification = New Unit_Price With {.price = If(linea.Suplemento = 0, linea.Precio, linea.Total_Sin_Dto_Linea / linea.Unidades)}}}
             If linea.Dto1_Importe <> 0 OrElse ordenFacturada.Cabecera.Dto_Total <> 0 Then
                 ' The department is the first three characters of the identifier. It is set only
                 ' on lines reached by a line or general discount.
