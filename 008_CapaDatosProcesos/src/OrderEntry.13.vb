@@ -366,7 +366,7 @@ Partial Public Class OrderEntry
                     Linea_Pack_Dto.Descripcion_Cocina = Pack_Linea_Doc.Descripcion
                     Linea_Pack_Dto.Unidades = Pack_Linea_Doc.Unidades
                     If Fidelizar Then
-                        Linea_Pack_Dto.Precio = Pack_Linea_Doc.Unidades
+                        Linea_Pack_Dto.Precio = Pack_Linea_Doc.Precio
                         Linea_Pack_Dto.Suplemento = 0
                         Linea_Pack_Dto.Total_Linea = Pack_Linea_Doc.Total_Linea
                     Else
