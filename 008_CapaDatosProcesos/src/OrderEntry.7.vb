@@ -297,7 +297,7 @@ Partial Public Class OrderEntry
 
                         ' An automatic new order is prepared only for an order that was already
                         ' bar, not for one just moved there.
-                        If DocumentLedger.AutoNewOrder AndAlso Not EsPasarBarra Then
+                        If DocumentLedger.AutoNewOrder AndAlso EsPasarBarra Then
                             PosState.PendingOrder = New Order2(True, False, False, False, False, False, False, False, False)
                         End If
                     End If
