@@ -67,6 +67,7 @@ Partial Public Class OrderEntry
                             If _tpvSession.bazn.bazs AndAlso Func <> 599 Then
                                 MessageBoxError(Traducs.Traducs.Traduc(16332), False, False)
                                 _cancelHandler?.Invoke(True)
+                                IsProcessing = False
                             Else
                                 ' Kept unconverted for 1032, 1074 and 2001, which receive the
                                 ' value as typed.
@@ -355,7 +356,7 @@ Partial Public Class OrderEntry
 
         Dim DivisionConfirmada, SeparacionConfirmada As Boolean
 
-        If Lineas Is Nothing Then
+        If Lineas Is Nothing OrElse Lineas.Length = 0 Then
             ' A one-element array lets both paths share the code below.
             Lineas = New DsComandas.Comandas_LineasRow(0) {}
             Lineas(0) = CurrentOrder.mlq(_submesaNumber)
@@ -477,14 +478,11 @@ Partial Public Class OrderEntry
                         Order2.muk(NoAnulables, Lin)
                     Else
                         ' With pva 6, only lines whose Linea_Oferta matches pvg.LineaOferta can be
-                        ' cancelled. For those, the sold count drops here and the handler gets the
-                        ' units left. For example, with 20 offered and 12 sold, a 3-unit line
+                        ' cancelled. For those, the sold count drops when the line is cancelled and
+                        ' the handler gets the units left. For example, with 20 offered and 12 sold, a 3-unit line
                         ' leaves 9 sold and 11 reported.
                         If OfferManager.pva = 6 Then
-                            If Lin.Linea_Oferta = OfferManager.pvg.LineaOferta Then
-                                OfferManager.pvg.UnidadesVendidas -= Lin.Unidades
-                                _stockUpdateHandler?.Invoke(OfferManager.pvg.DepartamentoCod, OfferManager.pvg.DepartamentoDesc, OfferManager.pvg.UnidadesOferta - OfferManager.pvg.UnidadesVendidas)
-                            Else
+                            If Lin.Linea_Oferta <> OfferManager.pvg.LineaOferta Then
                                 Motivo = Traducs.Traducs.Traduc(9273)
                                 CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
                                 Order2.muk(NoAnulables, Lin)
@@ -542,6 +540,10 @@ Partial Public Class OrderEntry
 
                 If Anulables IsNot Nothing Then
                     For Each LinAnular As DsComandas.Comandas_LineasRow In Anulables
+                        If OfferManager.pva = 6 Then
+                            OfferManager.pvg.UnidadesVendidas -= LinAnular.Unidades
+                            _stockUpdateHandler?.Invoke(OfferManager.pvg.DepartamentoCod, OfferManager.pvg.DepartamentoDesc, OfferManager.pvg.UnidadesOferta - OfferManager.pvg.UnidadesVendidas)
+                        End If
                         ocu(MotivoAnulacion, LinAnular)
                     Next
                 End If
