@@ -279,8 +279,10 @@ Partial Public MustInherit Class OrderLineBuilderBase
             linComa.Hora = New Date(pOrden.Cabecera.Fecha.Year, pOrden.Cabecera.Fecha.Month, pOrden.Cabecera.Fecha.Day, lHra.Hour, lHra.Minute, lHra.Second)
             ' The price is captured here, before an invitation zeroes Precio further down.
             linComa.Precio_Teorico_Venta = linComa.Precio
-            linComa.Uds_Proporcion = linComa.Unidades
-            linComa.PLU_Descontar_Proporcion = linComa.PLU
+            If linComa.Numero_Proporcion = 1 Then
+                linComa.Uds_Proporcion = linComa.Unidades
+                linComa.PLU_Descontar_Proporcion = linComa.PLU
+            End If
             linComa.Uds_Impre_Cocina = 0
             ' Any empty ticket, kitchen or display text falls back to the main description.
             If linComa.Descripcion_Cocina.Trim = "" Then linComa.Descripcion_Cocina = linComa.Descripcion
