@@ -243,7 +243,7 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
           ' Find returns the first bundle with this PLU. A line without a bundle keeps its
           ' description.
           Dim id As GatewayTextBundle = lp.Find(Function(p0) p0.Plu = Line.PLU)
-          If id IsNot Nothing Then
+          If id IsNot Nothing AndAlso Line.PLU_Aux_Combinado = 0 AndAlso Line.PLU_Mitad2 = 0 AndAlso Not Line.Descripcion_Modificada Then
             If Line.Es_Proporcion = True Then
               ' Proportion numbers 1..9 map to TextValue6..TextValue14, so portion 3 takes
               ' TextValue8. A number outside that range leaves the description unchanged.
