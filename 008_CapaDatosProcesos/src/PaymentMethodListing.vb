@@ -106,6 +106,7 @@ Partial Public Class PaymentMethodListing
         Dim DrFpNuevo As DsInformesPuente.DtFormasPagoNuevoRow
         Dim MiForma As String = ""
         Dim xEmpAct As Decimal = 0
+        Dim HayEmpleado As Boolean = False
         Dim DrRow As CapaDatos.DsFormasDePago.FormasDePagoRow
         Dim DrCAPI As CapaDatos.DsFormasDePago.FormasDePagoRow
 
@@ -115,9 +116,9 @@ Partial Public Class PaymentMethodListing
         For Each DrCab In DtDocCabe.Rows
 
 
-            ' xEmpAct = 0 means no employee has been read yet, so the first row never triggers a
+            ' HayEmpleado stays False until the first row is read, so the first row never triggers a
             ' flush.
-            If (xEmpAct <> 0) And (xEmpAct <> DrCab.Empleado_Cierre) Then
+            If HayEmpleado And (xEmpAct <> DrCab.Empleado_Cierre) Then
                 For Each DrFpNuevo In DtFpNuevo.Select("Empleado_Cierre = " & xEmpAct)
 
                     ' This stores the method code, not an amount. It works as a "seen" flag: the >
@@ -165,6 +166,7 @@ Partial Public Class PaymentMethodListing
             ' This runs after the flush, so the current document counts toward the new employee.
             xVentas += DrCab.Total_Con_Propina
             xEmpAct = DrCab.Empleado_Cierre
+            HayEmpleado = True
         Next
 
 
@@ -189,6 +191,11 @@ Partial Public Class PaymentMethodListing
                 DsImpuestosAcumuladosFp.AddFpRow(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
             End If
         Next
+
+        If SumVentas <> xVentas Then
+            Dim Diferencia As Decimal = xVentas - SumVentas
+            DsImpuestosAcumuladosFp.AddFpRow(100, zSQL.FechaMinima, 0, Diferencia, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", xEmpAct)
+        End If
 
 
         ' The employee table fills the "Empleado" sub-report bound below.
