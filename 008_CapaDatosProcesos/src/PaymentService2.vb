@@ -40,8 +40,8 @@ Partial Public Class PaymentService2
         Dim inicioTransaccionExitosa As Boolean = True
         Dim logPay As New LogEnDebug
         ' The log file name uses the RequestID already present on the incoming
-        ' DatosInicioTransaccion.
-        Dim logPayIn As New LogEnFichero(zClsAplicacion.Rutas.Logs, "IniciarTransaccionPago", pParams.DatosInicioTransaccion.RequestID)
+        ' DatosInicioTransaccion, when there is one.
+        Dim logPayIn As New LogEnFichero(zClsAplicacion.Rutas.Logs, "IniciarTransaccionPago", pParams?.DatosInicioTransaccion?.RequestID)
 
         Try
 
@@ -375,7 +375,8 @@ Partial Public Class PaymentService2
                         .PaymentCancelled = True
                     })
                 Else
-                    Dim rDevolucion As New MultiSafePayWeb_RealizarDevolucion(Await rMultiSafe.RealizarDevolucion(pRequestID, pImporte, nombreVendedor))
+                    Dim rDevolucionPasarela = Await rMultiSafe.RealizarDevolucion(pRequestID, pImporte, nombreVendedor)
+                    Dim rDevolucion As MultiSafePayWeb_RealizarDevolucion = If(rDevolucionPasarela Is Nothing, Nothing, New MultiSafePayWeb_RealizarDevolucion(rDevolucionPasarela))
                     If (rDevolucion IsNot Nothing) Then
                         If (Not String.IsNullOrEmpty(rDevolucion.MensajeError)) Then Return New RefundCommand(RefundCommand.RefundStep.ErrorPasarela)
                         rta = New RefundCommand(New ResultadoRealizarDevolucion With {
