@@ -293,11 +293,11 @@ Partial Public Class SalesDocumentBuilder
                 For Each l As CapaDatos.DsDocumentos.Documentos_LineasRow In lineas.Select(String.Format("Serie='{0}' AND Numero={1}", .Serie, .Numero))
 
                     ' Invitations use the theoretical price, not the line total. A price of 10.00
-                    ' at IVA 10 adds 9.00 and 10.00 when IVA is included, or 10.00 and 11.00 when
+                    ' at IVA 10 adds 9.09 and 10.00 when IVA is included, or 10.00 and 11.00 when
                     ' it is not.
                     If l.Invitacion Then 'Invitaciones
                         If l.IVA_Incluido Then
-                            InvSinIva += CType(l.Precio_Teorico_Venta * (100 - l.IVA) / 100, Decimal)
+                            InvSinIva += CType(l.Precio_Teorico_Venta * 100 / (100 + l.IVA), Decimal)
                             InvConIva += l.Precio_Teorico_Venta
                         Else
                             InvSinIva += l.Precio_Teorico_Venta
@@ -329,12 +329,12 @@ Partial Public Class SalesDocumentBuilder
 
                     If AnTerminal.SerieTpv = SerieTpvD And AnTerminal.NumeroDoc = CodigoMesaD Then
 
-                        ' With 100.00 at 21%: when IVA is included, AnIvaIn gets 79.00 and
+                        ' With 100.00 at 21%: when IVA is included, AnIvaIn gets 82.64 and
                         ' AnSinIva gets 100.00. When it is not included, AnIvaIn gets 100.00 and
                         ' AnSinIva gets 121.00.
                         If AnTerminal.Iva_Incluido Then
 
-                            AnIvaIn += AnTerminal.Total_Linea * (100 - AnTerminal.Porcentaje_Iva) / 100
+                            AnIvaIn += AnTerminal.Total_Linea * 100 / (100 + AnTerminal.Porcentaje_Iva)
                             AnSinIva += AnTerminal.Total_Linea
 
                         Else
