@@ -65,6 +65,7 @@ Partial Public Class PinpadClient
         Dim trama As String = cabecera & tipo & terminal & New String(" "c, 134) & importeTexto & referencia & operador
         Dim paso As Integer = 0
         Dim respuesta As String = ""
+        Dim cliente As TcpClient = Nothing
         Try
             paso = 1
             RaiseEvent StatusChanged(Traduc(10226))
@@ -85,7 +86,7 @@ Partial Public Class PinpadClient
                 End If
             End If
 
-            Dim cliente As New TcpClient
+            cliente = New TcpClient
             ' Timeouts are set before Connect so they apply to this connection. The constructor in
             ' the other branch connects at once.
             If tiempoEspera > 0 Then
@@ -93,6 +94,7 @@ Partial Public Class PinpadClient
                 cliente.ReceiveTimeout = tiempoEspera * 1000
                 cliente.Connect(servidor, puerto)
             Else
+                cliente.Close()
                 cliente = New TcpClient(servidor, puerto)
             End If
             oLog.AnyadirMensaje("PAYTEF Conectado al pinpad: {0}:{1}", servidor, puerto)
@@ -136,10 +138,12 @@ Partial Public Class PinpadClient
                 Case 2
                     oLog.AnyadirMensaje("PAYTEF Excepción enviando: {0}", ex.Message)
                     mensajeError = Traduc(10233) & vbNewLine & vbNewLine & ex.Message
+                    cliente.Close()
                     Return False
                 Case 3
                     oLog.AnyadirMensaje("PAYTEF Excepción recibiendo: {0}", ex.Message)
                     mensajeError = Traduc(10234) & vbNewLine & vbNewLine & ex.Message
+                    cliente.Close()
                     Return False
                 Case 4
                     oLog.AnyadirMensaje("PAYTEF Excepción cerrando: {0}", ex.Message)
@@ -149,6 +153,11 @@ Partial Public Class PinpadClient
         If String.IsNullOrEmpty(respuesta) Then
             oLog.AnyadirMensaje("PAYTEF Respuesta vacía recibida")
             mensajeError = "SE HA RECIBIDO UNA RESPUESTA VACÍA DEL SISTEMA DE COBRO."
+            Return False
+        End If
+        If respuesta.Length < 237 Then
+            oLog.AnyadirMensaje("PAYTEF Respuesta incompleta recibida")
+            mensajeError = "SE HA RECIBIDO UNA RESPUESTA INCOMPLETA DEL SISTEMA DE COBRO."
             Return False
         End If
         '' Exito. Montamos la operación de historial
@@ -163,8 +172,8 @@ Partial Public Class PinpadClient
             Case "D"
                 operacionActual.Operation = Operacion.Devolucion
         End Select
-        ' Fields are read by fixed offset up to character 237. A shorter reply makes Substring
-        ' throw out of this method.
+        ' Fields are read by fixed offset up to character 237. A shorter reply is rejected
+        ' above.
         operacionActual.OperationNumber = respuesta.Substring(8, 20).Trim
         ' The date is day, month, year in 8 characters and the time is hour, minute in 4. Any
         ' parse failure falls back to the local clock.
