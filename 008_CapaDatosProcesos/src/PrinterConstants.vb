@@ -4,7 +4,7 @@ Public Class PrinterConstants
     ''' Public Const values are copied into callers at compile time. Changing this value means
     ''' rebuilding those callers.
     ''' </summary>
-    Public Const PointsPerInch As Double = 11.1
+    Public Const PointsPerInch As Double = 72.0
 
     ''' <summary>
     ''' Each member is a single bit, so members combine with Or. For example, 1 Or 8 = 9.
