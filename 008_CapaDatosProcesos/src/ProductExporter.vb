@@ -55,6 +55,9 @@ Public Class ProductExporter
                 fexportarDescargasProveedores = ""
                 Exit Function
             End If
+        ElseIf soloEstructura = False Then
+            fexportarDescargasProveedores = ""
+            Exit Function
         End If
 
         reCadena = ""
@@ -76,6 +79,7 @@ Public Class ProductExporter
         'Cod_IVA_PPC;Cod_Merca;Cantidad;Equiv_Cant_Grande2;
         '----------------------------------------------------------
 
+        Try
         If soloEstructura = False Then
             'Linea de facturación:
             control = False
@@ -229,7 +233,9 @@ Public Class ProductExporter
 
 
         ' Closing flushes the buffered text. Until then the file may be incomplete.
-        writer.Close()
+        Finally
+            writer.Close()
+        End Try
         writer = Nothing
         fexportarDescargasProveedores = ""
     End Function
@@ -387,6 +393,7 @@ Public Class ProductExporter
             Exit Function
         End Try
 
+        Try
         If exportarBDP = False Then
             'Exportarlo todo
             If soloEstructura = False Then
@@ -727,16 +734,18 @@ Public Class ProductExporter
                     iDto4 = 0
                     iDto5 = 0
 
-                    ' With the space default separator, this also strips the padding of the last
-                    ' fixed-width field and shortens the record.
-                    reCadena = reCadena.TrimEnd(SepCampos)
+                    ' Only the final separator is removed, so the last fixed-width field keeps
+                    ' its padding.
+                    If reCadena.EndsWith(SepCampos, System.StringComparison.Ordinal) Then reCadena = reCadena.Substring(0, reCadena.Length - SepCampos.Length)
                     writer.WriteLine(reCadena)
                     reCadena = ""
                 Next
             End If
         End If
 
-        writer.Close()
+        Finally
+            writer.Close()
+        End Try
         writer = Nothing
         fexportarArticulos = ""
     End Function
