@@ -184,14 +184,27 @@ RTratamientos:
 		vCampos += "SUM(Documentos_Tratamientos.Unidades) AS Unidades, "
 		vCampos += "SUM(Documentos_Tratamientos.Total_Con_Rec_Dto) AS Total_Con_Rec_Dto"
 
-		' Treatments are not joined to Documentos_Cabecera and never get AFiltro. The bar, dining
-		' room or delivery selection does not restrict them.
-		vFrom = "Documentos_Tratamientos"
+		' Treatments reach the header through their document line when filtering, like the
+		' other passes, so the bar, dining room or delivery selection restricts them.
+		If FiltroFechas Then
+		vFrom = "dbo.Documentos_Tratamientos INNER JOIN dbo.Documentos_Lineas ON 
+                                                        dbo.Documentos_Tratamientos.Serie = dbo.Documentos_Lineas.Serie AND 
+                                                        dbo.Documentos_Tratamientos.Numero = dbo.Documentos_Lineas.Numero AND 
+                                                        dbo.Documentos_Tratamientos.Linea_Documentos = dbo.Documentos_Lineas.Linea 
+                                                    INNER JOIN dbo.Documentos_Cabecera ON 
+                                                        dbo.Documentos_Lineas.Serie = dbo.Documentos_Cabecera.Serie AND 
+                                                        dbo.Documentos_Lineas.Numero = dbo.Documentos_Cabecera.Numero "
+		Else
+			vFrom = "Documentos_Tratamientos"
+		End If
 
 		vGroupBy = "Documentos_Tratamientos.PLU, "
 		vGroupBy += "Documentos_Tratamientos.Descripcion"
 
 		vOrder = BuildFilter("Documentos_Tratamientos.")
+		If FiltroFechas Then
+            vOrder += AFiltro
+        End If
 
         Ta.FillMasivo(varios3, vCampos, vFrom, vOrder, "PLU", False, True, vGroupBy)
 
