@@ -192,31 +192,31 @@ Partial Public Class ProfileArticleService
                 'PVP1_PROP_2
                 If .Proportion2Price1 < 0 OrElse .Proportion2Price1 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_1_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_1_Proporcion_2_Invalido)
                 End If
 
                 'PVP2_PROP_2
                 If .Proportion2Price2 < 0 OrElse .Proportion2Price2 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_2_Proporcion_2_Invalido)
                 End If
 
                 'PVP3_PROP_2
                 If .Proportion2Price3 < 0 OrElse .Proportion2Price3 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_2_Invalido)
                 End If
 
                 'PVP4_PROP_2
                 If .Proportion2Price4 < 0 OrElse .Proportion2Price4 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_4_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_4_Proporcion_2_Invalido)
                 End If
 
                 'PVP5_PROP_2
                 If .Proportion2Price5 < 0 OrElse .Proportion2Price5 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_5_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_5_Proporcion_2_Invalido)
                 End If
 
                 'PVP1_PROP_3
@@ -228,7 +228,7 @@ Partial Public Class ProfileArticleService
                 'PVP2_PROP_3
                 If .Proportion3Price2 < 0 OrElse .Proportion3Price2 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_3_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_2_Proporcion_3_Invalido)
                 End If
 
                 'PVP3_PROP_3
@@ -257,7 +257,7 @@ Partial Public Class ProfileArticleService
                 'PVP2_PROP_4
                 If .Proportion4Price2 < 0 OrElse .Proportion4Price2 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_4_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_2_Proporcion_4_Invalido)
                 End If
 
                 'PVP3_PROP_4
@@ -287,7 +287,7 @@ Partial Public Class ProfileArticleService
                 'PVP2_PROP_5
                 If .Proportion5Price2 < 0 OrElse .Proportion5Price2 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_5_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_2_Proporcion_5_Invalido)
                 End If
 
                 'PVP3_PROP_5
@@ -316,7 +316,7 @@ Partial Public Class ProfileArticleService
                 'PVP2_PROP_6
                 If .Proportion6Price2 < 0 OrElse .Proportion6Price2 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_6_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_2_Proporcion_6_Invalido)
                 End If
 
                 'PVP3_PROP_6
@@ -345,7 +345,7 @@ Partial Public Class ProfileArticleService
                 'PVP2_PROP_7
                 If .Proportion7Price2 < 0 OrElse .Proportion7Price2 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_7_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_2_Proporcion_7_Invalido)
                 End If
 
                 'PVP3_PROP_7
@@ -374,25 +374,25 @@ Partial Public Class ProfileArticleService
                 'PVP2_PROP_8
                 If .Proportion8Price2 < 0 OrElse .Proportion8Price2 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_2_Proporcion_8_Invalido)
                 End If
 
                 'PVP3_PROP_8
                 If .Proportion8Price3 < 0 OrElse .Proportion8Price3 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_8_Invalido)
                 End If
 
                 'PVP4_PROP_8
                 If .Proportion8Price4 < 0 OrElse .Proportion8Price4 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_4_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_4_Proporcion_8_Invalido)
                 End If
 
                 'PVP5_PROP_8
                 If .Proportion8Price5 < 0 OrElse .Proportion8Price5 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_5_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_5_Proporcion_8_Invalido)
                 End If
                 'PVP1_PROP_9
                 If .Proportion9Price1 < 0 OrElse .Proportion9Price1 > 999999999.99 Then
@@ -403,7 +403,7 @@ Partial Public Class ProfileArticleService
                 'PVP2_PROP_9
                 If .Proportion9Price2 < 0 OrElse .Proportion9Price2 > 999999999.99 Then
                     errores_suministro = True
-                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_3_Proporcion_9_Invalido)
+                    entrada_log.ListaErrores.Add(SalesTree.SalesLine.LineStatus.Precio_2_Proporcion_9_Invalido)
                 End If
 
                 'PVP3_PROP_9
@@ -488,7 +488,11 @@ Partial Public Class ProfileArticleService
         Dim separador As String = ","
         ' Only lines carrying Sin_Errores contribute codes, so rows are loaded only for items that
         ' passed every range check.
-        filtro = String.Format(filtro, String.Join(separador, (From s In lista_logs Where s.ListaErrores.Contains(SalesTree.SalesLine.LineStatus.Sin_Errores) Select codigo = s.CodigoElemento.ToString()).ToArray()))
+        Dim codigos_validos As String() = (From s In lista_logs Where s.ListaErrores.Contains(SalesTree.SalesLine.LineStatus.Sin_Errores) Select codigo = s.CodigoElemento.ToString()).ToArray()
+        If codigos_validos.Length = 0 Then
+            Return New SalesTree(SalesTree.SalesKind.Algunos_suministros_han_causado_errores, lista_logs)
+        End If
+        filtro = String.Format(filtro, String.Join(separador, codigos_validos))
         Dim parametros As New List(Of SqlClient.SqlParameter)
         parametros.Add(New SqlClient.SqlParameter("@CodigoPerfil", IdPerfil))
 
@@ -500,11 +504,15 @@ Partial Public Class ProfileArticleService
         End If
 
         ' This loop walks every input item, valid or not. Items that failed validation are never
-        ' written, because their codes were left out of the IN list. No row was loaded for them,
-        ' so they fall into the Nothing branch below and keep their own field errors on their log
+        ' written: they are skipped by their own log line, even when a valid item with the same
+        ' code loaded a row, and keep their own field errors on their log
         ' line.
+        idx = 0
         For Each suministro As BrabeRo.WebLink_Comandos_InOut.ArticlePricesType In lista_suministros
             Dim eRow_perfil As DsArticulosPerfiles.Articulos_PerfilRow = Nothing
+            Dim suministro_valido As Boolean = lista_logs(idx).ListaErrores.Contains(SalesTree.SalesLine.LineStatus.Sin_Errores)
+            idx += 1
+            If Not suministro_valido Then Continue For
 
             ' Select with no arguments returns every loaded row, so this is a linear scan per
             ' input item. The number of comparisons grows with items times rows.
@@ -516,8 +524,7 @@ Partial Public Class ProfileArticleService
                 End If
             Next
 
-            ' No row means either the item failed validation, so its code was never loaded, or the
-            ' article does not exist in this profile.
+            ' No row means the article does not exist in this profile.
             If eRow_perfil Is Nothing Then
                 ' Find returns the first log line with this article code. With duplicate codes in
                 ' the input, the relabel therefore always lands on the earliest entry with that

@@ -993,6 +993,23 @@ Public Class SalesTree
             Dto_Rebajas_2_Invalido = Code51
             Dto_Rebajas_3_Invalido = Code52
             Articulo_no_existente = Code53
+            ' The price checks that had no code of their own take the free codes, so each field
+            ' reports itself.
+            Precio_1_Proporcion_2_Invalido = Code54
+            Precio_2_Proporcion_2_Invalido = Code55
+            Precio_3_Proporcion_2_Invalido = Code56
+            Precio_4_Proporcion_2_Invalido = Code57
+            Precio_5_Proporcion_2_Invalido = Code58
+            Precio_2_Proporcion_3_Invalido = Code59
+            Precio_2_Proporcion_4_Invalido = Code60
+            Precio_2_Proporcion_5_Invalido = Code61
+            Precio_2_Proporcion_6_Invalido = Code62
+            Precio_2_Proporcion_7_Invalido = Code63
+            Precio_2_Proporcion_8_Invalido = Code64
+            Precio_3_Proporcion_8_Invalido = Code65
+            Precio_4_Proporcion_8_Invalido = Code66
+            Precio_5_Proporcion_8_Invalido = Code67
+            Precio_2_Proporcion_9_Invalido = Code68
         End Enum
 
         Public Sub New(ByVal CodigoElemento As Long, ByVal Indice As Integer)
