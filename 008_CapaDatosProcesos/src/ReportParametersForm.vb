@@ -361,7 +361,7 @@ Public Class ReportParametersForm
             End If
         End If
         If g_tipo_analisicoste = 14 Then
-            If SeriesValue.Text = "" Then bError = True
+            If SeriesValue.Text.Trim = "" Then bError = True
 
             If bError Then
                 zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
