@@ -558,7 +558,7 @@ Partial Public Class SalesDataLoader
         Dim Elemento As Integer
 
         For Each Elemento In Tickets
-            If filtroPreventas.Length > 0 Then filtroPreventas = filtroPreventas & " OR "
+            If filtroPreventas.Length > 0 Then filtroPreventas = filtroPreventas & " AND "
             filtroPreventas = filtroPreventas & String.Format("Num_Concepto <> {0}", Elemento)
         Next
 
