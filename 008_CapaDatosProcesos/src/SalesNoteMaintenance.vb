@@ -816,7 +816,7 @@ Partial Public Class SalesNoteMaintenance
             End If
         End If
 
-        If DRSerie.Codigo_Iva = 0 Then
+        If DRSerie IsNot Nothing AndAlso DRSerie.Codigo_Iva = 0 Then
             Return "CÓDIGO DE IVA DE LA SERIE INCORRECTO."
         End If
 
