@@ -61,10 +61,10 @@ Public Class SalesReports
             Dim IndiceSerie As Integer = -1
             Dim SerieAnterior As String = ""
             Dim ListaSerie() As String = Nothing
-            ' Sorting by Serie makes equal series adjacent. A series equal to the empty string
-            ' matches the initial SerieAnterior and is never added to the list.
+            ' Sorting by Serie makes equal series adjacent. The first row always starts a new
+            ' series, so an empty series is also added to the list.
             For Each Doc In Lista.Select("", "Serie")
-                If Doc.Serie <> SerieAnterior Then
+                If IndiceSerie = -1 OrElse Doc.Serie <> SerieAnterior Then
                     SerieAnterior = Doc.Serie
                     IndiceSerie += 1
                     If IndiceSerie = 0 Then
@@ -239,7 +239,7 @@ Public Class SalesReports
             SerieAnterior = ""
             ListaSerie = Nothing
             For Each Doc In Lista.Select("", "Serie")
-                If Doc.Serie <> SerieAnterior Then
+                If IndiceSerie = -1 OrElse Doc.Serie <> SerieAnterior Then
                     SerieAnterior = Doc.Serie
                     IndiceSerie += 1
                     If IndiceSerie = 0 Then
@@ -432,12 +432,11 @@ Public Class SalesReports
                         tengo = True
                     End If
                 Else
-                    ' The range wraps midnight. Example: 20 to 2 keeps openings from 20:00 up to,
-                    ' but not including, 23:59, and from 00:00 up to, but not including, 02:59.
-                    ' Openings in the 23:59 minute or in the last minute of HoraFinal are dropped.
+                    ' The range wraps midnight. Example: 20 to 2 keeps openings from 20:00 to
+                    ' 23:59 and from 00:00 to 02:59, so both final hours are kept whole.
                     Dim miniApe, maxApe As DateTime
                     miniApe = New DateTime(Apertura.Year, Apertura.Month, Apertura.Day, HoraInicial, 0, 0)
-                    maxApe = New DateTime(Apertura.Year, Apertura.Month, Apertura.Day, 23, 59, 0)
+                    maxApe = New DateTime(Apertura.Year, Apertura.Month, Apertura.Day, 0, 0, 0).AddDays(1)
 
                     If Apertura >= miniApe AndAlso Apertura < maxApe Then
                         Duracion = Cierre.Subtract(Apertura)
@@ -445,7 +444,7 @@ Public Class SalesReports
                     End If
 
                     miniApe = New DateTime(Apertura.Year, Apertura.Month, Apertura.Day, 0, 0, 0)
-                    maxApe = New DateTime(Apertura.Year, Apertura.Month, Apertura.Day, HoraFinal, 59, 0)
+                    maxApe = New DateTime(Apertura.Year, Apertura.Month, Apertura.Day, HoraFinal, 0, 0).AddHours(1)
                     If Apertura >= miniApe AndAlso Apertura < maxApe Then
                         Duracion = Cierre.Subtract(Apertura)
                         tengo = True
