@@ -199,7 +199,7 @@ Partial Public Class SalesReports
 
                             ' Fpok marks a close caused by a numbering gap, not by a change of
                             ' series.
-                            If SiguienteNumero <> 0 And FilaDoc.Numero <> SiguienteNumero Then
+                            If SerieA = FilaDoc.Serie And SiguienteNumero <> 0 And FilaDoc.Numero <> SiguienteNumero Then
                                 Fpok = True
                             Else
                                 Fpok = False
