@@ -149,14 +149,17 @@ Public Class SalesReports
       Dim select_string As String
 
       Dim acumulado_Resto As Decimal = 0
+      ' Part of each department total that comes from VAT-included rows, indexed like the matrices.
+      Dim matrizTotalIvaIncl(cuentaMatriz) As Decimal
 
       For i As Integer = 0 To cuentaMatriz
         'aqui recogemos las ventas para el departamento principal y el auxiliar
         select_string = "Departamento = " & matrizCodDepartDec(i) & " OR Departamento_Aux_Combinado = " & matrizCodDepartDec(i)
         For Each DtDeparintRow In DsDeparintID.Select(select_string)
+          Dim totalAntes As Decimal = total
 
-          ' ivaIncluido is not reset per department; after this loop it holds the flag of the last
-          ' row read, and that one flag drives the split of every department row further down.
+          ' ivaIncluido holds the flag of the row being read; the split further down uses the
+          ' VAT-included part gathered per department instead.
           If DtDeparintRow.IVA_Incluido = True Then
             ivaIncluido = True
           Else
@@ -190,6 +193,9 @@ Public Class SalesReports
               End If
             End If
           End If
+          If DtDeparintRow.IVA_Incluido = True Then
+            matrizTotalIvaIncl(i) += total - totalAntes
+          End If
         Next
         nr += 1
         ' Convert.ToInt32 rounds a fractional code to the nearest integer and throws
@@ -203,20 +209,18 @@ Public Class SalesReports
       Dim lineaDiferenciaAcumulando As New zClsDinero(zDecimales.TipoRedondeo.VentasParaTotal)
       Dim BaseRestada As Decimal
 
+      Dim k As Integer = 0
       For Each lin_q_hay_que_tocar As DeparPlusRow In DsInf
         BaseRestada = lin_q_hay_que_tocar.Numerico2
 
-        ' Every department row is split with the same arguments; only the ivaIncluido flag left by
-        ' the last row of the totals loop changes the result.
-        If ivaIncluido Then
-          lineaDiferenciaAcumulando.Asignar(BaseRestada, 10, True, 0)
-          lin_q_hay_que_tocar.Numerico3 = lineaDiferenciaAcumulando.ValorBase()
-          lin_q_hay_que_tocar.Numerico4 = lineaDiferenciaAcumulando.ValorIva()
-        Else
-          lineaDiferenciaAcumulando.Asignar(BaseRestada, 10, False, 0)
-          lin_q_hay_que_tocar.Numerico3 = lineaDiferenciaAcumulando.ValorBase()
-          lin_q_hay_que_tocar.Numerico4 = lineaDiferenciaAcumulando.ValorIva()
-        End If
+        ' Each department row is split in two parts: its VAT-included part and the rest.
+        lineaDiferenciaAcumulando.Asignar(matrizTotalIvaIncl(k), 10, True, 0)
+        lin_q_hay_que_tocar.Numerico3 = lineaDiferenciaAcumulando.ValorBase()
+        lin_q_hay_que_tocar.Numerico4 = lineaDiferenciaAcumulando.ValorIva()
+        lineaDiferenciaAcumulando.Asignar(BaseRestada - matrizTotalIvaIncl(k), 10, False, 0)
+        lin_q_hay_que_tocar.Numerico3 += lineaDiferenciaAcumulando.ValorBase()
+        lin_q_hay_que_tocar.Numerico4 += lineaDiferenciaAcumulando.ValorIva()
+        k += 1
 
       Next
 
@@ -232,9 +236,13 @@ Public Class SalesReports
       Me.AsignarParametro("DescTermFin", StrTerminal, True)
 
       'Realmente lo que necesitamos es ordernar por el primer varchar de la tabla pero como no queremos perder el tiempo hacemos esta trampilla.
-      DsInf.Select("", "NumericoInt1")
+      Dim DsInfOrdenado As New DeparPlusDataTable
+      For Each filaOrdenada As DeparPlusRow In DsInf.Select("", "NumericoInt1")
+        DsInfOrdenado.ImportRow(filaOrdenada)
+      Next
+      DsInfOrdenado.AcceptChanges()
 
-      EnlazarListado(DsInf)
+      EnlazarListado(DsInfOrdenado)
 
     End Sub
 
