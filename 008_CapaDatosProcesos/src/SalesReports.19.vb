@@ -72,8 +72,8 @@ Partial Public Class SalesReports
 
             ' The window checked here runs from the day after the start to the day before the end,
             ' so the two boundary counts are not included. With 01/03 to 31/03 it covers 02/03 to
-            ' 30/03. Any result above 2 blocks the report.
-            If LineItemValidator.ajgp(fechaDesde, fechaFinal.AddDays(-1), almacen) > 2 Then
+            ' 30/03. Any result above zero blocks the report.
+            If LineItemValidator.ajgp(fechaDesde, fechaFinal.AddDays(-1), almacen) > 0 Then
                 msgIntermedio = "NO SE PUEDE EJECUTAR EL LISTADO. EXISTEN COMPROBACIONES DE STOCK ENTRE LOS DÍAS " & fechaDesde.ToString("dd/MM/yyyy") & " Y " & fechaFinal.AddDays(-1).ToString("dd/MM/yyyy") & " PARA EL ALMACÉN " & almacen.ToString()
             End If
 
