@@ -142,10 +142,10 @@ Partial Public Class SalesReports
                                 If ContadorIvaDocumentos(ConContador) = ivaAux(0) AndAlso ivaAux(0) > 0 Then
                                     ImporteIvaDocumento1 = ImporteIvaDocumentos(ConContador)
                                 End If
-                                If ContadorIvaDocumentos(ConContador) = ivaAux(1) AndAlso ivaAux(0) > 1 Then
+                                If ContadorIvaDocumentos(ConContador) = ivaAux(1) AndAlso ivaAux(1) > 0 Then
                                     ImporteIvaDocumento2 = ImporteIvaDocumentos(ConContador)
                                 End If
-                                If ContadorIvaDocumentos(ConContador) = ivaAux(2) AndAlso ivaAux(0) > 2 Then
+                                If ContadorIvaDocumentos(ConContador) = ivaAux(2) AndAlso ivaAux(2) > 0 Then
                                     ImporteIvaDocumento3 = ImporteIvaDocumentos(ConContador)
                                 End If
                             Next
@@ -210,10 +210,10 @@ Partial Public Class SalesReports
                         If ContadorIvaDocumentos(i) = ivaAux(0) AndAlso ivaAux(0) > 0 Then
                             ImporteIvaDocumento1 = ImporteIvaDocumentos(i)
                         End If
-                        If ContadorIvaDocumentos(i) = ivaAux(1) AndAlso ivaAux(0) > 1 Then
+                        If ContadorIvaDocumentos(i) = ivaAux(1) AndAlso ivaAux(1) > 0 Then
                             ImporteIvaDocumento2 = ImporteIvaDocumentos(i)
                         End If
-                        If ContadorIvaDocumentos(i) = ivaAux(2) AndAlso ivaAux(0) > 2 Then
+                        If ContadorIvaDocumentos(i) = ivaAux(2) AndAlso ivaAux(2) > 0 Then
                             ImporteIvaDocumento3 = ImporteIvaDocumentos(i)
                         End If
                     Next
