@@ -52,6 +52,7 @@ Partial Class SalesReports
             Dim sPLUActual As Decimal = -1
             Dim PluRow As CapaDatosProcesos.DsEspecialDos.DtArticulosVentaRow
             Dim SumaHijos As Decimal
+            Dim SumaTotalHijos As Decimal
 
 
             ' Control break over combined lines sorted by PLU. When the PLU changes, the previous
@@ -61,11 +62,13 @@ Partial Class SalesReports
             For Each PluRow In PluTA.Select("PLU_Aux_Combinado>0", "PLU")
                 If PluRow.PLU <> sPLUActual And sPLUActual <> -1 Then
                     SumaHijos = 0
+                    SumaTotalHijos = 0
                     ' Simple units are the sum of the PLU's lines with PLU_Aux_Combinado = 0, and
                     ' the row is skipped when they add to zero. A PLU never sold combined gets no
                     ' simple row, because this loop visits only combined lines.
                     For Each PluRowSon As CapaDatosProcesos.DsEspecialDos.DtArticulosVentaRow In PluTA.Select("PLU= " & sPLUActual & " AND PLU_Aux_Combinado=0")
                         SumaHijos = SumaHijos + PluRowSon.Unidades
+                        SumaTotalHijos = SumaTotalHijos + PluRowSon.Total_Real_Linea
                     Next
                     If SumaHijos <> 0 Then
                         DetalleRow = DetalleTA.NewDtDetalleVentaRow
@@ -78,9 +81,8 @@ Partial Class SalesReports
                         DetalleRow.PLU = sPLUActual
                         DetalleRow.PLUEnlace = sPLUActual
                         DetalleRow.Terminal = MiTerminalTT
-                        ' This is the last combined line's Total_Real_Linea, not a sum over the
-                        ' simple lines.
-                        DetalleRow.Total_Real_Linea = MiTotalRealLineaTT
+                        ' This is the sum of Total_Real_Linea over the simple lines.
+                        DetalleRow.Total_Real_Linea = SumaTotalHijos
                         DetalleRow.Turno = MiTurnoTT
                         DetalleRow.Unidades = SumaHijos
                         DetalleRow.PLUCompuesto = sPLUActual
@@ -158,8 +160,10 @@ Partial Class SalesReports
             ' found.
             If sPLUActual <> -1 Then
                 SumaHijos = 0
+                SumaTotalHijos = 0
                 For Each PluRowSon As CapaDatosProcesos.DsEspecialDos.DtArticulosVentaRow In PluTA.Select("PLU= " & sPLUActual & " AND PLU_Aux_Combinado=0")
                     SumaHijos = SumaHijos + PluRowSon.Unidades
+                    SumaTotalHijos = SumaTotalHijos + PluRowSon.Total_Real_Linea
                 Next
                 If SumaHijos <> 0 Then
                     DetalleRow = DetalleTA.NewDtDetalleVentaRow
@@ -172,7 +176,7 @@ Partial Class SalesReports
                     DetalleRow.PLU = sPLUActual
                     DetalleRow.PLUEnlace = sPLUActual
                     DetalleRow.Terminal = MiTerminalTT
-                    DetalleRow.Total_Real_Linea = MiTotalRealLineaTT
+                    DetalleRow.Total_Real_Linea = SumaTotalHijos
                     DetalleRow.Turno = MiTurnoTT
                     DetalleRow.Unidades = SumaHijos
                     DetalleRow.PLUCompuesto = sPLUActual
