@@ -264,7 +264,7 @@ Partial Public Class SalesReports
 
             Dim Fi As CapaDatos.DsClientes.ClientesRow
 
-            Dim nuemax As Decimal
+            Dim nuemax As Decimal = -1
             Dim arc As Decimal
 
             Dim ib As DataRow
@@ -514,7 +514,7 @@ Partial Public Class SalesReports
                     ' Expiry comes from the first lot line with the same lot. If there is none, it
                     ' stays at FechaMinima. Lot lines were loaded for this article only, so a lot
                     ' code is matched within the article.
-                    repe = _DsLotes.Select("Lote = '" & CType(ab, DsInformesTres.DtAlbaLotesRow).Lote & "'")
+                    repe = _DsLotes.Select("Lote = '" & CType(ab, DsInformesTres.DtAlbaLotesRow).Lote.Replace("'", "''") & "'")
 
                     For i = 0 To repe.Length - 1
 
@@ -533,7 +533,7 @@ Partial Public Class SalesReports
                     'TPV
                     desfecha = zSQL.FechaMinima
 
-                    ban = _DsLotes.Select("Lote = '" & CType(itr, DsInformesTres.DtTpvLotesRow).Lote & "'")
+                    ban = _DsLotes.Select("Lote = '" & CType(itr, DsInformesTres.DtTpvLotesRow).Lote.Replace("'", "''") & "'")
 
                     For i = 0 To ban.Length - 1
 
