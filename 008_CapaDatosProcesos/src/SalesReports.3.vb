@@ -61,8 +61,8 @@ Public Class SalesReports
                 For Each rwMov In dtDoc.Select("PLU = " & ArticulosSelecionados(I))
                     bfUni += rwMov.Unidades
                     bfBas += rwMov.Base
-                    bfUPC += rwMov.UPC
-                    bfPMC += rwMov.PMC
+                    bfUPC += rwMov.UPC * rwMov.Unidades
+                    bfPMC += rwMov.PMC * rwMov.Unidades
                     bfDes = rwMov.Descripcion
                 Next
                 ' Margin is the sales base minus the summed cost. For example, base 100 with UPC
