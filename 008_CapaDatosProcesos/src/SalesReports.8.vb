@@ -226,8 +226,10 @@ Partial Public Class SalesReports
 					' nTotCom and nIva are never reset, so they run over all departments. nUniTot
 					' and nTotalTotal are cleared after each department's row.
 					nUniTot = nUniTot + rowGesEspecial48.Unidades
-					nTotCom = nTotCom + rowGesEspecial48.Total_Real_Linea
-					nIva = nIva + rowGesEspecial48.Importe_IVA
+					If rowGesEspecial48.Departamento_Aux_Combinado <= 0 OrElse rowGesEspecial48.Departamento = arrDeparBruto(n1) Then
+						nTotCom = nTotCom + rowGesEspecial48.Total_Real_Linea
+						nIva = nIva + rowGesEspecial48.Importe_IVA
+					End If
 					
 					If rowGesEspecial48.Departamento_Aux_Combinado <= 0 Then
 						nTotalTotal = nTotalTotal + rowGesEspecial48.Total_Real_Linea
