@@ -12,7 +12,7 @@ Partial Public Class SalesReports
         Inherits ParameterListing
 
         ''' <summary>
-        ''' Every query shares the terminal and date range. All but the type 4 query also share the
+        ''' Every query shares the terminal and date range. All of them also share the
         ''' shift filter.
         ''' </summary>
         Protected Overrides Sub GenerarDatos()
@@ -76,12 +76,9 @@ Partial Public Class SalesReports
                           strFacturas,
                           "Terminal,Fecha,Numero")
 
-            ' This filter is built without strWhere, so type 4 documents come from every shift
-            ' even when one shift is chosen.
-            strFacAlb = "Tipo = 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND " &
-             "Terminal <= " & ParametroSQL("TerminalFinal") & " AND " &
-             "Fecha >= " & ParametroSQL("FechaInicial") & " AND " &
-             "Fecha <= " & ParametroSQL("FechaFinal")
+            ' This filter is built from strWhere, so type 4 documents follow the chosen shift
+            ' like the other document types.
+            strFacAlb = strWhere & " AND Tipo = 4"
             Ta.FillMasivo(dtFacAlb, "Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3," &
                                     "Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3," &
                                     "Importe_IVA4,Importe_IVA5,Total_Documento,Fecha,Comensales,Serie",
