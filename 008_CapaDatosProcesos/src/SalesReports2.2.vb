@@ -111,7 +111,7 @@ Public Class SalesReports2
             ' Sorting by Articulo keeps equal codes adjacent, so comparing with the previous code
             ' is enough to list each article once.
             For Each RgiA In TgiA.Select("", "Articulo")
-                If RgiA.Articulo <> PLAct Then
+                If I = -1 OrElse RgiA.Articulo <> PLAct Then
                     PLAct = RgiA.Articulo
                     I = I + 1
                     If I = 0 Then
@@ -345,7 +345,7 @@ Public Class SalesReports2
             Dim deci As zClsDinero
             Dim pre As Integer
             For Each RgiA In TgiA.Select("", "Articulo")
-                If RgiA.Articulo <> PLAct Then
+                If I = -1 OrElse RgiA.Articulo <> PLAct Then
                     PLAct = RgiA.Articulo
                     I = I + 1
                     If I = 0 Then
