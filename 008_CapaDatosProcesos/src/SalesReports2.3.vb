@@ -169,9 +169,9 @@ Partial Public Class SalesReports2
                             ' from Total so that Base holds only the net amount.
                             obDinero.Asignar(Linea.Total, Linea.Porcen_Iva, True, Linea.Porcen_Recargo)
                             BaseIva1 = obDinero.ValorIva() + obDinero.ValorRE()
-                            Base1 = Linea.Total - BaseIva1
+                            Base1 += Linea.Total - BaseIva1
                         Else
-                            Base1 = Linea.Total  ' Todo el total es la base
+                            Base1 += Linea.Total  ' Todo el total es la base
                         End If
                         'aquí Comprobar que estan en el rango de fechas seleccionadas
                     ElseIf Linea.Fecha_Factura >= ParametroDate("FechaInicial2") AndAlso Linea.Fecha_Factura <= ParametroDate("FechaFinal2") Then
@@ -180,9 +180,9 @@ Partial Public Class SalesReports2
                         If Linea.Iva_Incluidor_Venta Then  ' Separamos el total en Base + Iva + RE
                             obDinero.Asignar(Linea.Total, Linea.Porcen_Iva, True, Linea.Porcen_Recargo)
                             BaseIva1 = obDinero.ValorIva() + obDinero.ValorRE()
-                            Base2 = Linea.Total - BaseIva1
+                            Base2 += Linea.Total - BaseIva1
                         Else
-                            Base2 = Linea.Total  ' Todo el total es la base
+                            Base2 += Linea.Total  ' Todo el total es la base
                         End If
                     End If
                 Next
