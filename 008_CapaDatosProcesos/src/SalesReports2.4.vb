@@ -253,7 +253,7 @@ Partial Public Class SalesReports2
             Next
 
             For aux = 0 To IndicePLU
-                Dim lineas2() As DataRow = dtPLUTic.Select("PLU = " & MatrizPLU(aux))
+                Dim lineas2() As DataRow = dtPLUTic.Select("PLU = " & MatrizPLU(aux) & " AND PLU_Aux_Combinado <= 0 ")
                 For Each filaTic In lineas2
 
                     If filaTic.Fecha >= ParametroDate("FechaInicial") AndAlso filaTic.Fecha <= ParametroDate("FechaFinal") Then
