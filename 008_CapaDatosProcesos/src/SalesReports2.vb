@@ -280,7 +280,7 @@ Public Class SalesReports2
 					' The retention is taken here and stamped on every row created below, before
 					' aba is reused for the commission rate.
 					aba = Comisiones.DatosRepresentante.Retencion
-					Vga = CapaUtil.zDatos.CrearTablaEdicion(Vbr, "Representante = " & MAtRepresentantes(Rp), "Serie,Num_Albaran")
+					Vga = CapaUtil.zDatos.CrearTablaEdicion(Vbr, "Representante = " & MAtRepresentantes(Rp), "Serie,Num_Albaran,Articulo")
 					For Each Vrab In Vga
 						' Collects the distinct delivery notes of this representative. Vga is
 						' sorted by Serie and Num_Albaran, so each note appears as one consecutive
