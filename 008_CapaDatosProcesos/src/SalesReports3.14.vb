@@ -117,6 +117,12 @@ Public Class SalesReports3
                                 NumDevol += rowz.NumericoInt2
                                 NumTra += rowz.NumericoInt3
                                 NumOtr += rowz.NumericoInt4
+                                If AppConfiguration.AddReturnsToSales() = True Then
+                                    ImpVenta += ImpDevol
+                                    ImpDevol = 0
+                                    NumVenta += NumDevol
+                                    NumDevol = 0
+                                End If
                                 rowz.Numerico1 = ImpVenta
                                 rowz.Numerico2 = ImpDevol
                                 rowz.Numerico3 = ImpOtr
@@ -134,7 +140,7 @@ Public Class SalesReports3
                         If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TermRup)
                         If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.ObtenerDescripcionLocal(TermRup)
                         If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.DescripcionGrupo(TermRup)
-                        ' Returns are folded into sales only when a line is first created, not
+                        ' Returns are folded into sales both when a line is first created and
                         ' when merging. For example, sales of 500 over 10 tickets with returns of
                         ' 30 over 2 are written as 530 over 12, with returns 0.
                         If AppConfiguration.AddReturnsToSales() = True Then
@@ -207,6 +213,12 @@ Public Class SalesReports3
                             NumDevol += rowz.NumericoInt2
                             NumTra += rowz.NumericoInt3
                             NumOtr += rowz.NumericoInt4
+                            If AppConfiguration.AddReturnsToSales() = True Then
+                                ImpVenta += ImpDevol
+                                ImpDevol = 0
+                                NumVenta += NumDevol
+                                NumDevol = 0
+                            End If
                             rowz.Numerico1 = ImpVenta
                             rowz.Numerico2 = ImpDevol
                             rowz.Numerico3 = ImpOtr
