@@ -82,7 +82,7 @@ Partial Public Class SalesReports3
 
             ' Totals are flushed when the terminal changes, so one terminal's rows must arrive
             ' together or it will appear twice. A zero terminal counts as no terminal seen yet.
-            For Each drCabecera In dtDocIva.Rows
+            For Each drCabecera In dtDocIva.Select("", "Terminal")
                 If drCabecera.Terminal <> v_TerminalActual And v_TerminalActual > 0 Then
                     Terminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(v_TerminalActual)
                     For i = 0 To 99
