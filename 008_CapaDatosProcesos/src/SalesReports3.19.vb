@@ -163,7 +163,7 @@ Partial Public Class SalesReports3
                         Linea = 0
                         Do
                             ' Find the slot already holding this rate. Otherwise PosActual ends
-                            ' just after the last slot with a nonzero base. Example: with slots 0
+                            ' just after the last slot marked as used. Example: with slots 0
                             ' = 21 and 1 = 10, a row at 4 finds no match and goes to slot 2. Empty
                             ' slots hold rate 0, so a 0% rate matches the first empty slot. The
                             ' scan stops after index 99, so only 100 slots per day are ever
@@ -172,7 +172,7 @@ Partial Public Class SalesReports3
                                 PosActual = Linea
                                 Exit Do
                             Else
-                                If BaseRe(Linea) Then PosActual = Linea + 1
+                                If Letra(Linea) = "X" Then PosActual = Linea + 1
                             End If
                             Linea = Linea + 1
                             If Linea > 99 Then Exit Do
@@ -194,7 +194,7 @@ Partial Public Class SalesReports3
                                 PosActual = Linea
                                 Exit Do
                             Else
-                                If BaseRe(Linea) Then PosActual = Linea + 1
+                                If Letra(Linea) = "X" Then PosActual = Linea + 1
                             End If
                             Linea = Linea + 1
                             If Linea > 99 Then Exit Do
@@ -214,7 +214,7 @@ Partial Public Class SalesReports3
                                 PosActual = Linea
                                 Exit Do
                             Else
-                                If BaseRe(Linea) Then PosActual = Linea + 1
+                                If Letra(Linea) = "X" Then PosActual = Linea + 1
                             End If
                             Linea = Linea + 1
                             If Linea > 99 Then Exit Do
@@ -234,7 +234,7 @@ Partial Public Class SalesReports3
                                 PosActual = Linea
                                 Exit Do
                             Else
-                                If BaseRe(Linea) Then PosActual = Linea + 1
+                                If Letra(Linea) = "X" Then PosActual = Linea + 1
                             End If
                             Linea = Linea + 1
                             If Linea > 99 Then Exit Do
@@ -254,7 +254,7 @@ Partial Public Class SalesReports3
                                 PosActual = Linea
                                 Exit Do
                             Else
-                                If BaseRe(Linea) Then PosActual = Linea + 1
+                                If Letra(Linea) = "X" Then PosActual = Linea + 1
                             End If
                             Linea = Linea + 1
                             If Linea > 99 Then Exit Do
