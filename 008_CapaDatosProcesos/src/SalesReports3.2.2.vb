@@ -111,6 +111,7 @@ Partial Public Class SalesReports3
             sDesPlu = sDesPlu.Substring(0, n)
 
             Dim nGrupo As Decimal
+            Dim bPrimero As Boolean = True
             Dim nImporte As Decimal = 0
             Dim nUnidades As Decimal = 0
             Dim nTotUnidadesX As Decimal = 0
@@ -123,9 +124,8 @@ Partial Public Class SalesReports3
             ' ordenamos por Grupo
             For Each oDr In ReportDataTable.Select("", "Numerico5")
 
-                ' nGrupo starts at 0, so the first row opens a group header. A row whose Numerico5
-                ' is 0 leaves nGrupo at 0, so the header repeats for each such row.
-                If nGrupo = 0 Then
+                ' The first row opens a group header.
+                If bPrimero Then
                     oPDE.EscribirTexto(VT.Ralla)
                     sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico5), zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
                     Dim sDes As String = DepartmentLookup.ObtenerDescripcion(oDr.Numerico5, True)
@@ -138,7 +138,7 @@ Partial Public Class SalesReports3
                 ' On a group change, the previous group's subtotal is printed and reset before the
                 ' current row is added. The subtotal therefore never includes the row that opens
                 ' the new group.
-                If nGrupo <> 0 And nGrupo <> oDr.Numerico5 Then
+                If Not bPrimero And nGrupo <> oDr.Numerico5 Then
                     oPDE.EscribirTexto(" ")
                     sCadena = CapaUtil.zFormatStr.sString(Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
                     Dim sTotUnid As String = CapaUtil.zFormatStr.sDecimal(nUnidades, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
@@ -188,12 +188,13 @@ Partial Public Class SalesReports3
                 ' Group breaks rely on the rows being sorted by Numerico5. A group split across
                 ' the order would get two headers and two subtotals.
                 nGrupo = CDec(oDr.Numerico5)
+                bPrimero = False
 
             Next
 
             ' The last group has no later change to trigger its subtotal, so it is printed here.
-            ' It is skipped when there were no rows or the last group is 0.
-            If nGrupo > 0 Then
+            ' It is skipped when there were no rows.
+            If Not bPrimero Then
                 oPDE.EscribirTexto(" ")
                 sCadena = CapaUtil.zFormatStr.sString(Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
                 Dim sTotUnid As String = CapaUtil.zFormatStr.sDecimal(nUnidades, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
