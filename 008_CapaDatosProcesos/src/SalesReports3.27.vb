@@ -102,7 +102,7 @@ Partial Public Class SalesReports3
             ' Sorting by the grouping columns is what lets the change check below print each group
             ' name only once.
             For Each xLiGeneral In General_dt.Select("", "Numerico3,Numerico4")
-                strGrupOld = xLiGeneral.Numerico3 & xLiGeneral.Numerico4
+                strGrupOld = xLiGeneral.Numerico3 & "|" & xLiGeneral.Numerico4
                 If strGrupAct <> strGrupOld Then
                     strMensaje = xLiGeneral.Cadena1
                 Else
