@@ -83,7 +83,7 @@ Partial Public Class SalesReports3
             Dim NumeroSalidas(999) As Integer
             Dim Terminal As Decimal = 0
 
-            For Each dr In Tb.Select("", "Num_Concepto")
+            For Each dr In Tb.Select("", "Terminal, Num_Concepto")
                 ' Concept 999 is dropped from the listing entirely.
                 If dr.Num_Concepto = 999 Then Continue For
                 ' Totals are flushed each time the terminal changes. The first row does not flush
