@@ -323,7 +323,7 @@ Partial Public Class SalesReports3
             Dim dwDesFormaPago(99) As String
             Dim impEntrada(99) As Decimal
             Dim varSumImporteFPTerm As Decimal = 0
-            For Each dr In CashLinesTable.Rows
+            For Each dr In CashLinesTable.Select("", "Terminal")
                 ' When the terminal changes, the totals gathered for the previous terminal are
                 ' written out and cleared. The first row finds 0 and only starts gathering.
                 If varSumImporteFPTerm <> 0 And dr.Terminal <> varSumImporteFPTerm Then
