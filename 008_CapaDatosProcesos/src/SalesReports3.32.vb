@@ -225,8 +225,8 @@ Partial Public Class SalesReports3
                                 ReDim Preserve cdescr(MaxActual)
                             End If
                             cd(MaxActual) = ultimo
-                            If tLin.Es_Plu_Aux_Combinado_SinDesComb = False Then
-                                cdescr(MaxActual) = tLin.Descripcion_Aux
+                            If tLin.Es_Plu_Combinado_SinDesComb = False Then
+                                cdescr(MaxActual) = tLin.Descripcion
                             Else
                                 cdescr(MaxActual) = ""
                             End If
@@ -497,15 +497,15 @@ Partial Public Class SalesReports3
             TotImporte = 0
             TotUnidades = 0
             Dim CodDepTemp As Decimal
-            CodDepTemp = 0
+            CodDepTemp = -1
 
             Dim cadCodigoDepartamento As String = ""
 
             For Each tLin In dtListado.Select("", "NumericoInt2")
                 ' Control break on NumericoInt2: a department line is printed when the code
-                ' changes. A code of 0 or less never triggers a print, so the amounts of such rows
+                ' changes. A negative code never triggers a print, so the amounts of such rows
                 ' are carried into the next department's line.
-                If CodDepTemp > 0 AndAlso CodDepTemp <> CInt(tLin.NumericoInt2) Then
+                If CodDepTemp >= 0 AndAlso CodDepTemp <> CInt(tLin.NumericoInt2) Then
                     cadNumerica = zFormatStr.sString(cadCodigoDepartamento, mAnch2, zFormatStr.TipoAlineado.Izquierda)
                     ' Numerico1 totals go to the 9-wide three-decimal column and Numerico2 totals
                     ' to the 10-wide currency column; the grand totals below keep the same
@@ -531,7 +531,7 @@ Partial Public Class SalesReports3
             Next
 
             'Imprimir último departamento
-            If CodDepTemp > 0 Then
+            If CodDepTemp >= 0 Then
                 cadNumerica = zFormatStr.sString(cadCodigoDepartamento, mAnch2, zFormatStr.TipoAlineado.Izquierda)
                 cadUnidades = zFormatStr.sDecimal(TotImpDep, zFormatStr.TipoDecimales.Basico, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                 cadImporte = zFormatStr.sDecimal(TotalUnidades, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
