@@ -116,6 +116,7 @@ Partial Public Class SalesReports3
             lineadescip = lineadescip.Substring(0, longdescripcion)
 
             Dim tunid5Tmp As Decimal
+            Dim primero As Boolean = True
             Dim unidades As Decimal
             Dim total As Decimal
             Dim coste As Decimal
@@ -128,9 +129,9 @@ Partial Public Class SalesReports3
             ' Sorting by department keeps each department's rows together. The break check below
             ' only compares a row with the one before it.
             For Each rowD In TablaGeneral.Select("", "Numerico5")
-                ' Zero means no department has been printed yet. A department code of 0 leaves it
-                ' at 0, so the header prints again for every such row.
-                If tunid5Tmp = 0 Then
+                ' primero means no department has been printed yet, so the first row prints the
+                ' header.
+                If primero Then
                     impresion.EscribirTexto(vt.Ralla)
                     linea = zFormatStr.sDecimal(rowD.Numerico5, 0, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
                     linea &= " " & DepartmentLookup.ObtenerDescripcion(rowD.Numerico5, True)
@@ -141,7 +142,7 @@ Partial Public Class SalesReports3
 
                 ' When the department changes, the previous department's subtotals print and reset
                 ' before the new header. The grand totals are not reset.
-                If tunid5Tmp <> 0 And tunid5Tmp <> rowD.Numerico5 Then
+                If Not primero And tunid5Tmp <> rowD.Numerico5 Then
                     impresion.EscribirTexto(" ")
                     linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(7084), 20, 0)
                     linea &= " " & CapaUtil.zFormatStr.sDecimal(unidades, 3, 3, True, False, 11)
@@ -184,11 +185,12 @@ Partial Public Class SalesReports3
                 tottotal5102 += rowD.Numerico2
                 totcoste5102 += rowD.Numerico4
                 tunid5Tmp = rowD.Numerico5
+                primero = False
             Next
 
             ' This closes the last department. With no rows it is skipped, and only the grand
             ' totals print, all at zero.
-            If tunid5Tmp > 0 Then
+            If Not primero Then
                 impresion.EscribirTexto(" ")
                 linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(7084), 20, 0)
                 linea &= " " & CapaUtil.zFormatStr.sDecimal(unidades, 3, 3, True, False, 11)
