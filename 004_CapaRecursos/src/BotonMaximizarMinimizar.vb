@@ -131,6 +131,7 @@ Public Class BotonMaximizarMinimizar
             ' The new BackgroundImage shows on the paint this queues, not on the current one.
             Me.Invalidate()
         End If
+        MyBase.OnPaint(pe)
         Try
             DibujarControl(pe)
         Catch ex As Exception
