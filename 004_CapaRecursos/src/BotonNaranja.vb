@@ -682,6 +682,7 @@ Public Class BotonNaranja : Inherits UserControl
     End Property
 
     Protected Overrides Sub OnKeyDown(ByVal e As System.Windows.Forms.KeyEventArgs)
+        MyBase.OnKeyDown(e)
         ' Enter and Space raise the same Click as the mouse, with the KeyEventArgs as e. Keys
         ' arrive here only while the control has focus; see ConFoco.
         If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Space Then
