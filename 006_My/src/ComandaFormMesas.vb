@@ -279,30 +279,55 @@ Partial Class ComandaForm
             bill.Cabecera.Codigo_IVA1 = 0
             bill.Cabecera.IVA1 = totalMoney.Desglose(0).Iva
             bill.Cabecera.Importe_IVA1 = totalMoney.Desglose(0).ValorIva
+        Else
+            bill.Cabecera.Base1 = 0
+            bill.Cabecera.Codigo_IVA1 = 0
+            bill.Cabecera.IVA1 = 0
+            bill.Cabecera.Importe_IVA1 = 0
         End If
         If totalMoney.NumeroIvas >= 2 Then
             bill.Cabecera.Base2 = totalMoney.Desglose(1).ValorBase
             bill.Cabecera.Codigo_IVA2 = 0
             bill.Cabecera.IVA2 = totalMoney.Desglose(1).Iva
             bill.Cabecera.Importe_IVA2 = totalMoney.Desglose(1).ValorIva
+        Else
+            bill.Cabecera.Base2 = 0
+            bill.Cabecera.Codigo_IVA2 = 0
+            bill.Cabecera.IVA2 = 0
+            bill.Cabecera.Importe_IVA2 = 0
         End If
         If totalMoney.NumeroIvas >= 3 Then
             bill.Cabecera.Base3 = totalMoney.Desglose(2).ValorBase
             bill.Cabecera.Codigo_IVA3 = 0
             bill.Cabecera.IVA3 = totalMoney.Desglose(2).Iva
             bill.Cabecera.Importe_IVA3 = totalMoney.Desglose(2).ValorIva
+        Else
+            bill.Cabecera.Base3 = 0
+            bill.Cabecera.Codigo_IVA3 = 0
+            bill.Cabecera.IVA3 = 0
+            bill.Cabecera.Importe_IVA3 = 0
         End If
         If totalMoney.NumeroIvas >= 4 Then
             bill.Cabecera.Base4 = totalMoney.Desglose(3).ValorBase
             bill.Cabecera.Codigo_IVA4 = 0
             bill.Cabecera.IVA4 = totalMoney.Desglose(3).Iva
             bill.Cabecera.Importe_IVA4 = totalMoney.Desglose(3).ValorIva
+        Else
+            bill.Cabecera.Base4 = 0
+            bill.Cabecera.Codigo_IVA4 = 0
+            bill.Cabecera.IVA4 = 0
+            bill.Cabecera.Importe_IVA4 = 0
         End If
         If totalMoney.NumeroIvas >= 5 Then
             bill.Cabecera.Base5 = totalMoney.Desglose(4).ValorBase
             bill.Cabecera.Codigo_IVA5 = 0
             bill.Cabecera.IVA5 = totalMoney.Desglose(4).Iva
             bill.Cabecera.Importe_IVA5 = totalMoney.Desglose(4).ValorIva
+        Else
+            bill.Cabecera.Base5 = 0
+            bill.Cabecera.Codigo_IVA5 = 0
+            bill.Cabecera.IVA5 = 0
+            bill.Cabecera.Importe_IVA5 = 0
         End If
         bill.Cabecera.Total_Comanda = CapaUtil.zDecimales.FPrecioParaTotal(totalMoney.ValorConIva())
 
