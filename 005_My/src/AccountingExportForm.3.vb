@@ -168,7 +168,7 @@ Partial Public Class AccountingExportForm
                         linesTotal += SalesAccountBases(j)
                     End If
                 Next
-                If linesTotal <> expectedTotal Then
+                If linesTotal <> expectedTotal AndAlso linesTotal <> 0 Then
                     ' Worked example: an expected 100.00 against lines summing 100.03 gives
                     ' 0.99970..., which is kept to 4 decimals as 0.9997 and turned into a
                     ' reduction percentage of 0.03.
@@ -211,7 +211,7 @@ Partial Public Class AccountingExportForm
                         linesTotal += SalesAccountBases(lineIndex)
                     End If
                 Next
-                If linesTotal <> expectedTotal Then
+                If linesTotal <> expectedTotal AndAlso linesTotal <> 0 Then
                     difference = linesTotal - expectedTotal
                     For lineIndex = 0 To _lastLineIndex
                         If SalesAccountTaxes(lineIndex) = VatRates(vatIndex) Then
