@@ -300,6 +300,7 @@ Partial Public Class AccountingExportForm
         Dim OldNumero As Decimal
 
         Dim Importpropina As Decimal = 0
+        Dim loteConDocumentos As Boolean = False
 
         Dim fechaCambioDeOrden As Date = CapaUtil.zSQL.FechaMinima()
         Dim faentesdeDescuadresCaja As Date = CapaUtil.zSQL.FechaMinima()
@@ -396,6 +397,7 @@ Partial Public Class AccountingExportForm
             fechaCambioDeOrden = CapaUtil.zSQL.FechaMinima()
             faentesdeDescuadresCaja = CapaUtil.zSQL.FechaMinima()
             Importpropina = 0
+            loteConDocumentos = False
             Dim collecDatosform() As DataRow = tablaDesglosepago.Select("Fecha = " & CapaUtil.zSQL.FechaMem(arrayFechas(r)) & filtro)
 
             For Each varDesglosepago In collecDatosform
@@ -419,7 +421,7 @@ Partial Public Class AccountingExportForm
                 ' that document opens the next group. With a limit of 1000 and totals of 400, 500
                 ' and 300, the third document brings the sum to 1200. The entry covers the first
                 ' two, and Pagos1 restarts at 300.
-                If tope AndAlso Pagos1 >= Agrupado Then
+                If tope AndAlso loteConDocumentos AndAlso Pagos1 >= Agrupado Then
 
                     'GRABAR EL PAGO 
                     If grabarLinearmalfp Then CloseArticleAccountEntries()
@@ -489,6 +491,7 @@ Partial Public Class AccountingExportForm
                 ' Tips add up across the whole date. In the customer loop they are assigned
                 ' instead, because each entry covers one document.
                 Importpropina = Importpropina + varcabecera.Propina
+                loteConDocumentos = True
                 _lastNumber = varcabecera.Numero.ToString
 
             Next
