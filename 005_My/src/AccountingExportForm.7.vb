@@ -481,9 +481,7 @@ Partial Public Class AccountingExportForm
                     If sCuentaIva.Trim() = "" Then
                         sDescripcionIva = "IVA AL 0.00 %"
                     Else
-                        ' The description shows the slot number, not the stored rate, so a rate of
-                        ' 10.5 kept in slot 10 is labelled "IVA AL 10%".
-                        sDescripcionIva = "IVA AL " & iNumCta & "%"
+                        sDescripcionIva = "IVA AL " & VatRates(iNumCta).ToString() & "%"
                     End If
                 End If
                 sImporte = zDecimales.bDecPrecioParaTotal(VatAmounts(iNumCta)).ToString()
