@@ -655,7 +655,7 @@ Partial Public Class PurchaseTransferForm2
                             If ncta.Trim = "" Then
                                 situacion = "IVA AL 0.00 %"
                             Else
-                                situacion = "IVA AL " & K & "%"
+                                situacion = "IVA AL " & D22(K) & "%"
                             End If
                         End If
                         ' A nonzero surcharge rate replaces the account with CC1, which is blank
