@@ -226,4 +226,35 @@ Public Class PuntoVentaTests
         Assert.Equal(6.75D, CDec(Ta.EjecutarEscalar($"SELECT SUM(Importe_Entrada) FROM Caja_Lineas WHERE Terminal = {Terminal} AND FormaPago = 1")))
     End Sub
 
+    <Fact>
+    Public Sub EnLaContabilidadLasLineasSinCuentaOConCuentaNoNumericaVanALaCuentaDeVentasDeLaSerie()
+        ' One invoice of terminal 8 with a line whose code names no article (its account reads null
+        ' through the outer join) and one whose article has a non-numeric sales account.
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        FilaCompleta(New CapaDatos.DsArticulos.ArticulosDataTable, 5997)
+        FilaCompleta(New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable, 990001, "Numero")
+        FilaCompleta(New CapaDatos.DsDocumentos.Documentos_LineasDataTable, 990001, "Linea")
+        FilaCompleta(New CapaDatos.DsDocumentos.Documentos_LineasDataTable, 990002, "Linea")
+        For Each s In {"DELETE FROM Articulos WHERE Codigo = 5996",
+                       "UPDATE Articulos SET Cuenta_PGC_Ventas = 'VENTAS' WHERE Codigo = 5997",
+                       "UPDATE Documentos_Cabecera SET Serie = 'FC8', Tipo = 1, Terminal = 8, Fecha_Sistema = '2024-03-01' WHERE Numero = 990001",
+                       "UPDATE Documentos_Lineas SET Serie = 'FC8', Numero = 990001, Tipo = 1, Terminal = 8, PLU = 5996, Total_Con_Rec_Dto = 10, IVA = 21 WHERE Linea = 990001",
+                       "UPDATE Documentos_Lineas SET Serie = 'FC8', Numero = 990001, Tipo = 1, Terminal = 8, PLU = 5997, Total_Con_Rec_Dto = 2.5, IVA = 21 WHERE Linea = 990002"}
+            Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
+        Next
+        Dim Serie = New CapaDatos.DsSeriesTpv.SeriesTpvDataTable().NewSeriesTpvRow()
+        Serie.Cta_Ventas = "70000000"
+
+        Using Exportacion As New AccountingExportForm()
+            Dim Campo = Function(Nombre As String) GetType(AccountingExportForm).GetField(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            ' An entry with no account line yet, as the export starts each one.
+            Campo("_lastLineIndex").SetValue(Exportacion, -1)
+            GetType(AccountingExportForm).GetMethod("GroupDocumentLinesByAccount", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Exportacion, {Serie, 8D, #3/1/2024#, 990001D, Nothing, 1D})
+            ' Both amounts are in the entry, under the series' account.
+            Assert.Equal({"70000000"}, CType(Campo("SalesAccountCodes").GetValue(Exportacion), String()))
+            Assert.Equal({12.5D}, CType(Campo("SalesAccountBases").GetValue(Exportacion), Decimal()))
+        End Using
+    End Sub
+
 End Class
