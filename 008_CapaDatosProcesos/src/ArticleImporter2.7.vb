@@ -744,6 +744,7 @@ Partial Public Class ArticleImporter2
                             ' The row joins lIva only after Grabar succeeds.
                             If SwAutoincriIva = False Then
                                 If CrearIVACom Then
+                                    If idOldIva > idNuevoIva Then idNuevoIva = idOldIva
                                     idNuevoIva += 1
                                     If idNuevoIva > 99 Then
                                         If qUIER Then
