@@ -305,6 +305,7 @@ Partial Public Class ArticleImporter
             ' Retries the save until it succeeds. Each failed pass swaps rejected references for
             ' fallback codes and logs the original value. A Nif error or an unhandled column skips
             ' this record and moves on to the next one.
+            Dim replacedColumns As New System.Collections.Generic.List(Of String)
             While Not customer.Grabar(False, True, True, True)
                 Dim dataErrors As DataColumn() = customer.CustomerRow.GetColumnsInError
 
@@ -316,6 +317,13 @@ Partial Public Class ArticleImporter
                 End If
 
                 For Each dataError As DataColumn In dataErrors
+                    ' A column still rejected after its replacement value skips the customer.
+                    If replacedColumns.Contains(dataError.ColumnName) Then
+                        WriteLog("Cliente " & fatsRow.CampoCodigo(1) & " no generado." & customer.CadenaExcepcion, 2)
+                        WriteLog("Cliente " & fatsRow.CampoCodigo(1) & " no generado." & customer.CadenaExcepcion, 1)
+                        Exit While
+                    End If
+                    replacedColumns.Add(dataError.ColumnName)
                     Select Case dataError.ColumnName
                         Case "Forma_Pago"
                             ' The log reports the original code from field 23, not the substituted
