@@ -711,10 +711,12 @@ Partial Public Class ClsCocina
     ''' Truncated to the minute: 13:45:27 becomes 13:45:00.
     ''' </summary>
     Private Function DameFecha() As Date
-        Return New DateTime(Date.Today.Year, Date.Today.Month, Date.Today.Day, Date.Now.Hour, Date.Now.Minute, 0)
+        Dim ahora As Date = Date.Now
+        Return New DateTime(ahora.Year, ahora.Month, ahora.Day, ahora.Hour, ahora.Minute, 0)
     End Function
     Private Function DameFechaConSegundos() As Date
-        Return New DateTime(Date.Today.Year, Date.Today.Month, Date.Today.Day, Date.Now.Hour, Date.Now.Minute, Date.Now.Second)
+        Dim ahora As Date = Date.Now
+        Return New DateTime(ahora.Year, ahora.Month, ahora.Day, ahora.Hour, ahora.Minute, ahora.Second)
     End Function
     ''' <summary>
     ''' Moves lines between orders. Nothing happens when the origin order is not on the monitor.
