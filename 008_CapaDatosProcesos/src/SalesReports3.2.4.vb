@@ -307,7 +307,11 @@ Partial Public Class SalesReports3
       ' is applied.
       AsignarParametro("DescParam", Cad, True)
 
-      TablaInforme.Select("", "Numerico3")
+      Dim TablaInformeOrdenada As DsInformes.DeparPlusDataTable = CType(TablaInforme.Clone(), DsInformes.DeparPlusDataTable)
+      For Each FilaOrd As System.Data.DataRow In TablaInforme.Select("", "Numerico3")
+        TablaInformeOrdenada.ImportRow(FilaOrd)
+      Next
+      TablaInforme = TablaInformeOrdenada
 
       EnlazarListado(TablaInforme)
 
