@@ -134,7 +134,11 @@ Partial Class SalesReports
                 TotalRealLineaTempo = 0
             Next
 
-            GeneralTA.Select("", "Numerico3")
+            Dim GeneralTAOrdenada As CapaDatosProcesos.DsInformes.GeneralDataTable = CType(GeneralTA.Clone(), CapaDatosProcesos.DsInformes.GeneralDataTable)
+            For Each FilaOrd As System.Data.DataRow In GeneralTA.Select("", "Numerico3")
+                GeneralTAOrdenada.ImportRow(FilaOrd)
+            Next
+            GeneralTA = GeneralTAOrdenada
 
             Dim TerminalInicial As String
             Dim TerminalFinal As String
