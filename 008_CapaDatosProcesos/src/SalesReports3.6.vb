@@ -275,7 +275,11 @@ Partial Public Class SalesReports3
             ' header builds.
             AsignarParametro("DescParam", Des, True)
 #Enable Warning BC42016
-            DeparPlusTable.Select("", "NumericoInt1")
+            Dim DeparPlusTableOrdenada As DsInformes.DeparPlusDataTable = CType(DeparPlusTable.Clone(), DsInformes.DeparPlusDataTable)
+            For Each FilaOrd As System.Data.DataRow In DeparPlusTable.Select("", "NumericoInt1")
+                DeparPlusTableOrdenada.ImportRow(FilaOrd)
+            Next
+            DeparPlusTable = DeparPlusTableOrdenada
             EnlazarListado(DeparPlusTable)
 
         End Sub
