@@ -425,7 +425,11 @@ Partial Public Class SalesReports3
                 End If
             End If
             AsignarParametro("DescParam", DescrPara, True)
-            DeparPlus.Select("", "NumericoInt1")
+            Dim DeparPlusOrdenada As DsInformes.DeparPlusDataTable = CType(DeparPlus.Clone(), DsInformes.DeparPlusDataTable)
+            For Each FilaOrd As System.Data.DataRow In DeparPlus.Select("", "NumericoInt1")
+                DeparPlusOrdenada.ImportRow(FilaOrd)
+            Next
+            DeparPlus = DeparPlusOrdenada
             EnlazarListado(DeparPlus)
 
         End Sub
