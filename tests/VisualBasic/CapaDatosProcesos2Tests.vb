@@ -327,4 +327,33 @@ Public Class CapaDatosProcesos2Tests
         IO.Directory.Delete(Carpeta, True)
     End Sub
 
+    <Fact>
+    Public Sub UnFicheroDeCallesConFinesDeLineaLFDaDeAltaTodasSusCalles()
+        Dim Ta = Conectar()
+        Ejecutar(Ta, "DELETE FROM Calles WHERE Codigo IN (901001, 901002)", "DELETE FROM Zonas WHERE Codigo = 901", "DELETE FROM Poblaciones WHERE Codigo = '08901'",
+                 "INSERT INTO Zonas (Codigo, Descripcion, Tipo_Oferta, Tipo_Precio_Oferta, Dto_Oferta) VALUES (901, 'CENTRO', 1, 0, 0)",
+                 "INSERT INTO Poblaciones (Codigo, Poblacion, Provincia) VALUES ('08901', 'VILA', '')")
+        Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "imp_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Carpeta)
+        Dim Fichero = IO.Path.Combine(Carpeta, "calles.txt")
+        ' Two streets, each line ended by a bare line feed.
+        IO.File.WriteAllText(Fichero, "901001;901;CALLE MAYOR;2;98;1;99;08901;VILA" & vbLf & "901002;901;CALLE NOVA;2;50;1;51;08901;VILA" & vbLf)
+        Dim Ds As New CapaDatos.DsImportaciones
+        Dim R = Ds.DTImport.NewDTImportRow()
+        Rellenar(R)
+        R.Codigo = 1
+        R.FicheroCalles = Fichero
+        R.FicheroRapport = IO.Path.Combine(Carpeta, "rapport.txt")
+        R.Rapport = True
+        R.Separador = ";"
+        Ds.DTImport.AddDTImportRow(R)
+
+        Dim Log As String = ConAvisos(Sub() ArticleImporter2.ImportStreets(R, False))
+        Assert.True(Log = "", Log)
+        Dim Calles As New DataTable
+        Ta.Fill(Calles, "Codigo, Nombre_Calle, Poblacion", "Calles", "Codigo IN (901001, 901002)", "Codigo")
+        Assert.Equal({"CALLE MAYOR|VILA", "CALLE NOVA|VILA"}, Calles.Rows.Cast(Of DataRow)().Select(Function(c) CStr(c("Nombre_Calle")).Trim() & "|" & CStr(c("Poblacion")).Trim()).ToArray())
+        IO.Directory.Delete(Carpeta, True)
+    End Sub
+
 End Class
