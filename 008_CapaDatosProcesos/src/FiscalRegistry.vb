@@ -338,7 +338,7 @@ Partial Public Class FiscalRegistry
 
                 Case DocumentKind.TIC
                     If disenoDoc.Length > 0 AndAlso
-                        disenoDoc.Substring(0, 3).ToUpper <> "FRE" Then
+                        vb.Left(disenoDoc, 3).ToUpper <> "FRE" Then
                         ActivaError("")
 
                     End If
@@ -377,7 +377,7 @@ Partial Public Class FiscalRegistry
 
                 Case DocumentKind.FAC
                     If disenoDoc.Length > 0 AndAlso
-                        disenoDoc.Substring(0, 3).ToUpper <> "FRA" Then
+                        vb.Left(disenoDoc, 3).ToUpper <> "FRA" Then
                         ActivaError("")
 
                     End If
