@@ -1021,6 +1021,7 @@ Partial Public Class GalnetorImporter
                     If Rapport Then
                         Detalle &= String.Format("EL FICHERO DE ALBARANES DE COMPRA: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", NomFichero) & Chr(13) + Chr(10)
                         My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                        Detalle = ""
                     End If
 
                     ErrorCarga = True
