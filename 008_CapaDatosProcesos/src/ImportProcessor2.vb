@@ -547,7 +547,7 @@ Partial Public Class ImportProcessor2
       Dim lines() As String
       lines = Split(fileText, vbCrLf)
       For i As Integer = 0 To lines.GetUpperBound(0)
-        If lines(i).Length >= (fieldEnd(lastField) - 1) Then
+        If lines(i).Length >= fieldEnd(lastField) Then
           Dim trimmedLine As String = lines(i).Trim()
           If trimmedLine <> "" Then
             ' Unlike the articles file, fields here are trimmed before being checked.
@@ -757,8 +757,8 @@ Partial Public Class ImportProcessor2
       Dim lines() As String
       lines = Split(fileText, vbCrLf)
       For i As Integer = 0 To lines.GetUpperBound(0)
-        ' The minimum length is fieldEnd(8) - 1 = 65 characters.
-        If lines(i).Length >= (fieldEnd(lastField) - 1) Then
+        ' The minimum length is fieldEnd(8) = 66 characters.
+        If lines(i).Length >= fieldEnd(lastField) Then
           Dim trimmedLine As String = lines(i).Trim()
           If trimmedLine <> "" Then
             For j As Integer = 1 To lastField
