@@ -199,7 +199,7 @@ Partial Public Class ImportProcessor3
             fieldStart(15) = 89 : fieldEnd(15) = 94
             fieldCount = 15
             ' E lines hold the main article code in columns 2-7 and the alternative code in
-            ' columns 8-20, so a trimmed E line must reach column 20.
+            ' columns 8-20; a trimmed E line is padded with blanks up to column 20.
             altFieldStart(1) = 1 : altFieldEnd(1) = 1
             altFieldStart(2) = 2 : altFieldEnd(2) = 7
             altFieldStart(3) = 8 : altFieldEnd(3) = 20
@@ -446,7 +446,7 @@ Partial Public Class ImportProcessor3
                     'CREA LOS CÓDIGOS DE ARTICULO ALTERNATIVOS DE COMPRA / VENTA
                     If recordType = "E" Then
                         For fieldIndex = 1 To altFieldCount
-                            altFields(fieldIndex) = line.Substring(altFieldStart(fieldIndex) - 1, altFieldEnd(fieldIndex) - altFieldStart(fieldIndex) + 1)
+                            altFields(fieldIndex) = line.PadRight(altFieldEnd(altFieldCount)).Substring(altFieldStart(fieldIndex) - 1, altFieldEnd(fieldIndex) - altFieldStart(fieldIndex) + 1)
                         Next
 
                         'COMPRUEBA LOS CÓDIGOS DE ARTICULO
@@ -599,7 +599,7 @@ Partial Public Class ImportProcessor3
                         If line.Substring(0, 1) = "L" Then
 
                             For fieldIndex = 1 To fieldCount
-                                fields(fieldIndex) = line.Substring(fieldStart(fieldIndex) - 1, fieldEnd(fieldIndex) - fieldStart(fieldIndex) + 1)
+                                fields(fieldIndex) = line.PadRight(fieldEnd(fieldCount)).Substring(fieldStart(fieldIndex) - 1, fieldEnd(fieldIndex) - fieldStart(fieldIndex) + 1)
                             Next
 
                             'COMPRUEBA LOS CÓDIGOS DE ARTICULO
