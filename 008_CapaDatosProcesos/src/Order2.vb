@@ -2950,7 +2950,7 @@ Partial Public Class Order2
             loteNuevo.Numero_Referencia = lineaNueva.Numero_Referencia
             loteNuevo.Terminal = lineaNueva.Terminal
             loteNuevo.Linea = lineaNueva.Linea
-            loteNuevo.Sublinea = comanda.Lineas_MaximoValorEntero(Tabla.LotesNSerie, "Linea") + 1
+            loteNuevo.Sublinea = comanda.Lineas_MaximoValorEntero(Tabla.LotesNSerie, "Sublinea") + 1
             loteNuevo.PLU = loteDoc.PLU
             loteNuevo.Unidades = signo * loteDoc.Unidades
             loteNuevo.Lote = loteDoc.Lote
