@@ -275,6 +275,9 @@ Public Class ProductExporter
                 fexportarDeptos = ""
                 Exit Function
             End If
+        ElseIf soloEstructura = False Then
+            fexportarDeptos = ""
+            Exit Function
         End If
 
         reCadena = ""
@@ -286,6 +289,7 @@ Public Class ProductExporter
         End Try
 
 
+        Try
         If soloEstructura = False Then
             control = False
 
@@ -338,7 +342,9 @@ Public Class ProductExporter
         End If
 
 
-        writer.Close()
+        Finally
+            writer.Close()
+        End Try
         writer = Nothing
         fexportarDeptos = ""
     End Function
@@ -383,6 +389,9 @@ Public Class ProductExporter
                 fexportarArticulos = ""
                 Exit Function
             End If
+        ElseIf soloEstructura = False Then
+            fexportarArticulos = ""
+            Exit Function
         End If
 
         reCadena = ""
