@@ -303,6 +303,7 @@ Partial Public Class PaymentMethodListing
 
         Dim DecTotalEmp As Decimal = 0
         Dim Empleado As Decimal = 0
+        Dim HayEmpleado As Boolean = False
 
         ' Rows are re-sorted by employee and Numero_Documento here, because the break logic below
         ' needs them grouped by employee.
@@ -310,7 +311,7 @@ Partial Public Class PaymentMethodListing
 
             ' The header for the first employee is written here. Headers for later employees are
             ' written at the break below.
-            If Empleado = 0 Then
+            If Not HayEmpleado Then
 
                 oImp.EscribirTexto(Par.Ralla)
                 StrWork1 = zFormatStr.sDecimal(DrCab.Empleado_Cierre, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
@@ -322,7 +323,7 @@ Partial Public Class PaymentMethodListing
 
             ' Before the new employee's header, the previous employee's payment lines, document
             ' count and total are written.
-            If (Empleado <> 0) And (Empleado <> DrCab.Empleado_Cierre) Then
+            If HayEmpleado And (Empleado <> DrCab.Empleado_Cierre) Then
                 ' primero ponemos el encabezado con las terminales, 
                 ' pues todas las formas de pago han salido de la misma terminal... supongo
                 For Each DrFp In DsImpuestosAcumuladosFp
@@ -358,11 +359,12 @@ Partial Public Class PaymentMethodListing
             NumeroDoc += 1
             DecTotalEmp += DrCab.Total_Con_Propina
             Empleado = DrCab.Empleado_Cierre
+            HayEmpleado = True
         Next
 
 
         ' Añadimos la última línea
-        If Empleado > 0 Then
+        If HayEmpleado Then
             ' This runs only if at least one document was read. With no documents, no employee
             ' block is printed, only the header and footer.
             For Each DrFp In DsImpuestosAcumuladosFp
