@@ -27,6 +27,7 @@ Partial Public Class SalesReports3
 			Dim Total As Decimal = 0
 			Dim Total_Pagos As Decimal = 0
 			Dim ContrTerm As Decimal = 0
+			Dim HayEmpleado As Boolean = False
 			Dim EmpleadoIni As Integer = ParametroInt("EmpleadoInicial")
 			Dim EmpleadoFin As Integer = ParametroInt("EmpleadoFinal")
 
@@ -96,9 +97,9 @@ Partial Public Class SalesReports3
 			'cargamos los pagos que hay por Forma de pago, obtenidos antes de consulta SQL.
 			For Each Fila In DtDocCabe.Rows
 				' When the employee changes, the finished employee's payments are summed before
-				' the current row's amount is added. ContrTerm = 0 means no employee has been seen
-				' yet.
-				If Not ContrTerm = 0 And Not Fila.Empleado_Cierre = ContrTerm Then
+				' the current row's amount is added. HayEmpleado is False until the first row has been
+				' read.
+				If HayEmpleado And Not Fila.Empleado_Cierre = ContrTerm Then
 
 					For Each FilaPago As DsInformesPuente.DtFormasPagoNuevoRow In DsImportesPagos.Select("Empleado_Cierre =" & ContrTerm)
 
@@ -153,6 +154,7 @@ Partial Public Class SalesReports3
 				' new employee.
 				Total += Fila.Total_Con_Propina
 				ContrTerm = Fila.Empleado_Cierre
+				HayEmpleado = True
 			Next
 
 			' The loop above only writes a summary when the employee changes, so the last
@@ -177,6 +179,11 @@ Partial Public Class SalesReports3
 					DsImpuestosAcumuladosFp.AddFpRow(CDec(i), zSQL.FechaMinima, DatosAcumulador(i), PagosAcumulador(i), 0, ContadorAcumulador(i), 0, 0, DescrAcumulador(i), " ", " ", ContrTerm)
 				End If
 			Next
+
+			If Not Total_Pagos = Total Then
+				Dim Devol As Decimal = Total - Total_Pagos
+				DsImpuestosAcumuladosFp.AddFpRow(CDec(100), zSQL.FechaMinima, 0, Devol, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", ContrTerm)
+			End If
 
 			Ta.FillMasivo(DtCamareros, "*", "Camareros", "", "Codigo")
 
@@ -262,14 +269,15 @@ Partial Public Class SalesReports3
 			Dim Contador As Integer = 0
 			Dim Importe As Decimal = 0
 			Dim ContrTerm As Decimal = 0	'contador terminal.
+			Dim HayEmpleado As Boolean = False
 
 			' Grouping depends on this sort by Empleado_Cierre. Each change of employee closes one
 			' block and opens the next.
 			For Each FilaCabecera In Me.DtDocCabe.Select("", "Empleado_Cierre,Numero_Documento")
 
-				' ContrTerm is 0 only before the first row, so the first employee's header is
+				' HayEmpleado is False only before the first row, so the first employee's header is
 				' printed here. Later headers are printed inside the change block below.
-				If ContrTerm = 0 Then
+				If Not HayEmpleado Then
 
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
@@ -286,7 +294,7 @@ Partial Public Class SalesReports3
 
 				' On a change of employee, the previous employee's payment breakdown, document
 				' count and amount are printed first, followed by the header of the new employee.
-				If Not ContrTerm = 0 And Not ContrTerm = FilaCabecera.Empleado_Cierre Then
+				If HayEmpleado And Not ContrTerm = FilaCabecera.Empleado_Cierre Then
 
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
@@ -341,12 +349,13 @@ Partial Public Class SalesReports3
 
 				Importe += FilaCabecera.Total_Con_Propina
 				ContrTerm = FilaCabecera.Empleado_Cierre
+				HayEmpleado = True
 
 			Next
 
 			' This block prints the totals of the last employee, which the loop never closes
 			' itself. It is skipped when no document was printed.
-			If ContrTerm > 0 Then
+			If HayEmpleado Then
 				Imp.EscribirTexto(VarTrabajo.Ralla)
 
 				For Each FilaD In DsImpuestosAcumuladosFp
