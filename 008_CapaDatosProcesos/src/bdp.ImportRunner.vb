@@ -514,7 +514,7 @@ Partial Public Class ImportRunner
                     vComponents = Split(vCvsBufer, "|")
 
                     ' Field 2 is the alternative code and field 3 the main article code.
-                    If vComponents(0) = "DET" AndAlso (vComponents(1) = "A" Or vComponents(1) = "M" Or vComponents(3) = "S") Then
+                    If vComponents.GetUpperBound(0) >= 3 AndAlso vComponents(0) = "DET" AndAlso (vComponents(1) = "A" Or vComponents(1) = "M" Or vComponents(1) = "S") Then
 
                         ' Both codes go through an implicit Decimal conversion, so a non-numeric
                         ' value throws here.
