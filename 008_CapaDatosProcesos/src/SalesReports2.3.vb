@@ -269,7 +269,7 @@ Partial Public Class SalesReports2
 
             'Lineas_Tic
             For Contador = 0 To ContPLU
-                For Each LineaTic In DatasetTic.Select("PLU = " & TempPLU(Contador))
+                For Each LineaTic In DatasetTic.Select("PLU = " & TempPLU(Contador) & " AND PLU_Aux_Combinado <= 0 ")
                     'aquí Comprobar que estan en el rango de fechas seleccionadas
                     If LineaTic.Fecha >= ParametroDate("FechaInicial") AndAlso LineaTic.Fecha <= ParametroDate("FechaFinal") Then
                         Unidade1 += LineaTic.Unidades
