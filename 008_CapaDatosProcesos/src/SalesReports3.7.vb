@@ -103,7 +103,7 @@ Partial Public Class SalesReports3
             cabecera = cabecera.PadRight(anchoTo, " "c)
             cabecera = cabecera.Substring(0, anchoTo)
 
-            Dim nVprima As Decimal = 0
+            Dim nVprima As Decimal = -1
 
 
             Dim s1 As String = ""
@@ -118,9 +118,9 @@ Partial Public Class SalesReports3
             ' The group break below compares only with the previous row and relies on this order.
             For Each fila In ReportResultTable.Select("", "Numerico5")
 
-                ' nVprima is still 0 only before the first row has been printed, so this prints
+                ' nVprima is still -1 only before the first row has been printed, so this prints
                 ' the heading of the first department.
-                If nVprima = 0 Then
+                If nVprima = -1 Then
                     impresion.EscribirTexto(trabajo.Ralla)
                     s1 = zFormatStr.sDecimal(fila.Numerico5, zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
                     s2 = DepartmentLookup.ObtenerDescripcion(fila.Numerico5, True)
@@ -131,7 +131,7 @@ Partial Public Class SalesReports3
 
                 ' The department changed: close the previous group with its subtotals, reset them,
                 ' and open the new group with the same heading lines as the first one.
-                If nVprima <> 0 And nVprima <> fila.Numerico5 Then
+                If nVprima <> -1 And nVprima <> fila.Numerico5 Then
                     impresion.EscribirTexto(" ")
                     s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
                     s2 = zFormatStr.sDecimal(nToT1, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
@@ -176,7 +176,7 @@ Partial Public Class SalesReports3
             ' After at least one row, nVprima holds the last department, so its subtotals are
             ' still pending here. With an empty table nothing is printed here, and the grand
             ' totals below print as zero.
-            If nVprima > 0 Then
+            If nVprima <> -1 Then
                 impresion.EscribirTexto(" ")
                 s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
                 s2 = zFormatStr.sDecimal(nToT1, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
