@@ -118,9 +118,9 @@ Partial Public Class SalesReports3
 
             Dim dTotalCantidadGrupoProd As Decimal = 0
             Dim dTotalImporteGrupoProd As Decimal = 0
-            ' Zero means no row has been printed yet. It is Decimal so it compares directly with
+            ' -1 means no row has been printed yet. It is Decimal so it compares directly with
             ' Numerico5.
-            Dim iGrupoProd As Decimal = 0
+            Dim iGrupoProd As Decimal = -1
 
             Dim iTotalCantidad As Decimal = 0
             Dim iTotalImporte As Decimal = 0
@@ -133,7 +133,7 @@ Partial Public Class SalesReports3
             For Each moRow In TablaGeneral.Select("", "Numerico5,Numerico1 DESC")
 
                 ' First row: print the heading of its department.
-                If iGrupoProd = 0 Then
+                If iGrupoProd = -1 Then
                     impresion.EscribirTexto(vt.Ralla)
                     sString1 = sDecimal(moRow.Numerico5, TipoDecimales.Basico, 0, True, False, 3, TipoAlineado.Izquierda)
                     sString2 = DepartmentLookup.ObtenerDescripcion(moRow.Numerico5, True)
@@ -147,7 +147,7 @@ Partial Public Class SalesReports3
                 ' Department changed. The subtotals still belong to the previous department,
                 ' because the current row is added only further down. They are printed and reset
                 ' before the new heading.
-                If iGrupoProd <> 0 And iGrupoProd <> moRow.Numerico5 Then
+                If iGrupoProd <> -1 And iGrupoProd <> moRow.Numerico5 Then
 
                     impresion.EscribirTexto(" ")
 
@@ -194,7 +194,7 @@ Partial Public Class SalesReports3
 
             ' Closes the last department, which has no following row to trigger its subtotal. With
             ' no rows, nothing is printed here, but the grand totals below still print as zero.
-            If iGrupoProd > 0 Then
+            If iGrupoProd <> -1 Then
 
                 impresion.EscribirTexto(" ")
 
