@@ -113,7 +113,7 @@ Partial Public Class SalesReports3
             sw = sw.PadRight(ancho2, " "c)
             sw = sw.Substring(0, ancho2)
 
-            grupoImpreso = 0
+            grupoImpreso = -1
             TotalInter = 0
             ImpInter = 0
             Ttotal = 0
@@ -125,9 +125,9 @@ Partial Public Class SalesReports3
             ' break below depends on this order, and an unsorted select would print one department
             ' several times.
             For Each ventasRow In TablaGeneral.Select("", "Numerico5")
-                ' A grupoImpreso of 0 means no department header has been printed yet, so the
+                ' A grupoImpreso of -1 means no department header has been printed yet, so the
                 ' first row prints one.
-                If grupoImpreso = 0 Then
+                If grupoImpreso = -1 Then
                     'imprime nombre de grupo 
                     ini.EscribirTexto(v.Ralla)
                     imp = CapaUtil.zFormatStr.sDecimal(ventasRow.Numerico5, 0, 0, True, False, 3, 0)
@@ -142,7 +142,7 @@ Partial Public Class SalesReports3
                 ' On a change of department, print the previous department's subtotal, reset its
                 ' accumulators, and only then print the new header. The current row is added after
                 ' this, so it counts towards the new department.
-                If grupoImpreso <> 0 And grupoImpreso <> ventasRow.Numerico5 Then
+                If grupoImpreso <> -1 And grupoImpreso <> ventasRow.Numerico5 Then
                     'imprime el total anterior 
                     ini.EscribirTexto(" ")
                     imp = CapaUtil.zFormatStr.sString(Traduc(5986), 20, 0)
@@ -180,9 +180,9 @@ Partial Public Class SalesReports3
                 grupoImpreso = ventasRow.Numerico5
             Next
             ' The loop prints a subtotal only when the next department starts, so the last
-            ' department's subtotal is printed here. With no rows, grupoImpreso stays 0 and this
+            ' department's subtotal is printed here. With no rows, grupoImpreso stays -1 and this
             ' block is skipped.
-            If grupoImpreso > 0 Then
+            If grupoImpreso <> -1 Then
                 'imprime el total anterior 
                 ini.EscribirTexto(" ")
 
