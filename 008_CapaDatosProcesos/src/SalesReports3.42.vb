@@ -467,9 +467,9 @@ Partial Public Class SalesReports3
             Dim TotImportes As Decimal
 
 
-            ' MiLetra holds the department of the last printed row. 0 means nothing has been
+            ' MiLetra holds the department of the last printed row. -1 means nothing has been
             ' printed yet, which triggers the first department heading.
-            Dim MiLetra As Decimal = 0
+            Dim MiLetra As Decimal = -1
 
             TotImportes = 0
 
@@ -477,7 +477,7 @@ Partial Public Class SalesReports3
             ' Sorting by department and then employee keeps each department's rows together, so a
             ' change in Numerico3 marks a department break.
             For Each Rowdep In TablaDeparPlus.Select("", "Numerico3,NumericoInt1")
-                If MiLetra = 0 Then
+                If MiLetra = -1 Then
                     Print.EscribirTexto(vt.Ralla)
                     Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
                     Texto1 = zFormatStr.sString(Rowdep.Cadena2, 23, zFormatStr.TipoAlineado.Izquierda)
@@ -488,7 +488,7 @@ Partial Public Class SalesReports3
 
                 ' On a department change, the previous department's subtotals are printed and
                 ' reset before the new heading.
-                If MiLetra <> 0 And MiLetra <> Rowdep.Numerico3 Then
+                If MiLetra <> -1 And MiLetra <> Rowdep.Numerico3 Then
 
                     Print.EscribirTexto(" ")
                     Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
@@ -531,7 +531,7 @@ Partial Public Class SalesReports3
 
             ' Subtotals of the last department, which no later change prints. They are skipped
             ' when no row was printed.
-            If MiLetra > 0 Then
+            If MiLetra <> -1 Then
 
 
                 Print.EscribirTexto(" ")
