@@ -211,6 +211,40 @@ Public Class CapaDatosProcesos2Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ElListadoDeLineasValoraElCosteDeCadaLineaPorSusUnidades()
+        Dim Ta = Conectar()
+        Ejecutar(Ta, "DELETE FROM Documentos_Lineas WHERE Serie = 'L3'")
+        ' Two till lines of article 301 (unit costs 2 last price and 1.5 average): 3 units for 30 and 1 unit for 10.
+        Dim Lineas As New CapaDatos.DsDocumentos.Documentos_LineasDataTable
+        For Each v In {(1D, 3D, 30D), (2D, 1D, 10D)}
+            Dim L = Lineas.NewDocumentos_LineasRow()
+            L.Serie = "L3" : L.Numero = 1 : L.Linea = v.Item1 : L.Tipo = 1 : L.Terminal = 61 : L.Fecha = #3/5/2026#
+            L.PLU = 301 : L.Descripcion = "CAFE" : L.Unidades = v.Item2 : L.Base = v.Item3 : L.UPC = 2 : L.PMC = 1.5D
+            zDatos.ControlaNulosFila(L)
+            ' Saved with every field the line's table requires (a GUID for the identifiers).
+            Dim Cols = Lineas.Columns.Cast(Of DataColumn)().Where(Function(k) Not k.AllowDBNull OrElse Not L.IsNull(k)).ToList()
+            Ta.EjecutarEscalarConParametros($"INSERT INTO Documentos_Lineas ({String.Join(", ", Cols.Select(Function(k) k.ColumnName))}) VALUES ({String.Join(", ", Cols.Select(Function(k) "@" & k.ColumnName))})",
+                                            Cols.Select(Function(k) New SqlClient.SqlParameter("@" & k.ColumnName, If(L.IsNull(k), CObj(Guid.NewGuid().ToByteArray()), L(k)))).ToList())
+        Next
+        Assert.Equal(2, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Documentos_Lineas WHERE Serie = 'L3'"))
+
+        Using Listado = ReportFactory.CreateReport(ReportFactory.ReportKind.Kind1008)
+            Listado.AsignarParametro("TerminalInicial", 61D)
+            Listado.AsignarParametro("TerminalFinal", 61D)
+            Listado.AsignarParametro("FechaInicial", #3/5/2026#)
+            Listado.AsignarParametro("FechaFinal", #3/5/2026#)
+            Listado.AsignarParametro("SerieInicial", "L3")
+            Listado.AsignarParametro("SerieFinal", "L3")
+            Dim Log As String = ConAvisos(Sub() Listado.ImprimirSinVisualizar())
+            Assert.True(Log = "", Log)
+
+            ' 4 units for 40: costs 8 and 6, margins 32 and 34.
+            Dim Fila = Listado.DatosListado(0).Datos.Select("Numerico1 = 301").Single()
+            Assert.Equal({4D, 40D, 8D, 6D, 32D, 34D}, {"Numerico2", "Numerico3", "Numerico4", "Numerico5", "Numerico6", "Numerico7"}.Select(Function(c) CDec(Fila(c))).ToArray())
+        End Using
+    End Sub
+
     ''' <summary>The import settings of the articles file (short layout, ";"), as its screen keeps them.</summary>
     Private Shared Function Importacion(Fichero As String, Rapport As String) As CapaDatos.DsImportaciones.DTImportRow
         Dim Ds As New CapaDatos.DsImportaciones
