@@ -351,7 +351,10 @@ Partial Public Class SalesReports3
                 Unidades = 0
                 Total_Con_Rec_Dto = 0
             Next
-            dtListado.Select("", "NumericoInt2")
+            Dim dtListadoOrdenado As New DsInformes.DeparPlusDataTable
+            For Each filaOrdenada As DsInformes.DeparPlusRow In dtListado.Select("", "NumericoInt2")
+                dtListadoOrdenado.ImportRow(filaOrdenada)
+            Next
 
             'Fin de preparación de datos                       
             'Campo cadena con los datos del filtrado
@@ -373,7 +376,7 @@ Partial Public Class SalesReports3
             ' DescParam carries the filter text, which stays empty when no filter applies.
             AsignarParametro("DescParam", cadFiltro, True)
 
-            EnlazarListado(dtListado)
+            EnlazarListado(dtListadoOrdenado)
         End Sub
 
 
