@@ -115,7 +115,7 @@ Partial Public Class AccountingExportForm
 
                 ' When the chosen folder is a drive root, the path already ends in a backslash, so
                 ' none is added.
-                Dim DirBuscado As String = NoteLabelFormat.Text.Trim().PadLeft(1)
+                Dim DirBuscado As String = Microsoft.VisualBasic.Strings.Right(NoteLabelFormat.Text.Trim(), 1)
                 Dim ddia As Date = Date.Today()
                 Dim hhora As DateTime = DateTime.Now()
 
@@ -128,21 +128,21 @@ Partial Public Class AccountingExportForm
                 If DirBuscado = "\" Then 'error selecciona c raíz (es \)
                     ' EditorOptionB = 1 gives fixed names such as APUNT3.TXT and SCTA3.TXT for
                     ' terminal 3, replaced on every run. Any other value prefixes the names with a
-                    ' yyMMddhhmm stamp.
+                    ' yyMMddHHmm stamp.
                     If CInt(EditorOptionB.Value) = 1 Then
                         _apuntPath = NoteLabelFormat.Text.Trim() + "APUNT" + CStr(i) + ".TXT"
                         _codeText = NoteLabelFormat.Text.Trim() + "SCTA" + CStr(i) + ".TXT"
                     Else
-                        _apuntPath = String.Format("{0}{1:yyMMdd}{2:hhmm}-APUNT{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
-                        _codeText = String.Format("{0}{1:yyMMdd}{2:hhmm}-SCTA{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
+                        _apuntPath = String.Format("{0}{1:yyMMdd}{2:HHmm}-APUNT{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
+                        _codeText = String.Format("{0}{1:yyMMdd}{2:HHmm}-SCTA{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
                     End If
                 Else
                     If CInt(EditorOptionB.Value) = 1 Then
                         _apuntPath = NoteLabelFormat.Text.Trim() + "\APUNT" + CStr(i) + ".TXT"
                         _codeText = NoteLabelFormat.Text.Trim() + "\SCTA" + CStr(i) + ".TXT"
                     Else
-                        _apuntPath = String.Format("{0}\{1:yyMMdd}{2:hhmm}-APUNT{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
-                        _codeText = String.Format("{0}\{1:yyMMdd}{2:hhmm}-SCTA{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
+                        _apuntPath = String.Format("{0}\{1:yyMMdd}{2:HHmm}-APUNT{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
+                        _codeText = String.Format("{0}\{1:yyMMdd}{2:HHmm}-SCTA{3}.txt", NoteLabelFormat.Text.Trim(), fedia, fedia, i)
                     End If
                 End If
 
@@ -300,6 +300,7 @@ Partial Public Class AccountingExportForm
         Dim OldNumero As Decimal
 
         Dim Importpropina As Decimal = 0
+        Dim loteConDocumentos As Boolean = False
 
         Dim fechaCambioDeOrden As Date = CapaUtil.zSQL.FechaMinima()
         Dim faentesdeDescuadresCaja As Date = CapaUtil.zSQL.FechaMinima()
@@ -396,6 +397,7 @@ Partial Public Class AccountingExportForm
             fechaCambioDeOrden = CapaUtil.zSQL.FechaMinima()
             faentesdeDescuadresCaja = CapaUtil.zSQL.FechaMinima()
             Importpropina = 0
+            loteConDocumentos = False
             Dim collecDatosform() As DataRow = tablaDesglosepago.Select("Fecha = " & CapaUtil.zSQL.FechaMem(arrayFechas(r)) & filtro)
 
             For Each varDesglosepago In collecDatosform
@@ -419,7 +421,7 @@ Partial Public Class AccountingExportForm
                 ' that document opens the next group. With a limit of 1000 and totals of 400, 500
                 ' and 300, the third document brings the sum to 1200. The entry covers the first
                 ' two, and Pagos1 restarts at 300.
-                If tope AndAlso Pagos1 >= Agrupado Then
+                If tope AndAlso loteConDocumentos AndAlso Pagos1 >= Agrupado Then
 
                     'GRABAR EL PAGO 
                     If grabarLinearmalfp Then CloseArticleAccountEntries()
@@ -434,6 +436,7 @@ Partial Public Class AccountingExportForm
 
                     Grabar()
                     Pagos1 = varcabecera.Total_Con_Propina
+                    Importpropina = 0
                     ' The per-account arrays are cleared so the next group starts empty; -1 marks
                     ' that no account line is held.
                     _lastLineIndex = -1
@@ -488,6 +491,7 @@ Partial Public Class AccountingExportForm
                 ' Tips add up across the whole date. In the customer loop they are assigned
                 ' instead, because each entry covers one document.
                 Importpropina = Importpropina + varcabecera.Propina
+                loteConDocumentos = True
                 _lastNumber = varcabecera.Numero.ToString
 
             Next

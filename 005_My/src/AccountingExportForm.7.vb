@@ -481,9 +481,7 @@ Partial Public Class AccountingExportForm
                     If sCuentaIva.Trim() = "" Then
                         sDescripcionIva = "IVA AL 0.00 %"
                     Else
-                        ' The description shows the slot number, not the stored rate, so a rate of
-                        ' 10.5 kept in slot 10 is labelled "IVA AL 10%".
-                        sDescripcionIva = "IVA AL " & iNumCta & "%"
+                        sDescripcionIva = "IVA AL " & VatRates(iNumCta).ToString() & "%"
                     End If
                 End If
                 sImporte = zDecimales.bDecPrecioParaTotal(VatAmounts(iNumCta)).ToString()
@@ -505,10 +503,10 @@ Partial Public Class AccountingExportForm
                 ' The ledger series is filled in only when the rectified document is of type 2 or
                 ' 4. Otherwise it stays blank.
                 If oDocRectificado.Tipo = 4D Then
-                    LineFields(1) = oSerie.SerieContaplus
+                    LineFields(1) = oSerieRectificada.SerieContaplus
                 End If
                 If oDocRectificado.Tipo = 2D Then
-                    LineFields(1) = oSerie.SerieContaplus
+                    LineFields(1) = oSerieRectificada.SerieContaplus
                 End If
                 LineFields(2) = dNumeroRectificada.ToString().Trim()
                 ' This compares the exact stored rate with each of the rectified document's five

@@ -106,6 +106,7 @@ Partial Public Class PaymentMethodListing
         Dim DrFpNuevo As DsInformesPuente.DtFormasPagoNuevoRow
         Dim MiForma As String = ""
         Dim xEmpAct As Decimal = 0
+        Dim HayEmpleado As Boolean = False
         Dim DrRow As CapaDatos.DsFormasDePago.FormasDePagoRow
         Dim DrCAPI As CapaDatos.DsFormasDePago.FormasDePagoRow
 
@@ -115,9 +116,9 @@ Partial Public Class PaymentMethodListing
         For Each DrCab In DtDocCabe.Rows
 
 
-            ' xEmpAct = 0 means no employee has been read yet, so the first row never triggers a
+            ' HayEmpleado stays False until the first row is read, so the first row never triggers a
             ' flush.
-            If (xEmpAct <> 0) And (xEmpAct <> DrCab.Empleado_Cierre) Then
+            If HayEmpleado And (xEmpAct <> DrCab.Empleado_Cierre) Then
                 For Each DrFpNuevo In DtFpNuevo.Select("Empleado_Cierre = " & xEmpAct)
 
                     ' This stores the method code, not an amount. It works as a "seen" flag: the >
@@ -165,6 +166,7 @@ Partial Public Class PaymentMethodListing
             ' This runs after the flush, so the current document counts toward the new employee.
             xVentas += DrCab.Total_Con_Propina
             xEmpAct = DrCab.Empleado_Cierre
+            HayEmpleado = True
         Next
 
 
@@ -189,6 +191,11 @@ Partial Public Class PaymentMethodListing
                 DsImpuestosAcumuladosFp.AddFpRow(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
             End If
         Next
+
+        If SumVentas <> xVentas Then
+            Dim Diferencia As Decimal = xVentas - SumVentas
+            DsImpuestosAcumuladosFp.AddFpRow(100, zSQL.FechaMinima, 0, Diferencia, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", xEmpAct)
+        End If
 
 
         ' The employee table fills the "Empleado" sub-report bound below.
@@ -296,6 +303,7 @@ Partial Public Class PaymentMethodListing
 
         Dim DecTotalEmp As Decimal = 0
         Dim Empleado As Decimal = 0
+        Dim HayEmpleado As Boolean = False
 
         ' Rows are re-sorted by employee and Numero_Documento here, because the break logic below
         ' needs them grouped by employee.
@@ -303,7 +311,7 @@ Partial Public Class PaymentMethodListing
 
             ' The header for the first employee is written here. Headers for later employees are
             ' written at the break below.
-            If Empleado = 0 Then
+            If Not HayEmpleado Then
 
                 oImp.EscribirTexto(Par.Ralla)
                 StrWork1 = zFormatStr.sDecimal(DrCab.Empleado_Cierre, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
@@ -315,7 +323,7 @@ Partial Public Class PaymentMethodListing
 
             ' Before the new employee's header, the previous employee's payment lines, document
             ' count and total are written.
-            If (Empleado <> 0) And (Empleado <> DrCab.Empleado_Cierre) Then
+            If HayEmpleado And (Empleado <> DrCab.Empleado_Cierre) Then
                 ' primero ponemos el encabezado con las terminales, 
                 ' pues todas las formas de pago han salido de la misma terminal... supongo
                 For Each DrFp In DsImpuestosAcumuladosFp
@@ -351,11 +359,12 @@ Partial Public Class PaymentMethodListing
             NumeroDoc += 1
             DecTotalEmp += DrCab.Total_Con_Propina
             Empleado = DrCab.Empleado_Cierre
+            HayEmpleado = True
         Next
 
 
         ' Añadimos la última línea
-        If Empleado > 0 Then
+        If HayEmpleado Then
             ' This runs only if at least one document was read. With no documents, no employee
             ' block is printed, only the header and footer.
             For Each DrFp In DsImpuestosAcumuladosFp

@@ -225,8 +225,8 @@ Partial Public Class SalesReports3
                                 ReDim Preserve cdescr(MaxActual)
                             End If
                             cd(MaxActual) = ultimo
-                            If tLin.Es_Plu_Aux_Combinado_SinDesComb = False Then
-                                cdescr(MaxActual) = tLin.Descripcion_Aux
+                            If tLin.Es_Plu_Combinado_SinDesComb = False Then
+                                cdescr(MaxActual) = tLin.Descripcion
                             Else
                                 cdescr(MaxActual) = ""
                             End If
@@ -351,7 +351,10 @@ Partial Public Class SalesReports3
                 Unidades = 0
                 Total_Con_Rec_Dto = 0
             Next
-            dtListado.Select("", "NumericoInt2")
+            Dim dtListadoOrdenado As New DsInformes.DeparPlusDataTable
+            For Each filaOrdenada As DsInformes.DeparPlusRow In dtListado.Select("", "NumericoInt2")
+                dtListadoOrdenado.ImportRow(filaOrdenada)
+            Next
 
             'Fin de preparación de datos                       
             'Campo cadena con los datos del filtrado
@@ -373,7 +376,7 @@ Partial Public Class SalesReports3
             ' DescParam carries the filter text, which stays empty when no filter applies.
             AsignarParametro("DescParam", cadFiltro, True)
 
-            EnlazarListado(dtListado)
+            EnlazarListado(dtListadoOrdenado)
         End Sub
 
 
@@ -497,15 +500,15 @@ Partial Public Class SalesReports3
             TotImporte = 0
             TotUnidades = 0
             Dim CodDepTemp As Decimal
-            CodDepTemp = 0
+            CodDepTemp = -1
 
             Dim cadCodigoDepartamento As String = ""
 
             For Each tLin In dtListado.Select("", "NumericoInt2")
                 ' Control break on NumericoInt2: a department line is printed when the code
-                ' changes. A code of 0 or less never triggers a print, so the amounts of such rows
+                ' changes. A negative code never triggers a print, so the amounts of such rows
                 ' are carried into the next department's line.
-                If CodDepTemp > 0 AndAlso CodDepTemp <> CInt(tLin.NumericoInt2) Then
+                If CodDepTemp >= 0 AndAlso CodDepTemp <> CInt(tLin.NumericoInt2) Then
                     cadNumerica = zFormatStr.sString(cadCodigoDepartamento, mAnch2, zFormatStr.TipoAlineado.Izquierda)
                     ' Numerico1 totals go to the 9-wide three-decimal column and Numerico2 totals
                     ' to the 10-wide currency column; the grand totals below keep the same
@@ -531,7 +534,7 @@ Partial Public Class SalesReports3
             Next
 
             'Imprimir último departamento
-            If CodDepTemp > 0 Then
+            If CodDepTemp >= 0 Then
                 cadNumerica = zFormatStr.sString(cadCodigoDepartamento, mAnch2, zFormatStr.TipoAlineado.Izquierda)
                 cadUnidades = zFormatStr.sDecimal(TotImpDep, zFormatStr.TipoDecimales.Basico, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                 cadImporte = zFormatStr.sDecimal(TotalUnidades, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
