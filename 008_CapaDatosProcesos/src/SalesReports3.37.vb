@@ -143,6 +143,9 @@ Partial Public Class SalesReports3
 
                         iRep.EscribirTexto(varP.Ralla)
 
+                    Else
+                        UnidadesTotal = 0
+                        ImporteTotal = 0
                     End If
                     a_imprimir = zFormatStr.sString(rwd.Cadena1, tamano, zFormatStr.TipoAlineado.Izquierda)
 
