@@ -122,6 +122,7 @@ Partial Public Class SalesReports3
                 If fila.Fecha <> fechaAnt Then
                     datosEscribir = sFecha(fila.Fecha, TipoFecha.SoloFecha)
                     impresora.EscribirTexto("**" & datosEscribir & "**")
+                    fechaAnt = fila.Fecha
                 End If
                 If fila.Numerico1 <> 0 Then
                     datosEscribir = sDecimal(fila.Numerico1, TipoDecimales.Basico, 2)
