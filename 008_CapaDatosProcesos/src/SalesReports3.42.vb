@@ -234,7 +234,7 @@ Partial Public Class SalesReports3
                 For Each Rowdep In Dtdep.Select("Departamento = " & arrDepartamentos(I1) & " OR Departamento_Aux_Combinado = " & arrDepartamentos(I1), "Empleado")
 
                     'Recorremos todos los departamentos
-                    If MiCamarero > 0 And MiCamarero <> Rowdep.Empleado Then
+                    If MiCamarero >= 0 And MiCamarero <> Rowdep.Empleado Then
 
                         'Ponemos las cantidades del sumatorio del camarero:
                         Idg = Idg + 1
@@ -299,7 +299,7 @@ Partial Public Class SalesReports3
                 Next
                 ' The last employee of the department has no following row to trigger the flush,
                 ' so it is written here.
-                If MiCamarero > 0 Then
+                If MiCamarero >= 0 Then
                     Idg = Idg + 1
                     TablaDeparPlus.AddDeparPlusRow(Idg, zSQL.FechaMinima, TotUnidades, TotImporte, MiCamarero, CInt(arrDepartamentos(I1)), 0, 0, arrDenDep(I1), MiNomCam, "", 0)
                     Total_General = Total_General + TotImporte
