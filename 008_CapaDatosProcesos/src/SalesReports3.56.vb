@@ -418,7 +418,7 @@ Partial Public Class SalesReports3
 
                 Dim iva_impIva As DsInformes.IvaRow
                 Dim formasPago As DsInformes.FpRow
-                Dim FActual As Date
+                Dim FActual As Date = Nothing
                 ' Document totals restart for every terminal.
                 Ctbase = 0
                 CtImporte = 0
