@@ -252,6 +252,7 @@ Partial Public Class SalesReports3
 
                 'SubTotales
                 Bases = 0
+                FechaCabe1 = Nothing
                 Ivas = 0
                 Totales = 0
 
@@ -284,9 +285,9 @@ Partial Public Class SalesReports3
 
                 For Each Fila In DtDocCabe1
                     If Fila.Terminal = Terminales2(Contaux) Then
-                        ' FechaCabe1 is never reset between terminals. A date heading is printed
-                        ' only when the date differs from the last row printed, even when that row
-                        ' belonged to the previous terminal.
+                        ' FechaCabe1 is reset at the start of each terminal block. A date heading is
+                        ' printed only when the date differs from the last row printed in this
+                        ' block.
                         If Fila.Fecha <> FechaCabe1 Then
                             Imp.EscribirTexto(Traduc(6068) & Fila.Fecha)
                             FechaCabe1 = Fila.Fecha
