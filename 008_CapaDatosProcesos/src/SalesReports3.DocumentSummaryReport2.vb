@@ -13,8 +13,8 @@ Partial Public Class SalesReports3
 
         Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
             Dim Cadena As String
-            ' FechaUltima is not reset between terminals. A terminal's first date header is
-            ' skipped when it equals the last date printed for the previous terminal.
+            ' FechaUltima is reset for each terminal, so every terminal block starts with its
+            ' date header.
             Dim FechaUltima As Date
             ' Leemos los valores de la tabla de trabajo
             Dim CAB As CapaDatos.DsDocumentos.Documentos_CabeceraRow
@@ -78,6 +78,7 @@ Partial Public Class SalesReports3
                 Sumatorio = 0
                 Sumatorio1 = 0
                 Sumatorio2 = 0
+                FechaUltima = Nothing
                 oS.EscribirTexto(TituloListado)
                 oS.EscribirTexto(Traduc(6511) & " : " & CDate(Parametro("FechaInicial")))
                 oS.EscribirTexto(Traduc(5890) & "   : " & CDate(Parametro("FechaFinal")))
