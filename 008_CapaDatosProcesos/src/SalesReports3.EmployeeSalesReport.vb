@@ -200,7 +200,7 @@ Partial Public Class SalesReports3
                         PMC = RowT.PMC
                     End If
 
-                    RowD(0).Numerico8 = PMC
+                    RowD(0).Numerico8 = RowD(0).Numerico8 + PMC
                 Else
                     ' NumLin counts only new report rows, numbering them 1, 2, 3 in the order
                     ' their keys first appear.
