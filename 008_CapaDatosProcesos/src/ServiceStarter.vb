@@ -31,12 +31,12 @@ Partial Public Class ServiceStarter
         ' A failure here stops startup before any server is created; the text is returned as is.
         Dim errores As String = ValidateServer(ConfigReader.ConfigWebLink.IP_ServidorMensajes)
         If errores.Length > 0 Then
-            Return (errores, True)
+            Return (errores, False)
         End If
         ' The detailed validation text is replaced by one fixed message.
         errores = ConfigReader.Validate()
         If errores.Length > 0 Then
-            Return ("ERROR EN LA CONFIGURACIÓN DE LOS SERVICIOS", True)
+            Return ("ERROR EN LA CONFIGURACIÓN DE LOS SERVICIOS", False)
         End If
 
         'Nombre del log de cada tipo de servidor REST
@@ -217,6 +217,7 @@ Partial Public Class ServiceStarter
                 End If
                 errores = errores & grupoPuerto.Server.ServiceStart()
             Catch ex As Exception
+                errores = errores & String.Format("Servidor de sockets {0}. Error: {1}", grupoPuerto.SocketConfig.Puerto, ex.Message)
             End Try
         Next
 
