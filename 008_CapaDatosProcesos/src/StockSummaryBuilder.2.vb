@@ -158,9 +158,10 @@ Partial Public Class StockSummaryBuilder
             If Fila.IsUVNull = False Then UV = Fila.UV Else UV = 0
             If Fila.IsUGNull = False Then UG = Fila.UG Else UG = 0
 
-            ' URI, UFI and UTI add stock, and URO, UFO, UTO, UV and UG subtract it. For example,
+            ' URI, UFI and UTI add stock; URO and UFO already hold negative sums and are added, and
+            ' UTO, UV and UG subtract it. For example,
             ' UI 10, UC 5 and UV 3 with nothing else give a stock of 12.
-            Dim St As Decimal = (UI + UC + URI + UTI + UFI - URO - UTO - UFO - UV - UG)
+            Dim St As Decimal = (UI + UC + URI + UTI + UFI + URO - UTO + UFO - UV - UG)
             Fila.SA = St
             Select Case TipoValoracion
                 Case 1, 2, 5, 6
