@@ -231,7 +231,7 @@ Partial Public Class StockSummaryBuilder
             ' URO and UFO hold sums of negative units, so adding udsRegSalida lowers the stock.
             ' Example: UI 10, UC 5, URO -2, UV 3 gives 10 + 5 - 2 - 3 = 10. Any change of sign
             ' here has to be matched against the Uds < 0 filters in the query.
-            stockCalculado = udsIniciales + udsCompradas + udsRegEntrada + udsTraspEntrada + udsFabEntrada + udsRegSalida - udsTraspSalida - udsFabSalida - udsVentas - udsAlbaranes
+            stockCalculado = udsIniciales + udsCompradas + udsRegEntrada + udsTraspEntrada + udsFabEntrada + udsRegSalida - udsTraspSalida + udsFabSalida - udsVentas - udsAlbaranes
             fila.SA = stockCalculado
 
             '*** PRECIO ARTICULO ***********************************
