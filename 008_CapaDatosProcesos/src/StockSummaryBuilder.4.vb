@@ -25,6 +25,14 @@ Partial Public Class StockSummaryBuilder
 		'------------------------------------------
 		'Poner todos los stocks informados a cero
 		'------------------------------------------
+		If Not AppState.GeneralParams.EntradaCiegaAlbaC Then
+			Dim ComprobAlbaranesC As New CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraDataTable
+			Adaptador.Fill(ComprobAlbaranesC, "*", "AlbaranesC_Cabecera", "PrecioCosteActualizar = 'True'", "Serie_Albaran,Codigo", False, True, "")
+			If ComprobAlbaranesC.Rows.Count > 0 Then
+				zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(21196), Traducs.Traducs.Traduc(5224), MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+				Exit Sub
+			End If
+		End If
 		_changeHandler?.Invoke(Traducs.Traducs.Traduc(8732))
 		' The update has no WHERE clause and resets every article in every warehouse.
 		Sql = "UPDATE Articulos_Stock "
@@ -120,9 +128,8 @@ Partial Public Class StockSummaryBuilder
 			Adaptador.Fill(b_AlbaranesC_Cabecera, "*", "AlbaranesC_Cabecera", "PrecioCosteActualizar = 'True'", "Serie_Albaran,Codigo", False, True, "")
 			If b_AlbaranesC_Cabecera.Rows.Count > 0 Then
 				zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(21196), Traducs.Traducs.Traduc(5224), MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
-				' Leaving here happens after every stock, cost and lot total has been cleared and
-				' initial stocks replayed, so those tables stay in that state until a run gets
-				' past this check.
+				' The same check already runs before any total is cleared, so this exit is only
+				' reached when a note was flagged while the recalculation was running.
 				Exit Sub
 			End If
 			' Reached only when the previous query returned no rows, so the table ends up holding
