@@ -438,6 +438,7 @@ Partial Public Class StockSummaryBuilder
                             WriteLogLine(logPath, messageText)
                         End If
                     Else
+                        lastCode = codeText
                         CapaUtil.zDecimales.TryParseRenverel(articleCode, codeNumber)
                     End If
 
@@ -773,7 +774,7 @@ Partial Public Class StockSummaryBuilder
                 Dim prefix As String = "F" & Now.ToString("yyyyMMdd-HHmmss") & "-"
                 Dim fileName As String = My.Computer.FileSystem.GetName(filePath)
                 Dim newName As String = prefix & fileName
-                Dim targetPath As String = filePath.Replace(fileName, newName)
+                Dim targetPath As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(filePath), newName)
                 Try
                     ' Overwrite is True, so an existing file with the target name is replaced.
                     My.Computer.FileSystem.MoveFile(filePath, targetPath, True)
