@@ -143,7 +143,11 @@ Partial Public Class StockSummaryBuilder
             dtrCV = DSVentas.NewDTCVRow
 
             dtrCV.Codigo = rowDt.Codigo
-            dtrCV.Nombre = rowDt.Nombre
+            If rowDt.IsNombreNull Then
+                dtrCV.Nombre = ""
+            Else
+                dtrCV.Nombre = rowDt.Nombre
+            End If
             dtrCV.CodFamilia = rowDt.CodFamilia
             ' Family and subfamily names are blank when the code has no match in Familias or
             ' SubFamilias.
