@@ -900,11 +900,11 @@ Partial Public Class TableConverter
                     Instancia.shItemString(FRowReg, "SerieTpv") = ""
                 Else
                     Dim fTerminal As Decimal = Instancia.shItemDecimal(FRowReg, "Terminal")
-                    Dim fTipoDoc As String = NumDocConSerie.Substring(NumDocConSerie.Length - 8, 2)
                     ' An unknown type code, a terminal missing from the series map, or a
                     ' non-numeric tail throws here. Any of these blanks SerieTpv, NumeroDoc and
                     ' Num_Documento.
                     Try
+                        Dim fTipoDoc As String = NumDocConSerie.Substring(NumDocConSerie.Length - 8, 2)
                         Instancia.shItemString(FRowReg, "SerieTpv") = diSeriesPorTerminalYTpoDoc(fTerminal)(TiposDoc.Item(fTipoDoc))
                         Instancia.shItemDecimal(FRowReg, "NumeroDoc") = Decimal.Parse(NumDocConSerie.Substring(NumDocConSerie.Length - 6))
                     Catch ex As Exception
@@ -942,7 +942,7 @@ Partial Public Class TableConverter
             For Each rowReg As DataRow In Tabla.Select
 
                 InfoDataConfAuto.SetOption(SyncOptionsC.SyncOptionsCKind.PermisosCamareros, False)
-                Instancia.ItemString(rowReg, "NuevosPermisos") = InfoAutoconf.Label
+                Instancia.ItemString(rowReg, "NuevosPermisos") = InfoDataConfAuto.Label
 
             Next
 
@@ -1319,7 +1319,7 @@ Partial Public Class TableConverter
                         Dim fNumeroAlbaran As Decimal = Instancia.shItemDecimal(FRowReg, "Num_Albaran")
                         Dim fRecuperaSerie = SerieNumberResolver.BuscaCrearSerieCabeceraPorTPVOSerie(fSerieAlbaran, fTerminalAlbaran, ModTiposTpv.TiposDocumento.Albaran, fNumeroAlbaran, fFechaAlbaran)
                         If fRecuperaSerie IsNot Nothing Then
-                            Instancia.shItemString(FRowReg, "Serie") = fRecuperaSerie.SeriesCode
+                            Instancia.shItemString(FRowReg, "Serie_Albaran") = fRecuperaSerie.SeriesCode
 
                         End If
                     Next
@@ -1466,10 +1466,10 @@ Partial Public Class TableConverter
         ' are used.
         If shItemDecimal(rowTerminal, "EnSalon_Siempre_Ticket_Barra_Mesa_Indis") <> 2 Then
             fIvaGeneralIvaArticulo = shItemDecimal(rowTerminal, "IvaGeneral_IvaArticulo_Tickets")
-            fTipoIva = shItemDecimal(rowTerminal, "IvaGeneral_IvaArticulo_Tickets")
+            fTipoIva = shItemDecimal(rowTerminal, "Tipo_Iva_Tickets")
         Else
             fIvaGeneralIvaArticulo = shItemDecimal(rowTerminal, "IvaGeneral_IvaArticulo_FacturasMesas")
-            fTipoIva = shItemDecimal(rowTerminal, "IvaGeneral_IvaArticulo_FacturasMesas")
+            fTipoIva = shItemDecimal(rowTerminal, "Tipo_Iva_FacturasMesas")
         End If
 
         fSerieDoc = mapaSeries.Series(ModTiposTpv.TiposDocumento.FacturaMesa)
