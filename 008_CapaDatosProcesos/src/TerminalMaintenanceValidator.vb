@@ -340,10 +340,10 @@ Partial Public Class TerminalMaintenanceValidator
             DatosTerminal.Fondo_Espera_Ruta_Imagen.Trim <> "" AndAlso Not DatosTerminal.Fondo_Espera_Ruta_Imagen.StartsWith("@") Then MsgError = Traducs.Traducs.Traduc(5813)  '5813 Imagen guardada en la Base de Datos y es del tipo: nombre_tabla.nombre_campo.id_registro
 
         If Columna.ColumnName = "Password_Bloqueo" Then
-            ' IsNumeric is tested first, so non-numeric text never reaches CInt.
+            ' IsNumeric is tested first, so non-numeric text never reaches CDbl.
             If Not IsNumeric(DatosTerminal.Password_Bloqueo) Then
                 MsgError = Traducs.Traducs.Traduc(6333)   '6333 El password debe de ser numérico
-            ElseIf CInt(DatosTerminal.Password_Bloqueo) < 0 Then
+            ElseIf CDbl(DatosTerminal.Password_Bloqueo) < 0 Then
                 MsgError = Traducs.Traducs.Traduc(6334)   '6334 No se admiten números negativos
             Else
                 ' Pads to four digits: "7" becomes "0007" and " 42" becomes "0042". Values of four
