@@ -61,6 +61,10 @@ Partial Public Class TicketCodeParser
         If code.ToUpper().StartsWith(PrefixIn) Then
             ' Removes the KIN wrapper from the front and four characters (the length of KOUT) from
             ' the end, without checking those four. For example, "KIN12345KOUT" becomes "12345".
+            If code.Length < PrefixIn.Length + PrefixOut.Length Then
+                errorMessage = Traducs.Traducs.Traduc(9580)
+                Return False
+            End If
             code = code.Substring(0, code.Length - PrefixOut.Length).Substring(PrefixIn.Length)
         End If
 
@@ -146,7 +150,7 @@ Partial Public Class TicketCodeParser
                 ' The six characters after the first voucherDateChar are read as yymmdd and
                 ' rewritten as dd/mm/20yy; for example, "250630" becomes "30/06/2025". If there is
                 ' no marker or the date is invalid, expiry is not checked.
-                For position As Integer = 0 To code.Length - 1
+                For position As Integer = 0 To code.Length - 7
                     If code.Substring(position, 1) = voucherDateChar Then
                         expiryText = code.Substring(position + 5, 2) & "/" & code.Substring(position + 3, 2) & "/20" & code.Substring(position + 1, 2)
                         Exit For
