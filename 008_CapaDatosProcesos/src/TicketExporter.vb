@@ -172,15 +172,17 @@ Partial Public Class TicketExporter
                 ' The ticket is added before the file write, so a failed write still leaves it in
                 ' the list to push or write later.
                 tickets.Add(ticket)
+                If _config.Tipo_Envio = 1 Then Continue For
                 Dim fileName As String = targetDir & "\Ticket_" & header.Numero_Documento & ".xml"
                 ' OpenOrCreate does not truncate, so an old longer file would keep its trailing
                 ' bytes without this delete.
                 If IO.File.Exists(fileName) Then IO.File.Delete(fileName)
-                Dim stream As New FileStream(targetDir & "\Ticket_" & header.Numero_Documento & ".xml", FileMode.OpenOrCreate, FileAccess.Write, FileShare.None)
+                Using stream As New FileStream(targetDir & "\Ticket_" & header.Numero_Documento & ".xml", FileMode.OpenOrCreate, FileAccess.Write, FileShare.None)
                 Dim serializer As New XmlSerializer(GetType(Ticket))
                 serializer.Serialize(stream, ticket)
                 stream.Close()
                 stream.Dispose()
+                End Using
             Catch ex As DirectoryNotFoundException
                 Dim logger As New EventLogger
                 Dim message As String = String.Format(Traduc(6004), targetDir)
@@ -235,11 +237,12 @@ Partial Public Class TicketExporter
                 Try
                     Dim fileName As String = targetDir & "\Ticket_" & pending.TicketNumber & ".xml"
                     If IO.File.Exists(fileName) Then IO.File.Delete(fileName)
-                    Dim stream As New FileStream(targetDir & "\Ticket_" & pending.TicketNumber & ".xml", FileMode.OpenOrCreate, FileAccess.Write, FileShare.None)
+                    Using stream As New FileStream(targetDir & "\Ticket_" & pending.TicketNumber & ".xml", FileMode.OpenOrCreate, FileAccess.Write, FileShare.None)
                     Dim serializer As New XmlSerializer(GetType(Ticket))
                     serializer.Serialize(stream, pending)
                     stream.Close()
                     stream.Dispose()
+                    End Using
                     ' The header is flagged only after its file is written.
                     If Not headers(index).DevoluIVA_Emitido Then headers(index).DevoluIVA_Emitido = True
                     exported += 1
