@@ -8,6 +8,7 @@ Partial Public Class TpvBasicPaymentOptions
   Private mLabel As String
   Private mAllowsChange As Boolean
   Private mIsRecurring As Boolean
+  Private mIsTest As Boolean
 
   Private mDialogs As IPosDialogs
 
@@ -73,7 +74,7 @@ Partial Public Class TpvBasicPaymentOptions
 
   Public ReadOnly Property IsTest() As Boolean Implements IPaymentContext.bccx
     Get
-      Return Me.mAllowsChange
+      Return Me.mIsTest
     End Get
   End Property
 
