@@ -12,6 +12,7 @@ Namespace Tranferencias_Pagos_SEPA
  System.ComponentModel.DesignerCategoryAttribute("code"), _
  System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:iso:std:iso:20022:tech:xsd:pain.001.001.03")> _
 Public Class Cheque6
+    Implements IValidatableObject
 
     ''' <summary>
     ''' ChqTp and InstrPrty are enums without a Specified flag, so both are always written. When
@@ -175,9 +176,6 @@ Public Class Cheque6
     ''' Campos libres definidos y especificados por el emisor del cheque.
     ''' </summary>
     <XmlElementAttribute("MemoFld")> _
-    <MinLengthAttribute(1)> _
-    <MaxLengthAttribute(35)> _
-    <StringLengthAttribute(35, MinimumLength:=1)> _
     Public Property MemoFld() As List(Of String)
         Get
             Return Me._memoFld
@@ -216,6 +214,21 @@ Public Class Cheque6
             Me._prtLctn = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' Cada campo MemoFld debe tener entre 1 y 35 caracteres.
+    ''' </summary>
+    Private Function ValidarMemoFld(validationContext As ValidationContext) As IEnumerable(Of ValidationResult) Implements IValidatableObject.Validate
+        Dim resultados As New List(Of ValidationResult)
+        If Me._memoFld IsNot Nothing Then
+            For Each memo As String In Me._memoFld
+                If memo IsNot Nothing AndAlso (memo.Length < 1 OrElse memo.Length > 35) Then
+                    resultados.Add(New ValidationResult("MemoFld debe tener entre 1 y 35 caracteres.", New String() {"MemoFld"}))
+                End If
+            Next
+        End If
+        Return resultados
+    End Function
 End Class
 
 End Namespace
