@@ -20,9 +20,11 @@ Public Class ExchangeRateInformation1
     Private _xchgRate As Decimal
 
     ''' <summary>
-    ''' An enum, so RateTp is always written. Unset, it gives the enum's zero member.
+    ''' An enum, so RateTp is written only when RateTpSpecified is set, which setting RateTp does.
     ''' </summary>
     Private _rateTp As ExchangeRateType1Code
+
+    Private _rateTpSpecified As Boolean
 
     ''' <summary>
     ''' CtrctId takes 1 to 35 characters when validated. Nothing omits it.
@@ -52,6 +54,17 @@ Public Class ExchangeRateInformation1
         End Get
         Set(value As ExchangeRateType1Code)
             Me._rateTp = value
+            Me._rateTpSpecified = True
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlIgnoreAttribute()> _
+    Public Property RateTpSpecified() As Boolean
+        Get
+            Return Me._rateTpSpecified
+        End Get
+        Set(value As Boolean)
+            Me._rateTpSpecified = value
         End Set
     End Property
 
