@@ -274,9 +274,7 @@ Namespace Tranferencias_Pagos_SEPA
         ''' wrapping element. Nothing or an empty list writes no lines at all.
         ''' </summary>
         <XmlElement("AdrLine")>
-        <MinLength(1)>
-        <MaxLength(70)>
-        <StringLength(70, MinimumLength:=1)>
+        <LineLength(70)>
         Public Property AdrLine() As List(Of String)
             Get
                 Return Me._adrLine
@@ -296,6 +294,28 @@ Namespace Tranferencias_Pagos_SEPA
 
             End Get
         End Property
+
+        ''' <summary>
+        ''' Checks that every non-Nothing line holds 1 to the given number of characters.
+        ''' </summary>
+        Private NotInheritable Class LineLengthAttribute
+            Inherits ValidationAttribute
+
+            Private ReadOnly _maximumLength As Integer
+
+            Public Sub New(maximumLength As Integer)
+                Me._maximumLength = maximumLength
+            End Sub
+
+            Public Overrides Function IsValid(value As Object) As Boolean
+                Dim lines = TryCast(value, List(Of String))
+                If lines Is Nothing Then Return True
+                For Each line In lines
+                    If line IsNot Nothing AndAlso (line.Length < 1 OrElse line.Length > Me._maximumLength) Then Return False
+                Next
+                Return True
+            End Function
+        End Class
 
     End Class
 
@@ -725,9 +745,7 @@ Namespace Tranferencias_Pagos_SEPA
         ''' not wrapped.
         ''' </summary>
         <XmlElementAttribute("Ustrd")> _
-        <MinLength(1)>
-        <MaxLength(140)>
-        <StringLength(140, MinimumLength:=1)>
+        <LineLength(140)>
         Public Property Ustrd() As List(Of String)
             Get
                 Return Me._ustrd
@@ -760,6 +778,28 @@ Namespace Tranferencias_Pagos_SEPA
 
             End Get
         End Property
+
+        ''' <summary>
+        ''' Checks that every non-Nothing line holds 1 to the given number of characters.
+        ''' </summary>
+        Private NotInheritable Class LineLengthAttribute
+            Inherits ValidationAttribute
+
+            Private ReadOnly _maximumLength As Integer
+
+            Public Sub New(maximumLength As Integer)
+                Me._maximumLength = maximumLength
+            End Sub
+
+            Public Overrides Function IsValid(value As Object) As Boolean
+                Dim lines = TryCast(value, List(Of String))
+                If lines Is Nothing Then Return True
+                For Each line In lines
+                    If line IsNot Nothing AndAlso (line.Length < 1 OrElse line.Length > Me._maximumLength) Then Return False
+                Next
+                Return True
+            End Function
+        End Class
 
     End Class
 
