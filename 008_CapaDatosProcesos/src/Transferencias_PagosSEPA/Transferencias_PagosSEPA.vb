@@ -185,10 +185,7 @@ Namespace Transferencias_PagosSEPA
         ''' elements. With it, each entry is its own MemoFld element inside the cheque. Nothing or
         ''' an empty list writes none.
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute("MemoFld"),
-     System.ComponentModel.DataAnnotations.MinLengthAttribute(1),
-     System.ComponentModel.DataAnnotations.MaxLengthAttribute(35),
-     System.ComponentModel.DataAnnotations.StringLengthAttribute(35, MinimumLength:=1)>
+        <System.Xml.Serialization.XmlElementAttribute("MemoFld")>
         Public Property MemoFld() As List(Of String)
             Get
                 Return Me._memoFld
@@ -227,10 +224,7 @@ Namespace Transferencias_PagosSEPA
         ''' Each signature line becomes its own Sgntr element with no wrapper. Nothing or an empty
         ''' list writes none.
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute("Sgntr"),
-     System.ComponentModel.DataAnnotations.MinLengthAttribute(1),
-     System.ComponentModel.DataAnnotations.MaxLengthAttribute(70),
-     System.ComponentModel.DataAnnotations.StringLengthAttribute(70, MinimumLength:=1)>
+        <System.Xml.Serialization.XmlElementAttribute("Sgntr")>
         Public Property Sgntr() As List(Of String)
             Get
                 Return Me._sgntr
