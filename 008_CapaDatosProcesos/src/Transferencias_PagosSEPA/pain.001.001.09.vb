@@ -842,7 +842,7 @@ Namespace Transferencias_PagosSEPA
         ''' <summary>
         ''' Each string in the list is written as a separate AddtlRmtInf element, in list order.
         ''' </summary>
-        <XmlElement("AddtlRmtInf"), MinLength(1), MaxLength(140), StringLength(140, MinimumLength:=1)>
+        <XmlElement("AddtlRmtInf"), EachStringLength(140)>
         Public Property AddtlRmtInf() As List(Of String)
             Get
                 Return _addtlRmtInf
@@ -859,6 +859,29 @@ Namespace Transferencias_PagosSEPA
                 Return _serializerXml
             End Get
         End Property
+
+        ''' <summary>
+        ''' Checks that every non-Nothing string in a list has between 1 and the given number of characters.
+        ''' </summary>
+        <AttributeUsage(AttributeTargets.Property)>
+        Private NotInheritable Class EachStringLengthAttribute
+            Inherits ValidationAttribute
+
+            Private ReadOnly _max As Integer
+
+            Public Sub New(ByVal max As Integer)
+                _max = max
+            End Sub
+
+            Public Overrides Function IsValid(ByVal value As Object) As Boolean
+                Dim items As IEnumerable(Of String) = TryCast(value, IEnumerable(Of String))
+                If items Is Nothing Then Return True
+                For Each s As String In items
+                    If s IsNot Nothing AndAlso (s.Length < 1 OrElse s.Length > _max) Then Return False
+                Next
+                Return True
+            End Function
+        End Class
     End Class
 
     ''' <summary>
@@ -878,7 +901,7 @@ Namespace Transferencias_PagosSEPA
         ''' <summary>
         ''' Each string becomes one Ustrd element; a list that is Nothing or empty writes none.
         ''' </summary>
-        <XmlElement("Ustrd"), MinLength(1), MaxLength(140), StringLength(140, MinimumLength:=1)>
+        <XmlElement("Ustrd"), EachStringLength(140)>
         Public Property Ustrd() As List(Of String)
             Get
                 Return _ustrd
@@ -905,6 +928,29 @@ Namespace Transferencias_PagosSEPA
                 Return _serializerXml
             End Get
         End Property
+
+        ''' <summary>
+        ''' Checks that every non-Nothing string in a list has between 1 and the given number of characters.
+        ''' </summary>
+        <AttributeUsage(AttributeTargets.Property)>
+        Private NotInheritable Class EachStringLengthAttribute
+            Inherits ValidationAttribute
+
+            Private ReadOnly _max As Integer
+
+            Public Sub New(ByVal max As Integer)
+                _max = max
+            End Sub
+
+            Public Overrides Function IsValid(ByVal value As Object) As Boolean
+                Dim items As IEnumerable(Of String) = TryCast(value, IEnumerable(Of String))
+                If items Is Nothing Then Return True
+                For Each s As String In items
+                    If s IsNot Nothing AndAlso (s.Length < 1 OrElse s.Length > _max) Then Return False
+                Next
+                Return True
+            End Function
+        End Class
     End Class
 
     ''' <summary>
@@ -1283,7 +1329,7 @@ Namespace Transferencias_PagosSEPA
         ''' <summary>
         ''' Each string in the list is written as a separate Inf element.
         ''' </summary>
-        <XmlElement("Inf"), MinLength(1), MaxLength(35), StringLength(35, MinimumLength:=1)>
+        <XmlElement("Inf"), EachStringLength(35)>
         Public Property Inf() As List(Of String)
             Get
                 Return _inf
@@ -1300,6 +1346,29 @@ Namespace Transferencias_PagosSEPA
                 Return _serializerXml
             End Get
         End Property
+
+        ''' <summary>
+        ''' Checks that every non-Nothing string in a list has between 1 and the given number of characters.
+        ''' </summary>
+        <AttributeUsage(AttributeTargets.Property)>
+        Private NotInheritable Class EachStringLengthAttribute
+            Inherits ValidationAttribute
+
+            Private ReadOnly _max As Integer
+
+            Public Sub New(ByVal max As Integer)
+                _max = max
+            End Sub
+
+            Public Overrides Function IsValid(ByVal value As Object) As Boolean
+                Dim items As IEnumerable(Of String) = TryCast(value, IEnumerable(Of String))
+                If items Is Nothing Then Return True
+                For Each s As String In items
+                    If s IsNot Nothing AndAlso (s.Length < 1 OrElse s.Length > _max) Then Return False
+                Next
+                Return True
+            End Function
+        End Class
     End Class
 
     ''' <summary>
