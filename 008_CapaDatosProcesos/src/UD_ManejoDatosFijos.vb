@@ -62,13 +62,13 @@ Public Class ScaleHeaderValidator
             ' not reported here.
             If ScaleConfig.PFN_Tipo = 1D AndAlso ScaleConfig.Puerto_Epelsa.Trim <> "" Then
                 Dim PuertoEpelsa As Integer = 0
-                ' A numeric port must lie between 0 and 65536, both ends allowed. Anything that
+                ' A numeric port must lie between 0 and 65535, both ends allowed. Anything that
                 ' does not parse as an Integer must start with "COM" in any letter case. For
                 ' example "9100" and "com3" pass, while "70000" and "LPT1" fail. TryParse accepts
                 ' spaces around a number, but StartsWith sees the untrimmed value, so " COM1"
                 ' fails.
                 If Integer.TryParse(ScaleConfig.Puerto_Epelsa, PuertoEpelsa) Then
-                    If PuertoEpelsa < 0 OrElse PuertoEpelsa > 65536 Then
+                    If PuertoEpelsa < 0 OrElse PuertoEpelsa > 65535 Then
                         ActivaError("")
                     End If
                 Else
