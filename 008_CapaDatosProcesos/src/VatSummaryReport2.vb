@@ -101,7 +101,7 @@ Partial Public Class SalesReports3
             Ta.FillMasivo(DsTrabajo,
                           "*",
                           "Documentos_Cabecera",
-                           Filtro, "Fecha,Numero", False, True, "")
+                           Filtro, CampoRef & ",Numero", False, True, "")
 
 
             'Rellamos al dataset de informes con los resultados
@@ -115,7 +115,7 @@ Partial Public Class SalesReports3
             Dim Terminales As Decimal = 0
 
             ' Builds VectorFechas in row order. Only consecutive repeats are merged, and the rows
-            ' were loaded ordered by Fecha, Numero. With no rows, ContadorDias stays -1 and the
+            ' were loaded ordered by CampoRef, Numero. With no rows, ContadorDias stays -1 and the
             ' day loop below never runs.
             If OpcionLeerRef = PrintMode.Normal Then
                 For Each Fila In DsTrabajo
@@ -357,7 +357,7 @@ Partial Public Class SalesReports3
 
             Dim NumeroTerminalIva As Decimal = 0
 
-            ' Rates take slots in first-seen order over the load order (Fecha, Numero). The VAT
+            ' Rates take slots in first-seen order over the load order (CampoRef, Numero). The VAT
             ' breakdown is listed in that order, not sorted by rate.
             For Each Fila In DsTrabajo.Rows
 
