@@ -93,7 +93,7 @@ Partial Public Class IvaTerminalListing
         Dim nPos As Integer = 0
         Dim xPosF As Integer = 0
         Dim xTerminal As Decimal = 0
-        For Each xfDocumentoCabeceraPuente In DtDocIvaFac.Rows
+        For Each xfDocumentoCabeceraPuente In DtDocIvaFac.Select("", "Terminal")
 
             ' Totals are written out whenever Terminal differs from the previous row, so each run
             ' of consecutive rows for one terminal gives its own block. The xTerminal > 0 test
