@@ -287,7 +287,7 @@ Partial Public Class ImportRunner
                     vComponents = Split(vCvsBufer, "|")
                     ' Els d'alça poden ser de tipus A, M o B, però els de baixa només de A o M
                     If vComponents.GetUpperBound(0) >= vIndexMinTipusIva Then
-                        If vComponents(0) = "DET" AndAlso (vComponents(1) = "A" Or vComponents(1) = "M") AndAlso vComponents(4) = "A" Then
+                        If vComponents(0) = "DET" AndAlso (vComponents(1) = "A" Or vComponents(1) = "M") Then
                             If vComponents(4) <> "B" And vComponents(4) <> "M" And vComponents(4) <> "A" Then
                                 If vRapport Then
                                     vReport.AppendFormat("IVA INCORRECTO: {0}" & vbCrLf, vCvsBufer)
@@ -961,7 +961,7 @@ Partial Public Class ImportRunner
                 Dim vMiss As String = objImpAlbC.ListaErroresValidacion
                 If vMiss <> "" Then
                     If vRapport Then
-                        vErrores &= String.Format("INTENTANDO CREAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", vItem, vMiss, vCvs(vIndex)) & vbCrLf
+                        vErrores &= String.Format("INTENTANDO CREAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", vItem, vMiss, vCvsBufer) & vbCrLf
                     End If
                     ' Continue For skips the rename, so a note that fails validation leaves its
                     ' file unmarked, and it is imported again next run.
@@ -970,7 +970,7 @@ Partial Public Class ImportRunner
 
                 If objImpAlbC.Grabar(False, True, True, True) = False Then
                     If vRapport Then
-                        vErrores &= String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", vItem, vMiss, vCvs(vIndex)) & vbCrLf
+                        vErrores &= String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", vItem, vMiss, vCvsBufer) & vbCrLf
                     End If
                     vObsolete = True
                 End If
