@@ -428,7 +428,7 @@ Inherits ParameterListing
         Dim TotalUnid As Decimal = 0
         Dim TotalImpo As Decimal = 0
 
-        Dim wPlu As Decimal = 0
+        Dim wPlu As Decimal = -1
 
         Dim Aux1 As String = ""
 
@@ -438,7 +438,7 @@ Inherits ParameterListing
 
         For Each CliVoz In TablaGeneral.Select("", "Numerico5,Numerico3")
             ' wPlu holds the previous row's hour, not a PLU. The "hour-hp" label, such as "13-14",
-            ' is printed only when the hour differs from the row before, starting from 0. The
+            ' is printed only when the hour differs from the row before, starting from -1. The
             ' other rows get five spaces so the columns stay aligned.
             If wPlu <> CliVoz.Numerico5 Then
                 Aux1 = Convert.ToInt32(CliVoz.Numerico5) & "-" & Convert.ToInt32(CliVoz.Numerico6)
