@@ -126,7 +126,7 @@ Public Class ClientFollowupListing
                   & " AND Serie <= " & ParametroSQL("SerieFinal") _
                   & " AND " & CampoFechaFacturas & " >= " & Fecha1 _
                   & " AND " & CampoFechaFacturas & " <= " & Fecha2
-            Columnas = "FacturasVenta_Cabecera.Codigo_Cliente, FacturasVenta_Cabecera.Total_Factura, Clientes.Nombre_Fiscal, Clientes.Nif, FacturasVenta_Cabecera.Fecha_Factura, Clientes.Codigo_Postal as CP, Clientes.Poblacion"
+            Columnas = "FacturasVenta_Cabecera.Codigo_Cliente, FacturasVenta_Cabecera.Total_Factura, Clientes.Nombre_Fiscal, Clientes.Nif, FacturasVenta_Cabecera." & CampoFechaFacturas & " as Fecha_Factura, Clientes.Codigo_Postal as CP, Clientes.Poblacion"
             Tablas = "FacturasVenta_Cabecera INNER JOIN Clientes ON FacturasVenta_Cabecera.Codigo_Cliente = Clientes.Codigo"
             Ta.FillMasivo(DtFacturas, Columnas, Tablas, Where, "Nif", False, True, "")
             ' Keeps only digits and letters A to Z including Ñ, in upper case. For example "
@@ -206,7 +206,7 @@ Public Class ClientFollowupListing
 
                 End If
                 ' The yearly total takes every row, while each quarter only takes rows whose
-                ' invoice date falls inside it.
+                ' date on the chosen basis falls inside it.
                 TotalPeriodo(j) = TotalPeriodo(j) + RcFacturas.Total_Factura
                 ' 1er Trimestre
                 If RcFacturas.Fecha_Factura >= dateMinT1 AndAlso RcFacturas.Fecha_Factura <= dateMaxT1 Then
@@ -236,7 +236,7 @@ Public Class ClientFollowupListing
               & " AND Codigo_Cliente > 0"
         ' Columns are aliased to the invoice column names so the same row type and the same
         ' totalling code serve both sources.
-        Columnas = "Documentos_Cabecera.Codigo_Cliente, Documentos_Cabecera.Fecha_Sistema as Fecha_Factura, Documentos_Cabecera.Total_Documento AS Total_Factura, Documentos_Cabecera.Nombre_Cliente as Nombre_Fiscal, Documentos_Cabecera.CIF_Cliente as Nif, Documentos_Cabecera.CP_Cliente as CP, Documentos_Cabecera.Poblacion_Cliente as Poblacion"
+        Columnas = "Documentos_Cabecera.Codigo_Cliente, Documentos_Cabecera." & CampoFechaTickets & " as Fecha_Factura, Documentos_Cabecera.Total_Documento AS Total_Factura, Documentos_Cabecera.Nombre_Cliente as Nombre_Fiscal, Documentos_Cabecera.CIF_Cliente as Nif, Documentos_Cabecera.CP_Cliente as CP, Documentos_Cabecera.Poblacion_Cliente as Poblacion"
         Tablas = "Documentos_Cabecera"
         Ta.FillMasivo(DtTickets, Columnas, Tablas, Where, "CIF_Cliente", False, True, "")
         TempNif = ""
