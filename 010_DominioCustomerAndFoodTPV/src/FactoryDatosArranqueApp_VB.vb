@@ -172,12 +172,12 @@ Public Class FactoryDatosArranqueApp_VB
             retorno.Idiomas = New DatosConfiguracionIdiomas With {
                 .Lista = New List(Of DatosConfiguracionIdioma) From {
                     New DatosConfiguracionIdioma With {
-                        .Codigo = "1",
+                        .Codigo = GuidUtils.Int2Guid(1).ToString(),
                         .Nombre = "Castellano",
                         .Ruta_Grafico = ""
                     },
                     New DatosConfiguracionIdioma With {
-                        .Codigo = "2",
+                        .Codigo = GuidUtils.Int2Guid(2).ToString(),
                         .Nombre = "Català",
                         .Ruta_Grafico = ""
                     }
