@@ -24,7 +24,7 @@ Partial Public Class FactoryDatosCarta_VB
                         .Nombre = "Pistachos",
                         .Descripcion = "El pistacho es un fruto seco de pequeño tamaño, alargado con una cáscara dura, delgada y de color marrón claro. La parte comestible es verde-amarillenta y tierna.",
                         .Precio = 0.5,
-                        .RutaImagen = "http:'www.frutas-hortalizas.com/img/fruites_verdures/presentacio/82.jpg",
+                        .RutaImagen = "http://www.frutas-hortalizas.com/img/fruites_verdures/presentacio/82.jpg",
                         .Alergenos = New List(Of DatosConfiguracionAlergeno) From {
                         New DatosConfiguracionAlergeno With {
                             .Codigo = 4,
@@ -42,7 +42,7 @@ Partial Public Class FactoryDatosCarta_VB
                         .Nombre = "Altramuces",
                         .Descripcion = "Tal vez no les llames altramuces; puede que los conozcas como lupinos, lupín, tremosos o chochos… no importa el nombre que les des, lo cierto es que esta legumbre que solemos picotear mientras nos tomamos una cerveza en un bar tiene propiedades nutricionales asombrosas.",
                         .Precio = 1.3,
-                        .RutaImagen = "https:'www.pequerecetas.com/wp-content/uploads/2018/08/altramuces-propiedades.jpg",
+                        .RutaImagen = "https://www.pequerecetas.com/wp-content/uploads/2018/08/altramuces-propiedades.jpg",
                         .Alergenos = New List(Of DatosConfiguracionAlergeno) From {
                         New DatosConfiguracionAlergeno With {
                             .Codigo = 5,
@@ -60,7 +60,7 @@ Partial Public Class FactoryDatosCarta_VB
                         .Nombre = "Cacahuetes",
                         .Descripcion = "Aunque los tratamos como frutos secos, los cacahuetes son legumbres muy saludables de las que, aún así, no debemos abusar.",
                         .Precio = 2.0,
-                        .RutaImagen = "https'okdiario.com/img/vida-sana/2017/07/05/cacahuetes-propiedades.jpg",
+                        .RutaImagen = "https://okdiario.com/img/vida-sana/2017/07/05/cacahuetes-propiedades.jpg",
                         .Alergenos = New List(Of DatosConfiguracionAlergeno) From {
                         New DatosConfiguracionAlergeno With {
                             .Codigo = 5,
@@ -78,7 +78,7 @@ Partial Public Class FactoryDatosCarta_VB
                             .Nombre = "Aceitunas",
                             .Descripcion = "No faltan en ningún aperitivo. Tampoco en muchas ensaladas. Las aceitunas de mesa son un buen alimento, aunque como, en muchos casos, deben consumirse con moderación.",
                             .Precio = 2.0,
-                            .RutaImagen = "https:'okdiario.com/img/vida-sana/2017/07/05/cacahuetes-propiedades.jpg",
+                            .RutaImagen = "https://okdiario.com/img/vida-sana/2017/07/05/cacahuetes-propiedades.jpg",
                             .Alergenos = New List(Of DatosConfiguracionAlergeno) From {
                         },
                             .InformacionAdicional = "El mineral más destacado en este fruto es el sodio, debido al proceso de salazón a las que se someten para que pueden ser comestibles. El sodio ayuda a mantener el equilibrio de agua dentro y fuera de la célula, está relacionado con la actividad nerviosa y muscular y también con la presión sanguínea. En este sentido, las personas hipertensas no pueden abusar de las aceitunas.",
