@@ -205,9 +205,12 @@ Partial Public Class ComandaCommandHandler
                         Case 1
                             Client.TPV.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvCobros, "", Nothing, False, False)
                         Case 2
-                            If Client.TPV.PrepareDivision() = False Then nOpcion = -1
-                            Client.TPV.ApplyDivision()
-                            Client.TPV.RecalculateTotals()
+                            If Client.TPV.PrepareDivision() = False Then
+                                nOpcion = -1
+                            Else
+                                Client.TPV.ApplyDivision()
+                                Client.TPV.RecalculateTotals()
+                            End If
 
                             ' A division that leaves nothing pending also sets bNoBorrar.
                             If Client.TPV.PendingAmount = 0 Then bNoBorrar = True
