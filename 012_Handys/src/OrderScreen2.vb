@@ -305,9 +305,11 @@ Partial Public Class OrderScreen2
                 bhk.__nda994ae702706699db344975(CapaUtil.ModTiposTpv.FuncionesTpv.ecj, "", Nothing)
                 bic()
             Case HermesShared.FunctionCode.LineComment 'Comentario de linea
+                If lineCmd Is Nothing Then Exit Select
                 bhj.aqx($"(COM) COMENTARIO DE LINEA Pulsado => ARTICULO {lineCmd.PLU:0} LINEA {lineCmd.Linea:0}")
                 bhj.bvo.__nda994ae702706699db344975(CapaUtil.ModTiposTpv.FuncionesTpv.edk, "", lineCmd)
             Case HermesShared.FunctionCode.EditLineTimeSlot 'Editar Franja
+                If lineCmd Is Nothing Then Exit Select
                 Dim prer As Decimal = lineCmd.Total_Linea
                 bhj.aqx($"(F-F) EDITAR FF LINEA Pulsado => ARTICULO {lineCmd.PLU:0} LINEA {lineCmd.Linea:0}")
                 bhj.bvo.__nda994ae702706699db344975(CapaUtil.ModTiposTpv.FuncionesTpv.edl, "", lineCmd)
@@ -316,6 +318,7 @@ Partial Public Class OrderScreen2
                 If lineCmd.Total_Linea = prer Then Exit Select
                 bic()
             Case HermesShared.FunctionCode.EditLineMenu
+                If lineCmd Is Nothing Then Exit Select
                 bhj.aqx($"(MNU) EDITAR MENU LINEA Pulsado => ARTICULO {lineCmd.PLU:0} LINEA {lineCmd.Linea:0}")
                 Dim prer As Decimal = lineCmd.Total_Linea
                 bhj.bvo.__nda994ae702706699db344975(CType(1037, CapaUtil.ModTiposTpv.FuncionesTpv), "", lineCmd)
@@ -323,6 +326,7 @@ Partial Public Class OrderScreen2
                 If lineCmd.Total_Linea = prer Then Exit Select
                 bic()
             Case HermesShared.FunctionCode.LinePrintLevel 'Nivel de impresion
+                If lineCmd Is Nothing Then Exit Select
                 bhj.aqx($"(NIV) NIVEL DE LINEA Pulsado => ARTICULO {lineCmd.PLU:0} LINEA {lineCmd.Linea:0}")
                 Dim nn As Decimal = 0
                 ' Cancel, a level of zero or less, or the line's current level all abort without a
@@ -335,10 +339,12 @@ Partial Public Class OrderScreen2
                 _lines.aqe(True)
                 bie()
             Case HermesShared.FunctionCode.LineSupplement
+                If lineCmd Is Nothing Then Exit Select
                 bhj.aqx($"(SUP) SUPLEMENTO LINEA Pulsado => ARTICULO {lineCmd.PLU:0} LINEA {lineCmd.Linea:0}")
                 Dim Csp As New SummaryScreen(Me)
                 Csp.bex(lineCmd)
             Case HermesShared.FunctionCode.TransferLine
+                If lineCmd Is Nothing Then Exit Select
                 bhj.aqx($"(TSP) TRASPASO LINEA Pulsado => ARTICULO {lineCmd.PLU:0} LINEA {lineCmd.Linea:0}")
                 Dim iMesDes As Decimal = 0
                 Dim titulo As String = ""
@@ -363,6 +369,7 @@ Partial Public Class OrderScreen2
                     bie()
                 End If
             Case HermesShared.FunctionCode.LinePrice
+                If lineCmd Is Nothing Then Exit Select
                 bhj.aqx($"(PRC) CAMBIO PRECIO LINEA Pulsado => ARTICULO {lineCmd.PLU:0} LINEA {lineCmd.Linea:0}")
                 Dim Res As Decimal = 0
                 ' Zero is accepted as a line price; only negative values and a cancelled dialog
