@@ -49,7 +49,7 @@ Partial Public Class PaymentCommandHandler
                 ' Sorting by OrdenEnPantalla makes the terminal show the methods in the same order
                 ' as the main screen.
                 For Each fdp As DsParametrosTpv.FormasDePagoRow In dtFp.Select("", "OrdenEnPantalla")
-                    Dim tFp As Handys.ProtoPagos.enumTipoPago
+                    Dim tFp As Handys.ProtoPagos.enumTipoPago = Nothing
                     ' Code 1 is always reported as cash, whatever its Tipo_FP says.
                     If fdp.Codigo = 1 Then
                         tFp = Handys.ProtoPagos.enumTipoPago.Efectivo
@@ -114,7 +114,7 @@ Partial Public Class PaymentCommandHandler
                     ' and it is not itself a refund (Devolucion = 0).
                     Dim lPermisos As New Handys.ProtoPermisos() With {.Modificar = ((dtFp.FindByCodigo(rFormaPago.Codigo) IsNot Nothing) And ((rPago.Devolucion = 0)))}
                     Dim bDevWalletPermitir As Boolean = True
-                    Dim tFp As Handys.ProtoPagos.enumTipoPago
+                    Dim tFp As Handys.ProtoPagos.enumTipoPago = Nothing
                     If rFormaPago.Codigo = 1 Then
                         tFp = Handys.ProtoPagos.enumTipoPago.Efectivo
                     Else
@@ -158,7 +158,7 @@ Partial Public Class PaymentCommandHandler
                           .Descripcion2 = "",
                            .Id = CType(rPago.Linea, Integer),
                           .EstadoPago = Handys.ProtoPagos.enumEstadoProgreso.NoIniciado,
-                          .Importe = String.Format("{0} {1}", zDecimales.bDecPrecioParaTotal(rPago.Importe), "€"),
+                          .Importe = String.Format("{0} {1}", zDecimales.bDecPrecioParaTotal(rPago.Importe), zMetrologia.Moneda),
                           .Tipo = tFp,
                           .PermisosImporte = lPermisos
                       }
