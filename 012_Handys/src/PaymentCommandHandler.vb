@@ -35,6 +35,7 @@ Partial Public Class PaymentCommandHandler
                                 Case 2 'hotel
                                     tp = ProtoPagos.enumTipoPago.Hotel
                                 Case 7 'CabinaRemota
+                                    tp = ProtoPagos.enumTipoPago.NoEspecificado
                                 Case 8 'tarjetas pasarela
                                     tp = ProtoPagos.enumTipoPago.Pasarela
 
@@ -91,6 +92,7 @@ Partial Public Class PaymentCommandHandler
                                     anyadir = False
 
                                 Case 7 'CabinaRemota
+                                    tpPago = ProtoPagos.enumTipoPago.NoEspecificado
                                     anyadir = False
                                 Case 8 'tarjetas pasarela
                                     tpPago = ProtoPagos.enumTipoPago.Pasarela
