@@ -24,7 +24,6 @@ Public Class SupplementCommandHandler
                     Contexto.ActualizarComanda()
                     Contexto.TPV.mod_Proceso(CType(1001, FuncionesTpv), "", CType(Nothing, DsComandas.Comandas_LineasRow), False, False, CType(0, UtilidadesEspecialesTpv))
                 End If
-                Contexto.TPV.mod_Proceso(CType(1001, FuncionesTpv), "", CType(Nothing, DsComandas.Comandas_LineasRow), False, False, CType(0, UtilidadesEspecialesTpv))
                 Contexto.TPV.mod_ProcesoSuplementos(CType(599, FuncionesTpv), "", Nothing)
                 Contexto.CambiarEstado(New InitialStateChange(Contexto))
                 FinCambioEstado()
@@ -67,6 +66,7 @@ Public Class SupplementCommandHandler
                     If Decimal.TryParse(partes(0), unidades) Then
                         prefijoUnidades = partes(0) & "*"
                     Else
+                        unidades = 1D
                         prefijoUnidades = ""
                     End If
                 Else
