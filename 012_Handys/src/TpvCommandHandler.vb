@@ -13,7 +13,6 @@ Partial Public Class TpvCommandHandler
                     Client.mg()
                     Client.TPV.EjecutaFuncionTpv(CapaUtil.ModTiposTpv.FuncionesTpv.IMPRIMIR_DOCUMENTO_TICKET, "", Nothing, False, False, CapaUtil.ModTiposTpv.UtilidadesEspecialesTpv.Ninguna)
                 End If
-                Client.TPV.EjecutaFuncionTpv(CapaUtil.ModTiposTpv.FuncionesTpv.IMPRIMIR_DOCUMENTO_TICKET, "", Nothing, False, False, CapaUtil.ModTiposTpv.UtilidadesEspecialesTpv.Ninguna)
                 Client.TPV.EjecutaFuncionTpv(CapaUtil.ModTiposTpv.FuncionesTpv.CambioEstado_Cancelar, "", Nothing)
                 Client.kr(New HomeScreenAction(Client))
                 EstadoEditorSuplementos()
@@ -46,6 +45,7 @@ Partial Public Class TpvCommandHandler
                 If strs.Length > 1 AndAlso Decimal.TryParse(strs(0), unidades) Then
                     cantidad = strs(0) & "*"
                 Else
+                    unidades = 1
                     cantidad = ""
                 End If
                 ' The PLU is always the last segment, so a code sent without '*' is handled the
