@@ -116,8 +116,8 @@ Public Module Traducs
                 End If
             Case enumIdiomasTraducibles.Ingles
                 DameOrdinal = CStr(Numero)
-                ' Only the exact values 1, 2 and 3 get st, nd or rd, so 21 becomes "21th".
-                Select Case Numero
+                ' Last digit 1, 2 or 3 gets st, nd or rd, except 11, 12 and 13 endings, which get th.
+                Select Case If(Math.Abs(Numero Mod 100) >= 11 AndAlso Math.Abs(Numero Mod 100) <= 13, 0, Math.Abs(Numero Mod 10))
                     Case 1 : DameOrdinal += "st"
                     Case 2 : DameOrdinal += "nd"
                     Case 3 : DameOrdinal += "rd"
@@ -128,12 +128,13 @@ Public Module Traducs
                 If Masculino Then
                     Select Case Numero
                         Case 1 : DameOrdinal += "er"
+                        Case 2 : DameOrdinal += If(Dual, "nd", "ème")
                         Case Else : DameOrdinal += "ème"
                     End Select
                 Else
                     Select Case Numero
                         Case 1 : DameOrdinal += "ère"
-                        ' Dual only changes a feminine 2, giving "2nde". Every other feminine
+                        ' Dual only changes a 2, giving "2nd" or "2nde". Every other feminine
                         ' number except 1 gets "ème".
                         Case 2
                             If Dual Then
