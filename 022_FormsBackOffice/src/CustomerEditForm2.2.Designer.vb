@@ -829,7 +829,7 @@ Partial Class CustomerEditForm2
         Me.NoEnviar_Documentacion_Email.Name = "NoEnviar_Documentacion_Email"
         Me.NoEnviar_Documentacion_Email.Size = New System.Drawing.Size(247, 20)
         Me.NoEnviar_Documentacion_Email.TabIndex = 406
-        Me.NoEnviar_Documentacion_Email.Text = "Enviar Documentación x E-Mail"
+        Me.NoEnviar_Documentacion_Email.Text = "NO Enviar Documentación x E-Mail"
         '
         'PaisLabel
         '
