@@ -208,7 +208,7 @@ Partial Class DocumentBrowserForm
             'FORMATEAR COLUMNAS ACEPTAN DECIMALES
             '*******************************************************
             'FORMATEAR TOTAL ALBARAN
-            .Columns("Total_Albaran").MaskInput = ("{LOC}{double:-10." & zDecimales.Uds & "}")
+            .Columns("Total_Albaran").MaskInput = ("{LOC}{double:-10." & zDecimales.Precio & "}")
             'ALINEAR A LA DERECHA COLUMNAS QUE ACEPTAN DECIMALES
             .Columns("Total_Albaran").CellAppearance.TextHAlign = HAlign.Right
         End With
@@ -307,7 +307,7 @@ Partial Class DocumentBrowserForm
             'FORMATEAR COLUMNAS ACEPTAN DECIMALES
             '*******************************************************
             'FORMATEAR TOTAL DOCUMENTO
-            .Columns("Total_Documento").MaskInput = ("{LOC}{double:-10." & CapaUtil.zDecimales.Uds & "}")
+            .Columns("Total_Documento").MaskInput = ("{LOC}{double:-10." & CapaUtil.zDecimales.Precio & "}")
             'ALINEAR A LA DERECHA COLUMNAS QUE ACEPTAN DECIMALES
             .Columns("Total_Documento").CellAppearance.TextHAlign = HAlign.Right
 
