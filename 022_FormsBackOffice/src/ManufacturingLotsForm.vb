@@ -95,7 +95,7 @@ Public Class ManufacturingLotsForm
         With UG1.DisplayLayout.Bands(0)
             .Override.AllowAddNew = AllowAddNew.No
             .Override.AllowDelete = DefaultableBoolean.False
-            .Override.AllowUpdate = DefaultableBoolean.False
+            .Override.AllowUpdate = DefaultableBoolean.Default
             ' Every column is hidden first and only the five below are shown again, so Codigo,
             ' Linea, Perfil and any column later added to DTCabProductos stay hidden unless listed
             ' here.
