@@ -43,8 +43,8 @@ Public Class PurchaseDeliveryNotesForm
 
 			GCAbono.AniadirWhere(strWhere, " AlbaranesC_Cabecera.Codigo ", FechaFinal.Value.ToString(formatoFecha), "<=")
 			GCAbono.AniadirWhere(strWhere, " AlbaranesC_Cabecera.Codigo ", FechaInicial.Value.ToString(formatoFecha), ">=")
-			GCAbono.AniadirWhere(strWhere, " AlbaranesC_Cabecera.Serie_Albaran ", LblSerieIni.Text, ">=")
-			GCAbono.AniadirWhere(strWhere, " AlbaranesC_Cabecera.Serie_Albaran ", LblSerieFin.Text, "<=")
+			GCAbono.AniadirWhere(strWhere, " AlbaranesC_Cabecera.Serie_Albaran ", SerieIni.Text, ">=")
+			GCAbono.AniadirWhere(strWhere, " AlbaranesC_Cabecera.Serie_Albaran ", SerieFin.Text, "<=")
 			GCAbono.AniadirWhere(strWhere, " AlbaranesC_Cabecera.Tipo_Albaran ", TipoIni.Text, ">=")
 			GCAbono.AniadirWhere(strWhere, " AlbaranesC_Cabecera.Tipo_Albaran ", TipoFin.Text, "<=")
 
