@@ -19,9 +19,9 @@ Partial Public Class ReportViewerForm
         obj.CargaCombo(Me.ReportCombo, "EXEC Recursos_Ficheros_Basicos @TABLA='RAPPORTS_CMB'", "T4E_LITERAL", "T4E_LITERAL", False)
         CargarTextosIdioma()
         ' Setting the index fires SelectedIndexChanged, which enables CargarButton, so the button
-        ' is disabled only after this line. An empty list throws here.
+        ' stays enabled after this line. An empty list throws here.
         ReportCombo.SelectedIndex = 0
-        CargarButton.Enabled = False
+        CargarButton.Enabled = True
     End Sub
     Private Sub ReportCombo_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ReportCombo.SelectedIndexChanged
         ' Any change of selection allows loading again.
