@@ -476,27 +476,15 @@ Partial Class SepaReceiptPrintForm
                     Next
 
                     codigoCliente = 0
-                    ' The originals are removed from the lines table before the due-date dialog
-                    ' opens. From here on their data lives only in dsVistaLineasRemesas, which
-                    ' later becomes the sub-lines. The earlier check makes every copied row share
-                    ' one customer, so codigoCliente ends as that customer. Example: receipts of
-                    ' 120.50 and 79.50 give a qtTotalRemesa of 200.00.
+                    ' The originals are removed from the lines table only after the due-date
+                    ' dialog is accepted. From then on their data lives only in
+                    ' dsVistaLineasRemesas, which later becomes the sub-lines. The earlier check
+                    ' makes every copied row share one customer, so codigoCliente ends as that
+                    ' customer. Example: receipts of 120.50 and 79.50 give a qtTotalRemesa of
+                    ' 200.00.
                     For Each dlg_VistaLineasRemesasRow In dsVistaLineasRemesas.Rows
                         qtTotalRemesa += dlg_VistaLineasRemesasRow.Importe
                         codigoCliente = dlg_VistaLineasRemesasRow.Codigo_Cliente
-                        ' Select() returns an array copy of the current rows. Deleting inside the
-                        ' loop therefore does not disturb the enumeration, and rows already
-                        ' deleted are not matched again. Exit For removes only the first match, so
-                        ' each copied line deletes exactly one original.
-                        For Each lineRow In DsRemesasSEPA.Remesas_Lineas_SEPA.Select
-                            ' A line matches on Num_Remesa 0 plus serie, invoice, receipt and
-                            ' customer. Linea is not compared, so two lines with the same keys are
-                            ' told apart only by the order in which they are deleted.
-                            If lineRow.Num_Remesa = 0 AndAlso lineRow.Num_Factura = dlg_VistaLineasRemesasRow.Num_Factura AndAlso lineRow.Num_Recibo = dlg_VistaLineasRemesasRow.Num_Recibo AndAlso lineRow.Num_Serie = dlg_VistaLineasRemesasRow.Num_Serie AndAlso lineRow.Codigo_Cliente = dlg_VistaLineasRemesasRow.Codigo_Cliente Then
-                                lineRow.Delete()
-                                Exit For
-                            End If
-                        Next
                     Next
 
                     Dim flSalir As Boolean = False
@@ -514,6 +502,22 @@ Partial Class SepaReceiptPrintForm
                             Exit Sub
                         End If
                     End Using
+
+                    For Each dlg_VistaLineasRemesasRow In dsVistaLineasRemesas.Rows
+                        ' Select() returns an array copy of the current rows. Deleting inside the
+                        ' loop therefore does not disturb the enumeration, and rows already
+                        ' deleted are not matched again. Exit For removes only the first match, so
+                        ' each copied line deletes exactly one original.
+                        For Each lineRow In DsRemesasSEPA.Remesas_Lineas_SEPA.Select
+                            ' A line matches on Num_Remesa 0 plus serie, invoice, receipt and
+                            ' customer. Linea is not compared, so two lines with the same keys are
+                            ' told apart only by the order in which they are deleted.
+                            If lineRow.Num_Remesa = 0 AndAlso lineRow.Num_Factura = dlg_VistaLineasRemesasRow.Num_Factura AndAlso lineRow.Num_Recibo = dlg_VistaLineasRemesasRow.Num_Recibo AndAlso lineRow.Num_Serie = dlg_VistaLineasRemesasRow.Num_Serie AndAlso lineRow.Codigo_Cliente = dlg_VistaLineasRemesasRow.Codigo_Cliente Then
+                                lineRow.Delete()
+                                Exit For
+                            End If
+                        Next
+                    Next
 
                     ' New lines are numbered after the current highest line number in the table.
                     qtUltimaLinea = CalcularMaxLinea()
