@@ -531,6 +531,7 @@ Partial Class ServiceOrderTransferForm
         Me.Panel2.Location = New System.Drawing.Point(6, 6)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(632, 530)
+        Me.Panel2.AutoScroll = True
         Me.Panel2.TabIndex = 24
         Me.Panel2.Visible = False
         '
