@@ -155,7 +155,7 @@ Partial Public Class PrepaidCardPaymentForm
                     If CardExpiryService.HasWarning(Card.Numero, WarningText) Then
                         Using Msg As New TimedMessageForm(Terminal.Idioma, 30)
                             Msg.BackColor = BackColor
-                            Msg.Text = String.Format(WarningText, ExpiredOn.ToShortDateString())
+                            Msg.Text = String.Format(WarningText, ExpiryDate.ToShortDateString())
                             Msg.ShowDialog()
                             Application.DoEvents()
                         End Using
