@@ -131,7 +131,7 @@ Public Class VendingPluBuilder
             If AppPriceHost.Cfg.PrecioFijo_SumasPrecio = 2 AndAlso
                 dr.Aplicar_Precio Then
                 ' This price is shown even when it is zero.
-                famLinea.Precio = CapaUtil.zDecimales.bDecPrecioParaTotal(CDec(art(CampoPrecio))) & " " & TPVVending.ClsEstiloVending.ObtenEstilo.Moneda
+                If CampoPrecio.Length > 0 Then famLinea.Precio = CapaUtil.zDecimales.bDecPrecioParaTotal(CDec(art(CampoPrecio))) & " " & TPVVending.ClsEstiloVending.ObtenEstilo.Moneda
             End If
             If Not (art.IsRuta_Grafico_VendingNull) Then famLinea.RutaImagen = art.Ruta_Grafico_Vending
             famLinea.TamanyoBorde = If(VendingDataHub.FP.Articulos_Con_Borde, 1, 0)
