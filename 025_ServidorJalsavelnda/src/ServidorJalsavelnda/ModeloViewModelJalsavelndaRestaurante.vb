@@ -16,6 +16,7 @@ Public Class ArticulosPorDepartamentoViewModel
 	''' Estableceremos enla cartr la propiedad apuntandoa este objeto
 	''' </summary>
 	Public ReadOnly ComandaViewModel As ComandaViewModel
+	<NonSerialized>
 	Private _listaArticulosDataRow As List(Of DsArticulosJalsavelnda.VistaJalsavelndaArticulosPerfilRow)
 
 	Private _editorComentariosDeArticulo As EditorComentariosDeArticuloViewModel
@@ -133,6 +134,7 @@ Public Class EditorMenuViewModel
 	Inherits WS_ViewModel
 	Private mdtPlatosMenuParaComanda As DsArticulosJalsavelnda.VistaJalsavelndaPlatosMenuPerfilDataTable
 
+	<NonSerialized>
 	Private mListaGrupos As List(Of MenuGroup)
 
 
@@ -182,6 +184,7 @@ Public Class DesgloseDeMenuArticuloLectura
 	''' <summary>
 	''' Se trata de una clase auxiliar que seinjectará en el Json
 	''' </summary>
+	<Serializable>
 	Private Class MenuGroupEntry
 		Public Property NombreGrupo As String
 		Public Property Value As String
