@@ -121,7 +121,7 @@ Public Module AccionFirewall
     Private Sub _configurar_FirewallAplicacion(NombreAccion As String, RutaPrograma As String)
         Try
             'Manual: SistemaOperativoWindowsServer.chm / .etc\Configuration details.htm
-            Shell(String.Format("netsh firewall set allowedprogram ""{0}"" {1} ENABLE", SinComillas(RutaPrograma), NombreAccion), vbHide)
+            Shell(String.Format("netsh firewall set allowedprogram ""{0}"" ""{1}"" ENABLE", SinComillas(RutaPrograma), SinComillas(NombreAccion)), vbHide)
 
         Catch ex As Exception
         End Try
@@ -132,7 +132,7 @@ Public Module AccionFirewall
             'Manual para Windows 7-8-10: consultar 'https://www.synopsys.com/blogs/software-security/configure-windows-7-firewall-from-command-line/'
             'Show all existing rules: netsh advfirewall firewall show rule name=all'
             'https://technet.microsoft.com/es-es/library/dd734783(v=ws.10).aspx
-            Dim Procesoimicial = New Process
+            Using Procesoimicial As New Process
             Procesoimicial.StartInfo.FileName = "netsh"
             Procesoimicial.StartInfo.Arguments = String.Format("advfirewall firewall show rule name=""{0}""", SinComillas(NombreAccion))
             Procesoimicial.StartInfo.UseShellExecute = False
@@ -157,6 +157,7 @@ Public Module AccionFirewall
                     Return True
                 End If
             End If
+            End Using
 
         Catch ex As Exception
         End Try
