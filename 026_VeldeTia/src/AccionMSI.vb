@@ -65,14 +65,18 @@ Public Module AccionMSI
             End If
 
             Dim ResultadoEsperaMSI As String
+            Dim ResultadoDesinstalacion As String = ""
             ' A previous version found above is uninstalled by its code before the new package is
             ' installed.
             If sCodigoUltimaVersionInstalada <> "" Then
-                ResultadoEsperaMSI = EsperaShell("MSIEXEC", $"/quiet /x {sCodigoUltimaVersionInstalada}")
+                ResultadoDesinstalacion = EsperaShell("MSIEXEC", $"/quiet /x {sCodigoUltimaVersionInstalada}")
             End If
             ResultadoEsperaMSI = EsperaShell2(ProcessWindowStyle.Normal, "MSIEXEC", $"/quiet /i ""{sDirectorio & "\" & sMsi}""") 'Siempre la misma instalación
             If ResultadoEsperaMSI <> "" Then
                 Return $"ERROR INSTALANDO {sCadenaInicialMSI}:  {ResultadoEsperaMSI}"
+            End If
+            If ResultadoDesinstalacion <> "" Then
+                Return $"ERROR DESINSTALANDO {sCadenaInicialMSI}:  {ResultadoDesinstalacion}"
             End If
         Catch ex As Exception
             ' Errors are returned as text, never thrown.
