@@ -13,7 +13,9 @@ Public Module AccionProcesos
                 Try
                     ' A failure does not stop the loop. Failed paths are collected one per line,
                     ' and an empty result means all were stopped.
-                    Proceso.Terminate(0)
+                    If Proceso.Terminate(0) <> 0 Then
+                        Throw New InvalidOperationException(RutaEjecutable)
+                    End If
 
                 Catch ex As Exception
                     If RespuestaError <> "" Then
