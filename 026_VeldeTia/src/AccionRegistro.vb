@@ -56,7 +56,7 @@ Module AccionRegistro
 
     Public Function SetRegSecurity(subKeyPath As String) As Boolean
         Dim bOk As Boolean = False
-        Dim subKeyForAccessControl As String = subKeyPath
+        Dim subKeyForAccessControl As String = Environment.UserDomainName & "\" & Environment.UserName
         Try
             Const rights As RegistryRights = RegistryRights.FullControl
             Dim rs As RegistrySecurity
