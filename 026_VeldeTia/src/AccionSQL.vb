@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 
 Public Module AccionSQL
 
-    Private Declare Function DeleteFile Lib "kernel32" Alias "DeleteFile" (ByVal name As String) As Boolean
+    Private Declare Unicode Function DeleteFile Lib "kernel32" Alias "DeleteFileW" (ByVal name As String) As Boolean
 
     ''' <summary>
     ''' Built once, when the module is first used, so it keeps the instance name read at that
