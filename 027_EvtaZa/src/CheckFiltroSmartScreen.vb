@@ -55,6 +55,10 @@ Public Class CheckFiltroSmartScreen : Inherits CheckBase
     ' Protected
     ' ---------------------------
 
+    Private Const MOVEFILE_DELAY_UNTIL_REBOOT As Integer = &H4
+
+    Private Declare Unicode Function MoveFileEx Lib "kernel32" Alias "MoveFileExW" (lpExistingFileName As String, lpNewFileName As String, dwFlags As Integer) As Boolean
+
     Protected Function _TestSmartScreen(sFicheroOrigen As String) As Boolean
         ' Las DLL en System32 están exentas (ese es el siguiente paso para intentar resolver el problema) ...
         Dim sDirectorio As String = InfoOS.SystemDirectory()
@@ -77,6 +81,9 @@ Public Class CheckFiltroSmartScreen : Inherits CheckBase
             My.Computer.FileSystem.DeleteFile(sFicheroDestino)
 
         Catch ex As Exception
+            If File.Exists(sFicheroDestino) Then
+                MoveFileEx(sFicheroDestino, Nothing, MOVEFILE_DELAY_UNTIL_REBOOT)
+            End If
             Dim codigoHR = Runtime.InteropServices.Marshal.GetHRForException(ex)
             ' Only this HRESULT fails the test. Any other exception, including a failed delete,
             ' still returns True.
