@@ -38,7 +38,10 @@ Public Class CheckSinReiniciosPendientesWindows : Inherits CheckBase
             ' No existe la clave RebootRequired
             If RegistroWindowsUpdate Is Nothing Then
                 _PruebaSuperada = True
+            Else
+                RegistroWindowsUpdate.Close()
             End If
+            RegistroWindows.Close()
 
         Catch ex As Exception
             '' Hago superar la prueba pues no me importa
