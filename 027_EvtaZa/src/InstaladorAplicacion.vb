@@ -16,7 +16,7 @@ Public Class InstaladorAplicacion
 
 #Region "PROPIEDADES E INICIALIZACION"
 
-	Private Declare Function DeleteFile Lib "kernel32" Alias "DeleteFile" ( _
+	Private Declare Unicode Function DeleteFile Lib "kernel32" Alias "DeleteFileW" ( _
 			ByVal name As String) As Boolean
 
 
