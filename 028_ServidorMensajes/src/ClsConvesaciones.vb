@@ -16,7 +16,8 @@ Public Class ClsConvesaciones
         listaFicherosLeidos.Clear()
         For Each fic As FileInfo In Di.GetFiles
             Try
-                Dim n = fic.Name.Substring(0, fic.Name.LastIndexOf("."c)).Split("-"c)
+                Dim b = fic.Name.Substring(0, fic.Name.LastIndexOf("."c))
+                Dim n = {b.Substring(0, b.LastIndexOf("-"c)), b.Substring(b.LastIndexOf("-"c) + 1)}
                 lista.Add(n(0) & "-" & Date.FromFileTime(Long.Parse(n(1))).ToString("dd/MM/yyyy HH:mm"))
                 listaFicherosLeidos.Add(fic)
             Catch
@@ -43,10 +44,12 @@ Public Class ClsConvesaciones
 
     Public Sub Cargar(index As Integer, ByRef ds As DsServidorMensajes)
         Try
-            Dim fs = listaFicherosLeidos(index).OpenRead
-            ds.Mensaje.Clear()
-            ds.Mensaje.ReadXml(fs)
-            fs.Close()
+            Using fs = listaFicherosLeidos(index).OpenRead
+                Dim tmp = ds.Mensaje.Clone()
+                tmp.ReadXml(fs)
+                ds.Mensaje.Clear()
+                ds.Mensaje.Merge(tmp)
+            End Using
         Catch
         End Try
 
