@@ -65,14 +65,19 @@ Public Class ClsMensajesEnCliente
 
     Public Sub MostrarNotificacion(datos As Object)
         Dim mensaje As String = CStr(datos)
-        mfNotificacion.establecerMensaje(mensaje)
         Try
-            If mfNotificacion.Visible Then
-                mfNotificacion.BringToFront()
-                mfNotificacion.TopMost = False
-                mfNotificacion.TopMost = True
-                mfNotificacion.Select()
+            Dim fVisible As FormNotificacion = mfNotificacion
+            If fVisible.Visible Then
+                fVisible.Invoke(New MethodInvoker(Sub()
+                                                      fVisible.establecerMensaje(mensaje)
+                                                      fVisible.BringToFront()
+                                                      fVisible.TopMost = False
+                                                      fVisible.TopMost = True
+                                                      fVisible.Select()
+                                                  End Sub))
             Else
+                mfNotificacion = New FormNotificacion
+                mfNotificacion.establecerMensaje(mensaje)
                 mfNotificacion.ShowDialog()
                 mfNotificacion.Visible = False
                 If mfNotificacion.Responder Then Mostrar()
@@ -88,7 +93,11 @@ Public Class ClsMensajesEnCliente
             mfCliente.Dispose()
             mfCliente = Nothing
         End If
-        mfNotificacion.Close()
+        If mfNotificacion.Visible AndAlso mfNotificacion.InvokeRequired Then
+            mfNotificacion.BeginInvoke(New MethodInvoker(AddressOf mfNotificacion.Close))
+        Else
+            mfNotificacion.Close()
+        End If
         If Cliente.Conectado Then
             Cliente.cerrarConexion()
             Cliente = Nothing
