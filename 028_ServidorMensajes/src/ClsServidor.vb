@@ -7,6 +7,7 @@ Public Class ClsServidor
     Private tcpLsn As TcpListener
     Private tcpThd As Thread
     Private socketConexion As Socket
+    Private ReadOnly mSocketCopiado As New AutoResetEvent(False)
     Private Shared Usuarios As New Dictionary(Of Integer, Socket)
     ''' <summary>
     ''' Se lanza este evento cuando se conecta un nuevo cliente
@@ -102,6 +103,7 @@ Public Class ClsServidor
                 socketConexion = conexionEntrante
                 Dim thd As New Thread(AddressOf LeerSocket)
                 thd.Start()
+                mSocketCopiado.WaitOne()
             Loop
         Catch ex As Threading.ThreadAbortException
 
@@ -110,12 +112,18 @@ Public Class ClsServidor
 
     Private Sub LeerSocket()
         Dim cliente As Socket = socketConexion
+        mSocketCopiado.Set()
         Dim bytes(1024) As Byte        ' Contains the letter from the sender
         Dim leidos As Integer = 0
         Dim mensaje As String
         Dim IdNuevaConexion As Integer = -1
 
-        leidos = cliente.Receive(bytes, bytes.Length, SocketFlags.None)
+        Try
+            leidos = cliente.Receive(bytes, bytes.Length, SocketFlags.None)
+        Catch ex As Exception
+            cliente.Close()
+            Exit Sub
+        End Try
         If leidos > 0 Then
             mensaje = Encoding.UTF8.GetString(bytes, 0, leidos)
             If Not mensaje.StartsWith("#000#") Then
@@ -134,7 +142,9 @@ Public Class ClsServidor
                 Exit Sub
             End If
 
-            Usuarios.Add(IdNuevaConexion, cliente)
+            SyncLock Usuarios
+                Usuarios(IdNuevaConexion) = cliente
+            End SyncLock
 
             cliente.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.KeepAlive, True)
 
@@ -153,6 +163,9 @@ Public Class ClsServidor
                                 RaiseEvent DatosRecibidos(IdNuevaConexion, mensaje)
                             End If
                         Else
+                            SyncLock Usuarios
+                                If Usuarios.ContainsKey(IdNuevaConexion) AndAlso Usuarios(IdNuevaConexion) Is cliente Then Usuarios.Remove(IdNuevaConexion)
+                            End SyncLock
                             If mEventosHabilitados Then
                                 RaiseEvent ConexionTerminada(IdNuevaConexion)
                             End If
@@ -161,6 +174,9 @@ Public Class ClsServidor
                         End If
                     Catch ex As Exception
                         If Not cliente.Connected Then
+                            SyncLock Usuarios
+                                If Usuarios.ContainsKey(IdNuevaConexion) AndAlso Usuarios(IdNuevaConexion) Is cliente Then Usuarios.Remove(IdNuevaConexion)
+                            End SyncLock
                             If mEventosHabilitados Then
                                 RaiseEvent ConexionTerminada(IdNuevaConexion)
                             End If
