@@ -97,7 +97,9 @@ Public Class FormCliente
             If Cliente.Conectado Then
                 Cliente.EnviarMensaje(TextBoxMensaje.Text)
                 ' The sender is the local id and the recipient is always "Admin".
-                dtMensajes.AddMensajeRow(Date.Now, mIdLocal, TextBoxMensaje.Text, "Admin")
+                SyncLock dtMensajes
+                    dtMensajes.AddMensajeRow(Date.Now, mIdLocal, TextBoxMensaje.Text, "Admin")
+                End SyncLock
                 Me.MensajesGrid.ActiveRowScrollRegion.Scroll(Infragistics.Win.UltraWinGrid.RowScrollAction.LastRowInGrid)
                 TextBoxMensaje.Text = ""
                 TextBoxMensaje.Focus()
