@@ -15,7 +15,7 @@ Public Class FormConfiguracionCliente
     Protected Overrides Sub OnKeyUp(e As KeyEventArgs)
         MyBase.OnKeyUp(e)
         ' Enter moves focus to the next control and wraps around at the end.
-        If e.KeyData = Keys.Enter Then Me.SelectNextControl(Me, True, True, True, True)
+        If e.KeyData = Keys.Enter Then Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
 
     Protected Overrides Sub OnLoad(e As System.EventArgs)
@@ -47,7 +47,8 @@ Public Class FormConfiguracionCliente
             End If
 
         Catch ex As Exception
-
+            zInterCU.MessageBoxOk(Traduc(5263) & ex.Message, zMsgBox.EstiloBasico.Informativo, 0, False)
+            Me.Close()
         End Try
 
         TraducirFormulario()
