@@ -17,6 +17,19 @@ Public Class FormConfiguracionServidor
     Dim ValorInicialEjecutarAlInicio As Boolean
 
     Dim mConfig As ClsConfiguracionSM
+    Dim mConfigClienteBorrada As Boolean
+
+    Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
+        If claveRegistry IsNot Nothing Then
+            claveRegistry.Close()
+            claveRegistry = Nothing
+        End If
+        ' The caller sees OK when the client setup was removed.
+        If mConfigClienteBorrada Then
+            Me.DialogResult = DialogResult.OK
+        End If
+        MyBase.OnFormClosed(e)
+    End Sub
 
     Protected Overrides Sub OnKeyUp(e As KeyEventArgs)
         MyBase.OnKeyUp(e)
@@ -57,8 +70,8 @@ Public Class FormConfiguracionServidor
                     Exit Sub
                 End If
                 ConfigCliente.BorrarConfiguracion()
-                ' Marks the form OK so the caller sees that the client setup was removed.
-                Me.DialogResult = DialogResult.OK
+                ' Remembers the removal so the form closes as OK and the caller sees it.
+                mConfigClienteBorrada = True
             End If
 
             mConfig = ClsConfiguracionSM.ObtenerConfiguracionExistente(ClsConfiguracionSM.enumTipoMensajeria.Servidor)
@@ -75,6 +88,9 @@ Public Class FormConfiguracionServidor
             txt_puerto.Text = mPuertoInicial
 
         Catch ex As Exception
+            zInterCU.MessageBoxOk(ex.Message)
+            Me.Close()
+            Exit Sub
         End Try
 
         ' 'Ejecutar al iniciar Windows'
@@ -82,7 +98,7 @@ Public Class FormConfiguracionServidor
         CheckBoxEjecutarAlInicio.Enabled = False
         Try
             ' Opening this key for writing under LocalMachine needs administrator rights. A denied
-            ' permission leaves the checkbox disabled and returns before TraducirFormulario runs.
+            ' permission leaves the checkbox disabled; the form is still translated.
             claveRegistry = Registry.LocalMachine.OpenSubKey(keyName, True)
 
             CheckBoxEjecutarAlInicio.Checked = (claveRegistry.GetValue(nombreValor) IsNot Nothing)
@@ -93,6 +109,7 @@ Public Class FormConfiguracionServidor
 
         Catch ex As System.Security.SecurityException
             'Se ha denegado el permiso
+            TraducirFormulario()
             Exit Sub
         End Try
 
