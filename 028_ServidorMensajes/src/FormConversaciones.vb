@@ -47,7 +47,12 @@ Public Class FormConversaciones
         If CapaUtil.zInterCU.MessageBoxQuestion(Traducs.Traducs.Traduc(14476), MessageBoxDefaultButton.Button2, CapaUtil.zMsgBox.EstiloBasico.mbInformacion, 0, False) = Windows.Forms.DialogResult.Yes Then
             ' Clear the grid only when the deleted conversation is the one loaded, so other
             ' deletions keep the loaded messages on screen.
-            If mIndexConversacionCargada = ListBoxConvesaciones.SelectedIndex Then DsServidorMensajes.Mensaje.Clear()
+            If mIndexConversacionCargada = index Then
+                DsServidorMensajes.Mensaje.Clear()
+                mIndexConversacionCargada = -1
+            ElseIf mIndexConversacionCargada > index Then
+                mIndexConversacionCargada -= 1
+            End If
             ' Rebuild the list from what Borrar returns, since removing one entry shifts the index
             ' of every later one.
             ListBoxConvesaciones.Items.Clear()
