@@ -67,13 +67,18 @@ Public Class FormServidor
     Dim mCierreHabilitado As Boolean
 
     ''' <summary>
-    ''' Closing only hides the window and keeps the server running. Only the exit menu sets
-    ''' mCierreHabilitado, which lets the close go through.
+    ''' A close by the user only hides the window and keeps the server running. Only the exit menu
+    ''' sets mCierreHabilitado, which lets that close go through. Other closes, such as logoff or
+    ''' shutdown, close the server and go through.
     ''' </summary>
     Protected Overrides Sub OnFormClosing(ByVal e As System.Windows.Forms.FormClosingEventArgs)
-        If Not mCierreHabilitado Then
+        If Not mCierreHabilitado AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
             Me.Hide()
+        ElseIf Not mCierreHabilitado Then
+            If Servidor.Conectado Then Servidor.DeshabilitarEventos()
+            Servidor.Cerrar()
+            mCierreHabilitado = True
         End If
         MyBase.OnFormClosing(e)
     End Sub
