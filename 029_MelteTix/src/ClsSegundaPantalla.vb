@@ -36,6 +36,7 @@ Public Class ClsSegundaPantalla
                 ' Loading the file checks that it is a readable image; files that fail are listed
                 ' in cadError and skipped without using an order slot.
                 Dim IMG As Image = Image.FromFile(Fic)
+                IMG.Dispose()
                 Dim OrdenLinea As Decimal
                 If InsertarEnMedio Then
                     ' With selection 4 and two valid images, they take Orden 4 and 5, and the rows
@@ -128,11 +129,12 @@ Public Class ClsSegundaPantalla
         If mDsConfig.Voces.FindByIndex(CType(Pantallas.TipoVoz.SonidoÚnico, Short)) Is Nothing Then mDsConfig.Voces.AddVocesRow(Pantallas.TipoVoz.SonidoÚnico, "SONIDO ÚNICO", "")
         ' Installed voices are numbered from 1 in the order the synthesizer lists them.
         Dim idVoz As Short = 1
-        Dim ss As SpeechSynthesizer = New SpeechSynthesizer()
-        For Each voice As InstalledVoice In ss.GetInstalledVoices()
-            mDsConfig.Voces.AddVocesRow(idVoz, voice.VoiceInfo.Name, voice.VoiceInfo.Id)
-            idVoz += 1
-        Next
+        Using ss As SpeechSynthesizer = New SpeechSynthesizer()
+            For Each voice As InstalledVoice In ss.GetInstalledVoices()
+                mDsConfig.Voces.AddVocesRow(idVoz, voice.VoiceInfo.Name, voice.VoiceInfo.Id)
+                idVoz += 1
+            Next
+        End Using
 
         mDtCabecera = mDsConfig.SegundaPantallaCabecera
 
