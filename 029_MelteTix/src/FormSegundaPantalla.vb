@@ -24,6 +24,7 @@ Public Class FormSegundaPantalla
     Private mTurnoColorFondoPresentacion As Color
     Private mTurnoColorLetraPresentacion As Color
     Private mSintetizador As clsRenverelSintetizadorSonido
+    Private mTamanyoLetraTurnoBase As Single
 
 
     Private mds As DsSegundaPantalla
@@ -37,6 +38,7 @@ Public Class FormSegundaPantalla
         InitializeComponent()
 
         actualizador = AddressOf ActualizaTurno
+        mTamanyoLetraTurnoBase = LabelSuTurno.Font.SizeInPoints
 
         mSintetizador = New clsRenverelSintetizadorSonido
 
@@ -154,6 +156,9 @@ Public Class FormSegundaPantalla
                 SRV = SF.GetServer(Of SuTurnoService_Host)()
                 Dim res As String = SRV.ArrancarThread
                 If res <> "" Then
+                    SRV.Dispose()
+                    SRV = Nothing
+                    Me.ResumeLayout()
                     Return res
                 End If
 
@@ -166,6 +171,9 @@ Public Class FormSegundaPantalla
             If mPresentacionActiva = True Then
                 PictureBox1.BackColor = ColorTranslator.FromWin32(.PresentacionColorFondo)
                 'Iniciarlizamos el gestor de presentación
+                If Gestor Is Nothing = False Then
+                    Gestor.Dispose()
+                End If
                 Gestor = New ClsGestorPresentacion(AxWindowsMediaPlayer1, PictureBox1, mds, mLog)
                 Gestor.IniciarPresentacion()
 
@@ -176,8 +184,8 @@ Public Class FormSegundaPantalla
                 ' Seconds to milliseconds, e.g. 5 becomes 5000; Timer.Interval rejects values
                 ' below 1.
                 TimerCortesia.Interval = .PresentacionTiempoCortesiaSegundos * 1000
-                ' Scales the current size by a factor, e.g. 100 pt with 1.5 gives 150 pt.
-                LabelSuTurno.Font = New Font(LabelSuTurno.Font.FontFamily, LabelSuTurno.Font.SizeInPoints * .PresentacionTamanyoTurno, LabelSuTurno.Font.Style)
+                ' Scales the designer size by a factor, e.g. 100 pt with 1.5 gives 150 pt.
+                LabelSuTurno.Font = New Font(LabelSuTurno.Font.FontFamily, mTamanyoLetraTurnoBase * .PresentacionTamanyoTurno, LabelSuTurno.Font.Style)
 
             Else
                 AxWindowsMediaPlayer1.Visible = False
