@@ -14,7 +14,9 @@ Public Class LabelFontResize
         End Get
         Set(value As String)
             MyBase.Text = value
-            mSzTexto = CreateGraphics.MeasureString(Text, Font) ' al sobrecargar esta propiedad, podemos acceder al tamaño del texto sin redibujarlo
+            Using oGM As Graphics = CreateGraphics()
+                mSzTexto = oGM.MeasureString(Text, Font) ' al sobrecargar esta propiedad, podemos acceder al tamaño del texto sin redibujarlo
+            End Using
             Invalidate()
         End Set
     End Property
@@ -24,7 +26,9 @@ Public Class LabelFontResize
     End Sub
     Protected Overrides Sub OnFontChanged(e As EventArgs)
         MyBase.OnFontChanged(e)
-        mSzTexto = CreateGraphics.MeasureString(Text, Font) ' si cambiamos el tipo de letra o tamaño, se redimensiona el texto
+        Using oGM As Graphics = CreateGraphics()
+            mSzTexto = oGM.MeasureString(Text, Font) ' si cambiamos el tipo de letra o tamaño, se redimensiona el texto
+        End Using
         ReestablecerSize()
     End Sub
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
@@ -32,7 +36,7 @@ Public Class LabelFontResize
         Dim oG As Graphics = e.Graphics
         oG.SmoothingMode = SmoothingMode.AntiAlias
         oG.Clear(BackColor)
-        oG.ScaleTransform((Width - Padding.Horizontal) / mSzTexto.Width, (Height - Padding.Vertical) / mSzTexto.Height) ' ajustamos la escala del graphics para que el texto quepa en el rectángulo
+        If mSzTexto.Width > 0 AndAlso mSzTexto.Height > 0 Then oG.ScaleTransform((Width - Padding.Horizontal) / mSzTexto.Width, (Height - Padding.Vertical) / mSzTexto.Height) ' ajustamos la escala del graphics para que el texto quepa en el rectángulo
         Dim oSB As New SolidBrush(ForeColor)
         oG.DrawString(Text, Font, oSB, New Point(Padding.Left, Padding.Top))
         oSB.Dispose()
