@@ -105,7 +105,8 @@ Public Class FormBusquedaSeleccion
                     Me.Close()
                 End If
             Catch ex As Exception
-
+                mNumComandaSeleccionada = -1
+                mNumTerminalSeleccionado = -1
             End Try
         End If
     End Sub
@@ -159,6 +160,7 @@ Public Class FormBusquedaSeleccion
                 mColumnfilter = GridComandas.Rows.ColumnFilters(ColumnaSeleccionada)
             End If
         Catch ex As Exception
+            GridComandas.ResumeLayout()
             Exit Sub
         End Try
 
@@ -179,8 +181,8 @@ Public Class FormBusquedaSeleccion
 
             End If
             mColumnfilter.FilterConditions.Add(ColumnaModificadas)
-            GridComandas.ResumeLayout()
         End If
+        GridComandas.ResumeLayout()
 
 
     End Sub
