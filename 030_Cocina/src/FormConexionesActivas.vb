@@ -164,9 +164,9 @@ Public Class FormConexionesActivas
                         mlog.AnyadirMensaje("Conexion realizada")
                         celProbada.Value = True
                     Else
-                        ' When this check fails without an exception, Probada keeps its previous
-                        ' value.
+                        ' When this check fails without an exception, Probada is set to False.
                         mlog.AnyadirMensaje("Error al conectar con Monitor Externo'{0}'", drConex.Direccion)
+                        celProbada.Value = False
                     End If
                 Catch ex As Exception
                     mlog.AnyadirMensaje("Configuración Errónea de '{0}'", drConex.Direccion)
