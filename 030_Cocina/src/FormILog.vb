@@ -27,10 +27,17 @@ Public Class FormILog
         If Me.InvokeRequired Then
             ' Controls may only be touched on the thread that created them; BeginInvoke queues the
             ' add there and returns without waiting.
-            Me.BeginInvoke(New DMensaje(Sub() ListBox1.Items.Add(Mensaje)))
+            Me.BeginInvoke(New DMensaje(Sub() AgregarItem(Mensaje)))
         Else
-            ListBox1.Items.Add(Mensaje)
+            AgregarItem(Mensaje)
         End If
+    End Sub
+
+    Private Sub AgregarItem(ByVal Mensaje As String)
+        ListBox1.Items.Add(Mensaje)
+        While MaxMensajes > 0 AndAlso ListBox1.Items.Count > MaxMensajes
+            ListBox1.Items.RemoveAt(0)
+        End While
     End Sub
 
     Public Sub AnyadirMensaje(ByVal format As String, ByVal ParamArray args() As Object) Implements CapaUtil.ILog.AnyadirMensaje
@@ -50,7 +57,10 @@ Public Class FormILog
 
     Public Sub Activar() Implements CapaUtil.ILog.Activar
         If Me.InvokeRequired Then
-            Me.BeginInvoke(New DMensaje(Sub() Me.Show()))
+            Me.BeginInvoke(New DMensaje(Sub()
+                                            ListBox1.Items.Clear()
+                                            Me.Show()
+                                        End Sub))
         Else
             ListBox1.Items.Clear()
             Me.Show()
