@@ -27,8 +27,8 @@ Public Class FormMensajesEmpleadosEnvio
     Public Sub Seleccionar(DestPosibles As DsConfigCocina.DtCoDescDataTable, ByRef Mensaje As String, ByRef DestSeleccionados As List(Of Integer), ByRef Cancel As Boolean)
         CancelarSeleccion = False
         xDestinatarios = DestPosibles
-        ' Nothing becomes "" so the length check after the dialog cannot fail.
-        xMensaje = If(Mensaje, "")
+        ' Starts empty, so closing the window without pressing a button counts as cancelled.
+        xMensaje = ""
         ConfigurarFormulario()
         ShowDialog()
         Me.Refresh()
