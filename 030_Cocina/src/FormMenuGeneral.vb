@@ -90,6 +90,7 @@ Public Class FormMenuGeneral
 		' This checks the primary screen's bounds, not the screen chosen above.
 		If pantallaActiva.Width < 1024 OrElse pantallaActiva.Height < 768 Then
 			MessageBoxOk("LA RESOLUCIÓN MÍNIMA DE PANTALLA ES 1024x768", zMsgBox.EstiloBasico.ModalSistema)
+			CerrandoPorError = True
 			Me.Close()
 			Exit Sub
 		End If
