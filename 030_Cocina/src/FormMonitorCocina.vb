@@ -345,12 +345,13 @@ Public Class FormMonitorCocina
         If mEmisorMonitorEntregaConfigurado Then
             Task.Factory.StartNew(Function() mEmisorMonitorEntrega.ComandaAnyadida(dr)).ContinueWith(Sub(t2)
                                                                                                          If Not t2.Result Then
-                                                                                                             mNotificacionesActivas = mNotificacionesActivas Or ClsMonitorCocina.TipoConexion.MonitorEntrega
                                                                                                              If InvokeRequired Then
                                                                                                                  Me.Invoke(Sub()
+                                                                                                                               mNotificacionesActivas = mNotificacionesActivas Or ClsMonitorCocina.TipoConexion.MonitorEntrega
                                                                                                                                RefrescarNotificaciones()
                                                                                                                            End Sub)
                                                                                                              Else
+                                                                                                                 mNotificacionesActivas = mNotificacionesActivas Or ClsMonitorCocina.TipoConexion.MonitorEntrega
                                                                                                                  RefrescarNotificaciones()
                                                                                                              End If
                                                                                                          End If
@@ -370,12 +371,13 @@ Public Class FormMonitorCocina
            (Not NotificarComandaParcialmentePasada OrElse zInterCU.MessageBoxQuestion("La comanda a borrar no está totalmente servida ¿ Quiere notificar la preparación al monitor de entregas ?", MessageBoxDefaultButton.Button1) = DialogResult.Yes) Then
             Task.Factory.StartNew(Function() mEmisorMonitorEntrega.ComandaFinalizada(Terminal, numComandaCocina, TipoComanda)).ContinueWith(Sub(t2)
                                                                                                                                                 If Not t2.Result Then
-                                                                                                                                                    mNotificacionesActivas = mNotificacionesActivas Or ClsMonitorCocina.TipoConexion.MonitorEntrega
                                                                                                                                                     If InvokeRequired Then
                                                                                                                                                         Me.Invoke(Sub()
+                                                                                                                                                                      mNotificacionesActivas = mNotificacionesActivas Or ClsMonitorCocina.TipoConexion.MonitorEntrega
                                                                                                                                                                       RefrescarNotificaciones()
                                                                                                                                                                   End Sub)
                                                                                                                                                     Else
+                                                                                                                                                        mNotificacionesActivas = mNotificacionesActivas Or ClsMonitorCocina.TipoConexion.MonitorEntrega
                                                                                                                                                         RefrescarNotificaciones()
                                                                                                                                                     End If
                                                                                                                                                 End If
@@ -426,7 +428,7 @@ Public Class FormMonitorCocina
         ' Acts only when the order falls on the current page. Example: index 8 with 6 per page
         ' gives (8 \ 6) * 6 = 6, so it applies only while mIndiceInicialVisible is 6. The index is
         ' capped at mTotalComandas first.
-        If drComanda IsNot Nothing AndAlso (Math.Min(MMonitorCocina.DameIndex(Terminal, NumComanda), mTotalComandas) \ mComandasXPagina) * mComandasXPagina = mIndiceInicialVisible Then
+        If drComanda IsNot Nothing AndAlso (Math.Min(ObtenerComandasOrdenadas().IndexOf(drComanda), mTotalComandas) \ mComandasXPagina) * mComandasXPagina = mIndiceInicialVisible Then
             For Each Comanda As CtrlComandaCocina In ctrlComandasVisibles
                 If Comanda.ComandaMostrada Is drComanda Then
                     Comanda.ScrollLineaPasadaEnOtroMonitor(drLinea)
@@ -478,13 +480,15 @@ Public Class FormMonitorCocina
         ' is the opener or the last sender, depending on mMostrarEmpleadoApertura.
         Task.Factory.StartNew(Function() mEmisorAvisos.EmitirMensajeSimple(drComanda, mensaje, If(mMostrarEmpleadoApertura, drComanda.CodEmpleadoApertura, drComanda.CodEmpleadoUltimoEnvio))).ContinueWith(Sub(t2)
                                                                                                                                         If Not t2.Result Then
-                                                                                                                                            mNotificacionesActivas = mNotificacionesActivas Or
-                                                                                                                                                ClsMonitorCocina.TipoConexion.TPV
                                                                                                                                             If InvokeRequired Then
                                                                                                                                                 Me.Invoke(Sub()
+                                                                                                                                                              mNotificacionesActivas = mNotificacionesActivas Or
+                                                                                                                                                                  ClsMonitorCocina.TipoConexion.TPV
                                                                                                                                                               RefrescarNotificaciones()
                                                                                                                                                           End Sub)
                                                                                                                                             Else
+                                                                                                                                                mNotificacionesActivas = mNotificacionesActivas Or
+                                                                                                                                                    ClsMonitorCocina.TipoConexion.TPV
                                                                                                                                                 RefrescarNotificaciones()
                                                                                                                                             End If
                                                                                                                                         End If
@@ -492,7 +496,7 @@ Public Class FormMonitorCocina
     End Sub
 
     Private Sub CtrlComandaCocina_AvisosCambioEstado(ByVal drLinea As DsMonitorCocina.ComandasLineasRow)
-        mEmisorCambioEstado.EnviarCambioEstado(drLinea)
+        mEmisorCambioEstado?.EnviarCambioEstado(drLinea)
     End Sub
 
     ''' <summary>
@@ -1086,7 +1090,7 @@ Public Class FormMonitorCocina
         Dim comandasXPaginaPrevio As Integer = mComandasXPagina
         mComandasXPagina = ctrlComandasVisibles.Count
 
-        mIndiceInicialVisible = mIndiceInicialVisible \ (Math.Max(comandasXPaginaPrevio - 1, 1) * mComandasXPagina)
+        mIndiceInicialVisible = (mIndiceInicialVisible \ Math.Max(comandasXPaginaPrevio, 1)) * mComandasXPagina
         PaginaActual()
     End Sub
 
@@ -1110,7 +1114,6 @@ Public Class FormMonitorCocina
     ''' </summary>
     Private Sub VerMonitorToolStripButton_Click(sender As Object, e As EventArgs) Handles VerMonitorToolStripButton.Click
 
-        Dim FLecturas As New FormTpvLecturasRestyling
         Dim DtMonitorCocina As New DsConfigCocina.ConexionesDataTable
         Dim DtMonitorCocinaRow As DsConfigCocina.ConexionesRow
 
@@ -1124,9 +1127,11 @@ Public Class FormMonitorCocina
         ElseIf DtMonitorCocina.Count = 1 Then
             DtMonitorCocinaRow = DtMonitorCocina.Rows(0)
         Else
-            Dim ResultadoSeleccion = FLecturas.Seleccionar(DtMonitorCocina, "Seleccione Monitor", 3)
-            If ResultadoSeleccion Is Nothing Then Exit Sub
-            DtMonitorCocinaRow = ResultadoSeleccion.Datos
+            Using FLecturas As New FormTpvLecturasRestyling
+                Dim ResultadoSeleccion = FLecturas.Seleccionar(DtMonitorCocina, "Seleccione Monitor", 3)
+                If ResultadoSeleccion Is Nothing Then Exit Sub
+                DtMonitorCocinaRow = ResultadoSeleccion.Datos
+            End Using
         End If
 
         ' The connection copies the active one and changes only the machine and the description.
