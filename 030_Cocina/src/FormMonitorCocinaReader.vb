@@ -287,7 +287,7 @@ Public Class FormMonitorCocinaReader
     MComandasPorPagina = mComandasXPagina
     ' Page size always follows the number of tiles in use.
     mComandasXPagina = ctrlComandasVisibles.Count
-    mIndiceInicialVisible \= Math.Max(MComandasPorPagina - 1, 1) * mComandasXPagina
+    mIndiceInicialVisible = (mIndiceInicialVisible \ Math.Max(MComandasPorPagina, 1)) * mComandasXPagina
 
     PaginaActual()
   End Sub
