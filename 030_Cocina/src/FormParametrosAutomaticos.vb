@@ -78,7 +78,7 @@ Public Class FormParametrosAutomaticos
             ' written, so copied lines occupy 1 to 29.
             If IndiceImpre = 29 Then Exit For
             If archi(i).Trim <> xCadena Then
-                If Actu = True Then
+                If Actu = True AndAlso Mid(archi(i), 1, 1) <> "[" Then
                     IndiceImpre = IndiceImpre + 1
                     xParametros(IndiceImpre) = archi(i)
                 End If
