@@ -34,9 +34,9 @@ Public Class FormVerEstadoMonitoresExternos
         mCodTerminal = codTerminal
         ' A new splash is made for each query. OnShown shows it and finConsulta hides it.
         sp = New SplashEspere2
-        ' The query starts before the dialog opens, and finConsulta runs on a thread-pool thread
+        ' The query starts before the dialog opens, and finConsulta runs on the UI thread
         ' once it completes. It may finish before or after the form is shown.
-        mTaskConsulta = mEmisorConsultaComanda.DameEstadoDeLacomandaAsync(numComanda, codTerminal).ContinueWith(AddressOf finConsulta)
+        mTaskConsulta = mEmisorConsultaComanda.DameEstadoDeLacomandaAsync(numComanda, codTerminal).ContinueWith(AddressOf finConsulta, TaskScheduler.FromCurrentSynchronizationContext())
 
         ' ShowDialog blocks, so Seleccionar returns only after the dialog has closed.
         ShowDialog()
@@ -187,7 +187,9 @@ Public Class FormVerEstadoMonitoresExternos
         MyBase.OnShown(e)
 
 
-        sp.zMostrar("Cargando ...")
+        If mTaskConsulta Is Nothing OrElse Not mTaskConsulta.IsCompleted Then
+            sp.zMostrar("Cargando ...")
+        End If
 
 
     End Sub
@@ -260,7 +262,7 @@ Public Class FormVerEstadoMonitoresExternos
 
 
         ' Grid, binding and splash belong to the UI thread, so every step below is marshalled
-        ' through Invoke when called from the continuation.
+        ' through Invoke when called from another thread.
         If Me.InvokeRequired Then
             Invoke(Sub()
                        If sp IsNot Nothing Then
