@@ -54,6 +54,7 @@ Public Class FormAtencion
             If Me.PasswordTextBox.Text <> "<ACCESS_PASSWORD>" Then
                 MessageBox.Show(Traducs.Traducs.Traduc(4080), "", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.PasswordTextBox.Text = ""
+                Exit Sub
             Else
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 Me.Hide()
@@ -62,8 +63,8 @@ Public Class FormAtencion
                 End Using
             End If
 
-            ' Runs on both paths. A wrong password also closes the dialog after the message, and a
-            ' right one closes it only once the tool's dialog returns.
+            ' Runs only after a right password, and closes the dialog only once the tool's dialog
+            ' returns.
             Me.Close()
         Else
             Me.DialogResult = Windows.Forms.DialogResult.OK
