@@ -388,11 +388,16 @@ Public Class FormHerramientasSQL
                         zInterCU.MessageBoxOk(Traduc(11678), MessageBoxIcon.Information)
                         fallo = True
                     End If
+                    If Param2ComandosBD_TextBox.Text <> "" AndAlso Comprobar_nombre_fichero(Param2ComandosBD_TextBox.Text) = False Then
+                        zInterCU.MessageBoxOk(Traduc(11675), MessageBoxIcon.Information)
+                        fallo = True
+                    End If
                     If fallo = False Then
-                        ' The new database takes the file name without ".mdf", so
-                        ' "D:\Datos\Empresa.mdf" becomes "Empresa". Replace removes every ".mdf"
-                        ' in the name, not only the last one.
+                        ' The new database takes the typed new name or, when it is empty, the
+                        ' file name without ".mdf", so "D:\Datos\Empresa.mdf" becomes "Empresa".
+                        ' Replace removes every ".mdf" in the name, not only the last one.
                         Dim A_Nom_bdp_Nueva As String = My.Computer.FileSystem.GetName(Param1ComandosBD_TextBox.Text).Replace(".mdf", "")
+                        If Param2ComandosBD_TextBox.Text <> "" Then A_Nom_bdp_Nueva = Param2ComandosBD_TextBox.Text
                         Dim resultado = Herramienta.RestaurarBD_mdf(cad_conex, A_Nom_bdp_Nueva, Param1ComandosBD_TextBox.Text)
                         If resultado = "" Then
                             zInterCU.MessageBoxOk(Traduc(11676), MessageBoxIcon.Information)
@@ -465,6 +470,11 @@ Public Class FormHerramientasSQL
                 End If
 
                 Dim result = Herramienta.CheckDB(BasesDeDatosParamCombo.Text, cad_conex)
+                If result = "" Then
+                    zInterCU.MessageBoxOk("Proceso Concluido", MessageBoxIcon.Information)
+                Else
+                    zInterCU.MessageBoxOk("Error: " & result, MessageBoxIcon.Error)
+                End If
             Case ComandosBaseDatos.EjecutarConsulta
                 If Comprobar_nombre_fichero(BasesDeDatosParamCombo.Text) = False Then
                     zInterCU.MessageBoxOk(Traduc(11664), MessageBoxIcon.Information)
@@ -927,6 +937,7 @@ Public Class FormHerramientasSQL
         If Integer.TryParse(PuertoConexionBD.Text, puerto) = True Then
             If puerto = 0 Then
                 zInterCU.MessageBoxOk(Traduc(11751), MessageBoxIcon.Information)
+                Exit Sub
             End If
         End If
         ' Always connects to master. When the advanced options are unchecked, the server and port
@@ -1041,7 +1052,9 @@ Public Class FormHerramientasSQL
         Try
             ' CreateSubKey opens the key or creates it. Writing under HKEY_LOCAL_MACHINE needs
             ' administrator rights, and a refusal ends in the Catch.
-            Registry.LocalMachine.CreateSubKey(ruta).SetValue("DisabledByDefault", 0, RegistryValueKind.DWord)
+            Using clave As RegistryKey = Registry.LocalMachine.CreateSubKey(ruta)
+                clave.SetValue("DisabledByDefault", 0, RegistryValueKind.DWord)
+            End Using
             zInterCU.MessageBoxOk("Proceso Concluido", MessageBoxIcon.Information)
         Catch ex As Exception
             zInterCU.MessageBoxOk("Error activando tls 1.2:" & ex.Message, MessageBoxIcon.Information)
