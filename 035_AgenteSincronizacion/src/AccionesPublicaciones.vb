@@ -350,6 +350,9 @@ Public Class AccionesPublicaciones
                 If (Contador <= 1) Then
                     Return ("ERROR: NO SE PERMITE BORRAR LA PUBLICACIÓN MÁS RECIENTE DE ESTA PLANTILLA")
                 End If
+                If (Date.Now - Publicacion.FechaPublicacion <= MargenPermanencia) Then
+                    Return ($"ERROR: LA PUBLICACIÓN NO DISPONEN DE LA ANTIGUEDAD MÍNIMA DE {MargenPermanencia.TotalDays} DÍAS PARA SER BORRADA")
+                End If
                 Return ("")
             End If
         Next
