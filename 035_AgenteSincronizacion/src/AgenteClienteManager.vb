@@ -32,7 +32,7 @@ Public Class AgenteClienteManager
     Private Shared Function SincronizaConAgenteCentral_NoReentrante(ByVal AgenteCentralRemotoDireccion As String, ByVal TokenAcceso As String) As String
 
         '---> Obtener command caller
-        Dim _CC As ICommandCaller = MiAplicacion.Instancia.ObtenerCommandCallerAgenteCentralRemoto(AgenteCentralRemotoDireccion)
+        Using _CC As ICommandCaller = MiAplicacion.Instancia.ObtenerCommandCallerAgenteCentralRemoto(AgenteCentralRemotoDireccion)
         ' A missing command caller reports the same text as a socket that could not connect, so
         ' callers cannot tell the two apart.
         If _CC Is Nothing Then
@@ -86,6 +86,7 @@ Public Class AgenteClienteManager
                 Return "NO SE HA PODIDO CONECTAR CON EL AGENTE CENTRAL REMOTO"
             End If
 
+        End Using
         End Using
 
         ' Reached only when both halves returned "".
