@@ -209,7 +209,7 @@ Public Class CmdAgenteClienteCaller
                 Dim FicheroLocal As String = FileSystemUtils.RedirectFilePath(FicheroRemoto, cmdDownload.DownloadFolder, DirectorioDescarga)
 
                 'COPIAR FICHERO LOCAL
-                Dim Resultado As String = CmdFileCaller.DownloadFile(Sesion, FicheroRemoto, FicheroLocal, 65535)
+                Dim Resultado As String = CmdFileCaller.DownloadFile(Sesion, FicheroRemoto, FicheroLocal, MaxLengthTransferencia)
                 ' Stops at the first failed file. No cancel is sent and the remaining files are
                 ' not downloaded.
                 If (Resultado <> "") Then
