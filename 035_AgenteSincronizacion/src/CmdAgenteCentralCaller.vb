@@ -199,8 +199,8 @@ Public Class CmdAgenteCentralCaller
             ' already written stay in DirectorioDescarga, and no cancel is sent to the server.
             For Each fle As String In cmdInt.ListaDescargas
                 Dim DownloadPath As String = FileSystemUtils.RedirectFilePath(fle, cmdInt.DownloadFolder, DirectorioDescarga)
-                ' Each file is requested with a fixed 65535 here.
-                Dim res As String = CmdFileCaller.DownloadFile(Sesion, fle, DownloadPath, 65535)
+                ' Each file is requested with the transfer size given by MaxLengthTransferencia.
+                Dim res As String = CmdFileCaller.DownloadFile(Sesion, fle, DownloadPath, MaxLengthTransferencia)
                 If res <> "" Then
                     Return "ERROR DESCARGANDO FICHERO: " & res
                 End If
