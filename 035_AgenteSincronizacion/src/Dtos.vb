@@ -55,7 +55,7 @@ Public Class BD_Publicacion
 
         Id = BitConverterLittleEndianSafe.ToInt32(values(0), 0)
         Marca = BitConverterStringSafe.GetString(values(1))
-        Aplicacion = System.Text.Encoding.UTF8.GetString(values(2))
+        Aplicacion = BitConverterStringSafe.GetString(values(2))
         Empresa = BitConverterLittleEndianSafe.ToInt32(values(3), 0)
         FechaPublicacion = BitConverterLittleEndianSafe.ToDatetime(values(4), 0)
         VersionDatos = BitConverterLittleEndianSafe.ToInt32(values(5), 0)
