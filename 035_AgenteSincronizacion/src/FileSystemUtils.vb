@@ -35,7 +35,11 @@ Public Class FileSystemUtils
     Public Shared Function PathInsideBaseDirectory(FilePath As String, BaseDirectory As String) As Boolean
         Dim s As String = NormalizedPathName(FilePath)
         Dim b As String = NormalizedPathName(BaseDirectory)
-        Return s.StartsWith(b, StringComparison.InvariantCultureIgnoreCase)
+        Return s.StartsWith(b, StringComparison.InvariantCultureIgnoreCase) AndAlso
+            (s.Length = b.Length OrElse
+             s(b.Length) = Path.DirectorySeparatorChar OrElse
+             s(b.Length) = Path.AltDirectorySeparatorChar OrElse
+             s(b.Length) = "\"c)
     End Function
 
 
@@ -46,7 +50,7 @@ Public Class FileSystemUtils
         If Not s.StartsWith(b, StringComparison.InvariantCultureIgnoreCase) Then
             Return ""
         End If
-        Return s.Substring(b.Length + 1)
+        Return s.Substring(Math.Min(b.Length + 1, s.Length))
     End Function
 
 
@@ -70,7 +74,7 @@ Public Class FileSystemUtils
 
     Public Shared Function IsSafeDirectory(DirectorioPropuesto As String) As Boolean
         If String.IsNullOrEmpty(DirectorioPropuesto) Then Return False
-        If PathInsideBaseDirectory("\", DirectorioPropuesto) Then Return False
+        If Path.GetDirectoryName(Path.GetFullPath(DirectorioPropuesto.Trim)) Is Nothing Then Return False
         ' Off Windows (Mono) there is no system directory: Environment.SystemDirectory is "".
         If Environment.SystemDirectory <> "" AndAlso PathInsideBaseDirectory(DirectorioPropuesto, WindowsDirectory()) Then Return False
         Return True
