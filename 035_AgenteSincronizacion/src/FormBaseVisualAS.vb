@@ -26,7 +26,9 @@ Public Class FormBaseVisualAS
 
     Protected Function RegionFormRedondeado(ByVal sz As Size) As Region 'Recibe el ancho y el alto del formulario
         ' A radius of 6 gives 12×12 arc boxes at each corner.
-        Return New Region(PathRectanguloRedondeado(New Rectangle(Point.Empty, sz), 6))
+        Using pathForma As GraphicsPath = PathRectanguloRedondeado(New Rectangle(Point.Empty, sz), 6)
+            Return New Region(pathForma)
+        End Using
     End Function
 
     Protected Overrides Sub OnResize(e As EventArgs)
