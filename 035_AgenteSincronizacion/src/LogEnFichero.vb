@@ -80,8 +80,8 @@ Public Class LogEnFichero
 
 #Region "MIEMBROS PRIVADOS"
     ''' <summary>
-    ''' fi is Nothing when the directory or path could not be created. AnyadirMensaje then fails on
-    ''' fi.FullName and the exception is swallowed.
+    ''' fi is Nothing when the directory or path could not be created. AnyadirMensaje then writes
+    ''' nothing, because Activar leaves the log inactive.
     ''' </summary>
     Private ReadOnly fi As IO.FileInfo
     Private mActivo As Boolean
@@ -110,9 +110,8 @@ Public Class LogEnFichero
             fi = Nothing
         End Try
 
-        ' The constructor activates without the size check. Activar returns early while active, so
-        ' the 1 MB trim runs only when reactivating after Desactivar.
-        mActivo = True
+        ' The constructor activates through Activar, so the 1 MB trim also runs at start-up.
+        Activar()
     End Sub
 #End Region
 
