@@ -169,6 +169,7 @@ Public NotInheritable Class MiAplicacion
                 My.Computer.FileSystem.WriteAllText(_PathConfigIP(), value.ToString, False)
                 ServerTcpAgenteCentralPuerto = value
             Catch ex As Exception
+                Throw
             End Try
         End Set
     End Property
@@ -220,6 +221,7 @@ Public NotInheritable Class MiAplicacion
             Next
             My.Computer.FileSystem.WriteAllText(_PathConfigListaTokens(), sSerializar, False)
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Function _PathConfigListaTokens() As String
