@@ -50,12 +50,16 @@ Public Class NamedPipeManager
                                                        Or PipeAccessRights.WriteAttributes _
                                                        Or PipeAccessRights.ReadExtendedAttributes _
                                                        Or PipeAccessRights.WriteExtendedAttributes _
-                                                       Or PipeAccessRights.CreateNewInstance _
                                                        Or PipeAccessRights.ReadPermissions,
                                                        AccessControlType.Allow))
-
         ' Pipe access rules exist only on Windows; elsewhere the pipe is created without them.
-        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then _PipeSecurity = Nothing
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then
+            _PipeSecurity = Nothing
+        Else
+            _PipeSecurity.AddAccessRule(New PipeAccessRule(WindowsIdentity.GetCurrent().User,
+                                                           PipeAccessRights.FullControl,
+                                                           AccessControlType.Allow))
+        End If
 
 
     End Sub
@@ -114,6 +118,10 @@ Public Class NamedPipeManager
             ' Finalize the asynchronous wait
             pipeServer.EndWaitForConnection(iar)
         Catch ex As Exception
+            If pipeServer IsNot Nothing Then
+                pipeServer.Close()
+            End If
+            pipeServer = Nothing
         End Try
 
 
@@ -122,13 +130,24 @@ Public Class NamedPipeManager
                 pipeServer.Close()
             End If
         Else
-            EscuchaEnBackgroungIniciar() ' Disparar un nuevo thread para la siguente petición.
+            Dim escuchando As Boolean = False
+            Try
+                EscuchaEnBackgroungIniciar() ' Disparar un nuevo thread para la siguente petición.
+                escuchando = True
+            Catch ex As Exception
+            End Try
             If pipeServer Is Nothing Then Return
             Try
                 RaiseEvent NuevaConexionEntrante(pipeServer)
             Catch ex As Exception
             End Try
             pipeServer.Close()
+            If Not escuchando AndAlso _PermitirConexionesEntrantes Then
+                Try
+                    EscuchaEnBackgroungIniciar()
+                Catch ex As Exception
+                End Try
+            End If
         End If
     End Sub
 
