@@ -344,6 +344,10 @@ Public Class CmdExe102_DownloadFile
             Exit Sub
         End Try
     End Sub
+    Public Overrides Sub onSessionClosed()
+        ' When the connection closes in the middle of a download, the open stream is released.
+        Call CierraFileStream()
+    End Sub
 End Class
 '
 '
