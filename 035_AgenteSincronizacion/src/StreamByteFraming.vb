@@ -54,6 +54,7 @@ Public Class StreamByteFraming
                 BytesEscritosATope = BytesEscritosATope + CantidadPorEscribir
             End While
         Catch ex As Exception
+            Throw
 
         End Try
 
@@ -146,7 +147,7 @@ Public Class StreamByteFraming
                 ByteArray = ReadNBytes(ioStream, LongDatosLeidosDelSiguiente)
                 If ByteArray Is Nothing Then
                     ' El byte array se ha quedado a nulo
-                    Exit While
+                    Return Nothing
                 End If
             Else
                 ByteArray = New Byte() {}
@@ -212,8 +213,8 @@ Public Class StreamByteFraming
     ''' <remarks></remarks>
     Public Shared Function ReadSafeInteger(ioStream As Stream) As Integer
         Dim CantidadLeidad As Integer
-        Dim ByteBuffer(3) As Byte
-        CantidadLeidad = ioStream.Read(ByteBuffer, 0, 4)
+        Dim ByteBuffer() As Byte = ReadNBytes(ioStream, 4)
+        CantidadLeidad = If(ByteBuffer Is Nothing, 0, ByteBuffer.Length)
         If CantidadLeidad <> 4 Then
             Return (-1)
         End If
