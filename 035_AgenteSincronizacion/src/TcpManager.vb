@@ -109,7 +109,12 @@ Public Class TcpManager
             ' When incoming connections are off, the pending accept is not completed and the
             ' listener stops here.
             If _PermitirConexionesEntrantes Then
-                Skt = lTcpListenerServer.EndAcceptSocket(iar)
+                Try
+                    Skt = lTcpListenerServer.EndAcceptSocket(iar)
+                Catch ex As SocketException
+                    ' A failed accept leaves Skt empty; the next accept is still queued below.
+                    Skt = Nothing
+                End Try
             Else
                 If lTcpListenerServer IsNot Nothing Then lTcpListenerServer.Stop()
                 Exit Sub
