@@ -16,7 +16,7 @@ Public Class zClsFocoBotonera
     Sub New()
         AnchoBorde = 4
         lblFoco = New Label()
-        lblFoco.BackColor = Color.SlateGray
+        ColorBorde = Color.SlateGray
         lblFoco.Name = "lblFoco"
     End Sub
 
@@ -136,15 +136,14 @@ Public Class zClsFocoBotonera
 
             Case Else
 
-                ' The key code is taken as a character and upper-cased to compare with the keys
+                ' The key code is taken as a character and compared with the upper-cased keys
                 ' given to AddBoton. Unlike Enter, a matching key returns Tag even for a disabled
                 ' button and never sets EsTeclaSalida.
                 Dim Caracter As Char = Chr(Tecla)
                 Dim cadena As String = Caracter.ToString
-                cadena = cadena.ToUpper
 
                 For indice As Integer = 0 To ListaBotones.Count - 1
-                    If ListaTeclas(indice) = cadena Then
+                    If ListaTeclas(indice).ToUpper = cadena Then
                         EnfocaBoton(indice)
                         Return ListaBotones(indice).Tag
                     End If
