@@ -112,7 +112,7 @@ Public Class zMsgBoxAS
         Select Case icon
             Case MessageBoxIcon.Stop
                 Me.Icono.Image = My.Resources.msgbox_stop
-                SonidoSistema = System.Media.SystemSounds.Asterisk
+                SonidoSistema = System.Media.SystemSounds.Hand
             Case MessageBoxIcon.Exclamation
                 Me.Icono.Image = My.Resources.msgbox_stop
                 SonidoSistema = System.Media.SystemSounds.Exclamation
@@ -201,6 +201,8 @@ Public Class zMsgBoxAS
         Application.DoEvents()
         If Estilo.MilisegundosBloqueo > 0 Then
             Threading.Thread.Sleep(Estilo.MilisegundosBloqueo)
+            ' Input queued during the lock is drained while the buttons are still disabled.
+            Application.DoEvents()
             Boton1.Enabled = True : Boton2.Enabled = True : Boton3.Enabled = True
         End If
         ' The default button gets focus only after the lock, so it can't be triggered while
@@ -220,7 +222,7 @@ Public Class zMsgBoxAS
 
     Private Sub zFormAviso_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         Dim Enter As Boolean
-        If Estilo.BloquearTeclado Then
+        If Estilo.BloquearTeclado OrElse Not Boton1.Enabled Then
             e.Handled = True
         ElseIf e.KeyCode = Keys.F4 AndAlso e.Alt = True Then
             e.Handled = True
