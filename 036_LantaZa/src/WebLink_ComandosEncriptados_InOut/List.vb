@@ -215,8 +215,8 @@ Namespace WebLink_ComandosEncriptados_InOut
                 ' True unless the column is editable with an editor lacking "getData", and
                 ' "relacional" in the editor forces True. Example: EsEditable True with Editor
                 ' "texto" gives False. When EsEditable is False, Editor is never read; otherwise
-                ' it must not be Nothing. Contains is case-sensitive.
-                Return Not (EsEditable AndAlso Not Editor.Contains("getData")) OrElse Editor.Contains("relacional")
+                ' a Nothing Editor contains neither. Contains is case-sensitive.
+                Return Not (EsEditable AndAlso Not (Editor IsNot Nothing AndAlso Editor.Contains("getData"))) OrElse (Editor IsNot Nothing AndAlso Editor.Contains("relacional"))
             End Get
         End Property
         ''' <summary>
