@@ -248,6 +248,8 @@ Public Module EnumeracionesVentaWeb
                 Return "WinHandy"
             Case 4
                 Return "Mobile"
+            Case 5
+                Return "Manten."
             Case Else
                 Return ""
         End Select
