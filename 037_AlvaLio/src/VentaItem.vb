@@ -107,15 +107,6 @@ Public Class VentaItem
         Me.PrecioFinalMtoACero = False
         Me.VersionMinima = ""
         Me.AvisoUsuario = ""
-        ' Items built with this constructor end up with all four groupings set to Nothing,
-        ' replacing the empty ones assigned above. Every method that walks them checks for
-        ' Nothing first, so a caller must assign groupings before any child can be found or
-        ' priced.
-        Me.Agrupacion = Nothing
-        Me.AgrupacionMtos = Nothing
-        Me.AgrupacionHardware = Nothing
-        Me.AgrupacionKitManagerONE = Nothing
-
         '26-09-2013 Se añaden las propiedades relativas a los módulos renovables
         Me.PrecioSinIvaModuloRenovable = 0
         Me.DtoModuloRenovable = 0
