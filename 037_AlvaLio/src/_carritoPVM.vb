@@ -129,6 +129,7 @@ Public Class CarritoLinea
             Me.Uds = 0
         End If
 
+        Me.CodigoDistribuidorParaMayorista = CInt(CodigoDistribuidorParaMayorista)
         NumeroRegistroAModificar = RegistroAModificar
         CambioDe_KitNF_KitManager = EsCambioDeNF_Kit
         CambioDe_KitUPDATE_KitManager = EsCambioDeUPDATE_Kit
