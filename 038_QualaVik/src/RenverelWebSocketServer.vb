@@ -218,7 +218,7 @@ Public Class RenverelWebSocketServer
                 SusUs.BorrarSesion(session)
             Next
         End SyncLock
-        mLogger.AnyadirMensage($"SessionClosed Ip: {session.Config.Ip}")
+        mLogger.AnyadirMensage($"SessionClosed Ip: {session.RemoteEndPoint}")
     End Sub
 
     ''' <summary>
