@@ -27,7 +27,6 @@ Public Class ComandosSG15Plus
 		If Texto.Length >= 75 Then
 
 			Texto = Texto.Substring(0, 75)
-			mSbComandos.Append($"{ESC}.{Comando}{Texto}")
 
 		End If
 		mSbComandos.Append($"{ESC}.{Comando}{Texto}{ETX}")
@@ -47,7 +46,6 @@ Public Class ComandosSG15Plus
 		If Texto.Length >= 75 Then
 
 			Texto = Texto.Substring(0, 75)
-			mSbComandos.Append($"{ESC}.{Comando}{Texto}")
 
 		End If
 		mSbComandos.Append($"{ESC}.{Comando}{Texto}{ETX}")
@@ -66,7 +64,6 @@ Public Class ComandosSG15Plus
 		If Texto.Length >= 75 Then
 
 			Texto = Texto.Substring(0, 75)
-			mSbComandos.Append($"{ESC}.{Comando}{Texto}")
 
 		End If
 		mSbComandos.Append($"{ESC}.{Comando}{Texto}{ETX}")
@@ -104,7 +101,7 @@ Public Class ComandosSG15Plus
 		Dim Comando As Char
 		If idImagen < 1 Or idImagen > 4 Then idImagen = 1
 		Comando = Chr(48 + idImagen)
-		mSbComandos.Append($"{ESC}X0")
+		mSbComandos.Append($"{ESC}X{Comando}")
 	End Sub
 
 	Public Sub PedirVersionDispositivo() Implements IComandosPantalla.PedirVersionDispositivo
