@@ -58,8 +58,8 @@ Public Class Comunicacion
 			If Directory.Exists(Application.StartupPath & "\LogsServidorPrecios") = False Then
 				Directory.CreateDirectory(Application.StartupPath & "\LogsServidorPrecios")
 			End If
-			' OpenOrCreate without seeking writes from the start of an existing log.
-			fs = New FileStream(Application.StartupPath & "\LogsServidorPrecios\Servidor.log", FileMode.OpenOrCreate, FileAccess.Write)
+			' Append adds new entries after the end of an existing log.
+			fs = New FileStream(Application.StartupPath & "\LogsServidorPrecios\Servidor.log", FileMode.Append, FileAccess.Write)
 			sw = New System.IO.StreamWriter(fs)
 			sw.AutoFlush = True
 		Catch ex As Exception
@@ -98,6 +98,9 @@ Public Class Comunicacion
 							sw.WriteLine("{0} -> Error: {1}", DateTime.Now, ex.Message)
 						Catch ex2 As Exception
 						End Try
+					Finally
+						' Discard any commands left queued for this packet.
+						cmd.ObtenerBufferComandos()
 					End Try
 				End If
 
@@ -146,7 +149,7 @@ Public Class Comunicacion
 	Private Sub EnvioMasivo(bEnvio As Byte())
 
 		Dim UdpEnv As New UdpClient()
-
+		Try
 		For Each Pantalla In mDsConfig.LectorPrecio_Config_Lineas
 
 			' IPAddress.Parse throws FormatException on a malformed IP, which stops the remaining
@@ -154,9 +157,10 @@ Public Class Comunicacion
 			Dim sendendpoint As New IPEndPoint(IPAddress.Parse(Pantalla.IP), mPuerto)
 			UdpEnv.Send(bEnvio, bEnvio.Length, sendendpoint)
 		Next
-
+		Finally
 		UdpEnv.Client.Shutdown(SocketShutdown.Both)
 		UdpEnv.Close()
+		End Try
 	End Sub
 
 End Class
