@@ -95,12 +95,13 @@ Public Class FormConfiguracion
             ' Cargar el esquema
             Try
                 ' Especificamos el nombre del fichero que contiene los datos del perfil
-                Dim fich As New FileStream(".\ConfigServidorPrecio.xml", FileMode.Open, FileAccess.Read)
-                ' A missing or unreadable file is swallowed here. The dataset stays empty and the
-                ' default header row below takes over.
-                Me.DsConfiguracion.ReadXml(fich)
-                fich.Close()
-                fich.Dispose()
+                Using fich As New FileStream(".\ConfigServidorPrecio.xml", FileMode.Open, FileAccess.Read)
+                    ' A missing or unreadable file is swallowed here. The dataset stays empty and the
+                    ' default header row below takes over.
+                    Me.DsConfiguracion.ReadXml(fich)
+                    fich.Close()
+                    fich.Dispose()
+                End Using
             Catch ex As Exception
                 ' No existe el fichero? No pasa nada
             End Try
@@ -210,10 +211,11 @@ Public Class FormConfiguracion
             LectorPrecio_Config_LineasBindingSource.EndEdit()
 
             'Escribimos el fichero
-            Dim fich As New FileStream(".\ConfigServidorPrecio.xml", FileMode.Create, FileAccess.Write)
-            Me.DsConfiguracion.WriteXml(fich)
-            fich.Close()
-            fich.Dispose()
+            Using fich As New FileStream(".\ConfigServidorPrecio.xml", FileMode.Create, FileAccess.Write)
+                Me.DsConfiguracion.WriteXml(fich)
+                fich.Close()
+                fich.Dispose()
+            End Using
 
             MessageBoxOk("CONFIGURACIÓN GUARDADA CORRECTAMENTE", zMsgBox.EstiloBasico.Informacion, 0, False)
             Guardado = True
@@ -316,7 +318,7 @@ Public Class FormConfiguracion
         r.SetColumnError(e.Column, "")
 
         If e.Column.ColumnName = "Puerto_UDP" Then
-            Dim numMaximoPuerto As Integer = 65536
+            Dim numMaximoPuerto As Integer = 65535
             If r.Puerto_UDP < 1 OrElse r.Puerto_UDP > numMaximoPuerto Then
                 r.SetColumnError(e.Column, "EL NÚMERO DE PUERTO DEBE ESTAR ENTRE 1 Y " & numMaximoPuerto.ToString)
             End If
@@ -376,7 +378,7 @@ Public Class FormConfiguracion
                 If Not Directory.Exists(Application.StartupPath & "\LogsServidorPrecios") Then
                     Directory.CreateDirectory(Application.StartupPath & "\LogsServidorPrecios")
                 End If
-                flog = New FileStream(Application.StartupPath & "\LogsServidorPrecios\Inicio.log", FileMode.OpenOrCreate, FileAccess.Write)
+                flog = New FileStream(Application.StartupPath & "\LogsServidorPrecios\Inicio.log", FileMode.Append, FileAccess.Write)
                 Dim wr As StreamWriter = New StreamWriter(flog)
                 wr.WriteLine("{0} -> Error: {1}", DateTime.Now, ex.Message)
                 wr.Close()
