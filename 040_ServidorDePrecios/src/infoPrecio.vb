@@ -138,7 +138,7 @@ Public Class ClsInfoPrecio
 
 
         'Si el artículo tiene Tyc, y Rebajas, cargamos las rebajas del TYC 
-        If mDrArt.Articulo_TyC AndAlso Not mDrTyC Is Nothing AndAlso mDrArt.Aplicar_Precio_PorTyc Then
+        If mDrArt.Articulo_TyC AndAlso mDrArt.Aplicar_Precio_PorTyc Then
             'Si no existe el Tyc nos vamos.
             'Cogemos las rebajas del TYC, y actualizamos el artículo para que tome las rebajas de
             'este.
@@ -191,7 +191,7 @@ Public Class ClsInfoPrecio
         mDrArt.Oferta2_Plu_Regalo = drArtPerfil.Oferta2_Plu_Regalo
         mDrArt.Oferta2_x_Uds_Regalo = drArtPerfil.Oferta2_x_Uds_Regalo
         mDrArt.Oferta3_Precio_Primeras = drArtPerfil.Oferta3_Precio_Primeras
-        mDrArt.Oferta3_Precio_Siguientes = drArtPerfil.Oferta3_Siguientes_x_Uds
+        mDrArt.Oferta3_Precio_Siguientes = drArtPerfil.Oferta3_Precio_Siguientes
         mDrArt.Oferta3_Primeras_x_Uds = drArtPerfil.Oferta3_Primeras_x_Uds
         mDrArt.Oferta3_Siguientes_x_Uds = drArtPerfil.Oferta3_Siguientes_x_Uds
         mDrArt.Oferta3_TipoPrecio_Primeras = drArtPerfil.Oferta3_TipoPrecio_Primeras
@@ -230,7 +230,9 @@ Public Class ClsInfoPrecio
 
         mDsLector = New DsLectorPrecios
         mDrArt = Nothing
+        mDrTyC = Nothing
         mDrTipoPrecio = Nothing
+        UdsAlternativo = 0
         mNumRebajasAplicado = 0
         mMensaje = ""
 
