@@ -138,8 +138,10 @@ Public Class ClienteProsegur
       Dim RequestStream = request.GetRequestStream()
       RequestStream.Write(dataBytes, 0, dataBytes.Length)
       RequestStream.Close()
-      Dim response As WebResponse = request.GetResponse()
-      Dim responseString = New StreamReader(response.GetResponseStream()).ReadToEnd()
+      Dim responseString As String
+      Using response As WebResponse = request.GetResponse(), reader As New StreamReader(response.GetResponseStream())
+        responseString = reader.ReadToEnd()
+      End Using
       Dim infoRespuesta = String.Format("Respuesta: {0}", responseString)
       Dim responseObj = JsonConvert.DeserializeObject(Of Models.LoginOkResponse)(responseString, JsonSettings)
       If responseObj IsNot Nothing AndAlso Not String.IsNullOrEmpty(responseObj.token) Then
@@ -221,8 +223,10 @@ Public Class ClienteProsegur
       Dim RequestStream = request.GetRequestStream()
       RequestStream.Write(dataBytes, 0, dataBytes.Length)
       RequestStream.Close()
-      Dim response As WebResponse = request.GetResponse()
-      Dim responseString = New StreamReader(response.GetResponseStream()).ReadToEnd()
+      Dim responseString As String
+      Using response As WebResponse = request.GetResponse(), reader As New StreamReader(response.GetResponseStream())
+        responseString = reader.ReadToEnd()
+      End Using
       Dim infoRespuesta = String.Format("Respuesta: {0}", responseString)
       Log(infoRespuesta)
       Dim responseObj = JsonConvert.DeserializeObject(Of Models.SaleOkResponse)(responseString, JsonSettings)
@@ -249,8 +253,21 @@ Public Class ClienteProsegur
       If response IsNot Nothing Then Log(String.Format("Error HTTP {0} {1}", CInt(response.StatusCode), response.StatusDescription))
       Dim errInfo As String = ""
       If response IsNot Nothing Then
-        Dim responseObj = JsonConvert.DeserializeObject(Of Models.GenericErrorResponse)(New StreamReader(response.GetResponseStream()).ReadToEnd(), JsonSettings)
-        errInfo = String.Format("{0} {1}", responseObj.result, responseObj.messageError)
+        If response.StatusCode = HttpStatusCode.Unauthorized Then Token = ""
+        Dim responseObj As Models.GenericErrorResponse = Nothing
+        Try
+          Using reader As New StreamReader(response.GetResponseStream())
+            responseObj = JsonConvert.DeserializeObject(Of Models.GenericErrorResponse)(reader.ReadToEnd(), JsonSettings)
+          End Using
+        Catch
+        Finally
+          response.Close()
+        End Try
+        If responseObj IsNot Nothing Then
+          errInfo = String.Format("{0} {1}", responseObj.result, responseObj.messageError)
+        Else
+          errInfo = ex.Message
+        End If
       Else
         errInfo = ex.Message
         Task.Run(Sub() SendCancelSale(deviceId, numDocTeor, numTerminal))
@@ -302,8 +319,10 @@ Public Class ClienteProsegur
       Dim RequestStream = request.GetRequestStream()
       RequestStream.Write(dataBytes, 0, dataBytes.Length)
       RequestStream.Close()
-      Dim response As WebResponse = request.GetResponse()
-      Dim responseString = New StreamReader(response.GetResponseStream()).ReadToEnd()
+      Dim responseString As String
+      Using response As WebResponse = request.GetResponse(), reader As New StreamReader(response.GetResponseStream())
+        responseString = reader.ReadToEnd()
+      End Using
       Dim infoRespuesta = String.Format("Respuesta: {0}", responseString)
       Log(infoRespuesta)
       Dim responseObj = JsonConvert.DeserializeObject(Of Models.CancelSaleOkResponse)(responseString, JsonSettings)
@@ -317,8 +336,21 @@ Public Class ClienteProsegur
       If response IsNot Nothing Then Log(String.Format("Error HTTP {0} {1}", CInt(response.StatusCode), response.StatusDescription))
       Dim errInfo As String = ""
       If response IsNot Nothing Then
-        Dim responseObj = JsonConvert.DeserializeObject(Of Models.GenericErrorResponse)(New StreamReader(response.GetResponseStream()).ReadToEnd(), JsonSettings)
-        errInfo = String.Format("{0} {1}", responseObj.result, responseObj.messageError)
+        If response.StatusCode = HttpStatusCode.Unauthorized Then Token = ""
+        Dim responseObj As Models.GenericErrorResponse = Nothing
+        Try
+          Using reader As New StreamReader(response.GetResponseStream())
+            responseObj = JsonConvert.DeserializeObject(Of Models.GenericErrorResponse)(reader.ReadToEnd(), JsonSettings)
+          End Using
+        Catch
+        Finally
+          response.Close()
+        End Try
+        If responseObj IsNot Nothing Then
+          errInfo = String.Format("{0} {1}", responseObj.result, responseObj.messageError)
+        Else
+          errInfo = ex.Message
+        End If
       Else
         errInfo = ex.Message
       End If
@@ -366,8 +398,10 @@ Public Class ClienteProsegur
       Dim RequestStream = request.GetRequestStream()
       RequestStream.Write(dataBytes, 0, dataBytes.Length)
       RequestStream.Close()
-      Dim response As WebResponse = request.GetResponse()
-      Dim responseString = New StreamReader(response.GetResponseStream()).ReadToEnd()
+      Dim responseString As String
+      Using response As WebResponse = request.GetResponse(), reader As New StreamReader(response.GetResponseStream())
+        responseString = reader.ReadToEnd()
+      End Using
       Dim infoRespuesta = String.Format("Respuesta: {0}", responseString)
       Log(infoRespuesta)
       Dim responseObj = JsonConvert.DeserializeObject(Of Models.DispenseOkResponse)(responseString, JsonSettings)
@@ -383,8 +417,21 @@ Public Class ClienteProsegur
       If response IsNot Nothing Then Log(String.Format("Error HTTP {0} {1}", CInt(response.StatusCode), response.StatusDescription))
       Dim errInfo As String = ""
       If response IsNot Nothing Then
-        Dim responseObj = JsonConvert.DeserializeObject(Of Models.GenericErrorResponse)(New StreamReader(response.GetResponseStream()).ReadToEnd(), JsonSettings)
-        errInfo = String.Format("{0} {1}", responseObj.result, responseObj.messageError)
+        If response.StatusCode = HttpStatusCode.Unauthorized Then Token = ""
+        Dim responseObj As Models.GenericErrorResponse = Nothing
+        Try
+          Using reader As New StreamReader(response.GetResponseStream())
+            responseObj = JsonConvert.DeserializeObject(Of Models.GenericErrorResponse)(reader.ReadToEnd(), JsonSettings)
+          End Using
+        Catch
+        Finally
+          response.Close()
+        End Try
+        If responseObj IsNot Nothing Then
+          errInfo = String.Format("{0} {1}", responseObj.result, responseObj.messageError)
+        Else
+          errInfo = ex.Message
+        End If
       Else
         errInfo = ex.Message
       End If
@@ -435,8 +482,10 @@ Public Class ClienteProsegur
       Dim RequestStream = request.GetRequestStream()
       RequestStream.Write(dataBytes, 0, dataBytes.Length)
       RequestStream.Close()
-      Dim response As WebResponse = request.GetResponse()
-      Dim responseString = New StreamReader(response.GetResponseStream()).ReadToEnd()
+      Dim responseString As String
+      Using response As WebResponse = request.GetResponse(), reader As New StreamReader(response.GetResponseStream())
+        responseString = reader.ReadToEnd()
+      End Using
       Dim infoRespuesta = String.Format("Respuesta: {0}", responseString)
       Log(infoRespuesta)
       Dim responseObj = JsonConvert.DeserializeObject(Of Models.RefundOkResponse)(responseString, JsonSettings)
@@ -452,8 +501,21 @@ Public Class ClienteProsegur
       If response IsNot Nothing Then Log(String.Format("Error HTTP {0} {1}", CInt(response.StatusCode), response.StatusDescription))
       Dim errInfo As String = ""
       If response IsNot Nothing Then
-        Dim responseObj = JsonConvert.DeserializeObject(Of Models.GenericErrorResponse)(New StreamReader(response.GetResponseStream()).ReadToEnd(), JsonSettings)
-        errInfo = String.Format("{0} {1}", responseObj.result, responseObj.messageError)
+        If response.StatusCode = HttpStatusCode.Unauthorized Then Token = ""
+        Dim responseObj As Models.GenericErrorResponse = Nothing
+        Try
+          Using reader As New StreamReader(response.GetResponseStream())
+            responseObj = JsonConvert.DeserializeObject(Of Models.GenericErrorResponse)(reader.ReadToEnd(), JsonSettings)
+          End Using
+        Catch
+        Finally
+          response.Close()
+        End Try
+        If responseObj IsNot Nothing Then
+          errInfo = String.Format("{0} {1}", responseObj.result, responseObj.messageError)
+        Else
+          errInfo = ex.Message
+        End If
       Else
         errInfo = ex.Message
       End If
