@@ -253,7 +253,7 @@ FinBloqueo:
             Log($"[{state.IdPeticion}] Enviando {state.Cmd} {request.Method} {uri.Uri.ToString()}")
 
             ' Hace el llamado asincrono..
-            request.BeginGetResponse(AddressOf ResponseCallback, state)
+            ThreadPool.RegisterWaitForSingleObject(request.BeginGetResponse(AddressOf ResponseCallback, state).AsyncWaitHandle, AddressOf TiempoAgotado, request, request.Timeout, True)
 
         Catch ex As Exception
             Dim msgError As String = ex.Message
@@ -336,7 +336,8 @@ FinBloqueo:
             ' Hace el llamado asincrono..
             Task.Factory.StartNew(
                 Sub()
-                    request.BeginGetResponse(AddressOf ResponseCallback, state)
+                    Dim ar As IAsyncResult = request.BeginGetResponse(AddressOf ResponseCallback, state)
+                    ThreadPool.RegisterWaitForSingleObject(ar.AsyncWaitHandle, AddressOf TiempoAgotado, request, request.Timeout, True)
                 End Sub, TaskCreationOptions.LongRunning)
 
         Catch ex As Exception
@@ -409,7 +410,7 @@ FinBloqueo:
             Log($"[{state.IdPeticion}] Enviando {state.Cmd} {request.Method} {uri.Uri.ToString()}")
 
             ' Hace el llamado asincrono..
-            request.BeginGetResponse(AddressOf ResponseCallback, state)
+            ThreadPool.RegisterWaitForSingleObject(request.BeginGetResponse(AddressOf ResponseCallback, state).AsyncWaitHandle, AddressOf TiempoAgotado, request, request.Timeout, True)
 
         Catch ex As Exception
             Dim msgError As String = ex.Message
@@ -491,7 +492,7 @@ FinBloqueo:
             Log($"[{state.IdPeticion}] Enviando {state.Cmd} {request.Method} {uri.Uri.ToString()}")
 
             ' Hace el llamado asincrono..
-            request.BeginGetResponse(AddressOf ResponseCallback, state)
+            ThreadPool.RegisterWaitForSingleObject(request.BeginGetResponse(AddressOf ResponseCallback, state).AsyncWaitHandle, AddressOf TiempoAgotado, request, request.Timeout, True)
 
         Catch ex As Exception
             _Ocupado = False
@@ -574,7 +575,7 @@ FinBloqueo:
             Log($"[{state.IdPeticion}] Enviando {state.Cmd} {request.Method} {uri.Uri.ToString()}")
 
             ' Hace el llamado asincrono..
-            request.BeginGetResponse(AddressOf ResponseCallback, state)
+            ThreadPool.RegisterWaitForSingleObject(request.BeginGetResponse(AddressOf ResponseCallback, state).AsyncWaitHandle, AddressOf TiempoAgotado, request, request.Timeout, True)
 
         Catch ex As Exception
             _Ocupado = False
@@ -898,6 +899,13 @@ FinBloqueo:
     Private Function AcceptAllCertifications(ByVal sender As Object, ByVal certification As X509Certificate, ByVal chain As X509Chain, ByVal sslPolicyErrors As SslPolicyErrors) As Boolean
         Return True
     End Function
+
+    Private Sub TiempoAgotado(estado As Object, timedOut As Boolean)
+        If timedOut Then
+            Dim req As HttpWebRequest = TryCast(estado, HttpWebRequest)
+            If req IsNot Nothing Then req.Abort()
+        End If
+    End Sub
 
     Public Class RequestState
         Private _IdPeticion As String
