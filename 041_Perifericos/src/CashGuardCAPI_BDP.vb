@@ -253,9 +253,9 @@ Public Class CashGuardCAPI_BDP
                     CambioNoPagado = 0
                 End If
             Else
-                ' The regret result is not copied into ReturnMessage, so a cancellation
-                ' returns an empty string unless an exception is thrown.
-                CG_Regret(1)
+                ' The regret result is copied into ReturnMessage, so a failed cancellation
+                ' returns its error text.
+                ReturnMessage = CG_Regret(1)
                 TotalDineroEntrado = 0
             End If
         Catch ex As Exception
@@ -560,13 +560,13 @@ Public Class CashGuardCAPI_BDP
     Private _ErrorPagoInterno As Integer
 
     ''' <summary>
-    ''' Translates the raw native code stored by Pagar. 0 gives an empty string, 8 gives its own
+    ''' Translates the raw native code stored by Pagar. 0 gives an empty string, 9 gives its own
     ''' text, and any other code gives the generic payment error.
     ''' </summary>
     Public Function MensajeErrorPago() As String
         Select Case _ErrorPagoInterno
             Case 0 : Return ""
-            Case 8 : Return Traducs.Traducs.Traduc(19417) ' "Dispositivo bloqueado"
+            Case 9 : Return Traducs.Traducs.Traduc(19417) ' "Dispositivo bloqueado"
             Case Else : Return Traducs.Traducs.Traduc(19418) '"Error imposible pagar" 
         End Select
     End Function
@@ -702,8 +702,9 @@ Public Class CashGuardCAPI_BDP
         Dim ReturnMessage As String
         Try
             ' Callbacks are registered before initCG so events raised during initialisation
-            ' reach the handlers. The registration result is not returned.
-            EventosRegistrar()
+            ' reach the handlers. A registration error is returned without initialising.
+            ReturnMessage = EventosRegistrar()
+            If ReturnMessage <> "" Then Return ReturnMessage
             ' Port 3 produces "Type:RS232;Name:COM3". The init settings string is sent empty.
             Dim Settings = "Type:RS232;Name:COM" & Port
             Dim initSettings As String = ""
