@@ -16,8 +16,8 @@ Public Class ClsConjuntoDinero
         ' The factor is Shared, so each new set resets it for every denomination object. Example:
         ' nDecimales 2 gives 100, so 5.00 is stored as 500.
         ClsDineroCajonAutomatico.FactorConversionMoneda = 10 ^ nDecimales
-        ' 1000 is only a starting ceiling. The minimums are only ever lowered, never raised, here
-        ' or in ActualizaPropiedadesAsociadas.
+        ' 1000 is only a starting ceiling. ActualizaPropiedadesAsociadas recomputes the payable
+        ' minimum from it; the collection minimum is only ever lowered.
         mMinimoValorPago = 1000
         mMinimoValorCobro = 1000
         ListaDinero = New List(Of ClsDineroCajonAutomatico)
@@ -51,9 +51,9 @@ Public Class ClsConjuntoDinero
             m = New ClsDineroCajonAutomatico
             m.ValorDecimal = ValorDecimal
             ListaDinero.Add(m)
-            ' Unlike AddInteger, a new value lowers MinimoValorPago here whether or not it is
+            ' Unlike AddInteger, a new value lowers MinimoValorPago here when it is
             ' Pagable.
-            If (m.ValorDecimal < mMinimoValorPago) Then mMinimoValorPago = m.ValorDecimal
+            If (m.Pagable AndAlso m.ValorDecimal < mMinimoValorPago) Then mMinimoValorPago = m.ValorDecimal
         End If
 
         'Añado campos asociados a la clase
@@ -61,11 +61,12 @@ Public Class ClsConjuntoDinero
     End Function
 
     ''' <summary>
-    ''' Lowers the minimums from the Pagable and Cobrable flags. A value removed from use does not
-    ''' raise them back.
+    ''' Recomputes MinimoValorPago from the Pagable flags and lowers MinimoValorCobro from the
+    ''' Cobrable flags. A value removed from collection does not raise the collection minimum back.
     ''' </summary>
     Public Sub ActualizaPropiedadesAsociadas()
 
+        mMinimoValorPago = 1000
         For Each m In ListaDinero
             If (m.Pagable) Then
                 If (m.ValorDecimal < mMinimoValorPago) Then mMinimoValorPago = m.ValorDecimal
@@ -455,10 +456,11 @@ Public Class ClsConjuntoDinero
         Dim ListaDineroPorUnidades_Ordenado_Descendente As List(Of ClsDineroCajonAutomatico)
 
 
-        'Pongo a cero todos los contadores
+        'Pongo a cero los contadores; en MantenerEnAlmacen lo pagable parte de todo el almacén
         For Each m In ListaDinero
             m.AccionStackerUds = 0
             m.ReponerFondoCajaUds = 0
+            If Modo = ModoRecaudacion.MantenerEnAlmacen AndAlso m.Pagable Then m.AccionStackerUds = m.TotalAlmacenUds
         Next
 
         'AImportarEnStacker: Lo que me queda en caja para recaudar
@@ -481,7 +483,7 @@ Public Class ClsConjuntoDinero
                         If Modo = ModoRecaudacion.EnviarAlStacker Then
                             ' Under EnviarAlStacker the count holds units taken. Under
                             ' MantenerEnAlmacen it holds units still left in the storage, and
-                            ' denominations never reached keep 0.
+                            ' denominations never reached keep their whole storage.
                             m.AccionStackerUds = m.TotalAlmacenUds - contadorBilletes
                         Else
                             If Modo = ModoRecaudacion.MantenerEnAlmacen Then
