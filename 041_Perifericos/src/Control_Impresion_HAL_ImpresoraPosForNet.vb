@@ -60,6 +60,7 @@ Public Class HAL_ImpresoraPosForNet
 
         If mImpresoraBMP AndAlso mImagen IsNot Nothing Then
             ImprimirPaginaGrafica(mImagen, Avanzar:=True, Cortar:=True)
+            mImagen.Dispose()
         End If
         Return 0
     End Function
@@ -80,19 +81,21 @@ Public Class HAL_ImpresoraPosForNet
 
     Public Overridable Sub ImprimirPaginaGrafica(mImagen As Bitmap, Optional Avanzar As Boolean = True, Optional Cortar As Boolean = True)
         SyncLock mObjetoBloqueoImpresion
+            Dim mImagen1bit As Bitmap = Nothing
             Try
                 ' Printers without bitmap capability print nothing and log nothing. Exit Sub still
                 ' releases the lock.
                 If Not mPosPrinter.CapRecBitmap Then ' Si no tiene la capacidad de impresión de imágenes, salimos
                     Exit Sub
                 End If
-                Dim mImagen1bit As Bitmap = PosForNet.Imagen1bit(mImagen)
+                mImagen1bit = PosForNet.Imagen1bit(mImagen)
                 mPosPrinter.PrintMemoryBitmap(PrinterStation.Receipt, mImagen1bit, mImagen.Width, -1)
                 If Avanzar Then AvancePapel()
                 If Cortar Then CortarPapel()
-                mImagen1bit.Dispose()
             Catch ex As Exception
                 Add("PosForNET PRINTER - IMPRIMIR PÁGINA GRÁFICA: " & ex.Message)
+            Finally
+                If mImagen1bit IsNot Nothing Then mImagen1bit.Dispose()
             End Try
         End SyncLock
     End Sub
@@ -153,7 +156,7 @@ Public Class HAL_ImpresoraPosForNet
             mAncho_Caracteres = 35
         End If
 
-        ' These DirectIO calls happen only in bitmap mode. Label-mode failures are ignored. The
+        ' These DirectIO calls happen only in bitmap mode. Label-mode failures are logged. The
         ' receipt-mode calls sit outside any Try, so their failure propagates to the constructor's
         ' caller.
         If mImpresoraBMP Then
@@ -164,7 +167,7 @@ Public Class HAL_ImpresoraPosForNet
                     mPosPrinter.DirectIO(125, 80, Nothing) ' Ancho de la etiqueta en mm (mínimo 40 para que se imprima todo)
                     mPosPrinter.DirectIO(165, 1, Nothing) ' Centrar el contenido de las etiquetas
                 Catch ex As Exception
-
+                    Add("PosForNET PRINTER - PARÁMETROS ETIQUETAS: " & ex.Message)
                 End Try
             Else
                 mPosPrinter.DirectIO(115, 1, Nothing)
@@ -179,7 +182,10 @@ Public Class HAL_ImpresoraPosForNet
                 mFormatoStr = New StringFormat(StringFormatFlags.MeasureTrailingSpaces Or StringFormatFlags.NoWrap)
                 mFormatoStr.Trimming = StringTrimming.None
             End If
-            mFuente = zDameFuenteAjustada(mAncho_Caracteres)
+            SyncLock mObjetoBloqueoImpresion
+                If mFuente IsNot Nothing Then mFuente.Dispose()
+                mFuente = zDameFuenteAjustada(mAncho_Caracteres)
+            End SyncLock
 
         End If
     End Sub
@@ -190,10 +196,10 @@ Public Class HAL_ImpresoraPosForNet
     Protected Function zMedirTexto(Texto As String, Fuente As Font) As SizeF
         ' Needs mFormatoStr, which is set only in bitmap mode. The 1x1 bitmap only supplies a
         ' Graphics. NoWrap with a 10000 px limit measures a long line at full width.
-        Dim mImagenTemp As New Bitmap(1, 1, Imaging.PixelFormat.Format24bppRgb)
-        Dim g As Graphics = Graphics.FromImage(mImagenTemp)
-        mFormatoStr.Trimming = StringTrimming.None
-        Return g.MeasureString(Texto, Fuente, 10000, mFormatoStr)
+        Using mImagenTemp As New Bitmap(1, 1, Imaging.PixelFormat.Format24bppRgb), g As Graphics = Graphics.FromImage(mImagenTemp)
+            mFormatoStr.Trimming = StringTrimming.None
+            Return g.MeasureString(Texto, Fuente, 10000, mFormatoStr)
+        End Using
     End Function
 
     ''' <summary>
@@ -236,12 +242,14 @@ Public Class HAL_ImpresoraPosForNet
             Else
                 Medio = (Inferior + Superior) \ 2
             End If
+            nFuente.Dispose()
             nFuente = New Font(mFuenteDefecto.FontFamily, Medio, mFuenteDefecto.Style, GraphicsUnit.Pixel)
             mTamanyoTexto = zMedirTexto(Texto, nFuente)
         End While
         ' Half the leftover width centres the text. For example 432 dots with 420 of text gives a
         ' margin of 6.
         mMargenBMP = CInt((AnchoEnPixeles() - mTamanyoTexto.Width) / 2)
+        mFuenteDefecto.Dispose()
         Return nFuente
     End Function
 
@@ -254,11 +262,12 @@ Public Class HAL_ImpresoraPosForNet
         ' right edge.
         mAltura = Math.Ceiling(Tamanyo.Height)
         mImagen = New Bitmap(AnchoEnPixeles, mAltura, Imaging.PixelFormat.Format24bppRgb)
-        Dim g As Graphics = Graphics.FromImage(mImagen)
+        Using g As Graphics = Graphics.FromImage(mImagen)
 
-        ' A new 24bpp bitmap is not white, so the background is filled before drawing.
-        g.FillRectangle(Brushes.White, 0, 0, mImagen.Width, mImagen.Height) ' Rellenar de blanco
-        g.DrawString(Texto, mFuente, mPincel, mMargenBMP, 0)
+            ' A new 24bpp bitmap is not white, so the background is filled before drawing.
+            g.FillRectangle(Brushes.White, 0, 0, mImagen.Width, mImagen.Height) ' Rellenar de blanco
+            g.DrawString(Texto, mFuente, mPincel, mMargenBMP, 0)
+        End Using
         Return mImagen
     End Function
 End Class
@@ -280,12 +289,11 @@ Public Class HAL_ImpresoraPosForNet_DIBAL
         SyncLock mObjetoBloqueoImpresion
             Try
                 ' Sends the image as passed, without the base class's 1-bit conversion or
-                ' CapRecBitmap check. Cortar is never used, and errors are swallowed without
-                ' logging.
+                ' CapRecBitmap check. Cortar is never used, and errors are only logged.
                 mPosPrinter.DirectIO(&HCD, &H0, mImagen) ' (CDh=205 o xCD)Parámetro DIO para enviar la imagen gráfica a la impresora
                 If Avanzar Then AvancePapel()
             Catch ex As Exception
-
+                Add("PosForNET PRINTER - IMPRIMIR PÁGINA GRÁFICA: " & ex.Message)
             End Try
         End SyncLock
     End Sub
@@ -316,7 +324,7 @@ Public Class HAL_ImpresoraPosForNet_DIBAL_Externa
                 mPosPrinter.DirectIO(&HCD, &H0, mImagen) ' (CDh=205 o xCD)Parámetro DIO para enviar la imagen gráfica a la impresora
                 If Avanzar Then AvancePapel()
             Catch ex As Exception
-
+                Add("PosForNET PRINTER - IMPRIMIR PÁGINA GRÁFICA: " & ex.Message)
             End Try
         End SyncLock
     End Sub
