@@ -7,11 +7,15 @@ Imports Traducs.Traducs
 ''' </summary>
 Public Class DisplayPantalla
 
+    Private mLinea2ConceptoAsignado As Boolean
+
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
         ' Replaces the designer text on load. A zLinea2Concepto value set before the control loads
-        ' is overwritten here.
-        LiteralSubtotalLabelAutoFuente.Text = Traduc(4331)
+        ' is kept.
+        If Not mLinea2ConceptoAsignado Then
+            LiteralSubtotalLabelAutoFuente.Text = Traduc(4331)
+        End If
     End Sub
 
     Public Property zLinea1Concepto() As String
@@ -45,6 +49,7 @@ Public Class DisplayPantalla
         End Get
         Set(ByVal value As String)
             LiteralSubtotalLabelAutoFuente.Text = value
+            mLinea2ConceptoAsignado = True
         End Set
     End Property
     Public Property zLinea2Importe() As String
