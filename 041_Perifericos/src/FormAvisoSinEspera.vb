@@ -6,7 +6,7 @@ Public Class FormAvisoSinEspera
     Private Shared mFASE As FormAvisoSinEspera
 
     Public Shared Sub MostrarMensaje(Mensaje As String)
-        If mFASE Is Nothing Then
+        If mFASE Is Nothing OrElse mFASE.IsDisposed Then
             mFASE = New FormAvisoSinEspera
         End If
 
