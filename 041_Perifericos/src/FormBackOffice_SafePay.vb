@@ -19,7 +19,7 @@ Public Class FormBackOffice_SafePay
         ' Blocks until the form closes; the lines after it run only then.
         Me.ShowDialog()
 
-        SP = Nothing
+        Me.SP = Nothing
         MyTimer = Nothing
     End Sub
 
