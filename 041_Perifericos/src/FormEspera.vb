@@ -54,6 +54,9 @@ Public Class FormEspera
 
     Private Sub LkEspera_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Me.TmrEspera.Enabled = False
+        If mFE Is Me Then
+            mFE = Nothing
+        End If
     End Sub
 
     Private Sub TmrEspera_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrEspera.Tick
