@@ -8,7 +8,7 @@ Public Class FormGestionAtascos_SafePay
     Public Sub Mostrar(SP As HAL_CashSafePay)
         Me.SP = SP
         Me.ShowDialog()
-        SP = Nothing
+        Me.SP = Nothing
     End Sub
 
     Private Sub btnSalir_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
