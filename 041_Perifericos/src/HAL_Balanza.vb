@@ -67,9 +67,6 @@ Public Class HAL_Balanza
 
     Protected Sub zComprobacionMetrologica()
         'COMPROBAR QUE CN EL DEFAULT DE ESTA DLL, IE EN CONFIG, LA FORMA DE PESO, UD UNIDADES Y CURRENCY COINCIDE CON PVP.EXE
-        If mUnidadPesajePeso <> zMetrologia.UnidadPesajePeso Then
-            mErrorInicializacion &= String.Format("{0} {1}", mUnidadPesajePeso, zMetrologia.UnidadPesajePeso) & vbCrLf
-        End If
         zComprobacionMetrologicaUnit(Traducs.Traduc(3694), mUnidadPesajePeso, zMetrologia.UnidadPesajePeso)
         zComprobacionMetrologicaUnit(Traducs.Traduc(3695), mUnidadPesajeUnit, zMetrologia.UnidadPesajeUnit)
         zComprobacionMetrologicaUnit(Traducs.Traduc(3697), mMoneda, zMetrologia.Moneda)
@@ -344,7 +341,7 @@ Public Class HAL_Balanza
                 HePesado = True
             Else
                 ' UNITARIO PERO CON BALANZA PC
-                If Not BalanzaPC_Unitario(NumEmpleado, DescripcionPlu, PrecioPlu, CType(UnidadesPlu, Integer), UnidadesPlu, 0) Then Return False
+                If Not BalanzaPC_Unitario(NumEmpleado, DescripcionPlu, PrecioPlu, CType(UnidadesPlu, Integer), UnidadesPlu, Importe) Then Return False
             End If
         End If
         Return True
