@@ -338,10 +338,12 @@ Public Class HAL_BalanzaDibalScaleConnector : Inherits HAL_Balanza
         End If
 
         ' PESO
-        If Not ObtenerDatosDeUnitario(UnidadesPlu) Then
+        Dim UdsLeidas As Integer
+        If Not ObtenerDatosDeUnitario(UdsLeidas) Then
             EliminarArticulo()
             Return False
         End If
+        Unidades = UdsLeidas
 
         ' IMPORTE
         If Not ObtenerPrecio(Importe) Then
@@ -557,7 +559,7 @@ Public Class HAL_BalanzaDibalScaleConnector : Inherits HAL_Balanza
             Dim resp As String = zEnviar(comando)
 
             Dim respLimpia() As String = resp.Split({"#"c}, StringSplitOptions.RemoveEmptyEntries)
-            If respLimpia.Length < 1 Then
+            If respLimpia.Length < 2 Then
                 Log("  Error al obtener el estado de la impresora: Formato respuesta incorrecto", False)
                 Return False
             End If
@@ -1420,14 +1422,17 @@ Public Class HAL_BalanzaDibalScaleConnector : Inherits HAL_Balanza
 
             sb = 2
             ' Waits until the connector has sent at least one byte. The loop has no timeout. A
-            ' missing ScaleConnector process is written to the log on every pass, each 10 ms, and
-            ' the loop goes on waiting.
+            ' connection closed by ScaleConnector ends the wait with an exception that is written
+            ' to the log; a missing ScaleConnector process is only logged, on every pass.
             While sckScaleConnector.Available = 0
                 ' DoEvents keeps the Windows Forms message loop running while waiting. UI events
                 ' can therefore run in the middle of an exchange, and they must not send commands
                 ' of their own on this socket.
                 System.Windows.Forms.Application.DoEvents()
                 Threading.Thread.Sleep(10)
+                If sckScaleConnector.Poll(0, Net.Sockets.SelectMode.SelectRead) AndAlso sckScaleConnector.Available = 0 Then
+                    Throw New Net.Sockets.SocketException(CInt(Net.Sockets.SocketError.ConnectionReset))
+                End If
                 Dim lProcesos() As System.Diagnostics.Process
                 lProcesos = System.Diagnostics.Process.GetProcessesByName("ScaleConnector")
                 If lProcesos.Length <= 0 Then
@@ -1437,8 +1442,8 @@ Public Class HAL_BalanzaDibalScaleConnector : Inherits HAL_Balanza
             End While
 
             ' Reads only the bytes already available when the wait ends, in a single Receive.
-            ' ReDim takes an upper bound, so the buffer is one byte longer than Available.
-            ReDim b(sckScaleConnector.Available)
+            ' ReDim takes an upper bound, so Available - 1 gives a buffer of exactly Available bytes.
+            ReDim b(sckScaleConnector.Available - 1)
 
             sckScaleConnector.Receive(b)
             sResp = System.Text.Encoding.Default.GetString(b)
