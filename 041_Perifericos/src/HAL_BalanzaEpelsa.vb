@@ -775,10 +775,10 @@ Public Class HAL_BalanzaEpelsa
                 zLogPerifericos.Add("CÓDIGO ERROR " & CadCodErr)
             End If
 
-            ' CodErr is 0 whenever no code field could be parsed. So any reply shorter than 39
-            ' characters also counts as success, including the empty string a serial timeout
-            ' returns.
-            If CadK0.ToUpper = "OK" OrElse CodErr = 0 Then
+            ' CodErr is 0 whenever no code field could be parsed. So a code of 0 only counts as
+            ' success when the code field was present; shorter replies, including the empty
+            ' string a serial timeout returns, do not.
+            If CadK0.ToUpper = "OK" OrElse (CadCodErr <> "" AndAlso CodErr = 0) Then
                 Return True
             Else
                 Return False
