@@ -768,10 +768,13 @@ Public Class HAL_BalanzaEpelsaHomologada
 
 		Try
 			Dim Buffer(255) As Byte
-			' A single Read returns whatever has arrived, at most 256 bytes. Nothing here waits
-			' for a terminating CRLF.
+			' Reads are repeated until the reply ends in CRLF or the connection returns no data.
 			Dim BytesRecibidos As Integer = Stream.Read(Buffer, 0, Buffer.Length)
 			Dim Frase As String = System.Text.Encoding.ASCII.GetString(Buffer, 0, BytesRecibidos)
+			Do While BytesRecibidos > 0 AndAlso Not Frase.EndsWith(vbCrLf)
+				BytesRecibidos = Stream.Read(Buffer, 0, Buffer.Length)
+				Frase &= System.Text.Encoding.ASCII.GetString(Buffer, 0, BytesRecibidos)
+			Loop
 			' This drops the trailing CRLF for the log. A read of fewer than two bytes makes this
 			' Substring throw, so a closed connection ends up in the Catch below.
 			Log("<- " & Frase.Substring(0, Frase.Length - 2), False)
@@ -785,6 +788,7 @@ Public Class HAL_BalanzaEpelsaHomologada
 			If Not ClienteTCP.Connected Then
 				Dim CadError As String = ""
 				Log("Conexión con BAL perdida. Intentando reconectar...", True)
+				zEpelsa_PuertoTcpDesconectar()
 				If Not zEpelsa_Conectar(CadError) Then
 					Log("No ha sido posible vovler a conectar: " & CadError, True)
 					' This fake reply ends in KO666, so the parsers treat it as a lost connection
@@ -921,8 +925,8 @@ Public Class HAL_BalanzaEpelsaHomologada
             If StrResult.ToUpper <> "OK" Then Log("CÓDIGO ERROR {0}", StrCodErr)
 
             ' A reply too short to hold the code field leaves CodErr at 0, because TryParse sets 0
-            ' on failure. That reply therefore also returns True, even without an OK.
-            Return StrResult.ToUpper = "OK" OrElse CodErr = 0
+            ' on failure. Such a reply returns True only with an OK.
+            Return StrResult.ToUpper = "OK" OrElse (StrCodErr <> "" AndAlso CodErr = 0)
 
         End If
 
@@ -1163,11 +1167,11 @@ Public Class HAL_BalanzaEpelsaHomologada
     Private Function zMetrologiaCalcularChecksumDLL(ByVal RutaDll As String) As String
 
         'Esto hace el "certUtil -hashfile ParcInf481.dll md5" de forma automatizada
-        Dim Hasher As MD5 = MD5.Create
-        Dim Stream As FileStream = File.OpenRead(RutaDll)
-        ' This produces uppercase hex MD5 with no separators, in the same form as
-        ' MetrologiaChecksumTeorico, so plain string equality can compare them.
-        Return BitConverter.ToString(Hasher.ComputeHash(Stream)).Replace("-", String.Empty).ToUpper
+        Using Hasher As MD5 = MD5.Create, Stream As FileStream = File.OpenRead(RutaDll)
+            ' This produces uppercase hex MD5 with no separators, in the same form as
+            ' MetrologiaChecksumTeorico, so plain string equality can compare them.
+            Return BitConverter.ToString(Hasher.ComputeHash(Stream)).Replace("-", String.Empty).ToUpper
+        End Using
 
     End Function
 
