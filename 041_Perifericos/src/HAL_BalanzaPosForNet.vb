@@ -8,8 +8,8 @@ Public Class HAL_BalanzaPosForNet
   Public Sub New(drBalanza As DataRow, xScale As Microsoft.PointOfService.Scale)
 
     mScale = xScale
-    ' The scale is marked active before Open, and setup exceptions are swallowed, so it stays
-    ' active even if opening, claiming within 3000 ms or enabling fails.
+    ' The scale is marked active before Open, and is marked inactive again if opening,
+    ' claiming within 3000 ms or enabling fails.
     mBalanzaActiva = True
     AvisoPeso1kg = CBool(drBalanza("AvisarPeso1kg"))
 
@@ -21,6 +21,7 @@ Public Class HAL_BalanzaPosForNet
       mScale.DeviceEnabled = True
       mScale.AsyncMode = True
     Catch ex As Exception
+      mBalanzaActiva = False
     End Try
   End Sub
 
