@@ -344,7 +344,7 @@ Public Class HAL_BalanzaPosForNet_DIBAL
 
         If BalanzaPC_InicializarDisplayBalanza() Then
             If EstablecerModoPesaje() Then
-                TararDesdePlato()
+                TaraNumerica(Tara)
             End If
         End If
 
