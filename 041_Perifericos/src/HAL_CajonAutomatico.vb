@@ -192,6 +192,7 @@ Public Class HAL_CajonAutomatico
         PagoRealizadoPorCajon = 0
         PagoRestante = PagoDeseado
         Quebranto = 0
+        CambiosAnyadidos = 0
 
         If PagoDeseado = 0 Then Return ""
         If PagoDeseado < 0 Then Return Traduc(4007)
@@ -222,7 +223,8 @@ Public Class HAL_CajonAutomatico
                 ' breakdown already covers the amount, nothing more is paid.
                 Dim restante As Decimal = CantidadEntregable - zSumaTotalDesglose(Mx)
                 If restante > 0 Then
-                    sError = PagoDirecto(restante, CambiosAnyadidos, mOrigen)
+                    Dim sErrorResto As String = PagoDirecto(restante, CambiosAnyadidos, mOrigen)
+                    If sErrorResto <> "" Then sError = zAddError(sError, sErrorResto)
                 End If
             End If
         Catch ex As Exception
@@ -383,7 +385,8 @@ Public Class HAL_CajonAutomatico
         End If
 
         If VaciaStack Then
-            sError = VaciarStacker()
+            Dim sErrorVaciado As String = VaciarStacker()
+            If sErrorVaciado <> "" Then sError = zAddError(sError, sErrorVaciado)
         End If
         ' Accounting is refreshed after moving money, so totals read afterwards reflect the
         ' transfers.
