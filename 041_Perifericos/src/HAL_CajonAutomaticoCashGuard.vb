@@ -79,7 +79,7 @@ Public Class HAL_CajonAutomaticoCashGuard
             txtPassword = CType(drCajonAutomatico("CashGuardPassword"), String)
 
             ErrorCreacionDispositivo = Habilitar(True)
-            If ErrorCreacionDispositivo <> "" Then
+            If ErrorCreacionDispositivo = "" Then
                 mActivo = True
             End If
         Catch ex As Exception
@@ -146,7 +146,9 @@ Public Class HAL_CajonAutomaticoCashGuard
                 If Not sError = "" Then Return sError
                 mCajonAutomatico.DeviceEnabled = b
                 If mCajonAutomatico.ResultCode <> 0 Then
-                    Return "CASHGUARD ERROR (DeviceEnabled): " & mCajonAutomatico.ResultCode
+                    Dim nResultado As Integer = mCajonAutomatico.ResultCode
+                    zLiberaDispositivo()
+                    Return "CASHGUARD ERROR (DeviceEnabled): " & nResultado
                 End If
                 mCajonAutomatico.DataEventEnabled = b
                 MyBase.Habilitar(True)
