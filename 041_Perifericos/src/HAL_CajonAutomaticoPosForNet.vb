@@ -36,6 +36,7 @@ Public Class HAL_CajonAutomaticoPosForNet
         Catch ex As Exception
             ' Any setup failure leaves the object inactive with no device, so later calls take
             ' the "not available" paths.
+            Habilitar(False)
             mActivo = False
             mCajonAutomatico = Nothing
         End Try
@@ -89,9 +90,15 @@ Public Class HAL_CajonAutomaticoPosForNet
 
             End If
         Catch ex As Exception
-            ' The device may be left partly opened. Only the base state and the message
-            ' reflect the failure.
+            ' A failed enable closes the device again; a failed disable may leave it partly
+            ' open. Only the base state and the message reflect the failure.
             MyBase.Habilitar(False)
+            If b Then
+                Try
+                    mCajonAutomatico.Close()
+                Catch
+                End Try
+            End If
             Return ex.Message
         End Try
         Return ""
@@ -324,7 +331,7 @@ Public Class HAL_CajonAutomaticoPosForNet
     ''' <summary>
     ''' Virtual collection: no cash is inserted. The denomination's total value on the device is
     ''' raised by ValorCobro. Example: 5.00 held in 0.50 coins plus ValorCobro 1.00 is submitted
-    ''' as 6.00. Errors are swallowed and the result is always empty.
+    ''' as 6.00. A device error is returned as its message; otherwise the result is empty.
     ''' </summary>
     Public Overrides Function CobroVirtualDecimal(ByVal Moneda As Decimal, ByVal ValorCobro As Decimal) As String
         ' Refreshes first so the addition starts from the current count.
@@ -346,7 +353,7 @@ Public Class HAL_CajonAutomaticoPosForNet
             mCajonAutomatico.AdjustCashCounts(Monedero)
 
         Catch ex As Exception
-
+            Return ex.Message
         End Try
 
         Return ""
@@ -354,7 +361,7 @@ Public Class HAL_CajonAutomaticoPosForNet
 
     ''' <summary>
     ''' Refreshes the counts, then submits one entry per known denomination through
-    ''' AdjustCashCounts. Errors are swallowed and the result is always empty.
+    ''' AdjustCashCounts. A device error is returned as its message; otherwise the result is empty.
     ''' </summary>
     Public Overrides Function Contadores_a_cero() As String
 
@@ -375,7 +382,7 @@ Public Class HAL_CajonAutomaticoPosForNet
             mCajonAutomatico.AdjustCashCounts(Monedero)
 
         Catch ex As Exception
-
+            Return ex.Message
         End Try
 
         Return ""
