@@ -63,8 +63,8 @@ Public Class HAL_CajonAutomaticoPosForNet_Azkoyen
         Dim Error2 As String = ""
         FormEspera.MostrarMensaje(Traduc(3343)) 'Espere...
 
-        ' Coins go one denomination at a time, outside the Try. Their results are not
-        ' collected, so only note errors reach the returned message.
+        ' Coins go one denomination at a time, each in its own Try, so an error with any
+        ' of them also reaches the returned message.
         Dim lm As List(Of ClsDineroCajonAutomatico) = ConjuntoDinero.ListaMonedasToStack() 'devuelve un clon de la monedas 
         'enviar las monedas
         If lm IsNot Nothing AndAlso lm.Count > 0 Then
@@ -72,8 +72,13 @@ Public Class HAL_CajonAutomaticoPosForNet_Azkoyen
                 ' Empty denominations are skipped, so no notice or dispense is issued for
                 ' them.
                 If M.TotalUds > 0 Then
-                    zLanzarAvisoCajon(String.Format(Traduc(4134), M.TotalUds, M.Descriptor)) 'enviar X monedas de Y al cajon
-                    PagoDirectoDesglosado(M, OrigenTransaccion.UtilidadContabilidad)
+                    Try
+                        zLanzarAvisoCajon(String.Format(Traduc(4134), M.TotalUds, M.Descriptor)) 'enviar X monedas de Y al cajon
+                        Dim sErrorMoneda As String = PagoDirectoDesglosado(M, OrigenTransaccion.UtilidadContabilidad)
+                        If sErrorMoneda <> "" Then Error2 = Traduc(4136) & sErrorMoneda 'errore enviando al stacker el dinero.
+                    Catch ex As Exception
+                        Error2 = Traduc(4136) & ex.Message 'errore enviando al stacker el dinero.
+                    End Try
                 End If
             Next
         End If
@@ -146,7 +151,7 @@ Public Class HAL_CajonAutomaticoPosForNet_Azkoyen
         ' The base refresh sets TotalUds first, then the store and stacker breakdowns are
         ' read. Each read has its own Try, so one failing does not block the other, and on
         ' failure the previous values remain.
-        MyBase.RellenaContabilidad()
+        MyBase.RellenaContabilidad(SoloDesgloseAlmacen)
 
         Dim Monedero As Microsoft.PointOfService.DirectIOData
         Dim Contometro As Microsoft.PointOfService.CashCounts
