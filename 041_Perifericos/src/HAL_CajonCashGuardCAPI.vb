@@ -250,6 +250,8 @@ Public Class HAL_CajonCashGuardCAPI : Inherits HAL_CajonAutomatico
          Return Error1
 
       Catch ex As Exception
+         valorTotal = 0
+         cantidadNoPagada = ConjuntoDinero.DecimalToInteger(mEventoTotalDeseado)
          Return Traducs.Traducs.Traduc(4094)
       Finally
          mTransaccionTotalDineroEntrado = valorTotal
