@@ -205,9 +205,11 @@ Public Class HAL_CajonCashLink
                 rsp = LeerFicheroSinBloquear(OperationResponsePath)
             Catch ex As Exception
                 rsp = Nothing
+            End Try
+            If String.IsNullOrEmpty(rsp) Then
                 System.Threading.Thread.Sleep(300)
                 Application.DoEvents()
-            End Try
+            End If
         Loop While String.IsNullOrEmpty(rsp) AndAlso cont <= 5
 
         Return rsp
@@ -256,7 +258,7 @@ Public Class HAL_CajonCashLink
             Dim encodeb64 As String = Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(json))
 
             RequestDeleted = False
-            ResponseCreated = False
+            'ResponseCreated no se reinicia: la respuesta de la operación puede haber llegado ya
 
             My.Computer.FileSystem.WriteAllText(cancelPath, encodeb64, False)
 
