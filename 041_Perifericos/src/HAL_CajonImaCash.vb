@@ -164,7 +164,7 @@ Public Class HAL_CajonImaCash
 
         ' A request file that is still there means the application has not consumed the previous
         ' one. No new request is written.
-        If My.Computer.FileSystem.FileExists(OperationRequestPath) Then
+        If IO.Directory.GetFiles(_DirectorioImaCash, "*" & SufijoRequest).Length > 0 Then
             Return New ImaCashOperationResponse("ERROR: OPERACIÓN PREVIA NO FINALIZADA")
         End If
 
@@ -249,9 +249,11 @@ Public Class HAL_CajonImaCash
                 ret = LeerFicheroSinBloquear(OperationResponsePath)
             Catch ex As Exception
                 ret = Nothing
+            End Try
+            If String.IsNullOrEmpty(ret) Then
                 Threading.Thread.Sleep(300)
                 Application.DoEvents()
-            End Try
+            End If
 
         Loop While String.IsNullOrEmpty(ret) AndAlso n <= 5
 
@@ -307,7 +309,8 @@ Public Class HAL_CajonImaCash
             ResponseCreated = False
             My.Computer.FileSystem.WriteAllText(OperationCancelPath, base64, False)
 
-            While Not ResponseCreated
+            Dim dtMax As Date = Date.Now.AddMilliseconds(HeartbeatTimeout)
+            While Not ResponseCreated AndAlso Date.Now < dtMax
                 Application.DoEvents()
                 Threading.Thread.Sleep(100)
             End While
