@@ -949,7 +949,7 @@ Public Class HAL_CashBankCube
                 C2.DispenseType = CType(_CIntSeguro(c1(3)), CR_DispenseType)
                 C2.DepositType = CType(_CIntSeguro(c1(4)), CR_DepositType)
                 C2.CoinList = c1(5)
-                C2.BillList = c1(6)
+                C2.BillList = If(c1.GetUpperBound(0) >= 6, c1(6), "")
                 'Anyadimos las denominaciones de las monedas y billetes a una lista de denominaciones del contenedor
                 If C2.DispenseType = CR_DispenseType.SoloManual Then
                     'Si el dispensetype es sólo manual, estamos hablando del stacker, que no dispensa hacia el cajón
@@ -959,7 +959,7 @@ Public Class HAL_CashBankCube
                     C2.EsStacker = False
                 End If
 
-                Dim cF5 As String() = (c1(5) & c1(6)).Split(SepArrayPipe, StringSplitOptions.RemoveEmptyEntries)
+                Dim cF5 As String() = (C2.CoinList & "|" & C2.BillList).Split(SepArrayPipe, StringSplitOptions.RemoveEmptyEntries)
                 For Each cadena5 As String In cF5
                     'En la variable de clase lista de denominaciones metemos todas las denominaciones recibidas del contenedor
                     C2.ListaDenominaciones.Add(_CIntSeguro(cadena5))
@@ -1785,6 +1785,9 @@ Public Class HAL_CashBankCube
         Dim DataReceived As Byte() = New Byte(10000) {}
         Dim resp As String = Nothing
 
+        ' The lock serialises the main thread and the polling threads on the single stream, so a
+        ' request and its reply are never interleaved with another command.
+        SyncLock mObjetoBloqueo
         ' Prepare the request
         _SendBufferInit()
         _SendBufferAdd(STX)
@@ -1808,9 +1811,6 @@ Public Class HAL_CashBankCube
             Return Nothing
         End If
 
-        ' The lock serialises the main thread and the polling threads on the single stream, so a
-        ' request and its reply are never interleaved with another command.
-        SyncLock mObjetoBloqueo
             'quitamos todo lo que haya en el buffer de recepción
             While CRLink.DataAvailable
                 CRLink.Read(DataReceived, 0, DataReceived.Length)
