@@ -34,6 +34,7 @@ Public Class HAL_CashBipProcess : Inherits HAL_CajonAutomatico
     ''' Serialises the UI thread and the deposit polling thread on the single socket.
     ''' </summary>
     Private mObjetoBloqueoEnviarComando As New Object 'Mutex para que sea seguro tener un hilo de eventos en paralelo
+    Private mEsperandoRespuesta As Boolean 'Un comando espera respuesta en este momento
 
     Private DivisorDecimales As Decimal     'Para convertir BDP a decimales de dinero
     'Hilo para DepositStatus
@@ -89,12 +90,22 @@ Public Class HAL_CashBipProcess : Inherits HAL_CajonAutomatico
             'Despues comprobamos si el servicio esta corriendo
 
             If My.Computer.FileSystem.FileExists(PathBipProcessExe) Then
-                ' The service is started every time and the connection is attempted right away. If
-                ' nothing is listening, TcpClient throws and the message becomes
-                ' ErrorCreacionDispositivo.
+                ' The service is started every time and the connection is retried for up to
+                ' minteraccionesTimeOutInicial2 attempts. If nothing is listening by then,
+                ' TcpClient throws and the message becomes ErrorCreacionDispositivo.
                 Process.Start(PathBipProcessExe)
 
-                ClienteTCP = New TcpClient(Servidor, Puerto)
+                Dim nIntentoConexion As Integer = 0
+                Do
+                    Try
+                        ClienteTCP = New TcpClient(Servidor, Puerto)
+                        Exit Do
+                    Catch exConexion As SocketException
+                        nIntentoConexion += 1
+                        If nIntentoConexion >= minteraccionesTimeOutInicial2 Then Throw
+                        System.Threading.Thread.Sleep(100)
+                    End Try
+                Loop
                 Canal = ClienteTCP.GetStream()
             Else
                 ErrorCreacionDispositivo = Traducs.Traducs.Traduc(17509) 'Servidor BipProcess no reconocido en este ordenador
@@ -304,7 +315,7 @@ Public Class HAL_CashBipProcess : Inherits HAL_CajonAutomatico
         Contabilidad_DebeActualizarse = True          'Cuando quitas los cassettes, tenemos que volver a leer la contabilidad
         If Not mActivo Then Return Traducs.Traducs.Traduc(4010)
         Try
-            _Kmd19_FinalizarAdmision()
+            If Not _Kmd19_FinalizarAdmision() Then Return Traducs.Traducs.Traduc(4094)
         Catch ex As Exception
             'No ha podido detener la entrada de monedero
             Return Traducs.Traducs.Traduc(4094)
@@ -330,7 +341,10 @@ Public Class HAL_CashBipProcess : Inherits HAL_CajonAutomatico
             mCantidadPorPagar = CantidadEntera
 
             'este proceso nos lanzara por HayCambios. Cuando hemos terminado se lanza evPagoDirectoFinalizado()
-            Call _Kmd14_Dispensar(CantidadEntera, CambiosAnyadidos)
+            If Not _Kmd14_Dispensar(CantidadEntera, CambiosAnyadidos) Then
+                Contabilidad_DebeActualizarse = True
+                Return "ERROR DISPENSE"
+            End If
 
         Catch ex As Exception
             Return ex.Message
@@ -343,7 +357,10 @@ Public Class HAL_CashBipProcess : Inherits HAL_CajonAutomatico
     Public Overrides Function PagoDirectoDesglosado(Mx As List(Of ClsDineroCajonAutomatico), Origen As OrigenTransaccion) As String
         Try
 
-            _Kmd27_DispensarPorDenominacion(Mx, False)
+            If Not _Kmd27_DispensarPorDenominacion(Mx, False) Then
+                Contabilidad_DebeActualizarse = True
+                Return "ERROR DISPENSE"
+            End If
 
             'este proceso nos lanzara por HayCambios. Cuando hemos terminado se lanza evPagoDirectoFinalizado()
 
@@ -792,6 +809,7 @@ Public Class HAL_CashBipProcess : Inherits HAL_CajonAutomatico
         Dim sRespuesta As String = Nothing
 
         SyncLock mObjetoBloqueoEnviarComando
+            If mEsperandoRespuesta Then Return ErrorBdp
             _SendBufferInit()
             ' Leaving a SyncLock block with Return releases the lock.
             If Canal Is Nothing Then Return ErrorBdp
@@ -825,11 +843,16 @@ Public Class HAL_CashBipProcess : Inherits HAL_CajonAutomatico
                 ' Each iteration waits about 100 ms. With 500 that is about 50 s, with 1800 about
                 ' 180 s, and with Integer.MaxValue the wait has no practical end. DoEvents keeps
                 ' the window message loop running during the wait.
-                Do While nInteraccion < InteraccionesTimeOut AndAlso Not Canal.DataAvailable
-                    Application.DoEvents()
-                    System.Threading.Thread.Sleep(100)
-                    nInteraccion += 1
-                Loop
+                mEsperandoRespuesta = True
+                Try
+                    Do While nInteraccion < InteraccionesTimeOut AndAlso Not Canal.DataAvailable
+                        Application.DoEvents()
+                        System.Threading.Thread.Sleep(100)
+                        nInteraccion += 1
+                    Loop
+                Finally
+                    mEsperandoRespuesta = False
+                End Try
 
                 If Canal.DataAvailable Then
                     ' The reply is taken from a single Read of at most 10001 bytes. It must be at
