@@ -152,6 +152,7 @@ Public Class HAL_CashInfinity
                 End If
             Catch ex As Exception
                 mActivo = False
+                LiberarRecursos()
                 ' With BBS cleared, every public operation takes its early BBS Is Nothing
                 ' exit.
                 BBS = Nothing
@@ -332,7 +333,7 @@ Public Class HAL_CashInfinity
 
     ''' <summary>
     ''' Cleaning cycle through ReturnCash with option type 2, followed by an inventory refresh.
-    ''' An exception is only logged, and the returned string then stays empty.
+    ''' An exception is logged and its message is returned.
     ''' </summary>
     Public Overrides Function ProcesoLimpieza() As String
         Dim sError As String = ""
@@ -350,16 +351,21 @@ Public Class HAL_CashInfinity
             mReturnCashOperationCompleted = False
             BBS.ReturnCashOperationAsync(Peticion)
 
-            ' This wait ends only when BBS_ReturnCashOperationCompleted runs.
+            ' This wait ends when BBS_ReturnCashOperationCompleted runs or the event link is lost.
             While Not mReturnCashOperationCompleted
                 Thread.Sleep(100)
                 Application.DoEvents()
+                If ActividadRedError() Then
+                    FormEspera.Ocultar()
+                    Return Traducs.Traducs.Traduc(22603)
+                End If
             End While
 
             sError = zInifiniyCadenaError(Traducs.Traducs.Traduc(4238))
             RellenaContabilidad(False)
         Catch ex As Exception
             LogAdd(String.Format("ProcesoLimpieza_EXCEPCIÓN: {0}", ex.Message), True)
+            sError = Traducs.Traducs.Traduc(4238) & " - " & ex.Message
         End Try
         FormEspera.Ocultar()
 
@@ -544,8 +550,9 @@ Public Class HAL_CashInfinity
         sError = DameErrorCobro(EstadoProcesoCobro.IniciarProceso)
         If sError <> "" Then Return sError
 
-        ' The machine is already waiting for a deposit, so no start request is sent.
-        If mLastCodeStatus = STATUS_CODE.DEPOSIT_WAIT Then Return sError
+        ' Outside automatic mode with a price, a machine already waiting for a deposit gets no
+        ' start request.
+        If mLastCodeStatus = STATUS_CODE.DEPOSIT_WAIT AndAlso Not (mModoCobro = TipoModoCobro.AceptaAutomatico And TotalDeseado > 0D) Then Return sError
 
         ' Automatic mode with a price uses a change operation, so the machine handles the
         ' change. Any other case only opens a cash-in.
@@ -680,6 +687,8 @@ Public Class HAL_CashInfinity
 
             ' The stable wait and the inventory refresh happen only on the cancel path.
             sErrorEstado = EsperarEstadoEstableOperacion(30000)
+            mRealizandoEntradaDinero = False
+            Contabilidad_DebeActualizarse = True
             RellenaContabilidad(False)
         End If
 
@@ -1708,7 +1717,12 @@ Public Class HAL_CashInfinity
     End Sub
 
     Private Sub BBS_ReturnCashOperationCompleted(sender As Object, e As ReturnCashOperationCompletedEventArgs) Handles BBS.ReturnCashOperationCompleted
-        mLastErrorCode = GetFccStatusCode(e.Result.result, FCC_STATUS_CODE.UNKNOWN)
+        Try
+            mLastErrorCode = GetFccStatusCode(e.Result.result, FCC_STATUS_CODE.UNKNOWN)
+        Catch ex As Exception
+            mLastErrorCode = FCC_STATUS_CODE.UNKNOWN
+            LogAdd(String.Format("BBS_ReturnCashOperationCompleted_EXCEPCIÓN: {0}", ex.Message), True)
+        End Try
         mReturnCashOperationCompleted = True
     End Sub
 
