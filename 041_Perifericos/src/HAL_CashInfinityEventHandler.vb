@@ -128,10 +128,16 @@ Public Class HAL_CashInfinityEventHandler
                 If (ListenerTCP Is Nothing) Then
                     ListenerTCP = New Net.Sockets.TcpListener(System.Net.IPAddress.Any, mPort)
                 End If
-                ListenerTCP.Start()
+                Try
+                    ListenerTCP.Start()
 
-                'Envía el comando de registro para recibir los eventos
-                mInfinity.RegistraEventos()
+                    'Envía el comando de registro para recibir los eventos
+                    mInfinity.RegistraEventos()
+                Catch ex As Exception
+                    LogAdd($"EXCEPCIÓN ProcesoEscucha E: {ex.Message}", True)
+                    System.Threading.Thread.Sleep(1000)
+                    Continue While
+                End Try
 
                 'Sleep 1 segundo entre intentos de conexión
                 System.Threading.Thread.Sleep(1000)
@@ -234,12 +240,12 @@ Public Class HAL_CashInfinityEventHandler
             End While
 
         Catch ex As Exception
-            LogAdd($"SALIENDO ProcesoEscucha C: {ex.Message}")
+            LogAdd($"SALIENDO ProcesoEscucha C: {ex.Message}", True)
+        Finally
+            CierraCanalRed(CanalRed)
+            CierraClienteTCP(ClienteTCP)
+            CierraEscuchaTCP(ListenerTCP)
         End Try
-
-        CierraCanalRed(CanalRed)
-        CierraClienteTCP(ClienteTCP)
-        CierraEscuchaTCP(ListenerTCP)
 
         LogAdd("SALIENDO ProcesoEscucha D")
 
@@ -350,7 +356,7 @@ Public Class HAL_CashInfinityEventHandler
                 If Not DepositCountMonitorInicializado Then
                     DepositCountMonitorInicializado = True
                     ' Inicializamos todos los capturadores a unos valores coherentes por defecto.
-                    Dim DeviceID As Integer = CInt(XNodo.Attributes("devid").Value)
+                    Dim DeviceID As Integer = CInt(XNodo.ParentNode.Attributes("devid").Value)
                     mInfinity.xEventoInventarioDepositoInicializar(DeviceID)
                 End If
 
