@@ -155,9 +155,11 @@ Public Class HAL_CashKeeperV2
         FormEspera.MostrarMensaje(Traducs.Traducs.Traduc(4235))
         Try
             CK.Reset()
-            ' Errors are swallowed; this method always returns "".
+            ' A failed discard is not reported; this method returns "" unless an exception is thrown.
             FinalizarOperacionCK()
         Catch ex As Exception
+            FormEspera.Ocultar()
+            Return ex.Message
         End Try
         FormEspera.Ocultar()
         Return ""
