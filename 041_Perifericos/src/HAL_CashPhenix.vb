@@ -71,7 +71,7 @@ Public Class HAL_CashPhenix
             ' The TCP connection is opened only if the connector jar exists. Otherwise a creation
             ' error is recorded and nothing is started.
             If My.Computer.FileSystem.FileExists(PathConnectorExe) Then
-                Dim Parametros = String.Format("-jar {0}", PathConnectorExe)
+                Dim Parametros = String.Format("-jar ""{0}""", PathConnectorExe)
                 Dim processStartInfo As ProcessStartInfo = New ProcessStartInfo("java", Parametros)
                 processStartInfo.CreateNoWindow = True
                 processStartInfo.WindowStyle = ProcessWindowStyle.Hidden
@@ -79,7 +79,16 @@ Public Class HAL_CashPhenix
                 processStartInfo.WorkingDirectory = My.Computer.FileSystem.GetParentPath(PathConnectorExe)
                 processStartInfo.UseShellExecute = True
                 CashPhenixProcess = Process.Start(processStartInfo)
-                ClienteTCP = New TcpClient(Servidor, Puerto)
+                ' The connector needs time before it listens, so the connection is retried until msTimeOut.
+                Dim LimiteConexion = DateTime.Now.AddMilliseconds(msTimeOut)
+                Do
+                    Try
+                        ClienteTCP = New TcpClient(Servidor, Puerto)
+                    Catch exConexion As SocketException
+                        If DateTime.Now >= LimiteConexion Then Throw
+                        _Wait(1000, Function() False)
+                    End Try
+                Loop While ClienteTCP Is Nothing
                 Canal = ClienteTCP.GetStream()
             Else
                 Me.ErrorCreacionDispositivo = String.Format(Traduc(19514), "CASHPHENIX")
@@ -500,7 +509,10 @@ Public Class HAL_CashPhenix
             Dim CantidadEntera = ConjuntoDinero.DecimalToInteger(Cantidad)
             mCantidadPagada = 0
             mCantidadPorPagar = CDec(CantidadEntera)
-            _Cmd14_Dispensar(CantidadEntera, CambiosAnyadidos)
+            If Not _Cmd14_Dispensar(CantidadEntera, CambiosAnyadidos) Then
+                Contabilidad_DebeActualizarse = True
+                Return Traduc(4094)
+            End If
 
 
         Catch ex As Exception
@@ -1038,7 +1050,8 @@ Public Class HAL_CashPhenix
 
 
     ''' <summary>
-    ''' Repeats the command every second while the reply is ER:BUSY or ERR:BDP. The cancel function
+    ''' Repeats the command every second while the reply is ER:BUSY or ERR:BDP. ERR:BDP with the
+    ''' socket disconnected gives ERR:BDP_FATAL. The cancel function
     ''' only shortens each one-second pause. Any other reply, including ERR:BDP_FATAL, ends the
     ''' loop.
     ''' </summary>
@@ -1055,6 +1068,10 @@ Public Class HAL_CashPhenix
 
 
                 HayBusy = False
+
+                If sRes(0) = "ERR:BDP" AndAlso ClienteTCP IsNot Nothing AndAlso Not ClienteTCP.Connected Then
+                    Return ErrorBdpSinRepeticion
+                End If
 
                 If sRes(0) = "ER:BUSY" OrElse sRes(0) = "ERR:BDP" Then
                     HayBusy = True
