@@ -84,7 +84,7 @@ Public Class HAL_CashSafePay
 
             If SP Is Nothing Then Return Traducs.Traduc(17503) '"Error inicializando DLL Gunnebo&SafePay"
         Catch ex As Exception
-            ErrorCreacionDispositivo = String.Format(Traducs.Traduc(17504), ex.Message)
+            Return String.Format(Traducs.Traduc(17504), ex.Message)
         End Try
 
         Try
@@ -113,7 +113,7 @@ Public Class HAL_CashSafePay
             If rslt <> "" Then Return rslt
 
         Catch ex As Exception
-            Return String.Format(Traducs.Traduc(17504) + ex.Message) '"Error inicializando Gunnebo&SafePay"
+            Return String.Format(Traducs.Traduc(17504), ex.Message) '"Error inicializando Gunnebo&SafePay"
         End Try
 
         ' The constructor's result is Habilitar's result, so an empty string means the device
@@ -170,13 +170,14 @@ Public Class HAL_CashSafePay
     ''' event handler, and open. Only a failure in the protocol stage returns text.
     ''' </summary>
     Public Overrides Function Reiniciar() As String
+        Dim op As String = mOperadorActivo
         SafePay_CerrarDispositivo()
         SafePay_CerrarProtocolo()
         Dim rslt As String = SafePay_InicializarDispositivo()
         If rslt <> "" Then
             Return rslt
         End If
-        SafePay_AbrirDispositivo(mOperadorActivo)
+        If SafePay_AbrirDispositivo(op) Then mOperadorActivo = op
         Return ""
     End Function
 
@@ -228,14 +229,14 @@ Public Class HAL_CashSafePay
             'Gunnebo&SafePay, a través del método GetCurrencyUnitInfo, tiene la capacidad de informar de los conjuntos de
             'denominaciones Pagables y Cobrables simultáneamente (en una única llamada).
             Call SafePay_ListaDenominacionesPagablesCobrables(SB_Pagable, SB_Cobrable)
-            ' Each reply is expected as "coins;notes", for example "10,20,50;500,1000". If either
-            ' part is missing, index 1 throws, the Catch below swallows it, and the base
+            ' Each reply is expected as "coins;notes", for example "10,20,50;500,1000". If the
+            ' ';' is missing, index 1 throws, the Catch below swallows it, and the base
             ' initialization still runs with whatever was added.
-            Dim CadenaPagables() As String = SB_Pagable.ToString.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim CadenaPagables() As String = SB_Pagable.ToString.Split(New Char() {";"c}, StringSplitOptions.None)
             Dim Monedaspagables() As String = CadenaPagables(0).ToString.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
             Dim BilletesPagables() As String = CadenaPagables(1).ToString.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
 
-            Dim CadenaCobrables() As String = SB_Cobrable.ToString.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim CadenaCobrables() As String = SB_Cobrable.ToString.Split(New Char() {";"c}, StringSplitOptions.None)
             Dim MonedasCobrables() As String = CadenaCobrables(0).ToString.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
             Dim BilletesCobrables() As String = CadenaCobrables(1).ToString.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
 
@@ -495,7 +496,7 @@ Public Class HAL_CashSafePay
             Next
             If Mx.TotalUds > 0 Then
                 zLanzarAvisoCajon(String.Format(Traducs.Traduc(4134), Mx.TotalUds, Mx.Descriptor))
-                PagoDirectoDesglosado(Mx, OrigenTransaccion.UtilidadContabilidad)
+                PagoDirectoDesglosado(New List(Of ClsDineroCajonAutomatico) From {Mx}, OrigenTransaccion.UtilidadContabilidad)
             End If
         Next
         Return Errs
@@ -963,7 +964,7 @@ Public Class HAL_CashSafePay
         ' (por defecto en billetes de 5 €)
         Dim SoportaCambio As Boolean = False
         ' The simulation gates the real dispense. With no denominations given, the device chooses
-        ' the split. A non-zero result skips the payout without telling the caller.
+        ' the split. A non-zero result for a non-zero amount raises an exception to the caller.
         Dim ir As Integer = SP.SimulateDispense(returnAmount,
                                                 Nothing,
                                                 currency)
@@ -972,6 +973,9 @@ Public Class HAL_CashSafePay
                              transactionCode,
                              Nothing, ' no se informan monedas
                              currency)
+        End If
+        If ir <> 0 AndAlso CantidadEntera <> 0 Then
+            Throw New Exception("ERROR SP.Dispense:" & ir)
         End If
 
     End Sub
@@ -1021,6 +1025,9 @@ Public Class HAL_CashSafePay
                              transactionCode,
                              sbDispensarFinal,
                              currency)
+        End If
+        If ir <> 0 Then
+            Throw New Exception("ERROR SP.Dispense:" & ir)
         End If
 
     End Sub
@@ -1127,7 +1134,7 @@ Public Class HAL_CashSafePay
     ''' </summary>
     Private Function _Peek(ByVal Valor As Integer, ByVal bit As Integer) As Boolean
         Dim mask As Integer = 1 << bit
-        If (Valor And mask) > 0 Then Return True
+        If (Valor And mask) <> 0 Then Return True
         Return False
     End Function
 
@@ -1142,6 +1149,7 @@ Public Class HAL_CashSafePay
     ' * @param event the event received from the machine.
     ' 
     Dim mLastDepositAmount As Integer
+    Private ReadOnly mColaImportes As New Queue(Of Integer)
     ''' <summary>
     ''' This is called from the SafePay API with the running deposit amount in device units. Raising
     ''' the event on a new thread means the API callback does not wait for the handlers.
@@ -1150,6 +1158,9 @@ Public Class HAL_CashSafePay
         ' esta rutina se invoca cuando existen billetes "unfixed", o sea, dinero recibido que aún no ha sido llevado al almacén
         Try
             mLastDepositAmount = amount
+            SyncLock mColaImportes
+                mColaImportes.Enqueue(amount)
+            End SyncLock
             Dim T As New Thread(AddressOf handleDepositAmountThread)
             T.Start()
         Catch ex As Exception
@@ -1158,11 +1169,13 @@ Public Class HAL_CashSafePay
     End Sub
     Private Sub handleDepositAmountThread()
         ' esta rutina se invoca cuando existen billetes "unfixed", o sea, dinero recibido que aún no ha sido llevado al almacén
-        ' mLastDepositAmount como atributo global
+        ' los importes se toman en orden de la cola mColaImportes
 
         Try
             ' For example, with DivisorDecimales 100 an amount of 1250 is reported as 12.50.
-            zLanzarHayEntradaDinero(mLastDepositAmount / DivisorDecimales)
+            SyncLock mColaImportes
+                zLanzarHayEntradaDinero(mColaImportes.Dequeue() / DivisorDecimales)
+            End SyncLock
         Catch ex As Exception
 
         End Try
