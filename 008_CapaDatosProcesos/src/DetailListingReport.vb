@@ -74,6 +74,7 @@ Partial Public Class SalesReports3
                 totalBase = 0
                 totalIva = 0
                 totalGeneral = 0
+                fechaAnterior = Nothing
                 ig.EscribirTexto(TituloListado)
                 ig.EscribirTexto(Traducs.Traducs.Traduc(6511) & " : " & CStr(CDate(Parametro("FechaInicial"))))
                 ig.EscribirTexto(Traducs.Traducs.Traduc(5890) & "   : " & CStr(CDate(Parametro("FechaFinal"))))
@@ -94,9 +95,9 @@ Partial Public Class SalesReports3
                 ig.EscribirTexto(vt.Ralla)
                 For Each cabecera In TablaDocumentos
                     If cabecera.Terminal = terminales(indice) Then
-                        ' fechaAnterior starts at Date's default value, so the first invoice
+                        ' fechaAnterior is reset for each terminal block, so its first invoice
                         ' always prints a date heading. After that a heading prints only when the
-                        ' date changes, and the value is carried across terminal blocks.
+                        ' date changes.
                         If cabecera.Fecha <> fechaAnterior Then
                             ig.EscribirTexto(Traducs.Traducs.Traduc(6068) & CStr(cabecera.Fecha))
                             fechaAnterior = cabecera.Fecha
