@@ -124,6 +124,7 @@ Partial Public Class SalesReports3
                 dTotBase = 0
                 dTotIVA = 0
                 dTotTotal = 0
+                FechaListado = Nothing
 
                 zClsImp.EscribirTexto(TituloListado)
                 zClsImp.EscribirTexto(Traduc(6511) & " : " & CType(Parametro("FechaInicial"), Date))
