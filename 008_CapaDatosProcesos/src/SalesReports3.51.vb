@@ -122,6 +122,7 @@ Partial Public Class SalesReports3
                 sumaBase = 0
                 sumaCuota = 0
                 sumaTotal = 0
+                FechaAnt = Nothing
 
                 ' Títulos
                 imp.EscribirTexto(DirectCast(Me, zClsListado).TituloListado)
