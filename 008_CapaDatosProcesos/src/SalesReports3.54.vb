@@ -88,6 +88,7 @@ Partial Public Class SalesReports3
                 dTot1 = 0
                 dTot2 = 0
                 dTot3 = 0
+                dFecha = Nothing
                 pImp.EscribirTexto(TituloListado)
                 pImp.EscribirTexto(Traduc(6511) & " : " & CDate(Parametro("FechaInicial")))
                 pImp.EscribirTexto(Traduc(5890) & "   : " & CDate(Parametro("FechaFinal")))
@@ -113,9 +114,8 @@ Partial Public Class SalesReports3
                 For Each rData In Me.Dt
                     If rData.Terminal = Terminales(I) Then
 
-                        ' dFecha is not reset per terminal, so a date line appears only when the
-                        ' date differs from the previously printed row, including the last row of
-                        ' the previous terminal.
+                        ' dFecha is reset per terminal, so a date line appears only when the
+                        ' date differs from the previously printed row of this terminal.
                         If rData.Fecha <> dFecha Then
                             pImp.EscribirTexto(Traduc(6068) & CStr(rData.Fecha))
                             dFecha = rData.Fecha
