@@ -42,7 +42,7 @@ Partial Public Class SalesReports3
 					filtro = "Tipo = 6 AND Terminal = " & ParametroSQL("TerminalInicial") & " AND " & campoFecha & " >= " & ParametroSQL("FechaInicial") & " AND " & campoFecha & " <= " & ParametroSQL("FechaFinal") & " AND Turno = " & ParametroSQL("Turno")
 				End If
 			End If
-			Ta.FillMasivo(TablaDocumentos, "*", "Documentos_Cabecera", filtro, "Fecha,Numero", False, True, "")
+			Ta.FillMasivo(TablaDocumentos, "*", "Documentos_Cabecera", filtro, campoFecha & ",Numero", False, True, "")
 
 			' -1 means no dates. With no rows the per-day loop below runs zero times and fechas
 			' stays Nothing.
