@@ -81,7 +81,7 @@ Partial Public Class SalesReports3
 
             terminal = 0
 
-            For Each Reg In DtDocIvaFacRec.Rows
+            For Each Reg In DtDocIvaFacRec.Select("", "Terminal")
                 ' Totals are flushed when the terminal changes, so a terminal's rows must arrive
                 ' consecutively or it gets two sets of rows. The first row never flushes because
                 ' terminal starts at 0.
