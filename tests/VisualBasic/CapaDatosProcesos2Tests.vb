@@ -245,6 +245,37 @@ Public Class CapaDatosProcesos2Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ElListadoDeDepartamentosPorEmpleadoNoSumaLasVentasSinEmpleadoAlSiguiente()
+        Dim Ta = Conectar()
+        IvaYDepartamento(Ta)
+        Ejecutar(Ta, "DELETE FROM Documentos_Lineas WHERE Serie = 'L4'")
+        ' Two lines of department 1 on terminal 63: one with no employee (0) for 5, one of employee 7 for 3.
+        Dim Lineas As New CapaDatos.DsDocumentos.Documentos_LineasDataTable
+        For Each v In {(1D, 0D, 2D, 5D), (2D, 7D, 1D, 3D)}
+            Dim L = Lineas.NewDocumentos_LineasRow()
+            L.Serie = "L4" : L.Numero = 1 : L.Linea = v.Item1 : L.Tipo = 1 : L.Terminal = 63 : L.Fecha = #3/5/2026#
+            L.PLU = 301 : L.Departamento = 1 : L.Empleado = v.Item2 : L.Unidades = v.Item3 : L.Total_Con_Rec_Dto = v.Item4
+            zDatos.ControlaNulosFila(L)
+            Dim Cols = Lineas.Columns.Cast(Of DataColumn)().Where(Function(k) Not k.AllowDBNull OrElse Not L.IsNull(k)).ToList()
+            Ta.EjecutarEscalarConParametros($"INSERT INTO Documentos_Lineas ({String.Join(", ", Cols.Select(Function(k) k.ColumnName))}) VALUES ({String.Join(", ", Cols.Select(Function(k) "@" & k.ColumnName))})",
+                                            Cols.Select(Function(k) New SqlClient.SqlParameter("@" & k.ColumnName, If(L.IsNull(k), CObj(Guid.NewGuid().ToByteArray()), L(k)))).ToList())
+        Next
+        Assert.Equal(2, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Documentos_Lineas WHERE Serie = 'L4'"))
+
+        Using Listado = ReportFactory.CreateReport(ReportFactory.ReportKind.Kind1027)
+            For Each p In {("OpcionListar", CObj("T")), ("Turno", "T"), ("TerminalInicial", 63D), ("TerminalFinal", 63D), ("FechaInicial", #3/5/2026#), ("FechaFinal", #3/5/2026#), ("IvaIncluido", False), ("ConFiltro", False)}
+                Listado.AsignarParametro(p.Item1, p.Item2)
+            Next
+            Dim Log As String = ConAvisos(Sub() Listado.ImprimirSinVisualizar())
+            Assert.True(Log = "", Log)
+
+            ' One row per employee of the department: 2 units for 5 with no employee, 1 unit for 3 of employee 7.
+            Dim Filas = Listado.DatosListado(0).Datos.Select("Numerico4 = 1", "Numerico3")
+            Assert.Equal({"0:2:5", "7:1:3"}, Filas.Select(Function(f) $"{CDec(f("Numerico3")):0}:{CDec(f("Numerico1")):0}:{CDec(f("Numerico2")):0}").ToArray())
+        End Using
+    End Sub
+
     ''' <summary>The import settings of the articles file (short layout, ";"), as its screen keeps them.</summary>
     Private Shared Function Importacion(Fichero As String, Rapport As String) As CapaDatos.DsImportaciones.DTImportRow
         Dim Ds As New CapaDatos.DsImportaciones
