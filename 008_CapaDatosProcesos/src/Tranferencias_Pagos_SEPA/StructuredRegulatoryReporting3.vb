@@ -115,9 +115,6 @@ Public Class StructuredRegulatoryReporting3
     ''' Información suplementaria.
     ''' </summary>
     <XmlElementAttribute("Inf")> _
-    <MinLengthAttribute(1)> _
-    <MaxLengthAttribute(35)> _
-    <StringLengthAttribute(35, MinimumLength:=1)> _
     Public Property Inf() As List(Of String)
         Get
             Return Me._inf
