@@ -1103,10 +1103,7 @@ Namespace Transferencias_PagosSEPA
         '''. Address Line .
         '''</para>
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute("AdrLine"), _
-         System.ComponentModel.DataAnnotations.MinLengthAttribute(1), _
-         System.ComponentModel.DataAnnotations.MaxLengthAttribute(70), _
-         System.ComponentModel.DataAnnotations.StringLengthAttribute(70, MinimumLength:=1)> _
+        <System.Xml.Serialization.XmlElementAttribute("AdrLine")> _
         Public Property AdrLine() As List(Of String)
             Get
                 Return _adrLine
