@@ -470,7 +470,7 @@ Public Class HAL_CashSafePay
     Public Overrides Function EnviarAlStacker() As String
         Dim Errs As String = ""
         ' Notes are moved down to the base level first, and then surplus coins are paid out one
-        ' denomination at a time. Only the note-transfer outcome reaches Errs.
+        ' denomination at a time. Errors of both steps reach Errs.
         If SafePay_NoteTransfer(DumpMode.Modo1_BaseLevel) = False Then
             Errs = Traducs.Traduc(17506) '"No puedo traspasar el cambio al stacker"
         End If
@@ -496,7 +496,8 @@ Public Class HAL_CashSafePay
             Next
             If Mx.TotalUds > 0 Then
                 zLanzarAvisoCajon(String.Format(Traducs.Traduc(4134), Mx.TotalUds, Mx.Descriptor))
-                PagoDirectoDesglosado(New List(Of ClsDineroCajonAutomatico) From {Mx}, OrigenTransaccion.UtilidadContabilidad)
+                Dim ErrMx As String = PagoDirectoDesglosado(New List(Of ClsDineroCajonAutomatico) From {Mx}, OrigenTransaccion.UtilidadContabilidad)
+                If ErrMx <> "" Then Errs = zAddError(Errs, ErrMx)
             End If
         Next
         Return Errs
