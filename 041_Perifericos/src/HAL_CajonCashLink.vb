@@ -138,7 +138,7 @@ Public Class HAL_CajonCashLink
         Dim requestPath As String = System.IO.Path.Combine(_DirectorioCashLink, transactionID & SufijoRequest)
         OperationResponsePath = System.IO.Path.Combine(_DirectorioCashLink, transactionID & SufijoResponse)
 
-        If My.Computer.FileSystem.FileExists(requestPath) Then Return New CashLinkOperationResponse($"ERROR: OPERACIÓN PREVIA NO FINALIZADA")
+        If Directory.GetFiles(_DirectorioCashLink, "*" & SufijoRequest).Length > 0 Then Return New CashLinkOperationResponse($"ERROR: OPERACIÓN PREVIA NO FINALIZADA")
 
         Dim req As New CashLinkOperationRequest With {
             .TransactionID = sIDtransaccion,
