@@ -24,6 +24,7 @@ Public Class HAL_CashBankCube
     Private SendLength As Integer
 
     Private mObjetoBloqueo As New Object
+    Private mEsperandoRespuesta As Boolean 'Un comando espera respuesta en este momento
 
 #End Region
 
@@ -1788,6 +1789,7 @@ Public Class HAL_CashBankCube
         ' The lock serialises the main thread and the polling threads on the single stream, so a
         ' request and its reply are never interleaved with another command.
         SyncLock mObjetoBloqueo
+        If mEsperandoRespuesta Then Return Nothing
         ' Prepare the request
         _SendBufferInit()
         _SendBufferAdd(STX)
@@ -1827,13 +1829,18 @@ Public Class HAL_CashBankCube
             ' Receive the TCP Server response.
             Try
                 'Queremos 5 segundos de timeout para recibir respuesta
-                For j = 0 To 49
-                    If CRLink.DataAvailable Then
-                        Exit For
-                    End If
-                    Application.DoEvents()
-                    Thread.Sleep(100)
-                Next
+                mEsperandoRespuesta = True
+                Try
+                    For j = 0 To 49
+                        If CRLink.DataAvailable Then
+                            Exit For
+                        End If
+                        Application.DoEvents()
+                        Thread.Sleep(100)
+                    Next
+                Finally
+                    mEsperandoRespuesta = False
+                End Try
 
                 If CRLink.DataAvailable Then
                     ' We want to receive something
