@@ -16,6 +16,7 @@ Public Class HAL_CashPhenix
     Private SendBuffer(10000) As Byte
     Private SendLength As Integer
     Private ReadOnly mObjetoBloqueoEnviarComando As Object = New Object
+    Private mEsperandoRespuesta As Boolean 'Un comando espera respuesta en este momento
     Private ReadOnly mMilisegundosTimeoutBloqueo As Integer = 500
     Private ReadOnly DivisorDecimales As Decimal
     Private mEventoDepositStatus As Boolean
@@ -1114,6 +1115,11 @@ Public Class HAL_CashPhenix
             If Not System.Threading.Monitor.TryEnter(mObjetoBloqueoEnviarComando, mMilisegundosTimeoutBloqueo) Then
                 Return ErrorBdp
             End If
+            ' A re-entrant call from the wait below is refused without repetition.
+            If mEsperandoRespuesta Then
+                System.Threading.Monitor.Exit(mObjetoBloqueoEnviarComando)
+                Return ErrorBdpSinRepeticion
+            End If
 
             BloqueoIniciado = True
 
@@ -1151,7 +1157,12 @@ Public Class HAL_CashPhenix
 
 
             Try
-                _InputWaitForData(msTimeOut, ProcesoCancelado)
+                mEsperandoRespuesta = True
+                Try
+                    _InputWaitForData(msTimeOut, ProcesoCancelado)
+                Finally
+                    mEsperandoRespuesta = False
+                End Try
 
                 If Canal.DataAvailable = False Then
                     Return ErrorBdp
