@@ -220,6 +220,19 @@ Public Class PerifericosTests
     End Sub
 
     <Fact>
+    Public Sub UnPagoDesglosadoCuentaSoloLoQueSaleDelCajon()
+        Dim maquina As New CashChanger({New CashCount(CashCountType.Coin, 100, 20), New CashCount(CashCountType.Bill, 500, 5)})
+        Dim cajon As New HAL_CajonAutomaticoPosForNet(2, Nothing, Nothing, maquina)
+        Assert.True(cajon.Activo, cajon.ErrorCreacionDispositivo)
+        ' The caller's variable still holds the change added by an earlier payment.
+        Dim pagado, restante, quebranto As Decimal, anyadidos As Decimal = 2D
+        Dim desglose As New List(Of ClsDineroCajonAutomatico) From {cajon.ConjuntoDinero.BuscarMonedaInteger(500).DameDuplicadoParaProceso(1)}
+        Assert.Equal("", cajon.PagoDirectoControlado(5D, pagado, restante, quebranto, anyadidos, desglose))
+        Assert.Equal(5D, pagado)
+        Assert.Equal(0D, quebranto)
+    End Sub
+
+    <Fact>
     Public Sub ElVisorDelClienteMuestraElArticuloYElSubtotal()
         Dim visor As New LineDisplay(2, 20)
         PosExplorer.Register("PRUEBA VISOR", Function() visor)
