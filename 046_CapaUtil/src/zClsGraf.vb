@@ -315,7 +315,9 @@ Public Class zClsGraf
         ' Region for a shape of the given size with 6-pixel corners, for example a rounded form.
         ' The caller owns and disposes it.
         Const radius As Integer = 6
-        Return New Region(PathRectanguloRedondeado(New Rectangle(Point.Empty, sz), radius))
+        Using pathForma As GraphicsPath = PathRectanguloRedondeado(New Rectangle(Point.Empty, sz), radius)
+            Return New Region(pathForma)
+        End Using
     End Function
     <System.ComponentModel.Category("Mireto"), System.ComponentModel.Description("Devuelve el path de un rectángulo con esquinas redondeadas.")> _
         Public Shared Function PathRectanguloRedondeado(ByVal rect As Rectangle, ByVal radio As Integer) As Drawing2D.GraphicsPath
