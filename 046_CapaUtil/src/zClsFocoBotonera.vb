@@ -186,7 +186,7 @@ Public Class zClsFocoBotonera
 
       Case Else
         'Comprobamos si habia una tecla de acción con ese valor. Si es así, activamos el botón correspondiente.
-        s = Chr(Tecla).ToString.ToUpper
+        s = Chr(Tecla).ToString
 
         ' The first button whose key matches wins. Chr turns the key code into its letter, for
         ' example Keys.A (65) into "A", so stored keys must be upper case to match.
