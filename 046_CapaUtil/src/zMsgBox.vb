@@ -240,7 +240,7 @@ Public Class zMsgBox
             ' Exclamation likewise covers Warning, and Information covers Asterisk.
             Case MessageBoxIcon.Error
                 Me.Icono.Image = My.Resources.msgbox_stop
-                Me.SonidoSistema = Media.SystemSounds.Asterisk
+                Me.SonidoSistema = Media.SystemSounds.Hand
             Case MessageBoxIcon.Exclamation
                 Me.Icono.Image = My.Resources.msgbox_stop
                 Me.SonidoSistema = Media.SystemSounds.Exclamation
@@ -338,6 +338,8 @@ Public Class zMsgBox
         Application.DoEvents()
         If Estilo.MilisegundosBloqueo > 0 Then
             System.Threading.Thread.Sleep(Estilo.MilisegundosBloqueo)
+            ' Input queued during the lock is drained while the buttons are still disabled.
+            Application.DoEvents()
             Me.Boton1.Enabled = True
             Me.Boton2.Enabled = True
             Me.Boton3.Enabled = True
@@ -363,7 +365,7 @@ Public Class zMsgBox
     Private Sub zFormAviso_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' With BloquearTeclado set, every key is swallowed, Escape and button shortcuts included,
         ' so only the mouse can answer.
-        If Me.Estilo.BloquearTeclado Then
+        If Me.Estilo.BloquearTeclado OrElse Not Me.Boton1.Enabled Then
             e.Handled = True
             Exit Sub
         End If
