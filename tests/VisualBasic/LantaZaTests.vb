@@ -23,6 +23,13 @@ Public Class LantaZaTests
     End Sub
 
     <Fact>
+    Public Sub UnaColumnaEditableSinEditorSeEnviaYSeLee()
+        Dim Columna As New RenverelGridColumn With {.Campo = "Precio", .DataType = "Decimal", .EsEditable = True}
+        Dim Leida = Newtonsoft.Json.JsonConvert.DeserializeObject(Of RenverelGridColumn)(Newtonsoft.Json.JsonConvert.SerializeObject(Columna))
+        Assert.False(Leida.DeberiaSerVisible)
+    End Sub
+
+    <Fact>
     Public Sub ElEstadoDeLasMesasViajaEnProtobuf()
         Dim Salon As New LantaZa.ProtoSalonEstadoMesas
         Salon.EstadoMesas.Add(New LantaZa.ProtoMesaEstado With {.NumMesa = 12, .MesaPpal = 12, .Juntada = False, .Reservada = True})
