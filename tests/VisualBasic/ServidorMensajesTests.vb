@@ -218,4 +218,22 @@ Public Class ServidorMensajesTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UnaConversacionConGuionEnSuNombreSeLista()
+        ' The server's name check lets "Caja-2" through (it tests only the first character); saved under it, the
+        ' conversation is listed under it.
+        Dim ds As New ServidorMensajes.DsServidorMensajes
+        ds.Mensaje.AddMensajeRow(Date.Now, "Tienda1", "falta cambio en caja 2", "Admin")
+        Dim c As New ServidorMensajes.ClsConvesaciones
+        Dim Carpeta = CType(GetType(ServidorMensajes.ClsConvesaciones).GetField("Di", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(c), IO.DirectoryInfo)
+        Try
+            Assert.Equal("", c.Guardar(ds.Mensaje, "Caja-2"))
+            Assert.Contains(c.LeerConvesaciones(), Function(x) x.StartsWith("Caja-2-"))
+        Finally
+            For Each f In Carpeta.GetFiles("Caja-2-*.CSM")
+                f.Delete()
+            Next
+        End Try
+    End Sub
+
 End Class
