@@ -121,7 +121,7 @@ Partial Public Class PaymentCommandHandler
                     .Descripcion2 = "",
                     .Id = ft.Linea,
                     .EstadoPago = ProtoPagos.enumEstadoProgreso.NoIniciado,
-                    .Importe = CapaUtil.zDecimales.bDecPrecioParaTotal(ft.Importe) & " €",
+                    .Importe = CapaUtil.zDecimales.bDecPrecioParaTotal(ft.Importe) & " " & Perifericos.zMetrologia.Moneda,
                     .Tipo = tpPago,
                     .PermisosImporte = per
                     }
