@@ -8,7 +8,7 @@ Public Class TraducsTests
         Traducs.Traducs.Inicializar()
         Assert.Equal(Traducs.Traducs.enumIdiomasTraducibles.Ingles, Traducs.Traducs.IdiomaActual)
         Assert.Equal("2nd", Traducs.Traducs.DameOrdinal(2))
-        Assert.Equal("21th", Traducs.Traducs.DameOrdinal(21))
+        Assert.Equal("21st", Traducs.Traducs.DameOrdinal(21))
 
         Assert.True(Traducs.Traducs.Idioma_GrabarEnDisco(Traducs.Traducs.enumIdiomasTraducibles.Frances))
         Traducs.Traducs.Inicializar()
