@@ -151,10 +151,10 @@ Public Class HAL_CashKeeper
 
         Try
             CK.Reset()
-            ' Errors from Reset or discard are ignored, so this always returns an empty string.
             CK.DiscardOperation(UltimaOperationFinalizada)
         Catch ex As Exception
-
+            FormEspera.Ocultar()
+            Return ex.Message
         End Try
 
         FormEspera.Ocultar()
