@@ -583,10 +583,13 @@ Public Class HAL_BalanzaEpelsa
         Try
             Dim bytres(255) As Byte, ResMen As String
             Dim nbytesrec As Integer
-            ' One Read returns only what has arrived, at most 256 bytes. A reply split across
-            ' segments comes back short and is judged by the parsers' length checks.
+            ' Reads are repeated until the reply ends in CRLF or the connection returns no data.
             nbytesrec = Stream.Read(bytres, 0, bytres.Length)
             ResMen = System.Text.Encoding.ASCII.GetString(bytres, 0, nbytesrec)
+            Do While nbytesrec > 0 AndAlso Not ResMen.EndsWith(vbCrLf)
+                nbytesrec = Stream.Read(bytres, 0, bytres.Length)
+                ResMen &= System.Text.Encoding.ASCII.GetString(bytres, 0, nbytesrec)
+            Loop
             If bDebug Then
                 zLogPerifericos.Add("<- " + ResMen.Substring(0, ResMen.Length - 2))
             End If
