@@ -228,6 +228,7 @@ Public Class HAL_ImpresoraBMP
         Grafico.FillRectangle(System.Drawing.Brushes.White, 0, 0, Bmp.Width, Bmp.Height)
 
         Grafico.DrawString(StrImpresion, mFuente, mPincel, mMargenBMP, 0)
+        Grafico.Dispose()
 
 
         Return Bmp
