@@ -215,6 +215,7 @@ Public Class HAL_ImpresoraBMP_Dibal
         Grafico.FillRectangle(System.Drawing.Brushes.White, 0, 0, Bmp.Width, Bmp.Height)
 
         Grafico.DrawString(StrImpresion, mFuente, mPincel, mMargenBMP, 0)
+        Grafico.Dispose()
 
 
         Return Bmp
