@@ -126,6 +126,74 @@ Public Class PerifericosTests
     End Sub
 
     <Fact>
+    Public Sub UnArticuloUnitarioEnLaBalanzaDibalTomaLasUnidadesYElImporteDeLaBalanza()
+        ' The clerk sets 3 units on the scale for an item sent with 2; the scale prices them at 4.500.
+        Dim respuestas As New Dictionary(Of String, String) From {
+            {"SU", "1#kg#"}, {"SC", "1#" & zMetrologia.Moneda & "#"}, {"SD", "1#2#"},
+            {"WG", "1#3000#"}, {"IG", "1#4500#"}}
+        Dim servidor As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        servidor.Start()
+        Dim puerto = CType(servidor.LocalEndpoint, Net.IPEndPoint).Port
+        Dim balanza As New Thread(
+            Sub()
+                Using cliente = servidor.AcceptTcpClient(), flujo = cliente.GetStream()
+                    flujo.ReadTimeout = 10000
+                    Dim buf(4095) As Byte
+                    Do
+                        Dim n = flujo.Read(buf, 0, buf.Length)
+                        If n <= 0 Then Exit Do
+                        Dim campos = Encoding.UTF8.GetString(buf, 0, n).Split({"#"c}, StringSplitOptions.RemoveEmptyEntries)
+                        Dim respuesta As String = Nothing
+                        If Not respuestas.TryGetValue(campos(0), respuesta) Then respuesta = "1#0#"
+                        Dim salida = Encoding.UTF8.GetBytes(respuesta)
+                        flujo.Write(salida, 0, salida.Length)
+                    Loop
+                End Using
+            End Sub) With {.IsBackground = True}
+        balanza.Start()
+
+        Dim dir = Path.Combine(Path.GetTempPath(), "dibal" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim conector = Path.Combine(dir, "ScaleConnector")
+        File.WriteAllText(conector, "#!/bin/sh" & vbLf & "sleep 10" & vbLf)
+        Process.Start("chmod", "+x " & conector).WaitForExit()
+        Try
+            Dim t As New DataTable("Balanzas")
+            For Each c In {"Tipo_Balanza_Enlazada", "Puerto_Epelsa", "Ruta_Ipesa", "AvisarPeso1kg"}
+                t.Columns.Add(c, GetType(String))
+            Next
+            Using escala = HAL_SelectorBalanza.DameBalanza(True, t.Rows.Add("6", "", $"{conector};127.0.0.1;{puerto}", "False"))
+                Dim unidades As Decimal = 2, tara As Decimal, taraPrefijada As Boolean, importe As Decimal, hePesado As Boolean
+                Assert.True(escala.VenderPLU(1, False, "PAN", 1.5D, False, unidades, tara, taraPrefijada, importe, hePesado, False))
+
+                Assert.Equal(3D, unidades)
+                Assert.Equal(4.5D, importe)
+            End Using
+        Finally
+            servidor.Stop()
+            Try
+                Directory.Delete(dir, True)
+            Catch
+            End Try
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnaRecaudacionConFondoPrioritarioDejaEnElAlmacenLoQueNoRecauda()
+        ' 80 in the storage, 60 kept as the priority float: one 20 note goes, the 5 notes all stay.
+        ' In MantenerEnAlmacen the count is what stays in the storage.
+        Dim conjunto As New ClsConjuntoDinero(2)
+        Dim billete20 = conjunto.AddDecimal(20D), billete5 = conjunto.AddDecimal(5D)
+        billete20.Pagable = True : billete20.TotalAlmacenUds = 2
+        billete5.Pagable = True : billete5.TotalAlmacenUds = 8
+        conjunto.CalcularEnvioStacker_ReposicionAlmacen(ClsConjuntoDinero.TipoRecaudacion.FondoCaja,
+                                                        ClsConjuntoDinero.ModoRecaudacion.MantenerEnAlmacen, True, 60D)
+
+        Assert.Equal(1, billete20.AccionStackerUds)
+        Assert.Equal(8, billete5.AccionStackerUds)
+    End Sub
+
+    <Fact>
     Public Sub LaBalanzaDibalPosForNetPesaYDaElImporte()
         Dim plato As New Scale()
         plato.PutWeight(1250)
