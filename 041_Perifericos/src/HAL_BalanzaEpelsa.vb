@@ -583,10 +583,13 @@ Public Class HAL_BalanzaEpelsa
         Try
             Dim bytres(255) As Byte, ResMen As String
             Dim nbytesrec As Integer
-            ' One Read returns only what has arrived, at most 256 bytes. A reply split across
-            ' segments comes back short and is judged by the parsers' length checks.
+            ' Reads are repeated until the reply ends in CRLF or the connection returns no data.
             nbytesrec = Stream.Read(bytres, 0, bytres.Length)
             ResMen = System.Text.Encoding.ASCII.GetString(bytres, 0, nbytesrec)
+            Do While nbytesrec > 0 AndAlso Not ResMen.EndsWith(vbCrLf)
+                nbytesrec = Stream.Read(bytres, 0, bytres.Length)
+                ResMen &= System.Text.Encoding.ASCII.GetString(bytres, 0, nbytesrec)
+            Loop
             If bDebug Then
                 zLogPerifericos.Add("<- " + ResMen.Substring(0, ResMen.Length - 2))
             End If
@@ -775,10 +778,10 @@ Public Class HAL_BalanzaEpelsa
                 zLogPerifericos.Add("CÓDIGO ERROR " & CadCodErr)
             End If
 
-            ' CodErr is 0 whenever no code field could be parsed. So any reply shorter than 39
-            ' characters also counts as success, including the empty string a serial timeout
-            ' returns.
-            If CadK0.ToUpper = "OK" OrElse CodErr = 0 Then
+            ' CodErr is 0 whenever no code field could be parsed. So a code of 0 only counts as
+            ' success when the code field was present; shorter replies, including the empty
+            ' string a serial timeout returns, do not.
+            If CadK0.ToUpper = "OK" OrElse (CadCodErr <> "" AndAlso CodErr = 0) Then
                 Return True
             Else
                 Return False

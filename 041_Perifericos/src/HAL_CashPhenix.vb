@@ -16,6 +16,7 @@ Public Class HAL_CashPhenix
     Private SendBuffer(10000) As Byte
     Private SendLength As Integer
     Private ReadOnly mObjetoBloqueoEnviarComando As Object = New Object
+    Private mEsperandoRespuesta As Boolean 'Un comando espera respuesta en este momento
     Private ReadOnly mMilisegundosTimeoutBloqueo As Integer = 500
     Private ReadOnly DivisorDecimales As Decimal
     Private mEventoDepositStatus As Boolean
@@ -71,7 +72,7 @@ Public Class HAL_CashPhenix
             ' The TCP connection is opened only if the connector jar exists. Otherwise a creation
             ' error is recorded and nothing is started.
             If My.Computer.FileSystem.FileExists(PathConnectorExe) Then
-                Dim Parametros = String.Format("-jar {0}", PathConnectorExe)
+                Dim Parametros = String.Format("-jar ""{0}""", PathConnectorExe)
                 Dim processStartInfo As ProcessStartInfo = New ProcessStartInfo("java", Parametros)
                 processStartInfo.CreateNoWindow = True
                 processStartInfo.WindowStyle = ProcessWindowStyle.Hidden
@@ -79,7 +80,16 @@ Public Class HAL_CashPhenix
                 processStartInfo.WorkingDirectory = My.Computer.FileSystem.GetParentPath(PathConnectorExe)
                 processStartInfo.UseShellExecute = True
                 CashPhenixProcess = Process.Start(processStartInfo)
-                ClienteTCP = New TcpClient(Servidor, Puerto)
+                ' The connector needs time before it listens, so the connection is retried until msTimeOut.
+                Dim LimiteConexion = DateTime.Now.AddMilliseconds(msTimeOut)
+                Do
+                    Try
+                        ClienteTCP = New TcpClient(Servidor, Puerto)
+                    Catch exConexion As SocketException
+                        If DateTime.Now >= LimiteConexion Then Throw
+                        _Wait(1000, Function() False)
+                    End Try
+                Loop While ClienteTCP Is Nothing
                 Canal = ClienteTCP.GetStream()
             Else
                 Me.ErrorCreacionDispositivo = String.Format(Traduc(19514), "CASHPHENIX")
@@ -500,7 +510,10 @@ Public Class HAL_CashPhenix
             Dim CantidadEntera = ConjuntoDinero.DecimalToInteger(Cantidad)
             mCantidadPagada = 0
             mCantidadPorPagar = CDec(CantidadEntera)
-            _Cmd14_Dispensar(CantidadEntera, CambiosAnyadidos)
+            If Not _Cmd14_Dispensar(CantidadEntera, CambiosAnyadidos) Then
+                Contabilidad_DebeActualizarse = True
+                Return Traduc(4094)
+            End If
 
 
         Catch ex As Exception
@@ -1038,7 +1051,8 @@ Public Class HAL_CashPhenix
 
 
     ''' <summary>
-    ''' Repeats the command every second while the reply is ER:BUSY or ERR:BDP. The cancel function
+    ''' Repeats the command every second while the reply is ER:BUSY or ERR:BDP. ERR:BDP with the
+    ''' socket disconnected gives ERR:BDP_FATAL. The cancel function
     ''' only shortens each one-second pause. Any other reply, including ERR:BDP_FATAL, ends the
     ''' loop.
     ''' </summary>
@@ -1055,6 +1069,10 @@ Public Class HAL_CashPhenix
 
 
                 HayBusy = False
+
+                If sRes(0) = "ERR:BDP" AndAlso ClienteTCP IsNot Nothing AndAlso Not ClienteTCP.Connected Then
+                    Return ErrorBdpSinRepeticion
+                End If
 
                 If sRes(0) = "ER:BUSY" OrElse sRes(0) = "ERR:BDP" Then
                     HayBusy = True
@@ -1097,6 +1115,11 @@ Public Class HAL_CashPhenix
             If Not System.Threading.Monitor.TryEnter(mObjetoBloqueoEnviarComando, mMilisegundosTimeoutBloqueo) Then
                 Return ErrorBdp
             End If
+            ' A re-entrant call from the wait below is refused without repetition.
+            If mEsperandoRespuesta Then
+                System.Threading.Monitor.Exit(mObjetoBloqueoEnviarComando)
+                Return ErrorBdpSinRepeticion
+            End If
 
             BloqueoIniciado = True
 
@@ -1134,7 +1157,12 @@ Public Class HAL_CashPhenix
 
 
             Try
-                _InputWaitForData(msTimeOut, ProcesoCancelado)
+                mEsperandoRespuesta = True
+                Try
+                    _InputWaitForData(msTimeOut, ProcesoCancelado)
+                Finally
+                    mEsperandoRespuesta = False
+                End Try
 
                 If Canal.DataAvailable = False Then
                     Return ErrorBdp
