@@ -523,7 +523,12 @@ Public Class HAL_CashlogyConnectorII
             ' Amounts are held as integers in minor units.
             mCantidadPorPagar = CantidadEntera
 
-            _Cmd14_Dispensar(CantidadEntera, CambiosAnyadidos)
+            If Not _Cmd14_Dispensar(CantidadEntera, CambiosAnyadidos) Then
+                Contabilidad_DebeActualizarse = True
+                Dim sError As String = "ERROR DISPENSE"
+                zLogPerifericos.Add(String.Format("Cashlogy Error: {0}", sError))
+                Return sError
+            End If
 
 
         Catch ex As Exception
@@ -857,7 +862,7 @@ Public Class HAL_CashlogyConnectorII
             Return Resultado(0)
         End If
 
-        CantidadRecargada = CDec(Resultado(1)) * DivisorDecimales
+        CantidadRecargada = CDec(Resultado(1)) / DivisorDecimales
 
         Return ""
 
