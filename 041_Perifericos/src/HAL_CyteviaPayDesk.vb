@@ -565,10 +565,12 @@ Public Class HAL_CyteviaPayDesk
     Private Function ComunicacionIniciar(Optional ByVal TimeOut As Integer = 60000) As String
 
         Dim reintentar As Boolean
+        Dim nº As Integer
 
         Do
             ComunicacionIniciar = ComunicacionIniciarInterno(reintentar, TimeOut)
-        Loop While reintentar
+            nº += 1
+        Loop While reintentar And nº < 30
 
     End Function
 
@@ -596,6 +598,10 @@ Public Class HAL_CyteviaPayDesk
             CanalAutenticado = New SslStream(CanalBase, False, ClbkValidation, Nothing)
             CanalAutenticado.ReadTimeout = TimeOutEnviarComando
             CanalAutenticado.WriteTimeout = TimeOutEnviarComando
+            If Not CertificadoCliente Is Nothing Then
+                CertificadoCliente.Reset()
+                CertificadoCliente = Nothing
+            End If
             CertificadoCliente = New X509Certificate2(CertificadoPath, CertificadoPassword)
             cert = New X509Certificate2Collection
             cert.Add(CertificadoCliente)
@@ -1262,13 +1268,15 @@ Public Class HAL_CyteviaPayDesk
         Dim sError As String = ""
 
         Dim ReintentarComando As Boolean
+        Dim nº As Integer
         Do
             sError = EnviarComandoConEventos_Interno(Comando, CodigosRespuestaFinal,
                                                      ListasRespuestasValidas,
                                                      TimeOutEvento, ProcesandoStatus,
                                                      IgnorarErrorTimeoutEvento, TimeOutComando)
             ReintentarComando = HayQueRepetirComando(ProcesandoStatus, True)
-        Loop While ReintentarComando
+            nº += 1
+        Loop While ReintentarComando And nº < 30
 
         Return sError
 
