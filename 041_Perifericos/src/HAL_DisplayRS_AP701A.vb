@@ -17,8 +17,8 @@ Public Class HAL_DisplayRS_AP701A
 
     Public Overrides Sub TxtArticuloPeso(ByVal Linea1 As String, ByVal Linea2 As String)
         ImprimirDisplayAP701A_Derecha(Linea1)
-        ' A weighed item writes both lines to the right-hand area, as two separate writes.
-        ImprimirDisplayAP701A_Derecha(Linea2)
+        ' A weighed item writes the weight and price line to the left-hand area.
+        ImprimirDisplayAP701A_Izquierda(Linea2, "")
     End Sub
 
 
