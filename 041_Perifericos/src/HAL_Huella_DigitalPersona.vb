@@ -96,11 +96,11 @@ Public Class HAL_Huella_DigitalPersona
 
         'Crear una huella digital
         Try
-            ' Any exception is swallowed so that the form is always hidden and the busy flag
-            ' always cleared.
+            ' Any exception is caught and raised as a message so that the form is always hidden
+            ' and the busy flag always cleared.
             ProcesarHuella(pRawSample)
         Catch ex As Exception
-
+            LanzarMensaje(ex.Message)
         End Try
 
         'Cerrar el fomulario
@@ -155,6 +155,10 @@ Public Class HAL_Huella_DigitalPersona
             ' Enrollment takes a single pre-registration template, and its exported bytes become
             ' the stored pattern.
             res = ftrex.Process(sample, DpSdkEngLib.AITemplateTypes.Tt_PreRegistration, Template, SampleQuality)
+            If res <> DpSdkEngLib.AIErrors.Err_OK Then
+                LanzarMensaje(Traducs.Traducs.Traduc(4978))
+                Exit Sub
+            End If
 
             ' Only a sample of good quality is stored. Otherwise a message is raised and the store
             ' request stays pending for the next scan.
@@ -170,6 +174,10 @@ Public Class HAL_Huella_DigitalPersona
         Else
             If ReconocerHuella Then
                 res = ftrex.Process(sample, DpSdkEngLib.AITemplateTypes.Tt_Verification, Template, SampleQuality)
+                If res <> DpSdkEngLib.AIErrors.Err_OK Then
+                    LanzarHuellaNoIdentificada()
+                    Exit Sub
+                End If
 
                 If Not ComprobarCalidad(SampleQuality) Then
                     Exit Sub
