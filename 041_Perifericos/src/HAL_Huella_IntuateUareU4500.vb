@@ -90,7 +90,8 @@ Public Class HAL_Huella_IntuateUareU4500
             ProcesandoHuella = True
             Try
                 ProcesarMuestraInterna(Sample)
-            Catch
+            Catch ex As Exception
+                LanzarMensaje(ex.Message)
             End Try
             ProcesandoHuella = False
         End If
@@ -101,7 +102,10 @@ Public Class HAL_Huella_IntuateUareU4500
             Dim ConvertorHuella As New DPFP.Capture.SampleConversion()  ' Create a sample convertor.
             Dim Imagen As Bitmap = Nothing
             ConvertorHuella.ConvertToPicture(Sample, Imagen)
+            Dim ImagenAnterior As Image = mControlVisualizacion.Image
             mControlVisualizacion.Image = New Bitmap(Imagen, mControlVisualizacion.Size)
+            Imagen.Dispose()
+            If ImagenAnterior IsNot Nothing Then ImagenAnterior.Dispose()
         End If
 
         If AlmacenarHuellaEnCodigo > 0 Then
