@@ -23,7 +23,6 @@ Public Class HAL_Huella_Nitgen
             If Cronometro Is Nothing Then
                 Cronometro = New Timers.Timer(500)
             End If
-            AddHandler Cronometro.Elapsed, AddressOf zCronometro_Elapsed
         Catch ex As Exception
             mErrorActivacion = ex.Message
         End Try
@@ -42,6 +41,8 @@ Public Class HAL_Huella_Nitgen
             Try
                 m_NBioAPI.OpenDevice(255) ' 255: Todos los dispositivos
                 mDispositivoActivo = True
+                RemoveHandler Cronometro.Elapsed, AddressOf zCronometro_Elapsed
+                AddHandler Cronometro.Elapsed, AddressOf zCronometro_Elapsed
                 Cronometro.Start()
                 Activar = True
                 Exit Function
@@ -57,6 +58,7 @@ Public Class HAL_Huella_Nitgen
         If mDispositivoActivo = True Then
             Try
                 Cronometro.Stop()
+                RemoveHandler Cronometro.Elapsed, AddressOf zCronometro_Elapsed
                 mDispositivoActivo = False
                 m_NBioAPI.CloseDevice(255) ' 255: Todos los dispositivos
             Catch ex As Exception
@@ -103,7 +105,7 @@ Public Class HAL_Huella_Nitgen
                 End If
 
             Catch ex As Exception
-
+                LanzarMensaje(ex.Message)
             End Try
             If Cronometro IsNot Nothing Then
                 Cronometro.Start()
@@ -117,7 +119,9 @@ Public Class HAL_Huella_Nitgen
         Dim hfir As NITGEN.SDK.NBioBSP.NBioAPI.Type.HFIR = New NITGEN.SDK.NBioBSP.NBioAPI.Type.HFIR()
         Dim fir As NITGEN.SDK.NBioBSP.NBioAPI.Type.FIR = New NITGEN.SDK.NBioBSP.NBioAPI.Type.FIR()
         Try
-            m_NBioAPI.Capture(hfir, -1, m_WinOption)
+            If m_NBioAPI.Capture(hfir, -1, m_WinOption) <> NITGEN.SDK.NBioBSP.NBioAPI.Error.NONE Then
+                hfir = Nothing
+            End If
         Catch ex As Exception
             hfir = Nothing
         End Try
@@ -125,7 +129,9 @@ Public Class HAL_Huella_Nitgen
             LanzarMensaje(Traduc(4990))
             Exit Sub
         End If
-        m_NBioAPI.GetFIRFromHandle(hfir, fir)
+        If m_NBioAPI.GetFIRFromHandle(hfir, fir) <> NITGEN.SDK.NBioBSP.NBioAPI.Error.NONE Then
+            fir = Nothing
+        End If
         If fir Is Nothing Then
             LanzarMensaje(Traduc(4991))
             Exit Sub

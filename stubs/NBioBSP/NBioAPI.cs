@@ -53,6 +53,11 @@ namespace NITGEN.SDK.NBioBSP
             }
         }
 
+        public static class Error
+        {
+            public const uint NONE = 0;
+        }
+
         bool open;
         byte[] finger;
 
