@@ -52,9 +52,11 @@ Public Class HAL_ImpresoraBMP
                 Dim bmp1 As Bitmap = PosForNet.Imagen1bit(bmp)
                 bmp.Dispose()
 
-                zEnviarBMP(bmp1)
-
-                bmp1.Dispose()
+                Try
+                    zEnviarBMP(bmp1)
+                Finally
+                    bmp1.Dispose()
+                End Try
 
 
             Catch ex As Exception
@@ -108,12 +110,15 @@ Public Class HAL_ImpresoraBMP
 
         ' Throws on a non-success HTTP status or a timeout. The exception ends up in Imprimir's
         ' catch.
-        Dim mResp As System.Net.WebResponse = mHttp.GetResponse()
+        Dim lStrRespuesta As String
+        Using mResp As System.Net.WebResponse = mHttp.GetResponse()
 
-        Dim mResp2 As System.Net.HttpWebResponse = DirectCast(mResp, System.Net.HttpWebResponse)
+            Dim mResp2 As System.Net.HttpWebResponse = DirectCast(mResp, System.Net.HttpWebResponse)
 
-        Dim lReader As New IO.StreamReader(mResp2.GetResponseStream())
-        Dim lStrRespuesta = lReader.ReadToEnd
+            Using lReader As New IO.StreamReader(mResp2.GetResponseStream())
+                lStrRespuesta = lReader.ReadToEnd
+            End Using
+        End Using
 
         If mEstoyEnDebug Then zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN Recibido: {0}", lStrRespuesta)
 
