@@ -59,12 +59,16 @@ Public Class HAL_ImpresoraBMP_Dibal
                 Dim bmp As System.Drawing.Bitmap
                 bmp = GenerarBMPDesdeTexto(szString)
 
-                Dim bmp1 As Bitmap = PosForNet.Imagen1bit(bmp)
-                bmp.Dispose()
+                Dim bmp1 As Bitmap = Nothing
+                Try
+                    bmp1 = PosForNet.Imagen1bit(bmp)
+                Finally
+                    bmp.Dispose()
+                End Try
 
-                zEnviarBMP(bmp1)
-
-                bmp1.Dispose()
+                Using bmp1
+                    zEnviarBMP(bmp1)
+                End Using
 
 
             Catch ex As Exception
@@ -99,6 +103,12 @@ Public Class HAL_ImpresoraBMP_Dibal
             If objBalanza.ErrorInicializacion <> "" Then
                 FormAvisoPerifericos.MostrarMensaje(objBalanza.ErrorInicializacion)
                 zLogPerifericos.Add(objBalanza.ErrorInicializacion)
+                objBalanza.Dispose()
+                Try
+                    My.Computer.FileSystem.DeleteFile(nombreBMP)
+                Catch ex As Exception
+
+                End Try
                 Exit Sub
             End If
             'Tengo la balanza, vamos a inicializarla
@@ -107,17 +117,19 @@ Public Class HAL_ImpresoraBMP_Dibal
 
 
         ' mEtiquetadora tells the scale to print the file as a label or as a ticket.
-        objBalanza.BalanzaPC_ImprimirFicheroBMP(nombreBMP, mEtiquetadora)
-
-
-        If Not BorrarAlFinal Then objBalanza.Dispose()
-
-        ' A failed delete is ignored, so a print that already went out is not reported as an
-        ' error.
         Try
-            My.Computer.FileSystem.DeleteFile(nombreBMP)
-        Catch ex As Exception
+            objBalanza.BalanzaPC_ImprimirFicheroBMP(nombreBMP, mEtiquetadora)
+        Finally
 
+            If Not BorrarAlFinal Then objBalanza.Dispose()
+
+            ' A failed delete is ignored, so a print that already went out is not reported as an
+            ' error.
+            Try
+                My.Computer.FileSystem.DeleteFile(nombreBMP)
+            Catch ex As Exception
+
+            End Try
         End Try
 
     End Sub
@@ -178,6 +190,7 @@ Public Class HAL_ImpresoraBMP_Dibal
             Else
                 nFondoMin = (nFondoMax + nTope) \ 2
             End If
+            DameFuenteAjustada.Dispose()
             DameFuenteAjustada = New System.Drawing.Font(FuenteBase.FontFamily, nFondoMin, FuenteBase.Style, GraphicsUnit.Pixel)
 
             SZBuscar = GraficoFalso.MeasureString(strPrueba, DameFuenteAjustada, 10000, mFormatoStr)
@@ -187,6 +200,7 @@ Public Class HAL_ImpresoraBMP_Dibal
 
         GraficoFalso.Dispose()
         ImagenFalsa.Dispose()
+        FuenteBase.Dispose()
 
         mMargenBMP = (AnchoEnPixeles() - SZBuscar.Width) / 2
 
