@@ -50,7 +50,7 @@ Public Class HAL_LectorTarjetasPosForNet
                 mLectorTarjetas.Claim(3000)
             End If
             mLectorTarjetas.DeviceEnabled = True
-            ' Only set once claim and enable both succeed. Until then ActivarInterno does nothing.
+            ' Only set once claim and enable both succeed. Until then ActivarInterno retries them on activation.
             mDispositivoInicializado = True
         Catch ex As Exception
             zLogPerifericos.Add("LECTOR TARJETAS OPOS: ERROR INICIALIZANDO EL DISPOSITIVO: " & ex.Message)
@@ -58,6 +58,7 @@ Public Class HAL_LectorTarjetasPosForNet
     End Sub
 
   Protected Overrides Sub ActivarInterno(ByVal b As Boolean)
+    If b AndAlso Not mDispositivoInicializado Then ReintentarInicializacion()
     If mDispositivoInicializado Then
         Try
             ' Discards reads queued while disabled, so an old swipe is not typed when the reader
@@ -80,7 +81,7 @@ Public Class HAL_LectorTarjetasPosForNet
       ' the loop unrun and sends only the line break.
       Dim ab() As Byte = mLectorTarjetas.Track1Data
       For x As Integer = 0 To ab.GetUpperBound(0)
-        szTextoTarjeta = szTextoTarjeta & Chr(ab(x))
+        szTextoTarjeta = szTextoTarjeta & EscaparSendKeys(Chr(ab(x)))
       Next
 
       Try
@@ -99,6 +100,26 @@ Public Class HAL_LectorTarjetasPosForNet
     End If
 
   End Sub
+
+    Private Shared Function EscaparSendKeys(ByVal c As Char) As String
+        If "+^%~(){}[]".IndexOf(c) >= 0 Then Return "{" & c & "}"
+        Return c
+    End Function
+
+    Private Sub ReintentarInicializacion()
+        Try
+            If mLectorTarjetas.State = Microsoft.PointOfService.ControlState.Closed Then
+                mLectorTarjetas.Open()
+            End If
+            If Not mLectorTarjetas.Claimed Then
+                mLectorTarjetas.Claim(3000)
+            End If
+            mLectorTarjetas.DeviceEnabled = True
+            mDispositivoInicializado = True
+        Catch ex As Exception
+            zLogPerifericos.Add("LECTOR TARJETAS OPOS: ERROR INICIALIZANDO EL DISPOSITIVO: " & ex.Message)
+        End Try
+    End Sub
 
     Private Sub mLectorTarjetas_ErrorEvent(sender As Object, e As Microsoft.PointOfService.DeviceErrorEventArgs) Handles mLectorTarjetas.ErrorEvent
         zLogPerifericos.Add("LECTOR TARJETAS OPOS: ERROR " & CStr(e.ErrorCode))
