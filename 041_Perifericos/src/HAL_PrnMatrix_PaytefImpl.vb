@@ -26,14 +26,16 @@ Public Class HAL_PrnMatrix_PaytefImpl
             ' A WebException that carries a response, such as an HTTP error status, has its
             ' body logged. A timeout or refused connection has no response, so only the
             ' message is logged.
-            Dim wresp As HttpWebResponse = CType(exWeb.Response, HttpWebResponse)
-            If wresp IsNot Nothing Then
-                Dim streamReader As New System.IO.StreamReader(wresp.GetResponseStream())
-                Dim contenido As String = streamReader.ReadToEnd()
-                zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN WebException respuesta: {0}", contenido)
-            Else
-                zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN WebException {0}", exWeb.Message)
-            End If
+            Using wresp As HttpWebResponse = CType(exWeb.Response, HttpWebResponse)
+                If wresp IsNot Nothing Then
+                    Using streamReader As New System.IO.StreamReader(wresp.GetResponseStream())
+                        Dim contenido As String = streamReader.ReadToEnd()
+                        zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN WebException respuesta: {0}", contenido)
+                    End Using
+                Else
+                    zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN WebException {0}", exWeb.Message)
+                End If
+            End Using
         Catch ex As Exception
             zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN Exception {0}", ex.Message)
         End Try
@@ -68,9 +70,12 @@ Public Class HAL_PrnMatrix_PaytefImpl
         datastream.Write(postBytes, 0, postBytes.Length)
         datastream.Close()
 
-        Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
-
-        Dim strRespuesta As String = New StreamReader(response.GetResponseStream()).ReadToEnd()
+        Dim strRespuesta As String
+        Using response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
+            Using reader As New StreamReader(response.GetResponseStream())
+                strRespuesta = reader.ReadToEnd()
+            End Using
+        End Using
 
         If mEstoyEnDebug Then
             zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN Recibido: {0}", strRespuesta)
