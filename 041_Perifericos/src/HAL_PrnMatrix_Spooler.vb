@@ -24,8 +24,8 @@ Public Class HAL_PrnMatrix_Spooler
     ''' the native layout. Zeroed fields request the printer's default data type and device mode.
     ''' </summary>
     <StructLayout(LayoutKind.Sequential)> Public Class Printer_Defaults
-        Public pDataType As Integer
-        Public pDevMode As Integer
+        Public pDataType As IntPtr
+        Public pDevMode As IntPtr
         Public permissions As Integer
     End Class
 
@@ -117,14 +117,19 @@ Public Class HAL_PrnMatrix_Spooler
                 If StartPagePrinter(hPrinter) Then
                     Try
                         bPrint = Perifericos.HAL_PrnMatrix_Spooler.WritePrinter2(hPrinter, bytesToPrint, bytesToPrint.Length, dwWritten)
+                        If Not bPrint Then res = System.Runtime.InteropServices.Marshal.GetLastWin32Error()
                     Catch ex As Exception
                         bPrint = False
                     End Try
                     ' The page, the document and the handle are closed even when the write fails,
                     ' in reverse order of opening, so no job or handle is left open.
                     EndPagePrinter(hPrinter)
+                Else
+                    res = System.Runtime.InteropServices.Marshal.GetLastWin32Error()
                 End If
                 EndDocPrinter(hPrinter)
+            Else
+                res = System.Runtime.InteropServices.Marshal.GetLastWin32Error()
             End If
             ClosePrinter(hPrinter)
         End If
@@ -132,7 +137,7 @@ Public Class HAL_PrnMatrix_Spooler
         ' bPrint stays False if opening, starting the document, starting the page or writing
         ' fails.
         If bPrint = False Then
-            res = System.Runtime.InteropServices.Marshal.GetLastWin32Error()
+            If res = 0 Then res = System.Runtime.InteropServices.Marshal.GetLastWin32Error()
             Me.UltimoErrorPrn = res
             Perifericos.zLogPerifericos.Add(String.Format("SPOOLER - ({0}) - Error Win32: {1}", Me.PrinterName, res))
         End If
