@@ -108,11 +108,13 @@ Public Class HAL_PrnUtils
     End Sub
 
     Private Shared Sub InicializaListaImpresoras()
+        SyncLock ObjetoBloqueo
         If HAL_PrnUtils.ListaImpresorasRedCompartidas IsNot Nothing Then Exit Sub
 
         HAL_PrnUtils.ListaImpresorasRedCompartidas = New Dictionary(Of String, String)
 
         ActualizaListaImpresorasShared()
+        End SyncLock
 
     End Sub
 
