@@ -40,6 +40,9 @@ Public Class HAL_Pulseras
         ' reader.
         Try
             RaiseEvent Mensaje(s)
+        Catch ex As Exception
+        End Try
+        Try
             ComprobarCierreIndirecto()
         Catch ex As Exception
         End Try
@@ -51,6 +54,9 @@ Public Class HAL_Pulseras
         mEstoyEnEvento = True
         Try
             RaiseEvent PulseraLeida(Valor)
+        Catch ex As Exception
+        End Try
+        Try
             ComprobarCierreIndirecto()
         Catch ex As Exception
         End Try
