@@ -34,6 +34,7 @@ Public Class HAL_PulserasMagneticasSharp
     ''' </summary>
     Private Shared DispositivoReclamado As Boolean
     Private Shared ObjetoBloqueo As New Object
+    Private Shared InstanciasActivas As Integer
 
     Public Function Configurar(ByVal drPulsera As System.Data.DataRow) As Boolean
         SyncLock ObjetoBloqueo
@@ -51,6 +52,7 @@ Public Class HAL_PulserasMagneticasSharp
         If Not mDispositivoActivo Then
             Try
                 mDispositivoActivo = True
+                Threading.Interlocked.Increment(InstanciasActivas)
                 ' The timer is shared: each activation adds its own handler and deactivation
                 ' removes only that one.
                 If Cronometro Is Nothing Then Cronometro = New Timers.Timer(500)
@@ -68,8 +70,9 @@ Public Class HAL_PulserasMagneticasSharp
         If mDispositivoActivo Then
             Try
                 mDispositivoActivo = False
+                Dim Restantes As Integer = Threading.Interlocked.Decrement(InstanciasActivas)
                 If Cronometro IsNot Nothing Then
-                    Cronometro.Stop()
+                    If Restantes <= 0 Then Cronometro.Stop()
                     RemoveHandler Cronometro.Elapsed, AddressOf zCronometro_Elapsed
                 End If
             Catch ex As Exception
@@ -98,13 +101,14 @@ Public Class HAL_PulserasMagneticasSharp
                     LanzarPulseraLeida(Llave)
                 End If
             Catch ex As Exception
+                zLogPerifericos.Add("SHARP/ProcesarInfoLlave:" & ex.Message)
             End Try
         End If
         ' Applies a close requested during the event before deciding whether to restart the
         ' timer.
         ComprobarCierreIndirecto()
         ' Reinicio el cronometro...
-        If Cronometro IsNot Nothing AndAlso mDispositivoActivo Then Cronometro.Start()
+        If Cronometro IsNot Nothing AndAlso InstanciasActivas > 0 Then Cronometro.Start()
     End Sub
     Private Function zClaimDevice() As Boolean
         Try
@@ -134,13 +138,16 @@ Public Class HAL_PulserasMagneticasSharp
             ' The 8-byte buffer is only read when the call returns RET_SUCCESS with Status 0;
             ' otherwise the result is "".
             Dim pData As IntPtr = Marshal.AllocCoTaskMem(8)
-            res = GetContactLessClerkKey(Status, pData)
-            If res = RET_SUCCESS AndAlso Status = 0 Then
-                Dim ArrayMemoria(7) As Byte
-                Marshal.Copy(pData, ArrayMemoria, 0, 8)
-                Datos = Byte2Str(ArrayMemoria)
-            End If
-            Marshal.FreeCoTaskMem(pData)
+            Try
+                res = GetContactLessClerkKey(Status, pData)
+                If res = RET_SUCCESS AndAlso Status = 0 Then
+                    Dim ArrayMemoria(7) As Byte
+                    Marshal.Copy(pData, ArrayMemoria, 0, 8)
+                    Datos = Byte2Str(ArrayMemoria)
+                End If
+            Finally
+                Marshal.FreeCoTaskMem(pData)
+            End Try
         Catch ex As Exception
             zLogPerifericos.Add("SHARP/zGetContactLessClerkKey:" & ex.Message)
             Return ""
