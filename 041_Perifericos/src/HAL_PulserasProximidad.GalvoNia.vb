@@ -61,7 +61,7 @@ Public Class HAL_PulserasProximidadGalvonia
             zLogPerifericos.Add("PULSERAS PROXIMIDAD GALVONIA - IMPOSIBLE ABRIR EL PUERTO")
         End If
 
-        mHardwareActivado = bOK
+        mHardwareActivado = mHardwareActivado AndAlso bOK
 
         Return bOK
 
