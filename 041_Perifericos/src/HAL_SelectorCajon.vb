@@ -1,6 +1,6 @@
 Public Class HAL_SelectorCajon
 
-    Private Shared mDiccionarioPosForNet As Dictionary(Of String, HAL_CajonPosForNet)
+    Private Shared mDiccionarioPosForNet As New Dictionary(Of String, HAL_CajonPosForNet)
 
 
     ''' <summary>
@@ -43,7 +43,7 @@ Public Class HAL_SelectorCajon
         End If
 
 
-        ' Created outside the lock. The cache keeps one drawer per identifier so each device
+        ' Created with the class. The cache keeps one drawer per identifier so each device
         ' is opened and claimed only once.
         If mDiccionarioPosForNet Is Nothing Then mDiccionarioPosForNet = New Dictionary(Of String, HAL_CajonPosForNet)
 
