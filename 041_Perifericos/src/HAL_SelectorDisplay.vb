@@ -31,7 +31,7 @@ Public Class HAL_SelectorDisplay
     ''' One HAL_DisplayPosForNet per identifier, shared by every caller, so each LineDisplay is
     ''' wrapped only once.
     ''' </summary>
-    Private Shared mDiccionarioPosForNet As Dictionary(Of String, HAL_DisplayPosForNet)
+    Private Shared mDiccionarioPosForNet As New Dictionary(Of String, HAL_DisplayPosForNet)
 
     Public Overloads Shared Function DameDisplayPosForNet(ByVal drImpresora As DataRow) As HAL_DisplayPosForNet
         Dim Identificador As String = PosForNet.Identificador(drImpresora)
