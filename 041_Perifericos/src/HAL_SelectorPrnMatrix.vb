@@ -39,7 +39,7 @@ Public Class HAL_SelectorPrnMatrix
     ''' Instances are cached by a key built per device type. Entries are never removed.
     ''' </summary>
     Private Shared mDispositivos As New Dictionary(Of String, HAL_PrnMatrix)
-    Private Shared mDiccionarioPosForNet As Dictionary(Of String, HAL_ImpresoraPosForNet)
+    Private Shared mDiccionarioPosForNet As New Dictionary(Of String, HAL_ImpresoraPosForNet)
     Private Shared SpoolerCadena As String = "SpoolerWindows"
 
     Private Shared gestorPrintAndroid As GestorAndroidPrinter
