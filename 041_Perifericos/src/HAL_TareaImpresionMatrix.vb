@@ -150,11 +150,13 @@ Public Class HAL_TareaImpresionMatrix
       ' printer. Getting the printer is inside the lock as well.
       SyncLock mObjetoBloqueoImpresion
         Dim Printer As HAL_PrnMatrix = HAL_SelectorPrnMatrix.DamePrinterSerie(mszPrinterName, mDispositivoOrigen)
+        mPrn = Printer
         mResultadoOperacion = Printer.Imprimir(mszString)
       End SyncLock
     Else
       SyncLock mObjetoBloqueoImpresion
         Dim Printer As HAL_PrnMatrix = HAL_SelectorPrnMatrix.DamePrinter(mdrImpresora, mDispositivoOrigen)
+        mPrn = Printer
         mResultadoOperacion = Printer.Imprimir(mszString)
       End SyncLock
     End If
@@ -170,6 +172,7 @@ Public Class HAL_TareaImpresionMatrix
     If mszPrinterName IsNot Nothing Then
       SyncLock mObjetoBloqueoImpresion
         Dim Printer As HAL_PrnMatrix = HAL_SelectorPrnMatrix.DamePrinterSerie(mszPrinterName, mDispositivoOrigen)
+        mPrn = Printer
         ' Prints only if the printer reports no previous error. Otherwise its last error becomes
         ' the result and nothing is printed.
         If Printer.UltimoErrorPrn = 0 Then
@@ -181,12 +184,17 @@ Public Class HAL_TareaImpresionMatrix
     Else
       SyncLock mObjetoBloqueoImpresion
         Dim Printer As HAL_PrnMatrix = HAL_SelectorPrnMatrix.DamePrinter(mdrImpresora, mDispositivoOrigen)
+        mPrn = Printer
         If Printer.UltimoErrorPrn = 0 Then
           mResultadoOperacion = Printer.Imprimir(mszString)
         Else
           mResultadoOperacion = Printer.UltimoErrorPrn
         End If
       End SyncLock
+    End If
+
+    If mSoyAsincrona AndAlso mResultadoOperacion <> 0 Then
+      GestorErroresAsincronos.AddError(mIdentificadorOperacion, mDispositivoOrigen)
     End If
 
   End Sub
