@@ -80,8 +80,15 @@ namespace DpSdkEngLib
     }
 
     [ComImport, Guid("AAADA241-2282-11D3-8B93-00104BB056F7")]
-    public interface FPDevice : IFPDevice
+    public interface FPDevice : IFPDevice, _IFPDeviceEvents_Event
     {
+    }
+
+    // The device's events as .NET events (the source interface _IFPDeviceEvents).
+    [ComVisible(false)]
+    public interface _IFPDeviceEvents_Event
+    {
+        event _IFPDeviceEvents_SampleAcquiredEventHandler SampleAcquired;
     }
 
     [ComImport, Guid("DE38EC80-24E3-11D3-8B95-00104BB056F7"), CoClass(typeof(FPDevicesClass))]

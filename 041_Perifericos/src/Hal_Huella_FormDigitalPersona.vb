@@ -10,7 +10,7 @@ Public Class Hal_Huella_FormDigitalPersona
         Me.CurDev = CD
     End Sub
 
-    Private Sub EventoSampleAcquired(ByVal pRawSample As Object)
+    Private Sub EventoSampleAcquired(ByVal pRawSample As Object) Handles CurDev.SampleAcquired
         RaiseEvent SampleAcquired(pRawSample)
     End Sub
 
