@@ -144,6 +144,7 @@ Public Class PayDeskServerMessage
             Return
         End If
         Dim ValorEnterioAnterior As Integer = UltimaCantidadEntradaSalida
+        If Math.Sign(ValorEnterioAnterior) <> Math.Sign(ValorEnteroActual) Then ValorEnterioAnterior = 0
         UltimaCantidadEntradaSalida = ValorEnteroActual
         Dim ValorNuevo As Integer = ValorEnteroActual - ValorEnterioAnterior
         If ValorNuevo <> 0 Then RaiseEvent onInventoryChangeOneDenom(ValorNuevo)
@@ -281,7 +282,10 @@ Public Class PayDeskServerMessage
                 End If
                 Dim Leidos As Integer = CanalAutenticado.Read(Buffer, xLen, 1)
                 If Leidos = 0 Then
-                    Continue While
+                    Dim sCierre = "PAYDESK SSL STREAM CLOSED"
+                    zLogPerifericos.Add(sCierre)
+                    BucleEscuchaProcesoCanalSSL_Autocierre(sCierre)
+                    Exit While
                 End If
                 G = Buffer(xLen)
                 If G = Asc("{") Then
@@ -310,7 +314,7 @@ Public Class PayDeskServerMessage
                     If (G = 10) OrElse ((llaves = 0) AndAlso (G = Asc("}"))) Then
                         llaves = 0
                         Try
-                            Dim s = System.Text.Encoding.ASCII.GetString(Buffer, 0, xLen)
+                            Dim s = System.Text.Encoding.UTF8.GetString(Buffer, 0, xLen)
                             ' If parsing throws, the reply handshake in LeerMensajeJSON is
                             ' skipped, so a waiting caller runs until its timeout. The error text
                             ' is kept, though.
