@@ -228,7 +228,7 @@ Public Class PosForNet
     End Function
 
     Private Shared Function MAKERGB(r As Integer, g As Integer, b As Integer) As UInteger
-        Return (CUInt(b And 255) Or CUInt((r And 255) << 8) Or CUInt((g And 255) << 16))
+        Return (CUInt(b And 255) Or CUInt((g And 255) << 8) Or CUInt((r And 255) << 16))
     End Function
 
 End Class
