@@ -75,7 +75,7 @@ Public Class RenverelUtils
         If JTR.Read Then
             If JTR.TokenType = JsonToken.Date Then
                 Try
-                    Return CDate(CStr(JTR.Value))
+                    Return CDate(JTR.Value)
                 Catch ex As Exception
                     Return FechaMinima()
                 End Try
