@@ -94,6 +94,11 @@ Public Structure STRCaracteresControl
         ExpulsionPapelSlip = CC.ExpulsionPapelSlip
         LineasSaltoFinal = CC.LineasSaltoFinal
 
+        AP701AActivar = CC.AP701AActivar
+        AP701AImprimirDer = CC.AP701AImprimirDer
+        AP701AImprimirIzqLin1 = CC.AP701AImprimirIzqLin1
+        AP701AImprimirIzqLin2 = CC.AP701AImprimirIzqLin2
+
         CmdExterno_AperturaCajon = CC.CmdExterno_AperturaCajon
     End Sub
 
