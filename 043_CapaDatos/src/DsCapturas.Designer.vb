@@ -604,6 +604,7 @@ Partial Public Class DsCapturas
             Me.columnFicheroRapport5.AllowDBNull = false
             Me.columnFicheroRapport5.DefaultValue = CType("",String)
             Me.columnFichero6.AllowDBNull = false
+            Me.columnFichero6.DefaultValue = CType("",String)
             Me.columnPosicion6.AllowDBNull = false
             Me.columnPosicion6.DefaultValue = CType(false,Boolean)
             Me.columnIniA6.AllowDBNull = false
@@ -645,6 +646,7 @@ Partial Public Class DsCapturas
             Me.columnFicheroRapport6.AllowDBNull = false
             Me.columnFicheroRapport6.DefaultValue = CType("",String)
             Me.columnFichero7.AllowDBNull = false
+            Me.columnFichero7.DefaultValue = CType("",String)
             Me.columnPosicion7.AllowDBNull = false
             Me.columnPosicion7.DefaultValue = CType(false,Boolean)
             Me.columnIniA7.AllowDBNull = false
