@@ -221,6 +221,8 @@ Public Class BdpSocketCertificates
             End If
         Catch ex As Exception
             Return String.Format(Traduc(19476), ex.Message)
+        Finally
+            netsh.Dispose()
         End Try
         Return ""
     End Function
@@ -242,6 +244,8 @@ Public Class BdpSocketCertificates
             End If
         Catch ex As Exception
             Return String.Format(Traduc(19478), ex.Message)
+        Finally
+            netsh.Dispose()
         End Try
         Return ""
     End Function
@@ -259,10 +263,12 @@ Public Class BdpSocketCertificates
             netsh.WaitForExit()
             Dim sOutput = netsh.StandardOutput.ReadToEnd
             If netsh.ExitCode <> 0 Then
-                Dim ret = String.Format(Traduc(19479), netsh.ExitCode)
+                Return String.Format(Traduc(19479), netsh.ExitCode)
             End If
         Catch ex As Exception
             Return String.Format(Traduc(19480), ex.Message)
+        Finally
+            netsh.Dispose()
         End Try
         Return ""
     End Function
