@@ -36,17 +36,30 @@ Public Class BdpSocketClient
                 Threading.Thread.Sleep(200)
                 Dim TimeOut As TimeSpan = DateTime.Now.Subtract(Inicio)
                 If TimeOut.TotalMilliseconds > _Config.TimeOutConectionMilliseconds Then
+                    DisposeSocket()
                     Return "TIMEOUT ERROR"
                 End If
             Loop
             If _WebSocket.State <> WebSocket4Net.WebSocketState.Open Then
+                DisposeSocket()
                 Return "CONNECTION ERROR"
             End If
             Return ""
         Catch ex As Exception
+            DisposeSocket()
             Return ex.Message
         End Try
     End Function
+
+    Private Sub DisposeSocket()
+        If _WebSocket IsNot Nothing Then
+            Try
+                _WebSocket.Dispose()
+            Catch
+            End Try
+            _WebSocket = Nothing
+        End If
+    End Sub
 
     Public Sub Close()
         If _WebSocket IsNot Nothing Then
