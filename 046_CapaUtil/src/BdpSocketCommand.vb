@@ -73,6 +73,7 @@ Public MustInherit Class BdpSocketCommand(Of TIn, TOut)
                 Return BdpSocketTransactionProcessor.Serialize(Vo)
             End If
         Catch ex As Exception
+            Return Fail(ex.Message)
         End Try
         Return ""
     End Function
