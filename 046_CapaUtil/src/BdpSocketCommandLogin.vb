@@ -15,6 +15,10 @@ Public MustInherit Class BdpSocketCommandLogin(Of TIn, TOut)
                 Return BdpSocketTransactionProcessor.Serialize(Vo)
             End If
         Catch ex As Exception
+            Dim VoError = CrearObjetoSalida(ex.Message)
+            If VoError IsNot Nothing Then
+                Return BdpSocketTransactionProcessor.Serialize(VoError)
+            End If
         End Try
         Return ""
     End Function
