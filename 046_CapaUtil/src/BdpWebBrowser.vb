@@ -55,11 +55,11 @@ Public Class BdpWebBrowser
             "" +
             "" +
             " function InsertStyle(id, newCss) {" +
-            "document.getElementById(id).innerHTML += newCss;}" +
+            "var el = document.getElementById(id); if (el.styleSheet) el.styleSheet.cssText += newCss; else el.innerHTML += newCss;}" +
             "" +
             " function ReplaceStyle(id, newCss)" +
             "{ " +
-            " document.getElementById(id).innerHTML = newCss; " +
+            " var el = document.getElementById(id); if (el.styleSheet) el.styleSheet.cssText = newCss; else el.innerHTML = newCss; " +
             "}" +
             "" +
             " function ReplaceJS(id, newJS)" +
@@ -156,6 +156,7 @@ Public Class BdpWebBrowser
             String.Format("<!--[if lt IE 8]><script type='text/javascript'>alert('{0}');</script><![endif]-->", Traducs.Traducs.Traduc(17624)) +
             "<style> html, body {height: 99%; margin: 0; padding: 0; } p { word-wrap: break-word;  white-space: normal !important;} * {line-height:1.4em;} </style>" +
             "<style id='user-style'></style>" +
+            "<script type='text/javascript' id='user-scripts'></script>" +
             "</head></body></html>"
 
         Me.Scripts = ""
@@ -582,7 +583,8 @@ Public Class BdpWebBrowser
     <DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)> _
     Public Property FontType As Font
         Get
-            Return New Font(FontName, FontSize)
+            Dim size As Integer = FontSize
+            Return New Font(FontName, If(size > 0, CSng(size), DefaultFont.SizeInPoints))
         End Get
         Set(ByVal value As Font)
             FontName = value.Name
@@ -1187,9 +1189,8 @@ Public Class BdpWebBrowser
 
         If e.CtrlKeyPressed Then kd = kd Or Keys.Control
         If e.AltKeyPressed Then kd = kd Or Keys.Alt
-        ' ShiftKey is OR-ed in here as a key-code value, not as the Keys.Shift modifier flag, so
-        ' the cases below must match the combined numeric value.
-        If e.ShiftKeyPressed Then kd = kd Or Keys.ShiftKey
+        ' Shift is OR-ed in here as the Keys.Shift modifier flag, like Control and Alt.
+        If e.ShiftKeyPressed Then kd = kd Or Keys.Shift
 
         ' create event arguments
         kea = New KeyEventArgs(kd)
@@ -1222,6 +1223,7 @@ Public Class BdpWebBrowser
                             txt = txt.Replace(Chr(10), "")
                         End If
 
+                        If Not String.IsNullOrEmpty(txt) Then
                         My.Computer.Clipboard.SetText(txt)
 
                         Me.Pegar()
@@ -1236,16 +1238,15 @@ Public Class BdpWebBrowser
                         ' This puts the user's original clipboard text back, so the stripped copy
                         ' only exists for the duration of the paste.
                         My.Computer.Clipboard.SetText(txt_pegado)
+                        End If
 
                     End If
                     handled = True
                 Case Keys.Tab
                     Me.Tab()
                     handled = True
-                ' Shift is folded in as Keys.ShiftKey (16) above, so Shift+Tab arrives as 9 Or 16
-                ' = 25, which is the value of Keys.HanjaMode. This case is therefore Shift+Tab,
-                ' and it outdents.
-                Case Keys.HanjaMode
+                ' Shift+Tab outdents.
+                Case Keys.Tab Or Keys.Shift
                     Me.UnTab()
                     handled = True
                 ' The Escape key always ends with ReturnValue False and raises Salir.
@@ -1259,7 +1260,7 @@ Public Class BdpWebBrowser
                     handled = True
                 ' With new lines disallowed, Enter is marked handled. Otherwise the red marker is
                 ' reset before the browser processes the key.
-                Case Keys.Return
+                Case Keys.Return, Keys.Return Or Keys.Shift
                     'Quitado Shift Para evitar la inserción de saltos de líneas en Campos libres con Control + Enter.
                     If _allowNewLines = False Then
                         handled = True
