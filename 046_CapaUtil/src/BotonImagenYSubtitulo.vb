@@ -47,7 +47,7 @@ Public Class BotonImagenYSubtitulo
         End Get
         Set(ByVal value As Image)
             mImagen = value
-            If DesignMode Then Refresh()
+            Invalidate()
         End Set
     End Property
 
@@ -246,6 +246,7 @@ Public Class BotonImagenYSubtitulo
             FormatoTexto.LineAlignment = StringAlignment.Center
             gr.DrawString(Text, Font, BrochaTexto, RectTexto, FormatoTexto)
             BrochaTexto.Dispose()
+            FormatoTexto.Dispose()
 
             ' Quitamos el espacio que ha utilizado el texto del subtítulo
             ' del rectangulo donde pondremos la imagen
@@ -263,14 +264,14 @@ Public Class BotonImagenYSubtitulo
             If SizeMode = PictureBoxSizeMode.Zoom Then
                 ' Preservamos la anchura
                 Dim relacion As Double
-                ' As in BotonTextoImagen.DibujaImagen, relacion is short side over long side, in
-                ' (0, 1].
+                ' relacion is always height over width, so it is below 1 for a wide image and at
+                ' least 1 for a tall one.
                 If SizeImagen.Width > SizeImagen.Height Then
                     ' Ratio alto/ancho (> 1)
                     relacion = SizeImagen.Height / SizeImagen.Width
                 Else
-                    ' Ratio ancho/alto (> 1)
-                    relacion = SizeImagen.Width / SizeImagen.Height
+                    ' Ratio alto/ancho (>= 1)
+                    relacion = SizeImagen.Height / SizeImagen.Width
                 End If
 
                 If RectDibujo.Width * relacion > RectDibujo.Height Then
