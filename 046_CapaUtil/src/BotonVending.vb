@@ -96,10 +96,8 @@ Partial Public Class BotonVending
             ' The control owns only its own scaled copy, and the old copy is disposed here. A
             ' bitmap taken from the getter is unusable after another image is assigned. The value
             ' passed in is never kept.
-            If Not mImagen Is Nothing Then
-                mImagen.Dispose()
-                mImagen = Nothing
-            End If
+            Dim anterior As Image = mImagen
+            mImagen = Nothing
 
             If Not value Is Nothing Then
 
@@ -114,6 +112,8 @@ Partial Public Class BotonVending
                 mImagen = bmp
 
             End If
+
+            If Not anterior Is Nothing Then anterior.Dispose()
 
             Me.Refresh()
 
