@@ -87,10 +87,9 @@ Public Class zClsPowerResume : Implements IDisposable
             mResumeListener = Nothing
             mGestorEstadoRed = Nothing
         End If
-        ' The handler is Shared, so removing it here stops session notifications for every
-        ' instance, not only this one. It runs on every Dispose call, whether or not the instance
-        ' was already disposed.
-        RemoveHandler Microsoft.Win32.SystemEvents.SessionSwitch, AddressOf OnSessionSwitch
+        ' The handler is Shared, so it is removed only when this instance is the one receiving
+        ' session notifications, leaving a newer live instance subscribed.
+        If switchsesion IsNot Nothing AndAlso switchsesion.Target Is Me Then RemoveHandler Microsoft.Win32.SystemEvents.SessionSwitch, AddressOf OnSessionSwitch
         mResumeListener = Nothing
         mGestorEstadoRed = Nothing
         disposedValue = True
@@ -689,7 +688,7 @@ Public Class zFecha
     ''' <param name="Tipo">FechaConHora, FechaCorta, HoraMin, HoraMinSec o MinSec</param>
     ''' <param name="EsInfragistics">Añade prefijos si se va a usar en el campo .EditMask de un Infragistics</param>
     ''' <returns></returns>
-    ''' <remarks>Campos de control .mask: d, M, y, h, m, s. Ej: FechaConHora -> "dd/MM/yyyy hh:mm"</remarks>
+    ''' <remarks>Campos de control .mask: d, M, y, h, m, s. Ej: FechaConHora -> "dd/MM/yyyy HH:mm"</remarks>
     Public Shared Function FormatoEdicion(ByVal Tipo As TipoFecha, ByVal EsInfragistics As Boolean) As String
         Dim sFmt As String = FormatoParse(Tipo)
         If sFmt = "" Then Return ""
@@ -707,13 +706,13 @@ Public Class zFecha
 
         Select Case Tipo
             Case TipoFecha.FechaConHora
-                Return "dd/MM/yyyy hh:mm"
+                Return "dd/MM/yyyy HH:mm"
             Case TipoFecha.FechaCorta
                 Return "dd/MM/yyyy"
             Case TipoFecha.HoraMin
-                Return "hh:mm"
+                Return "HH:mm"
             Case TipoFecha.HoraMinSec
-                Return "hh:mm:ss"
+                Return "HH:mm:ss"
             Case TipoFecha.MinSec
                 Return "mm:ss"
             Case Else
@@ -771,8 +770,12 @@ Public Class zFecha
         If año = 0 Then año = Date.Today.Year
 
         ' An impossible combination such as 31/02 makes the Date constructor raise
-        ' ArgumentOutOfRangeException.
-        Return New Date(año, mes, dia)
+        ' ArgumentOutOfRangeException, and today's date is returned instead.
+        Try
+            Return New Date(año, mes, dia)
+        Catch ex As ArgumentOutOfRangeException
+            Return Date.Today
+        End Try
     End Function
 
     Private Shared Function zSubcadena(ByVal CadenaIn As String, ByVal CadenaPatron As String, ByVal Caracter As Char) As String
