@@ -31,6 +31,7 @@ Public Class ClienteRESTMonitorDeEntrega
     Private ReadOnly mDescripcionConexion As String
 
     Private mlogInterno As ILog
+    Private ReadOnly mBloqueoPeticion As New Object
 
     Public Sub New(direccion As String, log As ILog, DescripcionConexion As String)
         ' direccion must be a bare host; the scheme and port are fixed here.
@@ -55,6 +56,7 @@ Public Class ClienteRESTMonitorDeEntrega
     End Sub
 
     Public Function ProbarConexion() As Boolean
+        SyncLock mBloqueoPeticion
         Try
             RellenarBearerToken()
             Dim ListaTest As List(Of EstadoEntrega_Comandos_InOut.wsInOutEstadoVisualEntrega)
@@ -82,6 +84,7 @@ Public Class ClienteRESTMonitorDeEntrega
             mLog.AnyadirMensaje($"{mDescripcionConexion}: Error de comunicación")
         End Try
         Return False
+        End SyncLock
     End Function
 
     Private Shared Function CreateJwt(SecretKey As Byte(), Audience As String, Issuer As String) As String
@@ -189,6 +192,7 @@ Public Class ClienteRESTMonitorDeEntrega
     ''' and deserialization of the reply.
     ''' </summary>
     Private Function RealizarPeticionEstadoEntrega(Of Tin, Tout)(UrlAction As String, vin As Tin) As Tout
+        SyncLock mBloqueoPeticion
         Try
             RellenarBearerToken()
             Dim datos As String = JsonConvert.SerializeObject(vin)
@@ -241,6 +245,7 @@ Public Class ClienteRESTMonitorDeEntrega
             mLog.AnyadirMensaje($"{mDescripcionConexion}: Error de comunicación")
             Return Nothing
         End Try
+        End SyncLock
     End Function
 
 End Class
