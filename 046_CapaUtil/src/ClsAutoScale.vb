@@ -25,7 +25,7 @@ Public Class ClsAutoScale
                 Dim ficheroAutoscale As IO.FileInfo
                 ficheroAutoscale = New IO.FileInfo(CapaUtil.zClsAplicacion.Rutas.DatosAplicacion2_TodasLasEmpresas & "\AutoScale.bdp")
                 If ficheroAutoscale.Exists = True Then
-                    Dim fs As IO.FileStream = ficheroAutoscale.Open(IO.FileMode.Open)
+                    Using fs As IO.FileStream = ficheroAutoscale.Open(IO.FileMode.Open)
                     Dim r As New IO.BinaryReader(fs)
 
                     ' The file holds three Booleans in this order: TPV scaling, keep TPV size,
@@ -40,6 +40,7 @@ Public Class ClsAutoScale
                     autoscale = r.ReadBoolean
 
                     r.Close()
+                    End Using
                     
                 End If
 
