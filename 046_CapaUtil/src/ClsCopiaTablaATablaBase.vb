@@ -130,7 +130,9 @@ Public MustInherit Class ClsCopiaTablaATablaBase
                 End If
 
             Catch ex As Exception
-
+                Mensaje = ex.Message
+                Hsql.EliminarBD(mConexDestino.BaseDatosConexion, mConexDestino.CadenaConexionMaster)
+                Return Mensaje
             End Try
             Mensaje = ""
         End If
