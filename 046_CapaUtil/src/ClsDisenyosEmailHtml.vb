@@ -141,7 +141,7 @@ Public Class ClsDisenyosEmailHtml
 	''' <summary>
 	''' The table is copied because a DataTable can belong to only one DataSet. Fields read the
 	''' first row of the copied table, so the table name must match each field's
-	''' zKeyTablaAsociada. On failure, the previous rendered values are kept.
+	''' zKeyTablaAsociada. On failure, the rendered values are cleared.
 	''' </summary>
 	Public Sub Renderizar(ByVal drDatosDisenyo As DataRow)
 		Try
@@ -150,6 +150,8 @@ Public Class ClsDisenyosEmailHtml
 			_asuntoRenderizado = MyBase.Renderizar(_asuntoHtml, datasetDisenyo)
 			_mensajeRenderizado = MyBase.Renderizar(_mensajeHtml, datasetDisenyo)
 		Catch ex As Exception
+			_asuntoRenderizado = ""
+			_mensajeRenderizado = ""
 		End Try
 	End Sub
 	
