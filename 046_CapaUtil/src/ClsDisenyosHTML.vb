@@ -145,9 +145,9 @@ Public Class ClsDisenyosHtml
 
     Private Sub _obtenerPosicionesSiguienteCampoAsociado(ByVal disenyo As String, ByRef posicionAperturaCampoAsociado As Integer, ByRef posicionCierreCampoAsociado As Integer, ByRef posicionAperturaComentarioHTML As Integer, ByRef posicionCierreComentarioHTML As Integer)
         posicionAperturaCampoAsociado = disenyo.IndexOf(_cadenaAperturaCampoAsociado)
-        posicionCierreCampoAsociado = disenyo.IndexOf(_cadenaCierreCampoAsociado)
-        posicionAperturaComentarioHTML = disenyo.IndexOf(_cadenaAperturaComentarioHtml)
-        posicionCierreComentarioHTML = disenyo.IndexOf(_cadenaCierreComentarioHtml)
+        posicionAperturaComentarioHTML = disenyo.IndexOf(_cadenaAperturaComentarioHtml, Math.Max(posicionAperturaCampoAsociado, 0))
+        posicionCierreComentarioHTML = disenyo.IndexOf(_cadenaCierreComentarioHtml, Math.Max(posicionAperturaComentarioHTML, 0))
+        posicionCierreCampoAsociado = disenyo.IndexOf(_cadenaCierreCampoAsociado, Math.Max(posicionCierreComentarioHTML, 0))
     End Sub
 
     ''' <summary>
