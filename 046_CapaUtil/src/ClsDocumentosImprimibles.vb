@@ -50,6 +50,7 @@ Public Class ClsDocumentosImprimibles
         mCopiasXDocumento = New Dictionary(Of List(Of ClsPaginaImprimible), Integer) From {{mDocumentos(0), 1}}
         mIndexPaginaActual = 0
         _UnidadReferenciaImpresion = UnidadReferenciaImpresion
+        mUnidades = UnidadReferenciaImpresion
     End Sub
     Public ReadOnly Property Unidades() As enumUnidadesEnDocumento
         Get
