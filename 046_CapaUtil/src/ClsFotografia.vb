@@ -102,8 +102,6 @@ Public Class ClsFotografia
             img = RedimensionarImagenEnCuadrado(img, Xmax)
         End If
 
-        Comentario = ""
-        Fecha = Date.Today
         'Mostrar con la fecha actual. En el modo de captura espera esto.
         'Se crea foto temporal que se usa para edición.
         Dim CFoto As New ClsFotografia(img)
@@ -113,6 +111,8 @@ Public Class ClsFotografia
             If Not frmEd.Mostrar(CFoto, False, VerInfo) Then Return False
         End Using
 
+        Comentario = ""
+        Fecha = Date.Today
         Imagen = img
         If ConThumbnail Then
             ' The thumbnail comes from the already limited image. For example, 800x600 fitted into
@@ -172,7 +172,9 @@ Public Class ClsFotografia
             Dim sRutaCompleta As String = Directorio & "\" & Nombre
             If zClsAplicacion.RemoteFileSystem().FileExists(sRutaCompleta) Then
                 Dim sMs As IO.MemoryStream = zClsAplicacion.RemoteFileSystem().FileToMemoryStream(sRutaCompleta)
-                img = Image.FromStream(sMs)
+                Using imgTmp As Image = Image.FromStream(sMs)
+                    img = New Bitmap(imgTmp)
+                End Using
                 sMs.Close()
             End If
         Catch ex As Exception
@@ -290,12 +292,15 @@ Public Class ClsFotografia
             nombreFichero = OpenFileDialog1.FileName.Trim
             UltimaRutaBusqueda = My.Computer.FileSystem.GetParentPath(nombreFichero)
             If My.Computer.FileSystem.FileExists(nombreFichero) Then
-                Imagen = Image.FromFile(nombreFichero)
+                Using imgTmp As Image = Image.FromFile(nombreFichero)
+                    Imagen = New Bitmap(imgTmp)
+                End Using
             End If
             Dim sNombreBase As String = My.Computer.FileSystem.GetName(nombreFichero)
 
         End If
 
+        OpenFileDialog1.Dispose()
         Return Imagen
 
     End Function
@@ -346,6 +351,7 @@ Public Class ClsFotografia
 
         '*DIBUJADO DE IMAGEN REDIMENSIONADA
         v_g.DrawImage(ImagenIn, New Rectangle(0, 0, x, y), 0, 0, ImagenIn.Width, ImagenIn.Height, GraphicsUnit.Pixel)
+        v_g.Dispose()
 
         Return imagenOut
     End Function
@@ -371,10 +377,12 @@ Public Class ClsFotografia
             ' side.
             SobranX = (ImagenIn.Width - ImagenIn.Height) \ 2
             v_g.DrawImage(ImagenIn, New Rectangle(0, 0, Lado, Lado), SobranX, 0, ImagenIn.Height, ImagenIn.Height, GraphicsUnit.Pixel)
+            v_g.Dispose()
             Return imagenOut
         Else
             SobranX = (ImagenIn.Height - ImagenIn.Width) \ 2
             v_g.DrawImage(ImagenIn, New Rectangle(0, 0, Lado, Lado), 0, SobranX, ImagenIn.Width, ImagenIn.Width, GraphicsUnit.Pixel)
+            v_g.Dispose()
             Return imagenOut
         End If
 
