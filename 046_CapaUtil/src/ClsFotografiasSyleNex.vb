@@ -32,13 +32,13 @@ Public Class ClsFotografiasSyleNex
             Using imagenCuadrada = NormalizaSiImagenVertical(imagen)
 
                 Dim NombreBase = IO.Path.GetFileName(pathFichero)
-                ' The last four characters are dropped as the extension, so "foto.jpg" gives
+                ' The extension is dropped, so "foto.jpg" gives
                 ' "foto-320.jpg" and the other widths. Names of four characters or fewer give an
                 ' empty list.
                 If NombreBase.Length <= 4 Then
                     Return salida
                 End If
-                NombreBase = NombreBase.Substring(0, NombreBase.Length - 4)
+                NombreBase = IO.Path.GetFileNameWithoutExtension(NombreBase)
 
                 ' Every width keeps the aspect ratio, and sources narrower than the target are
                 ' scaled up.
@@ -73,7 +73,8 @@ Public Class ClsFotografiasSyleNex
 
         NormalizaOrientacionImagen(imagen)
 
-        Using imagenCuadrada = NormalizaSiImagenVertical(imagen)
+        Dim imagenCuadrada = NormalizaSiImagenVertical(imagen)
+        Using recorte = If(imagenCuadrada Is imagen, Nothing, imagenCuadrada)
 
             Dim Jpg320 = FicheroJpgConAchoFijo(imagenCuadrada, 320)
             salida.Add((320, Jpg320))
