@@ -24,6 +24,10 @@ Public Class ClsImpresionDocumentResolver
     ''' objects are the same ones.
     ''' </summary>
     Private ReadOnly mElementos As New Dictionary(Of Integer, List(Of zIImpresionElementos))
+    ''' <summary>
+    ''' Section 1 elements as designed; restored into mElementos before each document's VF preparation.
+    ''' </summary>
+    Private ReadOnly mElementosSeccionVF As List(Of zIImpresionElementos)
     Private ReadOnly OpCLP As zClsImpresion.OpcionesCLP = Nothing
     Private ReadOnly PapelDisenyo As zModImpresionDeclaracions.PapelesDefinidos.Papel
 
@@ -48,6 +52,9 @@ Public Class ClsImpresionDocumentResolver
         For Each kv As KeyValuePair(Of Integer, List(Of zIImpresionElementos)) In DiseñodeImpresion.ListaElementos()
             mElementos.Add(kv.Key, New List(Of zIImpresionElementos)(kv.Value))
         Next
+        If mElementos.ContainsKey(1) Then
+            mElementosSeccionVF = New List(Of zIImpresionElementos)(mElementos(1))
+        End If
 
         PapelDisenyo = DiseñodeImpresion.PapelDisenyo
         ' A paper height of 0 marks continuous roll paper; any other height is sheet paper.
@@ -289,6 +296,9 @@ Public Class ClsImpresionDocumentResolver
     ''' </summary>
     Private Function PrepararImpresionVF(pTablaMaster As DataTable) As Boolean
         Dim dr As DataRow = pTablaMaster.Rows(0)
+        If mElementosSeccionVF IsNot Nothing Then
+            Me.mElementos(1) = New List(Of zIImpresionElementos)(mElementosSeccionVF)
+        End If
 
         Dim hayInfoControlFiscal As Boolean = pTablaMaster.Columns.Contains("ControlFiscalQR") AndAlso dr.Item("ControlFiscalQR").ToString.Length > 0
         Dim hayInfoControlFiscalIdentificativo As Boolean = pTablaMaster.Columns.Contains("ControlFiscalIdentificativo") AndAlso dr.Item("ControlFiscalIdentificativo").ToString.Length > 0
@@ -572,6 +582,9 @@ Public Class ClsImpresionDocumentResolver
 
                             Dim cChars, nLines As Integer
                             g.MeasureString(oem.zTexto, oem.zFuente, sizeImpresion, format, cChars, nLines)
+                            g.Dispose()
+                            myC.Dispose()
+                            format.Dispose()
                             nLines = Math.Max(1, nLines)
 
                             ' Example: a font height of 15 with 3 lines gives 45, plus the border.
@@ -594,6 +607,13 @@ Public Class ClsImpresionDocumentResolver
                                         Dim r As Rectangle = el2.zBordes
                                         r.Offset(0, dif)
                                         el2.zBordes = r
+                                    End If
+                                Next
+                                For Each el3 As ElementoDisenyo In poElemDisenyo
+                                    If el3.zBordes.Y > yLimit Then
+                                        Dim r3 As Rectangle = el3.zBordes
+                                        r3.Offset(0, dif)
+                                        el3.zBordes = r3
                                     End If
                                 Next
                                 Altura += dif
@@ -708,8 +728,10 @@ Public Class ClsImpresionDocumentResolver
         Dim poElementos As New List(Of zIImpresionElementos)
 
         Dim iAnchoFijoVF As Integer = ConvierteMMAPixels(36)
-        ' Reads both split identifier columns directly, so they must exist in the master table.
-        Dim imprimirLiteralVF As Boolean = dr("ControlFiscalIdentificativo1").ToString.Length = 0 AndAlso _
+        ' Reads both split identifier columns when they exist in the master table.
+        Dim imprimirLiteralVF As Boolean = dr.Table.Columns.Contains("ControlFiscalIdentificativo1") AndAlso _
+            dr.Table.Columns.Contains("ControlFiscalIdentificativo2") AndAlso _
+            dr("ControlFiscalIdentificativo1").ToString.Length = 0 AndAlso _
             dr("ControlFiscalIdentificativo2").ToString.Length > 0
 
         ' A fixed 36 mm wide block, centred in that width, starting at Y 0.
