@@ -47,6 +47,7 @@ Public MustInherit Class ClsImpresorBaseDriver
                         CMRTF.Text = "#### error rtf ###"
                     End Try
                     CMRTF.PrintElementoImpresion(Me.gPagina, Elemento)
+                    CMRTF.Dispose()
                 Else
                     Dim sf As New StringFormat
                     If .zTipoMultiline = zModImpresionDeclaracions.enumTipoMultiline.NoMultiLine Then
@@ -100,6 +101,8 @@ Public MustInherit Class ClsImpresorBaseDriver
                 ' When ErrorCode is above 0, nothing is drawn for the barcode and the border step
                 ' below is skipped as well.
                 If abc.ErrorCode > 0 Then
+                    abc.Dispose()
+                    If bmp1 IsNot Nothing Then bmp1.Dispose()
                     Exit Sub
                 Else
                     gPagina.DrawImage(bmp1, .zBordes)
