@@ -50,18 +50,21 @@ Public Class ClsImpresorDriverPosForNet
         ' Height in pixels is the paper height times the factor, converted to Integer; 400 × 2
         ' gives 800. For continuous paper, mAltoPapel is the content height set earlier.
         Dim Alto As Integer = mAltoPapel * mConversorGrafico
-        If ancho > 0 AndAlso Alto >= 0 Then
+        If ancho > 0 AndAlso Alto > 0 Then
             mImagen = New Drawing.Bitmap(ancho, Alto, Imaging.PixelFormat.Format24bppRgb)
             gPagina = Drawing.Graphics.FromImage(mImagen)
-            gPagina.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
-            'Parece ser que el objeto gpagina cuando se crea desde una imagen, arranca con color transparente,
-            'rellenamos con blanco para lograr fondo blanco
-            gPagina.FillRectangle(Drawing.Brushes.White, 0, 0, mImagen.Width, mImagen.Height)
-            ImprimirPagina()
-            ' The Graphics and bitmap are released only after the printer has received the image.
-            mImpresora.ImprimirPaginaGrafica(mImagen, True, True)
-            gPagina.Dispose()
-            mImagen.Dispose()
+            Try
+                gPagina.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
+                'Parece ser que el objeto gpagina cuando se crea desde una imagen, arranca con color transparente,
+                'rellenamos con blanco para lograr fondo blanco
+                gPagina.FillRectangle(Drawing.Brushes.White, 0, 0, mImagen.Width, mImagen.Height)
+                ImprimirPagina()
+                ' The Graphics and bitmap are released only after the printer call has finished.
+                mImpresora.ImprimirPaginaGrafica(mImagen, True, True)
+            Finally
+                gPagina.Dispose()
+                mImagen.Dispose()
+            End Try
 
         End If
     End Sub
