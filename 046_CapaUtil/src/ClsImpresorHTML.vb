@@ -64,17 +64,19 @@ Public Class ClsImpresorHTML : Inherits ClsImpresorBase
             .Add("background-color", String.Format("{0}", Drawing.ColorTranslator.ToHtml(Elemento.zColorFondo)))
 
 
-            .Add("font-family", Elemento.zFuente.FontFamily.Name)
-            ' Replacing the comma keeps CSS valid under comma-decimal cultures, for example
-            ' "10,5" becomes "10.5pt".
-            .Add("font-size", String.Format("{0}pt", Elemento.zFuente.SizeInPoints.ToString.Replace(",", ".")))
-            .Add("color", String.Format("{0}", Drawing.ColorTranslator.ToHtml(Elemento.zColorFuente)))
-            If Elemento.zFuente.Bold Then .Add("font-weight", "bold")
-            If Elemento.zFuente.Italic Then .Add("font-style", "italic")
-            Dim texdec As New List(Of String)
-            If Elemento.zFuente.Strikeout Then texdec.Add("line-through")
-            If Elemento.zFuente.Underline Then texdec.Add("underline")
-            If texdec.Count > 0 Then .Add("text-decoration", String.Format("{0};", String.Join(" ", texdec.ToArray)))
+            If Elemento.zFuente IsNot Nothing Then
+                .Add("font-family", Elemento.zFuente.FontFamily.Name)
+                ' Replacing the comma keeps CSS valid under comma-decimal cultures, for example
+                ' "10,5" becomes "10.5pt".
+                .Add("font-size", String.Format("{0}pt", Elemento.zFuente.SizeInPoints.ToString.Replace(",", ".")))
+                .Add("color", String.Format("{0}", Drawing.ColorTranslator.ToHtml(Elemento.zColorFuente)))
+                If Elemento.zFuente.Bold Then .Add("font-weight", "bold")
+                If Elemento.zFuente.Italic Then .Add("font-style", "italic")
+                Dim texdec As New List(Of String)
+                If Elemento.zFuente.Strikeout Then texdec.Add("line-through")
+                If Elemento.zFuente.Underline Then texdec.Add("underline")
+                If texdec.Count > 0 Then .Add("text-decoration", String.Format("{0};", String.Join(" ", texdec.ToArray)))
+            End If
         End With
         Dim cadEstc As String = ""
         For Each entr In propiedades
@@ -128,12 +130,13 @@ Public Class ClsImpresorHTML : Inherits ClsImpresorBase
                 ' the body.
                 mMailMsg.Body = String.Format("<div style='position:relative;'>{0}</div>", mcontent)
                 mConfigImpresora.MailPDFCliente.Send(mMailMsg)
-                mMailMsg.Dispose()
             End Using
         Catch ex As SmtpFailedRecipientException
             mCadenaError = String.Format(Traducs.Traducs.Traduc(20369), ex.Message)
         Catch ex As Exception
             mCadenaError = String.Format(Traducs.Traducs.Traduc(20370), ex.Message)
+        Finally
+            If mMailMsg IsNot Nothing Then mMailMsg.Dispose()
         End Try
 
     End Sub
