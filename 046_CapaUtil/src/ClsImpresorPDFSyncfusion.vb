@@ -61,16 +61,20 @@ Public Class ClsImpresorPDFSyncfusion : Inherits ClsImpresorBase
             ' shorter new PDF could leave old bytes at the end.
             If FileInfoDocumento.Exists Then FileInfoDocumento.Delete()
             FileDocumentoPDF = New FileStream(FileInfoDocumento.FullName, FileMode.OpenOrCreate, FileAccess.ReadWrite)
-            DocumentoPdfGenerado.Save(FileDocumentoPDF)
-            FileDocumentoPDF.Close()
+            Try
+                DocumentoPdfGenerado.Save(FileDocumentoPDF)
+            Finally
+                FileDocumentoPDF.Close()
+            End Try
 
             ' The sender gets the document before Close(True) releases it.
             If mPostImpresionDoc IsNot Nothing Then
                 mPostImpresionDoc.Enviar(DocumentoPdfGenerado, mNombreFicheroDestino)
             End If
-            DocumentoPdfGenerado.Close(True)
         Catch ex As Exception
             Me.mCadenaError = ex.Message
+        Finally
+            DocumentoPdfGenerado.Close(True)
         End Try
     End Sub
 
@@ -213,7 +217,8 @@ Public Class ClsImpresorPDFSyncfusion : Inherits ClsImpresorBase
 
                     ' The barcode library draws through a GDI Graphics, so a temporary
                     ' PictureBox of the target size supplies one.
-                    Dim g As Graphics = (New PictureBox With {.Size = rect.Size.ToSize}).CreateGraphics
+                    Dim pic As New PictureBox With {.Size = rect.Size.ToSize}
+                    Dim g As Graphics = pic.CreateGraphics
                     g.PageUnit = GraphicsUnit.Display
 
                     Dim emf As Imaging.Metafile
@@ -225,11 +230,12 @@ Public Class ClsImpresorPDFSyncfusion : Inherits ClsImpresorBase
                         If emf IsNot Nothing Then
                             Dim pdfMetafile As New PdfMetafile(emf)
                             gPagina.DrawImage(pdfMetafile, rect)
-                            emf.Dispose()
-                            g.Dispose()
-                            obj.Dispose()
                         End If
                     End If
+                    If emf IsNot Nothing Then emf.Dispose()
+                    g.Dispose()
+                    pic.Dispose()
+                    obj.Dispose()
 
                     ' Código de barras con libreria "dualsoft The Barcode Generator Wizard para .NET 2.3
                     ' En el x86 funciona bien, en el 64 bit, no aguanta mas de 3 o 4. No se porque
