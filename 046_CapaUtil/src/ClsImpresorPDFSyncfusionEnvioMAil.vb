@@ -41,11 +41,12 @@ Public Class ClsImpresorPDFSyncfusionEnvioMAil : Inherits ClsImpresorPDFSyncfusi
             mMailMsg.Attachments.Add(New Attachment(ms, mNombreFicheroDestino, "application/pdf"))
 
             mConfigImpresora.MailPDFCliente.Send(mMailMsg)
-            mMailMsg.Dispose()
         Catch ex As SmtpFailedRecipientException
             mCadenaError = String.Format(Traducs.Traducs.Traduc(20369), ex.Message)
         Catch ex As Exception
             mCadenaError = String.Format(Traducs.Traducs.Traduc(20370), ex.Message)
+        Finally
+            If mMailMsg IsNot Nothing Then mMailMsg.Dispose()
         End Try
     End Sub
 End Class
