@@ -20,6 +20,7 @@ Public Class ClsImpresorPDFSyncfusionMemoryStream : Inherits ClsImpresorPDFSyncf
 
     Public Overrides Sub DespueDeGenerarDocumento(DocumentoPdfGenerado As PdfDocument)
         ' Each generation writes into the same stream from the start.
+        ms.SetLength(0)
         ms.Position = 0
         DocumentoPdfGenerado.Save(ms)
         DocumentoPdfGenerado.Close(True)
