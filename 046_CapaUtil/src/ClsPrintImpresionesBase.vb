@@ -79,7 +79,7 @@ Public Class ClsImpresionSeccionResuelta
             For Each uinElem As zIImpresionElementos In Elementos
                 Dim bordes = uinElem.zBordes
                 If bordes.Bottom > nuevaAltura Then
-                    bordes.Height -= (bordes.Bottom - nuevaAltura)
+                    bordes.Height = Math.Max(0, nuevaAltura - bordes.Top)
                     uinElem.zBordes = bordes
                 End If
             Next
