@@ -62,6 +62,11 @@ Public Class ContenedorOpcionesVending
                 Me.SuspendLayout()
                 'Creamos un Contenedor Opcion por cada elemento de la pagina
                 'inciales deshabilitados
+                For iCtl As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                    Dim AuxOld As OpcionesVending = TryCast(FlowLayoutPanel1.Controls(iCtl), OpcionesVending)
+                    If AuxOld IsNot Nothing Then RemoveHandler AuxOld.Click, AddressOf OpcionClickada
+                    FlowLayoutPanel1.Controls(iCtl).Dispose()
+                Next
                 FlowLayoutPanel1.Controls.Clear()
                 ' A fixed pool of sixteen hidden tiles is built once per call and reused by every
                 ' page; paging only refills the tiles and shows or hides them.
