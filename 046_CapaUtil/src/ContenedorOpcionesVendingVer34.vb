@@ -62,6 +62,11 @@ Public Class ContenedorOpcionesVendingVer34
                 Me.SuspendLayout()
                 'Creamos un Contenedor Opcion por cada elemento de la pagina
                 'inciales deshabilitados
+                For iCtl As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                    Dim AuxOld As OpcionesVendingVer34 = TryCast(FlowLayoutPanel1.Controls(iCtl), OpcionesVendingVer34)
+                    If AuxOld IsNot Nothing Then RemoveHandler AuxOld.Click, AddressOf OpcionClickada
+                    FlowLayoutPanel1.Controls(iCtl).Dispose()
+                Next
                 FlowLayoutPanel1.Controls.Clear()
                 ' A fixed pool of sixteen hidden tiles is built once per call and reused by every
                 ' page; paging only refills the tiles and shows or hides them.
