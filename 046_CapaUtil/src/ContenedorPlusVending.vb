@@ -19,6 +19,8 @@ Public Class ContenedorPlusVending
 
     Private mTamanyoPlus As TamanyoPLUs
 
+    Private mFuentesCreadas As New Generic.List(Of Font)
+
     Private _pantallaAncho As Integer = Screen.PrimaryScreen.Bounds.Width
     Private _pantallaAlto As Integer = Screen.PrimaryScreen.Bounds.Height
     ''' <summary>
@@ -69,11 +71,11 @@ Public Class ContenedorPlusVending
         'Debemos calcular el numero de plus que caben, no el de columnas y las filas
         'comprobaremos cuantos caben todos 
         Dim sz As Size = _dameTamanyoPluPaginaActual()
-        ' Both sides are whole multiples of the button size, so the area division equals columns ×
-        ' rows. Example: a 1087x452 panel with 154x170 buttons gives 1078 x 340, and (1078 × 340)
-        ' \ (154 × 170) = 14.
+        ' Both sides are whole multiples of the button size plus its margins, so the area division
+        ' equals columns × rows. Example: a 1087x452 panel with 154x170 buttons (164x180 with
+        ' margins) gives 984 x 360, and (984 × 360) \ (164 × 180) = 12.
         Dim plusPorPantalla As Integer = (DameAnchoPluParaFlowLayout() * DameAltoPluParaFlowLayout())
-        Dim plusOcupadosPorUnSoloPlu As Integer = sz.Width * sz.Height
+        Dim plusOcupadosPorUnSoloPlu As Integer = (sz.Width + 10) * (sz.Height + 10)
         Dim Maxplus As Integer = plusPorPantalla \ plusOcupadosPorUnSoloPlu
 
         If Maxplus >= 1 Then
@@ -82,10 +84,11 @@ Public Class ContenedorPlusVending
             If numerodePLUS > Maxplus Then
                 posicionUltimo = Maxplus - 1
             End If
-            ' Everything fits, so there is one page with no navigation buttons.
-            If numerodePLUS <= Maxplus Then
+            ' Everything fits, or there are fewer than three slots for navigation, so there is one
+            ' page with no navigation buttons holding the products that fit.
+            If numerodePLUS <= Maxplus OrElse Maxplus < 3 Then
                 mPlusXpagina.Add(New Generic.List(Of IPluTPVVisualizacion))
-                For i = 0 To ((numerodePLUS - 1))
+                For i = 0 To Math.Min(numerodePLUS, Maxplus) - 1
                     mPlusXpagina(0).Add(lplus(i))
                 Next
             Else
@@ -150,7 +153,7 @@ Public Class ContenedorPlusVending
 
     Private Sub _ponerPagina(ByVal numPagina As Integer)
         Dim szpluActual As Size = _dameTamanyoPluPaginaActual()
-        ' Centres the grid: (1087 - 1078) \ 2 = 4 left, (452 - 340) \ 2 = 56 top.
+        ' Centres the grid: (1087 - 984) \ 2 = 51 left, (452 - 360) \ 2 = 46 top.
         Dim paddingleft As Integer = (Me.FlowLayoutPanel1.Width - DameAnchoPluParaFlowLayout()) \ 2
         Dim paddingTop As Integer = (Me.FlowLayoutPanel1.Height - DameAltoPluParaFlowLayout()) \ 2
         If (numPagina <= mPlusXpagina.Count) AndAlso (mPlusXpagina.Count <> 0) AndAlso (numPagina >= 0) Then
@@ -158,7 +161,24 @@ Public Class ContenedorPlusVending
 
             Dim index As Integer = 0
             Me.SuspendLayout()
+            Dim controlesAnteriores(Me.FlowLayoutPanel1.Controls.Count - 1) As Control
+            Me.FlowLayoutPanel1.Controls.CopyTo(controlesAnteriores, 0)
+            Dim fuentesAnteriores As Font() = mFuentesCreadas.ToArray()
+            mFuentesCreadas.Clear()
             Me.FlowLayoutPanel1.Controls.Clear()
+            Dim liberar As MethodInvoker = Sub()
+                                               For Each c As Control In controlesAnteriores
+                                                   c.Dispose()
+                                               Next
+                                               For Each f As Font In fuentesAnteriores
+                                                   f.Dispose()
+                                               Next
+                                           End Sub
+            If Me.IsHandleCreated Then
+                Me.BeginInvoke(liberar)
+            Else
+                liberar()
+            End If
             For Each iplu As IPluTPVVisualizacion In mPlusXpagina(numPagina)
                 _agregarIPluTPVVisualizacion_a_FlowPanelLayout(szpluActual, iplu, 0.0!)
                 index += 1
@@ -176,10 +196,10 @@ Public Class ContenedorPlusVending
     Private Function DameAnchoPluParaFlowLayout() As Integer
         Dim sz As Size = _dameTamanyoPluPaginaActual()
         Dim dimension As Integer = 0
-        ' Slots are the bare button width, without the 5-pixel margins added per button. Example:
-        ' 7 × 154 = 1078 within 1087.
-        Do While (dimension + (sz.Width) <= Me.FlowLayoutPanel1.Width)
-            dimension += (sz.Width)
+        ' Slots are the button width plus the 5-pixel margins added per button. Example:
+        ' 6 × 164 = 984 within 1087.
+        Do While (dimension + (sz.Width + 10) <= Me.FlowLayoutPanel1.Width)
+            dimension += (sz.Width + 10)
         Loop
         Return dimension
 
@@ -188,8 +208,8 @@ Public Class ContenedorPlusVending
     Private Function DameAltoPluParaFlowLayout() As Integer
         Dim sz As Size = _dameTamanyoPluPaginaActual()
         Dim dimension As Integer = 0
-        Do While (dimension + (sz.Height) <= Me.FlowLayoutPanel1.Height)
-            dimension += (sz.Height)
+        Do While (dimension + (sz.Height + 10) <= Me.FlowLayoutPanel1.Height)
+            dimension += (sz.Height + 10)
         Loop
         Return dimension
 
@@ -228,10 +248,12 @@ Public Class ContenedorPlusVending
         'establecemos el tamaño de la letra
         If Me.mTamanyoPlus = TamanyoPLUs.Pequeño Then
             pluvend.Font = New Font(pluvend.Font.FontFamily, 10, FontStyle.Bold)
+            mFuentesCreadas.Add(pluvend.Font)
         End If
 
         If Me.mTamanyoPlus = TamanyoPLUs.Normal Then
             pluvend.Font = New Font(pluvend.Font.FontFamily, 11, FontStyle.Bold)
+            mFuentesCreadas.Add(pluvend.Font)
         End If
 
         pluvend.Margin = New Padding(5)
