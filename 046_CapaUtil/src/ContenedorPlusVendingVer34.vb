@@ -110,7 +110,7 @@ Public Class ContenedorPlusVendingVer34
                 ' Each pass starts at product indexlPlus - 1. After the loop, indexlPlus holds the
                 ' first value past the limit, which the remainder branch reads. Example: 12 takes
                 ' products 11 to 20, and the loop ends at 22.
-                For indexlPlus = Maxplus To numerodePLUS - j - 1 Step Maxplus - 2
+                For indexlPlus = Maxplus To numerodePLUS - j Step Maxplus - 2
                     mPlusXpagina.Add(New Generic.List(Of IPluTPVVisualizacion))
                     'agregamos el plu anterior a las siguientes 
                     mPlusXpagina(mPlusXpagina.Count - 1).Add(pluAnterior)
@@ -161,7 +161,14 @@ Public Class ContenedorPlusVendingVer34
 
             Dim index As Integer = 0
             Me.SuspendLayout()
+            Dim anteriores(Me.FlowLayoutPanel1.Controls.Count - 1) As Control
+            Me.FlowLayoutPanel1.Controls.CopyTo(anteriores, 0)
             Me.FlowLayoutPanel1.Controls.Clear()
+            For Each c As Control In anteriores
+                RemoveHandler c.Click, AddressOf PluClickado
+                c.Font.Dispose()
+                c.Dispose()
+            Next
             For Each iplu As IPluTPVVisualizacion In mPlusXpagina(numPagina)
                 _agregarIPluTPVVisualizacion_a_FlowPanelLayout(szpluActual, iplu, 0.0!)
                 index += 1
