@@ -218,7 +218,7 @@ Partial Public Class zClsAplicacion
                 Case "decimal" : Return GetType(Decimal)
                 Case "varbinary(max))" : Return GetType(Byte())
                 Case "float" : Return GetType(Double)
-                Case "imagen" : Return GetType(Byte())
+                Case "image" : Return GetType(Byte())
                 Case "int" : Return GetType(Integer)
                 Case "money" : Return GetType(Decimal)
                 Case "nchar" : Return GetType(String)
@@ -259,7 +259,7 @@ Partial Public Class zClsAplicacion
 
             Dim Lc As New List(Of String)
 
-            For Each DC As DataColumn In Me.DTP.Columns
+            For Each DC As DataColumn In DDT.Columns
 
                 Lc.Add(DC.ColumnName)
 
