@@ -257,6 +257,7 @@ Partial Public Class DepartamentoVending
 
             Dim pincel As New Pen(brochaGradiente, mTamanyoBorde)
             pincel.Alignment = Drawing2D.PenAlignment.Center
+            g.DrawPath(pincel, botonPath)
 
             ' Ahora podemos liberar brocha
             pincel.Dispose()
@@ -282,6 +283,7 @@ Partial Public Class DepartamentoVending
 
             Dim sb As SolidBrush = New SolidBrush(Me.ForeColor)
             g.DrawString(mTexto, Me.Font, sb, rString, format)
+            sb.Dispose()
             format.Dispose()
 
         End If
