@@ -451,12 +451,14 @@ Partial Public Class DepartamentoVending2
             g.DrawString(mTexto, Me.Font, sb, rString, format)
 
             format.Dispose()
+            sb.Dispose()
         End If
 
 
         ' The reflection is drawn only while the button is not pressed.
         If Not mSeleccionado And mConReflejo Then
             ' Hacer el "path" del resplandor...
+            sombraPath.Dispose()
             sombraPath = UtilGraficos.damePathReflejo(rect, mRadioEsquinas, 0, mReflejoAlto, mReflejoAncho)
             ' Converts opacity to alpha: the start is 255 * o^4 and the end is 255 * o, both
             ' truncated. The default 0.333 gives 3 and 84, so the gradient runs from nearly clear
@@ -464,6 +466,7 @@ Partial Public Class DepartamentoVending2
             Dim iNivelUno As Integer = CInt(Int(255 * Math.Pow(mReflejoOpacidad, 4)))
             Dim iNivelDos As Integer = CInt(Int(255 * mReflejoOpacidad))
 
+            brushGrad.Dispose()
             brushGrad = New LinearGradientBrush(rect, Color.FromArgb(iNivelUno, Color.White), Color.FromArgb(iNivelDos, Color.White), mReflejoAngulo)
             g.FillPath(brushGrad, sombraPath)
         End If
