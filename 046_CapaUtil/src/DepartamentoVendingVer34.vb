@@ -516,7 +516,7 @@ Imports CapaRecursos
             '10 píxles. Pues bien, para repartirlos por los dos extremos, la fórmula anterior, aplicada a uno de ellos, da (50*(1-.8))/2=5 píxeles.
             'que al quitarlo tanto por arriba como por abajo (o izquierda a derecha...) hay 10 píxeles eliminados en total.
             Dim ValorDespl As Single = (1 - ValorBorde) / 2
-            g.TranslateTransform(Me.ClientSize.Width * ValorDespl, Me.ClientSize.Height * ValorDespl)
+            g.TranslateTransform(Me.ClientSize.Width * ValorDespl, Me.ClientSize.Height * ValorDespl, Drawing2D.MatrixOrder.Append)
 
         End If
 
@@ -528,11 +528,14 @@ Imports CapaRecursos
         Dim pathTmp As Drawing2D.GraphicsPath = UtilGraficos.damePath(rcBoton, mRadioEsquinas)
 
         '////Siempre dibujamos el botón
-        g.Clip = New Region(pathTmp)
+        Using rgClip As New Region(pathTmp)
+            g.Clip = rgClip
+        End Using
         ' Everything drawn after the clip is set, including the image and text, is cut to the
         ' rounded outline.
         Dim brushB As New SolidBrush(clrUtilizado)
         g.FillPath(brushB, pathTmp)
+        brushB.Dispose()
 
         '//////////// Dibuja la imagen.
 
@@ -582,6 +585,7 @@ Imports CapaRecursos
             StrFormat.LineAlignment = StringAlignment.Center
             Dim brushS As New SolidBrush(Me.ForeColor)
             g.DrawString(mTexto, Me.Font, brushS, rcTexto, StrFormat)
+            brushS.Dispose()
             StrFormat.Dispose()
         End If
 
@@ -595,17 +599,19 @@ Imports CapaRecursos
             Dim pathBorde As Drawing2D.GraphicsPath = UtilGraficos.damePath( _
                 New Rectangle(0, 0, ClientSize.Width - 1, ClientSize.Height - 0), _
                 mRadioEsquinas)
-            g.DrawPath(New Pen(mColorBorde, 1.5), pathBorde)
+            Dim penBorde As New Pen(mColorBorde, 1.5)
+            g.DrawPath(penBorde, pathBorde)
 
             'Dibujamos una línea de unión del borde superior con el inferior, por si acaso es más bajo que alto:
             If Not mSeleccionado OrElse (mPctReduccionPulsado <= 0) Then
                 ' This line joins the two bottom corners, from half a radius in on each side, 2
                 ' pixels above the bottom edge. It is skipped while the button is drawn shrunk.
-                g.DrawLine(New Pen(mColorBorde, 1.5), _
+                g.DrawLine(penBorde, _
                            CSng(mRadioEsquinas / 2), CSng(Me.ClientSize.Height - 2), _
                            CSng(Me.ClientSize.Width - 1 - (mRadioEsquinas / 2)), CSng(Me.ClientSize.Height - 2))
             End If
 
+            penBorde.Dispose()
             pathBorde.Dispose()
         End If
 
