@@ -210,6 +210,8 @@ Public Class FilaTextoFlow
                     Controls(i).Text = ""
                     Controls(i).Tag = Nothing
                 Next
+                Controls(zCaracteresActuales - 1).Text = ""
+                Controls(zCaracteresActuales - 1).Tag = Nothing
 
             Case Keys.Insert
                 ' DESPLAZA TODO EL CONTENIDO PARA INSERTAR UNA NUEVA LETRA
