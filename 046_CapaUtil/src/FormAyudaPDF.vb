@@ -83,7 +83,10 @@ Public Class FormAyudaPDF
             ' Recuperar número de página anotado en los nodos, 
             '   porque tardan mucho porque hay que ir buscándolo 
             '   en la colección de páginas.
-            Dim numPagina As Integer = _diccionarioDeNumerosDePaginaPorPaginas(bookmark.Destination.Page)
+            Dim numPagina As Integer = 0
+            If bookmark.Destination IsNot Nothing AndAlso bookmark.Destination.Page IsNot Nothing Then
+                _diccionarioDeNumerosDePaginaPorPaginas.TryGetValue(bookmark.Destination.Page, numPagina)
+            End If
             Dim titulo As String = bookmark.Title
             ' The page number goes before the first underscore. AfterSelect splits on that
             ' underscore, so titles may contain underscores but the number must come first. For
@@ -142,7 +145,9 @@ Public Class FormAyudaPDF
         Handles Me.Closed
 
         ' DocPDF is only created in Shown.
-        Me.DocPDF.Dispose()
+        If Me.DocPDF IsNot Nothing Then
+            Me.DocPDF.Dispose()
+        End If
         Me.pdfViewerControl1.Dispose()
 
     End Sub
