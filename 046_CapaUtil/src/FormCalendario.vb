@@ -50,6 +50,7 @@ Public Class FormCalendario
             Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         End If
 
+        CancelarSeleccion = True
         zInterCU.MostrarFormulario(Me, Nothing)
 
         Cancel = CancelarSeleccion
