@@ -89,9 +89,9 @@ Public Class FormCampoAsociado
         ' The dataset is cleared even when the file does not exist, which leaves both lists empty.
         Me.ZDsConfiguracionDisenyo.Clear()
         If System.IO.File.Exists(m_NombreCDS) Then
-            Dim ArchivoEntrada As New IO.FileStream(m_NombreCDS, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-            Dim CST As New Security.Cryptography.CryptoStream(ArchivoEntrada, zModImpresionDeclaracions.Crypto.DameDesencriptador, Security.Cryptography.CryptoStreamMode.Read)
-            Dim SR As New IO.StreamReader(CST)
+            Using ArchivoEntrada As New IO.FileStream(m_NombreCDS, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
+            Using CST As New Security.Cryptography.CryptoStream(ArchivoEntrada, zModImpresionDeclaracions.Crypto.DameDesencriptador, Security.Cryptography.CryptoStreamMode.Read)
+            Using SR As New IO.StreamReader(CST)
             'Cargar el CDS
             Me.ZDsConfiguracionDisenyo.ReadXml(SR)
             'Cerrar Stream
@@ -103,10 +103,13 @@ Public Class FormCampoAsociado
             'Cerrar archivo
             ArchivoEntrada.Close()
             ArchivoEntrada.Dispose()
+            End Using
+            End Using
+            End Using
             ' The filter is reset before rebuilding, so a previous load's filter never carries
             ' over.
             Me.CamposAsociadosBindingSource.Filter = ""
-            If Me.m_FiltroAplicacion.Length > 0 Then
+            If Not String.IsNullOrEmpty(Me.m_FiltroAplicacion) Then
                 'Segun nos piden, no podemos poner el campo de codigo de barras, ya que sino, podemos ir a errores
                 If Me.m_MostrarCamposCodigoDeBarras Then
                     Me.CamposAsociadosBindingSource.Filter = Me.m_FiltroAplicacion
