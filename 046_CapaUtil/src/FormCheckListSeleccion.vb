@@ -31,6 +31,7 @@ Public Class FormCheckListSeleccion
         Me.Text = Titulo
 
 
+        ListaCheck.Items.Clear()
         For Each s As String In sListaElementos
             ListaCheck.Items.Add(s)
         Next
