@@ -171,6 +171,7 @@ Public Class FormCodigoDeBarras
         CheckBoxMostrarTexto.Enabled = panelCodigoBarras.zCodBarras.TextoHabilitado
         UltraOptionSetAlineacionTexto.Value = CShort(CodBarras.TextAlign)
         LabelNombreCampoAsociado.ForeColor = Color.Red
+        mCodBarrasCompuestoSeleccionado = Nothing
 
         ' For the label, an associated field takes precedence over a composite code. A blank name
         ' falls back to the key.
@@ -297,11 +298,6 @@ Public Class FormCodigoDeBarras
             CheckBoxMostrarDigitoControl.Checked = False
             CheckBoxMostrarTexto.Checked = False
             UltraOptionSetAlineacionTexto.Value = CShort(1)
-            If (CodBarras.CodeType = AbcnetDual.bCode.Aztec_Rune) Then
-                CodBarras.Ymultiplier = 34.0 'El mínimo recomendado es 34
-            Else
-                CodBarras.Ymultiplier = 3.0
-            End If
 
         ElseIf Not Es1D And CodBarras.CodeTypeValue < 80 Then
             Es1D = True
@@ -309,6 +305,11 @@ Public Class FormCodigoDeBarras
 
         End If
         If Not Es1D Then
+            If (CodBarras.CodeType = AbcnetDual.bCode.Aztec_Rune) Then
+                CodBarras.Ymultiplier = 34.0 'El mínimo recomendado es 34
+            Else
+                CodBarras.Ymultiplier = 3.0
+            End If
             Dim drow As DsTipoCodigoBarras.CodigoDeBarrasRow
             drow = DsTipoCodigoBarras.CodigoDeBarras.FindByTipo(UltraComboEditorTipoCodigoBarras.Value)
 
