@@ -101,7 +101,6 @@ Public Class FormConectarEsclavoOnlineTPV
     End Sub
 
     Private Sub ListBoxComprobacionConexion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBoxComprobacionConexion.SelectedIndexChanged
-        mLogComprobacionConexion.Borrar()
     End Sub
 
 #End Region
