@@ -55,18 +55,27 @@ Public Class FormConfigDisenyos
 
         If File.Exists(NombreFicheroGrabacion) Then
             Dim fsr As New FileStream(NombreFicheroGrabacion, FileMode.OpenOrCreate, FileAccess.Read)
-            Dim csr As New CryptoStream(fsr, Crypto.DameDesencriptador(), CryptoStreamMode.Read)
-            Dim lectorr As New StreamReader(csr)
+            Dim csr As CryptoStream = Nothing
+            Dim lectorr As StreamReader = Nothing
+            Try
+                csr = New CryptoStream(fsr, Crypto.DameDesencriptador(), CryptoStreamMode.Read)
+                lectorr = New StreamReader(csr)
 
-            ' ReadXml merges into existing rows, so the previous file's data is cleared first.
-            Me.zDsImpresionConfigDisenyo.Clear()
-            Me.zDsImpresionConfigDisenyo.ReadXml(lectorr)
-            lectorr.Close()
-            lectorr.Dispose()
-            csr.Close()
-            csr.Dispose()
-            fsr.Close()
-            fsr.Dispose()
+                ' ReadXml merges into existing rows, so the previous file's data is cleared first.
+                Me.zDsImpresionConfigDisenyo.Clear()
+                Me.zDsImpresionConfigDisenyo.ReadXml(lectorr)
+            Finally
+                If lectorr IsNot Nothing Then
+                    lectorr.Close()
+                    lectorr.Dispose()
+                End If
+                If csr IsNot Nothing Then
+                    csr.Close()
+                    csr.Dispose()
+                End If
+                fsr.Close()
+                fsr.Dispose()
+            End Try
             ' Field rows with no section, or whose section code is not among the loaded sections,
             ' are deleted. Select returns an array, so deleting inside the loop does not disturb
             ' the enumeration.
@@ -318,11 +327,11 @@ Public Class FormConfigDisenyos
                         Next
                     Next
 
-                    Me.SeccionBindingSource.ResumeBinding()
-                    Me.CamposAsociadosBindingSource.ResumeBinding()
-
                 Catch ex As Exception
                     zInterCU.MessageBoxOk("Error: " + ex.ToString, zMsgBox.EstiloBasico.Medio, 0, False)
+                Finally
+                    Me.SeccionBindingSource.ResumeBinding()
+                    Me.CamposAsociadosBindingSource.ResumeBinding()
                 End Try
                 zInterCU.MessageBoxOk(Traduc(5280), zMsgBox.EstiloBasico.Medio, 0, False)
             End If
