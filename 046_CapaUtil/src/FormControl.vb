@@ -135,7 +135,11 @@ Public Class FormControl
                     ' It pairs with the AddHandler for each new panel below.
                     RemoveHandler vCntPnElm.PanelSeleccionClick, AddressOf FormDisenyo.PanelEdicion.seleccionPanel
                 Next
+                Dim PanelesAnteriores As Control() = FormDisenyo.PanelEdicion.Controls.Cast(Of Control)().ToArray()
                 FormDisenyo.PanelEdicion.Controls.Clear()             'Borramos los contoles que hubiera en ese momento en el panel de edición.
+                For Each vPanelAnterior As Control In PanelesAnteriores
+                    vPanelAnterior.Dispose()
+                Next
                 'Buscamos el papel del diseño y establecemos los datos necesarios:
                 For Each papel In Papeles.ListaPapeles()
                     ' Matched by name. If no paper matches, the position stays where it was.
@@ -307,10 +311,10 @@ Public Class FormControl
                     End If
 
                     zClsImpresion.GuardarDisenyo(RCargarDisenyosImpresion.zFicheroSeleccionado, clsImp)
+                    FormDisenyo.Text = FormDisenyo.Text.Split({":"c}, 2)(0) & ":    " & RCargarDisenyosImpresion.zFicheroSeleccionado.Substring(RCargarDisenyosImpresion.zFicheroSeleccionado.LastIndexOf("\"c) + 1)
                 Catch ex As Exception
                     zInterCU.MessageBoxOk(Traduc(11423), MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                 End Try
-                FormDisenyo.Text = FormDisenyo.Text.Split({":"c}, 2)(0) & ":    " & RCargarDisenyosImpresion.zFicheroSeleccionado.Substring(RCargarDisenyosImpresion.zFicheroSeleccionado.LastIndexOf("\"c) + 1)
             End Using
         End If
     End Sub
@@ -380,7 +384,7 @@ Public Class FormControl
                 End If
 
             Catch ex As Exception
-
+                zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
             End Try
         ElseIf Codigo = 1 Then
             Using FrmOpcionesCocinaCLP As New FormOpcionesCocinaCLP
@@ -450,16 +454,19 @@ Public Class FormControl
     Private Sub FormControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Cargamos las secciones:
         If File.Exists(m_nombreCDS) Then
-            Dim FileStream As New FileStream(m_nombreCDS, FileMode.OpenOrCreate, FileAccess.Read)
-            Dim DesencriptadorStream As New CryptoStream(FileStream, Crypto.DameDesencriptador, CryptoStreamMode.Read)
-            Dim cs As New StreamReader(DesencriptadorStream)
-            DataSetConfigDisenyo.ReadXml(cs)
-            cs.Close()
-            cs.Dispose()
-            DesencriptadorStream.Close()
-            DesencriptadorStream.Dispose()
-            FileStream.Close()
-            FileStream.Dispose()
+            Using FileStream As New FileStream(m_nombreCDS, FileMode.OpenOrCreate, FileAccess.Read)
+                Using DesencriptadorStream As New CryptoStream(FileStream, Crypto.DameDesencriptador, CryptoStreamMode.Read)
+                    Using cs As New StreamReader(DesencriptadorStream)
+                        DataSetConfigDisenyo.ReadXml(cs)
+                        cs.Close()
+                        cs.Dispose()
+                        DesencriptadorStream.Close()
+                        DesencriptadorStream.Dispose()
+                        FileStream.Close()
+                        FileStream.Dispose()
+                    End Using
+                End Using
+            End Using
 
             If m_FiltroAplicacion <> "" Then
                 ' Select() returns an array snapshot, so rows can be marked deleted while looping.
@@ -710,7 +717,7 @@ Public Class FormControl
         If m_ValorComparacion <> AlturaMMMaskedTextBox.Text Then
             If String.IsNullOrEmpty(AlturaMMMaskedTextBox.Text) Then
                 zInterCU.MessageBoxOk(Traduc(11435), MessageBoxIcon.Warning, zMsgBox.EstiloBasico.Medio, 0, False)
-                AnchuraPapelMaskedTextBox.Text = m_ValorComparacion
+                AlturaMMMaskedTextBox.Text = SeccionActual.AlturaMM.ToString
             Else
                 Dim AlturaSeccionMM As Integer = Integer.Parse(AlturaMMMaskedTextBox.Text)
                 Dim AlturaPapelMM As Integer = Integer.Parse(AlturaPapelMaskedTextBox.Text)
