@@ -33,6 +33,7 @@ Public Class FormDefinirMesa
 	End Sub
 
 	Private Sub ButtonAceptar_Click(sender As System.Object, e As System.EventArgs) Handles ZBotonInsertar.Click
+		If Me.ErrorProvider.GetError(Me.UltraMaskedEditComensales) <> "" Then Exit Sub
 		Me.DialogResult = Windows.Forms.DialogResult.OK
 		Me.Close()
 	End Sub
@@ -103,7 +104,7 @@ Public Class FormDefinirMesa
 
 	Private Sub UltraMaskedEditComensales_ValueChanged(sender As System.Object, e As System.EventArgs) Handles UltraMaskedEditComensales.ValueChanged
 
-		If String.IsNullOrEmpty(Me.UltraMaskedEditComensales.Value) Then
+		If IsDBNull(Me.UltraMaskedEditComensales.Value) OrElse String.IsNullOrEmpty(Me.UltraMaskedEditComensales.Value) Then
 			Me.ErrorProvider.SetError(Me.UltraMaskedEditComensales, Traduc(7095))
 		Else
 			Dim mComensales As Integer = Me.UltraMaskedEditComensales.Value
@@ -168,7 +169,7 @@ Public Class FormDefinirMesa
 			Else
 				' If parsing fails, TryParse writes 0 into mUnidades, so Unidades then returns 0.
 				Integer.TryParse(UltraMaskedEditNumMesas.Value.ToString(), mUnidades)
-				Me.ErrorProvider.Clear()
+				Me.ErrorProvider.SetError(Me.UltraMaskedEditNumMesas, "")
 			End If
 		End If
 	End Sub
