@@ -348,8 +348,8 @@ Public Class FormDisenyo
         ' the handler from using FrmPosicionyTamanyo or FrmControl while they are still Nothing.
         If m_FormularioCargado Then
             Dim posicion As New Point
-            posicion.X = Me.Bounds.Location.X + 3
-            posicion.Y = Me.Bounds.Location.Y + 27
+            posicion.X = Me.Bounds.Location.X + 1
+            posicion.Y = Me.Bounds.Location.Y + 31
             FrmPosicionyTamanyo.Location = posicion
             posicion.X = posicion.X + FrmPosicionyTamanyo.Width
             FrmControl.Location = posicion
