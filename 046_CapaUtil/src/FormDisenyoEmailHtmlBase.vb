@@ -41,11 +41,12 @@ Public Class FormDisenyoEmailHtmlBase
         _frmCampoAsociado_asunto.Location = New System.Drawing.Point(Me.Location.X + Me.Size.Width - _frmCampoAsociado_asunto.Width - 10, Me.Location.Y + 10)
         _frmCampoAsociado_asunto.Owner = Me
 
-        ' Load errors are ignored. If the subject fails, the message is not loaded either.
+        ' Load errors are passed on to the caller. If the subject fails, the message is not loaded either.
         Try
             Me.asunto.BodyHTML = _controller.Asunto
             Me.htmlEditor.BodyHTML = _controller.Mensaje
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
