@@ -403,7 +403,7 @@ Public Class FormDisenyoHtmlBase
         Select Case Luma(color)
             Case Is > 158 : Return Color.Black
             Case Is > 135 : Return Color.FromArgb(50, 50, 50)
-            Case 115 To 134 : Return Color.FromArgb(80, 80, 80)
+            Case 115 To 135 : Return Color.FromArgb(80, 80, 80)
             Case Is > 96 : Return Color.FromArgb(135, 135, 135)
             Case Is > 60 : Return Color.FromArgb(180, 180, 180)
             Case Else : Return Color.White
