@@ -112,17 +112,20 @@ Public Class FormDisenyoTickets
 
         ' m_nombreCDS must be set by ZInicializarDisenyo before the form is shown.
         ' DameNuevoFormModulado checks that the file exists.
-        Dim fs As New IO.FileStream(m_nombreCDS, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
-        Dim cs As New Security.Cryptography.CryptoStream(fs, zModImpresionDeclaracions.Crypto.DameDesencriptador(), Security.Cryptography.CryptoStreamMode.Read)
-        Dim DSXmlReducido As New IO.StreamReader(cs)
-        ZDsConfiguracionDisenyo.ReadXml(DSXmlReducido)
-        ' Closed innermost first: reader, then decrypting stream, then file.
-        DSXmlReducido.Close()
-        DSXmlReducido.Dispose()
-        cs.Close()
-        cs.Dispose()
-        fs.Close()
-        fs.Dispose()
+        Using fs As New IO.FileStream(m_nombreCDS, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
+            Using cs As New Security.Cryptography.CryptoStream(fs, zModImpresionDeclaracions.Crypto.DameDesencriptador(), Security.Cryptography.CryptoStreamMode.Read)
+                Using DSXmlReducido As New IO.StreamReader(cs)
+                    ZDsConfiguracionDisenyo.ReadXml(DSXmlReducido)
+                    ' Closed innermost first: reader, then decrypting stream, then file.
+                    DSXmlReducido.Close()
+                    DSXmlReducido.Dispose()
+                    cs.Close()
+                    cs.Dispose()
+                    fs.Close()
+                    fs.Dispose()
+                End Using
+            End Using
+        End Using
 
         'Filtra las secciones que no cumplen el filtro del código de aplicación de aplicacion
         '
@@ -548,6 +551,7 @@ Public Class FormDisenyoTickets
             Next
 
             'Introducimos los elementos de la matriz
+            Dim codSeccionValida As Integer = m_CodSeccionActiva
             For Each elementosSeccion In DisenyoCargado.ListaElementos().Values
                 For Each el In elementosSeccion
                     ' Each element makes its own section active, so the active section ends as
@@ -556,9 +560,11 @@ Public Class FormDisenyoTickets
                     m_CodSeccionActiva = el.zCodSeccion
                     If PanelSeccionActual IsNot Nothing Then
                         PanelSeccionActual.InsertaElemento(el)
+                        codSeccionValida = m_CodSeccionActiva
                     End If
                 Next el
             Next
+            m_CodSeccionActiva = codSeccionValida
 
             Dim idxPuntos As Integer = Me.LabelNombreDisenyo.Text.IndexOf(CChar(":")) + 1
             Dim fich = fgcd.zFicheroSeleccionado
