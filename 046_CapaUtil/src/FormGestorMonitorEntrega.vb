@@ -115,6 +115,7 @@ Public Class FormGestorMonitorEntrega
         ' The continuation runs off the UI thread. Every change to the dataset bound to the grid
         ' is therefore marshalled through Invoke.
         Task.Factory.StartNew(Function() _objClienteRestMonitorEntrega.GetAllEstados()).ContinueWith(Sub(t)
+                                                                                                        DirectCast(_objClienteRestMonitorEntrega, IDisposable).Dispose()
 
                                                                                                         ' A Nothing result means the load failed. The rows
                                                                                                         ' already in the grid are left untouched.
@@ -284,7 +285,7 @@ Public Class FormGestorMonitorEntrega
         End If
 
         '-- Proceso
-        Using clienteRest = New ClienteRESTMonitorDeEntrega(HostAddress, mLogAvisos, "Monitor de entregas")
+        Using clienteRest = New ClienteRESTMonitorDeEntrega(HostAddress, mLogComunicacion, "Monitor de entregas")
             Dim rw = CType(EntregasTellaNoGrid.DataRowDeLinea(EntregasTellaNoGrid.ActiveRow), DsMonitorDeEntrega.ComandaEstadoRow)
             ' No call is made when the order is already in the requested state.
             If rw.estado <> estadoSeleccionado Then
@@ -326,7 +327,7 @@ Public Class FormGestorMonitorEntrega
         End If
 
         '-- Proceso
-        Using clienteRest = New ClienteRESTMonitorDeEntrega(HostAddress, mLogAvisos, "Monitor de entregas")
+        Using clienteRest = New ClienteRESTMonitorDeEntrega(HostAddress, mLogComunicacion, "Monitor de entregas")
 
             '-- Eliminar
             Dim _drw = CType(EntregasTellaNoGrid.DataRowDeLinea(EntregasTellaNoGrid.ActiveRow), DsMonitorDeEntrega.ComandaEstadoRow)
