@@ -95,8 +95,9 @@ Public Class FormGuardarCargarDisenyoImpresion
             'Fichero terminado por el código .DIS
             mFicheroSeleccionado = $"{zClsAplicacion.Rutas.Disenyos}\{LabelSeleccion.Text}.dis"
         Else
-            If Not System.Text.RegularExpressions.Regex.IsMatch(Me.TellaNoEditorTextoSufijo.Text, "[0-9A-Z]{0,10}") Then
+            If Not System.Text.RegularExpressions.Regex.IsMatch(Me.TellaNoEditorTextoSufijo.Text, "^[0-9A-Z]{0,10}$") Then
                 zInterCU.MessageBoxOk(Traduc(21849), MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
+                Exit Sub
             End If
             ' The name is prefix plus suffix plus ".dis", so a prefix "ABC" with suffix "01" gives
             ' "ABC01.dis" inside the designs folder.
@@ -187,7 +188,7 @@ Public Class FormGuardarCargarDisenyoImpresion
                 If sDisenyoSel.Length > iPosBase Then
                     Me.TellaNoEditorTextoSufijo.Value = sDisenyoSel.Substring(iPosBase)
                 Else
-                    Me.TellaNoEditorTextoSufijo.Value = sDisenyoSel
+                    Me.TellaNoEditorTextoSufijo.Value = String.Empty
                 End If
             Else
                 ' Accept builds the path from this label text, not from the list item.
