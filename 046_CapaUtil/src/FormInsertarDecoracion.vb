@@ -115,9 +115,9 @@ Public Class FormInsertarDecoracion
       Try
          ' The size is taken from the file as it loads now, not from the thumbnail. If that load
          ' yields nothing, the dialog stays open.
-         With zClsGraf.bCargarImagenBmp(Nombrefichero)
-            size = .Size
-         End With
+         Using bmpTamanyo As Bitmap = zClsGraf.bCargarImagenBmp(Nombrefichero)
+            size = bmpTamanyo.Size
+         End Using
       Catch ex As NullReferenceException
          zInterCU.MessageBoxOk(Traduc(7161), MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
          Exit Sub
