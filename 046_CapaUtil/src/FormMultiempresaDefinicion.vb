@@ -84,7 +84,7 @@ Public Class FormMultiempresaDefinicion
         End If
 
         zOrdenarDataTable()
-        zInterCU.MessageBoxQuestion(Traduc(9867), MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+        If zInterCU.MessageBoxQuestion(Traduc(9867), MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.No Then Return
         Res = zClsMultiempresa.grabar_fichero_empresas(Empresas, "")
         If Res <> "" Then
             zInterCU.MessageBoxOk(Traduc(9868) & " " & Res, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
@@ -107,10 +107,10 @@ Public Class FormMultiempresaDefinicion
         ' Clear the old error first, so a corrected value removes the message.
         e.Row.SetColumnError(e.Column, "")
         If e.Column.ColumnName = "Codigo" Then
-            If CInt(e.ProposedValue) <= 0 Then e.Row.SetColumnError(e.Column, Traduc(5840))
+            If IsDBNull(e.ProposedValue) OrElse CInt(e.ProposedValue) <= 0 Then e.Row.SetColumnError(e.Column, Traduc(5840))
         End If
         If e.Column.ColumnName = "Descripcion" Then
-            If CStr(e.ProposedValue).Trim = "" Then e.Row.SetColumnError(e.Column, Traduc(9873))
+            If IsDBNull(e.ProposedValue) OrElse CStr(e.ProposedValue).Trim = "" Then e.Row.SetColumnError(e.Column, Traduc(9873))
         End If
     End Sub
     Private Function zValidaTabla() As String
@@ -157,9 +157,12 @@ Public Class FormMultiempresaDefinicion
 
     Private Sub btnBorrarLinea_Click(sender As Object, e As EventArgs) Handles btnBorrarLinea.Click
         If UG.ActiveRow Is Nothing = False Then
-            UG.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.DeleteRows)
-            UG.ActiveRow.Selected = True
-            UG.ActiveRow.Delete(False)
+            If UG.Selected.Rows.Count > 0 Then
+                UG.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.DeleteRows)
+            Else
+                UG.ActiveRow.Selected = True
+                UG.ActiveRow.Delete(False)
+            End If
         End If
     End Sub
 
