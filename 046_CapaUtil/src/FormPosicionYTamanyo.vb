@@ -115,7 +115,12 @@ Public Class FormPosicionYTamanyo
         ' trip stable: 100 → 393.8 → 394 px → 100.05 → 100.
         factor = 3.9380953
 
-        RectanguloNuevo = New Rectangle(CInt(Math.Ceiling(PosicionX * factor)), CInt(Math.Ceiling(PosicionY * factor)), CInt(Math.Ceiling(ANCHURA * factor)), CInt(Math.Ceiling(Altura * factor)))
+        Try
+            RectanguloNuevo = New Rectangle(CInt(Math.Ceiling(PosicionX * factor)), CInt(Math.Ceiling(PosicionY * factor)), CInt(Math.Ceiling(ANCHURA * factor)), CInt(Math.Ceiling(Altura * factor)))
+        Catch ex As OverflowException
+            zInterCU.MessageBoxOk(Traduc(11276), MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
+            Exit Sub
+        End Try
         ' The whole new rectangle must lie inside Limites; a negative X or Y passes parsing and is
         ' refused here only if it falls outside.
         If Not RectanguloLimites.Contains(RectanguloNuevo) Then
