@@ -17,6 +17,7 @@ Public Class FormTecladoTactil
 
         Teclado.zTitulo = Titulo.Trim
         Teclado.Text = Texto
+        Teclado.UltraTextEditorTexto.PasswordChar = PasswordChar
         zInterCU.MostrarFormulario(Me, Nothing)
 
         Texto = SeleccionTexto
