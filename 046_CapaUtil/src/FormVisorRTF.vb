@@ -4,7 +4,7 @@ Public Class FormVisorRTF
     Inherits FormBaseVisualConPie
     Private mNombreFichero As String
     ''' <summary>
-    ''' Not reset between calls. Aceptar and Salir set it True, Rechazar sets it False.
+    ''' Reset to False on each MostrarContenidoRTF call. Aceptar and Salir set it True, Rechazar sets it False.
     ''' </summary>
     Private Respuesta As Boolean
 
@@ -52,6 +52,7 @@ Public Class FormVisorRTF
         End If
 
         ConfigurarBotones(AceptarRechazar)
+        Respuesta = False
 
         Try
 
