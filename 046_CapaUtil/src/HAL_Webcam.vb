@@ -224,6 +224,7 @@ Public Class HAL_Webcam
             escala = CDbl(Me.Width) / imagenCapturada.Width
             mTamanyoAjustado = New Size(CInt(imagenCapturada.Width * escala), CInt(imagenCapturada.Height * escala))
         End If
+        imagenCapturada.Dispose()
 
     End Sub
 
