@@ -134,7 +134,7 @@ Public Class LogEnLista
 	End Sub
 
 	Public Sub Desactivar() Implements ILog.Desactivar
-		mActivo = True
+		mActivo = False
 	End Sub
 
 	Public Sub AnyadirMensaje(ByVal Mensaje As String) Implements ILog.AnyadirMensaje
