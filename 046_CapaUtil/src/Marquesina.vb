@@ -184,8 +184,8 @@ Public Class Marquesina
         End If
     End Sub
     Private Sub mTmrScroll_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mTmrScroll.Tick
-        ' The timer is stopped during the step and started again after it, so the interval counts
-        ' from the end of each step.
+        ' The timer is stopped during the step and started again after it, unless the control was
+        ' hidden, so the interval counts from the end of each step.
         mTmrScroll.[Stop]()
         SuspendLayout()
         'Restamos para deplazar el dibujado
@@ -200,6 +200,8 @@ Public Class Marquesina
             ElseIf Not Me.DesignMode Then
                 Visible = False
                 mTmrScroll.Enabled = False
+                ResumeLayout()
+                Return
             End If
         End If
         ResumeLayout()
