@@ -6,6 +6,7 @@ Public Class MenuStripRENVEREL
 
     Private _PaletaColores As EnumPaletaColores
     Private _RenderMode As ToolStripRenderMode
+    Private _PaletaAplicada As Boolean
 
     Public Sub New()
 
@@ -15,8 +16,8 @@ Public Class MenuStripRENVEREL
         ' Cojo las propiedades que me interesan, para que no me las muentan
         _PaletaColores = EnumPaletaColores.CabeceraMto
         RenderMode = ToolStripRenderMode.Professional
-        ' The lateral palette is installed here, but _PaletaColores already reads CabeceraMto, so
-        ' choosing CabeceraMto later does not replace this renderer.
+        ' The lateral palette is installed here; choosing a palette later replaces this renderer
+        ' even when _PaletaColores already reads that value.
         Renderer = New ToolStripProfessionalRenderer(New PaletaColoresMenuGeneralLateral)
         GripStyle = ToolStripGripStyle.Hidden
 
@@ -30,8 +31,10 @@ Public Class MenuStripRENVEREL
             Return _PaletaColores
         End Get
         Set(ByVal value As EnumPaletaColores)
-            ' Only a change of value builds a new renderer.
-            If value <> _PaletaColores Then
+            ' A change of value, or the first choice of palette, builds a new renderer.
+            If value <> _PaletaColores OrElse Not _PaletaAplicada Then
+                _PaletaColores = value
+                _PaletaAplicada = True
                 Dim PaletaCol As ProfessionalColorTable
                 Select Case value
 
