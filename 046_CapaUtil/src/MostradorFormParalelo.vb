@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.Threading
 ''' <summary>
 ''' Shows one form of the given type on its own STA thread, with its own message loop, so that it
@@ -52,7 +53,7 @@ Public Class MostradorFormParalelo
         SyncLock ObjetoBloqueo
             ' A Close before the worker has created the form does nothing. Invoke blocks while the
             ' lock is held, until the form thread runs the delegate.
-            If Not _FormMostrar Is Nothing Then _FormMostrar.Invoke(DelegadoClose)
+            If Not _FormMostrar Is Nothing AndAlso _FormMostrar.IsHandleCreated AndAlso Not _FormMostrar.IsDisposed Then _FormMostrar.Invoke(DelegadoClose)
         End SyncLock
     End Sub
 
@@ -65,10 +66,15 @@ Public Class MostradorFormParalelo
             _FormMostrar.BringToFront()
             _FormMostrar.ShowDialog()
         Catch ex As Exception
-
+            Trace.TraceError(ex.ToString())
         Finally
+            ' A modal form is not disposed when it closes, so it is disposed here, outside the lock.
+            If Not _FormMostrar Is Nothing Then _FormMostrar.Dispose()
             ' Clearing the thread reference lets the next Show start a new thread and form.
-            HiloShowDialog = Nothing
+            SyncLock ObjetoBloqueo
+                _FormMostrar = Nothing
+                HiloShowDialog = Nothing
+            End SyncLock
         End Try
 
 
