@@ -207,7 +207,7 @@ Public Class OpcionesLineaGridVending
       puntoResultante.X = puntoSender.X - Me.Width - 1
     End If
 
-    Dim y41 As Integer = Me.ParentForm.PointToClient(mGrid.PointToScreen(New Point(0, mGrid.Bottom))).Y
+    Dim y41 As Integer = Me.ParentForm.PointToClient(mGrid.PointToScreen(New Point(0, mGrid.Height))).Y
     Dim yfinpdf As Integer = y41
 
     ' The panel's top is level with the row if the whole panel fits above the lower limit.
@@ -221,7 +221,7 @@ Public Class OpcionesLineaGridVending
         puntoResultante.Y = puntoSender.Y + sz.Height - Me.Height
       Else
         'Se ve entero asomando por arriba, pero por abajo toco el alto del pdf, con tal de que me quepa entero no me importa, así quito el diferencial
-        puntoResultante.Y = ((yfinpdf - Me.Height) \ 2)
+        puntoResultante.Y = yfinpdf - Me.Height
       End If
     End If
 
@@ -264,6 +264,7 @@ Public Class OpcionesLineaGridVending
     pen.Alignment = Drawing2D.PenAlignment.Center
     e.Graphics.DrawPath(pen, p)
     pen.Dispose()
+    p.Dispose()
 
   End Sub
 
