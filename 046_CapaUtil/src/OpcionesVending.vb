@@ -321,6 +321,7 @@ Partial Public Class OpcionesVending
         ' The shadow base covers the lower half, e.g. height 106 gives 53 starting at y 55.
         rInferiorTapasDarkDark.Height \= 2
         rInferiorTapasDarkDark.Y += rInferiorTapasDarkDark.Height
+        gpTapaDarkDark.Dispose()
         gpTapaDarkDark = UtilGraficos.damePath(rInferiorTapasDarkDark, CInt(rInferiorTapasDarkDark.Height * 0.666))
         Dim PbTapaDarkDark As Drawing2D.PathGradientBrush = New Drawing2D.PathGradientBrush(gpTapaDarkDark)
         PbTapaDarkDark.CenterColor = ControlPaint.DarkDark(Color.Silver)
@@ -328,6 +329,7 @@ Partial Public Class OpcionesVending
         PbTapaDarkDark.SurroundColors = New Color() {Color.FromArgb(0, Color.Gray)}
         g.FillPath(PbTapaDarkDark, gpTapaDarkDark)
         PbTapaDarkDark.Dispose()
+        gpTapaDarkDark.Dispose()
 
         'Rectangulo exterior I: (redondeaos) de la zona sombreada
         rBoton.Height -= mSombraTamanyo
@@ -340,6 +342,7 @@ Partial Public Class OpcionesVending
         If mTamanyoBorde > 0 Then
             rInterior.Inflate(-mTamanyoBorde, -mTamanyoBorde)
         End If
+        gpBoton.Dispose()
         gpBoton = UtilGraficos.damePath(rInterior, CInt(rInterior.Height * 0.666))
 
         'Rectangulo tapa superior (repuesto)
@@ -409,6 +412,7 @@ Partial Public Class OpcionesVending
         pn = New Pen(lgbCirculo, szCirculo.Height \ 10)
         g.DrawEllipse(pn, szCirculo)
         pn.Dispose()
+        lgbCirculo.Dispose()
 
         Dim Recortada As Integer
         ' Side of the square inscribed in the circle (width · sin 45°) cut to 80%: 73 gives 41,
@@ -422,7 +426,9 @@ Partial Public Class OpcionesVending
         ' The tick shows only in toggle mode; momentary selection shows only as the circle colour
         ' while pressed.
         If mIOpcion.Seleccionado AndAlso MantenerSeleccion Then
-            g.DrawImage(My.Resources.ResourcesVending.ic_tick_on_negro, szCirculo)
+            Dim imgTick As Image = My.Resources.ResourcesVending.ic_tick_on_negro
+            g.DrawImage(imgTick, szCirculo)
+            imgTick.Dispose()
         End If
 
         If Not String.IsNullOrEmpty(mIOpcion.Descripcion) Then
@@ -440,6 +446,7 @@ Partial Public Class OpcionesVending
             ' The description uses the control's ForeColor and Font.
             sb = New SolidBrush(ForeColor)
             g.DrawString(mIOpcion.Descripcion, Font, sb, rText, fmt)
+            sb.Dispose()
 
             fmt.Dispose()
         End If
