@@ -616,9 +616,13 @@ Public Class OpcionesVendingVer34
         Dim pathV As System.Drawing.Drawing2D.GraphicsPath = UtilGraficos.damePath(rectGeneral, mRadioEsquinas)
 
         ' The clip keeps the selector, price block and text inside the rounded outline.
-        g.Clip = New Region(pathV)
+        Using rgnClip As New Region(pathV)
+            g.Clip = rgnClip
+        End Using
 
-        g.FillPath(New SolidBrush(colorFondoActual), pathV)
+        Using brFondo As New SolidBrush(colorFondoActual)
+            g.FillPath(brFondo, pathV)
+        End Using
         pathV.Dispose()
 
 
@@ -634,8 +638,10 @@ Public Class OpcionesVendingVer34
             rect = New Rectangle(CInt((rectGeneral.Height - tam) / 2), CInt((rectGeneral.Height - tam) / 2), CInt(tam), CInt(tam))
             Dim colorRedond As Color = If(mIOpcion.Seleccionado, mIOpcion.ColorCirculoSeleccionado, mIOpcion.ColorRedonda)
 
-            g.FillEllipse(New System.Drawing.SolidBrush(colorRedond), rect)
-            g.DrawEllipse(New Pen(Color.DarkSlateGray, 1), rect)
+            Using brRedonda As New System.Drawing.SolidBrush(colorRedond), penRedonda As New Pen(Color.DarkSlateGray, 1)
+                g.FillEllipse(brRedonda, rect)
+                g.DrawEllipse(penRedonda, rect)
+            End Using
 
         Else
             Dim tam As Double = Math.Min(rectGeneral.Height, rectGeneral.Width)
@@ -645,12 +651,16 @@ Public Class OpcionesVendingVer34
             rect = New Rectangle(CInt((rectGeneral.Height - tam) / 2), CInt((rectGeneral.Height - tam) / 2), CInt(tam), CInt(tam))
             Dim colorRedond As Color = If(mIOpcion.Seleccionado, mIOpcion.ColorCirculoSeleccionado, mIOpcion.ColorRedonda)
             Dim circ As Drawing2D.GraphicsPath = UtilGraficos.damePath(rect, 5)
-            g.FillPath(New System.Drawing.SolidBrush(colorRedond), circ)
-            g.DrawPath(New Pen(Color.DarkSlateGray, 1), circ)
+            Using brRedonda As New System.Drawing.SolidBrush(colorRedond), penRedonda As New Pen(Color.DarkSlateGray, 1)
+                g.FillPath(brRedonda, circ)
+                g.DrawPath(penRedonda, circ)
+            End Using
             circ.Dispose()
 
             If mIOpcion.Seleccionado Then
-                g.DrawImage(My.Resources.ResourcesVending.ic_tick_negro, rect)
+                Using bmpTick As System.Drawing.Bitmap = My.Resources.ResourcesVending.ic_tick_negro
+                    g.DrawImage(bmpTick, rect)
+                End Using
             End If
         End If
 
@@ -664,9 +674,11 @@ Public Class OpcionesVendingVer34
             formElement.Alignment = StringAlignment.Near
             formElement.LineAlignment = StringAlignment.Center
 
-            g.DrawString(mIOpcion.Descripcion, Me.Font, New System.Drawing.SolidBrush(mIOpcion.ColorLetra), _
-                     rectTexto, _
-                     formElement)
+            Using brLetra As New System.Drawing.SolidBrush(mIOpcion.ColorLetra)
+                g.DrawString(mIOpcion.Descripcion, Me.Font, brLetra, _
+                         rectTexto, _
+                         formElement)
+            End Using
 
         End If
 
@@ -695,11 +707,13 @@ Public Class OpcionesVendingVer34
             ' keeps its default.
             formElement.Alignment = StringAlignment.Far
             ' mPrecioFormato may only reference argument {0}. A "{1}" throws FormatException here.
-            g.DrawString(String.Format(Me.mPrecioFormato, mIOpcion.Precio), _
-                         mPrecioFont, _
-                         New System.Drawing.SolidBrush(mIOpcion.ColorPrecio), _
-                         nombreProducto, _
-                         formElement)
+            Using brPrecio As New System.Drawing.SolidBrush(mIOpcion.ColorPrecio)
+                g.DrawString(String.Format(Me.mPrecioFormato, mIOpcion.Precio), _
+                             mPrecioFont, _
+                             brPrecio, _
+                             nombreProducto, _
+                             formElement)
+            End Using
 
             pathPrecio.Dispose()
 
@@ -707,18 +721,19 @@ Public Class OpcionesVendingVer34
 
 
         If mTamanyoBorde > 0 Then
-            mTamanyoBorde = 1
             Dim v As Drawing2D.GraphicsPath = UtilGraficos.damePath(New Rectangle(0, 0, Me.ClientSize.Width - 1, Me.ClientSize.Height - 0), mRadioEsquinas)
             ' The stroke width is always 1.5, whatever BordeTamanyo holds.
-            g.DrawPath(New Pen(mColorBorde, 1.5), v)
+            Using penBorde As New Pen(mColorBorde, 1.5)
+                g.DrawPath(penBorde, v)
 
-            ' The extra line near the bottom edge is skipped while the shrink transform is active.
-            If Not (mPulsado AndAlso mPctReduccionPulsado > 0) Then
-                g.DrawLine(New Pen(mColorBorde, 1.5), CSng(mRadioEsquinas / 2), _
-                       Me.ClientSize.Height - 2, CSng(Me.ClientSize.Width - 1 - (mRadioEsquinas / 2)), _
-                       Me.ClientSize.Height - 2)
+                ' The extra line near the bottom edge is skipped while the shrink transform is active.
+                If Not (mPulsado AndAlso mPctReduccionPulsado > 0) Then
+                    g.DrawLine(penBorde, CSng(mRadioEsquinas / 2), _
+                           Me.ClientSize.Height - 2, CSng(Me.ClientSize.Width - 1 - (mRadioEsquinas / 2)), _
+                           Me.ClientSize.Height - 2)
 
-            End If
+                End If
+            End Using
             v.Dispose()
         End If
 
