@@ -538,7 +538,9 @@ Partial Public Class PLUVending2
         MyBase.OnFontChanged(e)
 
         'Si cambia la fuente del PLUVending2, debemos cambiar también la del subtítulo, para que sea la más adecuada
+        Dim fuenteAnterior As Font = mFuenteSubtitulo
         mFuenteSubtitulo = New Font(Me.Font.FontFamily, CSng(0.75 * Me.Font.SizeInPoints), Me.Font.Style)
+        If fuenteAnterior IsNot Nothing Then fuenteAnterior.Dispose()
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -573,7 +575,9 @@ Partial Public Class PLUVending2
         rect = New Rectangle(rectBase.X, rectBase.Bottom - Hsub, rectBase.Width, Hsub)
         frmt.Alignment = StringAlignment.Center
         frmt.LineAlignment = StringAlignment.Center
-        g.DrawString(mSubtitulo, mFuenteSubtitulo, New SolidBrush(mColorSubtitulo), rect, frmt)
+        Using brSub As New SolidBrush(mColorSubtitulo)
+            g.DrawString(mSubtitulo, mFuenteSubtitulo, brSub, rect, frmt)
+        End Using
 
         ' Integer division binds before the subtraction, so the shadow overlaps the subtitle strip
         ' by half its size. Example: height 150, subtitle font height 19, shadow 10 gives Hsub 38
@@ -584,6 +588,7 @@ Partial Public Class PLUVending2
             ' The shadow is drawn only without an image: a dark centre fading to transparent gray
             ' over the full area. The button drawn later is smaller, so the shadow shows on the
             ' right and bottom.
+            path.Dispose()
             path = UtilGraficos.damePath(rectBase, mRadioEsquinas)
             Using brPath As New Drawing2D.PathGradientBrush(path)
                 brPath.CenterColor = ControlPaint.DarkDark(Color.Silver)
@@ -605,6 +610,7 @@ Partial Public Class PLUVending2
         If mImagen Is Nothing Then
             ' Botón bonito
             rectModificado = New Rectangle(rectBase.Location, rectBase.Size)
+            pathRedondeado.Dispose()
             pathRedondeado = UtilGraficos.damePath(rectModificado, mRadioEsquinas)
             Dim c1 As Color = mColorBoton
             ' Applying LightLight three times gives the pale end of the gradient.
@@ -616,6 +622,7 @@ Partial Public Class PLUVending2
             rectModificado.Inflate(-mTamanyoBorde, -mTamanyoBorde)
             ' The radius is reduced by the border so the inner corners stay concentric with the
             ' outer ones. Example: radius 20, border 5 gives an inner radius of 15.
+            pathRedondeado.Dispose()
             pathRedondeado = UtilGraficos.damePath(rectModificado, mRadioEsquinas - mTamanyoBorde)
             'Fondo rectModificado
             Using br As New Drawing2D.LinearGradientBrush(rectModificado, c1, c2, mColorGradAngulo + 180)
@@ -654,6 +661,7 @@ Partial Public Class PLUVending2
             ' This height is taken off the text area below so the three lines do not run into the
             ' price box.
             altoPrecio = rect.Height
+            path.Dispose()
 
             If mImagen Is Nothing Then
                 path = UtilGraficos.damePath(rect, 0, mRadioEsquinas - mTamanyoBorde, 0, mRadioEsquinas - mTamanyoBorde)
@@ -672,7 +680,9 @@ Partial Public Class PLUVending2
             frmt.Alignment = StringAlignment.Far
             frmt.LineAlignment = StringAlignment.Center
 
-            g.DrawString(mPrecio, mPrecioFont, New SolidBrush(mForeColorPrecio), rect, frmt)
+            Using brPrecio As New SolidBrush(mForeColorPrecio)
+                g.DrawString(mPrecio, mPrecioFont, brPrecio, rect, frmt)
+            End Using
 
         End If
 
@@ -697,6 +707,7 @@ Partial Public Class PLUVending2
 
         ' The reflection is drawn only on buttons without an image.
         If Me.mConReflejo AndAlso mImagen Is Nothing Then
+            path.Dispose()
             path = UtilGraficos.damePathReflejoBueno(rectModificado, mRadioEsquinas - mTamanyoBorde, mReflejoAlto, mReflejoAncho, 2)
 
             ' Opacity to the fourth power makes the start of the reflection much fainter than the
@@ -716,6 +727,7 @@ Partial Public Class PLUVending2
 
 
     Dim mBackColorPrecio As Color = Color.White
+    Dim mPrecioAntesAviso As String = ""
     Public Sub ActivarEfectoErrorPack(unidadesMaximas As Integer)
         Try
             'Activamos el efecto de error poniendo el texto rojo y tal vez añadiendo información de las unidades máximas.
@@ -725,6 +737,7 @@ Partial Public Class PLUVending2
             ' The timer is stopped first so a tick left over from an earlier warning cannot clear
             ' this one midway. Re-enabling it restarts the full 3000 ms, so repeated calls extend
             ' the warning.
+            If Not Me.TimerAviso.Enabled Then Me.mPrecioAntesAviso = Me.mPrecio
             Me.TimerAviso.Enabled = False
             'Establecemos la propiedad fondo según las unidades máximas de los packs
             Me.mPrecio = String.Format("MAX. {0}", unidadesMaximas)
@@ -748,7 +761,7 @@ Partial Public Class PLUVending2
         Me.TimerAviso.Enabled = False
 
         'Procedemos a restaurar el texto y el color del BG del precio anterior.
-        Me.mPrecio = ""
+        Me.mPrecio = Me.mPrecioAntesAviso
         Me.mBackColorPrecio = Color.White
         Me.Invalidate()
     End Sub
