@@ -107,6 +107,7 @@ Public Class PLUVendingVer34
         ' Setting Font raises OnFontChanged, which already rebuilds the subtitle font at 75% size.
         ' With 16 pt the subtitle gets 12 pt.
         Me.Font = New Font(Font.FontFamily, 16.0!, FontStyle.Bold)
+        If mFuenteSubtitulo IsNot Nothing Then mFuenteSubtitulo.Dispose()
         mFuenteSubtitulo = New Font(Font.FontFamily, _
                                     CSng(0.75 * Me.Font.SizeInPoints), _
                                     Font.Style)
@@ -726,7 +727,9 @@ Public Class PLUVendingVer34
 
             ' Whatever zClsGraf.bCargarImagen returns becomes the drawn image. If that is Nothing,
             ' OnPaint falls back to ImagenDefault.
-            mImagen = zClsGraf.bCargarImagen(Value)
+            Dim imgNueva As Image = zClsGraf.bCargarImagen(Value)
+            If mImagen IsNot Nothing Then mImagen.Dispose()
+            mImagen = imgNueva
             mRutaImagen = Value
             Me.Refresh()
 
@@ -808,6 +811,7 @@ Public Class PLUVendingVer34
         '---------------------------------------------------------------------------
         ' Cuando cambiamos la fuente inicializamos el subtítulo
         '---------------------------------------------------------------------------
+        If Me.mFuenteSubtitulo IsNot Nothing Then Me.mFuenteSubtitulo.Dispose()
         Me.mFuenteSubtitulo = New Font(Font.FontFamily, _
                                     CSng(0.75 * Me.Font.SizeInPoints), _
                                     Font.Style)
@@ -852,9 +856,13 @@ Public Class PLUVendingVer34
         Dim path As GraphicsPath = UtilGraficos.damePath(rcTotal, mRadioEsquinas)
         ' Clipping to the rounded path keeps the image, price, overlay and border inside the
         ' corners.
-        grafico.Clip = New Region(path)
+        Using rgnClip As New Region(path)
+            grafico.Clip = rgnClip
+        End Using
 
-        grafico.FillPath(New SolidBrush(colorFondoReal), path)
+        Using brushFondo As New SolidBrush(colorFondoReal)
+            grafico.FillPath(brushFondo, path)
+        End Using
 
         ' The clip region has already been built from the path.
         path.Dispose()
@@ -935,7 +943,9 @@ Public Class PLUVendingVer34
             cfSubtitulo.Alignment = StringAlignment.Far
             cfSubtitulo.LineAlignment = StringAlignment.Center
 
-            grafico.DrawString(mPrecio, mPrecioFont, New SolidBrush(mForeColorPrecio), rcPrecio, cfSubtitulo)
+            Using brushPrecioTexto As New SolidBrush(mForeColorPrecio)
+                grafico.DrawString(mPrecio, mPrecioFont, brushPrecioTexto, rcPrecio, cfSubtitulo)
+            End Using
 
 
         End If
@@ -976,12 +986,17 @@ Public Class PLUVendingVer34
 
         If Not String.IsNullOrEmpty(Me.mSubtitulo) Then
             ' Painted after the text, so the white band covers anything that spills into it.
-            grafico.FillRectangle(New SolidBrush(Color.White), rcSubtit)
+            Using brushBanda As New SolidBrush(Color.White)
+                grafico.FillRectangle(brushBanda, rcSubtit)
+            End Using
 
+            cfSubtitulo.Dispose()
             cfSubtitulo = New StringFormat()
             cfSubtitulo.Alignment = StringAlignment.Center
             cfSubtitulo.LineAlignment = StringAlignment.Center
-            grafico.DrawString(Me.mSubtitulo, mFuenteSubtitulo, New SolidBrush(mColorSubtitulo), rcSubtit, cfSubtitulo)
+            Using brushSubtitulo As New SolidBrush(mColorSubtitulo)
+                grafico.DrawString(Me.mSubtitulo, mFuenteSubtitulo, brushSubtitulo, rcSubtit, cfSubtitulo)
+            End Using
         End If
 
         '-------------------------------------------------------------------------------------------------
@@ -990,7 +1005,9 @@ Public Class PLUVendingVer34
         If Me.mPulsado Then
             ' Drawn after all content so everything is lightened, and before the border so the
             ' border keeps its full colour.
-            grafico.FillRectangle(New SolidBrush(Color.FromArgb(128, Color.White)), rcTotal)
+            Using brushPulsado As New SolidBrush(Color.FromArgb(128, Color.White))
+                grafico.FillRectangle(brushPulsado, rcTotal)
+            End Using
         End If
 
         '-------------------------------------------------------------------------------------------------
@@ -1005,7 +1022,9 @@ Public Class PLUVendingVer34
                                                                                 rcTotal.Width - Me.mTamanyoBorde, _
                                                                                 rcTotal.Height - Me.mTamanyoBorde), _
                                                                    Me.mRadioEsquinas)
-            grafico.DrawPath(New Pen(mColorBorde, Me.mTamanyoBorde), pathBorde)
+            Using penBorde As New Pen(mColorBorde, Me.mTamanyoBorde)
+                grafico.DrawPath(penBorde, pathBorde)
+            End Using
             pathBorde.Dispose()
         End If
 
