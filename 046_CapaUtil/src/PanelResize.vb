@@ -390,7 +390,10 @@ Imports System.IO
         ' next repaint.
         If m_CtrlCodBarras IsNot Nothing Then
             Dim gr As Graphics = Picture.CreateGraphics
+            Dim anterior As Image = Picture.Image
             Picture.Image = m_CtrlCodBarras.Barcode(gr)
+            gr.Dispose()
+            If anterior IsNot Nothing Then anterior.Dispose()
         End If
     End Sub
     Sub zDeshabilitarContextMenu()
@@ -451,6 +454,7 @@ Imports System.IO
                     If zKeyCampoAsociado = "#VeriFactu" Then EstablecerTamanyos()
                     Dim gr As Graphics = Picture.CreateGraphics
                     Picture.Image = m_CtrlCodBarras.Barcode(gr)
+                    gr.Dispose()
                 End If
 
             End If
@@ -604,7 +608,7 @@ Imports System.IO
             ' left and right.
             If m_tipo = zModImpresionDeclaracions.TipoElemento.LINEA_GUIA Then
                 If Orientacion = enumOrientacion.HORIZONTAL Then
-                    movimiento = New Point(zBordes.Left - m_PuntodeClick.X, _
+                    movimiento = New Point(zBordes.Left, _
                                       zBordes.Top + e.Y - m_PuntodeClick.Y)
                 Else
                     movimiento = New Point(zBordes.Left + e.X - m_PuntodeClick.X, _
@@ -851,7 +855,9 @@ Imports System.IO
             Try
                 ' The previous image is disposed before loading. If the load returns nothing or
                 ' throws, the stored path stays as it was.
-                If Picture.Image IsNot Nothing Then Picture.Image.Dispose()
+                Dim anterior As Image = Picture.Image
+                Picture.Image = Nothing
+                If anterior IsNot Nothing Then anterior.Dispose()
                 Picture.Image = zClsGraf.bCargarImagenBmp(value)
                 If Picture.Image Is Nothing Then Exit Property
                 Picture.Enabled = True
@@ -1073,7 +1079,8 @@ Imports System.IO
             m_CodBarras = value
 
             If value Is Nothing Then
-                m_CtrlCodBarras.Dispose()
+                If m_CtrlCodBarras IsNot Nothing Then m_CtrlCodBarras.Dispose()
+                m_CtrlCodBarras = Nothing
             Else
                 ' A non-null value creates the barcode control if missing, pushes the properties
                 ' into it and repaints.
