@@ -201,6 +201,7 @@ Public Class PanelTexto
                 End Try
                 Fila.BorderStyle = BorderStyle.None
                 Filas.Controls.Add(Fila, 0, pos)
+                Fila.ResumeLayout(False)
             End If
             Fila.SuspendLayout()
             Fila.zCaracteres = m_Caracteres
