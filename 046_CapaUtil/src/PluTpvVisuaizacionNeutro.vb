@@ -48,7 +48,7 @@ Public Class PluTpvVisuaizacionNeutro
             If _RutaImagen = "" Then
                 ' The previous image is disposed before being replaced, so no other holder of that
                 ' Image may use it afterwards.
-                If mImagen IsNot Nothing Then
+                If mImagen IsNot Nothing AndAlso mImagen IsNot value Then
                     mImagen.Dispose()
                 End If
                 mImagen = value
