@@ -92,6 +92,8 @@ Public Class PostImpresionEcopaynetImageSender
             Dim reqstream As StreamReader = New StreamReader(ResponsefromServer.GetResponseStream())
 
             Dim json As String = reqstream.ReadToEnd().ToString
+            reqstream.Close()
+            ResponsefromServer.Close()
 
             Dim settings As JsonSerializerSettings = New JsonSerializerSettings()
 
@@ -100,8 +102,9 @@ Public Class PostImpresionEcopaynetImageSender
             Dim respuesta As Ecopaynet_Respuesta = JsonConvert.DeserializeObject(Of Ecopaynet_Respuesta)(json, settings)
 
 
-            If Not respuesta.header.error_code?.Length > 0 Then
-                zLogPerifericos.AddFormat("Ecopaynet IMPRESIÓN Recibido: {0}", respuesta.header.error_message)
+            If respuesta.header.error_code?.Length > 0 Then
+                zLogPerifericos.AddFormat("Ecopaynet IMPRESIÓN Recibido: {0} {1}", respuesta.header.error_code, respuesta.header.error_message)
+                Return (respuesta.header.error_code & " " & respuesta.header.error_message).Trim()
             End If
 
         Catch ex As Exception
