@@ -92,14 +92,25 @@ Public Class PostImpresionHoneiBitmapSender
         reqst.Write(st.ToArray(), 0, length) 'Respond image. Note that this contents will be printed out on HoneI.
         reqst.Close() 'Close the RequestStream, this must be done.
 
-        ' Error statuses raise a WebException here. It is not caught in this method.
-        httpResponse = CType(req.GetResponse(), HttpWebResponse)
+        ' Error statuses raise a WebException here. Its response, when there is one, is read below.
+        Try
+            httpResponse = CType(req.GetResponse(), HttpWebResponse)
+        Catch ex As WebException
+            httpResponse = TryCast(ex.Response, HttpWebResponse)
+            If httpResponse Is Nothing Then Return ex.Message
+        End Try
 
-        Dim srRes As StreamReader = New StreamReader(httpResponse.GetResponseStream())
-        Dim jsonResponse As String = srRes.ReadToEnd()
+        Dim jsonResponse As String
+        Dim codigoRespuesta As HttpStatusCode
+        Using httpResponse
+            codigoRespuesta = httpResponse.StatusCode
+            Using srRes As StreamReader = New StreamReader(httpResponse.GetResponseStream())
+                jsonResponse = srRes.ReadToEnd()
+            End Using
+        End Using
 
         ' A response other than 200 is read as {code, message} and returned as "code message".
-        If httpResponse.StatusCode <> HttpStatusCode.OK Then
+        If codigoRespuesta <> HttpStatusCode.OK Then
             Dim response = JsonConvert.DeserializeObject(Of PrintPesponse)(jsonResponse)
             retorno = response.code.ToString & " " & response.message
         Else
