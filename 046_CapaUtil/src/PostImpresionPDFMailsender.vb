@@ -49,10 +49,12 @@ Public Class PostImpresionPDFMailsender
 
         elMail.Attachments.Add(New Attachment(st, Me.MailPDFNombreAdjunto, "application/pdf"))
 
-        Me.MailPDFCliente.Send(elMail)
-
-        ' Disposing the message also disposes its attachments, and with them the stream passed in.
-        elMail.Dispose()
+        Try
+            Me.MailPDFCliente.Send(elMail)
+        Finally
+            ' Disposing the message also disposes its attachments, and with them the stream passed in.
+            elMail.Dispose()
+        End Try
 
         Return ""
 
@@ -84,7 +86,7 @@ Public Class PostImpresionPDFMailsender
             Return Nothing
         Catch ex As Exception
             mail.Dispose()
-
+            Throw
         End Try
         Return Nothing
     End Function
