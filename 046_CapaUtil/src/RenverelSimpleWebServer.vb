@@ -8,6 +8,7 @@ Imports System.Threading
 Public MustInherit Class RenverelSimpleWebServer
     Private ReadOnly listener As HttpListener = New HttpListener()
     Private running As Boolean
+    Private stopRequested As Boolean
     Private ReadOnly connthread As Thread
     Protected mLog As ILog
 
@@ -31,8 +32,10 @@ Public MustInherit Class RenverelSimpleWebServer
     End Sub
 
     Public Sub ServerStop()
-        ' When the listener never started, running stays False, so this call does nothing. A
-        ' second call also does nothing.
+        ' When the listener never started, running stays False, so this call only keeps it from
+        ' starting later. A second call also does nothing.
+        SyncLock listener
+        stopRequested = True
         If running Then
             running = False
             mLog.AnyadirMensaje("FINAIZANDO escucha...")
@@ -43,6 +46,7 @@ Public MustInherit Class RenverelSimpleWebServer
                 connthread.Abort()
             End If
         End If
+        End SyncLock
     End Sub
 
     ''' <summary>
@@ -55,8 +59,12 @@ Public MustInherit Class RenverelSimpleWebServer
             For Each prefix As String In listener.Prefixes
                 mLog.AnyadirMensaje($"Iniciando escucha en '{prefix}'")
             Next
-            listener.Start()
-            running = True
+            SyncLock listener
+                If Not stopRequested Then
+                    listener.Start()
+                    running = True
+                End If
+            End SyncLock
         Catch ex As HttpListenerException
             mLog.AnyadirMensaje($"Excepcion Iniciando escucha-> {ex.Message}")
         Catch ex As Threading.ThreadAbortException
@@ -83,6 +91,7 @@ Public MustInherit Class RenverelSimpleWebServer
 
     Protected Sub ListenerCallback(ByVal result As IAsyncResult)
         ' The check skips EndGetContext once the listener has been stopped.
+        Try
         If (listener IsNot Nothing AndAlso listener.IsListening) Then
             ' listener is not null and still running, so we can process the incoming request.
             mLog.AnyadirMensaje($"Recibido mensaje-> ----------------------")
@@ -94,5 +103,8 @@ Public MustInherit Class RenverelSimpleWebServer
             ' Runs on the callback thread from BeginGetContext, not on the server thread.
             OnRequestReceived(context)
         End If
+        Catch ex As Exception
+            mLog.AnyadirMensaje($"Excepcion Procesando peticion-> {ex.Message}")
+        End Try
     End Sub
 End Class
