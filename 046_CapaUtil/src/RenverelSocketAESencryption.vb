@@ -13,7 +13,9 @@ Public Class RenverelSocketAESencryption
         Dim Key As Byte() = (From X In Encoding.UTF8.GetBytes(sKey) Take 16).ToArray
         Dim IV As Byte() = (From X In Encoding.UTF8.GetBytes(sIV) Take 16).ToArray
 
-        Return Convert.ToBase64String(EncryptStringToBytes(plainText, Key, IV))
+        Dim encrypted As Byte() = EncryptStringToBytes(plainText, Key, IV)
+        If encrypted Is Nothing Then Return ""
+        Return Convert.ToBase64String(encrypted)
     End Function
     Public Shared Function DecryptStringFromBase64string(ByVal TextoEncriptadoBase64 As String, ByVal sKey As String, ByVal sIV As String) As String
         sKey = sKey.PadRight(16, " "c)
