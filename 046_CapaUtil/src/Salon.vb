@@ -216,7 +216,9 @@ Public Class Salon
                 End If
             Else
                 ' A custom image replaces the resource texture.
+                Dim imagenAnterior As Image = mImagenFondo
                 mImagenFondo = zClsGraf.bCargarImagen(value)
+                If imagenAnterior IsNot Nothing AndAlso imagenAnterior IsNot mImagenFondo Then imagenAnterior.Dispose()
                 mRutaImagenFondo = zClsGraf.RutaGrafico_Relativiza(value)
                 If mImagenRecursoFondo IsNot Nothing Then
                     mImagenRecursoFondo.Dispose()
@@ -368,6 +370,14 @@ Public Class Salon
     ''' </summary>
     Dim mPuedoReestablecerFondo As Boolean
 
+    Private Sub AsignarFondoBase(ByVal nuevo As Image)
+        Dim anterior As Image = MyBase.BackgroundImage
+        MyBase.BackgroundImage = nuevo
+        If anterior IsNot Nothing AndAlso anterior IsNot nuevo AndAlso anterior IsNot mImagenFondo AndAlso anterior IsNot mImagenRecursoFondo Then
+            anterior.Dispose()
+        End If
+    End Sub
+
     Private Sub zReestableceFondo()
 
         If mPuedoReestablecerFondo Then
@@ -379,7 +389,7 @@ Public Class Salon
             ElseIf mImagenRecursoFondo IsNot Nothing Then
                 fondo = mImagenRecursoFondo
             Else
-                MyBase.BackgroundImage = Nothing
+                AsignarFondoBase(Nothing)
                 Exit Sub
             End If
             Dim w, h As Integer
@@ -391,7 +401,7 @@ Public Class Salon
                 h = CInt(fondo.Height * mDetalleTextura)
                 If w > Me.Size.Width Then w = Me.Size.Width
                 If h > Me.Size.Height Then h = Me.Size.Height
-                MyBase.BackgroundImage = fondo.GetThumbnailImage(w, h, Nothing, IntPtr.Zero)
+                AsignarFondoBase(fondo.GetThumbnailImage(w, h, Nothing, IntPtr.Zero))
             Else
                 w = fondo.Width
                 h = fondo.Height
@@ -399,7 +409,7 @@ Public Class Salon
                 ' only one direction is stretched out of proportion.
                 If w > Me.Size.Width Then w = Me.Size.Width
                 If h > Me.Size.Height Then h = Me.Size.Height
-                MyBase.BackgroundImage = ClsFotografia.RedimensionarImagen(fondo, w, h)
+                AsignarFondoBase(ClsFotografia.RedimensionarImagen(fondo, w, h))
             End If
 
         End If
@@ -597,6 +607,7 @@ Public Class Salon
                 elemento.Dispose()
             End If
         Next
+        If mControlSeleccionado IsNot Nothing AndAlso mControlSeleccionado.IsDisposed Then mControlSeleccionado = Nothing
 
         zRecursoFondoSalon = EnumRecursosFondoSalon.Ninguno
         zRutaImagenFondo = Nothing
@@ -637,6 +648,7 @@ Public Class Salon
         ListaTaburetes.Clear()
 
         ' Any exception, including a missing design, ends in False.
+        Dim nSuspensiones As Integer = 0
         Try
             '
             Dim drSalon As DataSetDisenyoSalon.SalonRow = dsDisenyo.Salon.Rows(0)
@@ -699,6 +711,7 @@ Public Class Salon
             Next
             '
             ctrlSalon.SuspendLayout()
+            nSuspensiones += 1
             ctrlSalon.zInicializarSalon()
 
             ' Each of these setters rebuilds the background, and the rebuild depends on the
@@ -719,6 +732,7 @@ Public Class Salon
             If Not drSalon.IszMostrarComensalesSentadosNull Then ctrlSalon.MostrarComensalesSentados = drSalon.zMostrarComensalesSentados
             If Not drSalon.IszMostrarTiempoOcupacionMesaNull Then ctrlSalon.MostrarTiempoOcupacionMesa = drSalon.zMostrarTiempoOcupacionMesa
             ctrlSalon.SuspendLayout()
+            nSuspensiones += 1
             ' Automatic placement is switched off so the saved coordinates survive OnControlAdded.
             ' Afterwards it is restored only when the salon is in edit mode.
             ctrlSalon.PosicionAutomaticaAlInsertar = False
@@ -728,10 +742,15 @@ Public Class Salon
             ctrlSalon.Controls.AddRange(ListaMesas.ToArray)
             ctrlSalon.Controls.AddRange(oPanelesResize.ToArray)
             ctrlSalon.ResumeLayout()
+            nSuspensiones -= 1
             ctrlSalon.PosicionAutomaticaAlInsertar = ctrlSalon.zModoEdicion
             '
         Catch ex As Exception
             Return False
+        Finally
+            For i As Integer = 1 To nSuspensiones
+                ctrlSalon.ResumeLayout()
+            Next
         End Try
         Return True
 
