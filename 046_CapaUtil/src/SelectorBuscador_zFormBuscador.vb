@@ -362,7 +362,10 @@ Public Class SelectorBuscador_zFormBuscador
         Try
             ' If Current is not a DataRowView, RowSeleccionado stays Nothing while the codes are
             ' still filled.
-            mDrSeleccionado = CType(BS.Current, DataRowView).Row
+            Dim drActual As DataRow = CType(BS.Current, DataRowView).Row
+            Dim tbCopia As DataTable = drActual.Table.Clone()
+            tbCopia.ImportRow(drActual)
+            mDrSeleccionado = tbCopia.Rows(0)
         Catch ex As Exception
 
         End Try
