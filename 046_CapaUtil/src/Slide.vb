@@ -169,12 +169,20 @@ Public Class Slide
                 If Not Me.DesignMode Then
                     Visible = False
                     mTmrScroll.Enabled = False
+                    ResumeLayout()
+                    Return
                 End If
             End If
         End If
         ResumeLayout()
         Refresh()
         mTmrScroll.Start()
+    End Sub
+
+    Private Sub Slide_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        If sb IsNot Nothing Then
+            sb.Dispose()
+        End If
     End Sub
 
 #End Region
