@@ -2,13 +2,12 @@ Imports Traducs.Traducs
 Public Class SplashEspere2
 
     Sub zMostrar(Mensaje As String)
-        ' Only the label update is marshalled to the UI thread.
+        ' The whole update is marshalled to the UI thread.
         If InvokeRequired Then
             Invoke(Sub()
-                       Label1.Text = Mensaje
-                       Label1.Refresh()
-
+                       zMostrar(Mensaje)
                    End Sub)
+            Return
         Else
             Label1.Text = Mensaje
             Label1.Refresh()
