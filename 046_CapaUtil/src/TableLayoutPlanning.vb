@@ -786,7 +786,10 @@ Public Class TableLayoutPlanning
         Dim colection As List(Of Control) = New List(Of Control)
         For Each Cita In citas
             Dim labelActual As Label = New Label
-            AsignarCitaALabel(Cita, labelActual)
+            If Not AsignarCitaALabel(Cita, labelActual) Then
+                labelActual.Dispose()
+                Continue For
+            End If
 
             AddHandler labelActual.MouseClick, AddressOf CitaMouseClick
             colection.Add(labelActual)
@@ -870,16 +873,16 @@ Public Class TableLayoutPlanning
         l.BorderStyle = Windows.Forms.BorderStyle.Fixed3D
         l.Font = mFuenteCita
         If NuevaCita.CitaDeBloqueo Then
-            ' A label gets the selected colour whenever any appointment is selected. ModificarCita
+            ' A label gets the selected colour when it is the selected appointment. ModificarCita
             ' depends on this, since it rewrites the selected label.
-            If mCitaSeleccionada IsNot Nothing Then
+            If Object.ReferenceEquals(l, mCitaSeleccionada) Then
                 l.BackColor = mColorCitaBloqueadaSeleccionada
             Else
                 l.BackColor = mColorCitaBloqueada
             End If
             l.ForeColor = mColorLetraCitaBloqueada
         Else
-            If mCitaSeleccionada IsNot Nothing Then
+            If Object.ReferenceEquals(l, mCitaSeleccionada) Then
                 l.BackColor = mColorCitaSeleccionada
             Else
                 l.BackColor = mColorCita
@@ -906,10 +909,8 @@ Public Class TableLayoutPlanning
         Dim PunteroFinTruncada As TableLayoutPanelCellPosition = DicDatosACoordenadas(coordenadaFin)
 
         Dim rowSpan2 As Integer = PunteroFinTruncada.Row - PCinicio.Row + 1
-        ' A span of 1 is the default, so it is only set for longer appointments.
-        If rowSpan2 > 1 Then
-            SetRowSpan(l, rowSpan2)
-        End If
+        ' The span is set every time, since a rewritten label may still carry an older span.
+        SetRowSpan(l, Math.Max(rowSpan2, 1))
         Return True
 
     End Function
