@@ -340,7 +340,6 @@ Public Class Taburete
             b2.Dispose()
             p2.Dispose()
         End If
-        g.Dispose()
     End Sub
 
     Protected Sub PintarNumeroMesa(ByVal g As Graphics)
@@ -364,6 +363,7 @@ Public Class Taburete
             g.SmoothingMode = SmoothingMode.Default
             g.DrawString(mNumeroTaburete.ToString, fFuente, Brushes.White, rNumero, AlineadoGrande)
             fFuente.Dispose()
+            AlineadoGrande.Dispose()
 
         End If
     End Sub
