@@ -401,6 +401,7 @@ Partial Public Class Taula
             End If
 
             mTamanyo = Value
+            Dim fAnterior As Font = f
             If Value = enumTamanyoMesa.Tamanyo1 Then
                 f = New Font(f.FontFamily, 10, FontStyle.Bold, GraphicsUnit.Pixel)
             ElseIf Value = enumTamanyoMesa.Tamanyo2 Then
@@ -408,6 +409,7 @@ Partial Public Class Taula
             ElseIf Value = enumTamanyoMesa.Tamanyo3 Then
                 f = New Font(f.FontFamily, 14, FontStyle.Bold, GraphicsUnit.Pixel)
             End If
+            If f IsNot fAnterior Then fAnterior.Dispose()
 
             ' The size set here is provisional. Each paint recalculates the final size from the
             ' diner count.
@@ -684,8 +686,10 @@ Partial Public Class Taula
                 mBrochaPlato = New LinearGradientBrush(mRectanguloPlatoEfecto, Color.FromArgb(168, 168, 168), Color.FromArgb(255, 255, 255), 360 - mAngulo + 45)
                 g.FillEllipse(mBrochaPlato, mRectanguloPlatoEfecto)
                 mBrochaPlato.Dispose()
-                g.DrawEllipse(New Pen(Color.FromArgb(240, 240, 240)), mRectanguloPlatoEfecto)
-                g.DrawEllipse(New Pen(Color.FromArgb(220, 220, 220)), mRectanguloPlato)
+                Using mLapizEfecto As New Pen(Color.FromArgb(240, 240, 240)), mLapizPlato As New Pen(Color.FromArgb(220, 220, 220))
+                    g.DrawEllipse(mLapizEfecto, mRectanguloPlatoEfecto)
+                    g.DrawEllipse(mLapizPlato, mRectanguloPlato)
+                End Using
             End If
 
             ' Together with the previous step, this puts the chair mSeparacionSillaBordeMesa
@@ -748,6 +752,7 @@ Partial Public Class Taula
 
         ' The brush rotation is applied and cleared around this one fill, so round tables, which
         ' rotate the Graphics instead, never inherit it.
+        mTexturaMesa.ResetTransform()
         mTexturaMesa.RotateTransform(mAnguloRotacionTexturaMesa)
         g.FillRectangle(mTexturaMesa, mRectangulo)
         mTexturaMesa.ResetTransform()
@@ -762,6 +767,8 @@ Partial Public Class Taula
         mBrochaGradiente.SetSigmaBellShape(0.5)
         mBrochaGradiente.CenterPoint = New Point(0, 0)
         g.FillPath(mBrochaGradiente, mPathGradiente)
+        mBrochaGradiente.Dispose()
+        mPathGradiente.Dispose()
 
         g.ResetTransform()
         Dim mRectanguloPlato As Rectangle
