@@ -102,10 +102,12 @@ Public Class TellaNoBotonBuscador
                 Exit Sub
             End If
             Dim Buscador As New zFormBuscador
+            Try
             Buscador.EnlaceDatos(Me.sTablaSQL, Me.sColumnasSQL, Me.sWhereSQL, Me.sOrderBySQL, Me.CtrlEnlace.GetUpperBound(0))
             Dim Res As DialogResult = Buscador.ShowDialog()
             If Res = Windows.Forms.DialogResult.OK Then
                 For i As Int32 = 0 To Buscador.CodSeleccionadoN.GetUpperBound(0)
+                    If CtrlEnlace(i) Is Nothing Then Continue For
                     ' TellaNoLabelFormat takes the value through Value, other controls through Text.
                     If TypeOf CtrlEnlace(i) Is CapaUtil.TellaNoLabelFormat Then
                         CType(CtrlEnlace(i), CapaUtil.TellaNoLabelFormat).Value = Buscador.CodSeleccionadoN(i)
@@ -126,7 +128,9 @@ Public Class TellaNoBotonBuscador
             ' Alt+Enter is sent only after an accepted key lookup, and after the focus call so
             ' that it reaches that control.
             If Res = Windows.Forms.DialogResult.OK And Me.bEnlazado_A_Clave Then My.Computer.Keyboard.SendKeys("%({ENTER})", True)
+            Finally
             Buscador.Dispose()
+            End Try
         End If
     End Sub
     ''' <summary>
