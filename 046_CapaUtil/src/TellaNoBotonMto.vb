@@ -87,7 +87,7 @@ Public Class TellaNoBotonMto
                 Exit Sub
             End If
             If FormEnlace IsNot Nothing Then
-                Dim fmEnlace As Form
+                Dim fmEnlace As Form = Nothing
                 ' Errors while creating or showing the form are discarded; the reread and focus
                 ' below still run.
                 Try
@@ -98,10 +98,11 @@ Public Class TellaNoBotonMto
                     If TypeOf fmEnlace Is zFormBase Then CType(fmEnlace, zFormBase).ConsultarDirectamente = CtrlEnlace.Text.Trim()
                     'Ejecutamos el formulario embebido completo
                     fmEnlace.ShowDialog()
-                    'Confirmación para que el GC libere la Memoria
-                    fmEnlace.Dispose()
-                    fmEnlace = Nothing
                 Catch ex As Exception
+                Finally
+                    'Confirmación para que el GC libere la Memoria
+                    If fmEnlace IsNot Nothing Then fmEnlace.Dispose()
+                    fmEnlace = Nothing
                 End Try
                 'Refrescamos el valor del control enlace por si ha sido modificado en el formulario
                 zReleerControl()
@@ -128,25 +129,38 @@ Public Class TellaNoBotonMto
                 With CType(CtrlEnlace, TellaNoEditorNumerico)
                     Dim sChar As Object = .Value
                     .Value = DBNull.Value
-                    zActualizaBindingControl()
-                    .Value = sChar
+                    Try
+                        zActualizaBindingControl()
+                    Finally
+                        .Value = sChar
+                    End Try
                 End With
             ElseIf TypeOf Me.CtrlEnlace Is TellaNoEditorTexto Then
                 With CType(CtrlEnlace, TellaNoEditorTexto)
                     Dim sChar As Object = .Value
                     .Value = DBNull.Value
-                    zActualizaBindingControl()
-                    .Value = sChar
+                    Try
+                        zActualizaBindingControl()
+                    Finally
+                        .Value = sChar
+                    End Try
                 End With
             Else
                 ' Text cannot take DBNull, so plain controls use "0" as the placeholder.
                 Dim sChar As String = Me.CtrlEnlace.Text
                 Me.CtrlEnlace.Text = "0"
-                zActualizaBindingControl()
-                Me.CtrlEnlace.Text = sChar
+                Try
+                    zActualizaBindingControl()
+                Finally
+                    Me.CtrlEnlace.Text = sChar
+                End Try
             End If
             zActualizaBindingControl()
         Catch ex As Exception
+            Try
+                zActualizaBindingControl()
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub zActualizaBindingControl()
