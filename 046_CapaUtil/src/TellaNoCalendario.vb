@@ -534,7 +534,9 @@ Public Class TellaNoCalendario
         GR.FillRectangle(BrushGradiente, RectDegrad)
 
         If mTamanyoBorde > 0 Then
-            GR.DrawRectangle(New Pen(mColorBorde, mTamanyoBorde), RectBorde)
+            Using PenBorde As New Pen(mColorBorde, mTamanyoBorde)
+                GR.DrawRectangle(PenBorde, RectBorde)
+            End Using
         End If
 
         ' The day arrays are filled only here, from mFecha. OnMouseDown reads them, so a click is
