@@ -62,7 +62,7 @@ Public Class TellaNoEditorCheck
         '  00000000000000000000000000001000
         Dim Mascara As Integer = 1 << Nivel
 
-        If ((_BitArray And Mascara) > 0) Then
+        If ((_BitArray And Mascara) <> 0) Then
             _PeekInteger = True
         Else
             _PeekInteger = False
@@ -87,8 +87,8 @@ Public Class TellaNoEditorCheck
         End Get
         Set(ByVal value As String)
 
-            ' When an equal string is assigned again, the edited characters are kept.
-            If value <> _BitArrayString Then
+            ' When an equal string is assigned again and no characters were edited, nothing changes.
+            If value <> _BitArrayString OrElse value <> BitArrayString Then
                 _BitArrayString = value
                 If value IsNot Nothing Then
                     PermisosChar = value.ToArray()
@@ -194,7 +194,7 @@ Public Class TellaNoEditorCheck
         MyBase.OnKeyUp(e)
     End Sub
     Protected Sub ActualizarValorEnBD()
-        ' Any write-back failure is ignored.
+        ' On a write-back failure, the value held by the data source is read back.
         Try
 
             If DataBindings Is Nothing Then Exit Sub
@@ -203,6 +203,12 @@ Public Class TellaNoEditorCheck
             DataBindings.Item(0).WriteValue()
 
         Catch ex As System.Exception
+            Try
+                If DataBindings IsNot Nothing AndAlso DataBindings.Count > 0 Then
+                    DataBindings.Item(0).ReadValue()
+                End If
+            Catch
+            End Try
         End Try
     End Sub
     Protected Overrides Sub Dispose(disposing As Boolean)
