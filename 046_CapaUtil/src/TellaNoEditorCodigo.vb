@@ -827,6 +827,7 @@ Imports Infragistics.Win.UltraWinEditors
                     xFuente = New System.Drawing.Font(.Name, .SizeInPoints, FontStyle)
                 End With
                 AnchoReal = gr.MeasureString(New String("0"c, Ancho), xFuente).ToSize().Width + 10
+                xFuente.Dispose()
 
                 ' Widths beyond the number of columns are ignored. Columns without a width keep
                 ' their default width.
@@ -940,6 +941,7 @@ Imports Infragistics.Win.UltraWinEditors
         'Inicializa visualmente
         ReseteaVisualizacion()
         zFiltraVisualizacionBotones()
+        If bVerLabelInfo AndAlso Not DesignMode Then RealizarLecturaLabelAsociado(True)
 
         MyBase.OnCreateControl()
     End Sub
@@ -1078,6 +1080,7 @@ Imports Infragistics.Win.UltraWinEditors
         Dim ValorEncontrado As Object = Nothing
 
         If Not bVerLabelInfo Then Exit Sub
+        If BtnLabelInfo Is Nothing Then Exit Sub
 
         ' The lock is shared by every instance, so description lookups from all these controls run
         ' one at a time. Exit Sub inside the block releases it.
@@ -1088,11 +1091,13 @@ Imports Infragistics.Win.UltraWinEditors
                 ' check only looks for empty text.
                 If Me.ValueDecimal = 0 Then
                     Me.BtnLabelInfo.Text = ""
+                    UltimoValorLeido = ""
                     Exit Sub
                 End If
             Else
                 If String.IsNullOrEmpty(Me.Text) Then
                     Me.BtnLabelInfo.Text = ""
+                    UltimoValorLeido = ""
                     Exit Sub
                 End If
             End If
@@ -1192,8 +1197,9 @@ Imports Infragistics.Win.UltraWinEditors
             If mFormEnlace IsNot Nothing Then
                 ' Reached only when no menu command is set; a menu command takes precedence over
                 ' the form type. The form type needs a public parameterless constructor.
+                Dim f As Form = Nothing
                 Try
-                    Dim f As Form = DirectCast(Activator.CreateInstance(mFormEnlace), Form)
+                    f = DirectCast(Activator.CreateInstance(mFormEnlace), Form)
 
                     ' Only forms derived from zFormBase receive the current text through
                     ' ConsultarDirectamente.
@@ -1208,7 +1214,9 @@ Imports Infragistics.Win.UltraWinEditors
                     RealizarLecturaLabelAsociado(True)
 
                 Catch ex As Exception
-                    'nada
+                    If f IsNot Nothing Then f.Dispose()
+                    zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Error)
+                    RealizarLecturaLabelAsociado(True)
                 End Try
                 Me.Focus()
             End If
