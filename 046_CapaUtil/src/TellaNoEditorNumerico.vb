@@ -306,6 +306,12 @@ Public Class TellaNoEditorNumerico
         'Preparar datos para saber si hay cambios en este edit
         sStringInicial = MyBase.Text
         mModificadoEdicion = False
+        If mRestaurarDataBinding Then
+            'Reactivar el binding
+            For n = 0 To Me.DataBindings.Count - 1
+                Me.DataBindings(n).DataSourceUpdateMode = Windows.Forms.DataSourceUpdateMode.OnValidation
+            Next
+        End If
         mRestaurarDataBinding = False
         'Llamar al evento
         MyBase.FireBeforeEnterEditMode(e)
@@ -362,7 +368,7 @@ Public Class TellaNoEditorNumerico
 
     Protected Overrides Sub Dispose(disposing As Boolean)
         ' Bindings and appearance are released once; Appearance is Nothing afterwards.
-        If Not Me.disposedValue Then
+        If Not Me.disposedValue AndAlso disposing Then
             Call zLiberarRecursos()
         End If
         Me.disposedValue = True
