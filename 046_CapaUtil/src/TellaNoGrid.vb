@@ -361,12 +361,13 @@ Public Class TellaNoGrid
     ''' </summary>
     ''' <param name="uRow"></param>
     Public Sub LinEd_InsertarDespues(ByVal uRow As Infragistics.Win.UltraWinGrid.UltraGridRow)
+        If mLinEdActiva = False Then Exit Sub
+        If uRow Is Nothing Then Exit Sub
+        If uRow.Band.Index <> mLinEdBanda Then Exit Sub
         Dim nGrupo, Orden As Integer
         Dim dr As DataRow
         Dim sColOrden As String = mLinEdMto.LinOrden(mLinEdnTabla)
         Dim sColGrupo As String = mLinEdMto.LinOrdenGrupo(mLinEdnTabla)
-        If mLinEdActiva = False Then Exit Sub
-        If uRow Is Nothing Then Exit Sub
 
         If uRow.Hidden = False Then
             dr = Me.DataRowDeLinea(uRow)
@@ -448,8 +449,8 @@ Public Class TellaNoGrid
         Dim nGrupo As Integer
         Dim ulW As UltraGridRow
         Dim enumerador As RowEnumerator
-        Dim sColGrupo As String = mLinEdMto.LinOrdenGrupo(mLinEdnTabla)
         If mLinEdActiva = False Then Exit Sub
+        Dim sColGrupo As String = mLinEdMto.LinOrdenGrupo(mLinEdnTabla)
 
         enumerador = Me.Rows.GetEnumerator()
         While enumerador.MoveNext()
@@ -826,9 +827,11 @@ Public Class TellaNoGrid
             For i = 0 To ActiveRow.Cells.Count - 1
                 With ActiveRow.Cells(i)
                     If .Column.Hidden = False Then
-                        If Not .Value Is DBNull.Value AndAlso Not .Value Is "" Then Exit For 'Si hay un valor la línea es válida y salimos controlando que no existen mas valores 
+                        If Not .Value Is DBNull.Value AndAlso Not .Value Is "" Then
+                            NoTieneValores = False
+                            Exit For 'Si hay un valor la línea es válida y salimos controlando que no existen mas valores 
+                        End If
                         NoTieneValores = True 'Como no hay valores es posible que la línea no sea válida
-                        Exit For 'Pasamos a validar la linea
                     End If
                 End With
             Next
