@@ -83,7 +83,7 @@ Public Class TellaNoLabelFit
                                _FontStyleInicial)
 
             Do
-                If CInt(graf.MeasureString(Me.Text, MyBase.Font).Width) > Me.Size.Width Then
+                If CInt(graf.MeasureString(Me.Text, MyBase.Font).Width) > Me.Size.Width AndAlso MyBase.Font.Size - 0.25F > 0 Then
                     Dim nFntSize = MyBase.Font.Size - 0.25F
                     MyBase.Font = New Font(MyBase.Font.FontFamily,
                                             nFntSize,
