@@ -64,7 +64,7 @@ Public Class TellaNoLabelFormat
     End Property
 
     Public Function ValueDecimal() As Decimal
-        If xValue IsNot Nothing Then
+        If IsNumeric(xValue) Then
             Return CDec(xValue)
         Else
             Return 0
@@ -72,7 +72,7 @@ Public Class TellaNoLabelFormat
     End Function
 
     Public Function ValueInteger() As Integer
-        If xValue IsNot Nothing Then
+        If IsNumeric(xValue) Then
             Return CInt(xValue)
         Else
             Return 0
