@@ -3,7 +3,7 @@ Public Class TellaNoLabelParpadeo
     Inherits Label
 
 
-    Private Shared mIntervalo As Double = 500 ' Intervalo del temporizador, en milisegundos
+    Private mIntervalo As Double = 500 ' Intervalo del temporizador, en milisegundos
     Private Cronometro As Timers.Timer
     Private mBackColor1 As System.Drawing.Color = System.Drawing.Color.Blue
     Private mForeColor1 As System.Drawing.Color = System.Drawing.Color.White
