@@ -65,6 +65,14 @@ Public Class TellaNoPanelDegradado
         MyBase.OnResize(e)
     End Sub
 
+    Protected Overrides Sub OnBackgroundImageChanged(ByVal e As System.EventArgs)
+        If MyBase.BackgroundImage IsNot Nothing Then
+            pImg = New Point((Me.Width - MyBase.BackgroundImage.Width) \ 2, (Me.Height - MyBase.BackgroundImage.Height) \ 2)
+            pImg2 = New Point(pImg.X + MyBase.BackgroundImage.Width, pImg.Y + MyBase.BackgroundImage.Height)
+        End If
+        MyBase.OnBackgroundImageChanged(e)
+    End Sub
+
 #End Region
 
 #Region "Propiedades Públicas del usercontrol"
@@ -134,7 +142,9 @@ Public Class TellaNoPanelDegradado
 5:          gr.DrawImageUnscaled(Me.BackgroundImage, pImg)
 6:      End If
 7:      If Me.mTamanyoBorde > 0 Then
-8:          gr.DrawRectangle(New Pen(Me.mColorBorde, Me.mTamanyoBorde), RectBorde)
+8:          Using pen As New Pen(Me.mColorBorde, Me.mTamanyoBorde)
+                gr.DrawRectangle(pen, RectBorde)
+            End Using
 9:      End If
 10:     br.Dispose()
     End Sub
