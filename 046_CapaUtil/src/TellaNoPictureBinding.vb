@@ -28,7 +28,11 @@ Public Class TellaNoPictureBinding
             End If
             xRutaImagen = Valor
             ' Every assignment reloads the image, even when the path has not changed.
+            Dim xImagenAnterior As System.Drawing.Image = Image
             Image = zClsGraf.bCargarImagenBmp(xRutaImagen)
+            If xImagenAnterior IsNot Nothing AndAlso xImagenAnterior IsNot Image Then
+                xImagenAnterior.Dispose()
+            End If
         End Set
 
 
