@@ -212,13 +212,14 @@ Public Class TellaNoRTF_Imprimible
         If TextLength <> 0 Then
             If ps Is Nothing Then
                 Try
-                    Dim pd As New PrintDialog()
+                    Using pd As New PrintDialog()
                     pd.UseEXDialog = True
                     ' Cancelling the dialog ends without printing.
                     If pd.ShowDialog() <> DialogResult.OK Then
                         Exit Sub
                     End If
                     ps = pd.PrinterSettings
+                    End Using
                 Catch ex As Exception
                     zInterCU.MessageBoxOk(ex.Message, zMsgBox.EstiloBasico.Medio, 0, False)
                 End Try
@@ -226,7 +227,7 @@ Public Class TellaNoRTF_Imprimible
             Try
                 ' Reset so each job starts from the first character.
                 checkPrint = 0
-                Dim doc As New PrintDocument()
+                Using doc As New PrintDocument()
                 ' StandardPrintController prints without the progress dialog that the default
                 ' controller shows.
                 doc.PrintController = New StandardPrintController()
@@ -239,6 +240,7 @@ Public Class TellaNoRTF_Imprimible
                 doc.DocumentName = NombreDocumento
                 AddHandler doc.PrintPage, AddressOf zImprimirPagina
                 doc.Print()
+                End Using
             Catch ex As Exception
                 zInterCU.MessageBoxOk(ex.Message, zMsgBox.EstiloBasico.Medio, 0, False)
             End Try
@@ -252,6 +254,8 @@ Public Class TellaNoRTF_Imprimible
             ev.HasMorePages = True
             Exit Sub
         End If
+        ' Releases the device information the control cached while formatting.
+        SendMessage(Handle, EM_FORMATRANGE, IntPtr.Zero, IntPtr.Zero)
         ev.HasMorePages = False
     End Sub
 
