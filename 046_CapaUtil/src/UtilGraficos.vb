@@ -14,10 +14,10 @@ Public Class UtilGraficos
     Public Shared Function damePathconPadding(ByVal rc As Rectangle, ByVal radios As Padding) As GraphicsPath
         'Creo el path
         Dim gr As New Drawing2D.GraphicsPath
-        gr.AddArc(rc.X, rc.Y, radios.Left, radios.Left, 180, 90)
-        gr.AddArc(rc.X + rc.Width - radios.Top, rc.Y, radios.Top, radios.Top, 270, 90)
-        gr.AddArc(rc.X + rc.Width - radios.Right, rc.Y + rc.Height - radios.Right, radios.Right, radios.Right, 0, 90)
-        gr.AddArc(rc.X, rc.Y + rc.Height - radios.Bottom, radios.Bottom, radios.Bottom, 90, 90)
+        If radios.Left = 0 Then gr.AddLine(rc.X, rc.Y, rc.X, rc.Y) Else gr.AddArc(rc.X, rc.Y, radios.Left, radios.Left, 180, 90)
+        If radios.Top = 0 Then gr.AddLine(rc.X + rc.Width, rc.Y, rc.X + rc.Width, rc.Y) Else gr.AddArc(rc.X + rc.Width - radios.Top, rc.Y, radios.Top, radios.Top, 270, 90)
+        If radios.Right = 0 Then gr.AddLine(rc.X + rc.Width, rc.Y + rc.Height, rc.X + rc.Width, rc.Y + rc.Height) Else gr.AddArc(rc.X + rc.Width - radios.Right, rc.Y + rc.Height - radios.Right, radios.Right, radios.Right, 0, 90)
+        If radios.Bottom = 0 Then gr.AddLine(rc.X, rc.Y + rc.Height, rc.X, rc.Y + rc.Height) Else gr.AddArc(rc.X, rc.Y + rc.Height - radios.Bottom, radios.Bottom, radios.Bottom, 90, 90)
         gr.CloseFigure()
         Return gr
     End Function
@@ -114,8 +114,8 @@ Public Class UtilGraficos
 
     Public Shared Function damePathReflejo(ByVal rc As Rectangle, ByVal Radio As Integer, ByVal hReflejo As Single, ByVal wReflejo As Single) As GraphicsPath
         ' Radius is never below 2, so the top corners are always rounded.
-        If Radio <= 0 Then Radio = 2
         Radio = Radio - Radio Mod 2 'Por ejemplo radio 7 are 6
+        If Radio <= 0 Then Radio = 2
         rc.Height = rc.Height - rc.Height Mod 2 'Para tener altura par
         Dim hArco As Integer = 3 * rc.Height
 
@@ -168,10 +168,10 @@ Public Class UtilGraficos
     ''' Here the left radius comes before the right one, the reverse of the five-argument damePath.
     ''' </summary>
     Public Shared Function damePathReflejo(ByVal rc As Rectangle, ByVal RadioSupIzq As Integer, ByVal RadioSupDer As Integer, ByVal hReflejo As Single, ByVal wReflejo As Single) As GraphicsPath
-        If RadioSupIzq <= 0 Then RadioSupIzq = 2
-        If RadioSupDer <= 0 Then RadioSupDer = 2
         RadioSupIzq = RadioSupIzq - RadioSupIzq Mod 2
         RadioSupDer = RadioSupDer - RadioSupDer Mod 2
+        If RadioSupIzq <= 0 Then RadioSupIzq = 2
+        If RadioSupDer <= 0 Then RadioSupDer = 2
         rc.Height = rc.Height - rc.Height Mod 2 'Para tener altura par
         Dim hArco As Integer = 3 * rc.Height
 
