@@ -135,6 +135,7 @@ Public Class zClsOpcionesMenuGeneral
 
             Try
                 If ControlAcceso = True AndAlso TengoPermisoParaEntrarAlFormulario(Frm) = False Then
+                    Frm.Dispose()
                     Exit Sub
                 End If
                 FormsNoModales.Add(New NodoForm(Frm, Titulo, Identificador))
@@ -371,6 +372,7 @@ Public Class zClsOpcionesMenuGeneral
         ' the wait cursor apply only on the menu form's own thread. Calls from other threads skip
         ' both.
         Dim EsMiThread As Boolean = (Not mFormMenuGeneral.InvokeRequired)
+        Dim EstabaProcesando As Boolean = mProcesandoSeleccionarComando
 
         If EsMiThread Then
             ' While one command is being processed, a second one on the UI thread is ignored
@@ -380,6 +382,7 @@ Public Class zClsOpcionesMenuGeneral
             mFormMenuGeneral.Cursor = Cursors.WaitCursor
         End If
 
+        Try
         Dim EjecComando As Boolean = True
 
         If Nodo.ControlAcceso IsNot Nothing Then
@@ -395,6 +398,7 @@ Public Class zClsOpcionesMenuGeneral
 
         If EjecComando Then
 
+            Try
             Select Case Nodo.Tipo
 
                 Case zClsOpcionMenu.TipoComando.Cadena
@@ -414,17 +418,21 @@ Public Class zClsOpcionesMenuGeneral
                     zEjecutaSubmenu(Nodo)
 
             End Select
+            Finally
 
             ' This runs once the executor returns. For a dialog, the window has closed by then.
             ' For a free window, it has only been shown, because Show returns at once.
             ControlNivelesSalir(Nodo)
+            End Try
 
         End If
 
-        If EsMiThread Then
+        Finally
+        If EsMiThread AndAlso Not EstabaProcesando Then
             mFormMenuGeneral.Cursor = Cursors.Default
             mProcesandoSeleccionarComando = False
         End If
+        End Try
 
     End Sub
 
@@ -556,7 +564,7 @@ Public Class zClsOpcionesMenuGeneral
 
     Private Shared Sub zActivaForm(ByVal Frm As Form)
         ' A minimized window is restored before it is activated.
-        Frm.WindowState = FormWindowState.Normal
+        If Frm.WindowState = FormWindowState.Minimized Then Frm.WindowState = FormWindowState.Normal
         zActivarEntradaTecladoYMouse(Frm)
         Frm.Activate()
     End Sub
