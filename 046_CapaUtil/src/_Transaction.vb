@@ -177,12 +177,14 @@ Public Class zTransactionManager
 
     Private Shared Function zDameListaTransaccionesDelThread(ByVal ThreadID As Integer) As Stack(Of zTransaction)
         Dim Lista As Stack(Of zTransaction)
-        If Not mListaTransaccionesPorThread.ContainsKey(ThreadID) Then
-            Lista = New Stack(Of zTransaction)
-            mListaTransaccionesPorThread.Add(ThreadID, Lista)
-        Else
-            Lista = mListaTransaccionesPorThread.Item(ThreadID)
-        End If
+        SyncLock mListaTransaccionesPorThread
+            If Not mListaTransaccionesPorThread.ContainsKey(ThreadID) Then
+                Lista = New Stack(Of zTransaction)
+                mListaTransaccionesPorThread.Add(ThreadID, Lista)
+            Else
+                Lista = mListaTransaccionesPorThread.Item(ThreadID)
+            End If
+        End SyncLock
         Return Lista
     End Function
 
@@ -276,11 +278,14 @@ Public Class zTransactionPrimaria
         zTransactionManager.DesagregaTransaccion(Me)
 
         If mTransMulti IsNot Nothing Then
-            If mTransaccionIniciada Then
-                mTransMulti.Rollback()
-            End If
-            mTransMulti.Dispose()
-            mTransMulti = Nothing
+            Try
+                If mTransaccionIniciada Then
+                    mTransMulti.Rollback()
+                End If
+            Finally
+                mTransMulti.Dispose()
+                mTransMulti = Nothing
+            End Try
         End If
     End Sub
 
@@ -377,7 +382,9 @@ Public Class zTransMultiConex
     Public Sub Rollback()
         Dim TMC As zTransMonoConex
         For Each TMC In mListaTransMonoConex
-            TMC.Rollback()
+            If TMC.Transaction() IsNot Nothing Then
+                TMC.Rollback()
+            End If
         Next
     End Sub
 
