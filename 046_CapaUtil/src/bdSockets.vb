@@ -212,7 +212,7 @@ Public Class ClsWCF_Cliente
 		Dim stream_salida As IO.FileStream
 
 		Try
-			stream_salida = Fich.OpenWrite
+			stream_salida = Fich.Open(IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
 		Catch ex As Exception
 			Return False
 		End Try
@@ -308,8 +308,7 @@ Public Class ClsWCF_Cliente
 		Dim Md5boject As New System.Security.Cryptography.MD5CryptoServiceProvider
 		Dim datos As Byte() = My.Computer.FileSystem.ReadAllBytes(RutaLocal + "\" + NombreFichero)
 		Dim MDCTestigo As String = BitConverter.ToString(Md5boject.ComputeHash(datos))
-		ClienteBloqueo.Enviar_archivo(RutaRemota, NombreFichero, datos, MDCTestigo)
-		Return False
+		Return ClienteBloqueo.Enviar_archivo(RutaRemota, NombreFichero, datos, MDCTestigo) = 1
 	End Function
 	Public Function GrabarDatosRemotos(ByVal RutaRemota As String, ByVal NombreFichero As String, ByVal DatosBin As Byte()) As Boolean
 		Dim Md5boject As New System.Security.Cryptography.MD5CryptoServiceProvider
@@ -365,7 +364,7 @@ Public Class ClsWCF_Cliente
 		End If
 	End Sub
 	Public Function DameDireccionUtilizada() As String
-		Return _Direccion.Uri.AbsolutePath
+		Return _Direccion.Uri.Authority
 	End Function
 	Public ReadOnly Property Broadacaster As ISuscriptorNotificador
 		Get
@@ -514,7 +513,8 @@ Public Class WCF_ServiceHost
 
 
 		Catch ex As Exception
-
+			If HostServicio IsNot Nothing Then HostServicio.Abort()
+			HostServicio = Nothing
 		End Try
 	End Sub
 
