@@ -42,6 +42,7 @@ Public Class clsFatsBase
         ' is missing keeps zero fields.
         If Dir(txt) <> "" Then
             rOL = LeerFicheroArray(txt)
+            If rOL Is Nothing Then Exit Function
             For i = 0 To rOL.GetUpperBound(0)
                 ' The largest numeric line sets the table count; non-numeric lines count as 0.
                 If Val(rOL(i)) > MaxTablas Then MaxTablas = CInt(Val(rOL(i)))
@@ -58,6 +59,7 @@ Public Class clsFatsBase
                     p = 1
                     j = 0
                     rOL = LeerFicheroArray(txt)
+                    If rOL Is Nothing Then Exit Function
                     ' Each field takes five lines: the third is its format, the fourth its length
                     ' and the fifth "S" if indexed. A blank first line skips that record.
                     For g = 0 To rOL.GetUpperBound(0) Step 5
@@ -81,7 +83,7 @@ Public Class clsFatsBase
                         xFmt(i, s) = ArrayOri(s)
                         xLon(i, s) = LonOL(s)
                         xInd(i, s) = IA(s)
-                        xIaC(i, s) = MaxOL(s)
+                        If s < p Then xIaC(i, s) = MaxOL(s)
                     Next s
                 End If
             Next i
