@@ -124,7 +124,14 @@ Public Class clsFatsTabla
 		
 		' ---------------------- Situarlo en el modo de red indicado
 		zComando_Y(ModoRed)
-        If ErrorFats Then Exit Sub
+        If ErrorFats Then
+            ' Releases the .DAT and the index when the network mode cannot be set, keeping its error.
+            Dim ErrorModoRed As Integer = ErrorFats
+            FicheroBinario.Cerrar()
+            zComando_K(1)
+            ErrorFats = ErrorModoRed
+            Exit Sub
+        End If
 
 		' Only set once every step has succeeded. CerrarTabla does nothing until then.
 		DatEstaAbierto = True
@@ -243,8 +250,8 @@ Public Class clsFatsTabla
             ' really holds, not the values of a previously read record.
             zLeeClavesDisco(DatPunteroReg)
             ActualizarRegistro()
-            ' A failed update falls back to inserting a new record.
-            If ErrorFats Then CrearNuevoRegistro()
+            ' Only an update that could not start falls back to inserting a new record.
+            If ErrorFats = 2001 Then CrearNuevoRegistro()
         Else
             CrearNuevoRegistro()
         End If
