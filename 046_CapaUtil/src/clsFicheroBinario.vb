@@ -24,7 +24,7 @@ Public Class clsFicheroBinario
     Public Property NumRegistros As Long
         Get
             If _TamRegistro > 0 Then
-                Return st.Length / _TamRegistro
+                Return st.Length \ _TamRegistro
             Else
                 Return 0
             End If
