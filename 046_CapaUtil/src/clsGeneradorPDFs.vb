@@ -114,8 +114,11 @@ Public Class clsGeneradorPDFs
                 Dim pdf = _GenerarDocumentoPDF(Fichero.PlantillaWord)
                 ' FicheroPDF is treated here as a name inside PDF_DirectorioSalida. For example,
                 ' "Out" and "a.pdf" give "Out\a.pdf".
-                pdf.Save(PDF_DirectorioSalida + "\" + Fichero.FicheroPDF)
-                pdf.Close(True)
+                Try
+                    pdf.Save(PDF_DirectorioSalida + "\" + Fichero.FicheroPDF)
+                Finally
+                    pdf.Close(True)
+                End Try
             Next
         Catch ex As Exception
             Return ex.Message
@@ -128,19 +131,24 @@ Public Class clsGeneradorPDFs
         Try
             ' The RTF text is loaded from its UTF-8 bytes.
             Dim mstream As New MemoryStream(Encoding.UTF8.GetBytes(cadenaRecursoRTF))
+            Dim document As WordDocument = Nothing
+            Dim pdf As PdfDocument = Nothing
+            Try
+                document = New WordDocument(mstream, Syncfusion.DocIO.FormatType.Rtf)
+                For Each replaceName As KeyValuePair(Of String, String) In DiccionarioSustituciones
+                    ' Matching is case-sensitive and whole-word only, so placeholders in the template
+                    ' must match the keys exactly.
+                    document.Replace(replaceName.Key, replaceName.Value, True, True)
+                Next
+                pdf = ConversorToPDF.ConvertToPDF(document)
+                _PonerAtributosPDF(pdf)
 
-            Dim document As New WordDocument(mstream, Syncfusion.DocIO.FormatType.Rtf)
-            For Each replaceName As KeyValuePair(Of String, String) In DiccionarioSustituciones
-                ' Matching is case-sensitive and whole-word only, so placeholders in the template
-                ' must match the keys exactly.
-                document.Replace(replaceName.Key, replaceName.Value, True, True)
-            Next
-            Dim pdf = ConversorToPDF.ConvertToPDF(document)
-            _PonerAtributosPDF(pdf)
-
-            pdf.Save(pathSalida)
-            pdf.Close(True)
-            document.Close()
+                pdf.Save(pathSalida)
+            Finally
+                If pdf IsNot Nothing Then pdf.Close(True)
+                If document IsNot Nothing Then document.Close()
+                mstream.Dispose()
+            End Try
         Catch ex As Exception
             Return ex.Message
         End Try
