@@ -148,9 +148,7 @@ Public Class ctrlTpvLecturasScroller
 
         ' Over 16 rows, the Up and Down buttons move a whole page of 8 rows (440 px) instead of
         ' one.
-        If xdt.Rows.Count() > 2 * MaxOpciones Then
-            AvPagRePag = True
-        End If
+        AvPagRePag = xdt.Rows.Count() > 2 * MaxOpciones
 
         'Relleno el panel de opciones con los botones de cada opción
         Me.SuspendLayout()
@@ -160,7 +158,14 @@ Public Class ctrlTpvLecturasScroller
             RemoveHandler xControl.GotFocus, AddressOf BotonRestylingRecibeFoco
         Next
 
+        Dim anteriores(PanelOpciones.Controls.Count - 1) As Control
+        PanelOpciones.Controls.CopyTo(anteriores, 0)
         PanelOpciones.Controls.Clear()
+        For Each xControl As Control In anteriores
+            Dim fuente As Font = xControl.Font
+            xControl.Dispose()
+            fuente.Dispose()
+        Next
 
         For FilaCounter As Integer = 0 To xdt.Rows.Count - 1
             Dim dr As DataRow = xdt.Rows(FilaCounter)
@@ -218,7 +223,7 @@ Public Class ctrlTpvLecturasScroller
 #End Region
 
     Private Sub BotonRestylingPulsado(sender As Object, e As EventArgs)
-        ' Exceptions thrown by ClickOpcion handlers are also caught and dropped here.
+        ' Exceptions thrown by ClickOpcion handlers are also caught and reported here.
         Try
             ' Tag holds the ClickOpcionEventArgs built in CargarDatos.
             Dim args As ctrlTpvLecturasScroller.ClickOpcionEventArgs = CType(CType(sender, Control).Tag, ctrlTpvLecturasScroller.ClickOpcionEventArgs)
@@ -227,7 +232,7 @@ Public Class ctrlTpvLecturasScroller
             'Los campos del evento ClickOpcionEventArgs deberían asentarse igual para que no salte ningún fallo
             'todo lo que pase por este evento
             'Debería ser manejable siempre
-
+            zInterCU.MessageBoxOk(ex.Message, zMsgBox.EstiloBasico.Medio, 0, False)
         End Try
     End Sub
 
