@@ -195,6 +195,7 @@ Public Class zAvisoTpv
         Dim brush As SolidBrush
         brush = New SolidBrush(colorFondoNivel)
         e.Graphics.FillRectangle(brush, rectangulo)
+        brush.Dispose()
 
         Panel1.BackColor = colorLetraNivel
         LblAviso.BackColor = colorFondoNivel
