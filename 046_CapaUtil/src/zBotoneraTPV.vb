@@ -951,6 +951,7 @@ Public Class zBotoneraTPV
     Private Sub CalcularRectanguloLogo()
         ' The built-in resource logo takes priority over RutaLogo. If the file cannot be loaded,
         ' ImgLogo is left Nothing and RectLogo keeps its old value.
+        If ImgLogo IsNot Nothing Then ImgLogo.Dispose()
         If Me.mConLogoChicote Then
             ImgLogo = My.Resources.Resources.RENVEREL_logo_med
         ElseIf Not String.IsNullOrEmpty(Me.mRutaLogo) Then
@@ -1402,7 +1403,7 @@ Public Class zBotoneraTPV
         Dim rect As New Rectangle(EstructuraParaPoner.Columna, EstructuraParaPoner.Fila, EstructuraParaPoner.TamanyoW, EstructuraParaPoner.TamanyoH)
         ' The cells are reserved at once, so a second AnyadirTecla before the next paint sees them
         ' as taken.
-        RectangulosOkupadosPorTeclas.Add(IndiceEnContenedor(fil, col), rect)
+        If mPagina = EstructuraParaPoner.Pagina Then RectangulosOkupadosPorTeclas.Add(IndiceEnContenedor(fil, col), rect)
 
         'Ponemos la tecla en su lugar si se ha puesto
         If mPagina = EstructuraParaPoner.Pagina Then RedibujarControl(False, True)
@@ -1422,7 +1423,7 @@ Public Class zBotoneraTPV
             dr = CType(rows(i), DsBotonera.BotoneraRow)
 
             'Eliminamos la tecla de lo rectangulos ocupados
-            RectangulosOkupadosPorTeclas.Remove(IndiceEnContenedor(fil, col))
+            If mPagina = pag Then RectangulosOkupadosPorTeclas.Remove(IndiceEnContenedor(fil, col))
 
             'Eliminamos la fila del datatable
             dtTeclas.RemoveBotoneraRow(dr)
@@ -1452,7 +1453,7 @@ Public Class zBotoneraTPV
             dr = row
 
             'Eliminamos la tecla de lo rectangulos ocupados
-            RectangulosOkupadosPorTeclas.Remove(IndiceEnContenedor(dr.Fila, dr.Columna))
+            If mPagina = dr.Pagina Then RectangulosOkupadosPorTeclas.Remove(IndiceEnContenedor(dr.Fila, dr.Columna))
 
             'Indicamos que la página actual está modificada
             If Not rowsModificados AndAlso mPagina = dr.Pagina Then rowsModificados = True
@@ -1533,8 +1534,15 @@ Public Class zBotoneraTPV
         End If
 
         'Si cabe dentro ahora comprobamos que no se pise con el resto de teclas
+        If st.Pagina <> mPagina Then
+            For Each row As DataRow In dtTeclas.Select(String.Format("Pagina = {0}", st.Pagina))
+                Dim dr As DsBotonera.BotoneraRow = CType(row, DsBotonera.BotoneraRow)
+                If dr.TamanyoW > 0 AndAlso dr.TamanyoH > 0 AndAlso New Rectangle(dr.Columna, dr.Fila, dr.TamanyoW, dr.TamanyoH).IntersectsWith(rect) Then Return Traducs.Traducs.Traduc(3486)
+            Next
+            Return ""
+        End If
         For Each recOcupado As Rectangle In RectangulosOkupadosPorTeclas.Values
-            ' Overlap is checked only against RectangulosOkupadosPorTeclas. That holds the cells
+            ' For the page on screen, overlap is checked against RectangulosOkupadosPorTeclas. That holds the cells
             ' PonerPagina reserved for the page on screen, plus whatever AnyadirTecla has reserved
             ' since.
             If recOcupado.IntersectsWith(rect) Then Return Traducs.Traducs.Traduc(3486)
@@ -2061,14 +2069,14 @@ Public Class zBotoneraTPV
         mPaginas += 1
         Dim BotoneraRow As DsBotonera.BotoneraRow
         ' Pages are walked from the highest down. Every key from the current page upward moves one
-        ' page up, leaving the current page empty. The walk stops at the first key on mPagina - 1.
+        ' page up, leaving the current page empty. The walk stops at the first key below mPagina.
         ' Example: on page 2 with keys on pages 1, 2 and 3, keys on 3 move to 4 and keys on 2 move
         ' to 3. On page 0 every key moves.
         For Each row As DataRow In dtTeclas.Select("", "Pagina DESC")
             BotoneraRow = CType(row, DsBotonera.BotoneraRow)
 
             'Recorremos hacia atras, si hemos llegado a la página que modificamos, salimos
-            If BotoneraRow.Pagina = mPagina - 1 Then Exit For
+            If BotoneraRow.Pagina < mPagina Then Exit For
 
             'Movemos la siguiente página
             BotoneraRow.Pagina += 1
