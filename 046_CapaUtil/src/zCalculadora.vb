@@ -1169,10 +1169,9 @@ Public Partial Class zCalculadora
                 BtnW = CInt((anchoUtil - ((BtnsXFil - 1) * mSepHorBtn)) / BtnsXFil)
                 ' With a single row of keys the useful height is split into two equal rows, one
                 ' for the screen and one for the keys. PantallaHeight is not used in this branch.
-                ' The Fila 0 keys line up with the screen top only when PantallaHeight plus
-                ' SeparacionVerPant equals BtnH plus SeparacionVerBtn. With the defaults, altoUtil
-                ' 258 gives BtnH = 129, and with a screen of 25 and a gap of 5 the Fila 0 keys
-                ' start at y = 4 + 25 + 5 - 129 = -95.
+                ' The screen height is taken from BtnH so that the Fila 0 keys line up with the
+                ' screen top. With the defaults, altoUtil 258 gives BtnH = 129, and the Fila 0
+                ' keys start at y = 4, the same as the screen.
                 BtnH = CInt((altoUtil - mSepVerBtn) / 2)
             End If
             BtnDeltaL = BtnW + mSepHorBtn
@@ -1199,7 +1198,7 @@ Public Partial Class zCalculadora
                     Else
                         LblPantalla.Width = BtnW * 8 - mSepVerPant
                     End If
-                    LblPantalla.Height = mPantallaHeight
+                    LblPantalla.Height = BtnH + mSepVerBtn - mSepVerPant
                 End If
 
                 'el tamaño de la letra dependerá de la altura del label
