@@ -25,12 +25,14 @@ Partial Public Class zClsAplicacion
                 ' Every cached connection is closed before the dictionary is cleared. Clearing the
                 ' pools afterwards makes later opens use new physical connections. An exception
                 ' anywhere here skips the remaining steps without reporting.
+                SyncLock mListaConexionesPorThread
                 For Each LC As List(Of SqlConnection) In mListaConexionesPorThread.Values
                     For Each C As SqlConnection In LC
                         C.Close()
                     Next
                 Next
                 mListaConexionesPorThread.Clear()
+                End SyncLock
                 DesactivaPooling()
             Catch ex As Exception
 
@@ -225,6 +227,8 @@ Partial Public Class zClsAplicacion
                     Dim uno_dos As EnumSqlnotif = CrearEstructuraSQL(Conex, C.BaseDatosConexion & "-" & mIdDatos)
                     If uno_dos = EnumSqlnotif.IdEstructuraIniIncorrecto Then
                         Return "Versión de 'estructura.ini' no coincide con idDatos de la aplicación. Obtenga datosgen"
+                    ElseIf uno_dos <> EnumSqlnotif.CreacionBDOk Then
+                        Return MsgError(TE.ErrorAlCrearEstructuraSQL)
                     End If
                     nombreBDAux0 = C.BaseDatosConexion & "-" & mIdDatos
                 End If
@@ -326,7 +330,11 @@ Partial Public Class zClsAplicacion
                 tb2 = zClsHerramientasSQL.Obtener_InfoServer_Marca(ConexionActiva.ConexSql.ObtenerConexV36.CadenaConexionMaster, CadenaNombreBD_SinVersion(-1, Nothing))
                 If tb2 IsNot Nothing AndAlso tb2.Rows.Count > 0 Then
                     'combinamos la informacion de las BB.DD.
-                    tb.Merge(tb2)
+                    If tb Is Nothing Then
+                        tb = tb2
+                    Else
+                        tb.Merge(tb2)
+                    End If
                 End If
             End If
 
@@ -357,7 +365,7 @@ Partial Public Class zClsAplicacion
                         'en herramientas en la V37 existe la tabla version
                         Return l.Item(l.Count - 2)
                     End If
-                Else
+                ElseIf l.Count > 0 Then
                     If Obtener_IdBaseDatos(l.Item(l.Count - 1)) <> -1 Then
                         'en herramientas en la V37 existe la tabla version
                         Return l.Item(l.Count - 1)
@@ -646,11 +654,12 @@ Partial Public Class zClsAplicacion
                 Precision = DatosFila("NUMERIC_PRECISION") : Scale = DatosFila("NUMERIC_SCALE")
                 vf = zDecimales.RoundRenverel(v, Scale, MidpointRounding.AwayFromZero)
                 ' Example with precision 5 and scale 2: 1234.567 rounds to 1234.57, which reaches
-                ' Max = 10^3 = 1000, so it becomes Max - Min = 1000 - 0.01 = 999.99. Only the
-                ' upper bound is applied here.
+                ' Max = 10^3 = 1000, so it becomes Max - Min = 1000 - 0.01 = 999.99. Negative
+                ' values are bounded the same way, to Min - Max.
                 Max = Math.Pow(10, Precision - Scale)
                 Min = Math.Pow(10, -Scale)
                 If vf >= Max Then vf = Max - Min
+                If vf <= -Max Then vf = Min - Max
             Else
                 vf = v
             End If
@@ -753,8 +762,9 @@ Partial Public Class zClsAplicacion
             TaAux.Columns.Add("TABLE_NAME", GetType(String))
             TaAux.Columns.Add("COLUMN_NAME", GetType(String))
             TaAux.Columns.Add("CHARACTER_MAXIMUM_LENGTH", GetType(Integer))
+            TaAux.Columns.Add("IS_NULLABLE", GetType(String))
 
-            Dim Campos As String = "TABLE_NAME,COLUMN_NAME,CHARACTER_MAXIMUM_LENGTH"
+            Dim Campos As String = "TABLE_NAME,COLUMN_NAME,CHARACTER_MAXIMUM_LENGTH,IS_NULLABLE"
 
             zTa.Fill(TaAux, Campos, "INFORMATION_SCHEMA.COLUMNS", "DATA_TYPE = 'nvarchar'", "TABLE_NAME,COLUMN_NAME", False, True, "")
 
@@ -767,10 +777,12 @@ Partial Public Class zClsAplicacion
                 Tabla = "[" & fila("TABLE_NAME").ToString.Replace("]", "]]") & "]"
                 Campo = "[" & fila("COLUMN_NAME").ToString.Replace("]", "]]") & "]"
                 Max_length = fila("CHARACTER_MAXIMUM_LENGTH").ToString
+                If Max_length = "-1" Then Max_length = "max"
+                Dim Nulo As String = If(fila("IS_NULLABLE").ToString = "YES", "NULL", "NOT NULL")
 
-                ' Each nvarchar column becomes varchar of the same length, set to NOT NULL. Every
+                ' Each nvarchar column becomes varchar of the same length, keeping its nullability. Every
                 ' column is altered by its own statement, one after another.
-                scriptString = $"ALTER TABLE {Tabla} ALTER COLUMN {Campo} varchar({Max_length}) NOT NULL"
+                scriptString = $"ALTER TABLE {Tabla} ALTER COLUMN {Campo} varchar({Max_length}) {Nulo}"
 
                 zTa.EjecutarEscalar(scriptString)
             Next
