@@ -882,8 +882,8 @@ Partial Public Class zClsAplicacion
             Dim iLongBuffer As Integer = CInt(ms.Length - 1L)
             If iLongBuffer >= 0 Then
                 Dim buffer(iLongBuffer) As Byte
-                ' GetBuffer can be longer than the data, so only Length bytes are copied.
-                Array.Copy(ms.GetBuffer, buffer, ms.Length)
+                ' ToArray works on any MemoryStream and holds exactly Length bytes.
+                Array.Copy(ms.ToArray, buffer, ms.Length)
                 Me.WriteAllBytes([file], buffer, False)
             End If
         End Sub
