@@ -548,7 +548,12 @@ Public Class HAL_CashlogyConnectorII
 
         Try
 
-            _Cmd27_DispensarPorDenominacion(Mx, False)
+            If Not _Cmd27_DispensarPorDenominacion(Mx, False) Then
+                Contabilidad_DebeActualizarse = True
+                Dim sError As String = "ERROR DISPENSE"
+                zLogPerifericos.Add(String.Format("Cashlogy Error: {0}", sError))
+                Return sError
+            End If
 
         Catch ex As Exception
             zLogPerifericos.Add(String.Format("Cashlogy Exception [PagoDirectoDesglosado]: {0}", ex.Message))
