@@ -148,7 +148,9 @@ Public Class HAL_Huella_DigitalPersona
             Dim Pic As stdole.IPictureDisp
             Pic = CType(sample.Picture, stdole.IPictureDisp)
             'Aquí sustituye PasaControl, que estaba en modulo huella.
+            Dim ImagenAnterior As System.Drawing.Image = Me.ControlVisualizacion.Image
             Me.ControlVisualizacion.Image = System.Drawing.Image.FromHbitmap(New IntPtr(Pic.Handle))
+            If ImagenAnterior IsNot Nothing Then ImagenAnterior.Dispose()
         End If
 
         If AlmacenarHuellaEnCodigo > 0 Then
