@@ -193,6 +193,7 @@ Public Class HAL_ImpresoraBMP
             Else
                 nFondoMin = (nFondoMax + nTope) \ 2
             End If
+            DameFuenteAjustada.Dispose()
             DameFuenteAjustada = New Font(FuenteBase.FontFamily, nFondoMin, FuenteBase.Style, GraphicsUnit.Pixel)
 
             SZBuscar = GraficoFalso.MeasureString(strPrueba, DameFuenteAjustada, 10000, mFormatoStr)
@@ -202,6 +203,7 @@ Public Class HAL_ImpresoraBMP
 
         GraficoFalso.Dispose()
         ImagenFalsa.Dispose()
+        FuenteBase.Dispose()
 
         ' Centres the text block. Example: 420 − 400 px measured = 20, giving a 10 px left margin.
         mMargenBMP = (AnchoEnPixeles() - SZBuscar.Width) / 2
