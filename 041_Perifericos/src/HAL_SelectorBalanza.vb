@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class HAL_SelectorBalanza
 
-    Private Shared mDiccionarioPosForNet As Dictionary(Of String, HAL_BalanzaPosForNet)
+    Private Shared mDiccionarioPosForNet As New Dictionary(Of String, HAL_BalanzaPosForNet)
 
     ''' <summary>
     ''' Devuelve una balanza a partir de la configuración
