@@ -132,7 +132,7 @@ End Class
 ''' and claimed once.
 ''' </summary>
 Public Class HAL_SelectorLectorTarjetas
-  Private Shared mDiccionarioPosForNet As Dictionary(Of String, HAL_LectorTarjetasPosForNet)
+  Private Shared mDiccionarioPosForNet As New Dictionary(Of String, HAL_LectorTarjetasPosForNet)
 
   Public Shared Function DameLectorTarjetas(ByVal LectorTarjetasActivo As Boolean, ByVal DrLectorTarjetas As DataRow) As HAL_LectorTarjetas
     If LectorTarjetasActivo AndAlso DrLectorTarjetas IsNot Nothing Then
