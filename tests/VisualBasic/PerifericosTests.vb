@@ -194,6 +194,19 @@ Public Class PerifericosTests
     End Sub
 
     <Fact>
+    Public Sub ElCambioDevueltoTrasUnCobroSeCuentaDesdeCero()
+        ' 500 taken in, then 200 given back: the dispense is -200, not measured from the intake.
+        Dim mensajes As New PayDeskServerMessage()
+        Dim pasos As New System.Collections.Concurrent.BlockingCollection(Of Integer)
+        AddHandler mensajes.onInventoryChangeOneDenom, Sub(v) pasos.Add(v)
+        mensajes.LeerMensajeJSON("{""status"":{""status"":""MSG230"",""amount_cash"":500}}")
+        mensajes.LeerMensajeJSON("{""status"":{""status"":""MSG236"",""amount_cash_dispense"":200}}")
+        Dim v1, v2 As Integer
+        Assert.True(pasos.TryTake(v1, 5000) AndAlso pasos.TryTake(v2, 5000))
+        Assert.Equal({-200, 500}, {v1, v2}.OrderBy(Function(x) x))
+    End Sub
+
+    <Fact>
     Public Sub LaBalanzaDibalPosForNetPesaYDaElImporte()
         Dim plato As New Scale()
         plato.PutWeight(1250)
