@@ -286,7 +286,7 @@ Public Class BotonTextoImagen
         End Get
         Set(ByVal value As Image)
             mImagen = value
-            If DesignMode Then Refresh()
+            Invalidate()
         End Set
     End Property
 
@@ -791,13 +791,14 @@ Public Class BotonTextoImagen
         If SizeMode = PictureBoxSizeMode.Zoom Then
             ' Preservamos la anchura
             Dim relacion As Double
-            ' relacion is the short side divided by the long side, so it lies in (0, 1].
+            ' relacion is always height over width, so it is below 1 for a wide image and at
+            ' least 1 for a tall one.
             If SizeImagen.Width > SizeImagen.Height Then
                 ' Ratio alto/ancho (> 1)
                 relacion = SizeImagen.Height / SizeImagen.Width
             Else
-                ' Ratio ancho/alto (> 1)
-                relacion = SizeImagen.Width / SizeImagen.Height
+                ' Ratio alto/ancho (>= 1)
+                relacion = SizeImagen.Height / SizeImagen.Width
             End If
 
             ' Fits the shape inside the area, then centres it in the unscaled area above the text.
