@@ -163,11 +163,13 @@ Public Class ClsDisenyosEmailHtml
 		Try
                _asuntoRenderizado = MyBase.Renderizar(_asuntoHtml, datosDisenyo)
 		Catch ex As Exception
+			_asuntoRenderizado = ""
 		End Try
 		
 		Try
                _mensajeRenderizado = MyBase.Renderizar(_mensajeHtml, datosDisenyo)
 		Catch ex As Exception
+			_mensajeRenderizado = ""
 		End Try
 	End Sub
 	
