@@ -122,6 +122,13 @@ Public Class CapaUtilTests
     End Sub
 
     <Fact>
+    Public Sub UnaFechaConHoraDeLaTardeSeEditaEn24Horas()
+        ' The format zClsFoco gives a DateTimePicker keeps 14:30 as 14:30, not 02:30.
+        Dim Formato As String = zFecha.FormatoEdicion(zFecha.TipoFecha.FechaConHora, False)
+        Assert.Equal("01/05/2024 14:30", New Date(2024, 5, 1, 14, 30, 0).ToString(Formato, CultureInfo.InvariantCulture))
+    End Sub
+
+    <Fact>
     Public Sub UnCampoNumericoVacioPulsadoTomaElDigitoEscrito()
         ' An empty discount field as the screens set it up (zClsFoco: a right-aligned decimal mask), beside a description.
         Using frm As New Form
