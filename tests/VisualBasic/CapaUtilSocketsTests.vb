@@ -186,4 +186,13 @@ Public Class CapaUtilSocketsTests
         Assert.Equal("HOLA ana@tienda", BdpSocketTransactionProcessor.Deserialize(Of Eco)(Respuesta.Substring("O ECO 2 ".Length)).Texto)
     End Sub
 
+    <Fact>
+    Public Sub UnComandoQueFallaRespondeConSuError()
+        Dim Procesador As New BdpSocketTransactionProcessor
+        Procesador.AddCommand(New ComandoEco)
+        ' With no text the command throws; the reply still carries the error.
+        Dim Respuesta = Procesador.onMessageReceived("I ECO 1 " & BdpSocketTransactionProcessor.Serialize(New Eco), Nothing)
+        Assert.NotEmpty(BdpSocketTransactionProcessor.Deserialize(Of Eco)(Respuesta.Substring("O ECO 1 ".Length)).ErrorMessage)
+    End Sub
+
 End Class
