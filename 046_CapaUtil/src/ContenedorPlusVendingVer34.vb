@@ -85,10 +85,11 @@ Public Class ContenedorPlusVendingVer34
             If numerodePLUS > Maxplus Then
                 posicionUltimo = Maxplus - 1
             End If
-            ' Everything fits, so there is one page with no navigation buttons.
-            If numerodePLUS <= Maxplus Then
+            ' Everything fits, or there are fewer than three slots for navigation, so there is one
+            ' page with no navigation buttons holding the products that fit.
+            If numerodePLUS <= Maxplus OrElse Maxplus < 3 Then
                 mPlusXpagina.Add(New Generic.List(Of IPluTPVVisualizacion))
-                For i = 0 To ((numerodePLUS - 1))
+                For i = 0 To Math.Min(numerodePLUS, Maxplus) - 1
                     mPlusXpagina(0).Add(lplus(i))
                 Next
             Else
