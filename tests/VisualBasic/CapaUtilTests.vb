@@ -189,4 +189,14 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnDepartamentoDeArticulosGrandesMuestraLosQueCabenEnLaPantallaDePedido()
+        ' The vending order screen's article panel (568x845) fits two large buttons: no room for "Anterior" and "Siguiente".
+        Using Plus As New ContenedorPlusVendingVer34 With {.Size = New Drawing.Size(568, 845)}
+            Dim Articulos = {"AGUA", "CAFE", "TE"}.Select(Function(d) CType(New PluTpvVisuaizacionNeutro With {.Descripcion = d, .RutaImagen = ""}, IPluTPVVisualizacion)).ToList()
+            Plus.EstablecerPLUS(Articulos, 3D, New PluTpvVisuaizacionNeutro With {.RutaImagen = ""}, New PluTpvVisuaizacionNeutro With {.RutaImagen = ""})
+            Assert.Equal({"AGUA", "CAFE"}, Plus.Controls(0).Controls.OfType(Of PLUVendingVer34)().Select(Function(p) p.Descripcion))
+        End Using
+    End Sub
+
 End Class
