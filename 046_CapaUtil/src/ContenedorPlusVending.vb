@@ -110,7 +110,7 @@ Public Class ContenedorPlusVending
                 ' Each pass starts at product indexlPlus - 1. After the loop, indexlPlus holds the
                 ' first value past the limit, which the remainder branch reads. Example: 14 takes
                 ' products 13 to 24, and the loop ends at 26.
-                For indexlPlus = Maxplus To numerodePLUS - j - 1 Step Maxplus - 2
+                For indexlPlus = Maxplus To numerodePLUS - j Step Maxplus - 2
                     mPlusXpagina.Add(New Generic.List(Of IPluTPVVisualizacion))
                     'agregamos el plu anterior a las siguientes 
                     mPlusXpagina(mPlusXpagina.Count - 1).Add(pluAnterior)
