@@ -156,7 +156,7 @@ Public Class ContenedorDepartamentosVendingVer34
         ' Middle pages hold "Anterior", N-2 departments and "Siguiente". For N=5 and T=12, the
         ' first page holds 0-3, the middle pages hold 4-6 and 7-9, the remainder is 2, and a last
         ' page holds 10-11. The Mod divides by N-2, so paging needs at least three buttons.
-        For posActual = MaxPlusXPagina To TotalPlu - restoDeDeparamentos - 1 Step MaxPlusXPagina - 2
+        For posActual = MaxPlusXPagina To TotalPlu - restoDeDeparamentos Step MaxPlusXPagina - 2
 
             Dim lPagina As New List(Of IDepartamentoTPVVisualizacion)
             Me.mDepXpagina.Add(lPagina)
