@@ -46,11 +46,15 @@ Public Class ContenedorDepartamentosVending
             Tamaño.Width = Me.FlowLayoutPanel1.Width - nudo.Margin.Horizontal
             '''que tengar tipados los botones
             Tamaño.Height = -nudo.Margin.Vertical + Me.FlowLayoutPanel1.Height \ Value
+            nudo.Dispose()
 
             Me.SuspendLayout()
 
             ' Pages are not rebuilt here; call EstablecerDepartamentos again after changing the
             ' button count.
+            For i As Integer = Me.FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                Me.FlowLayoutPanel1.Controls(i).Dispose()
+            Next
             Me.FlowLayoutPanel1.Controls.Clear()
             For i As Integer = 0 To Value - 1
                 ' Buttons start hidden; PonerPagina shows only the ones the current page fills.
@@ -103,6 +107,9 @@ Public Class ContenedorDepartamentosVending
 
     Public Sub EstablecerDepartamentos(ByVal lDep As List(Of IDepartamentoTPVVisualizacion))
         Me.mDepXpagina.Clear()
+        For Each botonViejo As Control In Me.FlowLayoutPanel1.Controls
+            botonViejo.Visible = False
+        Next
         ' Pages are cleared first, so null or empty input, or having no buttons, leaves no pages.
         If lDep Is Nothing OrElse lDep.Count = 0 Then Exit Sub
 
