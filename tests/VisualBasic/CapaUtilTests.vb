@@ -167,6 +167,19 @@ Public Class CapaUtilTests
     End Sub
 
     <Fact>
+    Public Sub UnaFechaPedidaCerradaConSuAspaQuedaCancelada()
+        ' A report's date asked with its title; the window is closed by its close box, no day chosen.
+        Dim Cancelado As Boolean
+        Dim Fecha As Date
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of FormCalendario)().FirstOrDefault(Function(x) x.Visible)?.Close()
+            t.Start()
+            zInterCU.PedirFecha(Cancelado, Fecha, Nothing, Nothing, "Desde fecha")
+        End Using
+        Assert.True(Cancelado)
+    End Sub
+
+    <Fact>
     Public Sub EnUnGridSobreSusDatosEnterPasaDeLaCeldaTecleadaALaSiguiente()
         ' A grid bound to a table, its columns as the data brings them, registered as the screens register theirs; a click on
         ' the first line's description, a text typed and Enter.
