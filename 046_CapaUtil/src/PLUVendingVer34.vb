@@ -700,7 +700,7 @@ Public Class PLUVendingVer34
 
             ' The previous image is disposed, so the control owns any image it was given. The
             ' caller must not keep using an image after replacing it.
-            If Me.mImagen IsNot Nothing Then
+            If Me.mImagen IsNot Nothing AndAlso Me.mImagen IsNot Value Then
 
                 Me.mImagen.Dispose()
                 Me.mImagen = Nothing
@@ -1041,15 +1041,17 @@ Public Class PLUVendingVer34
     ''' White normally, red only while the maximum-units warning is shown.
     ''' </summary>
     Private mBackColorPrecio As Color = Color.White
+    Private mPrecioAntesAviso As String = ""
     ''' <summary>
-    ''' Replaces the price with "MAX. n" on a red tag for 3 seconds. Afterwards the price text is
-    ''' empty, not the previous price, so the caller must set Precio again to show it.
+    ''' Replaces the price with "MAX. n" on a red tag for 3 seconds. Afterwards the previous price
+    ''' is shown again.
     ''' </summary>
     Public Sub ActivarEfectoErrorPack(unidadesMaximas As Integer)
         Try
             TimerAviso.Interval = 3000
             ' Disabling before enabling restarts the 3 second countdown if a warning is already on
             ' screen.
+            If Not TimerAviso.Enabled Then mPrecioAntesAviso = Me.mPrecio
             TimerAviso.Enabled = False
             'Mostrar Error
             Me.mPrecio = String.Format("MAX. {0}", unidadesMaximas)
@@ -1067,7 +1069,7 @@ Public Class PLUVendingVer34
     Private Sub TimerAviso_Tick(sender As Object, e As EventArgs) Handles TimerAviso.Tick
         ' Disabling first makes the timer fire only once per warning.
         TimerAviso.Enabled = False
-        Me.mPrecio = ""
+        Me.mPrecio = mPrecioAntesAviso
         mBackColorPrecio = Color.White
         Me.Invalidate()
     End Sub
