@@ -424,7 +424,7 @@ Partial Public Class PLUVending2
         Set(ByVal value As Image)
             ' The previous image is disposed even when the new value is Nothing. Assigning Nothing
             ' therefore clears the image, but it does not repaint.
-            If mImagen IsNot Nothing Then
+            If mImagen IsNot Nothing AndAlso mImagen IsNot value Then
                 mImagen.Dispose()
                 mImagen = Nothing
             End If
