@@ -591,9 +591,7 @@ Imports CapaRecursos
 
         '//////////// Dibuja el borde.
         If (mTamanyoBorde > 0) Then
-            ' Any positive border size is stored back as 1, so after the first paint with a
-            ' border, TamanyoBorde reads 1. The pen width is always 1.5 whatever the setting.
-            mTamanyoBorde = 1
+            ' The pen width is always 1.5 whatever the setting.
             ' The width loses one pixel so the right edge of the stroke falls inside the rounded
             ' clip. The height keeps its full value.
             Dim pathBorde As Drawing2D.GraphicsPath = UtilGraficos.damePath( _
