@@ -73,6 +73,8 @@ Public Class PostImpresionPaytefImageSender
         Dim reqstream As StreamReader = New StreamReader(ResponsefromServer.GetResponseStream())
 
         Dim json As String = reqstream.ReadToEnd().ToString
+        reqstream.Close()
+        ResponsefromServer.Close()
 
         Dim settings As JsonSerializerSettings = New JsonSerializerSettings()
 
