@@ -212,4 +212,23 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaImpresionQueElTerminalEcopaynetRechazaSeDevuelveComoError()
+        ' The terminal (here on this machine) answers the printed page with its error header.
+        Using Terminal As New Net.HttpListener()
+            Terminal.Prefixes.Add("http://127.0.0.1:2031/")
+            Terminal.Start()
+            Dim Atiende = Tasks.Task.Run(Sub()
+                                             Dim c = Terminal.GetContext()
+                                             Dim b = Text.Encoding.UTF8.GetBytes("{""header"":{""result"":""Denied"",""error_code"":""8210"",""error_message"":""Terminal ocupado""}}")
+                                             c.Response.OutputStream.Write(b, 0, b.Length)
+                                             c.Response.Close()
+                                         End Sub)
+            Using Pagina As New Drawing.Bitmap(8, 8)
+                Assert.Equal("8210 Terminal ocupado", New PostImpresionEcopaynetImageSender("127.0.0.1").Enviar(Pagina, ""))
+            End Using
+            Atiende.Wait()
+        End Using
+    End Sub
+
 End Class
