@@ -403,11 +403,11 @@ Public Class TellaNoGrid
     ''' that.
     ''' </summary>
     Public Sub LinEd_EnfocaLineaGrid(ByVal Grupo As Integer, ByVal Orden As Integer, Optional ByVal Editar As Boolean = True)
+        If mLinEdActiva = False Then Exit Sub
         Dim nOrden, nGrupo As Integer
         Dim dr As DataRow
         Dim sColOrden As String = mLinEdMto.LinOrden(mLinEdnTabla)
         Dim sColGrupo As String = mLinEdMto.LinOrdenGrupo(mLinEdnTabla)
-        If mLinEdActiva = False Then Exit Sub
 
         Dim ListaUltraRows As Infragistics.Win.UltraWinGrid.RowsCollection = zLinEd_ListaUltraRows()
         If ListaUltraRows Is Nothing Then Exit Sub
