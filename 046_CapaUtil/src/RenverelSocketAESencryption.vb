@@ -27,7 +27,9 @@ Public Class RenverelSocketAESencryption
         Return DecryptStringFromBytes(Convert.FromBase64String(TextoEncriptadoBase64), Key, IV)
     End Function
     Public Shared Function EncryptStringToBase64string(ByVal plainText As String, ByVal Key As Byte(), ByVal IV As Byte()) As String
-        Return Convert.ToBase64String(EncryptStringToBytes(plainText, Key, IV))
+        Dim encrypted As Byte() = EncryptStringToBytes(plainText, Key, IV)
+        If encrypted Is Nothing Then Return ""
+        Return Convert.ToBase64String(encrypted)
     End Function
     Public Shared Function DecryptStringFromBase64string(ByVal TextoEncriptadoBase64 As String, ByVal Key As Byte(), ByVal IV As Byte()) As String
         Return DecryptStringFromBytes(Convert.FromBase64String(TextoEncriptadoBase64), Key, IV)
