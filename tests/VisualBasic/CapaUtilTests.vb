@@ -231,4 +231,21 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaLineaConPrecioYSinDescripcionNoSeDescartaAlSalir()
+        Dim dt As New DataTable("Articulos")
+        dt.Columns.Add("Descripcion", GetType(String))
+        dt.Columns.Add("Precio", GetType(Decimal))
+        dt.Rows.Add(DBNull.Value, 1.5D)
+        Using frm As New Form
+            Dim Grid As New TellaNoGrid With {.Dock = DockStyle.Fill, .DataSource = dt}
+            frm.Controls.Add(Grid)
+            frm.Show()
+            Grid.RestricIni(Drawing.Color.Yellow)
+            Grid.ActiveRow = Grid.Rows(0)
+            Grid.SalirModoEdicion()
+            Assert.Equal(1.5D, Assert.Single(dt.Rows.Cast(Of DataRow)()).Item("Precio"))
+        End Using
+    End Sub
+
 End Class
