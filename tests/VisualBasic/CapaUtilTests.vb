@@ -248,4 +248,23 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LaFilaElegidaEnElBuscadorSeLeeTrasCerrarlo()
+        zFormBuscador.InitSelectorPorDefecto(New ClsSelectorBuscadorPorDefectoTPV(True, 2))
+        Dim dt As New DataTable("Clientes")
+        dt.Columns.Add("Codigo", GetType(Integer))
+        dt.Columns.Add("Nombre", GetType(String))
+        dt.Rows.Add(7, "ANA")
+        Using Buscador As New zFormBuscador, t As New Windows.Forms.Timer With {.Interval = 100}
+            Buscador.EnlaceDatos(dt, 1)
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   CType(Application.OpenForms.OfType(Of SelectorBuscador_zFormBuscador)().Single().Controls.Find("cmdSeleccionar", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                               End Sub
+            t.Start()
+            Assert.Equal(DialogResult.OK, Buscador.ShowDialog())
+            Assert.Equal("ANA", Buscador.RowSeleccionado("Nombre"))
+        End Using
+    End Sub
+
 End Class
