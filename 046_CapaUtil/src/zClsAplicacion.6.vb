@@ -120,12 +120,12 @@ Partial Public Class zClsAplicacion
             Return If(data Is Nothing, Nothing, New MemoryStream(data))
         End Function
         Public Overrides Sub MemoryStreamToFile(ms As MemoryStream, file As String)
-            ' GetBuffer can be longer than the stream, so only Length bytes are written. An empty
+            ' ToArray works on any MemoryStream and holds exactly Length bytes. An empty
             ' stream writes nothing and leaves any existing file as it was.
             Dim z As Integer = CInt(ms.Length - 1)
             If z >= 0 Then
                 Dim DatosBin(z) As Byte
-                Array.Copy(ms.GetBuffer, DatosBin, ms.Length)
+                Array.Copy(ms.ToArray, DatosBin, ms.Length)
                 WriteAllBytes(file, DatosBin, False)
             End If
         End Sub
