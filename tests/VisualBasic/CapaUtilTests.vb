@@ -51,6 +51,31 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    Private ReadOnly Pedidos As New List(Of String)
+
+    Private Sub EjecutarComandoQueFalla(Descrip As String, ByRef NuevoForm As Form)
+        Pedidos.Add(Descrip)
+        If Descrip = "FALLA" Then Throw New InvalidOperationException(Descrip)
+    End Sub
+
+    <Fact>
+    Public Sub UnComandoDelMenuQueFallaNoBloqueaLosSiguientes()
+        Dim raiz As New zClsOpcionMenu("Menu", "RAIZ")
+        raiz.AddSubOpcion("Falla", "FALLA")
+        raiz.AddSubOpcion("Ventas", "VENTAS")
+        Using menu As New Form()
+            zClsOpcionesMenuGeneral.Inicializar(raiz, menu)
+            AddHandler zClsOpcionesMenuGeneral.EjecutarComando, AddressOf EjecutarComandoQueFalla
+            Try
+                Assert.Throws(Of InvalidOperationException)(Sub() zClsOpcionesMenuGeneral.SeleccionarComando("FALLA"))
+                zClsOpcionesMenuGeneral.SeleccionarComando("VENTAS")
+            Finally
+                RemoveHandler zClsOpcionesMenuGeneral.EjecutarComando, AddressOf EjecutarComandoQueFalla
+            End Try
+        End Using
+        Assert.Equal({"FALLA", "VENTAS"}, Pedidos)
+    End Sub
+
     <Fact>
     Public Sub LosFicherosDeConexionSeGrabanYSeLeen()
         Dim ds As New DsConexionesRemotas()
