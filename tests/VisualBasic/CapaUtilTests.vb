@@ -77,6 +77,20 @@ Public Class CapaUtilTests
     End Sub
 
     <Fact>
+    Public Sub UnRegistroAMedioGrabarNoCuentaEnElFicheroBinario()
+        Dim Ruta As String = IO.Path.GetTempFileName()
+        ' Two whole records of 4 bytes and 3 bytes of a third one.
+        IO.File.WriteAllBytes(Ruta, New Byte(10) {})
+        Dim Fichero As New clsFicheroBinario(Ruta, 4)
+        Try
+            Assert.Equal(2L, Fichero.NumRegistros)
+        Finally
+            Fichero.Cerrar()
+            IO.File.Delete(Ruta)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LosFicherosDeConexionSeGrabanYSeLeen()
         Dim ds As New DsConexionesRemotas()
         ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "clave", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
