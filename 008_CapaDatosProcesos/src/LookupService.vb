@@ -35,7 +35,7 @@ Public Module LookupService
     ''' <summary>One of the TPV series given; Nothing when none is chosen.</summary>
     Public Function BuscarSerieTpv(ByVal Series As CapaDatos.DsSeriesTpv.SeriesTpvDataTable) As CapaDatos.DsSeriesTpv.SeriesTpvRow
         Dim Cancelado As Boolean
-        Dim Fila As DataRow = Elegir(Series, Cancelado)
+        Dim Fila As DataRow = Elegir(Series.Copy(), Cancelado)
         If Fila Is Nothing Then Return Nothing
         Return Series.FindBySerie(CStr(Fila("Serie")))
     End Function
