@@ -84,11 +84,9 @@ Public Class PostImpresionPaytefImageSender
 
         Dim r200 As Perifericos.HAL_PrnMatrix_PaytefImpl.DataContract_Paytef_PrinterPrint_Resp200 = JsonConvert.DeserializeObject(Of Perifericos.HAL_PrnMatrix_PaytefImpl.DataContract_Paytef_PrinterPrint_Resp200)(json, settings)
 
-        ' A failure reported in the reply body is only logged. The method still returns "" as
-        ' success.
         If Not r200.result.success Then
             zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN Recibido: {0}", r200.result.message)
-
+            Return r200.result.message
         End If
 
         Return ""
