@@ -523,7 +523,12 @@ Public Class HAL_CashlogyConnectorII
             ' Amounts are held as integers in minor units.
             mCantidadPorPagar = CantidadEntera
 
-            _Cmd14_Dispensar(CantidadEntera, CambiosAnyadidos)
+            If Not _Cmd14_Dispensar(CantidadEntera, CambiosAnyadidos) Then
+                Contabilidad_DebeActualizarse = True
+                Dim sError As String = "ERROR DISPENSE"
+                zLogPerifericos.Add(String.Format("Cashlogy Error: {0}", sError))
+                Return sError
+            End If
 
 
         Catch ex As Exception
@@ -543,7 +548,12 @@ Public Class HAL_CashlogyConnectorII
 
         Try
 
-            _Cmd27_DispensarPorDenominacion(Mx, False)
+            If Not _Cmd27_DispensarPorDenominacion(Mx, False) Then
+                Contabilidad_DebeActualizarse = True
+                Dim sError As String = "ERROR DISPENSE"
+                zLogPerifericos.Add(String.Format("Cashlogy Error: {0}", sError))
+                Return sError
+            End If
 
         Catch ex As Exception
             zLogPerifericos.Add(String.Format("Cashlogy Exception [PagoDirectoDesglosado]: {0}", ex.Message))
@@ -857,7 +867,7 @@ Public Class HAL_CashlogyConnectorII
             Return Resultado(0)
         End If
 
-        CantidadRecargada = CDec(Resultado(1)) * DivisorDecimales
+        CantidadRecargada = CDec(Resultado(1)) / DivisorDecimales
 
         Return ""
 

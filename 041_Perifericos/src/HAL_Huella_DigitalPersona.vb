@@ -96,11 +96,11 @@ Public Class HAL_Huella_DigitalPersona
 
         'Crear una huella digital
         Try
-            ' Any exception is swallowed so that the form is always hidden and the busy flag
-            ' always cleared.
+            ' Any exception is caught and raised as a message so that the form is always hidden
+            ' and the busy flag always cleared.
             ProcesarHuella(pRawSample)
         Catch ex As Exception
-
+            LanzarMensaje(ex.Message)
         End Try
 
         'Cerrar el fomulario
@@ -148,13 +148,19 @@ Public Class HAL_Huella_DigitalPersona
             Dim Pic As stdole.IPictureDisp
             Pic = CType(sample.Picture, stdole.IPictureDisp)
             'Aquí sustituye PasaControl, que estaba en modulo huella.
+            Dim ImagenAnterior As System.Drawing.Image = Me.ControlVisualizacion.Image
             Me.ControlVisualizacion.Image = System.Drawing.Image.FromHbitmap(New IntPtr(Pic.Handle))
+            If ImagenAnterior IsNot Nothing Then ImagenAnterior.Dispose()
         End If
 
         If AlmacenarHuellaEnCodigo > 0 Then
             ' Enrollment takes a single pre-registration template, and its exported bytes become
             ' the stored pattern.
             res = ftrex.Process(sample, DpSdkEngLib.AITemplateTypes.Tt_PreRegistration, Template, SampleQuality)
+            If res <> DpSdkEngLib.AIErrors.Err_OK Then
+                LanzarMensaje(Traducs.Traducs.Traduc(4978))
+                Exit Sub
+            End If
 
             ' Only a sample of good quality is stored. Otherwise a message is raised and the store
             ' request stays pending for the next scan.
@@ -170,6 +176,10 @@ Public Class HAL_Huella_DigitalPersona
         Else
             If ReconocerHuella Then
                 res = ftrex.Process(sample, DpSdkEngLib.AITemplateTypes.Tt_Verification, Template, SampleQuality)
+                If res <> DpSdkEngLib.AIErrors.Err_OK Then
+                    LanzarHuellaNoIdentificada()
+                    Exit Sub
+                End If
 
                 If Not ComprobarCalidad(SampleQuality) Then
                     Exit Sub

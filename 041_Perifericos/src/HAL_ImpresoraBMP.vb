@@ -52,9 +52,11 @@ Public Class HAL_ImpresoraBMP
                 Dim bmp1 As Bitmap = PosForNet.Imagen1bit(bmp)
                 bmp.Dispose()
 
-                zEnviarBMP(bmp1)
-
-                bmp1.Dispose()
+                Try
+                    zEnviarBMP(bmp1)
+                Finally
+                    bmp1.Dispose()
+                End Try
 
 
             Catch ex As Exception
@@ -108,12 +110,15 @@ Public Class HAL_ImpresoraBMP
 
         ' Throws on a non-success HTTP status or a timeout. The exception ends up in Imprimir's
         ' catch.
-        Dim mResp As System.Net.WebResponse = mHttp.GetResponse()
+        Dim lStrRespuesta As String
+        Using mResp As System.Net.WebResponse = mHttp.GetResponse()
 
-        Dim mResp2 As System.Net.HttpWebResponse = DirectCast(mResp, System.Net.HttpWebResponse)
+            Dim mResp2 As System.Net.HttpWebResponse = DirectCast(mResp, System.Net.HttpWebResponse)
 
-        Dim lReader As New IO.StreamReader(mResp2.GetResponseStream())
-        Dim lStrRespuesta = lReader.ReadToEnd
+            Using lReader As New IO.StreamReader(mResp2.GetResponseStream())
+                lStrRespuesta = lReader.ReadToEnd
+            End Using
+        End Using
 
         If mEstoyEnDebug Then zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN Recibido: {0}", lStrRespuesta)
 
@@ -188,6 +193,7 @@ Public Class HAL_ImpresoraBMP
             Else
                 nFondoMin = (nFondoMax + nTope) \ 2
             End If
+            DameFuenteAjustada.Dispose()
             DameFuenteAjustada = New Font(FuenteBase.FontFamily, nFondoMin, FuenteBase.Style, GraphicsUnit.Pixel)
 
             SZBuscar = GraficoFalso.MeasureString(strPrueba, DameFuenteAjustada, 10000, mFormatoStr)
@@ -197,6 +203,7 @@ Public Class HAL_ImpresoraBMP
 
         GraficoFalso.Dispose()
         ImagenFalsa.Dispose()
+        FuenteBase.Dispose()
 
         ' Centres the text block. Example: 420 − 400 px measured = 20, giving a 10 px left margin.
         mMargenBMP = (AnchoEnPixeles() - SZBuscar.Width) / 2

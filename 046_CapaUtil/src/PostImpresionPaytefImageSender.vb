@@ -73,6 +73,8 @@ Public Class PostImpresionPaytefImageSender
         Dim reqstream As StreamReader = New StreamReader(ResponsefromServer.GetResponseStream())
 
         Dim json As String = reqstream.ReadToEnd().ToString
+        reqstream.Close()
+        ResponsefromServer.Close()
 
         Dim settings As JsonSerializerSettings = New JsonSerializerSettings()
 
@@ -82,11 +84,9 @@ Public Class PostImpresionPaytefImageSender
 
         Dim r200 As Perifericos.HAL_PrnMatrix_PaytefImpl.DataContract_Paytef_PrinterPrint_Resp200 = JsonConvert.DeserializeObject(Of Perifericos.HAL_PrnMatrix_PaytefImpl.DataContract_Paytef_PrinterPrint_Resp200)(json, settings)
 
-        ' A failure reported in the reply body is only logged. The method still returns "" as
-        ' success.
         If Not r200.result.success Then
             zLogPerifericos.AddFormat("PAYTEF IMPRESIÓN Recibido: {0}", r200.result.message)
-
+            Return r200.result.message
         End If
 
         Return ""

@@ -51,6 +51,45 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    Private ReadOnly Pedidos As New List(Of String)
+
+    Private Sub EjecutarComandoQueFalla(Descrip As String, ByRef NuevoForm As Form)
+        Pedidos.Add(Descrip)
+        If Descrip = "FALLA" Then Throw New InvalidOperationException(Descrip)
+    End Sub
+
+    <Fact>
+    Public Sub UnComandoDelMenuQueFallaNoBloqueaLosSiguientes()
+        Dim raiz As New zClsOpcionMenu("Menu", "RAIZ")
+        raiz.AddSubOpcion("Falla", "FALLA")
+        raiz.AddSubOpcion("Ventas", "VENTAS")
+        Using menu As New Form()
+            zClsOpcionesMenuGeneral.Inicializar(raiz, menu)
+            AddHandler zClsOpcionesMenuGeneral.EjecutarComando, AddressOf EjecutarComandoQueFalla
+            Try
+                Assert.Throws(Of InvalidOperationException)(Sub() zClsOpcionesMenuGeneral.SeleccionarComando("FALLA"))
+                zClsOpcionesMenuGeneral.SeleccionarComando("VENTAS")
+            Finally
+                RemoveHandler zClsOpcionesMenuGeneral.EjecutarComando, AddressOf EjecutarComandoQueFalla
+            End Try
+        End Using
+        Assert.Equal({"FALLA", "VENTAS"}, Pedidos)
+    End Sub
+
+    <Fact>
+    Public Sub UnRegistroAMedioGrabarNoCuentaEnElFicheroBinario()
+        Dim Ruta As String = IO.Path.GetTempFileName()
+        ' Two whole records of 4 bytes and 3 bytes of a third one.
+        IO.File.WriteAllBytes(Ruta, New Byte(10) {})
+        Dim Fichero As New clsFicheroBinario(Ruta, 4)
+        Try
+            Assert.Equal(2L, Fichero.NumRegistros)
+        Finally
+            Fichero.Cerrar()
+            IO.File.Delete(Ruta)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub LosFicherosDeConexionSeGrabanYSeLeen()
         Dim ds As New DsConexionesRemotas()
@@ -122,6 +161,13 @@ Public Class CapaUtilTests
     End Sub
 
     <Fact>
+    Public Sub UnaFechaConHoraDeLaTardeSeEditaEn24Horas()
+        ' The format zClsFoco gives a DateTimePicker keeps 14:30 as 14:30, not 02:30.
+        Dim Formato As String = zFecha.FormatoEdicion(zFecha.TipoFecha.FechaConHora, False)
+        Assert.Equal("01/05/2024 14:30", New Date(2024, 5, 1, 14, 30, 0).ToString(Formato, CultureInfo.InvariantCulture))
+    End Sub
+
+    <Fact>
     Public Sub UnCampoNumericoVacioPulsadoTomaElDigitoEscrito()
         ' An empty discount field as the screens set it up (zClsFoco: a right-aligned decimal mask), beside a description.
         Using frm As New Form
@@ -160,6 +206,19 @@ Public Class CapaUtilTests
     End Sub
 
     <Fact>
+    Public Sub UnaFechaPedidaCerradaConSuAspaQuedaCancelada()
+        ' A report's date asked with its title; the window is closed by its close box, no day chosen.
+        Dim Cancelado As Boolean
+        Dim Fecha As Date
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of FormCalendario)().FirstOrDefault(Function(x) x.Visible)?.Close()
+            t.Start()
+            zInterCU.PedirFecha(Cancelado, Fecha, Nothing, Nothing, "Desde fecha")
+        End Using
+        Assert.True(Cancelado)
+    End Sub
+
+    <Fact>
     Public Sub EnUnGridSobreSusDatosEnterPasaDeLaCeldaTecleadaALaSiguiente()
         ' A grid bound to a table, its columns as the data brings them, registered as the screens register theirs; a click on
         ' the first line's description, a text typed and Enter.
@@ -179,6 +238,71 @@ Public Class CapaUtilTests
             Assert.Equal("CAFE", CStr(dt.Rows(0)("Descripcion")))
             Assert.Equal("Precio", Grid.ActiveCell.Column.Key)
             Assert.True(Grid.ActiveCell.IsInEditMode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnDepartamentoDeArticulosGrandesMuestraLosQueCabenEnLaPantallaDePedido()
+        ' The vending order screen's article panel (568x845) fits two large buttons: no room for "Anterior" and "Siguiente".
+        Using Plus As New ContenedorPlusVendingVer34 With {.Size = New Drawing.Size(568, 845)}
+            Dim Articulos = {"AGUA", "CAFE", "TE"}.Select(Function(d) CType(New PluTpvVisuaizacionNeutro With {.Descripcion = d, .RutaImagen = ""}, IPluTPVVisualizacion)).ToList()
+            Plus.EstablecerPLUS(Articulos, 3D, New PluTpvVisuaizacionNeutro With {.RutaImagen = ""}, New PluTpvVisuaizacionNeutro With {.RutaImagen = ""})
+            Assert.Equal({"AGUA", "CAFE"}, Plus.Controls(0).Controls.OfType(Of PLUVendingVer34)().Select(Function(p) p.Descripcion))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaImpresionQueElTerminalEcopaynetRechazaSeDevuelveComoError()
+        ' The terminal (here on this machine) answers the printed page with its error header.
+        Using Terminal As New Net.HttpListener()
+            Terminal.Prefixes.Add("http://127.0.0.1:2031/")
+            Terminal.Start()
+            Dim Atiende = Tasks.Task.Run(Sub()
+                                             Dim c = Terminal.GetContext()
+                                             Dim b = Text.Encoding.UTF8.GetBytes("{""header"":{""result"":""Denied"",""error_code"":""8210"",""error_message"":""Terminal ocupado""}}")
+                                             c.Response.OutputStream.Write(b, 0, b.Length)
+                                             c.Response.Close()
+                                         End Sub)
+            Using Pagina As New Drawing.Bitmap(8, 8)
+                Assert.Equal("8210 Terminal ocupado", New PostImpresionEcopaynetImageSender("127.0.0.1").Enviar(Pagina, ""))
+            End Using
+            Atiende.Wait()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaLineaConPrecioYSinDescripcionNoSeDescartaAlSalir()
+        Dim dt As New DataTable("Articulos")
+        dt.Columns.Add("Descripcion", GetType(String))
+        dt.Columns.Add("Precio", GetType(Decimal))
+        dt.Rows.Add(DBNull.Value, 1.5D)
+        Using frm As New Form
+            Dim Grid As New TellaNoGrid With {.Dock = DockStyle.Fill, .DataSource = dt}
+            frm.Controls.Add(Grid)
+            frm.Show()
+            Grid.RestricIni(Drawing.Color.Yellow)
+            Grid.ActiveRow = Grid.Rows(0)
+            Grid.SalirModoEdicion()
+            Assert.Equal(1.5D, Assert.Single(dt.Rows.Cast(Of DataRow)()).Item("Precio"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaFilaElegidaEnElBuscadorSeLeeTrasCerrarlo()
+        zFormBuscador.InitSelectorPorDefecto(New ClsSelectorBuscadorPorDefectoTPV(True, 2))
+        Dim dt As New DataTable("Clientes")
+        dt.Columns.Add("Codigo", GetType(Integer))
+        dt.Columns.Add("Nombre", GetType(String))
+        dt.Rows.Add(7, "ANA")
+        Using Buscador As New zFormBuscador, t As New Windows.Forms.Timer With {.Interval = 100}
+            Buscador.EnlaceDatos(dt, 1)
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   CType(Application.OpenForms.OfType(Of SelectorBuscador_zFormBuscador)().Single().Controls.Find("cmdSeleccionar", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                               End Sub
+            t.Start()
+            Assert.Equal(DialogResult.OK, Buscador.ShowDialog())
+            Assert.Equal("ANA", Buscador.RowSeleccionado("Nombre"))
         End Using
     End Sub
 
