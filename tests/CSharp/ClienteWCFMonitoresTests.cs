@@ -106,7 +106,7 @@ namespace Backend.Tests
                 emisor.EnviarCambioEstado(linea);
 
             var enElOtro = dsOtroMonitor.ComandasLineas.Single();
-            for (int i = 0; i < 600 && enElOtro.EstadoLinea != (short)EstadosLineaComandaMonitorCocina.Pasada; i++) Thread.Sleep(50);
+            for (int i = 0; i < 600 && (enElOtro.EstadoLinea != (short)EstadosLineaComandaMonitorCocina.Pasada || enElOtro.MinutosDesdeAltaHastaPasado != 4); i++) Thread.Sleep(50);
             Assert.Equal((short)EstadosLineaComandaMonitorCocina.Pasada, enElOtro.EstadoLinea);
             Assert.Equal((short)4, enElOtro.MinutosDesdeAltaHastaPasado);
         }
