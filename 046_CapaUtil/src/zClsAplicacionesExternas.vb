@@ -78,23 +78,24 @@ Public Class zClsAplicacionesExternas
                     'puede haber quedado un proceso anterior abierto, fruto de anteriores ejecuciones.
                     'Buscamos y activamos los procesos que haya con el nombre del exe que queremos lanzar
                     For Each pro In Process.GetProcesses
-                        ' This is a prefix match. "app.exe" matches a process named "app", and
-                        ' also one named "ap". The first match is brought forward and nothing new
+                        ' The process name must equal the file name without its extension. "app.exe"
+                        ' matches a process named "app". The first match is brought forward and nothing new
                         ' is launched.
-                        If sNomEXE.StartsWith(pro.ProcessName.ToLower) Then
+                        If IO.Path.GetFileNameWithoutExtension(sNomEXE) = pro.ProcessName.ToLower Then
                             ShowWindow(pro.MainWindowHandle, 9)
                             Return ""
                         End If
                     Next
                     'Lanzamos el exe nuevo
                     aplicacion = New Process
-                    ' Added before Start so the next call finds it.
-                    zClsAplicacionesExternas.ListaAplicaciones.Add(aplicacion)
                     aplicacion.StartInfo.FileName = sEXE
                     aplicacion.StartInfo.WindowStyle = ProcessWindowStyle.Normal
                     aplicacion.StartInfo.UseShellExecute = True
                     If Not aplicacion.Start() Then
                         'No se ha podido arrancar la aplicación
+                    Else
+                        ' Added once started so the next call finds it.
+                        zClsAplicacionesExternas.ListaAplicaciones.Add(aplicacion)
                     End If
                     ' Returns "" even when Start reports that no process was started.
                     Return ""
