@@ -182,6 +182,10 @@ Public Class zClsCalculadora
         If ultimoCaracter = "+" Or ultimoCaracter = "-" Or ultimoCaracter = "*" Or ultimoCaracter = "/" Then
             mPantalla = mPantalla.Substring(0, mPantalla.Length - 1)
         End If
+        ultimoCaracter = If(mPantalla.Length > 0, mPantalla.Substring(mPantalla.Length - 1), "")
+        If ultimoCaracter = "+" Or ultimoCaracter = "-" Or ultimoCaracter = "*" Or ultimoCaracter = "/" Then
+            mPantalla = mPantalla.Substring(0, mPantalla.Length - 1)
+        End If
         If mPantalla.Trim() = "" Then Exit Sub
         '--- Se comprueba si se aplica un porcentaje ---
         Dim Operadores() As Char = New Char() {"+", "-", "*", "/"}
@@ -212,6 +216,8 @@ Public Class zClsCalculadora
                 mPantalla = mPantalla.Substring(0, posicion)
             End If
 
+            Dim resultado1 As Decimal
+            Try
             ' Holds at most 51 values. Past that the index overflows and the Catch shows "Error".
             Dim valores(50) As String
             Dim operadores2(50) As String
@@ -230,8 +236,6 @@ Public Class zClsCalculadora
                     End If
                 End If
             Next pos
-            Dim resultado1 As Decimal
-            Try
                 resultado1 = CType(valores(0), Decimal)
                 ' Applies operators strictly left to right with no precedence, so "2+3*4" would
                 ' give 20.
