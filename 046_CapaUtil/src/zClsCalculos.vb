@@ -49,7 +49,7 @@ Public Class zClsCalculos
 
         Next
 
-        If sumatorioP <> sumatorioPV Then
+        If sumatorioP <> sumatorioPV AndAlso result.Length > 0 Then
 
             'Corrige el ultimo decimal
             Dim Error_ As [Decimal] = sumatorioP - sumatorioPV
