@@ -288,7 +288,7 @@ Public Class zClsDinero
             If SumaTotal <> 0 Then
                 Prop = Desglose(i).Valor / SumaTotal
             Else
-                Prop = 1
+                Prop = 1D / Me.zNumIvas
             End If
 
             Desglose(i).Valor += p * Prop
