@@ -18,7 +18,7 @@ Public Class zClsDineroUnitario
 
         Me.zIvaIncluido = True
         Me.zIva = 1
-        Me.zRE0 = 1
+        Me.zRE0 = 0
 
         Me.Tr = zTr
 
@@ -51,6 +51,7 @@ Public Class zClsDineroUnitario
 
         zPrecioBase = -zPrecioBase
         zPrecioConIva = -zPrecioConIva
+        zPrecioDelRE = -zPrecioDelRE
 
     End Sub
 
