@@ -30,10 +30,11 @@ Public Class zClsEsteticaBDP
         Dim g As Graphics = e.Graphics
         ' The brush is anchored to the panel's full height, from dark orange at the top to light
         ' orange at the bottom. Partial repaints therefore stay aligned with the gradient.
-        Dim b As New LinearGradientBrush(New Point(0, 0), New Point(0, p.Height), BDP_NaranjaOscuro, BDP_NaranjaClaro)
+        Using b As New LinearGradientBrush(New Point(0, 0), New Point(0, p.Height), BDP_NaranjaOscuro, BDP_NaranjaClaro)
         ' Only the visible clip area is filled. The gradient position still comes from the panel's
         ' height, not from this rectangle.
         g.FillRectangle(b, g.VisibleClipBounds)
+        End Using
     End Sub
 
 
