@@ -802,10 +802,9 @@ Public Class zClsFoco
             Select Case ModoMto
                 Case TipoModoMto.Inicial, TipoModoMto.Seleccion
 
-                    ' In key modes the first detail index is still tried. Those controls are
-                    ' disabled, so Enfocar fails and the next step wraps to 0. Example: with
-                    ' MaxClaveIndice 1, Down from index 1 tries 2, then 3 wraps to 0.
-                    If Ptr > MaxClaveIndice + 1 Then Ptr = 0
+                    ' In key modes, stepping past the last key field wraps to 0. Example: with
+                    ' MaxClaveIndice 1, Down from index 1 wraps to 0.
+                    If Ptr > MaxClaveIndice Then Ptr = 0
 
                 Case TipoModoMto.Edicion                                    'En modo edición, la clave ya está rellena
 
