@@ -207,6 +207,10 @@ Public Class zClsGestorUltraGrid
         ' to compute the insertion position.
         mGrid.DisplayLayout.Bands(mBanda).ResetSortedColumns()
 
+        '--- Buscamos un número de línea para la nueva fila
+        NuevaLinea = DameNuevoCodigoLinea()
+        If NuevaLinea <= 0 Then Exit Sub
+
         '--- Desplazamos hacia abajo las líneas
         For Each dr As DataRow In Datos.Rows
             If dr.RowState = DataRowState.Deleted Then Continue For
@@ -226,10 +230,6 @@ Public Class zClsGestorUltraGrid
                 If GrupoTmp < Grupo Then PuntoInserccion = Datos.Rows.IndexOf(dr) + 1
             End If
         Next
-
-        '--- Buscamos un número de línea para la nueva fila
-        NuevaLinea = DameNuevoCodigoLinea()
-        If NuevaLinea <= 0 Then Exit Sub
 
         ' Pending edits are committed and edit mode is left before the table changes, so a
         ' half-edited cell is not lost.
@@ -259,6 +259,10 @@ Public Class zClsGestorUltraGrid
 
         mGrid.DisplayLayout.Bands(mBanda).ResetSortedColumns()
 
+        '--- Buscamos un número de línea para la nueva fila
+        NuevaLinea = DameNuevoCodigoLinea()
+        If NuevaLinea <= 0 Then Exit Sub
+
         '--- Desplazamos hacia abajo las líneas
         For Each dr As DataRow In Datos.Rows
             If dr.RowState = DataRowState.Deleted Then Continue For
@@ -267,10 +271,6 @@ Public Class zClsGestorUltraGrid
             If OrdenTmp = Orden Then PuntoInserccion = Datos.Rows.IndexOf(dr)
             If OrdenTmp >= Orden Then dr(ColOrden) = CType(dr(ColOrden), Integer) + 1
         Next
-
-        '--- Buscamos un número de línea para la nueva fila
-        NuevaLinea = DameNuevoCodigoLinea()
-        If NuevaLinea <= 0 Then Exit Sub
 
         mGrid.PerformAction(UltraGridAction.CommitRow)
         mGrid.PerformAction(UltraGridAction.ExitEditMode)
@@ -380,15 +380,13 @@ Public Class zClsGestorUltraGrid
 
         mGrid.DisplayLayout.Bands(mBanda).ResetSortedColumns()
 
-        ' The scan runs backwards and stops at the first live row of the group. Its order is taken
-        ' as the maximum, which holds only when the table is stored by order.
+        ' The scan runs backwards over every live row of the group and keeps the highest order.
         For i = Datos.Rows.Count - 1 To 0 Step -1
             dr = Datos.Rows(i)
             If dr.RowState = DataRowState.Deleted Then Continue For
             GrupoTmp = CType(dr(ColGrupo), Integer)
             If Grupo = GrupoTmp Then
-                MaxOrden = CType(dr(ColOrden), Integer)
-                Exit For
+                If CType(dr(ColOrden), Integer) > MaxOrden Then MaxOrden = CType(dr(ColOrden), Integer)
             End If
         Next
         MaxOrden += 1
@@ -408,8 +406,7 @@ Public Class zClsGestorUltraGrid
         For i = Datos.Rows.Count - 1 To 0 Step -1
             dr = Datos.Rows(i)
             If dr.RowState = DataRowState.Deleted Then Continue For
-            MaxOrden = CType(dr(ColOrden), Integer)
-            Exit For
+            If CType(dr(ColOrden), Integer) > MaxOrden Then MaxOrden = CType(dr(ColOrden), Integer)
         Next
         MaxOrden += 1
         InsertarLinea(MaxOrden)
@@ -478,15 +475,17 @@ Public Class zClsGestorUltraGrid
         Dr1.Item(ColOrden) = Orden2
         Dr2.Item(ColOrden) = Orden1
         ' This only moves the row in the grid display. The table order is unchanged.
-        mGrid.Rows.Move(Ur1, Ur2.Index, False)
+        ListaUltraRows().Move(Ur1, Ur2.Index, False)
 
     End Sub
 
     Public Function DameUltraRow(ByVal Orden As Integer, Optional ByVal Grupo As Integer = -1) As UltraGridRow
         Dim dr As DataRow
         Dim ur As UltraGridRow = Nothing
+        Dim rt As RowsCollection = ListaUltraRows()
 
-        For Each ur In mGrid.Rows
+        If rt Is Nothing Then Return Nothing
+        For Each ur In rt
             dr = DataRowDeLinea(ur)
             If dr Is Nothing Then Continue For
             If Grupo >= 0 Then
@@ -691,6 +690,7 @@ Public Class zClsGestorUltraGrid
 
         If UG.DisplayLayout.Override.AllowAddNew = AllowAddNew.No Then Return 0
         If UG.DisplayLayout.Bands(0).Override.AllowAddNew = AllowAddNew.No Then Return 0
+        If UG.DisplayLayout.Override.AllowAddNew = AllowAddNew.Default AndAlso UG.DisplayLayout.Bands(0).Override.AllowAddNew = AllowAddNew.Default Then Return 0
         Return 1
 
     End Function
