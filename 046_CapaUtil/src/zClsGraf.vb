@@ -60,20 +60,23 @@ Public Class zClsGraf
         Try
             If RutaImagen Is Nothing Then Return Nothing
             Dim img As Drawing.Image
+            Dim ms As IO.MemoryStream = Nothing
             If RutaImagen.StartsWith("#") Then
-                ' Every "#" in the path is replaced, not only the leading one.
-                Dim RutaCompletaImagen As String = RutaImagen.Replace("#", zClsAplicacion.Rutas.ImagenesCompartidas & "\")
+                ' Only the leading "#" is replaced.
+                Dim RutaCompletaImagen As String = zClsAplicacion.Rutas.ImagenesCompartidas & "\" & RutaImagen.Substring(1)
                 If Not zClsAplicacion.RemoteFileSystem.FileExists(RutaCompletaImagen) Then Return Nothing
-                Dim ms As IO.MemoryStream = zClsAplicacion.RemoteFileSystem.FileToMemoryStream(RutaCompletaImagen)
+                ms = zClsAplicacion.RemoteFileSystem.FileToMemoryStream(RutaCompletaImagen)
                 img = Drawing.Image.FromStream(ms)
-                ms.Close()
             Else
                 img = bCargarImagen(RutaImagen)
             End If
 
             If img Is Nothing Then Return Nothing
             ' Copies the pixels into a new Bitmap, which is what the caller receives.
-            Return New Bitmap(img)
+            Dim bmp As New Bitmap(img)
+            img.Dispose()
+            If ms IsNot Nothing Then ms.Close()
+            Return bmp
 
         Catch ex As Exception
             Return Nothing
@@ -103,7 +106,7 @@ Public Class zClsGraf
 
         Dim RutaImagenesAPP As String = zClsAplicacion.Rutas.Imagenes
 
-        If Ruta.StartsWith(RutaImagenesAPP, StringComparison.CurrentCultureIgnoreCase) Then
+        If Ruta.StartsWith(RutaImagenesAPP & "\", StringComparison.CurrentCultureIgnoreCase) Then
             Return "@" & Ruta.Substring(RutaImagenesAPP.Length)
         Else
             Return Ruta
@@ -139,8 +142,10 @@ Public Class zClsGraf
         ' translated string.
         OpenFileDialog1.Filter = Traducs.Traducs.Traduc(6416) + "(*.jpg,*.jpeg,*.bmp,*.png)|*.bmp;*.jpg;*.jpeg;*.png"
         Respuesta = OpenFileDialog1.ShowDialog()
+        Dim NombreSeleccionado As String = OpenFileDialog1.FileName
+        OpenFileDialog1.Dispose()
         If Respuesta = System.Windows.Forms.DialogResult.OK Then
-            Ruta_ArchivoSeleccionado = OpenFileDialog1.FileName.Trim
+            Ruta_ArchivoSeleccionado = NombreSeleccionado.Trim
             If Trim(Ruta_ArchivoSeleccionado) <> "" _
             AndAlso My.Computer.FileSystem.FileExists(Ruta_ArchivoSeleccionado) Then
                 Ruta_ArchivoSeleccionado = RutaGrafico_Relativiza(Ruta_ArchivoSeleccionado)
@@ -174,8 +179,10 @@ Public Class zClsGraf
         OpenFileDialog1.CheckFileExists = True
         OpenFileDialog1.CheckPathExists = True
         Respuesta = OpenFileDialog1.ShowDialog()
+        Dim NombresSeleccionados As String() = OpenFileDialog1.FileNames
+        OpenFileDialog1.Dispose()
         If Respuesta = System.Windows.Forms.DialogResult.OK Then
-            Ruta_ArchivoSeleccionado.AddRange(OpenFileDialog1.FileNames)
+            Ruta_ArchivoSeleccionado.AddRange(NombresSeleccionados)
             For i As Integer = 0 To Ruta_ArchivoSeleccionado.Count - 1
                 Ruta_ArchivoSeleccionado(i) = RutaGrafico_Relativiza(Ruta_ArchivoSeleccionado(i))
             Next
@@ -188,6 +195,7 @@ Public Class zClsGraf
         Public Shared Sub FondoDegradado(ByVal Rect As System.Drawing.Rectangle, ByRef pe As System.Windows.Forms.PaintEventArgs, ByVal ColorIni As System.Drawing.Color, ByVal ColorFin As System.Drawing.Color, ByVal Direccion As Drawing2D.LinearGradientMode)
         Dim gbr As New System.Drawing.Drawing2D.LinearGradientBrush(Rect, ColorIni, ColorFin, Direccion)
         pe.Graphics.FillRectangle(gbr, Rect)
+        gbr.Dispose()
     End Sub
 
     <System.ComponentModel.Category("Mireto"), System.ComponentModel.Description("Dibuja un borde en un control.")> _
@@ -200,7 +208,7 @@ Public Class zClsGraf
         Dim bordeInterior As New System.Drawing.SolidBrush(ColorInterior)
 
         ' Corners outside a rounded border keep this colour.
-        pe.Graphics.FillRectangle(New SolidBrush(ColorExterior), Rect)
+        pe.Graphics.FillRectangle(bordeExterior, Rect)
 
         If Apariencia.EstiloBorde = BorderStyle.FixedSingle Then
             'Fragmento antiguo: Dos rectángulos con esquinas cuadradas
@@ -214,6 +222,7 @@ Public Class zClsGraf
             Else
                 inColor = Apariencia.Color
             End If
+            Dim pincelBorde As New SolidBrush(inColor)
             If Apariencia.RadioCurvatura <= 0 Then
                 Dim r1 As Rectangle = System.Drawing.Rectangle.FromLTRB(0, 0, Rect.Width, Rect.Height)
                 ' The inner rectangle is inset by Tamanyo on each side. A 100x40 area with Tamanyo
@@ -223,7 +232,7 @@ Public Class zClsGraf
                 ' Clipping out the inner rectangle limits the border colour to the ring. The clip
                 ' is reset before the interior fill, which it would otherwise block.
                 pe.Graphics.SetClip(r2, CombineMode.Exclude)
-                pe.Graphics.FillRectangle(New SolidBrush(inColor), r1)
+                pe.Graphics.FillRectangle(pincelBorde, r1)
                 pe.Graphics.ResetClip()
                 pe.Graphics.FillRectangle(bordeInterior, r2)
             Else
@@ -239,17 +248,18 @@ Public Class zClsGraf
                 ' Only Color.Transparent itself takes this branch. Color equality also compares
                 ' the name, so a FromArgb colour with alpha 0 does not.
                 If ColorInterior <> Color.Transparent Then
-                    pe.Graphics.FillPath(New SolidBrush(inColor), p1)
+                    pe.Graphics.FillPath(pincelBorde, p1)
                     pe.Graphics.FillPath(bordeInterior, p2)
                 Else
                     pe.Graphics.SetClip(p2, CombineMode.Exclude)
-                    pe.Graphics.FillPath(New SolidBrush(inColor), p1)
+                    pe.Graphics.FillPath(pincelBorde, p1)
                     pe.Graphics.ResetClip()
                 End If
 
                 p1.Dispose()
                 p2.Dispose()
             End If
+            pincelBorde.Dispose()
 
         ElseIf Apariencia.EstiloBorde = BorderStyle.Fixed3D Then
             'Fragmento antiguo: Dibuja un borde típico de un control: tres lados con degradados negros, uno blanco
@@ -274,7 +284,9 @@ Public Class zClsGraf
                 pe.Graphics.FillRectangle(bordeInterior, System.Drawing.Rectangle.Inflate(Rect, -Apariencia.Tamanyo, -Apariencia.Tamanyo))
             Else
                 pe.Graphics.SmoothingMode = SmoothingMode.AntiAlias
-                pe.Graphics.FillPath(bordeInterior, zClsGraf.PathRectanguloRedondeado(Rect, Apariencia.RadioCurvatura))
+                Dim pRelleno As Drawing2D.GraphicsPath = zClsGraf.PathRectanguloRedondeado(Rect, Apariencia.RadioCurvatura)
+                pe.Graphics.FillPath(bordeInterior, pRelleno)
+                pRelleno.Dispose()
 
                 ' One pixel smaller, so the halves fall on the last pixel row and column instead
                 ' of just outside the area.
@@ -283,15 +295,18 @@ Public Class zClsGraf
                 bordeSombra2.Width = 2
                 pe.Graphics.DrawPath(bordeSombra2, p)
                 bordeIluminacion2.Width = 2
+                p.Dispose()
                 p = zClsGraf.PathSemiRectanguloInferiorRedondeado(rec, Apariencia.RadioCurvatura)
                 pe.Graphics.DrawPath(bordeIluminacion2, p)
 
                 If Apariencia.Tamanyo > 1 Then
                     rec = System.Drawing.Rectangle.FromLTRB(1, 1, Rect.Width - 2, Rect.Height - 2)
+                    p.Dispose()
                     p = zClsGraf.PathSemiRectanguloSuperiorRedondeado(rec, Apariencia.RadioCurvatura - 1)
                     pe.Graphics.DrawPath(bordeSombra, p)
                 End If
                 If Apariencia.Tamanyo > 1 Then
+                    p.Dispose()
                     p = zClsGraf.PathSemiRectanguloInferiorRedondeado(rec, Apariencia.RadioCurvatura - 1)
                     pe.Graphics.DrawPath(bordeIluminacion, p)
                 End If
@@ -379,7 +394,9 @@ Public Class zClsGraf
         If diam_bL > 0 Then graphPath.AddArc(sizeRadio_bL, 90, 90) Else graphPath.AddLine(sizeRadio_bL.Location, New Point(sizeRadio_bL.X, sizeRadio_ul.Y))
 
         graphPath.CloseFigure()
-        Return New Region(graphPath)
+        Dim rgn As New Region(graphPath)
+        graphPath.Dispose()
+        Return rgn
 
     End Function
     <System.ComponentModel.Category("Mireto"), System.ComponentModel.Description("Devuelve el path de la mitad superior izquierda de un rectángulo con esquinas redondeadas.")> _
