@@ -68,7 +68,7 @@ Public Class zClsHerramientasSQL
 
         Dim strsql As String = "
 DECLARE @sqlcmd NVARCHAR(MAX) = ''
-SELECT @sqlcmd = @sqlcmd +  'EXEC sp_refreshview ''' + name + ''';
+SELECT @sqlcmd = @sqlcmd +  'EXEC sp_refreshview ''' + QUOTENAME(SCHEMA_NAME(so.schema_id)) + '.' + QUOTENAME(so.name) + ''';
 ' 
 FROM sys.objects AS so 
 WHERE so.type = 'V' 
@@ -208,6 +208,7 @@ EXEC(@sqlcmd)"
             ' still goes ahead, creating a new database. If it exists, it is set aside under the
             ' Rst- name so it can be dropped only after the restore succeeds.
             errores = RenombrarBD(nombre_BD, conexion, nombre_alternativo)
+            If errores.Length > 0 AndAlso ExisteBd(nombre_BD, conexion) Then Return errores
             Conex.Open()
             Cmd = New SqlClient.SqlCommand(comando, Conex)
             If timeout <= 0 Then timeout = 2400
@@ -315,12 +316,16 @@ EXEC(@sqlcmd)"
             ' dropped and the set-aside copy gets its original name back. When there was no
             ' previous database, the rename back fails and only the drop takes effect.
             If diferencialError Then
+                Conex.Close()
                 Try
                     EliminarBD(nombre_BD, conexion)
                     errores = RenombrarBD(nombre_alternativo, conexion, nombre_BD)
                     Const msgDiferencialError As String = "No se ha podido recuperar la cópia de seguridad diferencial, se ha restaurado la base de datos original."
                     ' errores holds the result of renaming back, "" when it worked.
                     Escribir_log(zLogs, Date.Now & ":Base de Datos " & nombre_BD & ": " & errores, 4)
+                    If errores.Length > 0 AndAlso ExisteBd(nombre_alternativo, conexion) Then
+                        Return "No se ha podido recuperar la cópia de seguridad diferencial ni restablecer la base de datos original: " & errores
+                    End If
                     Escribir_log(zLogs, Date.Now & ":Base de Datos " & nombre_BD & ": " & msgDiferencialError, 4)
                     Return msgDiferencialError
                 Catch ex As Exception
@@ -628,6 +633,7 @@ EXEC(@sqlcmd)"
             ' A backup made by a newer major version cannot be restored on an older server. For
             ' example, SoftwareVersionMajor 16 on a server reporting 15 is rejected here.
             If VersionSQl < softwareVersionMajor Then
+                Conex.Close()
                 Return "Versión del sql instalado inferior a la versión del fichero restaurar"
             End If
             Conex.Close()
@@ -1005,6 +1011,12 @@ EXEC(@sqlcmd)"
             '--------------Comprobamos Info Fichero---------------
             errores = Obtener_InfoBAK(rutaTemp, conexion, info)
             If errores <> "" Then
+                Conex.Close()
+                Try
+                    rutaTemp.Delete()
+                Catch ex As Exception
+                    Escribir_log(zLogs, Date.Now + ":" & "Error eliminando copia temporal", 1)
+                End Try
                 Return errores
             End If
 
@@ -1129,10 +1141,18 @@ EXEC(@sqlcmd)"
             Return ""
         Catch ex As Exception
             If borrado AndAlso Not hayerror Then
+                Try
+                    Dim ruta_db_nueva As String = My.Computer.FileSystem.GetParentPath(ruta_db) & "\" & nombre_bd & ".mdf"
+                    Dim ruta_log_nueva As String = My.Computer.FileSystem.GetParentPath(ruta_log) & "\" & nombre_bd & ".ldf"
+                    If Not IO.File.Exists(ruta_db) AndAlso IO.File.Exists(ruta_db_nueva) Then My.Computer.FileSystem.RenameFile(ruta_db_nueva, IO.Path.GetFileName(ruta_db))
+                    If Not IO.File.Exists(ruta_log) AndAlso IO.File.Exists(ruta_log_nueva) Then My.Computer.FileSystem.RenameFile(ruta_log_nueva, IO.Path.GetFileName(ruta_log))
 
-                Comando = "EXEC sp_attach_db @dbname= """ & EscaparComillas(bd) & """,@filename1=N'" & EscaparTexto(ruta_db) & "',@filename2=N'" & EscaparTexto(ruta_log) & "'"
-                Dim Cmd = New SqlClient.SqlCommand(Comando, Conex)
-                Cmd.ExecuteNonQuery()
+                    Comando = "EXEC sp_attach_db @dbname= """ & EscaparComillas(bd) & """,@filename1=N'" & EscaparTexto(ruta_db) & "',@filename2=N'" & EscaparTexto(ruta_log) & "'"
+                    Dim Cmd = New SqlClient.SqlCommand(Comando, Conex)
+                    Cmd.ExecuteNonQuery()
+                Catch ex2 As Exception
+                    Escribir_log(zLogs, Date.Now + ":" + ex2.Message, 1)
+                End Try
             End If
             If (Conex.State = ConnectionState.Open) Then
                 Conex.Close()
@@ -1216,9 +1236,12 @@ EXEC(@sqlcmd)"
         Catch ex As Exception
             ' Tries to return the database to MULTI_USER whatever step failed, so it is not left
             ' in single-user mode.
-            Comando = String.Format("ALTER DATABASE [{0}] SET MULTI_USER", EscaparNombre(bd))
-            Dim Cmd = New SqlClient.SqlCommand(Comando, Conex)
-            Cmd.ExecuteNonQuery()
+            Try
+                Comando = String.Format("ALTER DATABASE [{0}] SET MULTI_USER", EscaparNombre(bd))
+                Dim Cmd = New SqlClient.SqlCommand(Comando, Conex)
+                Cmd.ExecuteNonQuery()
+            Catch ex2 As Exception
+            End Try
             If (Conex.State = ConnectionState.Open) Then
                 Conex.Close()
             End If
@@ -1521,10 +1544,12 @@ EXEC(@sqlcmd)"
                 Return Nothing
             End If
 
+            Using RK
             For Each currentKey In RK.GetSubKeyNames
 
                 KatiTimeKey = Registry.LocalMachine.OpenSubKey(TimeZonePath & "\" & currentKey)
 
+                Using KatiTimeKey
                 If KatiTimeKey IsNot Nothing AndAlso myTimeZone IsNot Nothing AndAlso
                     CStr(KatiTimeKey.GetValue("Std")) = myTimeZone.StandardName Then
 
@@ -1532,8 +1557,10 @@ EXEC(@sqlcmd)"
                     Exit For
 
                 End If
+                End Using
 
             Next
+            End Using
 
         Catch ex As Exception
             If myTimeZone IsNot Nothing Then
