@@ -84,17 +84,18 @@ Public Class zClsImpresion
             Const NumeroDeSeccionPie As Integer = 21
             Const NumeroDeSeccionHistorica As Integer = 1
 
-            ' mElementos must hold sections 21 and 1 here; indexing a missing key throws
-            ' KeyNotFoundException.
-            Dim identificadorConTextoPlano As zIImpresionElementos = Me.mElementos(NumeroDeSeccionPie).Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo")
-            Dim identificadorConTextoPlano1 As zIImpresionElementos = Me.mElementos(NumeroDeSeccionPie).Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo1")
-            Dim identificadorConTextoPlano2 As zIImpresionElementos = Me.mElementos(NumeroDeSeccionPie).Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo2")
+            ' A missing section 21 or 1 counts as a section without elements.
+            Dim elementosPie As List(Of zIImpresionElementos) = If(Me.mElementos.ContainsKey(NumeroDeSeccionPie), Me.mElementos(NumeroDeSeccionPie), New List(Of zIImpresionElementos))
+            Dim elementosHistorico As List(Of zIImpresionElementos) = If(Me.mElementos.ContainsKey(NumeroDeSeccionHistorica), Me.mElementos(NumeroDeSeccionHistorica), New List(Of zIImpresionElementos))
+            Dim identificadorConTextoPlano As zIImpresionElementos = elementosPie.Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo")
+            Dim identificadorConTextoPlano1 As zIImpresionElementos = elementosPie.Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo1")
+            Dim identificadorConTextoPlano2 As zIImpresionElementos = elementosPie.Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo2")
             ' AndAlso binds tighter than OrElse, so the plain identifier is enough on its own.
             ' Otherwise both the "1" and the "2" parts are needed.
             Dim tieneControlEnPie As Boolean = identificadorConTextoPlano IsNot Nothing OrElse identificadorConTextoPlano1 IsNot Nothing AndAlso identificadorConTextoPlano2 IsNot Nothing
-            Dim identificadorConTextoPlanoHistorico As zIImpresionElementos = Me.mElementos(NumeroDeSeccionHistorica).Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo")
-            Dim identificadorConTextoPlanoHistorico1 As zIImpresionElementos = Me.mElementos(NumeroDeSeccionHistorica).Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo1")
-            Dim identificadorConTextoPlanoHistorico2 As zIImpresionElementos = Me.mElementos(NumeroDeSeccionHistorica).Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo2")
+            Dim identificadorConTextoPlanoHistorico As zIImpresionElementos = elementosHistorico.Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo")
+            Dim identificadorConTextoPlanoHistorico1 As zIImpresionElementos = elementosHistorico.Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo1")
+            Dim identificadorConTextoPlanoHistorico2 As zIImpresionElementos = elementosHistorico.Find(Function(x) x.zKeyCampoAsociado = "ControlFiscalIdentificativo2")
             Dim tieneIdentificadorControlEnHistorico As Boolean = identificadorConTextoPlanoHistorico IsNot Nothing OrElse identificadorConTextoPlanoHistorico1 IsNot Nothing AndAlso identificadorConTextoPlanoHistorico2 IsNot Nothing
             ' A QR in section 21 is accepted. A QR found only in section 1 raises a warning; with
             ' IgnorarAdvertencias set, the check goes on to the identifier instead. A QR in
@@ -584,7 +585,7 @@ Public Class zClsImpresion
                 Dim fecha2 As DateTime
                 If DateTime.TryParse(valor2.ToString, fecha2) Then
 
-                    Dim cadenaFecha2 As String = String.Format("{0" & c.Operador1StrFormato & "}", valor2)
+                    Dim cadenaFecha2 As String = String.Format("{0" & c.Operador1StrFormato & "}", fecha2)
                     fecha2 = DateTime.Parse(cadenaFecha2)
                     If Not CondicionFechaCumplida(tcondi, fecha1, fecha2, cadenaFecha1, cadenaFecha2) Then Return False
                 ElseIf Not CondicionCadenaCumplida(tcondi, cadenaFecha1, valor2.ToString) Then
@@ -1514,6 +1515,8 @@ Public Class zClsImpresion
                             Dim MySize As New SizeF(CSng((mRectangulo.Width * 3 / 4) * 0.96), 10000)
                             Dim cha, lines As Integer
                             g.MeasureString(elem.zTexto, elem.zFuente, MySize, Format, cha, lines)
+                            g.Dispose()
+                            ctrl.Dispose()
                             lines = Math.Max(1, lines)
                             ' The new height is the font height times the line count, with at
                             ' least one line. Example: 3 lines of a font 20 high give 60.
@@ -2022,7 +2025,9 @@ Public Class zClsImpresion
                                                                                                   .zTipoDeControl = zModImpresionDeclaracions.TipoElemento.TEXTO}
 
                             Dim ctrlMedida As New Control()
-                            Dim TextSize As Size = ctrlMedida.CreateGraphics.MeasureString(NuevoElemTitol.zTexto, NuevoElemTitol.zFuente).ToSize
+                            Dim gMedida As Graphics = ctrlMedida.CreateGraphics
+                            Dim TextSize As Size = gMedida.MeasureString(NuevoElemTitol.zTexto, NuevoElemTitol.zFuente).ToSize
+                            gMedida.Dispose()
                             ctrlMedida.Dispose()
                             Dim rNewElem As New Rectangle(New Point(10, Me.mPosicionYPaginaActual), TextSize)
                             NuevoElemTitol.zBordes = rNewElem
@@ -2039,7 +2044,9 @@ Public Class zClsImpresion
                                                                                 .zTexto = String.Format("NIVEL {0}", NivelLinea),
                                                                                 .zTipoDeControl = zModImpresionDeclaracions.TipoElemento.TEXTO}
                                 Dim ctrlMedidaNivel As New Control()
-                                Dim TextSizeNivel As Size = ctrlMedidaNivel.CreateGraphics.MeasureString(NuevoElemNivel.zTexto, NuevoElemNivel.zFuente).ToSize
+                                Dim gMedidaNivel As Graphics = ctrlMedidaNivel.CreateGraphics
+                                Dim TextSizeNivel As Size = gMedidaNivel.MeasureString(NuevoElemNivel.zTexto, NuevoElemNivel.zFuente).ToSize
+                                gMedidaNivel.Dispose()
                                 ctrlMedidaNivel.Dispose()
                                 Dim rNivel As New Rectangle(New Point(10, Me.mPosicionYPaginaActual), TextSizeNivel)
                                 NuevoElemNivel.zBordes = rNivel
@@ -2438,6 +2445,8 @@ Public Class zClsImpresion
                         End Try
 
                         intCrtFormato = zModImpresionDeclaracions.Formateador.CaracteresFormato(elem.zFormatoTextoAsociado)
+                        ' A width of -1 means the element prints nothing.
+                        If intCrtFormato = -1 Then intCrtFormato = 0
 
                         If Me.OpSerie.SubstituirCerosXBlancos AndAlso Decimal.TryParse(strCampo, DecimalAImprimir) AndAlso DecimalAImprimir = 0 Then strCampo = ""
 
@@ -2451,7 +2460,7 @@ Public Class zClsImpresion
                                 Case zModImpresionDeclaracions.enumAlineacionTexto.DERECHA
                                     PosAlinear = intCrtFormato - strCampo.Length
                                 Case zModImpresionDeclaracions.enumAlineacionTexto.CENTRADO
-                                    PosAlinear = CInt(Math.Floor((strCampo.Length + intCrtFormato) / 2))
+                                    PosAlinear = CInt(Math.Floor((intCrtFormato - strCampo.Length) / 2))
                                     If PosAlinear < 0 Then PosAlinear = 0
                             End Select
 
@@ -2952,9 +2961,8 @@ Public Class zClsImpresion
                                 End If
                             Next
                             ' Under PorComanda, a level whose lines all have an Id of 0 or below
-                            ' ends the loop over this relation, so later sibling levels are not
-                            ' printed in this pass either.
-                            If soloSuplementos Then Exit For
+                            ' is skipped.
+                            If soloSuplementos Then Continue For
                         End If
 
                         ' Change titles print in tall letters; red and bold are cancelled first
