@@ -594,7 +594,9 @@ Public Class zClsSelectorListados
     ''' </summary>
     Public Sub Add(TipoListado As Type, Optional TituloPersonalizado As String = "")
         Dim Cuantos As Integer = nListados
-        Add(CType(Activator.CreateInstance(TipoListado), zClsListado), TituloPersonalizado)
+        Dim Nuevo As zClsListado = CType(Activator.CreateInstance(TipoListado), zClsListado)
+        Add(Nuevo, TituloPersonalizado)
+        If nListados = Cuantos AndAlso Not Nuevo Is Nothing Then Nuevo.Dispose()
     End Sub
 
     Public Sub Add(MiListado As zClsListado, Optional TituloPersonalizado As String = "")
