@@ -159,7 +159,7 @@ Public Class zClsModifInternaBase
         Dim Fecha As Date
 
         Fecha = zSQL.FechaMinima()
-        Date.TryParse(s, Fecha)
+        If Not Date.TryParse(s, Fecha) Then Fecha = zSQL.FechaMinima()
 
         Return Fecha
 
@@ -170,7 +170,7 @@ Public Class zClsModifInternaBase
         Dim Fecha As Date
 
         Fecha = fechaSiError
-        Date.TryParse(s, Fecha)
+        If Not Date.TryParse(s, Fecha) Then Fecha = fechaSiError
 
         Return Fecha
 
