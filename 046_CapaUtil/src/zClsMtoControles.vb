@@ -243,6 +243,7 @@ Public Class zClsMtoControles
         If zControl IsNot Nothing Then
             For a = 0 To zControl.GetUpperBound(0)
                 '' Liberar esa posición del vector
+                If zControl(a) IsNot Nothing Then RemoveHandler zControl(a).MouseUp, AddressOf zEvento_MouseUp
                 zControl(a) = Nothing
             Next
         End If
