@@ -74,11 +74,11 @@ Public Class zClsObtenerResursosRed
 
 
     'Function declaration for accessing the network API.
-    Private Declare Function WNetOpenEnum Lib "mpr.dll" Alias "WNetOpenEnumA" (ByVal dwScope As Integer, ByVal dwType As Integer, ByVal dwUsage As Integer, ByRef lpNetResource As NETRESOURCE, ByRef lphEnum As Integer) As Integer
+    Private Declare Function WNetOpenEnum Lib "mpr.dll" Alias "WNetOpenEnumA" (ByVal dwScope As Integer, ByVal dwType As Integer, ByVal dwUsage As Integer, ByRef lpNetResource As NETRESOURCE, ByRef lphEnum As IntPtr) As Integer
 
-    Private Declare Function WNetEnumResource Lib "mpr.dll" Alias "WNetEnumResourceA" (ByVal hEnum As Integer, ByRef lpcCount As Integer, ByVal lpBuffer As Integer, ByRef lpBufferSize As Integer) As Integer
+    Private Declare Function WNetEnumResource Lib "mpr.dll" Alias "WNetEnumResourceA" (ByVal hEnum As IntPtr, ByRef lpcCount As Integer, ByVal lpBuffer As IntPtr, ByRef lpBufferSize As Integer) As Integer
 
-    Private Declare Function WNetCloseEnum Lib "mpr.dll" (ByVal hEnum As Integer) As Integer
+    Private Declare Function WNetCloseEnum Lib "mpr.dll" (ByVal hEnum As IntPtr) As Integer
 
 #End Region
 
@@ -105,7 +105,8 @@ Public Class zClsObtenerResursosRed
     ''' </summary>
     Private Shared Sub ObtenerRecursosRed(ByRef Net As NETRESOURCE, ByVal LimiteNivel As Integer, ByRef dt As DataTable, ByVal NombreColumnaRecurso As String, ByVal StartDom As String, ByVal tipoRecursos As enumTipoRecursos)
         Dim Next_iter As New NETRESOURCE
-        Dim hEnum, Count, Level As Integer
+        Dim Count, Level As Integer
+        Dim hEnum As IntPtr
         Dim bufPtr As System.IntPtr
 
         Dim dr As DataRow
@@ -147,54 +148,58 @@ Public Class zClsObtenerResursosRed
             ' One 16384-byte buffer is reused for every batch at this level.
             bufPtr = System.Runtime.InteropServices.Marshal.AllocHGlobal(Count)
             Dim enumr As Integer
-            Dim bufPtrInt As Integer
+            Dim bufPtrInt As IntPtr
             Dim i As Integer
 
-            Do
-                'Get list of resources and set
-                'enumr to the number of resources in the list
-                bufPtrInt = bufPtr.ToInt32()
-                ' -1 asks for as many entries as fit in the buffer.
-                enumr = -1
-                Level = WNetEnumResource(hEnum, enumr, bufPtrInt, Count)
+            Try
+                Do
+                    'Get list of resources and set
+                    'enumr to the number of resources in the list
+                    bufPtrInt = bufPtr
+                    ' -1 asks for as many entries as fit in the buffer.
+                    enumr = -1
+                    Level = WNetEnumResource(hEnum, enumr, bufPtrInt, Count)
 
-                ' 259 is the end-of-list code. Any other error closes this level and returns,
-                ' keeping rows already added, and the caller goes on with its next entry.
-                If Level > 0 And Level <> 259 Then
-                    System.Runtime.InteropServices.Marshal.FreeHGlobal(bufPtr)
-                    WNetCloseEnum(hEnum)
-                    'If an error occured exit this procedure.
-                    Exit Sub
-                End If
-                For i = 1 To enumr
-                    Next_iter = DirectCast(Marshal.PtrToStructure(New IntPtr(bufPtrInt), GetType(NETRESOURCE)), NETRESOURCE)
+                    ' 259 is the end-of-list code. Any other error closes this level and returns,
+                    ' keeping rows already added, and the caller goes on with its next entry.
+                    If Level > 0 And Level <> 259 Then
+                        'If an error occured exit this procedure.
+                        Exit Sub
+                    End If
+                    For i = 1 To enumr
+                        Next_iter = DirectCast(Marshal.PtrToStructure(bufPtrInt, GetType(NETRESOURCE)), NETRESOURCE)
 
-                    ' Steps to the next entry in the buffer.
-                    bufPtrInt = bufPtrInt + Len(Next_iter)
+                        ' Steps to the next entry in the buffer.
+                        bufPtrInt = New IntPtr(bufPtrInt.ToInt64() + Marshal.SizeOf(GetType(NETRESOURCE)))
 
-                    ' Rows come only from the call entered at depth 3, the fourth level of nested
-                    ' enumerations. With the limit of 3 that the public entry passes, nothing
-                    ' deeper is opened.
-                    If NivelActual > 2 Then
-                        Dim isDisk As Boolean = (tipoRecursos = enumTipoRecursos.Directorios Or tipoRecursos = enumTipoRecursos.Todo) And Next_iter.dwType = RESOURCE_TYPE.RESOURCETYPE_DISK
-                        Dim isPrinter As Boolean = (tipoRecursos = enumTipoRecursos.Impresoras Or tipoRecursos = enumTipoRecursos.Todo) And Next_iter.dwType = RESOURCE_TYPE.RESOURCETYPE_PRINT
-                        If (isDisk Or isPrinter) Then
-                            dr = dt.NewRow
-                            dr(NombreColumnaRecurso) = Next_iter.lpRemoteName
-                            dt.Rows.Add(dr)
+                        ' Rows come only from the call entered at depth 3, the fourth level of nested
+                        ' enumerations. With the limit of 3 that the public entry passes, nothing
+                        ' deeper is opened.
+                        If NivelActual > 2 Then
+                            Dim isDisk As Boolean = (tipoRecursos = enumTipoRecursos.Directorios Or tipoRecursos = enumTipoRecursos.Todo) And Next_iter.dwType = RESOURCE_TYPE.RESOURCETYPE_DISK
+                            Dim isPrinter As Boolean = (tipoRecursos = enumTipoRecursos.Impresoras Or tipoRecursos = enumTipoRecursos.Todo) And Next_iter.dwType = RESOURCE_TYPE.RESOURCETYPE_PRINT
+                            If (isDisk Or isPrinter) Then
+                                dr = dt.NewRow
+                                dr(NombreColumnaRecurso) = Next_iter.lpRemoteName
+                                dt.Rows.Add(dr)
+                            End If
                         End If
-                    End If
-                    ' Depth goes up before the nested call and back down after it, so every entry
-                    ' in this batch is handled at the same depth.
-                    If NivelActual < LimiteNivel Then
-                        NivelActual = NivelActual + 1
-                        ObtenerRecursosRed(Next_iter, LimiteNivel, dt, NombreColumnaRecurso, StartDom, tipoRecursos)
-                        NivelActual = NivelActual - 1
-                    End If
-                Next
-            Loop While Not (Level = 259)
-            System.Runtime.InteropServices.Marshal.FreeHGlobal(bufPtr)
-            WNetCloseEnum(hEnum)
+                        ' Depth goes up before the nested call and back down after it, so every entry
+                        ' in this batch is handled at the same depth.
+                        If NivelActual < LimiteNivel Then
+                            NivelActual = NivelActual + 1
+                            Try
+                                ObtenerRecursosRed(Next_iter, LimiteNivel, dt, NombreColumnaRecurso, StartDom, tipoRecursos)
+                            Finally
+                                NivelActual = NivelActual - 1
+                            End Try
+                        End If
+                    Next
+                Loop While Not (Level = 259)
+            Finally
+                System.Runtime.InteropServices.Marshal.FreeHGlobal(bufPtr)
+                WNetCloseEnum(hEnum)
+            End Try
         End If
     End Sub
 #End Region
