@@ -364,7 +364,7 @@ Partial Public Class zContenedorPLUs
     <Category("Mireto"), Description("Color de fondo del componente por el lado exterior del borde hasta el límite del componente.")> _
     Public Overrides Property BackColor() As Color
         Get
-            Return mBackColorInt
+            Return MyBase.BackColor
         End Get
         Set(ByVal value As Color)
             ' Transparent is rejected; the outer area is painted from the parent's colour in
@@ -899,10 +899,10 @@ Partial Public Class zContenedorPLUs
 
     'Ampliar el array para agregar la nueva tecla.
     'Se dibujara la pagina la proxima vez que sea necesario.
-        ReDim Preserve mPLUs(mPLUs.GetLength(0) + 1)
+        ReDim Preserve mPLUs(mPLUs.GetLength(0))
         mPLUs(mPLUs.GetUpperBound(0)) = Estructura
         Call CalcularMaxPag()
-        If mPLUs.GetLength(0) = 1 Then
+        If mPLUs.GetLength(0) = 2 Then
             'Coger el ancho y alto del primer elemento que se añade. Y ponerlo por defecto.
             mImgPluWidth = Estructura.AnchoImagen
             mImgPluHeight = Estructura.AltoImagen
@@ -1100,14 +1100,14 @@ Partial Public Class zContenedorPLUs
 
         ElemPorPag = Nhor * Nver
         If mMultipagina Then
-            ' With 12 cells: index 0-9 gives page 0, index 10 falls in page 1's range 1..10,
-            ' and index 11-20 gives page 2.
-            If Index < ElemPorPag - 2 Then
+            ' With 12 cells: index 0-10 gives page 0, index 11-20 gives page 1,
+            ' and index 21-30 gives page 2.
+            If Index < ElemPorPag - 1 Then
                 Return 0
             End If
             For i = 1 To NPaginas - 1
-                Dim minPLU As Integer = (ElemPorPag - 2) * (i - 1) + 1
-                Dim MaxPLU As Integer = (ElemPorPag - 2) * i
+                Dim minPLU As Integer = (ElemPorPag - 2) * (i - 1) + ElemPorPag - 1
+                Dim MaxPLU As Integer = (ElemPorPag - 2) * i + ElemPorPag - 2
                 If Index >= minPLU And Index <= MaxPLU Then
                     Return i
                 End If
@@ -1147,7 +1147,7 @@ Partial Public Class zContenedorPLUs
             Dim TotalPLU As Integer = mPLUs.GetLength(0)
             ElemPorPag = Nhor * Nver
             'Si cabe todo en una pagina estamos a la pagina máxima
-            If TotalPLU <= ElemPorPag - 1 Then
+            If ElemPorPag <= 2 OrElse TotalPLU <= ElemPorPag - 1 Then
                 NPaginas = 1
                 Exit Sub
             End If
