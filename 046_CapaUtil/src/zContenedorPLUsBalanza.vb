@@ -449,7 +449,7 @@ Partial Public Class zContenedorPLUsBalanza
     <System.ComponentModel.Description("Color de fondo del componente por el lado exterior del borde hasta el límite del componente.")> _
     Public Overrides Property BackColor() As Color
         Get
-            Return mBackColorInt
+            Return MyBase.BackColor
         End Get
         Set(ByVal Value As Color)
             'No se admite el color transparente
@@ -912,11 +912,11 @@ Partial Public Class zContenedorPLUsBalanza
 
         'Ahora recolocar todos los PLUs necesita un redibujado de área de cliente total.
         'esto sucede si estamos añadiendo los PLUS inicialmente.
-        If Me.mPLUs.GetLength(0) = 1 Then
+        If Me.mPLUs.GetLength(0) = 2 Then
             'Ecribir el resto de propiedades como si estuviera añadiendo el primer PLU al contenedor
-            Estructura.AnchoImagen = Me.mImgPluWidth
-            Estructura.AltoImagen = Me.mImgPluHeight
-            Estructura.Subtitulo = Me.mPlusConSubtitulo
+            Me.mPLUs(Me.mPLUs.GetUpperBound(0)).AnchoImagen = Me.mImgPluWidth
+            Me.mPLUs(Me.mPLUs.GetUpperBound(0)).AltoImagen = Me.mImgPluHeight
+            Me.mPLUs(Me.mPLUs.GetUpperBound(0)).Subtitulo = Me.mPlusConSubtitulo
 
             Me.NecesitaRedibujarControl(True)
 
@@ -1160,14 +1160,14 @@ Partial Public Class zContenedorPLUsBalanza
         ' Single-screen mode always answers page 0, whatever the index.
         If Not Me.mMultipagina Then Return 0
 
-        ' Worked example with Nmax of 12: indexes 0 to 9 give page 0. Index 10 gives page 1,
-        ' because the range for i = 1 is 1 to 10, and 11 to 20 give page 2. Anything past the last
-        ' range falls back to the last page.
-        If Index < Nmax - 2 Then
+        ' Worked example with Nmax of 12: indexes 0 to 10 give page 0. Indexes 11 to 20 give page
+        ' 1, because the range for i = 1 is 11 to 20, and 21 to 30 give page 2. Anything past the
+        ' last range falls back to the last page.
+        If Index <= Nmax - 2 Then
             Return 0
         Else
             For i = 1 To NPaginas - 1
-                If Index >= (Nmax - 2) * (i - 1) + 1 And Index <= (Nmax - 2) * i Then Return i
+                If Index >= (Nmax - 2) * (i - 1) + Nmax - 1 And Index <= (Nmax - 2) * (i + 1) Then Return i
             Next
             Return NPaginas - 1
         End If
@@ -1249,6 +1249,7 @@ Partial Public Class zContenedorPLUsBalanza
                 RemoveHandler oControl.MouseDown, AddressOf PluMouseDown
             End If
             Me.Controls.RemoveAt(i)
+            oControl.Dispose()
         Next
         mPagina = 0
     End Sub
@@ -1374,6 +1375,7 @@ Partial Public Class zContenedorPLUsBalanza
 
         Public Function Recuperar(ByVal nombre As String) As EstadoVisual
             Dim e As EstadoVisual
+            If mEstado Is Nothing Then Return Nothing
             For Each e In mEstado
                 If e.Identificador = nombre Then
                     Return e
