@@ -163,6 +163,7 @@ Public Class zFileText
         cont = cont.Substring(0, cont.Length - 2)
         x = Nothing
         x = Split(cont, vbCrLf)
+        mNumLineas = x.GetUpperBound(0) + 1
     End Sub
 
 End Class
