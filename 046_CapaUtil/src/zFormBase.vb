@@ -98,6 +98,7 @@ Public Class zFormBase
 
     Dim mVerErroresAlEntrar As Boolean
     Dim ErrorStr As String = ""
+    Dim bsErrorFinalizarEdicion As String = ""
     Dim BloqueoControlaModo As Boolean = False
     ''' <summary>
     ''' Key of the last record read or browsed; Nothing when the last read failed.
@@ -403,7 +404,7 @@ Public Class zFormBase
 
         'Pasamos los BindingSources que nos pasan a mi array bsLin
         If Not Cfg.zBS Is Nothing And Not zMto Is Nothing Then
-            If UBound(Cfg.zBS) > UBound(bsLin) Then ReDim Preserve bsLin(UBound(Cfg.zBS))
+            If UBound(Cfg.zBS) + 1 > UBound(bsLin) Then ReDim Preserve bsLin(UBound(Cfg.zBS) + 1)
 
             'Asignamos en primera posición el detalle del mto para que sea el que se ponga por defecto   22/06/2010
             Dim n As Integer = 1
@@ -709,8 +710,8 @@ Public Class zFormBase
         ' Ignored while layout is suspended, so binding moves during load do not reach
         ' CambioCabecera handlers.
         If Not LayoutSuspendido Then
-            zVerErroresDeValidacion()
             If IsNothing(zMto.Cab) Then Exit Sub 'Esto pasa si se ha cargado una fila duplicada con duplicador WS
+            zVerErroresDeValidacion()
             If Not zMto.HayDatos() Then Exit Sub
             RaiseEvent CambioCabecera(muTabla, muCampo, muValor)
         End If
@@ -1001,7 +1002,7 @@ Public Class zFormBase
             End If
 
             'Comprobar número máximo de registros que permiten
-            If Cfg.LimiteNumRegistros > 0 AndAlso zTableAdapter.DameNumRegistrosTabla(zMto.Cab.TableName) > Cfg.LimiteNumRegistros Then
+            If Cfg.LimiteNumRegistros > 0 AndAlso zTableAdapter.DameNumRegistrosTabla(zMto.Cab.TableName) >= Cfg.LimiteNumRegistros Then
                 zInterCU.MessageBoxRENVEREL(String.Format(zTraduccion.Traduc(7846), Cfg.LimiteNumRegistros), zClsTraducConfig.KdiAtencion,
                                        MessageBoxButtons.OK, MessageBoxIcon.Exclamation,
                                        MessageBoxDefaultButton.Button1, MiTamanyo, 0, False)
@@ -1250,7 +1251,7 @@ Public Class zFormBase
         End If
 
         'Comprobar número máximo de registros que permiten
-        If Cfg.LimiteNumRegistros > 0 AndAlso zTableAdapter.DameNumRegistrosTabla(zMto.Cab.TableName) > (Cfg.LimiteNumRegistros) Then
+        If Cfg.LimiteNumRegistros > 0 AndAlso zTableAdapter.DameNumRegistrosTabla(zMto.Cab.TableName) >= (Cfg.LimiteNumRegistros) Then
             zInterCU.MessageBoxRENVEREL(String.Format(zTraduccion.Traduc(7846), Cfg.LimiteNumRegistros), zClsTraducConfig.KdiAtencion,
                                   MessageBoxButtons.OK, MessageBoxIcon.Exclamation,
                                   MessageBoxDefaultButton.Button1, MiTamanyo, 0, False)              'Mensaje que No permite crear Nuevo Registro
@@ -1627,6 +1628,7 @@ Public Class zFormBase
         ' lines are committed. An exception from any EndEdit skips the remaining sources.
         Validate(False)
         System.Windows.Forms.Application.DoEvents()
+        bsErrorFinalizarEdicion = ""
         Try
             If Not bsLin(0) Is Nothing Then bsLin(0).EndEdit()
             For I = 1 To UBound(bsLin)
@@ -1637,6 +1639,7 @@ Public Class zFormBase
             Next
         Catch ex As Exception
             'Error edit finalizado
+            bsErrorFinalizarEdicion = ex.Message
         End Try
     End Sub
 
@@ -1825,6 +1828,12 @@ Public Class zFormBase
         ' errors collected.
         zFoco.ValidarControl(Nothing, True)                 'Comprobar que controles no han pasado por el Click
         bsFinalizarEdicion()                                'Si usas los Dr editando cuando se mete el binding no le da la gana de grabarlo el tío
+        If bsErrorFinalizarEdicion <> "" Then
+            If VerErrores Then zInterCU.MessageBoxRENVEREL(bsErrorFinalizarEdicion, zClsTraducConfig.KdiAtencion,
+                                      MessageBoxButtons.OK, MessageBoxIcon.Exclamation,
+                                      MessageBoxDefaultButton.Button1, MiTamanyo, 0, False)
+            Return False
+        End If
         zFoco.ValidarMantenimiento()                        'Comprobar líneas si no pulsan sobre el binding
         Dim Mens As String = zVerErroresDeValidacion()
         If Mens <> "" Then
