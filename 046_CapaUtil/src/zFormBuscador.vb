@@ -78,6 +78,7 @@ Public Class zFormBuscador : Implements ISelectorBuscador(Of DataTable, DataRow)
     Protected Overridable Sub Dispose(disposing As Boolean)
         If Not Me.disposedValue Then
             If disposing Then
+                Me.mSelector.Dispose()
             End If
         End If
         Me.disposedValue = True
