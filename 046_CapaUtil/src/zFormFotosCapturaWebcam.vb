@@ -52,7 +52,7 @@ Public Class zFormFotosCapturaWebcam
 
         ' When no frame is captured, the form stays open so the user can try again.
         If mImagen IsNot Nothing Then
-            Me.Close()
+            CerrarFormulario()
         End If
     End Sub
 
