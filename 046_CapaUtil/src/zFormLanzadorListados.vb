@@ -233,6 +233,7 @@ Public Class zFormLanzadorListados
         If pFoco < BotV Then
             If boton(BotN) Is Nothing Then Exit Sub
             With boton(BotN)
+                lblFoco.Parent = .Parent
                 T = .Top
                 L = .Left
                 W = .Width
@@ -240,6 +241,7 @@ Public Class zFormLanzadorListados
             End With
         Else
             With BotonSalir
+                lblFoco.Parent = .Parent
                 T = .Top
                 L = .Left
                 W = .Width
