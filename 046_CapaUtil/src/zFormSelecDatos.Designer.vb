@@ -336,7 +336,7 @@ Partial Class zFormSelecDatos
         Me.BtnAceptar.Name = "BtnAceptar"
         Me.BtnAceptar.Size = New System.Drawing.Size(122, 45)
         Me.BtnAceptar.TabIndex = 20
-        Me.BtnAceptar.Text = "Cancelar"
+        Me.BtnAceptar.Text = "Aceptar"
         Me.BtnAceptar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'zFormSelecDatos
