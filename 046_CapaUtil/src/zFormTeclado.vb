@@ -124,6 +124,7 @@ Public Class zFormTeclado
                         If TypeOf c Is TellaNoBotonMto OrElse TypeOf c Is TellaNoBotonBuscador Then
                             AddHandler c.MouseDown, AddressOf OcultarTeclado2
                             AddHandler c.MouseUp, AddressOf MostrarTeclado
+                            ControlesAsociados.Add(c)
                         End If
                         If c.Controls.Count > 0 Then
                             EstablecerControlesAsociados(c.Controls)
@@ -203,20 +204,20 @@ Public Class zFormTeclado
     Protected Function CalcularLocationTeclado(ByVal puntoSender As System.Drawing.Point, ByVal sz As System.Drawing.Size) As Drawing.Point
         Dim pt As New System.Drawing.Point()
 
-        Dim screenSize As System.Drawing.Size = Screen.GetBounds(puntoSender).Size
+        Dim screenBounds As Rectangle = Screen.GetBounds(puntoSender)
 
-        If screenSize.Height - (puntoSender.Y + sz.Height + 1) > Me.Height Then
+        If screenBounds.Bottom - (puntoSender.Y + sz.Height + 1) > Me.Height Then
             pt.Y = puntoSender.Y + sz.Height + 1
         Else
             pt.Y = puntoSender.Y - Me.Height - 1
         End If
-        If screenSize.Width - puntoSender.X > Me.Width Then
+        If screenBounds.Right - puntoSender.X > Me.Width Then
             pt.X = puntoSender.X
         Else
-            If puntoSender.X + sz.Width > Me.Width Then
+            If puntoSender.X + sz.Width - screenBounds.X > Me.Width Then
                 pt.X = puntoSender.X + sz.Width - Me.Width
             Else
-                pt.X = CInt((screenSize.Width - Me.Width) / 2)
+                pt.X = screenBounds.X + CInt((screenBounds.Width - Me.Width) / 2)
             End If
         End If
 
@@ -242,9 +243,9 @@ Public Class zFormTeclado
 
         Dim posiciones(3) As System.Drawing.Point
         posiciones(0) = New System.Drawing.Point(area.Location.X, yT)
-        posiciones(1) = New System.Drawing.Point(szT.Width - Me.Width, yT)
+        posiciones(1) = New System.Drawing.Point(area.Right - Me.Width, yT)
         posiciones(2) = New System.Drawing.Point(nPP.X, yT + szT.Height - Me.Height)
-        posiciones(3) = New System.Drawing.Point(szT.Width - Me.Width, yT + szT.Height - Me.Height)
+        posiciones(3) = New System.Drawing.Point(area.Right - Me.Width, yT + szT.Height - Me.Height)
 
 
         Dim p As Point = posiciones(3)
@@ -316,6 +317,8 @@ Public Class zFormTeclado
         For Each c As Control In ControlesAsociados
             RemoveHandler c.Enter, AddressOf CambioControlAsociado
             RemoveHandler c.Leave, AddressOf OcultarTeclado
+            RemoveHandler c.MouseDown, AddressOf OcultarTeclado2
+            RemoveHandler c.MouseUp, AddressOf MostrarTeclado
         Next
         For Each ug As UltraGrid In UgAsociados
             RemoveHandler ug.AfterEnterEditMode, AddressOf CambioControlAsociadoUltraGrid
