@@ -5,7 +5,7 @@ Imports Traducs.Traducs
 ''' range opens anything.
 ''' </summary>
 Public Class zForm_Enlace
-    Public IndexSel As Integer
+    Public IndexSel As Integer = -1
 
     Public Sub New()
 
