@@ -616,6 +616,8 @@ Partial Public Class zLabelsInfoTPV
                 RemoveHandler CType(LblTemp, Label).Click, AddressOf LabelClick
             End If
             Me.Controls.RemoveAt(i)
+            If TypeOf LblTemp Is Label Then LblTemp.Font.Dispose()
+            LblTemp.Dispose()
         Next
     End Sub
 
@@ -721,6 +723,8 @@ Partial Public Class zLabelsInfoTPV
                         Etiqueta.Text = ""
                 End Select
 
+                Me.mValoresEtiquetas(CInt(Etiqueta.Tag)) = Info
+
                 If TipoInfo <> zModTiposTPV.TiposLabelInformacion.Error AndAlso
                     Info IsNot Nothing AndAlso
                     Info.Trim <> "" Then
@@ -780,7 +784,7 @@ Partial Public Class zLabelsInfoTPV
         ' other type uses Date.ToString.
         Select Case TipoInfo
             Case zModTiposTPV.TiposLabelInformacion.Hora
-                Me.MostrarInformacion(TipoInfo, Info.Hour.ToString & ":" & Info.Minute.ToString)
+                Me.MostrarInformacion(TipoInfo, Info.Hour.ToString & ":" & Info.Minute.ToString("00"))
             Case zModTiposTPV.TiposLabelInformacion.Fecha
                 Me.MostrarInformacion(TipoInfo, Info.ToShortDateString)
             Case zModTiposTPV.TiposLabelInformacion.FechaHora
@@ -844,7 +848,7 @@ Partial Public Class zLabelsInfoTPV
                     zModTiposTPV.TiposLabelInformacion.ImprimirCocina
                 }
 
-                Me.NumeroEtiquetas = EtiquetasMuestra.Length
+                Me.mNumEtiquetas = EtiquetasMuestra.Length
                 Me.Etiquetas = EtiquetasMuestra
             Case 6
                 Me.mEsHosteleria = True
@@ -866,7 +870,7 @@ Partial Public Class zLabelsInfoTPV
                     zModTiposTPV.TiposLabelInformacion.Empleado,
                     zModTiposTPV.TiposLabelInformacion.ImprimirTicket,
                     zModTiposTPV.TiposLabelInformacion.ImprimirCocina}
-                Me.NumeroEtiquetas = EtiquetasMuestra.Length
+                Me.mNumEtiquetas = EtiquetasMuestra.Length
                 Me.Etiquetas = EtiquetasMuestra
             Case 9, 19 'Panaderia
                 Me.mEsHosteleria = False
@@ -892,7 +896,7 @@ Partial Public Class zLabelsInfoTPV
                         zModTiposTPV.TiposLabelInformacion.Empleado,
                         zModTiposTPV.TiposLabelInformacion.ImprimirTicket,
                         zModTiposTPV.TiposLabelInformacion.ImprimirCocina}
-                    Me.NumeroEtiquetas = EtiquetasMuestra.Length
+                    Me.mNumEtiquetas = EtiquetasMuestra.Length
                     Me.Etiquetas = EtiquetasMuestra
                 Else
                     Dim EtiquetasMuestra() As zModTiposTPV.TiposLabelInformacion = {zModTiposTPV.TiposLabelInformacion.Terminal,
@@ -906,7 +910,7 @@ Partial Public Class zLabelsInfoTPV
                         zModTiposTPV.TiposLabelInformacion.EmpleadoNombre,
                         zModTiposTPV.TiposLabelInformacion.ImprimirTicket,
                         zModTiposTPV.TiposLabelInformacion.ImprimirCocina}
-                    Me.NumeroEtiquetas = EtiquetasMuestra.Length
+                    Me.mNumEtiquetas = EtiquetasMuestra.Length
                     Me.Etiquetas = EtiquetasMuestra
                 End If
             Case 2, 7, 8, 12 'Comercio/Peluquerias/Tallas y Colores/Licencia Electrónica
@@ -930,7 +934,7 @@ Partial Public Class zLabelsInfoTPV
                         zModTiposTPV.TiposLabelInformacion.UltimoDocumento,
                         zModTiposTPV.TiposLabelInformacion.EmpleadoNombre,
                         zModTiposTPV.TiposLabelInformacion.ImprimirTicket}
-                    Me.NumeroEtiquetas = EtiquetasMuestra.Length
+                    Me.mNumEtiquetas = EtiquetasMuestra.Length
                     Me.Etiquetas = EtiquetasMuestra
                 Else
                     Dim EtiquetasMuestra() As zModTiposTPV.TiposLabelInformacion = {zModTiposTPV.TiposLabelInformacion.Terminal,
@@ -942,7 +946,7 @@ Partial Public Class zLabelsInfoTPV
                         zModTiposTPV.TiposLabelInformacion.UltimoDocumento,
                         zModTiposTPV.TiposLabelInformacion.EmpleadoNombre,
                         zModTiposTPV.TiposLabelInformacion.ImprimirTicket}
-                    Me.NumeroEtiquetas = EtiquetasMuestra.Length
+                    Me.mNumEtiquetas = EtiquetasMuestra.Length
                     Me.Etiquetas = EtiquetasMuestra
                 End If
             ' Unknown application numbers leave the types, flags and MargenHor unchanged, and only
