@@ -127,11 +127,18 @@ Public Class zMantenimiento
     End Function
 
     Public Sub ReiniciarConexionBD()
+        If TaCab IsNot Nothing Then TaCab.Dispose()
         TaCab = _DameNuevoTableAdapter()
+
+        If TaConexion IsNot Nothing Then
+            TaConexion.Dispose()
+            TaConexion = Nothing
+        End If
 
         ' Only slots that already have an adapter get a new one; EnlaceLineas creates the others.
         For Cx As Integer = 0 To TaLin.GetUpperBound(0)
             If (TaLin(Cx) IsNot Nothing) Then
+                TaLin(Cx).Dispose()
                 TaLin(Cx) = _DameNuevoTableAdapter()
             End If
         Next
@@ -246,7 +253,7 @@ Public Class zMantenimiento
     End Sub
 
     Protected Overridable Sub SiguienteCodigo(ColumnasClave() As String, ByRef ValoresClave() As Object)
-        Dim ts As New zTableAdapter
+        Dim ts As zTableAdapter = _DameNuevoTableAdapter()
         Dim op As Object
 
 
@@ -254,6 +261,7 @@ Public Class zMantenimiento
         ' IncrementaVectorValoresClave then adds one. Example: a returned 17 in an Integer or
         ' Decimal key becomes 18. A query returning Nothing leaves the array unchanged.
         op = ts.UtilEscalarMulticlave(zTableAdapter.TaCmdUtil.UltimoCodigo, Cab.TableName, ColumnasClave, ValoresClave)
+        ts.Dispose()
 
         If (op Is Nothing) Then
             Return
@@ -1354,11 +1362,13 @@ Public Class zMantenimiento
                             Try
                                 Call DespuesDeGrabarEnDiscoOMemoriaCancelable(ProcesoEnDisco, Confirmar)
                             Catch ex As Exception
+                                Call zActivaError(ex.Message, TipoExcep.ExcepcionCapturada)
+                                Confirmar = True
                             End Try
 
                             ' Confirmar is a cancel flag: the hook sets it to True to make Grabar
                             ' return False, and Complete is then skipped. Exceptions from this
-                            ' hook are ignored and count as not cancelling. This hook is never
+                            ' hook are recorded and count as cancelling. This hook is never
                             ' called on the non-transactional path.
                             If Confirmar Then Retorno = False
                         End If
@@ -1447,6 +1457,7 @@ Public Class zMantenimiento
                 ' Borrado de tablas lineas (no borramos las cabeceras !)
 
                 For i1 = TblAsoc.GetUpperBound(0) To 0 Step -1 ' Val 0 para grabar tb algunos datos de las cabeceras!
+                    If TblAsoc(i1) Is Nothing Then Continue For
                     ' Multi-level save, pass one: only Deleted rows, from the deepest level down
                     ' to level 0, so child rows leave the database before the rows above them. The
                     ' header was already updated above. Example: table 2 at level 1 and table 1 at
@@ -1463,6 +1474,7 @@ Public Class zMantenimiento
                 ' Insercion de la cabecera y las lineas
 
                 For i1 = 0 To TblAsoc.GetUpperBound(0) ' Val 0 para grabar tb algunos datos de las cabeceras!
+                    If TblAsoc(i1) Is Nothing Then Continue For
                     ' Pass two goes from level 0 upwards, so parents are inserted or modified
                     ' before their children. Select() without arguments returns current rows only,
                     ' with deleted ones excluded. Example: table 1, then table 2.
@@ -1573,6 +1585,7 @@ Public Class zMantenimiento
 
                 ' esborrem MULTI FILES
                 For i1 = TblAsoc.GetUpperBound(0) To 0 Step -1
+                    If TblAsoc(i1) Is Nothing Then Continue For
                     For i2 = 0 To TblAsoc(i1).GetUpperBound(0)
                         i3 = TblAsoc(i1)(i2)
                         ' Select() returns a snapshot array. Iterating it instead of Rows lets
@@ -1653,7 +1666,7 @@ Public Class zMantenimiento
             End If
 
             ' The lookup adapter is created on first use with this object's connection settings
-            ' and kept until disposal.
+            ' and kept until the connection is reset or the object is disposed.
             If TaConexion Is Nothing Then TaConexion = _DameNuevoTableAdapter()
 
             ' Hacemos colt b = "SELECT COUNT(*) FROM TablaY WHERE (ColumnaY='X')"
@@ -2475,6 +2488,11 @@ Public Class zMantenimiento
 
                 End If
             Catch ex As Exception
+                If CadBloq = "" Then CadBloq = ex.Message
+                Call zErrorValidacionPoner(Row, Column, CadBloq)
+                If MostrarMensajesError Then
+                    zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
+                End If
             End Try
             DrDeBloq = Nothing
             DcDeBloq = Nothing
@@ -2523,92 +2541,95 @@ Public Class zMantenimiento
 
         If BloqueoEventos.EstadoBloqueo() Then Return
         ' Per-table guard: writes made by the hooks below to the same table are not validated
-        ' again. The flag is reset only at the end of this method.
+        ' again. The flag is reset when this method ends, also after an exception.
         If AntiRecursionEventoChangeLin(nTabla) = True Then Return
 
         AntiRecursionEventoChangeLin(nTabla) = True
+        Try
 
-        ' Necesario para poder permitir la validacion de cambio de valor en una linea 
-        ' (segun las circunstancias de la cabecera) sin que la edicion deje que una 
-        ' columna oculte las demas esperando a que cambie la siguiente (de por ejemplo,
-        ' carga desde disco)
-        If zDataRowEnEdicion(Row, Column) Then
-            ' Pending edits on other columns are committed first so the checks below see the whole
-            ' row, not just this column.
-            Row.EndEdit()
-        End If
+            ' Necesario para poder permitir la validacion de cambio de valor en una linea 
+            ' (segun las circunstancias de la cabecera) sin que la edicion deje que una 
+            ' columna oculte las demas esperando a que cambie la siguiente (de por ejemplo,
+            ' carga desde disco)
+            If zDataRowEnEdicion(Row, Column) Then
+                ' Pending edits on other columns are committed first so the checks below see the whole
+                ' row, not just this column.
+                Row.EndEdit()
+            End If
 
-        If Cab.Rows.Count > 0 Then
-            Call EnlaceTipadoCabecera(Cab.Rows(0))
-        End If
+            If Cab.Rows.Count > 0 Then
+                Call EnlaceTipadoCabecera(Cab.Rows(0))
+            End If
 
-        'Debemos tener claros los campos a precintar en las lineas
-        Call EnlaceTipadoLineas(nTabla, Row)
+            'Debemos tener claros los campos a precintar en las lineas
+            Call EnlaceTipadoLineas(nTabla, Row)
 
-        ColEdicion(nTabla) = Column
+            ColEdicion(nTabla) = Column
 
-        ' Borramos solo los errores de validacion
-        CadError = ""
-        Call zErrorValidacionQuitar(Row, Column)
+            ' Borramos solo los errores de validacion
+            CadError = ""
+            Call zErrorValidacionQuitar(Row, Column)
 
 
-        If Row.IsNull(Column) = False OrElse (Row.IsNull(Column) AndAlso Row.HasVersion(DataRowVersion.Original)) Then
+            If Row.IsNull(Column) = False OrElse (Row.IsNull(Column) AndAlso Row.HasVersion(DataRowVersion.Original)) Then
 
-            DrDeBloq = Row
-            DcDeBloq = Column
-            Try
-                If Row.IsNull(Column) = False Then zClsAplicacion.Sql.FmtCampoBD(Row, Column)
-                Call BloquearCampoLineas(nTabla, Column, Row, CadBloq)
-                If CadBloq <> "" Then
-                    ' Must be set before the write below. Otherwise the RowChanged from restoring
-                    ' ValorDeBloq would run the table recalculation hooks as if the user had
-                    ' edited the row.
-                    IgnorarRowChangePorBloqueo = True
-                    Row(Column) = ValorDeBloq ' Debido a un bloqueo no recupera el ultimo dato
-                    If MostrarMensajesError Then
-                        zInterCU.MessageBoxOk(CadBloq, MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
+                DrDeBloq = Row
+                DcDeBloq = Column
+                Try
+                    If Row.IsNull(Column) = False Then zClsAplicacion.Sql.FmtCampoBD(Row, Column)
+                    Call BloquearCampoLineas(nTabla, Column, Row, CadBloq)
+                    If CadBloq <> "" Then
+                        ' Must be set before the write below. Otherwise the RowChanged from restoring
+                        ' ValorDeBloq would run the table recalculation hooks as if the user had
+                        ' edited the row.
+                        IgnorarRowChangePorBloqueo = True
+                        Row(Column) = ValorDeBloq ' Debido a un bloqueo no recupera el ultimo dato
+                        If MostrarMensajesError Then
+                            zInterCU.MessageBoxOk(CadBloq, MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
+                        End If
+
                     End If
+                Catch ex As Exception
+                End Try
+                DrDeBloq = Nothing
+                DcDeBloq = Nothing
+            End If
 
+            If Column.AllowDBNull = False Then
+                If Row.IsNull(Column) = True Then
+                    CadError = Traducs.Traducs.Traduc(8037)
+                    Call zErrorValidacionPoner(Row, Column, CadError)
                 End If
-            Catch ex As Exception
-            End Try
-            DrDeBloq = Nothing
-            DcDeBloq = Nothing
-        End If
-
-        If Column.AllowDBNull = False Then
-            If Row.IsNull(Column) = True Then
-                CadError = Traducs.Traducs.Traduc(8037)
-                Call zErrorValidacionPoner(Row, Column, CadError)
             End If
-        End If
 
-        ' El formateo SQL debe hacerse siempre (incluso con vb.empty) para luego borrar los errores
-        ' de null value, etc... (Habria que revisar como estan las BD para ver si necesita como mostrar el null por defecto
-        If CadError = "" AndAlso Not Row.IsNull(Column) Then
-            ' Unlike the header, formatting here is skipped for null values.
-            zClsAplicacion.Sql.FmtCampoBD(Row, Column)
-        End If
-
-        If CadError = "" AndAlso CadBloq = "" AndAlso Not Row.IsNull(Column) Then
-
-            ' Valida conexiones BD siempre que los controles basicos esten correctos
-            Call zValidarConexionesBD(nTabla, Row, Column)
-
-
-            ' Valida la columna con los criterios personalizados
-            Call ValidarCampoLineas(nTabla, Column, Row, ProposedValue, CadError)
-
-            If CadError <> "" Then
-                Call zErrorValidacionPoner(Row, Column, CadError)
+            ' El formateo SQL debe hacerse siempre (incluso con vb.empty) para luego borrar los errores
+            ' de null value, etc... (Habria que revisar como estan las BD para ver si necesita como mostrar el null por defecto
+            If CadError = "" AndAlso Not Row.IsNull(Column) Then
+                ' Unlike the header, formatting here is skipped for null values.
+                zClsAplicacion.Sql.FmtCampoBD(Row, Column)
             End If
-        End If
 
-        If CadError = "" AndAlso CadBloq = "" AndAlso Not Row.IsNull(Column) Then
-            Call CalcularCampoLineas(nTabla, Column, Row)
-        End If
+            If CadError = "" AndAlso CadBloq = "" AndAlso Not Row.IsNull(Column) Then
 
-        AntiRecursionEventoChangeLin(nTabla) = False
+                ' Valida conexiones BD siempre que los controles basicos esten correctos
+                Call zValidarConexionesBD(nTabla, Row, Column)
+
+
+                ' Valida la columna con los criterios personalizados
+                Call ValidarCampoLineas(nTabla, Column, Row, ProposedValue, CadError)
+
+                If CadError <> "" Then
+                    Call zErrorValidacionPoner(Row, Column, CadError)
+                End If
+            End If
+
+            If CadError = "" AndAlso CadBloq = "" AndAlso Not Row.IsNull(Column) Then
+                Call CalcularCampoLineas(nTabla, Column, Row)
+            End If
+
+        Finally
+            AntiRecursionEventoChangeLin(nTabla) = False
+        End Try
     End Sub
 
     ' Llena de datos no nulos los campos a null mejorando la integridad
@@ -3029,7 +3050,7 @@ Public Class zMantenimiento
 
 
     Public Overridable Function AutocodigoCodigoUnitario(Optional ByVal sWhere As String = "") As Decimal
-        Dim cts As New zTableAdapter
+        Dim cts As zTableAdapter = _DameNuevoTableAdapter()
         Dim S As Object = cts.UtilEscalar(zTableAdapter.TaCmdUtil.UltimoCodigo, Cab.TableName, Cab.PrimaryKey(0).ColumnName, "", sWhere)
         Dim AutoCod As Decimal
 
@@ -3132,46 +3153,54 @@ Public Class zMantenimiento
 
         If Mto Is Nothing Then Return "NO SE HA CREADO LA RUTINA <Duplicar_DameInstancia>"
 
-        ' El registro destino no debe existir
-        If Mto.Leer(CopiaCodigos) Then Return Traducs.Traducs.Traduc(8041)
+        Try
 
-        ' Leer returning True above means the target key already exists. The copy then locks its
-        ' own key.
-        If Not Mto.NuevoConBloqueo(CopiaCodigos) Then Return Traducs.Traducs.Traduc(8042)
+            ' El registro destino no debe existir
+            If Mto.Leer(CopiaCodigos) Then Return Traducs.Traducs.Traduc(8041)
 
-        ' Copiamos la cabecera
-        Mto.Cab = Cab.Clone()
-        ' Clone copies only the schema; CopiarTabla fills the rows.
-        zDatos.CopiarTabla(Mto.Cab, Cab, "", FiltroOrderBy(0))
-        Mto.EnlaceCabecera(Mto.Cab)
+            ' Leer returning True above means the target key already exists. The copy then locks its
+            ' own key.
+            If Not Mto.NuevoConBloqueo(CopiaCodigos) Then Return Traducs.Traducs.Traduc(8042)
 
-        ' Copiamos las lineas permitidas
-        For Cx As Integer = 0 To Lin.GetUpperBound(0)
-            ' Unlike most loops, slot 0 is included here when allowed.
-            If Lin(Cx) IsNot Nothing AndAlso PermitirDuplicarEnDisco(Cx) Then
-                Mto.Lin(Cx) = Lin(Cx).Clone()
-                zDatos.CopiarTabla(Mto.Lin(Cx), Lin(Cx), "", FiltroOrderBy(Cx))
-                Mto.EnlaceLineas(Cx, Mto.Lin(Cx), 0)
+            ' Copiamos la cabecera
+            Mto.Cab = Cab.Clone()
+            ' Clone copies only the schema; CopiarTabla fills the rows.
+            zDatos.CopiarTabla(Mto.Cab, Cab, "", FiltroOrderBy(0))
+            Mto.EnlaceCabecera(Mto.Cab)
+
+            ' Copiamos las lineas permitidas
+            For Cx As Integer = 0 To Lin.GetUpperBound(0)
+                ' Unlike most loops, slot 0 is included here when allowed.
+                If Lin(Cx) IsNot Nothing AndAlso PermitirDuplicarEnDisco(Cx) Then
+                    Mto.Lin(Cx) = Lin(Cx).Clone()
+                    zDatos.CopiarTabla(Mto.Lin(Cx), Lin(Cx), "", FiltroOrderBy(Cx))
+                    Mto.EnlaceLineas(Cx, Mto.Lin(Cx), 0)
+                End If
+            Next
+
+            ' All copied rows become Added with the new key, so Grabar inserts them.
+            Call Mto.CambiarClavePrincipal(CopiaCodigos)
+
+            Call Mto.EnlaceTipadoCabecera(Mto.Cab.Rows(0))
+
+            Call Mto.Duplicar_CambiosEnMemoriaAntesDeGrabar()
+
+            ' Saved with a transaction when possible and with the copy's own hook flags. On failure
+            ' the copy's row marks are reported.
+            If Not Mto.Grabar(False, True, Mto.DuplicarConEventoAntes, Mto.DuplicarConEventoDespues) Then
+                CadError = Mto.RapportErroresMantenimiento()
+                If CadError = "" Then CadError = Mto.CadenaExcepcion
+                If CadError = "" Then CadError = "NO SE HA GRABADO EL REGISTRO DUPLICADO"
+            Else
+                ' Called on this source instance, with the saved copy as argument.
+                Call Duplicar_CambiosDespuesDeGrabar(Mto)
             End If
-        Next
 
-        ' All copied rows become Added with the new key, so Grabar inserts them.
-        Call Mto.CambiarClavePrincipal(CopiaCodigos)
+            Call Mto.Desbloquear(False)
 
-        Call Mto.EnlaceTipadoCabecera(Mto.Cab.Rows(0))
-
-        Call Mto.Duplicar_CambiosEnMemoriaAntesDeGrabar()
-
-        ' Saved with a transaction when possible and with the copy's own hook flags. On failure
-        ' the copy's row marks are reported.
-        If Not Mto.Grabar(False, True, Mto.DuplicarConEventoAntes, Mto.DuplicarConEventoDespues) Then
-            CadError = Mto.RapportErroresMantenimiento()
-        Else
-            ' Called on this source instance, with the saved copy as argument.
-            Call Duplicar_CambiosDespuesDeGrabar(Mto)
-        End If
-
-        Call Mto.Desbloquear(False)
+        Finally
+            Mto.Dispose()
+        End Try
 
         Return CadError
     End Function
