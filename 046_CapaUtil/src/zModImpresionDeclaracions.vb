@@ -97,8 +97,8 @@ Public Module zModImpresionDeclaracions
     End Function
 
     Public Function DameInfoMask(ByVal MascaraDisenyo As enumMascaraNombreDisenyo) As MascDisenyos
-        ' This method does not call InitMaskDisenyo. Before any other lookup the dictionary is
-        ' empty and Nothing is returned.
+        ' Loads the masks first, as the other lookups do.
+        InitMaskDisenyo()
         If mDicMaskXenumMask.ContainsKey(MascaraDisenyo) Then
             Dim info As MascDisenyos = mDicMaskXenumMask(MascaraDisenyo)
             ' Returns a new instance built from the stored values, so changing it does not alter
@@ -553,7 +553,9 @@ Public Module zModImpresionDeclaracions
                     Dim cadenaValor As String = valorNumerico.ToString()
                     ' Digits beyond the width are cut, not rounded, before formatting: 1234.5678
                     ' with width 6 becomes 1234.5.
-                    cadenaValor = cadenaValor.Substring(0, Math.Min(caracteres, cadenaValor.Length))
+                    If caracteres > 0 Then
+                        cadenaValor = cadenaValor.Substring(0, Math.Min(caracteres, cadenaValor.Length))
+                    End If
                     resultado = String.Format(formato, Decimal.Parse(cadenaValor))
                     ' With an "N" prefix, trailing decimal zeros are turned into spaces so the
                     ' column keeps its width: N2 turns "3.50" into "3.5 ".
@@ -630,7 +632,9 @@ Public Module zModImpresionDeclaracions
                                 If TypeOf valorAsociado Is Decimal Then
                                     valorNumerico = CDec(valorAsociado)
                                     Dim cadenaAsociada As String = valorNumerico.ToString()
-                                    cadenaAsociada = cadenaAsociada.Substring(0, Math.Min(caracteres, cadenaAsociada.Length))
+                                    If caracteres > 0 Then
+                                        cadenaAsociada = cadenaAsociada.Substring(0, Math.Min(caracteres, cadenaAsociada.Length))
+                                    End If
                                     resultado = String.Format(formato, Decimal.Parse(cadenaAsociada))
                                 ElseIf TypeOf valorAsociado Is String Then
                                     resultado = CStr(valorAsociado)
@@ -657,6 +661,7 @@ Public Module zModImpresionDeclaracions
                             Else
                                 valorCondicion = If(dr.Table.DataSet IsNot Nothing, dr.Table.DataSet.Tables(camposCondicion(0)).Rows(0)(camposCondicion(1)), "")
                             End If
+                            literalVerdadero = False
                             If TypeOf valorCondicion Is Decimal Then
                                 literalVerdadero = CDec(valorCondicion) <> 0D
                             ElseIf TypeOf valorCondicion Is Boolean Then
