@@ -115,6 +115,7 @@ Partial Public Class zPLU
         Set(ByVal Valor As System.Drawing.Color)
             If Valor <> mColorBorde Then
                 If Valor = System.Drawing.Color.Transparent Then
+                    mColorBorde = Valor
                     TamanyoBorde = 0
                 Else
                     TamanyoBorde = 1
@@ -663,6 +664,7 @@ Partial Public Class zPLU
             EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Normal
             RedibujarControl(False)
         End If
+        MyBase.OnMouseLeave(e)
     End Sub
 
 
@@ -703,6 +705,7 @@ Partial Public Class zPLU
         g.DrawString(mTextoLinea3, FontLin, Brush, ReLin3, Format)
 
         Brush.Dispose()
+        Format.Dispose()
     End Sub
 
     Private Sub DibujarControlSoloGrafico(pe As System.Windows.Forms.PaintEventArgs)
@@ -764,6 +767,7 @@ Partial Public Class zPLU
         ' gives 14.
         RadioImg = Math.Min(ReImg.Width, ReImg.Height) * mRadioImgPorcentaje / 100
 
+        If mPathTotalImg IsNot Nothing Then mPathTotalImg.Dispose()
         mPathTotalImg = zClsGraf.PathRectanguloRedondeado(ReImg, RadioImg)
         ' Shrinks one pixel on each side so fill and border sit inside the outer outline. For 70 x
         ' 70 this leaves 68 x 68 at (1,1), and the radius below becomes 13.6, rounded to 14.
@@ -771,9 +775,11 @@ Partial Public Class zPLU
 
         RadioImg = Math.Min(ReImg.Width, ReImg.Height) * mRadioImgPorcentaje / 100
 
+        If PathBordeImg IsNot Nothing Then PathBordeImg.Dispose()
         PathBordeImg = zClsGraf.PathRectanguloRedondeado(ReImg, RadioImg)
 
         RadioImg = Math.Min(ReImg.Width, ReImg.Height) * mRadioImgPorcentaje / 100
+        If PathImg IsNot Nothing Then PathImg.Dispose()
         PathImg = zClsGraf.PathRectanguloRedondeado(ReImg, RadioImg)
 
 
@@ -784,6 +790,7 @@ Partial Public Class zPLU
         If FontSizeLin <= 0 Then FontSizeLin = FontSizeLinIni
 
 
+        If FontLin IsNot Nothing Then FontLin.Dispose()
         FontLin = New Font("Arial", FontSizeLin, FontStyle.Bold, GraphicsUnit.Point)
 
         ' 1. Calculamos el rectángulo de una línea.
@@ -798,6 +805,7 @@ Partial Public Class zPLU
         ' Calculo Rectángulo y Font del subtítulo del PLU.
         If mSubtitulo Then
             FontSizeSub = mAnchoImagen * FontSizeSubIni / AnchoImagenIni
+            If FontSub IsNot Nothing Then FontSub.Dispose()
             FontSub = New Font("Arial", FontSizeSub, FontStyle.Bold, GraphicsUnit.Point)
             Dim YSubtit As Integer = mAltoImagen + SeparacionSubtitulo
             Dim AltoTitIntero As Integer = SeparacionSubtitulo + CInt(Math.Ceiling(FontSub.Size * 96 / 72))
@@ -962,7 +970,10 @@ Partial Public Class zPLU
         If Not (String.IsNullOrEmpty(mTextoSubtitulo)) Then
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
             Dim Format As New System.Drawing.StringFormat With {.FormatFlags = System.Drawing.StringFormatFlags.NoWrap, .Alignment = System.Drawing.StringAlignment.Center, .LineAlignment = System.Drawing.StringAlignment.Near}
-            g.DrawString(mTextoSubtitulo, FontSub, New System.Drawing.SolidBrush(mColorSubtitulo), ReSubt, Format)
+            Using BrushSub As New System.Drawing.SolidBrush(mColorSubtitulo)
+                g.DrawString(mTextoSubtitulo, FontSub, BrushSub, ReSubt, Format)
+            End Using
+            Format.Dispose()
         End If
     End Sub
 
