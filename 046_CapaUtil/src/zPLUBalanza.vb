@@ -460,6 +460,7 @@ Public Class zPLUBalanza
             Est.Subtitulo = mSubtitulo
             Est.TextoSubtitulo = mTextoSubtitulo
             Est.Index = mIndiceContenedor
+            Est.NumeroBalanza = mNumeroBalanza
             ' A key with no code is reported as an empty slot.
             If String.IsNullOrEmpty(mCodigo) Then
                 Est.TipoElemento = ModTiposTpv.ElementosMaxipantalla.PLUVacio
@@ -539,7 +540,7 @@ Public Class zPLUBalanza
         Try
             ' Border 0 skips the fill; ReImg then covers the whole image.
             If mTamanyoBorde > 0 Then
-                pe.Graphics.FillRectangle(New SolidBrush(mColorBorde), ReBrd)
+                zRellenar(pe.Graphics, New SolidBrush(mColorBorde), ReBrd)
             End If
 
             ' GráficoYLetras, and any value outside the enum, fall through to Case Else.
@@ -592,6 +593,7 @@ Public Class zPLUBalanza
             EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Normal
             RedibujarControl(False)
         End If
+        MyBase.OnMouseLeave(e)
     End Sub
 
 #End Region
@@ -599,13 +601,13 @@ Public Class zPLUBalanza
     Private Sub DibujarControlLetraYGrafico(ByVal pe As System.Windows.Forms.PaintEventArgs)
         'Color fondo
         If Not mColorDegradado = True Then
-            pe.Graphics.FillRectangle(New SolidBrush(mColorFondo), ReImg)
+            zRellenar(pe.Graphics, New SolidBrush(mColorFondo), ReImg)
         Else
             ' 90 degrees runs the gradient from top to bottom, going from ColorClareado(+30) to
             ' ColorClareado(-30). LinearGradientBrush throws on a zero-width or zero-height
             ' rectangle, and the Try in OnPaint absorbs it.
             Dim LgBr As New System.Drawing.Drawing2D.LinearGradientBrush(ReImg, zClsGraf.ColorClareado(mColorFondo, 30), zClsGraf.ColorClareado(mColorFondo, -30), 90.0F)
-            pe.Graphics.FillRectangle(LgBr, ReImg)
+            zRellenar(pe.Graphics, LgBr, ReImg)
 
         End If
 
@@ -617,7 +619,7 @@ Public Class zPLUBalanza
         ' The filter is drawn after the picture and before the text, so it lightens the picture
         ' but not the text.
         If EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Then
-            pe.Graphics.FillRectangle(New SolidBrush(ColorFiltroPulsacion), ReImg)
+            zRellenar(pe.Graphics, New SolidBrush(ColorFiltroPulsacion), ReImg)
         End If
 
         'Texto. 
@@ -646,6 +648,8 @@ Public Class zPLUBalanza
             zRellenaSubtitulo(pe, sf)
         End If
 
+        SolidBr.Dispose()
+        sf.Dispose()
     End Sub
 
     Private Sub DibujarControlSoloGrafico(ByVal pe As System.Windows.Forms.PaintEventArgs)
@@ -653,17 +657,17 @@ Public Class zPLUBalanza
 
         'Color fondo
         If Not mColorDegradado = True Then
-            pe.Graphics.FillRectangle(New SolidBrush(mColorFondo), ReImg)
+            zRellenar(pe.Graphics, New SolidBrush(mColorFondo), ReImg)
         Else
             Dim LgBr As New System.Drawing.Drawing2D.LinearGradientBrush(ReImg, zClsGraf.ColorClareado(mColorFondo, 30), zClsGraf.ColorClareado(mColorFondo, -30), 90.0F)
-            pe.Graphics.FillRectangle(LgBr, ReImg)
+            zRellenar(pe.Graphics, LgBr, ReImg)
         End If
 
         'Fotografia
         If Not mImagenFoto Is Nothing Then
             pe.Graphics.DrawImage(mImagenFoto, ReImg)
             If EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Then
-                pe.Graphics.FillRectangle(New SolidBrush(ColorFiltroPulsacion), ReImg)
+                zRellenar(pe.Graphics, New SolidBrush(ColorFiltroPulsacion), ReImg)
             End If
             ' Whenever a picture is loaded, this Return skips both the text lines and the
             ' subtitle; text is shown only when there is no picture.
@@ -695,15 +699,17 @@ Public Class zPLUBalanza
             'Rellenamos con un rectangulo del color de fondo del Parent
             zRellenaSubtitulo(pe, sf)
         End If
+        SolidBr.Dispose()
+        sf.Dispose()
     End Sub
 
     Private Sub DibujarControlLetraYColor(ByVal pe As System.Windows.Forms.PaintEventArgs)
         'Color fondo
         If Not mColorDegradado = True Then
-            pe.Graphics.FillRectangle(New SolidBrush(mColorFondo), ReImg)
+            zRellenar(pe.Graphics, New SolidBrush(mColorFondo), ReImg)
         Else
             Dim LgBr As New System.Drawing.Drawing2D.LinearGradientBrush(ReImg, zClsGraf.ColorClareado(mColorFondo, 30), zClsGraf.ColorClareado(mColorFondo, -30), 90.0F)
-            pe.Graphics.FillRectangle(LgBr, ReImg)
+            zRellenar(pe.Graphics, LgBr, ReImg)
         End If
 
         'Si no hay ni linea1 ni linea2 ni linea3 al menos pintamos la fotografia unicamente.
@@ -714,13 +720,13 @@ Public Class zPLUBalanza
             'Fotografia
             pe.Graphics.DrawImage(mImagenFoto, ReImg)
             If EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Then
-                pe.Graphics.FillRectangle(New SolidBrush(ColorFiltroPulsacion), ReImg)
+                zRellenar(pe.Graphics, New SolidBrush(ColorFiltroPulsacion), ReImg)
             End If
         Else
             ' The filter goes over the background before the text, so the text itself is not
             ' lightened.
             If EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Then
-                pe.Graphics.FillRectangle(New SolidBrush(ColorFiltroPulsacion), ReImg)
+                zRellenar(pe.Graphics, New SolidBrush(ColorFiltroPulsacion), ReImg)
             End If
 
             'Texto. 
@@ -748,16 +754,18 @@ Public Class zPLUBalanza
                 'Rellenamos con un rectangulo del color de fondo del Parent
                 zRellenaSubtitulo(pe, sf)
             End If
+            SolidBr.Dispose()
+            sf.Dispose()
         End If
     End Sub
 
     Private Sub DibujarControlBalanzaNumeroSimple(ByVal pe As System.Windows.Forms.PaintEventArgs)
         'Color fondo
         If Not mColorDegradado = True Then
-            pe.Graphics.FillRectangle(New SolidBrush(mColorFondo), ReImg)
+            zRellenar(pe.Graphics, New SolidBrush(mColorFondo), ReImg)
         Else
             Dim LgBr As New System.Drawing.Drawing2D.LinearGradientBrush(ReImg, zClsGraf.ColorClareado(mColorFondo, 30), zClsGraf.ColorClareado(mColorFondo, -30), 90.0F)
-            pe.Graphics.FillRectangle(LgBr, ReImg)
+            zRellenar(pe.Graphics, LgBr, ReImg)
         End If
 
         'Fotografia
@@ -766,12 +774,7 @@ Public Class zPLUBalanza
         End If
 
         If EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Then
-            pe.Graphics.FillRectangle(New SolidBrush(ColorFiltroPulsacion), ReImg)
-        End If
-
-
-        If EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Then
-            pe.Graphics.FillRectangle(New SolidBrush(ColorFiltroPulsacion), ReImg)
+            zRellenar(pe.Graphics, New SolidBrush(ColorFiltroPulsacion), ReImg)
         End If
 
 
@@ -796,15 +799,17 @@ Public Class zPLUBalanza
             'Rellenamos con un rectangulo del color de fondo del Parent
             zRellenaSubtitulo(pe, sf)
         End If
+        SolidBr.Dispose()
+        sf.Dispose()
     End Sub
 
     Private Sub DibujarControlBalanzaNumeroGraf(ByVal pe As System.Windows.Forms.PaintEventArgs)
         'Color fondo
         If Not mColorDegradado = True Then
-            pe.Graphics.FillRectangle(New SolidBrush(mColorFondo), ReImg)
+            zRellenar(pe.Graphics, New SolidBrush(mColorFondo), ReImg)
         Else
             Dim LgBr As New System.Drawing.Drawing2D.LinearGradientBrush(ReImg, zClsGraf.ColorClareado(mColorFondo, 30), zClsGraf.ColorClareado(mColorFondo, -30), 90.0F)
-            pe.Graphics.FillRectangle(LgBr, ReImg)
+            zRellenar(pe.Graphics, LgBr, ReImg)
         End If
 
         'Fotografia
@@ -813,7 +818,7 @@ Public Class zPLUBalanza
         End If
 
         If EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Then
-            pe.Graphics.FillRectangle(New SolidBrush(ColorFiltroPulsacion), ReImg)
+            zRellenar(pe.Graphics, New SolidBrush(ColorFiltroPulsacion), ReImg)
         End If
 
         Dim sf As New System.Drawing.StringFormat
@@ -838,6 +843,8 @@ Public Class zPLUBalanza
             'Rellenamos con un rectangulo del color de fondo del Parent
             zRellenaSubtitulo(pe, sf)
         End If
+        SolidBr.Dispose()
+        sf.Dispose()
     End Sub
 
     Private Sub CalcularApariencia()
@@ -850,9 +857,18 @@ Public Class zPLUBalanza
         ReImg = Rectangle.FromLTRB(mTamanyoBorde, mTamanyoBorde, mAnchoImagen - mTamanyoBorde, mAltoImagen - mTamanyoBorde)
 
         'Calculamos alcada del text
+        ' The line font scales with the image width against a 58-pixel base: width 58 gives 8
+        ' pt, width 116 gives 16 pt.
+        FontSizeLin = mAnchoImagen * FontSizeLinIni / 58
+        ' Font rejects a size of 0. AsignarEstructura writes the width without the setter's
+        ' clamp, so a width of 0 can reach here, and it falls back to 8.
+        If FontSizeLin <= 0 Then FontSizeLin = 8
+        If FontLin IsNot Nothing Then FontLin.Dispose()
+        FontLin = New System.Drawing.Font("Arial", FontSizeLin, FontStyle.Bold, GraphicsUnit.Point)
         If mTipoVisualizacion = enumTipoVisualizacion.BalanzaNumCentro Then
             FontSizeNumBalIni = 28
             FontSizeNumBal = mAnchoImagen * FontSizeNumBalIni / 58
+            If FontNumBal IsNot Nothing Then FontNumBal.Dispose()
             FontNumBal = New System.Drawing.Font("Arial", FontSizeNumBal, FontStyle.Bold, GraphicsUnit.Point)
             ReNumBal = Rectangle.FromLTRB(0, 0, mAnchoImagen, mAltoImagen)
             ReLin1 = Rectangle.FromLTRB(0, 0, mAnchoImagen, CInt(mAltoImagen / 4))
@@ -862,18 +878,12 @@ Public Class zPLUBalanza
             ' 20 pt at width 58. The number takes the top half, drawn from the top-left corner,
             ' and the two lines share the bottom half.
             FontSizeNumBal = mAnchoImagen * FontSizeNumBalIni / 58
+            If FontNumBal IsNot Nothing Then FontNumBal.Dispose()
             FontNumBal = New System.Drawing.Font("Arial", FontSizeNumBal, FontStyle.Bold, GraphicsUnit.Point)
             ReNumBal = Rectangle.FromLTRB(0, 0, mAnchoImagen, CInt(mAltoImagen / 2))
             ReLin1 = Rectangle.FromLTRB(0, CInt(mAltoImagen / 2), mAnchoImagen, CInt(3 * mAltoImagen / 4))
             ReLin2 = Rectangle.FromLTRB(0, ReLin1.Bottom, mAnchoImagen, mAltoImagen)
         Else
-            ' The line font scales with the image width against a 58-pixel base: width 58 gives 8
-            ' pt, width 116 gives 16 pt.
-            FontSizeLin = mAnchoImagen * FontSizeLinIni / 58
-            ' Font rejects a size of 0. AsignarEstructura writes the width without the setter's
-            ' clamp, so a width of 0 can reach here, and it falls back to 8.
-            If FontSizeLin <= 0 Then FontSizeLin = 8
-            FontLin = New System.Drawing.Font("Arial", FontSizeLin, FontStyle.Bold, GraphicsUnit.Point)
             ' Three bands of a third each; height 58 gives 0 to 19, 19 to 39 and 39 to 58. The
             ' bands span the full image, border included, not just ReImg.
             ReLin1 = Rectangle.FromLTRB(0, 0, mAnchoImagen, CInt(mAltoImagen / 3))
@@ -885,6 +895,7 @@ Public Class zPLUBalanza
         If mSubtitulo Then
             'Actualizamos el tamaño del texto imprimir
             FontSizeSub = mAnchoImagen * FontSizeSubIni / 58
+            If FontSub IsNot Nothing Then FontSub.Dispose()
             FontSub = New System.Drawing.Font("Arial", FontSizeSub, FontStyle.Bold, GraphicsUnit.Point)
             'Actualizamos las dimensiones del superior rectangulo del nombre plu
             Dim iRectNomY, iRectNomH As Integer
@@ -1019,7 +1030,7 @@ Public Class zPLUBalanza
 
         ' ReSubt2 runs from the bottom of the image to the bottom of the control. Filling it is
         ' the only thing that clears this strip, since the background is never painted.
-        pe.Graphics.FillRectangle(New System.Drawing.SolidBrush(Col), ReSubt2)
+        zRellenar(pe.Graphics, New System.Drawing.SolidBrush(Col), ReSubt2)
 
         'Impresión del texto
         If mTextoSubtitulo <> "" Then
@@ -1029,8 +1040,18 @@ Public Class zPLUBalanza
             ' caller, and every caller passes Center.
             sf.LineAlignment = System.Drawing.StringAlignment.Near
 
-            pe.Graphics.DrawString(mTextoSubtitulo, FontSub, New SolidBrush(mColorSubtitulo), ReSubt, sf)
+            Using BrSub As New SolidBrush(mColorSubtitulo)
+                pe.Graphics.DrawString(mTextoSubtitulo, FontSub, BrSub, ReSubt, sf)
+            End Using
         End If
+    End Sub
+
+    Private Shared Sub zRellenar(ByVal g As Graphics, ByVal Br As Brush, ByVal Re As Rectangle)
+        Try
+            g.FillRectangle(Br, Re)
+        Finally
+            Br.Dispose()
+        End Try
     End Sub
 
 #End Region
