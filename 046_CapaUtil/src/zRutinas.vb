@@ -139,7 +139,10 @@ Public Class zRutinas
         Else
             Dim Resul As Integer
             If Integer.TryParse(s, Resul) Then
-                Return ContainsAlgunNumero(Numeros, Resul)
+                For Each Numero As Char In s
+                    If Numeros.Contains(Numero) Then Return True
+                Next
+                Return False
             Else
                 Return False
             End If
@@ -707,7 +710,7 @@ ByVal Tag As String, ByVal Xml As String, ByVal Posicion As Integer, ByRef Conte
     ''' <param name="cadenaHex">Cadena HEX </param><returns></returns>
     Public Shared Function HexToText(ByVal cadenaHex As String) As String
         If cadenaHex.Length Mod 2 <> 0 Then
-            cadenaHex = cadenaHex.Substring(cadenaHex.Length - 1)
+            cadenaHex = cadenaHex.Substring(0, cadenaHex.Length - 1)
         End If
         Dim sTexto As String = ""
         ' Each pair of hex digits becomes one character code, so "41" gives 65. Non-hex digits
