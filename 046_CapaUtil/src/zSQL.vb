@@ -1,5 +1,6 @@
 Option Explicit On
 Imports System.Data
+Imports System.Globalization
 
 ''' <summary>
 ''' Funciones de utilidad para el uso de operaciones SQL
@@ -29,14 +30,14 @@ Public NotInheritable Class zSQL
         End If
 
         For nK = 0 To nN
-            If AmpliarCadenaWHERE.Length > 0 Then
-                AmpliarCadenaWHERE &= " AND "
-            End If
             sVAL = ValorToStringSQL(KeyValues(nK))
             If sVAL.Length > 0 Then
+                If AmpliarCadenaWHERE.Length > 0 Then
+                    AmpliarCadenaWHERE &= " AND "
+                End If
                 AmpliarCadenaWHERE &= KeyColumns(nK).ColumnName & " = " & sVAL
             Else
-                ' For a null value, the AND is already appended but no condition follows.
+                ' For a null value, neither an AND nor a condition is appended.
                 ' HayValorNulo is never reset here, so callers initialise it.
                 HayValorNulo = True
             End If
@@ -61,9 +62,9 @@ Public NotInheritable Class zSQL
             Return Fecha(CDate(v))
         Else
             Try
-                ' Other numeric types use culture-dependent ToString. Only Decimal is normalised
-                ' to a dot.
-                Return v.ToString()
+                ' Other numeric types use the invariant culture, so the decimal separator is a
+                ' dot.
+                Return Convert.ToString(v, CultureInfo.InvariantCulture)
             Catch ex As Exception
                 Return ""
             End Try
@@ -120,8 +121,8 @@ Public NotInheritable Class zSQL
         Dim aC As String = ""
 
         For Each aF In Filas.Select
-            ' Values come from the default ToString, not from Numero.
-            aC &= String.Format(" {0} = {1} OR", Campo, aF.Item(Campo))
+            ' Values come from the invariant-culture ToString, not from Numero.
+            aC &= String.Format(" {0} = {1} OR", Campo, Convert.ToString(aF.Item(Campo), CultureInfo.InvariantCulture))
         Next
 
         Return aC.Substring(0, aC.Length - 2).Trim
@@ -147,8 +148,8 @@ Public NotInheritable Class zSQL
             Return ""
         End If
 
-        ' Decimal values use culture-dependent ToString here, unlike Numero.
-        Return String.Format("{0} IN ({1})", Campo, String.Join(", ", Numeros))
+        ' Decimal values are formatted with Numero.
+        Return String.Format("{0} IN ({1})", Campo, String.Join(", ", Array.ConvertAll(Numeros, New Converter(Of Decimal, String)(AddressOf Numero))))
     End Function
 
     Public Shared Function CadenaNumerosWhereIn(Numeros As Integer(), Optional Campo As String = "Codigo") As String
