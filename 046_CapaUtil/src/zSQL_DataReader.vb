@@ -140,9 +140,8 @@ Public Class zSQL_DataReader
         k(0) = sCol
         Dim dR As DataRow = DTcolumns.Rows.Find(k)
         If dR IsNot Nothing Then
-            ' ORDINAL_POSITION is 1-based, while reader ordinals are 0-based. This relies on
-            ' SELECT * returning columns in ordinal order.
-            Return CInt(dR.Item(1)) - 1
+            ' The reader ordinal is looked up by name, so it does not depend on ORDINAL_POSITION.
+            Return R.GetOrdinal(sCol)
         Else
             Return -1
         End If
