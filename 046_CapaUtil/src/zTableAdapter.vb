@@ -24,6 +24,9 @@ Public Class zTableAdapter
     Private ITaAdapter As SqlClient.SqlDataAdapter
     Private ITaConnection As SqlClient.SqlConnection
     Private ITaCommandBuilder As SqlClient.SqlCommandBuilder
+    Private mTablaFill As DataTable
+    Private mComandoFill As String = ""
+    Private mComandoEsquema As String = ""
 
 
     Private mUpdated, mUpdatedCount As Integer
@@ -95,11 +98,17 @@ Public Class zTableAdapter
             ITaCommand.CommandText = "SELECT " & sSELECT & vbCrLf & _
                                         "FROM " & sFROM
             ITaCommandBuilder.RefreshSchema()
+            mTablaFill = dataTable
+            mComandoFill = ITaCommand.CommandText
+            mComandoEsquema = ITaCommand.CommandText
         End If
 
-        If ITaCommand.CommandText = "" Then
+        If ITaCommand.CommandText = "" OrElse mTablaFill IsNot dataTable OrElse ITaCommand.CommandText <> mComandoFill Then
             ITaCommand.CommandText = "SELECT * FROM " & dataTable.TableName
+        End If
+        If ITaCommand.CommandText <> mComandoEsquema Then
             ITaCommandBuilder.RefreshSchema()
+            mComandoEsquema = ITaCommand.CommandText
         End If
         zComprobarSiTransaccion(True)   ' [02/03/2012]
 
@@ -137,9 +146,12 @@ Public Class zTableAdapter
         If dataRows Is Nothing OrElse dataRows.Length < 1 Then Return 0
         sRaiz = dataRows(0).Table.TableName
 
-        If ITaCommand.CommandText = "" Then
+        If ITaCommand.CommandText = "" OrElse mTablaFill IsNot dataRows(0).Table OrElse ITaCommand.CommandText <> mComandoFill Then
             ITaCommand.CommandText = "SELECT * FROM " & sRaiz
+        End If
+        If ITaCommand.CommandText <> mComandoEsquema Then
             ITaCommandBuilder.RefreshSchema()
+            mComandoEsquema = ITaCommand.CommandText
         End If
 
         zComprobarSiTransaccion(True)   ' [02/03/2012]
@@ -216,6 +228,8 @@ Public Class zTableAdapter
 
         ITaCommand.Connection = ITaConnection
         ITaCommand.CommandText = S
+        mTablaFill = DataTable
+        mComandoFill = S
         ITaCommand.CommandType = CommandType.Text
 
         ITaCommand.Parameters.Clear()
@@ -232,6 +246,7 @@ Public Class zTableAdapter
         zComprobarSiTransaccion(True)   ' [02/03/2012]
 
         Reintentar = False
+        Do
         Try
             DataTable.BeginLoadData()
 
@@ -247,6 +262,10 @@ Public Class zTableAdapter
             Dim sMsg As String
 
             Try
+                DataTable.EndLoadData()
+            Catch ex2 As Exception
+            End Try
+            Try
                 sTabla = If(sFROM = "", DataTable.TableName, sFROM)
             Catch ex2 As Exception
                 sTabla = ""
@@ -261,9 +280,10 @@ Public Class zTableAdapter
                 mGestorErrores.GrabarLogEnFichero(ex, "ERROR EN SEGUNDO INTENTO -> " & sMsg, ITaCommand.CommandText)
             End If
 
-            Return -1
         End Try
+        Loop Until Not Reintentar
 
+        Return -1
     End Function
 
     Public Function FillRaw(DataTable As DataTable, rawConsulta As String, ForzarAllowNull As Boolean, ClearBeforeFill As Boolean) As Integer
@@ -312,6 +332,8 @@ Public Class zTableAdapter
         mGestorErrores.ErrorInicializar()
         ITaCommand.Connection = ITaConnection
         ITaCommand.CommandText = ComandoSQL
+        mTablaFill = datatable
+        mComandoFill = ComandoSQL
         ITaCommand.CommandType = CommandType.Text
 
         zComprobarSiTransaccion(True)
@@ -329,6 +351,10 @@ Public Class zTableAdapter
 
                 Return r
             Catch ex As Exception
+                Try
+                    datatable.EndLoadData()
+                Catch ex2 As Exception
+                End Try
                 sMsg = String.Format(Traducs.Traducs.Traduc(6540), Nombretabla, ex.Message)
                 If Not Reintentar Then
                     If mGestorErrores.GestionarError(ex, sMsg, ITaCommand.CommandText) Then
@@ -463,7 +489,7 @@ Public Class zTableAdapter
         End If
 
         'Obtenemos la cadena WHERE excluyendo la columna PIVOTE
-        For c = 0 To MaxColumnIndex - 1
+        For c = 0 To MaxColumnIndex
             If c = Pivote Then Continue For
             sColCadenaWHERE = zSQL.ValorToStringSQL(ValoresColumna(c))
             If sColCadenaWHERE <> "" And sColCadenaWHERE <> "''" Then
@@ -491,14 +517,14 @@ Public Class zTableAdapter
 
             Case CmdNaveg.Anterior
                 'NOTA. SE PIERDE EL ORDER BY si viene ya informado
-                If zSQL.ValorToStringSQL(ValoresColumna(0)) = "" Then Exit Function
+                If VPivote = "" Then Exit Function
                 Columnas_K = "TOP (1) *"
                 WHERE_K = String.Format("{0} < {1}", sColPivote, VPivote)
                 ORDER_BY_K = KPivote & " DESC"
 
             Case CmdNaveg.Siguiente
                 'NOTA. SE PIERDE EL ORDER BY si viene ya informado
-                If zSQL.ValorToStringSQL(ValoresColumna(0)) = "" Then Exit Function
+                If VPivote = "" Then Exit Function
                 Columnas_K = "TOP (1) *"
                 WHERE_K = String.Format("{0} > {1}", sColPivote, VPivote)
                 ORDER_BY_K = KPivote
@@ -686,7 +712,8 @@ Public Class zTableAdapter
             Case TaCmdUtil.NumRegistrosConValor
                 NombreColumn = String.Format("COUNT(*)")
                 NombreWHERE = String.Format("{0} = {1}", sColPivote, VPivote)
-                ORDER_BY_NombreColumnas = sColPivote
+                If CadenaWHERE <> "" Then NombreWHERE &= " AND " & CadenaWHERE
+                ORDER_BY_NombreColumnas = ""
 
         End Select
 
@@ -899,7 +926,7 @@ Public Class zTableAdapter
 
         ITaCommand.Parameters.Clear()
 
-        Return 0
+        Return Nothing
     End Function
 
 
@@ -1283,6 +1310,7 @@ Public Class zTableAdapter
                 If mGestorErrores.ErrorDescripcion = "" Then
                     'Cargamos el evento para el progressBar
                     RaiseEvent FilasAdd(mAddedCount, NumRegProcesoMasivo, Stop_mCancelarRevision, sError)
+                    If Stop_mCancelarRevision Then ITaCommand.Cancel()
                 End If
 
                 mAdded = 0
