@@ -118,7 +118,7 @@ Partial Public Class zTeclaBase
                 mIntermitenteActivo = value
                 ' The timer is created on first use with the current Intervalo. Intervalo's setter
                 ' also creates it, even while blinking is off.
-                If Intermitente Is Nothing Then Intermitente = New Timers.Timer(mIntervalo)
+                If Intermitente Is Nothing Then Intermitente = New Timers.Timer(mIntervalo) With {.SynchronizingObject = Me}
                 If mIntermitenteActivo Then
                     Intermitente.Start()
                 Else
@@ -157,7 +157,7 @@ Partial Public Class zTeclaBase
             ' so such a value throws here.
             If value <> mIntervalo Then
                 mIntervalo = value
-                If Intermitente Is Nothing Then Intermitente = New Timers.Timer(mIntervalo)
+                If Intermitente Is Nothing Then Intermitente = New Timers.Timer(mIntervalo) With {.SynchronizingObject = Me}
                 Intermitente.Interval = value
             End If
         End Set
@@ -178,6 +178,8 @@ Partial Public Class zTeclaBase
         ' Each tick swaps the text alpha between 0 and 255 and keeps its RGB. One full on/off
         ' cycle takes two intervals: with the default 500 ms, the text is hidden 500 ms and shown
         ' 500 ms.
+        ' A tick already queued when the blink was stopped must not hide the text again.
+        If Not mIntermitenteActivo Then Exit Sub
         mFlipFlop = Not mFlipFlop
         Dim Alpha As Integer = 0
         If mFlipFlop = False Then Alpha = 255
@@ -667,7 +669,7 @@ Partial Public Class zTeclaBase
         End If
     End Sub
     Protected Function ShouldSerializeColorBorde() As Boolean
-        If mColorBorde = DefaultClasicoColorBorde Then
+        If mColorBorde = DefectoEstiloNuevoColorBorde() Then
             Return False
         Else
             Return True
@@ -1062,7 +1064,7 @@ Partial Public Class zTeclaBase
         End If
     End Sub
     Protected Function ShouldSerializeBordeExterno() As Boolean
-        If mBordeExterno = DefaultClasicoTamanyoBordeExterno Then
+        If mBordeExterno = DefectoEstiloNuevoTamanyoBorde() Then
             Return False
         Else
             Return True
@@ -1520,6 +1522,8 @@ Partial Public Class zTeclaBase
             ' Fonts are fitted before drawing because the draw routines read them directly. Styles
             ' Grafico and Ambos fit the symbol fonts FuenteGraf and FuenteGrafAlt; styles Texto
             ' and Ambos fit mFont and mFontAlt.
+            Dim RecalcularTexto As Boolean = RecalcularFuente
+            Dim RecalcularTextoAlt As Boolean = RecalcularFuenteAlt
             If mEstiloTecla <> zModTiposTPV.EstilosTecla.Texto Then
                 If mAutoTextSize = True Then
                     AjustaTamanyoFuente(pe, FuenteGraf)
@@ -1530,9 +1534,11 @@ Partial Public Class zTeclaBase
             End If
             If mEstiloTecla <> zModTiposTPV.EstilosTecla.Grafico Then
                 If mAutoTextSize = True Then
+                    RecalcularFuente = RecalcularTexto
                     AjustaTamanyoFuente(pe, mFont)
                 End If
                 If mAutoTextSizeAlt = True Then
+                    RecalcularFuenteAlt = RecalcularTextoAlt
                     AjustaTamanyoFuenteAlt(pe, mFontAlt)
                 End If
             End If
@@ -1635,6 +1641,7 @@ Partial Public Class zTeclaBase
                 RedibujarControl(True)
             End If
         End If
+        MyBase.OnMouseLeave(e)
     End Sub
 
     ''' <summary>
@@ -1766,9 +1773,11 @@ Partial Public Class zTeclaBase
         PonerGraficoYTexto(pe)
     End Sub
     Private Sub DibujoEstiloCuadrado_Vacia(ByVal pe As System.Windows.Forms.PaintEventArgs)
-        pe.Graphics.FillRectangle(New SolidBrush(mColorBaseRestyling), ReExt)
-        pe.Graphics.FillPath(New SolidBrush(Color.Black), GpBisel)
-        pe.Graphics.FillPath(New SolidBrush(mColorBaseRestyling), GpInt)
+        Using brochaBase As New SolidBrush(mColorBaseRestyling), brochaBorde As New SolidBrush(Color.Black)
+            pe.Graphics.FillRectangle(brochaBase, ReExt)
+            pe.Graphics.FillPath(brochaBorde, GpBisel)
+            pe.Graphics.FillPath(brochaBase, GpInt)
+        End Using
 
         PonerGraficoYTexto(pe)
     End Sub
@@ -1928,10 +1937,14 @@ Partial Public Class zTeclaBase
         Dim BrochaBiselInv As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(ReExt, iniColor, endColor, Angulo + 180)
 
         ' Pintar contenedor 
-        pe.Graphics.FillRectangle(New System.Drawing.SolidBrush(Parent.BackColor), ReCtrl)
+        Using brochaContenedor As New System.Drawing.SolidBrush(Parent.BackColor)
+            pe.Graphics.FillRectangle(brochaContenedor, ReCtrl)
+        End Using
 
         ' Pintar sombra 
-        pe.Graphics.FillPath(New System.Drawing.SolidBrush(mColorSombra), GpCtrl)
+        Using brochaSombra As New System.Drawing.SolidBrush(mColorSombra)
+            pe.Graphics.FillPath(brochaSombra, GpCtrl)
+        End Using
 
         ' Pintar exterior 
         pe.Graphics.FillPath(BrochaExt, GpExt)
@@ -2027,6 +2040,10 @@ Partial Public Class zTeclaBase
     ''' rectangles and paths.
     ''' </summary>
     Protected Sub RecalculaEstilos()
+        LiberarCamino(GpCtrl)
+        LiberarCamino(GpExt)
+        LiberarCamino(GpBisel)
+        LiberarCamino(GpInt)
         If (mTeclaVacia) Then
             CalculosEstiloCuadrado_Vacia()
         Else
@@ -2039,6 +2056,11 @@ Partial Public Class zTeclaBase
         End If
     End Sub
 
+    Private Shared Sub LiberarCamino(ByRef camino As System.Drawing.Drawing2D.GraphicsPath)
+        If camino IsNot Nothing Then camino.Dispose()
+        camino = Nothing
+    End Sub
+
     ''' <summary>
     ''' Fits the font so that the sample in TextoCadenaLimite fits ReTxt; the actual Text is not
     ''' measured. The search starts at a pixel size equal to ReTxt's width and drops 1 px per step
@@ -2047,8 +2069,8 @@ Partial Public Class zTeclaBase
     ''' </summary>
     Private Sub AjustaTamanyoFuente(ByVal pe As System.Windows.Forms.PaintEventArgs, ByRef Fuente As Font)
         ' RecalcularFuente is shared by every call to this routine and cleared on the first one.
-        ' After a geometry change, only the first font passed here is refitted. With style Ambos
-        ' that is FuenteGraf, and the later call for mFont finds the flag already False.
+        ' OnPaint sets it again before fitting mFont, so with style Ambos both FuenteGraf and
+        ' mFont are refitted after a geometry change.
         If mTextoCadenaLimite <> "" AndAlso RecalcularFuente Then
             RecalcularFuente = False
             pe.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAliasGridFit
@@ -2060,16 +2082,19 @@ Partial Public Class zTeclaBase
             If mCodTeclaProgramada > 0 Then
                 Estilo = Estilo Or FontStyle.Underline
             End If
-            FuenteVerificada = New Font(Fuente.FontFamily, ReTxt.Size.Width, Estilo, GraphicsUnit.Pixel)
+            FuenteVerificada = New Font(Fuente.FontFamily, Math.Max(1, ReTxt.Size.Width), Estilo, GraphicsUnit.Pixel)
             Extensiones = pe.Graphics.MeasureString(mTextoCadenaLimite, FuenteVerificada)
 
-            While (Extensiones.Width > ReTxt.Size.Width Or Extensiones.Height > ReTxt.Size.Height)
+            While (Extensiones.Width > ReTxt.Size.Width Or Extensiones.Height > ReTxt.Size.Height) And (FuenteVerificada.Size > 1)
+                Dim FuenteAnterior As Font = FuenteVerificada
                 FuenteVerificada = New Font(FuenteVerificada.FontFamily, Fix(FuenteVerificada.Size - 1), FuenteVerificada.Style, GraphicsUnit.Pixel)
+                FuenteAnterior.Dispose()
                 Extensiones = pe.Graphics.MeasureString(mTextoCadenaLimite, FuenteVerificada)
             End While
             ' Fuente is passed ByRef, so the caller's field (FuenteGraf or mFont) is replaced by
             ' the fitted font. After fitting, the Font property returns this pixel-sized font and
             ' not the one that was assigned.
+            If Fuente Is FuenteGraf Then Fuente.Dispose()
             Fuente = FuenteVerificada
         End If
     End Sub
@@ -2093,9 +2118,12 @@ Partial Public Class zTeclaBase
             While (Extensiones.Width > ReTxtAlt.Size.Width Or Extensiones.Height > ReTxtAlt.Size.Height) And (TamReal > 1)
                 TamReal = Fix(FuenteVerificada.Size - 1)
                 If TamReal < 1 Then TamReal = 1
+                Dim FuenteAnterior As Font = FuenteVerificada
                 FuenteVerificada = New Font(FuenteVerificada.FontFamily, TamReal, FuenteVerificada.Style, GraphicsUnit.Pixel)
+                FuenteAnterior.Dispose()
                 Extensiones = pe.Graphics.MeasureString(mTextoCadenaLimiteAlt, FuenteVerificada)
             End While
+            If Fuente Is FuenteGrafAlt Then Fuente.Dispose()
             Fuente = FuenteVerificada
         End If
     End Sub
@@ -2215,6 +2243,9 @@ Partial Public Class zTeclaBase
             sf.Alignment = StringAlignment.Near
             pe.Graphics.DrawString(LineaAlt, FuenteAlt, Bol.Brush, ReTxtAlt, sf)
         End If
+        sf.Dispose()
+        Bol.Dispose()
+        If mCodTeclaProgramada > 0 Then Fuente.Dispose()
     End Sub
 
     ''' <summary>
@@ -2283,7 +2314,9 @@ Partial Public Class zTeclaBase
         If Not Me.Enabled Then colorDibujo = Color.FromArgb(128, mColorTexto)
         Dim TextRendering As Drawing2D.SmoothingMode = pe.Graphics.SmoothingMode
         pe.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-        pe.Graphics.FillPath(New SolidBrush(colorDibujo), gp)
+        Using brochaDibujo As New SolidBrush(colorDibujo)
+            pe.Graphics.FillPath(brochaDibujo, gp)
+        End Using
         ' The smoothing mode is restored, so later drawing on this Graphics keeps its previous
         ' setting.
         pe.Graphics.SmoothingMode = TextRendering
@@ -2318,7 +2351,9 @@ Partial Public Class zTeclaBase
         If Not Me.Enabled Then colorDibujo = Color.FromArgb(128, mColorTexto)
         Dim TextRendering As Drawing2D.SmoothingMode = pe.Graphics.SmoothingMode
         pe.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-        pe.Graphics.FillPath(New SolidBrush(colorDibujo), gp)
+        Using brochaDibujo As New SolidBrush(colorDibujo)
+            pe.Graphics.FillPath(brochaDibujo, gp)
+        End Using
         pe.Graphics.SmoothingMode = TextRendering
     End Sub
 
