@@ -224,7 +224,9 @@ Partial Public Class zTotalDocumentoTpv
     End If
     Dim r As Rectangle = Rectangle.FromLTRB(0, 0, Me.Width, Me.Height)
     ' This fill is the only background painting, so removing it leaves stale pixels behind.
-    e.Graphics.FillRectangle(New SolidBrush(Me.BackColor), r)
+    Using brush As New SolidBrush(Me.BackColor)
+      e.Graphics.FillRectangle(brush, r)
+    End Using
 
     ' Child colours are only pushed here. A colour property change reaches the labels only after
     ' the next repaint, which is why the setters call Invalidate.
