@@ -128,6 +128,9 @@ Public Class zWebRequest
             ' The reply must be a JSON object. An array or non-JSON text returns the parse error.
             Me.Respuesta = JObject.Parse(sR)
         Catch Ex3 As Exception
+            If TypeOf Ex3 Is WebException AndAlso DirectCast(Ex3, WebException).Response IsNot Nothing Then
+                DirectCast(Ex3, WebException).Response.Close()
+            End If
             If TlsZ Then
                 SecurityProtocolTo_Default()
             End If
