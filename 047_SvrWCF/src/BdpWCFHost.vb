@@ -37,6 +37,7 @@ Public Class BdpWCFHost
                                  .ReceiveTimeout = tsc, .OpenTimeout = ts, .SendTimeout = tsc2, .CloseTimeout = tsr, .ReaderQuotas = xmlR,
                                  .PortSharingEnabled = False}
         _bind.Security.Mode = SecurityMode.None
+        _Binding = _bind
 
         Return _bind
     End Function
