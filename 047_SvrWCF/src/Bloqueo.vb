@@ -78,7 +78,8 @@ Public Class Bloqueo
 			Try
 				Dim cad_blo_des As String = DecodificarDatosSimplex(cad_blo)
 				If mDsBloqueos.Bloqueos.Rows.Count > 0 Then
-					Dim lsdrS As DataRow() = mDsBloqueos.Bloqueos.Select(String.Format("Cad_Blo_Des LIKE '{0}' AND Id_aplicacion='{1}'", cad_blo_des, id_aplicacion))
+					'Solo el * final es comodín (bloqueo jerárquico de tabla, "L_User_*"); el resto se compara literalmente
+					Dim lsdrS As DataRow() = mDsBloqueos.Bloqueos.Select(String.Format("Cad_Blo_Des LIKE '{0}' AND Id_aplicacion='{1}'", System.Text.RegularExpressions.Regex.Replace(cad_blo_des.Replace("'", "''"), "[\[\]%]|\*(?!$)", "[$0]"), id_aplicacion))
 					If lsdrS.Length = 0 Then
 						mDsBloqueos.Bloqueos.AddBloqueosRow(id_maquina, id_aplicacion, cad_blo, cad_blo_des)
 						Return 1
@@ -419,6 +420,8 @@ Public Class Bloqueo
 				Catch ex As Exception
 					lbuffer_bin(0) = 48
 				End Try
+			Else
+				lbuffer_bin(0) = 49
 			End If
 			lhash = md5.ComputeHash(lbuffer_bin)
 			checksum = BitConverter.ToString(lhash)
