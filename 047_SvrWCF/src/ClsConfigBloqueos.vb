@@ -27,11 +27,11 @@ Public Class ClsConfigBloqueosIO
             Dim PathArchivo As New FileInfo(My.Application.Info.DirectoryPath & "\ConfigPuertosBloqueos.bdp")
 
             If (PathArchivo.Exists) Then
-                Dim ArchivoSalida As FileStream = PathArchivo.Open(FileMode.Open)
+                Using ArchivoSalida As FileStream = PathArchivo.Open(FileMode.Open)
                 Dim Serializador As New XmlSerializer(GetType(ClsConfigBloqueos))
                 Dim Clase As ClsConfigBloqueos = Serializador.Deserialize(ArchivoSalida)
-                ArchivoSalida.Close()
                 Return Clase
+                End Using
             End If
         Catch ex As Exception
             Dim err As Exception = ex
@@ -56,7 +56,7 @@ Public Class ClsConfigBloqueosIO
                 PathArchivo.Open(FileMode.Truncate).Close()
             End If
 
-            Dim ArchivoSalida As FileStream = PathArchivo.Open(FileMode.OpenOrCreate)
+            Using ArchivoSalida As FileStream = PathArchivo.Open(FileMode.OpenOrCreate)
 
             Dim Serializador As New XmlSerializer(GetType(ClsConfigBloqueos))
             ' Always writes the default ports, never values loaded by Cargar.
@@ -66,7 +66,7 @@ Public Class ClsConfigBloqueosIO
                                          .PuertoBroadcast = PUERTO_SERVIDOR_WS_BROADCAST
                                    })
 
-            ArchivoSalida.Close()
+            End Using
         Catch ex As Exception
             Dim err As Exception = ex
         End Try
