@@ -16,6 +16,7 @@ Public Class FormServidorBloqueos
         MyBase.OnLoad(e)
 
         NotifyIcon1.Icon = My.Resources.wcf
+        NotifyIcon1.ContextMenuStrip = menu_wcf
 
         ClsDebug.Init()
 
