@@ -149,11 +149,11 @@ Partial Public Class ArticleForm3
         T.AddGridR(CodProveedor, "Total_A_PMC", CapaUtil.zModTipos.TipoRes.Texto, Nothing, Restriccion_Numero_Deshabilitado)
         T.AddGridR(CodProveedor, "Total_A_UPC", CapaUtil.zModTipos.TipoRes.Texto, Nothing, Restriccion_Numero_Deshabilitado)
         T.Add(Cambiar_PVP_Entrar_AlbaCUltraCheckEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
-        T.Add(Descrip_CoccionUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Restriccion_Precision5)
-        T.Add(Descrip_CorteUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Restriccion_Precision5)
-        T.Add(Descrip_PlatoUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Restriccion_Precision5)
-        T.Add(Descrip_SalsaUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Restriccion_Precision5)
-        T.Add(Descrip_ColorUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Restriccion_Precision5)
+        T.Add(Descrip_CoccionUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
+        T.Add(Descrip_CorteUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
+        T.Add(Descrip_PlatoUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
+        T.Add(Descrip_SalsaUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
+        T.Add(Descrip_ColorUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
         ' The option sets pass an integer as the third argument: 1 here, and 3, 0 or -1 elsewhere.
         ' Impresora_Cocina and Tipo_Servicio are the only controls passing -1.
         T.Add(Tipo_RedondeoUltraOptionSet, CapaUtil.zModTipos.TipoRes.Texto, 1, Nothing)
