@@ -20,12 +20,12 @@ Partial Class ArticleForm
         ' The text is fetched once and shared by the six labels below. Changing it changes all of
         ' them.
         Dim strTraduc As String = Traduc(22080) ' Comporta {0} y {1}
-        Me.StatusLabel10.Text = strTraduc ' "Artículos", "Artículo"
-        Me.StatusLabel14.Text = strTraduc ' "Tarifa-Artículos", "Tarifa-Artículo"
-        Me.StatusLabel6.Text = strTraduc ' "Artículos Serie", "Artículo Serie"
-        Me.StatusLabel8.Text = strTraduc ' "Artículos Transf. Almacén", "Artículo Transf. Almacén"
-        Me.StatusLabel2.Text = strTraduc ' "Almacenes-Artículos", "Almacén-Artículo"
-        Me.StatusLabel4.Text = strTraduc ' "Artículos Lote","Artículo Lote"
+        Me.StatusLabel10.Text = String.Format(strTraduc, "Artículos", "Artículo")
+        Me.StatusLabel14.Text = String.Format(strTraduc, "Tarifa-Artículos", "Tarifa-Artículo")
+        Me.StatusLabel6.Text = String.Format(strTraduc, "Artículos Serie", "Artículo Serie")
+        Me.StatusLabel8.Text = String.Format(strTraduc, "Artículos Transf. Almacén", "Artículo Transf. Almacén")
+        Me.StatusLabel2.Text = String.Format(strTraduc, "Almacenes-Artículos", "Almacén-Artículo")
+        Me.StatusLabel4.Text = String.Format(strTraduc, "Artículos Lote", "Artículo Lote")
 
         Me.ExtraCheckBox2.Text = Traduc(237)
         Me.StatusLabel11.Text = Traduc(237)
@@ -85,7 +85,7 @@ Partial Class ArticleForm
         Me.ExtraCheckBox3.Text = Traduc(1225) 'Facturas de Proveedor-Cliente 'Facturas Rectificativas de Proveedor-Cliente
 
         ' The text is fetched once and shared by the invoice-line labels below.
-        Dim strTraduc1 As String = Traduc(22081) ' Comporta {0} y {1}
+        Dim strTraduc1 As String = String.Format(Traduc(22081), "Líneas de Factura", "Línea de Factura") ' Comporta {0} y {1}
         Me.StatusLabel9.Text = strTraduc1 'Líneas de Factura 'Línea de Factura
         Me.InfoLabel01.Text = strTraduc1
         Me.StatusLabel5.Text = strTraduc1
