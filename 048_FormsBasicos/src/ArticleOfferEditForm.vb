@@ -258,6 +258,8 @@ Partial Public Class ArticleOfferEditForm
                         End If
                     Next
 
+                    If Filtro = "" Then Exit Sub
+
                     oCapaPerfiles.Fill(dt, "*", "Perfiles_Terminal", Filtro, "", False, True, "")
                     listPerfiles = oCapaDatos.CuadroSeleccionPerfil(Traduc(5331), dt)
 
