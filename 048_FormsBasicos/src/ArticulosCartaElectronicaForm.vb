@@ -37,9 +37,9 @@ Partial Public Class ArticulosCartaElectronicaForm
         AllergensGrid.eMantenimientoTabla = clases.mantenimientoGrid.Borrando Or clases.mantenimientoGrid.Actualizar Or clases.mantenimientoGrid.Insertar
 
         eGuardadoOK = True
-        Me.ArticuloBindingSource.EndEdit()
         Call Me.CommentsGrid.GridSoloLectura()
         Try
+            Me.ArticuloBindingSource.EndEdit()
             ' Validate pushes the focused editor's pending value into the binding, so this second
             ' EndEdit commits it too.
             Me.Validate()
@@ -51,6 +51,7 @@ Partial Public Class ArticulosCartaElectronicaForm
 
 
         Catch ex As Exception
+            Call Me.CommentsGrid.GridEditable()
             MessageBox.Show(ex.Message)
             ' A failed save is reported through this flag, which was set true before the attempt.
             eGuardadoOK = False
