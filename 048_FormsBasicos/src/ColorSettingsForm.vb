@@ -357,7 +357,7 @@ Public Class ColorSettingsForm
         InfoLabelsPanel.BackColor = ColorFormulario
 
         Dim EstiloBorde As System.Windows.Forms.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        EstiloBorde = System.Windows.Forms.BorderStyle.Fixed3D
+        If Bordes3D.Checked Then EstiloBorde = System.Windows.Forms.BorderStyle.Fixed3D
         CalculatorPanel.BorderStyle = EstiloBorde
         GridPanelB.BorderStyle = EstiloBorde
         SupplementPanel.BorderStyle = EstiloBorde
