@@ -36,6 +36,9 @@ Partial Public Class CounterModificationForm
                 DeliveryNoteInvoiceEditor.Visible = False
                 SetNumber5Button.Visible = False
                 DeliveryNoteInvoiceLabel.Visible = False
+                CorrectiveInvoiceEditor.Visible = False
+                SetNumber6Button.Visible = False
+                Label2.Visible = False
 
                 TicketNumberLabel.Text = Traduc(1593)
             End If
