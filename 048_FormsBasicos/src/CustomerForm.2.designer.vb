@@ -1233,7 +1233,7 @@ Partial Class CustomerForm
         Me.NoEnviar_Documentacion_Email.Name = "NoEnviar_Documentacion_Email"
         Me.NoEnviar_Documentacion_Email.Size = New System.Drawing.Size(249, 20)
         Me.NoEnviar_Documentacion_Email.TabIndex = 432
-        Me.NoEnviar_Documentacion_Email.Text = "Enviar Documentación por E-mail"
+        Me.NoEnviar_Documentacion_Email.Text = "No Enviar Documentación por E-mail"
         '
         'CloseButton
         '
