@@ -37,6 +37,9 @@ Partial Public Class GraphicsAssignmentForm
         ModificacionGraficos()
     End Sub
     Private Sub ModificacionGraficos()
+        ' ModeOptions values come from the designer: 1 is "Departamentos", 2 is "Artículos". Value
+        ' 1 hides the range box, list and new-image preview.
+        GroupBox4.Visible = Not ModeOptions.Value = 1
         ItemStartSearchButton.Visible = GroupBox4.Visible
         ItemEndSearchButton.Visible = GroupBox4.Visible
         PluStartEditor.Visible = GroupBox4.Visible
@@ -51,9 +54,6 @@ Partial Public Class GraphicsAssignmentForm
         Label6.Visible = GroupBox4.Visible
         LoadButton.Visible = GroupBox4.Visible
         ArticlesGrid.Visible = GroupBox4.Visible
-        ' ModeOptions values come from the designer: 1 is "Departamentos", 2 is "Artículos". Value
-        ' 1 hides the range box, list and new-image preview.
-        GroupBox4.Visible = Not ModeOptions.Value = 1
         AssignPluButton.Visible = False
         ClearPluButton.Visible = Not ModeOptions.Value = 1
         ItemList.Visible = Not ModeOptions.Value = 1
