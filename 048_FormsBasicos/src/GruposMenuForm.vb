@@ -41,6 +41,7 @@ Public Class GruposMenuForm
         ' Clearing every table first keeps rows from the previously shown group out of the new
         ' record.
         Me.MenuGroupsDataSet.Clear()
+        MenuGroupsDataSet.Idiomas.Merge(zFuncionesDataBase.LeerIdiomas())
 
         Me.MainTabControl.SelectedTab = Me.MainTabControl.Tabs(pTabDatosGenerales)
 
