@@ -594,9 +594,9 @@ Public Class MassColumnsEditForm
         If _EditaProduc = True Then
 
             If _Tipo = "String" Then
-                ' Temporada is entered in SerieEditor (see Cargar_Controles), so it is read from
-                ' there.
-                If _Tabla = "Temporada" Then
+                ' Temporada and the sale series are entered in SerieEditor (see Cargar_Controles),
+                ' so they are read from there.
+                If _Tabla = "Temporada" Or _Tabla = "Serie_Venta_Tpv" Or _Tabla = "Serie_Venta_Tpv2" Or _Tabla = "Serie_Venta_Tpv3" Then
                     zClss.Modificar_Registro_UltraGrid(_Tabla, SerieEditor.Text)
                 Else
                     zClss.Modificar_Registro_UltraGrid(_Tabla, StringEditor.Text)
@@ -636,6 +636,9 @@ Public Class MassColumnsEditForm
                 End If
                 If Producto_Servicio.Visible = True Then
                     zClss.Modificar_Registro_UltraGrid(_Tabla, CInt(Producto_Servicio.Value))
+                End If
+                If OfferOption.Visible = True Then
+                    zClss.Modificar_Registro_UltraGrid(_Tabla, CInt(OfferOption.Value))
                 End If
 
             End If
