@@ -31,6 +31,7 @@ Partial Public Class MassPriceForm
     Private Sub AcceptButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim splash As New CapaUtil.SplashEspere
         splash.zMostrar(Traducs.Traducs.Traduc(3639))
+        Try
 
         Dim priceType, variationMode As Integer
         Dim variation As Decimal
@@ -214,8 +215,10 @@ Partial Public Class MassPriceForm
 
 
         End If
+        Finally
+            splash.zOcultar()
+        End Try
         ' Close is only reached after every target update has returned.
-        splash.zOcultar()
         Me.Close()
     End Sub
 
