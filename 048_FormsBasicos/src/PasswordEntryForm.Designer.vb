@@ -71,7 +71,7 @@ Partial Class PasswordEntryForm
         'VerContraseñaBotonNaranja
         '
         Me.VerContraseñaBotonNaranja.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
-        Me.VerContraseñaBotonNaranja.Location = New System.Drawing.Point(387, 77)
+        Me.VerContraseñaBotonNaranja.Location = New System.Drawing.Point(387, 151)
         Me.VerContraseñaBotonNaranja.Name = "VerContraseñaBotonNaranja"
         Me.VerContraseñaBotonNaranja.Size = New System.Drawing.Size(150, 33)
         Me.VerContraseñaBotonNaranja.TabIndex = 1
