@@ -274,8 +274,8 @@ Partial Public Class PaymentGatewayConfigForm
         With TransactionsGrid.DisplayLayout.Bands(0)
             Dim gatewayTypeList As New Infragistics.Win.ValueList With {.Key = "TipoPasarelaList"}
             With gatewayTypeList
-                ' This list has no TPV entry. With showAndroid False it is empty, and
-                ' DropDownValidate leaves no value to choose.
+                ' TPV is 20 and Android is 21.
+                .ValueListItems.Add(New Infragistics.Win.ValueListItem With {.DisplayText = "TPV", .DataValue = 20S})
                 If showAndroid Then
                     .ValueListItems.Add(New Infragistics.Win.ValueListItem With {.DisplayText = "Handy Android", .DataValue = 21S})
                 End If
@@ -290,7 +290,7 @@ Partial Public Class PaymentGatewayConfigForm
             Dim typeFilter = .ColumnFilters("Tipo")
             typeFilter.FilterConditions.Clear()
             Dim filterValues As New List(Of Integer)
-            ' Rows of type 20 stay visible even though 20 has no entry in the Tipo list.
+            ' Rows of type 20 (TPV) and 21 (Android) stay visible.
             filterValues.Add(20)
             filterValues.Add(21)
             typeFilter.FilterConditions.Add(New Infragistics.Win.UltraWinGrid.ColumnValueFilterCondition(.Columns("Tipo"), filterValues))
