@@ -99,7 +99,7 @@ Partial Class PrintMenuParamsForm
         '
         Me.FinalText3Box.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FinalText3Box.Location = New System.Drawing.Point(204, 188)
-        Me.FinalText3Box.MaxLength = 6
+        Me.FinalText3Box.MaxLength = 0
         Me.FinalText3Box.Name = "TextoFinal3"
         Me.FinalText3Box.Size = New System.Drawing.Size(368, 22)
         Me.FinalText3Box.TabIndex = 112
@@ -108,7 +108,7 @@ Partial Class PrintMenuParamsForm
         '
         Me.FinalText2Box.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FinalText2Box.Location = New System.Drawing.Point(204, 160)
-        Me.FinalText2Box.MaxLength = 6
+        Me.FinalText2Box.MaxLength = 0
         Me.FinalText2Box.Name = "TextoFinal2"
         Me.FinalText2Box.Size = New System.Drawing.Size(368, 22)
         Me.FinalText2Box.TabIndex = 111
@@ -117,7 +117,7 @@ Partial Class PrintMenuParamsForm
         '
         Me.FinalText1Box.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FinalText1Box.Location = New System.Drawing.Point(204, 132)
-        Me.FinalText1Box.MaxLength = 6
+        Me.FinalText1Box.MaxLength = 0
         Me.FinalText1Box.Name = "TextoFinal1"
         Me.FinalText1Box.Size = New System.Drawing.Size(368, 22)
         Me.FinalText1Box.TabIndex = 110
@@ -136,7 +136,7 @@ Partial Class PrintMenuParamsForm
         '
         Me.TitleBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TitleBox.Location = New System.Drawing.Point(204, 82)
-        Me.TitleBox.MaxLength = 6
+        Me.TitleBox.MaxLength = 0
         Me.TitleBox.Name = "Titulo"
         Me.TitleBox.Size = New System.Drawing.Size(368, 22)
         Me.TitleBox.TabIndex = 108
