@@ -674,12 +674,12 @@ Partial Public Class ProgrammedPricesForm
             CheckColumnas.Items.Add(Traduc(14005), False)
             CheckColumnas.Items.Add(Traduc(14006), False)
 
-            ColumnasGrid(10) = "Precio_Rebajas1"
-            ColumnasGrid(11) = "Precio_Rebajas2"
-            ColumnasGrid(12) = "Precio_Rebajas3"
-            ColumnasGrid(13) = "Dto_Rebajas1"
-            ColumnasGrid(14) = "Dto_Rebajas2"
-            ColumnasGrid(15) = "Dto_Rebajas3"
+            ColumnasGrid(CheckColumnas.Items.Count - 6) = "Precio_Rebajas1"
+            ColumnasGrid(CheckColumnas.Items.Count - 5) = "Precio_Rebajas2"
+            ColumnasGrid(CheckColumnas.Items.Count - 4) = "Precio_Rebajas3"
+            ColumnasGrid(CheckColumnas.Items.Count - 3) = "Dto_Rebajas1"
+            ColumnasGrid(CheckColumnas.Items.Count - 2) = "Dto_Rebajas2"
+            ColumnasGrid(CheckColumnas.Items.Count - 1) = "Dto_Rebajas3"
 
         End If
 
