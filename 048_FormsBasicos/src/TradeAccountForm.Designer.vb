@@ -334,7 +334,7 @@ Partial Class TradeAccountForm
         Me.NoEnviar_Documentacion_Email.Name = "NoEnviar_Documentacion_Email"
         Me.NoEnviar_Documentacion_Email.Size = New System.Drawing.Size(220, 20)
         Me.NoEnviar_Documentacion_Email.TabIndex = 431
-        Me.NoEnviar_Documentacion_Email.Text = "Enviar Documentación por E-mail"
+        Me.NoEnviar_Documentacion_Email.Text = "No Enviar Documentos por E-mail"
         '
         'lblAvisoNIF
         '
