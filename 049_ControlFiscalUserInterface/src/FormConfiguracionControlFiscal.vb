@@ -322,9 +322,11 @@ Public Class FormConfiguracionControlFiscal
 
     Private Function CertificadoDescripcion(TipoCertificado As EnumeracionesFiscales.TipoCertificado, ID_Certificado As String) As String
         For Each Entrada As SelectorCertificado In ListaCertificadoDisponibles
-            ' This is a prefix match and the first entry of the same type wins; for example, a
-            ' stored ID "12" matches an identifier "1234".
-            If Entrada.TipoCertificado = TipoCertificado AndAlso Entrada.Identificador.StartsWith(ID_Certificado) Then
+            ' The identifier must equal the stored ID exactly, except that a device certificate
+            ' stored by its 17-character serial matches as a prefix, as UtilsCertificados does.
+            ' The first entry of the same type wins.
+            If Entrada.TipoCertificado = TipoCertificado AndAlso (Entrada.Identificador = ID_Certificado OrElse
+               (TipoCertificado = EnumeracionesFiscales.TipoCertificado.Dispositivo AndAlso Len(ID_Certificado) = 17 AndAlso Entrada.Identificador.StartsWith(ID_Certificado))) Then
                 Return $"[{ID_Certificado} / {Entrada.TipoCertificadoDescripcion}] - {Entrada.Descripcion}"
             End If
         Next
