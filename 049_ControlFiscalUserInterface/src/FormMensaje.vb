@@ -192,7 +192,7 @@ Partial Public Class FormMensaje
     Select Case icon
       Case MessageBoxIcon.Hand
         Icono.Image = My.Resources.Ico_Error
-        SonidoSistema = Media.SystemSounds.Asterisk
+        SonidoSistema = Media.SystemSounds.Hand
       Case MessageBoxIcon.Exclamation
         Icono.Image = My.Resources.Ico_Exclamation
         SonidoSistema = Media.SystemSounds.Exclamation
@@ -220,10 +220,11 @@ Partial Public Class FormMensaje
       Boton1.Enabled = False
       Boton2.Enabled = False
       Boton3.Enabled = False
+    Else
+      Boton1.Enabled = True
+      Boton2.Enabled = True
+      Boton3.Enabled = True
     End If
-    Boton1.Enabled = Not Estilo.BloquearTeclado
-    Boton2.Enabled = Not Estilo.BloquearTeclado
-    Boton3.Enabled = Not Estilo.BloquearTeclado
 
     With LblCaption
       .ForeColor = Est.CabeForeColor
@@ -364,6 +365,7 @@ Partial Public Class FormMensaje
     ' Verificar si hay bloqueo y se debe desbloquear el dialogo
     If Estilo.MilisegundosBloqueo > 0 Then ' Unlock this dialog.
       System.Threading.Thread.Sleep(Estilo.MilisegundosBloqueo)
+      Application.DoEvents()
       Boton1.Enabled = True
       Boton2.Enabled = True
       Boton3.Enabled = True
