@@ -45,15 +45,15 @@ Public Class FormProgresoEnvios
     End Sub
 
     Private Sub FormProgresoEnvios_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' If the user wants to cancel
+        ' Set CanceladorProceso.IsCancellationRequested to True
+        Me.CanceladorProceso = New CancellationTokenSource()
+
         ' Starting in Shown means the worker only runs once the dialog is visible.
         Me.BackgroundWorker1.RunWorkerAsync()
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-
-        ' If the user wants to cancel
-        ' Set CanceladorProceso.IsCancellationRequested to True
-        Me.CanceladorProceso = New CancellationTokenSource()
 
         ' An Operacion other than the two enum values calls neither method. MensajeFinal then
         ' keeps its previous value.
@@ -69,6 +69,7 @@ Public Class FormProgresoEnvios
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' Nothing also equals "" here, so a method returning Nothing counts as success. Any other
         ' text is shown as the error.
+        If e.Error IsNot Nothing Then MensajeFinal = e.Error.Message
         If MensajeFinal = "" Then
             Icono.Image = My.Resources.Ico_Info
             Me.lblProgreso.Text = "PROCESO FINALIZADO" & vbCrLf
