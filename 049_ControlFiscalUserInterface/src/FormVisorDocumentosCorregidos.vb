@@ -48,7 +48,7 @@ Public Class FormVisorDocumentosCorregidos
         ' SelectedIndex is -1 when nothing is selected.
         If indice < 0 OrElse indice > RF.ResultadosPrevios.Count - 1 Then Exit Sub
 
-        ' Any failure is ignored. Fields set before it keep the new values and the rest keep the
+        ' Any failure is shown to the user. Fields set before it keep the new values and the rest keep the
         ' previous correction's.
         Try
 
@@ -61,7 +61,7 @@ Public Class FormVisorDocumentosCorregidos
             lblMensajeWeb.Text = PrevioRF.MensajeWeb
 
         Catch ex As Exception
-
+            MessageBox.Show($"Error mostrando la corrección {indice + 1}: {ex.Message} ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
