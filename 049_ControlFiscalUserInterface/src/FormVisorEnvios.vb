@@ -611,6 +611,10 @@ Public Class FormVisorEnvios
 
         ' The zone is taken from the terminal of the first record in memory, so it applies to the
         ' whole selection.
+        If Not ListaResultadosEnMemoria.Any() Then
+            MessageBox.Show(Me, $"NO HA SELECCIONADO NADA PARA CORREGIR", "¡ATENCIÓN!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
         Dim infoG = ListaConfig.InfoGlobal(ListaResultadosEnMemoria.ToList()(0).Terminal)
 
         If infoG.PlataformaFiscal.Zona = EnumeracionesFiscales.ZonaAplicacion.Bizkaia Then
