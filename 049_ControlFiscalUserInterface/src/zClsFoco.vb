@@ -31,7 +31,7 @@ Public Class zClsFoco
         End Get
     End Property
     Public Function ReferenciaControl(ByVal n As Integer) As Control
-        If n <= xControl.GetUpperBound(0) Then
+        If xControl IsNot Nothing AndAlso n <= xControl.GetUpperBound(0) Then
             Return xControl(n)
         Else
             Return Nothing
@@ -156,7 +156,7 @@ Public Class zClsFoco
     ''' </summary>
     Private Sub zEnfocaHaciaAdelante(ByVal Ptr As Integer, Optional ByVal CambiarPestanya As Boolean = True)
         Dim Res As Boolean
-        Dim Inicio As Integer = Ptr
+        Dim Inicio As Integer = If(Ptr > nControles - 1, 0, Ptr)
 
         Dim esElPrimero As Boolean = True
 
@@ -300,8 +300,7 @@ Public Class zClsFoco
             If disposing Then
             End If
 
-            ' Only the array references are cleared. The handlers added in Add stay attached to
-            ' the controls.
+            ' The handlers added in Add are detached and the array references are cleared.
             zLiberarRecursos()
         End If
         Me.disposedValue = True
@@ -320,6 +319,15 @@ Public Class zClsFoco
         If xControl Is Nothing = False Then
             Dim i As Integer
             For i = 0 To xControl.GetUpperBound(0)
+                If xControl(i) IsNot Nothing Then
+                    If xControl(i).GetType Is GetType(CheckBox) Then
+                        RemoveHandler xControl(i).PreviewKeyDown, AddressOf zEvento_PreviewKeyDown
+                    Else
+                        RemoveHandler xControl(i).KeyDown, AddressOf zEvento_KeyDown
+                    End If
+                    RemoveHandler xControl(i).Enter, AddressOf zEvento_GotFocus
+                    RemoveHandler xControl(i).Leave, AddressOf zEvento_Leave
+                End If
                 xControl(i) = Nothing
             Next
         End If
