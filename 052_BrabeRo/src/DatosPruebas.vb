@@ -383,7 +383,7 @@ Public Class DatosPruebas
                                     .OnSale = False,       'True: Si la venta es en regimen de IVA de segunda mano, False: Resto de ventas
                                     .Discount = 0,      'Si aplicamos descuento a la línea
                                     .DiscountPct = False,   'True: El descuento anterior es un porcentaje, False: El descuento anterior es un importe
-                                    .Total = 3,         'Importe total final de la línea. CUIDADO Tener en cuenta el suplemento en caso de que se haya usado
+                                    .Total = 2.1,         'Importe total final de la línea. CUIDADO Tener en cuenta el suplemento en caso de que se haya usado
                                     .VatPct = 10,       'Porcentaje de IVA del artículo
                                     .TyC_D1 = 0,       'Información adicional de color o talla (Depende del módulo al que se esté exportando, puede ser obligatorio o no)  Si esta propiedad se utiliza, deben estar informadas también las propiedades .TyC_D2 y .TyC_D3.
                                     .TyC_D2 = 0,       'Si esta propiedad se utiliza, deben estar informadas tambien las propiedades .TyC_D1 y .TyC_D3
@@ -466,7 +466,7 @@ Public Class DatosPruebas
                                     .OnSale = False,       'True: Si la venta es en regimen de IVA de segunda mano, False: Resto de ventas
                                     .Discount = 0,      'Si aplicamos descuento a la línea
                                     .DiscountPct = False,   'True: El descuento anterior es un porcentaje, False: El descuento anterior es un importe
-                                    .Total = 3,         'Importe total final de la línea. CUIDADO Tener en cuenta el suplemento en caso de que se haya usado
+                                    .Total = 11.02,         'Importe total final de la línea. CUIDADO Tener en cuenta el suplemento en caso de que se haya usado
                                     .VatPct = 10,       'Porcentaje de IVA del artículo
                                     .TyC_D1 = 0,       'Información adicional de color o talla (Depende del módulo al que se esté exportando, puede ser obligatorio o no)  Si esta propiedad se utiliza, deben estar informadas también las propiedades .TyC_D2 y .TyC_D3.
                                     .TyC_D2 = 0,       'Si esta propiedad se utiliza, deben estar informadas tambien las propiedades .TyC_D1 y .TyC_D3
