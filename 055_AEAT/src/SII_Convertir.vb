@@ -529,7 +529,7 @@ Public Class SII_Convertir
         ' spellings alike, so "Correcta" from the service and "Correcto" from
         ' ModoEstadoRegistroTexto both give Correcto. Unknown text falls to NoProcesado, the
         ' same as an empty string.
-        sValor = sValor.Trim.ToUpper
+        If sValor IsNot Nothing Then sValor = sValor.Trim.ToUpper
         Select Case sValor
             Case Nothing, ""
                 Return TipoEstadoRegistro.NoProcesado
