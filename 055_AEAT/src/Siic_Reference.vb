@@ -402,6 +402,7 @@ Public Class SII_Identificacion
             ' certificates are never considered.
             stCerts = New System.Security.Cryptography.X509Certificates.X509Store(Security.Cryptography.X509Certificates.StoreName.My, Security.Cryptography.X509Certificates.StoreLocation.CurrentUser)
             stCerts.Open(Security.Cryptography.X509Certificates.OpenFlags.ReadOnly)
+            Try
             FechaActual = Date.Now
 
             For Each certificado As System.Security.Cryptography.X509Certificates.X509Certificate2 In stCerts.Certificates
@@ -441,6 +442,9 @@ Public Class SII_Identificacion
                     End Select
                 End If
             Next
+            Finally
+                stCerts.Close()
+            End Try
             Return False
         End If
     End Function
@@ -539,13 +543,15 @@ Public Class SII_Identificacion
             RequestHTTP.ClientCertificates.Add(_Certificado)
             ' A non-success HTTP status makes GetResponse throw a WebException, so that case ends
             ' in an exception rather than a False result.
-            Respuesta = Peticion.GetResponse.GetResponseStream
+            Using RespuestaWeb As System.Net.WebResponse = Peticion.GetResponse
+            Respuesta = RespuestaWeb.GetResponseStream
 
             For i = 0 To (nMaxCaracteres - 1) Step 1
                 ' Reads one byte at a time until end of stream or the 50000-byte cap. Text beyond
                 ' the cap is never examined.
                 If Respuesta.Read(bData, i, 1) <= 0 Then Exit For
             Next
+            End Using
 
             ' Any "401" anywhere in the body counts as rejection, including one inside unrelated
             ' text. The whole buffer is decoded at once, so multi-byte UTF-8 characters are not
