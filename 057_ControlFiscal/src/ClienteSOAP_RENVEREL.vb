@@ -12,6 +12,7 @@ Imports System.Text
 Public MustInherit Class ClienteSOAP_RENVEREL
     Implements IDisposable
     Protected _uri As String
+    Private _autorizacion As String = ""
 
     ''' <summary>
     ''' Dispose calls this once per instance, whether or not disposing is True. Subclasses release
@@ -31,6 +32,9 @@ Public MustInherit Class ClienteSOAP_RENVEREL
         ' datos de autentificación 
         Dim autorizacion As String = String.Format("{0}:{1}", UserName, Password)
         Dim datos As String = Convert.ToBase64String(Encoding.UTF8.GetBytes(autorizacion))
+        If Not String.IsNullOrEmpty(UserName) Then
+            _autorizacion = "Basic " & datos
+        End If
 
     End Sub
     ''
@@ -59,6 +63,11 @@ Public MustInherit Class ClienteSOAP_RENVEREL
             ' The account the process runs under is sent if the server asks for Windows
             ' authentication.
             request.UseDefaultCredentials = True
+
+            ' credenciales básicas indicadas al crear el cliente
+            If Not String.IsNullOrEmpty(_autorizacion) Then
+                request.Headers(HttpRequestHeader.Authorization) = _autorizacion
+            End If
 
             ' Añadimos encabezados de cabecera que indica que le mandamos parametros
             request.Headers.Add("SOAP:Action")
