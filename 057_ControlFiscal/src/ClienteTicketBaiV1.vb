@@ -133,17 +133,18 @@ Public Class ClienteTicketBai_v1_0
 
         Dim ms As System.IO.MemoryStream = New System.IO.MemoryStream()
 
-        Using writter As TextWriter = New StreamWriter(ms)
+        Using writter As TextWriter = New StreamWriter(ms, New System.Text.UTF8Encoding(False), 1024, True)
 
             Dim ser As Xml.Serialization.XmlSerializer
             ser = New System.Xml.Serialization.XmlSerializer(GetType(TicketBai))
 
             ser.Serialize(writter, ObjetoTB)
-            ' Disposing the writer also closes ms. The returned stream cannot be read or
-            ' seeked, only copied out with ToArray.
+            ' Disposing the writer leaves ms open, so the returned stream can be read and
+            ' seeked.
             writter.Close()
         End Using
 
+        ms.Position = 0
 
         Return ms
 
