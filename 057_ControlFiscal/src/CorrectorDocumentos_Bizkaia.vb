@@ -75,7 +75,6 @@ Public Class CorrectorDocumentos_Bizkaia
             Return ("Error: fecha no válida")
         End If
         Dim FechaFactura As Date = InfoGlobal.PlataformaFiscal.StringToFecha(CadFecha)
-        RFirma.Fecha = FechaFactura
         Dim NifEmisor As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NIF")
         If (NifEmisor = "") Then
             Return ("Error: NIF no encontrado")
@@ -88,19 +87,21 @@ Public Class CorrectorDocumentos_Bizkaia
         ' The previous invoice in the chain is looked up by series and number. If it is not found,
         ' the stored previous date and signature are kept.
         Dim RFAnt As IResultadoFirmaEntity = InfoGlobal.BaseDatos.ResultadoFirmaGet(RFirma.AnteriorSerie, RFirma.AnteriorNumero)
+        Dim AnteriorFecha As String = RFirma.AnteriorFecha
+        Dim AnteriorFirma As String = RFirma.AnteriorFirma
         If (RFAnt IsNot Nothing) Then
-            RFirma.AnteriorFecha = InfoGlobal.PlataformaFiscal.FechaToString(RFAnt.Fecha)
-            RFirma.AnteriorFirma = RFAnt.Firma
+            AnteriorFecha = InfoGlobal.PlataformaFiscal.FechaToString(RFAnt.Fecha)
+            AnteriorFirma = RFAnt.Firma
         End If
 
         'Vamos a eliminar las firmas
         Dim NodoExpedicionFacturaAnt As XmlNode = UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "FechaExpedicionFacturaAnterior")
         ' The chaining fields in the XML are overwritten with the record's values, so the signed
         ' document matches the local chain.
-        If (NodoExpedicionFacturaAnt IsNot Nothing) Then NodoExpedicionFacturaAnt.InnerText = RFirma.AnteriorFecha
+        If (NodoExpedicionFacturaAnt IsNot Nothing) Then NodoExpedicionFacturaAnt.InnerText = AnteriorFecha
 
         Dim NodoSignatureValueAnt As XmlNode = UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "SignatureValueFirmaFacturaAnterior")
-        If (NodoSignatureValueAnt IsNot Nothing) Then NodoSignatureValueAnt.InnerText = RFirma.AnteriorFirma
+        If (NodoSignatureValueAnt IsNot Nothing) Then NodoSignatureValueAnt.InnerText = AnteriorFirma
 
         Dim NodoSignature As XmlNode = UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "ds:Signature")
         ' The old signature element is removed before signing, so the document carries only the
@@ -120,6 +121,9 @@ Public Class CorrectorDocumentos_Bizkaia
             Return (String.Format("ERROR AL FIRMAR OBJETO TicketBAI: {0}", Firma.CadenaError))
         Else
             'RESULTADO CORRECTO
+            RFirma.Fecha = FechaFactura
+            RFirma.AnteriorFecha = AnteriorFecha
+            RFirma.AnteriorFirma = AnteriorFirma
             RFirma.DocumentoFirmadoZIP = CompresionCadenas.ZipString(Firma.DocumentoFirmado)
             ' Only the first 100 characters of the signature value are stored. That truncated
             ' value is the one used for the identifier.
