@@ -175,7 +175,7 @@ Public Class FacturaDTO
 		' Si el destinatario tiene un identificador cuyo valor no está vacío y tiene valor en el campo de Error (mensaje de error de validación), 
 		' hay que dar el error de forma inmediata. Esto no sucede si el campo ValorID está vacío (lo que significa que el destinatario no está identificado y no se comprueban sus datos).
 		If Destinatario_Identificador IsNot Nothing AndAlso Destinatario_Identificador.ValorID <> "" AndAlso Destinatario_Identificador.ValorID_Error <> "" Then
-			Return $"EL NIF {Destinatario_Identificador.ValorID_Error} ES INCORRECTO"
+			Return $"EL NIF {Destinatario_Identificador.ValorID} ES INCORRECTO"
 		End If
 
 
