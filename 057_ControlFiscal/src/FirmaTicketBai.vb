@@ -48,14 +48,16 @@ Public Class FirmaTicketBai
             ' One serializer per type is kept for the life of the process. Building an
             ' XmlSerializer with extra types generates a new assembly on every construction, and
             ' that assembly is never unloaded.
-            If SerializadoresEstaticos.ContainsKey(tipo) Then
-                serializer = SerializadoresEstaticos(tipo)
-            Else
-                ' Nested types of T are registered as extra types so they can be serialized as
-                ' part of T.
-                serializer = New XmlSerializer(tipo, tipo.GetNestedTypes())
-                SerializadoresEstaticos.Add(tipo, serializer)
-            End If
+            SyncLock SerializadoresEstaticos
+                If SerializadoresEstaticos.ContainsKey(tipo) Then
+                    serializer = SerializadoresEstaticos(tipo)
+                Else
+                    ' Nested types of T are registered as extra types so they can be serialized as
+                    ' part of T.
+                    serializer = New XmlSerializer(tipo, tipo.GetNestedTypes())
+                    SerializadoresEstaticos.Add(tipo, serializer)
+                End If
+            End SyncLock
 
             Dim result As (XmlDocument, String)
             Using sw As New MemoryStream()
