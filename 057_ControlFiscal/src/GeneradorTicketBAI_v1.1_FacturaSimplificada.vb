@@ -300,7 +300,8 @@ Public Class GeneradorTicketBAI_v1_1
         Return ""
     End Function
     ''' <summary>
-    ''' Adds one DetalleNoExenta per non-exempt operation type (S1 or S2). It exits only when the
+    ''' Adds one DetalleNoExenta per non-exempt operation type (S1 or S2) that has VAT detail for
+    ''' the filter. It exits early only when the
     ''' whole invoice has no non-exempt breakdown. The list is created lazily, so a second call on
     ''' the same SujetaType appends to it.
     ''' </summary>
@@ -311,9 +312,10 @@ Public Class GeneradorTicketBAI_v1_1
 
         If Fact.DesglosesNoExentas.Count = 0 Then Exit Sub
 
-        If DesgloseFacturaSujeta.NoExenta Is Nothing Then DesgloseFacturaSujeta.NoExenta = New List(Of ticketBai_v1_1.DetalleNoExentaType)
         For Each DesgloseDTO As KeyValuePair(Of EnumeracionesFiscales.TipoOperacionIVA, InfoDesgloseIVA_NoExenta) In Fact.DesglosesNoExentas
             Dim DetalleNoExentaType As ticketBai_v1_1.DetalleNoExentaType = GetDetalleNoExenta(DesgloseDTO.Key, DesgloseDTO.Value, Plataforma, OperacionRecargoEq_RegimenSimplificado, Filtro)
+            If DetalleNoExentaType.DesgloseIVA.Count = 0 Then Continue For
+            If DesgloseFacturaSujeta.NoExenta Is Nothing Then DesgloseFacturaSujeta.NoExenta = New List(Of ticketBai_v1_1.DetalleNoExentaType)
             DesgloseFacturaSujeta.NoExenta.Add(DetalleNoExentaType)
         Next
     End Sub
