@@ -362,9 +362,15 @@ Public Class GeneradorTicketBAI_v1_2
         If EsRecargoEquivalencia_RegimenSimplificado Then
             Try
                 ' When the breakdown was built per operation type, Item holds a
-                ' DesgloseTipoOperacionType, this cast throws, the empty Catch swallows it,
-                ' and no line gets flagged. Only the single whole-invoice breakdown is updated
+                ' DesgloseTipoOperacionType, and both its Entrega and PrestacionServicios
+                ' parts are updated. Otherwise the single whole-invoice breakdown is updated
                 ' here. If Item is Nothing, the cast gives Nothing and the next line exits.
+                Dim DesgloseOperacion As DesgloseTipoOperacionType = TryCast(TB.Factura.TipoDesglose.Item, DesgloseTipoOperacionType)
+                If DesgloseOperacion IsNot Nothing Then
+                    If DesgloseOperacion.Entrega IsNot Nothing Then MarcaRecargoEquivalenciaORegimenSimplificado(DesgloseOperacion.Entrega.Sujeta)
+                    If DesgloseOperacion.PrestacionServicios IsNot Nothing Then MarcaRecargoEquivalenciaORegimenSimplificado(DesgloseOperacion.PrestacionServicios.Sujeta)
+                    Exit Sub
+                End If
                 Dim DesgloseFactura As DesgloseFacturaType = CType(TB.Factura.TipoDesglose.Item, DesgloseFacturaType)
                 If DesgloseFactura Is Nothing Then Exit Sub
                 If DesgloseFactura.Sujeta Is Nothing Then Exit Sub
@@ -380,6 +386,18 @@ Public Class GeneradorTicketBAI_v1_2
             End Try
         End If
 
+    End Sub
+
+    Private Sub MarcaRecargoEquivalenciaORegimenSimplificado(Sujeta As ticketBai_v1_2.SujetaType)
+        If Sujeta Is Nothing OrElse Sujeta.NoExenta Is Nothing Then Exit Sub
+        For Each operN As ticketBai_v1_2.DetalleNoExentaType In Sujeta.NoExenta
+            If operN Is Nothing OrElse operN.DesgloseIVA Is Nothing Then Continue For
+            For Each desglose As ticketBai_v1_2.DetalleIVAType In operN.DesgloseIVA
+                If desglose.OperacionEnRecargoDeEquivalenciaORegimenSimplificado = SiNoType.N Then
+                    desglose.OperacionEnRecargoDeEquivalenciaORegimenSimplificado = SiNoType.S
+                End If
+            Next
+        Next
     End Sub
 
     ''' <summary>
@@ -537,10 +555,10 @@ Public Class GeneradorTicketBAI_v1_2
 
                 Try
                     If String.IsNullOrEmpty(ID_BDP.IsoPaisIso2Letras) = False Then
-                        ' Enum.Parse is case-sensitive here, so "fr" throws and falls into the
-                        ' Catch. The country then becomes FR, as it does when no country is
-                        ' given.
-                        OtroID.CodigoPais = CType([Enum].Parse(GetType(CountryType2), ID_BDP.IsoPaisIso2Letras), CountryType2)
+                        ' Enum.Parse ignores case here, so "fr" counts the same as "FR". A code
+                        ' missing from the list falls into the Catch and becomes FR, as when no
+                        ' country is given.
+                        OtroID.CodigoPais = CType([Enum].Parse(GetType(CountryType2), ID_BDP.IsoPaisIso2Letras, True), CountryType2)
                     Else
                         OtroID.CodigoPais = CountryType2.FR
                     End If
