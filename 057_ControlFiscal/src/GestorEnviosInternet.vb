@@ -210,7 +210,11 @@ Public Class GestorEnviosInternet
 
                 ' The returned error text is discarded here. Documents left unsaved keep their
                 ' state and are queried again on the next run for that NIF.
-                ValidarInternetNIF(sNIF_Actual, CanceladorGlobalSegundoPlano.Token)
+                Try
+                    ValidarInternetNIF(sNIF_Actual, CanceladorGlobalSegundoPlano.Token)
+                Catch ex As Exception
+                    If Log IsNot Nothing Then Log($"Error en validación web del NIF {sNIF_Actual}: {ex.Message}")
+                End Try
             Else
                 Thread.Sleep(5000)
             End If
