@@ -207,7 +207,7 @@ Public Class InfoGlobalControlFiscal
             Return "El epígrafe debe estar en blanco o contener solo números"
         End If
 
-        If String.IsNullOrEmpty(ConfigUsuario.ID_Certificado) Then
+        If String.IsNullOrEmpty(ID_Certificado) Then
             Return "Falta seleccionar un certificado"
         End If
 
