@@ -111,12 +111,19 @@ Public Class LROE_ZuzenduAlta
                 Dim WebResponseObject_HttpWebResponse As HttpWebResponse = DirectCast(WebResponseObject, HttpWebResponse)
                 Dim ResponseByteArray As Byte() = Nothing ' Byte array that will hold our bytes that make up the HTTP response from the webserver
 
-                ' The reply must carry a Content-Length header. Its value, narrowed from Long to
-                ' Integer, is the number of bytes read.
+                ' When the reply carries a Content-Length header, its value, narrowed from Long to
+                ' Integer, is the number of bytes read. Otherwise the whole stream is read.
                 Using BinaryReader = New BinaryReader(WebResponseObject_HttpWebResponse.GetResponseStream())
                     ' Must specify the number of bytes to return from the BinaryReader. We are using the ContentLength property of our HttpWebResponse object
                     ' to provide this value. We may also want to ensure that the content-length header value was returned correctly before doing this step
-                    ResponseByteArray = BinaryReader.ReadBytes(CType(WebResponseObject.ContentLength, Integer))
+                    If WebResponseObject.ContentLength < 0 Then
+                        Using MemoryStream As New MemoryStream()
+                            BinaryReader.BaseStream.CopyTo(MemoryStream)
+                            ResponseByteArray = MemoryStream.ToArray()
+                        End Using
+                    Else
+                        ResponseByteArray = BinaryReader.ReadBytes(CType(WebResponseObject.ContentLength, Integer))
+                    End If
                 End Using
                 ' The reply is decoded as UTF-8 whatever charset the portal declares.
                 Dim ResponseText As String = Encoding.UTF8.GetString(ResponseByteArray)
