@@ -65,11 +65,12 @@ Public Class OrdenarResultadoFirma
             If i = posFin Then Return resFirmaAnalizar 'El elemento i-desimo no tiene vecinos por su izquierda, por tanto no hay dependecia por la derecha
 
             Dim contador = 0
-            For j = i + 1 To posFin
+            For j = 0 To posFin
+                If j = i Then Continue For
                 contador = contador + 1
                 Dim resFirmaVecino = ListaRF(j)
-                ' A record is skipped while its predecessor sits later in the remaining list. Only
-                ' later positions are checked, never earlier ones.
+                ' A record is skipped while its predecessor is still in the remaining list. Every
+                ' other position is checked, earlier and later ones.
                 If A_DependeDe_B(resFirmaAnalizar, resFirmaVecino) Then Exit For 'Existe Dependencia directa
                 If j = posFin Then
                     Return resFirmaAnalizar ' Significa que el elemento i no tiene dependencias
