@@ -223,9 +223,9 @@ Public Class ParticipanteFiscal
 
             ' Leading X, Y or Z maps to 0, 1 or 2, so "Y1234567" becomes 11234567. Any other
             ' letter left in the string makes ToInt64 throw, which returns False.
-            sNumPart = sNumPart.Replace("X", "0")
-            sNumPart = sNumPart.Replace("Y", "1")
-            sNumPart = sNumPart.Replace("Z", "2")
+            If sNumPart.StartsWith("X") Then sNumPart = "0" & sNumPart.Substring(1)
+            If sNumPart.StartsWith("Y") Then sNumPart = "1" & sNumPart.Substring(1)
+            If sNumPart.StartsWith("Z") Then sNumPart = "2" & sNumPart.Substring(1)
 
             lNumPart = Convert.ToInt64(sNumPart)
 
