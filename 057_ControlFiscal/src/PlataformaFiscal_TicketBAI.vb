@@ -250,6 +250,7 @@ Friend MustInherit Class PlataformaFiscal_TicketBAI
         If EsDebug = False Then
             ID = FormateadorNumeroSerieDispositivo(sIDdispositivo)
         End If
+        If String.IsNullOrEmpty(ID) Then Return
 
         If Diccionario.ContainsKey(ID) = False Then
             Dim Texto As String = $"[{ID}]  {sDescripDispositivo}"
@@ -324,8 +325,9 @@ Friend MustInherit Class PlataformaFiscal_TicketBAI
         Dim mo As Management.ManagementObject = Nothing
 
         Try
-            Dim moSearchConf = New Management.ManagementObjectSearcher(sNamespaceName, sQuery)
-            For Each mo In moSearchConf.Get()
+            Using moSearchConf As New Management.ManagementObjectSearcher(sNamespaceName, sQuery)
+            Using moResultados As Management.ManagementObjectCollection = moSearchConf.Get()
+            For Each mo In moResultados
 
                 Dim bExisteIndex As Boolean
                 Dim sIndex As String = zDamePropiedadString(mo, sPNPNetIndexKey, bExisteIndex)
@@ -350,6 +352,8 @@ Friend MustInherit Class PlataformaFiscal_TicketBAI
 
                 Yield (sID, sName)
             Next
+            End Using
+            End Using
         Catch e As Exception
         End Try
     End Function
