@@ -23,21 +23,23 @@ Public Class ProcesadorFiscal
     End Sub
 
     ''' <summary>
-    ''' Returns -1 when the numbering lookup fails. An empty or non-numeric last number counts
-    ''' as 0, so the result is 1. A stored "41" gives 42.
+    ''' Returns -1 when the numbering lookup fails. An empty or non-numeric last number, or one of
+    ''' another series, counts as 0, so the result is 1. A stored "41" gives 42.
     ''' </summary>
     Public Function PrimerNumeroUsablePorSerie(ByVal Serie As String) As Int32
 
         Dim ResultadoBBDD As IUltimaNumeracionEntity
 
-        ResultadoBBDD = InfoGlobal.BaseDatos.UltimaNumeracionGet(Serie)
+        ResultadoBBDD = InfoGlobal.BaseDatos.UltimaNumeracionGet(InfoGlobal.InfoPresentador.IDFiscal.ValorID)
 
         If ResultadoBBDD.Status = EntityStatus.WithErrors Then
             Return -1
         End If
 
+        ' The last numbering is kept per tax ID; its number counts only when it belongs to this series.
         Dim ultimo_numero As Int32
-        If Not Int32.TryParse(ResultadoBBDD.UltimoNumero, ultimo_numero) Then
+        If ResultadoBBDD.UltimaSerie <> InfoGlobal.PlataformaFiscal.NormalizaCadenaSerieFactura(Serie) OrElse
+           Not Int32.TryParse(ResultadoBBDD.UltimoNumero, ultimo_numero) Then
             ultimo_numero = 0
         End If
 
