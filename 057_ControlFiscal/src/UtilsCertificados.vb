@@ -493,6 +493,7 @@ Public Class UtilsCertificados
     Public Shared Iterator Function IterarActivosInstaladosMyStore() As System.Collections.Generic.IEnumerable(Of X509Certificate2)
         Dim CertStore As New X509Store(StoreName.My, StoreLocation.CurrentUser)
         CertStore.Open(OpenFlags.ReadOnly)
+        Try
 
         '=== Sacamos la fecha AQUI y así evitamoslossegundos y milssegundso de la fecha
         Dim FechaAhora As DateTime = DateTime.Now
@@ -513,6 +514,9 @@ Public Class UtilsCertificados
 
             Yield CertList
         Loop
+        Finally
+            CertStore.Close()
+        End Try
 
     End Function
 
