@@ -1,8 +1,15 @@
+Imports System.Collections.Concurrent
 Imports System.IO
 Imports System.Text
 Imports System.Xml
 
 Public Class UtilsXML
+
+    Private Shared ReadOnly cacheSerializadores As New ConcurrentDictionary(Of Type, Xml.Serialization.XmlSerializer)()
+
+    Private Shared Function ObtenerSerializador(tipo As Type) As Xml.Serialization.XmlSerializer
+        Return cacheSerializadores.GetOrAdd(tipo, Function(t) New Xml.Serialization.XmlSerializer(t, t.GetNestedTypes()))
+    End Function
 
 #Region "Serialización o exportación XML"
 
@@ -34,7 +41,7 @@ Public Class UtilsXML
 
         ' Creamos un XMLSerializador sobre el objeto que queremos serializar
         ' cualquier tipo puede ser sustituido por el utilizado en este momento
-        Dim xmlSerializer As New Xml.Serialization.XmlSerializer(objeto.GetType, objeto.GetType.GetNestedTypes())
+        Dim xmlSerializer As Xml.Serialization.XmlSerializer = ObtenerSerializador(objeto.GetType)
 
         ' Nuestro Writer que permitirá la conversión del objeto a un string formateado XML
         Using writer As New StringWriter()
@@ -64,7 +71,7 @@ Public Class UtilsXML
 
                     ' Creamos un XMLSerializador sobre el objeto que queremos serializar
                     ' cualquier tipo puede ser sustituido por el utilizado en este momento
-                    Dim xmlSerializer As New Xml.Serialization.XmlSerializer(objeto.GetType, objeto.GetType.GetNestedTypes())
+                    Dim xmlSerializer As Xml.Serialization.XmlSerializer = ObtenerSerializador(objeto.GetType)
                     xmlSerializer.Serialize(xmlWriter, objeto)
 
                     ' The stream is rewound before loading. CanalMemoriaToXmlDocument rewinds
