@@ -226,7 +226,7 @@ Public Class ClsBorradorTablas
     Public Function TraspasarTabla(TaEmpresaDestino As zTableAdapter, TB As DefinicionTabla, TermIni As Decimal, TermFin As Decimal, FechaIni As Date, FechaFin As Date, TipoDoc As Decimal, NoFiltrar As Boolean) As Boolean
 
         Dim Where As String = ""
-        ' Only the T, F and D letters build conditions here.
+        ' The T, F, D and P letters build conditions here.
         If TB.Filtro <> "" And Not NoFiltrar Then
             If TB.Filtro.Contains("T") Then
                 If Where <> "" Then Where &= " AND "
@@ -241,6 +241,10 @@ Public Class ClsBorradorTablas
                     If Where <> "" Then Where &= " AND "
                     Where &= String.Format("Tipo = {0} ", TipoDoc)
                 End If
+            End If
+            If TB.Filtro.Contains("P") Then
+                If Where <> "" Then Where &= " AND "
+                Where &= zSQL.FechaEntre("FechaHora_Entrada", FechaIni, FechaFin)
             End If
         End If
 
