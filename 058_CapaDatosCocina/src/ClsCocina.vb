@@ -2,13 +2,13 @@ Imports System.ServiceModel
 Imports CapaUtil
 
 <ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single,
-                 ConcurrencyMode:=ConcurrencyMode.Multiple,
+                 ConcurrencyMode:=ConcurrencyMode.Single,
                  IncludeExceptionDetailInFaults:=True)>
 Partial Public Class ClsCocina
     Implements ICocina
 
     ''' <summary>
-    ''' One instance serves every client and calls may run at the same time, so all of them read
+    ''' One instance serves every client and calls run one at a time, so all of them read
     ''' and write this one DataSet.
     ''' </summary>
     Private ReadOnly mDsMonitor As DsMonitorCocina
@@ -360,11 +360,11 @@ Partial Public Class ClsCocina
                 Next
 
             Case zClsImpresion.TiposEnvioCocina.Cambio
-                Dim drsLinea As DataRow() = mDsMonitor.ComandasLineas.Select(String.Format("Terminal ={0} AND Num_Comanda ={1} AND Linea = {2} AND LineaMenu = {3}", Terminal, NumComanda, Math.Abs(drActualizacion.Linea_Cocina), Math.Abs(drActualizacion.Linea)), "NumCambio DESC")
+                Dim drsLinea As DataRow() = mDsMonitor.ComandasLineas.Select(String.Format("Terminal ={0} AND Num_Comanda ={1} AND Linea = {2} AND LineaMenu = {3} AND IdLinea > 0", Terminal, NumComanda, Math.Abs(drActualizacion.Linea_Cocina), Math.Abs(drActualizacion.Linea)), "NumCambio DESC")
                 If drsLinea.Length < 1 Then
                     Dim drNueva As DsMonitorCocina.ComandasLineasRow = CrearLineaMenuMonitorCocina(Terminal, NumComanda, drActualizacion)
                     mDsMonitor.ComandasLineas.AddComandasLineasRow(drNueva)
-                    AnyadirSubLineasMenu(drActualizacion.Id, drActualizacion.Linea, 0, drNueva.IdLinea, Datos)
+                    AnyadirSubLineasMenu(drActualizacion.Id, drActualizacion.Linea_Cocina, drActualizacion.Linea, drNueva.IdLinea, Datos)
                     Return
                 End If
                 For Each dr As DsMonitorCocina.ComandasLineasRow In drsLinea
@@ -857,16 +857,17 @@ Partial Public Class ClsCocina
                                 str.Append(.GenerarDescripcionSalonComanda())
                                 str.Append(" ")
                             End If
-                            ' When the text is longer than MaxLength - 3, it is cut to
-                            ' MaxLength - 3 characters and a space is added before the
-                            ' reference in parentheses.
-                            If str.Length + 3 > mMaxLenghtDescripcionTraspaso Then
-                                str.Remove(mMaxLenghtDescripcionTraspaso - 4, str.Length + 3 - mMaxLenghtDescripcionTraspaso)
+                            ' The reference has no decimals: 12 gives "(12)".
+                            Dim strReferencia As String = "(" & .NumeroReferencia.ToString("0") & ")"
+                            ' When the text and the reference do not fit in MaxLength, the
+                            ' text is cut and a space is added before the reference in
+                            ' parentheses. A column without a limit (MaxLength -1) cuts nothing.
+                            If mMaxLenghtDescripcionTraspaso > 0 AndAlso str.Length + strReferencia.Length > mMaxLenghtDescripcionTraspaso Then
+                                str.Remove(mMaxLenghtDescripcionTraspaso - strReferencia.Length - 1, str.Length + strReferencia.Length + 1 - mMaxLenghtDescripcionTraspaso)
                                 str.Append(" ")
                             End If
 
-                            ' The reference has no decimals: 12 gives "(12)".
-                            str.Append("(" & .NumeroReferencia.ToString("0") & ")")
+                            str.Append(strReferencia)
 
                             mDsMonitor.LineasTraspasos.AddLineasTraspasosRow(drOrigenGenerica, NumCambioLineaTraspaso, .NumeroReferencia, .SalonCodigo, str.ToString(), .Numero, CType(enumTipoTraspaso.SalidaDeComanda, Short))
                         End With
@@ -884,13 +885,14 @@ Partial Public Class ClsCocina
                             str.Append(.GenerarDescripcionSalonComanda())
                             str.Append(" ")
                         End If
-                        If str.Length + 3 > mMaxLenghtDescripcionTraspaso Then
-                            str.Remove(mMaxLenghtDescripcionTraspaso - 4, str.Length + 3 - mMaxLenghtDescripcionTraspaso)
+                        Dim strReferencia As String = "(" & .NumeroReferencia.ToString("0") & ")"
+                        If mMaxLenghtDescripcionTraspaso > 0 AndAlso str.Length + strReferencia.Length > mMaxLenghtDescripcionTraspaso Then
+                            str.Remove(mMaxLenghtDescripcionTraspaso - strReferencia.Length - 1, str.Length + strReferencia.Length + 1 - mMaxLenghtDescripcionTraspaso)
                             str.Append(" ")
                         End If
 
 
-                        str.Append("(" & .NumeroReferencia.ToString("0") & ")")
+                        str.Append(strReferencia)
 
                         mDsMonitor.LineasTraspasos.AddLineasTraspasosRow(drDestinoOrigen, NumCambioLineaTraspaso, .NumeroReferencia, .SalonCodigo, str.ToString(), .Numero, CType(enumTipoTraspaso.EntradaEnComanda, Short))
                     End With
