@@ -60,6 +60,7 @@ Public Class ClsConfiguracion
             Dim adap As New CapaUtil.zTableAdapter
             ' An empty filter and sort read every row.
             adap.Fill(Lin(1), "*", "NivelPlatos", "", "", False, True)
+            adap.Dispose()
         End If
 
         If leerConexiones Then
@@ -82,14 +83,14 @@ Public Class ClsConfiguracion
 
     Protected Overrides Sub ValidarCampoCabecera(ByRef dc As DataColumn, ByRef dr As DataRow, ByRef ValorPropuesto As Object, ByRef cadError As String)
         If dc.ColumnName = "NumColumnasEnPantalla" Then
-            Dim N = C.NumColumnasEnPantalla
+            Dim N = CInt(ValorPropuesto)
             ' Both limits are inclusive. Setting cadError rejects the value.
             If N < 2 OrElse N > 20 Then
                 cadError = "El número de columnas en pantalla tiene que estar entre 2 y 20"
             End If
         End If
         If dc.ColumnName = "NumFilasEnPantalla" Then
-            Dim N = C.NumFilasEnPantalla
+            Dim N = CInt(ValorPropuesto)
             If N < 1 OrElse N > 9 Then
                 cadError = "El número de filas en pantalla tiene que estar entre 1 y 9"
             End If
