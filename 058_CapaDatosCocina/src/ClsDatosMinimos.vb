@@ -23,17 +23,19 @@ Public Class ClsDatosMinimos
             CAConfig.Dispose()
         End If
 
-        ' This runs whenever fewer than nine levels exist. The nine default levels, gold on black,
+        ' This runs whenever fewer than nine levels exist. Only the missing default levels, gold on black,
         ' are merged with the rows already stored.
         If CInt(CA.EjecutarEscalar("select count(*) As exp from NivelPlatos")) < 9 Then
             Dim DtResultado = New DsMonitorCocina.NivelPlatosDataTable
             Dim DtNuevos As New DsMonitorCocina.NivelPlatosDataTable
-            Dim i As Integer
-            For i = 1 To 9
-                DtNuevos.AddNivelPlatosRow(i, "", ColorTranslator.ToOle(Color.Gold), ColorTranslator.ToOle(Color.Black))
-            Next
             Dim CAConfig As New CapaUtil.zTableAdapter
             CAConfig.Fill(DtResultado, "*", "NivelPlatos")
+            Dim i As Integer
+            For i = 1 To 9
+                If DtResultado.Rows.Find(i) Is Nothing Then
+                    DtNuevos.AddNivelPlatosRow(i, "", ColorTranslator.ToOle(Color.Gold), ColorTranslator.ToOle(Color.Black))
+                End If
+            Next
             DtResultado.Merge(DtNuevos)
 
             CAConfig.Update(DtResultado)
