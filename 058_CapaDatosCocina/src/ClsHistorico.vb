@@ -100,6 +100,7 @@ Public Class ClsHistorico
     Private Function SiguienteId() As Integer
         Dim Adap As New zTableAdapter
         Dim Nu = Adap.EjecutarEscalar("SELECT MAX(NumComandaHistorico) FROM HistoricoComandas")
+        Adap.Dispose()
         ' MAX returns DBNull when the archive is empty, which makes the first number 1.
         If IsDBNull(Nu) Then
             Nu = 0
