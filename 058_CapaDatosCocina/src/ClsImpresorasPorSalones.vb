@@ -55,7 +55,7 @@ Public Class ClsImpresorasPorSalones
                 ' The uppercased name must start with MONMAT or MONDRV, then up to five letters,
                 ' digits, hyphens or underscores, then one more character and DIS. MONDRV_A.DIS
                 ' passes; MONMAT123456.DIS fails.
-                If System.Text.RegularExpressions.Regex.IsMatch(L1.Disenyo.ToUpper, "^(MONMAT|MONDRV)[a-zA-Z0-9\-_]{0,5}.DIS") = False Then
+                If System.Text.RegularExpressions.Regex.IsMatch(L1.Disenyo.ToUpper, "^(MONMAT|MONDRV)[a-zA-Z0-9\-_]{0,5}.DIS$") = False Then
                     cadError = "Nombre de Diseño no válido".ToUpper
                     Exit Sub
                 End If
