@@ -177,6 +177,7 @@ Partial Public Class ClsMonitorCocina
             zTableAdapterSuplementosPack1.Update(mDsMonitorCocina.SuplementosPack.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.ModifiedOriginal))
             zTableAdapterSuplementosPack1.Dispose()
         Catch ex As Exception
+            System.Diagnostics.Trace.TraceError("Error al grabar los datos del monitor de cocina: " & ex.ToString())
             Return False
         End Try
 
