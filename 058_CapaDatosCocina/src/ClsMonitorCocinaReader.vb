@@ -176,11 +176,13 @@ Public Class ClsMonitorCocinaReader
                 If mDrConfiguracion.EstadoLineaCantada And Not mDrConfiguracion.MostrarNoCantadasEnResumen Then
                     With DameTableAdapterReader()
                         .Fill(mDsMonitorCocina.VistaResumen, "*", "VistaResumenSinCantadas", "", "", False, True, "")
+                        .Dispose()
                     End With
 
                 Else
                     With DameTableAdapterReader()
                         .Fill(mDsMonitorCocina.VistaResumen, "*", "VistaResumen", "", "", False, True, "")
+                        .Dispose()
                     End With
 
                 End If
