@@ -356,7 +356,7 @@ Partial Public Class CtrlComandaCocina
                                     End If
                                     Return
                                 Case TipoAutoScroll.PorNivelPasado
-                                    If rowpasada IsNot Nothing AndAlso RNivel Is rowpasada.ParentRow.ParentRow Then
+                                    If rowpasada IsNot Nothing AndAlso RNivel Is rowpasada.ParentRow Then
                                         Continue For
                                     End If
                                     Me.GridComanda.DisplayLayout.RowScrollRegions(0).FirstRow = RNivel
