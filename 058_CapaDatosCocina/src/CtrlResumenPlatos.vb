@@ -79,8 +79,8 @@ Public Class CtrlResumenPlatos
         mRedondeada = VisualizarRedondeada
 
         VistaResumenTellaNoGrid.DisplayLayout.Bands(1).Columns("SumUnidades").Width = 60
-        ' Fills the rest of the control width. Example: Width 334 gives 334 - 18 - 40 - 40 = 236.
-        VistaResumenTellaNoGrid.DisplayLayout.Bands(1).Columns(COLUMNA_DESCRIPCIONCOMANDA).Width = Width - 18 - 40 - 40
+        ' Fills the rest of the control width. Example: Width 334 gives 334 - 18 - 60 - 40 = 216.
+        VistaResumenTellaNoGrid.DisplayLayout.Bands(1).Columns(COLUMNA_DESCRIPCIONCOMANDA).Width = Width - 18 - 60 - 40
         VistaResumenTellaNoGrid.DisplayLayout.Bands(1).Columns("IrAComanda").Width = 40
 
     End Sub
