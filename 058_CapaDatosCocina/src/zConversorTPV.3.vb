@@ -56,9 +56,9 @@ Partial Public Class zConversorTPV
     Private Sub zPostProcesoBaseDatos_V22(ByVal C As CapaUtil.zClsAplicacion.ConexBdp, iConv As Int32)
         Dim TA As New CapaUtil.zTableAdapter(C, iConv)
         'Pasar los registros con pasado=0 a Estado Linea a Espera
-        TA.EjecutarEscalar("update ComandasLineas set EstadoLinea = 0 where Pasado =0")
+        TA.EjecutarEscalar("update ComandasLineas set EstadoLinea = 0 where Pasado =0 and (EstadoLinea is null or EstadoLinea <> 10)")
         'Pasar los registros con pasado=1 a Estado Linea Pasado
-        TA.EjecutarEscalar("update ComandasLineas set EstadoLinea = 3 where Pasado =1")
+        TA.EjecutarEscalar("update ComandasLineas set EstadoLinea = 3 where Pasado =1 and (EstadoLinea is null or EstadoLinea <> 10)")
     End Sub
 
     Private Sub zParam21(ByVal C As CapaUtil.zClsAplicacion.Conversion)
