@@ -44,7 +44,8 @@ Public Module Servicios
     End Function
 
     ''' <summary>
-    ''' Polls every 300 ms until the requested state is reached; Refresh rereads the state, without
+    ''' Polls every 300 ms until the requested state is reached, or throws if a service being started
+    ''' falls back to stopped; Refresh rereads the state, without
     ''' it the stored value would never change.
     ''' </summary>
     Public Sub ServicioEsperarLlegarAEstado(service As Service, ServiceState As ServiceState)
@@ -52,6 +53,10 @@ Public Module Servicios
         While (service.ServiceState <> ServiceState)
             Thread.Sleep(300)
             service.Refresh()
+            If ServiceState = Microsoft.SqlServer.Management.Smo.Wmi.ServiceState.Running AndAlso
+                service.ServiceState = Microsoft.SqlServer.Management.Smo.Wmi.ServiceState.Stopped Then
+                Throw New System.InvalidOperationException("El servicio se ha detenido sin llegar a arrancar")
+            End If
         End While
     End Sub
 End Module
