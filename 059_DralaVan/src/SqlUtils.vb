@@ -17,7 +17,12 @@ Module SqlUtils
             Return "ERROR PARANDO SERVICIO SQL:" & sMensajeError
         End If
 
-        CambiarPuertoIPALL(ManagedComputer, sNombreInstanciaSQL, NuevoPuerto)
+        Try
+            CambiarPuertoIPALL(ManagedComputer, sNombreInstanciaSQL, NuevoPuerto)
+        Catch ex As Exception
+            Servicios.ServicioArrancar(SqlService)
+            Return "ERROR CAMBIANDO PUERTO SQL:" & ex.Message
+        End Try
 
         sMensajeError = Servicios.ServicioArrancar(SqlService)
         If sMensajeError <> "" Then
@@ -53,10 +58,10 @@ Module SqlUtils
     Private Sub CambiarPuertoIPALL(ManagedComputer As ManagedComputer, sNombreInstanciaSQL As String, NuevoPuerto As Integer)
         Try
             Dim SMO_ServerInstance As ServerInstance = ServerInstanceDesdeNombreInstancia(ManagedComputer, sNombreInstanciaSQL)
-            If (SMO_ServerInstance Is Nothing) Then Return
+            If (SMO_ServerInstance Is Nothing) Then Throw New Exception("Instancia SQL no encontrada: " & sNombreInstanciaSQL)
             ' This lookup relies on the provider architecture left set by the search above.
             Dim SMO_ServerProtocols As ServerProtocol = ManagedComputer.ServerInstances(sNombreInstanciaSQL).ServerProtocols("Tcp")
-            If (SMO_ServerProtocols Is Nothing) Then Return
+            If (SMO_ServerProtocols Is Nothing) Then Throw New Exception("Protocolo Tcp no encontrado en " & sNombreInstanciaSQL)
             SMO_ServerProtocols.IsEnabled = True
             ' E.g. port 60012 is stored as the text "60012".
             SMO_ServerProtocols.IPAddresses("IPAll").IPAddressProperties("TcpPort").Value = NuevoPuerto.ToString
@@ -65,6 +70,7 @@ Module SqlUtils
             SMO_ServerProtocols.IPAddresses("IPAll").IPAddressProperties("TcpDynamicPorts").Value = ""
             SMO_ServerProtocols.Alter()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
