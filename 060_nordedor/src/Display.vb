@@ -66,7 +66,7 @@ Public Class Display
             ' weight must parse, or the whole block is skipped and the scale object is not
             ' started.
             If IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory.ToString + "\com.dat") Then
-                Dim configFromFile() As String = New IO.StreamReader(AppDomain.CurrentDomain.BaseDirectory.ToString + "\com.dat").ReadLine().Split(";")
+                Dim configFromFile() As String = IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory.ToString + "\com.dat")(0).Split(";")
                 porta_com = CInt(configFromFile(0))
                 peso_minimo = CDbl(configFromFile(1))
                 myscale = New MelreliaADC180
@@ -91,7 +91,7 @@ Public Class Display
                 ' The first three fields go to the ClientDisplay constructor. An optional fourth
                 ' field sets how many milliseconds writes stay locked after set_texto or
                 ' set_valor.
-                Dim defaultClientDisplay() As String = New IO.StreamReader(AppDomain.CurrentDomain.BaseDirectory.ToString + "fccd.dat").ReadLine.Split(";")
+                Dim defaultClientDisplay() As String = IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory.ToString + "fccd.dat")(0).Split(";")
                 display_serialport = New ClientDisplay(CInt(defaultClientDisplay(0)), CInt(defaultClientDisplay(1)), CInt(defaultClientDisplay(2)))
                 clientDisplayTimer = New Timers.Timer
                 Try
@@ -447,6 +447,9 @@ Public Class Display
                 last_get_peso = Now
 
                 Dim fields As String() = result_serial.Replace(Chr(20), "").Split(";")
+                If fields.Length < 2 Then
+                    Return "0;-1"
+                End If
                 ' set the last value to 0 because is negative
                 If fields(1).Contains("-") Then
                     fields(1) = "0,000"
@@ -1184,15 +1187,14 @@ Public Class Display
     Public Sub set_texto(ByVal texto As String)
         If display_serialport IsNot Nothing AndAlso display_serialport.writeenabled Then
             ' Starting the timer before the write means writes are locked for
-            ' clientDisplayDefaultTimer ms and then re-enabled. With no default timer, only
-            ' clientDisplayTimer_Elapsed in this class sets writeenabled back, so later text is
-            ' ignored.
+            ' clientDisplayDefaultTimer ms and then re-enabled. With no default timer, writes
+            ' are not locked.
             If clientDisplayDefaultTimer > 0 Then
                 clientDisplayTimer.Interval = clientDisplayDefaultTimer
                 clientDisplayTimer.Start()
             End If
             display_serialport.print_texto_livre(texto)
-            display_serialport.writeenabled = False
+            If clientDisplayDefaultTimer > 0 Then display_serialport.writeenabled = False
         End If
     End Sub
     <ComVisible(True)> _
@@ -1204,7 +1206,7 @@ Public Class Display
                     clientDisplayTimer.Start()
                 End If
                 display_serialport.print_peso(valor)
-                display_serialport.writeenabled = False
+                If clientDisplayDefaultTimer > 0 Then display_serialport.writeenabled = False
             End If
         ElseIf valor.Contains("=") Then
             func.toInteger(func.Send_Message("99;" + valor, "", 120))
