@@ -14,13 +14,14 @@ Public Class MelreliaADC180
     Private contador As Integer = 0
     ''' <summary>
     ''' A line is read on every third DataReceived event only; on the other events the incoming data
-    ''' is left unread in the port buffer.
+    ''' is only collected into recebido.
     ''' </summary>
     Private num_leituras As Integer = 3
     Private WithEvents ttsend As Timers.Timer
 
     Private pesoToSend As String = "0.000"
     Private lastSend As String = "0.000"
+    Private recebido As String = ""
 
     Public Sub New()
 
@@ -62,6 +63,10 @@ Public Class MelreliaADC180
     End Sub
 
     Public Sub stop_com()
+        If Not ttsend Is Nothing Then
+            ttsend.Stop()
+            ttsend.Dispose()
+        End If
         Try
             scale.Close()
         Catch ex As Exception
@@ -71,13 +76,20 @@ Public Class MelreliaADC180
 
 
     Private Sub scale_DataReceived(ByVal sender As Object, ByVal e As SerialDataReceivedEventArgs) Handles scale.DataReceived
+        Try
+            recebido &= scale.ReadExisting()
+        Catch ex As Exception
+            'nao processar
+        End Try
         contador += 1
         If contador >= num_leituras Then
             contador = 0
             Try
                 ' The third ';'-separated field is the weight. A line with fewer fields throws and
                 ' is dropped without notice.
-                Dim peso_string() As String = (scale.ReadLine.Split(";"))
+                Dim linhas() As String = recebido.Split(New String() {scale.NewLine}, StringSplitOptions.None)
+                recebido = linhas(linhas.Length - 1)
+                Dim peso_string() As String = (linhas(linhas.Length - 2).Split(";"))
                 ' For example, a weight field of 1.250 gives peso_serial "1.250 kg", while
                 ' pesoToSend keeps the bare "1.250".
                 peso_serial = peso_string(2) & " kg"
