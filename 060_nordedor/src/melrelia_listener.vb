@@ -190,7 +190,9 @@ Public Class Melrelia_Listener
 
         Catch ex As Exception
             myPrintDebug("ERRO NO LISTENER - exiting : No more listening active: " & ex.ToString)
-            gFunc.ListenerStarted = False
+            If gFunc IsNot Nothing Then
+                gFunc.ListenerStarted = False
+            End If
         End Try
 
     End Sub
@@ -340,6 +342,8 @@ Public Class Melrelia_Listener
             ' Send failures are shown to the user rather than passed to the caller.
             MsgBox(ex.Message)
             Exit Sub
+        Finally
+            SendClient_RPC.Close()
         End Try
     End Sub
 
@@ -370,8 +374,13 @@ Public Class Melrelia_Listener
         myPrintDebug("------------------------------ Stoping a Listener----------------------")
         ' Close and Shutdown errors are ignored so that the stop finishes.
         Try
+            Try
+                ' A UDP socket is not connected, so the shutdown may throw; the socket is closed
+                ' all the same.
+                ListenUDP.Client.Shutdown(SocketShutdown.Both)
+            Catch ex As Exception
+            End Try
             ListenUDP.Client.Close()
-            ListenUDP.Client.Shutdown(SocketShutdown.Both)
             ListenUDP.Close()
             ListenUDP = Nothing
         Catch ex As Exception
