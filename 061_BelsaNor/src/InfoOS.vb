@@ -56,9 +56,9 @@ Public Module InfoOS
 
     Public Function BitsDelSistemaOperativo() As Integer
         Try
-            ' Expects text like "64 bits", which lowered and stripped becomes "64". Any other
+            ' Expects text like "64 bits" or "64-bit", which lowered and stripped becomes "64". Any other
             ' wording makes CInt throw and the result is 0.
-            Return CInt(_DameManejadorSO.OSArchitecture.ToLower.Replace(" bits", ""))
+            Return CInt(_DameManejadorSO.OSArchitecture.ToLower.Replace(" bits", "").Replace("-bit", ""))
         Catch ex As Exception
             Return 0
         End Try
