@@ -70,7 +70,7 @@ Public Module InfoSQL
                     Case "14" : Return 2017
                     Case "15" : Return 2019
                     Case Else
-                        If aExploded(0) < "9" Then
+                        If Val(aExploded(0)) < 9 Then
                             Return 0
                         Else
                             Return 9999
