@@ -32,7 +32,7 @@ Public Class StatelessAuthBaseBootstraper
 
     Protected Function onAuthenticate(ByVal context As NancyContext, ByVal identityProvider As IIdentityProvider) As Security.Claims.ClaimsPrincipal
         Dim authorizationHeader As String = context.Request.Headers.Authorization
-        If (authorizationHeader.Length = 0)
+        If (authorizationHeader.Length = 0) OrElse Not authorizationHeader.StartsWith(_bearerDeclaration, StringComparison.OrdinalIgnoreCase)
             Return Nothing
         End If
         ' Everything after the length of "Bearer " becomes the token. For example, "Bearer abc"
