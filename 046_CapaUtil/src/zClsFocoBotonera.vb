@@ -46,6 +46,7 @@ Public Class zClsFocoBotonera
   Public Sub New()
     Me.AnchoBorde = 4
     lblFoco = New Label
+    _ColorBorde = Color.SlateGray
     lblFoco.BackColor = Color.SlateGray
     lblFoco.Name = "lblFoco"
   End Sub
@@ -101,8 +102,10 @@ Public Class zClsFocoBotonera
   ''' Enfoca un boton ya presente en el formulario
   ''' </summary>
   Public Sub EnfocaBoton(ByVal Boton As UserControl)
-    For pFoco = 0 To ListaBotones.Count - 1
-      If ListaBotones(pFoco) Is Boton Then
+    Dim i As Integer
+    For i = 0 To ListaBotones.Count - 1
+      If ListaBotones(i) Is Boton Then
+        pFoco = i
         Exit For
       End If
     Next
@@ -159,7 +162,7 @@ Public Class zClsFocoBotonera
         Boton = ListaBotones(pFoco)
         If Boton.Enabled Then
           'Si es el botón de salida, devuelve True
-          If ListaTeclas(pFoco) = CadenaSalir Then
+          If String.IsNullOrEmpty(ListaTeclas(pFoco)) OrElse ListaTeclas(pFoco) = CadenaSalir Then
             EsTeclaSalida = True
           End If
           If Boton.Tag IsNot Nothing Then
@@ -191,7 +194,7 @@ Public Class zClsFocoBotonera
         ' The first button whose key matches wins. Chr turns the key code into its letter, for
         ' example Keys.A (65) into "A", so stored keys must be upper case to match.
         For i = 0 To ListaBotones.Count - 1
-          If ListaTeclas(i) = s Then
+          If ListaTeclas(i) = s AndAlso ListaBotones(i).Enabled Then
             Me.EnfocaBoton(i)
             Return ListaBotones(i).Tag
           End If
