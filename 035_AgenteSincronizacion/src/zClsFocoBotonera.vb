@@ -137,13 +137,13 @@ Public Class zClsFocoBotonera
             Case Else
 
                 ' The key code is taken as a character and compared with the upper-cased keys
-                ' given to AddBoton. Unlike Enter, a matching key returns Tag even for a disabled
-                ' button and never sets EsTeclaSalida.
+                ' given to AddBoton. As with Enter, a disabled button is skipped. A matching key
+                ' never sets EsTeclaSalida.
                 Dim Caracter As Char = Chr(Tecla)
                 Dim cadena As String = Caracter.ToString
 
                 For indice As Integer = 0 To ListaBotones.Count - 1
-                    If ListaTeclas(indice).ToUpper = cadena Then
+                    If ListaTeclas(indice).ToUpper = cadena AndAlso ListaBotones(indice).Enabled Then
                         EnfocaBoton(indice)
                         Return ListaBotones(indice).Tag
                     End If
