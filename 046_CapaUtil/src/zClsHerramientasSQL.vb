@@ -296,6 +296,7 @@ EXEC(@sqlcmd)"
         comandoDiferencial = String.Format("RESTORE DATABASE [{0}] FROM DISK='{1}' WITH RECOVERY;", EscaparNombre(nombre_BD), EscaparTexto(fiOrigenDiferencial.FullName))
         Try
             errores = RenombrarBD(nombre_BD, conexion, nombre_alternativo)
+            If errores.Length > 0 AndAlso ExisteBd(nombre_BD, conexion) Then Return errores
             Conex.Open()
             Cmd = New SqlClient.SqlCommand(comando, Conex)
             If timeout <= 0 Then timeout = 2400
