@@ -815,6 +815,7 @@ Public Class zClsFoco
                     If Ptr > nControles - 1 Then Ptr = 0
 
             End Select
+            If Primera Then n = Ptr                                 'Inicio ya ajustado al rango
 
             EnfocadoOK = Enfocar(xControl(Ptr), CambiarPestanya)
 
@@ -854,6 +855,7 @@ Public Class zClsFoco
                 Case TipoModoMto.xLibre
                     If Ptr < 0 Then Ptr = nControles - 1
             End Select
+            If Primera Then n = Ptr                                 'Inicio ya ajustado al rango
 
             EnfocadoOK = Enfocar(xControl(Ptr), CambiarPestanya)
 
