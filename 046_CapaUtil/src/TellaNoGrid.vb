@@ -294,6 +294,8 @@ Public Class TellaNoGrid
             Return 0
         ElseIf Me.DisplayLayout.Bands(0).Override.AllowAddNew = AllowAddNew.No Then
             Return 0
+        ElseIf Me.DisplayLayout.Override.AllowAddNew = AllowAddNew.Default AndAlso Me.DisplayLayout.Bands(0).Override.AllowAddNew = AllowAddNew.Default Then
+            Return 0
         Else
             Return 1
         End If
@@ -936,7 +938,7 @@ Public Class TellaNoGrid
         If e.KeyCode = Keys.Space AndAlso _PuedoIntentarAddEditarCeldaPorCodigo() Then
             If Me.ActiveRow Is Nothing Then
                 Try
-                    If zDameBase() = 1 AndAlso Me.DisplayLayout.Bands(0).Override.AllowAddNew <> Infragistics.Win.UltraWinGrid.AllowAddNew.No Then
+                    If Me.DisplayLayout.Override.AllowAddNew <> Infragistics.Win.UltraWinGrid.AllowAddNew.No AndAlso Me.DisplayLayout.Bands(0).Override.AllowAddNew <> Infragistics.Win.UltraWinGrid.AllowAddNew.No Then
                         Me.ActiveRow = Me.DisplayLayout.Bands(0).AddNew()
                     End If
                 Catch ex As Exception
