@@ -306,4 +306,22 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EnUnaConsultaLaUltimaFilaSeAlcanzaConFinalYSiguiente()
+        ' A query grid bound as the arrangements screen binds it (add-new left as its designer leaves it).
+        Dim dt As New DataTable("Arreglos")
+        dt.Columns.Add("Codigo", GetType(Integer))
+        dt.Rows.Add(1) : dt.Rows.Add(2) : dt.Rows.Add(3)
+        Using frm As New Form
+            Dim Grid As New TellaNoGrid With {.Dock = DockStyle.Fill, .DataSource = dt}
+            frm.Controls.Add(Grid)
+            frm.Show()
+            Grid.SeleccionarFilaFinal()
+            Assert.Equal(2, Grid.ActiveRow.Index)
+            Grid.SeleccionarFilaInicio()
+            Grid.SeleccionarFilaSiguiente() : Grid.SeleccionarFilaSiguiente()
+            Assert.Equal(2, Grid.ActiveRow.Index)
+        End Using
+    End Sub
+
 End Class
