@@ -324,4 +324,26 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnAvisoDeUnBotonConOtroPorDefectoSeRespondeConEnter()
+        ' A notice with its OK button alone, asked with the second button as default; Enter answers it.
+        Dim Fallo As Exception = Nothing
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.OfType(Of zMsgBox)().FirstOrDefault()
+                                   If m Is Nothing OrElse Not m.Visible Then Exit Sub
+                                   t.Stop()
+                                   Try
+                                       GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {New KeyEventArgs(Keys.Enter)})
+                                   Catch ex As Exception
+                                       Fallo = ex
+                                       m.Close()
+                                   End Try
+                               End Sub
+            t.Start()
+            Assert.Equal(DialogResult.OK, zMsgBox.MostrarMensaje("Copia realizada", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2))
+        End Using
+        Assert.Null(Fallo)
+    End Sub
+
 End Class
