@@ -2590,6 +2590,11 @@ Public Class zMantenimiento
 
                     End If
                 Catch ex As Exception
+                    If CadBloq = "" Then CadBloq = ex.Message
+                    Call zErrorValidacionPoner(Row, Column, CadBloq)
+                    If MostrarMensajesError Then
+                        zInterCU.MessageBoxOk(ex.Message, MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
+                    End If
                 End Try
                 DrDeBloq = Nothing
                 DcDeBloq = Nothing
