@@ -1179,6 +1179,7 @@ Partial Public Class zContenedorPLUs
             'Las teclas también tienen el manejador enganchado
             If TypeOf c Is zPLU Or TypeOf c Is zLaTecla Then RemoveHandler c.MouseDown, AddressOf Me.PluMouseDown
             Controls.RemoveAt(i)
+            c.Dispose()
         Next
         mPagina = 0
     End Sub
