@@ -140,6 +140,8 @@ Public Class zMsgBox
             MiMsg.AutoCloseTimer.Start()
             ' Ahora muestra el msgbox
             zInterCU.MostrarFormulario(MiMsg, Nothing)
+            MiMsg.AutoCloseTimer.Enabled = False
+            MiMsg.AutoCloseTimer.Dispose()
             ' Resultado is read inside Using, before the form is disposed. If the box closes
             ' without a button, this is whatever Resultado already held.
             Return MiMsg.Resultado
