@@ -346,4 +346,13 @@ Public Class CapaUtilTests
         Assert.Null(Fallo)
     End Sub
 
+    <Fact>
+    Public Sub LaBarraDeInformacionDeHosteleriaMuestraLaHoraConSusMinutos()
+        Using Barra As New zLabelsInfoTPV With {.Size = New Drawing.Size(1000, 40)}
+            Barra.Configurar("6", False)
+            Barra.MostrarInformacion(zModTiposTPV.TiposLabelInformacion.Hora, New Date(2024, 1, 1, 9, 5, 0))
+            Assert.EndsWith("9:05", Barra.Controls("LblHora").Text)
+        End Using
+    End Sub
+
 End Class
