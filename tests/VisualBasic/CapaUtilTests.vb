@@ -355,4 +355,19 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaLineaPartidaEnDosNoPierdeLaSiguienteAlSuprimirOtra()
+        Dim Ruta As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(Ruta, "a" & vbCrLf & "b")
+        Try
+            Dim Fichero As New zFileText(Ruta)
+            Fichero.ModificarLinea(0, "x" & vbCrLf & "y")
+            Fichero.SuprimirLinea(0)
+            Fichero.GrabarFichero(Ruta, False)
+            Assert.Equal("y" & vbCrLf & "b", IO.File.ReadAllText(Ruta))
+        Finally
+            IO.File.Delete(Ruta)
+        End Try
+    End Sub
+
 End Class
