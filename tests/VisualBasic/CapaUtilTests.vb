@@ -370,4 +370,13 @@ Public Class CapaUtilTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub CadaPLUAnyadidoOcupaUnaSolaPosicion()
+        Using Contenedor As New zContenedorPLUs
+            Contenedor.AnyadirPLU(New ModTiposTpv.EstructuraPLU With {.Codigo = "1"})
+            Contenedor.AnyadirPLU(New ModTiposTpv.EstructuraPLU With {.Codigo = "2"})
+            Assert.Equal({"", "1", "2"}, Contenedor.PLUs.Select(Function(p) If(p.Codigo, "")))
+        End Using
+    End Sub
+
 End Class
