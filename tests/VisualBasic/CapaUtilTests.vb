@@ -379,4 +379,9 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaCadenaHexImparSoloPierdeSuUltimaCifra()
+        Assert.Equal("AB", zRutinas.HexToText("41420"))
+    End Sub
+
 End Class
