@@ -384,4 +384,12 @@ Public Class CapaUtilTests
         Assert.Equal("AB", zRutinas.HexToText("41420"))
     End Sub
 
+    <Fact>
+    Public Sub UnCampoDecimalSinFormatoSeImprime()
+        Dim dt As New DataTable
+        dt.Columns.Add("Total", GetType(Decimal))
+        Dim fila = dt.Rows.Add(12.5D)
+        Assert.Equal(12.5D.ToString(), zModImpresionDeclaracions.Formateador.FormateaCampo(fila, New ElementoDisenyo With {.zKeyCampoAsociado = "Total"}))
+    End Sub
+
 End Class
