@@ -392,4 +392,25 @@ Public Class CapaUtilTests
         Assert.Equal(12.5D.ToString(), zModImpresionDeclaracions.Formateador.FormateaCampo(fila, New ElementoDisenyo With {.zKeyCampoAsociado = "Total"}))
     End Sub
 
+    ' Needs the SQL Server stand-in, as CI starts it.
+    <Fact>
+    Public Sub UnAdaptadorGrabaCadaTablaEnLaSuyaAunqueAntesGrabaraOtra()
+        Dim ds As New DsConexionesRemotas()
+        Dim conexion As New zClsAplicacion.ConexBdp(ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)) With {.BaseDatosConexion = "TpvNet"}
+        Dim Ta As New zTableAdapter(conexion.ConexSql.CadenaConexionBD()) With {.MostrarMensajesError = False}
+        For Each Tabla In {"Iva", "Departamentos"}
+            Ta.Borrar(Tabla, "Codigo = 997")
+            Dim dt As New DataTable(Tabla)
+            Ta.Fill(dt, "*", Tabla, "Codigo = 997")
+            Dim fila = dt.NewRow()
+            fila("Codigo") = 997D
+            dt.Rows.Add(fila)
+            Assert.Equal(1, Ta.Update(dt))
+        Next
+        Dim Grabadas As Integer = Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Departamentos WHERE Codigo = 997")
+        Ta.Borrar("Iva", "Codigo = 997")
+        Ta.Borrar("Departamentos", "Codigo = 997")
+        Assert.Equal(1, Grabadas)
+    End Sub
+
 End Class
