@@ -435,7 +435,7 @@ Partial Class ClientEditForm
         Me.NoEnviar_Documentacion_Email.Name = "NoEnviar_Documentacion_Email"
         Me.NoEnviar_Documentacion_Email.Size = New System.Drawing.Size(224, 20)
         Me.NoEnviar_Documentacion_Email.TabIndex = 427
-        Me.NoEnviar_Documentacion_Email.Text = "Enviar Documentación por E-mail"
+        Me.NoEnviar_Documentacion_Email.Text = "No Enviar Documentación por E-mail"
         '
         'lblAvisoNIF
         '
