@@ -427,7 +427,7 @@ Partial Public Class ClientDataForm
         Me.NoEnviar_Documentacion_Email.Name = "NoEnviar_Documentacion_Email"
         Me.NoEnviar_Documentacion_Email.Size = New System.Drawing.Size(248, 20)
         Me.NoEnviar_Documentacion_Email.TabIndex = 432
-        Me.NoEnviar_Documentacion_Email.Text = "Enviar Documentación por E-mail"
+        Me.NoEnviar_Documentacion_Email.Text = "No Enviar Documentación por E-mail"
         '
         'lblAvisoNIF
         '
