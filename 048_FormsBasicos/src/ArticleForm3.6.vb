@@ -148,6 +148,8 @@ Partial Class ArticleForm3
                                 End If
                             Next
 
+                            If strDatos = "" Then Exit Sub
+
                             taT.Fill(dtTemp, "*", "Perfiles_Terminal", strDatos, , False)
 
 
