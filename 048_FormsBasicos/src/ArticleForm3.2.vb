@@ -154,6 +154,8 @@ Partial Class ArticleForm3
                                         End If
                                     Next
 
+                                    If NombresPerfiles = "" Then Exit Sub
+
                                     'Saco los codigos de los perfiles asociados a ese departamento
                                     TAPerfiles.Fill(DTPT, "*", "Perfiles_Terminal", NombresPerfiles, "", False, True, "")
                                     ValoresPerfiles = Perfiles.Elegir_Perfiles(Traducs.Traducs.Traduc(5331), DTPT)
