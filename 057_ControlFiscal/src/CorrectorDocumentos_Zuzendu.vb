@@ -88,7 +88,6 @@ Public Class CorrectorDocumentos_Zuzendu
             Return ("Error: fecha no válida")
         End If
         Dim FechaFactura As Date = InfoGlobal.PlataformaFiscal.StringToFecha(CadFecha)
-        RFirma.Fecha = FechaFactura
         Dim NifEmisor As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NIF")
         If (NifEmisor = "") Then
             Return ("Error: NIF no encontrado")
@@ -96,12 +95,6 @@ Public Class CorrectorDocumentos_Zuzendu
         Dim ImporteTotal As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "ImporteTotalFactura")
         If (ImporteTotal = "") Then
             Return ("Error: TotalFactura no encontrado")
-        End If
-
-        Dim RFAnt As IResultadoFirmaEntity = InfoGlobal.BaseDatos.ResultadoFirmaGet(RFirma.AnteriorSerie, RFirma.AnteriorNumero)
-        If (RFAnt IsNot Nothing) Then
-            RFirma.AnteriorFecha = InfoGlobal.PlataformaFiscal.FechaToString(RFAnt.Fecha)
-            RFirma.AnteriorFirma = RFAnt.Firma
         End If
 
         Dim SF As New zuzendu_v1_2.SubsanacionModificacionTicketBAI()
@@ -128,6 +121,14 @@ Public Class CorrectorDocumentos_Zuzendu
         ' they are filled from the corrected XML.
         Dim Resultado As (DocXml As XmlDocument, [Error] As String) = UtilsXML.SerializaObjeto_ToXmlDocument(SF)
         If (Resultado.Error <> "") Then Return (Resultado.Error)
+
+        ' RFirma changes only once no error can be returned
+        RFirma.Fecha = FechaFactura
+        Dim RFAnt As IResultadoFirmaEntity = InfoGlobal.BaseDatos.ResultadoFirmaGet(RFirma.AnteriorSerie, RFirma.AnteriorNumero)
+        If (RFAnt IsNot Nothing) Then
+            RFirma.AnteriorFecha = InfoGlobal.PlataformaFiscal.FechaToString(RFAnt.Fecha)
+            RFirma.AnteriorFirma = RFAnt.Firma
+        End If
 
         'Hay que copiar estos valores del "XmlCorregido" ya que el 'DocCorregido' no tiene todos los IVA desglosados, si existe un tipo más de IVA
         CopiarNodosEntreXML(XmlCorregido, "Sujetos", Resultado.DocXml)
