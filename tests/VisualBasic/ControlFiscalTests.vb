@@ -134,4 +134,10 @@ Public Class ControlFiscalTests
         Public Property UltimoTerminal As String Implements IUltimaNumeracion.UltimoTerminal
     End Class
 
+    <Fact>
+    Public Sub ElNIFSoloAdmiteLetraInicialEnLaParteNumerica()
+        Assert.Equal("", New ParticipanteFiscal("1Y345678P", ParticipanteFiscal.EnumTipoID.T01_NIF, 724).ValorID)
+        Assert.Equal("Y1234567X", New ParticipanteFiscal("Y1234567X", ParticipanteFiscal.EnumTipoID.T01_NIF, 724).ValorID)
+    End Sub
+
 End Class
