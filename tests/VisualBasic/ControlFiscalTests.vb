@@ -140,4 +140,36 @@ Public Class ControlFiscalTests
         Assert.Equal("Y1234567X", New ParticipanteFiscal("Y1234567X", ParticipanteFiscal.EnumTipoID.T01_NIF, 724).ValorID)
     End Sub
 
+    <Fact>
+    Public Sub OrdenarPorEncadenadoPoneCadaFacturaTrasSuAnterior()
+        Dim Lista As New List(Of IResultadoFirmaEntity) From {New Registro("2", "1"), New Registro("3", "2"), New Registro("1", "")}
+        Assert.Equal({"1", "2", "3"}, OrdenarResultadoFirma.OrdenarPorEncadenado(Lista).Select(Function(R) R.Numero).ToArray())
+    End Sub
+
+    Private Class Registro
+        Inherits ResultadoFirma
+        Implements IResultadoFirmaEntity
+        Public Sub New(Numero As String, Anterior As String)
+            MyBase.New("T1", Numero, New Date(2024, 3, 5), "1", "12345678Z")
+            AnteriorSerie = If(Anterior = "", "", "T1")
+            AnteriorNumero = Anterior
+        End Sub
+        Public Function EntityID() As Object Implements IEntity.EntityID
+            Return Numero
+        End Function
+        Public Function Status() As EntityStatus Implements IEntity.Status
+            Return EntityStatus.Loaded
+        End Function
+        Public Function ErrorMessage() As String Implements IEntity.ErrorMessage
+            Return ""
+        End Function
+        Public Sub SetError(sErrorMessage As String) Implements IEntity.SetError
+        End Sub
+        Public Sub SetStatus(Status As EntityStatus) Implements IEntity.SetStatus
+        End Sub
+        Public Function Clone() As Object Implements ICloneable.Clone
+            Return MemberwiseClone()
+        End Function
+    End Class
+
 End Class
