@@ -555,9 +555,11 @@ Public Class FormConfiguracionControlFiscalMultiempresa
 
     Private Function CertificadoDescripcion(TipoCertificado As EnumeracionesFiscales.TipoCertificado, ID_Certificado As String) As String
         For Each ItemCertificado As SelectorCertificado In Me.ListaCertificadoDisponibles
-            ' The type must match, and the stored ID only has to be a prefix of the certificate
-            ' identifier. Returns "" when no certificate matches.
-            If ItemCertificado.TipoCertificado = TipoCertificado AndAlso ItemCertificado.Identificador.StartsWith(ID_Certificado) Then
+            ' The type must match, and the stored ID must equal the certificate identifier; only a
+            ' device ID of 17 characters may be a prefix, as UtilsCertificados accepts. Returns ""
+            ' when no certificate matches.
+            If ItemCertificado.TipoCertificado = TipoCertificado AndAlso (ItemCertificado.Identificador = ID_Certificado OrElse
+               (TipoCertificado = EnumeracionesFiscales.TipoCertificado.Dispositivo AndAlso Len(ID_Certificado) = 17 AndAlso ItemCertificado.Identificador.StartsWith(ID_Certificado))) Then
                 Return $"[{ID_Certificado} / {ItemCertificado.TipoCertificadoDescripcion}] - {ItemCertificado.Descripcion}"
             End If
         Next
