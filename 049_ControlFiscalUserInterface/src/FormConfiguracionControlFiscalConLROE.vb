@@ -660,13 +660,15 @@ Public Class FormConfiguracionControlFiscalConLROE
 #Region "Certificados"
     ''' <summary>
     ''' ListaCertificadoDisponibles must have been filled by InicializaInfoCertificados before this
-    ''' runs. The type must match and the stored identifier only needs to be a prefix of the
-    ''' certificate's Identificador. With no match, the bare identifier is shown.
+    ''' runs. The type must match and the stored identifier must equal the certificate's
+    ''' Identificador; only a device identifier of 17 characters may be a prefix, as
+    ''' UtilsCertificados accepts. With no match, the bare identifier is shown.
     ''' </summary>
     Private Function CertificadoDescripcion(ByVal TipoCertificado As EnumeracionesFiscales.TipoCertificado, ByVal ID_Certificado As String) As String
         For Each CERT In ListaCertificadoDisponibles
             If CERT.TipoCertificado = TipoCertificado AndAlso _
-               CERT.Identificador.StartsWith(ID_Certificado) Then
+               (CERT.Identificador = ID_Certificado OrElse _
+                (TipoCertificado = EnumeracionesFiscales.TipoCertificado.Dispositivo AndAlso Len(ID_Certificado) = 17 AndAlso CERT.Identificador.StartsWith(ID_Certificado))) Then
                 Return $"[{ID_Certificado} / {CERT.TipoCertificadoDescripcion}] - {CERT.Descripcion}"
             End If
         Next
