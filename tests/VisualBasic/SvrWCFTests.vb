@@ -34,4 +34,17 @@ Public Class SvrWCFTests
         Assert.Equal(0, Servidor.Login("PC9", "TPV", B64("LIC1"), "Caja 1"))
     End Sub
 
+    <Fact>
+    Public Sub LaClaveSeComparaLiteralSalvoElAsteriscoFinal()
+        Dim Servidor As New SvrWCF.Bloqueo
+        Assert.Equal(1, Servidor.Login("PC1", "TPV", B64("LIC1"), "Caja 1"))
+        Assert.Equal(1, Servidor.Login("PC2", "TPV", B64("LIC2"), "Caja 2"))
+        Assert.Equal(1, Servidor.Bloquear("PC1", "TPV", B64("L_User_5")))
+        ' A quote or a % in the key is plain text, not a broken filter or a pattern.
+        Assert.Equal(1, Servidor.Bloquear("PC2", "TPV", B64("CLIENTE O'NEIL")))
+        Assert.Equal(1, Servidor.Bloquear("PC2", "TPV", B64("L_User_5%")))
+        ' The table-level lock "L_User_*" is refused while one of its rows is held.
+        Assert.Equal(0, Servidor.Bloquear("PC2", "TPV", B64("L_User_*")))
+    End Sub
+
 End Class
