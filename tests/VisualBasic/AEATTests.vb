@@ -77,4 +77,10 @@ Public Class AEATTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnEstadoSinTextoQuedaNoProcesado()
+        Dim SinEstado As String = Nothing
+        Assert.Equal(SII_Convertir.TipoEstadoRegistro.NoProcesado, SII_Convertir.ModoEstadoRegistro(SinEstado))
+    End Sub
+
 End Class
