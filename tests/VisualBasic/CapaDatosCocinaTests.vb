@@ -159,4 +159,23 @@ Public Class CapaDatosCocinaTests
         Assert.Equal(EstadosLineaComandaMonitorCocina.Bloqueado, g.SiguienteEstado(EstadosLineaComandaMonitorCocina.Bloqueado))
     End Sub
 
+    <Fact>
+    Public Sub UnCambioTraeUnPlatoNuevoDelMenuConSusComentarios()
+        Dim dsMonitor = Monitor()
+        Dim cocina As New ClsCocina(dsMonitor, Configuracion(0))
+        Dim envio1 = Envio(zClsImpresion.TiposEnvioCocina.Normal)
+        Linea(envio1, 1, 1, 1, "MENU DIA")
+        cocina.ActualizarComanda(envio1, IMPRESORA)
+
+        ' The change adds the menu's dessert, line 2 of the menu in kitchen line 1.
+        Dim cambio = Envio(zClsImpresion.TiposEnvioCocina.Cambio)
+        Linea(cambio, 1, -1, 1, "MENU DIA")
+        cambio.Cocina_Menu.Rows.Add(1, 1, -1, -2, 1, 1, "FLAN", False, 0)
+        cambio.Cocina_Comentarios_Menu.Rows.Add(1, 1, -1, -2, 1, 1, "SIN NATA")
+        cocina.ActualizarComanda(cambio, IMPRESORA)
+
+        Dim flan = CType(dsMonitor.ComandasLineas.Select("Descripcion = 'FLAN'").Single(), DsMonitorCocina.ComandasLineasRow)
+        Assert.Equal("SIN NATA", flan.GetLineasComentariosRows().Single().Descripcion)
+    End Sub
+
 End Class
