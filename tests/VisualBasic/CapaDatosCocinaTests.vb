@@ -178,4 +178,21 @@ Public Class CapaDatosCocinaTests
         Assert.Equal("SIN NATA", flan.GetLineasComentariosRows().Single().Descripcion)
     End Sub
 
+    <Fact>
+    Public Sub UnaLineaTraspasadaAOtraComandaDejaNotaEnLasDos()
+        Dim dsMonitor = Monitor()
+        Dim cocina As New ClsCocina(dsMonitor, Configuracion(0))
+        Dim envio1 = Envio(zClsImpresion.TiposEnvioCocina.Normal)
+        Linea(envio1, 1, 1, 1, "PAELLA")
+        cocina.ActualizarComanda(envio1, IMPRESORA)
+        Dim Info As New ICocina.InfoTrapaso With {
+            .InfoComandaOrigen = New ICocina.InfoTrapaso.InfoTraspasoComanda With {.Terminal = TERMINAL, .Numero = COMANDA, .NumeroReferencia = 12, .TipoComanda = 1, .SalonCodigo = 4},
+            .InfoComandaDestino = New ICocina.InfoTrapaso.InfoTraspasoComanda With {.Terminal = TERMINAL, .Numero = COMANDA + 1, .NumeroReferencia = 13, .TipoComanda = 1, .SalonCodigo = 4},
+            .Lineas = New List(Of ICocina.InfoTrapaso.LinTraspaso) From {New ICocina.InfoTrapaso.LinTraspaso With {.LinOrigen = 1, .LinDestino = 1}}}
+
+        cocina.TraspasarLineas(Info)
+
+        Assert.Equal({"Traspasada a (13)", "Traspasada desde (12)"}, dsMonitor.LineasTraspasos.Select(Function(n) n.Descripcion).ToArray())
+    End Sub
+
 End Class
