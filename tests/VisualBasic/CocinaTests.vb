@@ -367,4 +367,16 @@ Public Class CocinaTests
         Assert.Equal({Traducs.Traducs.Traduc(11503)}, Mensajes)
     End Sub
 
+    <Fact>
+    Public Sub LosNivelesQueFaltanSeRehacenSinTocarLosDemas()
+        Dim Ta = Arrancar()
+        Dim n As Integer
+        ' Level 8 has its own colour and level 9 is gone; the next start brings back only level 9.
+        Assert.True(Ta.EjecutarNonQuery(n, "UPDATE NivelPlatos SET ColorFondo = 255 WHERE Codigo = 8"))
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM NivelPlatos WHERE Codigo = 9"))
+        ClsDatosMinimos.CrearDatosMinimos()
+        Assert.Equal(9, CInt(Ta.EjecutarEscalar("SELECT COUNT(*) FROM NivelPlatos")))
+        Assert.Equal(255, CInt(Ta.EjecutarEscalar("SELECT ColorFondo FROM NivelPlatos WHERE Codigo = 8")))
+    End Sub
+
 End Class
