@@ -478,6 +478,9 @@ Public Class Display
                 If (result <> "-1") Then
                     If actual_prod_type = tipo_produto.kilograma Then
                         Dim fields As String() = result.Replace(Chr(20), "").Split(";")
+                        If fields.Length < 2 Then
+                            Return "0;-1"
+                        End If
                         fields(0) = "1"
                         result = fields(0) + ";" + fields(1)
                     End If
