@@ -95,8 +95,8 @@ Public Class zClsFoco
     End Sub
 
     Public Function ReferenciaControl(ByVal n As Integer) As Control ' Referencia Externa para el Control n
-        ' An index past the last registered control returns Nothing.
-        If n <= xControl.GetUpperBound(0) Then
+        ' An index past the last registered control, or a helper with none, returns Nothing.
+        If xControl IsNot Nothing AndAlso n <= xControl.GetUpperBound(0) Then
             Return xControl(n)
         Else
             Return Nothing
