@@ -95,8 +95,8 @@ Public Class zClsFoco
     End Sub
 
     Public Function ReferenciaControl(ByVal n As Integer) As Control ' Referencia Externa para el Control n
-        ' An index past the last registered control returns Nothing.
-        If n <= xControl.GetUpperBound(0) Then
+        ' An index past the last registered control, or a helper with none, returns Nothing.
+        If xControl IsNot Nothing AndAlso n <= xControl.GetUpperBound(0) Then
             Return xControl(n)
         Else
             Return Nothing
@@ -802,10 +802,9 @@ Public Class zClsFoco
             Select Case ModoMto
                 Case TipoModoMto.Inicial, TipoModoMto.Seleccion
 
-                    ' In key modes the first detail index is still tried. Those controls are
-                    ' disabled, so Enfocar fails and the next step wraps to 0. Example: with
-                    ' MaxClaveIndice 1, Down from index 1 tries 2, then 3 wraps to 0.
-                    If Ptr > MaxClaveIndice + 1 Then Ptr = 0
+                    ' In key modes, stepping past the last key field wraps to 0. Example: with
+                    ' MaxClaveIndice 1, Down from index 1 wraps to 0.
+                    If Ptr > MaxClaveIndice Then Ptr = 0
 
                 Case TipoModoMto.Edicion                                    'En modo edición, la clave ya está rellena
 
@@ -816,6 +815,7 @@ Public Class zClsFoco
                     If Ptr > nControles - 1 Then Ptr = 0
 
             End Select
+            If Primera Then n = Ptr                                 'Inicio ya ajustado al rango
 
             EnfocadoOK = Enfocar(xControl(Ptr), CambiarPestanya)
 
@@ -855,6 +855,7 @@ Public Class zClsFoco
                 Case TipoModoMto.xLibre
                     If Ptr < 0 Then Ptr = nControles - 1
             End Select
+            If Primera Then n = Ptr                                 'Inicio ya ajustado al rango
 
             EnfocadoOK = Enfocar(xControl(Ptr), CambiarPestanya)
 

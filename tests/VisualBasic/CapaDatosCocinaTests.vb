@@ -159,4 +159,40 @@ Public Class CapaDatosCocinaTests
         Assert.Equal(EstadosLineaComandaMonitorCocina.Bloqueado, g.SiguienteEstado(EstadosLineaComandaMonitorCocina.Bloqueado))
     End Sub
 
+    <Fact>
+    Public Sub UnCambioTraeUnPlatoNuevoDelMenuConSusComentarios()
+        Dim dsMonitor = Monitor()
+        Dim cocina As New ClsCocina(dsMonitor, Configuracion(0))
+        Dim envio1 = Envio(zClsImpresion.TiposEnvioCocina.Normal)
+        Linea(envio1, 1, 1, 1, "MENU DIA")
+        cocina.ActualizarComanda(envio1, IMPRESORA)
+
+        ' The change adds the menu's dessert, line 2 of the menu in kitchen line 1.
+        Dim cambio = Envio(zClsImpresion.TiposEnvioCocina.Cambio)
+        Linea(cambio, 1, -1, 1, "MENU DIA")
+        cambio.Cocina_Menu.Rows.Add(1, 1, -1, -2, 1, 1, "FLAN", False, 0)
+        cambio.Cocina_Comentarios_Menu.Rows.Add(1, 1, -1, -2, 1, 1, "SIN NATA")
+        cocina.ActualizarComanda(cambio, IMPRESORA)
+
+        Dim flan = CType(dsMonitor.ComandasLineas.Select("Descripcion = 'FLAN'").Single(), DsMonitorCocina.ComandasLineasRow)
+        Assert.Equal("SIN NATA", flan.GetLineasComentariosRows().Single().Descripcion)
+    End Sub
+
+    <Fact>
+    Public Sub UnaLineaTraspasadaAOtraComandaDejaNotaEnLasDos()
+        Dim dsMonitor = Monitor()
+        Dim cocina As New ClsCocina(dsMonitor, Configuracion(0))
+        Dim envio1 = Envio(zClsImpresion.TiposEnvioCocina.Normal)
+        Linea(envio1, 1, 1, 1, "PAELLA")
+        cocina.ActualizarComanda(envio1, IMPRESORA)
+        Dim Info As New ICocina.InfoTrapaso With {
+            .InfoComandaOrigen = New ICocina.InfoTrapaso.InfoTraspasoComanda With {.Terminal = TERMINAL, .Numero = COMANDA, .NumeroReferencia = 12, .TipoComanda = 1, .SalonCodigo = 4},
+            .InfoComandaDestino = New ICocina.InfoTrapaso.InfoTraspasoComanda With {.Terminal = TERMINAL, .Numero = COMANDA + 1, .NumeroReferencia = 13, .TipoComanda = 1, .SalonCodigo = 4},
+            .Lineas = New List(Of ICocina.InfoTrapaso.LinTraspaso) From {New ICocina.InfoTrapaso.LinTraspaso With {.LinOrigen = 1, .LinDestino = 1}}}
+
+        cocina.TraspasarLineas(Info)
+
+        Assert.Equal({"Traspasada a (13)", "Traspasada desde (12)"}, dsMonitor.LineasTraspasos.Select(Function(n) n.Descripcion).ToArray())
+    End Sub
+
 End Class

@@ -306,4 +306,111 @@ Public Class CapaUtilTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EnUnaConsultaLaUltimaFilaSeAlcanzaConFinalYSiguiente()
+        ' A query grid bound as the arrangements screen binds it (add-new left as its designer leaves it).
+        Dim dt As New DataTable("Arreglos")
+        dt.Columns.Add("Codigo", GetType(Integer))
+        dt.Rows.Add(1) : dt.Rows.Add(2) : dt.Rows.Add(3)
+        Using frm As New Form
+            Dim Grid As New TellaNoGrid With {.Dock = DockStyle.Fill, .DataSource = dt}
+            frm.Controls.Add(Grid)
+            frm.Show()
+            Grid.SeleccionarFilaFinal()
+            Assert.Equal(2, Grid.ActiveRow.Index)
+            Grid.SeleccionarFilaInicio()
+            Grid.SeleccionarFilaSiguiente() : Grid.SeleccionarFilaSiguiente()
+            Assert.Equal(2, Grid.ActiveRow.Index)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnAvisoDeUnBotonConOtroPorDefectoSeRespondeConEnter()
+        ' A notice with its OK button alone, asked with the second button as default; Enter answers it.
+        Dim Fallo As Exception = Nothing
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   Dim m = Application.OpenForms.OfType(Of zMsgBox)().FirstOrDefault()
+                                   If m Is Nothing OrElse Not m.Visible Then Exit Sub
+                                   t.Stop()
+                                   Try
+                                       GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {New KeyEventArgs(Keys.Enter)})
+                                   Catch ex As Exception
+                                       Fallo = ex
+                                       m.Close()
+                                   End Try
+                               End Sub
+            t.Start()
+            Assert.Equal(DialogResult.OK, zMsgBox.MostrarMensaje("Copia realizada", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2))
+        End Using
+        Assert.Null(Fallo)
+    End Sub
+
+    <Fact>
+    Public Sub LaBarraDeInformacionDeHosteleriaMuestraLaHoraConSusMinutos()
+        Using Barra As New zLabelsInfoTPV With {.Size = New Drawing.Size(1000, 40)}
+            Barra.Configurar("6", False)
+            Barra.MostrarInformacion(zModTiposTPV.TiposLabelInformacion.Hora, New Date(2024, 1, 1, 9, 5, 0))
+            Assert.EndsWith("9:05", Barra.Controls("LblHora").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaLineaPartidaEnDosNoPierdeLaSiguienteAlSuprimirOtra()
+        Dim Ruta As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(Ruta, "a" & vbCrLf & "b")
+        Try
+            Dim Fichero As New zFileText(Ruta)
+            Fichero.ModificarLinea(0, "x" & vbCrLf & "y")
+            Fichero.SuprimirLinea(0)
+            Fichero.GrabarFichero(Ruta, False)
+            Assert.Equal("y" & vbCrLf & "b", IO.File.ReadAllText(Ruta))
+        Finally
+            IO.File.Delete(Ruta)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CadaPLUAnyadidoOcupaUnaSolaPosicion()
+        Using Contenedor As New zContenedorPLUs
+            Contenedor.AnyadirPLU(New ModTiposTpv.EstructuraPLU With {.Codigo = "1"})
+            Contenedor.AnyadirPLU(New ModTiposTpv.EstructuraPLU With {.Codigo = "2"})
+            Assert.Equal({"", "1", "2"}, Contenedor.PLUs.Select(Function(p) If(p.Codigo, "")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaCadenaHexImparSoloPierdeSuUltimaCifra()
+        Assert.Equal("AB", zRutinas.HexToText("41420"))
+    End Sub
+
+    <Fact>
+    Public Sub UnCampoDecimalSinFormatoSeImprime()
+        Dim dt As New DataTable
+        dt.Columns.Add("Total", GetType(Decimal))
+        Dim fila = dt.Rows.Add(12.5D)
+        Assert.Equal(12.5D.ToString(), zModImpresionDeclaracions.Formateador.FormateaCampo(fila, New ElementoDisenyo With {.zKeyCampoAsociado = "Total"}))
+    End Sub
+
+    ' Needs the SQL Server stand-in, as CI starts it.
+    <Fact>
+    Public Sub UnAdaptadorGrabaCadaTablaEnLaSuyaAunqueAntesGrabaraOtra()
+        Dim ds As New DsConexionesRemotas()
+        Dim conexion As New zClsAplicacion.ConexBdp(ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)) With {.BaseDatosConexion = "TpvNet"}
+        Dim Ta As New zTableAdapter(conexion.ConexSql.CadenaConexionBD()) With {.MostrarMensajesError = False}
+        For Each Tabla In {"Iva", "Departamentos"}
+            Ta.Borrar(Tabla, "Codigo = 997")
+            Dim dt As New DataTable(Tabla)
+            Ta.Fill(dt, "*", Tabla, "Codigo = 997")
+            Dim fila = dt.NewRow()
+            fila("Codigo") = 997D
+            dt.Rows.Add(fila)
+            Assert.Equal(1, Ta.Update(dt))
+        Next
+        Dim Grabadas As Integer = Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM Departamentos WHERE Codigo = 997")
+        Ta.Borrar("Iva", "Codigo = 997")
+        Ta.Borrar("Departamentos", "Codigo = 997")
+        Assert.Equal(1, Grabadas)
+    End Sub
+
 End Class
