@@ -1,6 +1,6 @@
 -- Schema of the TpvNet database (T-SQL), derived from the typed DataSets and TableAdapters of
--- 043_CapaDatos, 009_CapaDatosStocks, 050_CapaDatosGestion, 051_CapaDatosComunicaciones,
--- 058_CapaDatosCocina, 062_CopiasProgramables and 040_ServidorDePrecios: each table and column their statements use, with keys.
+-- CapaDatos, CapaDatosStocks, CapaDatosGestion, CapaDatosComunicaciones,
+-- CapaDatosCocina, CopiasProgramables and ServidorDePrecios: each table and column their statements use, with keys.
 -- The SQL Server stand-in (stubs/SqlServer) creates it in a new database at start.
 
 CREATE TABLE [dbo].[Activacion_RebajasLineasTyC] (
@@ -11111,7 +11111,7 @@ CREATE TABLE [dbo].[PlantillasRecurrentes_Cabecera] (
 GO
 
 
--- 040_ServidorDePrecios: the price reader's objects, as its table adapter's SQL and DsLectorPrecios
+-- ServidorDePrecios: the price reader's objects, as its table adapter's SQL and DsLectorPrecios
 -- describe them. LectorPrecio_Articulos shows the articles of Tpv_Articulos (with the stock side's
 -- unit, proportion and size/colour definitions from Articulos), no column null; the others are tables.
 

@@ -1,4 +1,4 @@
-// Stand-in for the transaction-data upload server that 001_BDPAgent's ExportAgent posts to.
+// Stand-in for the transaction-data upload server that BDPAgent's ExportAgent posts to.
 // The real server can't be had; this one listens on loopback and keeps what it receives.
 // Routes, written from the agent's calls: POST {base}/authenticate answers {"TransId":n} with the
 // number of transactions already received for that store; POST {base}/transaction stores a batch;

@@ -1,6 +1,6 @@
 // Stand-in for the Infragistics WinForms controls: the calc manager component the forms drop
 // on their grids (UltraCalcManager) and the calc-engine types that the calc-manager pieces in
-// 021_FormulaBuilder and 065_InfragisticsWinUltraWinCalcManag name. Column formulas are kept
+// FormulaBuilder and InfragisticsWinUltraWinCalcManag name. Column formulas are kept
 // by the grid columns; this stand-in does not evaluate them.
 using System;
 using System.ComponentModel;

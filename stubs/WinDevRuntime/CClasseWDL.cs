@@ -1,4 +1,4 @@
-// Stand-in for the WinDev run time that 003_WL's TPVClient (a wrapper of the TPVInterface.WDL
+// Stand-in for the WinDev run time that WL's TPVClient (a wrapper of the TPVInterface.WDL
 // payment-terminal library) calls. Neither the run time nor the WDL can be had here, so no
 // library ever loads: nInitWDL answers -1, and allocating or calling an instance throws, as a
 // machine without the library would fail. Parameters and results pass as the wrapper expects.

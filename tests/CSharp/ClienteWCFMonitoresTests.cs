@@ -11,7 +11,7 @@ using Xunit;
 
 namespace Backend.Tests
 {
-    // 011_ClienteWCFMonitores: a kitchen monitor asks the other monitors (their ICocina service over
+    // ClienteWCFMonitores: a kitchen monitor asks the other monitors (their ICocina service over
     // WCF net.tcp) for an order's state and tells them when one of its lines changes state. Here the
     // other monitor is the kitchen's own service (058 ClsCocina) on loopback.
     public class ClienteWCFMonitoresTests : IDisposable

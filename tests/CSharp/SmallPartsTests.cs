@@ -8,7 +8,7 @@ using Xunit;
 
 namespace Backend.Tests
 {
-    // 039_PriraRex: the facade that loads the newest BDPAgent_<n>.dll (001_BDPAgent) in its own AppDomain
+    // PriraRex: the facade that loads the newest BDPAgent_<n>.dll (BDPAgent) in its own AppDomain
     // and forwards each call to the uploader that library's factory makes; 001 logs each transaction
     // and exports it over HTTP to the upload server (the stand-in in stubs/BDPExportServer on loopback,
     // address from App.config). Until a library is present, calls are logged (PriraRexLog.txt) as failed.
@@ -100,7 +100,7 @@ namespace Backend.Tests
     using DominioCustomerAndFood.Factories;
     using PasarelasModel.GlobalPayments;
 
-    // 044_PasarelasModel: the payment gateway's request and response models, as the gateway
+    // PasarelasModel: the payment gateway's request and response models, as the gateway
     // client (008) reads and writes them with System.Text.Json and web options.
     public class PasarelasModelTests
     {
@@ -134,7 +134,7 @@ namespace Backend.Tests
         }
     }
 
-    // 015_DominioCustomerAndFood: the carta travels between point of sale and web app packed by
+    // DominioCustomerAndFood: the carta travels between point of sale and web app packed by
     // Paqueteria (JSON with type names, optionally zipped); it must come back whole.
     public class DominioCustomerAndFoodTests
     {

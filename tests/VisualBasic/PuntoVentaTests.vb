@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports CapaUtil
 Imports Xunit
 
-' The point of sale (005_My + 006_My + 014_part, one program): its main menu as the program builds
+' The point of sale (App + App.Sales + App.MainMenu, one program): its main menu as the program builds
 ' it, and its options opening their screens.
 Public Class PuntoVentaTests
     Implements IDisposable
