@@ -1,5 +1,5 @@
--- The kitchen display's own database (030 Cocina, 058 CapaDatosCocina), for the SQL Server stand-in.
--- Tables, columns and keys as 058's typed DataSets (DsConfigCocina, DsImpresoras, DsImpresorasPorSalones,
+-- The kitchen display's own database (Cocina, CapaDatosCocina), for the SQL Server stand-in.
+-- Tables, columns and keys as CapaDatosCocina's typed DataSets (DsConfigCocina, DsImpresoras, DsImpresorasPorSalones,
 -- DsMonitorCocina, DsHistorico) and its TableAdapters/queries name them.
 
 CREATE TABLE ConfiguracionMonitor (
@@ -281,7 +281,7 @@ CREATE TABLE HistoricoSubLineas (
 )
 GO
 
--- The monitor's summary of dishes (030's FormMonitorCocina, CtrlResumenPlatos): the units of each dish
+-- The monitor's summary of dishes (Cocina's FormMonitorCocina, CtrlResumenPlatos): the units of each dish
 -- still to go out (lines neither passed nor cancelled) by level, and the orders they are in; the
 -- SoloCantadas pair keeps the lines called out (EstadoLinea 1).
 CREATE VIEW VistaResumen AS

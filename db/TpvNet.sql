@@ -8343,7 +8343,7 @@ CREATE TABLE [dbo].[TarjetasPrepago_Movimientos] (
 )
 GO
 
--- The table QR label lines kept when they are printed (022 JalsavelndaLabelsForm): room, table, labels,
+-- The table QR label lines kept when they are printed (FormsBackOffice JalsavelndaLabelsForm): room, table, labels,
 -- the descriptions printed and the self-ordering address of the QR code.
 CREATE TABLE [dbo].[TblParaEtiJalsaVelnda] (
     [Id] int IDENTITY(1,1) NOT NULL,
@@ -10896,7 +10896,7 @@ SELECT TS.Serie, TS.Terminal, TS.TipoMovimiento, 3, TS.ImpresoraComprobante, S.D
 FROM TerminalesSeries TS INNER JOIN SeriesTpv S ON S.Serie = TS.Serie
 GO
 
--- 024 TPVVending: what its profile loader (VendingProfileLoader) reads. The articles of the POS side
+-- TPVVending: what its profile loader (VendingProfileLoader) reads. The articles of the POS side
 -- (Tpv_Articulos) with their vending picture and colours (Articulos_Idiomas_Cabecera); a profile's articles
 -- (Tpv_ArticulosPerfil) and departments (Departamentos_Perfiles over Departamentos), its sub-departments,
 -- its articles with portions (no column null) and the menu groups of its menu articles (DefinicionMenu).
@@ -11027,7 +11027,7 @@ GO
 
 -- Size and colour stock per warehouse with the article's limits, family, department and barcode,
 -- read by the TyC replenishment listing (StockSummaryBuilder.BuildReplenishmentTable).
--- The self-ordering profiles with the address their table QR codes lead to (022 JalsavelndaLabelsForm):
+-- The self-ordering profiles with the address their table QR codes lead to (FormsBackOffice JalsavelndaLabelsForm):
 -- the profile's web server IP and port, its terminal and that terminal's premises.
 CREATE VIEW [dbo].[VistaJalsavelndaInfoURL] AS
 SELECT C.Perfil, C.Descripcion, C.IP_Entrada AS Ip, C.Puerto_Servidor_Web AS Puerto, C.Terminal_Asociado AS Terminal,

@@ -42,7 +42,7 @@ Partial Public Class MainMenuForm
     End Sub
 
     ''' <summary>
-    ''' The network dropped: 046's lock screen covers the menu until it is back, and the program ends
+    ''' The network dropped: CapaUtil's lock screen covers the menu until it is back, and the program ends
     ''' when the user answers there that it is to end.
     ''' </summary>
     Public Sub onRedDesactivada() Implements CapaUtil.zClsPowerResume.IEstadoRedListener.onRedDesactivada

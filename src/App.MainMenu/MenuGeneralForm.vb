@@ -1,7 +1,7 @@
 Imports CapaUtil
 
 ''' <summary>
-''' The point of sale's general menu, on 046's menu machinery. Each option is a zClsOpcionMenu whose
+''' The point of sale's general menu, on CapaUtil's menu machinery. Each option is a zClsOpcionMenu whose
 ''' ObjetoAsociado is the screen it opens (Tipo FormularioModal) or, for the exit, a command
 ''' (Tipo Cadena). The program's own menu form places the options in the three menus through
 ''' ApplyMenuOptions: the first is the window's button panel, the second its side menu, the third
@@ -81,7 +81,7 @@ Partial Public Class MenuGeneralForm
     End Sub
 
     ''' <summary>
-    ''' The logo opens the whole menu in 046's submenu screen.
+    ''' The logo opens the whole menu in CapaUtil's submenu screen.
     ''' </summary>
     Private Sub LogoPicture_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LogoPicture.Click
         zClsOpcionesMenuGeneral.SeleccionarComando(MenuCompleto)

@@ -46,7 +46,7 @@ Partial Public Class NetworkStateForm
     End Sub
 
     ''' <summary>
-    ''' The network dropped: 046's lock screen covers the sales screen until it is back; the screen
+    ''' The network dropped: CapaUtil's lock screen covers the sales screen until it is back; the screen
     ''' closes when the user answers there that it is to end.
     ''' </summary>
     Public Sub onRedDesactivada() Implements zClsPowerResume.IEstadoRedListener.onRedDesactivada

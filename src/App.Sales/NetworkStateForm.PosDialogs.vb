@@ -71,7 +71,7 @@ Partial Public Class NetworkStateForm
     End Sub
 
     ''' <summary>
-    ''' The articles of the terminal's PLU profile (Perfil_Plus), as 008's terminal configuration
+    ''' The articles of the terminal's PLU profile (Perfil_Plus), as CapaDatosProcesos's terminal configuration
     ''' holds them, by their screen position.
     ''' </summary>
     Private Sub CargarPLUs()
@@ -157,7 +157,7 @@ Partial Public Class NetworkStateForm
 #Region "IPosDialogs"
 
     ''' <summary>
-    ''' The collection screen (006 PaymentMethodsForm) holds fields only (README): the sale is left
+    ''' The collection screen (App.Sales PaymentMethodsForm) holds fields only (README): the sale is left
     ''' unpaid, as when the user leaves that screen.
     ''' </summary>
     Public Sub SelectCustomer(DndOrigen As PaymentDistributor, ByRef Objeto As DocumentHeader, ByRef huboCambios As Boolean) Implements IPosDialogs.SelectCustomer
@@ -182,8 +182,8 @@ Partial Public Class NetworkStateForm
     End Function
 
     ''' <summary>
-    ''' An amount to confirm: 006's amount screen (AmountEntryForm) holds fields only, so it is asked
-    ''' in 046's message box.
+    ''' An amount to confirm: App.Sales's amount screen (AmountEntryForm) holds fields only, so it is asked
+    ''' in CapaUtil's message box.
     ''' </summary>
     Public Function ConfirmAmount(Total As Decimal, Motivo As String) As Boolean Implements IPosDialogs.ConfirmAmount
         Return AskConfirmation(String.Format("{0}: {1:N2}", Motivo, Total))
@@ -198,7 +198,7 @@ Partial Public Class NetworkStateForm
     End Function
 
     ''' <summary>
-    ''' A PIN on 046's numeric keypad, hidden as it is typed.
+    ''' A PIN on CapaUtil's numeric keypad, hidden as it is typed.
     ''' </summary>
     Public Sub RequestPin(ByRef codigoPrecio As String, ByRef seleccionado As Boolean) Implements IPosDialogs.RequestPin
         Dim Cancelado As Boolean
@@ -215,7 +215,7 @@ Partial Public Class NetworkStateForm
     End Sub
 
     ''' <summary>
-    ''' The card's details and the gateway's dialog (008 CardPaymentForm, VisaCyteviaPayForm) hold
+    ''' The card's details and the gateway's dialog (CapaDatosProcesos CardPaymentForm, VisaCyteviaPayForm) hold
     ''' fields only (README): cancelled.
     ''' </summary>
     Public Sub PromptPaymentDetails(ByRef datosReparto As CardPayments.CardRequest, ByRef punteosSeleccionados As CardResponse, ByRef Cancelar As Boolean, MotivoDelCambio As CardPayments.CardOptions) Implements IPosDialogs.PromptPaymentDetails

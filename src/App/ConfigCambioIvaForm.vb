@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Partial Public Class ConfigCambioIvaForm
 
     ''' <summary>
-    ''' The VAT change settings the screen edits: 008's HeaderDefaults over DsCambioIVA, whose header
+    ''' The VAT change settings the screen edits: CapaDatosProcesos's HeaderDefaults over DsCambioIVA, whose header
     ''' row (CambiosIVA_Cabecera) is SELECTOR; its lines and articles bind through their relations.
     ''' </summary>
     Private CambioIvaConfig As New HeaderDefaults

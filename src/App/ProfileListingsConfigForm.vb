@@ -12,7 +12,7 @@ Partial Public Class ProfileListingsConfigForm
     Private _Listados As CapaUtil.zClsSelectorListados
 
     ''' <summary>
-    ''' Adds listing number Numero (its 008 ReportKind) to the selector.
+    ''' Adds listing number Numero (its CapaDatosProcesos ReportKind) to the selector.
     ''' </summary>
     Private Sub CargarListadoBorde(ByVal Numero As Integer, ByVal Selector As CapaUtil.zClsSelectorListados)
         Selector.Add(ReportFactory.CreateReport(CType(Numero, ReportFactory.ReportKind)))

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsAMG, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's GraphicsAssignmentForm and 005's MultipleGraphicsAssignmentForm (a table of the form, not of the database) bind and read.
+' Typed DataSet DsAMG, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's GraphicsAssignmentForm and App's MultipleGraphicsAssignmentForm (a table of the form, not of the database) bind and read.
 
 Partial Public Class DsAMG
     Inherits Global.System.Data.DataSet

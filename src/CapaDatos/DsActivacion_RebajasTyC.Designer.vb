@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsActivacion_RebajasTyC: the sales (rebajas) activation of size/colour articles and
-' the seasons it covers, in the designer's shape from 048's form and its callers.
+' the seasons it covers, in the designer's shape from FormsBasicos's form and its callers.
 
 Partial Public Class DsActivacion_RebajasTyC
     Inherits Global.System.Data.DataSet

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsAlmacenes_Virtuales, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's VirtualWarehouseForm and 008's ArticuloMantenimiento bind and read.
+' Typed DataSet DsAlmacenes_Virtuales, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's VirtualWarehouseForm and CapaDatosProcesos's ArticuloMantenimiento bind and read.
 
 Partial Public Class DsAlmacenes_Virtuales
     Inherits Global.System.Data.DataSet

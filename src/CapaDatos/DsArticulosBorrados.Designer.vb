@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' The typed DataSet DsArticulosBorrados: the tables and columns its callers (008's exporters and importers, the forms that
+' The typed DataSet DsArticulosBorrados: the tables and columns its callers (CapaDatosProcesos's exporters and importers, the forms that
 ' bind it) name, in the designer's shape.
 Partial Public Class DsArticulosBorrados
     Inherits Global.System.Data.DataSet

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsAvisosCocina, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's KitchenNoticesForm (Avisos_Cocina), 006's KitchenNoticesForm and 008's order entry (the auxiliary printers view) bind and read.
+' Typed DataSet DsAvisosCocina, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's KitchenNoticesForm (Avisos_Cocina), App.Sales's KitchenNoticesForm and CapaDatosProcesos's order entry (the auxiliary printers view) bind and read.
 
 Partial Public Class DsAvisosCocina
     Inherits Global.System.Data.DataSet

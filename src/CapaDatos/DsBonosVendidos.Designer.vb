@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsBonosVendidos, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 006's SoldBondsForm and 048's SoldBondsDraftForm (their grids' bands) bind and read.
+' Typed DataSet DsBonosVendidos, written in the designer's own shape;
+' its tables and columns are those App.Sales's SoldBondsForm and FormsBasicos's SoldBondsDraftForm (their grids' bands) bind and read.
 
 Partial Public Class DsBonosVendidos
     Inherits Global.System.Data.DataSet

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsCintaDeControl: the members, row classes and events that the
-' designer pieces of the first commit name but no file holds, written in the designer's
+' Typed DataSet DsCintaDeControl: the members, row classes and events that the
+' designer pieces name, written in the designer's
 ' own shape from the columns the pieces and the table adapters declare.
 
 Partial Public Class DsCintaDeControl

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' DataSet DsCobrosMasivosHos: the documents and the invoices of a mass collection (006 MassPaymentForm
+' DataSet DsCobrosMasivosHos: the documents and the invoices of a mass collection (App.Sales MassPaymentForm
 ' binds its grid to the table DsDocumentos, BulkChargesForm to DsFacturas, by name), with the
 ' columns of those grids' bands.
 

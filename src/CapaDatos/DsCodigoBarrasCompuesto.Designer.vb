@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsCodigoBarrasCompuesto (composite bar codes: header, lines and the list of fields a line
-' can take), which 022's CodigoBarrasCompuestoForm binds and no file holds, written in the designer's shape
+' can take), which FormsBackOffice's CodigoBarrasCompuestoForm binds and no file holds, written in the designer's shape
 ' from the columns the form binds.
 
 Partial Public Class DsCodigoBarrasCompuesto

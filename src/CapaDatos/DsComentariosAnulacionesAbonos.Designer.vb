@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsComentariosAnulacionesAbonos, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's CommentAnnulmentsAbonosForm bind and read.
+' Typed DataSet DsComentariosAnulacionesAbonos, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's CommentAnnulmentsAbonosForm bind and read.
 
 Partial Public Class DsComentariosAnulacionesAbonos
     Inherits Global.System.Data.DataSet

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsConceptosCaja, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's ConceptosCajaForm bind and read.
+' Typed DataSet DsConceptosCaja, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's ConceptosCajaForm bind and read.
 
 Partial Public Class DsConceptosCaja
     Inherits Global.System.Data.DataSet

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' The typed DataSet DsConfigAndroidPerfilesColores: the colour profiles of the Android handhelds (a profile and
-' the colour of each screen element), as the point of sale's ConfigAndroidColoresForm binds and 012 reads them.
+' the colour of each screen element), as the point of sale's ConfigAndroidColoresForm binds and Handys reads them.
 Partial Public Class DsConfigAndroidPerfilesColores
     Inherits Global.System.Data.DataSet
 

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsConfigExportStock, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's ExportStockConfigForm (a table of the form, not of the database) bind and read.
+' Typed DataSet DsConfigExportStock, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's ExportStockConfigForm (a table of the form, not of the database) bind and read.
 
 Partial Public Class DsConfigExportStock
     Inherits Global.System.Data.DataSet

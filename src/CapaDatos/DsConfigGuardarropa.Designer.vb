@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsConfigGuardarropa, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's ConfigWardrobeForm and 008's CloakroomSettings bind and read.
+' Typed DataSet DsConfigGuardarropa, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's ConfigWardrobeForm and CapaDatosProcesos's CloakroomSettings bind and read.
 
 Partial Public Class DsConfigGuardarropa
     Inherits Global.System.Data.DataSet

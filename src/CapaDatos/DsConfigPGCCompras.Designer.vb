@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsConfigPGCCompras: the members, row classes and events that the
-' designer pieces of the first commit name but no file holds, written in the designer's
+' Typed DataSet DsConfigPGCCompras: the members, row classes and events that the
+' designer pieces name, written in the designer's
 ' own shape from the columns the pieces and the table adapters declare; the IVA and payment
 ' lines of a series (FormConfigPGCCompras binds them by relation) and the invoice lines the
 ' purchase transfer reads (DtLineasArticulos), from the POS callers.

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsConfig_CierresAutomaticos, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's AutomaticClosureConfigForm bind and read.
+' Typed DataSet DsConfig_CierresAutomaticos, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's AutomaticClosureConfigForm bind and read.
 
 Partial Public Class DsConfig_CierresAutomaticos
     Inherits Global.System.Data.DataSet

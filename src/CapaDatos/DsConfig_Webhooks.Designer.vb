@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' The typed DataSet DsConfig_Webhooks: the webhooks of a configuration, their events and the events'
-' parameters (005's WebhooksConfigForm binds them; 008's WebhookSender holds one).
+' parameters (App's WebhooksConfigForm binds them; CapaDatosProcesos's WebhookSender holds one).
 Partial Public Class DsConfig_Webhooks
     Inherits Global.System.Data.DataSet
 

@@ -3,7 +3,7 @@ Option Explicit On
 
 ' Typed DataSet DsDepartamentosTerminales: per terminal, the departments that are invoiced in
 ' another series or terminal, written in the designer's shape from the columns their callers and
-' 048's form use.
+' FormsBasicos's form use.
 
 Partial Public Class DsDepartamentosTerminales
     Inherits Global.System.Data.DataSet

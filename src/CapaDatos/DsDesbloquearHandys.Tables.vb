@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' DataSet DsDesbloquearHandys: the tables the handhelds hold locked (006 UnlockHandysForm binds its
+' DataSet DsDesbloquearHandys: the tables the handhelds hold locked (App.Sales UnlockHandysForm binds its
 ' grid to the table BloqueosActivos by name), with the columns of that grid's band.
 
 Partial Public Class DsDesbloquearHandys

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsEstadisticaEspecial, written in the designer's own shape: no file of the first commit holds it;
+' Typed DataSet DsEstadisticaEspecial, written in the designer's own shape;
 ' its tables and columns are those the POS's special statistics screens (SpecialStatisticsForm, Estadistica.Especial,
 ' OtherModelsStockForm) bind and read.
 ' DtVentas/DtVentasTres hold the sales lines their queries select; the brand, subfamily and article

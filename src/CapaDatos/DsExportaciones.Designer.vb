@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' The typed DataSet DsExportaciones: the in-memory tables of the sales exports (008's PosExportWriter:
+' The typed DataSet DsExportaciones: the in-memory tables of the sales exports (CapaDatosProcesos's PosExportWriter:
 ' by hour, by day, sold items), with the columns the writer reads.
 Partial Public Class DsExportaciones
     Inherits Global.System.Data.DataSet

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsGenericoCheckedListbox, written in the designer's own shape: no file of the first commit holds it;
+' Typed DataSet DsGenericoCheckedListbox, written in the designer's own shape;
 ' its tables and columns are those the POS's CheckedListboxGridControl and ShippingOptionsForm bind and read.
 ' Seleccionado is a count (0 = not ticked); CodOpcionPadre 0 marks a top-level option.
 

@@ -3,7 +3,7 @@ Option Explicit On
 
 ' Typed DataSet DsImpresionSegundoDocumento: the second document printed after a sale (its
 ' switch, minimum amount, hours, bar and table designs and comments), in the designer's shape
-' from 005's form bindings.
+' from App's form bindings.
 
 Partial Public Class DsImpresionSegundoDocumento
     Inherits Global.System.Data.DataSet

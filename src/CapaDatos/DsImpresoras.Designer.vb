@@ -1,9 +1,9 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsImpresoras: the table, rows and members that the callers
-' name but no file of the first commit holds, written in the designer's own shape from the
-' columns the printers' table adapter (058) declares.
+' Typed DataSet DsImpresoras: the table, rows and members that the callers
+' name, written in the designer's own shape from the
+' columns the printers' table adapter (CapaDatosCocina) declares.
 
 Partial Public Class DsImpresoras
     Inherits Global.System.Data.DataSet

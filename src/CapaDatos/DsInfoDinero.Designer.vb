@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' The typed DataSet DsInfoDinero: the in-memory tables of an automatic cash drawer's money (per coin/note value:
-' store and stacker units and value, float, alarms), of a change given and of a cash count (008's cash drawer
+' store and stacker units and value, float, alarms), of a change given and of a cash count (CapaDatosProcesos's cash drawer
 ' forms bind them by these names).
 Partial Public Class DsInfoDinero
     Inherits Global.System.Data.DataSet

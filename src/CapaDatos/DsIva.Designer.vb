@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsIva (tax rates, table Iva), which 048's IvaForm binds and no file holds, written in
+' Typed DataSet DsIva (tax rates, table Iva), which FormsBasicos's IvaForm binds and no file holds, written in
 ' the designer's shape from the columns the form and the callers use.
 
 Partial Public Class DsIva

@@ -1,9 +1,9 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsMaxiPantallas: the members, row classes and events that the
-' designer pieces of the first commit name but no file holds, written in the designer's
-' own shape from the columns the pieces, the table adapters and 048's MaxiPantallaEditorForm use.
+' Typed DataSet DsMaxiPantallas: the members, row classes and events that the
+' designer pieces name, written in the designer's
+' own shape from the columns the pieces, the table adapters and FormsBasicos's MaxiPantallaEditorForm use.
 
 Partial Public Class DsMaxiPantallas
     Inherits Global.System.Data.DataSet

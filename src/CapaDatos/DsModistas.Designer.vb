@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsModistas: the members, row classes and events that the
-' designer pieces of the first commit name but no file holds, written in the designer's
+' Typed DataSet DsModistas: the members, row classes and events that the
+' designer pieces name, written in the designer's
 ' own shape from the columns the pieces and the table adapters declare.
 
 Partial Public Class DsModistas
@@ -546,7 +546,7 @@ Partial Public Class DsModistas
         End Property
     End Class
 
-    ' A seamstress's lines: the articles she works on and their price (048's ModistasForm grid;
+    ' A seamstress's lines: the articles she works on and their price (FormsBasicos's ModistasForm grid;
     ' ArticuloMantenimiento checks an article against them).
     Partial Public Class Modistas_LineasDataTable
         Inherits Global.System.Data.TypedTableBase(Of Modistas_LineasRow)

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsMotivosModificacion_ControlPresencia, written in the designer's own shape: no file of the first commit holds it;
+' Typed DataSet DsMotivosModificacion_ControlPresencia, written in the designer's own shape;
 ' its tables and columns are those the POS's PresenceControlReasonForm bind and read.
 
 Partial Public Class DsMotivosModificacion_ControlPresencia

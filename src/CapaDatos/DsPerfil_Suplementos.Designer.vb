@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsPerfil_Suplementos (supplement profiles: header, article lines, language lines),
-' which 048's SupplementProfileForm binds and no file holds, written in the designer's shape from the
+' which FormsBasicos's SupplementProfileForm binds and no file holds, written in the designer's shape from the
 ' columns the form and the callers use.
 
 Partial Public Class DsPerfil_Suplementos

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsPuntosManuales (customers' manual points: Puntos_Manuales, and Puntos_ManualesSDO for
-' home-delivery customers), which 005's PuntosManualesForm and ManualPointsForm bind and 008's points
+' home-delivery customers), which App's PuntosManualesForm and ManualPointsForm bind and CapaDatosProcesos's points
 ' import writes, and no file holds: written in the designer's shape from those callers' columns.
 
 Partial Public Class DsPuntosManuales

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsPuntos_Clientes (each customer's points total, table Puntos_Clientes), which 008's
+' Typed DataSet DsPuntos_Clientes (each customer's points total, table Puntos_Clientes), which CapaDatosProcesos's
 ' points import reads and writes and no file holds: written in the designer's shape from its columns.
 
 Partial Public Class DsPuntos_Clientes

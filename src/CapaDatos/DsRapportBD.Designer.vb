@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsRapportBD, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 005's DeletedReportForm and 048's KeyStyleSelectionForm and SelectScreenForm bind and read.
+' Typed DataSet DsRapportBD, written in the designer's own shape;
+' its tables and columns are those App's DeletedReportForm and FormsBasicos's KeyStyleSelectionForm and SelectScreenForm bind and read.
 
 Partial Public Class DsRapportBD
     Inherits Global.System.Data.DataSet

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsReservas: the members, row classes and events that the
-' designer pieces of the first commit name but no file holds, written in the designer's
+' Typed DataSet DsReservas: the members, row classes and events that the
+' designer pieces name, written in the designer's
 ' own shape from the columns the pieces and the table adapters declare.
 
 Partial Public Class DsReservas
@@ -1244,7 +1244,7 @@ Partial Public Class DsReservas
         End Property
     End Class
 
-    ' The products of a reservation (006's reservation screens; ArticuloMantenimiento checks an
+    ' The products of a reservation (App.Sales's reservation screens; ArticuloMantenimiento checks an
     ' article against them).
     Partial Public Class Reservas_ProductosDataTable
         Inherits Global.System.Data.TypedTableBase(Of Reservas_ProductosRow)

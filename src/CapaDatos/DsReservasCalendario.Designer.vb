@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsReservasCalendario (reservation calendars: header with its default profile, and the date
-' ranges with their profiles), which 022's ReservasCalendarioForm binds and no file holds, written in the
+' ranges with their profiles), which FormsBackOffice's ReservasCalendarioForm binds and no file holds, written in the
 ' designer's shape from the columns the form binds.
 
 Partial Public Class DsReservasCalendario

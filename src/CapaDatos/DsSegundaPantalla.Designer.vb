@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsSegundaPantalla: the members, row classes and events that the
-' designer pieces of the first commit name but no file holds, written in the designer's
+' Typed DataSet DsSegundaPantalla: the members, row classes and events that the
+' designer pieces name, written in the designer's
 ' own shape from the columns the pieces and the table adapters declare.
 
 Partial Public Class DsSegundaPantalla
@@ -822,7 +822,7 @@ End Class
 Namespace DsSegundaPantallaTableAdapters
 
     ''' <summary>
-    ''' The marquee texts' table adapter, as a screen drops it on its form (014 ZalleroTestForm sets
+    ''' The marquee texts' table adapter, as a screen drops it on its form (App.MainMenu ZalleroTestForm sets
     ''' only ClearBeforeFill).
     ''' </summary>
     Partial Public Class SegundaPantallaMarquesinaTextosTableAdapter

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsSonidoArticuloInexistente: per terminal, the sound the sale screen plays when a
-' scanned article does not exist, in the designer's shape from 048's form and the sale screen.
+' scanned article does not exist, in the designer's shape from FormsBasicos's form and the sale screen.
 
 Partial Public Class DsSonidoArticuloInexistente
     Inherits Global.System.Data.DataSet

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' The typed DataSet DsSugerencias: the tables and columns its callers (008's exporters and importers, the forms that
+' The typed DataSet DsSugerencias: the tables and columns its callers (CapaDatosProcesos's exporters and importers, the forms that
 ' bind it) name, in the designer's shape.
 Partial Public Class DsSugerencias
     Inherits Global.System.Data.DataSet

@@ -3,7 +3,7 @@ Option Explicit On
 
 ' Typed DataSet DsTurnos: the shifts (Turnos) and the drawer each terminal opens in a shift
 ' (Turnos_CajonTerminales), written in the designer's shape from the columns their callers and
-' 048's shift form use.
+' FormsBasicos's shift form use.
 
 Partial Public Class DsTurnos
     Inherits Global.System.Data.DataSet

@@ -31,7 +31,7 @@ Partial Public Class ClsMonitorCocina
         WCFComunicacionEstado = 4
         ConexionSQLConsulta = 8
         AvisosRecibidosTPV = 1024
-        ' The names the kitchen display (030) gives the same connections; Teclados (the kitchen
+        ' The names the kitchen display (Cocina) gives the same connections; Teclados (the kitchen
         ' keyboards' warnings) has no connection of its own here.
         TPV = RESTAvisosTPV
         MensajesTPV = RESTAvisosTPV

@@ -1,7 +1,7 @@
 Imports CapaUtil.CompartidoTPV_Y_MonitorCocina
 Imports Infragistics.Win
 
-' Members of CtrlComandaCocina that its own handlers name but no file of the first commit holds:
+' Members of CtrlComandaCocina that its own handlers name:
 ' touching a line, or a level's action button, moves the lines on to the next state of the
 ' kitchen's cycle (ClsGestorEstados) and tells the monitor (LineaCambioEstado).
 Partial Public Class CtrlComandaCocina

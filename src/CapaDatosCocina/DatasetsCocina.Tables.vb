@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the kitchen's typed DataSets: the tables, rows, relations and members that the
-' designer pieces and the callers name but no file of the first commit holds, written in the
+' The kitchen's typed DataSets: the tables, rows, relations and members that the
+' designer pieces and the callers name, written in the
 ' designer's own shape from the columns the pieces, table adapters and callers use.
 
 Partial Public Class DsCocina

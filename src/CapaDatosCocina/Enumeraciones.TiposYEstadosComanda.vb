@@ -1,4 +1,4 @@
-' Types the kitchen's files name but no file of the first commit holds, written from their
+' Types the kitchen's files name, written from their
 ' callers.
 
 ''' <summary>

@@ -15,7 +15,7 @@ Public Enum EnumAvisosTPV
     EnSalidaDePlatos
     AlBorrarComanda
     AlServirLineaEstadoPostPasado
-    ' The names the kitchen display (030) uses.
+    ' The names the kitchen display (Cocina) uses.
     NoNotificar = Desactivado
     NotificarAlPasar = AlServirLinea
     NotificarUltimoPlatoDeNivel = AlServirNivel

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-'The typed DataSet of a communications package (008's PackageImporter, ComponentBase, ExternalFileImport):
+'The typed DataSet of a communications package (CapaDatosProcesos's PackageImporter, ComponentBase, ExternalFileImport):
 'the typed tables its callers name; the other tables a package file carries are read as it holds them.
 
 Partial Public Class DsPaqueteComunicaciones

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsRecepcionProg, written in the designer's own shape: no file of the first commit holds it;
+' Typed DataSet DsRecepcionProg, written in the designer's own shape;
 ' its tables and columns are those the POS's ReceptionScheduleForm bind and read.
 ' D1..D7 are the week's days of a weekly reception (ER_semanal), D1..D31 the month's days otherwise.
 

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-'The typed DataSet of the received-package summary (008's PackageImporter and UnprocessedPacketsForm): one
+'The typed DataSet of the received-package summary (CapaDatosProcesos's PackageImporter and UnprocessedPacketsForm): one
 'InfoPaquete row a package file, its Resumen rows the tables it carried and their row counts.
 
 Partial Public Class DsResumenPaquete

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsTermLineControl, written in the designer's own shape: no file of the first commit holds it;
+' Typed DataSet DsTermLineControl, written in the designer's own shape;
 ' its tables and columns are those the POS's terminal grids (SendTerminalSalesForm, TerminalSelectionForm,
 ' InstantSalesReceptionForm, ButtonPanelForm, ConfigurationForm) bind and read.
 ' One row a terminal; Codigo is the line (head office destination) it sends through, shared by terminals.

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsTerminalesTAC, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's PlantillaTacForm bind and read.
+' Typed DataSet DsTerminalesTAC, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's PlantillaTacForm bind and read.
 
 Partial Public Class DsTerminalesTAC
     Inherits Global.System.Data.DataSet

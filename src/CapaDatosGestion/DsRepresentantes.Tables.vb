@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsRepresentantes: sales representatives and their commissions by family and by
-' article, in the designer's shape from 022's form and the callers' columns.
+' article, in the designer's shape from FormsBackOffice's form and the callers' columns.
 
 Partial Public Class DsRepresentantes
     Inherits Global.System.Data.DataSet

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsTarifas (billing rates, table Tarifas), which 022's TariffForm and 048's
+' Typed DataSet DsTarifas (billing rates, table Tarifas), which FormsBackOffice's TariffForm and FormsBasicos's
 ' PriceModificationForm bind and no file holds, written in the designer's shape from the columns they use.
 
 Partial Public Class DsTarifas

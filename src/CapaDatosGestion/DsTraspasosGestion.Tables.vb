@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsTraspasosGestion (the order lines picked for a transfer to a delivery note, table DsPedido),
-' which 022's OrderToDeliveryTransferForm binds and no file holds, written in the designer's shape from the
+' which FormsBackOffice's OrderToDeliveryTransferForm binds and no file holds, written in the designer's shape from the
 ' columns the form binds (types as in PedidosVenta_Lineas).
 
 Partial Public Class DsTraspasosGestion

@@ -310,7 +310,7 @@ End Class
 Namespace DsZonasFacturacionTableAdapters
 
     ''' <summary>
-    ''' The billing zones' table adapter, as a screen drops it on its form (014 CommandTestForm sets
+    ''' The billing zones' table adapter, as a screen drops it on its form (App.MainMenu CommandTestForm sets
     ''' only ClearBeforeFill).
     ''' </summary>
     Partial Public Class Zonas_FacturacionTableAdapter

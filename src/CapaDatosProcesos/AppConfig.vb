@@ -240,7 +240,7 @@ Public Class AppConfig
             End Get
         End Property
         ''' <summary>
-        ''' The main menu without its ninth option (014's MainMenuForm drops it).
+        ''' The main menu without its ninth option (App.MainMenu's MainMenuForm drops it).
         ''' </summary>
         Public Shared ReadOnly Property ReducedMenu As Boolean
             Get

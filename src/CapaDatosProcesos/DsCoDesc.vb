@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' DsCoDesc: a typed DataSet that no file of the first commit holds, written in the designer's own shape (in
+' DsCoDesc: a typed DataSet, written in the designer's own shape (in
 ' memory). DtCoDesc is a plain code/description list (the option and article lists of the fast food, double VAT
 ' and message screens bind it).
 

@@ -1,10 +1,10 @@
 Option Strict Off
 Option Explicit On
 
-' DsEntradaMasivaArticulos: a typed DataSet that no file of the first commit holds, written in the designer's
-' own shape (in memory). Articulos: the rows of the bulk article entry and price change screens (048
+' DsEntradaMasivaArticulos: a typed DataSet, written in the designer's
+' own shape (in memory). Articulos: the rows of the bulk article entry and price change screens (FormsBasicos
 ' ArticleMassEntryForm, PriceChangeForm), one new article each; a cell left empty holds 0, False or "" (the
-' save reads every column). ArticulosGraficos: the articles whose key graphic 048 GraphicsAssignmentForm
+' save reads every column). ArticulosGraficos: the articles whose key graphic FormsBasicos GraphicsAssignmentForm
 ' assigns (Modificado marks a changed one).
 
 Partial Public Class DsEntradaMasivaArticulos

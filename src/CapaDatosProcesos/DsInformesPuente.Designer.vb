@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' DsInformesPuente: a typed DataSet of the listings that no file of the first commit holds. Its tables and
+' DsInformesPuente: a typed DataSet of the listings. Its tables and
 ' columns are the ones its callers fill and read, written in the designer's own shape.
 
 Partial Public Class DsInformesPuente

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsListadosEspeciales: the members, table and row classes and events that the
-' designer pieces of the first commit name but no file holds, written in the designer's
+' Typed DataSet DsListadosEspeciales: the members, table and row classes and events that the
+' designer pieces name, written in the designer's
 ' own shape; the columns are those the listings that fill and read each table use.
 
 Partial Public Class DsListadosEspeciales

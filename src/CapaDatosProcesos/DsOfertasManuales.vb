@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' DsOfertasManuales: a typed DataSet that no file of the first commit holds, written in the designer's own shape
-' (in memory). DTOfertasManuales: the articles of a manual offer (048 ManualOffersForm) with their price and
+' DsOfertasManuales: a typed DataSet, written in the designer's own shape
+' (in memory). DTOfertasManuales: the articles of a manual offer (FormsBasicos ManualOffersForm) with their price and
 ' discount before and during the offer and its dates.
 
 

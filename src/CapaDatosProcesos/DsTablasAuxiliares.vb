@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' DsTablasAuxiliares: a typed DataSet that no file of the first commit holds, written in the designer's
+' DsTablasAuxiliares: a typed DataSet, written in the designer's
 ' own shape. SelectorCampos (in memory) lists the fields a section of an export template may carry:
 ' its section (Tabla), the column (Campo) and its caption (Nombre), as Config_Export_Lineas stores them.
 

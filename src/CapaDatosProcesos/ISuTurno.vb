@@ -1,7 +1,7 @@
 Imports System.ServiceModel
 
 ''' <summary>
-''' The turn-number ("su turno") service of the second screen (029 MelteTix hosts it over
+''' The turn-number ("su turno") service of the second screen (MelteTix hosts it over
 ''' net.tcp): the till sends it the turn to show and an extra text. The contract is the host's.
 ''' </summary>
 <ServiceContract()>

@@ -3,7 +3,7 @@ Imports CapaUtil
 Imports CapaUtil.ModTiposTpv
 
 ''' <summary>
-''' The members the handhelds' order handler (012 ComandaCommandHandler) reads and runs on the
+''' The members the handhelds' order handler (Handys ComandaCommandHandler) reads and runs on the
 ''' order engine: each one reads the engine's own state or runs its own functions.
 ''' </summary>
 Partial Public Class OrderEntry

@@ -182,7 +182,7 @@ Public Partial Class PaymentGatewayManager
         GlobalPaymentAgnosticaAndroid = 29
         HoneiTPV = 30
         HoneiAndroid = 31
-        ' The PayComet virtual POS (PayJar) whose transactions 048's gateway settings list; no
+        ' The PayComet virtual POS (PayJar) whose transactions FormsBasicos's gateway settings list; no
         ' file gives its stored value, so it takes the next free one.
         PayComet_PayJarVPos = 32
         PasarelaAutogestionadaAndroid = 50

@@ -1,4 +1,4 @@
-' The report classes that ReportFactory builds by type but that no file of the first commit holds:
+' The report classes that ReportFactory builds by type but:
 ' their queries, printing and layouts are not in the project. Each one is an empty listing, so the
 ' factory builds and a report made from one of them has no data.
 

@@ -22,7 +22,7 @@ Public Class SyncOptionsB
         Invitaciones_Mesas = 9
         Menus = 10
         FastFood = 11
-        ' Slots 008's TableConverter also clears.
+        ' Slots CapaDatosProcesos's TableConverter also clears.
         Varios = 12
         FacturasVenta = 13
         Agenda = 14

@@ -16,7 +16,7 @@ Public Class SyncOptionsC
         Acceso_al_modulo_Cliente_VIP = 7
         Acceso_controlado_a_las_Reservas_Mesas = 8
         Acceso_al_Mantenimiento_de_Clientes = 9
-        ' Permissions 008's WaiterPermissions reads.
+        ' Permissions CapaDatosProcesos's WaiterPermissions reads.
         VerTotalesResumenSaldos = 10
         VerHistoricoCierresAutomaticos = 11
         ReimpresionInformeCierreLocal = 12

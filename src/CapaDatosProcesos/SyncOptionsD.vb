@@ -20,7 +20,7 @@ Public Class SyncOptionsD
         AnchoProporciones = 10
         AnchoTicketsPersonal = 11
         AnchoPersonalDetallado = 12
-        ' Automatic reports 008's TableConverter also clears.
+        ' Automatic reports CapaDatosProcesos's TableConverter also clears.
         Caja_PeriodoAdicional = 13
         CierreTerminal_PeriodoAdicional = 14
         InformeStocks = 15

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Mass change of the tariff (price) columns of a table, row by row (048 MassPriceForm): copies one
+''' Mass change of the tariff (price) columns of a table, row by row (FormsBasicos MassPriceForm): copies one
 ''' price column into another, or writes a column varied by a percentage or an amount, up or down,
 ''' rounded to a multiple. Column names are the form's tariff field names; values go as parameters.
 ''' </summary>

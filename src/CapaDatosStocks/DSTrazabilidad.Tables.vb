@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DSTrazabilidad of the stock data layer: the lot stock lines (StockLotes_Lineas), written in the designer's own shape
-' from the columns the stock summaries of 008 read and write.
+' from the columns the stock summaries of CapaDatosProcesos read and write.
 
 Partial Public Class DSTrazabilidad
     Inherits Global.System.Data.DataSet

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Views of DsAlbaranesC that its designer files name nowhere but the listings of 008 fill and read: their
+' Views of DsAlbaranesC that its designer files name nowhere but the listings of CapaDatosProcesos fill and read: their
 ' table and row classes, in the designer's own shape, with the columns those listings use.
 
 Partial Public Class DsAlbaranesC

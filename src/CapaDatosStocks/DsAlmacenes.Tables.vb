@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsAlmacenes (warehouses, table Almacenes), which 006's PriceStockConsultForm binds and no
+' Typed DataSet DsAlmacenes (warehouses, table Almacenes), which App.Sales's PriceStockConsultForm binds and no
 ' file holds, written in the designer's shape from the columns its callers use.
 
 Partial Public Class DsAlmacenes

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsFabricacionesLotes (lot assignment in a fabrication: the ingredients with the lots taken
-' from each, and the products made), which 022's ManufacturingLotsForm binds and no file holds, written in
+' from each, and the products made), which FormsBackOffice's ManufacturingLotsForm binds and no file holds, written in
 ' the designer's shape from the columns the form binds.
 
 Partial Public Class DsFabricacionesLotes

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsFabricacionesSeries (serial numbers in a fabrication: the ingredients with the serial taken
-' from each, and the serial of the product made), which 022's SerialNumberAssignmentForm binds and no file
+' from each, and the serial of the product made), which FormsBackOffice's SerialNumberAssignmentForm binds and no file
 ' holds, written in the designer's shape from the columns the form binds.
 
 Partial Public Class DsFabricacionesSeries

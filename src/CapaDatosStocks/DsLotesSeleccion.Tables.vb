@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsLotesSeleccion (working tables of the lot screens: articles to copy a lot into, initial
-' lots by article and warehouse, lots to pick from), which 022's FormLotesCopiarEnArticulos, InitialBatchesForm
+' lots by article and warehouse, lots to pick from), which FormsBackOffice's FormLotesCopiarEnArticulos, InitialBatchesForm
 ' and LotSelectionForm bind and no file holds, written in the designer's shape from the columns they bind.
 
 Partial Public Class DsLotesSeleccion

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsStockLotes, written in the designer's own shape: no file of the first commit holds it;
-' its tables and columns are those 048's LotBreakdownForm, 006's LotSelectionForm and 008's order entry bind and read.
+' Typed DataSet DsStockLotes, written in the designer's own shape;
+' its tables and columns are those FormsBasicos's LotBreakdownForm, App.Sales's LotSelectionForm and CapaDatosProcesos's order entry bind and read.
 
 Partial Public Class DsStockLotes
     Inherits Global.System.Data.DataSet

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsSubFamilias (table SubFamilias), which 048's SubFamiliasForm binds and no file holds,
+' Typed DataSet DsSubFamilias (table SubFamilias), which FormsBasicos's SubFamiliasForm binds and no file holds,
 ' written in the designer's shape from the columns the form and the callers use.
 
 Partial Public Class DsSubFamilias

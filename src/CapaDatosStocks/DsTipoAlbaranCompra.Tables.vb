@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 
-' Typed DataSet DsTipoAlbaranCompra (purchase delivery note types, table TipoAlbaranCompra), which 022's
-' TipoAlbaranCompraForm binds and 008's DeliveryNoteImporter fills, and no file holds, written in the
+' Typed DataSet DsTipoAlbaranCompra (purchase delivery note types, table TipoAlbaranCompra), which FormsBackOffice's
+' TipoAlbaranCompraForm binds and CapaDatosProcesos's DeliveryNoteImporter fills, and no file holds, written in the
 ' designer's shape from the columns they use.
 
 Partial Public Class DsTipoAlbaranCompra

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' DsTyC tables the units entry screen (048 UnitsEntryForm) binds, written in the designer's own shape: the second
+' DsTyC tables the units entry screen (FormsBasicos UnitsEntryForm) binds, written in the designer's own shape: the second
 ' dimension values of an article (DTD1_D2) and, below each, its third dimension values (DTD2_D3), related on D2.
 ' The screen adds a units column per first dimension value at run time.
 
@@ -482,7 +482,7 @@ Partial Public Class DsTyC
         End Property
     End Class
 
-    ' The manual TyC labels screen's grid (022 ManualLabelSelectionForm): article code, description and units.
+    ' The manual TyC labels screen's grid (FormsBackOffice ManualLabelSelectionForm): article code, description and units.
     Private tableEtiquetasManualTYCAux As EtiquetasManualTYCAuxDataTable
 
     <Global.System.ComponentModel.Browsable(false),  _

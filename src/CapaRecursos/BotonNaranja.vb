@@ -9,7 +9,7 @@ Public Class BotonNaranja : Inherits UserControl
     Public Enum TipoEstiloVisual
         Naranja
         Gris
-        ' Styles named by the callers of 046; they draw with the current images.
+        ' Styles named by the callers of CapaUtil; they draw with the current images.
         Claro
         Azul
         Transparente
@@ -18,7 +18,7 @@ Public Class BotonNaranja : Inherits UserControl
         NuevaValoracion
         Personalizado
         Secundario
-        ' Styles the kitchen display (030) names.
+        ' Styles the kitchen display (Cocina) names.
         NaranjaMS = Naranja
         NaranjaRedondead = Naranja
         Solido
@@ -75,7 +75,7 @@ Public Class BotonNaranja : Inherits UserControl
         CursorFinHorizontal = 16
         CursorInicioVertical = 17
         CursorFinVertical = 18
-        ' Names used by the callers of 046: the same icon as the value they stand for...
+        ' Names used by the callers of CapaUtil: the same icon as the value they stand for...
         Ninguno = 0
         Nada = 0
         Sin_Icono = 0
@@ -110,7 +110,7 @@ Public Class BotonNaranja : Inherits UserControl
         Atras = 14
         FlechaArribaDoble = 17
         FlechaAbajoDoble = 18
-        ' Names used by 035 (AgenteSincronizacion) for the same icons.
+        ' Names used by (AgenteSincronizacion) for the same icons.
         TickWhite = 1
         CancelRedSmall = 2
         Cruz = 2
@@ -131,7 +131,7 @@ Public Class BotonNaranja : Inherits UserControl
         Ocultar
         Refrescar
         VistaPrevia
-        ' Names the kitchen display (030) uses: arrows and navigation as the cursor icons...
+        ' Names the kitchen display (Cocina) uses: arrows and navigation as the cursor icons...
         Flecha_Arriba = 11
         flecha_sel_arriba = 11
         Arriba = 11
@@ -154,7 +154,7 @@ Public Class BotonNaranja : Inherits UserControl
         MasFinAcceso = 200
         MenosInicioAcceso
         error1
-        ' Names 040's and 028's screens use for the icons above.
+        ' Names ServidorDePrecios's and ServidorMensajes's screens use for the icons above.
         Save = GUARDAR
         Acept = Aceptar
         ImgCancelar = Cancelar

@@ -1,6 +1,5 @@
 ''' <summary>
-''' One client of the socket server and what it may do (the class is not among the first commit's
-''' files; written from RenverelSocketServer, the login command and ServiceStarter). The same thing
+''' One client of the socket server and what it may do (written from RenverelSocketServer, the login command and ServiceStarter). The same thing
 ''' is named RenverelSocketSession in some callers.
 ''' </summary>
 Public Class BdpSocketSession

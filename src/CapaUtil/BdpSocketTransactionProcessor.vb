@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The socket transaction processor, on both ends of a connection: RenverelSocketServer hands it
-''' each message with the client's session, BdpSocketClient with none. No file of the first commit
-''' holds this class; written from its callers, the commands, the requests and the session, members
+''' each message with the client's session, BdpSocketClient with none.
+''' Written from its callers, the commands, the requests and the session, members
 ''' they call only. Data travels as JSON; a request is "I &lt;command&gt; &lt;id&gt; &lt;data&gt;" and
 ''' its reply "O &lt;command&gt; &lt;id&gt; &lt;data&gt;". A request runs the command whose sID it
 ''' names (the login command always); a reply ends the pending request with its id.

@@ -2,7 +2,7 @@ Imports Newtonsoft.Json
 Imports WebSocket4Net
 
 ''' <summary>
-''' Broadcast client of the lock server (its class is not among the first commit's files; written
+''' Broadcast client of the lock server (written
 ''' from ClsWCF_Cliente and the broadcast server's protocol): one WebSocket to ws://ip:port, each
 ''' message a WS_EmitArgs in JSON. A channel id is "general|specific"; subscribers get the values of
 ''' every notification on their channel.

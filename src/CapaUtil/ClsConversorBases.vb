@@ -1,6 +1,6 @@
 ''' <summary>
-''' Writes a number in base 60 and reads it back (alternative codes of CodigoAlternaivosTYC): no
-''' file of the first commit holds this class; written from its callers. The digits are 0-9, A-Z
+''' Writes a number in base 60 and reads it back (alternative codes of CodigoAlternaivosTYC);
+''' written from its callers. The digits are 0-9, A-Z
 ''' and a-z without the look-alikes O and o, most significant first. A code read with its letters'
 ''' case swapped (Invertido, as a scanner with caps lock gives it) is swapped back first.
 ''' </summary>

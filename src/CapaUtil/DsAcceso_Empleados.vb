@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet DsAcceso_Empleados: its designer files are not in the first commit; written from its
+''' Typed DataSet DsAcceso_Empleados, written from its
 ''' caller (zClsAcceso_Empleados: one row per employee access, saved to table Acceso_Empleados).
 ''' </summary>
 <Global.System.Serializable(), Global.System.ComponentModel.DesignerCategory("code"), Global.System.ComponentModel.ToolboxItem(True)>

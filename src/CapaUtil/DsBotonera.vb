@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet DsBotonera: its designer files are not in the first commit; written from its callers
+''' Typed DataSet DsBotonera, written from its callers
 ''' (tables, columns and members they use).
 ''' </summary>
 <Global.System.Serializable(), Global.System.ComponentModel.DesignerCategory("code"), Global.System.ComponentModel.ToolboxItem(True)>

@@ -1,6 +1,6 @@
 ''' <summary>
-''' What the lock server's Login answers for the user (bdSockets): no file of the first commit
-''' holds this enum; written from its caller and the server (SvrWCF Bloqueo.Login gives 0 when the
+''' What the lock server's Login answers for the user (bdSockets);
+''' written from its caller and the server (SvrWCF Bloqueo.Login gives 0 when the
 ''' user is refused).
 ''' </summary>
 Public Enum Iusuario

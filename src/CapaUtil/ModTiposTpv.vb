@@ -84,7 +84,7 @@ Public Class ModTiposTpv
         FacturaRectificativa = 5
         TicketMesa = 6
         Indistinto = 0
-        ' Kinds the sales screens (008) tell apart from the ones above.
+        ' Kinds the sales screens (CapaDatosProcesos) tell apart from the ones above.
         FacturaSimplificada = 7
         FacturaAutomatica = 8
         TicketRegalo = 9
@@ -131,7 +131,7 @@ Public Class ModTiposTpv
         DesvioFormaPago8 = 108
         DesvioFormaPago9 = 109
         DesvioFormaPago10 = 110
-        ' Series kinds 008's TerminalSeriesCatalog also lists.
+        ' Series kinds CapaDatosProcesos's TerminalSeriesCatalog also lists.
         Facturas_z = 20
         Labels = 21
         Labels_MD = 22
@@ -734,7 +734,7 @@ Public Class ModTiposTpv
         PasarelaDePagoWeb = 13
         PasarelaDePagoEnAndroid = 14
         ObraVel = 15
-        ' Kinds the sales screens (008) check for.
+        ' Kinds the sales screens (CapaDatosProcesos) check for.
         PagoDiferido = 16
         TarjetaManual = 17
         TarjetaExterna = 18
@@ -782,7 +782,7 @@ Public Class ModTiposTpv
         Encargos
         Jalsavelnda
         PresupuestosTPV
-        ' Kinds the sales screens (008) tell apart from the ones above.
+        ' Kinds the sales screens (CapaDatosProcesos) tell apart from the ones above.
         Domicilio
         Recoger
         Servir
@@ -791,7 +791,7 @@ Public Class ModTiposTpv
         LineaTicketEsporadico
         Interna
         Intermedia
-        ' Kinds of kitchen sending (008's ServicioImpresionCocina).
+        ' Kinds of kitchen sending (CapaDatosProcesos's ServicioImpresionCocina).
         Normal
         Venta
         AnularArticulosComanda

@@ -61,7 +61,7 @@ Public Module zModTipos
         PrecioAlmacenExtenso
         UdsAlmacenExtenso
         Porcentaje100
-        ' Names the kitchen display (030) uses: a locked column, an editable grid, and plain
+        ' Names the kitchen display (Cocina) uses: a locked column, an editable grid, and plain
         ' entries with no restriction of their own here.
         Bloqueado = ColumnaNoEditable
         Grid = GridEditable
@@ -74,7 +74,7 @@ Public Module zModTipos
         TodoSQLSinAcentos = Ninguna
         Disenyo_Impresion_Grid = Ninguna
         auto_contador_IDCentro = Ninguna
-        ' Names the callers of 040 use for the kinds above.
+        ' Names the callers of ServidorDePrecios use for the kinds above.
         Texto = Ninguna
         Opciones = Ninguna
         Numerico = Unidades

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Reads an element's inline style ("name: value; ..."), sets single properties and writes it back
-''' (BdpWebBrowser): no file of the first commit holds this class; written from its callers.
+''' (BdpWebBrowser); written from its callers.
 ''' Properties keep their order; setting one already there replaces its value.
 ''' </summary>
 Public Class StyleGenerator

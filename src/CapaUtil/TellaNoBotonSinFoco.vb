@@ -24,7 +24,7 @@ Public Class TellaNoBotonSinFoco
         Ayuda = 4
         Imprimir = CapaRecursos.BotonNaranja.IconoBoton.Imprimir
         VistaPrevia = CapaRecursos.BotonNaranja.IconoBoton.VistaPrevia
-        ' Names the kitchen display (030) uses, with the icon they show.
+        ' Names the kitchen display (Cocina) uses, with the icon they show.
         Ninguno = 0
         Sin_Imagen = 0
         TextoSolo = 0
@@ -46,7 +46,7 @@ Public Class TellaNoBotonSinFoco
         Flecha = CapaRecursos.BotonNaranja.IconoBoton.Flecha
         FlechaMarca = CapaRecursos.BotonNaranja.IconoBoton.Flecha
         Empleado = 300
-        ' The save button 040 names.
+        ' The save button ServidorDePrecios names.
         Guardar = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
     End Enum
 

@@ -733,7 +733,7 @@ Public Class TellaNoGrid
     ''' <summary>
     ''' Puts the alternative-code filter (mFiltroCodAlternativo) on the columns whose restriction asks
     ''' for it: the column Key, or every such column when Key is "". Written from its caller
-    ''' (zClsFoco); the first commit holds no body for it.
+    ''' (zClsFoco).
     ''' </summary>
     Public Sub RestricActivaFiltros(ByVal Key As String)
         For b As Integer = 0 To Me.DisplayLayout.Bands.Count - 1

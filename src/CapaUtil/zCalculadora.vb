@@ -1755,7 +1755,7 @@ Public Partial Class zCalculadora
         SimpleLineal = 3
         SimpleLinealSinDecimales = 4
         SimpleCuadradoTelefono = 5
-        DeshabilitadoFR = Completo ' the kitchen display's (030) name; the full layout
+        DeshabilitadoFR = Completo ' the kitchen display's (Cocina) name; the full layout
     End Enum
 
 #End Region

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
-' Members of zClsAplicacion.ConexBdp and ConexBdp.ConexionSQL that the callers use and that no
-' file of the first commit holds: written from their callers (connection file row, connection
+' Members of zClsAplicacion.ConexBdp and ConexBdp.ConexionSQL that the callers use,
+' written from their callers (connection file row, connection
 ' strings, database upkeep through zClsHerramientasSQL).
 Partial Public Class zClsAplicacion
 
@@ -26,7 +26,7 @@ Partial Public Class zClsAplicacion
             End Sub
 
             ''' <summary>
-            ''' A connection by type, description, server and database (040, 058).
+            ''' A connection by type, description, server and database (ServidorDePrecios, CapaDatosCocina).
             ''' </summary>
             Public Sub New(tipo As EnumTipoConexionDatos, descripcion As String, maquina As String, baseDatos As String)
                 TipoConexionDatos = tipo
@@ -63,7 +63,7 @@ Partial Public Class zClsAplicacion
             End Sub
 
             ''' <summary>
-            ''' A connection named by its callers (040, 031, 058): type, description, server and
+            ''' A connection named by its callers (ServidorDePrecios, HerramientasSQL, CapaDatosCocina): type, description, server and
             ''' database; a port given means a direct TCP connection on that port.
             ''' </summary>
             Public Sub New(tipo As EnumTipoConexionDatos, descripcion As String, servidor As String, baseDatos As String, Optional puerto As Integer = 0)

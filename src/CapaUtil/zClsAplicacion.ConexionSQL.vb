@@ -31,7 +31,7 @@ Partial Public Class zClsAplicacion
             Public Enum EnumTipoConexionDatos
                 SQLBrowser = 0
                 TcpDirecta = 1
-                ' Names the callers of 040, 031 and 058 use: a SQL Server reached by its name.
+                ' Names the callers of ServidorDePrecios, HerramientasSQL and CapaDatosCocina use: a SQL Server reached by its name.
                 SQL = SQLBrowser
                 SQLServer = SQLBrowser
             End Enum

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The order to install test data at start-up (zClsAplicacion.Sql.CrearEstructuraSQL): no file of
-''' the first commit holds this class; written from its callers. The order is a DatosPrueba
+''' The order to install test data at start-up (zClsAplicacion.Sql.CrearEstructuraSQL);
+''' written from its callers. The order is a DatosPrueba
 ''' folder in DatosGenerales holding the structure backup and its .ini, as the installer leaves it.
 ''' </summary>
 Public Class zClsDatosPrueba

@@ -197,7 +197,7 @@ Public Module zModImpresionDeclaracions
         BONDRV = 161          ' Bonos rellenables
         MONMAT = 162         ' Monedas
         MONDRV = 163        ' Monedas
-        ReservasTicketAbono = 901 ' named by the kitchen display's (030) designer launcher; no design of its own here
+        ReservasTicketAbono = 901 ' named by the kitchen display's (Cocina) designer launcher; no design of its own here
         RECOCITAPELHTML = 200      'RECordatorio Old  Cita PELuquería Html Para Correo Electrónico
         ALTACLHTML = 201        'ALta  Telemática CLiente Html Para Correo Electrónico
         ENVIODOCUMENTOHTML = 210        'ENviO DOcumento Html Para Correo Electrónico

@@ -309,12 +309,12 @@ Public Module zModTiposTPV
         Texto
         Grafico
         Ambos
-        NaranjaMS = Texto ' the kitchen display's (030) name; drawn as text
+        NaranjaMS = Texto ' the kitchen display's (Cocina) name; drawn as text
     End Enum
     <ComponentModel.DefaultValue(0)> Public Enum FormasTecla As Short
         Cuadrada
         Redonda
-        StandarBinibu = Cuadrada ' the kitchen display's (030) name
+        StandarBinibu = Cuadrada ' the kitchen display's (Cocina) name
     End Enum
     <ComponentModel.DefaultValue(0)> Public Enum EstadosPulsacion As Short
         Normal

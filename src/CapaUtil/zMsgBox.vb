@@ -29,13 +29,13 @@ Public Class zMsgBox
         Pequenyo
         Medio
         Grande
-        ' Names other parts (030, 040) use: the usual size.
+        ' Names other parts (Cocina, ServidorDePrecios) use: the usual size.
         Exclamacion = Medio
         Exclamation = Medio
         ModalSistema = Medio
-        ' The name 040's callers use for the plain information box.
+        ' The name ServidorDePrecios's callers use for the plain information box.
         Informacion = Pequenyo
-        ' The names 028's callers use for the plain and information boxes.
+        ' The names ServidorMensajes's callers use for the plain and information boxes.
         Normal = Medio
         Informativo = Pequenyo
         mbInformacion = Pequenyo

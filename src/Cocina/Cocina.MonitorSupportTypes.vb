@@ -1,7 +1,7 @@
 Imports CapaUtil
 Imports CapaDatosCocina
 
-' Types the kitchen display's files name but no file of the first commit holds, written from
+' Types the kitchen display's files name, written from
 ' their callers in FormMonitorCocina.
 
 ''' <summary>

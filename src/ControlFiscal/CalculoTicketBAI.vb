@@ -1,4 +1,4 @@
-' Modules that the first commit's files call but do not hold, written from their callers and
+' Modules that their callers name, written from their callers and
 ' the TicketBAI rules they follow: the identifier TBAI-NIF-DDMMAA-first 13 characters of the
 ' signature value-CRC, and the QR address with id, s, nf, i and its own CRC, both CRC-8
 ' (polynomial x^8+x^2+x+1, start 0) printed as three digits.

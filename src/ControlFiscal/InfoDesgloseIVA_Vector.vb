@@ -1,4 +1,4 @@
-' Classes that the first commit's files use but do not hold, written from their callers.
+' Classes written from their callers.
 
 ''' <summary>
 ''' Sums of base, VAT quota and RE quota of the lines added to one breakdown.

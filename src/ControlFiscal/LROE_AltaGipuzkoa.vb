@@ -169,7 +169,7 @@ Public Class LROE_AltaGipuzkoa
                 Exit Do
             End If
 
-            ' Code 005 overrides the state to YaPresentada, so the overall Estado stays
+            ' Code App overrides the state to YaPresentada, so the overall Estado stays
             ' Incorrecta even though the invoice is already on record.
             If Codigo = "005" Then
                 'Estado Factura = Codigo 005

@@ -4551,7 +4551,7 @@ Partial Public Class DsEti
         Friend Sub InitVars()
         End Sub
 
-        ' The table QR labels screen's lines (022 JalsavelndaLabelsForm): room and table, labels to print, the
+        ' The table QR labels screen's lines (FormsBackOffice JalsavelndaLabelsForm): room and table, labels to print, the
         ' descriptions printed, and the self-ordering address (IP, port, premises, table id) its QR code holds.
         ' Linea numbers the lines; a line with no section or situation has 0.
         Private Sub InitClass()

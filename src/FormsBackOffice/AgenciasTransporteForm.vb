@@ -9,7 +9,7 @@ Imports CapaUtil
 Public Class AgenciasTransporteForm
 
     ''' <summary>
-    ''' The screen edits the transport agencies (008's Carrier) over its DataSet.
+    ''' The screen edits the transport agencies (CapaDatosProcesos's Carrier) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.Carrier

@@ -1,7 +1,7 @@
 Partial Public Class BudgetForm
 
     ''' <summary>
-    ''' The screen edits the sales quotes with their lines (008's SalesQuoteRecord) over its DataSet.
+    ''' The screen edits the sales quotes with their lines (CapaDatosProcesos's SalesQuoteRecord) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.SalesQuoteRecord

@@ -41,7 +41,7 @@ Partial Public Class CustomerForm
 
 
     ''' <summary>
-    ''' The screen edits the customers (008's CustomerMaintenance) over its DataSet: the customer,
+    ''' The screen edits the customers (CapaDatosProcesos's CustomerMaintenance) over its DataSet: the customer,
     ''' its agreed prices (Lin(2)) and its contacts (Lin(4)).
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla

@@ -232,7 +232,7 @@ Partial Public Class DeliveryNoteForm
     Private _suppressEvents As Boolean
 
     ''' <summary>
-    ''' The screen edits the sales delivery notes (008's SalesNoteMaintenance) over its DataSet: the
+    ''' The screen edits the sales delivery notes (CapaDatosProcesos's SalesNoteMaintenance) over its DataSet: the
     ''' header and, in Lin(1), its lines.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
@@ -252,7 +252,7 @@ Partial Public Class DeliveryNoteForm
     Private _albaran As CapaDatosProcesos.SalesNoteMaintenance
 
     ''' <summary>
-    ''' The note is saved with its amounts: 008's totals step, which GrabarAlbaran runs before saving.
+    ''' The note is saved with its amounts: CapaDatosProcesos's totals step, which GrabarAlbaran runs before saving.
     ''' </summary>
     Private Sub Totalizar(ByRef Cancel As Boolean) Handles Me.cfg_AntesDeGrabarRegistro
         _albaran.Procesar()

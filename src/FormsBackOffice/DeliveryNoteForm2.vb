@@ -97,7 +97,7 @@ Partial Public Class DeliveryNoteForm2
 
 
     ''' <summary>
-    ''' The screen shows the sales invoices (008's NativeInvoiceDocument) over its DataSet: the
+    ''' The screen shows the sales invoices (CapaDatosProcesos's NativeInvoiceDocument) over its DataSet: the
     ''' header, its lines (one a delivery note) in Lin(1) and its due dates in Lin(2).
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla

@@ -1,7 +1,7 @@
 Partial Public Class DeliveryNoteForm3
 
     ''' <summary>
-    ''' The screen edits the sales orders with their lines (008's SalesOrderRecord) over its DataSet.
+    ''' The screen edits the sales orders with their lines (CapaDatosProcesos's SalesOrderRecord) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.SalesOrderRecord

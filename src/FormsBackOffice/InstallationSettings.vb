@@ -1,5 +1,5 @@
 ' The back office's per-installation and module switches. No file holds them under any name: they
-' come with the installation's licence, which no file holds, so each answers as 008's
+' come with the installation's licence, which no file holds, so each answers as CapaDatosProcesos's
 ' AppConfiguration edition checks do (off).
 
 ''' <summary>
@@ -82,7 +82,7 @@ Public Class FormBase
     End Enum
 
     ''' <summary>
-    ''' Asks the program's access checker (046) about a screen of that type.
+    ''' Asks the program's access checker (CapaUtil) about a screen of that type.
     ''' </summary>
     Public Shared Function TengoPermiso(ByVal TipoForm As Type, ByVal Tipo As EnumTipoPermiso) As Boolean
         Using Frm As Form = CType(Activator.CreateInstance(TipoForm), Form)

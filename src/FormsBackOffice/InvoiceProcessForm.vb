@@ -95,7 +95,7 @@ Partial Public Class InvoiceProcessForm
     End Sub
 
     Private Sub BuscarSerie2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchSeriesButton.Click
-        ' The list of series (code and description) is a search window of 046.
+        ' The list of series (code and description) is a search window of CapaUtil.
         Dim Series As New DataTable("Series")
         Using Ta As New zTableAdapter
             Ta.FillRaw(Series, "Select CodigoSerie, DescripcionSerie From Series Order By CodigoSerie", True, True)
@@ -184,7 +184,7 @@ Partial Public Class InvoiceProcessForm
     End Sub
 
     ''' <summary>
-    ''' The calendar (046's FormCalendario) opens on Fecha; the day chosen goes into the editor.
+    ''' The calendar (CapaUtil's FormCalendario) opens on Fecha; the day chosen goes into the editor.
     ''' </summary>
     Private Sub fSeleccionarFechaEnEditor(ByVal Fecha As Date, ByVal Editor As TellaNoEditorFecha)
         Using Calendario As New FormCalendario

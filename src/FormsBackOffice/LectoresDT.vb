@@ -1,5 +1,5 @@
 ''' <summary>
-''' Readers of one purchase invoice header (009's FacturasC_Cabecera), read by series and number.
+''' Readers of one purchase invoice header (CapaDatosStocks's FacturasC_Cabecera), read by series and number.
 ''' </summary>
 Public Class LectorFacturaCompra
     Inherits CapaUtil.zMantenimiento
@@ -18,7 +18,7 @@ Public Class LectorFacturaCompra
 End Class
 
 ''' <summary>
-''' A supplier's record by code (008's SupplierReader), Nothing when there is none.
+''' A supplier's record by code (CapaDatosProcesos's SupplierReader), Nothing when there is none.
 ''' </summary>
 Public Class ProveedoresDT
 
@@ -30,7 +30,7 @@ Public Class ProveedoresDT
 End Class
 
 ''' <summary>
-''' A remittance type's description by code (008's InvoiceRecord2), "" when there is none.
+''' A remittance type's description by code (CapaDatosProcesos's InvoiceRecord2), "" when there is none.
 ''' </summary>
 Public Class TipoRemesaDT
 

@@ -29,7 +29,7 @@ Public Class ManualReceiptSelectionForm
     Private TypeRecibo As Integer
     Private Compras As Boolean
     ''' <summary>
-    ''' The invoice header read by series and number: sales (008's NativeInvoiceDocument) or
+    ''' The invoice header read by series and number: sales (CapaDatosProcesos's NativeInvoiceDocument) or
     ''' purchases.
     ''' </summary>
     Private LeerCBF As New CapaDatosProcesos.NativeInvoiceDocument(False, False)

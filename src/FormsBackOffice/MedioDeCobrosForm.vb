@@ -1,7 +1,7 @@
 Partial Public Class MedioDeCobrosForm
 
     ''' <summary>
-    ''' The screen edits the collection media (008's PaymentMediumRecord) over its DataSet.
+    ''' The screen edits the collection media (CapaDatosProcesos's PaymentMediumRecord) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.PaymentMediumRecord

@@ -4,7 +4,7 @@ Partial Public Class PedidosProgramadosForm
     Inherits zFormBase
 
     ''' <summary>
-    ''' The screen edits the scheduled sales orders with their lines (008's ScheduledOrderRecord)
+    ''' The screen edits the scheduled sales orders with their lines (CapaDatosProcesos's ScheduledOrderRecord)
     ''' over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla

@@ -4,7 +4,7 @@
 Public Class RepresentativeEditForm
 
     ''' <summary>
-    ''' The screen edits the representatives (008's CommissionCalculator) with their commissions by family
+    ''' The screen edits the representatives (CapaDatosProcesos's CommissionCalculator) with their commissions by family
     ''' (Lin(1)) and by article (Lin(2)).
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla

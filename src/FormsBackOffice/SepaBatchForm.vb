@@ -10,7 +10,7 @@ Partial Public Class SepaBatchForm
     Private Const NumeroLineasPorPagina As Int32 = 45
 
     ''' <summary>
-    ''' The screen edits the SEPA remittances with their lines (008's SepaBatchRecord) over its DataSet.
+    ''' The screen edits the SEPA remittances with their lines (CapaDatosProcesos's SepaBatchRecord) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.SepaBatchRecord

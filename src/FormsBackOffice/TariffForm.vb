@@ -4,7 +4,7 @@
 Public Class TariffForm
 
     ''' <summary>
-    ''' The screen edits the rates (008's PriceList) over its DataSet.
+    ''' The screen edits the rates (CapaDatosProcesos's PriceList) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.PriceList

@@ -1,5 +1,5 @@
 ''' <summary>
-''' A long operation told to the user through the program's progress message (046's splash
+''' A long operation told to the user through the program's progress message (CapaUtil's splash
 ''' events): its description when it starts, each step, and its end.
 ''' </summary>
 Public Class zOperacion

@@ -7,7 +7,7 @@ Imports CapaDatos_Gestion
 Public Class ArticleTypesForm
 
     ''' <summary>
-    ''' The screen edits the article types (008's ArticleTypeLookup) over its DataSet.
+    ''' The screen edits the article types (CapaDatosProcesos's ArticleTypeLookup) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.ArticleTypeLookup

@@ -13,7 +13,7 @@ Partial Public Class CustomerForm
     Friend WithEvents Nombre_Fiscal_Largo As TellaNoEditorTexto
 
     ''' <summary>
-    ''' The screen edits the customers (008's CustomerMaintenance, as a simplified entry: it has no
+    ''' The screen edits the customers (CapaDatosProcesos's CustomerMaintenance, as a simplified entry: it has no
     ''' payment, rate or tax fields to check) with their employees' lines (the grid).
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As zClsMtoCfgForm) Handles Me.cfg_ActivarTabla

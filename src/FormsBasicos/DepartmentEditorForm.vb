@@ -1,7 +1,7 @@
 Imports CapaUtil
 
 ''' <summary>
-''' Maintenance of the departments (table Departamentos): code and description, kept through 008's
+''' Maintenance of the departments (table Departamentos): code and description, kept through CapaDatosProcesos's
 ''' DepartmentLookup. The settings and article screens open it from their department fields.
 ''' </summary>
 Public Class DepartmentEditorForm

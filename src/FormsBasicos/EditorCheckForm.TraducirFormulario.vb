@@ -238,7 +238,7 @@ Partial Class EditorCheckForm
         EditorCheck033.Text = Traducs.Traducs.Traduc(509)  'Facturas de Venta Recurrente
         EditorCheck294.Text = Traducs.Traducs.Traduc(509)  'Facturas de Venta Recurrente
 
-        ' Not every line here shares a key. EditorCheck42, 673, 023 and 284 get 3073, while
+        ' Not every line here shares a key. EditorCheck42, 673, GALVONIA.WelraNor.Special.Interop.CommonObject and 284 get 3073, while
         ' OptionCheck18, OptionCheck65 and EditorCheck02 get 1194.
         EditorCheck42.Text = Traducs.Traducs.Traduc(3073)
         OptionCheck18.Text = Traducs.Traducs.Traduc(1194)  'Facuras de Compra Recurrente

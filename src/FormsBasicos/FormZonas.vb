@@ -4,7 +4,7 @@
 Public Class FormZonas
 
     ''' <summary>
-    ''' The screen edits the zones (008's ZoneRecord) over its DataSet.
+    ''' The screen edits the zones (CapaDatosProcesos's ZoneRecord) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.ZoneRecord

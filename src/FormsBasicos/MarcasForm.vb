@@ -7,7 +7,7 @@ Imports CapaUtil
 Public Class MarcasForm
 
     ''' <summary>
-    ''' The screen edits the brands (008's BrandNameLookup) over its DataSet.
+    ''' The screen edits the brands (CapaDatosProcesos's BrandNameLookup) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.BrandNameLookup

@@ -4,7 +4,7 @@
 Public Class RemittanceConfigForm
 
     ''' <summary>
-    ''' The screen edits the remittance configurations (008's RemittanceConfigRecord) over its DataSet.
+    ''' The screen edits the remittance configurations (CapaDatosProcesos's RemittanceConfigRecord) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.RemittanceConfigRecord

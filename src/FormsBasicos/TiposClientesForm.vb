@@ -4,7 +4,7 @@
 Public Class TiposClientesForm
 
     ''' <summary>
-    ''' The screen edits the customer types (008's ClientTypeEditor) over its DataSet.
+    ''' The screen edits the customer types (CapaDatosProcesos's ClientTypeEditor) over its DataSet.
     ''' </summary>
     Private Sub ActivarTabla(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
         c.Ref_Mto = New CapaDatosProcesos.ClientTypeEditor

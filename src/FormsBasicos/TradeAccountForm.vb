@@ -1,7 +1,7 @@
 Partial Public Class TradeAccountForm
 
     ''' <summary>
-    ''' The commercial customers screen edits the customers (008's CustomerMaintenance, without line tables,
+    ''' The commercial customers screen edits the customers (CapaDatosProcesos's CustomerMaintenance, without line tables,
     ''' as a simplified entry like the point of sale's Clientes: no payment, rate or tax fields to check)
     ''' over its DataSet, as the back office's customer screen does.
     ''' </summary>

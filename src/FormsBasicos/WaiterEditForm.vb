@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Controls and their bindings to the waiter dataset are set in the designer partial. The screen edits
-''' the employees (008's EmployeeMaintenance, with the report access lines its permissions grid shows).
+''' the employees (CapaDatosProcesos's EmployeeMaintenance, with the report access lines its permissions grid shows).
 ''' </summary>
 Public Class WaiterEditForm
 

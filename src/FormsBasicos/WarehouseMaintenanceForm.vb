@@ -1,7 +1,7 @@
 Imports CapaUtil
 
 ''' <summary>
-''' Maintenance of the warehouses (table Almacenes): code and description, kept through 008's
+''' Maintenance of the warehouses (table Almacenes): code and description, kept through CapaDatosProcesos's
 ''' WarehouseLookup. The settings screens open it from their warehouse fields.
 ''' </summary>
 Public Class WarehouseMaintenanceForm

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The DataSet 014's ZalleroTestForm drops on its form and only names (DataSetName,
+''' The DataSet App.MainMenu's ZalleroTestForm drops on its form and only names (DataSetName,
 ''' SchemaSerializationMode); no file fills or reads it.
 ''' </summary>
 Public Class DsSol

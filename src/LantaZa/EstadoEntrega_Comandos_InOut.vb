@@ -1,7 +1,7 @@
 ''' <summary>
 ''' What the delivery monitor's service takes and returns for one kitchen order's state
-''' (CapaUtil.ClienteRESTMonitorDeEntrega, FormGestorMonitorEntrega): no file of the first commit
-''' holds it; written from its callers.
+''' (CapaUtil.ClienteRESTMonitorDeEntrega, FormGestorMonitorEntrega);
+''' written from its callers.
 ''' </summary>
 Namespace EstadoEntrega_Comandos_InOut
 
@@ -24,7 +24,7 @@ Namespace EstadoEntrega_Comandos_InOut
     End Class
 
     ''' <summary>
-    ''' A notice for the kitchen monitors (008's SetKitchenMonitorNotice commands): its text, the
+    ''' A notice for the kitchen monitors (CapaDatosProcesos's SetKitchenMonitorNotice commands): its text, the
     ''' terminal and employee that send it, as the kitchen service's Aviso takes them, and the
     ''' monitors' addresses.
     ''' </summary>

@@ -4,8 +4,8 @@ Public Class IdenticadorDispositivo
         TpvNet = 0
         Galvonia = 1
         Android = 4 'Acordado así
-        BALANZAANDROID_CS1200 = 5 ' the Android scale 046 prints to
-        Kiosko = 6 ' the self-service kiosk 008's sales tell apart
+        BALANZAANDROID_CS1200 = 5 ' the Android scale CapaUtil prints to
+        Kiosko = 6 ' the self-service kiosk CapaDatosProcesos's sales tell apart
     End Enum
 
     ReadOnly Property Tipo As TipoDispositivo

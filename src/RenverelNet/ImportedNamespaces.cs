@@ -1,3 +1,3 @@
-// Namespaces that files of 056 import (`using`) but from which they take no type that Back end holds
+// Namespaces that files of RenverelNet import (`using`) but from which they take no type that Back end holds
 // (TaxesRemoteCommandClient.cs). Declared here so the imports resolve.
 namespace VellaLio.Taxes.SharedRenverelNet.Extensions { }

@@ -1,5 +1,5 @@
 // Handler of the command ID_ComandoRequerimiento (no file of Back end held it); written from TaxesRemoteCommandClient's list of
-// handlers and the command's DTOs in 032, in the form of the other commands (CloudSyncCommand).
+// handlers and the command's DTOs in VellaLioTaxesSharedRenverelNet, in the form of the other commands (CloudSyncCommand).
 using VellaLio.Taxes.Renverel_Net;
 using VellaLio.Taxes.Shared;
 using VellaLio.Taxes.SharedRenverelNet;

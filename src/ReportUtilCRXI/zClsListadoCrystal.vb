@@ -4,9 +4,9 @@ Imports CrystalDecisions.Shared
 Imports CrystalDecisions.Windows.Forms
 
 ''' <summary>
-''' A listing shown through Crystal Reports. The first commit's files hold its callers
-''' (zFormImprimirListadosCrystal and the listings of 008 that inherit it) but not the class: it is
-''' written from them. The listing fills its data (GenerarDatos, EnlazarListado), names its layout
+''' A listing shown through Crystal Reports. It is written from its callers
+''' (zFormImprimirListadosCrystal and the listings of CapaDatosProcesos that inherit it).
+''' The listing fills its data (GenerarDatos, EnlazarListado), names its layout
 ''' file (FicheroCrystal) and marks the parameters the report gets (PasarAVisor); MostrarDatos opens
 ''' the preview form, which configures the document and exports it through the members below.
 ''' </summary>

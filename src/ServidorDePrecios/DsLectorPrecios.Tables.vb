@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-' Gaps of the typed DataSet DsLectorPrecios: the members, row classes and events that its designer
+' Typed DataSet DsLectorPrecios: the members, row classes and events that its designer
 ' pieces name but no file holds, written in the designer's own shape from the columns the
 ' pieces declare and the callers read.
 

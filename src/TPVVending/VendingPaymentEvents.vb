@@ -3,7 +3,7 @@ Imports CapaDatosProcesos.PasarelasPago.Impresion
 
 ''' <summary>
 ''' The vending terminal's payments: cash at the terminal, and card through the payment gateway
-''' line of the terminal's gateway settings (Config_VisaPayLink_HTTP_Lineas) whose client 008
+''' line of the terminal's gateway settings (Config_VisaPayLink_HTTP_Lineas) whose client CapaDatosProcesos
 ''' holds complete: the card reader's payment app (Tipo 28), at the address of the line.
 ''' </summary>
 Public Class VendingPaymentEvents

@@ -1,4 +1,4 @@
-// Namespaces that files of 054 import (`using`) but from which they take no type that Back end holds
+// Namespaces that files of VellaLioTaxes import (`using`) but from which they take no type that Back end holds
 // (VeriFactu/VeriFactuValidator.cs, TaxRegion.Set.cs, TicketBAI/LROE_Bizkaia/AppendHeaderBizkaia_JSON.cs). Declared here so the imports resolve.
 namespace VellaLio.Taxes.Ticketbai { }
 namespace VellaLio.Infrastructure.Shared { }

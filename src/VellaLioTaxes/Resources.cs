@@ -114,7 +114,7 @@ public static class Resources
 
     public static Message Error_NIF_control => Message.NewUserError( "HD.1.1.11.R", "El dígito de control del NIF no coincide con el cálculo" );
 
-    // Members that 054's files name and this class lacked (added from their use).
+    // Members that VellaLioTaxes's files name and this class lacked (added from their use).
     public static string Error_TaxRegistryListContext_SaveChanges => "SysData.TaxRegistryList.SaveChanges";
 
     public static string TaxEngineErrorExcepcion => "SysData.TaxEngine.Exception";
@@ -139,7 +139,7 @@ public static class Resources
     public static string Certificado_no_valido => "Certificado no válido";
     public static string Error_al_firmar => "Error al firmar: ";
     // Texts of the Bizkaia engine (TicketBAI/v1_2_2/TicketBaiTaxEngineBizkaia_1_2_2.cs): the LROE section its
-    // submissions open (income and invoices with TicketBAI, 1.1, as 057's LROE_AltaBizkaia sends it) and its errors.
+    // submissions open (income and invoices with TicketBAI, 1.1, as ControlFiscal's LROE_AltaBizkaia sends it) and its errors.
     public static string AppendHeaderBizkaia_Apartado_Apertura => "1.1";
     public static string Error_TaxEngineBizkaia_ModeloNoDefinido_Template => "El tipo de emisor no define el modelo LROE (140 o 240) del envío";
     public static string Error_TaxEngineBizkaia_EpigrafeNoDefinido_Template => "El emisor no tiene epígrafe por defecto, que el modelo 140 requiere";

@@ -1,4 +1,4 @@
-// Identifier enums that 054's classes name but no file of Back end declares.
+// Identifier enums that VellaLioTaxes's classes name but no file of Back end declares.
 // Written from their use (members named by the callers only).
 namespace VellaLio.Taxes
 {

@@ -19,7 +19,7 @@ namespace VellaLio.Taxes
 
 		Saved = 8,
 		Duplicated = 9,
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		NotApplicable,
 		Unsent,
 		Sent,

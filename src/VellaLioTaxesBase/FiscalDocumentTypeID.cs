@@ -12,7 +12,7 @@ namespace VellaLio.Taxes
 		FacturaRectifArt80_4 = 6,        //t_str_FiscalDocumentTypeID = 6  t_int_InvoiceTypeCodeAEAT = 8_4
 		FacturaRectifResto = 7,       //t_str_FiscalDocumentTypeID = 7   t_int_InvoiceTypeCodeAEAT = 8_0(Art 80 resto), 8_1, 8_2, 8_7
         FacturaRectifDeFraSimplif = 8,     //t_str_FiscalDocumentTypeID = 7   t_int_InvoiceTypeCodeAEAT = R5
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		F1_Completa,
 		F2_Simplificada,
 		F2_2_Simplificada_Sustitutiva,

@@ -7,7 +7,7 @@ namespace VellaLio.Taxes
 		TBAI_BIZKAIA_1_2_2 = 2,
 		TBAI_GIPUZKOA_1_2_2= 3,
 		VERIFACTU_1_0      = 4,
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		NO_VERI_FACTU,
 	}
 
@@ -17,7 +17,7 @@ namespace VellaLio.Taxes
 		ShiftClosing   			= 1, //Envío automático al cierre del turno
 		Immediate 				= 2, //Envío automático a la grabación del documento
 		OnDemand          		= 3,
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		None,
 		Hash,
 		Cloud,

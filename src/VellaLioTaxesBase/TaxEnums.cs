@@ -9,7 +9,7 @@ namespace VellaLio.Taxes
 		FOREIGN_OFFICIAL_ID = 4,
 		NO_ID = 5,
 		OTHER = 99,
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		IDType02,
 		NONE,
 		NIF_IVA,
@@ -27,7 +27,7 @@ namespace VellaLio.Taxes
 		LegalEntity = 0,       /* Sociedad */
 		Person = 1, /* Persona física */
 		CommunityOfGoods = 2,  /* Comunidad de bienes / Herencia yacente */
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		NaturalPersonNIF,
 		NIF,
 		NIE,

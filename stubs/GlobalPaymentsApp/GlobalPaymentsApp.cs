@@ -1,6 +1,6 @@
 // Stand-in for the Global Payments payment app's local JSON API, the app that drives the card reader
 // beside the till; the app and its reader can't be had here. It listens on 127.0.0.1 and answers what
-// 008's GlobalPaymentsGateway sends (its address is the gateway row's Servidor, "host:port"):
+// CapaDatosProcesos's GlobalPaymentsGateway sends (its address is the gateway row's Servidor, "host:port"):
 //   GET  /v1/getVersion          the app's version
 //   GET  /v1/createTransaction   a new transaction id, pending until a payment or refund uses it
 //   POST /v1/payment             {amount (cents), transactionId, currencyCode, ...}: the card presented
@@ -10,7 +10,7 @@
 //                                the sale with that number; otherwise result 105 (declined)
 //   POST /v1/cancelTransaction   {transactionId}: cancels a pending transaction
 // A request with an unknown or used transaction id, or an amount that is not positive, is answered
-// 400 with {errCode, errDescription}. Written from the gateway's client code and 044's models.
+// 400 with {errCode, errDescription}. Written from the gateway's client code and PasarelasModel's models.
 using System;
 using System.Collections.Generic;
 using System.Globalization;

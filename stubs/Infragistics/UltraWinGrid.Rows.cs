@@ -382,7 +382,7 @@ namespace Infragistics.Win.UltraWinGrid
         public ColumnValueFilterCondition(UltraGridColumn column, FilterComparisionOperator comparisionOperator, object compareValue) : base(column, comparisionOperator, compareValue) { }
 
         private readonly IEnumerable values;
-        /// <summary>Met by the rows whose cell holds one of the values (048's payment gateway grids).</summary>
+        /// <summary>Met by the rows whose cell holds one of the values (FormsBasicos's payment gateway grids).</summary>
         public ColumnValueFilterCondition(UltraGridColumn column, IEnumerable values) : base(column, FilterComparisionOperator.Equals, null) { this.values = values; }
 
         public override bool MeetsCriteria(UltraGridRow row)

@@ -1,5 +1,5 @@
 // Stand-in for the OPOS CashChanger control (OposCashChanger_1_10_Lib.OPOSCashChanger), a COM
-// control whose cash machine (a CashGuard) can't be had here; the type library part (019) holds
+// control whose cash machine (a CashGuard) can't be had here; the type library part (OposCashChanger110Lib) holds
 // only its event interface. Only the members the point of sale's HAL calls, written from that
 // caller; calls answer OPOS result codes (0 = success). The machine is a plain one: it holds
 // coins and notes per value, counts what is put in (Insert) during a deposit, raising DataEvent

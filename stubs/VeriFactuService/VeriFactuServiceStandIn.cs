@@ -1,5 +1,5 @@
 // Stand-in for the tax agency's VERI*FACTU web service (SistemaFacturacion, SOAP 1.1), which can't be had here.
-// It listens on 127.0.0.1 and answers what 054's engine sends (VeriFactuTaxEngine_1_0_1 through
+// It listens on 127.0.0.1 and answers what VellaLioTaxes's engine sends (VeriFactuTaxEngine_1_0_1 through
 // sfPortTypeVerifactuClient): a RegFactuSistemaFacturacion is answered line by line from the records sent
 // (each invoice's identity, Alta/Anulacion, Correcto; a record already received with the same identity is
 // answered as a duplicate), the submission code (CSV) is a digest of the body received; a

@@ -13,7 +13,7 @@ namespace Backend.Tests
 {
     // ClienteWCFMonitores: a kitchen monitor asks the other monitors (their ICocina service over
     // WCF net.tcp) for an order's state and tells them when one of its lines changes state. Here the
-    // other monitor is the kitchen's own service (058 ClsCocina) on loopback.
+    // other monitor is the kitchen's own service (CapaDatosCocina ClsCocina) on loopback.
     public class ClienteWCFMonitoresTests : IDisposable
     {
         private const int TERMINAL = 3, COMANDA = 57;

@@ -102,7 +102,7 @@ namespace Backend.Tests
             }
         }
 
-        // The comm server (042's service starts it so) opens its IPC port and registers its remoting objects; a
+        // The comm server (GALVONIA.WelraNor.Special.CommServerService's service starts it so) opens its IPC port and registers its remoting objects; a
         // client reaches "GALVONIA_Server.rem" over that port, as the 64 bit wrapper does, and asks its version;
         // then the classic client has it open the Hermes port, which answers a handheld's hello on loopback.
         [Fact]

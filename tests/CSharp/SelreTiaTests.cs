@@ -7,7 +7,7 @@ using Xunit;
 
 namespace Backend.Tests
 {
-    // 045 SelreTia is a WPF program: its view models, its proxies of the order states and its colour
+    // SelreTia is a WPF program: its view models, its proxies of the order states and its colour
     // utilities all hold WPF types (Brush, Color, Visibility), which Mono lacks, so none of them runs
     // here. What the monitor offers the terminals, the order-state service that
     // CapaUtil.ClienteRESTMonitorDeEntrega posts to, touches no WPF type and is tested on loopback.

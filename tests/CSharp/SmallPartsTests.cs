@@ -9,7 +9,7 @@ using Xunit;
 namespace Backend.Tests
 {
     // PriraRex: the facade that loads the newest BDPAgent_<n>.dll (BDPAgent) in its own AppDomain
-    // and forwards each call to the uploader that library's factory makes; 001 logs each transaction
+    // and forwards each call to the uploader that library's factory makes; BDPAgent logs each transaction
     // and exports it over HTTP to the upload server (the stand-in in stubs/BDPExportServer on loopback,
     // address from App.config). Until a library is present, calls are logged (PriraRexLog.txt) as failed.
     public class PriraRexTests
@@ -101,7 +101,7 @@ namespace Backend.Tests
     using PasarelasModel.GlobalPayments;
 
     // PasarelasModel: the payment gateway's request and response models, as the gateway
-    // client (008) reads and writes them with System.Text.Json and web options.
+    // client (CapaDatosProcesos) reads and writes them with System.Text.Json and web options.
     public class PasarelasModelTests
     {
         [Fact]

@@ -29,7 +29,7 @@ namespace Backend.Tests
 
         static string PipeKey() => "vl" + Guid.NewGuid().ToString("N").Substring(0, 10);
 
-        // 032: a command goes through the named-pipe client to the other side's server and is answered.
+        // VellaLioTaxesSharedRenverelNet: a command goes through the named-pipe client to the other side's server and is answered.
         [Fact]
         public void NamedPipeCommandIsAnswered()
         {
@@ -56,7 +56,7 @@ namespace Backend.Tests
             }
         }
 
-        // 032: a command whose answer doesn't come within the caller's time ends with the response-timeout error.
+        // VellaLioTaxesSharedRenverelNet: a command whose answer doesn't come within the caller's time ends with the response-timeout error.
         [Fact]
         public void NamedPipeCommandNotAnsweredInTimeTimesOut()
         {
@@ -91,7 +91,7 @@ namespace Backend.Tests
                 return base.Execute(cmd);
             }
         }
-        // 064: a result gathers the messages of several steps; warnings are no errors, an exception stops validation.
+        // VellaLioInfrastructure: a result gathers the messages of several steps; warnings are no errors, an exception stops validation.
         [Fact]
         public void ResultGathersMessagesAndTellsErrors()
         {
@@ -112,7 +112,7 @@ namespace Backend.Tests
             Assert.Equal("fallo -> interno", all.Messages[2].Description);
         }
 
-        // 016: the invoice types are told apart as the tax rules need (simplified, complete, rectifying).
+        // VellaLioTaxesBase: the invoice types are told apart as the tax rules need (simplified, complete, rectifying).
         [Fact]
         public void InvoiceTypesAreClassified()
         {

@@ -90,7 +90,7 @@ namespace Backend.Tests.Net
             }
         }
 
-        // 056: the bridge answers a command sent through its pipe, and a finalize command ends it.
+        // RenverelNet: the bridge answers a command sent through its pipe, and a finalize command ends it.
         [Fact]
         public void BridgeAnswersThroughItsPipeAndEndsOnFinalize()
         {
@@ -108,7 +108,7 @@ namespace Backend.Tests.Net
             Assert.True(bridge.WaitForExit(15000), "the bridge did not end: " + bridge.Output);
         }
 
-        // 056: configured with a seller, the bridge registers the seller's invoices; before configuration it
+        // RenverelNet: configured with a seller, the bridge registers the seller's invoices; before configuration it
         // refuses to.
         [Fact]
         public void BridgeRegistersInvoicesOnceConfigured()
@@ -185,7 +185,7 @@ namespace Backend.Tests.Net
             }
         }
 
-        // 056: configured for a seller under VERI*FACTU (its certificate in the user's store), the bridge registers an
+        // RenverelNet: configured for a seller under VERI*FACTU (its certificate in the user's store), the bridge registers an
         // invoice (the record goes to the host's database, chained) and on cloud sync submits the pending records to
         // the tax agency (the stand-in), saving each record with the agency's answer.
         [Fact]

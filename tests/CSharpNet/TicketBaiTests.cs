@@ -16,7 +16,7 @@ namespace Backend.Tests.Net
         static int Crc8(string text) => Encoding.UTF8.GetBytes(text).Aggregate(0, (crc, b) =>
             Enumerable.Range(0, 8).Aggregate(crc ^ b, (c, _) => (c & 0x80) == 0 ? (c << 1) & 0xFF : ((c << 1) ^ 0x07) & 0xFF));
 
-        // 054: two invoices registered under TicketBAI Gipuzkoa (the factory's engine for the seller's region):
+        // VellaLioTaxes: two invoices registered under TicketBAI Gipuzkoa (the factory's engine for the seller's region):
         // each signed with its identifier TBAI-NIF-DDMMYY-signature-CRC, the second chained to the first.
         [Fact]
         public void GipuzkoaInvoicesAreSignedIdentifiedAndChained()
@@ -51,7 +51,7 @@ namespace Backend.Tests.Net
             Assert.Equal(("4.00", "0.40"), (iva.BaseImponible, iva.CuotaImpuesto));
         }
 
-        // 054: a TicketBAI invoice's QR: its identifier, series, number and total as a query where the version's
+        // VellaLioTaxes: a TicketBAI invoice's QR: its identifier, series, number and total as a query where the version's
         // address places them, then the CRC-8 of the address before it.
         [Fact]
         public void GipuzkoaInvoiceQrHoldsItsValuesAndCrc()
@@ -69,7 +69,7 @@ namespace Backend.Tests.Net
             Assert.Equal(Crc8(parts[0]).ToString("000"), parts[1]);
         }
 
-        // 054: a TicketBAI invoice's signature (its prefixed SignedInfo, the invoice, KeyInfo and the signed properties)
+        // VellaLioTaxes: a TicketBAI invoice's signature (its prefixed SignedInfo, the invoice, KeyInfo and the signed properties)
         // verifies with .NET's SignedXml, and fails once a byte of the invoice changes.
         [Fact]
         public void GipuzkoaInvoiceSignatureVerifies()
@@ -92,7 +92,7 @@ namespace Backend.Tests.Net
             Assert.False(Verifies(xml.Replace("<ImporteTotalFactura>3.00<", "<ImporteTotalFactura>3.01<")));
         }
 
-        // 054: a TicketBAI invoice made on a clock two hours ahead of UTC is signed at its moment written in UTC,
+        // VellaLioTaxes: a TicketBAI invoice made on a clock two hours ahead of UTC is signed at its moment written in UTC,
         // as the signing time's 'Z' says.
         [Fact]
         public void GipuzkoaInvoiceSigningTimeIsUtc()
@@ -108,7 +108,7 @@ namespace Backend.Tests.Net
             Assert.Equal(created.UtcDateTime.ToString("yyyy-MM-dd'T'HH:mm:ss'Z'"), signingTime);
         }
 
-        // 054: an invoice registered under TicketBAI Bizkaia (the factory's Bizkaia engine): signed and identified,
+        // VellaLioTaxes: an invoice registered under TicketBAI Bizkaia (the factory's Bizkaia engine): signed and identified,
         // without the line detail that Bizkaia's version leaves out, its QR on Bizkaia's address.
         [Fact]
         public void BizkaiaInvoiceIsRegistered()
@@ -125,7 +125,7 @@ namespace Backend.Tests.Net
             Assert.DoesNotContain("<DetallesFactura", ZipUtils.UnzipBytes(registered.Value.XmlZipRegistry));
         }
 
-        // 054: Bizkaia's validator refuses a seller whose type leaves the activity heading (epígrafe) to it when the
+        // VellaLioTaxes: Bizkaia's validator refuses a seller whose type leaves the activity heading (epígrafe) to it when the
         // heading is missing, and takes it once given.
         [Fact]
         public void BizkaiaRefusesSellerWithoutActivityHeading()

@@ -85,7 +85,7 @@ namespace Backend.Tests.Net
 
         internal static string Errors(Result r) => string.Join("; ", r.Messages.Select(m => m.Id + " " + m.Description));
 
-        // 054: a record is built from an invoice, chained to the one before (its hash) and serialised through
+        // VellaLioTaxes: a record is built from an invoice, chained to the one before (its hash) and serialised through
         // the schema's own classes.
         [Fact]
         public void InvoiceRecordIsBuiltChainedAndSerialised()
@@ -120,7 +120,7 @@ namespace Backend.Tests.Net
             Assert.Equal(alta.IDFactura.FechaExpedicionFactura, query["fecha"]);
             Assert.Equal("4.40", query["importe"]);
         }
-            // 054: no record is made for a seller the manager doesn't hold, nor without the software's VERI*FACTU id.
+            // VellaLioTaxes: no record is made for a seller the manager doesn't hold, nor without the software's VERI*FACTU id.
         [Fact]
         public void RecordsAreRefusedForUnknownSellerOrWithoutSystemId()
         {
@@ -134,7 +134,7 @@ namespace Backend.Tests.Net
             Assert.Equal("VFY-30", refused.Messages[0].Id);
         }
 
-        // 054: a company (its NIF's letter and check digit) with its company seal certificate is taken as seller; a company
+        // VellaLioTaxes: a company (its NIF's letter and check digit) with its company seal certificate is taken as seller; a company
         // NIF with a wrong check digit isn't, nor one the certificate doesn't hold.
         [Fact]
         public void CompanySellerIsAcceptedAndWrongCompanyNifRefused()
@@ -151,7 +151,7 @@ namespace Backend.Tests.Net
             Assert.Equal("Seller.Ns_Cert", Assert.Single(tsm.AddSeller(company).Messages).Id);
         }
 
-        // 054: a person whose certificate holds the NIF in the subject's serial number attribute (after IDCES-, as 057
+        // VellaLioTaxes: a person whose certificate holds the NIF in the subject's serial number attribute (after IDCES-, as ControlFiscal
         // reads it) is taken as seller.
         [Fact]
         public void PersonWithNifInCertificateSerialNumberIsAccepted()
@@ -161,7 +161,7 @@ namespace Backend.Tests.Net
             Assert.True(added.IsOK, Errors(added));
         }
 
-        // 054: a record signed as the NO VERI*FACTU mode signs it (XAdES, enveloped, the version's policy): the
+        // VellaLioTaxes: a record signed as the NO VERI*FACTU mode signs it (XAdES, enveloped, the version's policy): the
         // signature verifies with .NET's SignedXml and fails once a byte of the record changes.
         [Fact]
         public void NoVerifactuRecordSignatureVerifies()
@@ -197,7 +197,7 @@ namespace Backend.Tests.Net
             return port;
         }
 
-        // 054: pending records are sent to the tax agency's web service (the stand-in on loopback, its address
+        // VellaLioTaxes: pending records are sent to the tax agency's web service (the stand-in on loopback, its address
         // from the setting) and each record takes the answer to its line; a record sent twice comes back refused.
         [Fact]
         public async Task PendingRecordsAreSentAndTakeTheAgencysAnswer()

@@ -71,7 +71,7 @@ Public Class ArranquesTests
 
         ' The program's main form as its start (My.MyApplication) creates it; its Load, which showing it raises,
         ' reads the file and starts the server. The Load is raised without a paint: under Mono the form's first
-        ' paint at 1x1 throws in GDI+, which another program's My.Application handler (047's) would show modally.
+        ' paint at 1x1 throws in GDI+, which another program's My.Application handler (SvrWCF's) would show modally.
         Dim Arranque = GetType(ServidorDePrecios.FormConfiguracion).Assembly.GetType("ServidorDePrecios.My.MyApplication", True)
         Dim App = Activator.CreateInstance(Arranque)
         Arranque.GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(App, Nothing)

@@ -2,7 +2,7 @@ Imports CapaUtil
 Imports System.Windows.Forms
 Imports Xunit
 
-' 022 FormsBackOffice: the back office's main menu and its customer screen, on the SQL Server stand-in.
+' FormsBackOffice: the back office's main menu and its customer screen, on the SQL Server stand-in.
 Public Class BackOfficeTests
 
     ' The active connection the back office's start sets (zClsAplicacion.InicializarConexion): the stand-in's TpvNet.
@@ -13,7 +13,7 @@ Public Class BackOfficeTests
         conexion.BaseDatosConexion = "TpvNet"
         GetType(zClsAplicacion).GetField("mConexActiva", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).SetValue(Nothing, conexion)
         zClsAplicacion.WCF_Cliente.ForzadoSinWCF = True
-        ' The installation's general parameters, which the screens read (008 AppState.GeneralParams).
+        ' The installation's general parameters, which the screens read (CapaDatosProcesos AppState.GeneralParams).
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         Dim n As Integer
         Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports CapaUtil
 Imports Xunit
 
-' The programs' own SQL layer (046's zTableAdapter and its transactions) against the database
+' The programs' own SQL layer (CapaUtil's zTableAdapter and its transactions) against the database
 ' that .ci/run starts (the SQL Server stand-in on 127.0.0.1:1433, the code's own login).
 Public Class BaseDeDatosTests
 

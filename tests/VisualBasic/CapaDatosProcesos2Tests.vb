@@ -2,7 +2,7 @@ Imports CapaDatosProcesos
 Imports CapaUtil
 Imports Xunit
 
-' 008 CapaDatosProcesos: the jobs its screens call on the database (the SQL Server stand-in that
+' CapaDatosProcesos: the jobs its screens call on the database (the SQL Server stand-in that
 ' .ci/run starts): a sale totalled and collected in two tenders, the day's cash summed from its
 ' sales, a listing filled from the database, an articles file imported, and a mistaken line of
 ' one that the importer's own check refuses.

@@ -5,7 +5,7 @@ Imports CapaDatosProcesos.PasarelasPago.Impresion
 Imports CapaUtil
 Imports Xunit
 
-' 008 CapaDatosProcesos: the processes behind the till's screens.
+' CapaDatosProcesos: the processes behind the till's screens.
 Public Class CapaDatosProcesosTests
 
     Private Shared Function PuertoLibre() As Integer

@@ -6,8 +6,8 @@ Imports Xunit
 Imports CapaUtil
 Imports BrabeRo.WebLink_Comandos_InOut
 
-' 046's socket server and client: the login gate, the dispatch by sID and the session's checks.
-' The program's commands are 008's; these tests bring small ones of their own.
+' CapaUtil's socket server and client: the login gate, the dispatch by sID and the session's checks.
+' The program's commands are CapaDatosProcesos's; these tests bring small ones of their own.
 Public Class CapaUtilSocketsTests
 
     Public Class Eco

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports CapaUtil
 Imports Xunit
 
-' The jobs the utility layer (046) gives the programs, through its own classes.
+' The jobs the utility layer (CapaUtil) gives the programs, through its own classes.
 Public Class CapaUtilTests
 
     <Fact>

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports CopiasProgramables
 Imports Xunit
 
-' 062: the scheduled-copies screen through its own controls, against the SQL Server stand-in that
+' CopiasProgramables: the scheduled-copies screen through its own controls, against the SQL Server stand-in that
 ' .ci/run starts (127.0.0.1:1433, the code's own login). The screen keeps its schedule in the
 ' program's folder; each test starts and ends without it.
 Public Class CopiasProgramablesTests

@@ -5,7 +5,7 @@ Imports DominioCustomerAndFood.Utilidades
 Imports DominioCustomerAndFood_TPV
 Imports Xunit
 
-' DominioCustomerAndFoodTPV (010): the point of sale's menu, start, connection and translation
+' DominioCustomerAndFoodTPV (DominioCustomerAndFoodTPV): the point of sale's menu, start, connection and translation
 ' data, converted by its factories into the cloud structures that ClienteConexion hands to the
 ' API client (which is not called here), and packed by PaqueteriaTPV.
 Public Class DominioTests

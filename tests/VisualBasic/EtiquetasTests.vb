@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Etiquetas
 Imports Xunit
 
-' The jobs 034 gives its callers: the label data sets and the label screens.
+' The jobs Etiquetas gives its callers: the label data sets and the label screens.
 Public Class EtiquetasTests
 
     Private Shared Function Miembro(Of T)(frm As Object, nombre As String) As T

@@ -3,8 +3,8 @@ Imports CapaUtil
 Imports FormsBasicos
 Imports Xunit
 
-' 048: the warehouses screen as the settings screens' maintenance button opens it (a zFormBase form
-' on 008's WarehouseLookup), the payment methods screen, the article screen and the terminal settings
+' FormsBasicos: the warehouses screen as the settings screens' maintenance button opens it (a zFormBase form
+' on CapaDatosProcesos's WarehouseLookup), the payment methods screen, the article screen and the terminal settings
 ' screen, against the SQL Server stand-in with db/TpvNet.sql.
 Public Class FormsBasicosTests
 

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports CapaUtil
 Imports Xunit
 
-' 012's order handler (ComandaCommandHandler) on 008's order engine (OrderEntry): a handheld's
+' Handys's order handler (ComandaCommandHandler) on CapaDatosProcesos's order engine (OrderEntry): a handheld's
 ' command at an open table adds the article's line to the order, a code that names no article comes
 ' back to the handheld as a message, and Aceptar leaves the table with its order saved.
 Public Class HandysComandaTests

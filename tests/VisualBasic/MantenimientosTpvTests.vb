@@ -4,7 +4,7 @@ Imports FormsBasicos
 Imports Xunit
 
 ' The point of sale's start (its connection step) and the customers and employees screens its menu
-' opens (048 CustomerForm, WaiterEditForm), on the SQL Server stand-in with db/TpvNet.sql.
+' opens (FormsBasicos CustomerForm, WaiterEditForm), on the SQL Server stand-in with db/TpvNet.sql.
 Public Class MantenimientosTpvTests
 
     <Fact>

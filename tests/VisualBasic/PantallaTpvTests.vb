@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports CapaUtil
 Imports Xunit
 
-' The point of sale's TPV screen (006 NetworkStateForm), opened from the main menu: a sale taken
+' The point of sale's TPV screen (App.Sales NetworkStateForm), opened from the main menu: a sale taken
 ' with its PLUs, its calculator and its key bar.
 Public Class PantallaTpvTests
     Implements IDisposable

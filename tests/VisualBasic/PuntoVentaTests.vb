@@ -142,7 +142,7 @@ Public Class PuntoVentaTests
     End Sub
 
     ''' <summary>
-    ''' This machine's terminal as the sales engine (008 OrderEntry) and the TPV screen take it: a bar
+    ''' This machine's terminal as the sales engine (CapaDatosProcesos OrderEntry) and the TPV screen take it: a bar
     ''' terminal that collects in cash directly, its shop, its ticket series, a waiter, two articles
     ''' on its PLU profile (the first in OLE colours, as the profile's editor saves them) and its key
     ''' bar (waiter, code typed, amount handed over). The engine keeps one terminal and its
@@ -183,7 +183,7 @@ Public Class PuntoVentaTests
 
     <Fact>
     Public Sub UnaVentaTecleadaEnElMotorDeVentaSeCobraEnEfectivoConCambioYUnCodigoQueNoExisteSeRechaza()
-        ' The sales engine the TPV screen drives (008 OrderEntry) on the terminal above.
+        ' The sales engine the TPV screen drives (CapaDatosProcesos OrderEntry) on the terminal above.
         Const Terminal As Integer = 8
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
         TerminalDeBarra()

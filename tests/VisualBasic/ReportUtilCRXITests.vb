@@ -4,11 +4,11 @@ Imports CrystalDecisions.Windows.Forms
 Imports ReportUtilCRXI
 Imports Xunit
 
-' The jobs 033 gives its callers: a Crystal listing's report from the data it was given, exported.
+' The jobs ReportUtilCRXI gives its callers: a Crystal listing's report from the data it was given, exported.
 ' (The .rpt layout itself can't be read here; the stand-in lays out the data as rows.)
 Public Class ReportUtilCRXITests
 
-    ' A listing as 008's are written: its layout file, its data and the parameters for the report.
+    ' A listing as CapaDatosProcesos's are written: its layout file, its data and the parameters for the report.
     Private Class ListadoDePrueba
         Inherits zClsListadoCrystal
         Public Carpeta As String

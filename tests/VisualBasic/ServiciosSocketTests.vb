@@ -6,8 +6,8 @@ Imports CapaUtil
 Imports CapaDatosProcesos
 Imports BrabeRo.WebLink_Comandos_InOut
 
-' 008's ServiceStarter: the socket server of a configured port, with its login gate and 008's commands,
-' reached through 046's client.
+' CapaDatosProcesos's ServiceStarter: the socket server of a configured port, with its login gate and CapaDatosProcesos's commands,
+' reached through CapaUtil's client.
 Public Class ServiciosSocketTests
 
     Public Sub New()
@@ -93,7 +93,7 @@ Public Class ServiciosSocketTests
             Login = Pedir(Of wsInputLogin, wsOutputLogin)(Cliente, sLogin, New wsInputLogin With {.Login = "tienda", .Password = "secreta12"})
             Assert.Equal("", Login.ErrorMessage)
 
-            ' After the login the server hands the request to 008's command, which reads the article.
+            ' After the login the server hands the request to CapaDatosProcesos's command, which reads the article.
             Respuesta = Pedir(Of wsInputGetArticle, wsOutputGetArticle)(Cliente, sArticulo, New wsInputGetArticle With {.ArtCode = 4712})
             Assert.True(Respuesta IsNot Nothing, "sin datos en la respuesta")
             Assert.Equal("", Respuesta.ErrorMessage)

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Xunit
 
-' 025 ServidorJalsavelnda: the program's start (My.MyApplication) opens the server's window. Its
+' ServidorJalsavelnda: the program's start (My.MyApplication) opens the server's window. Its
 ' WebSocket server, client application and order building are not in the build (README).
 Public Class ServidorJalsavelndaTests
 

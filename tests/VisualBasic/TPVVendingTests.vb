@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports TPVVending
 Imports Xunit
 
-' 024 TPVVending: the self-service vending screen's order.
+' TPVVending: the self-service vending screen's order.
 Public Class TPVVendingTests
 
     ' The order keeps a table adapter on the active connection, which the program's start
@@ -163,7 +163,7 @@ Public Class TPVVendingTests
 
     <Fact>
     Public Sub ElArranqueConElServidorDeBloqueosAlLadoLlegaALaPantallaDeEspera()
-        ' The lock server (047) beside it: its main form run as its start runs it, on a thread of its own
+        ' The lock server (SvrWCF) beside it: its main form run as its start runs it, on a thread of its own
         ' (its Load opens the lock service on 9011 and the broadcast on 9021, its first show hides it).
         Dim Servidor As SvrWCF.FormServidorBloqueos = Nothing
         Dim Abierto As New Threading.ManualResetEvent(False)
@@ -174,7 +174,7 @@ Public Class TPVVendingTests
                                          End Sub) With {.IsBackground = True}
         Hilo.SetApartmentState(Threading.ApartmentState.STA)
         Hilo.Start()
-        ' The application's database (024's assembly has no version: __0), served by a stand-in started as
+        ' The application's database (TPVVending's assembly has no version: __0), served by a stand-in started as
         ' the test runner starts its own, with that one database.
         Dim Raiz = IO.Path.GetFullPath(IO.Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "..", ".."))
         Dim Datos = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), $"vending-{Guid.NewGuid():N}"))

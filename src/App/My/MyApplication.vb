@@ -34,7 +34,7 @@ Namespace My
         End Sub
 
         ''' <summary>
-        ''' What the program's classes expect before the first screen, as 058's data layer starts the
+        ''' What the program's classes expect before the first screen, as CapaDatosCocina's data layer starts the
         ''' kitchen: the language, the paths, the version, the company's paths,
         ''' the searches' default selector, then the connection to the server, login and database of
         ''' the TpvNetConnectionString setting (this machine by default), without WCF, and the
@@ -60,7 +60,7 @@ Namespace My
 
         ''' <summary>
         ''' The start behind the paths' check: version, company paths, selector and connection, then
-        ''' the terminal's socket and REST services (008 ServiceStarter, from its Config_WebLink and
+        ''' the terminal's socket and REST services (CapaDatosProcesos ServiceStarter, from its Config_WebLink and
         ''' Config_WebService_Servidores rows). Their errors are told and the start goes on, so the
         ''' terminal's settings screen can mend them.
         ''' </summary>

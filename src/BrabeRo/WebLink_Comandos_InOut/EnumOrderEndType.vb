@@ -7,7 +7,7 @@ Public Enum EnumOrderEndType
   ''' </summary>
   AutomaticEnd = 0
   CheckedByWaiter = 1
-  ' End types that DominioCustomerAndFood and 010 name.
+  ' End types that DominioCustomerAndFood and DominioCustomerAndFoodTPV name.
   Take_away = 2
   Externo = 3
 

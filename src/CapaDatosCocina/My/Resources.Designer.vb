@@ -1,6 +1,6 @@
 '------------------------------------------------------------------------------
-' Strongly typed resources of CapaDatosCocina: the first commit holds the names its callers use
-' but not the resource files; the images are blank placeholders (see README).
+' Strongly typed resources of CapaDatosCocina: the names its callers use, without
+' their resource files; the images are blank placeholders (see README).
 '------------------------------------------------------------------------------
 Namespace My.Resources
     <Global.Microsoft.VisualBasic.HideModuleName()>

@@ -4,7 +4,7 @@ Imports CapaUtil.CompartidoTPV_Y_MonitorCocina
 Namespace ClienteWCFCocina
 
     ''' <summary>
-    ''' Client of the kitchen service (058's ICocina contract, served by the kitchen display):
+    ''' Client of the kitchen service (CapaDatosCocina's ICocina contract, served by the kitchen display):
     ''' each call goes through the channel to the endpoint the client was made for.
     ''' </summary>
     Public Class CocinaClient

@@ -2,7 +2,7 @@ Namespace CompartidoTPV_Y_MonitorCocina
 
     ''' <summary>
     ''' The point-of-sale and kitchen monitor share these numbers, so never renumber. The kitchen
-    ''' monitor (058) names some states otherwise (SinEstado, Pasado, SalidaPlatos/Impreso,
+    ''' monitor (CapaDatosCocina) names some states otherwise (SinEstado, Pasado, SalidaPlatos/Impreso,
     ''' EnviadoAviso/Avisado, AvisoInvalidaCabecera) and uses states of its own (2, 5, 9, 12, 13, -1).
     ''' </summary>
     Public Enum EstadosLineaComandaMonitorCocina

@@ -1,5 +1,5 @@
 '------------------------------------------------------------------------------
-' Strongly typed resources ResourcesBase of CapaUtil: the first commit holds the names its callers use
+' Strongly typed resources ResourcesBase of CapaUtil: the names its callers use
 ' but not the resource files; the images are blank placeholders (see README).
 '------------------------------------------------------------------------------
 Namespace My.Resources

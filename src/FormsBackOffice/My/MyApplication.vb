@@ -29,7 +29,7 @@ Namespace My
                 Return zClsAplicacion.Rutas.ErroresInicializacion()
             End If
 
-            ' The suite's version (39.3, as 030's InfoVersion); the build date is not kept.
+            ' The suite's version (39.3, as Cocina's InfoVersion); the build date is not kept.
             zClsAplicacion.InicializarVariables(39, 3, "", 2, zSQL.FechaMinima())
 
             Dim Falta As String = zClsAplicacion.Rutas.Inicializar_ConEmpresaYVersion

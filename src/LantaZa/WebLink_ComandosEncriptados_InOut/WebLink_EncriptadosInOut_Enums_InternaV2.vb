@@ -27,7 +27,7 @@ Namespace WebLink_ComandosEncriptados_InOut
         Terminales = 16
         TiposArticulo = 17
         TipoAgrupacionArticulo = 18
-        ' The document number range 008's export filters offer.
+        ' The document number range CapaDatosProcesos's export filters offer.
         Numeros = 19
     End Enum
 

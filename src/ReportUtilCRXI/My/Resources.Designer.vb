@@ -1,5 +1,5 @@
 '------------------------------------------------------------------------------
-' Strongly typed resources of ReportUtilCRXI: the first commit holds the names its form uses but not
+' Strongly typed resources of ReportUtilCRXI: the names its form uses, without
 ' the resource files; the images are blank placeholders (see README).
 '------------------------------------------------------------------------------
 Namespace My.Resources

@@ -1,4 +1,4 @@
-// The view models' command: no file of the first commit holds it; written from its callers in
+// The view models' command; written from its callers in
 // SelreTia (an action and whether it may run).
 using System;
 using System.Windows.Input;

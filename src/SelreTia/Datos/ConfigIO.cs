@@ -1,4 +1,4 @@
-// The delivery monitor's data layer: no file of the first commit holds it; written from its
+// The delivery monitor's data layer; written from its
 // callers in SelreTia (ConfigVM, DataProvider). The state names are those of
 // CapaUtil.FormGestorMonitorEntrega.
 using System;

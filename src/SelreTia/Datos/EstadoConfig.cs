@@ -1,4 +1,4 @@
-// The delivery monitor's data layer: no file of the first commit holds it; written from its
+// The delivery monitor's data layer; written from its
 // callers in SelreTia (the view models) and from CapaUtil.ClienteRESTMonitorDeEntrega, the client
 // that posts the states.
 using LantaZa.WebLink_Enums;

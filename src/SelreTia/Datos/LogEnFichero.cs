@@ -1,4 +1,4 @@
-// The delivery monitor's file log: no file of the first commit holds it for this ILog; written from
+// The delivery monitor's file log, for this ILog; written from
 // its caller in SelreTia (EstadosVisualesVM) after CapaUtil's LogEnFichero.
 using System;
 using System.IO;

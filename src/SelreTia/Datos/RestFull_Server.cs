@@ -1,4 +1,4 @@
-// The delivery monitor's data layer: no file of the first commit holds it; written from its
+// The delivery monitor's data layer; written from its
 // callers in SelreTia (EstadosVisualesVM) and from the routes of CapaUtil.ClienteRESTMonitorDeEntrega:
 // JSON posted to http://host:9019/MonitorEstados/1.0/{Get|Set|Del|Reset|GetAll}, each request with
 // the bearer token that client signs.

@@ -1,8 +1,8 @@
 // Types of Bizkaia's public LROE (Batuz) schemas that the schema classes beside this file and the Bizkaia
 // engine (TicketBAI/v1_2_2/TicketBaiTaxEngineBizkaia_1_2_2.cs) name but no C# file of Back end holds.
-// 057 ControlFiscal holds pieces of the same schemas in Visual Basic (LROE_1_X, left out of the build), which
+// ControlFiscal holds pieces of the same schemas in Visual Basic (LROE_1_X, left out of the build), which
 // this C# project can't compile and which in turn need types only these C# files hold; names and element
-// order follow those classes and the request that 057's LROE_AltaBizkaia writes. Only the members the callers
+// order follow those classes and the request that ControlFiscal's LROE_AltaBizkaia writes. Only the members the callers
 // use: the engine's model 140 and 240 income requests and their answers are complete; the other types are
 // named by schema classes that nothing builds, and stand here without members.
 using System.Xml.Schema;

@@ -1,6 +1,6 @@
-// Interfaces that 054 and 056 name but no file of Back end declares.
+// Interfaces that VellaLioTaxes and RenverelNet name but no file of Back end declares.
 // Written from their implementations (TaxSystem/*Memory.cs, EntityFramework/TaxRegistryListContextFake.cs,
-// 056's Renverel_Net contexts and TaxSystemManagerDependencies) and from TaxSystemManager's calls.
+// RenverelNet's Renverel_Net contexts and TaxSystemManagerDependencies) and from TaxSystemManager's calls.
 using VellaLio.Infrastructure;
 using VellaLio.Taxes.Shared;
 

@@ -16,7 +16,7 @@ namespace VellaLio.Taxes.ES
 		T1002_NoSujetaRL = 1002,
 		T1003_NoSujetaVT = 1003,
 		T1004_NoSujetaIE = 1004,
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		Sujeto,
 		NoSujeto,
 		OPERACIONES_SUJETAS_P_REP_DINV,
@@ -69,7 +69,7 @@ namespace VellaLio.Taxes.ES
 		T51_OperacionesEnRecargoDeEquivalencia = 51,
 		T52_OperacionesEnRegimenSimplificado = 52,
 		T53_NoEsEmpresarioProfesional = 53,
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		Desconocido,
 		Impuesto_Sustituido,
 		OroInversion_DocFacturacion,

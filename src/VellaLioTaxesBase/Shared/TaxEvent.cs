@@ -26,7 +26,7 @@ namespace VellaLio.Taxes.Shared
 		TrazabilidadOtros					= 15,
 
 		Otros 								= 90,
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		None,
 		Error,
 		Firma,
@@ -89,7 +89,7 @@ namespace VellaLio.Taxes.Shared
 		ExportOfEventRecords 					= 9,           //(N/I/P)  N=No han lanzado exportación de registros de eventos      / I=Importación o inicio exportaciones / F=Fin exportaciones
 		EventSummaryLog							= 10,              //Se genera en la exportación o al menos cada fin de mes
 		OtherEvents								= 90,
-		// Members the tax model (054) names, from its newer version.
+		// Members the tax model (VellaLioTaxes) names, from its newer version.
 		Vacio,
 		Sistema,
 		FailedRecordRecordingAttempt,

@@ -1,8 +1,8 @@
 // The TicketBAI extension of a record, which the Bizkaia engine appends (AppendTicketBaiExtension) and reads back
 // when it builds a model 140 submission (TaxRegistry.ExtensionGet(...).InfoEpigrafes), but no file of Back end
-// holds. Written from those callers and from 057's InfoFraAEmitir.GetInfoEpigrafes: the income of the invoice
+// holds. Written from those callers and from ControlFiscal's InfoFraAEmitir.GetInfoEpigrafes: the income of the invoice
 // under the seller's activity heading (epígrafe), the income being the bases plus the VAT quota, and the
-// income for IRPF the bases alone, or the same as the income under the equivalence surcharge regime. 054's
+// income for IRPF the bases alone, or the same as the income under the equivalence surcharge regime. VellaLioTaxes's
 // lines carry no department, so all of an invoice goes under the seller's default heading.
 using VellaLio.Taxes;
 using VellaLio.Taxes.ES;

@@ -1,6 +1,6 @@
 // Types of the public TicketBAI 1.2 invoice schema (urn:ticketbai:emision) and of the Zuzendu
 // correction header that TicketBaiRegistroAlta_1_2_2 and SubsanacionModificacionTicketBAI name but no
-// C# file of Back end holds. 057 ControlFiscal holds the same schema in Visual Basic
+// C# file of Back end holds. ControlFiscal holds the same schema in Visual Basic
 // (ticketBai_v1_2, zuzendu_v1_2), which this C# project can't compile; names, element order and
 // values follow those classes, with only the members the callers use. A Sujetos, Factura or
 // TicketBai is made with the parts the callers fill in place.

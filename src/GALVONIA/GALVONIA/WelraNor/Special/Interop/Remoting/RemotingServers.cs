@@ -1,5 +1,5 @@
 // The comm server's remoting objects, written from CommServer (which registers them), BaseRemotingServer
-// (their base) and the interfaces of the interop objects (023) their clients call: no file of the part holds them.
+// (their base) and the interfaces of the interop objects (GALVONIA.WelraNor.Special.Interop.CommonObject) their clients call: no file of the part holds them.
 using System;
 using System.Collections.Generic;
 using System.Reflection;
