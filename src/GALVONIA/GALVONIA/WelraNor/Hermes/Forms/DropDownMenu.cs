@@ -115,7 +115,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
                             break;
                         case HermesFrontendCommand.SET_FOCUS:
                             {
-                                string itemText = (string)CommandBlock.GetText(data, endPos, out endPos);
+                                string itemText = CommandBlock.GetText(data, endPos, out endPos);
                                 this.MenuItems.Add(itemText);
                                 bAnalize = true;
                             }
