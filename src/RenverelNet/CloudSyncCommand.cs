@@ -14,8 +14,7 @@ class CloudSyncCommand: CmdFunction<CmdCloudSync_OUT, CmdCloudSync_IN>
 	{
 		var excontext = BridgeHost.SubmissionService;
 		if (excontext != null && cmdIn != null) {
-			var cmdOut = BridgeHost.SubmissionService.CloudSyncAsync(cmdIn).GetAwaiter().GetResult();
-			return cmdOut;
+			return BridgeHost.SubmissionService.CloudSyncAsync(cmdIn).GetAwaiter().GetResult();
 		}
 		var ier = new CmdCloudSync_OUT() {
 			ErrorCodigo = "RENVEREL0300",

@@ -35,8 +35,7 @@ class TaxSystemManagerDependencies : ITaxSystemManagerDependencies
 			if (outDTO.ErrorDescripcion != "") {
 				return Message.NewUserError("", outDTO.ErrorDescripcion).ToResult<IChainingInfoContext>();
 			}
-			var res = new ResultBuilder<IChainingInfoContext>(new ChainingInfoContext(outDTO.ChainingDTO, m_CmdTaxesNET));
-			return res;
+			return new ResultBuilder<IChainingInfoContext>(new ChainingInfoContext(outDTO.ChainingDTO, m_CmdTaxesNET));
 		}
 		catch(Exception ex) {
 			return Message.NewExceptionError("", ex).ToResult<IChainingInfoContext>();
@@ -53,8 +52,7 @@ class TaxSystemManagerDependencies : ITaxSystemManagerDependencies
 			if (outDTO.ErrorDescripcion != "") {
 				return Message.NewUserError("", outDTO.ErrorDescripcion).ToResult<IChainingTaxEventInfoContext>();
 			}
-			var res = new ResultBuilder<IChainingTaxEventInfoContext>(new ChainingTaxEventInfoContext(outDTO.ChainingDTO, m_CmdTaxesNET));
-			return res;
+			return new ResultBuilder<IChainingTaxEventInfoContext>(new ChainingTaxEventInfoContext(outDTO.ChainingDTO, m_CmdTaxesNET));
 		}
 		catch(Exception ex) {
 			return Message.NewExceptionError("", ex).ToResult<IChainingTaxEventInfoContext>();
@@ -99,8 +97,7 @@ class TaxSystemManagerDependencies : ITaxSystemManagerDependencies
 			var taxRegList = TaxRegistryMapper.ToRegistryList(outDTO.Lista);
 			TaxRegistryListCleaner.ClearAndDisposeTaxRegistryDtos(outDTO.Lista);
 			outDTO.Lista = null;
-			var ier = new ResultBuilder<ITaxRegistryListContext>(new TaxRegistryListContext(m_CmdTaxesNET, contextID, taxRegList));
-			return ier;
+			return new ResultBuilder<ITaxRegistryListContext>(new TaxRegistryListContext(m_CmdTaxesNET, contextID, taxRegList));
 		}
 		catch(Exception ex) {
 			return Message.NewExceptionError("", ex).ToResult<ITaxRegistryListContext>();
@@ -161,8 +158,7 @@ class TaxSystemManagerDependencies : ITaxSystemManagerDependencies
             var taxRegList = TaxRegistryMapper.ToEventRegistryList(outDTO.Lista);
             TaxEventRegistryListCleaner.ClearAndDisposeTaxEventRegistryDtos(outDTO.Lista);
             outDTO.Lista = null;
-            var ier = new ResultBuilder<ITaxEventRegistryListContext>(new TaxEventRegistryListContext(m_CmdTaxesNET, contextID, taxRegList));
-            return ier;
+            return new ResultBuilder<ITaxEventRegistryListContext>(new TaxEventRegistryListContext(m_CmdTaxesNET, contextID, taxRegList));
 		}
 		catch(Exception ex) {
 			return Message.NewExceptionError("", ex).ToResult<ITaxEventRegistryListContext>();
@@ -181,8 +177,7 @@ class TaxSystemManagerDependencies : ITaxSystemManagerDependencies
             if (outDTO.ErrorDescripcion != "") {
                 return Message.NewUserError("", outDTO.ErrorDescripcion).ToResult<TaxEventInfoSummary>();
             }
-            var ier= new ResultBuilder<TaxEventInfoSummary>(outDTO.SummaryInfo);
-            return ier;
+            return new ResultBuilder<TaxEventInfoSummary>(outDTO.SummaryInfo);
         }
         catch(Exception ex) {
             return Message.NewExceptionError("Imprevisto en TaxesPool", ex).ToResult<TaxEventInfoSummary>();

@@ -17,24 +17,21 @@ namespace VellaLio.Taxes.Renverel_Net.ControlFiscal
         public static Message Error_IvaIncAdd
         {
             get {
-                var ier = Message.NewUserError("", "Hay líneas con 'iva incluido' y sin 'iva incluido'.");
-                return ier;
+                return Message.NewUserError("", "Hay líneas con 'iva incluido' y sin 'iva incluido'.");
             }
         }
         // ------------------------------------------------------------------------
         public static Message Error_DiscrepanciaTotales
         {
             get {
-                var ier = Message.NewUserError("Adaptador RENVEREL-Cloud / RENVERELTaxes", "Discrepancia en los totales de la factura entre RENVEREL-Cloud y TaxSystem (Renverel-Net)");
-                return ier;
+                return Message.NewUserError("Adaptador RENVEREL-Cloud / RENVERELTaxes", "Discrepancia en los totales de la factura entre RENVEREL-Cloud y TaxSystem (Renverel-Net)");
             }
         }
         // ------------------------------------------------------------------------
         public static Message Error_NoInvoicingInfo
         {
             get {
-                var ier = Message.NewInternalError("No se definió InvoicingInformation en FacturaFiscal");
-                return ier;
+                return Message.NewInternalError("No se definió InvoicingInformation en FacturaFiscal");
             }
         }
 
@@ -45,8 +42,7 @@ namespace VellaLio.Taxes.Renverel_Net.ControlFiscal
 			if (fdRes.HasErrors) {
 				return fdRes.ToNoValueResult<TaxRegistry>();
 			}
-			var ier = TSM.RegistroAlta(fdRes.Value);
-			return ier;
+			return TSM.RegistroAlta(fdRes.Value);
 		}
 		//--------------------------------------------------------------------------------------------
 		public static Result<TaxRegistry> GetTaxRegistryCorreccion(TaxSystemManager TSM, FraCoreInfo fraDTO, int idCorreccion)
@@ -55,8 +51,7 @@ namespace VellaLio.Taxes.Renverel_Net.ControlFiscal
 			if (fdRes.HasErrors) {
 				return fdRes.ToNoValueResult<TaxRegistry>();
 			}
-			var ier = TSM.RegistroCorreccion(fdRes.Value, idCorreccion);
-			return ier;
+			return TSM.RegistroCorreccion(fdRes.Value, idCorreccion);
 		}
 		//--------------------------------------------------------------------------------------------
 		public static Result<FiscalDocument> GetFiscalDocument(TaxSystemManager TSM, FraCoreInfo fraDTO)
