@@ -118,8 +118,7 @@ public class NodeClass<TParent, TClass> : NodeBase, IValidator<TParent>, IValida
         // Si ya existe como nodo ok
         if (SubNodes.TryGetValue(name, out NodeBase? nodeItem))
         {
-            var np = (NodePropMulti<TClass>)(object)nodeItem;
-            return np;
+            return (NodePropMulti<TClass>)(object)nodeItem;
         }
         NodePropMulti<TClass> newNode = new NodePropMulti<TClass>(props);
         SubNodes.Add(newNode.Name, newNode);
@@ -210,8 +209,7 @@ public class NodeClass<TParent, TClass> : NodeBase, IValidator<TParent>, IValida
         NodeClass<TParent, TClass> nodeRaiz = this;
         var resultRaiz = new ValidationResultBuilder();
         await nodeRaiz.ValidateBaseAsync(value, resultRaiz);
-        var result = resultRaiz;
-        return result;
+        return resultRaiz;
     }
 
     public void ValidateBase(TParent value, ValidationResultBuilder validationResult)
