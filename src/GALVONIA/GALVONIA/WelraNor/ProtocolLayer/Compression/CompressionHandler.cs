@@ -134,8 +134,7 @@ namespace GALVONIA.WelraNor.ProtocolLayer.Compression
                 }
 
                 ms.Flush();
-                byte[] compressedData = ms.ToArray();
-                return compressedData;
+                return ms.ToArray();
             }
         }
     }
