@@ -309,8 +309,7 @@ namespace BDPAgent
         {
             var a = Assembly.GetEntryAssembly();
             var assemblyName = a.GetName();
-            var version = assemblyName.Version;
-            return version;
+            return assemblyName.Version;
         }
 
         #endregion
