@@ -44,9 +44,9 @@ namespace GALVONIA.WelraNor.ProtocolLayer
         internal static ICommunication CreateRubiconCommunicator(int radioPort, ProtocolHandler handler)
         {
             _logger.Debug("ProtocolFactory.CreateRubiconCommunicator start");
-            ProtocolFramer20Rubicon wut = new ProtocolFramer20Rubicon(handler, radioPort);
+            ProtocolFramer20Rubicon framer = new ProtocolFramer20Rubicon(handler, radioPort);
             _logger.Debug("ProtocolFactory.CreateRubiconCommunicator end");
-            return wut;
+            return framer;
 
         }
 
