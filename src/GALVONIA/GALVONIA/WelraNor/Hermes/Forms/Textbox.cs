@@ -321,9 +321,9 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 
                         if ((flag & (byte)TextPackage.LAST) != 0)    // LAST package flag?
                         {
-                            UTF8Encoding encodor = new UTF8Encoding();
-                            encodor.GetString(_buffer.ToArray(), 0, _buffer.Count);
-                            _text.Value = encodor.GetString(_buffer.ToArray(), 0, _buffer.Count);     // Apply bufferdata to widget
+                            UTF8Encoding encoder = new UTF8Encoding();
+                            encoder.GetString(_buffer.ToArray(), 0, _buffer.Count);
+                            _text.Value = encoder.GetString(_buffer.ToArray(), 0, _buffer.Count);     // Apply bufferdata to widget
 
                             _text.AcceptChanges();
                         }
