@@ -11,7 +11,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.Drawing
         private int _yPos = 0;
         private int _radius = 0;
         private int _width = 0;
-        private int _heigt = 0;
+        private int _height = 0;
         private ShapeFillColor _fillColor;
         private ShapeFrameColor _frameColor = ShapeFrameColor.BLACK;
 
@@ -59,8 +59,8 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.Drawing
 
         public int Height
         {
-            get { return _heigt; }
-            set { _heigt = value; }
+            get { return _height; }
+            set { _height = value; }
         }
 
         public ShapeFillColor FillColor
