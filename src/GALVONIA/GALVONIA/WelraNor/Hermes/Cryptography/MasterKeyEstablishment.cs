@@ -235,8 +235,8 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
                 if (String.IsNullOrEmpty(putPmsResult.error) || putPmsResult.error != "OK")
                     throw new System.InvalidOperationException("Could not load pre-master secret to cradle on IP address: " + ipAddress);
 
-                MasterSecretRenewalFinishedEventArgs ergs = this.CalculateMasterSecret();
-                this._service.CallMSRenewalFinishedHandler(ergs);
+                MasterSecretRenewalFinishedEventArgs args = this.CalculateMasterSecret();
+                this._service.CallMSRenewalFinishedHandler(args);
             }
             else
             {
