@@ -346,9 +346,9 @@ namespace GALVONIA.WelraNor.CMC.HTTPd
 				memStream = new MemoryStream(length);
 				mem = memStream;
 				
-				int alread = Math.Min(length, buffer.Count);
-				mem.Write(buffer.ToArray(), 0, alread);
-				buffer.RemoveRange(0, alread);
+				int alreadyRead = Math.Min(length, buffer.Count);
+				mem.Write(buffer.ToArray(), 0, alreadyRead);
+				buffer.RemoveRange(0, alreadyRead);
 				readPos = 0;
 				
 				// Read the remaining bytes from the stream and add them to the memStream
