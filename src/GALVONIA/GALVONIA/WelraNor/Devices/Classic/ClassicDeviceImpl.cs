@@ -173,7 +173,7 @@ namespace GALVONIA.WelraNor.Devices.Classic
             ITelegramType0 tele = CreateTelegram(instrAsValue);
             if (tele != null)
             {
-                // #27838 Start macro command error with non 0 - 9 characters
+                // Start macro command error with non 0 - 9 characters
                 // For macro definition Telegrams: We need to put the length of the macro in the first Byte of the Data
                 if (tele.Instruction == Type0_Instruction.MACRO_DEFINE && Commands.CommandList[0].RawDataLength == 1)
                 {

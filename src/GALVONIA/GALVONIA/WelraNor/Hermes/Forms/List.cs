@@ -303,7 +303,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         }
         /// <exclude/>
         ///<summary>
-        ///Fix for bug #2865: To fix screen-designer-bug we need to set ClientSize
+        ///To fix screen-designer-bug we need to set ClientSize
         ///at onLoad-Event, if the actual ClientSize is null. But this will also remove a
         ///ClientSize set in design-time - this is workaround until the screen designer is changed 
         ///or native scrolling is used
