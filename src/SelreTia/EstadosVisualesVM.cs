@@ -410,7 +410,7 @@ namespace SelreTia
 
             List<EstadoConfig> estadosconfig = DataProvider.Instancia().Config.EstadosConfig;
 
-            var estadopendienteentrega = estadosconfig.Find(x => (int)x.IdEstadoEnum==500);
+            var estadopendienteentrega = estadosconfig.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparacionFinalizada);
 
             var estadopreparando = estadosconfig.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparacionIniciada);
 
