@@ -11,7 +11,7 @@ internal class AssemblyRef
 	/// </summary>
 	public const string BaseResourceName =				"Infragistics.Win.UltraWinCalcManager.FormulaBuilder.strings";
 
-	private const string AssemblyPrefix =				"Pelvalio";
+	private const string AssemblyPrefix =				"Infragistics";
 
 	internal const string AssemblyName =				AssemblyPrefix+".Win.UltraWinCalcManager.v6.1.FormulaBuilder";
 	internal const string AssemblyProduct =				AssemblyPrefix+".Win.UltraWinCalcManager";
