@@ -53,7 +53,7 @@ namespace GALVONIA.WelraNor.Devices.Classic
 				HandleHostLoginInstr();
 			}
 			else if (tele.Instruction == Type0_Instruction.XMT_ROUTER_INSTR
-				&& (bool)ProtocolFactory.Configuration.MaintenanceMode)
+				&& ProtocolFactory.Configuration.MaintenanceMode)
 			{
 				StartNetworkInspection();
 			}
@@ -101,7 +101,7 @@ namespace GALVONIA.WelraNor.Devices.Classic
 
 		private void HandleHostLoginInstr()
 		{
-			if ((bool)ProtocolFactory.Configuration.MaintenanceMode)
+			if (ProtocolFactory.Configuration.MaintenanceMode)
 			{
 				StartNetworkInspection();
 			}
