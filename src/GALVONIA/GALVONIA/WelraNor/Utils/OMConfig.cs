@@ -85,7 +85,7 @@ namespace GALVONIA.WelraNor.Utils
             get { return _machineName; }
             set
             {
-                var mname = (string)value;
+                var mname = value;
 
                 for (int i = 0; i < mname.Length; ++i)
                 {
