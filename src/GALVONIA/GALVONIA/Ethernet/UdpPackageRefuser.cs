@@ -20,9 +20,9 @@ namespace GALVONIA.Ethernet
 
         public bool IsHelloHostAllowed()
         {
-            TimeSpan timeBetweeGo = System.DateTime.Now.Subtract(_lastHelloHostRecTime);
+            TimeSpan timeSinceHelloHost = System.DateTime.Now.Subtract(_lastHelloHostRecTime);
 
-            if (timeBetweeGo.TotalMilliseconds > _blockedPackagesTime.TotalMilliseconds)
+            if (timeSinceHelloHost.TotalMilliseconds > _blockedPackagesTime.TotalMilliseconds)
                 return true;
 
             return false;
@@ -35,9 +35,9 @@ namespace GALVONIA.Ethernet
 
         public bool IsGoAllowed()
         {
-            TimeSpan timeBetweeGo = System.DateTime.Now.Subtract(_lastGoRecTime);
+            TimeSpan timeSinceGo = System.DateTime.Now.Subtract(_lastGoRecTime);
 
-            if (timeBetweeGo.TotalMilliseconds > _blockedPackagesTime.TotalMilliseconds)
+            if (timeSinceGo.TotalMilliseconds > _blockedPackagesTime.TotalMilliseconds)
                 return true;
 
             return false;
