@@ -106,7 +106,7 @@ namespace GALVONIA.WelraNor.CMC.REST
 		{
 			try {
 				MethodInfo handler = null;
-				int matchLenght = 0;
+				int matchLength = 0;
 				Match matchingUrl = null;
 				
 				IList<MethodInfo> requestHandlers;
@@ -123,12 +123,12 @@ namespace GALVONIA.WelraNor.CMC.REST
 				{
 
 					REST.Attributes.Handler attribute =  (REST.Attributes.Handler) Attribute.GetCustomAttribute(method, typeof(REST.Attributes.Handler));
-					int matchLenghtTmp = attribute.regexp.ToString().Length;
+					int matchLengthTmp = attribute.regexp.ToString().Length;
 					Match matchingUrlTmp =  attribute.regexp.Match(request.URL);
 
-					if (matchingUrlTmp.Success && matchLenghtTmp > matchLenght) {
+					if (matchingUrlTmp.Success && matchLengthTmp > matchLength) {
 						handler = method;
-						matchLenght = matchLenghtTmp;
+						matchLength = matchLengthTmp;
 						matchingUrl = matchingUrlTmp;
 					} 
 				}
