@@ -13,7 +13,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         private HermesFrontendCommand _resetActionsListCmd;
         private HermesFrontendCommand _addActionCmd;
         private IList<EventItem> _events;
-        private bool _isModfied;
+        private bool _isModified;
 
 
         internal EventActions(HermesFrontendCommand resetActionsListCmd, HermesFrontendCommand addActionCmd)
@@ -32,7 +32,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         }
         public void Clear()
         {
-            _isModfied |= (_events.Count > 0);
+            _isModified |= (_events.Count > 0);
             _events.Clear();
         }
         /// <summary>
@@ -54,7 +54,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
                     if (!_events.Contains(postBackEvent))
                     {
                         _events.Add(postBackEvent);
-                        _isModfied = true;
+                        _isModified = true;
                     }
                     bRes = true;
                 }
@@ -74,7 +74,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         {
             get
             {
-                if (!_isModfied)
+                if (!_isModified)
                 {
                     foreach (EventItem itm in this.Events)
                     {
@@ -82,11 +82,11 @@ namespace GALVONIA.WelraNor.Hermes.Forms
                             return true;
                     }
                 }
-                return _isModfied;
+                return _isModified;
             }
             set
             {
-                _isModfied = value;
+                _isModified = value;
                 foreach (EventItem itm in this.Events)
                 {
                     itm.IsModified = value;
