@@ -377,7 +377,7 @@ Public Class Display
         Dim result As String = func.Send_Message("13;0", "4", 120).Replace(Chr(20), "")
         ' A failed exchange returns "-1". For adctype 1 a placeholder record with the normal field
         ' count is returned instead, so callers that split on ";" still find every field.
-        If result <> CStr("-1") Then
+        If result <> "-1" Then
             Return result
         Else
             If adctype = 1 Then
@@ -601,7 +601,7 @@ Public Class Display
         Dim result As String
 
         result = func.Send_Message("43;0", "12", 120).Replace(Chr(20), "")
-        If result <> CStr("-1") Then
+        If result <> "-1" Then
             Return result
         Else
             ' The six-field placeholder keeps balancelineo's reads of fields 3 and 5 working. It
