@@ -20,14 +20,14 @@ Public Class ClsHistorico
         ' Only lines with IdLinea above 0 are archived. Their history numbers start at 0 in the
         ' order Select returns them.
         For Each sLin As DsMonitorCocina.ComandasLineasRow In Comanda.ComandasLineas.Select(String.Format("Terminal = {0} AND Num_Comanda = {1} AND IdLinea > 0", CabeComanda.Terminal, CabeComanda.Num_Comanda))
-            Dim psdf As CapaUtil.CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina
-            psdf = sLin.EstadoLinea
+            Dim Estado As CapaUtil.CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina
+            Estado = sLin.EstadoLinea
             ' Or evaluates all three comparisons. The SLA flag is stored separately from the
             ' passed flag.
-            Dim LineaPasada As Boolean = psdf = 3 Or psdf = 6 Or psdf = 4
+            Dim LineaPasada As Boolean = Estado = 3 Or Estado = 6 Or Estado = 4
 
 
-            LineaHistorico = Historico.HistoricoLineas.AddHistoricoLineasRow(CabeHistorico, NumLineaHistorico, sLin.Nivel, sLin.Unidades, sLin.Descripcion, LineaPasada, psdf = CapaUtil.CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.SuperaSLA, sLin.MinutosDesdeAltaHastaPasado)
+            LineaHistorico = Historico.HistoricoLineas.AddHistoricoLineasRow(CabeHistorico, NumLineaHistorico, sLin.Nivel, sLin.Unidades, sLin.Descripcion, LineaPasada, Estado = CapaUtil.CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.SuperaSLA, sLin.MinutosDesdeAltaHastaPasado)
 
             'Añadimos sublíneas (comentarios y fastfood de cada nivel)
             Dim ProximaSubLinea As Integer = 0
