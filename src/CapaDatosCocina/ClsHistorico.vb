@@ -24,7 +24,7 @@ Public Class ClsHistorico
             Estado = sLin.EstadoLinea
             ' Or evaluates all three comparisons. The SLA flag is stored separately from the
             ' passed flag.
-            Dim LineaPasada As Boolean = Estado = 3 Or Estado = 6 Or Estado = 4
+            Dim LineaPasada As Boolean = Estado = CapaUtil.CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Pasada Or Estado = CapaUtil.CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Avisada Or Estado = CapaUtil.CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Imprimida
 
 
             LineaHistorico = Historico.HistoricoLineas.AddHistoricoLineasRow(CabeHistorico, NumLineaHistorico, sLin.Nivel, sLin.Unidades, sLin.Descripcion, LineaPasada, Estado = CapaUtil.CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.SuperaSLA, sLin.MinutosDesdeAltaHastaPasado)
