@@ -25,7 +25,7 @@ Partial Public Class ClsCocina
         dr.MinutosDesdeAltaHastaPasado = 0
         dr.IdLineaSubstituta = idLineaSubstituta
         dr.NumImpresion = 0
-        dr.EstadoLinea = 0
+        dr.EstadoLinea = EstadosLineaComandaMonitorCocina.LineaNueva
         dr.Nivel_LineaSustituta = dr.Nivel
         Return dr
     End Function

@@ -172,7 +172,7 @@ Partial Public Class ClsCocina
                         Return
                     End If
                     ' EstadoLinea 10 keeps the line out of DameEstadoComanda.
-                    dr.EstadoLinea = 10
+                    dr.EstadoLinea = CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Anulada
                     Dim Ts As TimeSpan = Date.Now.Subtract(dr.HoraAlta)
                     ' Whole minutes from creation, rounded down: created at 12:00:30 and
                     ' passed at 12:07:10 gives 6.
@@ -182,7 +182,7 @@ Partial Public Class ClsCocina
                     If dr.IdLineaSubstituta <> 0 Then
                         Dim drAuxiliar As DsMonitorCocina.ComandasLineasRow = mDsMonitor.ComandasLineas.FindByIdLinea(dr.IdLineaSubstituta)
                         dr.IdLineaSubstituta = 0
-                        dr.EstadoLinea = 10
+                        dr.EstadoLinea = CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Anulada
                         If drAuxiliar IsNot Nothing Then
                             BorrarDatarowEnCascada(drAuxiliar)
                         End If
@@ -264,7 +264,7 @@ Partial Public Class ClsCocina
                             ' Tachar closes the current version with EstadoLinea 10, which
                             ' DameEstadoComanda leaves out, and adds the update as a new
                             ' version with NumCambio one higher.
-                            dr.EstadoLinea = 10
+                            dr.EstadoLinea = CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Anulada
                             drNuevaLinea = CrearLineaCambioMonitorCocina(Terminal, NumComanda, drActualizacion, 0, dr.NumCambio + 1)
                             ' The new version takes its level from the update. When that level
                             ' differs, it is registered for the order after the row is added;
@@ -306,7 +306,7 @@ Partial Public Class ClsCocina
                     Dim Dr As DsMonitorCocina.ComandasLineasRow = CType(mDsMonitor.ComandasLineas.Select(String.Format("Terminal ={0} AND Num_Comanda ={1} AND Linea = {2} AND LineaMenu = {3} AND IdLinea >0", Terminal, NumComanda, Math.Abs(drActualizacion.Linea), 0), "NumCambio DESC")(0), DsMonitorCocina.ComandasLineasRow)
                     ' The same description on a version that is still open (EstadoLinea other
                     ' than 10) means the update is a repeat, and it is dropped.
-                    If Dr.EstadoLinea <> 10 AndAlso Dr.Descripcion = dnew.Descripcion Then
+                    If Dr.EstadoLinea <> CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Anulada AndAlso Dr.Descripcion = dnew.Descripcion Then
                         Exit Sub
                     End If
                     'Eliminar linea Cruz
@@ -347,7 +347,7 @@ Partial Public Class ClsCocina
                         ActualizarLineasMenu(Terminal, NumComanda, drActualizacion, zClsImpresion.TiposEnvioCocina.Cambio, Datos)
                         Return
                     End If
-                    dr.EstadoLinea = 10
+                    dr.EstadoLinea = CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Anulada
                     If dr.IdLineaSubstituta <> 0 Then
                         Dim drAuxiliar As DsMonitorCocina.ComandasLineasRow = mDsMonitor.ComandasLineas.FindByIdLinea(dr.IdLineaSubstituta)
                         dr.IdLineaSubstituta = 0
@@ -406,7 +406,7 @@ Partial Public Class ClsCocina
                             mDsMonitor.ComandasLineas.AddComandasLineasRow(drNuevaLinea)
                             AnyadirSubLineasMenu(drActualizacion.Id, drActualizacion.Linea_Cocina, drActualizacion.Linea, drNuevaLinea.IdLinea, Datos)
                         Case enumComportamientoCambio.Tachar
-                            dr.EstadoLinea = 10
+                            dr.EstadoLinea = CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Anulada
                             drNuevaLinea = CrearLineaMenuCambioMonitorCocina(Terminal, NumComanda, drActualizacion, 0, dr.NumCambio + 1)
                             mDsMonitor.ComandasLineas.AddComandasLineasRow(drNuevaLinea)
                             AnyadirSubLineasMenu(drActualizacion.Id, drActualizacion.Linea_Cocina, drActualizacion.Linea, drNuevaLinea.IdLinea, Datos)
@@ -432,7 +432,7 @@ Partial Public Class ClsCocina
                     Dim Dr As DsMonitorCocina.ComandasLineasRow = CType(mDsMonitor.ComandasLineas.Select(String.Format("Terminal ={0} AND Num_Comanda ={1} AND Linea = {2} AND LineaMenu = {3} AND IdLinea >0", Terminal, NumComanda, Math.Abs(drActualizacion.Linea_Cocina), Math.Abs(drActualizacion.Linea)), "NumCambio DESC")(0), DsMonitorCocina.ComandasLineasRow)
                     ' A repeat of an open version with the same description is dropped, as for
                     ' plain lines.
-                    If Dr.EstadoLinea <> 10 AndAlso Dr.Descripcion = dnew.Descripcion Then
+                    If Dr.EstadoLinea <> CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Anulada AndAlso Dr.Descripcion = dnew.Descripcion Then
                         Exit Sub
                     End If
                     dnew.NumCambio = Dr.NumCambio + 1
@@ -783,7 +783,7 @@ Partial Public Class ClsCocina
                         ' When the newest destination version is closed (10) or transferred
                         ' out (11), the origin line is added as a new version. Otherwise the
                         ' open destination row is reused and only its state changes below.
-                        If drDestinoOrigen.EstadoLinea = 10 Or drDestinoOrigen.EstadoLinea = 11 Then
+                        If drDestinoOrigen.EstadoLinea = CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Anulada Or drDestinoOrigen.EstadoLinea = CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Traspasado Then
                             'La linea es continuación de la última del destino, aporto nuevos datos  
                             drDestinoOrigen = CopiarLineaTraspaso(drOrigenGenerica, InfoTrasp.InfoComandaDestino.Terminal, InfoTrasp.InfoComandaDestino.Numero, infoTraspLin, 0, NumCambioAux)
                         End If
@@ -832,7 +832,7 @@ Partial Public Class ClsCocina
                     ' The origin line's state moves to the destination row. The origin is
                     ' marked 11, which keeps it out of DameEstadoComanda.
                     Dim NuevoEstado As Short = drOrigenGenerica.EstadoLinea
-                    drOrigenGenerica.EstadoLinea = 11
+                    drOrigenGenerica.EstadoLinea = CompartidoTPV_Y_MonitorCocina.EstadosLineaComandaMonitorCocina.Traspasado
                     drDestinoOrigen.EstadoLinea = NuevoEstado
 
                     ' Only a partial transfer leaves an outgoing note on the origin line. The
