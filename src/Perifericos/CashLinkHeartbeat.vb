@@ -28,8 +28,7 @@ Class CashLinkHeartbeat
       Dim bytes As Byte() = System.Convert.FromBase64String(sContenidoBase64)
       Dim sContenido As String = Encoding.UTF8.GetString(bytes)
       Try
-         Dim pedirDenos As CashLinkHeartbeat = JsonConvert.DeserializeObject(Of CashLinkHeartbeat)(sContenido)
-         Return pedirDenos
+         Return JsonConvert.DeserializeObject(Of CashLinkHeartbeat)(sContenido)
       Catch ex As Exception
          Return New CashLinkHeartbeat($"CashLink: ERROR DESERIALIZANDO HEARTBEAT: {ex.Message}")
       End Try

@@ -28,8 +28,7 @@ Class ImaCashHeartbeat
       Dim bytes As Byte() = System.Convert.FromBase64String(sContenidoBase64)
       Dim sContenido As String = Encoding.UTF8.GetString(bytes)
       Try
-         Dim pedirDenos As ImaCashHeartbeat = JsonConvert.DeserializeObject(Of ImaCashHeartbeat)(sContenido)
-         Return pedirDenos
+         Return JsonConvert.DeserializeObject(Of ImaCashHeartbeat)(sContenido)
       Catch ex As Exception
          Return New ImaCashHeartbeat($"IMACASH: ERROR DESERIALIZANDO HEARTBEAT: {ex.Message}")
       End Try
