@@ -56,15 +56,15 @@ Class CashLinkOperationResponse
          End If
          Dim bytes As Byte() = System.Convert.FromBase64String(sContenidoBase64)
          Dim sContenido As String = System.Text.Encoding.UTF8.GetString(bytes)
-         Dim pedirDenos As CashLinkOperationResponse = JsonConvert.DeserializeObject(Of CashLinkOperationResponse)(sContenido)
+         Dim Respuesta As CashLinkOperationResponse = JsonConvert.DeserializeObject(Of CashLinkOperationResponse)(sContenido)
          ' Only this exact text marks a cancel, and any cancel forces IsOK to False.
-         If pedirDenos.ErrorMessage = "Operación cancelada por el usuario" Then
-            pedirDenos.IsCancel = True
+         If Respuesta.ErrorMessage = "Operación cancelada por el usuario" Then
+            Respuesta.IsCancel = True
          End If
-         If pedirDenos.IsCancel Then
-            pedirDenos.IsOK = False
+         If Respuesta.IsCancel Then
+            Respuesta.IsOK = False
          End If
-         Return pedirDenos
+         Return Respuesta
       Catch ex As Exception
          Return New CashLinkOperationResponse($"CashLink: ERROR DESERIALIZANDO OPERATIONRESPONSE: {ex.Message}")
       End Try
