@@ -25,13 +25,13 @@ Public Class EditorLiniaDeComandaViewModel
 	''' <summary>
 	''' Dim at class level makes this field Private. It is the backing store for Cerrar.
 	''' </summary>
-	Dim _cerar As WS_Command
+	Dim _cerrar As WS_Command
 	Public Property Cerrar As WS_Command
 		Get
-			Return _cerar
+			Return _cerrar
 		End Get
 		Set(value As WS_Command)
-			_cerar = value
+			_cerrar = value
 		End Set
 	End Property
 
