@@ -200,8 +200,8 @@ Partial Public Class ClsMonitorCocina
 
         If nuevoNivel <> drACambiar.Nivel Then
             Dim oldNivel As Byte = drACambiar.Nivel
-            Dim dratido = mDsMonitorCocina.ComandaNiveles.FindByTerminalNumComandaNivel(drACambiar.Terminal, drACambiar.Num_Comanda, nuevoNivel)
-            If dratido Is Nothing Then
+            Dim drNivelNuevo = mDsMonitorCocina.ComandaNiveles.FindByTerminalNumComandaNivel(drACambiar.Terminal, drACambiar.Num_Comanda, nuevoNivel)
+            If drNivelNuevo Is Nothing Then
                 mDsMonitorCocina.ComandaNiveles.AddComandaNivelesRow(drACambiar.Terminal, drACambiar.Num_Comanda, mDsMonitorCocina.NivelPlatos.FindByCodigo(nuevoNivel))
             End If
 
