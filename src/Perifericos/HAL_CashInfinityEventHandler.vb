@@ -402,9 +402,9 @@ Public Class HAL_CashInfinityEventHandler
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function GetDeviceStatusIDString(ByVal strID As String) As String
-        Dim conert As Long
-        conert = CLng(strID)
-        Select Case conert
+        Dim StatusId As Long
+        StatusId = CLng(strID)
+        Select Case StatusId
             Case 0
                 Return "STATUS_INTERNAL_ERROR"
             Case 1
