@@ -678,7 +678,7 @@ Partial Public Class ClsMonitorCocina
             Dim impresoraXSalon As IAvisosDeCocina
             Dim idSalon As Decimal
 
-            If c.ComandaMostrada.Tipo_Comanda = 2 Then
+            If c.ComandaMostrada.Tipo_Comanda = BrabeRo.MonitorCocina.TipoComanda.ServicioDomicilio Then
                 'SI ES MODALIDAD SERVICIO A DOMICILIO SIEMPRE ENVIO LA COMANDA A LA IMPRESORA DE LA COCINA DEFASULT
                 idSalon = 99
             Else
