@@ -253,9 +253,9 @@ Partial Public Class ClsMonitorCocina
             drFastFoods.Delete()
         Next
         'Suplementos
-        Dim drsSuplentos As DataRow() = mDsMonitorCocina.LineasSuplementos.Select(String.Format("IdLineaComanda = {0}", -idLineaIn))
-        For i As Integer = 0 To drsSuplentos.Length - 1
-            Dim drSuplemento As LineasSuplementosRow = drsSuplentos(i)
+        Dim drsSuplementos As DataRow() = mDsMonitorCocina.LineasSuplementos.Select(String.Format("IdLineaComanda = {0}", -idLineaIn))
+        For i As Integer = 0 To drsSuplementos.Length - 1
+            Dim drSuplemento As LineasSuplementosRow = drsSuplementos(i)
             Dim drSum As LineasSuplementosRow = mDsMonitorCocina.LineasSuplementos.NewLineasSuplementosRow()
             drSum.IdLineaComanda = idLineaIn
 
