@@ -45,7 +45,7 @@ Partial Public Class zContenedorPLUsBalanza
         mBorderRadius = 0
         mBorderSize = 1
         mBorderStyle = BorderStyle.FixedSingle
-        mBackColorInt = Color.FromArgb(CInt(192), CInt(192), CInt(0))
+        mBackColorInt = Color.FromArgb(192, 192, 0)
 
         'Apariencia PLUS
         mPluColorDegradado = False
@@ -984,13 +984,13 @@ Partial Public Class zContenedorPLUsBalanza
             Tecla.Text = Estructura.TextoLinea1
             Tecla.Text2 = Estructura.TextoLinea2
             Tecla.EstiloTecla = zModTiposTPV.EstilosTecla.Grafico
-            Tecla.ColorExtInicial = Color.FromArgb(CInt(242), CInt(242), CInt(242))
-            Tecla.ColorExtFinal = Color.FromArgb(CInt(118), CInt(118), CInt(118))
-            Tecla.ColorBiselInicial = Color.FromArgb(CInt(177), CInt(177), CInt(177))
-            Tecla.ColorBiselFinal = Color.FromArgb(CInt(212), CInt(212), CInt(212))
-            Tecla.ColorIntInicial = Color.FromArgb(CInt(235), CInt(235), CInt(235))
-            Tecla.ColorIntFinal = Color.FromArgb(CInt(124), CInt(124), CInt(124))
-            Tecla.ColorSombra = Color.FromArgb(CInt(46), CInt(46), CInt(46))
+            Tecla.ColorExtInicial = Color.FromArgb(242, 242, 242)
+            Tecla.ColorExtFinal = Color.FromArgb(118, 118, 118)
+            Tecla.ColorBiselInicial = Color.FromArgb(177, 177, 177)
+            Tecla.ColorBiselFinal = Color.FromArgb(212, 212, 212)
+            Tecla.ColorIntInicial = Color.FromArgb(235, 235, 235)
+            Tecla.ColorIntFinal = Color.FromArgb(124, 124, 124)
+            Tecla.ColorSombra = Color.FromArgb(46, 46, 46)
             Tecla.Font = Me.Font
 
             'Eliminamos el plu correspondiente de los controles del contenedor

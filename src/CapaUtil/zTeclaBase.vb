@@ -47,8 +47,8 @@ Partial Public Class zTeclaBase
     ''' Starting fonts for the drawn characters. The first fit keeps only their family and style,
     ''' because the size search starts from the text rectangle's width.
     ''' </summary>
-    Private FuenteGraf As New Font("Arial", CInt(48), FontStyle.Regular, GraphicsUnit.Pixel)
-    Private FuenteGrafAlt As New Font("Arial", CInt(24), FontStyle.Regular, GraphicsUnit.Pixel)
+    Private FuenteGraf As New Font("Arial", 48, FontStyle.Regular, GraphicsUnit.Pixel)
+    Private FuenteGrafAlt As New Font("Arial", 24, FontStyle.Regular, GraphicsUnit.Pixel)
 
     ' Flag que regula el redibujado del control
     Private mRecalcularEstilo As Boolean

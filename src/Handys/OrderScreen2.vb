@@ -66,7 +66,7 @@ Partial Public Class OrderScreen2
         Posi.X = Zon4._left
         ' One unit below the function column: 5 + 140 + 1 = 146, the same row as the footer zone.
         Posi.Y = Zon4._top + Zon4._height + 1
-        _pageToggle = New ToggleControl(but, Posi, String.Format("{0} {1}", Chr(CInt(24)), Chr(CInt(25))))
+        _pageToggle = New ToggleControl(but, Posi, String.Format("{0} {1}", Chr(24), Chr(25)))
 
         _functionGrid = New GridControl(but, 10, Zon4)
         _functionGrid.ami(Me, fmtPrecioDer)
