@@ -68,8 +68,7 @@ Public Class ClsPruebaDeDisenyos
             If DatosImpresion.Haydatos = False Then Return Traduc(19988)
 
 
-            Dim retorno = (clsimp.ImprimirDisenyo(False, DatosImpresion.Ds, DatosImpresion.DtMaster))
-            Return retorno
+            Return clsimp.ImprimirDisenyo(False, DatosImpresion.Ds, DatosImpresion.DtMaster)
         End Function
 
 
