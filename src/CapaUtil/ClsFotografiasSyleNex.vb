@@ -223,7 +223,7 @@ Public Class ClsFotografiasSyleNex
         Dim qualityEncoder As Encoder = System.Drawing.Imaging.Encoder.Quality
 
         Dim qualityParameters As New EncoderParameters(1)
-        qualityParameters.Param(0) = New EncoderParameter(qualityEncoder, CLng(NivelCalidad))
+        qualityParameters.Param(0) = New EncoderParameter(qualityEncoder, NivelCalidad)
         Dim FicheroSalida As New IO.MemoryStream
         imagen.Save(FicheroSalida, encoder, qualityParameters)
 

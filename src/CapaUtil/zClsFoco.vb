@@ -15,7 +15,7 @@ Public Class zClsFoco
 
     Private disposedValue As Boolean = False        ' Para detectar llamadas redundantes
 
-    Public ColorFoco As Color = Color.FromArgb(CType(CType(252, Byte), Integer), CType(CType(189, Byte), Integer), CType(CType(157, Byte), Integer))
+    Public ColorFoco As Color = Color.FromArgb(252, 189, 157)
     ''' <summary>
     ''' Integer Nothing is 0 until EnlazarAMto sets the key size.
     ''' </summary>
