@@ -89,7 +89,6 @@ Public Class BotonMaximizarMinimizar
             xHover = True
             RedibujarControl()
         End If
-        Return
     End Sub
 
     Protected Overloads Overrides Sub OnMouseLeave(ByVal e As EventArgs)
@@ -98,7 +97,6 @@ Public Class BotonMaximizarMinimizar
             xHover = False
             RedibujarControl()
         End If
-        Return
     End Sub
 
 
@@ -136,7 +134,6 @@ Public Class BotonMaximizarMinimizar
             DibujarControl(pe)
         Catch ex As Exception
         End Try
-        Return
     End Sub
 
     Public Delegate Sub ClickEventHandler(ByVal sender As Object, ByVal e As EventArgs)
@@ -147,7 +144,6 @@ Public Class BotonMaximizarMinimizar
     ''' </summary>
     Protected Overloads Overrides Sub OnClick(ByVal e As EventArgs)
         RaiseEvent Click(Me, e)
-        Return
     End Sub
     Protected Overloads Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         MyBase.OnKeyDown(e)
@@ -157,7 +153,6 @@ Public Class BotonMaximizarMinimizar
             RaiseEvent Click(Me, e)
             e.Handled = True
         End If
-        Return
     End Sub
 
     Private Sub DibujarControl(ByVal pe As PaintEventArgs)

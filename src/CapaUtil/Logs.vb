@@ -126,7 +126,6 @@ Public Class LogEnLista
 			' Invoke blocks the calling thread until the UI thread has cleared the list.
 			mListaLog.Invoke(Sub()
 								 mListaLog.Items.Clear()
-								 Return
 							 End Sub)
 		Else
 			mListaLog.Items.Clear()

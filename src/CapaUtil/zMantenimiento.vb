@@ -2675,8 +2675,6 @@ Public Class zMantenimiento
             dr(ubPK) = NLin
         Catch ex As Exception
         End Try
-
-        Return
     End Sub
 
     Private Function zMaxNumDeLinea(ByVal TblLin As DataTable) As Decimal
