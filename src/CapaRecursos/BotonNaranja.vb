@@ -300,7 +300,7 @@ Public Class BotonNaranja : Inherits UserControl
         ' few lines below.
         Text = ""
         xImage = Nothing
-        xIcono = 0
+        xIcono = IconoBoton.SinIcono
         LabelTexto.Text = ""
         ' Clears the designer's default icon. RecalcularTextoIcono does not run here, so the
         ' columns keep the designer's 33/60/7 split until Text, Icono or Image is set.

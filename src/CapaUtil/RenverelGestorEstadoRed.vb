@@ -49,7 +49,7 @@ Friend Class RenverelGestorEstadoRed
     Private Sub INetworkListManagerEvents_ConnectivityChanged(newConnectivity As NLM_CONNECTIVITY) Implements INetworkListManagerEvents.ConnectivityChanged
         Dim blEstadoPrevio As Boolean = mHayConexion
         ' Any nonzero NLM_CONNECTIVITY flag counts as connected. Zero means disconnected.
-        mHayConexion = (newConnectivity <> 0)
+        mHayConexion = (newConnectivity <> NLM_CONNECTIVITY.NLM_CONNECTIVITY_DISCONNECTED)
         ' Xor lets through transitions only, so repeated notifications of the same state raise
         ' nothing. The argument is the new state: True means reconnected.
         If (blEstadoPrevio Xor mHayConexion) Then
@@ -65,7 +65,7 @@ Friend Class RenverelGestorEstadoRed
 
         ' Obtener el estado inicial
         Dim ntwkConnection As NLM_CONNECTIVITY = mNlm.GetConnectivity()
-        mHayConexion = (ntwkConnection <> 0)
+        mHayConexion = (ntwkConnection <> NLM_CONNECTIVITY.NLM_CONNECTIVITY_DISCONNECTED)
 
         For Each myConnection As Integer In DirectCast(System.Enum.GetValues(GetType(NLM_CONNECTIVITY)), Integer())
         Next
