@@ -142,7 +142,7 @@ Public Class FormPropiedadesPanelResize
         ' Load reads m_PanelR without a check, so PaneldeEdicion must be set before the form is
         ' shown. Type 0 keeps only the image button; other types hide it and keep background and
         ' border.
-        If m_PanelR.zTipoDeControl <> 0 Then
+        If m_PanelR.zTipoDeControl <> zModImpresionDeclaracions.TipoElemento.IMAGEN Then
 
             ButtonImagen.Visible = False
         Else

@@ -71,9 +71,9 @@ Public Class zTecladoTactil
             ' "A". Only + ^ % ~ ( ) { } [ ] go in braces, so that SendKeys types them literally
             ' instead of reading them as modifiers or groups (Mono refuses others in braces).
             Case 33 To 122
-                Dim Caracter As zModTiposTPV.FuncionesTecla = 0
+                Dim Caracter As zModTiposTPV.FuncionesTecla = zModTiposTPV.FuncionesTecla.Vacia
                 'Tenemos 2 posibles caracteres por tecla.
-                If tecla.FuncionAlt <> 0 Then
+                If tecla.FuncionAlt <> zModTiposTPV.FuncionesTecla.Vacia Then
                     If ZLaTeclaShiftDer.EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Or ZLaTeclaShiftIzq.EstadoPulsacion = zModTiposTPV.EstadosPulsacion.Pulsado Then
                         Caracter = tecla.FuncionAlt
                     Else
