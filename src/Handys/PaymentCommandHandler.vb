@@ -32,20 +32,20 @@ Partial Public Class PaymentCommandHandler
 
                         Case Else
                             Select Case f.Tipo_FP
-                                Case 2 'hotel
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.TraspasoHotel 'hotel
                                     tp = ProtoPagos.enumTipoPago.Hotel
-                                Case 7 'CabinaRemota
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.TraspasoTerminal 'CabinaRemota
                                     tp = ProtoPagos.enumTipoPago.NoEspecificado
-                                Case 8 'tarjetas pasarela
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago 'tarjetas pasarela
                                     tp = ProtoPagos.enumTipoPago.Pasarela
 
                                     If Client.GetInfoActivacionPasarela(f.Codigo) IsNot Nothing Then
                                         tp = ProtoPagos.enumTipoPago.PasarelaGestionadaEnAndroid
                                     End If
 
-                                Case 12 'efectivo salon
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.EfectivoAuxiliar 'efectivo salon
                                     tp = ProtoPagos.enumTipoPago.Efectivo
-                                Case 14 'Comanderos
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePagoEnAndroid 'Comanderos
                                     tp = ProtoPagos.enumTipoPago.PasarelaGestionadaEnAndroid
                                     ' The last type-14 method in screen order is remembered here.
                                     ' A later CmdPagosAnyadirPagoODevolucionGestionadoAndroid that
@@ -87,14 +87,14 @@ Partial Public Class PaymentCommandHandler
 
                         Case Else
                             Select Case f.Tipo_FP
-                                Case 2 'hotel
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.TraspasoHotel 'hotel
                                     tpPago = ProtoPagos.enumTipoPago.Hotel
                                     anyadir = False
 
-                                Case 7 'CabinaRemota
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.TraspasoTerminal 'CabinaRemota
                                     tpPago = ProtoPagos.enumTipoPago.NoEspecificado
                                     anyadir = False
-                                Case 8 'tarjetas pasarela
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago 'tarjetas pasarela
                                     tpPago = ProtoPagos.enumTipoPago.Pasarela
                                     Dim pas = Client.GetInfoActivacionPasarela(f.Codigo)
 
@@ -105,9 +105,9 @@ Partial Public Class PaymentCommandHandler
                                     If pas IsNot Nothing AndAlso (pas.PaymentType = ProtoInfoActivacionPasarelaEnAndroid.enumTipoPasarelaEnAndroid.DojoPocket OrElse pas.PaymentType = ProtoInfoActivacionPasarelaEnAndroid.enumTipoPasarelaEnAndroid.GlobalPaymentsAgnostica OrElse pas.PaymentType = ProtoInfoActivacionPasarelaEnAndroid.enumTipoPasarelaEnAndroid.Honei) Then
                                         tpPago = ProtoPagos.enumTipoPago.PasarelaGestionadaEnAndroid
                                     End If
-                                Case 12 'efectivo salon
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.EfectivoAuxiliar 'efectivo salon
                                     tpPago = ProtoPagos.enumTipoPago.Efectivo
-                                Case 14 'Android
+                                Case CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePagoEnAndroid 'Android
                                     tpPago = ProtoPagos.enumTipoPago.PasarelaGestionadaEnAndroid
                                 Case Else
                                     tpPago = ProtoPagos.enumTipoPago.NoEspecificado
