@@ -920,7 +920,7 @@ Public Class ClsImpresionDocumentResolver
         'Descripcion
         Dim descripcion As String = dr("Descripcion").ToString
         If descripcion.Length > 25 Then
-            descripcion = descripcion.ToString.Substring(0, 25)
+            descripcion = descripcion.Substring(0, 25)
         End If
         Dim elDesc As New ElementoDisenyo With
                                   {
