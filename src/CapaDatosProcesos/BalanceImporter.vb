@@ -98,7 +98,7 @@ Partial Public Class BalanceImporter
             Dim ultimo_digito As Decimal
 
             Dim arr_texto() As String = Split(texto_fichero, vbNewLine)
-            If CInt(arr_texto.Length) <= 0 Then
+            If arr_texto.Length <= 0 Then
                 Return False
             End If
             For Each linea As String In arr_texto
@@ -206,7 +206,7 @@ Partial Public Class BalanceImporter
 
             Dim campos As String()
             Dim arr_texto() As String = Split(texto_fichero, vbNewLine)
-            If CInt(arr_texto.Length) <= 0 Then
+            If arr_texto.Length <= 0 Then
                 Return False
             End If
             For Each linea As String In arr_texto

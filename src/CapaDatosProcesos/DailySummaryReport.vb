@@ -389,7 +389,7 @@ Partial Public Class SalesReports3
                 ' When the result is not positive, Numeracion and DescNumeracion are not assigned
                 ' here.
                 If NumeroCalculado > 0 Then
-                    AsignarParametro("Numeracion", CDec(NumeroCalculado), True)
+                    AsignarParametro("Numeracion", NumeroCalculado, True)
                     AsignarParametro("DescNumeracion", Traducs.Traducs.Traduc(10797), False)
                 End If
             End If

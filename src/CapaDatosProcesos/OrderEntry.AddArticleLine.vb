@@ -150,9 +150,9 @@ Partial Public Class OrderEntry
 			End If
 			Dim isPack As Boolean
 			If Not profileRow Is Nothing Then
-				isPack = (profileRow.CodigoAsocPack > (CDec(0)))
+				isPack = (profileRow.CodigoAsocPack > 0)
 			Else
-				isPack = (articleRow.CodigoAsocPack > (CDec(0)))
+				isPack = (articleRow.CodigoAsocPack > 0)
 			End If
 
 			If isMenu Then
@@ -249,7 +249,7 @@ Partial Public Class OrderEntry
 					Return
 				End If
 
-				If articleRow.Codigo_Guardarropa > (CDec(0)) Then
+				If articleRow.Codigo_Guardarropa > 0 Then
 					MessageBoxError(Traducs.Traducs.Traduc(9139), False, False)
 					Return
 				End If

@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
             ' value adds each terminal once. With no rows Conta1 stays -1 and the terminal loop
             ' below never runs.
             For Each Dr In DtListado.Select("", "Numerico3")
-                If CBool(TerminalAnt = Dr.Numerico3) = False Then
+                If (TerminalAnt = Dr.Numerico3) = False Then
                     TerminalAnt = Dr.Numerico3
                     Conta1 += 1
                     If Conta1 = 0 Then

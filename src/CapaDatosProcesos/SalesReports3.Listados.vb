@@ -32,18 +32,18 @@ Partial Public Class SalesReports3
             ' If the closing cannot be read, no table is filled or bound.
             If Caja.Leer(TermSel, fechaSel) Then
                 'TRANSACCIONES
-                prmRst(1) = DocumentoVenta.ImportePorTipo(CInt(1), fechaSel, TermSel, TurnoSel)
-                prmRstInt(1) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(1), fechaSel, TermSel, TurnoSel))
-                prmRstInt(2) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(1), fechaSel, TermSel, TurnoSel))
-                prmRst(4) = DocumentoVenta.ImportePorTipo(CInt(6), fechaSel, TermSel, TurnoSel)
-                prmRstInt(3) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(6), fechaSel, TermSel, TurnoSel))
-                prmRstInt(4) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(6), fechaSel, TermSel, TurnoSel))
-                prmRst(7) = DocumentoVenta.ImportePorTipo(CInt(2), fechaSel, TermSel, TurnoSel)
-                prmRstInt(5) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(2), fechaSel, TermSel, TurnoSel))
-                prmRstInt(6) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(2), fechaSel, TermSel, TurnoSel))
-                prmRst(19) = DocumentoVenta.ImportePorTipo(CInt(5), fechaSel, TermSel, TurnoSel)
-                prmRstInt(7) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(5), fechaSel, TermSel, TurnoSel))
-                prmRstInt(8) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(5), fechaSel, TermSel, TurnoSel))
+                prmRst(1) = DocumentoVenta.ImportePorTipo(1, fechaSel, TermSel, TurnoSel)
+                prmRstInt(1) = Convert.ToInt32(DocumentoVenta.NumeroInicial(1, fechaSel, TermSel, TurnoSel))
+                prmRstInt(2) = Convert.ToInt32(DocumentoVenta.NumeroFinal(1, fechaSel, TermSel, TurnoSel))
+                prmRst(4) = DocumentoVenta.ImportePorTipo(6, fechaSel, TermSel, TurnoSel)
+                prmRstInt(3) = Convert.ToInt32(DocumentoVenta.NumeroInicial(6, fechaSel, TermSel, TurnoSel))
+                prmRstInt(4) = Convert.ToInt32(DocumentoVenta.NumeroFinal(6, fechaSel, TermSel, TurnoSel))
+                prmRst(7) = DocumentoVenta.ImportePorTipo(2, fechaSel, TermSel, TurnoSel)
+                prmRstInt(5) = Convert.ToInt32(DocumentoVenta.NumeroInicial(2, fechaSel, TermSel, TurnoSel))
+                prmRstInt(6) = Convert.ToInt32(DocumentoVenta.NumeroFinal(2, fechaSel, TermSel, TurnoSel))
+                prmRst(19) = DocumentoVenta.ImportePorTipo(5, fechaSel, TermSel, TurnoSel)
+                prmRstInt(7) = Convert.ToInt32(DocumentoVenta.NumeroInicial(5, fechaSel, TermSel, TurnoSel))
+                prmRstInt(8) = Convert.ToInt32(DocumentoVenta.NumeroFinal(5, fechaSel, TermSel, TurnoSel))
 
                 If AppConfiguration.ArqueoDetallado() Then
                     Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))

@@ -331,7 +331,7 @@ Partial Public Class SalesReports3
 
                 Next
 
-                vistaDeparPlus.AddDeparPlusRow(_loop, zSQL.FechaMinima, CDec(sQ), CDec(sT), sfPLU(_loop), 0, 0, 0, sfDes(_loop), "", "", 0D)
+                vistaDeparPlus.AddDeparPlusRow(_loop, zSQL.FechaMinima, sQ, sT, sfPLU(_loop), 0, 0, 0, sfDes(_loop), "", "", 0D)
                 ' Assigning Nothing sets a Decimal to 0, which resets the sums for the next PLU.
                 sQ = Nothing
                 sT = Nothing

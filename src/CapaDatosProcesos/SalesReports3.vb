@@ -133,7 +133,7 @@ Partial Public Class SalesReports3
 					' of 160.00 give a row of -10.00.
 					If Not Total_Pagos = Total Then
 						Dim Devol As Decimal = Total - Total_Pagos
-						DsImpuestosAcumuladosFp.AddFpRow(CDec(100), zSQL.FechaMinima, 0, Devol, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", ContrTerm)
+						DsImpuestosAcumuladosFp.AddFpRow(100, zSQL.FechaMinima, 0, Devol, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", ContrTerm)
 					End If
 
 					Total = 0
@@ -182,7 +182,7 @@ Partial Public Class SalesReports3
 
 			If Not Total_Pagos = Total Then
 				Dim Devol As Decimal = Total - Total_Pagos
-				DsImpuestosAcumuladosFp.AddFpRow(CDec(100), zSQL.FechaMinima, 0, Devol, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", ContrTerm)
+				DsImpuestosAcumuladosFp.AddFpRow(100, zSQL.FechaMinima, 0, Devol, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", ContrTerm)
 			End If
 
 			Ta.FillMasivo(DtCamareros, "*", "Camareros", "", "Codigo")
