@@ -4,7 +4,6 @@ Partial Public Class PaylinkReceiptPrinter : Implements PaymentBase
     Private amount As Decimal 'Para no tener que llamar múltiples veces a GetAmount desde el payDesk
     Private currencyCode As String 'Para no tener que llamar múltiples veces a GetCurrencyCode desde el payDesk
 
-    '#1407-#1408
     Private currentPayment As PaymentGatewayManager.PaymentData
     Private previousPayment As PaymentGatewayManager.PaymentData
     Private pendingPayment As PaymentGatewayManager.PaymentData
@@ -48,7 +47,7 @@ Partial Public Class PaylinkReceiptPrinter : Implements PaymentBase
         ' reprint starts at 2, so only the second copy comes out, which is the customer copy for
         ' both sales and refunds.
         Dim pVia As Integer = 1
-        '-#1408 Enviar el cierre en el ticket de establecimiento
+        'Enviar el cierre en el ticket de establecimiento
         If pReimpresion Then pVia = 2
         For pVia = pVia To 2
 
@@ -116,7 +115,6 @@ Partial Public Class PaylinkReceiptPrinter : Implements PaymentBase
             pAux = pImp.CadenaParaJustificantes(pOperacion.Invoice)
             pImp.EscribirTexto(pAux)
 
-            '#7491
             pAux = pImp.CadenaParaJustificantes(String.Format("Código FUC: {0}", pOperacion.aode))
             pImp.EscribirTexto(pAux)
 
