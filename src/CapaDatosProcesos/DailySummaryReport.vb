@@ -4,9 +4,9 @@ Partial Public Class SalesReports3
     ''' <summary> SPOO_VentasTGresumen </summary>
     Partial Public Class DailySummaryReport
         Inherits ParameterListing
-        Private AxfSqlDs As New DsInformes.GeneralDataTable
-        Private AxfSqlDsIvas As New DsInformes.IvaDataTable
-        Private AxfSqlDsFp As New DsInformes.FpDataTable
+        Private DtResumen As New DsInformes.GeneralDataTable
+        Private DtResumenIva As New DsInformes.IvaDataTable
+        Private DtResumenFp As New DsInformes.FpDataTable
         Private _LHayPropina As Boolean
         Private _Propina As Decimal
 
@@ -30,8 +30,8 @@ Partial Public Class SalesReports3
             Dim CuantosFisicas(99) As Decimal
             Dim DtFormasPagoNuevo As New DsInformesPuente.DtFormasPagoNuevoDataTable
             Dim ProxDoc As DsInformesPuente.DtFormasPagoNuevoRow
-            Dim _StSQLFechas_UnIva As String
-            Dim _StSQLFechas_OtrosIvas As String
+            Dim StCampos As String
+            Dim StTabla As String
             Dim Documento As DsInformesDos.DtDocFPRow
 
 
@@ -84,13 +84,13 @@ Partial Public Class SalesReports3
                 End If
             End If
             'CAMPOS
-            _StSQLFechas_UnIva = ""
-            _StSQLFechas_OtrosIvas = ""
+            StCampos = ""
+            StTabla = ""
 
             ' One aggregated row per terminal, document type and combination of the five rates,
             ' carrying the first and last document numbers, the count, and sums of total, bases
             ' and VAT amounts.
-            _StSQLFechas_UnIva = "Documentos_Cabecera.Terminal, Documentos_Cabecera.Tipo, MIN(Documentos_Cabecera.Numero_Documento) AS NumInicial, " &
+            StCampos = "Documentos_Cabecera.Terminal, Documentos_Cabecera.Tipo, MIN(Documentos_Cabecera.Numero_Documento) AS NumInicial, " &
                 "MAX(Documentos_Cabecera.Numero_Documento) AS NumFinal, COUNT(*) AS NumTic, SUM(Documentos_Cabecera.Total_Documento) AS Total_Documento, " &
                 "Terminales.Descripcion, Documentos_Cabecera.IVA1, Documentos_Cabecera.IVA2, Documentos_Cabecera.IVA3, Documentos_Cabecera.IVA4," &
                 "Documentos_Cabecera.IVA5, SUM(Documentos_Cabecera.Base1) AS Base1, SUM(Documentos_Cabecera.Base2) AS Base2, SUM(Documentos_Cabecera.Base3) AS Base3," &
@@ -98,7 +98,7 @@ Partial Public Class SalesReports3
                 "SUM(Documentos_Cabecera.Importe_IVA2) AS Importe_IVA2, SUM(Documentos_Cabecera.Importe_IVA3) AS Importe_IVA3," &
                 "SUM(Documentos_Cabecera.Importe_IVA4) AS Importe_IVA4, SUM(Documentos_Cabecera.Importe_IVA5) AS Importe_IVA5"
             'TABLA
-            _StSQLFechas_OtrosIvas = "Documentos_Cabecera LEFT OUTER JOIN Terminales ON Documentos_Cabecera.Terminal = Terminales.Codigo"
+            StTabla = "Documentos_Cabecera LEFT OUTER JOIN Terminales ON Documentos_Cabecera.Terminal = Terminales.Codigo"
             ' Otros Ivas
             'OTROS IVAS
             Dim _StOtrosIvasAgrupado As String
@@ -108,7 +108,7 @@ Partial Public Class SalesReports3
                 "Documentos_Cabecera.IVA1, Documentos_Cabecera.IVA2, Documentos_Cabecera.IVA3, Documentos_Cabecera.IVA4"
             ' Ordering by Tipo first keeps rows of one type together. The control break below
             ' relies on this, and any other order would emit the same type more than once.
-            Ta.FillMasivo(DtResumenDiario, _StSQLFechas_UnIva, _StSQLFechas_OtrosIvas, StWhere, "Tipo,Terminal,NumInicial", False, True, _StOtrosIvasAgrupado)
+            Ta.FillMasivo(DtResumenDiario, StCampos, StTabla, StWhere, "Tipo,Terminal,NumInicial", False, True, _StOtrosIvasAgrupado)
             Dim IvasEncontrados As Integer
             Dim IvasParaDesglosar As Integer
             Dim TotalDocumento As Decimal
@@ -135,7 +135,7 @@ Partial Public Class SalesReports3
                 If TipoDocumento > 0 Then
                     If ResumenDiario.Tipo <> TipoDocumento Then
                         IvasEncontrados = IvasEncontrados + 1
-                        AxfSqlDs.AddGeneralRow(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
+                        DtResumen.AddGeneralRow(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
                                               TipoDocumento, 0, 0, 0, 0, "", "", Desc,
                                               "", "", "", "", "",
                                               "", "")
@@ -145,7 +145,7 @@ Partial Public Class SalesReports3
                             If vBaseImponible(I) <> 0 Then
                                 ' Numbers breakdown rows across all types and is never reset.
                                 IvasParaDesglosar = IvasParaDesglosar + 1
-                                AxfSqlDsIvas.AddIvaRow(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
+                                DtResumenIva.AddIvaRow(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
                                                            TipoDocumento, 0, 0, NombreImpuesto, "", "",
                                                            0)
                             End If
@@ -264,7 +264,7 @@ Partial Public Class SalesReports3
             ' were read, TipoDocumento is 0 and nothing is emitted.
             If TipoDocumento > 0 Then
                 IvasEncontrados = IvasEncontrados + 1
-                AxfSqlDs.AddGeneralRow(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
+                DtResumen.AddGeneralRow(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
                                       TipoDocumento, 0, 0, 0, 0, "", "", Desc,
                                       "", "", "", "", "",
                                       "", "")
@@ -273,7 +273,7 @@ Partial Public Class SalesReports3
                 For I = 0 To 99
                     If vBaseImponible(I) <> 0 Then
                         IvasParaDesglosar = IvasParaDesglosar + 1
-                        AxfSqlDsIvas.AddIvaRow(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
+                        DtResumenIva.AddIvaRow(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
                                                    TipoDocumento, 0, 0, NombreImpuesto, "", "",
                                                    0)
                     End If
@@ -326,10 +326,10 @@ Partial Public Class SalesReports3
                 End If
             End If
             ' The tip-inclusive total is what gets compared with the payments below.
-            _StSQLFechas_UnIva = "Serie, Numero, Terminal, Total_Con_Propina as Total_Documento"
-            _StSQLFechas_OtrosIvas = "dbo.Documentos_Cabecera"
-            Ta.FillMasivo(DtDocFP, _StSQLFechas_UnIva, _StSQLFechas_OtrosIvas, StWhere, "", False, True, "")
-            Dim Italicaos As Integer
+            StCampos = "Serie, Numero, Terminal, Total_Con_Propina as Total_Documento"
+            StTabla = "dbo.Documentos_Cabecera"
+            Ta.FillMasivo(DtDocFP, StCampos, StTabla, StWhere, "", False, True, "")
+            Dim IndiceFP As Integer
             Dim ImporteTotalFp As Decimal
 
             DtFormasPagoNuevo = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(StWhere)
@@ -354,16 +354,16 @@ Partial Public Class SalesReports3
                     CuantosFisicas(0) += 1
                 End If
             Next
-            Italicaos = 1
+            IndiceFP = 1
             ' Starts at 1 so that slot 0 is not listed as a method. Pending is emitted after all
             ' methods. TotalFP numbers the rows 1, 2, … in emit order.
-            Do While Italicaos <= 99
-                If CuantosFp(Italicaos) > 0 Then
+            Do While IndiceFP <= 99
+                If CuantosFp(IndiceFP) > 0 Then
                     TotalFP += 1
-                    VecDescFP(Italicaos) = PaymentFormNames.FindPaymentMethod(CuantosFp(Italicaos))
-                    AxfSqlDsFp.AddFpRow(TotalFP, zSQL.FechaMinima, CuantosFisicas(Italicaos), VecFP(Italicaos), CuantosFp(Italicaos), 0, 0, 0, VecDescFP(Italicaos), " ", " ", 0)
+                    VecDescFP(IndiceFP) = PaymentFormNames.FindPaymentMethod(CuantosFp(IndiceFP))
+                    DtResumenFp.AddFpRow(TotalFP, zSQL.FechaMinima, CuantosFisicas(IndiceFP), VecFP(IndiceFP), CuantosFp(IndiceFP), 0, 0, 0, VecDescFP(IndiceFP), " ", " ", 0)
                 End If
-                Italicaos = Italicaos + 1
+                IndiceFP = IndiceFP + 1
             Loop
 
             ' Emitted only when the net pending amount is nonzero. Code 999 takes the place of a
@@ -371,13 +371,13 @@ Partial Public Class SalesReports3
             If VecFP(0) <> 0 Then
                 TotalFP += 1
                 VecDescFP(0) = "Pendiente de Cobro"
-                AxfSqlDsFp.AddFpRow(TotalFP, zSQL.FechaMinima, CuantosFisicas(0), VecFP(0), 999, 0, 0, 0, VecDescFP(0), " ", " ", 0)
+                DtResumenFp.AddFpRow(TotalFP, zSQL.FechaMinima, CuantosFisicas(0), VecFP(0), 999, 0, 0, 0, VecDescFP(0), " ", " ", 0)
             End If
-            For Italicaos = 1 To 99
-                CuantosFp(Italicaos) = 0
-                VecDescFP(Italicaos) = ""
-                VecFP(Italicaos) = 0
-                CuantosFisicas(Italicaos) = 0
+            For IndiceFP = 1 To 99
+                CuantosFp(IndiceFP) = 0
+                VecDescFP(IndiceFP) = ""
+                VecFP(IndiceFP) = 0
+                CuantosFisicas(IndiceFP) = 0
             Next
             '------------------------------------------------------------------------------------------------------------------------------------------------
             ' Damos la posibilidad de que en la entrada el usuario pueda dar numeraciones para resetear.(sobre todo para numerar agrupaciones)
@@ -430,9 +430,9 @@ Partial Public Class SalesReports3
             AsignarParametro("Propina", _Propina, True)
             AsignarParametro("ConPropinas", _LHayPropina, True)
             '------------------------------------------------------------------------------------------------------
-            EnlazarListado(AxfSqlDs)
-            EnlazarSublistado("xIvas", AxfSqlDsIvas)
-            EnlazarSublistado("xResumenFP", AxfSqlDsFp)
+            EnlazarListado(DtResumen)
+            EnlazarSublistado("xIvas", DtResumenIva)
+            EnlazarSublistado("xResumenFP", DtResumenFp)
         End Sub
 
 
