@@ -67,10 +67,10 @@ Partial Public Class SalesReports3
                        "COUNT(Caja_Lineas.Importe_Entrada) as NumEntradas, " &
                        "COUNT(Caja_Lineas.Importe_Salida) as NumSalida"
             Tablas = "Caja_Lineas"
-            Dim GroUpBjPr As String = "Caja_Lineas.Terminal, Caja_Lineas.Num_Concepto"
+            Dim GroupBy As String = "Caja_Lineas.Terminal, Caja_Lineas.Num_Concepto"
             ' Grouping by terminal and concept gives one row per pair, holding summed amounts and
             ' counts of non-null amounts.
-            Ta.FillMasivo(Tb, Columnas, Tablas, Where2, "Num_Concepto", False, True, GroUpBjPr)
+            Ta.FillMasivo(Tb, Columnas, Tablas, Where2, "Num_Concepto", False, True, GroupBy)
 
             Dim Con As Integer = 0
             ' Indexed directly by Num_Concepto, so concepts must fall within 0..999. Index 0 is

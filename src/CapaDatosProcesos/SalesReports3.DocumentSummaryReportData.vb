@@ -30,31 +30,31 @@ Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim Wherexload As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim FiltroTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty store filter would leave "AND () AND" in the clause, so it is replaced
                 ' with a filter on terminal 0. The replacement keeps the leading and trailing
                 ' spaces that the concatenation relies on.
-                If Wherexload.Trim = "()" Then Wherexload = " (Terminal = 0) "
+                If FiltroTerminales.Trim = "()" Then FiltroTerminales = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
-                    Cwhere = "Tipo <> 4 AND" & Wherexload & "AND " &
+                    Cwhere = "Tipo <> 4 AND" & FiltroTerminales & "AND " &
                         "Fecha >= " & ParametroSQL("FechaInicial") & " AND " &
                         "Fecha <= " & ParametroSQL("FechaFinal")
                 Else
-                    Cwhere = "Tipo <> 4 AND" & Wherexload & "AND " &
+                    Cwhere = "Tipo <> 4 AND" & FiltroTerminales & "AND " &
                         "Fecha >= " & ParametroSQL("FechaInicial") & " AND " &
                         "Fecha <= " & ParametroSQL("FechaFinal") & " AND " &
                         "Turno = " & ParametroSQL("Turno")
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim Wherexload As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
-                If Wherexload.Trim = "()" Then Wherexload = " (Terminal = 0) "
+                Dim FiltroTerminales As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                If FiltroTerminales.Trim = "()" Then FiltroTerminales = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
-                    Cwhere = "Tipo <> 4 AND" & Wherexload & "AND " &
+                    Cwhere = "Tipo <> 4 AND" & FiltroTerminales & "AND " &
                         "Fecha >= " & ParametroSQL("FechaInicial") & " AND " &
                         "Fecha <= " & ParametroSQL("FechaFinal")
                 Else
-                    Cwhere = "Tipo <> 4 AND" & Wherexload & "AND " &
+                    Cwhere = "Tipo <> 4 AND" & FiltroTerminales & "AND " &
                         "Fecha >= " & ParametroSQL("FechaInicial") & " AND " &
                         "Fecha <= " & ParametroSQL("FechaFinal") & " AND " &
                         "Turno = " & ParametroSQL("Turno")

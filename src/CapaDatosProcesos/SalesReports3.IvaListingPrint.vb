@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
             Dim DtIvaContraRow As DsInformes.IvaRow
             Dim Ind_Todos As Integer
             Dim Irow As Integer
-            Dim Ind_Draranix As Integer
+            Dim Ind_Iva As Integer
 
             For Ind_Todos = 0 To iPosTerm
 
@@ -167,12 +167,12 @@ Partial Public Class SalesReports3
                         ' Otherwise it goes just after the last slot with a nonzero base. For
                         ' example, with 21% in slot 0 and 10% in slot 1, a 4% rate lands in slot
                         ' 2. Unused slots hold 0, so a 0% rate matches the first unused slot.
-                        For Ind_Draranix = 0 To 99
-                            If LineasIva(Ind_Draranix) = DtDocIvaRow.IVA1 Then
-                                Ind_Recorrido = Ind_Draranix
+                        For Ind_Iva = 0 To 99
+                            If LineasIva(Ind_Iva) = DtDocIvaRow.IVA1 Then
+                                Ind_Recorrido = Ind_Iva
                                 Exit For
                             Else
-                                If LineasBase(Ind_Draranix) <> 0 Then Ind_Recorrido = Ind_Draranix + 1
+                                If LineasBase(Ind_Iva) <> 0 Then Ind_Recorrido = Ind_Iva + 1
                             End If
                         Next
                         LineasIva(Ind_Recorrido) = DtDocIvaRow.IVA1
@@ -185,12 +185,12 @@ Partial Public Class SalesReports3
                     If DtDocIvaRow.Base2 <> 0 Then
 
                         Ind_Recorrido = 0
-                        For Ind_Draranix = 0 To 99
-                            If LineasIva(Ind_Draranix) = DtDocIvaRow.IVA2 Then
-                                Ind_Recorrido = Ind_Draranix
+                        For Ind_Iva = 0 To 99
+                            If LineasIva(Ind_Iva) = DtDocIvaRow.IVA2 Then
+                                Ind_Recorrido = Ind_Iva
                                 Exit For
                             Else
-                                If LineasBase(Ind_Draranix) <> 0 Then Ind_Recorrido = Ind_Draranix + 1
+                                If LineasBase(Ind_Iva) <> 0 Then Ind_Recorrido = Ind_Iva + 1
                             End If
 
                         Next
@@ -204,13 +204,13 @@ Partial Public Class SalesReports3
 
                     If DtDocIvaRow.Base3 <> 0 Then
                         Ind_Recorrido = 0
-                        For Ind_Draranix = 0 To 99
+                        For Ind_Iva = 0 To 99
 
-                            If LineasIva(Ind_Draranix) = DtDocIvaRow.IVA3 Then
-                                Ind_Recorrido = Ind_Draranix
+                            If LineasIva(Ind_Iva) = DtDocIvaRow.IVA3 Then
+                                Ind_Recorrido = Ind_Iva
                                 Exit For
                             Else
-                                If LineasBase(Ind_Draranix) <> 0 Then Ind_Recorrido = Ind_Draranix + 1
+                                If LineasBase(Ind_Iva) <> 0 Then Ind_Recorrido = Ind_Iva + 1
                             End If
                         Next
                         LineasIva(Ind_Recorrido) = DtDocIvaRow.IVA3
@@ -223,13 +223,13 @@ Partial Public Class SalesReports3
                     If DtDocIvaRow.Base4 <> 0 Then
 
                         Ind_Recorrido = 0
-                        For Ind_Draranix = 0 To 99
+                        For Ind_Iva = 0 To 99
 
-                            If LineasIva(Ind_Draranix) = DtDocIvaRow.IVA4 Then
-                                Ind_Recorrido = Ind_Draranix
+                            If LineasIva(Ind_Iva) = DtDocIvaRow.IVA4 Then
+                                Ind_Recorrido = Ind_Iva
                                 Exit For
                             Else
-                                If LineasBase(Ind_Draranix) <> 0 Then Ind_Recorrido = Ind_Draranix + 1
+                                If LineasBase(Ind_Iva) <> 0 Then Ind_Recorrido = Ind_Iva + 1
                             End If
                         Next
                         LineasIva(Ind_Recorrido) = DtDocIvaRow.IVA4
@@ -241,12 +241,12 @@ Partial Public Class SalesReports3
 
                     If DtDocIvaRow.Base5 <> 0 Then
                         Ind_Recorrido = 0
-                        For Ind_Draranix = 0 To 99
-                            If LineasIva(Ind_Draranix) = DtDocIvaRow.IVA5 Then
-                                Ind_Recorrido = Ind_Draranix
+                        For Ind_Iva = 0 To 99
+                            If LineasIva(Ind_Iva) = DtDocIvaRow.IVA5 Then
+                                Ind_Recorrido = Ind_Iva
                                 Exit For
                             Else
-                                If LineasBase(Ind_Draranix) <> 0 Then Ind_Recorrido = Ind_Draranix + 1
+                                If LineasBase(Ind_Iva) <> 0 Then Ind_Recorrido = Ind_Iva + 1
                             End If
                         Next
                         LineasIva(Ind_Recorrido) = DtDocIvaRow.IVA5
