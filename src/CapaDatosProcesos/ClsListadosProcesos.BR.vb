@@ -313,7 +313,7 @@ Partial Public Class SalesReports3
 
                 ' Per-rate summary from a separate table, ordered by rate (Numerico1). The TOTAL
                 ' column is Numerico2 + Numerico3.
-                For Each filaIva As CapaDatosProcesos.DsInformes.IvaRow In Dbug.Select("Terminal = " & CStr(Terminales(rb)), "Numerico1")
+                For Each filaIva As CapaDatosProcesos.DsInformes.IvaRow In DtResumenIva.Select("Terminal = " & CStr(Terminales(rb)), "Numerico1")
                     Cadena = zFormatStr.sDecimal(filaIva.Numerico1, zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cadena1 = zFormatStr.sDecimal(filaIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     Cadena2 = zFormatStr.sDecimal(filaIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
@@ -334,7 +334,7 @@ Partial Public Class SalesReports3
                 ClsImp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto & "     TOTAL")
 
                 ' No sort order is given, so rates print in table order.
-                For Each totIva As CapaDatosProcesos.DsInformes.IvaRow In DbugDos.Select()
+                For Each totIva As CapaDatosProcesos.DsInformes.IvaRow In DtResumenIvaTotal.Select()
                     Cadena = zFormatStr.sDecimal(totIva.Numerico1, zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cadena1 = zFormatStr.sDecimal(totIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     Cadena2 = zFormatStr.sDecimal(totIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)

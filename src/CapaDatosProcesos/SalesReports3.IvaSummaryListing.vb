@@ -6,8 +6,8 @@ Partial Public Class SalesReports3
     Partial Public Class IvaSummaryListing
         Inherits ParameterListing
         Private DtDocIvaFacRec As New DsInformesDos.DtDocIvaFacRecDataTable
-        Private Dbug As New DsInformes.IvaDataTable
-        Private DbugDos As New DsInformes.IvaDataTable
+        Private DtResumenIva As New DsInformes.IvaDataTable
+        Private DtResumenIvaTotal As New DsInformes.IvaDataTable
 
         '==============================================================
         ' Generar Datos
@@ -90,7 +90,7 @@ Partial Public Class SalesReports3
                         ' Slots whose bases add up to zero are not written.
                         If Not bas_array_tot_cli(i) = 0 Then
                             nElementosVarios += 1
-                            Dbug.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(i), bas_array_tot_cli(i), imp_array_tot_cli(i), 0, 0, 0, " ", " ", "  ", terminal)
+                            DtResumenIva.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(i), bas_array_tot_cli(i), imp_array_tot_cli(i), 0, 0, 0, " ", " ", "  ", terminal)
                         End If
                     Next
                     For i = 0 To 99
@@ -195,7 +195,7 @@ Partial Public Class SalesReports3
                 For ii = 0 To 99
                     If Not bas_array_tot_cli(ii) = 0 Then
                         nElementosVarios += 1
-                        Dbug.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(ii), bas_array_tot_cli(ii), imp_array_tot_cli(ii), 0, 0, 0, " ", " ", " ", terminal)
+                        DtResumenIva.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(ii), bas_array_tot_cli(ii), imp_array_tot_cli(ii), 0, 0, 0, " ", " ", " ", terminal)
                     End If
                 Next
             End If
@@ -211,7 +211,7 @@ Partial Public Class SalesReports3
 
             ' Add the per-terminal rows by rate, using the same slot lookup, to get the overall
             ' summary.
-            For Each RegIva As DsInformes.IvaRow In Dbug
+            For Each RegIva As DsInformes.IvaRow In DtResumenIva
                 terminal_actual = 0
                 'busca la base correspon al iva que toca
                 For FilaArrays = 0 To 99
@@ -253,7 +253,7 @@ Partial Public Class SalesReports3
                             nElementosVarios += 1
                             ' The label is the translated text followed by the rate, for example
                             ' text & "21%". Terminal 0 marks a summary row.
-                            DbugDos.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(FilaArrays), bas_array_tot_cli(FilaArrays), imp_array_tot_cli(FilaArrays), 0, 0, 0, Traducs.Traducs.Traduc(1384) & iva_array_tot_cli(FilaArrays).ToString & "%", " ", " ", 0D)
+                            DtResumenIvaTotal.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(FilaArrays), bas_array_tot_cli(FilaArrays), imp_array_tot_cli(FilaArrays), 0, 0, 0, Traducs.Traducs.Traduc(1384) & iva_array_tot_cli(FilaArrays).ToString & "%", " ", " ", 0D)
                         End If
                     Next
                 End If
@@ -264,8 +264,8 @@ Partial Public Class SalesReports3
             End If
 
             EnlazarListado(DtDocIvaFacRec)
-            EnlazarSublistado("ResumenIva", Dbug)
-            EnlazarSublistado("DtResumenIvaTotal", DbugDos)
+            EnlazarSublistado("ResumenIva", DtResumenIva)
+            EnlazarSublistado("DtResumenIvaTotal", DtResumenIvaTotal)
         End Sub
     End Class
 End Class
