@@ -183,7 +183,7 @@ Partial Public Class NativeInvoiceDocument
                          ByVal oCfgCli As CustomerMaintenance)
 
 
-        Dim Oficar As New PaymentFormNames
+        Dim FormaPagoFactura As New PaymentFormNames
         Dim vLFV As FacturasVenta_LineasRow
 
         Dim IVA As Decimal
@@ -235,10 +235,10 @@ Partial Public Class NativeInvoiceDocument
 
         ' If the payment form cannot be read, no prompt-payment or financing is applied and both
         ' percentages stay 0 for the per-rate step below.
-        If Oficar.Leer(RegistroFactura.Forma_Pago) Then
+        If FormaPagoFactura.Leer(RegistroFactura.Forma_Pago) Then
 
-            If Oficar.Datos.Dto_Pronto_Pago > 0 Then
-                Porcen_Dto_ProntoPago = Oficar.Datos.Dto_Pronto_Pago
+            If FormaPagoFactura.Datos.Dto_Pronto_Pago > 0 Then
+                Porcen_Dto_ProntoPago = FormaPagoFactura.Datos.Dto_Pronto_Pago
                 suma2 = 0
 
                 For Each vLFV In Lin(1).Select()
@@ -250,9 +250,9 @@ Partial Public Class NativeInvoiceDocument
                 suma2 = suma2 - RegistroFactura.Importe_Dto
                 RegistroFactura.Base_Dto_ProntoPago = FPrecio(suma2)
 
-                RegistroFactura.Porcen_Dto_ProntoPago = Oficar.Datos.Dto_Pronto_Pago
+                RegistroFactura.Porcen_Dto_ProntoPago = FormaPagoFactura.Datos.Dto_Pronto_Pago
 
-                Pcd = Sign(Oficar.Datos.Dto_Pronto_Pago) * (Abs(FPrecio(RegistroFactura.Base_Dto_ProntoPago * Oficar.Datos.Dto_Pronto_Pago / 100)))
+                Pcd = Sign(FormaPagoFactura.Datos.Dto_Pronto_Pago) * (Abs(FPrecio(RegistroFactura.Base_Dto_ProntoPago * FormaPagoFactura.Datos.Dto_Pronto_Pago / 100)))
                 If RegistroFactura.Base_Dto_ProntoPago < 0 Then
                     RegistroFactura.Importe_Dto_ProntoPago = FPrecio(Pcd * -1)
                 Else
@@ -263,8 +263,8 @@ Partial Public Class NativeInvoiceDocument
             End If
 
             ' -- Calculamos la financiación
-            If Oficar.Datos.Financiacion > 0 Then
-                Porcen_Financiacion = Oficar.Datos.Financiacion
+            If FormaPagoFactura.Datos.Financiacion > 0 Then
+                Porcen_Financiacion = FormaPagoFactura.Datos.Financiacion
 
                 suma2 = 0
                 For Each vLFV In Lin(1).Select()
@@ -276,9 +276,9 @@ Partial Public Class NativeInvoiceDocument
                 suma2 = suma2 - RegistroFactura.Importe_Dto_ProntoPago
                 RegistroFactura.Base_Financiacion = FPrecio(suma2)
 
-                RegistroFactura.Porcen_Financiacion = Oficar.Datos.Financiacion
+                RegistroFactura.Porcen_Financiacion = FormaPagoFactura.Datos.Financiacion
 
-                Pcd = Sign(Oficar.Datos.Financiacion) * (Abs(FPrecio(RegistroFactura.Base_Financiacion * Oficar.Datos.Financiacion / 100)))
+                Pcd = Sign(FormaPagoFactura.Datos.Financiacion) * (Abs(FPrecio(RegistroFactura.Base_Financiacion * FormaPagoFactura.Datos.Financiacion / 100)))
                 If RegistroFactura.Base_Financiacion < 0 Then
                     RegistroFactura.Importe_Financiacion = FPrecio(Pcd * -1)
                 Else
@@ -443,10 +443,10 @@ Partial Public Class NativeInvoiceDocument
 
 
     ''' <summary>
-    ''' Oficar here is the customer configuration. Payment days and holiday periods come from it,
-    ''' while the payment form is read into Oficar2.
+    ''' oCfgCli here is the customer configuration. Payment days and holiday periods come from it,
+    ''' while the payment form is read into FormaPagoFactura.
     ''' </summary>
-    Private Sub Calculo_Vtos(ByVal Oficar As CustomerMaintenance,
+    Private Sub Calculo_Vtos(ByVal oCfgCli As CustomerMaintenance,
                              ByVal oEnumModoFecha As SeriesChecker.DateBasis)
 
 
@@ -461,11 +461,11 @@ Partial Public Class NativeInvoiceDocument
         Dim TipoVto As String = ""
 
 
-        Dim Oficar2 As New PaymentFormNames
+        Dim FormaPagoFactura As New PaymentFormNames
 
 
         ' If the payment form cannot be read, the existing installment rows are left untouched.
-        If Oficar2.Leer(RegistroFactura.Forma_Pago) Then
+        If FormaPagoFactura.Leer(RegistroFactura.Forma_Pago) Then
 
             ' Elegimos o la fecha de factura o la fecha de operacion como fecha base
             If oEnumModoFecha = SeriesChecker.DateBasis.EsFechaFactura Then
@@ -478,8 +478,8 @@ Partial Public Class NativeInvoiceDocument
 
             ' Without bank receipts, and without due dates issued without receipts, a single
             ' installment falls on the base date for the full amount.
-            If Oficar2.Datos.Recibo_Bancario = False AndAlso
-                Oficar2.Datos.EmitirVencimientos_SinRecibos = False Then
+            If FormaPagoFactura.Datos.Recibo_Bancario = False AndAlso
+                FormaPagoFactura.Datos.EmitirVencimientos_SinRecibos = False Then
                 ReDim _ListaVtos(0)
                 Num_Vtos = 1
                 _ListaVtos(0) = New DueInstallment()
@@ -487,29 +487,29 @@ Partial Public Class NativeInvoiceDocument
                 _ListaVtos(0).Importe = RegistroFactura.Total_A_Liquidar
 
             Else
-                Num_Vtos = Oficar2.Datos.Num_Vencimientos
-                Dias_Hasta_Primer_Vencimiento = Oficar2.Datos.Dias_Hasta_Primer_Vencimiento
-                Dias_Entre_Vencimientos = Oficar2.Datos.Dias_Entre_Vencimientos
+                Num_Vtos = FormaPagoFactura.Datos.Num_Vencimientos
+                Dias_Hasta_Primer_Vencimiento = FormaPagoFactura.Datos.Dias_Hasta_Primer_Vencimiento
+                Dias_Entre_Vencimientos = FormaPagoFactura.Datos.Dias_Entre_Vencimientos
 
 
                 Dim _NumDecimalesImporteTotal As Integer = zDecimales.PrecioParaTotal
 
                 ' TipoVto is "R" when there are no payment days, "U" when exactly one is set, and
                 ' "D" when both are set.
-                If CInt(Oficar.CustomerRow.Dia_Pago1) = 0 AndAlso
-                    CInt(Oficar.CustomerRow.Dia_Pago2) = 0 Then
+                If CInt(oCfgCli.CustomerRow.Dia_Pago1) = 0 AndAlso
+                    CInt(oCfgCli.CustomerRow.Dia_Pago2) = 0 Then
                     TipoVto = "R"
                 End If
-                If CInt(Oficar.CustomerRow.Dia_Pago1) > 0 AndAlso
-                    CInt(Oficar.CustomerRow.Dia_Pago2) = 0 Then
+                If CInt(oCfgCli.CustomerRow.Dia_Pago1) > 0 AndAlso
+                    CInt(oCfgCli.CustomerRow.Dia_Pago2) = 0 Then
                     TipoVto = "U"
                 End If
-                If CInt(Oficar.CustomerRow.Dia_Pago1) = 0 AndAlso
-                    CInt(Oficar.CustomerRow.Dia_Pago2) > 0 Then
+                If CInt(oCfgCli.CustomerRow.Dia_Pago1) = 0 AndAlso
+                    CInt(oCfgCli.CustomerRow.Dia_Pago2) > 0 Then
                     TipoVto = "U"
                 End If
-                If CInt(Oficar.CustomerRow.Dia_Pago1) > 0 AndAlso
-                    CInt(Oficar.CustomerRow.Dia_Pago2) > 0 Then
+                If CInt(oCfgCli.CustomerRow.Dia_Pago1) > 0 AndAlso
+                    CInt(oCfgCli.CustomerRow.Dia_Pago2) > 0 Then
                     TipoVto = "D"
                 End If
 
@@ -518,8 +518,8 @@ Partial Public Class NativeInvoiceDocument
                                       Dias_Entre_Vencimientos,
                                       TipoVto,
                                       _NumDecimalesImporteTotal,
-                                      Oficar.CustomerRow.Dia_Pago1,
-                                      Oficar.CustomerRow.Dia_Pago2)
+                                      oCfgCli.CustomerRow.Dia_Pago1,
+                                      oCfgCli.CustomerRow.Dia_Pago2)
 
                 ' Returning here leaves the earlier installment rows in place, because they are
                 ' deleted only further down.
@@ -539,43 +539,43 @@ Partial Public Class NativeInvoiceDocument
 
                 ' Periods are checked in order 1 to 4 and only the first match moves the date. A
                 ' moved date is not checked again against the other periods.
-                If _ListaVtos(zz).Vencimiento >= Oficar.CustomerRow.Fecha_Inicio_Vacaciones1 AndAlso
-                    _ListaVtos(zz).Vencimiento <= Oficar.CustomerRow.Fecha_Final_Vacaciones1 Then
+                If _ListaVtos(zz).Vencimiento >= oCfgCli.CustomerRow.Fecha_Inicio_Vacaciones1 AndAlso
+                    _ListaVtos(zz).Vencimiento <= oCfgCli.CustomerRow.Fecha_Final_Vacaciones1 Then
                     ' A fixed date replaces the due date, and the day count is then added to
                     ' whichever date results. Example: 10 Aug in period 1, with a fixed date of 1
                     ' Sep and 5 days, becomes 6 Sep.
-                    If Oficar.CustomerRow.Fecha_Vto_Vacaciones1 > zSQL.FechaMinima() Then
-                        _ListaVtos(zz).Vencimiento = Oficar.CustomerRow.Fecha_Vto_Vacaciones1
+                    If oCfgCli.CustomerRow.Fecha_Vto_Vacaciones1 > zSQL.FechaMinima() Then
+                        _ListaVtos(zz).Vencimiento = oCfgCli.CustomerRow.Fecha_Vto_Vacaciones1
                     End If
-                    If Oficar.CustomerRow.Dias_Vto_Vacaciones1 > 0 Then
-                        _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(Oficar.CustomerRow.Dias_Vto_Vacaciones1)
+                    If oCfgCli.CustomerRow.Dias_Vto_Vacaciones1 > 0 Then
+                        _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(oCfgCli.CustomerRow.Dias_Vto_Vacaciones1)
                     End If
                 Else
-                    If _ListaVtos(zz).Vencimiento >= Oficar.CustomerRow.Fecha_Inicio_Vacaciones2 AndAlso
-                        _ListaVtos(zz).Vencimiento <= Oficar.CustomerRow.Fecha_Final_Vacaciones2 Then
-                        If Oficar.CustomerRow.Fecha_Vto_Vacaciones2 > zSQL.FechaMinima() Then
-                            _ListaVtos(zz).Vencimiento = Oficar.CustomerRow.Fecha_Vto_Vacaciones2
+                    If _ListaVtos(zz).Vencimiento >= oCfgCli.CustomerRow.Fecha_Inicio_Vacaciones2 AndAlso
+                        _ListaVtos(zz).Vencimiento <= oCfgCli.CustomerRow.Fecha_Final_Vacaciones2 Then
+                        If oCfgCli.CustomerRow.Fecha_Vto_Vacaciones2 > zSQL.FechaMinima() Then
+                            _ListaVtos(zz).Vencimiento = oCfgCli.CustomerRow.Fecha_Vto_Vacaciones2
                         End If
-                        If Oficar.CustomerRow.Dias_Vto_Vacaciones2 > 0 Then
-                            _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(Oficar.CustomerRow.Dias_Vto_Vacaciones2)
+                        If oCfgCli.CustomerRow.Dias_Vto_Vacaciones2 > 0 Then
+                            _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(oCfgCli.CustomerRow.Dias_Vto_Vacaciones2)
                         End If
                     Else
-                        If _ListaVtos(zz).Vencimiento >= Oficar.CustomerRow.Fecha_Inicio_Vacaciones3 AndAlso
-                            _ListaVtos(zz).Vencimiento <= Oficar.CustomerRow.Fecha_Final_Vacaciones3 Then
-                            If Oficar.CustomerRow.Fecha_Vto_Vacaciones3 > zSQL.FechaMinima() Then
-                                _ListaVtos(zz).Vencimiento = Oficar.CustomerRow.Fecha_Vto_Vacaciones3
+                        If _ListaVtos(zz).Vencimiento >= oCfgCli.CustomerRow.Fecha_Inicio_Vacaciones3 AndAlso
+                            _ListaVtos(zz).Vencimiento <= oCfgCli.CustomerRow.Fecha_Final_Vacaciones3 Then
+                            If oCfgCli.CustomerRow.Fecha_Vto_Vacaciones3 > zSQL.FechaMinima() Then
+                                _ListaVtos(zz).Vencimiento = oCfgCli.CustomerRow.Fecha_Vto_Vacaciones3
                             End If
-                            If Oficar.CustomerRow.Dias_Vto_Vacaciones3 > 0 Then
-                                _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(Oficar.CustomerRow.Dias_Vto_Vacaciones3)
+                            If oCfgCli.CustomerRow.Dias_Vto_Vacaciones3 > 0 Then
+                                _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(oCfgCli.CustomerRow.Dias_Vto_Vacaciones3)
                             End If
                         Else
-                            If _ListaVtos(zz).Vencimiento >= Oficar.CustomerRow.Fecha_Inicio_Vacaciones4 AndAlso
-                                _ListaVtos(zz).Vencimiento <= Oficar.CustomerRow.Fecha_Final_Vacaciones4 Then
-                                If Oficar.CustomerRow.Fecha_Vto_Vacaciones4 > zSQL.FechaMinima() Then
-                                    _ListaVtos(zz).Vencimiento = Oficar.CustomerRow.Fecha_Vto_Vacaciones4
+                            If _ListaVtos(zz).Vencimiento >= oCfgCli.CustomerRow.Fecha_Inicio_Vacaciones4 AndAlso
+                                _ListaVtos(zz).Vencimiento <= oCfgCli.CustomerRow.Fecha_Final_Vacaciones4 Then
+                                If oCfgCli.CustomerRow.Fecha_Vto_Vacaciones4 > zSQL.FechaMinima() Then
+                                    _ListaVtos(zz).Vencimiento = oCfgCli.CustomerRow.Fecha_Vto_Vacaciones4
                                 End If
-                                If Oficar.CustomerRow.Dias_Vto_Vacaciones4 > 0 Then
-                                    _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(Oficar.CustomerRow.Dias_Vto_Vacaciones4)
+                                If oCfgCli.CustomerRow.Dias_Vto_Vacaciones4 > 0 Then
+                                    _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(oCfgCli.CustomerRow.Dias_Vto_Vacaciones4)
                                 End If
                             End If
                         End If
@@ -607,7 +607,7 @@ Partial Public Class NativeInvoiceDocument
                 lf.Fecha_Pago = zSQL.FechaMinima()
                 ' Each installment is flagged as a receipt only when the payment form uses bank
                 ' receipts.
-                lf.Recibo = Oficar2.Datos.Recibo_Bancario
+                lf.Recibo = FormaPagoFactura.Datos.Recibo_Bancario
                 lf.Devolucion = False
                 lf.Comentario_Devolucion = ""
                 lf.Cobro_Desde_Tpv = False
