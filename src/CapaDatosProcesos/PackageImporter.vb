@@ -77,7 +77,7 @@ Partial Public Class PackageImporter
         Dim vContinuar As Boolean = True
 
         If AppConfig.emg.atdt = True Then
-            akot(objDataSetDiasOperativa)
+            AnotarTablasPaquete(objDataSetDiasOperativa)
         End If
 
         Dim vofflineFdv As Boolean
@@ -93,7 +93,7 @@ Partial Public Class PackageImporter
         If vofflineFdv = True Then
             zrParamGenerales = AppState.GeneralParams
         Else
-            aknt().Fill(dtParamGenerales, "*", "ParamGenerales")
+            NuevoAdaptador().Fill(dtParamGenerales, "*", "ParamGenerales")
 
             zrParamGenerales = dtParamGenerales.FindByCodigo(1D)
 
@@ -107,7 +107,7 @@ Partial Public Class PackageImporter
         ' to be False.
         Dim vmActualizacionRecepcionDocu As Boolean = (zrParamGenerales.TipoActualizacionDocumentosComu = 0 And Me.modoOffline = False)
 
-        TerminalesInvolucrados_ImporteMovs = akoq(objDataSetDiasOperativa, vContinuar, zMsgError, vmActualizacionRecepcionDocu)
+        TerminalesInvolucrados_ImporteMovs = ImportarDocumentosVenta(objDataSetDiasOperativa, vContinuar, zMsgError, vmActualizacionRecepcionDocu)
         ' The import stops only when there is a message and vContinuar is still True. A message
         ' with vContinuar set to False lets the import go on.
         If vContinuar = True AndAlso zMsgError.Length > 0 Then Return zMsgError
@@ -160,7 +160,7 @@ Partial Public Class PackageImporter
             Next
         End If
 
-        ' Terminals returned by akoq are dropped from the list here, so none of the per-terminal
+        ' Terminals returned by ImportarDocumentosVenta are dropped from the list here, so none of the per-terminal
         ' steps below run for them.
         For Each vItert As Decimal In TerminalesInvolucrados_ImporteMovs
             vmitermin.Remove(vItert)
@@ -170,8 +170,8 @@ Partial Public Class PackageImporter
         vmfiln = CType(objDataSetDiasOperativa.Tables(vmttxEstd), CapaDatos.DsDocumentos.Documentos_CabeceraDataTable)
 
         For Each vTerminal2 As Decimal In vmitermin
-            ' akpd runs for each terminal before any of that terminal's tables are written.
-            akpd(objDataSetDiasOperativa, vTerminal2)
+            ' BorrarLineasCajaTerminal runs for each terminal before any of that terminal's tables are written.
+            BorrarLineasCajaTerminal(objDataSetDiasOperativa, vTerminal2)
 
             Dim vTerminalstx As String = vTerminal2.ToString("0")
             Dim vfiltTrmn As String = String.Format("Terminal = {0}", vTerminalstx)
@@ -180,23 +180,23 @@ Partial Public Class PackageImporter
             Dim vFiltDiariox As String = String.Format("Terminal = {0} AND {1}", vTerminalstx, zSQL.FechaEntre("Fecha", fechaini, fechafin))
 
             ' 0- Tablas de caja: Caja_Arqueo, Caja_Lineas, Caja_SubLineas, Caja_LineasArqueo
-            zResultadoImportacion = akoy(objDataSetDiasOperativa, objList_Tablas_Doc, vFiltDiariox, vfiltTrmn)
+            zResultadoImportacion = GrabarTablas(objDataSetDiasOperativa, objList_Tablas_Doc, vFiltDiariox, vfiltTrmn)
             If zResultadoImportacion.Length > 0 Then Return zResultadoImportacion
 
             ' 0b- Anulaciones y Anulaciones Auxiliares
-            zResultadoImportacion = akoy(objDataSetDiasOperativa, New List(Of String) From {"Anulaciones", "Anulaciones_Auxiliares"}, vFiltDiariox, vfiltTrmn)
+            zResultadoImportacion = GrabarTablas(objDataSetDiasOperativa, New List(Of String) From {"Anulaciones", "Anulaciones_Auxiliares"}, vFiltDiariox, vfiltTrmn)
             If zResultadoImportacion.Length > 0 Then Return zResultadoImportacion
 
-            zResultadoImportacion = akoz(objDataSetDiasOperativa, "AperturasCajon", vFiltDiariox, vfiltTrmn)
+            zResultadoImportacion = GrabarTabla(objDataSetDiasOperativa, "AperturasCajon", vFiltDiariox, vfiltTrmn)
             If zResultadoImportacion.Length > 0 Then Return zResultadoImportacion
 
-            zResultadoImportacion = akoz(objDataSetDiasOperativa, "HistoricoTraspasosMesas", vFiltDiariox, vfiltTrmn)
+            zResultadoImportacion = GrabarTabla(objDataSetDiasOperativa, "HistoricoTraspasosMesas", vFiltDiariox, vfiltTrmn)
             If zResultadoImportacion.Length > 0 Then Return zResultadoImportacion
 
-            zResultadoImportacion = akoz(objDataSetDiasOperativa, "HistoricoTraspasosMesas", vFiltDiariox, vfiltTrmn)
+            zResultadoImportacion = GrabarTabla(objDataSetDiasOperativa, "HistoricoTraspasosMesas", vFiltDiariox, vfiltTrmn)
             If zResultadoImportacion.Length > 0 Then Return zResultadoImportacion
 
-            zResultadoImportacion = akoz(objDataSetDiasOperativa, "ContadorInformes_Dias", vFiltDiariox, vfiltTrmn)
+            zResultadoImportacion = GrabarTabla(objDataSetDiasOperativa, "ContadorInformes_Dias", vFiltDiariox, vfiltTrmn)
             If zResultadoImportacion.Length > 0 Then Return zResultadoImportacion
 
             ComunConsola.AnyadirMensaje(Traduc(6153))
@@ -204,13 +204,13 @@ Partial Public Class PackageImporter
             ' Lines, sublines and the stock recalculation run only when the package has at least
             ' one summary header row.
             If Not objTable Is Nothing AndAlso objTable.Rows.Count > 0 Then
-                Dim daresumen As CapaUtil.zTableAdapter = aknt()
+                Dim daresumen As CapaUtil.zTableAdapter = NuevoAdaptador()
                 Dim dtresumen As New DataTable()
                 daresumen.TimeOut = 600
                 daresumen.Fill(dtresumen, "*", objList_Tablas_Resumen(0), vFiltDiariox)
                 If daresumen.ErrorDescripcion.Length > 0 Then Return daresumen.ErrorDescripcion
 
-                Dim dttemp As DataTable = akui(objTable, vfiltTrmn)
+                Dim dttemp As DataTable = FiltrarFilas(objTable, vfiltTrmn)
                 ' With Omitir_Unid_Act_Almacen, every incoming header is marked as not fully
                 ' updated.
                 If zrParamGenerales.Omitir_Unid_Act_Almacen Then
@@ -226,14 +226,14 @@ Partial Public Class PackageImporter
 
                 ' i is 1 for lines and 2 for sublines. The header at index 0 was written above.
                 For i As Integer = 1 To 2
-                    Dim dapreg As CapaUtil.zTableAdapter = aknt()
+                    Dim dapreg As CapaUtil.zTableAdapter = NuevoAdaptador()
                     dapreg.TimeOut = 600
                     Dim dtactpreg As DataTable = objDataSetDiasOperativa.Tables(objList_Tablas_Resumen(i)) 'Puede ser NULO, no necesariamente se envían todas las tablas
                     If dtactpreg Is Nothing = False Then
                         Dim dtpreg As New DataTable()
                         dapreg.Fill(dtpreg, "*", objList_Tablas_Resumen(i), vFiltDiariox)
                         If dapreg.ErrorDescripcion.Length > 0 Then Return dapreg.ErrorDescripcion
-                        Dim dtactpreg1 As DataTable = akui(dtactpreg, vfiltTrmn)
+                        Dim dtactpreg1 As DataTable = FiltrarFilas(dtactpreg, vfiltTrmn)
 
                         For Each vdrPreg As DataRow In dtactpreg1.Select
 
@@ -340,13 +340,13 @@ Partial Public Class PackageImporter
         Next
 
         'Controles fiscales
-        akov(objDataSetDiasOperativa)
+        ImportarFacturasSustitutivas(objDataSetDiasOperativa)
 
         'Ahora que hemos actualizado documento e historico lineas, vamos a actualizar cajon de arqueos
         If vvm_Esperar_Recepcion_Flag = True Then
             ComunConsola.AnyadirMensaje(Traduc(6157))
             If objDataSetDiasOperativa.Tables("Caja_Arqueo") IsNot Nothing Then
-                Dim zMensaje As String = aktd(objDataSetDiasOperativa.Tables("Caja_Arqueo"), New DateTime(1900, 1, 1))
+                Dim zMensaje As String = MarcarArqueosActualizados(objDataSetDiasOperativa.Tables("Caja_Arqueo"), New DateTime(1900, 1, 1))
                 If zMensaje.Length > 0 Then Return zMensaje
             End If
         End If
@@ -369,14 +369,14 @@ Partial Public Class PackageImporter
         '###################################################################### Tablas para el control fiscal
 
         If objDataSetDiasOperativa.Tables("ControlFiscal_ResultadoFirma") Is Nothing = False Then
-            ' Sorting by Fecha makes the first and last rows give the date range passed to akoz,
+            ' Sorting by Fecha makes the first and last rows give the date range passed to GrabarTabla,
             ' with an empty terminal filter. For example, rows at 09:00, 12:00 and 10:00 give a
             ' range of 09:00 to 12:00.
             Dim vModusDelete() As DataRow = objDataSetDiasOperativa.Tables("ControlFiscal_ResultadoFirma").Select("", "Fecha ASC")
             If vModusDelete.Length > 0 Then
                 Dim dateI As Date = CType(vModusDelete(0), CapaDatosProcesos.DsControlFiscal.ControlFiscal_ResultadoFirmaRow).Fecha
                 Dim dateF As Date = CType(vModusDelete(vModusDelete.Length - 1), CapaDatosProcesos.DsControlFiscal.ControlFiscal_ResultadoFirmaRow).Fecha
-                Call akoz(objDataSetDiasOperativa, "ControlFiscal_ResultadoFirma", zSQL.FechaEntre("Fecha", dateI, dateF), "")
+                Call GrabarTabla(objDataSetDiasOperativa, "ControlFiscal_ResultadoFirma", zSQL.FechaEntre("Fecha", dateI, dateF), "")
                 objDataSetDiasOperativa.Tables("ControlFiscal_ResultadoFirma").Clear()
             End If
 
@@ -394,7 +394,7 @@ Partial Public Class PackageImporter
                 Dim dateF As Date = CType(vModusDelete(vModusDelete.Length - 1), CapaDatos.DsControlFiscalCore.CFCoreTaxRegistryRow).GenerationDateTime
 
                 'Cargamos el rango a borrar
-                Dim vdacfcore_1 As zTableAdapter = aknt()
+                Dim vdacfcore_1 As zTableAdapter = NuevoAdaptador()
                 Dim vdtcfcore_1 As New CapaDatos.DsControlFiscalCore.CFCoreTaxRegistryDataTable
                 vdacfcore_1.Fill(vdtcfcore_1, "*", "CFCoreTaxRegistry", zSQL.FechaEntre("GenerationDateTime", dateI, dateF))
                 Dim vListBorrableCfCore_1 As New List(Of DataRow)
@@ -435,7 +435,7 @@ Partial Public Class PackageImporter
                     CType(objDataSetDiasOperativa.Tables("CFCoreChaining"), CapaDatos.DsControlFiscalCore.CFCoreChainingDataTable)
                 If vdtChaining.Select.Length > 0 Then
                     Dim vdstemp As New CapaDatos.DsControlFiscalCore.CFCoreChainingDataTable
-                    Dim vdatempt As zTableAdapter = aknt()
+                    Dim vdatempt As zTableAdapter = NuevoAdaptador()
                     ' The whole CFCoreChaining table is loaded. Rows are matched on seller NIF and
                     ' installation, and only the first match is used.
                     vdatempt.Fill(vdstemp, "*", "CFCoreChaining")
@@ -471,7 +471,7 @@ Partial Public Class PackageImporter
                 Dim dateF As Date = CType(vModusDelete(vModusDelete.Length - 1), CapaDatos.DsControlFiscalCore.CFCoreTaxEventRegistryRow).GenerationDateTime
 
                 'Cargamos el rango a borrar
-                Dim vdacfcore_1 As zTableAdapter = aknt()
+                Dim vdacfcore_1 As zTableAdapter = NuevoAdaptador()
                 Dim vdtcfcore_1 As New CapaDatos.DsControlFiscalCore.CFCoreTaxEventRegistryDataTable
                 vdacfcore_1.Fill(vdtcfcore_1, "*", "CFCoreTaxEventRegistry", zSQL.FechaEntre("GenerationDateTime", dateI, dateF))
                 Dim vListBorrableCfCore_1 As New List(Of DataRow)
@@ -506,7 +506,7 @@ Partial Public Class PackageImporter
                     CType(objDataSetDiasOperativa.Tables("CFCoreChainingTaxEvent"), CapaDatos.DsControlFiscalCore.CFCoreChainingTaxEventDataTable)
                 If vdtChainingEvent.Select.Length > 0 Then
                     Dim vdstemp As New CapaDatos.DsControlFiscalCore.CFCoreChainingTaxEventDataTable
-                    Dim vdatempt As zTableAdapter = aknt()
+                    Dim vdatempt As zTableAdapter = NuevoAdaptador()
                     vdatempt.Fill(vdstemp, "*", "CFCoreChainingTaxEvent")
                     Dim vInventarioInsert As New List(Of DataRow)
                     For Each vrowt As CapaDatos.DsControlFiscalCore.CFCoreChainingTaxEventRow In vdtChainingEvent.Select
@@ -557,7 +557,7 @@ Partial Public Class PackageImporter
         If objDataSetDiasOperativa.Tables("AlbaranesC_Cabecera") IsNot Nothing Then
             ComunConsola.AnyadirMensaje(Traduc(6223))
             vdsAlbaPV(0) = New DataTable
-            adaptersAlbaPV(0) = aknt()
+            adaptersAlbaPV(0) = NuevoAdaptador()
 
             dsRell(0) = objDataSetDiasOperativa.Tables("AlbaranesC_Cabecera")
             dsRell(1) = objDataSetDiasOperativa.Tables("AlbaranesC_Lineas")
@@ -567,7 +567,7 @@ Partial Public Class PackageImporter
             adaptersAlbaPV(0).Fill(vdsAlbaPV(0), "*", "AlbaranesC_Cabecera")
             If adaptersAlbaPV(0).ErrorDescripcion.Length > 0 Then Return adaptersAlbaPV(0).ErrorDescripcion
 
-            ' Column 0 is read as the series and column 1 as the number. akps is called only for
+            ' Column 0 is read as the series and column 1 as the number. BorrarAlbaranCompraExistente is called only for
             ' notes already stored on the platform.
             For Each oRow As DataRow In dsRell(0).Select
 
@@ -577,7 +577,7 @@ Partial Public Class PackageImporter
                 'Ya existe grabado en Plataforma
                 If vdsAlbaPV(0).Select(String.Format("Serie_Albaran='{0}' AND Codigo={1}", serie, numalba)).Length > 0 Then
 
-                    akps(serie, numalba, dsRell(0), dsRell(1), dsRell(2), dsRell(3))
+                    BorrarAlbaranCompraExistente(serie, numalba, dsRell(0), dsRell(1), dsRell(2), dsRell(3))
 
                 End If
 
@@ -587,7 +587,7 @@ Partial Public Class PackageImporter
         If objDataSetDiasOperativa.Tables("FacturasC_Cabecera") IsNot Nothing Then
             ComunConsola.AnyadirMensaje(Traduc(7399))
             vdsFacPV(0) = New DataTable
-            adaptersFacPV(0) = aknt()
+            adaptersFacPV(0) = NuevoAdaptador()
 
             dsRellFac(0) = objDataSetDiasOperativa.Tables("FacturasC_Cabecera")
             dsRellFac(1) = objDataSetDiasOperativa.Tables("FacturasC_Lineas")
@@ -606,7 +606,7 @@ Partial Public Class PackageImporter
 
                     ' The dsRell entries are Nothing here when the package had no delivery note
                     ' headers.
-                    akpt(serie, numalba, dsRellFac(0), dsRellFac(1), dsRellFac(2), dsRell(0), dsRell(1), dsRell(2), dsRell(3))
+                    BorrarFacturaCompraExistente(serie, numalba, dsRellFac(0), dsRellFac(1), dsRellFac(2), dsRell(0), dsRell(1), dsRell(2), dsRell(3))
 
                 End If
 
@@ -616,17 +616,17 @@ Partial Public Class PackageImporter
         ' These tables are loaded in full, not filtered by the package's notes, even when the
         ' package holds no notes.
         vdsAlbaPV(1) = New DataTable
-        adaptersAlbaPV(1) = aknt()
+        adaptersAlbaPV(1) = NuevoAdaptador()
         adaptersAlbaPV(1).Fill(vdsAlbaPV(1), "*", "AlbaranesC_Lineas")
         If adaptersAlbaPV(1).ErrorDescripcion.Length > 0 Then Return adaptersAlbaPV(1).ErrorDescripcion
 
         vdsAlbaPV(2) = New DataTable
-        adaptersAlbaPV(2) = aknt()
+        adaptersAlbaPV(2) = NuevoAdaptador()
         adaptersAlbaPV(2).Fill(vdsAlbaPV(2), "*", "AlbaranesC_Sublineas")
         If adaptersAlbaPV(2).ErrorDescripcion.Length > 0 Then Return adaptersAlbaPV(2).ErrorDescripcion
 
         vdsAlbaPV(3) = New DataTable
-        adaptersAlbaPV(3) = aknt()
+        adaptersAlbaPV(3) = NuevoAdaptador()
         adaptersAlbaPV(3).Fill(vdsAlbaPV(3), "*", "AlbaranesC_Sublineas_TyC")
         If adaptersAlbaPV(3).ErrorDescripcion.Length > 0 Then Return adaptersAlbaPV(3).ErrorDescripcion
 
@@ -635,7 +635,7 @@ Partial Public Class PackageImporter
         'Actualizamos ALBARANES
         If dsRell(0) Is Nothing = False Then
             ' Each child table is written only if its parent table was in the package. The TyC
-            ' table also needs the package feature, and akta runs only when lines were present.
+            ' table also needs the package feature, and ActualizarStockAlbaranesCompra runs only when lines were present.
             vdsAlbaPV(0).Merge(dsRell(0))
             adaptersAlbaPV(0).Update(vdsAlbaPV(0))
             If adaptersAlbaPV(0).ErrorDescripcion.Length > 0 Then Return adaptersAlbaPV(0).ErrorDescripcion
@@ -657,19 +657,19 @@ Partial Public Class PackageImporter
                 End If
 
                 'Es lo que antes se llamaba actualizo_rapido'
-                zMensaje = akta(fechaini, fechafin, dsRell(1))
+                zMensaje = ActualizarStockAlbaranesCompra(fechaini, fechafin, dsRell(1))
                 If zMensaje.Length > 0 Then Return zMensaje
 
             End If
         End If
 
         vdsFacPV(1) = New DataTable
-        adaptersFacPV(1) = aknt()
+        adaptersFacPV(1) = NuevoAdaptador()
         adaptersFacPV(1).Fill(vdsFacPV(1), "*", "FacturasC_Lineas")
         If adaptersFacPV(1).ErrorDescripcion.Length > 0 Then Return adaptersFacPV(1).ErrorDescripcion
 
         vdsFacPV(2) = New DataTable
-        adaptersFacPV(2) = aknt()
+        adaptersFacPV(2) = NuevoAdaptador()
         adaptersFacPV(2).Fill(vdsFacPV(2), "*", "FacturasC_Vtos")
         If adaptersFacPV(2).ErrorDescripcion.Length > 0 Then Return adaptersFacPV(2).ErrorDescripcion
 
@@ -726,26 +726,26 @@ Partial Public Class PackageImporter
 
             'DataTables Destino
             vdsAPV(0) = New DataTable
-            adaptersAPV(0) = aknt()
+            adaptersAPV(0) = NuevoAdaptador()
             dsRell(0) = objDataSetDiasOperativa.Tables("Regularizaciones_Cabecera")
             adaptersAPV(0).Fill(vdsAPV(0), "*", "Regularizaciones_Cabecera")
             If adaptersAPV(0).ErrorDescripcion.Length > 0 Then Return adaptersAPV(0).ErrorDescripcion
 
             dsRell(1) = objDataSetDiasOperativa.Tables("Regularizaciones_Lineas")
             vdsAPV(1) = New DataTable
-            adaptersAPV(1) = aknt()
+            adaptersAPV(1) = NuevoAdaptador()
             adaptersAPV(1).Fill(vdsAPV(1), "*", "Regularizaciones_Lineas")
             If adaptersAPV(1).ErrorDescripcion.Length > 0 Then Return adaptersAPV(1).ErrorDescripcion
 
             dsRell(2) = objDataSetDiasOperativa.Tables("Regularizaciones_Sublineas")
             vdsAPV(2) = New DataTable
-            adaptersAPV(2) = aknt()
+            adaptersAPV(2) = NuevoAdaptador()
             adaptersAPV(2).Fill(vdsAPV(2), "*", "Regularizaciones_Sublineas")
             If adaptersAPV(2).ErrorDescripcion.Length > 0 Then Return adaptersAPV(2).ErrorDescripcion
 
             dsRell(3) = objDataSetDiasOperativa.Tables("Regularizaciones_Sublineas_TyC")
             vdsAPV(3) = New DataTable
-            adaptersAPV(3) = aknt()
+            adaptersAPV(3) = NuevoAdaptador()
             adaptersAPV(3).Fill(vdsAPV(3), "*", "Regularizaciones_Sublineas_TyC")
             If adaptersAPV(3).ErrorDescripcion.Length > 0 Then Return adaptersAPV(3).ErrorDescripcion
 
@@ -837,8 +837,8 @@ Partial Public Class PackageImporter
             End If
 
             'Es lo que antes se llamaba actualizo_rapido'
-            vmsolret = aktb(fechaini, fechafin, dsRell(2))
-            ' aktb receives the sublines table, whereas for transfers aktc receives the lines
+            vmsolret = ActualizarStockRegularizaciones(fechaini, fechafin, dsRell(2))
+            ' ActualizarStockRegularizaciones receives the sublines table, whereas for transfers ActualizarStockTraspasos receives the lines
             ' table.
             If vmsolret.Length > 0 Then Return vmsolret
 
@@ -874,7 +874,7 @@ Partial Public Class PackageImporter
         If objDataSetDiasOperativa.Tables("TraspasoAlmacenes_Cabecera") IsNot Nothing Then
             ComunConsola.AnyadirMensaje(Traduc(6244))
             vdsAPV(0) = New DataTable
-            adaptersAPV(0) = aknt()
+            adaptersAPV(0) = NuevoAdaptador()
             dsRell(0) = objDataSetDiasOperativa.Tables("TraspasoAlmacenes_Cabecera")
 
             adaptersAPV(0).Fill(vdsAPV(0), "*", "TraspasoAlmacenes_Cabecera")
@@ -882,13 +882,13 @@ Partial Public Class PackageImporter
 
             dsRell(1) = objDataSetDiasOperativa.Tables("TraspasoAlmacenes_Lineas")
             vdsAPV(1) = New DataTable
-            adaptersAPV(1) = aknt()
+            adaptersAPV(1) = NuevoAdaptador()
             adaptersAPV(1).Fill(vdsAPV(1), "*", "TraspasoAlmacenes_Lineas")
             If adaptersAPV(1).ErrorDescripcion.Length > 0 Then Return adaptersAPV(1).ErrorDescripcion
 
             dsRell(2) = objDataSetDiasOperativa.Tables("TraspasoAlmacenes_Sublineas")
             vdsAPV(2) = New DataTable
-            adaptersAPV(2) = aknt()
+            adaptersAPV(2) = NuevoAdaptador()
             adaptersAPV(2).Fill(vdsAPV(2), "*", "TraspasoAlmacenes_Sublineas")
             If adaptersAPV(2).ErrorDescripcion.Length > 0 Then Return adaptersAPV(2).ErrorDescripcion
 
@@ -897,7 +897,7 @@ Partial Public Class PackageImporter
             If AppConfiguration.IsPackageFeatureEnabled() = True Then
                 dsRell(3) = objDataSetDiasOperativa.Tables("TraspasoAlmacenes_Sublineas_TyC")
                 vdsAPV(3) = New DataTable
-                adaptersAPV(3) = aknt()
+                adaptersAPV(3) = NuevoAdaptador()
                 adaptersAPV(3).Fill(vdsAPV(3), "*", "TraspasoAlmacenes_Sublineas_TyC")
                 If adaptersAPV(3).ErrorDescripcion.Length > 0 Then Return adaptersAPV(3).ErrorDescripcion
             End If
@@ -956,7 +956,7 @@ Partial Public Class PackageImporter
                 Return Traduc(6237)
             End Try
 
-            ' Only the header and lines tables are written here, before aktc runs.
+            ' Only the header and lines tables are written here, before ActualizarStockTraspasos runs.
             vdsAPV(0).Merge(dsRell(0))
             adaptersAPV(0).Update(vdsAPV(0))
             If adaptersAPV(0).ErrorDescripcion.Length > 0 Then Return adaptersAPV(0).ErrorDescripcion
@@ -966,7 +966,7 @@ Partial Public Class PackageImporter
             If adaptersAPV(1).ErrorDescripcion.Length > 0 Then Return adaptersAPV(1).ErrorDescripcion
 
             'Es lo que antes se llamaba actualizo_rapido'
-            vmsolret = aktc(fechaini, fechafin, dsRell(1))
+            vmsolret = ActualizarStockTraspasos(fechaini, fechafin, dsRell(1))
             If vmsolret.Length > 0 Then Return vmsolret
 
         End If
@@ -989,7 +989,7 @@ Partial Public Class PackageImporter
         Dim vcderivaRepo As String
         Dim objLog As New EventLogger
 
-        If Me.akqo(objLinea) Then
+        If Me.ExisteAlbaranVenta(objLinea) Then
 
             Mensaje = String.Format("{0}|{1}|Error ixverenndo albarán. Serie: {0} Numero: {1}. Albarán {1} ya existente.Se descartará", objLinea.Serie, objLinea.Num_Albaran)
             objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
@@ -1003,10 +1003,10 @@ Partial Public Class PackageImporter
 
         Else
 
-            ' A missing payment form, representative or carrier is logged and passed to akqs, akqr
-            ' or akqt. An empty reply lets checking continue, while any text rejects the note.
+            ' A missing payment form, representative or carrier is logged and passed to CrearFormaPago, CrearRepresentante
+            ' or CrearAgenciaTransporte. An empty reply lets checking continue, while any text rejects the note.
             If PaymentFormNames.FindPaymentMethod(objLinea.Forma_Pago).Length = 0 AndAlso objLinea.Forma_Pago <> 0 Then
-                vcderivaRepo = akqs(objLinea.Forma_Pago)
+                vcderivaRepo = CrearFormaPago(objLinea.Forma_Pago)
                 Mensaje = String.Format("{0}|{1}|Forma de Pago inexistente. Serie: {0} Numero: {1}. Forma de Pago {2} inexistente. Se creará.",
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
@@ -1020,7 +1020,7 @@ Partial Public Class PackageImporter
             End If
 
             If CommissionCalculator.FindRepresentative(objLinea.Representante).Length = 0 AndAlso objLinea.Representante <> 0 Then
-                vcderivaRepo = akqr(objLinea.Representante)
+                vcderivaRepo = CrearRepresentante(objLinea.Representante)
                 Mensaje = String.Format("{0}|{1}|Representante inexistente. Serie: {0} Numero: {1}. Representante {2} inexistente. Se creará.",
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
@@ -1037,7 +1037,7 @@ Partial Public Class PackageImporter
             End If
 
             If Carrier.CarrierExists(objLinea.Agencia_Transporte) = False AndAlso objLinea.Agencia_Transporte <> 0 Then
-                vcderivaRepo = akqt(objLinea.Agencia_Transporte)
+                vcderivaRepo = CrearAgenciaTransporte(objLinea.Agencia_Transporte)
                 Mensaje = String.Format("{0}|{1}|Agencia de Transporte inexistente. Serie: {0} Numero: {1}. Agencia de Trasporte {2} inexistente. Se creará.",
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
@@ -1062,8 +1062,8 @@ Partial Public Class PackageImporter
                 objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
-            ElseIf Me.akqh(objLinea.Base1, objLinea.Porcen_Iva1, objLinea.Porcen_Rec1) = False Then
-                ' Each band passes its base, VAT and surcharge percentages to akqh. The first band
+            ElseIf Me.EsIvaValido(objLinea.Base1, objLinea.Porcen_Iva1, objLinea.Porcen_Rec1) = False Then
+                ' Each band passes its base, VAT and surcharge percentages to EsIvaValido. The first band
                 ' that fails rejects the note.
                 Mensaje = String.Format("{0}|{1}|Código de iva o recargo de equivalencia incorrecto. Serie: {0} Numero: {1}. Porcentaje de iva {2} Recargo de equivalencia {3} icorrectos.",
                                         objLinea.Serie,
@@ -1073,7 +1073,7 @@ Partial Public Class PackageImporter
                 objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
-            ElseIf Me.akqh(objLinea.Base2, objLinea.Porcen_Iva2, objLinea.Porcen_Rec2) = False Then
+            ElseIf Me.EsIvaValido(objLinea.Base2, objLinea.Porcen_Iva2, objLinea.Porcen_Rec2) = False Then
                 Mensaje = String.Format("{0}|{1}|Código de iva o recargo de equivalencia incorrecto. Serie: {0} Numero: {1}. Porcentaje de iva {2} Recargo de equivalencia {3} icorrectos.",
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
@@ -1082,7 +1082,7 @@ Partial Public Class PackageImporter
                 objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
-            ElseIf Me.akqh(objLinea.Base3, objLinea.Porcen_Iva3, objLinea.Porcen_Rec3) = False Then
+            ElseIf Me.EsIvaValido(objLinea.Base3, objLinea.Porcen_Iva3, objLinea.Porcen_Rec3) = False Then
                 Mensaje = String.Format("{0}|{1}|Código de iva o recargo de equivalencia incorrecto. Serie: {0} Numero: {1}. Porcentaje de iva {2} Recargo de equivalencia {3} icorrectos.",
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
@@ -1091,7 +1091,7 @@ Partial Public Class PackageImporter
                 objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
-            ElseIf Me.akqh(objLinea.Base4, objLinea.Porcen_Iva4, objLinea.Porcen_Rec4) = False Then
+            ElseIf Me.EsIvaValido(objLinea.Base4, objLinea.Porcen_Iva4, objLinea.Porcen_Rec4) = False Then
                 Mensaje = String.Format("{0}|{1}|Código de iva o recargo de equivalencia incorrecto. Serie: {0} Numero: {1}. Porcentaje de iva {2} Recargo de equivalencia {3} icorrectos.",
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
@@ -1100,7 +1100,7 @@ Partial Public Class PackageImporter
                 objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
-            ElseIf Me.akqh(objLinea.Base5, objLinea.Porcen_Iva5, objLinea.Porcen_Rec5) = False Then
+            ElseIf Me.EsIvaValido(objLinea.Base5, objLinea.Porcen_Iva5, objLinea.Porcen_Rec5) = False Then
                 Mensaje = String.Format("{0}|{1}|Código de iva o recargo de equivalencia incorrecto. Serie: {0} Numero: {1}. Porcentaje de iva {2} Recargo de equivalencia {3} icorrectos.",
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
@@ -1145,7 +1145,7 @@ Partial Public Class PackageImporter
         nomtablas(10) = "Articulos_Alergias"
 
         If objDataSetDiasOperativa.Tables("Articulos_Borrados") Is Nothing = False Then
-            Dim vdaddel As zTableAdapter = aknt()
+            Dim vdaddel As zTableAdapter = NuevoAdaptador()
             ' Only deletions with Cod_perfil=0 remove the article itself. Deletions with a profile
             ' are handled in ImportarPerfiles.
             For Each vgentest As DataRow In objDataSetDiasOperativa.Tables("Articulos_Borrados").Select("Cod_perfil=0")
@@ -1168,7 +1168,7 @@ Partial Public Class PackageImporter
         End If
 
         If objDataSetDiasOperativa.Tables("ArticulosAlter_Borrados") IsNot Nothing Then
-            Dim vdaddela As zTableAdapter = aknt()
+            Dim vdaddela As zTableAdapter = NuevoAdaptador()
             Dim vArticAlt As New CapaDatos.DsArticulos.Articulos_AlternativosDataTable
             vdaddela.Fill(vArticAlt, "*", "Articulos_Alternativos")
             For Each vRowt As DataRow In objDataSetDiasOperativa.Tables("ArticulosAlter_Borrados").Select
@@ -1186,7 +1186,7 @@ Partial Public Class PackageImporter
         If AppConfig.epz.atkf = True Then
             ' When set, every bill of materials row is deleted. The package's
             ' Articulos_Escandallos then replaces the table rather than merging into it.
-            aknt().Borrar("Articulos_Escandallos", "")
+            NuevoAdaptador().Borrar("Articulos_Escandallos", "")
         End If
 
         ' Index order matters here: Articulos, at index 0, is written before the tables that refer
@@ -1196,7 +1196,7 @@ Partial Public Class PackageImporter
             If Not dsActual Is Nothing Then
 
                 ComunConsola.AnyadirMensaje(Traduc(6167) & nomtablas(n) & "...")
-                Dim adapterA As zTableAdapter = aknt()
+                Dim adapterA As zTableAdapter = NuevoAdaptador()
                 Dim vdsA As New DataTable
 
                 adapterA.Fill(vdsA, "*", nomtablas(n))
@@ -1268,37 +1268,37 @@ Partial Public Class PackageImporter
 
         If Not objDataSetDiasOperativa.Tables("Articulos_Borrados") Is Nothing Then
 
-            ' This is True when the active connection points at the same database as aknb. That
+            ' This is True when the active connection points at the same database as _conexionPlataforma. That
             ' means the connection strings are equal. Failing that, with the same connection type,
             ' both connections are local or on the same machine, and for anything other than a named instance
             ' also on the same port. With different types, only the machine is compared.
             Dim vmlocalismoUltimaPlataformaCargada As Boolean = (
-                zClsAplicacion.ConexionActiva.ConexSql.CadenaConexionBD = aknb.CadenaConexionBD)
+                zClsAplicacion.ConexionActiva.ConexSql.CadenaConexionBD = _conexionPlataforma.CadenaConexionBD)
 
             If vmlocalismoUltimaPlataformaCargada = False Then
 
-                If zClsAplicacion.ConexionActiva.ConexSql.TipoConexionDatos = aknb.TipoConexionDatos Then
-                    vmlocalismoUltimaPlataformaCargada = zClsAplicacion.ConexionActiva.ConexSql.EsConexionLocal AndAlso aknb.EsConexionLocal
+                If zClsAplicacion.ConexionActiva.ConexSql.TipoConexionDatos = _conexionPlataforma.TipoConexionDatos Then
+                    vmlocalismoUltimaPlataformaCargada = zClsAplicacion.ConexionActiva.ConexSql.EsConexionLocal AndAlso _conexionPlataforma.EsConexionLocal
 
                     If vmlocalismoUltimaPlataformaCargada = False Then
                         If zClsAplicacion.ConexionActiva.ConexSql.TipoConexionDatos = CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQLBrowser Then
                             vmlocalismoUltimaPlataformaCargada =
-                                zClsAplicacion.ConexionActiva.ConexSql.Maquina = aknb.Maquina
+                                zClsAplicacion.ConexionActiva.ConexSql.Maquina = _conexionPlataforma.Maquina
                         Else
                             vmlocalismoUltimaPlataformaCargada =
-                                zClsAplicacion.ConexionActiva.ConexSql.Maquina = aknb.Maquina _
-                            AndAlso zClsAplicacion.ConexionActiva.ConexSql.PuertoConexion = aknb.PuertoConexion
+                                zClsAplicacion.ConexionActiva.ConexSql.Maquina = _conexionPlataforma.Maquina _
+                            AndAlso zClsAplicacion.ConexionActiva.ConexSql.PuertoConexion = _conexionPlataforma.PuertoConexion
                         End If
                     End If
                 Else
                     vmlocalismoUltimaPlataformaCargada = zClsAplicacion.ConexionActiva.ConexSql.Maquina =
-                                                         aknb.Maquina
+                                                         _conexionPlataforma.Maquina
                 End If
 
             End If
 
             Dim vdtTempArticBorr As DataTable = objDataSetDiasOperativa.Tables("Articulos_Borrados")
-            Dim vdataTableAdapterBORRADOPERFIL As zTableAdapter = aknt()
+            Dim vdataTableAdapterBORRADOPERFIL As zTableAdapter = NuevoAdaptador()
             Dim vrClzArtPerfBorrComprArti As New ProfileLineValidator(True)
             For Each vrowConPerfilAsoAbor As DataRow In vdtTempArticBorr.Select("Cod_perfil<>0")
                 ' Deletions are applied only for profiles that Leer finds.
@@ -1331,7 +1331,7 @@ Partial Public Class PackageImporter
 
                     dsTables = New DataTable
 
-                    Dim dav As zTableAdapter = aknt()
+                    Dim dav As zTableAdapter = NuevoAdaptador()
 
                     ' This runs once, before the first profile table is written, and reads
                     ' Perfiles_Terminal. That table must therefore be in the package whenever
@@ -1370,7 +1370,7 @@ Partial Public Class PackageImporter
                 dsActual = objDataSetDiasOperativa.Tables(maxtablas(n))
                 If Not dsActual Is Nothing Then
                     dsTables = New DataTable
-                    Dim dav As zTableAdapter = aknt()
+                    Dim dav As zTableAdapter = NuevoAdaptador()
                     dav.Fill(dsTables, "*", maxtablas(n))
 
                     ComunConsola.AnyadirMensaje(Traduc(6196) & dsActual.Rows.Count.ToString & Traduc(6739) & maxtablas(n) & "...")
@@ -1384,7 +1384,7 @@ Partial Public Class PackageImporter
             ' mode.
             If Not objDataSetDiasOperativa.Tables("Articulos_Borrados") Is Nothing Then
                 If vmtblBorrDelArti = True Then
-                    Dim vddad As zTableAdapter = aknt()
+                    Dim vddad As zTableAdapter = NuevoAdaptador()
                     Dim vddst As New CapaDatos.DsArticulosPerfiles.Articulos_PerfilDataTable
                     Dim vlingrup As Decimal
                     Dim vnumlinfiil As Integer = 0
@@ -1439,7 +1439,7 @@ Partial Public Class PackageImporter
 
         ComunConsola.AnyadirMensaje(Traduc(20372))
 
-        AddHandler aplica.MessageLogged, AddressOf aktw
+        AddHandler aplica.MessageLogged, AddressOf NotificarMensaje
 
         aplica.PrepararRecepcion()
 
@@ -1467,26 +1467,26 @@ Partial Public Class PackageImporter
                         PackageFileReader.ReadPackage(qfichero, vmsolret)
 
                 ' A read failure records the package with PaqueteConGestion set to False, passes
-                ' the file to aktu and moves on to the next file.
+                ' the file to MoverAErroneos and moves on to the next file.
                 If vmsolret.Length > 0 Then
                     ComunConsola.AnyadirMensaje(String.Format(Traduc(20376), qfichero.Name, vmsolret))
                     onrechistinom.InfoPaquete.
-                        AddInfoPaqueteRow(Date.Now, akom(qfichero.Name), qfichero.Name, akol(qfichero.Name),
+                        AddInfoPaqueteRow(Date.Now, TerminalDelNombre(qfichero.Name), qfichero.Name, FechaDelNombre(qfichero.Name),
                                           "Error de lectura del fichero: " & vmsolret, False, qcursmicump, vIdTrm)
-                    aktu(qfichero)
+                    MoverAErroneos(qfichero)
                     Continue For
                 End If
 
                 Dim opConPreg As DsPaqueteComunicaciones
                 Try
                     ' A dataset that is not a DsPaqueteComunicaciones fails this cast. The package
-                    ' is recorded, but unlike a read failure, aktu is not called for its file.
+                    ' is recorded, but unlike a read failure, MoverAErroneos is not called for its file.
                     opConPreg = CType(loPaquetesb, DsPaqueteComunicaciones)
                 Catch ex As Exception
                     ComunConsola.AnyadirMensaje(String.Format("Error al convertir el paquete leído '{0}' -> {1} ",
                                                               qfichero.Name, vmsolret))
                     onrechistinom.InfoPaquete.
-                        AddInfoPaqueteRow(Date.Now, akom(qfichero.Name), qfichero.Name, akol(qfichero.Name),
+                        AddInfoPaqueteRow(Date.Now, TerminalDelNombre(qfichero.Name), qfichero.Name, FechaDelNombre(qfichero.Name),
                                           "Error obteniendo paquete: " & vmsolret, False,
                                           Integer.Parse(CapaUtil.zClsAplicacion.CadenaEmpresaId), vIdTrm)
                     Continue For
@@ -1494,8 +1494,8 @@ Partial Public Class PackageImporter
 
                 ComunConsola.AnyadirMensaje(String.Format(Traduc(20379), qfichero.Name))
 
-                ' akoo performs the import, and any returned text counts as a failure.
-                vmsolret = akoo(opConPreg, conx)
+                ' ImportarPaquete performs the import, and any returned text counts as a failure.
+                vmsolret = ImportarPaquete(opConPreg, conx)
 
                 If vmsolret.Length > 0 Then
 
@@ -1503,11 +1503,11 @@ Partial Public Class PackageImporter
                     ComunConsola.AnyadirMensaje(String.Format(Traduc(20380), vmsolret))
                     Dim zRowIN As DsResumenPaquete.InfoPaqueteRow =
                             onrechistinom.InfoPaquete.AddInfoPaqueteRow(Date.Now,
-                                                                        akom(qfichero.Name),
+                                                                        TerminalDelNombre(qfichero.Name),
                                                                         qfichero.Name,
-                                                                        akol(qfichero.Name),
+                                                                        FechaDelNombre(qfichero.Name),
                                                                         "Error al procesar: " & vmsolret,
-                                                                        aktv(opConPreg),
+                                                                        EsPaqueteConGestion(opConPreg),
                                                                         qcursmicump,
                                                                         vIdTrm)
                     'Lineas del resumen
@@ -1515,7 +1515,7 @@ Partial Public Class PackageImporter
                         ' Only non-empty tables are listed in the summary.
                         If dt.Rows.Count <> 0 Then onrechistinom.Resumen.AddResumenRow(zRowIN, dt.TableName, dt.Rows.Count)
                     Next
-                    aktu(qfichero)
+                    MoverAErroneos(qfichero)
                 Else
 
                     ComunConsola.AnyadirMensaje(String.Format(Traduc(20383), qfichero.Name))
@@ -1533,7 +1533,7 @@ Partial Public Class PackageImporter
                     End Try
 
                     ComunConsola.AnyadirMensaje(Traduc(7276))
-                    aksz(qfichero.Name, opConPreg)
+                    GuardarFicherosExternos(qfichero.Name, opConPreg)
 
                     vmitetrans += 1
 
@@ -1543,7 +1543,7 @@ Partial Public Class PackageImporter
 
             Next
 
-            RemoveHandler aplica.MessageLogged, AddressOf aktw
+            RemoveHandler aplica.MessageLogged, AddressOf NotificarMensaje
 
             ' Failures are written to the log only when at least one package did not import.
             If vconpendrecepsnumtot.Count = vmitetrans Then
@@ -1629,18 +1629,18 @@ Partial Public Class PackageImporter
 #Region "Recepción de un paquete"
 
     ''' <summary>
-    ''' The platform connection of the package being imported (akoo sets it); the adapters aknt
+    ''' The platform connection of the package being imported (ImportarPaquete sets it); the adapters NuevoAdaptador
     ''' gives write there.
     ''' </summary>
-    Private aknb As CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL
+    Private _conexionPlataforma As CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL
 
     ''' <summary>
     ''' A new table adapter on the platform connection (the active connection before any package
     ''' set one).
     ''' </summary>
-    Private Function aknt() As CapaUtil.zTableAdapter
-        If aknb Is Nothing Then Return New CapaUtil.zTableAdapter()
-        Return New CapaUtil.zTableAdapter(aknb)
+    Private Function NuevoAdaptador() As CapaUtil.zTableAdapter
+        If _conexionPlataforma Is Nothing Then Return New CapaUtil.zTableAdapter()
+        Return New CapaUtil.zTableAdapter(_conexionPlataforma)
     End Function
 
     ''' <summary>
@@ -1648,8 +1648,8 @@ Partial Public Class PackageImporter
     ''' references need: articles, profiles, stock adjustments, transfers, purchase notes and
     ''' invoices, sales notes, the days' sales. Returns "" or the first error text.
     ''' </summary>
-    Private Function akoo(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal conexion As CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL) As String
-        aknb = conexion
+    Private Function ImportarPaquete(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal conexion As CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL) As String
+        _conexionPlataforma = conexion
         Dim zResultado As String
 
         If objDataSetDiasOperativa.Tables.Contains("Articulos") OrElse objDataSetDiasOperativa.Tables.Contains("Articulos_Borrados") OrElse objDataSetDiasOperativa.Tables.Contains("ArticulosAlter_Borrados") Then
@@ -1708,7 +1708,7 @@ Partial Public Class PackageImporter
         For Each vTabla As String In {"AlbaranesVenta_Cabecera", "AlbaranesVenta_Lineas", "AlbaranesVenta_Sublineas_Stock", "AlbaranesVenta_Sublineas_TyC"}
             If Not objDataSetDiasOperativa.Tables.Contains(vTabla) Then Continue For
             Dim vdtPaquete As DataTable = objDataSetDiasOperativa.Tables(vTabla)
-            Dim vda As CapaUtil.zTableAdapter = aknt()
+            Dim vda As CapaUtil.zTableAdapter = NuevoAdaptador()
             Dim vdtDestino As New DataTable
             vda.Fill(vdtDestino, "*", vTabla, "1 = 0")
             If vda.ErrorDescripcion.Length > 0 Then Return vda.ErrorDescripcion
@@ -1739,7 +1739,7 @@ Partial Public Class PackageImporter
     ''' Lists in the log every table the package carries and its rows (the detailed reception log
     ''' option).
     ''' </summary>
-    Private Sub akot(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
+    Private Sub AnotarTablasPaquete(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
         For Each vdt As DataTable In objDataSetDiasOperativa.Tables
             ComunConsola.AnyadirMensaje(String.Format("{0}: {1}", vdt.TableName, vdt.Rows.Count))
         Next
@@ -1752,7 +1752,7 @@ Partial Public Class PackageImporter
     ''' vContinuar False, so its other tables are not imported; a database that cannot be read
     ''' leaves vContinuar True and the reason, which stops the import.
     ''' </summary>
-    Private Function akoq(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByRef vContinuar As Boolean, ByRef zMsgError As String, ByVal vActualizar As Boolean) As List(Of Decimal)
+    Private Function ImportarDocumentosVenta(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByRef vContinuar As Boolean, ByRef zMsgError As String, ByVal vActualizar As Boolean) As List(Of Decimal)
         Dim vFallidos As New List(Of Decimal)
         If Not objDataSetDiasOperativa.Tables.Contains("Documentos_Cabecera") Then Return vFallidos
 
@@ -1768,7 +1768,7 @@ Partial Public Class PackageImporter
             Dim vDocumentos As New List(Of DataRow)
             For Each vdrDoc As DataRow In vdtCabeceras.Select("Terminal = " & CapaUtil.zSQL.Numero(vTerminal))
                 Dim vParametros As New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", vdrDoc("Serie")), New SqlClient.SqlParameter("@Numero", vdrDoc("Numero"))}
-                Dim vda As CapaUtil.zTableAdapter = aknt()
+                Dim vda As CapaUtil.zTableAdapter = NuevoAdaptador()
                 Dim vExiste As Object = vda.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Documentos_Cabecera WHERE Serie = @Serie AND Numero = @Numero", vParametros)
                 If vda.ErrorDescripcion.Length > 0 Then
                     zMsgError = vda.ErrorDescripcion
@@ -1778,7 +1778,7 @@ Partial Public Class PackageImporter
                 If vExiste IsNot Nothing AndAlso Not IsDBNull(vExiste) AndAlso CInt(vExiste) > 0 Then
                     If Not vActualizar Then Continue For
                     For n As Integer = vTablas.Length - 1 To 0 Step -1
-                        aknt().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie = @Serie AND Numero = @Numero", vTablas(n)),
+                        NuevoAdaptador().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie = @Serie AND Numero = @Numero", vTablas(n)),
                                                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", vdrDoc("Serie")), New SqlClient.SqlParameter("@Numero", vdrDoc("Numero"))})
                     Next
                 End If
@@ -1788,7 +1788,7 @@ Partial Public Class PackageImporter
             For Each vTabla As String In vTablas
                 If Not objDataSetDiasOperativa.Tables.Contains(vTabla) Then Continue For
                 Dim vdtPaquete As DataTable = objDataSetDiasOperativa.Tables(vTabla)
-                Dim vda As CapaUtil.zTableAdapter = aknt()
+                Dim vda As CapaUtil.zTableAdapter = NuevoAdaptador()
                 Dim vdtDestino As New DataTable
                 vda.Fill(vdtDestino, "*", vTabla, "1 = 0")
                 If vda.ErrorDescripcion.Length > 0 Then
@@ -1818,12 +1818,12 @@ Partial Public Class PackageImporter
     ''' (Caja_Arqueo) the package brings for that terminal are removed, so the day's lines are those
     ''' of the package.
     ''' </summary>
-    Private Sub akpd(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTerminal As Decimal)
+    Private Sub BorrarLineasCajaTerminal(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTerminal As Decimal)
         If Not objDataSetDiasOperativa.Tables.Contains("Caja_Arqueo") Then Exit Sub
         For Each vdr As DataRow In objDataSetDiasOperativa.Tables("Caja_Arqueo").Select("Terminal = " & CapaUtil.zSQL.Numero(vTerminal))
             Dim vDia As Date = CDate(vdr("Fecha")).Date
             For Each vTabla As String In {"Caja_SubLineas", "Caja_Lineas", "Caja_LineasArqueo"}
-                aknt().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Terminal = @Terminal AND Fecha >= @Desde AND Fecha < @Hasta", vTabla),
+                NuevoAdaptador().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Terminal = @Terminal AND Fecha >= @Desde AND Fecha < @Hasta", vTabla),
                                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", vTerminal),
                                                                                              New SqlClient.SqlParameter("@Desde", vDia), New SqlClient.SqlParameter("@Hasta", vDia.AddDays(1))})
             Next
@@ -1831,11 +1831,11 @@ Partial Public Class PackageImporter
     End Sub
 
     ''' <summary>
-    ''' akoz for each table of the list, stopping at the first error.
+    ''' GrabarTabla for each table of the list, stopping at the first error.
     ''' </summary>
-    Private Function akoy(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTablas As List(Of String), ByVal vFiltroBD As String, ByVal vFiltroPaquete As String) As String
+    Private Function GrabarTablas(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTablas As List(Of String), ByVal vFiltroBD As String, ByVal vFiltroPaquete As String) As String
         For Each vTabla As String In vTablas
-            Dim zResultado As String = akoz(objDataSetDiasOperativa, vTabla, vFiltroBD, vFiltroPaquete)
+            Dim zResultado As String = GrabarTabla(objDataSetDiasOperativa, vTabla, vFiltroBD, vFiltroPaquete)
             If zResultado.Length > 0 Then Return zResultado
         Next
         Return ""
@@ -1846,14 +1846,14 @@ Partial Public Class PackageImporter
     ''' of vFiltroPaquete ("" all) merged into them by key, then saved. Returns "" (also when the
     ''' package lacks the table) or the error text.
     ''' </summary>
-    Private Function akoz(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTabla As String, ByVal vFiltroBD As String, ByVal vFiltroPaquete As String) As String
+    Private Function GrabarTabla(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones, ByVal vTabla As String, ByVal vFiltroBD As String, ByVal vFiltroPaquete As String) As String
         If Not objDataSetDiasOperativa.Tables.Contains(vTabla) Then Return ""
-        Dim vda As CapaUtil.zTableAdapter = aknt()
+        Dim vda As CapaUtil.zTableAdapter = NuevoAdaptador()
         vda.TimeOut = 600
         Dim vdtDestino As New DataTable
         vda.Fill(vdtDestino, "*", vTabla, vFiltroBD)
         If vda.ErrorDescripcion.Length > 0 Then Return vda.ErrorDescripcion
-        Dim vdtPaquete As DataTable = akui(objDataSetDiasOperativa.Tables(vTabla), vFiltroPaquete)
+        Dim vdtPaquete As DataTable = FiltrarFilas(objDataSetDiasOperativa.Tables(vTabla), vFiltroPaquete)
         vdtDestino.Merge(vdtPaquete)
         vda.Update(vdtDestino)
         Return vda.ErrorDescripcion
@@ -1862,7 +1862,7 @@ Partial Public Class PackageImporter
     ''' <summary>
     ''' A copy of the rows of a package table that vFiltro selects ("" all of them).
     ''' </summary>
-    Private Shared Function akui(ByVal vdt As DataTable, ByVal vFiltro As String) As DataTable
+    Private Shared Function FiltrarFilas(ByVal vdt As DataTable, ByVal vFiltro As String) As DataTable
         Dim vCopia As DataTable = vdt.Clone()
         For Each vdr As DataRow In vdt.Select(vFiltro)
             vCopia.ImportRow(vdr)
@@ -1874,13 +1874,13 @@ Partial Public Class PackageImporter
     ''' The fiscal documents the package brings besides the signatures: the substitute invoices
     ''' (FacturasSustitutivas) of its dates.
     ''' </summary>
-    Private Sub akov(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
+    Private Sub ImportarFacturasSustitutivas(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
         If Not objDataSetDiasOperativa.Tables.Contains("FacturasSustitutivas_Cabecera") Then Exit Sub
         Dim fechaini As Date = CDate(objDataSetDiasOperativa.Tables("ParametrosPaquete").Rows(0).Item("Fechaini"))
         Dim fechafin As Date = CDate(objDataSetDiasOperativa.Tables("ParametrosPaquete").Rows(0).Item("Fechafin"))
-        Dim zResultado As String = akoz(objDataSetDiasOperativa, "FacturasSustitutivas_Cabecera", zSQL.FechaEntre("Fecha", fechaini, fechafin), "")
+        Dim zResultado As String = GrabarTabla(objDataSetDiasOperativa, "FacturasSustitutivas_Cabecera", zSQL.FechaEntre("Fecha", fechaini, fechafin), "")
         If zResultado.Length = 0 Then
-            zResultado = akoz(objDataSetDiasOperativa, "FacturasSustitutivas_Lineas",
+            zResultado = GrabarTabla(objDataSetDiasOperativa, "FacturasSustitutivas_Lineas",
                               "EXISTS (SELECT 1 FROM FacturasSustitutivas_Cabecera C WHERE C.Serie = FacturasSustitutivas_Lineas.Serie AND C.Numero = FacturasSustitutivas_Lineas.Numero AND " &
                               zSQL.FechaEntre("C.Fecha", fechaini, fechafin) & ")", "")
         End If
@@ -1891,11 +1891,11 @@ Partial Public Class PackageImporter
     ''' The cash counts the package brought (dated from vDesde on) are marked as brought up to date
     ''' now, once the documents they count are in.
     ''' </summary>
-    Private Function aktd(ByVal vdtArqueos As DataTable, ByVal vDesde As DateTime) As String
+    Private Function MarcarArqueosActualizados(ByVal vdtArqueos As DataTable, ByVal vDesde As DateTime) As String
         Dim vAhora As Date = Date.Now
         For Each vdr As DataRow In vdtArqueos.Select()
             If CDate(vdr("Fecha")) < vDesde Then Continue For
-            Dim vda As CapaUtil.zTableAdapter = aknt()
+            Dim vda As CapaUtil.zTableAdapter = NuevoAdaptador()
             vda.EjecutarEscalarConParametros("UPDATE Caja_Arqueo SET Fecha_Ult_Actualizacion = @Dia, Hora_Ult_Actualizacion = @Hora WHERE Terminal = @Terminal AND Fecha = @Fecha",
                                              New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Dia", vAhora.Date), New SqlClient.SqlParameter("@Hora", vAhora),
                                                                                       New SqlClient.SqlParameter("@Terminal", vdr("Terminal")), New SqlClient.SqlParameter("@Fecha", vdr("Fecha"))})
@@ -1908,13 +1908,13 @@ Partial Public Class PackageImporter
     ''' A purchase note the platform already holds is replaced by the package's: its stored lines,
     ''' serial-number and size/colour sublines are removed (those the package brings).
     ''' </summary>
-    Private Sub akps(ByVal serie As String, ByVal numalba As String, ByVal vdtCabecera As DataTable, ByVal vdtLineas As DataTable, ByVal vdtSublineas As DataTable, ByVal vdtTyC As DataTable)
+    Private Sub BorrarAlbaranCompraExistente(ByVal serie As String, ByVal numalba As String, ByVal vdtCabecera As DataTable, ByVal vdtLineas As DataTable, ByVal vdtSublineas As DataTable, ByVal vdtTyC As DataTable)
         Dim vTablas As New List(Of String)
         If vdtTyC IsNot Nothing Then vTablas.Add("AlbaranesC_Sublineas_TyC")
         If vdtSublineas IsNot Nothing Then vTablas.Add("AlbaranesC_Sublineas")
         If vdtLineas IsNot Nothing Then vTablas.Add("AlbaranesC_Lineas")
         For Each vTabla As String In vTablas
-            aknt().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie_Albaran = @Serie AND Codigo = @Codigo", vTabla),
+            NuevoAdaptador().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie_Albaran = @Serie AND Codigo = @Codigo", vTabla),
                                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", serie), New SqlClient.SqlParameter("@Codigo", CDec(numalba))})
         Next
     End Sub
@@ -1922,20 +1922,20 @@ Partial Public Class PackageImporter
     ''' <summary>
     ''' A purchase invoice the platform already holds is replaced by the package's: its stored lines
     ''' and due dates are removed (those the package brings), and so are the parts of the notes it
-    ''' invoices that the package brings again (akps).
+    ''' invoices that the package brings again (BorrarAlbaranCompraExistente).
     ''' </summary>
-    Private Sub akpt(ByVal serie As String, ByVal numfra As String, ByVal vdtFacCabecera As DataTable, ByVal vdtFacLineas As DataTable, ByVal vdtFacVtos As DataTable,
+    Private Sub BorrarFacturaCompraExistente(ByVal serie As String, ByVal numfra As String, ByVal vdtFacCabecera As DataTable, ByVal vdtFacLineas As DataTable, ByVal vdtFacVtos As DataTable,
                      ByVal vdtAlbCabecera As DataTable, ByVal vdtAlbLineas As DataTable, ByVal vdtAlbSublineas As DataTable, ByVal vdtAlbTyC As DataTable)
         Dim vTablas As New List(Of String)
         If vdtFacVtos IsNot Nothing Then vTablas.Add("FacturasC_Vtos")
         If vdtFacLineas IsNot Nothing Then vTablas.Add("FacturasC_Lineas")
         For Each vTabla As String In vTablas
-            aknt().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie = @Serie AND N_FRA = @Numero", vTabla),
+            NuevoAdaptador().EjecutarEscalarConParametros(String.Format("DELETE FROM {0} WHERE Serie = @Serie AND N_FRA = @Numero", vTabla),
                                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", serie), New SqlClient.SqlParameter("@Numero", CDec(numfra))})
         Next
         If vdtAlbCabecera Is Nothing Then Exit Sub
         For Each vdrNota As DataRow In vdtAlbCabecera.Select(String.Format("Serie_Factura = '{0}' AND Cod_Factura = {1}", serie.Replace("'", "''"), CapaUtil.zSQL.Numero(CDec(numfra))))
-            akps(CStr(vdrNota("Serie_Albaran")), CStr(vdrNota("Codigo")), vdtAlbCabecera, vdtAlbLineas, vdtAlbSublineas, vdtAlbTyC)
+            BorrarAlbaranCompraExistente(CStr(vdrNota("Serie_Albaran")), CStr(vdrNota("Codigo")), vdtAlbCabecera, vdtAlbLineas, vdtAlbSublineas, vdtAlbTyC)
         Next
     End Sub
 
@@ -1943,7 +1943,7 @@ Partial Public Class PackageImporter
     ''' Stock of the received purchase notes: each note whose lines the package brought posts the
     ''' articles of those lines as a purchase (PriceUpdater2.ActualizarStock).
     ''' </summary>
-    Private Function akta(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtLineas As DataTable) As String
+    Private Function ActualizarStockAlbaranesCompra(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtLineas As DataTable) As String
         Dim vNotas As New Dictionary(Of String, HashSet(Of Decimal))
         For Each vdr As DataRow In vdtLineas.Select()
             Dim vClave As String = CStr(vdr("Serie_Albaran")) & ControlChars.Tab & CStr(vdr("Codigo"))
@@ -1964,7 +1964,7 @@ Partial Public Class PackageImporter
     ''' Stock of the received adjustments: their warehouse sublines are posted as adjustments, one
     ''' posting per date.
     ''' </summary>
-    Private Function aktb(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtSublineas As DataTable) As String
+    Private Function ActualizarStockRegularizaciones(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtSublineas As DataTable) As String
         If vdtSublineas Is Nothing Then Return ""
         Dim vPorFecha As New Dictionary(Of Date, CapaDatos_Stocks.DsStock.DTStockDataTable)
         For Each vdr As DataRow In vdtSublineas.Select()
@@ -1985,7 +1985,7 @@ Partial Public Class PackageImporter
     ''' Stock of the received transfers: their lines move the units from Alma_Salida to Alma_Entrada,
     ''' one posting per date.
     ''' </summary>
-    Private Function aktc(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtLineas As DataTable) As String
+    Private Function ActualizarStockTraspasos(ByVal fechaini As Date, ByVal fechafin As Date, ByVal vdtLineas As DataTable) As String
         If vdtLineas Is Nothing Then Return ""
         Dim vPorFecha As New Dictionary(Of Date, CapaDatos_Stocks.DsStock.DTStockDataTable)
         For Each vdr As DataRow In vdtLineas.Select()
@@ -2010,8 +2010,8 @@ Partial Public Class PackageImporter
     ''' <summary>
     ''' True when the platform already holds the sales note (series and number).
     ''' </summary>
-    Private Function akqo(ByVal objLinea As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraRow) As Boolean
-        Dim vCuantos As Object = aknt().EjecutarEscalarConParametros("SELECT COUNT(*) FROM AlbaranesVenta_Cabecera WHERE Serie = @Serie AND Num_Albaran = @Numero",
+    Private Function ExisteAlbaranVenta(ByVal objLinea As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraRow) As Boolean
+        Dim vCuantos As Object = NuevoAdaptador().EjecutarEscalarConParametros("SELECT COUNT(*) FROM AlbaranesVenta_Cabecera WHERE Serie = @Serie AND Num_Albaran = @Numero",
                                                                      New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", objLinea.Serie), New SqlClient.SqlParameter("@Numero", objLinea.Num_Albaran)})
         Return vCuantos IsNot Nothing AndAlso Not IsDBNull(vCuantos) AndAlso CInt(vCuantos) > 0
     End Function
@@ -2019,21 +2019,21 @@ Partial Public Class PackageImporter
     ''' <summary>
     ''' Creates a payment form a received note names and the platform lacks. "" or the error text.
     ''' </summary>
-    Private Function akqs(ByVal vCodigo As Decimal) As String
+    Private Function CrearFormaPago(ByVal vCodigo As Decimal) As String
         Return CrearRegistroMaestro("FormasDePago", "Descripcion", vCodigo, String.Format("FORMA DE PAGO {0}", vCodigo))
     End Function
 
     ''' <summary>
     ''' Creates a sales representative a received note names and the platform lacks.
     ''' </summary>
-    Private Function akqr(ByVal vCodigo As Decimal) As String
+    Private Function CrearRepresentante(ByVal vCodigo As Decimal) As String
         Return CrearRegistroMaestro("Representantes", "Nombre", vCodigo, String.Format("REPRESENTANTE {0}", vCodigo))
     End Function
 
     ''' <summary>
     ''' Creates a carrier a received note names and the platform lacks.
     ''' </summary>
-    Private Function akqt(ByVal vCodigo As Decimal) As String
+    Private Function CrearAgenciaTransporte(ByVal vCodigo As Decimal) As String
         Return CrearRegistroMaestro("Agencias_Transporte", "Nombre", vCodigo, String.Format("AGENCIA DE TRANSPORTE {0}", vCodigo))
     End Function
 
@@ -2041,7 +2041,7 @@ Partial Public Class PackageImporter
     ''' A new row of a master table, its code and name, the other columns filled as a new record's.
     ''' </summary>
     Private Function CrearRegistroMaestro(ByVal vTabla As String, ByVal vColumnaNombre As String, ByVal vCodigo As Decimal, ByVal vNombre As String) As String
-        Dim vda As CapaUtil.zTableAdapter = aknt()
+        Dim vda As CapaUtil.zTableAdapter = NuevoAdaptador()
         Dim vdt As New DataTable
         vda.Fill(vdt, "*", vTabla, "1 = 0")
         If vda.ErrorDescripcion.Length > 0 Then Return vda.ErrorDescripcion
@@ -2058,9 +2058,9 @@ Partial Public Class PackageImporter
     ''' True when a VAT band of a received note is right: an empty base, or a VAT percentage of the
     ''' Iva table whose surcharge is the band's (or the band has none).
     ''' </summary>
-    Private Function akqh(ByVal vBase As Decimal, ByVal vPorcentajeIva As Decimal, ByVal vPorcentajeRecargo As Decimal) As Boolean
+    Private Function EsIvaValido(ByVal vBase As Decimal, ByVal vPorcentajeIva As Decimal, ByVal vPorcentajeRecargo As Decimal) As Boolean
         If vBase = 0 Then Return True
-        Dim vCuantos As Object = aknt().EjecutarEscalarConParametros("SELECT COUNT(*) FROM Iva WHERE Iva = @Iva AND (@Recargo = 0 OR Recargo = @Recargo)",
+        Dim vCuantos As Object = NuevoAdaptador().EjecutarEscalarConParametros("SELECT COUNT(*) FROM Iva WHERE Iva = @Iva AND (@Recargo = 0 OR Recargo = @Recargo)",
                                                                      New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Iva", vPorcentajeIva), New SqlClient.SqlParameter("@Recargo", vPorcentajeRecargo)})
         Return vCuantos IsNot Nothing AndAlso Not IsDBNull(vCuantos) AndAlso CInt(vCuantos) > 0
     End Function
@@ -2068,7 +2068,7 @@ Partial Public Class PackageImporter
     ''' <summary>
     ''' Messages of the package reader go to the log and to whoever listens to MessageReported.
     ''' </summary>
-    Private Sub aktw(ByVal mensaje As String)
+    Private Sub NotificarMensaje(ByVal mensaje As String)
         ComunConsola.AnyadirMensaje(mensaje)
         RaiseEvent MessageReported(mensaje)
     End Sub
@@ -2077,7 +2077,7 @@ Partial Public Class PackageImporter
     ''' The terminal that generated a package, from its file name (the number that follows the
     ''' kind prefix, as in ECAT321-Datos-3-20240131120000.xml); 0 when the name has none.
     ''' </summary>
-    Private Shared Function akom(ByVal vNombre As String) As Integer
+    Private Shared Function TerminalDelNombre(ByVal vNombre As String) As Integer
         For Each vParte As String In PartesNombrePaquete(vNombre)
             Dim vNumero As Integer
             If vParte.Length < 8 AndAlso Integer.TryParse(vParte, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, vNumero) Then Return vNumero
@@ -2089,7 +2089,7 @@ Partial Public Class PackageImporter
     ''' The date in a package's file name (yyyyMMddHHmmss or yyyyMMdd); the minimum date when it has
     ''' none.
     ''' </summary>
-    Private Shared Function akol(ByVal vNombre As String) As Date
+    Private Shared Function FechaDelNombre(ByVal vNombre As String) As Date
         Dim vFecha As Date
         For Each vParte As String In PartesNombrePaquete(vNombre)
             If Date.TryParseExact(vParte, {"yyyyMMddHHmmss", "yyyyMMdd"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, vFecha) Then Return vFecha
@@ -2115,7 +2115,7 @@ Partial Public Class PackageImporter
     ''' <summary>
     ''' True when the package carries management data (ParametrosPaquete.PaqueteConGestion).
     ''' </summary>
-    Private Shared Function aktv(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones) As Boolean
+    Private Shared Function EsPaqueteConGestion(ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones) As Boolean
         Dim vdt As DataTable = objDataSetDiasOperativa.Tables("ParametrosPaquete")
         If vdt Is Nothing OrElse vdt.Rows.Count = 0 OrElse Not vdt.Columns.Contains("PaqueteConGestion") OrElse vdt.Rows(0).IsNull("PaqueteConGestion") Then Return False
         Return CBool(vdt.Rows(0)("PaqueteConGestion"))
@@ -2125,7 +2125,7 @@ Partial Public Class PackageImporter
     ''' A package that could not be imported is moved to the Erroneos folder beside it, so the next
     ''' reception does not take it again.
     ''' </summary>
-    Private Sub aktu(ByVal vFichero As IO.FileInfo)
+    Private Sub MoverAErroneos(ByVal vFichero As IO.FileInfo)
         Try
             Dim vCarpeta As String = Path.Combine(vFichero.DirectoryName, "Erroneos")
             Directory.CreateDirectory(vCarpeta)
@@ -2141,7 +2141,7 @@ Partial Public Class PackageImporter
     ''' After a package is imported: the files it carries (FicherosExternos, the articles'
     ''' photographs) are written to the images folder.
     ''' </summary>
-    Private Sub aksz(ByVal vNombre As String, ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
+    Private Sub GuardarFicherosExternos(ByVal vNombre As String, ByVal objDataSetDiasOperativa As DsPaqueteComunicaciones)
         If Not objDataSetDiasOperativa.Tables.Contains("FicherosExternos") Then Exit Sub
         For Each vdr As DataRow In objDataSetDiasOperativa.Tables("FicherosExternos").Select()
             If vdr.IsNull("NombreFichero") OrElse vdr.IsNull("Contenido") Then Continue For
