@@ -93,7 +93,7 @@ Partial Public Class DeliveryNoteInvoicer
         estruct._sendEmail = enviarEmail
 
         Dim porId_error As String = ""
-        estruct._series = aigx(estruct._terminalId, porId_error)
+        estruct._series = LeerSerieFacturasAlbaran(estruct._terminalId, porId_error)
         ' Without a series nothing is processed, and errores is replaced here rather than appended
         ' to.
         If estruct._series Is Nothing Then
@@ -141,7 +141,7 @@ Partial Public Class DeliveryNoteInvoicer
             porId_error = ""
 
             ' A customer that cannot be loaded is skipped, with its error appended.
-            cliente = aigx(LisSubclientes(i), _cabeceras, porId_error)
+            cliente = LeerClienteFacturar(LisSubclientes(i), _cabeceras, porId_error)
 
             If cliente Is Nothing Then
                 errores = errores & porId_error
@@ -177,17 +177,17 @@ Partial Public Class DeliveryNoteInvoicer
             porId_error = ""
             ' A customer whose notes fail this check gets no invoice. The error is appended and
             ' the next customer is taken.
-            If Not aigx(LisSubclientes(i), _cabeceras, dtClientFinal, porId_error) Then
+            If Not ComprobarAlbaranes(LisSubclientes(i), _cabeceras, dtClientFinal, porId_error) Then
                 errores = errores & porId_error
                 Continue For
             End If
 
             'cargamos en el datatable _cobrosAlbaranes los cobros de esos albaranes sin liquidar
             _cobrosAlbaranes.Clear()
-            blgi(dtClientFinal)
+            CargarCobrosAlbaranes(dtClientFinal)
 
-            ' The value from aigy becomes the Propina of this customer's invoice.
-            imp_prop = aigy(dtClientFinal)
+            ' The value from SumarPropinas becomes the Propina of this customer's invoice.
+            imp_prop = SumarPropinas(dtClientFinal)
 
             ' One DocumentoVenta is reused for every invoice, and Nuevo resets it before each one
             ' is built.
@@ -297,7 +297,7 @@ Partial Public Class DeliveryNoteInvoicer
                         docActu.guv(pagos)
                         grabado = True
                         'hay que grabar el documento para que grabenp los pagos
-                        Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.Cabecera.Serie, docActu.Cabecera.Numero_Documento, pagos, docActu.Cabecera.Codigo_Cliente, docActu.Cabecera.Numero, docActu.Cabecera.Empleado_Cierre)
+                        Dim ErrorUp As String = GrabarPagosFactura(estruct._printAfterSave, docActu.Cabecera.Serie, docActu.Cabecera.Numero_Documento, pagos, docActu.Cabecera.Codigo_Cliente, docActu.Cabecera.Numero, docActu.Cabecera.Empleado_Cierre)
                         If ErrorUp <> "" Then
                             docActu.gvd()
                             CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
@@ -307,7 +307,7 @@ Partial Public Class DeliveryNoteInvoicer
                 End If
 
                 Dim Error_Puntos As String = ""
-                docActu.Cabecera.Puntos_Acumulados = aigx(cliente.CustomerRow.Codigo, docActu.Cabecera.Total_Puntos, docActu.Cabecera.Total_Puntos_Regalo, docActu.Cabecera.Terminal, docActu.Cabecera.Fecha, Error_Puntos)
+                docActu.Cabecera.Puntos_Acumulados = AnotarPuntosFactura(cliente.CustomerRow.Codigo, docActu.Cabecera.Total_Puntos, docActu.Cabecera.Total_Puntos_Regalo, docActu.Cabecera.Terminal, docActu.Cabecera.Fecha, Error_Puntos)
                 If Error_Puntos <> "" Then errores = errores & Error_Puntos
 
                 CustomerMaintenance.PuntosAcumulados(docActu.Cabecera.Codigo_Cliente, "")
@@ -344,9 +344,9 @@ Partial Public Class DeliveryNoteInvoicer
 
                     'cargamos en el datatable _cobrosAlbaranes los cobros de esos albaranes sin liquidar
                     _cobrosAlbaranes.Clear()
-                    blgi(dtCabSubCli)
+                    CargarCobrosAlbaranes(dtCabSubCli)
 
-                    imp_prop = aigy(dtCabSubCli)
+                    imp_prop = SumarPropinas(dtCabSubCli)
 
                     docActu.gxo(dtCabSubCli, LisSubclientes(i), fechaDesde, fechaHasta, estruct._series.Serie, agrupar, aSubClientes(xcont), AsNomSubClientes(xcont), estruct._terminalId)
                     docActu.gxn(_cobrosAlbaranes)
@@ -428,7 +428,7 @@ Partial Public Class DeliveryNoteInvoicer
                     End If
 
                     Dim errorPtos As String = ""
-                    docActu.Cabecera.Puntos_Acumulados = aigx(cliente.CustomerRow.Codigo, docActu.Cabecera.Total_Puntos, docActu.Cabecera.Total_Puntos_Regalo, docActu.Cabecera.Terminal, docActu.Cabecera.Fecha, errorPtos)
+                    docActu.Cabecera.Puntos_Acumulados = AnotarPuntosFactura(cliente.CustomerRow.Codigo, docActu.Cabecera.Total_Puntos, docActu.Cabecera.Total_Puntos_Regalo, docActu.Cabecera.Terminal, docActu.Cabecera.Fecha, errorPtos)
                     If errorPtos <> "" Then errores = errores & errorPtos
 
                     If estruct._printAfterSave Then
@@ -438,7 +438,7 @@ Partial Public Class DeliveryNoteInvoicer
                             grabado = True
                             'hay que grabar el documento para que grabe los pagos
 
-                            Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.Cabecera.Serie, docActu.Cabecera.Numero_Documento, pagos, docActu.Cabecera.Codigo_Cliente, docActu.Cabecera.Numero, docActu.Cabecera.Empleado_Cierre)
+                            Dim ErrorUp As String = GrabarPagosFactura(estruct._printAfterSave, docActu.Cabecera.Serie, docActu.Cabecera.Numero_Documento, pagos, docActu.Cabecera.Codigo_Cliente, docActu.Cabecera.Numero, docActu.Cabecera.Empleado_Cierre)
                             If ErrorUp <> "" Then
                                 docActu.gvd()
                                 CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
@@ -459,7 +459,7 @@ Partial Public Class DeliveryNoteInvoicer
         Next 'Next de lista de clientes
 
         'ahora recorremos los albaranes a facturar
-        Dim errorFac As String = aigx(estruct)
+        Dim errorFac As String = ImprimirYEnviarFacturas(estruct)
         If errorFac <> "" Then errores = errores & errorFac
 
         Return ""
@@ -525,7 +525,7 @@ Partial Public Class DeliveryNoteInvoicer
     ''' The terminal's series for invoices of delivery notes (its TerminalesSeries row of
     ''' movement 2); Nothing, with the error, when it has none.
     ''' </summary>
-    Private Function aigx(ByVal Terminal As Decimal, ByRef MensajeError As String) As DsSeriesTpv.SeriesTpvRow
+    Private Function LeerSerieFacturasAlbaran(ByVal Terminal As Decimal, ByRef MensajeError As String) As DsSeriesTpv.SeriesTpvRow
         Dim Ta As New zTableAdapter
         Dim Serie As Object = Ta.EjecutarEscalarConParametros("SELECT Serie FROM TerminalesSeries WHERE Terminal = @Terminal AND TipoMovimiento = 2",
                                                              New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", Terminal)})
@@ -538,7 +538,7 @@ Partial Public Class DeliveryNoteInvoicer
     ''' <summary>
     ''' The customer whose notes are invoiced; Nothing, with the error, when it cannot be read.
     ''' </summary>
-    Private Function aigx(ByVal Cliente As Decimal, ByVal Cabeceras As Documentos_CabeceraDataTable, ByRef MensajeError As String) As CustomerMaintenance
+    Private Function LeerClienteFacturar(ByVal Cliente As Decimal, ByVal Cabeceras As Documentos_CabeceraDataTable, ByRef MensajeError As String) As CustomerMaintenance
         Dim Mto As New CustomerMaintenance(True, False, False, False, False)
         If Not Mto.Leer(Cliente) Then
             MensajeError = String.Format("NO EXISTE EL CLIENTE {0}", Cliente) & vbNewLine
@@ -551,7 +551,7 @@ Partial Public Class DeliveryNoteInvoicer
     ''' Checks the notes of a customer before invoicing them: each is a delivery note of that
     ''' customer not invoiced yet. False, with the notes that fail, otherwise.
     ''' </summary>
-    Private Function aigx(ByVal Cliente As Decimal, ByVal Cabeceras As Documentos_CabeceraDataTable, ByVal Albaranes As Documentos_CabeceraDataTable, ByRef MensajeError As String) As Boolean
+    Private Function ComprobarAlbaranes(ByVal Cliente As Decimal, ByVal Cabeceras As Documentos_CabeceraDataTable, ByVal Albaranes As Documentos_CabeceraDataTable, ByRef MensajeError As String) As Boolean
         If Albaranes Is Nothing OrElse Albaranes.Count = 0 Then
             MensajeError = String.Format("EL CLIENTE {0} NO TIENE ALBARANES PARA FACTURAR", Cliente) & vbNewLine
             Return False
@@ -571,7 +571,7 @@ Partial Public Class DeliveryNoteInvoicer
     ''' Saves the payments of Pagos on the invoice Serie/Numero just saved (ConCobro: it is
     ''' charged now). "" when saved, the error otherwise.
     ''' </summary>
-    Private Function aigx(ByVal ConCobro As Boolean, ByVal Serie As String, ByVal NumeroDocumento As String, ByVal Pagos As DocumentoVenta.PaymentSet,
+    Private Function GrabarPagosFactura(ByVal ConCobro As Boolean, ByVal Serie As String, ByVal NumeroDocumento As String, ByVal Pagos As DocumentoVenta.PaymentSet,
                           ByVal Cliente As Decimal, ByVal Numero As Decimal, ByVal Empleado As Decimal) As String
         If Not ConCobro OrElse Pagos Is Nothing OrElse Pagos.Entries.Count = 0 Then Return ""
         Dim Factura As New DocumentoVenta(False, False, False, False, False, False, False, True)
@@ -586,7 +586,7 @@ Partial Public Class DeliveryNoteInvoicer
     ''' Adds the points of the invoice (less the gift points spent) to the customer and gives back
     ''' the points the customer has; the error, if any, in MensajeError.
     ''' </summary>
-    Private Function aigx(ByVal Cliente As Decimal, ByVal Puntos As Decimal, ByVal PuntosRegalo As Decimal, ByVal Terminal As Decimal,
+    Private Function AnotarPuntosFactura(ByVal Cliente As Decimal, ByVal Puntos As Decimal, ByVal PuntosRegalo As Decimal, ByVal Terminal As Decimal,
                           ByVal Fecha As Date, ByRef MensajeError As String) As Decimal
         Dim Neto As Decimal = Puntos - PuntosRegalo
         If Neto <> 0 Then CustomerMaintenance.AnotarPuntos(Cliente, Neto, Fecha, Terminal, MensajeError)
@@ -598,7 +598,7 @@ Partial Public Class DeliveryNoteInvoicer
     ''' it was charged, and e-mailed to the customers that take their documents by e-mail. The
     ''' errors, "" when there is none.
     ''' </summary>
-    Private Function aigx(ByVal Contexto As InvoiceContext) As String
+    Private Function ImprimirYEnviarFacturas(ByVal Contexto As InvoiceContext) As String
         Dim Errores As New System.Text.StringBuilder
         For i As Integer = 0 To Contexto._lastIndex
             Dim Factura As New DocumentoVenta(True, False, False, False, False, False, False, True)
@@ -620,7 +620,7 @@ Partial Public Class DeliveryNoteInvoicer
     ''' Loads into _cobrosAlbaranes the payments collected on the notes (not deferred), which the
     ''' invoice takes over.
     ''' </summary>
-    Private Sub blgi(ByVal Albaranes As Documentos_CabeceraDataTable)
+    Private Sub CargarCobrosAlbaranes(ByVal Albaranes As Documentos_CabeceraDataTable)
         Dim Ta As New zTableAdapter
         For Each Albaran As Documentos_CabeceraRow In Albaranes
             Dim Pagos As New Documentos_PagosDataTable
@@ -643,7 +643,7 @@ Partial Public Class DeliveryNoteInvoicer
     ''' <summary>
     ''' The tips of a group of notes, which become the invoice's tip.
     ''' </summary>
-    Private Function aigy(ByVal Albaranes As Documentos_CabeceraDataTable) As Decimal
+    Private Function SumarPropinas(ByVal Albaranes As Documentos_CabeceraDataTable) As Decimal
         Dim Total As Decimal = 0
         For Each Albaran As Documentos_CabeceraRow In Albaranes
             If Not Albaran.IsNull("Propina") Then Total += Albaran.Propina
