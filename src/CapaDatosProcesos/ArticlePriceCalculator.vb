@@ -166,14 +166,14 @@ Partial Public Class ArticlePriceCalculator
     End Structure
 
     ''' <summary>
-    ''' Runs only when bkeg() returns True; otherwise Result keeps what it held. The main slot, and
+    ''' Runs only when HayArticuloQueValorar() returns True; otherwise Result keeps what it held. The main slot, and
     ''' the aux slot when hasAuxSlot is set, go through the same stages in lock step: each stage
     ''' finishes for main and then aux before the next one starts. An alternative from rrn and a
     ''' promotion from rro are built on copies and taken only under the rules below. At the end the
     ''' tariff prices are looked up and written into Result.
     ''' </summary>
     Public Sub CalculatePrices()
-        If bkeg() Then
+        If HayArticuloQueValorar() Then
             ' A tariff index of -1 is read as tariff 1 by GetTariffPrice unless a later stage sets
             ' it. Tariff3Index and Tariff4Index are not reset here.
             mainSlot.IsChanged = False
@@ -1303,7 +1303,7 @@ Partial Public Class ArticlePriceCalculator
     ''' (a combined article or a second half with its article rows) and clears what the stages set
     ''' on the slots in an earlier calculation.
     ''' </summary>
-    Private Function bkeg() As Boolean
+    Private Function HayArticuloQueValorar() As Boolean
         If ArticleRow Is Nothing AndAlso ProfileArticleRow Is Nothing Then Return False
 
         hasAuxSlot = (IsCombinedPrice OrElse HasAuxiliaryArticle) AndAlso (AuxArticleRow IsNot Nothing OrElse AuxProfileArticleRow IsNot Nothing)

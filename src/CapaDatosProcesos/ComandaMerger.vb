@@ -9,7 +9,7 @@ Partial Public Class ComandaMerger
     ''' that both orders share. Lin(1), Lin(2) and Lin(3) are used as the line, comment and menu
     ''' tables.
     ''' </summary>
-    Private Sub agpm(ByRef comandaA As Order2, ByRef comandaB As Order2)
+    Private Sub FusionarComponentesMenu(ByRef comandaA As Order2, ByRef comandaB As Order2)
         Dim menusA As DsComandas.Comandas_MenusDataTable = comandaA.Lin(3)
         Dim menusB As DsComandas.Comandas_MenusDataTable = comandaB.Lin(3)
 
@@ -74,8 +74,8 @@ Partial Public Class ComandaMerger
             End If
         Next
 
-        componentesA = Me.agpl(comandaA, menusAuxA, clavesA)
-        componentesB = Me.agpl(comandaB, menusAuxB, clavesB)
+        componentesA = Me.ExtraerComponentesMenu(comandaA, menusAuxA, clavesA)
+        componentesB = Me.ExtraerComponentesMenu(comandaB, menusAuxB, clavesB)
         If componentesA.Count = 0 AndAlso componentesB.Count = 0 Then Exit Sub
 
         Dim lineaMenu As Decimal
@@ -163,7 +163,7 @@ Partial Public Class ComandaMerger
     ''' back as a new row of the order's menu table, a copy not yet added, while the component
     ''' itself is removed, so the caller can add it again under the shared line.
     ''' </summary>
-    Private Function agpl(ByVal Comanda As Order2, ByVal Componentes As DsComandas.Comandas_MenusRow(), ByVal Excluidas As List(Of ComandaLines.ClaveLineaComanda)) As List(Of DsComandas.Comandas_MenusRow)
+    Private Function ExtraerComponentesMenu(ByVal Comanda As Order2, ByVal Componentes As DsComandas.Comandas_MenusRow(), ByVal Excluidas As List(Of ComandaLines.ClaveLineaComanda)) As List(Of DsComandas.Comandas_MenusRow)
         Dim Resultado As New List(Of DsComandas.Comandas_MenusRow)
         Dim Menus As DsComandas.Comandas_MenusDataTable = Comanda.Lin(3)
         For Each Componente As DsComandas.Comandas_MenusRow In Componentes

@@ -20,7 +20,7 @@ Partial Public Class FiscalInvoiceBuilder
         Dim tipoDocCliente As Decimal = documento.Cabecera.TipoDocumento_Cliente
         Dim nifCliente As String = documento.Cabecera.CIF_Cliente
         Dim paisCliente As Integer = documento.Cabecera.PaisResidencia_Cliente
-        Dim nombreCliente As String = bjzd(documento.Cabecera)
+        Dim nombreCliente As String = NombreClienteFiscal(documento.Cabecera)
         ' A customer only counts when both a document type above zero and a NIF are present.
         ' Otherwise the recipient block is left empty.
         Dim tieneCliente As Boolean = tipoDocCliente > 0 AndAlso String.IsNullOrEmpty(nifCliente) = False
@@ -53,7 +53,7 @@ Partial Public Class FiscalInvoiceBuilder
                     documento.Cabecera.Nombre_Fiscal_Largo = cliente.Nombre_Fiscal_Largo
                     documento.Cabecera.CP_Cliente = cliente.Codigo_Postal
                     documento.Cabecera.Direccion_Cliente = cliente.Direccion
-                    nombreCliente = bjzd(documento.Cabecera)
+                    nombreCliente = NombreClienteFiscal(documento.Cabecera)
                 End If
             End If
 
@@ -162,7 +162,7 @@ Partial Public Class FiscalInvoiceBuilder
     ''' The customer's name for the fiscal record: the long fiscal name when the document has one,
     ''' else the customer's name.
     ''' </summary>
-    Private Shared Function bjzd(ByVal cabecera As DsDocumentos.Documentos_CabeceraRow) As String
+    Private Shared Function NombreClienteFiscal(ByVal cabecera As DsDocumentos.Documentos_CabeceraRow) As String
         If Not cabecera.IsNull("Nombre_Fiscal_Largo") AndAlso cabecera.Nombre_Fiscal_Largo.Trim() <> "" Then Return cabecera.Nombre_Fiscal_Largo.Trim()
         If cabecera.IsNull("Nombre_Cliente") Then Return ""
         Return cabecera.Nombre_Cliente.Trim()

@@ -518,7 +518,7 @@ Partial Public Class OrderEntry
             ' Loyalty is ReadOnly and assigned only here, so it stays Nothing whenever the
             ' constructor returns early, or when no provider is at hand: the sale steps then skip it.
             Loyalty = LoyaltyService.GetProvider()
-            PromotionEngine = PrinterDriverBase.Crear(_configuration, bcgd)
+            PromotionEngine = PrinterDriverBase.Crear(_configuration, FechaSesionPromociones)
 
             ' Handy terminals always use shift profile 0.
             nPerfilTurno = _configuration.TerminalSettings.Perfil_SuTurno
@@ -716,7 +716,7 @@ Partial Public Class OrderEntry
             CandidatoInicio2.IsMixed = IsRetail
             CandidatoInicio2.IsOnSite = _configuration.HasJalterix
             CandidatoInicio2.IsTakeAway = IsDelivery2
-            CandidatoInicio2.ComboIndex = bchj
+            CandidatoInicio2.ComboIndex = IndiceCombinacionSeleccionada
             If Me.OfferManager.pva = OrderStatusInfo.OrderStage.Dietas Then
                 CandidatoInicio2.ProfileCode = Me.OfferManager.pvg.TipoPrecio
             End If

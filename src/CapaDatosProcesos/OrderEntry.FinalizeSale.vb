@@ -330,8 +330,8 @@ Partial Public Class OrderEntry
                             End If
                             Dim closingText As String = ""
                             Dim errorDetail As String = ""
-                            ' bcga gates the whole cash step.
-                            If bcga Then
+                            ' CajeroAutomaticoEnDevolucion gates the whole cash step.
+                            If CajeroAutomaticoEnDevolucion Then
                                 Dim reportOk As Boolean = ReportTotals.ComprobarCajaTerminal(TerminalNumber, closingText, errorDetail, -1D)
                                 ' An error text from ReportTotals.ComprobarCajaTerminal is shown but does not stop
                                 ' the refund. The refund also goes on without the cash step when

@@ -172,7 +172,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The cash step of a refund goes through the automatic cash machine when the terminal has one.
     ''' </summary>
-    Private ReadOnly Property bcga As Boolean
+    Private ReadOnly Property CajeroAutomaticoEnDevolucion As Boolean
         Get
             Return _cashMachineHandler IsNot Nothing
         End Get
@@ -252,7 +252,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The combination index of the selected line (-1 when no line is selected).
     ''' </summary>
-    Private ReadOnly Property bchj As Integer
+    Private ReadOnly Property IndiceCombinacionSeleccionada As Integer
         Get
             Return SelectedIndex
         End Get
@@ -261,7 +261,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The promotion engine works for the terminal's current session date.
     ''' </summary>
-    Private ReadOnly Property bcgd As Date
+    Private ReadOnly Property FechaSesionPromociones As Date
         Get
             Return _sessionDate
         End Get

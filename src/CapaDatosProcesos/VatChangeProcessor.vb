@@ -39,7 +39,7 @@ Partial Public Class VatChangeProcessor
     ''' stops there. Each table is saved before the next is read, so a failure on a later table
     ''' returns with the earlier tables' updates already sent, and this method does not undo them.
     ''' </summary>
-    Private Function agfm(ByVal pDataCambios As DsCambioIVA.CambiosIVA_LineasDataTable) As String
+    Private Function CambiarCodigosIva(ByVal pDataCambios As DsCambioIVA.CambiosIVA_LineasDataTable) As String
         'si finaliza bien devuelve "" sino el mensaje descriptivo
 
         RaiseEvent Progress(String.Format(Traducs.Traducs.Traduc(6347), AppState.GeneralParams.Nombre_Impuesto_Corto))
@@ -170,7 +170,7 @@ Partial Public Class VatChangeProcessor
     ''' 10.00 with PorcentajeCambio 21 gives 10.00 + 2.10 = 12.10 before RedondearPrecio and FPrecio. A
     ''' negative percentage lowers the price, so -10 on 50.00 gives 45.00.
     ''' </summary>
-    Private Function agfv(ByRef pFila As DsArticulos.ArticulosRow, ByVal pCambioCabecera As DsCambioIVA.CambiosIVA_CabeceraRow,
+    Private Function AplicarCambioPreciosArticulo(ByRef pFila As DsArticulos.ArticulosRow, ByVal pCambioCabecera As DsCambioIVA.CambiosIVA_CabeceraRow,
                           ByVal PorcentajeCambio As Decimal, ByVal pdecRedondeo As Decimal, ByVal pbytRedondeo As Boolean) As Boolean
         ' decPrecio is reused for every price, but it is always assigned right before use, so no
         ' value carries over from one price to the next.
@@ -349,11 +349,11 @@ Partial Public Class VatChangeProcessor
     End Function
 
     ''' <summary>
-    ''' Same rule as agfv, applied to article profiles but driven by the ...Perf flags. A proportion
+    ''' Same rule as AplicarCambioPreciosArticulo, applied to article profiles but driven by the ...Perf flags. A proportion
     ''' chosen for articles is not raised on profiles unless its Perf flag is also set, and the
     ''' other way round.
     ''' </summary>
-    Private Function aggg(ByRef pFila As DsArticulosPerfiles.Articulos_PerfilRow, ByVal pCambioCabecera As DsCambioIVA.CambiosIVA_CabeceraRow,
+    Private Function AplicarCambioPreciosPerfil(ByRef pFila As DsArticulosPerfiles.Articulos_PerfilRow, ByVal pCambioCabecera As DsCambioIVA.CambiosIVA_CabeceraRow,
                           ByVal PorcentajeCambio As Decimal, ByVal pdecRedondeo As Decimal, ByVal pbytRedondeo As Boolean) As Boolean
         Dim decPrecio As Decimal
 
