@@ -45,7 +45,7 @@ Partial Public Class ImportProcessor
         Dim dpreciocoste As Decimal
         Dim dcod_iva As Decimal
         Dim dpvp As Decimal
-        Dim bcid As ArticuloMantenimiento
+        Dim darticulo As ArticuloMantenimiento
         Dim serr As String
 
         ifrom(1) = 1 : ito(1) = 8
@@ -84,7 +84,7 @@ Partial Public Class ImportProcessor
         If Not My.Computer.FileSystem.FileExists(sfichero) Then Exit Sub
         lco = New CapaUtil.zTableAdapter
         viva_estandar = New CapaDatos.DsIva.IvaDataTable
-        bcid = New ArticuloMantenimiento(False, False, True, False, False, False, False, False, False, False, False)
+        darticulo = New ArticuloMantenimiento(False, False, True, False, False, False, False, False, False, False, False)
         Dim oart As New FamilyLookup
         ' Any missing default aborts the whole import. The report is written straight away because
         ' the final write at the end is never reached.
@@ -265,56 +265,56 @@ salif:
 
                     RaiseEvent StatusReported("CREANDO ARTÍCULO: " & dcodigo_articulo)
 
-                    ' Leer loads the article into bcid when it exists. Otherwise the Else branch
+                    ' Leer loads the article into darticulo when it exists. Otherwise the Else branch
                     ' starts a new one with the same object.
-                    If bcid.Leer(dcodigo_articulo) Then
+                    If darticulo.Leer(dcodigo_articulo) Then
                         If bsobrearticulos Then
                             ' Sets the date only, with the time at midnight.
-                            bcid.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                            darticulo.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
                             ' These comparisons must run before PVP1 to PVP5 are overwritten
                             ' below. They set the label flags only for price levels that really
                             ' change.
-                            If dpvp <> bcid.Article.PVP1 Then
-                                bcid.Article.ArticuloModificado = True
-                                bcid.Article.Es_Modificado_Etiquetas = True
+                            If dpvp <> darticulo.Article.PVP1 Then
+                                darticulo.Article.ArticuloModificado = True
+                                darticulo.Article.Es_Modificado_Etiquetas = True
                             End If
-                            If dpvp <> bcid.Article.PVP1 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                            If dpvp <> bcid.Article.PVP2 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                            If dpvp <> bcid.Article.PVP3 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                            If dpvp <> bcid.Article.PVP4 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                            If dpvp <> bcid.Article.PVP5 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                            If dpvp <> darticulo.Article.PVP1 Then darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                            If dpvp <> darticulo.Article.PVP2 Then darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                            If dpvp <> darticulo.Article.PVP3 Then darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                            If dpvp <> darticulo.Article.PVP4 Then darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                            If dpvp <> darticulo.Article.PVP5 Then darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
-                            bcid.Article.CodFamilia = dfamilia
-                            bcid.Article.CodSubfamilia = dsubfamilia
-                            bcid.Article.Cod_Depto_Venta = ddepartamento
-                            bcid.Article.Descripcion = sdescripcion_articulo
-                            bcid.Article.Cod_IVA_Compra = dcod_iva
-                            bcid.Article.Codigo_IVA_Venta = dcod_iva
-                            bcid.Article.UPC = dpreciocoste
-                            bcid.Article.PVP1 = dpvp
-                            bcid.Article.PVP2 = dpvp
-                            bcid.Article.PVP3 = dpvp
-                            bcid.Article.PVP4 = dpvp
-                            bcid.Article.PVP5 = dpvp
-                            bcid.Article.Es_Inventariable = True
-                            bcid.Article.Es_Vendible = True
-                            bcid.Article.Es_Articulo_Vendible_TPV = True
-                            bcid.Article.Emitir_Etiqueta = True
-                            bcid.Article.Descripcion_Ticket = sdescripcion_articulo
-                            bcid.Article.Descripcion_Display = sdescripcion_articulo
+                            darticulo.Article.CodFamilia = dfamilia
+                            darticulo.Article.CodSubfamilia = dsubfamilia
+                            darticulo.Article.Cod_Depto_Venta = ddepartamento
+                            darticulo.Article.Descripcion = sdescripcion_articulo
+                            darticulo.Article.Cod_IVA_Compra = dcod_iva
+                            darticulo.Article.Codigo_IVA_Venta = dcod_iva
+                            darticulo.Article.UPC = dpreciocoste
+                            darticulo.Article.PVP1 = dpvp
+                            darticulo.Article.PVP2 = dpvp
+                            darticulo.Article.PVP3 = dpvp
+                            darticulo.Article.PVP4 = dpvp
+                            darticulo.Article.PVP5 = dpvp
+                            darticulo.Article.Es_Inventariable = True
+                            darticulo.Article.Es_Vendible = True
+                            darticulo.Article.Es_Articulo_Vendible_TPV = True
+                            darticulo.Article.Emitir_Etiqueta = True
+                            darticulo.Article.Descripcion_Ticket = sdescripcion_articulo
+                            darticulo.Article.Descripcion_Display = sdescripcion_articulo
                             ' Empty header fields are filled before validation runs.
-                            bcid.RellenaNulosCabecera()
+                            darticulo.RellenaNulosCabecera()
                             ' The first row of line set 3 also holds a UPC, which is kept equal to
                             ' the header cost.
-                            CType(bcid.Lin(3).Rows(0), CapaDatos.DsArticulos.Articulos_CoeficientesRow).UPC = dpreciocoste
-                            serr = bcid.ListaErroresValidacion()
+                            CType(darticulo.Lin(3).Rows(0), CapaDatos.DsArticulos.Articulos_CoeficientesRow).UPC = dpreciocoste
+                            serr = darticulo.ListaErroresValidacion()
                             If serr.Length > 0 Then
                                 If bimporta Then
                                     sbrapport &= String.Format("EL ARTÍCULO {0} TIENE LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", dcodigo_articulo, serr, slinea) & vbCrLf
                                 End If
                                 GoTo sigl
                             End If
-                            If Not bcid.Grabar(False, True, True, True) Then
+                            If Not darticulo.Grabar(False, True, True, True) Then
                                 If bimporta Then
                                     sbrapport &= String.Format("AL INTENTAR GRABAR EL ARTÍCULO {0}, SE HA PRODUCIDO UN ERROR >>> {1}", dcodigo_articulo, slinea) & vbCrLf
                                 End If
@@ -330,38 +330,38 @@ salif:
                         GoTo sigl
                     Else
                         'ARTICULO Nuevo
-                        bcid.Nuevo(dcodigo_articulo)
+                        darticulo.Nuevo(dcodigo_articulo)
                         ' A new article gets every modification and label flag set, because no
                         ' earlier price exists to compare with.
-                        bcid.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
-                        bcid.Article.ArticuloModificado = True
-                        bcid.Article.Es_Modificado_Etiquetas = True
-                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                        darticulo.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                        darticulo.Article.ArticuloModificado = True
+                        darticulo.Article.Es_Modificado_Etiquetas = True
+                        darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                        darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                        darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                        darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                        darticulo.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
-                        bcid.Article.CodFamilia = dfamilia
-                        bcid.Article.CodSubfamilia = dsubfamilia
-                        bcid.Article.Cod_Depto_Venta = ddepartamento
-                        bcid.Article.Descripcion = sdescripcion_articulo
-                        bcid.Article.Cod_IVA_Compra = dcod_iva
-                        bcid.Article.Codigo_IVA_Venta = dcod_iva
-                        bcid.Article.UPC = dpreciocoste
-                        bcid.Article.PVP1 = dpvp
-                        bcid.Article.PVP2 = dpvp
-                        bcid.Article.PVP3 = dpvp
-                        bcid.Article.PVP4 = dpvp
-                        bcid.Article.PVP5 = dpvp
-                        bcid.Article.Es_Inventariable = True
-                        bcid.Article.Es_Vendible = True
-                        bcid.Article.Es_Articulo_Vendible_TPV = True
-                        bcid.Article.Emitir_Etiqueta = True
-                        bcid.Article.Descripcion_Ticket = sdescripcion_articulo
-                        bcid.Article.Descripcion_Display = sdescripcion_articulo
-                        bcid.RellenaNulosCabecera()
-                        serr = bcid.ListaErroresValidacion()
+                        darticulo.Article.CodFamilia = dfamilia
+                        darticulo.Article.CodSubfamilia = dsubfamilia
+                        darticulo.Article.Cod_Depto_Venta = ddepartamento
+                        darticulo.Article.Descripcion = sdescripcion_articulo
+                        darticulo.Article.Cod_IVA_Compra = dcod_iva
+                        darticulo.Article.Codigo_IVA_Venta = dcod_iva
+                        darticulo.Article.UPC = dpreciocoste
+                        darticulo.Article.PVP1 = dpvp
+                        darticulo.Article.PVP2 = dpvp
+                        darticulo.Article.PVP3 = dpvp
+                        darticulo.Article.PVP4 = dpvp
+                        darticulo.Article.PVP5 = dpvp
+                        darticulo.Article.Es_Inventariable = True
+                        darticulo.Article.Es_Vendible = True
+                        darticulo.Article.Es_Articulo_Vendible_TPV = True
+                        darticulo.Article.Emitir_Etiqueta = True
+                        darticulo.Article.Descripcion_Ticket = sdescripcion_articulo
+                        darticulo.Article.Descripcion_Display = sdescripcion_articulo
+                        darticulo.RellenaNulosCabecera()
+                        serr = darticulo.ListaErroresValidacion()
                         If serr.Length > 0 Then
                             If bimporta Then
                                 sbrapport &= String.Format("EL ARTÍCULO {0} TIENE LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", dcodigo_articulo, serr, slinea) & vbCrLf
@@ -369,8 +369,8 @@ salif:
                             GoTo sigl
                         End If
                         ' Here the coefficient UPC is set after validation, just before the save.
-                        CType(bcid.Lin(3).Rows(0), CapaDatos.DsArticulos.Articulos_CoeficientesRow).UPC = dpreciocoste
-                        If Not bcid.Grabar(False, True, True, True) Then
+                        CType(darticulo.Lin(3).Rows(0), CapaDatos.DsArticulos.Articulos_CoeficientesRow).UPC = dpreciocoste
+                        If Not darticulo.Grabar(False, True, True, True) Then
                             If bimporta Then
                                 sbrapport &= String.Format("AL INTENTAR GRABAR EL ARTÍCULO {0}, SE HA PRODUCIDO UN ERROR >>> {1}", dcodigo_articulo, slinea) & vbCrLf
                             End If
@@ -774,7 +774,7 @@ sigl:
         Dim aca_rowc As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow
         Dim lc As CapaUtil.zTableAdapter
         Dim alba_row_l As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_LineasRow
-        Dim bgac As Boolean
+        Dim berror As Boolean
 
         sbrapport = ""
         bimporta = q.Rapport
@@ -834,7 +834,7 @@ sigl:
         iindicedato = 13
         For Each sfichero In sigfich
             ' Reset for each file. When set, the file is neither validated nor saved.
-            bgac = False
+            berror = False
             Try
                 sdato = CapaUtil.zClsAplicacion.FileSystemVB6.ReadAllTextVB6(sfichero, 1252)
             Catch ex As Exception
@@ -843,7 +843,7 @@ sigl:
                     My.Computer.FileSystem.WriteAllText(sficherorapport, sbrapport, True)
                     sbrapport = ""
                 End If
-                bgac = True
+                berror = True
                 Continue For
             End Try
             slineas = Split(sdato, vbCrLf)
@@ -882,7 +882,7 @@ sigl:
                         If bimporta Then
                             sbrapport &= String.Format("EL FICHERO DE ALBARANES DE COMPRA: {0} CON FECHA {1} Y CÓDIGO DE ALBARÁN DE PROVEEDOR {2} YA EXISTE. NO SERÁ PROVESADO.", sfichero, dfechal, slinidfac) & vbCrLf
                         End If
-                        bgac = True
+                        berror = True
                         Exit For
                     End If
                     ' Gets the next note number for the series. The number is kept in
@@ -892,7 +892,7 @@ sigl:
                         If bimporta Then
                             sbrapport &= String.Format("IMPOSIBLE CREAR EL ALBARÁN DE COMPRA {0}: NO ES POSIBLE PUES O SE HA LLEGADO AL LÍMITE O SE SOBREESCRIBIRÍAN ALBARANES >>> {1}", slinidfac, slinea) & vbCrLf
                         End If
-                        bgac = True
+                        berror = True
                         Exit For
                     End If
                     RaiseEvent StatusReported("CREANDO ALBARÁN DE COMPRA: " & sserie & "-" & dcodigo_articulo)
@@ -910,7 +910,7 @@ sigl:
                         If bimporta Then
                             sbrapport &= String.Format("EL ALBARÁN DE COMPRA {0} TIENE LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", slinidfac, svalcr, slinea) & vbCrLf
                         End If
-                        bgac = True
+                        berror = True
                         Exit For
                     End If
                     ' Line numbers restart at 1 for each note.
@@ -1061,7 +1061,7 @@ sigl:
             Next
             ' A file flagged while reading its lines is not validated or saved. Any lines already
             ' added are not saved either.
-            If bgac Then Continue For
+            If berror Then Continue For
             serr = dalbac.ListaErroresValidacion()
             If serr <> "" Then
                 If bimporta Then
@@ -1075,7 +1075,7 @@ sigl:
                 If bimporta Then
                     sbrapport &= String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1}", slinidfac, serr) & vbCrLf
                 End If
-                bgac = True
+                berror = True
                 Continue For
             End If
         Next
