@@ -38,7 +38,7 @@ Public Class BreakdownRules
     ''' <summary>
     ''' How the pack of that code is priced (a fixed price when the pack does not exist).
     ''' </summary>
-    Public Shared Function blbw(ByVal Codigo As Decimal) As BreakdownKind
+    Public Shared Function TipoDesglosePack(ByVal Codigo As Decimal) As BreakdownKind
         Dim Pack As New BreakdownRules(False)
         If Codigo <= 0 OrElse Not Pack.Leer(Codigo) OrElse Pack.Cabecera.IsNull("PrecioFijo_SumasPrecio") Then Return BreakdownKind.No_Unitario
         Return If(Pack.Cabecera.PrecioFijo_SumasPrecio = 1, BreakdownKind.PlatadPLUsDePack, BreakdownKind.No_Unitario)

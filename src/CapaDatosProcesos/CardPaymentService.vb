@@ -79,7 +79,7 @@ Public Class CardPaymentService
     ''' Gives back Importe to the card of a refunded document: a refund movement referring to the
     ''' original document, and the card's balance and sales lowered by it. Returns the new balance.
     ''' </summary>
-    Public Shared Function ajyq(ByVal Tipo As CardTransactionState, ByVal Numero As Decimal, ByVal Importe As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal,
+    Public Shared Function DevolverImporteTarjeta(ByVal Tipo As CardTransactionState, ByVal Numero As Decimal, ByVal Importe As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal,
                                 ByVal Original As CapaDatos.DsDocumentos.Documentos_CabeceraRow) As Decimal
         Using ta As New zTableAdapter
             Dim Clave As New List(Of SqlParameter) From {New SqlParameter("@Tipo", CInt(Tipo)), New SqlParameter("@Numero", Numero)}

@@ -35,7 +35,7 @@ Partial Public Class CloakroomSettings
     ''' <summary>
     ''' The hanger taken by the last check-in, 0 when none.
     ''' </summary>
-    Public ReadOnly Property bdaf As Decimal
+    Public ReadOnly Property UltimaPercha As Decimal
         Get
             Return _hanger
         End Get
@@ -43,7 +43,7 @@ Partial Public Class CloakroomSettings
 
     ''' <summary>
     ''' Checks a garment in at cloakroom Guardarropa: takes hanger Numero when it is free, else the
-    ''' first free one, and keeps it in bdaf (0 when every hanger is taken). With Ocupar the hanger
+    ''' first free one, and keeps it in UltimaPercha (0 when every hanger is taken). With Ocupar the hanger
     ''' is marked taken at once.
     ''' </summary>
     Public Sub qql(ByVal Guardarropa As Decimal, ByVal Numero As Decimal, ByVal Texto As String, ByVal Ocupar As Boolean)

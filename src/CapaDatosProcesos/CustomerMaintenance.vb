@@ -1098,7 +1098,7 @@ Partial Public Class CustomerMaintenance
     ''' The customer who wears the wristband: its code (0 when none), the local identifier of its
     ''' prepaid cards, and whether it holds such a card.
     ''' </summary>
-    Public Shared Function agng(ByVal CodigoPulsera As String) As (Decimal, String, Boolean)
+    Public Shared Function BuscarClientePorPulsera(ByVal CodigoPulsera As String) As (Decimal, String, Boolean)
         If String.IsNullOrEmpty(CodigoPulsera) Then Return (0D, "", False)
         Dim Tabla As New CapaDatos.DsClientes.ClientesDataTable
         Using ta As New CapaUtil.zTableAdapter

@@ -1951,7 +1951,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' True when part of the document was left on the customer's account.
     ''' </summary>
-    Public ReadOnly Property bbcb As Boolean
+    Public ReadOnly Property QuedaACuenta As Boolean
         Get
             Return Lin(8) IsNot Nothing AndAlso Lin(8).Select("Pago_Aplazado = True").Length > 0
         End Get
@@ -1960,7 +1960,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' True when the sale came from a scale (its barcode string or lines weighed on a scale).
     ''' </summary>
-    Public ReadOnly Property bbce As Boolean
+    Public ReadOnly Property EsVentaBalanza As Boolean
         Get
             If Cabecera.CadenaBalanzaBDP.Trim() <> "" Then Return True
             Return Lin(1) IsNot Nothing AndAlso Lin(1).Select("Balanza_Fichero = True").Length > 0
@@ -1970,7 +1970,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' True when the sale earned loyalty points.
     ''' </summary>
-    Public ReadOnly Property bbch As Boolean
+    Public ReadOnly Property GeneraPuntos As Boolean
         Get
             Return Cabecera.Total_Puntos <> 0 OrElse Cabecera.Total_Puntos_Regalo <> 0
         End Get
@@ -1979,7 +1979,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' True when part of the sale was paid with points.
     ''' </summary>
-    Public ReadOnly Property bbci As Boolean
+    Public ReadOnly Property PagadoConPuntos As Boolean
         Get
             Return Cabecera.Importe_Pago_Puntos <> 0
         End Get
@@ -1988,7 +1988,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' True when the document has been invoiced.
     ''' </summary>
-    Public ReadOnly Property bbcj As Boolean
+    Public ReadOnly Property EstaFacturado As Boolean
         Get
             Return Cabecera.Facturado
         End Get

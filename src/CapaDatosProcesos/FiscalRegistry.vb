@@ -75,7 +75,7 @@ Partial Public Class FiscalRegistry
     ''' <summary>
     ''' The document type of Serie (LIQ when the series does not exist).
     ''' </summary>
-    Public Shared Function bkhs(ByVal Serie As String) As DocumentKind
+    Public Shared Function ObtenerTipoDocumentoSerie(ByVal Serie As String) As DocumentKind
         Dim Fila As DsSeriesTpv.SeriesTpvRow = LeerSerieFiltrada(Serie)
         If Fila Is Nothing OrElse Fila.IsNull("Tipo_Documento") Then Return DocumentKind.LIQ
         Return CType(Convert.ToInt32(Fila.Tipo_Documento), DocumentKind)

@@ -28,7 +28,7 @@ Public Class GatewayConfigData
     ''' <summary>
     ''' The gateway settings of the terminal, or Nothing when it has none.
     ''' </summary>
-    Public Shared Function agtf(ByVal Terminal As Decimal) As DsConfigPasarelaPago.Config_VisaPaylinkRow
+    Public Shared Function ObtenerConfiguracionTerminal(ByVal Terminal As Decimal) As DsConfigPasarelaPago.Config_VisaPaylinkRow
         Dim Config As New GatewayConfigData
         If Config.Leer(Terminal) Then Return Config.GeneralConfig
         Return Nothing

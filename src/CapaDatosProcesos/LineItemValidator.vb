@@ -444,14 +444,14 @@ Partial Public Class LineItemValidator
     ''' Posts the whole adjustment to stock when the stock is rebuilt (ConLotes: with its lots and
     ''' size/colour units). "" or the error.
     ''' </summary>
-    Public Function ajfn(ByVal ConLotes As Boolean) As String
+    Public Function RegularizarStockCompleto(ByVal ConLotes As Boolean) As String
         Return ActualizarStock(Nothing, ConLotes)
     End Function
 
     ''' <summary>
     ''' Posts again the lines of the articles whose stock is being recalculated. "" or the error.
     ''' </summary>
-    Public Function ajfo(ByVal Articulos As HashSet(Of Decimal)) As String
+    Public Function RegularizarArticulos(ByVal Articulos As HashSet(Of Decimal)) As String
         Return ActualizarStock(Articulos, True)
     End Function
 
@@ -459,7 +459,7 @@ Partial Public Class LineItemValidator
     ''' How many stock-adjustment lines of a warehouse there are from Desde to Hasta (whole days):
     ''' the stock counts the stock listings start and end from.
     ''' </summary>
-    Public Shared Function ajgp(ByVal Desde As Date, ByVal Hasta As Date, ByVal Almacen As Decimal) As Integer
+    Public Shared Function ContarLineasRegularizacion(ByVal Desde As Date, ByVal Hasta As Date, ByVal Almacen As Decimal) As Integer
         Dim Ta As New zTableAdapter
         Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Regularizaciones_Lineas WHERE Almacen = @Almacen AND Fecha >= @Desde AND Fecha < @Hasta",
                                                              New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Almacen", Almacen),

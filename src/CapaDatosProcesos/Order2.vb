@@ -1004,7 +1004,7 @@ Partial Public Class Order2
 
             precioSinOferta = precio
 
-         ElseIf linea.Tipo_Desglose <> 7 OrElse BreakdownRules.blbw(linea.Codigo_Desglose) <> BreakdownRules.BreakdownKind.No_Unitario Then ' PACK
+         ElseIf linea.Tipo_Desglose <> 7 OrElse BreakdownRules.TipoDesglosePack(linea.Codigo_Desglose) <> BreakdownRules.BreakdownKind.No_Unitario Then ' PACK
 
             ' For Tipo_Articulo_Oferta_Tda 0 or 1, the calculated price replaces the line price.
             ' From 2 up, the current price is kept and the calculated one is stored only as the
@@ -3429,7 +3429,7 @@ Partial Public Class Order2
       Return Maximo
    End Function
 
-   Public ReadOnly Property bcfn As Integer
+   Public ReadOnly Property NumeroSubmesas As Integer
       Get
          Dim Submesas As New HashSet(Of Integer)
          For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select()
@@ -3444,7 +3444,7 @@ Partial Public Class Order2
    ''' </summary>
    Public ReadOnly Property bcfm As Boolean
       Get
-         Return bcfn > 1
+         Return NumeroSubmesas > 1
       End Get
    End Property
 
@@ -3567,7 +3567,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' True when the payments cover the whole order.
    ''' </summary>
-   Public ReadOnly Property bcet As Boolean
+   Public ReadOnly Property PagosCubrenTotal As Boolean
       Get
          Return BolDocumIniciado AndAlso PaidAmount >= Cabecera.Total_Con_Propina
       End Get
@@ -3576,7 +3576,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' The number of lines of the order.
    ''' </summary>
-   Public ReadOnly Property bcer As Integer
+   Public ReadOnly Property NumeroLineas As Integer
       Get
          Return Lin(Tabla.Lineas).Select().Length
       End Get
@@ -3585,7 +3585,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' True when the order holds lines brought by the ordering server, which stay with it.
    ''' </summary>
-   Public ReadOnly Property bcem As Boolean
+   Public ReadOnly Property TieneLineasServidor As Boolean
       Get
          Return Lin(Tabla.Lineas).Select("Jalsavelnda = True").Length > 0
       End Get
@@ -3594,7 +3594,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' True when the order holds parked lines.
    ''' </summary>
-   Public ReadOnly Property bcfu As Boolean
+   Public ReadOnly Property TieneLineasAparcadas As Boolean
       Get
          Return Lin(Tabla.Lineas).Select("Linea_Aparcada = True").Length > 0
       End Get

@@ -16,7 +16,7 @@ Partial Public Class OrderEntry
 
 	Private Sub AddArticleLine(ByVal articleCode As Decimal, ByVal units As Decimal, ByVal groupLine As Boolean, ByVal price As Decimal, ByVal manualPrice As Boolean, ByVal sizeColorPriceRow As CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow, Optional ByVal keepSeparate As Boolean = False)
 		' The message is formatted with the same 6 as the test, so the two must change together.
-		If AppConfiguration.absc() AndAlso IsHandy AndAlso CurrentOrder.bcer >= 6 Then
+		If AppConfiguration.absc() AndAlso IsHandy AndAlso CurrentOrder.NumeroLineas >= 6 Then
 			MessageBoxError(String.Format(Traducs.Traducs.Traduc(9115), 6), False, False)
 			Return
 		End If
@@ -489,7 +489,7 @@ Partial Public Class OrderEntry
 
 
 													If articleRow.Codigo_Guardarropa > Decimal.Zero Then
-														PerchaWriter.qql(articleRow.Codigo_Guardarropa, PerchaWriter.bdaf, String.Empty, True)
+														PerchaWriter.qql(articleRow.Codigo_Guardarropa, PerchaWriter.UltimaPercha, String.Empty, True)
 													End If
 
 

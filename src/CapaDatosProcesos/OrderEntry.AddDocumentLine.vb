@@ -391,7 +391,7 @@ Partial Public Class OrderEntry
                 If Not Fidelizar Then
                     ' For this kind the parent line is priced from its pack contents: pack totals
                     ' of 9.00 over 2 units give a total of 9.00 and a price of 4.50 through FUds.
-                    If BreakdownRules.blbw(Linea.Codigo_Desglose) = BreakdownRules.BreakdownKind.PlatadPLUsDePack Then
+                    If BreakdownRules.TipoDesglosePack(Linea.Codigo_Desglose) = BreakdownRules.BreakdownKind.PlatadPLUsDePack Then
                         Linea.Total_Linea = TotalesPacks
                         ' Assumes Linea.Unidades is not zero; Decimal division by zero throws
                         ' DivideByZeroException.

@@ -50,9 +50,9 @@ Partial Public Class OrderEntry
                     MessageBoxError(Traduc(9401), False, False)
                 ElseIf order.Cabecera.Regalo Then
                     MessageBoxError(Traduc(9402), False, False)
-                ElseIf order.bcfu Then
+                ElseIf order.TieneLineasAparcadas Then
                     MessageBoxError(Traduc(13779), False, False)
-                ElseIf order.bcet Then
+                ElseIf order.PagosCubrenTotal Then
                     MessageBoxError(Traduc(21403), False, False)
                 ElseIf orb(order) Then
                     Dim canProceed As Boolean = True
@@ -200,11 +200,11 @@ Partial Public Class OrderEntry
                                             movedLines = True
                                         Else
                                             ' CurrentOrder returns to its state before this pass,
-                                            ' and the loop repeats until bcet is set.
+                                            ' and the loop repeats until PagosCubrenTotal is set.
                                             zDatos.CopiaMto(CurrentOrder, backup)
                                             Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
                                             CurrentOrder.mmz(newOrder.Lin(9))
-                                            If CurrentOrder.bcet = True Then finished = True
+                                            If CurrentOrder.PagosCubrenTotal = True Then finished = True
                                         End If
                                     End If
                                 End If
@@ -256,9 +256,9 @@ Partial Public Class OrderEntry
                 MessageBoxError(Traduc(9393), False, False)
             ElseIf order.Cabecera.Regalo Then
                 MessageBoxError(Traduc(9394), False, False)
-            ElseIf order.bcfu Then
+            ElseIf order.TieneLineasAparcadas Then
                 MessageBoxError(Traduc(13778), False, False)
-            ElseIf order.bcet Then
+            ElseIf order.PagosCubrenTotal Then
                 MessageBoxError(Traduc(21404), False, False)
             ElseIf orb(order) = True Then
                 Dim canProceed As Boolean = True
@@ -469,8 +469,8 @@ Partial Public Class OrderEntry
                             'si completo todas las lineas de todas las comandas las junto en una
                             If isSubtable = True OrElse (AppState.GeneralParams.EnDivisionDeMesas_Tpv = 1 AndAlso order.bcdm) Then
                                 Dim firstSubtable As Integer = 0
-                                ' The sub-table to start from is mpm when bcfn is 1, otherwise 0.
-                                If CurrentOrder.bcfn = 1 Then
+                                ' The sub-table to start from is mpm when NumeroSubmesas is 1, otherwise 0.
+                                If CurrentOrder.NumeroSubmesas = 1 Then
                                     firstSubtable = CurrentOrder.mpm
                                 End If
                                 ' When pce succeeds, the final nwb call is skipped.

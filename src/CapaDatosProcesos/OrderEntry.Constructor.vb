@@ -41,7 +41,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago1 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago1)
             sSerie = ConfigContext.GetPaymentMethodSeries(1)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 1 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -60,7 +60,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago2 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago2)
             sSerie = ConfigContext.GetPaymentMethodSeries(2)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 2 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -76,7 +76,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago3 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago3)
             sSerie = ConfigContext.GetPaymentMethodSeries(3)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 3 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -92,7 +92,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago4 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago4)
             sSerie = ConfigContext.GetPaymentMethodSeries(4)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 4 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -108,7 +108,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago5 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago5)
             sSerie = ConfigContext.GetPaymentMethodSeries(5)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 5 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -124,7 +124,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago6 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago6)
             sSerie = ConfigContext.GetPaymentMethodSeries(6)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 6 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -140,7 +140,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago7 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago7)
             sSerie = ConfigContext.GetPaymentMethodSeries(7)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 7 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -156,7 +156,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago8 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago8)
             sSerie = ConfigContext.GetPaymentMethodSeries(8)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 8 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -172,7 +172,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago9 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago9)
             sSerie = ConfigContext.GetPaymentMethodSeries(9)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 9 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)
@@ -188,7 +188,7 @@ Partial Public Class OrderEntry
         If _configuration.TerminalSettings.Forma_Pago10 <> 0 Then
             formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago10)
             sSerie = ConfigContext.GetPaymentMethodSeries(10)
-            tipoSerie = FiscalRegistry.bkhs(sSerie)
+            tipoSerie = FiscalRegistry.ObtenerTipoDocumentoSerie(sSerie)
             If _configuration.SecondDocumentIndex = 10 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
                     sMensaje = String.Format("LA FORMA DE PAGO {0} DEBE TENER ASOCIADA UNA SERIE DE DESTINO DE ALBARANES DE GRANSUR.", formaPago.Descripcion)

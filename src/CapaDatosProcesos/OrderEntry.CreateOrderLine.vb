@@ -823,7 +823,7 @@ Partial Public Class OrderEntry
     End If
 
     line.Codigo_Guardarropa = article.Codigo_Guardarropa
-    line.Numero_Percha = PerchaWriter.bdaf
+    line.Numero_Percha = PerchaWriter.UltimaPercha
 
     If SessionLog.EnBono Then
       line.Tipo_Bono = 1D

@@ -142,7 +142,7 @@ Partial Public Class OrderEntry
                         MessageBoxError(Traducs.Traducs.Traduc(21945), False, False)
                         Return
                     End If
-                    If Perifericos.HAL_Balanza.SoyBalanzaPC() AndAlso document.bbce Then
+                    If Perifericos.HAL_Balanza.SoyBalanzaPC() AndAlso document.EsVentaBalanza Then
                         MessageBoxError(Traducs.Traducs.Traduc(9322), False, False)
                         Return
                     End If
@@ -173,7 +173,7 @@ Partial Public Class OrderEntry
                         MessageBoxError(Traducs.Traducs.Traduc(9329), False, False)
                         Return
                     End If
-                    If document.bbcj Then
+                    If document.EstaFacturado Then
                         MessageBoxError(Traducs.Traducs.Traduc(9331), False, False)
                         Return
                     End If
@@ -189,7 +189,7 @@ Partial Public Class OrderEntry
                         Dim cancelled As Boolean = True
                         ' The delegate is copied to a local before the null test. cancelled starts
                         ' as True, so with no handler attached the refund stops here. cardState
-                        ' and cardCode, as the handler leaves them, feed CardPaymentService.ajyq
+                        ' and cardCode, as the handler leaves them, feed CardPaymentService.DevolverImporteTarjeta
                         ' after the credit note is generated. This runs before the warning prompt
                         ' and the series checks below.
                         Dim cardHandler As CardOperationHandler = _cardOperationRequested
@@ -200,14 +200,14 @@ Partial Public Class OrderEntry
                             Return
                         End If
                     End If
-                    ' Warnings from bbch and bbci are joined into one prompt that defaults to Yes.
+                    ' Warnings from GeneraPuntos and PagadoConPuntos are joined into one prompt that defaults to Yes.
                     ' Any other answer stops the refund.
                     Dim warning As String = ""
-                    If document.bbch AndAlso document.bbci Then
+                    If document.GeneraPuntos AndAlso document.PagadoConPuntos Then
                         warning = Traducs.Traducs.Traduc(9333)
-                    ElseIf document.bbci Then
+                    ElseIf document.PagadoConPuntos Then
                         warning = Traducs.Traducs.Traduc(9334)
-                    ElseIf document.bbch Then
+                    ElseIf document.GeneraPuntos Then
                         warning = Traducs.Traducs.Traduc(9335)
                     End If
                     If warning <> "" Then
@@ -422,7 +422,7 @@ Partial Public Class OrderEntry
                                 ' The card balance is written only when the original had a
                                 ' Monedero amount.
                                 If cardBalance <> 0D Then
-                                    creditNote.Cabecera.Saldo_Tarjeta = CardPaymentService.ajyq(cardState, cardCode, cardBalance, _sessionDate, creditNote.Cabecera.Terminal, document.Cabecera)
+                                    creditNote.Cabecera.Saldo_Tarjeta = CardPaymentService.DevolverImporteTarjeta(cardState, cardCode, cardBalance, _sessionDate, creditNote.Cabecera.Terminal, document.Cabecera)
                                 End If
                                 ' The string is cleared first, so it stays empty unless
                                 ' _scaleBarcodeSender accepts the credit note. Its layout is

@@ -54,7 +54,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If Perifericos.HAL_Balanza.SoyBalanzaPC() AndAlso documento.bbce Then
+        If Perifericos.HAL_Balanza.SoyBalanzaPC() AndAlso documento.EsVentaBalanza Then
             MessageBoxError(Traduc(9322), False, False)
             Return False
         End If
@@ -94,7 +94,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If documento.bbcj Then
+        If documento.EstaFacturado Then
             MessageBoxError(Traduc(9331), False, False)
             Return False
         End If
@@ -144,14 +144,14 @@ Partial Public Class OrderEntry
             End If
         End If
 
-        ' bbch and bbci each have their own warning, and a combined one is used when both hold. If
+        ' GeneraPuntos and PagadoConPuntos each have their own warning, and a combined one is used when both hold. If
         ' neither holds, no question is asked.
         Dim MsgCliente As String = ""
-        If documento.bbch AndAlso documento.bbci Then
+        If documento.GeneraPuntos AndAlso documento.PagadoConPuntos Then
             MsgCliente = Traduc(9333)
-        ElseIf documento.bbci Then
+        ElseIf documento.PagadoConPuntos Then
             MsgCliente = Traduc(9334)
-        ElseIf documento.bbch Then
+        ElseIf documento.GeneraPuntos Then
             MsgCliente = Traduc(9335)
         End If
         If MsgCliente <> "" Then
@@ -311,7 +311,7 @@ Partial Public Class OrderEntry
 
         'Saldo Monedero
         If impPagoTarjeta <> 0 Then
-            abono.Cabecera.Saldo_Tarjeta = CardPaymentService.ajyq(estadoTarjeta, impAplicar, impPagoTarjeta, _sessionDate, abono.Cabecera.Terminal, documento.Cabecera)
+            abono.Cabecera.Saldo_Tarjeta = CardPaymentService.DevolverImporteTarjeta(estadoTarjeta, impAplicar, impPagoTarjeta, _sessionDate, abono.Cabecera.Terminal, documento.Cabecera)
         End If
 
         ' The field is cleared first so it stays empty unless the scale importer accepts this
@@ -465,7 +465,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If documento.Cabecera.Codigo_Cliente <> 0 AndAlso documento.bbcb Then
+        If documento.Cabecera.Codigo_Cliente <> 0 AndAlso documento.QuedaACuenta Then
             MessageBoxError(Traduc(21115), False, False)
             Return False
         End If

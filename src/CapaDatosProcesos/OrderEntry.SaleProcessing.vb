@@ -297,7 +297,7 @@ Partial Public Class OrderEntry
     ''' </summary>
     Private Function TipoDocumentoSerie(ByVal Serie As String, ByVal Tipo As TiposComanda) As TiposDocumento
         Dim Clase As FiscalRegistry.DocumentKind = FiscalRegistry.DocumentKind.TIC
-        If Serie <> "" Then Clase = FiscalRegistry.bkhs(Serie)
+        If Serie <> "" Then Clase = FiscalRegistry.ObtenerTipoDocumentoSerie(Serie)
         Select Case Clase
             Case FiscalRegistry.DocumentKind.FAC
                 Return TiposDocumento.FacturaAutomatica

@@ -84,15 +84,15 @@ Partial Public Class OrderEntry
 
         If _configuration.rgc(IsHandy) = ModTiposTpv.SistemasDeTrabajo.Tarifador Then Exit Sub
 
-        If Not ConfigContext.bcyj Then Exit Sub
+        If Not ConfigContext.TieneSerieMesas Then Exit Sub
 
         ' Only tables 1 to 999 are accepted, and others return without a message.
         If mesaDestino <= 0 OrElse mesaDestino > 999 Then Exit Sub
 
         ' Selecting every line counts as a whole-order transfer, with the whole-order checks and
         ' header merge. For example, picking all 4 of 4 lines takes this path, not the per-line
-        ' one. A lone Nothing element or bcer = 1 does the same.
-        Dim edTodasLasLineas As Boolean = lineasSeleccionadas Is Nothing OrElse CurrentOrder.bcer = 1 OrElse (lineasSeleccionadas.Length = 1 AndAlso lineasSeleccionadas(0) Is Nothing) OrElse lineasSeleccionadas.Length = CurrentOrder.Lineas_NumeroRegistros(1)
+        ' one. A lone Nothing element or NumeroLineas = 1 does the same.
+        Dim edTodasLasLineas As Boolean = lineasSeleccionadas Is Nothing OrElse CurrentOrder.NumeroLineas = 1 OrElse (lineasSeleccionadas.Length = 1 AndAlso lineasSeleccionadas(0) Is Nothing) OrElse lineasSeleccionadas.Length = CurrentOrder.Lineas_NumeroRegistros(1)
         Dim bdUnaSolaLinea As Boolean = lineasSeleccionadas IsNot Nothing AndAlso lineasSeleccionadas.Length = 1
 
         Dim DgVentasNormales() As DsComandas.Comandas_LineasRow = Nothing
@@ -116,7 +116,7 @@ Partial Public Class OrderEntry
                 MessageBoxError(Traduc(14157), False, False)
                 Exit Sub
             End If
-            If CurrentOrder.bcem Then
+            If CurrentOrder.TieneLineasServidor Then
                 MessageBoxError(Traduc(14156), False, False)
                 Exit Sub
             End If
@@ -124,7 +124,7 @@ Partial Public Class OrderEntry
                 MessageBoxError(Traduc(9251), False, False)
                 Exit Sub
             End If
-            If CurrentOrder.bcet Then
+            If CurrentOrder.PagosCubrenTotal Then
                 MessageBoxError(Traduc(21401), False, False)
                 Exit Sub
             End If
@@ -138,7 +138,7 @@ Partial Public Class OrderEntry
 
             ' Each selected line is either rejected with a reason or queued as normal.
             ' DgMotivosVentasNoAdmitidas stays index-aligned with DgVentasNoAdmitidas, and the
-            ' report below relies on that. Gift and staff lines are checked before bcet, so they
+            ' report below relies on that. Gift and staff lines are checked before PagosCubrenTotal, so they
             ' are recorded instead of stopping the transfer.
             For Each lin As DsComandas.Comandas_LineasRow In lineasSeleccionadas
 
@@ -155,7 +155,7 @@ Partial Public Class OrderEntry
                     DsMotivoVentaNoAdmitida = Traduc(9255)
                     zRutinas.AnyadirAlArray(DgMotivosVentasNoAdmitidas, DsMotivoVentaNoAdmitida)
                     Order2.muk(DgVentasNoAdmitidas, lin)
-                ElseIf CurrentOrder.bcet Then
+                ElseIf CurrentOrder.PagosCubrenTotal Then
                     MessageBoxError(Traduc(21402), False, False)
                     Exit Sub
                 Else

@@ -18,25 +18,25 @@ Public Class PaymentBatch
         _idDocumento = TotalDocumentos
     End Sub
 
-    Public ReadOnly Property bdjp As List(Of Employee)
+    Public ReadOnly Property Empleados As List(Of Employee)
         Get
             Return _empleados
         End Get
     End Property
 
-    Public ReadOnly Property bdjq As List(Of Tender)
+    Public ReadOnly Property FormasPago As List(Of Tender)
         Get
             Return _tenders
         End Get
     End Property
 
-    Public ReadOnly Property bdjr As CapaDatos.DsDocumentos
+    Public ReadOnly Property Documentos As CapaDatos.DsDocumentos
         Get
             Return _dsDocumentos
         End Get
     End Property
 
-    Public ReadOnly Property bdjs As Long
+    Public ReadOnly Property TotalDocumentos As Long
         Get
             Return _idDocumento
         End Get

@@ -75,19 +75,19 @@ Partial Public Class PosDocumentsLoader
 
     ''' <summary>
     ''' Builds one POSDocument per header row with its VAT breakdown, payments, lines and nested
-    ''' sub-items. Employee and tender names come from _body.bdjp and _body.bdjq by Id, and an
+    ''' sub-items. Employee and tender names come from _body.Empleados and _body.FormasPago by Id, and an
     ''' unknown Id gives an empty name.
     ''' </summary>
     Public Sub FillDocuments(documents As WebLink_ComandosEncriptados_InOut.wsOutputGetPOSDocuments) Implements IRequestHandler(Of WebLink_ComandosEncriptados_InOut.wsOutputGetPOSDocuments).FillDocuments
-        documents.NumberItems = _body.bdjs
+        documents.NumberItems = _body.TotalDocumentos
         documents.DocumentsTypesAvaliables = _documentsType
         Dim iFilaCab As Integer
 
         ' The upper bound is evaluated once, and Select() with no filter returns every row. Each
         ' row is fetched by index from a fresh Select(), which relies on the table not changing
         ' during the loop and Select() returning the same order.
-        For iFilaCab = 0 To _body.bdjr.Documentos_Cabecera.Select().Length - 1
-            Dim drCa As DsDocumentos.Documentos_CabeceraRow = _body.bdjr.Documentos_Cabecera.Select()(iFilaCab)
+        For iFilaCab = 0 To _body.Documentos.Documentos_Cabecera.Select().Length - 1
+            Dim drCa As DsDocumentos.Documentos_CabeceraRow = _body.Documentos.Documentos_Cabecera.Select()(iFilaCab)
 
             Dim pos As New WebLink_ComandosEncriptados_InOut.POSDocument With {
                     .Serie = drCa.Serie,
@@ -109,10 +109,10 @@ Partial Public Class PosDocumentsLoader
             pos.OpeningEmployeeId = drCa.Empleado_Apertura
             ' Any followed by Find keeps a missing employee from throwing, and the name falls back
             ' to an empty string.
-            pos.OpeningEmployeeName = If(_body.bdjp.Any(Function(n) n.Id = drCa.Empleado_Apertura), _body.bdjp.Find(Function(n) n.Id = drCa.Empleado_Apertura).Name, "")
+            pos.OpeningEmployeeName = If(_body.Empleados.Any(Function(n) n.Id = drCa.Empleado_Apertura), _body.Empleados.Find(Function(n) n.Id = drCa.Empleado_Apertura).Name, "")
 
             pos.ClosingEmployeeId = drCa.Empleado_Cierre
-            pos.ClosingEmployeeName = If(_body.bdjp.Any(Function(n) n.Id = drCa.Empleado_Cierre), _body.bdjp.Find(Function(n) n.Id = drCa.Empleado_Cierre).Name, "")
+            pos.ClosingEmployeeName = If(_body.Empleados.Any(Function(n) n.Id = drCa.Empleado_Cierre), _body.Empleados.Find(Function(n) n.Id = drCa.Empleado_Cierre).Name, "")
 
             pos.CustomerId = drCa.Codigo_Cliente
             pos.CustomerName = drCa.Nombre_Cliente
@@ -147,19 +147,19 @@ Partial Public Class PosDocumentsLoader
             Dim iFilaPago As Integer
             ' Payments belong to the header by Serie, quoted through zSQL.Cadena, and by
             ' Numero. The same filter is rerun to fetch each row by index.
-            For iFilaPago = 0 To _body.bdjr.Documentos_Pagos.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero)).Length - 1
-                Dim drPago As DsDocumentos.Documentos_PagosRow = _body.bdjr.Documentos_Pagos.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero))(iFilaPago)
+            For iFilaPago = 0 To _body.Documentos.Documentos_Pagos.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero)).Length - 1
+                Dim drPago As DsDocumentos.Documentos_PagosRow = _body.Documentos.Documentos_Pagos.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero))(iFilaPago)
                 pos.Payments.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentPayment() With {
                                  .TenderId = drPago.Forma_Pago,
-                                 .TenderName = If(_body.bdjq.Any(Function(n) n.Id = drPago.Forma_Pago), _body.bdjq.Find(Function(n) n.Id = drPago.Forma_Pago).Name, ""),
+                                 .TenderName = If(_body.FormasPago.Any(Function(n) n.Id = drPago.Forma_Pago), _body.FormasPago.Find(Function(n) n.Id = drPago.Forma_Pago).Name, ""),
                                  .Amount = drPago.Importe_Pago,
                                  .Date = drPago.Fecha_Pago
                                  })
             Next
 
             Dim iFilaLinea As Integer
-            For iFilaLinea = 0 To _body.bdjr.Documentos_Lineas.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero)).Length - 1
-                Dim drLinea As DsDocumentos.Documentos_LineasRow = _body.bdjr.Documentos_Lineas.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero))(iFilaLinea)
+            For iFilaLinea = 0 To _body.Documentos.Documentos_Lineas.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero)).Length - 1
+                Dim drLinea As DsDocumentos.Documentos_LineasRow = _body.Documentos.Documentos_Lineas.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero))(iFilaLinea)
                 Dim item As New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                     .Description = drLinea.Descripcion,
                     .Units = drLinea.Unidades,
@@ -170,7 +170,7 @@ Partial Public Class PosDocumentsLoader
                     .Total = drLinea.Total_Linea,
                     .VatPct = drLinea.IVA,
                     .EmployeeId = drLinea.Empleado,
-                    .EmployeeName = If(_body.bdjp.Any(Function(n) n.Id = drLinea.Empleado), _body.bdjp.Find(Function(n) n.Id = drLinea.Empleado).Name, ""),
+                    .EmployeeName = If(_body.Empleados.Any(Function(n) n.Id = drLinea.Empleado), _body.Empleados.Find(Function(n) n.Id = drLinea.Empleado).Name, ""),
                     .Subitems = New List(Of WebLink_ComandosEncriptados_InOut.POSDocumentItem)
                 }
 
@@ -187,7 +187,7 @@ Partial Public Class PosDocumentsLoader
                     'Search the external sublines
                     search = $"CodSerie = {zSQL.Cadena(drCa.Serie)} and CodNumero = {drCa.Numero} "
 
-                    Dim rows As DataRow() = _body.bdjr.SubLineasAlbaran.Select(search)
+                    Dim rows As DataRow() = _body.Documentos.SubLineasAlbaran.Select(search)
 
 
                     For Each oSubline As DsDocumentos.SubLineasAlbaranRow In rows
@@ -201,7 +201,7 @@ Partial Public Class PosDocumentsLoader
                                 .Total = oSubline.Total_Linea,
                                 .VatPct = oSubline.IVA,
                                 .EmployeeId = oSubline.Empleado,
-                                .EmployeeName = If(_body.bdjp.Any(Function(n) n.Id = oSubline.Empleado), _body.bdjp.Find(Function(n) n.Id = oSubline.Empleado).Name, "")
+                                .EmployeeName = If(_body.Empleados.Any(Function(n) n.Id = oSubline.Empleado), _body.Empleados.Find(Function(n) n.Id = oSubline.Empleado).Name, "")
                             }
                         item.Subitems.Add(subitem)
 
@@ -214,7 +214,7 @@ Partial Public Class PosDocumentsLoader
 
                         ' Documentos_Menus rows show only their supplement, since Price and Total
                         ' both take Suplemento. A row with no supplement therefore appears at 0.
-                        For Each oSubitemInternal As DsDocumentos.Documentos_MenusRow In _body.bdjr.Documentos_Menus.Select(search)
+                        For Each oSubitemInternal As DsDocumentos.Documentos_MenusRow In _body.Documentos.Documentos_Menus.Select(search)
 
                             subitem.Subitems.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                                .Description = oSubitemInternal.Descripcion,
@@ -232,7 +232,7 @@ Partial Public Class PosDocumentsLoader
 
                         ' Documentos_Fastfood rows carry description and units only, and every
                         ' amount is 0.
-                        For Each oSubitemInternal As DsDocumentos.Documentos_FastfoodRow In _body.bdjr.Documentos_Fastfood.Select(search)
+                        For Each oSubitemInternal As DsDocumentos.Documentos_FastfoodRow In _body.Documentos.Documentos_Fastfood.Select(search)
 
                             subitem.Subitems.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                                                    .Description = oSubitemInternal.Descripcion,
@@ -250,7 +250,7 @@ Partial Public Class PosDocumentsLoader
 
                         ' Supplements tied to a menu, where Suplemento_de_Menu is not 0, are left
                         ' out here.
-                        For Each oSubitemInternal As DsDocumentos.Documentos_SuplementosRow In _body.bdjr.Documentos_Suplementos.Select(search & " AND Suplemento_de_Menu = 0")
+                        For Each oSubitemInternal As DsDocumentos.Documentos_SuplementosRow In _body.Documentos.Documentos_Suplementos.Select(search & " AND Suplemento_de_Menu = 0")
 
                             subitem.Subitems.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                                                    .Description = oSubitemInternal.Descripcion,
@@ -268,7 +268,7 @@ Partial Public Class PosDocumentsLoader
 
                         ' Documentos_Packs rows take their own Price and Total but report VatPct
                         ' 0.
-                        For Each oSubitemInternal As DsDocumentos.Documentos_PacksRow In _body.bdjr.Documentos_Packs.Select(search)
+                        For Each oSubitemInternal As DsDocumentos.Documentos_PacksRow In _body.Documentos.Documentos_Packs.Select(search)
 
                             subitem.Subitems.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                                                    .Description = oSubitemInternal.Descripcion,
@@ -296,7 +296,7 @@ Partial Public Class PosDocumentsLoader
 
                     item.Subitems = New List(Of WebLink_ComandosEncriptados_InOut.POSDocumentItem)
                     ' Price and Total are the menu row's Suplemento, as in the type 4 branch.
-                    For Each oMenuSubLine As DsDocumentos.Documentos_MenusRow In _body.bdjr.Documentos_Menus.Select(search)
+                    For Each oMenuSubLine As DsDocumentos.Documentos_MenusRow In _body.Documentos.Documentos_Menus.Select(search)
 
                         item.Subitems.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                            .Description = oMenuSubLine.Descripcion,
@@ -313,7 +313,7 @@ Partial Public Class PosDocumentsLoader
                     Next
 
                     ' Fast food rows carry no amounts, as in the type 4 branch.
-                    For Each oFastFoodSubLine As DsDocumentos.Documentos_FastfoodRow In _body.bdjr.Documentos_Fastfood.Select(search)
+                    For Each oFastFoodSubLine As DsDocumentos.Documentos_FastfoodRow In _body.Documentos.Documentos_Fastfood.Select(search)
 
                         item.Subitems.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                                                .Description = oFastFoodSubLine.Descripcion,
@@ -330,7 +330,7 @@ Partial Public Class PosDocumentsLoader
                     Next
 
                     ' Only supplements outside a menu are listed.
-                    For Each oSupplementSubLine As DsDocumentos.Documentos_SuplementosRow In _body.bdjr.Documentos_Suplementos.Select(search & " AND Suplemento_de_Menu = 0")
+                    For Each oSupplementSubLine As DsDocumentos.Documentos_SuplementosRow In _body.Documentos.Documentos_Suplementos.Select(search & " AND Suplemento_de_Menu = 0")
 
                         item.Subitems.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                                                .Description = oSupplementSubLine.Descripcion,
@@ -347,7 +347,7 @@ Partial Public Class PosDocumentsLoader
                     Next
 
                     ' Pack rows keep their price and total, with VatPct 0.
-                    For Each oPackSubLine As DsDocumentos.Documentos_PacksRow In _body.bdjr.Documentos_Packs.Select(search)
+                    For Each oPackSubLine As DsDocumentos.Documentos_PacksRow In _body.Documentos.Documentos_Packs.Select(search)
 
                         item.Subitems.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                                                .Description = oPackSubLine.Descripcion,

@@ -112,7 +112,7 @@ Public Class SalesReports
                     'en alguna linea, error que solo se da en los albaranes y no en los documentos, y por ello se ha hecho esta
                     'comprobación, por si los datos del albarán están sin redondear.
 
-                    If Not SeriesChecker.blkg(rwAlb.Serie) Then
+                    If Not SeriesChecker.EsSerieConIvaIncluido(rwAlb.Serie) Then
                         ' For these series the line total is added as it is. Otherwise the base is
                         ' derived from the total with the VAT and surcharge percentages.
                         bfBas += rwAlb.Total

@@ -381,7 +381,7 @@ Public Class SalesReports
             Dim mMediosCobro As String()
             Dim mModifCobrada As Boolean()
 
-            ' This builds one entry per distinct invoice series with its SeriesChecker.blkc
+            ' This builds one entry per distinct invoice series with its SeriesChecker.EsSerieBloqueadaFacturas
             ' result. The rows are sorted by series, so each series appears once. NumMediosCobro
             ' stays at -1 when there are no invoices.
             If TaDoc.Rows.Count > 0 Then
@@ -396,7 +396,7 @@ Public Class SalesReports
                             ReDim Preserve mModifCobrada(NumMediosCobro)
                         End If
                         mMediosCobro(NumMediosCobro) = FilaDoc.Serie_Factura
-                        mModifCobrada(NumMediosCobro) = SeriesChecker.blkc(FilaDoc.Serie_Factura)
+                        mModifCobrada(NumMediosCobro) = SeriesChecker.EsSerieBloqueadaFacturas(FilaDoc.Serie_Factura)
                     End If
                     CodComprobante = FilaDoc.Serie_Factura
                 Next
@@ -418,7 +418,7 @@ Public Class SalesReports
                         CodigoFP = Fila.Descripcion
                         Exit For
                     Next
-                    ' Tipo is 5 for a line whose series has blkc true, otherwise 1.
+                    ' Tipo is 5 for a line whose series has EsSerieBloqueadaFacturas true, otherwise 1.
                     Tipo = 1
                     For k As Integer = 0 To NumMediosCobro
                         If mMediosCobro(k) = FilaDoc.Serie_Factura AndAlso mModifCobrada(k) = True Then

@@ -42,12 +42,12 @@ Partial Public Class SalesReports
             fechaFinal = New DateTime(fechaParamFin.Year, fechaParamFin.Month, fechaParamFin.Day, 0, 0, 0)
             fechaHasta = fechaFinal
 
-            If LineItemValidator.ajgp(fechaInicial, fechaInicial, almacen) <= 0 Then
+            If LineItemValidator.ContarLineasRegularizacion(fechaInicial, fechaInicial, almacen) <= 0 Then
                 ' A result of zero or less for the start day means there is no opening figure, so
                 ' the report cannot run.
                 msgInicial = "NO SE PUEDE EJECUTAR EL LISTADO. NO SE PUEDE CALCULAR LAS UNIDADES INICIALES, NO EXISTE NINGUNA COMPROBACIÓN DE STOCK REALIZADA EL DÍA " & fechaInicial.ToString("dd/MM/yyyy") & " PARA EL ALMACÉN " & almacen.ToString()
             End If
-            If LineItemValidator.ajgp(fechaFinal, fechaFinal, almacen) <= 0 Then
+            If LineItemValidator.ContarLineasRegularizacion(fechaFinal, fechaFinal, almacen) <= 0 Then
                 ' The same rule applies to the end day, which supplies the closing stock.
                 msgActual = "NO SE PUEDE EJECUTAR EL LISTADO. NO SE PUEDE CALCULAR EL STOCK ACTUAL, NO EXISTE NINGUNA COMPROBACIÓN DE STOCK REALIZADA EL DÍA " & fechaFinal.ToString("dd/MM/yyyy") & " PARA EL ALMACÉN " & almacen.ToString()
             End If
@@ -73,7 +73,7 @@ Partial Public Class SalesReports
             ' The window checked here runs from the day after the start to the day before the end,
             ' so the two boundary counts are not included. With 01/03 to 31/03 it covers 02/03 to
             ' 30/03. Any result above zero blocks the report.
-            If LineItemValidator.ajgp(fechaDesde, fechaFinal.AddDays(-1), almacen) > 0 Then
+            If LineItemValidator.ContarLineasRegularizacion(fechaDesde, fechaFinal.AddDays(-1), almacen) > 0 Then
                 msgIntermedio = "NO SE PUEDE EJECUTAR EL LISTADO. EXISTEN COMPROBACIONES DE STOCK ENTRE LOS DÍAS " & fechaDesde.ToString("dd/MM/yyyy") & " Y " & fechaFinal.AddDays(-1).ToString("dd/MM/yyyy") & " PARA EL ALMACÉN " & almacen.ToString()
             End If
 

@@ -62,14 +62,14 @@ Public Class SeriesChecker
     ''' <summary>
     ''' True when the series is blocked for sales invoices.
     ''' </summary>
-    Public Shared Function blkc(ByVal Serie As String) As Boolean
+    Public Shared Function EsSerieBloqueadaFacturas(ByVal Serie As String) As Boolean
         Return SerieBloqueada(Serie, TipoDoc.Facturas)
     End Function
 
     ''' <summary>
     ''' True when the series' sales prices include VAT.
     ''' </summary>
-    Public Shared Function blkg(ByVal Serie As String) As Boolean
+    Public Shared Function EsSerieConIvaIncluido(ByVal Serie As String) As Boolean
         Dim Fila As CapaDatos.DsSeries.SeriesRow = GetSerie(Serie)
         Return Fila IsNot Nothing AndAlso Not Fila.IsNull("Iva_Incluidor_Venta") AndAlso Fila.Iva_Incluidor_Venta
     End Function

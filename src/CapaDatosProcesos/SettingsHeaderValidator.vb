@@ -78,8 +78,8 @@ Partial Public Class SettingsHeaderValidator
             msgError = Traduc(8252)
         End If
 
-        ' The default series is rejected whenever blkc returns True for it.
-        If columna.ColumnName = "SerieFacturacion_Por_Defecto" AndAlso SeriesChecker.blkc(SystemSettings.SerieFacturacion_Por_Defecto) Then msgError = Traduc(8254)
+        ' The default series is rejected whenever EsSerieBloqueadaFacturas returns True for it.
+        If columna.ColumnName = "SerieFacturacion_Por_Defecto" AndAlso SeriesChecker.EsSerieBloqueadaFacturas(SystemSettings.SerieFacturacion_Por_Defecto) Then msgError = Traduc(8254)
 
         ' This rule spans two columns: an offer type of 3 needs a discount above zero. Any other
         ' offer type accepts any discount.

@@ -190,7 +190,7 @@ Partial Public Class StockSummaryBuilder
 			FechaRegulariz = RLinReg.Fecha
 			_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8740), FechaRegulariz))
 			If ClaseRegularizac.Leer(FechaRegulariz) Then
-				MensError = ClaseRegularizac.ajfn(True)
+				MensError = ClaseRegularizac.RegularizarStockCompleto(True)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -518,7 +518,7 @@ Partial Public Class StockSummaryBuilder
 		For Each RLinPost As CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_CabeceraRow In b_Regularizaciones_Cabecera.Select
 			FechaRegulariz = RLinPost.Fecha
 			If RegularizPost.Leer(FechaRegulariz) Then
-				MensError = RegularizPost.ajfo(ArticulosAfectados)
+				MensError = RegularizPost.RegularizarArticulos(ArticulosAfectados)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If

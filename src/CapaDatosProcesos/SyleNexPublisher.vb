@@ -101,7 +101,7 @@ Partial Public Class SyleNexPublisher
             If paymentForms.Datos.Tipo_FP <> 13D Then
                 Return "La forma de pago configurada no es de tipo 'Pasarela Web'"
             End If
-            Dim gatewayConfig As DsConfigPasarelaPago.Config_VisaPaylinkRow = GatewayConfigData.agtf(CapaUtil.zClsAplicacion.TerminalPorDefecto)
+            Dim gatewayConfig As DsConfigPasarelaPago.Config_VisaPaylinkRow = GatewayConfigData.ObtenerConfiguracionTerminal(CapaUtil.zClsAplicacion.TerminalPorDefecto)
             If gatewayConfig Is Nothing Then
                 Return "Pasarela de Pago no configurada. Por favor configurela en Utilidades -> Configuración Periféricos -> Configuración Pasarelas de Pago"
             End If

@@ -152,7 +152,7 @@ Partial Public Class TerminalSeriesCatalog
     ''' <summary>
     ''' True when the terminal has a table series, so lines can move between tables.
     ''' </summary>
-    Public ReadOnly Property bcyj As Boolean
+    Public ReadOnly Property TieneSerieMesas As Boolean
         Get
             Return _CanUseOrderSeries
         End Get

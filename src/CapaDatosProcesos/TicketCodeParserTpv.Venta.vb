@@ -295,7 +295,7 @@ Partial Public Class TicketCodeParser
                     primaryId = CInt(employeeId)
                     sourceKind = CodeSourceKind.Keyboard
                 Else
-                    Dim customerResult As (Decimal, String, Boolean) = CustomerMaintenance.agng(personCode)
+                    Dim customerResult As (Decimal, String, Boolean) = CustomerMaintenance.BuscarClientePorPulsera(personCode)
                     If customerResult.Item1 > 0 Then
                         primaryId = CInt(customerResult.Item1)
                         ' If Item3 is False, the customer code was scanned. If it is True, it is a
