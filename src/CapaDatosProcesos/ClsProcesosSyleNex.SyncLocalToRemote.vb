@@ -88,7 +88,7 @@ Partial Public Class SyleNexPublisher
             End If
 
             Dim _allergens As New List(Of DatosAlergeno)()
-            Dim _allergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.bksr(_language.Codigo, _articleRow.Cod_Articulo)
+            Dim _allergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.ObtenerAlergenos(_language.Codigo, _articleRow.Cod_Articulo)
             If _allergenRows IsNot Nothing Then
                 _allergens = _allergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                 For Each allergen As DatosAlergeno In _allergens
@@ -147,7 +147,7 @@ Partial Public Class SyleNexPublisher
             End If
 
             If _commentProfileCode > 0D Then
-                Dim commentGroupRows As DsArticulosJalsavelnda.VistaJalsavelndaGruposComentarioRow() = _catalogRepository.adkb(_language.Codigo, CInt(_commentProfileCode))
+                Dim commentGroupRows As DsArticulosJalsavelnda.VistaJalsavelndaGruposComentarioRow() = _catalogRepository.ObtenerGruposComentario(_language.Codigo, CInt(_commentProfileCode))
                 If commentGroupRows IsNot Nothing Then
                     For Each commentGroupRow As DsArticulosJalsavelnda.VistaJalsavelndaGruposComentarioRow In commentGroupRows
                         ' Comment groups are unique per pair of profile and group across the card.
@@ -156,7 +156,7 @@ Partial Public Class SyleNexPublisher
                                 .CodigoPerfil = _commentProfileCode,
                                 .CodigoGrupo = commentGroupRow.Codigo_Grupo,
                                 .Nombre = commentGroupRow.Descripcion,
-                                .Comentarios = _catalogRepository.adkb(_language.Codigo, CInt(_commentProfileCode), CInt(commentGroupRow.Codigo_Grupo)).Select(Function(row) New DatosComentario() With {.Codigo = row.Codigo_Comentario, .Nombre = row.Descripcion}).ToList()})
+                                .Comentarios = _catalogRepository.ObtenerComentarios(_language.Codigo, CInt(_commentProfileCode), CInt(commentGroupRow.Codigo_Grupo)).Select(Function(row) New DatosComentario() With {.Codigo = row.Codigo_Comentario, .Nombre = row.Descripcion}).ToList()})
                         End If
                     Next
                 End If
@@ -168,7 +168,7 @@ Partial Public Class SyleNexPublisher
                 Dim proportionPrice As Decimal = 0D
                 Dim proportionDiscount As Decimal = 0D
                 Dim proportionOfferPrice As Decimal = 0D
-                Dim proportionRows As DsArticulosJalsavelnda.ProprocionesJalsavelndaRow() = _catalogRepository.bkss(_language.Codigo, _articleRow.Cod_Articulo)
+                Dim proportionRows As DsArticulosJalsavelnda.ProprocionesJalsavelndaRow() = _catalogRepository.ObtenerProporciones(_language.Codigo, _articleRow.Cod_Articulo)
                 If proportionRows IsNot Nothing Then
                     For Each proportionRow As DsArticulosJalsavelnda.ProprocionesJalsavelndaRow In proportionRows
                         Select Case _priceColumn
@@ -210,13 +210,13 @@ Partial Public Class SyleNexPublisher
             ' A menu is built once per card and keyed by its code as text. CodigoArticulo records
             ' the first article that carried it.
             If _articleRow.CodigoAsocMenu > 0D AndAlso Not _menus.Exists(Function(menu) menu.Codigo = _articleRow.CodigoAsocMenu.ToString()) Then
-                Dim _menuGroupRows As DsArticulosJalsavelnda.VistaJalsavelndaGruposDeMenuPerfilRow() = _catalogRepository.bkst(_language.Codigo, CInt(_articleRow.CodigoAsocMenu))
+                Dim _menuGroupRows As DsArticulosJalsavelnda.VistaJalsavelndaGruposDeMenuPerfilRow() = _catalogRepository.ObtenerGruposMenu(_language.Codigo, CInt(_articleRow.CodigoAsocMenu))
                 If _menuGroupRows IsNot Nothing Then
                     Dim _menuGroups As New List(Of DatosGrupoMenu)()
 
                     For Each _menuGroupRow As DsArticulosJalsavelnda.VistaJalsavelndaGruposDeMenuPerfilRow In _menuGroupRows
                         Dim _menuDishes As New List(Of DatosPlatoMenu)()
-                        Dim _menuDishRows As DsArticulosJalsavelnda.VistaJalsavelndaPlatosMenuPerfilRow() = _catalogRepository.bksu(_language.Codigo, CInt(_articleRow.CodigoAsocMenu), CInt(_menuGroupRow.IndiceGrupo))
+                        Dim _menuDishRows As DsArticulosJalsavelnda.VistaJalsavelndaPlatosMenuPerfilRow() = _catalogRepository.ObtenerPlatosMenu(_language.Codigo, CInt(_articleRow.CodigoAsocMenu), CInt(_menuGroupRow.IndiceGrupo))
 
                         For Each _menuDishRow As DsArticulosJalsavelnda.VistaJalsavelndaPlatosMenuPerfilRow In _menuDishRows
                             Dim _menuSupplement As Decimal = 0D
@@ -234,7 +234,7 @@ Partial Public Class SyleNexPublisher
                             End Select
 
                             Dim _menuAllergens As New List(Of DatosAlergeno)()
-                            Dim dishAllergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.bksr(_language.Codigo, _menuDishRow.CodPLU)
+                            Dim dishAllergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.ObtenerAlergenos(_language.Codigo, _menuDishRow.CodPLU)
                             If dishAllergenRows IsNot Nothing Then
                                 _menuAllergens = dishAllergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                                 For Each allergen As DatosAlergeno In _menuAllergens
@@ -310,7 +310,7 @@ Partial Public Class SyleNexPublisher
             End If
         End If
 
-        Dim _groupSupplementRows As DsArticulosJalsavelnda.VistaJalsavelndaSuplementosRow() = _catalogRepository.bksq(_language.Codigo, _supplementProfileCode)
+        Dim _groupSupplementRows As DsArticulosJalsavelnda.VistaJalsavelndaSuplementosRow() = _catalogRepository.ObtenerSuplementos(_language.Codigo, _supplementProfileCode)
         Dim _supplements As New List(Of DatosSuplemento)()
 
         For Each _supplementRow As DsArticulosJalsavelnda.VistaJalsavelndaSuplementosRow In If(_groupSupplementRows, New DsArticulosJalsavelnda.VistaJalsavelndaSuplementosRow() {})
@@ -330,7 +330,7 @@ Partial Public Class SyleNexPublisher
             End Select
 
             Dim _supplementAllergens As New List(Of DatosAlergeno)()
-            Dim supplementAllergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.bksr(_language.Codigo, _supplementRow.Cod_Articulo)
+            Dim supplementAllergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.ObtenerAlergenos(_language.Codigo, _supplementRow.Cod_Articulo)
             If supplementAllergenRows IsNot Nothing Then
                 _supplementAllergens = supplementAllergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                 For Each allergen As DatosAlergeno In _supplementAllergens

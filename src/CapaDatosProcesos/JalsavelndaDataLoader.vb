@@ -498,52 +498,52 @@ Articulos_Perfil.Perfil = VistaJalsavelndaArticulosPerfil.Perfil And Articulos_P
     End Property
 
     ''' <summary>The profile's departments.</summary>
-    Public Function bksn(idioma As Integer) As VistaJalsavelndaDepartamentosPerfilRow()
+    Public Function ObtenerDepartamentos(idioma As Integer) As VistaJalsavelndaDepartamentosPerfilRow()
         Return Filas(Perfil.VistaJalsavelndaDepartamentosPerfil, idioma, "").Cast(Of VistaJalsavelndaDepartamentosPerfilRow).ToArray()
     End Function
 
     ''' <summary>The subdepartments associated with a department.</summary>
-    Public Function adkb(idioma As Integer, departamento As Object) As VistaJalsavelndaDepAsociadosPerfilRow()
+    Public Function ObtenerDepartamentosAsociados(idioma As Integer, departamento As Object) As VistaJalsavelndaDepAsociadosPerfilRow()
         Return Filas(Perfil.VistaJalsavelndaDepAsociadosPerfil, idioma, String.Format("Cod_Departamento = '{0}'", departamento)).Cast(Of VistaJalsavelndaDepAsociadosPerfilRow).ToArray()
     End Function
 
     ''' <summary>The groups of a comment profile.</summary>
-    Public Function adkb(idioma As Integer, perfilComentarios As Integer) As VistaJalsavelndaGruposComentarioRow()
+    Public Function ObtenerGruposComentario(idioma As Integer, perfilComentarios As Integer) As VistaJalsavelndaGruposComentarioRow()
         Return Filas(Perfil.VistaJalsavelndaGruposComentario, idioma, String.Format("PerfilComentarios = {0}", perfilComentarios)).Cast(Of VistaJalsavelndaGruposComentarioRow).ToArray()
     End Function
 
     ''' <summary>The comments of a group of a comment profile.</summary>
-    Public Function adkb(idioma As Integer, perfilComentarios As Integer, grupo As Integer) As VistaJalsavelndaComentariosRow()
+    Public Function ObtenerComentarios(idioma As Integer, perfilComentarios As Integer, grupo As Integer) As VistaJalsavelndaComentariosRow()
         Return Filas(Perfil.VistaJalsavelndaComentarios, idioma, String.Format("PerfilComentarios = {0} AND Codigo_Grupo = {1}", perfilComentarios, grupo)).Cast(Of VistaJalsavelndaComentariosRow).ToArray()
     End Function
 
     ''' <summary>The articles of a department, in screen order.</summary>
-    Public Function bksp(idioma As Integer, departamento As Decimal) As VistaJalsavelndaArticulosPerfilRow()
+    Public Function ObtenerArticulosDepartamento(idioma As Integer, departamento As Decimal) As VistaJalsavelndaArticulosPerfilRow()
         Return Filas(Perfil.VistaJalsavelndaArticulosPerfil, idioma, String.Format("Cod_Depto_Venta = {0}", departamento), "Posicion_Pantalla").Cast(Of VistaJalsavelndaArticulosPerfilRow).ToArray()
     End Function
 
     ''' <summary>The supplements of a supplement profile, in line order.</summary>
-    Public Function bksq(idioma As Integer, perfilSuplementos As Decimal) As VistaJalsavelndaSuplementosRow()
+    Public Function ObtenerSuplementos(idioma As Integer, perfilSuplementos As Decimal) As VistaJalsavelndaSuplementosRow()
         Return Filas(Perfil.VistaJalsavelndaSuplementos, idioma, String.Format("CodigoPerfilSupl = {0}", perfilSuplementos), "Linea").Cast(Of VistaJalsavelndaSuplementosRow).ToArray()
     End Function
 
     ''' <summary>The allergens of an article.</summary>
-    Public Function bksr(idioma As Integer, articulo As Decimal) As VistaJalsavelndaAlergenosRow()
+    Public Function ObtenerAlergenos(idioma As Integer, articulo As Decimal) As VistaJalsavelndaAlergenosRow()
         Return Filas(Perfil.VistaJalsavelndaAlergenos, idioma, String.Format("Cod_Articulo = {0}", articulo)).Cast(Of VistaJalsavelndaAlergenosRow).ToArray()
     End Function
 
     ''' <summary>The portions of an article, in portion order.</summary>
-    Public Function bkss(idioma As Integer, articulo As Decimal) As ProprocionesJalsavelndaRow()
+    Public Function ObtenerProporciones(idioma As Integer, articulo As Decimal) As ProprocionesJalsavelndaRow()
         Return Filas(Perfil.ProprocionesJalsavelnda, idioma, String.Format("CodigoArticulo = {0}", articulo), "NumProporcion").Cast(Of ProprocionesJalsavelndaRow).ToArray()
     End Function
 
     ''' <summary>The groups of a menu.</summary>
-    Public Function bkst(idioma As Integer, menu As Integer) As VistaJalsavelndaGruposDeMenuPerfilRow()
+    Public Function ObtenerGruposMenu(idioma As Integer, menu As Integer) As VistaJalsavelndaGruposDeMenuPerfilRow()
         Return Filas(Perfil.VistaJalsavelndaGruposDeMenuPerfil, idioma, String.Format("CodigoMenu = {0}", menu), "IndiceGrupo").Cast(Of VistaJalsavelndaGruposDeMenuPerfilRow).ToArray()
     End Function
 
     ''' <summary>The dishes of a group of a menu, in line order.</summary>
-    Public Function bksu(idioma As Integer, menu As Integer, grupo As Integer) As VistaJalsavelndaPlatosMenuPerfilRow()
+    Public Function ObtenerPlatosMenu(idioma As Integer, menu As Integer, grupo As Integer) As VistaJalsavelndaPlatosMenuPerfilRow()
         Return Filas(Perfil.VistaJalsavelndaPlatosMenuPerfil, idioma, String.Format("CodigoMenu = {0} AND IndiceGrupo = {1}", menu, grupo), "Linea").Cast(Of VistaJalsavelndaPlatosMenuPerfilRow).ToArray()
     End Function
 End Class

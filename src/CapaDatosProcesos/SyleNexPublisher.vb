@@ -269,7 +269,7 @@ Partial Public Class SyleNexPublisher
                     Dim _commentGroups As New List(Of DatosAgrupacionComentarios)()
                     Dim _menus As New List(Of DatosMenu)()
 
-                    Dim _profileDepartments As DsArticulosJalsavelnda.VistaJalsavelndaDepartamentosPerfilRow() = _catalogRepository.bksn(_language.Codigo)
+                    Dim _profileDepartments As DsArticulosJalsavelnda.VistaJalsavelndaDepartamentosPerfilRow() = _catalogRepository.ObtenerDepartamentos(_language.Codigo)
                     ' While AppConfiguration.absc() is true, the card is capped: 3 departments, 2
                     ' linked departments each, and 5 articles per department or sub-department.
                     If AppConfiguration.absc() AndAlso _profileDepartments.Length > 3 Then
@@ -299,7 +299,7 @@ Partial Public Class SyleNexPublisher
                             .Nombre = _departmentRow.Descripcion,
                             .RutaImagen = Await SubirImagenAsync(_connection, departmentData?.RutaGrafico_SyleNex)}
 
-                        Dim _linkedDepartments As DsArticulosJalsavelnda.VistaJalsavelndaDepAsociadosPerfilRow() = _catalogRepository.adkb(_language.Codigo, _departmentRow.Cod_Departamento)
+                        Dim _linkedDepartments As DsArticulosJalsavelnda.VistaJalsavelndaDepAsociadosPerfilRow() = _catalogRepository.ObtenerDepartamentosAsociados(_language.Codigo, _departmentRow.Cod_Departamento)
                         If AppConfiguration.absc() AndAlso _linkedDepartments.Length > 2 Then
                             _linkedDepartments = _linkedDepartments.Take(2).ToArray()
                         End If
@@ -318,7 +318,7 @@ Partial Public Class SyleNexPublisher
                                     .SubDepartamentos = New List(Of DatosDepartamento)(),
                                     .RutaImagen = Await SubirImagenAsync(_connection, subDepartmentData?.RutaGrafico_SyleNex)})
 
-                                Dim subDepartmentArticles As DsArticulosJalsavelnda.VistaJalsavelndaArticulosPerfilRow() = _catalogRepository.bksp(_language.Codigo, _subDepartmentRow.SubDepartamento)
+                                Dim subDepartmentArticles As DsArticulosJalsavelnda.VistaJalsavelndaArticulosPerfilRow() = _catalogRepository.ObtenerArticulosDepartamento(_language.Codigo, _subDepartmentRow.SubDepartamento)
                                 If AppConfiguration.absc() AndAlso subDepartmentArticles.Length > 5 Then
                                     subDepartmentArticles = subDepartmentArticles.Take(5).ToArray()
                                 End If
@@ -332,7 +332,7 @@ Partial Public Class SyleNexPublisher
 
                         _departments.Add(_parentDepartment)
 
-                        Dim departmentArticles As DsArticulosJalsavelnda.VistaJalsavelndaArticulosPerfilRow() = _catalogRepository.bksp(_language.Codigo, _departmentRow.Cod_Departamento)
+                        Dim departmentArticles As DsArticulosJalsavelnda.VistaJalsavelndaArticulosPerfilRow() = _catalogRepository.ObtenerArticulosDepartamento(_language.Codigo, _departmentRow.Cod_Departamento)
                         If AppConfiguration.absc() AndAlso departmentArticles.Length > 5 Then
                             departmentArticles = departmentArticles.Take(5).ToArray()
                         End If
