@@ -62,7 +62,7 @@ Public Class CommissionCalculator
     ''' <summary>
     ''' The representative's commission for the customer, whatever the article.
     ''' </summary>
-    Public Function ajhl(ByVal Cliente As Decimal, ByVal Representante As Decimal) As Decimal
+    Public Function ComisionCliente(ByVal Cliente As Decimal, ByVal Representante As Decimal) As Decimal
         If Cliente = 0 Then Return 0D
         Return PorcentajeComision("Representantes_Comision_Articulos", "Articulo", 0D, 0D, Cliente, Representante)
     End Function
@@ -70,14 +70,14 @@ Public Class CommissionCalculator
     ''' <summary>
     ''' The representative's commission for the article, by tariff and customer.
     ''' </summary>
-    Public Function ajhl(ByVal Articulo As Decimal, ByVal Tarifa As Decimal, ByVal Cliente As Decimal, ByVal Representante As Decimal) As Decimal
+    Public Function ComisionArticulo(ByVal Articulo As Decimal, ByVal Tarifa As Decimal, ByVal Cliente As Decimal, ByVal Representante As Decimal) As Decimal
         Return PorcentajeComision("Representantes_Comision_Articulos", "Articulo", Articulo, Tarifa, Cliente, Representante)
     End Function
 
     ''' <summary>
     ''' The representative's commission for the family, by tariff and customer.
     ''' </summary>
-    Public Function ajhm(ByVal Familia As Decimal, ByVal Tarifa As Decimal, ByVal Cliente As Decimal, ByVal Representante As Decimal) As Decimal
+    Public Function ComisionFamilia(ByVal Familia As Decimal, ByVal Tarifa As Decimal, ByVal Cliente As Decimal, ByVal Representante As Decimal) As Decimal
         Return PorcentajeComision("Representantes_Comision_Familias", "Familia", Familia, Tarifa, Cliente, Representante)
     End Function
 
@@ -85,7 +85,7 @@ Public Class CommissionCalculator
     ''' The article's own commission in tariff Tarifa (1 to 5), else Comision; 0 when the article
     ''' earns no commission.
     ''' </summary>
-    Public Function ajhl(ByVal Articulo As Decimal, ByVal Tarifa As Decimal, ByVal Comision As Decimal) As Decimal
+    Public Function ComisionPropiaArticulo(ByVal Articulo As Decimal, ByVal Tarifa As Decimal, ByVal Comision As Decimal) As Decimal
         Dim Columna As String = "Por_Comision" & If(Tarifa >= 1 AndAlso Tarifa <= 5, CInt(Tarifa), 1)
         Dim Datos As New DataTable("Articulos")
         Using ta As New CapaUtil.zTableAdapter

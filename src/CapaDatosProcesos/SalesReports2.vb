@@ -335,15 +335,15 @@ Public Class SalesReports2
 							' representative, article rule, family rule, and finally the article
 							' lookup with the representative's own commission. Zero means no rule
 							' applies.
-							aba = Comisiones.ajhl(Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
+							aba = Comisiones.ComisionCliente(Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
 							If aba = 0 Then
-								aba = Comisiones.ajhl(Vrac.Articulo, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
+								aba = Comisiones.ComisionArticulo(Vrac.Articulo, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
 							End If
 							If aba = 0 Then
-								aba = Comisiones.ajhm(Vrac.CodFamilia, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
+								aba = Comisiones.ComisionFamilia(Vrac.CodFamilia, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
 							End If
 							If aba = 0 Then
-								aba = Comisiones.ajhl(Vrac.Articulo, FamDec, Comisiones.DatosRepresentante.Comision)
+								aba = Comisiones.ComisionPropiaArticulo(Vrac.Articulo, FamDec, Comisiones.DatosRepresentante.Comision)
 							End If
 
 							For Each Vaj In Vai
@@ -482,15 +482,15 @@ Public Class SalesReports2
 									Exit For
 								End If
 							End If
-							aba = Comisiones.ajhl(Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
+							aba = Comisiones.ComisionCliente(Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
 							If aba = 0 Then
-								aba = Comisiones.ajhl(Vrac.Articulo, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
+								aba = Comisiones.ComisionArticulo(Vrac.Articulo, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
 							End If
 							If aba = 0 Then
-								aba = Comisiones.ajhm(Vrac.CodFamilia, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
+								aba = Comisiones.ComisionFamilia(Vrac.CodFamilia, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
 							End If
 							If aba = 0 Then
-								aba = Comisiones.ajhl(Vrac.Articulo, FamDec, Comisiones.DatosRepresentante.Comision)
+								aba = Comisiones.ComisionPropiaArticulo(Vrac.Articulo, FamDec, Comisiones.DatosRepresentante.Comision)
 							End If
 
 							For Each Vaj In Vai
