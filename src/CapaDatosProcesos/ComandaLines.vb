@@ -36,7 +36,7 @@ Public Class ComandaLines : Implements System.IDisposable
   ''' <summary>
   ''' The monitor of a terminal's orders.
   ''' </summary>
-  Public Shared Function agoq(ByVal Entrada As OrderEntry) As ComandaLines
+  Public Shared Function Crear(ByVal Entrada As OrderEntry) As ComandaLines
     Dim Monitor As New ComandaLines
     Monitor._entrada = Entrada
     Monitor._activo = Entrada IsNot Nothing AndAlso Entrada.CurrentSession IsNot Nothing AndAlso Entrada.CurrentSession.TerminalSettings IsNot Nothing AndAlso

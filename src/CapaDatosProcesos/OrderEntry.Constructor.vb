@@ -428,7 +428,7 @@ Partial Public Class OrderEntry
             If Monitor IsNot Nothing Then
                 Monitor.Dispose()
             End If
-            Monitor = ComandaLines.agoq(Me)
+            Monitor = ComandaLines.Crear(Me)
             TicketNumbering = New TicketCodeParser(_configuration.TerminalSettings.Numero_Identificacion_Local, _configuration.HasJalterix, _sessionDate)
             ConsumptionControl = New SerialNumberRegistry()
             SessionLog = New CacheEntry(_sessionDate)
