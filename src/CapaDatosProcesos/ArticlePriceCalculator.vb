@@ -82,7 +82,7 @@ Partial Public Class ArticlePriceCalculator
     ''' The order's own price type (the order header's Tipo_Precio_Comanda), 1 to 5; 0 leaves the
     ''' salon's or the terminal's.
     ''' </summary>
-    Public rqm As Integer
+    Public TipoPrecioComanda As Integer
 
     Public Result As PriceResult
 
@@ -168,8 +168,8 @@ Partial Public Class ArticlePriceCalculator
     ''' <summary>
     ''' Runs only when HayArticuloQueValorar() returns True; otherwise Result keeps what it held. The main slot, and
     ''' the aux slot when hasAuxSlot is set, go through the same stages in lock step: each stage
-    ''' finishes for main and then aux before the next one starts. An alternative from rrn and a
-    ''' promotion from rro are built on copies and taken only under the rules below. At the end the
+    ''' finishes for main and then aux before the next one starts. An alternative from AplicarTipoPrecioCliente and a
+    ''' promotion from AplicarPrecioTemporalTerminal are built on copies and taken only under the rules below. At the end the
     ''' tariff prices are looked up and written into Result.
     ''' </summary>
     Public Sub CalculatePrices()
@@ -196,18 +196,18 @@ Partial Public Class ArticlePriceCalculator
                 End If
             End If
 
-            rrn(mainSlot)
-            If hasAuxSlot Then rrn(auxSlot)
-            rro(mainSlot)
-            If hasAuxSlot Then rro(auxSlot)
-            rrp(mainSlot)
-            If hasAuxSlot Then rrp(auxSlot)
-            rrq(mainSlot)
-            If hasAuxSlot Then rrq(auxSlot)
-            rrr(mainSlot)
-            If hasAuxSlot Then rrr(auxSlot)
-            rrs(mainSlot)
-            If hasAuxSlot Then rrs(auxSlot)
+            AplicarTipoPrecioBase(mainSlot)
+            If hasAuxSlot Then AplicarTipoPrecioBase(auxSlot)
+            AplicarPrecioTemporalTerminal(mainSlot)
+            If hasAuxSlot Then AplicarPrecioTemporalTerminal(auxSlot)
+            AplicarHoraFeliz(mainSlot)
+            If hasAuxSlot Then AplicarHoraFeliz(auxSlot)
+            AplicarTipoPrecioDomicilio(mainSlot)
+            If hasAuxSlot Then AplicarTipoPrecioDomicilio(auxSlot)
+            AplicarTipoPrecioConsumicion(mainSlot)
+            If hasAuxSlot Then AplicarTipoPrecioConsumicion(auxSlot)
+            AplicarTarifaEspecial(mainSlot)
+            If hasAuxSlot Then AplicarTarifaEspecial(auxSlot)
 
             Dim hasAlternative As Boolean = False
             ' PriceSlot is a Structure, so these are copies. The stages below can change them
@@ -216,11 +216,11 @@ Partial Public Class ArticlePriceCalculator
             Dim altAux As PriceSlot = auxSlot
             Dim isBetter As Boolean = False
 
-            ' The aux copy goes through rrn only when hasAlternative is still True after the main
+            ' The aux copy goes through AplicarTipoPrecioCliente only when hasAlternative is still True after the main
             ' copy.
-            rrn(altMain, hasAlternative)
+            AplicarTipoPrecioCliente(altMain, hasAlternative)
             If hasAuxSlot Then
-                If hasAlternative Then rrn(altAux, hasAlternative)
+                If hasAlternative Then AplicarTipoPrecioCliente(altAux, hasAlternative)
             End If
             If hasAlternative Then
 
@@ -328,28 +328,28 @@ Partial Public Class ArticlePriceCalculator
 
             End If
 
-            rrt(mainSlot)
-            If hasAuxSlot Then rrt(auxSlot)
-            rru(mainSlot)
-            If hasAuxSlot Then rru(auxSlot)
-            rrv(mainSlot)
-            If hasAuxSlot Then rrv(auxSlot)
-            ' rrw runs on the main slot only.
-            rrw(mainSlot)
-            rrx(mainSlot)
-            If hasAuxSlot Then rrx(auxSlot)
+            AplicarTipoPrecioPersonal(mainSlot)
+            If hasAuxSlot Then AplicarTipoPrecioPersonal(auxSlot)
+            AplicarTipoPrecioRegalo(mainSlot)
+            If hasAuxSlot Then AplicarTipoPrecioRegalo(auxSlot)
+            AplicarRebajas(mainSlot)
+            If hasAuxSlot Then AplicarRebajas(auxSlot)
+            ' AplicarDescuentoCliente runs on the main slot only.
+            AplicarDescuentoCliente(mainSlot)
+            AplicarInvitacion(mainSlot)
+            If hasAuxSlot Then AplicarInvitacion(auxSlot)
 
             Dim hasPromo As Boolean = False
             Dim promoMain As PriceSlot = mainSlot
             Dim promoAux As PriceSlot = auxSlot
             Dim isPromoBetter As Boolean = False
 
-            ' The promotion is checked on copies taken after rrt to rrx, so it competes with the
+            ' The promotion is checked on copies taken after AplicarTipoPrecioPersonal to AplicarInvitacion, so it competes with the
             ' prices those stages produced. Unlike the alternative, it is kept only when strictly
             ' cheaper, whatever abnz() and Mejor_Precio_Cliente say.
-            rro(promoMain, hasPromo)
+            AplicarPrecioTemporalTerminal(promoMain, hasPromo)
             If hasAuxSlot Then
-                If hasPromo Then rro(promoAux, hasPromo)
+                If hasPromo Then AplicarPrecioTemporalTerminal(promoAux, hasPromo)
             End If
             If hasPromo Then
 
@@ -430,11 +430,11 @@ Partial Public Class ArticlePriceCalculator
 
             End If
 
-            ' rrz runs for both slots before rry starts.
-            rrz(mainSlot)
-            If hasAuxSlot Then rrz(auxSlot)
-            rry(mainSlot)
-            If hasAuxSlot Then rry(auxSlot)
+            ' AplicarOferta runs for both slots before AplicarPrecioManual starts.
+            AplicarOferta(mainSlot)
+            If hasAuxSlot Then AplicarOferta(auxSlot)
+            AplicarPrecioManual(mainSlot)
+            If hasAuxSlot Then AplicarPrecioManual(auxSlot)
 
 
             'Calcular los 2 precios de Base y Devolver los precios en tpvt_comandas
@@ -1327,14 +1327,14 @@ Partial Public Class ArticlePriceCalculator
     End Sub
 
     ''' <summary>
-    ''' The base price type: the order's own (rqm), else the salon's for a salon order, else the
+    ''' The base price type: the order's own (TipoPrecioComanda), else the salon's for a salon order, else the
     ''' terminal's; 1 when none is set. It prices the sale, the theoretical prices and the price
     ''' without invitation.
     ''' </summary>
-    Private Sub rrn(ByRef slot As PriceSlot)
+    Private Sub AplicarTipoPrecioBase(ByRef slot As PriceSlot)
         Dim tipo As Integer = 0
-        If rqm >= 1 AndAlso rqm <= 5 Then
-            tipo = rqm
+        If TipoPrecioComanda >= 1 AndAlso TipoPrecioComanda <= 5 Then
+            tipo = TipoPrecioComanda
         ElseIf RoomPriceTypeRow IsNot Nothing AndAlso Valor(RoomPriceTypeRow, "Tipo_Precio") > 0 Then
             tipo = CInt(Valor(RoomPriceTypeRow, "Tipo_Precio"))
         ElseIf TerminalPriceTypeRow IsNot Nothing Then
@@ -1353,7 +1353,7 @@ Partial Public Class ArticlePriceCalculator
     ''' other stages worked out; found tells whether the customer has one. The theoretical prices
     ''' keep the base price type.
     ''' </summary>
-    Private Sub rrn(ByRef slot As PriceSlot, ByRef found As Boolean)
+    Private Sub AplicarTipoPrecioCliente(ByRef slot As PriceSlot, ByRef found As Boolean)
         found = False
         Dim cliente As CapaDatos.DsClientes.ClientesRow = ClienteVenta()
         If cliente Is Nothing Then Return
@@ -1369,7 +1369,7 @@ Partial Public Class ArticlePriceCalculator
     ''' The terminal's temporary price (Precios_Temporales) for the slot's sale price type: it
     ''' applies when the row marks that price type (Precio1 to Precio5). found tells whether it does.
     ''' </summary>
-    Private Sub rro(ByRef slot As PriceSlot, Optional ByRef found As Boolean = False)
+    Private Sub AplicarPrecioTemporalTerminal(ByRef slot As PriceSlot, Optional ByRef found As Boolean = False)
         found = False
         If TemporaryPriceRow IsNot Nothing AndAlso slot.Tariff1Index >= 1 AndAlso slot.Tariff1Index <= 5 Then
             found = Marca(TemporaryPriceRow, "Precio" & slot.Tariff1Index)
@@ -1382,7 +1382,7 @@ Partial Public Class ArticlePriceCalculator
     ''' the terminal's happy hour bands (Terminales_HoraFeliz: Tramo1..4 from Hora1 to Hora2, each
     ''' with its price type) give the sale price type for the time the article is priced at.
     ''' </summary>
-    Private Sub rrp(ByRef slot As PriceSlot)
+    Private Sub AplicarHoraFeliz(ByRef slot As PriceSlot)
         If TerminalParametersRow Is Nothing OrElse Not Marca(TerminalParametersRow, "Activar_HoraFeliz") Then Return
         Dim tipoPrecio As DataRow = If(RoomPriceTypeRow IsNot Nothing, CType(RoomPriceTypeRow, DataRow), TerminalPriceTypeRow)
         If tipoPrecio Is Nothing OrElse Not Marca(tipoPrecio, "Hora_Feliz") Then Return
@@ -1420,7 +1420,7 @@ Partial Public Class ArticlePriceCalculator
     ''' Home delivery and pick-up orders are sold at the terminal's home delivery price type
     ''' (Tipo_Precio_SDO) when it has one.
     ''' </summary>
-    Private Sub rrq(ByRef slot As PriceSlot)
+    Private Sub AplicarTipoPrecioDomicilio(ByRef slot As PriceSlot)
         If OrderType <> TiposComanda.Domicilio AndAlso OrderType <> TiposComanda.Recoger Then Return
         Dim tipo As Decimal = Valor(TerminalParametersRow, "Tipo_Precio_SDO")
         If tipo < 1 OrElse tipo > 5 Then Return
@@ -1433,7 +1433,7 @@ Partial Public Class ArticlePriceCalculator
     ''' (ComboIndex, -1 when the line has none), else at the article's Tipo_Precio_Consumicion, which
     ''' the line then keeps. Price type 0 makes it free.
     ''' </summary>
-    Private Sub rrr(ByRef slot As PriceSlot)
+    Private Sub AplicarTipoPrecioConsumicion(ByRef slot As PriceSlot)
         If Not IsTakeAway Then Return
         If ComboIndex < 0 OrElse ComboIndex > 5 Then
             If ArticleRow Is Nothing OrElse ArticleRow.IsNull("Tipo_Precio_Consumicion") Then Return
@@ -1446,7 +1446,7 @@ Partial Public Class ArticlePriceCalculator
     ''' <summary>
     ''' The special tariff (diets) the order is in gives its own price type (ProfileCode).
     ''' </summary>
-    Private Sub rrs(ByRef slot As PriceSlot)
+    Private Sub AplicarTarifaEspecial(ByRef slot As PriceSlot)
         If ProfileCode < 1 OrElse ProfileCode > 5 Then Return
         slot.Tariff1Index = ProfileCode
         slot.Tariff4Index = ProfileCode
@@ -1456,7 +1456,7 @@ Partial Public Class ArticlePriceCalculator
     ''' Staff consumption (IsPromotion) is sold at the terminal's staff price type
     ''' (Tipo_Precio_Personal); 0 makes it free.
     ''' </summary>
-    Private Sub rrt(ByRef slot As PriceSlot)
+    Private Sub AplicarTipoPrecioPersonal(ByRef slot As PriceSlot)
         If Not IsPromotion Then Return
         slot.Tariff1Index = PriceTypeOrZero(Valor(TerminalParametersRow, "Tipo_Precio_Personal"))
     End Sub
@@ -1465,7 +1465,7 @@ Partial Public Class ArticlePriceCalculator
     ''' A gift (IsMixed) is sold at the terminal's gift price type (Tipo_Precio_Regalo); 0 makes it
     ''' free.
     ''' </summary>
-    Private Sub rru(ByRef slot As PriceSlot)
+    Private Sub AplicarTipoPrecioRegalo(ByRef slot As PriceSlot)
         If Not IsMixed Then Return
         slot.Tariff1Index = PriceTypeOrZero(Valor(TerminalParametersRow, "Tipo_Precio_Regalo"))
     End Sub
@@ -1476,7 +1476,7 @@ Partial Public Class ArticlePriceCalculator
     ''' Temporada), sale price 1 to 3 (Precio_Rebajas_n with Dto_Rebajas_n) is the slot's price,
     ''' also without invitation.
     ''' </summary>
-    Private Sub rrv(ByRef slot As PriceSlot)
+    Private Sub AplicarRebajas(ByRef slot As PriceSlot)
         Dim fila As DataRow = If(ProfileArticleRow IsNot Nothing, CType(ProfileArticleRow, DataRow), ArticleRow)
         Dim conRebajas As Boolean = False
         For n As Integer = 1 To 3
@@ -1532,7 +1532,7 @@ Partial Public Class ArticlePriceCalculator
     ''' <summary>
     ''' The customer's discount (Clientes.Descuento) for the whole item, on the main slot only.
     ''' </summary>
-    Private Sub rrw(ByRef slot As PriceSlot)
+    Private Sub AplicarDescuentoCliente(ByRef slot As PriceSlot)
         Dim cliente As CapaDatos.DsClientes.ClientesRow = ClienteVenta()
         If cliente Is Nothing Then Return
         Dim dto As Decimal = Valor(cliente, "Descuento")
@@ -1544,7 +1544,7 @@ Partial Public Class ArticlePriceCalculator
     ''' invitation keeps its own. An article that may not be sold as an invitation
     ''' (NO_VenderComoInvitacion) clears the invitation and its reason.
     ''' </summary>
-    Private Sub rrx(ByRef slot As PriceSlot)
+    Private Sub AplicarInvitacion(ByRef slot As PriceSlot)
         If Not IsEatIn Then Return
         Dim fila As DataRow = If(ProfileArticleRow IsNot Nothing, CType(ProfileArticleRow, DataRow), ArticleRow)
         If Marca(fila, "NO_VenderComoInvitacion") Then
@@ -1563,7 +1563,7 @@ Partial Public Class ArticlePriceCalculator
     ''' given on free lines, on sale prices, or to a customer who takes no offers
     ''' (Aplicar_Ofertas_En_TPV).
     ''' </summary>
-    Private Sub rrz(ByRef slot As PriceSlot)
+    Private Sub AplicarOferta(ByRef slot As PriceSlot)
         If slot.Tariff1Index = 0 OrElse slot.SlotExempt Then Return
         Dim cliente As CapaDatos.DsClientes.ClientesRow = ClienteVenta()
         If cliente IsNot Nothing AndAlso Not cliente.IsNull("Aplicar_Ofertas_En_TPV") AndAlso Not cliente.Aplicar_Ofertas_En_TPV Then Return
@@ -1590,7 +1590,7 @@ Partial Public Class ArticlePriceCalculator
     ''' item) replaces every other price, the one without invitation too, and locks the line's
     ''' price; offers and sale prices no longer apply.
     ''' </summary>
-    Private Sub rry(ByRef slot As PriceSlot)
+    Private Sub AplicarPrecioManual(ByRef slot As PriceSlot)
         If Not IsHalfPrice Then Return
         slot.HasOverride = True
         slot.ProfilePrice = BasePrice

@@ -195,7 +195,7 @@ Partial Public Class OrderEntry
             ' Prices are looked up for the span from the session date up to the current moment.
             .ValidFrom = _sessionDate
             .ValidTo = Date.Now
-            .rqm = Me.ozz()
+            .TipoPrecioComanda = Me.ozz()
             .OrderType = Me._orderType
             .FirstIndex = Me.OrderNumber
             .TerminalPriceTypeRow = _configuration.TerminalPriceType

@@ -401,7 +401,7 @@ Partial Public Class OrderEntry
                         If ArticleSelection.IsEnabled = False OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.NoPedir OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EnLasDos Then
                             InfoTrabajarEmp.TerminalParametersRow = _configuration.TerminalSettings
                             InfoTrabajarEmp.ValidFrom = _sessionDate
-                            InfoTrabajarEmp.rqm = GetPriceMode()
+                            InfoTrabajarEmp.TipoPrecioComanda = GetPriceMode()
                             InfoTrabajarEmp.OrderType = Me._orderType
                             InfoTrabajarEmp.FirstIndex = Me.OrderNumber
 
@@ -431,7 +431,7 @@ Partial Public Class OrderEntry
                     If AppConfiguration.EmployeePromotionsEnabled OrElse Not AppConfiguration.DocumentTypesEnabled OrElse (ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.SoloEnDetalles OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EnLasDos) Then
                         InfoTrabajarEmpDet.TerminalParametersRow = _configuration.TerminalSettings
                         InfoTrabajarEmpDet.ValidFrom = _sessionDate
-                        InfoTrabajarEmpDet.rqm = GetPriceMode()
+                        InfoTrabajarEmpDet.TipoPrecioComanda = GetPriceMode()
                         InfoTrabajarEmpDet.OrderType = Me._orderType
                         InfoTrabajarEmpDet.FirstIndex = Me.OrderNumber
 

@@ -599,7 +599,7 @@ Partial Public Class OrderEntry
                 CandidatoInicioPedido.TerminalParametersRow = _configuration.TerminalSettings
                 CandidatoInicioPedido.ValidFrom = _sessionDate
                 CandidatoInicioPedido.ValidTo = Date.Now
-                CandidatoInicioPedido.rqm = ozz()
+                CandidatoInicioPedido.TipoPrecioComanda = ozz()
                 CandidatoInicioPedido.OrderType = Me._orderType
                 CandidatoInicioPedido.FirstIndex = Me.OrderNumber
                 CandidatoInicioPedido.TerminalPriceTypeRow = _configuration.TerminalPriceType
@@ -664,7 +664,7 @@ Partial Public Class OrderEntry
             CandidatoInicio2.TerminalParametersRow = _configuration.TerminalSettings
             CandidatoInicio2.ValidFrom = _sessionDate
             CandidatoInicio2.ValidTo = System.DateTime.Now
-            CandidatoInicio2.rqm = ozz()
+            CandidatoInicio2.TipoPrecioComanda = ozz()
             CandidatoInicio2.OrderType = Me._orderType
             CandidatoInicio2.FirstIndex = Me.OrderNumber
             CandidatoInicio2.TerminalPriceTypeRow = _configuration.TerminalPriceType

@@ -642,7 +642,7 @@ Partial Public Class OrderEntry
                         calculator.ValidFrom = _sessionDate
                         ' Prices are valid from the session date to the current time.
                         calculator.ValidTo = Date.Now
-                        calculator.rqm = ozz()
+                        calculator.TipoPrecioComanda = ozz()
                         calculator.OrderType = _orderType
                         calculator.FirstIndex = OrderNumber
                         calculator.TerminalPriceTypeRow = _configuration.TerminalPriceType
