@@ -154,7 +154,7 @@ Partial Public Class ArticleListBuilder
           End If
 
           ' Only dimensions that have values count. Example: 2 sizes and 3 colours give 6 calls to
-          ' loi, with 0 for the unused third id.
+          ' FilaPrecioTallaColor, with 0 for the unused third id.
           Dim lDimensiones As List(Of SAC_DimensionInfo) = lResultadoSac.GetData().Dimensions.Where(Function(lDimension) lDimension.Values.Count > 0).ToList()
           If lDimensiones.Count = 0 OrElse lDimensiones(0) Is Nothing Then
             Continue For
@@ -162,8 +162,8 @@ Partial Public Class ArticleListBuilder
 
           For Each lValor1 As SAC_DimensionInfo_Value In lDimensiones(0).Values
             If lDimensiones.Count = 1 Then
-              Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.loi(lArticulo, lTyC, lTyCStock, lValor1.LineId, 0, 0, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
-              ' loi may return Nothing for a combination, so the table can hold fewer rows than
+              Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.FilaPrecioTallaColor(lArticulo, lTyC, lTyCStock, lValor1.LineId, 0, 0, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
+              ' FilaPrecioTallaColor may return Nothing for a combination, so the table can hold fewer rows than
               ' the number of combinations.
               If lFilaPrecio IsNot Nothing Then
                 lArticuloEcommerce.SAC_PricesTable.Add(lFilaPrecio)
@@ -171,13 +171,13 @@ Partial Public Class ArticleListBuilder
             Else
               For Each lValor2 As SAC_DimensionInfo_Value In lDimensiones(1).Values
                 If lDimensiones.Count = 2 Then
-                  Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.loi(lArticulo, lTyC, lTyCStock, lValor1.LineId, lValor2.LineId, 0, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
+                  Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.FilaPrecioTallaColor(lArticulo, lTyC, lTyCStock, lValor1.LineId, lValor2.LineId, 0, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
                   If lFilaPrecio IsNot Nothing Then
                     lArticuloEcommerce.SAC_PricesTable.Add(lFilaPrecio)
                   End If
                 Else
                   For Each lValor3 As SAC_DimensionInfo_Value In lDimensiones(2).Values
-                    Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.loi(lArticulo, lTyC, lTyCStock, lValor1.LineId, lValor2.LineId, lValor3.LineId, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
+                    Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.FilaPrecioTallaColor(lArticulo, lTyC, lTyCStock, lValor1.LineId, lValor2.LineId, lValor3.LineId, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
                     If lFilaPrecio IsNot Nothing Then
                       lArticuloEcommerce.SAC_PricesTable.Add(lFilaPrecio)
                     End If
@@ -235,7 +235,7 @@ Partial Public Class ArticleListBuilder
   ''' 0 none) and its stock in the warehouse. Nothing when the article has no such combination,
   ''' or when it has no price or no stock and the matching include flag is off.
   ''' </summary>
-  Private Function loi(ByVal pArticulo As InternalArticleListDataType, ByVal pTyC As CapaDatos.DsArticulos.Articulos_TyCDataTable, ByVal pTyCStock As CapaDatos.DsArticulos.Articulos_TyC_StockDataTable,
+  Private Function FilaPrecioTallaColor(ByVal pArticulo As InternalArticleListDataType, ByVal pTyC As CapaDatos.DsArticulos.Articulos_TyCDataTable, ByVal pTyCStock As CapaDatos.DsArticulos.Articulos_TyC_StockDataTable,
                        ByVal pD1 As Integer, ByVal pD2 As Integer, ByVal pD3 As Integer, ByVal pTipoPrecio As ArticlePriceType, ByVal pNivelRebaja As Integer, ByVal pCodigoAlmacen As Integer,
                        ByVal pIncluirSinPrecio As Boolean, ByVal pIncluirSinStock As Boolean) As SAC_DimensionInfo_PriceRow
     Dim lFiltro As String = String.Format("Articulo = {0} AND D1 = {1} AND D2 = {2} AND D3 = {3}", pArticulo.ArtCode, pD1, pD2, pD3)

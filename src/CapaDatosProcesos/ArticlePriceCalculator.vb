@@ -1571,9 +1571,9 @@ Partial Public Class ArticlePriceCalculator
         Dim oferta As OfertaTda
         Dim hayOferta As Boolean
         If ProfileArticleRow IsNot Nothing Then
-            hayOferta = PosTerminalConfig.riw(ProfileArticleRow, ValidTo, oferta)
+            hayOferta = PosTerminalConfig.TieneOfertaPerfil(ProfileArticleRow, ValidTo, oferta)
         Else
-            hayOferta = PosTerminalConfig.rix(ArticleRow, ValidTo, oferta)
+            hayOferta = PosTerminalConfig.TieneOfertaArticulo(ArticleRow, ValidTo, oferta)
         End If
         If Not hayOferta OrElse oferta.Tipo <> TiposOfertaTDA.PrecioDto Then Return
 

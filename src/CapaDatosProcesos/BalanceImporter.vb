@@ -308,7 +308,7 @@ Partial Public Class BalanceImporter
     ''' <summary>
     ''' Sends a credit note to the scale, as Enviar does a sale, under the credit notes' prefix.
     ''' </summary>
-    Public Function pth(ByVal documento As DocumentoVenta) As Boolean
+    Public Function EnviarAbono(ByVal documento As DocumentoVenta) As Boolean
         Return EscribirDocumento(documento, TotalTax)
     End Function
 

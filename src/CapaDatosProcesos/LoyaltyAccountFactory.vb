@@ -14,7 +14,7 @@ Public Class LoyaltyAccountFactory
     ''' </summary>
     Public Shared Function LoadDocument(ByVal Cabecera As DsComandas.Comandas_CabeceraRow) As SalesDocumentBase
         If Cabecera Is Nothing Then Return New AnonymousLoyaltyAccount()
-        If Cabecera.Codigo_Cliente_SD > 0 Then Return xwo(Cabecera.Codigo_Cliente_SD)
+        If Cabecera.Codigo_Cliente_SD > 0 Then Return ClienteDomicilio(Cabecera.Codigo_Cliente_SD)
         Return LoadDocument(Cabecera.Codigo_Cliente)
     End Function
 
@@ -35,7 +35,7 @@ Public Class LoyaltyAccountFactory
     ''' <summary>
     ''' The home-delivery customer with that code.
     ''' </summary>
-    Public Shared Function xwo(ByVal Codigo As Decimal) As SalesDocumentBase
+    Public Shared Function ClienteDomicilio(ByVal Codigo As Decimal) As SalesDocumentBase
         If Codigo <= 0 Then Return New AnonymousLoyaltyAccount()
 
         Dim Tabla As New DsClientesSDO.Tpv_ClientesSDDataTable

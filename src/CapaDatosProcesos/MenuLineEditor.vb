@@ -78,7 +78,7 @@ Public Class MenuLineEditor
     ''' A menu line repriced at another tariff: the shares its dishes take of the menu's price
     ''' (Precio_Para_Desglose) are scaled so that they add up to the line's new price.
     ''' </summary>
-    Public Shared Sub rba(ByVal Pedido As Order2, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Tarifa As Integer)
+    Public Shared Sub ReescalarDesgloseMenu(ByVal Pedido As Order2, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Tarifa As Integer)
         If Pedido Is Nothing OrElse Linea Is Nothing Then Return
         Dim Platos() As CapaDatos.DsComandas.Comandas_MenusRow = Pedido.mtj(Linea)
         Dim Suma As Decimal = 0

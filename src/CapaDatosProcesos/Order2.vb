@@ -610,7 +610,7 @@ Partial Public Class Order2
          If AppConfiguration.IsPackageFeatureEnabled() Then
             For Each linMenu As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_Sublineas_TyCRow In docuGestion.Lin(Tabla.Menus).Select(String.Format("Linea = {0}", lineaDocu.Linea))
                ' Assigning Nothing clears the structure so no values from the previous line remain
-               ' before riq fills it.
+               ' before RellenarDescripcionesTallaColor fills it.
                tyc = Nothing
 
                nuLin.TyC = True
@@ -619,7 +619,7 @@ Partial Public Class Order2
                tyc.NumD1 = linMenu.D1
                tyc.NumD2 = linMenu.D2
                tyc.NumD3 = linMenu.D3
-               tasas.riq(tyc)
+               tasas.RellenarDescripcionesTallaColor(tyc)
 
                nuLin.TyCD1 = tyc.NumD1
                nuLin.TyCNombre_D1 = tyc.NombreD1
@@ -936,8 +936,8 @@ Partial Public Class Order2
 
          calculador.ProfileArticleRow = tasas.getRowArticuloPerfil(linea.PLU, tarifa)
          calculador.ArticleRow = tasas.ObtenerArticulo(linea.PLU)
-         calculador.TemporaryPriceRow = tasas.roi(linea.PLU)
-         calculador.TaxCode = tasas.roq(calculador.ProfileArticleRow, calculador.ArticleRow)
+         calculador.TemporaryPriceRow = tasas.PrecioTemporal(linea.PLU)
+         calculador.TaxCode = tasas.CodigoIvaVenta(calculador.ProfileArticleRow, calculador.ArticleRow)
 
          calculador.IsCombinedPrice = linea.PLU_Aux_Combinado > 0
          calculador.HasAuxiliaryArticle = linea.PLU_Mitad2 > 0
@@ -951,7 +951,7 @@ Partial Public Class Order2
             calculador.AuxArticleRow = tasas.ObtenerArticulo(linea.PLU_Mitad2)
          End If
 
-         calculador.IsCombinedSale = tasas.rie(calculador.ProfileArticleRow, calculador.ArticleRow)
+         calculador.IsCombinedSale = tasas.SeVendeEnProporciones(calculador.ProfileArticleRow, calculador.ArticleRow)
 
          calculador.ProportionCount = CInt(linea.Numero_Proporcion)
 
@@ -962,7 +962,7 @@ Partial Public Class Order2
          tyc.NumD1 = linea.TyCD1
          tyc.NumD2 = linea.TyCD2
          tyc.NumD3 = linea.TyCD3
-         calculador.TycPriceRow = tasas.rir(tyc)
+         calculador.TycPriceRow = tasas.PreciosTallaColor(tyc)
 
          ' A manual price is passed to the calculator as the base price to keep.
          calculador.IsHalfPrice = linea.Precio_Manual
@@ -990,7 +990,7 @@ Partial Public Class Order2
 
             Dim totales As New OrderTotals(Nothing, Me, linea, tasas, tarifa, calculador.Result.ArticleId, CInt(AppState.GeneralParams.Tipo_Precio_Desglose_Almacen), calculador.Result.ProfileId, calculador.Result.TariffCode, calculador.Result.Flag1, calculador.Result.Price1)
 
-            totales.qwp(calculador.Result.ArticleId, calculador.Result.ProfileId, calculador.Result.TariffCode, precio, precioTeorico, precioTeorBase, precioTeorAux, precioSinInvita)
+            totales.PreciosFastfood(calculador.Result.ArticleId, calculador.Result.ProfileId, calculador.Result.TariffCode, precio, precioTeorico, precioTeorBase, precioTeorAux, precioSinInvita)
 
             If Not linea.Invitacion Then
                precio = zDecimales.FPrecio(precio)
@@ -1063,7 +1063,7 @@ Partial Public Class Order2
          linea.Dto1_Pct_Sin_Invita = calculador.Result.Price5
 
          If linea.Tipo_Desglose = 1 Then
-            MenuLineEditor.rba(Me, linea, calculador.Result.ArticleId)
+            MenuLineEditor.ReescalarDesgloseMenu(Me, linea, calculador.Result.ArticleId)
          End If
 
          ' This price is set after hayCambios was computed. A change in the treatment price alone
@@ -1077,8 +1077,8 @@ Partial Public Class Order2
          For Each supLinea As CapaDatos.DsComandas.Comandas_SuplementosRow In Lin(Tabla.Suplementos).Select("Linea_Comandas = " & linea.Linea & " AND Suplemento_De_Menu = False")
             calculador.ProfileArticleRow = tasas.getRowArticuloPerfil(supLinea.PLU, tarifa)
             calculador.ArticleRow = tasas.ObtenerArticulo(supLinea.PLU)
-            calculador.TemporaryPriceRow = tasas.roi(supLinea.PLU)
-            calculador.TaxCode = tasas.roq(calculador.ProfileArticleRow, calculador.ArticleRow)
+            calculador.TemporaryPriceRow = tasas.PrecioTemporal(supLinea.PLU)
+            calculador.TaxCode = tasas.CodigoIvaVenta(calculador.ProfileArticleRow, calculador.ArticleRow)
 
             ' Cleared so the parent line's combined or half-2 article is not applied to the
             ' supplement. Calculator inputs not set in this loop, such as ValidTo, TycPriceRow,
@@ -1088,7 +1088,7 @@ Partial Public Class Order2
             calculador.IsCombinedPrice = False
             calculador.HasAuxiliaryArticle = False
 
-            calculador.IsCombinedSale = tasas.rie(calculador.ProfileArticleRow, calculador.ArticleRow)
+            calculador.IsCombinedSale = tasas.SeVendeEnProporciones(calculador.ProfileArticleRow, calculador.ArticleRow)
             calculador.ProportionCount = CInt(supLinea.Numero_Proporcion)
             calculador.IsHalfPrice = False
 
@@ -2087,7 +2087,7 @@ Partial Public Class Order2
             tyc.NumD1 = lineaNueva.TyCD1
             tyc.NumD2 = lineaNueva.TyCD2
             tyc.NumD3 = lineaNueva.TyCD3
-            tasas.riq(tyc)
+            tasas.RellenarDescripcionesTallaColor(tyc)
 
             lineaNueva.TyCD1 = tyc.NumD1
             lineaNueva.TyCNombre_D1 = tyc.NombreD1
@@ -2142,7 +2142,7 @@ Partial Public Class Order2
                upc = 0
             End If
 
-            DirectCast(comanda.Lin(Tabla.Menus), CapaDatos.DsComandas.Comandas_MenusDataTable).AddComandas_MenusRow(lineaNueva.Tipo, lineaNueva.Salon_Barra, lineaNueva.Numero_Referencia, lineaNueva.Terminal, lineaNueva.Linea, lineaMenu, 0, menuDoc.PLU, menuDoc.Descripcion, menuDoc.Unidades, menuDoc.Suplemento, pmc, upc, "", 0, 0, tasas.rhq(tasas.TerminalCode, menuDoc.PLU, tarifa), zGUID.VALOR_NULO, False, False, menuDoc.Descripcion)
+            DirectCast(comanda.Lin(Tabla.Menus), CapaDatos.DsComandas.Comandas_MenusDataTable).AddComandas_MenusRow(lineaNueva.Tipo, lineaNueva.Salon_Barra, lineaNueva.Numero_Referencia, lineaNueva.Terminal, lineaNueva.Linea, lineaMenu, 0, menuDoc.PLU, menuDoc.Descripcion, menuDoc.Unidades, menuDoc.Suplemento, pmc, upc, "", 0, 0, tasas.PrecioArticulo(tasas.TerminalCode, menuDoc.PLU, tarifa), zGUID.VALOR_NULO, False, False, menuDoc.Descripcion)
 
             ' When a document line has children of several kinds, the last loop that finds rows
             ' decides Tipo_Desglose, and packs come last.
@@ -2165,7 +2165,7 @@ Partial Public Class Order2
             fastNuevo.Unidades = -1 * fastDoc.Unidades
             fastNuevo.Es_fijo = fastDoc.Es_Fijo
             fastNuevo.Uds_Impre_Cocina = 0
-            fastNuevo.Precio_Para_Desglose = tasas.rhq(tasas.TerminalCode, fastNuevo.PLU, tarifa)
+            fastNuevo.Precio_Para_Desglose = tasas.PrecioArticulo(tasas.TerminalCode, fastNuevo.PLU, tarifa)
             fastNuevo.GUID_Item = zGUID.VALOR_NULO
             fastNuevo.Comprobante_Emitido = False
             fastNuevo.Linea_Aparcada = False
@@ -2241,7 +2241,7 @@ Partial Public Class Order2
             tratNuevo.Unidades = -1 * tratDoc.Unidades
             tratNuevo.Precio = tratDoc.Precio
             tratNuevo.Total_Linea = -1 * tratDoc.Total_Linea
-            tratNuevo.Precio_Para_Desglose = tasas.rhq(tasas.TerminalCode, tratNuevo.PLU, tarifa)
+            tratNuevo.Precio_Para_Desglose = tasas.PrecioArticulo(tasas.TerminalCode, tratNuevo.PLU, tarifa)
             tratNuevo.Comprobante_Emitido = False
             tratNuevo.Linea_Aparcada = False
             comanda.Lin(Tabla.Tratamientos).Rows.Add(tratNuevo)
@@ -2285,10 +2285,10 @@ Partial Public Class Order2
             packNuevo.Precio = packDoc.Precio
             packNuevo.Suplemento = 0
             packNuevo.Total_Linea = packDoc.Total_Linea
-            packNuevo.Precio_Para_Desglose = tasas.rhq(tasas.TerminalCode, packNuevo.PLU, tarifa)
+            packNuevo.Precio_Para_Desglose = tasas.PrecioArticulo(tasas.TerminalCode, packNuevo.PLU, tarifa)
             packNuevo.SumarPrecio = packDoc.SumarPrecio
             packNuevo.Uds_Impre_Cocina = 0
-            packNuevo.Precio_Para_Desglose = tasas.rhq(tasas.TerminalCode, packDoc.PLU, tarifa)
+            packNuevo.Precio_Para_Desglose = tasas.PrecioArticulo(tasas.TerminalCode, packDoc.PLU, tarifa)
             packNuevo.GUID_Item = zGUID.VALOR_NULO
             packNuevo.Comprobante_Emitido = False
             packNuevo.Linea_Aparcada = False
@@ -2386,8 +2386,8 @@ Partial Public Class Order2
                   For Each linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
                      calcPerfil.ProfileArticleRow = tasas.getRowArticuloPerfil(linea.PLU, tarifa)
                      calcPerfil.ArticleRow = tasas.ObtenerArticulo(linea.PLU)
-                     calcPerfil.TemporaryPriceRow = tasas.roi(linea.PLU)
-                     calcPerfil.TaxCode = tasas.roq(calcPerfil.ProfileArticleRow, calcPerfil.ArticleRow)
+                     calcPerfil.TemporaryPriceRow = tasas.PrecioTemporal(linea.PLU)
+                     calcPerfil.TaxCode = tasas.CodigoIvaVenta(calcPerfil.ProfileArticleRow, calcPerfil.ArticleRow)
                      calcPerfil.CalculatePrices()
                      ' Net price after the first discount, used only for the comparison. Example:
                      ' 10.00 with 10% gives 9.00.
@@ -2395,8 +2395,8 @@ Partial Public Class Order2
 
                      calcTarifa.ProfileArticleRow = tasas.getRowArticuloPerfil(linea.PLU, tarifa)
                      calcTarifa.ArticleRow = tasas.ObtenerArticulo(linea.PLU)
-                     calcTarifa.TemporaryPriceRow = tasas.roi(linea.PLU)
-                     calcTarifa.TaxCode = tasas.roq(calcTarifa.ProfileArticleRow, calcTarifa.ArticleRow)
+                     calcTarifa.TemporaryPriceRow = tasas.PrecioTemporal(linea.PLU)
+                     calcTarifa.TaxCode = tasas.CodigoIvaVenta(calcTarifa.ProfileArticleRow, calcTarifa.ArticleRow)
                      calcTarifa.CalculatePrices()
                      precioTarifa = calcTarifa.Result.RoundedPrice1 * (1 - calcTarifa.Result.Price4 / 100)
 
@@ -2781,7 +2781,7 @@ Partial Public Class Order2
             tyc.NumD1 = lineaNueva.TyCD1
             tyc.NumD2 = lineaNueva.TyCD2
             tyc.NumD3 = lineaNueva.TyCD3
-            tasas.riq(tyc)
+            tasas.RellenarDescripcionesTallaColor(tyc)
 
             lineaNueva.TyCD1 = tyc.NumD1
             lineaNueva.TyCNombre_D1 = tyc.NombreD1
@@ -2837,7 +2837,7 @@ Partial Public Class Order2
                upc = 0
             End If
 
-            DirectCast(comanda.Lin(Tabla.Menus), CapaDatos.DsComandas.Comandas_MenusDataTable).AddComandas_MenusRow(lineaNueva.Tipo, lineaNueva.Salon_Barra, lineaNueva.Numero_Referencia, lineaNueva.Terminal, lineaNueva.Linea, lineaMenu, 1, menuDoc.PLU, menuDoc.Descripcion, menuDoc.Unidades, menuDoc.Suplemento, pmc, upc, "", 0, 0, tasas.rhq(tasas.TerminalCode, menuDoc.PLU, tarifa), zGUID.VALOR_NULO, False, False, menuDoc.Descripcion)
+            DirectCast(comanda.Lin(Tabla.Menus), CapaDatos.DsComandas.Comandas_MenusDataTable).AddComandas_MenusRow(lineaNueva.Tipo, lineaNueva.Salon_Barra, lineaNueva.Numero_Referencia, lineaNueva.Terminal, lineaNueva.Linea, lineaMenu, 1, menuDoc.PLU, menuDoc.Descripcion, menuDoc.Unidades, menuDoc.Suplemento, pmc, upc, "", 0, 0, tasas.PrecioArticulo(tasas.TerminalCode, menuDoc.PLU, tarifa), zGUID.VALOR_NULO, False, False, menuDoc.Descripcion)
 
             ' When several child kinds exist, the last loop that finds rows decides Tipo_Desglose,
             ' and packs come last.
@@ -2860,7 +2860,7 @@ Partial Public Class Order2
             fastNuevo.Unidades = signo * fastDoc.Unidades
             fastNuevo.Es_fijo = fastDoc.Es_Fijo
             fastNuevo.Uds_Impre_Cocina = 0
-            fastNuevo.Precio_Para_Desglose = tasas.rhq(tasas.TerminalCode, fastNuevo.PLU, tarifa)
+            fastNuevo.Precio_Para_Desglose = tasas.PrecioArticulo(tasas.TerminalCode, fastNuevo.PLU, tarifa)
             fastNuevo.GUID_Item = zGUID.VALOR_NULO
             fastNuevo.Comprobante_Emitido = False
             fastNuevo.Linea_Aparcada = False
@@ -2934,7 +2934,7 @@ Partial Public Class Order2
             tratNuevo.Unidades = signo * tratDoc.Unidades
             tratNuevo.Precio = tratDoc.Precio
             tratNuevo.Total_Linea = signo * tratDoc.Total_Linea
-            tratNuevo.Precio_Para_Desglose = tasas.rhq(tasas.TerminalCode, tratNuevo.PLU, tarifa)
+            tratNuevo.Precio_Para_Desglose = tasas.PrecioArticulo(tasas.TerminalCode, tratNuevo.PLU, tarifa)
             tratNuevo.Comprobante_Emitido = False
             tratNuevo.Linea_Aparcada = False
             comanda.Lin(Tabla.Tratamientos).Rows.Add(tratNuevo)
@@ -2978,10 +2978,10 @@ Partial Public Class Order2
             packNuevo.Precio = packDoc.Precio
             packNuevo.Suplemento = 0
             packNuevo.Total_Linea = packDoc.Total_Linea
-            packNuevo.Precio_Para_Desglose = tasas.rhq(tasas.TerminalCode, packNuevo.PLU, tarifa)
+            packNuevo.Precio_Para_Desglose = tasas.PrecioArticulo(tasas.TerminalCode, packNuevo.PLU, tarifa)
             packNuevo.SumarPrecio = packDoc.SumarPrecio
             packNuevo.Uds_Impre_Cocina = 0
-            packNuevo.Precio_Para_Desglose = tasas.rhq(tasas.TerminalCode, packDoc.PLU, tarifa)
+            packNuevo.Precio_Para_Desglose = tasas.PrecioArticulo(tasas.TerminalCode, packDoc.PLU, tarifa)
             packNuevo.GUID_Item = zGUID.VALOR_NULO
             packNuevo.Comprobante_Emitido = False
             packNuevo.Linea_Aparcada = False
@@ -4012,7 +4012,7 @@ Partial Public Class Order2
       If Not mnt(Linea, PriceTier.Cliente, Linea.Precio) Then Return
       Contexto._profileArticle = Tasas.getRowArticuloPerfil(Linea.PLU, Tarifa)
       Contexto._article = Tasas.ObtenerArticulo(Linea.PLU)
-      Contexto._temporaryPrice = Tasas.roi(Linea.PLU)
+      Contexto._temporaryPrice = Tasas.PrecioTemporal(Linea.PLU)
       Contexto._tariff = ArticuloMantenimiento.ObtenerTarifaFacturacion(Linea.PLU, Documento.PendingAmount)
       Contexto._agreedPrice = Documento.__ne29486ee54f2209a0bab6d82(Linea.PLU, Fecha)
       Contexto.qsb()

@@ -290,7 +290,7 @@ Partial Public Class OrderEntry
 									sizeColor.NumD1 = sizeColorPriceRow.D1
 									sizeColor.NumD2 = sizeColorPriceRow.D2
 									sizeColor.NumD3 = sizeColorPriceRow.D3
-									_configuration.riq(sizeColor)
+									_configuration.RellenarDescripcionesTallaColor(sizeColor)
 								End If
 
 								If Me.oqt(profileRow, articleRow, units) Then
@@ -374,7 +374,7 @@ Partial Public Class OrderEntry
 											' Returning an article with a shop offer active on the
 											' session date is refused unless the line is at half
 											' price.
-											If PosTerminalConfig.riw(profileRow, _sessionDate, New CapaUtil.ModTiposTpv.OfertaTda) OrElse PosTerminalConfig.rix(articleRow, _sessionDate, New CapaUtil.ModTiposTpv.OfertaTda) Then
+											If PosTerminalConfig.TieneOfertaPerfil(profileRow, _sessionDate, New CapaUtil.ModTiposTpv.OfertaTda) OrElse PosTerminalConfig.TieneOfertaArticulo(articleRow, _sessionDate, New CapaUtil.ModTiposTpv.OfertaTda) Then
 
 												MessageBoxError(Traducs.Traducs.Traduc(14571), False, False)
 												Exit Sub

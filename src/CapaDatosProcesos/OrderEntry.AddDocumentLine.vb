@@ -185,7 +185,7 @@ Partial Public Class OrderEntry
         ' Stock control is worked out from the article only for proportion 1. Every other
         ' proportion always controls stock.
         If Num_Proporcion = 1 Then
-            ControlarStock = _configuration.rie(ArticuloPerfil, Tpv_Articulo)
+            ControlarStock = _configuration.SeVendeEnProporciones(ArticuloPerfil, Tpv_Articulo)
         End If
 
         Dim InfoItemPedidoHandy As New ArticlePriceCalculator
@@ -219,8 +219,8 @@ Partial Public Class OrderEntry
             Else
                 .ProfileArticleRow = ArticuloPerfil
                 .ArticleRow = Tpv_Articulo
-                .TemporaryPriceRow = _configuration.roi(PLU)
-                .TaxCode = _configuration.roq(ArticuloPerfil, Tpv_Articulo)
+                .TemporaryPriceRow = _configuration.PrecioTemporal(PLU)
+                .TaxCode = _configuration.CodigoIvaVenta(ArticuloPerfil, Tpv_Articulo)
             End If
             .IsCombinedPrice = Me.IsSplit
             .HasAuxiliaryArticle = Me.IsCustomerLinked
@@ -316,7 +316,7 @@ Partial Public Class OrderEntry
                     Linea_Fastfood_Dto.Uds_Impre_Cocina = 0
                     ' The breakdown price comes from the terminal's own price source, not from the
                     ' price source chosen by the calculator.
-                    Linea_Fastfood_Dto.Precio_Para_Desglose = _configuration.rhq(_configuration.TerminalCode, Linea_Fastfood_Dto.PLU, Me.GetCurrentPriceList())
+                    Linea_Fastfood_Dto.Precio_Para_Desglose = _configuration.PrecioArticulo(_configuration.TerminalCode, Linea_Fastfood_Dto.PLU, Me.GetCurrentPriceList())
                     Linea_Fastfood_Dto.GUID_Item = CapaUtil.zGUID.VALOR_NULO
                     Linea_Fastfood_Dto.Comprobante_Emitido = False
                     Linea_Fastfood_Dto.Linea_Aparcada = False
@@ -326,7 +326,7 @@ Partial Public Class OrderEntry
                 ' fast-food row for this line.
                 With InfoItemPedidoHandy
                     Dim Cambiar As New OrderTotals(Me.HandyManager, Me.CurrentOrder, Linea, _configuration, Me.GetCurrentPriceList(), .Result.ArticleId, _configuration.TerminalCode, .Result.ProfileId, .Result.TariffCode, .Result.Flag1, .Result.Price1)
-                    Cambiar.qvg()
+                    Cambiar.ValorarFastfood()
                 End With
             End If
 
@@ -373,13 +373,13 @@ Partial Public Class OrderEntry
                         ' Re-priced from the price source chosen by the calculator. Total = units
                         ' × price through FPrecioParaTotal, e.g. 2 × 1.25 = 2.50 before that
                         ' rounding.
-                        Linea_Pack_Dto.Precio = _configuration.rhq(InfoItemPedidoHandy.Result.ArticleId, Linea_Pack_Dto.PLU, Me.GetCurrentPriceList())
+                        Linea_Pack_Dto.Precio = _configuration.PrecioArticulo(InfoItemPedidoHandy.Result.ArticleId, Linea_Pack_Dto.PLU, Me.GetCurrentPriceList())
                         Linea_Pack_Dto.Suplemento = 0
                         Linea_Pack_Dto.Total_Linea = CapaUtil.zDecimales.FPrecioParaTotal(Pack_Linea_Doc.Unidades * Linea_Pack_Dto.Precio)
                     End If
                     Linea_Pack_Dto.SumarPrecio = Pack_Linea_Doc.SumarPrecio
                     Linea_Pack_Dto.Uds_Impre_Cocina = 0
-                    Linea_Pack_Dto.Precio_Para_Desglose = _configuration.rhq(_configuration.TerminalCode, Linea_Pack_Dto.PLU, Me.GetCurrentPriceList())
+                    Linea_Pack_Dto.Precio_Para_Desglose = _configuration.PrecioArticulo(_configuration.TerminalCode, Linea_Pack_Dto.PLU, Me.GetCurrentPriceList())
                     Linea_Pack_Dto.GUID_Item = CapaUtil.zGUID.VALOR_NULO
                     Linea_Pack_Dto.Comprobante_Emitido = False
                     Linea_Pack_Dto.Linea_Aparcada = False

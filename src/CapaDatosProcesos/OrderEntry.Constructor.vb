@@ -396,12 +396,12 @@ Partial Public Class OrderEntry
             End If
 
             InitialCash = nCajaInicial
-            _configuration.rls(InitialCash)
+            _configuration.GuardarEfectivoInicial(InitialCash)
             ovo()
 
-            ' The Mixto working system needs at least one row from rme. The error message differs
+            ' The Mixto working system needs at least one row from SalonesExistentes. The error message differs
             ' between handy and fixed terminals.
-            If _configuration.rme(LinePrices).Rows.Count <= 0 AndAlso _configuration.rgc(IsHandy) = ModTiposTpv.SistemasDeTrabajo.BarraMesas Then
+            If _configuration.SalonesExistentes(LinePrices).Rows.Count <= 0 AndAlso _configuration.SistemaDeTrabajo(IsHandy) = ModTiposTpv.SistemasDeTrabajo.BarraMesas Then
                 HasError = True
                 If IsHandy Then
                     ErrorMessage = Traducs.Traducs.Traduc(9106)
@@ -624,15 +624,15 @@ Partial Public Class OrderEntry
                     Else
                         CandidatoInicioPedido.ProfileArticleRow = PerfilArticulosRow
                         CandidatoInicioPedido.ArticleRow = ArticulosRow
-                        CandidatoInicioPedido.TemporaryPriceRow = _configuration.roi(ArticulosRow.Codigo)
-                        CandidatoInicioPedido.TaxCode = _configuration.roq(PerfilArticulosRow, ArticulosRow)
+                        CandidatoInicioPedido.TemporaryPriceRow = _configuration.PrecioTemporal(ArticulosRow.Codigo)
+                        CandidatoInicioPedido.TaxCode = _configuration.CodigoIvaVenta(PerfilArticulosRow, ArticulosRow)
                     End If
                 End If
                 CandidatoInicioPedido.IsCombinedPrice = IsSplit
                 CandidatoInicioPedido.HasAuxiliaryArticle = IsCustomerLinked
-                CandidatoInicioPedido.IsCombinedSale = _configuration.rie(PerfilArticulosRow, ArticulosRow)
+                CandidatoInicioPedido.IsCombinedSale = _configuration.SeVendeEnProporciones(PerfilArticulosRow, ArticulosRow)
                 CandidatoInicioPedido.ProportionCount = nIVACambiado
-                CandidatoInicioPedido.TycPriceRow = _configuration.rir(TallaColorCopaSeleccionadas)
+                CandidatoInicioPedido.TycPriceRow = _configuration.PreciosTallaColor(TallaColorCopaSeleccionadas)
                 ' Quantity is set only when a line is selected; otherwise it keeps the
                 ' calculator's default.
                 If HasSelectedLine Then
@@ -687,16 +687,16 @@ Partial Public Class OrderEntry
                 Else
                     CandidatoInicio2.ProfileArticleRow = PerfilArticulosRow
                     CandidatoInicio2.ArticleRow = ArticulosRow
-                    CandidatoInicio2.TemporaryPriceRow = _configuration.roi(ArticulosRow.Codigo)
-                    CandidatoInicio2.TaxCode = _configuration.roq(PerfilArticulosRow, ArticulosRow)
+                    CandidatoInicio2.TemporaryPriceRow = _configuration.PrecioTemporal(ArticulosRow.Codigo)
+                    CandidatoInicio2.TaxCode = _configuration.CodigoIvaVenta(PerfilArticulosRow, ArticulosRow)
                 End If
 
             End If
             CandidatoInicio2.IsCombinedPrice = IsSplit
             CandidatoInicio2.HasAuxiliaryArticle = IsCustomerLinked
-            CandidatoInicio2.IsCombinedSale = _configuration.rie(PerfilArticulosRow, ArticulosRow)
+            CandidatoInicio2.IsCombinedSale = _configuration.SeVendeEnProporciones(PerfilArticulosRow, ArticulosRow)
             CandidatoInicio2.ProportionCount = nIVACambiado
-            CandidatoInicio2.TycPriceRow = _configuration.rir(TallaColorCopaSeleccionadas)
+            CandidatoInicio2.TycPriceRow = _configuration.PreciosTallaColor(TallaColorCopaSeleccionadas)
             If HasSelectedLine Then
                 CandidatoInicio2.IsSpecial = True
                 CandidatoInicio2.Quantity = SelectedLine
@@ -734,7 +734,7 @@ Partial Public Class OrderEntry
                 CandidatoSincroFin._priceDate = _sessionDate
                 CandidatoSincroFin._profileArticle = PerfilArticulosRow
                 CandidatoSincroFin._article = ArticulosRow
-                CandidatoSincroFin._temporaryPrice = _configuration.roi(ArticulosRow.Codigo)
+                CandidatoSincroFin._temporaryPrice = _configuration.PrecioTemporal(ArticulosRow.Codigo)
                 CandidatoSincroFin._tariff = articulosTarifasFacturaRow
                 CandidatoSincroFin._agreedPrice = PrecioPactadoRow
                 CandidatoSincroFin._isSplit = bPrecioFijado

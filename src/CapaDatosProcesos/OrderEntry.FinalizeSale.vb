@@ -431,7 +431,7 @@ Partial Public Class OrderEntry
                                 ' and Terminal 3 the result is 1250000420000030. PadLeft never
                                 ' truncates, so longer numbers make the string wider.
                                 creditNote.Cabecera.CadenaBalanzaBDP = ""
-                                If _scaleBarcodeSender IsNot Nothing AndAlso _scaleBarcodeSender.pth(creditNote) Then
+                                If _scaleBarcodeSender IsNot Nothing AndAlso _scaleBarcodeSender.EnviarAbono(creditNote) Then
                                     creditNote.Cabecera.CadenaBalanzaBDP = _scaleBarcodeSender.TotalTax.ToString() & creditNote.Cabecera.Numero.ToString().PadLeft(6, "0"c) & creditNote.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
                                 End If
                                 ' These are reset just before saving, whatever
@@ -459,7 +459,7 @@ Partial Public Class OrderEntry
                                 If printCopy Then
                                     creditNote.ConfirmNumber()
                                 End If
-                                DocumentLedger.ppc(creditNote)
+                                DocumentLedger.AnotarUltimoDocumento(creditNote)
                                 Dim creditType As CapaUtil.ModTiposTpv.TiposDocumento = CType(CInt(creditNote.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)
                                 Dim creditNoteNumber As Integer = CInt(creditNote.Cabecera.Numero)
                                 ' The field names don't follow the values. _withholding takes the
@@ -652,8 +652,8 @@ Partial Public Class OrderEntry
                         End If
                         calculator.ProfileArticleRow = profileArticle
                         calculator.ArticleRow = article
-                        calculator.TemporaryPriceRow = _configuration.roi(articleCode)
-                        calculator.TaxCode = _configuration.roq(profileArticle, article)
+                        calculator.TemporaryPriceRow = _configuration.PrecioTemporal(articleCode)
+                        calculator.TaxCode = _configuration.CodigoIvaVenta(profileArticle, article)
                         calculator.IsCombinedPrice = False
                         calculator.HasAuxiliaryArticle = False
                         calculator.IsCombinedSale = combined
@@ -743,8 +743,8 @@ Partial Public Class OrderEntry
                             supplement.Comprobante_Emitido = False
                             supplement.Linea_Aparcada = False
                             CurrentOrder.mja(supplement, _supplementTable, _currentLine)
-                            ' oml runs only after mja, and only when rhu is true.
-                            If _configuration.rhu(profileArticle, article) Then
+                            ' oml runs only after mja, and only when AbreComentariosAlVender is true.
+                            If _configuration.AbreComentariosAlVender(profileArticle, article) Then
                                 oml(supplement)
                             End If
                         End If

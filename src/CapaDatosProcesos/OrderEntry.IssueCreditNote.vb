@@ -318,7 +318,7 @@ Partial Public Class OrderEntry
         ' credit note.
         abono.Cabecera.CadenaBalanzaBDP = ""
 
-        If _scaleBarcodeSender IsNot Nothing AndAlso _scaleBarcodeSender.pth(abono) Then
+        If _scaleBarcodeSender IsNot Nothing AndAlso _scaleBarcodeSender.EnviarAbono(abono) Then
             ' Example: TotalTax 12, credit note number 345 and terminal 7 give "12" & "000345" &
             ' "000007" & "0" = "120003450000070". PadLeft does not shorten values longer than six
             ' digits.
@@ -357,7 +357,7 @@ Partial Public Class OrderEntry
             abono.ConfirmNumber()
         End If
 
-        DocumentLedger.ppc(abono)
+        DocumentLedger.AnotarUltimoDocumento(abono)
 
         Dim tipoAbono As TiposDocumento = CType(abono.Cabecera.Tipo, TiposDocumento)
         Dim numeroAbono As Integer = CInt(abono.Cabecera.Numero)
@@ -522,7 +522,7 @@ Partial Public Class OrderEntry
         ElseIf Not documento.Cabecera.Servicio_Domicilio Then
             cuentaPuntos = LoyaltyAccountFactory.LoadDocument(documento.Cabecera.Codigo_Cliente)
         Else
-            cuentaPuntos = LoyaltyAccountFactory.xwo(documento.Cabecera.Codigo_Cliente)
+            cuentaPuntos = LoyaltyAccountFactory.ClienteDomicilio(documento.Cabecera.Codigo_Cliente)
         End If
 
         ' copia holds the document as it was before gwk rewrites it. At the end, its payments

@@ -431,7 +431,7 @@ Partial Public Class OrderEntry
         Dim Cambiado As Boolean = False
         For Each Linea As DsComandas.Comandas_LineasRow In Pedido.Lin(1).Select()
             If Linea.Precio_Manual OrElse Linea.PLU <= 0 Then Continue For
-            Dim Precio As Decimal = _configuration.rhq(ozz(), Linea.PLU, Perfil)
+            Dim Precio As Decimal = _configuration.PrecioArticulo(ozz(), Linea.PLU, Perfil)
             If Precio <> 0 AndAlso Precio <> Linea.Precio Then
                 Linea.Precio = Precio
                 Pedido.UpdateLineTotals(Linea)
@@ -611,7 +611,7 @@ Partial Public Class OrderEntry
             Documento.ConfirmNumber()
             If _numerosReservados.ContainsKey(Documento.Cabecera.Serie) Then _numerosReservados.Remove(Documento.Cabecera.Serie)
             CashClosing.RegistrarDocumento(Documento)
-            If DocumentLedger IsNot Nothing Then DocumentLedger.ppc(Documento)
+            If DocumentLedger IsNot Nothing Then DocumentLedger.AnotarUltimoDocumento(Documento)
             Cobrado = Documento.ImporteCobrado
             Entregado = Documento.Cabecera.Importe_Entregado
             Cambio = Documento.Cabecera.Cambio
@@ -1243,7 +1243,7 @@ Partial Public Class OrderEntry
     Private Function nxh(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByRef EsProporcion As Boolean, ByRef Proporcion As Integer) As Boolean
         Proporcion = 1
         EsProporcion = False
-        If Not _configuration.rie(Perfil, Articulo) Then Return True
+        If Not _configuration.SeVendeEnProporciones(Perfil, Articulo) Then Return True
         For n As Integer = 2 To 9
             If CBool(Articulo("Es_Activar_Proporcion_" & n)) Then
                 Proporcion = n
@@ -1265,7 +1265,7 @@ Partial Public Class OrderEntry
         RaiseEvent ProfileSelected(Perfil, Nothing, TallaColor, Aceptado)
         If Not Aceptado Then Return False
         TallaColor.TyC = True
-        _configuration.riq(TallaColor)
+        _configuration.RellenarDescripcionesTallaColor(TallaColor)
         Return True
     End Function
 
@@ -1720,7 +1720,7 @@ Partial Public Class OrderEntry
     ''' when none is chosen).
     ''' </summary>
     Private Function oxd(ByVal Salon As Integer, ByVal Libres As Boolean) As Integer
-        Dim Tabla As DataTable = _configuration.rmz(LinePrices, Salon)
+        Dim Tabla As DataTable = _configuration.SalonesConMesa(LinePrices, Salon)
         Dim Indice As Integer = -1
         Dim Aceptado As Boolean = False
         _tableSelector?.Invoke(Tabla, Indice, Aceptado)

@@ -82,7 +82,7 @@ Partial Public Class OrderEntry
 
         If _orderType <> ModTiposTpv.TiposComanda.Barra AndAlso _orderType <> ModTiposTpv.TiposComanda.Mesa Then Exit Sub
 
-        If _configuration.rgc(IsHandy) = ModTiposTpv.SistemasDeTrabajo.Tarifador Then Exit Sub
+        If _configuration.SistemaDeTrabajo(IsHandy) = ModTiposTpv.SistemasDeTrabajo.Tarifador Then Exit Sub
 
         If Not ConfigContext.TieneSerieMesas Then Exit Sub
 
@@ -173,11 +173,11 @@ Partial Public Class OrderEntry
         If Not oxb(mesaDestino, salonDestino) Then Exit Sub
 
         ' With several matching rows, _tableSelector chooses and may ask to abort. One row gives
-        ' its Codigo. Otherwise rmx supplies the salon.
-        If _orderType <> ModTiposTpv.TiposComanda.Mesa AndAlso salonDestino = 0 AndAlso Not _configuration.rmt(salonDestino, LinePrices) Then
+        ' its Codigo. Otherwise SalonPorDefecto supplies the salon.
+        If _orderType <> ModTiposTpv.TiposComanda.Mesa AndAlso salonDestino = 0 AndAlso Not _configuration.TrabajaConUnSoloSalon(salonDestino, LinePrices) Then
 
             Dim seVaA_CrearUnaNuevaCuenta As Boolean = False
-            Dim dtMesasBarra As DataTable = _configuration.rmz(LinePrices, mesaDestino)
+            Dim dtMesasBarra As DataTable = _configuration.SalonesConMesa(LinePrices, mesaDestino)
             Dim K As Integer = dtMesasBarra.Select.Length
 
             If K > 1 Then
@@ -191,7 +191,7 @@ Partial Public Class OrderEntry
             If seVaA_CrearUnaNuevaCuenta Then Exit Sub
 
             If salonDestino = 0 Then
-                salonDestino = _configuration.rmx(LinePrices)
+                salonDestino = _configuration.SalonPorDefecto(LinePrices)
             End If
         End If
         If salonDestino = 0 Then salonDestino = OrderNumber
@@ -213,8 +213,8 @@ Partial Public Class OrderEntry
             Dim DsMensaje As String
 
             ' AndAlso binds tighter than OrElse, so this reads (Mesa AndAlso another salon) OrElse
-            ' Not rmw(). The salon appears in the question only in that case.
-            If _orderType = ModTiposTpv.TiposComanda.Mesa AndAlso salonDestino <> OrderNumber OrElse Not _configuration.rmw() Then
+            ' Not TrabajaConVariosSalones(). The salon appears in the question only in that case.
+            If _orderType = ModTiposTpv.TiposComanda.Mesa AndAlso salonDestino <> OrderNumber OrElse Not _configuration.TrabajaConVariosSalones() Then
                 DsMensaje = String.Format(Traduc(9257), mesaDestino, salonDestino)
             Else
                 DsMensaje = String.Format(Traduc(9259), mesaDestino)
@@ -226,7 +226,7 @@ Partial Public Class OrderEntry
 
 
         ' Comprobamos si la mesa de destino aun existe 
-        If salonDestino <> OrderNumber AndAlso _configuration.rmf(salonDestino, LinePrices) Is Nothing Then
+        If salonDestino <> OrderNumber AndAlso _configuration.ObtenerSalon(salonDestino, LinePrices) Is Nothing Then
             MessageBoxError(String.Format(Traduc(9935), salonDestino), False, False)
             Exit Sub
         End If
@@ -365,8 +365,8 @@ Partial Public Class OrderEntry
                         End If
 
                         If d_PlazosDeEntrega < 0 Then
-                            slPrecioBasico = _configuration.rhz(Lin2.PLU, GetCurrentPriceList())
-                            slTipoIVA = _configuration.ria(Lin2.PLU, GetCurrentPriceList())
+                            slPrecioBasico = _configuration.CodigoIvaArticulo(Lin2.PLU, GetCurrentPriceList())
+                            slTipoIVA = _configuration.PorcentajeIvaArticulo(Lin2.PLU, GetCurrentPriceList())
                         End If
 
                         TpvAlQueTranferir.TraspasoRecibirLinea(CurrentOrder, Lin2, CurrentOrder.Cabecera.IVA_Incluido, slPrecioBasico, slTipoIVA, Lin, LineasBarra, -1D, LineaWeblinkDestino)
@@ -387,8 +387,8 @@ Partial Public Class OrderEntry
                     ' 5.3 Traspaso del Recargo_Total y el Recargo_De_Pct.
                     If bdSePuedePasarEl_Recargo_De_Propina Then
                         ' A partial transfer never carries the source surcharge. Only a positive
-                        ' salon surcharge from rml is applied.
-                        RecargoTotal = _configuration.rml(salonDestino)
+                        ' salon surcharge from RecargoSalon is applied.
+                        RecargoTotal = _configuration.RecargoSalon(salonDestino)
                         If RecargoTotal > 0 Then
                             TpvAlQueTranferir.mny(RecargoTotal)
                         End If
@@ -417,9 +417,9 @@ Partial Public Class OrderEntry
 
 
                 ' Surcharge priority: the destination's own percentage or total comes first. If
-                ' that is zero and surcharges may pass, the salon value from rml is used as a
+                ' that is zero and surcharges may pass, the salon value from RecargoSalon is used as a
                 ' percentage. If still zero, the source's fixed total is used. For example,
-                ' destination 0 and rml 10 gives 10 %; rml 0 and source total 5 gives a fixed 5.
+                ' destination 0 and RecargoSalon 10 gives 10 %; RecargoSalon 0 and source total 5 gives a fixed 5.
                 If Recargo_De_Pct Then
                     Recargo = TpvAlQueTranferir.Cabecera.Recargo_Pct
 
@@ -428,7 +428,7 @@ Partial Public Class OrderEntry
                 End If
 
                 If bdSePuedePasarEl_Recargo_De_Propina AndAlso Recargo = 0 Then
-                    Recargo = _configuration.rml(salonDestino)
+                    Recargo = _configuration.RecargoSalon(salonDestino)
                     Recargo_De_Pct = Recargo > 0
                 End If
                 If bdSePuedePasarEl_Recargo_De_Propina AndAlso Recargo = 0 Then
@@ -487,8 +487,8 @@ Partial Public Class OrderEntry
                         End If
                     End If
                     If d_PlazosDeEntrega < 0 Then
-                        slPrecioBasico = _configuration.rhz(Lin2.PLU, GetCurrentPriceList())
-                        slTipoIVA = _configuration.ria(Lin2.PLU, GetCurrentPriceList())
+                        slPrecioBasico = _configuration.CodigoIvaArticulo(Lin2.PLU, GetCurrentPriceList())
+                        slTipoIVA = _configuration.PorcentajeIvaArticulo(Lin2.PLU, GetCurrentPriceList())
                     End If
 
 

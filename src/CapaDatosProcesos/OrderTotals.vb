@@ -89,7 +89,7 @@ Public Class OrderTotals
     ''' prices of its items, units included; the menu's price when it has no items), and the price
     ''' without invitation.
     ''' </summary>
-    Public Sub qwp(ByVal Tarifa1 As Integer, ByVal Tarifa2 As Integer, ByVal Tarifa4 As Integer, ByRef Precio As Decimal, ByRef PrecioTeorico As Decimal,
+    Public Sub PreciosFastfood(ByVal Tarifa1 As Integer, ByVal Tarifa2 As Integer, ByVal Tarifa4 As Integer, ByRef Precio As Decimal, ByRef PrecioTeorico As Decimal,
                    ByRef PrecioTeorBase As Decimal, ByRef PrecioTeorAux As Decimal, ByRef PrecioSinInvita As Decimal)
         Precio = _precio1
         PrecioSinInvita = _precio1
@@ -111,10 +111,10 @@ Public Class OrderTotals
     ''' Prices the fast-food line from its menu (the price typed by hand stays) and works out its
     ''' totals.
     ''' </summary>
-    Public Sub qvg()
+    Public Sub ValorarFastfood()
         If _linea Is Nothing Then Return
         Dim Precio, Teorico, TeorBase, TeorAux, SinInvita As Decimal
-        qwp(0, 0, 0, Precio, Teorico, TeorBase, TeorAux, SinInvita)
+        PreciosFastfood(0, 0, 0, Precio, Teorico, TeorBase, TeorAux, SinInvita)
         If Not _linea.Precio_Manual Then _linea.Precio = If(_linea.Invitacion, 0D, CapaUtil.zDecimales.FPrecio(Precio))
         _linea.Precio_Teorico_Venta = CapaUtil.zDecimales.FPrecio(Teorico)
         _linea.Precio_Sin_Invita = CapaUtil.zDecimales.FPrecio(SinInvita)

@@ -572,7 +572,7 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' The VAT code the article is sold with: the profile's, else the article's.
     ''' </summary>
-    Public Function roq(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Integer
+    Public Function CodigoIvaVenta(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Integer
         Dim Valor As Object = ValorArticulo(FilaPerfil, "Cod_Iva_Venta", FilaArticulo, "Codigo_IVA_Venta")
         Return If(Valor Is Nothing, 0, CInt(Valor))
     End Function
@@ -580,14 +580,14 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' The VAT code of article Codigo in profile Perfil.
     ''' </summary>
-    Public Function rhz(ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
-        Return roq(getRowArticuloPerfil(Codigo, Perfil), ObtenerArticulo(Codigo))
+    Public Function CodigoIvaArticulo(ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
+        Return CodigoIvaVenta(getRowArticuloPerfil(Codigo, Perfil), ObtenerArticulo(Codigo))
     End Function
 
     ''' <summary>
     ''' The VAT percentage of article Codigo in profile Perfil.
     ''' </summary>
-    Public Function ria(ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
+    Public Function PorcentajeIvaArticulo(ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
         Dim Valor As Object = ValorArticulo(getRowArticuloPerfil(Codigo, Perfil), "Iva", ObtenerArticulo(Codigo), "Iva")
         Return If(Valor Is Nothing, 0D, CDec(Valor))
     End Function
@@ -596,7 +596,7 @@ Partial Public Class PosTerminalConfig
     ''' The price of article Codigo in tariff Tarifa (1 to 5; any other value reads tariff 1) of
     ''' profile Perfil, else of the article.
     ''' </summary>
-    Public Function rhq(ByVal Tarifa As Decimal, ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
+    Public Function PrecioArticulo(ByVal Tarifa As Decimal, ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
         Dim Columna As String = "PVP" & If(Tarifa >= 1 AndAlso Tarifa <= 5, CInt(Tarifa), 1)
         Dim Valor As Object = ValorArticulo(getRowArticuloPerfil(Codigo, Perfil), Columna, ObtenerArticulo(Codigo), Columna)
         Return If(Valor Is Nothing, 0D, CDec(Valor))
@@ -605,7 +605,7 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' True when the article is sold in proportions (any of proportions 2 to 9 active).
     ''' </summary>
-    Public Function rie(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+    Public Function SeVendeEnProporciones(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Boolean
         For n As Integer = 2 To 9
             Dim Valor As Object = ValorArticulo(FilaPerfil, "Activar_Proporcion_" & n, FilaArticulo, "Es_Activar_Proporcion_" & n)
             If Valor IsNot Nothing AndAlso CBool(Valor) Then Return True
@@ -616,7 +616,7 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' True when the article opens its comments on its own when it is sold.
     ''' </summary>
-    Public Function rhu(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+    Public Function AbreComentariosAlVender(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Boolean
         Dim Valor As Object = ValorArticulo(FilaPerfil, "Activar_Coment_Auto", FilaArticulo, "ActivarComentAuto")
         Return Valor IsNot Nothing AndAlso CBool(Valor)
     End Function
@@ -624,7 +624,7 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' The terminal's temporary price of the article, Nothing when it has none.
     ''' </summary>
-    Public Function roi(ByVal Codigo As Decimal) As Global.CapaDatos.DsPreciosTemporales.Precios_TemporalesRow
+    Public Function PrecioTemporal(ByVal Codigo As Decimal) As Global.CapaDatos.DsPreciosTemporales.Precios_TemporalesRow
         For Each Fila As Global.CapaDatos.DsPreciosTemporales.Precios_TemporalesRow In _temporaryPricesData.Precios_Temporales.Select("Articulo = " & CapaUtil.zSQL.Numero(Codigo))
             Return Fila
         Next
@@ -635,7 +635,7 @@ Partial Public Class PosTerminalConfig
     ''' The prices of the article's size/colour combination (Articulos_TyC), Nothing when it has
     ''' none.
     ''' </summary>
-    Public Function rir(ByVal TyC As CapaUtil.ModTiposTpv.TallaColorCopa) As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow
+    Public Function PreciosTallaColor(ByVal TyC As CapaUtil.ModTiposTpv.TallaColorCopa) As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow
         Dim Tabla As New Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosDataTable
         Using ta As New CapaUtil.zTableAdapter
             ta.FillConParametros(Tabla, "D1, D2, D3, PVP1, PVP2, PVP3, PVP4, PVP5", "Articulos_TyC",
@@ -652,7 +652,7 @@ Partial Public Class PosTerminalConfig
     ''' Fills the names of the article's size/colour dimensions and the description of each chosen
     ''' value (dimensions whose number is above 0).
     ''' </summary>
-    Public Sub riq(ByRef TyC As CapaUtil.ModTiposTpv.TallaColorCopa)
+    Public Sub RellenarDescripcionesTallaColor(ByRef TyC As CapaUtil.ModTiposTpv.TallaColorCopa)
         Dim Numeros() As Decimal = {TyC.NumD1, TyC.NumD2, TyC.NumD3}
         Dim NombresD() As String = {"", "", ""}
         Dim Descripciones() As String = {"", "", ""}
@@ -678,14 +678,14 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' True when the profile's article has a shop offer on Fecha; Oferta then holds it.
     ''' </summary>
-    Public Shared Function riw(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Fecha As Date, ByRef Oferta As CapaUtil.ModTiposTpv.OfertaTda) As Boolean
+    Public Shared Function TieneOfertaPerfil(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Fecha As Date, ByRef Oferta As CapaUtil.ModTiposTpv.OfertaTda) As Boolean
         Return LeerOferta(FilaPerfil, Fecha, Oferta)
     End Function
 
     ''' <summary>
     ''' True when the article has a shop offer on Fecha; Oferta then holds it.
     ''' </summary>
-    Public Shared Function rix(ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow, ByVal Fecha As Date, ByRef Oferta As CapaUtil.ModTiposTpv.OfertaTda) As Boolean
+    Public Shared Function TieneOfertaArticulo(ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow, ByVal Fecha As Date, ByRef Oferta As CapaUtil.ModTiposTpv.OfertaTda) As Boolean
         Return LeerOferta(FilaArticulo, Fecha, Oferta)
     End Function
 
@@ -786,7 +786,7 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' The terminal's salons that exist (Salones rows).
     ''' </summary>
-    Public Function rme(ByVal Salones As Dictionary(Of Integer, Decimal)) As DataTable
+    Public Function SalonesExistentes(ByVal Salones As Dictionary(Of Integer, Decimal)) As DataTable
         LeerSalonesUtilizables(Salones)
         Dim Tabla As DataTable = _rooms.Salones.Clone
         For Each Codigo As Decimal In Salones.Values
@@ -799,8 +799,8 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' When the terminal works with one salon only, Salon takes it and the answer is True.
     ''' </summary>
-    Public Function rmt(ByRef Salon As Integer, ByVal Salones As Dictionary(Of Integer, Decimal)) As Boolean
-        Dim Tabla As DataTable = rme(Salones)
+    Public Function TrabajaConUnSoloSalon(ByRef Salon As Integer, ByVal Salones As Dictionary(Of Integer, Decimal)) As Boolean
+        Dim Tabla As DataTable = SalonesExistentes(Salones)
         If Tabla.Rows.Count <> 1 Then Return False
         Salon = CInt(Tabla.Rows(0)("Codigo"))
         Return True
@@ -809,8 +809,8 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' The terminal's salons whose tables include Mesa.
     ''' </summary>
-    Public Function rmz(ByVal Salones As Dictionary(Of Integer, Decimal), ByVal Mesa As Integer) As DataTable
-        Dim Tabla As DataTable = rme(Salones)
+    Public Function SalonesConMesa(ByVal Salones As Dictionary(Of Integer, Decimal), ByVal Mesa As Integer) As DataTable
+        Dim Tabla As DataTable = SalonesExistentes(Salones)
         For Each Fila As DataRow In Tabla.Select()
             Dim Inicial As Decimal = If(IsDBNull(Fila("Mesa_Inicial")), 0D, CDec(Fila("Mesa_Inicial")))
             Dim Final As Decimal = If(IsDBNull(Fila("Mesa_Final")), 0D, CDec(Fila("Mesa_Final")))
@@ -823,23 +823,23 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' The terminal's default salon, else its first salon, 0 when it has none.
     ''' </summary>
-    Public Function rmx(ByVal Salones As Dictionary(Of Integer, Decimal)) As Integer
+    Public Function SalonPorDefecto(ByVal Salones As Dictionary(Of Integer, Decimal)) As Integer
         If _terminalSettings IsNot Nothing AndAlso Not _terminalSettings.IsNull("Salon_Defecto") AndAlso _terminalSettings.Salon_Defecto <> 0 Then Return CInt(_terminalSettings.Salon_Defecto)
-        Dim Tabla As DataTable = rme(Salones)
+        Dim Tabla As DataTable = SalonesExistentes(Salones)
         Return If(Tabla.Rows.Count > 0, CInt(Tabla.Rows(0)("Codigo")), 0)
     End Function
 
     ''' <summary>
     ''' True when the terminal works with more than one salon.
     ''' </summary>
-    Public Function rmw() As Boolean
-        Return rme(New Dictionary(Of Integer, Decimal)).Rows.Count > 1
+    Public Function TrabajaConVariosSalones() As Boolean
+        Return SalonesExistentes(New Dictionary(Of Integer, Decimal)).Rows.Count > 1
     End Function
 
     ''' <summary>
     ''' The salon when it exists and the terminal works with it, else Nothing.
     ''' </summary>
-    Public Function rmf(ByVal Salon As Integer, ByVal Salones As Dictionary(Of Integer, Decimal)) As Global.CapaDatos.DsSalones.SalonesRow
+    Public Function ObtenerSalon(ByVal Salon As Integer, ByVal Salones As Dictionary(Of Integer, Decimal)) As Global.CapaDatos.DsSalones.SalonesRow
         LeerSalonesUtilizables(Salones)
         If Not Salones.ContainsValue(Salon) Then Return Nothing
         Return _rooms.Salones.FindByCodigo(Salon)
@@ -848,7 +848,7 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' The salon's surcharge, 0 when it has none.
     ''' </summary>
-    Public Function rml(ByVal Salon As Decimal) As Decimal
+    Public Function RecargoSalon(ByVal Salon As Decimal) As Decimal
         Dim Fila As Global.CapaDatos.DsSalones.SalonesRow = _rooms.Salones.FindByCodigo(Salon)
         If Fila Is Nothing OrElse Fila.IsNull("Recargo") Then Return 0D
         Return Fila.Recargo
@@ -867,7 +867,7 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' The working system: the terminal's (Sistema_Accesos); a handheld works on tables.
     ''' </summary>
-    Public Function rgc(ByVal EsHandy As Boolean) As CapaUtil.ModTiposTpv.SistemasDeTrabajo
+    Public Function SistemaDeTrabajo(ByVal EsHandy As Boolean) As CapaUtil.ModTiposTpv.SistemasDeTrabajo
         If EsHandy Then Return CapaUtil.ModTiposTpv.SistemasDeTrabajo.SoloMesas
         If _terminalSettings Is Nothing OrElse _terminalSettings.IsNull("Sistema_Accesos") OrElse CDec(_terminalSettings("Sistema_Accesos")) = 0 Then Return CapaUtil.ModTiposTpv.SistemasDeTrabajo.BarraMesas
         Return CType(CShort(_terminalSettings("Sistema_Accesos")), CapaUtil.ModTiposTpv.SistemasDeTrabajo)
@@ -882,7 +882,7 @@ Partial Public Class PosTerminalConfig
     ''' <summary>
     ''' Keeps the initial cash of the session.
     ''' </summary>
-    Public Sub rls(ByVal Importe As Decimal)
+    Public Sub GuardarEfectivoInicial(ByVal Importe As Decimal)
         _initialCash = Importe
     End Sub
 

@@ -77,7 +77,7 @@ Public Class TicketState
     ''' <summary>
     ''' Records the last document issued in the session: its number and amounts.
     ''' </summary>
-    Public Sub ppc(ByVal Documento As DocumentoVenta)
+    Public Sub AnotarUltimoDocumento(ByVal Documento As DocumentoVenta)
         With Documento.Cabecera
             _label = .Numero_Documento
             _subtotal = .Total_Lineas
