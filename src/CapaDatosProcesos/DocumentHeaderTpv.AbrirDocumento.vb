@@ -103,7 +103,7 @@ Public Class DocumentHeader
     ''' The header of a saved sale: its type, series and number, amounts, amount handed over and
     ''' change, and its made payments as lines in the terminal's payment methods.
     ''' </summary>
-    Public Shared Function qcq(ByVal Documento As DocumentoVenta, ByVal Terminal As PosTerminalConfig) As DocumentHeader
+    Public Shared Function DesdeDocumento(ByVal Documento As DocumentoVenta, ByVal Terminal As PosTerminalConfig) As DocumentHeader
         Dim Cabecera As New DocumentHeader
         With Documento.Cabecera
             Cabecera.DocumentType = CType(CInt(.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)
@@ -137,7 +137,7 @@ Public Class DocumentHeader
     ''' <summary>
     ''' True when a payment line is in a method of the special type Tipo.
     ''' </summary>
-    Public Function qcq(ByVal Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales) As Boolean
+    Public Function TienePagoEspecial(ByVal Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales) As Boolean
         If Lines Is Nothing Then Return False
         For Each Linea As PaymentMethodAmount In Lines
             If Linea._paymentMethod IsNot Nothing AndAlso Not Linea._paymentMethod.IsNull("Tipo_FP") AndAlso Linea._paymentMethod.Tipo_FP = Tipo Then Return True
@@ -148,7 +148,7 @@ Public Class DocumentHeader
     ''' <summary>
     ''' The payment lines in a method of the special type Tipo pass to the method FormaPago.
     ''' </summary>
-    Public Sub qcq(ByVal Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales, ByVal FormaPago As CapaDatos.DsParametrosTpv.FormasDePagoRow)
+    Public Sub TraspasarPagosEspeciales(ByVal Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales, ByVal FormaPago As CapaDatos.DsParametrosTpv.FormasDePagoRow)
         If Lines Is Nothing OrElse FormaPago Is Nothing Then Return
         For i As Integer = 0 To Lines.Count - 1
             Dim Linea As PaymentMethodAmount = Lines(i)

@@ -177,7 +177,7 @@ Partial Public Class OrderEntry
                         MessageBoxError(Traducs.Traducs.Traduc(9331), False, False)
                         Return
                     End If
-                    Dim header As DocumentHeader = DocumentHeader.qcq(document, _configuration)
+                    Dim header As DocumentHeader = DocumentHeader.DesdeDocumento(document, _configuration)
                     Dim cardState As CardPaymentService.CardTransactionState = CardPaymentService.CardTransactionState.Ninguna
                     Dim cardCode As Decimal = 0D
                     Dim cardBalance As Decimal = 0D
@@ -263,7 +263,7 @@ Partial Public Class OrderEntry
                         ' GenerarAbonoConLineas.
                         If RequestReason(1, authorization) Then
                             Dim cardReference As String = ""
-                            If header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago) OrElse header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaManual) Then
+                            If header.TienePagoEspecial(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago) OrElse header.TienePagoEspecial(CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaManual) Then
                                 ' docType can never be Abono here, because credit notes were
                                 ' rejected above, so ota always receives False.
                                 If Not ReserveReferenceNumber(creditSeries, docType = CapaUtil.ModTiposTpv.TiposDocumento.FacturaRectificativa, cardDocumentNumber) Then
@@ -297,9 +297,9 @@ Partial Public Class OrderEntry
                                         If cancelSelection Then
                                             Return
                                         End If
-                                        ' The chosen method goes to header.qcq before the cash
+                                        ' The chosen method goes to header.TraspasarPagosEspeciales before the cash
                                         ' totals are read from the header below.
-                                        header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago, selectedMethod)
+                                        header.TraspasarPagosEspeciales(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago, selectedMethod)
                                     Else
                                         Dim paymentLines As List(Of PaymentMethodAmount) = header.Lines
                                         Dim cardLine As PaymentMethodAmount = paymentLines.Find(AddressOf EsLineaTarjeta)
@@ -325,7 +325,7 @@ Partial Public Class OrderEntry
                                     If cancelChoice Then
                                         Return
                                     End If
-                                    header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago, chosenMethod)
+                                    header.TraspasarPagosEspeciales(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago, chosenMethod)
                                 End If
                             End If
                             Dim closingText As String = ""

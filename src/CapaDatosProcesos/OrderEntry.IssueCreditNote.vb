@@ -115,7 +115,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        Dim cabecera As DocumentHeader = DocumentHeader.qcq(documento, _configuration)
+        Dim cabecera As DocumentHeader = DocumentHeader.DesdeDocumento(documento, _configuration)
         Dim estadoTarjeta As CardPaymentService.CardTransactionState = CardPaymentService.CardTransactionState.None
         Dim impAplicar As Decimal = 0
         Dim impPagoTarjeta As Decimal = 0
@@ -216,7 +216,7 @@ Partial Public Class OrderEntry
         Dim referenciaNumero As String = ""
         ' A reference number is reserved only for external card or EasyGoBand payments. Otherwise
         ' ValidateCreditHeader receives an empty reference.
-        If cabecera.qcq(TiposFPEspeciales.TarjetaExterna) OrElse cabecera.qcq(TiposFPEspeciales.EasyGoBand) Then
+        If cabecera.TienePagoEspecial(TiposFPEspeciales.TarjetaExterna) OrElse cabecera.TienePagoEspecial(TiposFPEspeciales.EasyGoBand) Then
             If Not ReserveReferenceNumber(serieFinal, tipoDocumento = TiposDocumento.Encargo, numeroReferencia) Then
                 Return False
             End If
@@ -532,7 +532,7 @@ Partial Public Class OrderEntry
         copia.Nuevo(New Object() {})
         zDatos.CopiaMtoParaEditar(copia, documento)
 
-        Dim cabeceraOriginal As DocumentHeader = DocumentHeader.qcq(documento, _configuration)
+        Dim cabeceraOriginal As DocumentHeader = DocumentHeader.DesdeDocumento(documento, _configuration)
         Dim cabeceraNueva As DocumentHeader = DocumentHeader.Clonar(cabeceraOriginal)
         Dim distribuidor As New PaymentDistributor(BuildPaymentContext(documento, cuentaPuntos, CurrentWaiter))
 
