@@ -1506,7 +1506,7 @@ Public Class ArticleOrderMapper
             oli.Status = pwc.Status
 
             Dim comments As New List(Of WebLink_Comandos_InOut.OrderItemComment)
-            For Each dr2 As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.mip(dr)
+            For Each dr2 As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.ComentariosLinea(dr)
                 Dim com As New WebLink_Comandos_InOut.OrderItemComment
 
                 com.Id = CType(dr2.Codigo, Long)
@@ -1519,7 +1519,7 @@ Public Class ArticleOrderMapper
 
 
             Dim supplements As New List(Of WebLink_Comandos_InOut.OrderItemSupplement)
-            For Each dr2 As CapaDatos.DsComandas.Comandas_SuplementosRow In pCd.miv(dr)
+            For Each dr2 As CapaDatos.DsComandas.Comandas_SuplementosRow In pCd.SuplementosLinea(dr)
                 Dim com As New WebLink_Comandos_InOut.OrderItemSupplement
 
                 com.Id = CType(dr2.PLU, Long)
@@ -1529,9 +1529,9 @@ Public Class ArticleOrderMapper
                 com.Total = CapaUtil.zDecimales.FPrecioParaTotal(dr2.Total_Linea)
 
                 ' Each supplement gets a new list. The line's own comments were already assigned
-                ' to oli.Comments, and reusing that list would mix supplement comments into it.
+                ' to oli.Comments, and reusing that list would GuardarSuplementosLinea supplement comments into it.
                 comments = New List(Of WebLink_Comandos_InOut.OrderItemComment)
-                For Each dr3 As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.miw(dr2)
+                For Each dr3 As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.ComentariosSuplemento(dr2)
                     Dim com2 As New WebLink_Comandos_InOut.OrderItemComment
 
                     com2.Id = CType(dr3.Codigo, Long)
@@ -1685,7 +1685,7 @@ Public Class ArticleOrderMapper
             oli.Status = pwc.Status
 
             oli.Comments = New List(Of WebLink_Comandos_InOut.OrderItemComment)
-            For Each dr2 As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.mip(dr)
+            For Each dr2 As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.ComentariosLinea(dr)
                 oli.Comments.Add(New WebLink_Comandos_InOut.OrderItemComment With
                                      {
                                          .Id = CType(dr2.Codigo, Long),
@@ -1695,7 +1695,7 @@ Public Class ArticleOrderMapper
             Next
 
             oli.Supplements = New List(Of WebLink_Comandos_InOut.OrderItemSupplement)
-            For Each dr2 As CapaDatos.DsComandas.Comandas_SuplementosRow In pCd.miv(dr)
+            For Each dr2 As CapaDatos.DsComandas.Comandas_SuplementosRow In pCd.SuplementosLinea(dr)
                 Dim suplemento As New WebLink_Comandos_InOut.OrderItemSupplement With
                                       {
                                           .Id = CType(dr2.PLU, Long),
@@ -1706,7 +1706,7 @@ Public Class ArticleOrderMapper
                                           .Comments = New List(Of WebLink_Comandos_InOut.OrderItemComment)
                                       }
 
-                For Each dr3 As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.miw(dr2)
+                For Each dr3 As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.ComentariosSuplemento(dr2)
                     suplemento.Comments.Add(New WebLink_Comandos_InOut.OrderItemComment With
                                                 {
                                                     .Id = CType(dr3.Codigo, Long),
@@ -1724,7 +1724,7 @@ Public Class ArticleOrderMapper
             ' A line with menu rows is sent as a menu. The fastfood and pack checks run after this
             ' one and overwrite both the type and the JSON, so when a line has more than one kind,
             ' pack wins over fastfood and fastfood wins over menu.
-            If pCd.mtj(dr).Length > 0 Then
+            If pCd.MenusLinea(dr).Length > 0 Then
 
                 Dim dicMaterials As New Dictionary(Of Integer, String)
                 ' The dictionary is keyed by the line's PLU and maps a group index to its name. A
@@ -1738,7 +1738,7 @@ Public Class ArticleOrderMapper
                      .Items = New List(Of WebLink_Comandos_InOut.MultichannelOrder_MenuItemDataType)
                  }
 
-                For Each drMe As CapaDatos.DsComandas.Comandas_MenusRow In pCd.mtj(dr)
+                For Each drMe As CapaDatos.DsComandas.Comandas_MenusRow In pCd.MenusLinea(dr)
                     Dim ito As New WebLink_Comandos_InOut.MultichannelOrder_MenuItemDataType
                     With ito
                         'Con el índice del grupo buscamos en pDicMaterials su descripción
@@ -1752,7 +1752,7 @@ Public Class ArticleOrderMapper
                         .Supplement = CapaUtil.zDecimales.FPrecioParaTotal(drMe.Suplemento)
 
                         .Comments = New List(Of WebLink_Comandos_InOut.OrderItemComment)
-                        For Each drMeComment As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.mtk(drMe)
+                        For Each drMeComment As CapaDatos.DsComandas.Comandas_ComentariosRow In pCd.ComentariosMenu(drMe)
                             .Comments.Add(New WebLink_Comandos_InOut.OrderItemComment With
                                                   {
                                                       .Id = CType(drMeComment.Codigo, Long),
@@ -1773,14 +1773,14 @@ Public Class ArticleOrderMapper
                 oli.OrderItemType = WebLink_Enums.EnumOrderItemType.Menu
             End If
 
-            If pCd.msz(dr).Length > 0 Then
+            If pCd.FastfoodLinea(dr).Length > 0 Then
 
                 Dim jsonObject As New WebLink_Comandos_InOut.MultichannelOrder_FastfoodDataType With {
                     .FixedItems = New List(Of WebLink_Comandos_InOut.MultichannelOrder_FastfoodItemDataType),
                     .VariableItems = New List(Of WebLink_Comandos_InOut.MultichannelOrder_FastfoodItemDataType)
                 }
 
-                For Each drMe As CapaDatos.DsComandas.Comandas_FastfoodRow In pCd.msz(dr)
+                For Each drMe As CapaDatos.DsComandas.Comandas_FastfoodRow In pCd.FastfoodLinea(dr)
                     ' Es_fijo decides whether each ingredient goes to the fixed or the variable
                     ' list.
                     If drMe.Es_fijo Then
@@ -1805,7 +1805,7 @@ Public Class ArticleOrderMapper
 
             End If
 
-            If pCd.mpd(dr).Length > 0 Then
+            If pCd.PacksLinea(dr).Length > 0 Then
 
                 Dim dicMaterials As New Dictionary(Of Integer, String)
                 ' Pack group names come from the second dictionary, not from the one used for
@@ -1816,7 +1816,7 @@ Public Class ArticleOrderMapper
                     .Items = New List(Of WebLink_Comandos_InOut.MultichannelOrder_PackItemDataType)
                 }
 
-                For Each drMe As CapaDatos.DsComandas.Comandas_PacksRow In pCd.mpd(dr)
+                For Each drMe As CapaDatos.DsComandas.Comandas_PacksRow In pCd.PacksLinea(dr)
                     With jsonObject
                         ' Inside the initializer, .Group refers to the new pack item, so the name
                         ' lookup uses the group that was just set.

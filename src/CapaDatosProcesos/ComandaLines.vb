@@ -46,7 +46,7 @@ Public Class ComandaLines : Implements System.IDisposable
 
   Private Shared Function Clave(ByVal Pedido As Order2) As String
     If Pedido Is Nothing OrElse Not Pedido.HayDatos() Then Return ""
-    Return Pedido.mrd
+    Return Pedido.ClaveMonitor
   End Function
 
   ''' <summary>

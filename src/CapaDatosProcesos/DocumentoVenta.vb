@@ -1891,7 +1891,7 @@ Partial Public Class DocumentoVenta
     Private Shared ReadOnly NumerosReservados As New Dictionary(Of String, SortedSet(Of Decimal))
 
     ''' <summary>
-    ''' Payment rows added by the last guv, which gvd takes out again.
+    ''' Payment rows added by the last AgregarPagosCobro, which QuitarPagosAgregados takes out again.
     ''' </summary>
     Private PagosAnyadidos As New List(Of DataRow)
 
@@ -1997,7 +1997,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' The number of payments in FormaPago; their amount is added to Importe.
     ''' </summary>
-    Public Function gup(ByVal FormaPago As Decimal, ByRef Importe As Decimal) As Integer
+    Public Function ContarPagosFormaPago(ByVal FormaPago As Decimal, ByRef Importe As Decimal) As Integer
         Dim Cuantos As Integer = 0
         For Each Pago As DsDocumentos.Documentos_PagosRow In Lin(8).Select(String.Format("Forma_Pago = {0}", zSQL.Numero(FormaPago)))
             Cuantos += 1
@@ -2009,7 +2009,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' True when any payment was made on another day than Fecha.
     ''' </summary>
-    Public Function gut(ByVal Fecha As Date) As Boolean
+    Public Function HayPagosOtroDia(ByVal Fecha As Date) As Boolean
         For Each Pago As DsDocumentos.Documentos_PagosRow In Lin(8).Select()
             If Pago.Fecha_Pago.Date <> Fecha.Date Then Return True
         Next
@@ -2019,7 +2019,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' True when any payment was taken on another terminal.
     ''' </summary>
-    Public Function guu(ByVal Terminal As Decimal) As Boolean
+    Public Function HayPagosOtroTerminal(ByVal Terminal As Decimal) As Boolean
         For Each Pago As DsDocumentos.Documentos_PagosRow In Lin(8).Select()
             If Pago.TPV_Pago <> Terminal Then Return True
         Next
@@ -2031,7 +2031,7 @@ Partial Public Class DocumentoVenta
     ''' amount handed over, change, foreign currency amounts and points payment. Anterior is the
     ''' document as it was; the amounts it had come back in Entregado, Cambio and Puntos.
     ''' </summary>
-    Public Sub gwk(ByVal Documento As DocumentHeader, ByVal Anterior As DocumentoVenta, ByRef Entregado As Decimal, ByRef Cambio As Decimal, ByRef Puntos As Decimal)
+    Public Sub RedistribuirPagos(ByVal Documento As DocumentHeader, ByVal Anterior As DocumentoVenta, ByRef Entregado As Decimal, ByRef Cambio As Decimal, ByRef Puntos As Decimal)
         Entregado = Anterior.Cabecera.Importe_Entregado
         Cambio = Anterior.Cabecera.Cambio
         Puntos = Anterior.Cabecera.Importe_Pago_Puntos
@@ -2054,10 +2054,10 @@ Partial Public Class DocumentoVenta
     End Sub
 
     ''' <summary>
-    ''' Adds the payments of Pagos to the document (guv); gvd takes them out again when they could
+    ''' Adds the payments of Pagos to the document (AgregarPagosCobro); QuitarPagosAgregados takes them out again when they could
     ''' not be saved.
     ''' </summary>
-    Public Sub guv(ByVal Pagos As PaymentSet)
+    Public Sub AgregarPagosCobro(ByVal Pagos As PaymentSet)
         PagosAnyadidos.Clear()
         For Each Pago As PaymentEntry In Pagos.Entries
             PagosAnyadidos.Add(MovimientoPago(Pago.PaymentMethod, Pago.Amount, Pago.PaymentDate, Pago.Terminal, False, False, "", EstadosCobros.Realizado, Cabecera.Empleado_Cierre, 0, 0, "", TicketStatus.Open))
@@ -2065,7 +2065,7 @@ Partial Public Class DocumentoVenta
         Cabecera.Pendiente = Cabecera.Total_Con_Propina > 0 AndAlso Cabecera.Total_Con_Propina > kwLimiteAplazarPagoSinCliente
     End Sub
 
-    Public Sub gvd()
+    Public Sub QuitarPagosAgregados()
         For Each Pago As DataRow In PagosAnyadidos
             If Pago.RowState <> DataRowState.Deleted AndAlso Pago.RowState <> DataRowState.Detached Then Pago.Delete()
         Next
@@ -2077,7 +2077,7 @@ Partial Public Class DocumentoVenta
     ''' Builds the invoice of a customer's delivery notes (Albaranes, all of Cliente, of SubCliente
     ''' when it is not 0): one line per delivery-note line, or one per delivery note when Agrupar.
     ''' </summary>
-    Public Sub gxo(ByVal Albaranes As DsDocumentos.Documentos_CabeceraDataTable, ByVal Cliente As Decimal, ByVal FechaDesde As Date, ByVal FechaHasta As Date,
+    Public Sub FacturarAlbaranes(ByVal Albaranes As DsDocumentos.Documentos_CabeceraDataTable, ByVal Cliente As Decimal, ByVal FechaDesde As Date, ByVal FechaHasta As Date,
                    ByVal Serie As String, ByVal Agrupar As Boolean, ByVal SubCliente As Decimal, ByVal NombreSubCliente As String, ByVal Terminal As Decimal)
 
         Dim Numero As Decimal = 0
@@ -2179,7 +2179,7 @@ Partial Public Class DocumentoVenta
     ''' <summary>
     ''' Adds to the invoice the payments already collected on its delivery notes.
     ''' </summary>
-    Public Sub gxn(ByVal Cobros As DsDocumentos.DtCobrosAlbaranesDataTable)
+    Public Sub AgregarCobrosAlbaranes(ByVal Cobros As DsDocumentos.DtCobrosAlbaranesDataTable)
         If Lin(8) Is Nothing Then Return
         For Each Cobro As DsDocumentos.DtCobrosAlbaranesRow In Cobros
             MovimientoPago(Cobro.Forma_Pago, Cobro.Importe_Pago, Cobro.Fecha_Pago, Cobro.TPV_Pago, False, True, "", EstadosCobros.Realizado, Cabecera.Empleado_Cierre, 0, 0, "", TicketStatus.Open)

@@ -80,7 +80,7 @@ Public Class MenuLineEditor
     ''' </summary>
     Public Shared Sub ReescalarDesgloseMenu(ByVal Pedido As Order2, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Tarifa As Integer)
         If Pedido Is Nothing OrElse Linea Is Nothing Then Return
-        Dim Platos() As CapaDatos.DsComandas.Comandas_MenusRow = Pedido.mtj(Linea)
+        Dim Platos() As CapaDatos.DsComandas.Comandas_MenusRow = Pedido.MenusLinea(Linea)
         Dim Suma As Decimal = 0
         For Each Plato As CapaDatos.DsComandas.Comandas_MenusRow In Platos
             Suma += Plato.Precio_Para_Desglose

@@ -32,7 +32,7 @@ Partial Public Class Order2
    End Enum
 
    ''' <summary>
-   ''' Result of mht: 0 no differences, 1 the other copy (mgu) does not exist, 2 differences found,
+   ''' Result of CompararConGuardada: 0 no differences, 1 the other copy (mgu) does not exist, 2 differences found,
    ''' 3 this order does not exist.
    ''' </summary>
    Public Enum ComparisonResult
@@ -45,7 +45,7 @@ Partial Public Class Order2
    Public Cabecera As CapaDatos.DsComandas.Comandas_CabeceraRow
 
    ''' <summary>
-   ''' The other copy of this order that mht compares against.
+   ''' The other copy of this order that CompararConGuardada compares against.
    ''' </summary>
    Public mgu As Order2
 
@@ -88,7 +88,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Devuelve 0 si no hay diferencias. Devuelve en general 1 si la comanda o documento NO existe y otro valor si ha habido cambios.
    ''' </summary>
-   Public Function mht() As ComparisonResult
+   Public Function CompararConGuardada() As ComparisonResult
       '      0: Sin diferencias.
       '      1: Comanda/Documento no está en la comanda (La otra no existe)
       '      2: Diferencias encontradas.
@@ -644,8 +644,8 @@ Partial Public Class Order2
 
          'SGA     'no apunto nada, porque lo que hay en el articulo no tiene nada que ver con las unidades.
          If lineaDocu.Num_Lote.Trim() <> "" Then
-            mow(comandaAtrapar, lineaDocu.Num_Lote, "", lineaDocu.Unidades, nuLin)
-            ' A line with a lot number gets its lot row through mow and is marked with
+            AgregarLote(comandaAtrapar, lineaDocu.Num_Lote, "", lineaDocu.Unidades, nuLin)
+            ' A line with a lot number gets its lot row through AgregarLote and is marked with
             ' Tipo_Desglose 6.
             nuLin.Tipo_Desglose = 6
          End If
@@ -906,10 +906,10 @@ Partial Public Class Order2
          If LineaComanda.Tipo <> 1 Then
             ' The line's Suplemento, Suplemento_Sin_Invita and Puntos_Regalo_Suplemento are
             ' rebuilt from the supplements just copied, and then UpdateLineTotals runs on the line. VB passes
-            ' these row properties ByRef by writing the results back into the row after mjh
+            ' these row properties ByRef by writing the results back into the row after SumarSuplementos
             ' returns.
             Dim supsLinea As CapaDatos.DsComandas.Comandas_SuplementosRow() = DirectCast(Lin(Tabla.Suplementos).Select("Linea_Comandas = " & nuevaLinea.Linea), CapaDatos.DsComandas.Comandas_SuplementosRow())
-            mjh(supsLinea, nuevaLinea.Suplemento, nuevaLinea.Suplemento_Sin_Invita, nuevaLinea.Puntos_Regalo_Suplemento)
+            SumarSuplementos(supsLinea, nuevaLinea.Suplemento, nuevaLinea.Suplemento_Sin_Invita, nuevaLinea.Puntos_Regalo_Suplemento)
             UpdateLineTotals(nuevaLinea)
          End If
       End If
@@ -919,7 +919,7 @@ Partial Public Class Order2
 
    ''' <summary>
    ''' Reprices one line and its free supplements through calculador at the given tier. It runs only
-   ''' when mnt accepts the line. UpdateLineTotals runs on the line only if the price, the first discount
+   ''' when HayQueRevalorar accepts the line. UpdateLineTotals runs on the line only if the price, the first discount
    ''' percentage or the supplement sum changed.
    ''' </summary>
    Private Sub RecalcularPrecioLinea(linea As CapaDatos.DsComandas.Comandas_LineasRow, nivelPrecio As PriceTier, calculador As ArticlePriceCalculator, tasas As PosTerminalConfig, tarifa As Decimal)
@@ -929,7 +929,7 @@ Partial Public Class Order2
       Dim hayCambios As Boolean
       Dim sumaSuplementos, sumaSupSinInvita As Decimal
 
-      If linea IsNot Nothing AndAlso mnt(linea, nivelPrecio, calculador.Result.RoundedPrice1) Then
+      If linea IsNot Nothing AndAlso HayQueRevalorar(linea, nivelPrecio, calculador.Result.RoundedPrice1) Then
 
          ' Prices are looked up as of the time the line was entered.
          calculador.ValidTo = linea.Hora
@@ -1110,7 +1110,7 @@ Partial Public Class Order2
          Dim supsLinea As CapaDatos.DsComandas.Comandas_SuplementosRow() = DirectCast(Lin(Tabla.Suplementos).Select("Linea_Comandas = " & linea.Linea), CapaDatos.DsComandas.Comandas_SuplementosRow())
          ' The sum goes into locals first so it can be compared with the stored Suplemento before
          ' being assigned.
-         mjh(supsLinea, sumaSuplementos, sumaSupSinInvita, linea.Puntos_Regalo_Suplemento)
+         SumarSuplementos(supsLinea, sumaSuplementos, sumaSupSinInvita, linea.Puntos_Regalo_Suplemento)
 
          If sumaSuplementos <> linea.Suplemento Then
             hayCambios = True
@@ -1132,7 +1132,7 @@ Partial Public Class Order2
    ''' rate. It then recomputes with TotalizarComanda_Ajustes and forces Total_Comanda back to its previous value by
    ''' adjusting one line.
    ''' </summary>
-   Public Sub moh(precio_Con_Iva As Boolean)
+   Public Sub CambiarPreciosIvaIncluido(precio_Con_Iva As Boolean)
 
       Dim sum_Cabe As Decimal
 
@@ -1165,9 +1165,9 @@ Partial Public Class Order2
 
             Dim supsLinea As CapaDatos.DsComandas.Comandas_SuplementosRow() = DirectCast(Lin(Tabla.Suplementos).Select("Linea_Comandas = " & drow1.Linea), CapaDatos.DsComandas.Comandas_SuplementosRow())
             ' Supplements were converted above, so this sum is made from converted prices before
-            ' UpdateLineTotals runs on the line. The three row properties are written back after mjh returns,
+            ' UpdateLineTotals runs on the line. The three row properties are written back after SumarSuplementos returns,
             ' because VB copies ByRef properties back.
-            mjh(supsLinea, drow1.Suplemento, drow1.Suplemento_Sin_Invita, drow1.Puntos_Regalo_Suplemento)
+            SumarSuplementos(supsLinea, drow1.Suplemento, drow1.Suplemento_Sin_Invita, drow1.Puntos_Regalo_Suplemento)
 
             ' Menus, fastfood, treatments and packs below are converted at the line's own rate.
             ' Supplements above used each supplement's own IVA.
@@ -1328,9 +1328,9 @@ Partial Public Class Order2
    ''' <summary>
    ''' Merges the order identified by numeroReferencia and terminal into this one, saves this order
    ''' and deletes the other. It returns False with mensaje set, and changes nothing, when the other
-   ''' order has no data, fails mhl.mws, differs in Personal, or when either order has Regalo.
+   ''' order has no data, fails mhl.EsCabeceraAbierta, differs in Personal, or when either order has Regalo.
    ''' </summary>
-   Public Function mqu(numeroReferencia As Decimal, terminal As Decimal, entrada As OrderEntry, ByRef mensaje As String) As Boolean
+   Public Function FusionarComanda(numeroReferencia As Decimal, terminal As Decimal, entrada As OrderEntry, ByRef mensaje As String) As Boolean
       Dim referencia As Decimal = numeroReferencia
 
       ' Using disposes the other order at the end, including on the early returns.
@@ -1342,7 +1342,7 @@ Partial Public Class Order2
             Return False
          End If
 
-         If Not otra.mhl.mws(otra.Cabecera) Then
+         If Not otra.mhl.EsCabeceraAbierta(otra.Cabecera) Then
             mensaje = Traducs.Traducs.Traduc(6603)
             Return False
          End If
@@ -1476,7 +1476,7 @@ Partial Public Class Order2
    ''' comments, free supplements with their comments, menus with their comments, fastfood items,
    ''' and packs with their supplements. Amounts are stored as formatted text.
    ''' </summary>
-   Public Function mrb() As CapaDatos.DsDesgloseComanda
+   Public Function CrearDesglose() As CapaDatos.DsDesgloseComanda
       Dim desglose As New CapaDatos.DsDesgloseComanda()
 
       Dim cabecera As CapaDatos.DsDesgloseComanda.CabeceraRow = desglose.Cabecera.NewCabeceraRow()
@@ -1796,7 +1796,7 @@ Partial Public Class Order2
       comanda.Cabecera.Recargo_Pct = -1 * documento.Cabecera.Recargo_Pct
       comanda.Cabecera.Recargo_Base = -1 * documento.Cabecera.Recargo_Base
       comanda.Cabecera.Recargo_Total = -1 * documento.Cabecera.Recargo_Importe
-      ' Surcharge and discount are stored as fixed amounts, so moh would convert them.
+      ' Surcharge and discount are stored as fixed amounts, so CambiarPreciosIvaIncluido would convert them.
       comanda.Cabecera.Recargo_De_Pct = False
       comanda.Cabecera.Dto_Pct = -1 * documento.Cabecera.Dto_Pct
       comanda.Cabecera.Dto_Base = -1 * documento.Cabecera.Dto_Base
@@ -2339,7 +2339,7 @@ Partial Public Class Order2
          Cabecera.SubCliente = documento.AdjustedAmount
          Cabecera.Nombre_SubCliente = documento.AdjustmentReason
 
-         msb(documento.ManualAmount)
+         AsignarDescuentoPactado(documento.ManualAmount)
 
          ' Without repricing, only TotalizarComanda_Ajustes runs after the customer data is copied.
          If Not recalcularPrecios Then
@@ -2377,7 +2377,7 @@ Partial Public Class Order2
 
                Case CustomerMaintenance.OrderFlowKind.PreciosPactados
                   For Each linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
-                     mnq(linea, contexto, documento, fecha, tasas, tarifa)
+                     ValorarPrecioPactado(linea, contexto, documento, fecha, tasas, tarifa)
                   Next
 
                Case CustomerMaintenance.OrderFlowKind.MasEconomico
@@ -2400,7 +2400,7 @@ Partial Public Class Order2
                      calcTarifa.CalculatePrices()
                      precioTarifa = calcTarifa.Result.RoundedPrice1 * (1 - calcTarifa.Result.Price4 / 100)
 
-                     ' contexto gets the same profile rows that were just compared, so mnq works
+                     ' contexto gets the same profile rows that were just compared, so ValorarPrecioPactado works
                      ' from the same article data.
                      contexto._profileArticle = calcPerfil.ProfileArticleRow
                      contexto._article = calcPerfil.ArticleRow
@@ -2429,7 +2429,7 @@ Partial Public Class Order2
                      ElseIf precioMinimo = precioTarifa Then
                         RecalcularPrecioLinea(linea, PriceTier.Cliente, calcTarifa, tasas, tarifa)
                      Else
-                        mnq(linea, contexto, documento, fecha, tasas, tarifa)
+                        ValorarPrecioPactado(linea, contexto, documento, fecha, tasas, tarifa)
                      End If
                   Next
             End Select
@@ -3082,7 +3082,7 @@ Partial Public Class Order2
    ''' the stored one when it exists, else a new one dated Fecha in shift Turno with the price
    ''' list Tarifa. False with Mensaje when another terminal holds it.
    ''' </summary>
-   Public Function mqn(ByVal Tipo As ModTiposTpv.TiposComanda, ByVal Salon As Decimal, ByVal Referencia As Decimal, ByVal Terminal As Decimal,
+   Public Function AbrirComanda(ByVal Tipo As ModTiposTpv.TiposComanda, ByVal Salon As Decimal, ByVal Referencia As Decimal, ByVal Terminal As Decimal,
                        ByVal Fecha As Date, ByVal Turno As Integer, ByVal Tarifa As Decimal, ByRef Mensaje As String) As Boolean
       If Not Leer_o_Nuevo_ConBloqueo(CInt(Tipo), Salon, Referencia, Terminal) Then
          Mensaje = If(CadenaExcepcion <> "", CadenaExcepcion, Traducs.Traducs.Traduc(6603))
@@ -3100,14 +3100,14 @@ Partial Public Class Order2
    ''' <summary>
    ''' Locks the stored order while it is split, billed or moved.
    ''' </summary>
-   Public Sub msq()
+   Public Sub BloquearComanda()
       Bloquear()
    End Sub
 
    ''' <summary>
    ''' Releases the order: its lock ends and the data is cleared.
    ''' </summary>
-   Public Sub mss()
+   Public Sub LiberarBloqueo()
       Desbloquear()
       Limpiar()
    End Sub
@@ -3115,7 +3115,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Deletes the stored order (it has been billed or moved as a whole).
    ''' </summary>
-   Public Sub mqr()
+   Public Sub BorrarComandaGuardada()
       If HayDatos() Then Borrar(False, True, True)
       Desbloquear()
    End Sub
@@ -3123,7 +3123,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Saves the order as it stands.
    ''' </summary>
-   Public Sub mof()
+   Public Sub GuardarComanda()
       Grabar(False, False, True, True)
    End Sub
 
@@ -3137,14 +3137,14 @@ Partial Public Class Order2
       End Get
    End Property
 
-   Public Function mws(ByVal Cab As CapaDatos.DsComandas.Comandas_CabeceraRow) As Boolean
+   Public Function EsCabeceraAbierta(ByVal Cab As CapaDatos.DsComandas.Comandas_CabeceraRow) As Boolean
       Return Cab IsNot Nothing AndAlso Cab.Estado = 0
    End Function
 
    ''' <summary>
    ''' The key the kitchen monitor knows the order by.
    ''' </summary>
-   Public ReadOnly Property mrd As String
+   Public ReadOnly Property ClaveMonitor As String
       Get
          Return String.Format("{0}-{1}-{2}-{3}", Cabecera.Tipo, Cabecera.Salon_Barra, Cabecera.Numero_Referencia, Cabecera.Terminal)
       End Get
@@ -3176,7 +3176,7 @@ Partial Public Class Order2
    ''' The sums of a line's supplements: their totals, their totals before an invitation and their
    ''' gift points.
    ''' </summary>
-   Private Sub mjh(ByVal Suplementos() As CapaDatos.DsComandas.Comandas_SuplementosRow, ByRef Suma As Decimal, ByRef SumaSinInvita As Decimal, ByRef PuntosRegalo As Decimal)
+   Private Sub SumarSuplementos(ByVal Suplementos() As CapaDatos.DsComandas.Comandas_SuplementosRow, ByRef Suma As Decimal, ByRef SumaSinInvita As Decimal, ByRef PuntosRegalo As Decimal)
       Suma = 0
       SumaSinInvita = 0
       PuntosRegalo = 0
@@ -3196,7 +3196,7 @@ Partial Public Class Order2
       If Lin(Tabla.Suplementos) IsNot Nothing Then
          Dim Suplementos() As CapaDatos.DsComandas.Comandas_SuplementosRow = DirectCast(Lin(Tabla.Suplementos).Select("Linea_Comandas = " & zSQL.Numero(Linea.Linea)), CapaDatos.DsComandas.Comandas_SuplementosRow())
          If Suplementos.Length > 0 Then
-            mjh(Suplementos, Linea.Suplemento, Linea.Suplemento_Sin_Invita, Linea.Puntos_Regalo_Suplemento)
+            SumarSuplementos(Suplementos, Linea.Suplemento, Linea.Suplemento_Sin_Invita, Linea.Puntos_Regalo_Suplemento)
          End If
       End If
       UpdateLineTotals(Linea)
@@ -3299,7 +3299,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' The surcharge percentage of the room the order moves to.
    ''' </summary>
-   Public Sub mny(ByVal Porcentaje As Decimal)
+   Public Sub AsignarRecargoSalon(ByVal Porcentaje As Decimal)
       AsignarRecargo(Porcentaje, True)
    End Sub
 
@@ -3314,7 +3314,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' The discount the customer has agreed, as the order's discount percentage.
    ''' </summary>
-   Private Sub msb(ByVal Porcentaje As Decimal)
+   Private Sub AsignarDescuentoPactado(ByVal Porcentaje As Decimal)
       If Porcentaje <> 0 Then
          Cabecera.Dto_De_Pct = True
          Cabecera.Dto_Pct = Porcentaje
@@ -3324,14 +3324,14 @@ Partial Public Class Order2
    ''' <summary>
    ''' The number of covers of the order.
    ''' </summary>
-   Public Sub mqv(ByVal Comensales As Decimal)
+   Public Sub AsignarComensales(ByVal Comensales As Decimal)
       Cabecera.Comensales = Comensales
    End Sub
 
    ''' <summary>
    ''' The cancellations reference of the order.
    ''' </summary>
-   Public Sub mrf(ByVal Referencia As Decimal)
+   Public Sub AsignarReferenciaAnulaciones(ByVal Referencia As Decimal)
       Cabecera.NumeroReferenciaAnulaciones = Referencia
    End Sub
 
@@ -3339,7 +3339,7 @@ Partial Public Class Order2
    ''' Copies the customer of another order into this one; a relations code given goes to the lines
    ''' that have none.
    ''' </summary>
-   Public Sub mrw(ByVal Codigo As Decimal, ByVal Nombre As String, ByVal NombreFiscalLargo As String, ByVal SubCliente As Decimal, ByVal NombreSubCliente As String,
+   Public Sub CopiarCliente(ByVal Codigo As Decimal, ByVal Nombre As String, ByVal NombreFiscalLargo As String, ByVal SubCliente As Decimal, ByVal NombreSubCliente As String,
                   ByVal Direccion As String, ByVal CP As String, ByVal Poblacion As String, ByVal Provincia As String, ByVal Pais As String, ByVal TelFijo As String,
                   ByVal TelMovil As String, ByVal Email As String, ByVal CIF As String, ByVal TipoDocumento As Decimal, ByVal PaisResidencia As Integer,
                   ByVal RelacionesPublicas As Decimal, ByVal ClientePago As Decimal)
@@ -3372,7 +3372,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Copies the marketplace of another order's header.
    ''' </summary>
-   Public Sub mrz(ByVal Origen As CapaDatos.DsComandas.Comandas_CabeceraRow)
+   Public Sub CopiarMarketplace(ByVal Origen As CapaDatos.DsComandas.Comandas_CabeceraRow)
       Cabecera.Market = Origen.Market
       Cabecera.MarketName = Origen.MarketName
       Cabecera.IdMarketplace = Origen.IdMarketplace
@@ -3388,7 +3388,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Appends Linea to the array Lineas (created when it is Nothing).
    ''' </summary>
-   Public Shared Sub muk(ByRef Lineas() As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+   Public Shared Sub AgregarLineaArray(ByRef Lineas() As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
       If Lineas Is Nothing Then
          ReDim Lineas(0)
       Else
@@ -3400,7 +3400,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' The last line of sub-table Submesa (every sub-table when it is 0), Nothing when it has none.
    ''' </summary>
-   Public Function mlq(ByVal Submesa As Integer) As CapaDatos.DsComandas.Comandas_LineasRow
+   Public Function UltimaLineaSubmesa(ByVal Submesa As Integer) As CapaDatos.DsComandas.Comandas_LineasRow
       Dim Filas() As DataRow = Lin(Tabla.Lineas).Select(FiltroSubmesa(Submesa), "Linea DESC")
       If Filas.Length = 0 Then Return Nothing
       Return DirectCast(Filas(0), CapaDatos.DsComandas.Comandas_LineasRow)
@@ -3409,7 +3409,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' The number of lines of sub-table Submesa (every sub-table when it is 0).
    ''' </summary>
-   Public Function mpn(ByVal Submesa As Integer) As Integer
+   Public Function NumeroLineasSubmesa(ByVal Submesa As Integer) As Integer
       Return Lin(Tabla.Lineas).Select(FiltroSubmesa(Submesa)).Length
    End Function
 
@@ -3421,7 +3421,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' The highest sub-table number of the order, and how many sub-tables it has.
    ''' </summary>
-   Public Function mpm() As Integer
+   Public Function MayorSubmesa() As Integer
       Dim Maximo As Integer = 0
       For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select()
          Maximo = Math.Max(Maximo, Linea.Submesa)
@@ -3451,11 +3451,11 @@ Partial Public Class Order2
    ''' <summary>
    ''' The order of sub-table Submesa alone: a copy of this order holding only its lines.
    ''' </summary>
-   Public Function mpp(ByVal Submesa As Integer) As Order2
+   Public Function ExtraerSubmesa(ByVal Submesa As Integer) As Order2
       Dim Parte As New Order2(True, True, True, True, True, True, True, True, True)
       zDatos.CopiaMto(Parte, Me)
       For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Parte.Lin(Tabla.Lineas).Select("Submesa <> " & Submesa)
-         Parte.mli(Linea)
+         Parte.QuitarLinea(Linea)
       Next
       Parte.TotalizarComanda_Ajustes()
       Return Parte
@@ -3464,8 +3464,8 @@ Partial Public Class Order2
    ''' <summary>
    ''' Puts back the lines of sub-table Submesa as they are in Parte.
    ''' </summary>
-   Public Sub mpu(ByVal Submesa As Integer, ByVal Parte As Order2)
-      mpq(Submesa)
+   Public Sub RestaurarSubmesa(ByVal Submesa As Integer, ByVal Parte As Order2)
+      QuitarSubmesa(Submesa)
       For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Parte.Lin(Tabla.Lineas).Select()
          TraspasoRecibirLinea(Parte, Linea, Parte.Cabecera.IVA_Incluido, Linea.Codigo_IVA, Linea.IVA, Submesa)
       Next
@@ -3475,16 +3475,16 @@ Partial Public Class Order2
    ''' <summary>
    ''' Takes the lines of sub-table Submesa out of the order.
    ''' </summary>
-   Public Sub mpq(ByVal Submesa As Integer)
+   Public Sub QuitarSubmesa(ByVal Submesa As Integer)
       For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select("Submesa = " & Submesa)
-         mli(Linea)
+         QuitarLinea(Linea)
       Next
    End Sub
 
    ''' <summary>
    ''' Moves the lines of sub-table Desde (every line when it is -1) to sub-table Hasta.
    ''' </summary>
-   Public Sub mpt(ByVal Hasta As Integer, ByVal Desde As Integer)
+   Public Sub MoverSubmesa(ByVal Hasta As Integer, ByVal Desde As Integer)
       For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select(If(Desde < 0, "", "Submesa = " & Desde))
          Linea.Submesa = Hasta
       Next
@@ -3493,7 +3493,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Takes a line out of the order with everything that hangs from it.
    ''' </summary>
-   Public Sub mli(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+   Public Sub QuitarLinea(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
       Dim Numero As String = zSQL.Numero(Linea.Linea)
       For Each t As Tabla In {Tabla.Comentarios, Tabla.Suplementos}
          If Lin(t) Is Nothing Then Continue For
@@ -3527,7 +3527,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Adds the payments of another order (Pagos) to this one.
    ''' </summary>
-   Public Sub mmz(ByVal Pagos As DataTable)
+   Public Sub AgregarPagosComanda(ByVal Pagos As DataTable)
       If Pagos Is Nothing OrElse Lin(Tabla.Pagos) Is Nothing Then Return
       For Each Origen As CapaDatos.DsComandas.Comandas_PagosRow In Pagos.Select()
          Dim Pago As CapaDatos.DsComandas.Comandas_PagosRow = DirectCast(Lin(Tabla.Pagos).NewRow(), CapaDatos.DsComandas.Comandas_PagosRow)
@@ -3851,40 +3851,40 @@ Partial Public Class Order2
    ''' The comments, supplements, menus, fast food and packs that hang from a line, and the
    ''' comments of a supplement or a menu.
    ''' </summary>
-   Public Function mip(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
+   Public Function ComentariosLinea(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
       Return DirectCast(Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 0", zSQL.Numero(Linea.Linea)), "Linea"), CapaDatos.DsComandas.Comandas_ComentariosRow())
    End Function
 
-   Public Function miv(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_SuplementosRow()
+   Public Function SuplementosLinea(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_SuplementosRow()
       Return DirectCast(Lin(Tabla.Suplementos).Select(String.Format("Linea_Comandas = {0} AND Suplemento_De_Menu = False AND Tipo_Desglose = 0", zSQL.Numero(Linea.Linea)), "Linea"), CapaDatos.DsComandas.Comandas_SuplementosRow())
    End Function
 
-   Public Function miw(ByVal Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
+   Public Function ComentariosSuplemento(ByVal Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
       Return DirectCast(Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 3 AND Linea_Desglose = {1}", zSQL.Numero(Suplemento.Linea_Comandas), zSQL.Numero(Suplemento.Linea)), "Linea"), CapaDatos.DsComandas.Comandas_ComentariosRow())
    End Function
 
-   Public Function mtj(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_MenusRow()
+   Public Function MenusLinea(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_MenusRow()
       Return DirectCast(Lin(Tabla.Menus).Select("Linea_Comanda = " & zSQL.Numero(Linea.Linea), "Linea"), CapaDatos.DsComandas.Comandas_MenusRow())
    End Function
 
-   Public Function mtk(ByVal Menu As CapaDatos.DsComandas.Comandas_MenusRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
+   Public Function ComentariosMenu(ByVal Menu As CapaDatos.DsComandas.Comandas_MenusRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
       Return DirectCast(Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 1 AND Linea_Desglose = {1}", zSQL.Numero(Menu.Linea_Comanda), zSQL.Numero(Menu.Linea)), "Linea"), CapaDatos.DsComandas.Comandas_ComentariosRow())
    End Function
 
-   Public Function msz(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_FastfoodRow()
+   Public Function FastfoodLinea(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_FastfoodRow()
       Return DirectCast(Lin(Tabla.Fastfood).Select("Linea_Comanda = " & zSQL.Numero(Linea.Linea), "Mitad, Linea"), CapaDatos.DsComandas.Comandas_FastfoodRow())
    End Function
 
-   Public Function mpd(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_PacksRow()
+   Public Function PacksLinea(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_PacksRow()
       Return DirectCast(Lin(Tabla.Packs).Select("Linea_Comanda = " & zSQL.Numero(Linea.Linea), "Grupo, Linea"), CapaDatos.DsComandas.Comandas_PacksRow())
    End Function
 
    ''' <summary>
-   ''' The free supplements of a line, as a table of their own to edit (miu); mix puts the edited
-   ''' table back as the line's supplements, and mja adds one supplement to it. The line and the
+   ''' The free supplements of a line, as a table of their own to edit (TablaSuplementosLinea); GuardarSuplementosLinea puts the edited
+   ''' table back as the line's supplements, and AgregarSuplemento adds one supplement to it. The line and the
    ''' order are recomputed.
    ''' </summary>
-   Public Function miu(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_SuplementosDataTable
+   Public Function TablaSuplementosLinea(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_SuplementosDataTable
       Dim Suplementos As New CapaDatos.DsComandas.Comandas_SuplementosDataTable
       For Each Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow In Lin(Tabla.Suplementos).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 0", zSQL.Numero(Linea.Linea)), "Linea")
          Suplementos.ImportRow(Suplemento)
@@ -3892,7 +3892,7 @@ Partial Public Class Order2
       Return Suplementos
    End Function
 
-   Public Sub mix(ByVal Suplementos As CapaDatos.DsComandas.Comandas_SuplementosDataTable, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+   Public Sub GuardarSuplementosLinea(ByVal Suplementos As CapaDatos.DsComandas.Comandas_SuplementosDataTable, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
       For Each Suplemento As DataRow In Lin(Tabla.Suplementos).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 0", zSQL.Numero(Linea.Linea)))
          Suplemento.Delete()
       Next
@@ -3912,7 +3912,7 @@ Partial Public Class Order2
       RegisterLine(Linea)
    End Sub
 
-   Public Sub mja(ByVal Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow, ByVal Suplementos As CapaDatos.DsComandas.Comandas_SuplementosDataTable, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+   Public Sub AgregarSuplemento(ByVal Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow, ByVal Suplementos As CapaDatos.DsComandas.Comandas_SuplementosDataTable, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
       Suplemento.Linea_Comandas = Linea.Linea
       Dim Maximo As Decimal = 0
       For Each Fila As CapaDatos.DsComandas.Comandas_SuplementosRow In Suplementos.Select()
@@ -3924,13 +3924,13 @@ Partial Public Class Order2
       Suplemento.Linea = Maximo + 1
       UpdateSupplementTotals(Suplemento)
       If Suplemento.RowState = DataRowState.Detached Then Suplementos.ImportRow(Suplemento)
-      mix(Suplementos, Linea)
+      GuardarSuplementosLinea(Suplementos, Linea)
    End Sub
 
    ''' <summary>
    ''' Adds a lot (or a serial number) of Unidades to the line in the order Destino.
    ''' </summary>
-   Private Sub mow(ByVal Destino As Order2, ByVal Lote As String, ByVal NumeroSerie As String, ByVal Unidades As Decimal, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+   Private Sub AgregarLote(ByVal Destino As Order2, ByVal Lote As String, ByVal NumeroSerie As String, ByVal Unidades As Decimal, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
       If Destino.Lin(Tabla.LotesNSerie) Is Nothing Then Return
       Dim Fila As CapaDatos.DsComandas.Comandas_LotesNSerieRow = DirectCast(Destino.Lin(Tabla.LotesNSerie).NewRow(), CapaDatos.DsComandas.Comandas_LotesNSerieRow)
       Fila.Tipo = Destino.Cabecera.Tipo
@@ -3950,9 +3950,9 @@ Partial Public Class Order2
    ''' Records the serial numbers typed for a line (separated by commas, semicolons or spaces), one
    ''' unit each.
    ''' </summary>
-   Public Sub mot(ByVal Series As String, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+   Public Sub AnotarNumerosSerie(ByVal Series As String, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
       For Each Serie As String In Series.Split({","c, ";"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
-         mow(Me, "", Serie.Trim(), 1, Linea)
+         AgregarLote(Me, "", Serie.Trim(), 1, Linea)
       Next
    End Sub
 
@@ -3960,7 +3960,7 @@ Partial Public Class Order2
    ''' False, with Mensaje, when Articulo is not sold on the terminal (neither in the price list
    ''' Tarifa nor as an article).
    ''' </summary>
-   Public Function mnk(ByVal Articulo As Decimal, ByVal Unidades As Decimal, ByVal Tasas As PosTerminalConfig, ByVal Tarifa As Decimal, ByRef Mensaje As String) As Boolean
+   Public Function SeVendeEnTerminal(ByVal Articulo As Decimal, ByVal Unidades As Decimal, ByVal Tasas As PosTerminalConfig, ByVal Tarifa As Decimal, ByRef Mensaje As String) As Boolean
       If Tasas.getRowArticuloPerfil(Articulo, Tarifa) Is Nothing AndAlso Tasas.ObtenerArticulo(Articulo) Is Nothing Then
          Mensaje = Articulo.ToString("0")
          Return False
@@ -3972,7 +3972,7 @@ Partial Public Class Order2
    ''' True when the order already sold at least as many units of Articulo as a return of Unidades
    ''' (negative) gives back.
    ''' </summary>
-   Public Function mra(ByVal Articulo As Decimal, ByVal Unidades As Decimal, ByVal Precio As Decimal) As Boolean
+   Public Function HayUnidadesParaDevolver(ByVal Articulo As Decimal, ByVal Unidades As Decimal, ByVal Precio As Decimal) As Boolean
       Dim Vendidas As Decimal = 0
       For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select("PLU = " & zSQL.Numero(Articulo))
          Vendidas += Linea.Unidades
@@ -3984,7 +3984,7 @@ Partial Public Class Order2
    ''' True when a line that came from dividing or separating a ticket still has its other part in
    ''' the order.
    ''' </summary>
-   Public Function mki(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As Boolean
+   Public Function TieneParteDividida(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As Boolean
       Dim Filtro As String = String.Format("PLU = {0} AND Linea <> {1} AND (VieneDeLaDivision = True OR VieneDeLaSeparacion = True)", zSQL.Numero(Linea.PLU), zSQL.Numero(Linea.Linea))
       Return Lin(Tabla.Lineas).Select(Filtro).Length > 0
    End Function
@@ -3992,7 +3992,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' True when the voucher of the line has elements already used.
    ''' </summary>
-   Public Function mng(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As Boolean
+   Public Function ValeConElementosUsados(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As Boolean
       Return Linea.Numero_Elemento_Bono > 0
    End Function
 
@@ -4000,16 +4000,16 @@ Partial Public Class Order2
    ''' True when a line is to be priced again: not a manual price, not an automatic opening line and
    ''' not a line whose price is kept (Tipo 1).
    ''' </summary>
-   Private Function mnt(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Nivel As PriceTier, ByVal Precio As Decimal) As Boolean
+   Private Function HayQueRevalorar(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Nivel As PriceTier, ByVal Precio As Decimal) As Boolean
       Return Not Linea.Precio_Manual AndAlso Not Linea.Linea_Apertura_Auto AndAlso Linea.Tipo <> 1
    End Function
 
    ''' <summary>
    ''' Prices a line at the customer's agreed price or tariff.
    ''' </summary>
-   Private Sub mnq(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Contexto As ArticleLineContext, ByVal Documento As SalesDocumentBase,
+   Private Sub ValorarPrecioPactado(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Contexto As ArticleLineContext, ByVal Documento As SalesDocumentBase,
                    ByVal Fecha As DateTime, ByVal Tasas As PosTerminalConfig, ByVal Tarifa As Decimal)
-      If Not mnt(Linea, PriceTier.Cliente, Linea.Precio) Then Return
+      If Not HayQueRevalorar(Linea, PriceTier.Cliente, Linea.Precio) Then Return
       Contexto._profileArticle = Tasas.getRowArticuloPerfil(Linea.PLU, Tarifa)
       Contexto._article = Tasas.ObtenerArticulo(Linea.PLU)
       Contexto._temporaryPrice = Tasas.PrecioTemporal(Linea.PLU)

@@ -44,7 +44,7 @@ Partial Public Class OrderEntry
 
 		If IsPriceLocked Then
 			Dim lockMessage As String = ""
-			If Not CurrentOrder.mnk(articleCode, Decimal.Zero, _configuration, GetCurrentPriceList(), lockMessage) Then
+			If Not CurrentOrder.SeVendeEnTerminal(articleCode, Decimal.Zero, _configuration, GetCurrentPriceList(), lockMessage) Then
 				MessageBoxError(String.Format(Traducs.Traducs.Traduc(22684), lockMessage), False, False)
 				Return
 			End If
@@ -434,10 +434,10 @@ Partial Public Class OrderEntry
 									End If
 
 
-									' A negative line goes ahead only if CurrentOrder.mra accepts
+									' A negative line goes ahead only if CurrentOrder.HayUnidadesParaDevolver accepts
 									' it or the user confirms. No is the default button, so
 									' pressing Enter cancels.
-									If units >= Decimal.Zero OrElse CurrentOrder.mra(articleCode, units, linePrice) OrElse MessageBoxPregunta(Traducs.Traducs.Traduc(9155), MessageBoxButtons.YesNo, DialogResult.No) <> DialogResult.No Then
+									If units >= Decimal.Zero OrElse CurrentOrder.HayUnidadesParaDevolver(articleCode, units, linePrice) OrElse MessageBoxPregunta(Traducs.Traducs.Traduc(9155), MessageBoxButtons.YesNo, DialogResult.No) <> DialogResult.No Then
 
 										Dim defaultAmount As Decimal
 										If Me.ooo(articleRow, defaultAmount) Then
@@ -534,7 +534,7 @@ Partial Public Class OrderEntry
 
 
 													If serialText.Trim <> "" Then
-														CurrentOrder.mot(serialText, newLine)
+														CurrentOrder.AnotarNumerosSerie(serialText, newLine)
 													End If
 
 

@@ -333,12 +333,12 @@ Partial Public Class OrderEntry
             'Y Comanda Art. Cmplmto?
             If TodasLas_LineasDoc.Lin(4).Select("Linea_Documentos = " & LineaDocumento.Linea).Length > 0 Then
                 Me._currentLine = Linea
-                Me._supplementTable = Me.CurrentOrder.miu(Linea)
+                Me._supplementTable = Me.CurrentOrder.TablaSuplementosLinea(Linea)
                 Dim LineaArtDoc As CapaDatos.DsDocumentos.Documentos_SuplementosRow
                 For Each LineaArtDoc In TodasLas_LineasDoc.Lin(4).Select("Linea_Documentos = " & LineaDocumento.Linea)
                     Me.phn(LineaArtDoc, Fidelizar)
                 Next
-                Me.CurrentOrder.mix(Me._supplementTable, Me._currentLine)
+                Me.CurrentOrder.GuardarSuplementosLinea(Me._supplementTable, Me._currentLine)
                 Me._currentSupplement = Nothing
                 Me._supplementTable = Nothing
             End If

@@ -19,7 +19,7 @@ Partial Public Class OrderEntry
         Dim isSubtable As Boolean = False
         Dim order As Order2 = CurrentOrder
         If IsPrepaid Then
-            order = CurrentOrder.mpp(_submesaNumber)
+            order = CurrentOrder.ExtraerSubmesa(_submesaNumber)
             isSubtable = True
         End If
         If order.bcdm Then
@@ -61,7 +61,7 @@ Partial Public Class OrderEntry
                     ' Answering No stops billing.
                     If Not IsHandy OrElse canProceed OrElse MessageBoxPregunta(Traduc(14844), Windows.Forms.MessageBoxButtons.YesNo, Windows.Forms.DialogResult.No) <> Windows.Forms.DialogResult.No Then
                         If orc(order) Then
-                            CurrentOrder.msq()
+                            CurrentOrder.BloquearComanda()
                             olj()
                             osu()
                             ' monitorKey stays empty and terminal stays 0 unless the monitor check
@@ -69,7 +69,7 @@ Partial Public Class OrderEntry
                             Dim monitorKey As String = ""
                             commandType = CurrentOrder.Cabecera.Tipo
                             If Monitor.__n2ef149c55017fc182f679350() Then
-                                monitorKey = CurrentOrder.mrd.ToString
+                                monitorKey = CurrentOrder.ClaveMonitor.ToString
                                 terminal = CInt(CurrentOrder.Cabecera.Terminal)
                             End If
                             ' These are read before the loop, so later steps use the order's
@@ -111,7 +111,7 @@ Partial Public Class OrderEntry
                                 Else
                                     ' The sub-table order, now without the chosen lines, is
                                     ' written back into CurrentOrder.
-                                    If isSubtable Then CurrentOrder.mpu(_submesaNumber, order)
+                                    If isSubtable Then CurrentOrder.RestaurarSubmesa(_submesaNumber, order)
                                     Dim moveLines As Boolean = Not doInvoice
                                     Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
                                     If doInvoice Then
@@ -138,7 +138,7 @@ Partial Public Class OrderEntry
                                                 ' here.
                                                 If moveLines = False OrElse AppState.GeneralParams.EnSeparacionDeMesas_Tpv <> 1 Then
                                                     LiberarMesaUnida(CurrentOrder.Cabecera.Salon_Barra, CurrentOrder.Cabecera.Numero_Referencia, True)
-                                                    CurrentOrder.mqr()
+                                                    CurrentOrder.BorrarComandaGuardada()
                                                     nvp(False, False)
                                                 End If
                                             End If
@@ -160,10 +160,10 @@ Partial Public Class OrderEntry
                                                     bolPuedeRealizarAccion = True
                                                 Else
                                                     newOrder.CambiarClavePrincipal(newOrder.Cabecera.Tipo, OrderNumber, newTable, TerminalNumber)
-                                                    ' mpt(1, -1) is applied only when the new table
+                                                    ' MoverSubmesa(1, -1) is applied only when the new table
                                                     ' differs from the current one.
                                                     If isSubtable AndAlso Not (newTable = _tableNumber) Then
-                                                        newOrder.mpt(1, -1)
+                                                        newOrder.MoverSubmesa(1, -1)
                                                     End If
                                                     newOrder.Grabar(False, True, True, True)
                                                     If linkTables Then owk(CInt(newTable), OrderNumber)
@@ -171,9 +171,9 @@ Partial Public Class OrderEntry
                                                     If Not linkTables Then owy(CInt(newTable), CInt(newOrder.Cabecera.Salon_Barra), True, 0)
                                                 End If
                                             Else
-                                                ' The new sub-table number is one above mpm. If mpm
+                                                ' The new sub-table number is one above MayorSubmesa. If MayorSubmesa
                                                 ' is 2, the lines go to sub-table 3.
-                                                Dim subtable As Integer = CurrentOrder.mpm + 1
+                                                Dim subtable As Integer = CurrentOrder.MayorSubmesa + 1
                                                 For Each rwLinAct In newOrder.Lin(1).Select
                                                     Dim row As CapaDatos.DsComandas.Comandas_LineasRow = rwLinAct
                                                     zDatos.CopiaDataRow(CurrentOrder.Lin(1).NewRow, row)
@@ -187,7 +187,7 @@ Partial Public Class OrderEntry
                                                 Next
                                                 CurrentOrder.TotalizarComanda_Ajustes()
                                                 Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
-                                                CurrentOrder.mmz(newOrder.Lin(9))
+                                                CurrentOrder.AgregarPagosComanda(newOrder.Lin(9))
                                                 ' The sub-table handler is told which sub-table now
                                                 ' holds the moved lines.
                                                 _submesaNumber = subtable
@@ -203,7 +203,7 @@ Partial Public Class OrderEntry
                                             ' and the loop repeats until PagosCubrenTotal is set.
                                             zDatos.CopiaMto(CurrentOrder, backup)
                                             Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
-                                            CurrentOrder.mmz(newOrder.Lin(9))
+                                            CurrentOrder.AgregarPagosComanda(newOrder.Lin(9))
                                             If CurrentOrder.PagosCubrenTotal = True Then finished = True
                                         End If
                                     End If
@@ -242,7 +242,7 @@ Partial Public Class OrderEntry
         Dim isSubtable As Boolean = False
         Dim order As Order2 = CurrentOrder
         If IsPrepaid Then
-            order = CurrentOrder.mpp(_submesaNumber)
+            order = CurrentOrder.ExtraerSubmesa(_submesaNumber)
             isSubtable = True
         End If
         ' Dividing into tickets applies only to Mostrador orders.
@@ -264,7 +264,7 @@ Partial Public Class OrderEntry
                 Dim canProceed As Boolean = True
                 otp(order, canProceed)
                 If orc(order) = True Then
-                    CurrentOrder.msq()
+                    CurrentOrder.BloquearComanda()
                     olj()
                     osu()
                     Dim monitorKey As String = ""
@@ -274,7 +274,7 @@ Partial Public Class OrderEntry
                     commandType = CurrentOrder.Cabecera.Tipo
                     ' salon is set only here. It is read only under the same monitor check.
                     If Monitor.__n2ef149c55017fc182f679350() Then
-                        monitorKey = CurrentOrder.mrd.ToString
+                        monitorKey = CurrentOrder.ClaveMonitor.ToString
                         terminal = CInt(CurrentOrder.Cabecera.Terminal)
                         salon = CurrentOrder.Cabecera.Salon_Barra
                     End If
@@ -298,9 +298,9 @@ Partial Public Class OrderEntry
                         ' The source order, or only its sub-table, is emptied before the tickets
                         ' are processed, because every line now belongs to one of splitOrders.
                         If isSubtable = False Then
-                            CurrentOrder.mqr()
+                            CurrentOrder.BorrarComandaGuardada()
                         Else
-                            CurrentOrder.mpq(_submesaNumber)
+                            CurrentOrder.QuitarSubmesa(_submesaNumber)
                             CurrentOrder.TotalizarComanda_Ajustes()
                         End If
                         Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
@@ -370,10 +370,10 @@ Partial Public Class OrderEntry
                                                 ' mlo instead of being saved as a separate order.
                                                 If isSubtable = False OrElse newTable <> _tableNumber Then
                                                     splitOrder.CambiarClavePrincipal(splitOrder.Cabecera.Tipo, OrderNumber, newTable, TerminalNumber)
-                                                    ' mpt(1, -1) is applied only when the ticket lands
+                                                    ' MoverSubmesa(1, -1) is applied only when the ticket lands
                                                     ' on a table other than the current one.
                                                     If Not (newTable = _tableNumber) Then
-                                                        splitOrder.mpt(1, -1)
+                                                        splitOrder.MoverSubmesa(1, -1)
                                                     End If
                                                     splitOrder.Grabar(False, True, True, True)
                                                 Else
@@ -395,13 +395,13 @@ Partial Public Class OrderEntry
                                             End If
                                         Else
                                             ' The lines of each ticket go to the sub-table one
-                                            ' above mpm. They are renumbered after the highest
+                                            ' above MayorSubmesa. They are renumbered after the highest
                                             ' existing line so line numbers stay unique.
-                                            Dim subtable As Integer = CurrentOrder.mpm + 1
+                                            Dim subtable As Integer = CurrentOrder.MayorSubmesa + 1
                                             ' CurrentOrder was emptied before the tickets were
                                             ' processed, so it is reopened with the current keys
                                             ' before sub-table lines are added to it.
-                                            If CurrentOrder.HayDatos = False Then CurrentOrder.mqn(_orderType, OrderNumber, _tableNumber, TerminalNumber, _sessionDate, TerminalId, nqj(_orderType), "")
+                                            If CurrentOrder.HayDatos = False Then CurrentOrder.AbrirComanda(_orderType, OrderNumber, _tableNumber, TerminalNumber, _sessionDate, TerminalId, nqj(_orderType), "")
                                             For Each rwLinAct In splitOrder.Lin(1).Select
                                                 Dim sourceRow As CapaDatos.DsComandas.Comandas_LineasRow = rwLinAct
                                                 Dim row As CapaDatos.DsComandas.Comandas_LineasRow = CurrentOrder.Lin(1).NewRow
@@ -412,7 +412,7 @@ Partial Public Class OrderEntry
                                             Next
                                             CurrentOrder.TotalizarComanda_Ajustes()
                                             Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
-                                            CurrentOrder.mmz(splitOrder.Lin(9))
+                                            CurrentOrder.AgregarPagosComanda(splitOrder.Lin(9))
                                             If ticketNumbers Is Nothing Then
                                                 ReDim ticketNumbers(0)
                                             Else
@@ -469,9 +469,9 @@ Partial Public Class OrderEntry
                             'si completo todas las lineas de todas las comandas las junto en una
                             If isSubtable = True OrElse (AppState.GeneralParams.EnDivisionDeMesas_Tpv = 1 AndAlso order.bcdm) Then
                                 Dim firstSubtable As Integer = 0
-                                ' The sub-table to start from is mpm when NumeroSubmesas is 1, otherwise 0.
+                                ' The sub-table to start from is MayorSubmesa when NumeroSubmesas is 1, otherwise 0.
                                 If CurrentOrder.NumeroSubmesas = 1 Then
-                                    firstSubtable = CurrentOrder.mpm
+                                    firstSubtable = CurrentOrder.MayorSubmesa
                                 End If
                                 ' When pce succeeds, the final nwb call is skipped.
                                 If pce(firstSubtable, False, True, True) Then

@@ -535,7 +535,7 @@ Partial Public Class OrderEntry
                 ovn()
             End If
             AppSettings3.AsignarTpv(Me)
-            CurrentOrder.mss()
+            CurrentOrder.LiberarBloqueo()
             CurrentOrder.mqf()
         End If
     End Sub

@@ -348,7 +348,7 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>
-    ''' Cancels the given lines, or the line from CurrentOrder.mlq when none are given. Each line is
+    ''' Cancels the given lines, or the line from CurrentOrder.UltimaLineaSubmesa when none are given. Each line is
     ''' either cancelled through ocu with one shared reason, or reported with the reason it was
     ''' kept. If okj returns False at any prompt, nothing is cancelled.
     ''' </summary>
@@ -359,17 +359,17 @@ Partial Public Class OrderEntry
         If Lineas Is Nothing OrElse Lineas.Length = 0 Then
             ' A one-element array lets both paths share the code below.
             Lineas = New DsComandas.Comandas_LineasRow(0) {}
-            Lineas(0) = CurrentOrder.mlq(_submesaNumber)
+            Lineas(0) = CurrentOrder.UltimaLineaSubmesa(_submesaNumber)
         End If
 
-        ' A Nothing first entry, for example when mlq returns Nothing, ends the call with no
+        ' A Nothing first entry, for example when UltimaLineaSubmesa returns Nothing, ends the call with no
         ' message.
         If Lineas(0) IsNot Nothing Then
             Dim UnaLinea As Boolean = Lineas.Length = 1
-            ' Several lines whose count equals CurrentOrder.mpn(_submesaNumber) go to ocv, the
+            ' Several lines whose count equals CurrentOrder.NumeroLineasSubmesa(_submesaNumber) go to ocv, the
             ' same routine as function 1009. Every per-line check below is then skipped. A single
             ' line never takes this path.
-            If Not UnaLinea AndAlso Lineas.Length = CurrentOrder.mpn(_submesaNumber) Then
+            If Not UnaLinea AndAlso Lineas.Length = CurrentOrder.NumeroLineasSubmesa(_submesaNumber) Then
                 ocv()
                 Return
             End If
@@ -430,52 +430,52 @@ Partial Public Class OrderEntry
                 If Not PuedeCocina AndAlso Lin.Uds_Impre_Cocina > 0D Then
                     Motivo = Traducs.Traducs.Traduc(9276)
                     CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                    Order2.muk(NoAnulables, Lin)
+                    Order2.AgregarLineaArray(NoAnulables, Lin)
                 ElseIf Not PuedeEmitido And Lin.Comprobante_Emitido Then
                     Motivo = Traducs.Traducs.Traduc(9267)
                     CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                    Order2.muk(NoAnulables, Lin)
+                    Order2.AgregarLineaArray(NoAnulables, Lin)
                 ElseIf Not PuedeAparcada And Lin.Linea_Aparcada Then
                     Motivo = Traducs.Traducs.Traduc(14818)
                     CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                    Order2.muk(NoAnulables, Lin)
+                    Order2.AgregarLineaArray(NoAnulables, Lin)
                 Else
-                    ' The question is asked only when mki(Lin) holds. A Yes covers later
+                    ' The question is asked only when TieneParteDividida(Lin) holds. A Yes covers later
                     ' VieneDeLaDivision lines in this call. A No refuses only this line, so the
                     ' next such line asks again.
-                    If Lin.VieneDeLaDivision AndAlso Not DivisionConfirmada AndAlso CurrentOrder.mki(Lin) Then
+                    If Lin.VieneDeLaDivision AndAlso Not DivisionConfirmada AndAlso CurrentOrder.TieneParteDividida(Lin) Then
                         If MessageBoxPregunta(Traducs.Traducs.Traduc(20455) & vbCrLf & Traducs.Traducs.Traduc(4171), MessageBoxButtons.YesNo, DialogResult.Yes) = DialogResult.Yes Then
                             DivisionConfirmada = True
                         Else
                             Motivo = Traducs.Traducs.Traduc(9269)
                             CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                            Order2.muk(NoAnulables, Lin)
+                            Order2.AgregarLineaArray(NoAnulables, Lin)
                             Continue For
                         End If
                     End If
                     ' Same rule for VieneDeLaSeparacion lines, with its own flag.
-                    If Lin.VieneDeLaSeparacion AndAlso Not SeparacionConfirmada AndAlso CurrentOrder.mki(Lin) Then
+                    If Lin.VieneDeLaSeparacion AndAlso Not SeparacionConfirmada AndAlso CurrentOrder.TieneParteDividida(Lin) Then
                         If MessageBoxPregunta(Traducs.Traducs.Traduc(20456) & vbCrLf & Traducs.Traducs.Traduc(4171), MessageBoxButtons.YesNo, DialogResult.Yes) = DialogResult.Yes Then
                             SeparacionConfirmada = True
                         Else
                             Motivo = Traducs.Traducs.Traduc(9270)
                             CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                            Order2.muk(NoAnulables, Lin)
+                            Order2.AgregarLineaArray(NoAnulables, Lin)
                             Continue For
                         End If
                     End If
-                    If Lin.Tipo_Bono = 1D AndAlso CurrentOrder.mng(Lin) Then
+                    If Lin.Tipo_Bono = 1D AndAlso CurrentOrder.ValeConElementosUsados(Lin) Then
                         Motivo = Traducs.Traducs.Traduc(9271)
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                        Order2.muk(NoAnulables, Lin)
+                        Order2.AgregarLineaArray(NoAnulables, Lin)
                     ElseIf RechargeClient.EsRecargaMovil(Lin.Tipo_Recarga) Then
                         oqh(Lin)
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, "")
-                        Order2.muk(NoAnulables, Lin)
+                        Order2.AgregarLineaArray(NoAnulables, Lin)
                     ElseIf RechargeClient.EsOtraRecarga(Lin.Tipo_Recarga) Then
                         Motivo = Traducs.Traducs.Traduc(9272)
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                        Order2.muk(NoAnulables, Lin)
+                        Order2.AgregarLineaArray(NoAnulables, Lin)
                     Else
                         ' With pva 6, only lines whose Linea_Oferta matches pvg.LineaOferta can be
                         ' cancelled. For those, the sold count drops when the line is cancelled and
@@ -485,7 +485,7 @@ Partial Public Class OrderEntry
                             If Lin.Linea_Oferta <> OfferManager.pvg.LineaOferta Then
                                 Motivo = Traducs.Traducs.Traduc(9273)
                                 CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                                Order2.muk(NoAnulables, Lin)
+                                Order2.AgregarLineaArray(NoAnulables, Lin)
                                 Continue For
                             End If
                         End If
@@ -494,9 +494,9 @@ Partial Public Class OrderEntry
                         If Lin.Regalo AndAlso Lin.LoyaltyId.Length > 0 Then
                             Motivo = "NO ES POSIBLE ANULAR ESTA LÍNEA PORQUE PERTENECE A UNA RECOMPENSA DE FIDELIZACIÓN."
                             CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
-                            Order2.muk(NoAnulables, Lin)
+                            Order2.AgregarLineaArray(NoAnulables, Lin)
                         Else
-                            Order2.muk(Anulables, Lin)
+                            Order2.AgregarLineaArray(Anulables, Lin)
                         End If
                     End If
                 End If
@@ -569,12 +569,12 @@ Partial Public Class OrderEntry
                     End If
                 End If
 
-                ' This follow-up runs only when at least one line was cancelled. mof() runs only
+                ' This follow-up runs only when at least one line was cancelled. GuardarComanda() runs only
                 ' while IsPrinting is False. LicenseKey gets the order (EnviarComanda) while printing,
                 ' and Limpiar otherwise.
                 If Anulables IsNot Nothing Then
                     If Not IsPrinting Then
-                        CurrentOrder.mof()
+                        CurrentOrder.GuardarComanda()
                     End If
                     If LicenseKey IsNot Nothing Then
                         If IsPrinting Then

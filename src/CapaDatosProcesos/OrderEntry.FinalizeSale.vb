@@ -623,11 +623,11 @@ Partial Public Class OrderEntry
                 Return
             End If
             If oop(article) Then
-                ' Supplements on an invitation line must pass CurrentOrder.mnk, and its reason
+                ' Supplements on an invitation line must pass CurrentOrder.SeVendeEnTerminal, and its reason
                 ' text is shown on refusal.
                 If _currentLine.Invitacion Then
                     Dim reason As String = ""
-                    If Not CurrentOrder.mnk(articleCode, 0D, _configuration, GetCurrentPriceList(), reason) Then
+                    If Not CurrentOrder.SeVendeEnTerminal(articleCode, 0D, _configuration, GetCurrentPriceList(), reason) Then
                         MessageBoxError(String.Format(Traducs.Traducs.Traduc(22684), reason), False, False)
                         Return
                     End If
@@ -693,7 +693,7 @@ Partial Public Class OrderEntry
                         ' When CreateOrderLine returns Nothing, no supplement is added and nothing
                         ' is shown.
                         If line IsNot Nothing Then
-                            ' NewRow only creates a detached row. It is handed to CurrentOrder.mja
+                            ' NewRow only creates a detached row. It is handed to CurrentOrder.AgregarSuplemento
                             ' together with the table and the parent line.
                             Dim supplement As CapaDatos.DsComandas.Comandas_SuplementosRow = CType(_supplementTable.NewRow(), CapaDatos.DsComandas.Comandas_SuplementosRow)
                             supplement.Tipo = CurrentOrder.Cabecera.Tipo
@@ -742,8 +742,8 @@ Partial Public Class OrderEntry
                             supplement.GUID_Item = CapaUtil.zGUID.VALOR_NULO
                             supplement.Comprobante_Emitido = False
                             supplement.Linea_Aparcada = False
-                            CurrentOrder.mja(supplement, _supplementTable, _currentLine)
-                            ' oml runs only after mja, and only when AbreComentariosAlVender is true.
+                            CurrentOrder.AgregarSuplemento(supplement, _supplementTable, _currentLine)
+                            ' oml runs only after AgregarSuplemento, and only when AbreComentariosAlVender is true.
                             If _configuration.AbreComentariosAlVender(profileArticle, article) Then
                                 oml(supplement)
                             End If

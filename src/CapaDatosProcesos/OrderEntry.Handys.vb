@@ -241,7 +241,7 @@ Partial Public Class OrderEntry
 
     ''' <summary>The sale with no table is kept (saved) as it is.</summary>
     Public Sub ExitQuickSale()
-        If IsQuickSale Then CurrentOrder.mof()
+        If IsQuickSale Then CurrentOrder.GuardarComanda()
     End Sub
 
     ''' <summary>

@@ -443,12 +443,12 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If documento.gut(_sessionDate) Then
+        If documento.HayPagosOtroDia(_sessionDate) Then
             MessageBoxError(Traduc(9410), False, False)
             Return False
         End If
 
-        If documento.guu(TerminalNumber) Then
+        If documento.HayPagosOtroTerminal(TerminalNumber) Then
             MessageBoxError(Traduc(9411), False, False)
             Return False
         End If
@@ -510,7 +510,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If documento.gup(_configuration.PaymentMethod9.Codigo, 0D) <> 0 AndAlso MessageBoxPregunta(Traduc(17629) & vbCrLf & vbCrLf & Traduc(4171), MessageBoxButtons.YesNo, DialogResult.Yes) <> DialogResult.Yes Then
+        If documento.ContarPagosFormaPago(_configuration.PaymentMethod9.Codigo, 0D) <> 0 AndAlso MessageBoxPregunta(Traduc(17629) & vbCrLf & vbCrLf & Traduc(4171), MessageBoxButtons.YesNo, DialogResult.Yes) <> DialogResult.Yes Then
             Return False
         End If
 
@@ -525,7 +525,7 @@ Partial Public Class OrderEntry
             cuentaPuntos = LoyaltyAccountFactory.ClienteDomicilio(documento.Cabecera.Codigo_Cliente)
         End If
 
-        ' copia holds the document as it was before gwk rewrites it. At the end, its payments
+        ' copia holds the document as it was before RedistribuirPagos rewrites it. At the end, its payments
         ' dated today go to pqz and the updated document's go to pqw, so both the old and the new
         ' distribution reach the cashier notices.
         Dim copia As New DocumentoVenta(True, True, True, True, True, True, True, True)
@@ -542,7 +542,7 @@ Partial Public Class OrderEntry
         Dim impCambio As Decimal = 0
         Dim origenPuntos As Decimal = 0
 
-        ' A True result from mbq abandons the change before gwk touches the document.
+        ' A True result from mbq abandons the change before RedistribuirPagos touches the document.
         If distribuidor.mbq(cabeceraOriginal, cabeceraNueva) Then
             Return False
         End If
@@ -563,7 +563,7 @@ Partial Public Class OrderEntry
 
         cabeceraNueva.IsReadOnly = distribuidor.PagoEnDivisa()
 
-        documento.gwk(cabeceraNueva, copia, impEntregado, impCambio, origenPuntos)
+        documento.RedistribuirPagos(cabeceraNueva, copia, impEntregado, impCambio, origenPuntos)
 
         ' Only the points tied to SurchargeAmount change. The old amount's points come off and the
         ' new amount's go on, so 50 before and 30 after shifts the total by -20.
@@ -591,7 +591,7 @@ Partial Public Class OrderEntry
         Dim vales As New List(Of VoucherPayment)
         Dim pagosExternos As New List(Of ExternalPayment)
 
-        ' Only payment rows with Estado 0 are handled. The loop runs after gwk, on the document as
+        ' Only payment rows with Estado 0 are handled. The loop runs after RedistribuirPagos, on the document as
         ' it is about to be saved.
         For Each pago As Documentos_PagosRow In documento.Lin(8).Select(String.Format("Estado = {0}", 0))
             Dim vale As New VoucherPayment()

@@ -86,7 +86,7 @@ Partial Public Class OrderEntry
             MantenimientoAlbaran.Dispose()
             MantenimientoAlbaran = Nothing
         End If
-        If CurrentOrder IsNot Nothing AndAlso CurrentOrder.HayDatos() Then CurrentOrder.mqr()
+        If CurrentOrder IsNot Nothing AndAlso CurrentOrder.HayDatos() Then CurrentOrder.BorrarComandaGuardada()
         If Monitor IsNot Nothing Then
             Monitor.Dispose()
             Monitor = Nothing
@@ -712,8 +712,8 @@ Partial Public Class OrderEntry
     ''' </summary>
     Private Sub LiberarComanda(ByVal Pedido As Order2)
         If Pedido Is Nothing Then Return
-        Pedido.mqr()
-        If Pedido Is CurrentOrder Then CurrentOrder.mss()
+        Pedido.BorrarComandaGuardada()
+        If Pedido Is CurrentOrder Then CurrentOrder.LiberarBloqueo()
         LiberarNumerosReservados()
     End Sub
 
@@ -1549,9 +1549,9 @@ Partial Public Class OrderEntry
     Private Sub SelectTable(ByVal Mesa As Integer)
         _tableNumber = Mesa
         If Mesa <= 0 Then Return
-        If CurrentOrder.HayDatos() Then CurrentOrder.mof()
+        If CurrentOrder.HayDatos() Then CurrentOrder.GuardarComanda()
         Dim Mensaje As String = ""
-        If Not CurrentOrder.mqn(TiposComanda.Mesa, OrderNumber, Mesa, TerminalNumber, _sessionDate, TerminalId, nqj(TiposComanda.Mesa), Mensaje) Then
+        If Not CurrentOrder.AbrirComanda(TiposComanda.Mesa, OrderNumber, Mesa, TerminalNumber, _sessionDate, TerminalId, nqj(TiposComanda.Mesa), Mensaje) Then
             MessageBoxError(Mensaje, False, False)
             _tableNumber = 0
             Return
@@ -1581,7 +1581,7 @@ Partial Public Class OrderEntry
     Private Sub ClearOrder(ByVal ConPagos As Boolean, ByVal Grabar As Boolean)
         If CurrentOrder Is Nothing OrElse Not CurrentOrder.HayDatos() Then Return
         For Each Linea As DsComandas.Comandas_LineasRow In CurrentOrder.Lin(1).Select()
-            CurrentOrder.mli(Linea)
+            CurrentOrder.QuitarLinea(Linea)
         Next
         If ConPagos AndAlso CurrentOrder.Lin(9) IsNot Nothing Then
             For Each Pago As DataRow In CurrentOrder.Lin(9).Select()
@@ -1589,7 +1589,7 @@ Partial Public Class OrderEntry
             Next
         End If
         CurrentOrder.TotalizarComanda_Ajustes()
-        If Grabar Then CurrentOrder.mof()
+        If Grabar Then CurrentOrder.GuardarComanda()
     End Sub
 
     ''' <summary>
@@ -1674,7 +1674,7 @@ Partial Public Class OrderEntry
     ''' The order is saved before it is split.
     ''' </summary>
     Private Function orc(ByVal Pedido As Order2) As Boolean
-        CurrentOrder.mof()
+        CurrentOrder.GuardarComanda()
         If CurrentOrder.CadenaExcepcion <> "" Then
             MessageBoxError(CurrentOrder.CadenaExcepcion, False, False)
             Return False
@@ -1909,7 +1909,7 @@ Partial Public Class OrderEntry
     Private Sub ocp(ByVal Valor As String)
         Dim Comensales As Decimal = NumeroDe(Valor)
         If Comensales < 0 OrElse Comensales > MaxCovers Then Return
-        CurrentOrder.mqv(Comensales)
+        CurrentOrder.AsignarComensales(Comensales)
         _guestCountHandler?.Invoke(CInt(Comensales))
     End Sub
 
@@ -1944,7 +1944,7 @@ Partial Public Class OrderEntry
         For Each Linea As DsComandas.Comandas_LineasRow In CurrentOrder.Lin(1).Select()
             ocu(Motivo, Linea)
         Next
-        CurrentOrder.mqr()
+        CurrentOrder.BorrarComandaGuardada()
         nwb(False, False, False, False, Nothing)
     End Sub
 
@@ -1953,8 +1953,8 @@ Partial Public Class OrderEntry
     ''' from it and the order is totalled again.
     ''' </summary>
     Private Sub ocu(ByVal Motivo As String, ByVal Linea As DsComandas.Comandas_LineasRow)
-        If Motivo <> "" Then AnotarLog(String.Format("{0} {1} x {2}: {3}", CurrentOrder.mrd, Linea.Unidades, Linea.Descripcion.Trim(), Motivo))
-        CurrentOrder.mli(Linea)
+        If Motivo <> "" Then AnotarLog(String.Format("{0} {1} x {2}: {3}", CurrentOrder.ClaveMonitor, Linea.Unidades, Linea.Descripcion.Trim(), Motivo))
+        CurrentOrder.QuitarLinea(Linea)
         CurrentOrder.TotalizarComanda_Ajustes()
     End Sub
 
@@ -1962,8 +1962,8 @@ Partial Public Class OrderEntry
     Private Sub ocw(ByVal Valor As String)
         If Not CurrentOrder.HayDatos() Then Return
         CurrentOrder.Cabecera.Numero_Ticket_Aparcado = NumeroDe(Valor)
-        CurrentOrder.mof()
-        CurrentOrder.mss()
+        CurrentOrder.GuardarComanda()
+        CurrentOrder.LiberarBloqueo()
         nwb(False, False, False, False, Nothing)
     End Sub
 
@@ -2009,7 +2009,7 @@ Partial Public Class OrderEntry
         Next
         CurrentOrder.Cabecera.Comprobante_Emitido = True
         CurrentOrder.Cabecera.Num_Impresiones += 1
-        CurrentOrder.mof()
+        CurrentOrder.GuardarComanda()
     End Sub
 
     ''' <summary>TpvAbonarTicket: credit note of the document typed.</summary>
@@ -2067,7 +2067,7 @@ Partial Public Class OrderEntry
         For Each Linea As DsComandas.Comandas_LineasRow In Lineas
             Linea.Nivel_Impresion = NumeroDe(Valor)
         Next
-        CurrentOrder.mof()
+        CurrentOrder.GuardarComanda()
     End Sub
 
     ''' <summary>
@@ -2218,7 +2218,7 @@ Partial Public Class OrderEntry
     Private Sub oek(ByVal Linea As DsComandas.Comandas_LineasRow)
         If Linea Is Nothing Then Return
         _currentLine = Linea
-        _supplementTable = CurrentOrder.miu(Linea)
+        _supplementTable = CurrentOrder.TablaSuplementosLinea(Linea)
         RaiseEvent Supplement(_supplementTable, Linea)
     End Sub
 
@@ -2525,8 +2525,8 @@ Partial Public Class OrderEntry
             Return
         End If
         Dim Mensaje As String = ""
-        If CurrentOrder.HayDatos() Then CurrentOrder.mof()
-        If Not CurrentOrder.mqu(Referencia, TerminalNumber, Me, Mensaje) Then
+        If CurrentOrder.HayDatos() Then CurrentOrder.GuardarComanda()
+        If Not CurrentOrder.FusionarComanda(Referencia, TerminalNumber, Me, Mensaje) Then
             MessageBoxError(Mensaje, False, False)
             Return
         End If
@@ -2583,7 +2583,7 @@ Partial Public Class OrderEntry
         For Each Linea As DsComandas.Comandas_LineasRow In CurrentOrder.Lin(1).Select("Nivel_Impresion = " & zSQL.Numero(Nivel))
             Linea.Linea_Aparcada = False
         Next
-        CurrentOrder.mof()
+        CurrentOrder.GuardarComanda()
     End Sub
 
     Private Sub ohj(ByVal Valor As String)
@@ -2614,8 +2614,8 @@ Partial Public Class OrderEntry
     ''' </summary>
     Private Sub ohk()
         If TableNumber > 0 Then
-            If CurrentOrder.HayDatos() Then CurrentOrder.mof()
-            CurrentOrder.mss()
+            If CurrentOrder.HayDatos() Then CurrentOrder.GuardarComanda()
+            CurrentOrder.LiberarBloqueo()
             SelectTable(0)
             nwb(False, False, False, False, Nothing)
             Return

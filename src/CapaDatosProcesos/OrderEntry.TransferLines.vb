@@ -146,20 +146,20 @@ Partial Public Class OrderEntry
                 If lin.Regalo AndAlso lin.LoyaltyId.Length > 0 Then
                     DsMotivoVentaNoAdmitida = "NO ES POSIBLE TRASPASAR ESTA LÍNEA PORQUE PERTENECE A UNA RECOMPENSA DE FIDELIZACIÓN."
                     zRutinas.AnyadirAlArray(DgMotivosVentasNoAdmitidas, DsMotivoVentaNoAdmitida)
-                    Order2.muk(DgVentasNoAdmitidas, lin)
+                    Order2.AgregarLineaArray(DgVentasNoAdmitidas, lin)
                 ElseIf lin.Regalo Then
                     DsMotivoVentaNoAdmitida = Traduc(9254)
                     zRutinas.AnyadirAlArray(DgMotivosVentasNoAdmitidas, DsMotivoVentaNoAdmitida)
-                    Order2.muk(DgVentasNoAdmitidas, lin)
+                    Order2.AgregarLineaArray(DgVentasNoAdmitidas, lin)
                 ElseIf lin.Personal Then
                     DsMotivoVentaNoAdmitida = Traduc(9255)
                     zRutinas.AnyadirAlArray(DgMotivosVentasNoAdmitidas, DsMotivoVentaNoAdmitida)
-                    Order2.muk(DgVentasNoAdmitidas, lin)
+                    Order2.AgregarLineaArray(DgVentasNoAdmitidas, lin)
                 ElseIf CurrentOrder.PagosCubrenTotal Then
                     MessageBoxError(Traduc(21402), False, False)
                     Exit Sub
                 Else
-                    Order2.muk(DgVentasNormales, lin)
+                    Order2.AgregarLineaArray(DgVentasNormales, lin)
                 End If
             Next
 
@@ -237,13 +237,13 @@ Partial Public Class OrderEntry
 
 
         ' The destination is always opened as a table order, even for a bar source.
-        If Not TpvAlQueTranferir.mqn(ModTiposTpv.TiposComanda.Mesa, salonDestino, mesaDestino, TerminalNumber, _sessionDate, TerminalId, nqj(ModTiposTpv.TiposComanda.Mesa), DsDebeSer) Then
+        If Not TpvAlQueTranferir.AbrirComanda(ModTiposTpv.TiposComanda.Mesa, salonDestino, mesaDestino, TerminalNumber, _sessionDate, TerminalId, nqj(ModTiposTpv.TiposComanda.Mesa), DsDebeSer) Then
             MessageBoxError(DsDebeSer, False, False)
             Exit Sub
         ElseIf TpvAlQueTranferir.Cabecera.Personal Then
             DsDebeSer = Traducs.Traducs.Traduc(21592)
             MessageBoxError(DsDebeSer, False, False)
-            TpvAlQueTranferir.mss()
+            TpvAlQueTranferir.LiberarBloqueo()
             Exit Sub
         Else
 
@@ -258,7 +258,7 @@ Partial Public Class OrderEntry
 
                 dg = MessageBoxPregunta(Traduc(9261), MessageBoxButtons.YesNoCancel, System.Windows.Forms.DialogResult.Yes)
                 If dg = System.Windows.Forms.DialogResult.Cancel Then
-                    TpvAlQueTranferir.mss()
+                    TpvAlQueTranferir.LiberarBloqueo()
                     Exit Sub
 
                 ElseIf dg = System.Windows.Forms.DialogResult.Yes Then
@@ -282,12 +282,12 @@ Partial Public Class OrderEntry
             End If
 
             ' Lin is the destination sub-table receiving the lines. A -1 from pcf means one past
-            ' the value of mpm().
+            ' the value of MayorSubmesa().
             Dim Lin As Integer = 1
 
             If TpvAlQueTranferir.bcfm Then
                 If Not pcf(Lin, TpvAlQueTranferir, False, True, False, True) Then Exit Sub
-                If Lin = -1 Then Lin = TpvAlQueTranferir.mpm() + 1
+                If Lin = -1 Then Lin = TpvAlQueTranferir.MayorSubmesa() + 1
             End If
             If _orderType = ModTiposTpv.TiposComanda.Barra Then
                 oyg(False)
@@ -328,14 +328,14 @@ Partial Public Class OrderEntry
 
                 ' The count is written only when the flag came back False.
                 If Not bdLaSeleccionCars_estuvo_Bien Then
-                    TpvAlQueTranferir.mqv(SeleccionCars_)
+                    TpvAlQueTranferir.AsignarComensales(SeleccionCars_)
                     oxi(TpvAlQueTranferir, Lin, salonDestino)
                 End If
             End If
 
             Dim LineasBarra As New List(Of CapaDatosCocina.ICocina.InfoTrapaso.LinTraspaso)
 
-            TpvAlQueTranferir.msq()
+            TpvAlQueTranferir.BloquearComanda()
 
             ' A value of zero or more fixes one price and VAT rate for every moved line. A
             ' negative value makes each line look both up from its PLU.
@@ -381,7 +381,7 @@ Partial Public Class OrderEntry
                         AppSettingsHolder.Instancia.Relay.SaveOrderHeader(CurrentOrder.Cabecera.IdWeblink, TpvAlQueTranferir.Cabecera.IdWeblink, Convert.ToInt32(CurrentOrder.Cabecera.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Salon_Barra), Convert.ToInt32(CurrentOrder.Cabecera.Mesa), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Mesa), Convert.ToInt32(Lin2.Linea), LineaWeblinkDestino)
                         ' The source row is removed only after the destination received it and the
                         ' weblink sync ran.
-                        CurrentOrder.mli(Lin2)
+                        CurrentOrder.QuitarLinea(Lin2)
                     Next
 
                     ' 5.3 Traspaso del Recargo_Total y el Recargo_De_Pct.
@@ -390,7 +390,7 @@ Partial Public Class OrderEntry
                         ' salon surcharge from RecargoSalon is applied.
                         RecargoTotal = _configuration.RecargoSalon(salonDestino)
                         If RecargoTotal > 0 Then
-                            TpvAlQueTranferir.mny(RecargoTotal)
+                            TpvAlQueTranferir.AsignarRecargoSalon(RecargoTotal)
                         End If
                     End If
                 End If
@@ -472,7 +472,7 @@ Partial Public Class OrderEntry
                 Dim EbeInternoAsociado As Decimal = 0
 
                 ' Lines are read from the array that Select returns rather than from the table,
-                ' because mli removes each row from CurrentOrder inside this loop.
+                ' because QuitarLinea removes each row from CurrentOrder inside this loop.
                 Dim r() As DataRow = CurrentOrder.Lin(1).Select()
                 For i As Integer = 0 To r.Length - 1
                     Dim Lin2 As DsComandas.Comandas_LineasRow = r(i)
@@ -480,7 +480,7 @@ Partial Public Class OrderEntry
                     If AppConfiguration.abnl() Then
                         If bdPedirValidacion Then
                             ' EbeInternoAsociado ends up holding the value of the last line
-                            ' visited, which mrw receives.
+                            ' visited, which CopiarCliente receives.
                             EbeInternoAsociado = Lin2.RelacionesPublicas
                         Else
                             If Not Lin2.Entrada Then Lin2.RelacionesPublicas = 0
@@ -505,11 +505,11 @@ Partial Public Class OrderEntry
                         Monitor.__n204aba6ed3039360c2304cca(Lin2.Linea, LineasBarra(LineasBarra.Count - 1).LinDestino, Lin)
                     End If
 
-                    CurrentOrder.mli(Lin2)
+                    CurrentOrder.QuitarLinea(Lin2)
                 Next
 
                 ' Covers are summed only after every line has moved. For example, 2 + 3 gives 5.
-                TpvAlQueTranferir.mqv(TpvAlQueTranferir.Cabecera.Comensales + CurrentOrder.Cabecera.Comensales)
+                TpvAlQueTranferir.AsignarComensales(TpvAlQueTranferir.Cabecera.Comensales + CurrentOrder.Cabecera.Comensales)
 
                 ' A negative line total flips the surcharge sign; for example, total -20 with
                 ' surcharge 5 stores -5.
@@ -523,12 +523,12 @@ Partial Public Class OrderEntry
 
                 If bdPedirValidacion Then
 
-                    TpvAlQueTranferir.mrw(CurrentOrder.Cabecera.Codigo_Cliente, CurrentOrder.Cabecera.Nombre_Cliente, CurrentOrder.Cabecera.Nombre_Fiscal_Largo, CurrentOrder.Cabecera.SubCliente, CurrentOrder.Cabecera.Nombre_SubCliente, CurrentOrder.Cabecera.Direccion_Entrega,
+                    TpvAlQueTranferir.CopiarCliente(CurrentOrder.Cabecera.Codigo_Cliente, CurrentOrder.Cabecera.Nombre_Cliente, CurrentOrder.Cabecera.Nombre_Fiscal_Largo, CurrentOrder.Cabecera.SubCliente, CurrentOrder.Cabecera.Nombre_SubCliente, CurrentOrder.Cabecera.Direccion_Entrega,
                                           CurrentOrder.Cabecera.CP_Cliente, CurrentOrder.Cabecera.Poblacion_Cliente, CurrentOrder.Cabecera.Provincia_Cliente, CurrentOrder.Cabecera.Pais_Cliente, CurrentOrder.Cabecera.Tel_Fijo_Cliente, CurrentOrder.Cabecera.Tel_Movil_Cliente,
                                           CurrentOrder.Cabecera.Email_Cliente, CurrentOrder.Cabecera.CIF_Cliente, CurrentOrder.Cabecera.TipoDocumento_Cliente, CurrentOrder.Cabecera.PaisResidencia_Cliente, EbeInternoAsociado, CurrentOrder.Cabecera.Codigo_Cliente_Pago)
 
                 End If
-                If bdPasarAlCliente_Market Then TpvAlQueTranferir.mrz(CurrentOrder.Cabecera)
+                If bdPasarAlCliente_Market Then TpvAlQueTranferir.CopiarMarketplace(CurrentOrder.Cabecera)
 
                 ' Each of these keeps the destination value when it is above zero; otherwise the
                 ' source value is used.
@@ -582,17 +582,17 @@ Partial Public Class OrderEntry
 
                 Monitor.EnviarTraspasoLineas(CurrentOrder, TpvAlQueTranferir, CurrentWaiter, Lin, LineasBarra.ToArray)
 
-                ' mrf runs only when bcdm holds and no NumeroReferenciaAnulaciones is set.
+                ' AsignarReferenciaAnulaciones runs only when bcdm holds and no NumeroReferenciaAnulaciones is set.
                 If TpvAlQueTranferir.bcdm And (TpvAlQueTranferir.Cabecera.NumeroReferenciaAnulaciones <= 0) Then
-                    TpvAlQueTranferir.mrf(SettingsHeaderValidator.SiguienteReferenciaAnulaciones())
+                    TpvAlQueTranferir.AsignarReferenciaAnulaciones(SettingsHeaderValidator.SiguienteReferenciaAnulaciones())
                 End If
 
                 TpvAlQueTranferir.Grabar(False, True, True, True)
 
-                TpvAlQueTranferir.mss()
+                TpvAlQueTranferir.LiberarBloqueo()
 
                 If Not IsPrinting Then
-                    CurrentOrder.mqr()
+                    CurrentOrder.BorrarComandaGuardada()
                     TicketPrinter.FinalizarTicket()
 
                     ScaleLock.BalanzaPC_InicializarDisplayBalanza()

@@ -10,6 +10,6 @@ Public Class PriceCatalog
     ''' Closes the till's order once it is invoiced: the stored order is deleted and its lock ends.
     ''' </summary>
     Public Sub CloseOrder(ByVal order As Order2, ByVal terminal As Decimal)
-        order.mqr()
+        order.BorrarComandaGuardada()
     End Sub
 End Class

@@ -156,7 +156,7 @@ Partial Public Class ReportCatalog
 
         Dim title900 As String
         ' Report 900 picks its title, group and detail in three separate Select blocks that must
-        ' keep the same three statuses. If one set changes without the others, the parts mix. For
+        ' keep the same three statuses. If one set changes without the others, the parts GuardarSuplementosLinea. For
         ' Pending, PartiallyPaid and Refunded, title and group are both Traduc(123) and the detail
         ' is "". For any other status the title is the group, a space and the detail: "Albaranes"
         ' + " " + "Balanza Emisor" gives "Albaranes Balanza Emisor". Those three texts are not

@@ -661,7 +661,7 @@ Partial Public Class ServicioImpresionCocina
 
 
     ''' <summary>
-    ''' The version of each order last sent to the kitchen, by the order's key (mrd). An order not
+    ''' The version of each order last sent to the kitchen, by the order's key (ClaveMonitor). An order not
     ''' sent yet compares against an empty order with the same tables.
     ''' </summary>
     Private NotInheritable Class GestorComandas
@@ -669,11 +669,11 @@ Partial Public Class ServicioImpresionCocina
 
         Public Sub ObtenerComandas(ByVal pComanda As Order2, ByRef pAnterior As Order2, ByRef pActual As Order2)
             pActual = pComanda
-            If Not _enviadas.TryGetValue(pComanda.mrd, pAnterior) Then pAnterior = Copia(pComanda, False)
+            If Not _enviadas.TryGetValue(pComanda.ClaveMonitor, pAnterior) Then pAnterior = Copia(pComanda, False)
         End Sub
 
         Public Sub Registrar(ByVal pComanda As Order2)
-            _enviadas(pComanda.mrd) = Copia(pComanda, True)
+            _enviadas(pComanda.ClaveMonitor) = Copia(pComanda, True)
         End Sub
 
         Private Shared Function Copia(ByVal pComanda As Order2, ByVal pConDatos As Boolean) As Order2

@@ -176,7 +176,7 @@ Partial Public Class VatChangeProcessor
         ' value carries over from one price to the next.
         Dim decPrecio As Decimal
 
-        ' Each flag is checked on its own, so any mix of lists and proportions can be raised. With
+        ' Each flag is checked on its own, so any GuardarSuplementosLinea of lists and proportions can be raised. With
         ' no flag set, the row is left as it was.
         If pCambioCabecera.P1P2 Then
             ' The increase is computed on the price as stored now, so running this twice on the

@@ -196,11 +196,11 @@ Partial Public Class DeliveryNoteInvoicer
             If Not bInsert Then
 
                 'Flujo para añadir un albarán
-                docActu.gxo(dtClientFinal, LisSubclientes(i), fechaDesde, fechaHasta, estruct._series.Serie, agrupar, 0, "", estruct._terminalId)
-                docActu.gxn(_cobrosAlbaranes)
+                docActu.FacturarAlbaranes(dtClientFinal, LisSubclientes(i), fechaDesde, fechaHasta, estruct._series.Serie, agrupar, 0, "", estruct._terminalId)
+                docActu.AgregarCobrosAlbaranes(_cobrosAlbaranes)
 
                 ' Zero leaves the totals untouched. Otherwise the amount is added on top of what
-                ' gxo set: a Total_Con_Propina of 50.00 with 3.50 becomes 53.50.
+                ' FacturarAlbaranes set: a Total_Con_Propina of 50.00 with 3.50 becomes 53.50.
                 If imp_prop <> 0 Then
                     docActu.Cabecera.Propina = imp_prop
                     docActu.Cabecera.Total_Con_Propina += imp_prop
@@ -294,12 +294,12 @@ Partial Public Class DeliveryNoteInvoicer
                     numeroFactura = estruct._invoiceNumbers(estruct._lastIndex)
                     ' Payments are applied only when charging and the payment set has entries.
                     If pagos.Entries.Count > 0 Then
-                        docActu.guv(pagos)
+                        docActu.AgregarPagosCobro(pagos)
                         grabado = True
                         'hay que grabar el documento para que grabenp los pagos
                         Dim ErrorUp As String = GrabarPagosFactura(estruct._printAfterSave, docActu.Cabecera.Serie, docActu.Cabecera.Numero_Documento, pagos, docActu.Cabecera.Codigo_Cliente, docActu.Cabecera.Numero, docActu.Cabecera.Empleado_Cierre)
                         If ErrorUp <> "" Then
-                            docActu.gvd()
+                            docActu.QuitarPagosAgregados()
                             CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                             errores = ErrorUp
                         End If
@@ -339,7 +339,7 @@ Partial Public Class DeliveryNoteInvoicer
                     'cargamos la cabecera de un subcliente
                     dtCabSubCli.Clear()
                     docActu.Nuevo()
-                    ' The notes of this sub-customer reach gxo in Fecha,Terminal order.
+                    ' The notes of this sub-customer reach FacturarAlbaranes in Fecha,Terminal order.
                     dtCabSubCli = CType(CapaUtil.zDatos.CrearTablaEdicion(dtClientFinal, "SubCliente = " & aSubClientes(xcont), "Fecha,Terminal"), Documentos_CabeceraDataTable)
 
                     'cargamos en el datatable _cobrosAlbaranes los cobros de esos albaranes sin liquidar
@@ -348,8 +348,8 @@ Partial Public Class DeliveryNoteInvoicer
 
                     imp_prop = SumarPropinas(dtCabSubCli)
 
-                    docActu.gxo(dtCabSubCli, LisSubclientes(i), fechaDesde, fechaHasta, estruct._series.Serie, agrupar, aSubClientes(xcont), AsNomSubClientes(xcont), estruct._terminalId)
-                    docActu.gxn(_cobrosAlbaranes)
+                    docActu.FacturarAlbaranes(dtCabSubCli, LisSubclientes(i), fechaDesde, fechaHasta, estruct._series.Serie, agrupar, aSubClientes(xcont), AsNomSubClientes(xcont), estruct._terminalId)
+                    docActu.AgregarCobrosAlbaranes(_cobrosAlbaranes)
 
                     If imp_prop <> 0 Then
                         docActu.Cabecera.Propina = imp_prop
@@ -434,13 +434,13 @@ Partial Public Class DeliveryNoteInvoicer
                     If estruct._printAfterSave Then
                         numeroFactura = estruct._invoiceNumbers(estruct._lastIndex)
                         If pagos.Entries.Count > 0 Then
-                            docActu.guv(pagos)
+                            docActu.AgregarPagosCobro(pagos)
                             grabado = True
                             'hay que grabar el documento para que grabe los pagos
 
                             Dim ErrorUp As String = GrabarPagosFactura(estruct._printAfterSave, docActu.Cabecera.Serie, docActu.Cabecera.Numero_Documento, pagos, docActu.Cabecera.Codigo_Cliente, docActu.Cabecera.Numero, docActu.Cabecera.Empleado_Cierre)
                             If ErrorUp <> "" Then
-                                docActu.gvd()
+                                docActu.QuitarPagosAgregados()
                                 CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                                 errores = ErrorUp
                             End If
@@ -577,7 +577,7 @@ Partial Public Class DeliveryNoteInvoicer
         Dim Factura As New DocumentoVenta(False, False, False, False, False, False, False, True)
         If Not Factura.Leer(Serie, Numero) Then Return String.Format("NO EXISTE LA FACTURA {0}", NumeroDocumento)
         Factura.Cabecera.Empleado_Cierre = Empleado
-        Factura.guv(Pagos)
+        Factura.AgregarPagosCobro(Pagos)
         If Not Factura.Grabar(False, True, True, True) Then Return Factura.RapportErroresMantenimiento()
         Return ""
     End Function
