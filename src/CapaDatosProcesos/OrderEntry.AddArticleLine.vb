@@ -75,9 +75,9 @@ Partial Public Class OrderEntry
 			Return
 		End If
 
-		' Unlike the checks around it, a false pke() only shows a message; the line is still
+		' Unlike the checks around it, a false PermitirFechaDistinta() only shows a message; the line is still
 		' added.
-		If Not pke() Then
+		If Not PermitirFechaDistinta() Then
 			Me.MostrarAviso(Traducs.Traducs.Traduc(17752), False)
 		End If
 
@@ -238,9 +238,9 @@ Partial Public Class OrderEntry
 			End If
 		End If
 
-		' If oop returns false, or any nested check below does, the method ends without a line and
+		' If EsArticuloVendible returns false, or any nested check below does, the method ends without a line and
 		' without a message from this method.
-		If Me.oop(articleRow) Then
+		If Me.EsArticuloVendible(articleRow) Then
 
 			If Me.IsHandy Then
 
@@ -265,23 +265,23 @@ Partial Public Class OrderEntry
 				Return
 			End If
 
-			If Me._submesaNumber <> 0 OrElse Not IsTakeaway2 OrElse (Me.pce(-69, False, True, False) AndAlso Me._submesaNumber <> 0) Then
-				Me.oyh(profileRow, articleRow)
+			If Me._submesaNumber <> 0 OrElse Not IsTakeaway2 OrElse (Me.SeleccionarSubmesa(-69, False, True, False) AndAlso Me._submesaNumber <> 0) Then
+				Me.AnotarUltimoArticulo(profileRow, articleRow)
 
 
-				If Me.oyj(profileRow, articleRow) Then
+				If Me.ComprobarSoloCombinado(profileRow, articleRow) Then
 
-					If Me.oys(profileRow, articleRow) Then
+					If Me.ComprobarArticuloRegalo(profileRow, articleRow) Then
 
-						If Me.oju(profileRow, articleRow, units) Then
+						If Me.ComprobarEscandalloFijo(profileRow, articleRow, units) Then
 
 							Dim linkedCount As Integer = 1
 
 							Dim linkedFlag As Boolean = False
-							If Me.nxh(profileRow, articleRow, linkedFlag, linkedCount) Then
+							If Me.ElegirProporcion(profileRow, articleRow, linkedFlag, linkedCount) Then
 								Dim sizeColor As New CapaUtil.ModTiposTpv.TallaColorCopa
 								If sizeColorPriceRow Is Nothing Then
-									If Not Me.pig(profileRow, articleRow, sizeColor) Then
+									If Not Me.ElegirTallaColor(profileRow, articleRow, sizeColor) Then
 										Exit Sub
 									End If
 								Else
@@ -293,7 +293,7 @@ Partial Public Class OrderEntry
 									_configuration.RellenarDescripcionesTallaColor(sizeColor)
 								End If
 
-								If Me.oqt(profileRow, articleRow, units) Then
+								If Me.ComprobarCreditoCliente(profileRow, articleRow, units) Then
 									Me.IsRetail = True
 								End If
 
@@ -315,7 +315,7 @@ Partial Public Class OrderEntry
 
 
 								Dim priceAccepted As Boolean = False
-								If Me.oba(profileRow, articleRow, units, linePrice, priceAccepted) Then
+								If Me.PedirConfirmacionPrecio(profileRow, articleRow, units, linePrice, priceAccepted) Then
 
 									' linePrice already holds the accepted price and lineDiscount
 									' is cleared here, so the line-discount check below cannot
@@ -440,7 +440,7 @@ Partial Public Class OrderEntry
 									If units >= Decimal.Zero OrElse CurrentOrder.HayUnidadesParaDevolver(articleCode, units, linePrice) OrElse MessageBoxPregunta(Traducs.Traducs.Traduc(9155), MessageBoxButtons.YesNo, DialogResult.No) <> DialogResult.No Then
 
 										Dim defaultAmount As Decimal
-										If Me.ooo(articleRow, defaultAmount) Then
+										If Me.ImporteVale(articleRow, defaultAmount) Then
 
 
 											' A zero default amount falls back to
@@ -450,7 +450,7 @@ Partial Public Class OrderEntry
 											End If
 
 
-											If Me.ooz(articleRow) AndAlso Me.pgq(articleRow, units) AndAlso Me.oqf(articleRow) Then
+											If Me.ComprobarGuardarropa(articleRow) AndAlso Me.ComprobarUnidadesTrazables(articleRow, units) AndAlso Me.ComprobarClienteVale(articleRow) Then
 
 												Dim newLine As Comandas_LineasRow
 												Dim serialText As String
@@ -461,10 +461,10 @@ Partial Public Class OrderEntry
 													newLine = Me.BuildOrderLine(CurrentOrder, profileRow, articleRow, lineContext, units, groupLine, sizeColor, OfferManager.pvc)
 												End If
 												serialText = ""
-												' If oca returns false, the built line is discarded.
+												' If PedirLote returns false, the built line is discarded.
 												' serialText is attached to the line only after it
 												' is registered.
-												If (Not newLine Is Nothing) AndAlso Not Me.oca(articleRow.Codigo, articleRow.Descripcion, newLine.Unidades, serialText) Then
+												If (Not newLine Is Nothing) AndAlso Not Me.PedirLote(articleRow.Codigo, articleRow.Descripcion, newLine.Unidades, serialText) Then
 													newLine = Nothing
 												End If
 
@@ -472,7 +472,7 @@ Partial Public Class OrderEntry
 												' still added.
 												If AppState.GeneralParams.AvisarEnTpv_StockNegativo AndAlso (Not newLine Is Nothing) AndAlso AppState.GeneralParams.Tipo_Control_Stock = Decimal.One Then
 
-													If Me.obw(articleRow, newLine) Then
+													If Me.DejaStockNegativo(articleRow, newLine) Then
 														Me.MostrarAviso(Traducs.Traducs.Traduc(14865), False)
 													End If
 												End If
@@ -503,15 +503,15 @@ Partial Public Class OrderEntry
 
 													If Me.IsSplit Then
 
-														Me.oyi()
+														Me.LimpiarComponentesCombinado()
 
 														If Me._combinedPending Then
-															Me.nwe()
+															Me.CompletarLineaPendiente()
 														End If
 
 
 														If _configuration.TerminalSettings.Desactivar_Combinado_Auto Then
-															Me.oyg(False)
+															Me.ActivarModoCombinado(False)
 														End If
 
 
@@ -541,15 +541,15 @@ Partial Public Class OrderEntry
 													Dim splitSourceTotals As SalesTotals = Me.SplitSource
 													Dim mergeSourceTotals As SummaryTotals = Me.MergeSource
 
-													If Me._orderType <> CType(3, CapaUtil.ModTiposTpv.TiposComanda) AndAlso Me.omr(profileRow, articleRow) Then
-														Me.omk(newLine)
+													If Me._orderType <> CType(3, CapaUtil.ModTiposTpv.TiposComanda) AndAlso Me.AbrirSugerencias(profileRow, articleRow) Then
+														Me.SeleccionarLineaAnyadida(newLine)
 													End If
 
 
 													' In stage Pedir_Pedido_Vale the line is only parked
-													' in _pendingLineState. nwr and the line-added
+													' in _pendingLineState. TerminarLineaRegistrada and the line-added
 													' handler do not run in this method then; in every
-													' other stage they run at once, nwr first.
+													' other stage they run at once, TerminarLineaRegistrada first.
 													If OfferManager.pva = OrderStatusInfo.OrderStage.Pedir_Pedido_Vale Then
 														Me._pendingLineState.Line = newLine
 														Me._pendingLineState.ParameterArticle = articleRow
@@ -560,7 +560,7 @@ Partial Public Class OrderEntry
 														Me._pendingLineState.SplitState = mergeSourceTotals
 													Else
 
-														Me.nwr(newLine, articleRow, profileRow, calculator, lineContext, splitSourceTotals, mergeSourceTotals)
+														Me.TerminarLineaRegistrada(newLine, articleRow, profileRow, calculator, lineContext, splitSourceTotals, mergeSourceTotals)
 
 
 														RaiseEvent ItemAdded(newLine)

@@ -195,7 +195,7 @@ Partial Public Class OrderEntry
             ' Prices are looked up for the span from the session date up to the current moment.
             .ValidFrom = _sessionDate
             .ValidTo = Date.Now
-            .TipoPrecioComanda = Me.ozz()
+            .TipoPrecioComanda = Me.TarifaInicial()
             .OrderType = Me._orderType
             .FirstIndex = Me.OrderNumber
             .TerminalPriceTypeRow = _configuration.TerminalPriceType
@@ -280,13 +280,13 @@ Partial Public Class OrderEntry
             ' These calls run only after the order line exists, so the combined article has
             ' already been priced into it.
             If Me.IsCustomerLinked Then
-                Me.oyr()
-                Me.oyq(False)
+                Me.LimpiarComponentesMitades()
+                Me.ActivarModoMitades(False)
             End If
 
             If Me.IsSplit Then
-                Me.oyi()
-                Me.oyg(False)
+                Me.LimpiarComponentesCombinado()
+                Me.ActivarModoCombinado(False)
             End If
 
             ' Fast-food rows are copied only when both the document line and the new line are
@@ -336,7 +336,7 @@ Partial Public Class OrderEntry
                 Me._supplementTable = Me.CurrentOrder.TablaSuplementosLinea(Linea)
                 Dim LineaArtDoc As CapaDatos.DsDocumentos.Documentos_SuplementosRow
                 For Each LineaArtDoc In TodasLas_LineasDoc.Lin(4).Select("Linea_Documentos = " & LineaDocumento.Linea)
-                    Me.phn(LineaArtDoc, Fidelizar)
+                    Me.AnyadirSuplementoDocumento(LineaArtDoc, Fidelizar)
                 Next
                 Me.CurrentOrder.GuardarSuplementosLinea(Me._supplementTable, Me._currentLine)
                 Me._currentSupplement = Nothing
@@ -406,11 +406,11 @@ Partial Public Class OrderEntry
             ' Called once, after all fast-food, supplement and pack rows are attached to the line.
             Me.CurrentOrder.RegisterLine(Linea, False)
 
-            ' Only for Fidelizar: the document's first discount is applied again through nxf when
+            ' Only for Fidelizar: the document's first discount is applied again through AsignarDescuentoLinea when
             ' the priced line ended up with a different percentage.
             If Fidelizar Then
                 If Not Linea.Dto1_Pct = Dto1_Pct Then
-                    Me.nxf(Dto1_Pct, True, Linea, False)
+                    Me.AsignarDescuentoLinea(Dto1_Pct, True, Linea, False)
                 End If
             End If
 

@@ -54,16 +54,16 @@ Partial Public Class OrderEntry
                     MessageBoxError(Traduc(13779), False, False)
                 ElseIf order.PagosCubrenTotal Then
                     MessageBoxError(Traduc(21403), False, False)
-                ElseIf orb(order) Then
+                ElseIf PuedeFacturarPorPartes(order) Then
                     Dim canProceed As Boolean = True
-                    otp(order, canProceed)
-                    ' The question is asked only on a handheld when otp cleared canProceed.
+                    ComprobarEnviadaCocina(order, canProceed)
+                    ' The question is asked only on a handheld when ComprobarEnviadaCocina cleared canProceed.
                     ' Answering No stops billing.
                     If Not IsHandy OrElse canProceed OrElse MessageBoxPregunta(Traduc(14844), Windows.Forms.MessageBoxButtons.YesNo, Windows.Forms.DialogResult.No) <> Windows.Forms.DialogResult.No Then
-                        If orc(order) Then
+                        If GuardarAntesDeDividir(order) Then
                             CurrentOrder.BloquearComanda()
-                            olj()
-                            osu()
+                            DeseleccionarLinea()
+                            DescartarLineaPendiente()
                             ' monitorKey stays empty and terminal stays 0 unless the monitor check
                             ' passes. They are used only under the same check after the loop.
                             Dim monitorKey As String = ""
@@ -118,7 +118,7 @@ Partial Public Class OrderEntry
                                         ' If settling fails, the chosen lines are handled as a
                                         ' move instead of being lost.
                                         If Not SettleOrder(newOrder, Decimal.Zero, sale, -1, False) Then
-                                            otv(newOrder)
+                                            DeshacerCierreParte(newOrder)
                                             moveLines = True
                                         Else
                                             invoiced = True
@@ -139,7 +139,7 @@ Partial Public Class OrderEntry
                                                 If moveLines = False OrElse AppState.GeneralParams.EnSeparacionDeMesas_Tpv <> 1 Then
                                                     LiberarMesaUnida(CurrentOrder.Cabecera.Salon_Barra, CurrentOrder.Cabecera.Numero_Referencia, True)
                                                     CurrentOrder.BorrarComandaGuardada()
-                                                    nvp(False, False)
+                                                    RefrescarPantallas(False, False)
                                                 End If
                                             End If
                                         End If
@@ -151,7 +151,7 @@ Partial Public Class OrderEntry
                                             ' sub-table.
                                             If AppState.GeneralParams.EnSeparacionDeMesas_Tpv = 0 Then
                                                 Dim newTable As Decimal
-                                                newTable = CDec(oxd(OrderNumber, True))
+                                                newTable = CDec(ElegirMesaDestino(OrderNumber, True))
                                                 ' A table number of zero or less ends the loop. The
                                                 ' lines are not saved anywhere else.
                                                 If newTable <= 0 Then
@@ -168,7 +168,7 @@ Partial Public Class OrderEntry
                                                     newOrder.Grabar(False, True, True, True)
                                                     If linkTables Then owk(CInt(newTable), OrderNumber)
                                                     If Not isSubtable = True AndAlso order.bcdm = False Then LiberarMesaUnida(salon, reference, True)
-                                                    If Not linkTables Then owy(CInt(newTable), CInt(newOrder.Cabecera.Salon_Barra), True, 0)
+                                                    If Not linkTables Then MarcarMesaOcupada(CInt(newTable), CInt(newOrder.Cabecera.Salon_Barra), True, 0)
                                                 End If
                                             Else
                                                 ' The new sub-table number is one above MayorSubmesa. If MayorSubmesa
@@ -218,18 +218,18 @@ Partial Public Class OrderEntry
                                 End If
                                 If invoiced OrElse movedLines Then
                                     If Monitor.__n2ef149c55017fc182f679350() Then Monitor.__nbddb71a2a0af6d29d915a821(monitorKey, kitchenNumber, terminal, salon)
-                                    ost(commandType, kitchenNumber, False)
+                                    AvisarCocinaDivision(commandType, kitchenNumber, False)
                                 End If
                                 ' This refresh happens only when lines were invoiced but none were
                                 ' moved, on a read-only order of type 1.
                                 If movedLines = False AndAlso IsReadOnly = True AndAlso _orderType = 1 Then
                                     nvv(False, False)
-                                    nvp(False, False)
+                                    RefrescarPantallas(False, False)
                                 End If
                                 ' The combined mode is kept after closing only on a split terminal
                                 ' whose settings ask for it.
                                 Dim keepCombined As Boolean = IsSplit AndAlso _configuration.TerminalSettings.NoDesactivar_Combinado_AL_Cerrar_Ticket
-                                nwb(keepCombined, invoiced, False, False, Nothing)
+                                PrepararSiguienteVenta(keepCombined, invoiced, False, False, Nothing)
                             End If
                         End If
                     End If
@@ -260,13 +260,13 @@ Partial Public Class OrderEntry
                 MessageBoxError(Traduc(13778), False, False)
             ElseIf order.PagosCubrenTotal Then
                 MessageBoxError(Traduc(21404), False, False)
-            ElseIf orb(order) = True Then
+            ElseIf PuedeFacturarPorPartes(order) = True Then
                 Dim canProceed As Boolean = True
-                otp(order, canProceed)
-                If orc(order) = True Then
+                ComprobarEnviadaCocina(order, canProceed)
+                If GuardarAntesDeDividir(order) = True Then
                     CurrentOrder.BloquearComanda()
-                    olj()
-                    osu()
+                    DeseleccionarLinea()
+                    DescartarLineaPendiente()
                     Dim monitorKey As String = ""
                     Dim terminal As Integer
                     Dim commandType As TiposComanda
@@ -333,14 +333,14 @@ Partial Public Class OrderEntry
                                     ' The ticket index is -1 when the handler supplied none for
                                     ' this ticket.
                                     If index <= ticketIndexes.Length - 1 Then ticketIndex = CInt(ticketIndexes(index))
-                                    ojt(splitOrder)
+                                    PrepararParte(splitOrder)
                                     Dim moveLines As Boolean
                                     moveLines = Not doInvoice
                                     If doInvoice Then
                                         ' If settling fails, the ticket's lines are moved instead,
                                         ' just as when no invoice is wanted.
                                         If Not SettleOrder(splitOrder, 0, sale, ticketIndex, False) Then
-                                            otv(splitOrder)
+                                            DeshacerCierreParte(splitOrder)
                                             moveLines = True
                                         Else
                                             invoiced = True
@@ -351,13 +351,13 @@ Partial Public Class OrderEntry
                                             Dim newTable As Decimal
                                             newTable = CDec(_tableNumber)
                                             ' The first ticket that moves lines keeps the current
-                                            ' table number, and only later ones ask oxd for a new
+                                            ' table number, and only later ones ask ElegirMesaDestino for a new
                                             ' table. ticketNumbers stays Nothing until the first
                                             ' ticket is recorded, so it also marks the first
                                             ' ticket. With three tickets in this mode, the first
                                             ' stays on _tableNumber and the second and third get
                                             ' new tables.
-                                            If ticketNumbers IsNot Nothing Then newTable = CDec(oxd(OrderNumber, True))
+                                            If ticketNumbers IsNot Nothing Then newTable = CDec(ElegirMesaDestino(OrderNumber, True))
                                             If newTable <= 0 Then
                                                 MessageBoxError(Traduc(9398), False, False)
                                                 ' This leaves at once. Tickets already handled stay
@@ -401,7 +401,7 @@ Partial Public Class OrderEntry
                                             ' CurrentOrder was emptied before the tickets were
                                             ' processed, so it is reopened with the current keys
                                             ' before sub-table lines are added to it.
-                                            If CurrentOrder.HayDatos = False Then CurrentOrder.AbrirComanda(_orderType, OrderNumber, _tableNumber, TerminalNumber, _sessionDate, TerminalId, nqj(_orderType), "")
+                                            If CurrentOrder.HayDatos = False Then CurrentOrder.AbrirComanda(_orderType, OrderNumber, _tableNumber, TerminalNumber, _sessionDate, TerminalId, TipoPrecioApertura(_orderType), "")
                                             For Each rwLinAct In splitOrder.Lin(1).Select
                                                 Dim sourceRow As CapaDatos.DsComandas.Comandas_LineasRow = rwLinAct
                                                 Dim row As CapaDatos.DsComandas.Comandas_LineasRow = CurrentOrder.Lin(1).NewRow
@@ -430,7 +430,7 @@ Partial Public Class OrderEntry
                             ' The monitors are updated with the keys read before the split,
                             ' because the source order has been emptied by now.
                             If Monitor.__n2ef149c55017fc182f679350() Then Monitor.__nbddb71a2a0af6d29d915a821(monitorKey, kitchenNumber, terminal, salon)
-                            ost(commandType, kitchenNumber, False)
+                            AvisarCocinaDivision(commandType, kitchenNumber, False)
                             If isSubtable = False AndAlso order.bcdm = False Then LiberarMesaUnida(OrderNumber, _tableNumber, True)
                             If ticketNumbers IsNot Nothing AndAlso ticketNumbers.Length > 0 Then
 
@@ -473,15 +473,15 @@ Partial Public Class OrderEntry
                                 If CurrentOrder.NumeroSubmesas = 1 Then
                                     firstSubtable = CurrentOrder.MayorSubmesa
                                 End If
-                                ' When pce succeeds, the final nwb call is skipped.
-                                If pce(firstSubtable, False, True, True) Then
+                                ' When SeleccionarSubmesa succeeds, the final PrepararSiguienteVenta call is skipped.
+                                If SeleccionarSubmesa(firstSubtable, False, True, True) Then
                                     GoTo Salto
                                 End If
                             End If
 
                             Dim keepCombined As Boolean
                             keepCombined = IsSplit AndAlso _configuration.TerminalSettings.NoDesactivar_Combinado_AL_Cerrar_Ticket
-                            nwb(keepCombined, invoiced, False, False, Nothing) 'hay que seguir en el TPV despues de separar tickets, porque al ir a tomar el total de la comanda, hay error xq apunta a una comanda nula
+                            PrepararSiguienteVenta(keepCombined, invoiced, False, False, Nothing) 'hay que seguir en el TPV despues de separar tickets, porque al ir a tomar el total de la comanda, hay error xq apunta a una comanda nula
                         End If
                     End If
                 End If

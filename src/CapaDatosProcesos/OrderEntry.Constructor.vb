@@ -339,7 +339,7 @@ Partial Public Class OrderEntry
             TerminalId = nTurnoCierre
         End If
 
-        nsq()
+        IniciarEstadoSesion()
 
         ' Without a device argument, the identifier created at field initialisation is kept.
         If Dispositivo IsNot Nothing Then
@@ -386,7 +386,7 @@ Partial Public Class OrderEntry
             ' session marked as started.
             SessionStarted = True
 
-            If Not nqc(TerminalNumber, IsHandy, WorkGroup, ErrorMessage) Then
+            If Not PuedeVender(TerminalNumber, IsHandy, WorkGroup, ErrorMessage) Then
                 HasError = True
                 Return
             End If
@@ -397,7 +397,7 @@ Partial Public Class OrderEntry
 
             InitialCash = nCajaInicial
             _configuration.GuardarEfectivoInicial(InitialCash)
-            ovo()
+            LeerFormasPago()
 
             ' The Mixto working system needs at least one row from SalonesExistentes. The error message differs
             ' between handy and fixed terminals.
@@ -423,7 +423,7 @@ Partial Public Class OrderEntry
                 Terminals.Add(DeviceId, Me)
             End If
 
-            nod()
+            LeerArticulos()
             ' Any previous Monitor is disposed before being replaced.
             If Monitor IsNot Nothing Then
                 Monitor.Dispose()
@@ -432,14 +432,14 @@ Partial Public Class OrderEntry
             TicketNumbering = New TicketCodeParser(_configuration.TerminalSettings.Numero_Identificacion_Local, _configuration.HasJalterix, _sessionDate)
             ConsumptionControl = New SerialNumberRegistry()
             SessionLog = New CacheEntry(_sessionDate)
-            opd()
+            IniciarContextoVenta()
 
             TicketPrinter = New CashDrawerJournal(Not IsHandy, _configuration.TerminalSettings, CurrentOrder.Lin(1))
             TicketPrinter.Iniciar()
-            oph()
+            IniciarVisor()
 
             CashDrawer = New CashDrawer(Not IsHandy, _configuration.TerminalSettings.Impresora_Cajon, TerminalNumber, _sessionDate, TerminalId)
-            nmt(TerminalNumber)
+            AnotarEfectivoApertura(TerminalNumber)
 
             ' The shared notices object is created once; later instances only update its three
             ' thresholds from their own settings.
@@ -452,7 +452,7 @@ Partial Public Class OrderEntry
             If DocumentLedger Is Nothing Then
                 DocumentLedger = New TicketState(Me, _configuration)
             End If
-            ozx()
+            AnotarUltimoDocumentoTerminal()
 
             If Not IsHandy Then
                 ' Only the minutes and seconds of the configured time count, and hours are
@@ -513,7 +513,7 @@ Partial Public Class OrderEntry
             If _configuration.HasJalterix Then
                 CurrentSession2.Configurar(_configuration.JalterixConfig)
             End If
-            oqj()
+            IniciarFidelizacion()
 
             ' Loyalty is ReadOnly and assigned only here, so it stays Nothing whenever the
             ' constructor returns early, or when no provider is at hand: the sale steps then skip it.
@@ -526,13 +526,13 @@ Partial Public Class OrderEntry
                 nPerfilTurno = 0
             End If
             ShiftProfile = New ShiftManager(nPerfilTurno)
-            osp()
+            IniciarTurno()
 
             DeviceProfile = New SyncFlag()
             DeviceProfile.AsignarTipoDispositivo(Device2.Tipo)
-            ovp(Me)
+            RegistrarDispositivo(Me)
             If Not _configuration.HasPendingSync AndAlso IsHandy Then
-                ovn()
+                IniciarSalonHandy()
             End If
             AppSettings3.AsignarTpv(Me)
             CurrentOrder.LiberarBloqueo()
@@ -599,7 +599,7 @@ Partial Public Class OrderEntry
                 CandidatoInicioPedido.TerminalParametersRow = _configuration.TerminalSettings
                 CandidatoInicioPedido.ValidFrom = _sessionDate
                 CandidatoInicioPedido.ValidTo = Date.Now
-                CandidatoInicioPedido.TipoPrecioComanda = ozz()
+                CandidatoInicioPedido.TipoPrecioComanda = TarifaInicial()
                 CandidatoInicioPedido.OrderType = Me._orderType
                 CandidatoInicioPedido.FirstIndex = Me.OrderNumber
                 CandidatoInicioPedido.TerminalPriceTypeRow = _configuration.TerminalPriceType
@@ -664,7 +664,7 @@ Partial Public Class OrderEntry
             CandidatoInicio2.TerminalParametersRow = _configuration.TerminalSettings
             CandidatoInicio2.ValidFrom = _sessionDate
             CandidatoInicio2.ValidTo = System.DateTime.Now
-            CandidatoInicio2.TipoPrecioComanda = ozz()
+            CandidatoInicio2.TipoPrecioComanda = TarifaInicial()
             CandidatoInicio2.OrderType = Me._orderType
             CandidatoInicio2.FirstIndex = Me.OrderNumber
             CandidatoInicio2.TerminalPriceTypeRow = _configuration.TerminalPriceType
@@ -730,7 +730,7 @@ Partial Public Class OrderEntry
             If Me.ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoProveedor OrElse Me.ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoClienteOProveedor Then
                 CandidatoSincroFin._orderType = Me._orderType
                 CandidatoSincroFin._terminalParams = _configuration.TerminalSettings
-                CandidatoSincroFin._isManual = _configuration.IsManualPricing(obu())
+                CandidatoSincroFin._isManual = _configuration.IsManualPricing(CodigoClientePrecios())
                 CandidatoSincroFin._priceDate = _sessionDate
                 CandidatoSincroFin._profileArticle = PerfilArticulosRow
                 CandidatoSincroFin._article = ArticulosRow

@@ -44,10 +44,10 @@ Partial Public Class OrderEntry
                     ' is blocked, except 1032 while OfferManager.pva is 4.
                     If OfferManager.pva = 4 AndAlso Func = 1032 OrElse (CustomerDisplay Is Nothing OrElse Not CustomerDisplay.FuncionesBloqueadas.Contains(Func)) Then
                         If Forzar OrElse Not IsProcessing Then
-                            ' This is set before opc() and the permission check, so the early
+                            ' This is set before LimpiarTextoPendiente() and the permission check, so the early
                             ' Return below must clear it again.
                             IsProcessing = True
-                            opc()
+                            LimpiarTextoPendiente()
                             Dim Linea As DsComandas.Comandas_LineasRow = Nothing
                             ' Handlers that take Linea see only the first selected row. An empty
                             ' or Nothing selection gives Nothing.
@@ -99,7 +99,7 @@ Partial Public Class OrderEntry
                                     Case 1008
                                         CancelLines(ComandasSel)
                                     Case 1009
-                                        ocv()
+                                        BorrarTicket()
                                     Case 1010
                                         ocw(ValorIN)
                                     Case 1011
@@ -155,7 +155,7 @@ Partial Public Class OrderEntry
                                     Case 1031
                                         oec(ValorIN)
                                     Case 1032
-                                        oef(ValorOriginal)
+                                        TeclearPlu(ValorOriginal)
                                     Case 1033
                                         oeg(ValorIN)
                                     Case 1034
@@ -229,9 +229,9 @@ Partial Public Class OrderEntry
                                     Case 1073
                                         ofr()
                                     Case 1074
-                                        ofz(ValorOriginal, False)
+                                        EjecutarUtilidadExterna(ValorOriginal, False)
                                     Case 2001
-                                        ofz(ValorOriginal, True)
+                                        EjecutarUtilidadExterna(ValorOriginal, True)
                                     Case 1046
                                         ogb(ValorIN)
                                     Case 1093
@@ -299,7 +299,7 @@ Partial Public Class OrderEntry
                                     Case 1106
                                         ohc()
                                     Case 1107
-                                        ohd(ValorIN, "", 0)
+                                        RecuperarTicket(ValorIN, "", 0)
                                     Case 1108
                                         ohe(ComandasSel)
                                     Case 1109
@@ -335,7 +335,7 @@ Partial Public Class OrderEntry
                                     Case 598
                                         ofy()
                                     Case 599
-                                        ohk()
+                                        DejarMesa()
                                 End Select
                                 IsProcessing = False
                             End If
@@ -349,7 +349,7 @@ Partial Public Class OrderEntry
 
     ''' <summary>
     ''' Cancels the given lines, or the line from CurrentOrder.UltimaLineaSubmesa when none are given. Each line is
-    ''' either cancelled through ocu with one shared reason, or reported with the reason it was
+    ''' either cancelled through AnularLinea with one shared reason, or reported with the reason it was
     ''' kept. If okj returns False at any prompt, nothing is cancelled.
     ''' </summary>
     Private Sub CancelLines(ByVal Lineas() As DsComandas.Comandas_LineasRow)
@@ -366,11 +366,11 @@ Partial Public Class OrderEntry
         ' message.
         If Lineas(0) IsNot Nothing Then
             Dim UnaLinea As Boolean = Lineas.Length = 1
-            ' Several lines whose count equals CurrentOrder.NumeroLineasSubmesa(_submesaNumber) go to ocv, the
+            ' Several lines whose count equals CurrentOrder.NumeroLineasSubmesa(_submesaNumber) go to BorrarTicket, the
             ' same routine as function 1009. Every per-line check below is then skipped. A single
             ' line never takes this path.
             If Not UnaLinea AndAlso Lineas.Length = CurrentOrder.NumeroLineasSubmesa(_submesaNumber) Then
-                ocv()
+                BorrarTicket()
                 Return
             End If
             ' When ComandaFacturada_Weblink is set, no line can be cancelled.
@@ -469,7 +469,7 @@ Partial Public Class OrderEntry
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
                         Order2.AgregarLineaArray(NoAnulables, Lin)
                     ElseIf RechargeClient.EsRecargaMovil(Lin.Tipo_Recarga) Then
-                        oqh(Lin)
+                        AbrirHistoricoRecargas(Lin)
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, "")
                         Order2.AgregarLineaArray(NoAnulables, Lin)
                     ElseIf RechargeClient.EsOtraRecarga(Lin.Tipo_Recarga) Then
@@ -544,7 +544,7 @@ Partial Public Class OrderEntry
                             OfferManager.pvg.UnidadesVendidas -= LinAnular.Unidades
                             _stockUpdateHandler?.Invoke(OfferManager.pvg.DepartamentoCod, OfferManager.pvg.DepartamentoDesc, OfferManager.pvg.UnidadesOferta - OfferManager.pvg.UnidadesVendidas)
                         End If
-                        ocu(MotivoAnulacion, LinAnular)
+                        AnularLinea(MotivoAnulacion, LinAnular)
                     Next
                 End If
 

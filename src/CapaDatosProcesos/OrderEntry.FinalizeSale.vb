@@ -104,8 +104,8 @@ Partial Public Class OrderEntry
         ' Nothing happens while printing, or for Recoger and Domicilio orders.
         If Not IsPrinting AndAlso _orderType <> CapaUtil.ModTiposTpv.TiposComanda.Recoger AndAlso _orderType <> CapaUtil.ModTiposTpv.TiposComanda.Domicilio Then
             Dim series As String = ""
-            ' When nqv returns False the method ends without a message.
-            If nqv(series, number, reference) Then
+            ' When PedirDocumentoAbonado returns False the method ends without a message.
+            If PedirDocumentoAbonado(series, number, reference) Then
                 Dim document As DocumentoVenta = DocumentoVenta.gyg(series, number)
                 ' A missing document ends the method in both cases. qhr only decides which message
                 ' is shown.
@@ -271,7 +271,7 @@ Partial Public Class OrderEntry
                                 End If
                                 cardReference = DocumentoVenta.NumeroDocumento(creditSeries, cardDocumentNumber)
                             End If
-                            ' With one card payment, Yes refunds to the card through oss with the
+                            ' With one card payment, Yes refunds to the card through DevolverPagoTarjeta with the
                             ' original Referencia_Visa. No lets the user pick another payment
                             ' method. Cancel is the default and stops the refund. With several
                             ' card payments the user must always pick a method.
@@ -308,7 +308,7 @@ Partial Public Class OrderEntry
                                         If cardLine._paymentMethod Is Nothing Then
                                             Return
                                         End If
-                                        If Not oss(document.Cabecera.Referencia_Visa, cardReference, cardLine._paymentMethod, cardLine._amount) Then
+                                        If Not DevolverPagoTarjeta(document.Cabecera.Referencia_Visa, cardReference, cardLine._paymentMethod, cardLine._amount) Then
                                             Return
                                         End If
                                     End If
@@ -349,8 +349,8 @@ Partial Public Class OrderEntry
                                     Dim cashTotal As Decimal = ReportTotals.ImporteFormaPago(header, 1D)
                                     Dim methodCode As Decimal = ReportTotals.ImporteFormaPago(header, _configuration.PaymentMethod3.Codigo)
                                     ' A positive cash total goes to the drawer handler as a
-                                    ' Devolucion transaction. A negative total goes to nmu as its
-                                    ' absolute value, so -12.50 becomes 12.50. Only the nmu path
+                                    ' Devolucion transaction. A negative total goes to DevolverEfectivo as its
+                                    ' absolute value, so -12.50 becomes 12.50. Only the DevolverEfectivo path
                                     ' sets cashHandled, and only that path can stop the refund.
                                     If cashTotal <> 0D Then
                                         If cashTotal > 0D Then
@@ -360,7 +360,7 @@ Partial Public Class OrderEntry
                                             End If
                                         Else
                                             Dim hasCashMethod As Boolean = _configuration.PaymentMethod3 IsNot Nothing
-                                            If Not nmu(Math.Abs(cashTotal), hasCashMethod, refundCash, refundCashCode, header.TipAmount, header.ChangeAmount, paidAmount, deliveredAmount, changeAmount) Then
+                                            If Not DevolverEfectivo(Math.Abs(cashTotal), hasCashMethod, refundCash, refundCashCode, header.TipAmount, header.ChangeAmount, paidAmount, deliveredAmount, changeAmount) Then
                                                 Return
                                             End If
                                             cashHandled = True
@@ -507,9 +507,9 @@ Partial Public Class OrderEntry
                                 RefreshScreen()
                                 RaiseEvent KitchenTicketCanceled(CType(CInt(creditNote.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento), creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Importe_Entregado, creditNote.Cabecera.Cambio, creditNote.Cabecera.Numero_Articulos)
                                 ' This is reached only on the success path. Every earlier Return
-                                ' leaves the scale lock and nwb untouched.
+                                ' leaves the scale lock and PrepararSiguienteVenta untouched.
                                 ScaleLock.BalanzaPC_Desbloquear(False)
-                                nwb(False, False, False, False, Nothing)
+                                PrepararSiguienteVenta(False, False, False, False, Nothing)
                             End If
                         End If
                     End If
@@ -622,7 +622,7 @@ Partial Public Class OrderEntry
                 MessageBoxError(Traducs.Traducs.Traduc(21585), False, False)
                 Return
             End If
-            If oop(article) Then
+            If EsArticuloVendible(article) Then
                 ' Supplements on an invitation line must pass CurrentOrder.SeVendeEnTerminal, and its reason
                 ' text is shown on refusal.
                 If _currentLine.Invitacion Then
@@ -632,17 +632,17 @@ Partial Public Class OrderEntry
                         Return
                     End If
                 End If
-                If oju(profileArticle, article, quantity) Then
+                If ComprobarEscandalloFijo(profileArticle, article, quantity) Then
                     Dim proportion As Integer = 1
                     Dim combined As Boolean = False
-                    ' nxh may change combined and proportion. Otherwise they stay False and 1.
-                    If nxh(profileArticle, article, combined, proportion) Then
+                    ' ElegirProporcion may change combined and proportion. Otherwise they stay False and 1.
+                    If ElegirProporcion(profileArticle, article, combined, proportion) Then
                         Dim calculator As New ArticlePriceCalculator()
                         calculator.TerminalParametersRow = _configuration.TerminalSettings
                         calculator.ValidFrom = _sessionDate
                         ' Prices are valid from the session date to the current time.
                         calculator.ValidTo = Date.Now
-                        calculator.TipoPrecioComanda = ozz()
+                        calculator.TipoPrecioComanda = TarifaInicial()
                         calculator.OrderType = _orderType
                         calculator.FirstIndex = OrderNumber
                         calculator.TerminalPriceTypeRow = _configuration.TerminalPriceType
@@ -743,9 +743,9 @@ Partial Public Class OrderEntry
                             supplement.Comprobante_Emitido = False
                             supplement.Linea_Aparcada = False
                             CurrentOrder.AgregarSuplemento(supplement, _supplementTable, _currentLine)
-                            ' oml runs only after AgregarSuplemento, and only when AbreComentariosAlVender is true.
+                            ' OfrecerComentariosSuplemento runs only after AgregarSuplemento, and only when AbreComentariosAlVender is true.
                             If _configuration.AbreComentariosAlVender(profileArticle, article) Then
-                                oml(supplement)
+                                OfrecerComentariosSuplemento(supplement)
                             End If
                         End If
                     End If

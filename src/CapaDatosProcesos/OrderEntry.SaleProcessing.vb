@@ -212,7 +212,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The customer code used to decide whether prices may be typed in (the work-order flows).
     ''' </summary>
-    Private Function obu() As Decimal
+    Private Function CodigoClientePrecios() As Decimal
         Return GetCustomerCode()
     End Function
 
@@ -243,7 +243,7 @@ Partial Public Class OrderEntry
     ''' The price tier (1 to 5) the calculators start from: the offer's when one is indicated,
     ''' else the terminal's price type.
     ''' </summary>
-    Private Function ozz() As Decimal
+    Private Function TarifaInicial() As Decimal
         If OfferManager.pva = OrderStatusInfo.OrderStage.Indicado AndAlso OfferManager.pvg.TipoPrecio > 0 Then Return OfferManager.pvg.TipoPrecio
         If _configuration IsNot Nothing AndAlso _configuration.TerminalPriceType IsNot Nothing Then Return _configuration.TerminalCode
         Return 1
@@ -431,7 +431,7 @@ Partial Public Class OrderEntry
         Dim Cambiado As Boolean = False
         For Each Linea As DsComandas.Comandas_LineasRow In Pedido.Lin(1).Select()
             If Linea.Precio_Manual OrElse Linea.PLU <= 0 Then Continue For
-            Dim Precio As Decimal = _configuration.PrecioArticulo(ozz(), Linea.PLU, Perfil)
+            Dim Precio As Decimal = _configuration.PrecioArticulo(TarifaInicial(), Linea.PLU, Perfil)
             If Precio <> 0 AndAlso Precio <> Linea.Precio Then
                 Linea.Precio = Precio
                 Pedido.UpdateLineTotals(Linea)
@@ -958,7 +958,7 @@ Partial Public Class OrderEntry
     ''' Asks which document is refunded: the reference read (series-number, as printed on the
     ''' ticket), or the terminal's last document when none is given.
     ''' </summary>
-    Private Function nqv(ByRef Serie As String, ByRef Numero As Integer, ByVal Referencia As String) As Boolean
+    Private Function PedirDocumentoAbonado(ByRef Serie As String, ByRef Numero As Integer, ByVal Referencia As String) As Boolean
         Referencia = If(Referencia, "").Trim()
         If Referencia = "" Then
             If String.IsNullOrEmpty(_lastSale._series) Then Return False
@@ -979,7 +979,7 @@ Partial Public Class OrderEntry
     ''' Refunds a card payment through the payment gateway of its method. False when the terminal
     ''' has no gateway for it.
     ''' </summary>
-    Private Function oss(ByVal ReferenciaOriginal As String, ByVal Referencia As String, ByVal FormaPago As DsParametrosTpv.FormasDePagoRow, ByVal Importe As Decimal) As Boolean
+    Private Function DevolverPagoTarjeta(ByVal ReferenciaOriginal As String, ByVal Referencia As String, ByVal FormaPago As DsParametrosTpv.FormasDePagoRow, ByVal Importe As Decimal) As Boolean
         If FormaPago Is Nothing OrElse FormaPago.Tipo_Pasarela <= 0 Then Return False
         If ReceiptBuilder Is Nothing Then
             MessageBoxError(Traduc(9332), False, False)
@@ -992,7 +992,7 @@ Partial Public Class OrderEntry
     ''' Pays back cash in a refund made without the cash machine: the whole amount in the cash
     ''' method, handed over and no change.
     ''' </summary>
-    Private Function nmu(ByVal Importe As Decimal, ByVal HayEfectivo As Boolean, ByRef ImporteEfectivo As Decimal, ByRef FormaPagoEfectivo As Decimal,
+    Private Function DevolverEfectivo(ByVal Importe As Decimal, ByVal HayEfectivo As Boolean, ByRef ImporteEfectivo As Decimal, ByRef FormaPagoEfectivo As Decimal,
                          ByVal Entregado As Decimal, ByVal Cambio As Decimal, ByRef Pagado As Decimal, ByRef ImporteEntregado As Decimal, ByRef ImporteCambio As Decimal) As Boolean
         If Not HayEfectivo Then
             MessageBoxError(Traduc(9869), False, False)
@@ -1178,14 +1178,14 @@ Partial Public Class OrderEntry
     ''' A line may be added on a working day other than today only with a warning: False when the
     ''' session date is not today's.
     ''' </summary>
-    Private Function pke() As Boolean
+    Private Function PermitirFechaDistinta() As Boolean
         Return _sessionDate.Date = Date.Today
     End Function
 
     ''' <summary>
     ''' The article may be sold (it is marked sellable).
     ''' </summary>
-    Private Function oop(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+    Private Function EsArticuloVendible(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
         If Articulo Is Nothing Then Return False
         If Not Articulo.Es_Vendible Then
             MessageBoxError(Traduc(9166), False, False)
@@ -1197,7 +1197,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The article read becomes the last one, whose description the customer display shows.
     ''' </summary>
-    Private Sub oyh(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow)
+    Private Sub AnotarUltimoArticulo(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow)
         ExtraText = If(Perfil IsNot Nothing, Perfil.Descripcion, Articulo.Descripcion)
         _extraTextChanged = True
     End Sub
@@ -1205,7 +1205,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' An article that is only sold combined cannot be sold on its own outside a combination.
     ''' </summary>
-    Private Function oyj(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+    Private Function ComprobarSoloCombinado(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
         If Articulo.Es_Activar_Siempre_Combinado AndAlso Not IsSplit AndAlso Not IsCustomerLinked Then
             MessageBoxError(Traduc(10024), False, False)
             Return False
@@ -1216,7 +1216,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' A gift article (paid with points) needs a customer with enough points.
     ''' </summary>
-    Private Function oys(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+    Private Function ComprobarArticuloRegalo(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
         If Not Articulo.Es_Articulo_Regalo OrElse Articulo.Puntos_Necesarios_Articulo_Regalo <= 0 Then Return True
         If ArticleSelection Is Nothing OrElse Not ArticleSelection.IsEnabled OrElse ArticleSelection.ObtenerPuntos(String.Empty) < Articulo.Puntos_Necesarios_Articulo_Regalo Then
             MessageBoxError(Traduc(9391), False, False)
@@ -1228,7 +1228,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The units of an article with a fixed pack (escandallo) must be whole packs.
     ''' </summary>
-    Private Function oju(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Unidades As Decimal) As Boolean
+    Private Function ComprobarEscandalloFijo(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Unidades As Decimal) As Boolean
         If Articulo.Uds_Escandalladas > 1 AndAlso Unidades <> Fix(Unidades) Then
             MessageBoxError(Traduc(9116), False, False)
             Return False
@@ -1240,7 +1240,7 @@ Partial Public Class OrderEntry
     ''' The proportion the article is sold in: when it has proportions (2 to 9 active) the first
     ''' active one is proposed; Proporcion comes back with its number and EsProporcion True.
     ''' </summary>
-    Private Function nxh(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByRef EsProporcion As Boolean, ByRef Proporcion As Integer) As Boolean
+    Private Function ElegirProporcion(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByRef EsProporcion As Boolean, ByRef Proporcion As Integer) As Boolean
         Proporcion = 1
         EsProporcion = False
         If Not _configuration.SeVendeEnProporciones(Perfil, Articulo) Then Return True
@@ -1258,7 +1258,7 @@ Partial Public Class OrderEntry
     ''' The size and colour of an article sold by size and colour, chosen by the user. False when
     ''' the choice is cancelled.
     ''' </summary>
-    Private Function pig(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByRef TallaColor As TallaColorCopa) As Boolean
+    Private Function ElegirTallaColor(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByRef TallaColor As TallaColorCopa) As Boolean
         If Not Articulo.TyC Then Return True
         Dim Aceptado As Boolean = False
         TallaColor.PLU = Articulo.Codigo
@@ -1272,7 +1272,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' A sale of a Jalterix terminal counts against the customer's credit when the customer has one.
     ''' </summary>
-    Private Function oqt(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Unidades As Decimal) As Boolean
+    Private Function ComprobarCreditoCliente(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Unidades As Decimal) As Boolean
         Return _configuration.HasJalterix AndAlso ArticleSelection IsNot Nothing AndAlso ArticleSelection.IsEnabled AndAlso ArticleSelection.CreditLimit > 0
     End Function
 
@@ -1280,7 +1280,7 @@ Partial Public Class OrderEntry
     ''' Articles that ask their price confirm it with the user (Es_Confirmacion_Precio): Precio
     ''' comes back with the price typed and Aceptado True. False when the user cancels.
     ''' </summary>
-    Private Function oba(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Unidades As Decimal, ByRef Precio As Decimal, ByRef Aceptado As Boolean) As Boolean
+    Private Function PedirConfirmacionPrecio(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Unidades As Decimal, ByRef Precio As Decimal, ByRef Aceptado As Boolean) As Boolean
         Aceptado = False
         If Not Articulo.Es_Confirmacion_Precio Then Return True
         Dim Nuevo As Decimal = Precio
@@ -1295,7 +1295,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The amount a voucher or gift cheque article is sold for (0 takes the sale's manual amount).
     ''' </summary>
-    Private Function ooo(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByRef Importe As Decimal) As Boolean
+    Private Function ImporteVale(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByRef Importe As Decimal) As Boolean
         Importe = 0
         Return True
     End Function
@@ -1303,7 +1303,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' A cloakroom article needs the cloakroom to be open on the terminal.
     ''' </summary>
-    Private Function ooz(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+    Private Function ComprobarGuardarropa(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
         If Articulo.Codigo_Guardarropa > 0 AndAlso PerchaWriter Is Nothing Then
             MessageBoxError(Traduc(9130), False, False)
             Return False
@@ -1314,7 +1314,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' A traceable article is sold only in whole units on the terminal.
     ''' </summary>
-    Private Function pgq(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Unidades As Decimal) As Boolean
+    Private Function ComprobarUnidadesTrazables(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Unidades As Decimal) As Boolean
         If Articulo.Trazabilidad_en_TPV AndAlso Unidades <> Fix(Unidades) Then
             MessageBoxError(Traduc(9116), False, False)
             Return False
@@ -1325,7 +1325,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' A voucher article needs a customer to hold the voucher.
     ''' </summary>
-    Private Function oqf(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+    Private Function ComprobarClienteVale(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
         If Articulo.CodigoAsocBono > 0 AndAlso (ArticleSelection Is Nothing OrElse Not ArticleSelection.IsEnabled) AndAlso _orderType <> TiposComanda.LineaTicketEsporadico Then
             MessageBoxError(Traduc(9131), False, False)
             Return False
@@ -1337,7 +1337,7 @@ Partial Public Class OrderEntry
     ''' The lot of a traceable article is asked to the user (Texto comes back with it). False when
     ''' the user cancels.
     ''' </summary>
-    Private Function oca(ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal Unidades As Decimal, ByRef Texto As String) As Boolean
+    Private Function PedirLote(ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal Unidades As Decimal, ByRef Texto As String) As Boolean
         Dim Articulo As DsParametrosTpv.Tpv_ArticulosRow = _configuration.ObtenerArticulo(Codigo)
         If Articulo Is Nothing OrElse Not Articulo.Trazabilidad_en_TPV Then Return True
         Dim Aceptado As Boolean = False
@@ -1348,7 +1348,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' True when the line leaves the article's stock below zero.
     ''' </summary>
-    Private Function obw(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Linea As DsComandas.Comandas_LineasRow) As Boolean
+    Private Function DejaStockNegativo(ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Linea As DsComandas.Comandas_LineasRow) As Boolean
         Dim Ta As New zTableAdapter
         Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT SUM(Stock_Actual) FROM Articulos_Stock WHERE Codigo = @Articulo",
                                                              New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", Articulo.Codigo)})
@@ -1359,14 +1359,14 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' Articles with a sales suggestion open it after the line (CodigoAsocSugerencias).
     ''' </summary>
-    Private Function omr(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+    Private Function AbrirSugerencias(ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow) As Boolean
         Return Articulo.CodigoAsocSugerencias > 0
     End Function
 
     ''' <summary>
     ''' The line just added becomes the selected one, so its suggestions apply to it.
     ''' </summary>
-    Private Sub omk(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub SeleccionarLineaAnyadida(ByVal Linea As DsComandas.Comandas_LineasRow)
         _currentLine = Linea
         HasSelectedLine = True
     End Sub
@@ -1375,16 +1375,16 @@ Partial Public Class OrderEntry
     ''' After a line is registered: the combined or half modes it was priced in end, and the line
     ''' is shown as the last one added.
     ''' </summary>
-    Private Sub nwr(ByVal Linea As DsComandas.Comandas_LineasRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow,
+    Private Sub TerminarLineaRegistrada(ByVal Linea As DsComandas.Comandas_LineasRow, ByVal Articulo As DsParametrosTpv.Tpv_ArticulosRow, ByVal Perfil As DsPerfilesTpv.Tpv_ArticulosPerfilRow,
                     ByVal Calculo As ArticlePriceCalculator, ByVal Contexto As ArticleLineContext, ByVal Combinado As SalesTotals, ByVal Mitad As SummaryTotals)
         _currentLine = Linea
         If IsSplit Then
-            oyi()
-            If _configuration.TerminalSettings.Desactivar_Combinado_Auto Then oyg(False)
+            LimpiarComponentesCombinado()
+            If _configuration.TerminalSettings.Desactivar_Combinado_Auto Then ActivarModoCombinado(False)
         End If
         If IsCustomerLinked Then
-            oyr()
-            oyq(False)
+            LimpiarComponentesMitades()
+            ActivarModoMitades(False)
         End If
         _lastAmount = Linea.Total_Linea
     End Sub
@@ -1392,14 +1392,14 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The line waiting for its voucher order is completed.
     ''' </summary>
-    Private Sub nwe()
+    Private Sub CompletarLineaPendiente()
         _combinedPending = False
     End Sub
 
     ''' <summary>
     ''' The pieces (combined) mode starts or ends; ending it drops its components.
     ''' </summary>
-    Private Sub oyg(ByVal Activar As Boolean)
+    Private Sub ActivarModoCombinado(ByVal Activar As Boolean)
         IsSplit = Activar
         If Not Activar Then
             SplitSource = Nothing
@@ -1411,14 +1411,14 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The components of the combined article are cleared for the next one.
     ''' </summary>
-    Private Sub oyi()
+    Private Sub LimpiarComponentesCombinado()
         If SplitSource IsNot Nothing Then SplitSource.Clear()
     End Sub
 
     ''' <summary>
     ''' The half-and-half mode starts or ends; ending it drops its components.
     ''' </summary>
-    Private Sub oyq(ByVal Activar As Boolean)
+    Private Sub ActivarModoMitades(ByVal Activar As Boolean)
         IsCustomerLinked = Activar
         If Not Activar Then
             MergeSource = Nothing
@@ -1429,7 +1429,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The components of the half-and-half article are cleared for the next one.
     ''' </summary>
-    Private Sub oyr()
+    Private Sub LimpiarComponentesMitades()
         If MergeSource IsNot Nothing Then MergeSource.Clear()
     End Sub
 
@@ -1437,7 +1437,7 @@ Partial Public Class OrderEntry
     ''' Gives a line of the order a first discount percentage (manual when Manual) and totals the
     ''' order again.
     ''' </summary>
-    Private Sub nxf(ByVal Porcentaje As Decimal, ByVal Manual As Boolean, ByVal Linea As DsComandas.Comandas_LineasRow, ByVal SinTotalizar As Boolean)
+    Private Sub AsignarDescuentoLinea(ByVal Porcentaje As Decimal, ByVal Manual As Boolean, ByVal Linea As DsComandas.Comandas_LineasRow, ByVal SinTotalizar As Boolean)
         Linea.Dto1_De_Pct = True
         Linea.Dto1_Pct = Porcentaje
         Linea.Dto1_Manual = Manual
@@ -1449,14 +1449,14 @@ Partial Public Class OrderEntry
     ''' A supplement of a document line added back to the current line: its article, its units
     ''' and, when the document is kept as it was, its price.
     ''' </summary>
-    Private Sub phn(ByVal Suplemento As DsDocumentos.Documentos_SuplementosRow, ByVal Fidelizar As Boolean)
+    Private Sub AnyadirSuplementoDocumento(ByVal Suplemento As DsDocumentos.Documentos_SuplementosRow, ByVal Fidelizar As Boolean)
         AddArticle(Suplemento.PLU, Suplemento.Unidades, False, If(Fidelizar, Suplemento.Precio, 0D), False)
     End Sub
 
     ''' <summary>
     ''' The automatic comments of the article of a supplement are offered for it.
     ''' </summary>
-    Private Sub oml(ByVal Suplemento As DsComandas.Comandas_SuplementosRow)
+    Private Sub OfrecerComentariosSuplemento(ByVal Suplemento As DsComandas.Comandas_SuplementosRow)
         RaiseEvent Comment(_commentsTable, Suplemento, Suplemento.Linea)
     End Sub
 
@@ -1488,22 +1488,22 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The price every line moved to another table takes (-1: each line keeps looking up its own).
     ''' </summary>
-    Private Function nqf(ByVal Tipo As TiposComanda) As Decimal
+    Private Function PrecioTraspaso(ByVal Tipo As TiposComanda) As Decimal
         Return -1D
     End Function
 
     ''' <summary>
     ''' The VAT rate of the lines moved with a fixed price.
     ''' </summary>
-    Private Function nqh(ByVal Tipo As TiposComanda) As Decimal
+    Private Function IvaTraspaso(ByVal Tipo As TiposComanda) As Decimal
         Return 0D
     End Function
 
     ''' <summary>
     ''' The price type (1 to 5) an order of that type opens with.
     ''' </summary>
-    Private Function nqj(ByVal Tipo As TiposComanda) As Decimal
-        Return ozz()
+    Private Function TipoPrecioApertura(ByVal Tipo As TiposComanda) As Decimal
+        Return TarifaInicial()
     End Function
 
 #End Region
@@ -1551,7 +1551,7 @@ Partial Public Class OrderEntry
         If Mesa <= 0 Then Return
         If CurrentOrder.HayDatos() Then CurrentOrder.GuardarComanda()
         Dim Mensaje As String = ""
-        If Not CurrentOrder.AbrirComanda(TiposComanda.Mesa, OrderNumber, Mesa, TerminalNumber, _sessionDate, TerminalId, nqj(TiposComanda.Mesa), Mensaje) Then
+        If Not CurrentOrder.AbrirComanda(TiposComanda.Mesa, OrderNumber, Mesa, TerminalNumber, _sessionDate, TerminalId, TipoPrecioApertura(TiposComanda.Mesa), Mensaje) Then
             MessageBoxError(Mensaje, False, False)
             _tableNumber = 0
             Return
@@ -1650,7 +1650,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The order may be billed in parts: it has lines.
     ''' </summary>
-    Private Function orb(ByVal Pedido As Order2) As Boolean
+    Private Function PuedeFacturarPorPartes(ByVal Pedido As Order2) As Boolean
         If Pedido.Lin(1).Select().Length = 0 Then
             MessageBoxError(Traduc(9116), False, False)
             Return False
@@ -1661,7 +1661,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' Puede is False when lines of the order are not sent to the kitchen yet.
     ''' </summary>
-    Private Sub otp(ByVal Pedido As Order2, ByRef Puede As Boolean)
+    Private Sub ComprobarEnviadaCocina(ByVal Pedido As Order2, ByRef Puede As Boolean)
         For Each Linea As DsComandas.Comandas_LineasRow In Pedido.Lin(1).Select()
             If Linea.Nivel_Impresion > 0 AndAlso Linea.Uds_Impre_Cocina < Linea.Unidades Then
                 Puede = False
@@ -1673,7 +1673,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The order is saved before it is split.
     ''' </summary>
-    Private Function orc(ByVal Pedido As Order2) As Boolean
+    Private Function GuardarAntesDeDividir(ByVal Pedido As Order2) As Boolean
         CurrentOrder.GuardarComanda()
         If CurrentOrder.CadenaExcepcion <> "" Then
             MessageBoxError(CurrentOrder.CadenaExcepcion, False, False)
@@ -1685,7 +1685,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' No line stays selected while the order is split.
     ''' </summary>
-    Private Sub olj()
+    Private Sub DeseleccionarLinea()
         SelectedIndex = -1
         HasSelectedLine = False
         _currentLine = Nothing
@@ -1694,21 +1694,21 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The pending line (waiting for its voucher order) is dropped.
     ''' </summary>
-    Private Sub osu()
+    Private Sub DescartarLineaPendiente()
         _pendingLineState = New PendingLineState
     End Sub
 
     ''' <summary>
     ''' A part that could not be billed gives back what its closing took.
     ''' </summary>
-    Private Sub otv(ByVal Pedido As Order2)
+    Private Sub DeshacerCierreParte(ByVal Pedido As Order2)
         DeshacerTotalizacion(Pedido)
     End Sub
 
     ''' <summary>
     ''' A split ticket takes the keys of the order it comes from and is totalled.
     ''' </summary>
-    Private Sub ojt(ByVal Parte As Order2)
+    Private Sub PrepararParte(ByVal Parte As Order2)
         If Not Parte.HayDatos() Then Return
         Parte.Cabecera.Fecha = _sessionDate
         Parte.Cabecera.Turno = TerminalId
@@ -1719,7 +1719,7 @@ Partial Public Class OrderEntry
     ''' The table the moved lines go to, chosen on the screen among the tables of the salon (0
     ''' when none is chosen).
     ''' </summary>
-    Private Function oxd(ByVal Salon As Integer, ByVal Libres As Boolean) As Integer
+    Private Function ElegirMesaDestino(ByVal Salon As Integer, ByVal Libres As Boolean) As Integer
         Dim Tabla As DataTable = _configuration.SalonesConMesa(LinePrices, Salon)
         Dim Indice As Integer = -1
         Dim Aceptado As Boolean = False
@@ -1755,21 +1755,21 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The table keeps its own order (it is not joined): it is shown as occupied.
     ''' </summary>
-    Private Sub owy(ByVal Mesa As Integer, ByVal Salon As Integer, ByVal Ocupada As Boolean, ByVal Estado As Integer)
+    Private Sub MarcarMesaOcupada(ByVal Mesa As Integer, ByVal Salon As Integer, ByVal Ocupada As Boolean, ByVal Estado As Integer)
         RefreshScreen()
     End Sub
 
     ''' <summary>
     ''' The kitchen is told the order it prepares was split (its number stays).
     ''' </summary>
-    Private Sub ost(ByVal Tipo As TiposComanda, ByVal NumeroCocina As Integer, ByVal Reenviar As Boolean)
+    Private Sub AvisarCocinaDivision(ByVal Tipo As TiposComanda, ByVal NumeroCocina As Integer, ByVal Reenviar As Boolean)
         RefreshPendingItems()
     End Sub
 
     ''' <summary>
     ''' The maxi screen and the salon map show the orders again.
     ''' </summary>
-    Private Sub nvp(ByVal Todo As Boolean, ByVal Forzar As Boolean)
+    Private Sub RefrescarPantallas(ByVal Todo As Boolean, ByVal Forzar As Boolean)
         RefreshScreen()
     End Sub
 
@@ -1781,22 +1781,22 @@ Partial Public Class OrderEntry
     ''' The terminal is ready for the next sale: the combined modes end (unless kept), no sub-table
     ''' or line is selected and the screen starts again.
     ''' </summary>
-    Private Sub nwb(ByVal MantenerCombinado As Boolean, ByVal Facturado As Boolean, ByVal MantenerCliente As Boolean, ByVal MantenerMesa As Boolean, ByVal Siguiente As Object)
+    Private Sub PrepararSiguienteVenta(ByVal MantenerCombinado As Boolean, ByVal Facturado As Boolean, ByVal MantenerCliente As Boolean, ByVal MantenerMesa As Boolean, ByVal Siguiente As Object)
         If Not MantenerCombinado Then
-            oyg(False)
-            oyq(False)
+            ActivarModoCombinado(False)
+            ActivarModoMitades(False)
         End If
         If Not MantenerCliente Then ArticleSelection = New AnonymousLoyaltyAccount()
         If Not MantenerMesa Then _submesaNumber = 0
-        olj()
-        osu()
+        DeseleccionarLinea()
+        DescartarLineaPendiente()
         RefreshScreen()
     End Sub
 
     ''' <summary>
     ''' Selects a sub-table of the order: True when it exists (it then becomes the current one).
     ''' </summary>
-    Private Function pce(ByVal Submesa As Integer, ByVal Nueva As Boolean, ByVal Avisar As Boolean, ByVal Refrescar As Boolean) As Boolean
+    Private Function SeleccionarSubmesa(ByVal Submesa As Integer, ByVal Nueva As Boolean, ByVal Avisar As Boolean, ByVal Refrescar As Boolean) As Boolean
         If Submesa < 0 OrElse CurrentOrder Is Nothing OrElse Not CurrentOrder.HayDatos() Then Return False
         If Not Nueva AndAlso CurrentOrder.Lin(1).Select("Submesa = " & Submesa.ToString()).Length = 0 Then Return False
         _submesaNumber = Submesa
@@ -1809,7 +1809,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The destination of a move must be a table of the salon.
     ''' </summary>
-    Private Function oxb(ByVal Mesa As Integer, ByVal Salon As Integer) As Boolean
+    Private Function EsMesaDelSalon(ByVal Mesa As Integer, ByVal Salon As Integer) As Boolean
         If Mesa <= 0 Then
             MessageBoxError(Traduc(9404), False, False)
             Return False
@@ -1820,21 +1820,21 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The destination of a move is remembered as the terminal's target.
     ''' </summary>
-    Private Sub oxe(ByVal Salon As Integer, ByVal Mesa As Integer)
+    Private Sub RecordarDestino(ByVal Salon As Integer, ByVal Mesa As Integer)
         _targetNumber = Mesa
     End Sub
 
     ''' <summary>
     ''' The destination order is not being billed on another terminal.
     ''' </summary>
-    Private Function oxc(ByVal Mesa As Decimal, ByVal Salon As Decimal) As Boolean
+    Private Function DestinoNoSeFactura(ByVal Mesa As Decimal, ByVal Salon As Decimal) As Boolean
         Return Mesa > 0
     End Function
 
     ''' <summary>
     ''' The sub-table of the destination the lines go to (Submesa -1: a new one).
     ''' </summary>
-    Private Function pcf(ByRef Submesa As Integer, ByVal Destino As Order2, ByVal Preguntar As Boolean, ByVal PermitirNueva As Boolean, ByVal Todas As Boolean, ByVal Refrescar As Boolean) As Boolean
+    Private Function ElegirSubmesaDestino(ByRef Submesa As Integer, ByVal Destino As Order2, ByVal Preguntar As Boolean, ByVal PermitirNueva As Boolean, ByVal Todas As Boolean, ByVal Refrescar As Boolean) As Boolean
         If Submesa <= 0 Then Submesa = 1
         Return True
     End Function
@@ -1842,35 +1842,35 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' A bar order moved to a table takes the table's waiter.
     ''' </summary>
-    Private Sub oxg(ByVal Destino As Order2, ByVal Submesa As Integer, ByVal Salon As Integer)
+    Private Sub AsignarCamareroMesa(ByVal Destino As Order2, ByVal Submesa As Integer, ByVal Salon As Integer)
         If CurrentWaiter IsNot Nothing Then Destino.Cabecera.Empleado_Ultimo = CurrentWaiter.Codigo
     End Sub
 
     ''' <summary>
     ''' The covers are asked for the destination when the terminal asks covers.
     ''' </summary>
-    Private Function oxa(ByVal Salon As Integer, ByRef EstabaVacia As Boolean) As Boolean
+    Private Function PedirComensalesDestino(ByVal Salon As Integer, ByRef EstabaVacia As Boolean) As Boolean
         Return _configuration.TerminalSettings.Pedir_Comensales
     End Function
 
     ''' <summary>
     ''' The destination took its covers: it is saved with them.
     ''' </summary>
-    Private Sub oxi(ByVal Destino As Order2, ByVal Submesa As Integer, ByVal Salon As Integer)
+    Private Sub GuardarComensalesDestino(ByVal Destino As Order2, ByVal Submesa As Integer, ByVal Salon As Integer)
         Destino.TotalizarComanda_Ajustes()
     End Sub
 
     ''' <summary>
     ''' A line moved to another table is no longer parked there.
     ''' </summary>
-    Private Sub nxc(ByVal Linea As DsComandas.Comandas_LineasRow, ByVal Mesa As Decimal)
+    Private Sub DesaparcarLinea(ByVal Linea As DsComandas.Comandas_LineasRow, ByVal Mesa As Decimal)
         Linea.Linea_Aparcada = False
     End Sub
 
     ''' <summary>
     ''' After the move, the source order is totalled again.
     ''' </summary>
-    Private Sub nxd(ByVal Pedido As Order2, ByVal Mesa As Decimal)
+    Private Sub TotalizarOrigen(ByVal Pedido As Order2, ByVal Mesa As Decimal)
         Pedido.TotalizarComanda_Ajustes()
     End Sub
 
@@ -1933,7 +1933,7 @@ Partial Public Class OrderEntry
     ''' TpvBorrarTicket: the whole order is cancelled (each line with the reason asked) and
     ''' deleted.
     ''' </summary>
-    Private Sub ocv()
+    Private Sub BorrarTicket()
         If Not CurrentOrder.HayDatos() Then Return
         If CurrentOrder.BolDocumIniciado Then
             MessageBoxError(Traduc(22457), False, False)
@@ -1942,17 +1942,17 @@ Partial Public Class OrderEntry
         Dim Motivo As String = ""
         If Not RequestReason(2, Motivo) Then Return
         For Each Linea As DsComandas.Comandas_LineasRow In CurrentOrder.Lin(1).Select()
-            ocu(Motivo, Linea)
+            AnularLinea(Motivo, Linea)
         Next
         CurrentOrder.BorrarComandaGuardada()
-        nwb(False, False, False, False, Nothing)
+        PrepararSiguienteVenta(False, False, False, False, Nothing)
     End Sub
 
     ''' <summary>
     ''' Cancels one line of the order (with the reason given): it leaves the order with what hangs
     ''' from it and the order is totalled again.
     ''' </summary>
-    Private Sub ocu(ByVal Motivo As String, ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub AnularLinea(ByVal Motivo As String, ByVal Linea As DsComandas.Comandas_LineasRow)
         If Motivo <> "" Then AnotarLog(String.Format("{0} {1} x {2}: {3}", CurrentOrder.ClaveMonitor, Linea.Unidades, Linea.Descripcion.Trim(), Motivo))
         CurrentOrder.QuitarLinea(Linea)
         CurrentOrder.TotalizarComanda_Ajustes()
@@ -1964,7 +1964,7 @@ Partial Public Class OrderEntry
         CurrentOrder.Cabecera.Numero_Ticket_Aparcado = NumeroDe(Valor)
         CurrentOrder.GuardarComanda()
         CurrentOrder.LiberarBloqueo()
-        nwb(False, False, False, False, Nothing)
+        PrepararSiguienteVenta(False, False, False, False, Nothing)
     End Sub
 
     ''' <summary>TpvTicketFactura: closes the order asking its document.</summary>
@@ -1991,7 +1991,7 @@ Partial Public Class OrderEntry
     Private Sub odd(ByVal Valor As String)
         Dim Serie As String = ""
         Dim Numero As Integer
-        If Not nqv(Serie, Numero, Valor) Then Return
+        If Not PedirDocumentoAbonado(Serie, Numero, Valor) Then Return
         Dim Documento As DocumentoVenta = DocumentoVenta.gyg(Serie, Numero)
         If Not Documento.HayDatos() Then
             MessageBoxError(String.Format(Traduc(21943), DocumentoVenta.NumeroDocumento(Serie, Numero)), False, False)
@@ -2031,7 +2031,7 @@ Partial Public Class OrderEntry
     Private Sub odn(ByVal Valor As String)
         Dim Serie As String = ""
         Dim Numero As Integer
-        If Not nqv(Serie, Numero, Valor) Then Return
+        If Not PedirDocumentoAbonado(Serie, Numero, Valor) Then Return
         Dim Documento As DocumentoVenta = DocumentoVenta.gyg(Serie, Numero)
         If Not Documento.HayDatos() Then
             MessageBoxError(String.Format(Traduc(21943), DocumentoVenta.NumeroDocumento(Serie, Numero)), False, False)
@@ -2166,7 +2166,7 @@ Partial Public Class OrderEntry
     Private Sub oeb(ByVal Valor As String, ByVal Lineas() As DsComandas.Comandas_LineasRow)
         If Lineas Is Nothing Then Return
         For Each Linea As DsComandas.Comandas_LineasRow In Lineas
-            nxf(NumeroDe(Valor), True, Linea, True)
+            AsignarDescuentoLinea(NumeroDe(Valor), True, Linea, True)
         Next
         CurrentOrder.TotalizarComanda_Ajustes()
     End Sub
@@ -2179,7 +2179,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' TpvPLU: adds the article typed ("units*code" or the code alone).
     ''' </summary>
-    Private Sub oef(ByVal Valor As String)
+    Private Sub TeclearPlu(ByVal Valor As String)
         Dim Texto As String = If(Valor, "").Trim()
         Dim Unidades As Decimal = 1
         Dim Asterisco As Integer = Texto.IndexOf("*"c)
@@ -2200,9 +2200,9 @@ Partial Public Class OrderEntry
     ''' <summary>TpvCombinado: the next articles are combined (pieces) or the combination ends.</summary>
     Private Sub oeh()
         If IsSplit Then
-            oyg(False)
+            ActivarModoCombinado(False)
         Else
-            oyg(True)
+            ActivarModoCombinado(True)
             SplitSource = New SalesTotals
         End If
         RefreshScreen()
@@ -2375,7 +2375,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' TpvUtilidadExterna: runs the program typed (waiting for it to end with Esperar).
     ''' </summary>
-    Private Sub ofz(ByVal Programa As String, ByVal Esperar As Boolean)
+    Private Sub EjecutarUtilidadExterna(ByVal Programa As String, ByVal Esperar As Boolean)
         If String.IsNullOrWhiteSpace(Programa) Then Return
         Try
             Dim Proceso As Process = Process.Start(Programa.Trim())
@@ -2508,7 +2508,7 @@ Partial Public Class OrderEntry
 
     ''' <summary>TpvSubmesas: the sub-table typed becomes the current one (a new one when it has no lines).</summary>
     Private Sub ohb(ByVal Valor As String)
-        pce(CInt(NumeroDe(Valor)), True, True, True)
+        SeleccionarSubmesa(CInt(NumeroDe(Valor)), True, True, True)
     End Sub
 
     Private Sub ohc()
@@ -2518,7 +2518,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' TpvRecuperarTicket: a parked ticket (by its reference) becomes the current order again.
     ''' </summary>
-    Private Sub ohd(ByVal Valor As String, ByVal Texto As String, ByVal Mesa As Integer)
+    Private Sub RecuperarTicket(ByVal Valor As String, ByVal Texto As String, ByVal Mesa As Integer)
         Dim Referencia As Decimal = NumeroDe(Valor)
         If Referencia <= 0 Then
             AbrirPantalla(FuncionesTpv.TpvRecuperarTicket)
@@ -2612,12 +2612,12 @@ Partial Public Class OrderEntry
     ''' Function 599: at a table the table is left with its order kept (saved and released, as a
     ''' parked ticket is); elsewhere the terminal's session closes.
     ''' </summary>
-    Private Sub ohk()
+    Private Sub DejarMesa()
         If TableNumber > 0 Then
             If CurrentOrder.HayDatos() Then CurrentOrder.GuardarComanda()
             CurrentOrder.LiberarBloqueo()
             SelectTable(0)
-            nwb(False, False, False, False, Nothing)
+            PrepararSiguienteVenta(False, False, False, False, Nothing)
             Return
         End If
         RaiseEvent CloseRequested()
@@ -2627,7 +2627,7 @@ Partial Public Class OrderEntry
     ''' A mobile top-up line cannot be cancelled from the order: the top-up history opens, where
     ''' it is cancelled with its provider.
     ''' </summary>
-    Private Sub oqh(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub AbrirHistoricoRecargas(ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvHistorialRecargas)
     End Sub
 
@@ -2641,7 +2641,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' Runs before every function: the pending text of the display is cleared.
     ''' </summary>
-    Private Sub opc()
+    Private Sub LimpiarTextoPendiente()
         _extraTextChanged = False
     End Sub
 
@@ -2664,7 +2664,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' Starts the state of a new session: no table, sub-table or reserved numbers.
     ''' </summary>
-    Private Sub nsq()
+    Private Sub IniciarEstadoSesion()
         _tableNumber = 0
         _submesaNumber = 0
         _numerosReservados.Clear()
@@ -2674,7 +2674,7 @@ Partial Public Class OrderEntry
     ''' The terminal can sell: it has its series (a handheld with its work group). False with the
     ''' reason in Mensaje.
     ''' </summary>
-    Private Function nqc(ByVal Terminal As Integer, ByVal Handy As Boolean, ByVal Grupo As DsParametrosHandyTPV.GruposTrabajoRow, ByRef Mensaje As String) As Boolean
+    Private Function PuedeVender(ByVal Terminal As Integer, ByVal Handy As Boolean, ByVal Grupo As DsParametrosHandyTPV.GruposTrabajoRow, ByRef Mensaje As String) As Boolean
         If Handy AndAlso Grupo Is Nothing Then
             Mensaje = Traduc(9106)
             Return False
@@ -2690,28 +2690,28 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The payment methods of the terminal are read.
     ''' </summary>
-    Private Sub ovo()
+    Private Sub LeerFormasPago()
         PaymentMethods2 = _configuration.rlf(ObtenerTotalesInforme(True))
     End Sub
 
     ''' <summary>
     ''' The articles of the terminal's price list are read.
     ''' </summary>
-    Private Sub nod()
+    Private Sub LeerArticulos()
         LoadPriceList(_configuration.GetPriceListTable(GetCurrentPriceList()))
     End Sub
 
     ''' <summary>
     ''' The sale context starts empty.
     ''' </summary>
-    Private Sub opd()
+    Private Sub IniciarContextoVenta()
         DatosVenta = New DatosVenta
     End Sub
 
     ''' <summary>
     ''' The display starts with no text.
     ''' </summary>
-    Private Sub oph()
+    Private Sub IniciarVisor()
         ExtraText = ""
         _extraTextChanged = False
     End Sub
@@ -2719,14 +2719,14 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The drawer records the opening cash of the session.
     ''' </summary>
-    Private Sub nmt(ByVal Terminal As Integer)
+    Private Sub AnotarEfectivoApertura(ByVal Terminal As Integer)
         If CashDrawer IsNot Nothing AndAlso InitialCash <> 0 Then CashDrawer.Abrir(InitialCash)
     End Sub
 
     ''' <summary>
     ''' The last document of the terminal is known to the ledger.
     ''' </summary>
-    Private Sub ozx()
+    Private Sub AnotarUltimoDocumentoTerminal()
         If DocumentLedger Is Nothing Then Return
         DocumentLedger.AutoNewOrder = _orderType = TiposComanda.Barra
     End Sub
@@ -2734,7 +2734,7 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The loyalty card service of the session starts with no card read.
     ''' </summary>
-    Private Sub oqj()
+    Private Sub IniciarFidelizacion()
         _cardResponse = Nothing
     End Sub
 
@@ -2742,7 +2742,7 @@ Partial Public Class OrderEntry
     ''' The shift profile just created starts the session's shift: the guest count of the previous
     ''' sale is forgotten.
     ''' </summary>
-    Private Sub osp()
+    Private Sub IniciarTurno()
         _previousGuestCount = 0
         _savedChairCount = 0
     End Sub
@@ -2750,14 +2750,14 @@ Partial Public Class OrderEntry
     ''' <summary>
     ''' The terminal is registered as the owner of its device.
     ''' </summary>
-    Private Sub ovp(ByVal Entrada As OrderEntry)
+    Private Sub RegistrarDispositivo(ByVal Entrada As OrderEntry)
         DeviceIdentifier = Device2
     End Sub
 
     ''' <summary>
     ''' A handheld starts on its work group's default salon.
     ''' </summary>
-    Private Sub ovn()
+    Private Sub IniciarSalonHandy()
         If WorkGroup IsNot Nothing AndAlso Not WorkGroup.IsNull("Salon_Defecto") Then OrderNumber = CInt(WorkGroup("Salon_Defecto"))
     End Sub
 

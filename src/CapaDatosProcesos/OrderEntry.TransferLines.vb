@@ -170,7 +170,7 @@ Partial Public Class OrderEntry
         End If
 
 
-        If Not oxb(mesaDestino, salonDestino) Then Exit Sub
+        If Not EsMesaDelSalon(mesaDestino, salonDestino) Then Exit Sub
 
         ' With several matching rows, _tableSelector chooses and may ask to abort. One row gives
         ' its Codigo. Otherwise SalonPorDefecto supplies the salon.
@@ -198,10 +198,10 @@ Partial Public Class OrderEntry
 
         If salonDestino = 0 Then Exit Sub
 
-        oxe(salonDestino, mesaDestino)
+        RecordarDestino(salonDestino, mesaDestino)
         ' A move onto the same salon and table is skipped.
         If CurrentOrder.Cabecera.Salon_Barra = salonDestino AndAlso CurrentOrder.Cabecera.Numero_Referencia = mesaDestino Then Exit Sub
-        If Not oxc(New Decimal(mesaDestino), New Decimal(salonDestino)) Then Exit Sub
+        If Not DestinoNoSeFactura(New Decimal(mesaDestino), New Decimal(salonDestino)) Then Exit Sub
 
         ' When absc() holds on a handheld, only tables 1 to 3 are accepted.
         If AppConfiguration.absc() AndAlso IsHandy AndAlso mesaDestino > 3 Then
@@ -237,7 +237,7 @@ Partial Public Class OrderEntry
 
 
         ' The destination is always opened as a table order, even for a bar source.
-        If Not TpvAlQueTranferir.AbrirComanda(ModTiposTpv.TiposComanda.Mesa, salonDestino, mesaDestino, TerminalNumber, _sessionDate, TerminalId, nqj(ModTiposTpv.TiposComanda.Mesa), DsDebeSer) Then
+        If Not TpvAlQueTranferir.AbrirComanda(ModTiposTpv.TiposComanda.Mesa, salonDestino, mesaDestino, TerminalNumber, _sessionDate, TerminalId, TipoPrecioApertura(ModTiposTpv.TiposComanda.Mesa), DsDebeSer) Then
             MessageBoxError(DsDebeSer, False, False)
             Exit Sub
         ElseIf TpvAlQueTranferir.Cabecera.Personal Then
@@ -281,17 +281,17 @@ Partial Public Class OrderEntry
                 bdPasarAlCliente_Market = True
             End If
 
-            ' Lin is the destination sub-table receiving the lines. A -1 from pcf means one past
+            ' Lin is the destination sub-table receiving the lines. A -1 from ElegirSubmesaDestino means one past
             ' the value of MayorSubmesa().
             Dim Lin As Integer = 1
 
             If TpvAlQueTranferir.bcfm Then
-                If Not pcf(Lin, TpvAlQueTranferir, False, True, False, True) Then Exit Sub
+                If Not ElegirSubmesaDestino(Lin, TpvAlQueTranferir, False, True, False, True) Then Exit Sub
                 If Lin = -1 Then Lin = TpvAlQueTranferir.MayorSubmesa() + 1
             End If
             If _orderType = ModTiposTpv.TiposComanda.Barra Then
-                oyg(False)
-                oyq(False)
+                ActivarModoCombinado(False)
+                ActivarModoMitades(False)
             End If
 
             ' Surcharge and tip handling, and the discount source priority below, depend on the
@@ -299,12 +299,12 @@ Partial Public Class OrderEntry
             Dim bdSePuedePasarEl_Recargo_De_Propina As Boolean = Not TpvAlQueTranferir.bcdm
 
             If _orderType <> ModTiposTpv.TiposComanda.Mesa Then
-                oxg(TpvAlQueTranferir, Lin, salonDestino)
+                AsignarCamareroMesa(TpvAlQueTranferir, Lin, salonDestino)
             End If
 
-            ' Covers are asked only for a bar source whose destination has no covers and when oxa
+            ' Covers are asked only for a bar source whose destination has no covers and when PedirComensalesDestino
             ' holds.
-            If _orderType <> ModTiposTpv.TiposComanda.Mesa AndAlso TpvAlQueTranferir.Cabecera.Comensales <= 0 AndAlso oxa(salonDestino, bdLaComandaDestinoEstabaVacia) Then
+            If _orderType <> ModTiposTpv.TiposComanda.Mesa AndAlso TpvAlQueTranferir.Cabecera.Comensales <= 0 AndAlso PedirComensalesDestino(salonDestino, bdLaComandaDestinoEstabaVacia) Then
 
                 Dim bdLaSeleccionCars_estuvo_Bien As Boolean = False
                 Dim ComensalesEstimados, SeleccionCars_ As Integer
@@ -329,7 +329,7 @@ Partial Public Class OrderEntry
                 ' The count is written only when the flag came back False.
                 If Not bdLaSeleccionCars_estuvo_Bien Then
                     TpvAlQueTranferir.AsignarComensales(SeleccionCars_)
-                    oxi(TpvAlQueTranferir, Lin, salonDestino)
+                    GuardarComensalesDestino(TpvAlQueTranferir, Lin, salonDestino)
                 End If
             End If
 
@@ -339,10 +339,10 @@ Partial Public Class OrderEntry
 
             ' A value of zero or more fixes one price and VAT rate for every moved line. A
             ' negative value makes each line look both up from its PLU.
-            Dim d_PlazosDeEntrega As Decimal = nqf(ModTiposTpv.TiposComanda.Mesa)
+            Dim d_PlazosDeEntrega As Decimal = PrecioTraspaso(ModTiposTpv.TiposComanda.Mesa)
             If d_PlazosDeEntrega >= 0 Then
                 slPrecioBasico = d_PlazosDeEntrega
-                slTipoIVA = nqh(ModTiposTpv.TiposComanda.Mesa)
+                slTipoIVA = IvaTraspaso(ModTiposTpv.TiposComanda.Mesa)
             End If
 
             ' Both orders are handed to Monitor before any line moves.
@@ -357,7 +357,7 @@ Partial Public Class OrderEntry
 
                     For Each Lin2 As DsComandas.Comandas_LineasRow In DgVentasNormales
 
-                        nxc(Lin2, TpvAlQueTranferir.Cabecera.Mesa)
+                        DesaparcarLinea(Lin2, TpvAlQueTranferir.Cabecera.Mesa)
                         ' When abnl holds, RelacionesPublicas is cleared on lines that are not
                         ' Entrada.
                         If AppConfiguration.abnl() AndAlso Not Lin2.Entrada Then
@@ -404,7 +404,7 @@ Partial Public Class OrderEntry
                     AnyadirTiposDeIva_Desdoblados = True
                 End If
 
-                nxd(CurrentOrder, TpvAlQueTranferir.Cabecera.Mesa)
+                TotalizarOrigen(CurrentOrder, TpvAlQueTranferir.Cabecera.Mesa)
 
                 Dim Comensales As Decimal = TpvAlQueTranferir.Cabecera.Comensales + CurrentOrder.Cabecera.Comensales
                 ' Tips add up; for example, 2.00 and 1.50 give 3.50.
@@ -597,7 +597,7 @@ Partial Public Class OrderEntry
 
                     ScaleLock.BalanzaPC_InicializarDisplayBalanza()
 
-                    nwb(IsSplit AndAlso _configuration.TerminalSettings.NoDesactivar_Combinado_AL_Cerrar_Ticket, False, False, False, Nothing)
+                    PrepararSiguienteVenta(IsSplit AndAlso _configuration.TerminalSettings.NoDesactivar_Combinado_AL_Cerrar_Ticket, False, False, False, Nothing)
                     Exit Sub
                 End If
 
