@@ -25,8 +25,8 @@ Partial Public Class FiscalInvoiceBuilder
         ' Otherwise the recipient block is left empty.
         Dim tieneCliente As Boolean = tipoDocCliente > 0 AndAlso String.IsNullOrEmpty(nifCliente) = False
 
-        Dim tipoDocumento As ModTiposTpv.TiposDocumento = hpj(documento.Cabecera.Tipo)
-        Dim tipoFiscal = hpj(tipoDocumento, tieneCliente, tipoOrigen)
+        Dim tipoDocumento As ModTiposTpv.TiposDocumento = TipoDocumentoCabecera(documento.Cabecera.Tipo)
+        Dim tipoFiscal = TipoFiscalDocumento(tipoDocumento, tieneCliente, tipoOrigen)
         ' Item2 False means this document type produces no fiscal record, so the function returns
         ' without an error.
         If Not tipoFiscal.Item2 Then Return (Nothing, "")
@@ -87,7 +87,7 @@ Partial Public Class FiscalInvoiceBuilder
                 If participante.ValorID_Error <> "" Then Return (Nothing, String.Format("ERROR EN LOS DATOS DEL CLIENTE: {0}", participante.ValorID_Error))
             End If
 
-            failModel.Destinatario_TipoID = hpj(participante.TipoID)
+            failModel.Destinatario_TipoID = TipoIdentificacionFiscal(participante.TipoID)
             failModel.Destinatario_ValorID = participante.ValorID
             failModel.Destinatario_Descripcion = nombreCliente
             failModel.Destinatario_CodigoPostal = documento.Cabecera.CP_Cliente
@@ -102,7 +102,7 @@ Partial Public Class FiscalInvoiceBuilder
         ' Convert.ToInt32 throws rather than truncating when the number does not fit an Int32.
         failModel.Numero = Convert.ToInt32(documento.Cabecera.Numero)
         failModel.FechaEmision = DateTimeOffset.Now
-        failModel.FechaOperacion = hpj(documento.Cabecera, offset)
+        failModel.FechaOperacion = ObtenerFechaOperacion(documento.Cabecera, offset)
         failModel.Descripcion = "Factura TPV"
         failModel.ImporteTotal = documento.Cabecera.Total_Documento
         If tipoDocumento = ModTiposTpv.TiposDocumento.FacturaRectificativa Then
@@ -119,7 +119,7 @@ Partial Public Class FiscalInvoiceBuilder
         ' Serie_Albaran/Num_Albaran, unless incluirTodasLineas asks for the ticket's own lines.
         If incluirTodasLineas OrElse tipoDocumento <> ModTiposTpv.TiposDocumento.TicketARectificar Then
             For Each row As DsDocumentos.Documentos_LineasRow In documento.Lin(1).Select()
-                Dim errorLinea As String = hpj(failModel, regimenIva, row)
+                Dim errorLinea As String = AnyadirLineaFiscal(failModel, regimenIva, row)
                 ' The first line error aborts the build, so no partial record is returned.
                 If errorLinea <> "" Then Return (Nothing, errorLinea)
             Next
@@ -139,7 +139,7 @@ Partial Public Class FiscalInvoiceBuilder
                     adaptador.Fill(lineasAlbaran, "*", "Documentos_Lineas", key, "", False, True, "")
 
                     For Each lineaAlbaran As DsDocumentos.Documentos_LineasRow In lineasAlbaran.Select()
-                        Dim errorLinea As String = hpj(failModel, regimenIva, lineaAlbaran)
+                        Dim errorLinea As String = AnyadirLineaFiscal(failModel, regimenIva, lineaAlbaran)
                         If errorLinea <> "" Then Return (Nothing, errorLinea)
                     Next
                 End If
@@ -148,11 +148,11 @@ Partial Public Class FiscalInvoiceBuilder
 
         ' Only the five header VAT slots are reported. A sixth rate would have no slot.
         failModel.DesgloseIva = New List(Of FraCoreInfo_DesgloseIva)
-        hpj(failModel.DesgloseIva, documento.Cabecera.Base1, documento.Cabecera.IVA1, documento.Cabecera.Importe_IVA1, 0D, 0D)
-        hpj(failModel.DesgloseIva, documento.Cabecera.Base2, documento.Cabecera.IVA2, documento.Cabecera.Importe_IVA2, 0D, 0D)
-        hpj(failModel.DesgloseIva, documento.Cabecera.Base3, documento.Cabecera.IVA3, documento.Cabecera.Importe_IVA3, 0D, 0D)
-        hpj(failModel.DesgloseIva, documento.Cabecera.Base4, documento.Cabecera.IVA4, documento.Cabecera.Importe_IVA4, 0D, 0D)
-        hpj(failModel.DesgloseIva, documento.Cabecera.Base5, documento.Cabecera.IVA5, documento.Cabecera.Importe_IVA5, 0D, 0D)
+        AnyadirTipoIva(failModel.DesgloseIva, documento.Cabecera.Base1, documento.Cabecera.IVA1, documento.Cabecera.Importe_IVA1, 0D, 0D)
+        AnyadirTipoIva(failModel.DesgloseIva, documento.Cabecera.Base2, documento.Cabecera.IVA2, documento.Cabecera.Importe_IVA2, 0D, 0D)
+        AnyadirTipoIva(failModel.DesgloseIva, documento.Cabecera.Base3, documento.Cabecera.IVA3, documento.Cabecera.Importe_IVA3, 0D, 0D)
+        AnyadirTipoIva(failModel.DesgloseIva, documento.Cabecera.Base4, documento.Cabecera.IVA4, documento.Cabecera.Importe_IVA4, 0D, 0D)
+        AnyadirTipoIva(failModel.DesgloseIva, documento.Cabecera.Base5, documento.Cabecera.IVA5, documento.Cabecera.Importe_IVA5, 0D, 0D)
 
         Return (failModel, "")
     End Function
@@ -169,7 +169,7 @@ Partial Public Class FiscalInvoiceBuilder
     End Function
 
     ''' <summary>The document type stored in a header.</summary>
-    Private Shared Function hpj(ByVal tipo As Decimal) As ModTiposTpv.TiposDocumento
+    Private Shared Function TipoDocumentoCabecera(ByVal tipo As Decimal) As ModTiposTpv.TiposDocumento
         Return CType(CInt(tipo), ModTiposTpv.TiposDocumento)
     End Function
 
@@ -181,7 +181,7 @@ Partial Public Class FiscalInvoiceBuilder
     ''' correct was a ticket). Delivery notes, orders, gift and zero tickets and cash entries are
     ''' not reported.
     ''' </summary>
-    Private Shared Function hpj(ByVal tipo As ModTiposTpv.TiposDocumento, ByVal conCliente As Boolean, ByVal tipoOrigen As ModTiposTpv.TiposDocumento) As (VellaLio.Taxes.FiscalDocumentTypeID, Boolean)
+    Private Shared Function TipoFiscalDocumento(ByVal tipo As ModTiposTpv.TiposDocumento, ByVal conCliente As Boolean, ByVal tipoOrigen As ModTiposTpv.TiposDocumento) As (VellaLio.Taxes.FiscalDocumentTypeID, Boolean)
         Select Case tipo
             Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.TicketMesa, ModTiposTpv.TiposDocumento.FacturaSimplificada
                 Return (If(conCliente, VellaLio.Taxes.FiscalDocumentTypeID.FacturaSimplificadaIdentificada, VellaLio.Taxes.FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada), True)
@@ -202,7 +202,7 @@ Partial Public Class FiscalInvoiceBuilder
     End Function
 
     ''' <summary>The fiscal identification type of the customer's document.</summary>
-    Private Shared Function hpj(ByVal tipoID As ControlFiscal.ParticipanteFiscal.EnumTipoID) As VellaLio.Taxes.IdDocumentTypeID
+    Private Shared Function TipoIdentificacionFiscal(ByVal tipoID As ControlFiscal.ParticipanteFiscal.EnumTipoID) As VellaLio.Taxes.IdDocumentTypeID
         Select Case tipoID
             Case ControlFiscal.ParticipanteFiscal.EnumTipoID.T01_NIF : Return VellaLio.Taxes.IdDocumentTypeID.NIF
             Case ControlFiscal.ParticipanteFiscal.EnumTipoID.T02_NIF_IVA : Return VellaLio.Taxes.IdDocumentTypeID.EU_VAT
@@ -217,7 +217,7 @@ Partial Public Class FiscalInvoiceBuilder
     ''' <summary>
     ''' When the sale took place: the document's date at its closing time, in the run's offset.
     ''' </summary>
-    Private Shared Function hpj(ByVal cabecera As DsDocumentos.Documentos_CabeceraRow, ByVal offset As TimeSpan) As DateTimeOffset
+    Private Shared Function ObtenerFechaOperacion(ByVal cabecera As DsDocumentos.Documentos_CabeceraRow, ByVal offset As TimeSpan) As DateTimeOffset
         Dim fecha As Date = If(cabecera.IsNull("Fecha"), Date.Today, cabecera.Fecha.Date)
         If Not cabecera.IsNull("Hora_Cierre") Then fecha = fecha.Add(cabecera.Hora_Cierre.TimeOfDay)
         Return New DateTimeOffset(fecha, offset)
@@ -227,7 +227,7 @@ Partial Public Class FiscalInvoiceBuilder
     ''' Adds a sold line to the fiscal record (lines without units are left out). The line's own
     ''' VAT regime, when forced, replaces the document's. "" or the error.
     ''' </summary>
-    Private Shared Function hpj(ByVal info As FraCoreInfo, ByVal regimenIva As VellaLio.Taxes.ES.RegimenIvaID, ByVal linea As DsDocumentos.Documentos_LineasRow) As String
+    Private Shared Function AnyadirLineaFiscal(ByVal info As FraCoreInfo, ByVal regimenIva As VellaLio.Taxes.ES.RegimenIvaID, ByVal linea As DsDocumentos.Documentos_LineasRow) As String
         Dim unidades As Decimal = If(linea.IsNull("Unidades"), 0D, linea.Unidades)
         If unidades = 0 Then Return ""
         If linea.IsNull("IVA") Then Return String.Format("LÍNEA {0} SIN IVA", linea.Linea)
@@ -249,7 +249,7 @@ Partial Public Class FiscalInvoiceBuilder
     End Function
 
     ''' <summary>Adds one VAT rate of the header to the breakdown (rates with no base are left out).</summary>
-    Private Shared Sub hpj(ByVal desglose As List(Of FraCoreInfo_DesgloseIva), ByVal base As Decimal, ByVal porcentaje As Decimal, ByVal cuota As Decimal,
+    Private Shared Sub AnyadirTipoIva(ByVal desglose As List(Of FraCoreInfo_DesgloseIva), ByVal base As Decimal, ByVal porcentaje As Decimal, ByVal cuota As Decimal,
                            ByVal porcentajeRE As Decimal, ByVal cuotaRE As Decimal)
         If base = 0D AndAlso cuota = 0D Then Return
         desglose.Add(New FraCoreInfo_DesgloseIva With {.BaseImponible = base, .PorcentajeIVA = porcentaje, .CuotaIVA = cuota, .PorcentajeRE = porcentajeRE, .CuotaRE = cuotaRE})
