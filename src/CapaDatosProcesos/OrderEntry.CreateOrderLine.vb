@@ -817,7 +817,7 @@ Partial Public Class OrderEntry
     ' A consumption number is stored only for take-away lines with consumption control active and
     ' data loaded.
     If priceCalculator.IsTakeAway AndAlso _configuration.TerminalSettings.Activar_Control_Consumiciones AndAlso ConsumptionControl.HayDatos() Then
-      line.Numero_Consumicion = ConsumptionControl.qir.Numero
+      line.Numero_Consumicion = ConsumptionControl.ConsumicionLeida.Numero
     Else
       line.Numero_Consumicion = 0D
     End If

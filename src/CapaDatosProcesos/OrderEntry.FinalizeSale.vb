@@ -444,7 +444,7 @@ Partial Public Class OrderEntry
                                 ' below assigns to creditNote.Cabecera.
                                 creditNote.Grabar(False, True, True, True)
                                 If serials.Count > 0 Then
-                                    SerialNumberRegistry.qit(serials)
+                                    SerialNumberRegistry.LiberarNumeros(serials)
                                 End If
                                 PerchaWriter.qql(hangers)
                                 Dim printError As String = ""

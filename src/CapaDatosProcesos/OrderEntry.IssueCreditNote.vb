@@ -340,7 +340,7 @@ Partial Public Class OrderEntry
         documento.ActualizarDocumentoAbonado()
 
         If listaSeries.Count > 0 Then
-            SerialNumberRegistry.qit(listaSeries)
+            SerialNumberRegistry.LiberarNumeros(listaSeries)
         End If
 
         PerchaWriter.qql(perchas)

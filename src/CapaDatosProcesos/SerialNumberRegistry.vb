@@ -13,10 +13,10 @@ Public Class SerialNumberRegistry
     ''' <summary>
     ''' The consumption read to be redeemed with the next take-away line (Nothing when none).
     ''' </summary>
-    Public qir As DsConsumiciones.ConsumicionesDiscotecaRow
+    Public ConsumicionLeida As DsConsumiciones.ConsumicionesDiscotecaRow
 
     Public Function HayDatos() As Boolean
-        Return qir IsNot Nothing
+        Return ConsumicionLeida IsNot Nothing
     End Function
 
     ''' <summary>
@@ -34,7 +34,7 @@ Public Class SerialNumberRegistry
     ''' <summary>
     ''' The serial numbers a credit note gives back may be sold again.
     ''' </summary>
-    Public Shared Sub qit(ByVal Numeros As List(Of Decimal))
+    Public Shared Sub LiberarNumeros(ByVal Numeros As List(Of Decimal))
         If Numeros Is Nothing Then Return
         SyncLock NumerosVendidos
             For Each Numero As Decimal In Numeros
