@@ -12,7 +12,7 @@ Public Class ProfileRecordLoader
     ''' <summary>
     ''' The profile's configuration row, Nothing until a profile is read.
     ''' </summary>
-    Public vcb As DsConfig_SyleNex.Config_SyleNexRow
+    Public FilaConfiguracion As DsConfig_SyleNex.Config_SyleNexRow
 
     ''' <summary>
     ''' ConIdiomas and ConSalones link the language and salon lines; Transaccionable is the base
@@ -35,7 +35,7 @@ Public Class ProfileRecordLoader
     End Sub
 
     Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
-        vcb = CType(dr, DsConfig_SyleNex.Config_SyleNexRow)
+        FilaConfiguracion = CType(dr, DsConfig_SyleNex.Config_SyleNexRow)
     End Sub
 
 End Class

@@ -33,16 +33,16 @@ Partial Public Class SyleNexPublisher
 
         Dim _profileLoader As New ProfileRecordLoader(True, True, True)
         _profileLoader.Leer(New Object() {_profileCode})
-        If _profileLoader.vcb Is Nothing Then
+        If _profileLoader.FilaConfiguracion Is Nothing Then
             Return "El perfil Customer & Food que ha seleccionado no existe."
         End If
 
-        Dim _host As String = _profileLoader.vcb.IP_Publica
-        Dim _port As Integer = CInt(_profileLoader.vcb.PuertoPublico)
-        Dim _login As String = _profileLoader.vcb.Login
-        Dim _password As String = _profileLoader.vcb.Password
-        Dim _employeeId As Integer = CInt(_profileLoader.vcb.Empleado)
-        Dim _terminalId As Integer = CInt(_profileLoader.vcb.Terminal_Asociado)
+        Dim _host As String = _profileLoader.FilaConfiguracion.IP_Publica
+        Dim _port As Integer = CInt(_profileLoader.FilaConfiguracion.PuertoPublico)
+        Dim _login As String = _profileLoader.FilaConfiguracion.Login
+        Dim _password As String = _profileLoader.FilaConfiguracion.Password
+        Dim _employeeId As Integer = CInt(_profileLoader.FilaConfiguracion.Empleado)
+        Dim _terminalId As Integer = CInt(_profileLoader.FilaConfiguracion.Terminal_Asociado)
 
         ' A non-empty value for this profile code replaces the profile's public IP. Only the host
         ' is replaced; the port still comes from the profile.
@@ -60,8 +60,8 @@ Partial Public Class SyleNexPublisher
         Dim messageServerIp As String = _serverConfig.ConfigWebLink.IP_ServidorMensajes
 
         Dim _tempImageDirectory As New IO.DirectoryInfo(CapaUtil.zClsAplicacion.Rutas.TempPublicacionImagenesCAF)
-        Dim _callWaiterEnabled As Boolean = _profileLoader.vcb.LlamarAlCamarero
-        Dim _appType As EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF = CType(CInt(_profileLoader.vcb.Tipo_Funcionamiento), EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF)
+        Dim _callWaiterEnabled As Boolean = _profileLoader.FilaConfiguracion.LlamarAlCamarero
+        Dim _appType As EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF = CType(CInt(_profileLoader.FilaConfiguracion.Tipo_Funcionamiento), EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF)
         ' Only the modes that take payments (menu plus payments, Customer & Food, order payment
         ' only) need a web payment gateway. Other modes skip the gateway block and publish gateway
         ' type 0 (Paytef, the contract's unset value).
@@ -69,9 +69,9 @@ Partial Public Class SyleNexPublisher
                                                  _appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.CustomerAndFood OrElse
                                                  _appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.SoloCobroComandas)
         ' Test mode is on if either the global flag or the profile flag is set.
-        Dim _testMode As Boolean = AppConfiguration.absc() OrElse _profileLoader.vcb.ActivarModoTest
-        Dim _allowSeparateBilling As Boolean = _profileLoader.vcb.PedirPagarPorSeparado
-        Dim _allowPartialPayment As Boolean = _profileLoader.vcb.PermitirPagarPorPartes
+        Dim _testMode As Boolean = AppConfiguration.absc() OrElse _profileLoader.FilaConfiguracion.ActivarModoTest
+        Dim _allowSeparateBilling As Boolean = _profileLoader.FilaConfiguracion.PedirPagarPorSeparado
+        Dim _allowPartialPayment As Boolean = _profileLoader.FilaConfiguracion.PermitirPagarPorPartes
         Dim _profileTag As String = ""
         Dim _translationBuilder As New LookupCache(Me)
         Dim _languages As New List(Of DatosIdiomas)()
@@ -89,10 +89,10 @@ Partial Public Class SyleNexPublisher
             End If
         Next
 
-        Dim _orderEndType As WebLink_Comandos_InOut.EnumOrderEndType = CType(CInt(_profileLoader.vcb.Tipo_Cierre), WebLink_Comandos_InOut.EnumOrderEndType)
+        Dim _orderEndType As WebLink_Comandos_InOut.EnumOrderEndType = CType(CInt(_profileLoader.FilaConfiguracion.Tipo_Cierre), WebLink_Comandos_InOut.EnumOrderEndType)
         Dim _gatewayType As WebLink_Comandos_InOut.EnumPaymentGatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.Paytef
         Dim paymentForms As New PaymentFormNames()
-        paymentForms.Leer(New Object() {_profileLoader.vcb.Forma_Pago})
+        paymentForms.Leer(New Object() {_profileLoader.FilaConfiguracion.Forma_Pago})
 
         If requiresPaymentGateway Then
             If Not paymentForms.HayDatos() Then
@@ -118,8 +118,8 @@ Partial Public Class SyleNexPublisher
                     ' test flag is on. Blank credentials with the flag off are rejected, and so
                     ' are filled credentials with the flag on. The global flag folded into
                     ' _testMode plays no part here.
-                    If (gatewayConfig IsNot Nothing AndAlso String.IsNullOrEmpty(gatewayConfig.UsuarioEcopaynetWeb) AndAlso String.IsNullOrEmpty(gatewayConfig.PasswordEcopaynetWeb)) <> _profileLoader.vcb.ActivarModoTest Then
-                        If _profileLoader.vcb.ActivarModoTest Then
+                    If (gatewayConfig IsNot Nothing AndAlso String.IsNullOrEmpty(gatewayConfig.UsuarioEcopaynetWeb) AndAlso String.IsNullOrEmpty(gatewayConfig.PasswordEcopaynetWeb)) <> _profileLoader.FilaConfiguracion.ActivarModoTest Then
+                        If _profileLoader.FilaConfiguracion.ActivarModoTest Then
                             Return "El modo test únicmente funciona con la pasarela Ecopaynet Web configurada con el usuario y el password en blanco (pasarela de pago en modo pruebas)."
                         End If
                         Return "Por favor, para continuar, configure la pasarela de pago de Ecopaynet Web."
@@ -150,20 +150,20 @@ Partial Public Class SyleNexPublisher
         End If
 
         Try
-            Dim phone As String = _profileLoader.vcb.Telefono
-            Dim email As String = _profileLoader.vcb.Email
-            Dim establishmentName As String = _profileLoader.vcb.Nombre_Establicimiento
-            Dim businessName As String = _profileLoader.vcb.Razon_Social
+            Dim phone As String = _profileLoader.FilaConfiguracion.Telefono
+            Dim email As String = _profileLoader.FilaConfiguracion.Email
+            Dim establishmentName As String = _profileLoader.FilaConfiguracion.Nombre_Establicimiento
+            Dim businessName As String = _profileLoader.FilaConfiguracion.Razon_Social
             ' For example: "Calle Mayor 1, Soria - 42001 (Soria)".
-            Dim address As String = String.Format("{0}, {1} - {2} ({3})", _profileLoader.vcb.Direccion, _profileLoader.vcb.Poblacion, _profileLoader.vcb.Codigo_Postal, _profileLoader.vcb.Provincia)
-            Dim taxId As String = _profileLoader.vcb.NIF
+            Dim address As String = String.Format("{0}, {1} - {2} ({3})", _profileLoader.FilaConfiguracion.Direccion, _profileLoader.FilaConfiguracion.Poblacion, _profileLoader.FilaConfiguracion.Codigo_Postal, _profileLoader.FilaConfiguracion.Provincia)
+            Dim taxId As String = _profileLoader.FilaConfiguracion.NIF
             Dim contactPhone As String = phone
             Dim contactEmail As String = email
             Dim websiteUrl As Uri = Nothing
             Dim purchaseTermsUrl As Uri = Nothing
-            Dim latitude As Double = CDbl(_profileLoader.vcb.Latitud)
-            Dim longitude As Double = CDbl(_profileLoader.vcb.Longitud)
-            Dim allowedRadius As Integer = CInt(_profileLoader.vcb.RadioPermitido)
+            Dim latitude As Double = CDbl(_profileLoader.FilaConfiguracion.Latitud)
+            Dim longitude As Double = CDbl(_profileLoader.FilaConfiguracion.Longitud)
+            Dim allowedRadius As Integer = CInt(_profileLoader.FilaConfiguracion.RadioPermitido)
             Dim invoiceMailDesign As CapaUtil.ClsDisenyosEmailHtml = CapaUtil.ClsDisenyosEmailHtml.CrearGeneradorMailParaImpresion(CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo.ENVIODOCUMENTOHTML)
             ' Invoices are offered to diners only when the terminal has billing configuration and
             ' the invoice email design file exists on disk.
@@ -179,7 +179,7 @@ Partial Public Class SyleNexPublisher
                     .PermitirPedirPagarPorSeparado = _allowSeparateBilling,
                     .PermitirPagarPorPartes = _allowPartialPayment,
                     .PermitirEnviarFacturasAlConsumidor = canSendInvoices},
-                .MostrarDescripcionIdiomas = _profileLoader.vcb.MostrarDesc_SelecIdioma,
+                .MostrarDescripcionIdiomas = _profileLoader.FilaConfiguracion.MostrarDesc_SelecIdioma,
                 .Establecimiento = New DatosEstablecimiento() With {
                     .Nombre = establishmentName,
                     .Direccion = address,
@@ -192,9 +192,9 @@ Partial Public Class SyleNexPublisher
                     .Latitud = latitude,
                     .Longitud = longitude,
                     .RadioPermitidoEnMetros = allowedRadius,
-                    .UrlFoto_Portada = Await SubirImagenAsync(_connection, _profileLoader.vcb.ImagenPortada)},
+                    .UrlFoto_Portada = Await SubirImagenAsync(_connection, _profileLoader.FilaConfiguracion.ImagenPortada)},
                 .Pasarela = New DatosPasarelaPago() With {
-                    .IdFormaDePagoRENVEREL = CLng(_profileLoader.vcb.Forma_Pago),
+                    .IdFormaDePagoRENVEREL = CLng(_profileLoader.FilaConfiguracion.Forma_Pago),
                     .TipoPasarela = _gatewayType}}) Then
                 Return "Error publicando los datos de arranque de la aplicación."
             End If
