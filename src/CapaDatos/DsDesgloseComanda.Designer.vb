@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet DsDesgloseComanda: the breakdown of an order as the order screens show it
-' (Order2.mrb builds it; App.Sales's breakdown and auto-order screens bind it): one header row, the lines
+' (Order2.CrearDesglose builds it; App.Sales's breakdown and auto-order screens bind it): one header row, the lines
 ' and, under each line, its comments, supplements with their comments, menus with their comments,
 ' fast-food items and packs with their supplements. Amounts the screens show are formatted text.
 
