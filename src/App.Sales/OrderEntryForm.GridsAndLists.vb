@@ -11,7 +11,7 @@ Partial Public Class OrderEntryForm
     ''' Sets up the four grids and resets the order entry fields. Every column is looked up by name,
     ''' so these names must match the columns of the bound tables.
     ''' </summary>
-    Private Sub ConfigureGrids(ByVal p As Object, ByVal r As EventArgs)
+    Private Sub ConfigureGrids(ByVal sender As Object, ByVal e As EventArgs)
 
         ' Band 0 of the order list never shows the expand sign, so rows cannot be expanded from
         ' this grid.

@@ -8,8 +8,8 @@ Partial Class BlockSettingsForm
     ''' must be a Button, since it is assigned to one. Each branch seeds the dialog from its own
     ''' editor's text and writes the chosen file back to that same editor.
     ''' </summary>
-    Private Sub OnPathButtonClick(x As Object, e As EventArgs)
-        Dim btn As Button = x
+    Private Sub OnPathButtonClick(sender As Object, e As EventArgs)
+        Dim btn As Button = sender
         ' The start folder is reset on every click, before the branch is chosen. Without this, a
         ' folder taken from one editor's path would carry over to the next button's dialog,
         ' because the dialog object is shared.
