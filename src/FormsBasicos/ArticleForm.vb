@@ -73,7 +73,7 @@ Partial Public Class ArticleForm
 
         ' Filtering always runs before AddFila, so each table is registered only after
         ' FilEmpTablas has processed it for its group.
-        If CBool(Me.chk_TB.Checked) Then
+        If Me.chk_TB.Checked Then
             ' A new list is built in each block so that tables from one category never get
             ' filtered under another category's code.
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
@@ -91,7 +91,7 @@ Partial Public Class ArticleForm
             Next
         End If
 
-        If CBool(Me.chk_TM.Checked) Then
+        If Me.chk_TM.Checked Then
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorTableTwo)
             dt.Add(_selectorTableSeven)
@@ -104,7 +104,7 @@ Partial Public Class ArticleForm
             Next
         End If
 
-        If CBool(Me.chk_FA.Checked) Then
+        If Me.chk_FA.Checked Then
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorFa1)
             dt.Add(_selectorFa2)
@@ -119,7 +119,7 @@ Partial Public Class ArticleForm
 
         ' This category is driven by ExtraCheckBox3, not by a chk_ box. The same is true of
         ' ExtraCheckBox2, ExtraCheckBox1, OptionCheckBox and OptionalCheck below.
-        If CBool(Me.ExtraCheckBox3.Checked) Then
+        If Me.ExtraCheckBox3.Checked Then
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorAbkv1)
             dt.Add(_selectorAbkv2)
@@ -132,7 +132,7 @@ Partial Public Class ArticleForm
             Next
         End If
 
-        If CBool(Me.chk_AL.Checked) Then
+        If Me.chk_AL.Checked Then
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorAl1)
             dt.Add(_selectorAl2)
@@ -147,20 +147,20 @@ Partial Public Class ArticleForm
 
         ' Categories with a single table use the overload that takes one SelectorCamposDataTable
         ' instead of a list. Codes 201 to 210 are only used this way.
-        If CBool(ExtraCheckBox2.Checked) Then
+        If ExtraCheckBox2.Checked Then
             ScriptTablas.FilEmpTablas(_selectorAbka, CType(201, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorAbka)
         End If
-        If CBool(chk_CLIENTESSDO.Checked) Then
+        If chk_CLIENTESSDO.Checked Then
             ScriptTablas.FilEmpTablas(_selectorClientesSdo, CType(202, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorClientesSdo)
         End If
-        If CBool(chk_Articulos.Checked) Then
+        If chk_Articulos.Checked Then
             ScriptTablas.FilEmpTablas(_selectorArticulos, CType(203, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorArticulos)
         End If
         ' This group has two tables, _selectorAbjz1 and _selectorAbjz2, not three.
-        If CBool(Me.ExtraCheckBox1.Checked) Then
+        If Me.ExtraCheckBox1.Checked Then
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorAbjz1)
             dt.Add(_selectorAbjz2)
@@ -186,7 +186,7 @@ Partial Public Class ArticleForm
 
         ' Registration order follows the order of these blocks, not the numeric codes. Group 300
         ' is registered before group 80, and moving a block changes the order of AddFila calls.
-        If CBool(Me.chk_FACV.Checked) Then
+        If Me.chk_FACV.Checked Then
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorFacv1)
             dt.Add(_selectorFacv2)
@@ -198,7 +198,7 @@ Partial Public Class ArticleForm
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
             Next
         End If
-        If CBool(chk_FAC.Checked) Then
+        If chk_FAC.Checked Then
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorFac1)
             dt.Add(_selectorFac2)
@@ -209,22 +209,22 @@ Partial Public Class ArticleForm
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
             Next
         End If
-        If CBool(Me.chk_PROV.Checked) Then
+        If Me.chk_PROV.Checked Then
             ScriptTablas.FilEmpTablas(_selectorProv, CType(205, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorProv)
         End If
 
-        If CBool(Me.chk_DEP.Checked) Then
+        If Me.chk_DEP.Checked Then
             ScriptTablas.FilEmpTablas(_selectorDep, CType(206, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorDep)
         End If
 
-        If CBool(Me.chk_FAM.Checked) Then
+        If Me.chk_FAM.Checked Then
             ScriptTablas.FilEmpTablas(_selectorFam, CType(207, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorFam)
         End If
 
-        If CBool(Me.chk_SUBF.Checked) Then
+        If Me.chk_SUBF.Checked Then
             ScriptTablas.FilEmpTablas(_selectorSubf, CType(208, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorSubf)
         End If
@@ -232,7 +232,7 @@ Partial Public Class ArticleForm
 
         ' OptionalCheck drives the _selectorAbpb1 and _selectorAbpb2 pair under code 220. That is
         ' the only list-based group with a code above 200.
-        If CBool(Me.OptionalCheck.Checked) Then
+        If Me.OptionalCheck.Checked Then
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorAbpb1)
             dt.Add(_selectorAbpb2)
@@ -243,12 +243,12 @@ Partial Public Class ArticleForm
             Next
         End If
 
-        If CBool(Me.chk_CA.Checked) Then
+        If Me.chk_CA.Checked Then
             ScriptTablas.FilEmpTablas(_selectorCa, CType(209, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorCa)
         End If
 
-        If CBool(Me.chk_puntos.Checked) Then
+        If Me.chk_puntos.Checked Then
             ScriptTablas.FilEmpTablas(_selectorPuntos, CType(210, SelectorGroupKind))
             CapaUtil.TellaNoScripTablas.AddFila(_selectorPuntos)
         End If
