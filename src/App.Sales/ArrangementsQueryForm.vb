@@ -22,9 +22,7 @@ Public Class ArrangementsQueryForm
     ''' This always wraps the selection of Grid, whatever grid a caller passes.
     ''' </summary>
     Private Function ObtenerSelecionActual() As Infragistics.Win.UltraWinGrid.UltraGridRow
-        Dim rc As Infragistics.Win.UltraWinGrid.UltraGridRow
-        rc = Grid.ActiveRow
-        Return rc
+        Return Grid.ActiveRow
     End Function
 
     ''' <summary>
