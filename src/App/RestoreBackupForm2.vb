@@ -21,7 +21,7 @@ Public Class RestoreBackupForm2
     ''' </summary>
     Private Sub FormCopiaSegRestoreBdpSecurity_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         'Para capturar el Esc y que no cierre el formulario
-        If e.KeyValue = 27 Then e.Handled = True
+        If e.KeyValue = Keys.Escape Then e.Handled = True
     End Sub
 
     Private Sub btn_directorio_Click(sender As Object, e As EventArgs) Handles BrowseDirectoryButton.Click
