@@ -118,7 +118,6 @@ Partial Public Class ControlPresenciaForm
                         Call zPrEscribirxlsPresenciaAccesos(lo_fecha, lo_hora, li_p_empleado_origen, li_p_empleado_destino, 2, entrada, 2)
                         Return
                     End If
-                    ' BUG-3472
                     Call zPrEscribirxlsPresenciaAccesos(lo_fecha, lo_hora, li_p_empleado_origen, li_p_empleado_destino, gi_Tipo_Exportacion_Control_Presencia_Salida)
                 Else
                     ' An exit for an employee with no row in the file is recorded as supervised,

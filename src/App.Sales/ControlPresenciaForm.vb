@@ -26,7 +26,7 @@ Public Class ControlPresenciaForm
     Private consultaRealizada As Boolean
     Private errorMostrado As Boolean
     Private ultimoMarcaje As DateTime
-    'Timer para control de tiempo minimo entre marcajes de empleado 20140128 Tarea 83
+    'Timer para control de tiempo minimo entre marcajes de empleado 20140128
     Private Const MinimoEntreMarcajesMs As Integer = 60000 ' 1 minuto en milisegundos
     ''' <summary>
     ''' 2000 ms is 2 seconds, a thirtieth of the 60000 ms minimum gap between marks.
