@@ -198,7 +198,7 @@ Partial Public Class ManualPriceChangeForm
 
     End Sub
 
-    Private Sub OnAceptar(ByVal Sender As Object, ByVal Ev As EventArgs) Handles AcceptButton.Click
+    Private Sub OnAceptar(ByVal Sender As Object, ByVal e As EventArgs) Handles AcceptButton.Click
         Grabar()
 
     End Sub
