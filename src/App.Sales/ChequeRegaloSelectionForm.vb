@@ -162,7 +162,7 @@ Partial Public Class ChequeRegaloSelectionForm
         ' Warns only when this is the last slot still to fill and the cheques fall short of the
         ' payment, and the cheque is still taken. Example: payment 100, other cheques 30, this one
         ' 50, so 100 > 80 and the warning shows.
-        If (CInt(nNumCheques) - nNumChequesPoner) = 1 Then
+        If (nNumCheques - nNumChequesPoner) = 1 Then
             If dTotalImporte > dImporteCh + oCh.Importe Then
                 Dim sMsgCheques As String
                 If nNumCheques = 1 Then
