@@ -183,7 +183,7 @@ Public Class ValesHistoryForm
                         ' Left-pads the code with zeros to six characters, e.g. "42" becomes
                         ' "0000" & "42" = "000042". MaxLength 6 keeps the pad length at zero or
                         ' more.
-                        .Text = Mid("000000", 1, 6 - Len(.Text.ToString)) + .Text.ToString
+                        .Text = Mid("000000", 1, 6 - Len(.Text)) + .Text
                         ' The branch is picked by the control's designer Name ("TermIni" or
                         ' "TermFin"), not by the field name. Renaming either Name changes which
                         ' editor gets a terminal lookup.
