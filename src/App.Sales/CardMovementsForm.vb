@@ -15,7 +15,7 @@ Public Class CardMovementsForm
 
     Private mvarSerieNumeroDocumento As String
 
-    Private Sub kgq(p As CardMovementsData)
+    Private Sub LoadCardData(p As CardMovementsData)
         mvarDatos = New CardMovementsData(True)
 
         ' Nothing, or data without rows, falls back to an empty set from Nuevo(0, 0).
