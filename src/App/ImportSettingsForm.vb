@@ -6,9 +6,9 @@ Partial Class ImportSettingsForm
     ''' throws. The button's Name picks both the editor whose text seeds the start folder and the
     ''' DTImport row that receives the chosen file.
     ''' </summary>
-    Private Sub OnFileBrowseClick(x As Object, [as] As EventArgs)
+    Private Sub OnFileBrowseClick(sender As Object, e As EventArgs)
 
-        Dim miBtn As Button = x
+        Dim miBtn As Button = sender
 
         ' Default start folder. It is replaced below only when the matching editor already holds a
         ' path whose folder exists.
