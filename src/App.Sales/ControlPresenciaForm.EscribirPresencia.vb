@@ -527,7 +527,6 @@ Partial Public Class ControlPresenciaForm
                                       ByVal im_ValAnt As Object,
                                       ByVal ip_NomCampo As String
                                       ) As Boolean
-        Dim lb_Dev As Boolean
         Dim Formato As String
 
         Dim ls_valAct As String
@@ -550,9 +549,7 @@ Partial Public Class ControlPresenciaForm
             ls_valAnt = CStr(im_ValAnt)
         End If
 
-        lb_Dev = ls_valAct <> ls_valAnt
-
-        Return lb_Dev
+        Return ls_valAct <> ls_valAnt
     End Function
 
 #End Region
