@@ -110,7 +110,7 @@ Public Class ArticleExportForm
             ' Removing both separators leaves two implied decimals. For example, "12,50" is
             ' written as "1250".
             Pvp_cad = Pvp_cad.Replace(".", "").Replace(",", "")
-            Linea(3) = Pvp_cad.ToString.Trim.PadLeft(7, " ")
+            Linea(3) = Pvp_cad.Trim.PadLeft(7, " ")
             Linea(3) = Linea(3).Substring(0, 7)
 
             Codigo_Alternativo = ""
@@ -118,7 +118,7 @@ Public Class ArticleExportForm
             For Each Fila2 As DataRow In mIvas.Select("Codigo=" & Fila.Codigo)
                 Codigo_Alternativo = Fila2.Item("Codigo_Alternativo").ToString
             Next
-            Linea(4) = Codigo_Alternativo.ToString.Trim.PadLeft(13, " ")
+            Linea(4) = Codigo_Alternativo.Trim.PadLeft(13, " ")
             Linea(4) = Linea(4).Substring(0, 13)
             Linea(5) = Fila.Cod_Depto_Venta.ToString.Trim.PadLeft(3, "0")
             Linea(5) = Linea(5).Substring(0, 3)
@@ -184,7 +184,7 @@ Public Class ArticleExportForm
 
             Pvp_cad = CapaUtil.zDecimales.bDec(Fila.Oferta5_Precio_1, 2)
             Pvp_cad = Pvp_cad.Replace(".", "").Replace(",", "")
-            Linea(10) = Pvp_cad.ToString.Trim.PadLeft(7, " ")
+            Linea(10) = Pvp_cad.Trim.PadLeft(7, " ")
             Linea(10) = Linea(10).Substring(0, 7)
 
             ntempo = Convert.ToInt32(Fila.Oferta5_Desde_x_Uds_2 * 1000)
@@ -197,7 +197,7 @@ Public Class ArticleExportForm
 
             Pvp_cad = CapaUtil.zDecimales.bDec(Fila.Oferta5_Precio_2, 2)
             Pvp_cad = Pvp_cad.Replace(".", "").Replace(",", "")
-            Linea(12) = Pvp_cad.ToString.Trim.PadLeft(7, " ")
+            Linea(12) = Pvp_cad.Trim.PadLeft(7, " ")
 
             Linea(12) = Linea(12).Substring(0, 7)
 
