@@ -357,15 +357,15 @@ Partial Public Class ArticleImporter
                     NuevoCamarero.EmployeeRow.TotalHorasParciales = 0
 
                     '
-                    Permisos.SetOption(CType(1, SyncOptionsC.SyncOptionsCKind), False)
-                    Permisos.SetOption(CType(2, SyncOptionsC.SyncOptionsCKind), False)
-                    Permisos.SetOption(CType(3, SyncOptionsC.SyncOptionsCKind), False)
-                    Permisos.SetOption(CType(4, SyncOptionsC.SyncOptionsCKind), False)
-                    Permisos.SetOption(CType(5, SyncOptionsC.SyncOptionsCKind), False)
-                    Permisos.SetOption(CType(6, SyncOptionsC.SyncOptionsCKind), False)
-                    Permisos.SetOption(CType(7, SyncOptionsC.SyncOptionsCKind), False)
-                    Permisos.SetOption(CType(8, SyncOptionsC.SyncOptionsCKind), False)
-                    Permisos.SetOption(CType(9, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_a_PLUS_Camareros, False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Visión_limitada_del_personal, False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Uso_del_Cajón_podemos_lanzarlo_y_abrirlo_con_llave, False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_los_informes_anular_lineas, False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_utilidades, False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_a_Recepcion_y_Almacen, False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_al_modulo_Cliente_VIP, False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_Reservas_Mesas, False)
+                    Permisos.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_al_Mantenimiento_de_Clientes, False)
                     ' The label is read only after all nine kinds are set, so it holds this
                     ' employee's values.
                     NuevoCamarero.EmployeeRow.NuevosPermisos = Permisos.Label

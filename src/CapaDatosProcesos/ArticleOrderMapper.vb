@@ -1846,7 +1846,7 @@ Public Class ArticleOrderMapper
 
         For Each dr As CapaDatos.DsComandas.Comandas_PagosRow In pCd.Lin(9).Select        'Pagos
             ' Any Estado other than the three mapped below stays at -1 cast to the enum.
-            Dim idPayment As WebLink_Comandos_InOut.EnumOrderPaymentState = CType(-1, WebLink_Comandos_InOut.EnumOrderPaymentState)
+            Dim idPayment As WebLink_Comandos_InOut.EnumOrderPaymentState = WebLink_Comandos_InOut.EnumOrderPaymentState.Unknoun
             ' A return is reported as Refunded whatever its Estado says.
             If dr.Devolucion = 1 Then
                 idPayment = WebLink_Comandos_InOut.EnumOrderPaymentState.Refunded

@@ -1363,9 +1363,9 @@ Partial Public Class ArticleSynchronizer
             itm.Units = zDecimales.FUdsAlmacen(itm.Units)
 
             'Se comprueba que el tipo sea 1, 2 ó 3
-            If (itm.AlternativePLUCodeType <> CType(1, EnumImportExportAlternativeCode)) And
-               (itm.AlternativePLUCodeType <> CType(2, EnumImportExportAlternativeCode)) And
-               (itm.AlternativePLUCodeType <> CType(3, EnumImportExportAlternativeCode)) Then
+            If (itm.AlternativePLUCodeType <> EnumImportExportAlternativeCode.BuyCode) And
+               (itm.AlternativePLUCodeType <> EnumImportExportAlternativeCode.SellCode) And
+               (itm.AlternativePLUCodeType <> EnumImportExportAlternativeCode.BuyAndSellCode) Then
                 ' Only the types 1, 2 and 3 are accepted.
                 msg &= $"EN LA FILA {line}, EL CAMPO 'TIPO' TIENE UN VALOR INCORRECTO" & ControlChars.NewLine & ControlChars.NewLine
                 Continue For
@@ -1373,7 +1373,7 @@ Partial Public Class ArticleSynchronizer
 
             'Si el código principal es igual al código alternativo, se comprueba que el artículo es sólo de compra y el proveedor sea 0
             If itm.AlternativePLUCode.Length = 13 AndAlso zRutinas.IsNumericoPuro(itm.AlternativePLUCode) AndAlso
-               itm.AlternativePLUCodeType = CType(1, EnumImportExportAlternativeCode) AndAlso
+               itm.AlternativePLUCodeType = EnumImportExportAlternativeCode.BuyCode AndAlso
                itm.SupplierCode = 0 AndAlso
                itm.AlternativePLUCode = itm.PLU.ToString Then
                 ' For type 1 with supplier 0, a 13-character numeric code equal to the PLU is
@@ -1383,7 +1383,7 @@ Partial Public Class ArticleSynchronizer
             End If
 
             'Comprobar que el código alternativo no coincida con el principal en artículos de tipo 2 o 3
-            If (itm.AlternativePLUCodeType = CType(2, EnumImportExportAlternativeCode) Or itm.AlternativePLUCodeType = CType(3, EnumImportExportAlternativeCode)) AndAlso
+            If (itm.AlternativePLUCodeType = EnumImportExportAlternativeCode.SellCode Or itm.AlternativePLUCodeType = EnumImportExportAlternativeCode.BuyAndSellCode) AndAlso
                zRutinas.IsNumericoPuro(itm.AlternativePLUCode) AndAlso
                itm.PLU.ToString.Length <= 13 AndAlso
                itm.AlternativePLUCode = itm.PLU.ToString Then
@@ -1393,7 +1393,7 @@ Partial Public Class ArticleSynchronizer
             End If
 
             'Comprobar que un código alternativo numérico no coincida con otro código principal
-            If Not (itm.SupplierCode > 0 And itm.AlternativePLUCodeType = CType(1, EnumImportExportAlternativeCode)) AndAlso
+            If Not (itm.SupplierCode > 0 And itm.AlternativePLUCodeType = EnumImportExportAlternativeCode.BuyCode) AndAlso
                zRutinas.IsNumericoPuro(itm.AlternativePLUCode) AndAlso
                itm.AlternativePLUCode.Length <= 13 Then
                 ' A numeric code of up to 13 characters is checked against the article codes,
@@ -1406,7 +1406,7 @@ Partial Public Class ArticleSynchronizer
             End If
 
             'Comprobar que no exista un elemento igual que el código que mando, siendo un artículo de tipo 2 o 3
-            If itm.AlternativePLUCodeType = CType(2, EnumImportExportAlternativeCode) Or itm.AlternativePLUCodeType = CType(3, EnumImportExportAlternativeCode) Then
+            If itm.AlternativePLUCodeType = EnumImportExportAlternativeCode.SellCode Or itm.AlternativePLUCodeType = EnumImportExportAlternativeCode.BuyAndSellCode Then
                 qry = "Codigo_Alternativo = @CodigoAlternativo AND Codigo <> @Codigo"
                 ' A code of type 2 or 3 must be unique across the alternative codes of every other
                 ' article, whatever the supplier. Rows of the same PLU are excluded by Codigo <>

@@ -1046,7 +1046,7 @@ Partial Public Class DocumentoVenta
                 .Total_Real_Linea = LCom.Total_Linea
 
                 'se deja la línea preparada con datos del primer IVA que sea
-                Dim imp As New zClsDinero(CType(5, TipoRedondeo))
+                Dim imp As New zClsDinero(TipoRedondeo.VentasParaTotal)
                 imp.Asignar(LCom.Total_Linea, LCom.IVA, Cabecera.IVA_Incluido, 0)
                 imp.OrdenarPorIva()
 
@@ -2391,7 +2391,7 @@ Partial Public Class DocumentoVenta
         End If
 
         For Each L As DsDocumentos.Documentos_LineasRow In Lineas
-            Dim Dinero As New zClsDinero(CType(5, TipoRedondeo))
+            Dim Dinero As New zClsDinero(TipoRedondeo.VentasParaTotal)
             Dinero.Asignar(L.Total_Real_Linea, L.IVA, L.IVA_Incluido, 0)
             L.Base = Dinero.ValorBase()
             L.Importe_IVA = Dinero.ValorIva()

@@ -14,7 +14,7 @@ Partial Public Class FiscalInvoiceBuilder
         If documento Is Nothing OrElse documento.Cabecera Is Nothing Then Return (Nothing, "")
 
         Dim flags As DocumentoVenta.DocumentFlags = Nothing
-        Dim tipoOrigen As ModTiposTpv.TiposDocumento = CType(0, ModTiposTpv.TiposDocumento)
+        Dim tipoOrigen As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.Indistinto
         If datosRectificacion IsNot Nothing Then flags = CType(datosRectificacion, DocumentoVenta.DocumentFlags) : tipoOrigen = flags.haf
 
         Dim tipoDocCliente As Decimal = documento.Cabecera.TipoDocumento_Cliente

@@ -541,7 +541,7 @@ Partial Public Class OrderEntry
 													Dim splitSourceTotals As SalesTotals = Me.SplitSource
 													Dim mergeSourceTotals As SummaryTotals = Me.MergeSource
 
-													If Me._orderType <> CType(3, CapaUtil.ModTiposTpv.TiposComanda) AndAlso Me.AbrirSugerencias(profileRow, articleRow) Then
+													If Me._orderType <> CapaUtil.ModTiposTpv.TiposComanda.Rectificativa AndAlso Me.AbrirSugerencias(profileRow, articleRow) Then
 														Me.SeleccionarLineaAnyadida(newLine)
 													End If
 

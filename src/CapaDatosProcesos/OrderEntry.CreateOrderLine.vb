@@ -195,19 +195,19 @@ Partial Public Class OrderEntry
       ' 1, 2, 5 and 7. With none set the type is 0.
       If profileArticle.CodigoAsocMenu > 0D Then
         breakdownCode = profileArticle.CodigoAsocMenu
-        breakdownType = CType(1, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.Menu
       ElseIf profileArticle.CodigoAsocFastFood > 0D Then
         breakdownCode = profileArticle.CodigoAsocFastFood
-        breakdownType = CType(2, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.FastFood
       ElseIf profileArticle.CodigoAsocTratamiento > 0D Then
         breakdownCode = profileArticle.CodigoAsocTratamiento
-        breakdownType = CType(5, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.Tratamiento
       ElseIf profileArticle.CodigoAsocPack > 0D Then
         breakdownCode = profileArticle.CodigoAsocPack
-        breakdownType = CType(7, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.Pack
       Else
         breakdownCode = 0D
-        breakdownType = CType(0, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.SinDesglose
       End If
 
       If profileArticle.Articulo_Con_Puntos Then
@@ -297,19 +297,19 @@ Partial Public Class OrderEntry
 
       If article.CodigoAsocMenu > 0D Then
         breakdownCode = article.CodigoAsocMenu
-        breakdownType = CType(1, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.Menu
       ElseIf article.CodigoAsocFastFood > 0D Then
         breakdownCode = article.CodigoAsocFastFood
-        breakdownType = CType(2, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.FastFood
       ElseIf article.CodigoAsocTratamiento > 0D Then
         breakdownCode = article.CodigoAsocTratamiento
-        breakdownType = CType(5, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.Tratamiento
       ElseIf article.CodigoAsocPack > 0D Then
         breakdownCode = article.CodigoAsocPack
-        breakdownType = CType(7, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.Pack
       Else
         breakdownCode = 0D
-        breakdownType = CType(0, TiposDesgloseComandas)
+        breakdownType = TiposDesgloseComandas.SinDesglose
       End If
 
       If article.Es_Articulo_Con_Puntos Then
@@ -453,7 +453,7 @@ Partial Public Class OrderEntry
         giftPointsRequired = 0D
       End If
 
-      breakdownType = CType(2, TiposDesgloseComandas)
+      breakdownType = TiposDesgloseComandas.FastFood
       breakdownCode = MergeSource.BreakdownCode
       secondHalfBreakdownCode = MergeSource.SecondHalfBreakdownCode
     End If
@@ -523,9 +523,9 @@ Partial Public Class OrderEntry
     ' Price confirmation is never asked for order types 5, 6, 8, 9 and 11, nor for split or linked
     ' items, nor when prompts are skipped.
     If confirmPrice AndAlso Not skipPrompts AndAlso Not IsSplit AndAlso Not IsCustomerLinked AndAlso
-       _orderType <> CType(5, TiposComanda) AndAlso _orderType <> CType(6, TiposComanda) AndAlso
-       _orderType <> CType(8, TiposComanda) AndAlso _orderType <> CType(9, TiposComanda) AndAlso
-       _orderType <> CType(11, TiposComanda) Then
+       _orderType <> TiposComanda.Roturas AndAlso _orderType <> TiposComanda.PedidosCentral AndAlso
+       _orderType <> TiposComanda.PedidoAlmacen AndAlso _orderType <> TiposComanda.Encargos AndAlso
+       _orderType <> TiposComanda.PresupuestosTPV Then
 
       ' Both flags start as cancelled. With no handler attached, the ?.Invoke does nothing and the
       ' price stays as calculated.

@@ -82,7 +82,7 @@ Partial Public Class StockSummaryBuilder
         Dim taSA As New CapaUtil.zTableAdapter
         Dim resultado_ As String
 
-        Using Transaction As zTransaction = zTransactionManager.NewTransaction(CType(0, zTransactionManager.TipoTransaccion))
+        Using Transaction As zTransaction = zTransactionManager.NewTransaction(zTransactionManager.TipoTransaccion.Nueva_o_Existente)
 
             ' inicio el bucle para cada unidad producto / almacen
             For Each DtRow In DT.Select()

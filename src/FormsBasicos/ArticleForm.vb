@@ -82,7 +82,7 @@ Partial Public Class ArticleForm
             dt.Add(_selectorTableEleven)
             ' CType turns a plain integer into SelectorGroupKind without checking that the value
             ' is a defined member. A mistyped code still compiles and is passed on as is.
-            ScriptTablas.FilEmpTablas(dt, CType(10, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.TicketsBarra)
 
             ' Tables are registered in the order they were added to the list. Here that is
             ' _selectorTableOne, then _selectorTableSix, then _selectorTableEleven.
@@ -97,7 +97,7 @@ Partial Public Class ArticleForm
             dt.Add(_selectorTableSeven)
             dt.Add(_selectorTableTwelve)
 
-            ScriptTablas.FilEmpTablas(dt, CType(20, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.TicketsMesa)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
@@ -110,7 +110,7 @@ Partial Public Class ArticleForm
             dt.Add(_selectorFa2)
             dt.Add(_selectorFa3)
 
-            ScriptTablas.FilEmpTablas(dt, CType(40, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.Facturas)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
@@ -125,7 +125,7 @@ Partial Public Class ArticleForm
             dt.Add(_selectorAbkv2)
             dt.Add(_selectorAbkv3)
 
-            ScriptTablas.FilEmpTablas(dt, CType(50, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.FacturasRectificativas)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
@@ -138,7 +138,7 @@ Partial Public Class ArticleForm
             dt.Add(_selectorAl2)
             dt.Add(_selectorAl3)
 
-            ScriptTablas.FilEmpTablas(dt, CType(60, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.Albaranes)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
@@ -148,15 +148,15 @@ Partial Public Class ArticleForm
         ' Categories with a single table use the overload that takes one SelectorCamposDataTable
         ' instead of a list. Codes 201 to 210 are only used this way.
         If ExtraCheckBox2.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorAbka, CType(201, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorAbka, SelectorGroupKind.Clientes)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorAbka)
         End If
         If chk_CLIENTESSDO.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorClientesSdo, CType(202, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorClientesSdo, SelectorGroupKind.ClientesSDO)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorClientesSdo)
         End If
         If chk_Articulos.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorArticulos, CType(203, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorArticulos, SelectorGroupKind.Articulos)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorArticulos)
         End If
         ' This group has two tables, _selectorAbjz1 and _selectorAbjz2, not three.
@@ -164,7 +164,7 @@ Partial Public Class ArticleForm
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorAbjz1)
             dt.Add(_selectorAbjz2)
-            ScriptTablas.FilEmpTablas(dt, CType(70, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.AlbaranesCompra)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
@@ -177,7 +177,7 @@ Partial Public Class ArticleForm
             dt.Add(_selectorAbnr1)
             dt.Add(_selectorAbnr2)
 
-            ScriptTablas.FilEmpTablas(dt, CType(90, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.AlbaranesVenta)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
@@ -192,7 +192,7 @@ Partial Public Class ArticleForm
             dt.Add(_selectorFacv2)
             dt.Add(_selectorFacv3)
 
-            ScriptTablas.FilEmpTablas(dt, CType(300, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.FacturasVenta)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
@@ -203,29 +203,29 @@ Partial Public Class ArticleForm
             dt.Add(_selectorFac1)
             dt.Add(_selectorFac2)
 
-            ScriptTablas.FilEmpTablas(dt, CType(80, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.FacturasCompra)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
             Next
         End If
         If Me.chk_PROV.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorProv, CType(205, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorProv, SelectorGroupKind.Proveedores)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorProv)
         End If
 
         If Me.chk_DEP.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorDep, CType(206, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorDep, SelectorGroupKind.Departamentos)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorDep)
         End If
 
         If Me.chk_FAM.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorFam, CType(207, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorFam, SelectorGroupKind.Familias)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorFam)
         End If
 
         If Me.chk_SUBF.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorSubf, CType(208, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorSubf, SelectorGroupKind.SubFamilias)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorSubf)
         End If
 
@@ -236,7 +236,7 @@ Partial Public Class ArticleForm
             Dim dt As New List(Of DsTablasAuxiliares.SelectorCamposDataTable)
             dt.Add(_selectorAbpb1)
             dt.Add(_selectorAbpb2)
-            ScriptTablas.FilEmpTablas(dt, CType(220, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(dt, SelectorGroupKind.Regularizaciones)
 
             For Each Tt In dt
                 CapaUtil.TellaNoScripTablas.AddFila(Tt)
@@ -244,12 +244,12 @@ Partial Public Class ArticleForm
         End If
 
         If Me.chk_CA.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorCa, CType(209, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorCa, SelectorGroupKind.CodigosAlternativos)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorCa)
         End If
 
         If Me.chk_puntos.Checked Then
-            ScriptTablas.FilEmpTablas(_selectorPuntos, CType(210, SelectorGroupKind))
+            ScriptTablas.FilEmpTablas(_selectorPuntos, SelectorGroupKind.Puntos)
             CapaUtil.TellaNoScripTablas.AddFila(_selectorPuntos)
         End If
 

@@ -321,7 +321,7 @@ Partial Public Class OrderScreen2
                 If lineCmd Is Nothing Then Exit Select
                 bhj.aqx($"(MNU) EDITAR MENU LINEA Pulsado => ARTICULO {lineCmd.PLU:0} LINEA {lineCmd.Linea:0}")
                 Dim prer As Decimal = lineCmd.Total_Linea
-                bhj.bvo.__nda994ae702706699db344975(CType(1037, CapaUtil.ModTiposTpv.FuncionesTpv), "", lineCmd)
+                bhj.bvo.__nda994ae702706699db344975(CapaUtil.ModTiposTpv.FuncionesTpv.TpvMenu, "", lineCmd)
                 ' As with the time slot, an unchanged line total skips the refresh.
                 If lineCmd.Total_Linea = prer Then Exit Select
                 bic()

@@ -18,20 +18,20 @@ Public Class SupplementCommandHandler
             ' and FinCambioEstado runs after the state change.
             Case CommandHandlerBase.enumComandos.CmdVolverAEstadoInicialCambioEstado
                 If bSuplementosDesdeTPV Then
-                    Contexto.TPV.mod_ProcesoSuplementos(CType(13, FuncionesTpv), "", Nothing)
+                    Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.Enter, "", Nothing)
                 Else
                     SupplementActions.Confirmar()
                     Contexto.ActualizarComanda()
-                    Contexto.TPV.mod_Proceso(CType(1001, FuncionesTpv), "", CType(Nothing, DsComandas.Comandas_LineasRow), False, False, CType(0, UtilidadesEspecialesTpv))
+                    Contexto.TPV.mod_Proceso(FuncionesTpv.TpvMesa, "", CType(Nothing, DsComandas.Comandas_LineasRow), False, False, UtilidadesEspecialesTpv.Ninguna)
                 End If
-                Contexto.TPV.mod_ProcesoSuplementos(CType(599, FuncionesTpv), "", Nothing)
+                Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.Salir, "", Nothing)
                 Contexto.CambiarEstado(New InitialStateChange(Contexto))
                 FinCambioEstado()
                 Exit Sub
 
             Case CommandHandlerBase.enumComandos.CmdSuplementosAceptarCambioEstado
                 If bSuplementosDesdeTPV Then
-                    Contexto.TPV.mod_ProcesoSuplementos(CType(13, FuncionesTpv), "", Nothing)
+                    Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.Enter, "", Nothing)
                     ' When editing started from the TPV, accept returns to a new TPV handler;
                     ' otherwise it returns to the handler that opened the editor.
                     Contexto.CambiarEstado(New TpvCommandHandler(Contexto))
@@ -44,7 +44,7 @@ Public Class SupplementCommandHandler
 
             Case CommandHandlerBase.enumComandos.CmdSuplementosCancelarCambioEstado
                 If bSuplementosDesdeTPV Then
-                    Contexto.TPV.mod_ProcesoSuplementos(CType(599, FuncionesTpv), "", Nothing)
+                    Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.Salir, "", Nothing)
                     Contexto.CambiarEstado(New TpvCommandHandler(Contexto))
                 Else
                     SupplementActions.Cancelar()
@@ -110,7 +110,7 @@ Public Class SupplementCommandHandler
                 ' moved.
                 Dim unidadesPrevias As Decimal = linea.Unidades
                 If bSuplementosDesdeTPV Then
-                    Contexto.TPV.mod_ProcesoSuplementos(CType(1059, FuncionesTpv), "", linea)
+                    Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.TpvUnidadesIncrementar, "", linea)
                 Else
                     SupplementActions.ModificarUnidades(linea, 1D)
                 End If
@@ -125,7 +125,7 @@ Public Class SupplementCommandHandler
                 Dim linea As DsComandas.Comandas_SuplementosRow = TraerLineaSuplemento(info)
                 Dim unidadesPrevias As Decimal = linea.Unidades
                 If bSuplementosDesdeTPV Then
-                    Contexto.TPV.mod_ProcesoSuplementos(CType(1060, FuncionesTpv), "", linea)
+                    Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.TpvUnidadesDecrementar, "", linea)
                 ElseIf linea.Unidades = 1D Then
                     EnviarMensaje(MessageBoxButtons.OK, Traducs.Traducs.Traduc(9625))
                 Else
@@ -145,7 +145,7 @@ Public Class SupplementCommandHandler
                 Dim unidadesPrevias As Decimal = linea.Unidades
                 Dim datos As String()
                 If bSuplementosDesdeTPV Then
-                    Contexto.TPV.mod_ProcesoSuplementos(CType(1058, FuncionesTpv), partes(0), linea)
+                    Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.TpvUnidades, partes(0), linea)
                 Else
                     Dim unidadesNuevas As Decimal = Nothing
                     ' The change is applied as a difference: 2 units set to 5 gives +3. Unparsable
@@ -164,7 +164,7 @@ Public Class SupplementCommandHandler
             Case CommandHandlerBase.enumComandos.CmdSuplementosLineaBorrar
                 Dim linea As DsComandas.Comandas_SuplementosRow = TraerLineaSuplemento(info)
                 If bSuplementosDesdeTPV Then
-                    Contexto.TPV.mod_ProcesoSuplementos(CType(1008, FuncionesTpv), "", linea)
+                    Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.TpvAnularLinea, "", linea)
                 Else
                     SupplementActions.BorrarLinea(linea)
                 End If
@@ -179,7 +179,7 @@ Public Class SupplementCommandHandler
             Case CommandHandlerBase.enumComandos.CmdSuplementosLineaComentarioCambioEstado
                 Dim linea As DsComandas.Comandas_SuplementosRow = TraerLineaSuplemento(info)
                 ' Comments always go through the TPV engine, whichever path started the editing.
-                Contexto.TPV.mod_ProcesoSuplementos(CType(1035, FuncionesTpv), "", linea)
+                Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.TpvComentarios, "", linea)
                 Dim resultados(0) As Boolean
                 resultados(0) = Contexto.ComandaModificada()
                 EnviarResultado(resultados, New String() {})
@@ -190,11 +190,11 @@ Public Class SupplementCommandHandler
         ' Reached only by commands not handled above: pending changes are closed, and the state
         ' goes back to the initial one.
         If bSuplementosDesdeTPV Then
-            Contexto.TPV.mod_ProcesoSuplementos(CType(13, FuncionesTpv), "", Nothing)
+            Contexto.TPV.mod_ProcesoSuplementos(FuncionesTpv.Enter, "", Nothing)
         Else
             SupplementActions.Confirmar()
             Contexto.ActualizarComanda()
-            Contexto.TPV.mod_Proceso(CType(1001, FuncionesTpv), "", CType(Nothing, DsComandas.Comandas_LineasRow), False, False, CType(0, UtilidadesEspecialesTpv))
+            Contexto.TPV.mod_Proceso(FuncionesTpv.TpvMesa, "", CType(Nothing, DsComandas.Comandas_LineasRow), False, False, UtilidadesEspecialesTpv.Ninguna)
         End If
         Contexto.CambiarEstado(New InitialStateChange(Contexto))
         FinMensajeTransparente()

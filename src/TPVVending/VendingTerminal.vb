@@ -177,7 +177,7 @@ Partial Public Class VendingTerminal
 
         'Cargar parámetros impresora ticket
 
-        Dim vImpresoras = ImpresorasDeSerie(terminal.Codigo, TipoVendETpv.Serie, CType(0, CapaUtil.ModTiposTpv.TipoSerieEnTerminal))
+        Dim vImpresoras = ImpresorasDeSerie(terminal.Codigo, TipoVendETpv.Serie, CapaUtil.ModTiposTpv.TipoSerieEnTerminal.BarraMostrador)
         ' Type 1 rows are ticket printers. If several match, only the first is used.
         Dim FiltroImpresorasTicket = vImpresoras.Select("ImpNormalOpcionalComprobante=1")
         If FiltroImpresorasTicket.Length > 0 Then
@@ -188,7 +188,7 @@ Partial Public Class VendingTerminal
             'Datos del diseño para Ticket
             If DemoLicense.IsDemo() Then
                 'Carga datos Demo
-                TpvTicket = zClsImpresion.CargarDisenyoDemo(CType(1, CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo))
+                TpvTicket = zClsImpresion.CargarDisenyoDemo(CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBDRV)
             Else
                 Traduccion.Traducir(rImpresora.Disenyo)
                 TpvTicket = Traduccion.DameDisenyo(rImpresora.Disenyo)
@@ -214,7 +214,7 @@ Partial Public Class VendingTerminal
             'datos de demo
             If DemoLicense.IsDemo() Then
                 'Carga datos Demo
-                TpvTicketCobro = zClsImpresion.CargarDisenyoDemo(CType(1, CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo))
+                TpvTicketCobro = zClsImpresion.CargarDisenyoDemo(CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBDRV)
             Else
 
                 Traduccion.Traducir(rImpresora.Disenyo)
