@@ -227,7 +227,7 @@ Public Class PanelDisenyoImpresion
     ''' Cambio de Sección actualiza el layout del formulario y las posiciones de los componentes que lo involucran
     ''' </summary>
     ''' <param name="nuevaSeccion"></param>
-    ''' <remarks>Barra de problemas Tarea #2191: Migración de la configuración de formatos de ticket.</remarks>
+    ''' <remarks>Migración de la configuración de formatos de ticket.</remarks>
     Public Sub CambioSeccion(ByVal nuevaSeccion As Integer, ByVal alturaSeccionMM As Integer)
         ' Showing only the elements whose zCodSeccion matches assumes no selection spans sections,
         ' so the selection is cleared first.

@@ -1255,7 +1255,7 @@ Public Class TellaNoGrid
     ''' stores the result in mPuedoMoverFoco for host screens.
     ''' </summary>
     Private Function zControlaTeclado_Edicion(ByVal e As System.Windows.Forms.KeyEventArgs) As Boolean
-        If e.SuppressKeyPress Then Return False '#2598
+        If e.SuppressKeyPress Then Return False
 
         Dim VerTodo As Boolean = True   'SIEMPRE = True si se quiere que se salga del campo cuando pulsamos ENTER
 
@@ -1269,7 +1269,7 @@ Public Class TellaNoGrid
             End If
             Return False
         End If
-        '#2598 - Activar grid tras borrar desde formulario y poder moverse arriba abajo y derecha izquierda al grid sin que haga cosas raras como borrar col
+        ' Activar grid tras borrar desde formulario y poder moverse arriba abajo y derecha izquierda al grid sin que haga cosas raras como borrar col
         If e.KeyCode = Keys.Return AndAlso Me.ActiveCell IsNot Nothing Then
             VerTodo = True
             ' ArribaAbajo makes Return move vertically instead of to the next editable column.

@@ -680,7 +680,7 @@ Partial Public Class ArticleForm3
                 .Columns("PVP3").Header.Caption = Traduc(2837) + " 3"
                 .Columns("PVP4").Header.Caption = Traduc(2837) + " 4"
                 .Columns("PVP5").Header.Caption = Traduc(2837) + " 5"
-                '05/04/2022 #24300
+                '05/04/2022
                 .Columns("PReb1").Header.Caption = Traduc(3330) + "1"
                 .Columns("DtoReb1").Header.Caption = Traduc(3331) + "1"
 
