@@ -81,49 +81,49 @@ Partial Public Class OrderEntry
                                 ' A Func with no Case falls through and only clears IsProcessing.
                                 Select Case Func
                                     Case 1000
-                                        ocl()
+                                        ToggleBarTable()
                                     Case 1001
-                                        ocm(ValorIN)
+                                        OpenTypedTable(ValorIN)
                                     Case 1002
-                                        ocn(ValorIN)
+                                        SelectSalon(ValorIN)
                                     Case 1003
-                                        oco(ValorIN, ComandasSel)
+                                        TransferLinesToTable(ValorIN, ComandasSel)
                                     Case 1004
-                                        ocp(ValorIN)
+                                        SetCovers(ValorIN)
                                     Case 1005
-                                        ocq(ValorIN)
+                                        SetHomeDelivery(ValorIN)
                                     Case 1006
-                                        ocr(ValorIN)
+                                        SetDeliveryPerson(ValorIN)
                                     Case 1007
-                                        ocs(ValorIN)
+                                        SettleWithAmountHanded(ValorIN)
                                     Case 1008
                                         CancelLines(ComandasSel)
                                     Case 1009
                                         BorrarTicket()
                                     Case 1010
-                                        ocw(ValorIN)
+                                        ParkTicket(ValorIN)
                                     Case 1011
-                                        ocx(ValorIN)
+                                        SettleTicketOrInvoice(ValorIN)
                                     Case 1012
-                                        ocy()
+                                        OpenDrawer()
                                     Case 1013
-                                        odb()
+                                        SettleWithPaymentScreen()
                                     Case 1014
-                                        odc()
+                                        OpenCashScreen()
                                     Case 1015
-                                        odd(ValorIN)
+                                        ReprintTicket(ValorIN)
                                     Case 1017
-                                        ode()
+                                        IssueProof()
                                     Case 1016
-                                        odi(ValorIN)
+                                        CreditTicket(ValorIN)
                                     Case 1018
-                                        odk()
+                                        SplitBarOrder()
                                     Case 1019
-                                        odl()
+                                        SeparateBill()
                                     Case 1020
-                                        odn(ValorIN)
+                                        TransferPayments(ValorIN)
                                     Case 1021
-                                        odo(ValorIN)
+                                        SelectTypedEmployee(ValorIN)
                                     Case 1022
                                         odp(ComandasSel)
                                     Case 1023

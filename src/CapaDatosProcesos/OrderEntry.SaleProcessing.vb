@@ -1882,18 +1882,18 @@ Partial Public Class OrderEntry
     ' or a device of the terminal go to the screen through AbrirPantalla.
 
     ''' <summary>TpvBarraMesa: the terminal goes from bar to tables and back.</summary>
-    Private Sub ocl()
+    Private Sub ToggleBarTable()
         ChangeOrderType(If(_orderType = TiposComanda.Barra, TiposComanda.Mesa, TiposComanda.Barra))
         RefreshScreen()
     End Sub
 
     ''' <summary>TpvMesa: opens the table typed.</summary>
-    Private Sub ocm(ByVal Valor As String)
+    Private Sub OpenTypedTable(ByVal Valor As String)
         SelectTable(CInt(NumeroDe(Valor)))
     End Sub
 
     ''' <summary>TpvSalon: the salon the tables are taken from.</summary>
-    Private Sub ocn(ByVal Valor As String)
+    Private Sub SelectSalon(ByVal Valor As String)
         Dim Salon As Integer = CInt(NumeroDe(Valor))
         If Salon <= 0 Then Return
         OrderNumber = Salon
@@ -1901,12 +1901,12 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvTraspasoMesa: the selected lines (all when none) go to the table typed.</summary>
-    Private Sub oco(ByVal Valor As String, ByVal Lineas() As DsComandas.Comandas_LineasRow)
+    Private Sub TransferLinesToTable(ByVal Valor As String, ByVal Lineas() As DsComandas.Comandas_LineasRow)
         TransferLines(CInt(NumeroDe(Valor)), 0, Lineas)
     End Sub
 
     ''' <summary>TpvCubiertos: the covers of the order.</summary>
-    Private Sub ocp(ByVal Valor As String)
+    Private Sub SetCovers(ByVal Valor As String)
         Dim Comensales As Decimal = NumeroDe(Valor)
         If Comensales < 0 OrElse Comensales > MaxCovers Then Return
         CurrentOrder.AsignarComensales(Comensales)
@@ -1914,18 +1914,18 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvServicioDomicilio: the order is a home delivery.</summary>
-    Private Sub ocq(ByVal Valor As String)
+    Private Sub SetHomeDelivery(ByVal Valor As String)
         ChangeOrderType(TiposComanda.Domicilio)
         RefreshScreen()
     End Sub
 
     ''' <summary>TpvRepartidor: the delivery person of the order.</summary>
-    Private Sub ocr(ByVal Valor As String)
+    Private Sub SetDeliveryPerson(ByVal Valor As String)
         If CurrentOrder.HayDatos() Then CurrentOrder.Cabecera.Repartidor = NumeroDe(Valor)
     End Sub
 
     ''' <summary>TpvImporteEntregado: closes the order with the amount handed over.</summary>
-    Private Sub ocs(ByVal Valor As String)
+    Private Sub SettleWithAmountHanded(ByVal Valor As String)
         SettleOrder(CurrentOrder, NumeroDe(Valor))
     End Sub
 
@@ -1959,7 +1959,7 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvAparcarTicket: the order is parked (saved and left) under the reference typed.</summary>
-    Private Sub ocw(ByVal Valor As String)
+    Private Sub ParkTicket(ByVal Valor As String)
         If Not CurrentOrder.HayDatos() Then Return
         CurrentOrder.Cabecera.Numero_Ticket_Aparcado = NumeroDe(Valor)
         CurrentOrder.GuardarComanda()
@@ -1968,27 +1968,27 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvTicketFactura: closes the order asking its document.</summary>
-    Private Sub ocx(ByVal Valor As String)
+    Private Sub SettleTicketOrInvoice(ByVal Valor As String)
         SettleOrder(CurrentOrder, NumeroDe(Valor))
     End Sub
 
     ''' <summary>TpvCajon: opens the cash drawer.</summary>
-    Private Sub ocy()
+    Private Sub OpenDrawer()
         OpenCashDrawer(False, New CashierSession(Nothing, Me))
     End Sub
 
     ''' <summary>TpvCobros: closes the order through the payment screen.</summary>
-    Private Sub odb()
+    Private Sub SettleWithPaymentScreen()
         SettleOrder(CurrentOrder)
     End Sub
 
     ''' <summary>TpvCaja: the cash screen.</summary>
-    Private Sub odc()
+    Private Sub OpenCashScreen()
         AbrirPantalla(FuncionesTpv.TpvCaja)
     End Sub
 
     ''' <summary>TpvReimprimirTicket: prints again the document typed (the last one when none).</summary>
-    Private Sub odd(ByVal Valor As String)
+    Private Sub ReprintTicket(ByVal Valor As String)
         Dim Serie As String = ""
         Dim Numero As Integer
         If Not PedirDocumentoAbonado(Serie, Numero, Valor) Then Return
@@ -2002,7 +2002,7 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvComprobante: the proof of the order is issued (its lines are marked issued).</summary>
-    Private Sub ode()
+    Private Sub IssueProof()
         If Not CurrentOrder.HayDatos() Then Return
         For Each Linea As DsComandas.Comandas_LineasRow In CurrentOrder.Lin(1).Select()
             Linea.Comprobante_Emitido = True
@@ -2013,22 +2013,22 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvAbonarTicket: credit note of the document typed.</summary>
-    Private Sub odi(ByVal Valor As String)
+    Private Sub CreditTicket(ByVal Valor As String)
         FinalizeSale(Valor)
     End Sub
 
     ''' <summary>TpvDividirFactura: the bar order is split into tickets.</summary>
-    Private Sub odk()
+    Private Sub SplitBarOrder()
         DivideBill()
     End Sub
 
     ''' <summary>TpvSepararFactura: part of the order is billed.</summary>
-    Private Sub odl()
+    Private Sub SeparateBill()
         BillOrder()
     End Sub
 
     ''' <summary>TpvTransferenciaPago: the payments of the document typed are distributed again.</summary>
-    Private Sub odn(ByVal Valor As String)
+    Private Sub TransferPayments(ByVal Valor As String)
         Dim Serie As String = ""
         Dim Numero As Integer
         If Not PedirDocumentoAbonado(Serie, Numero, Valor) Then Return
@@ -2041,7 +2041,7 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvEmpleado: the employee typed becomes the terminal's waiter.</summary>
-    Private Sub odo(ByVal Valor As String)
+    Private Sub SelectTypedEmployee(ByVal Valor As String)
         Dim Codigo As Decimal = NumeroDe(Valor)
         Dim Tabla As New DsCamareros.CamarerosDataTable
         Dim Ta As New zTableAdapter
