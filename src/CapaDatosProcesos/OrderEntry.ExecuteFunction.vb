@@ -125,49 +125,49 @@ Partial Public Class OrderEntry
                                     Case 1021
                                         SelectTypedEmployee(ValorIN)
                                     Case 1022
-                                        odp(ComandasSel)
+                                        OpenAuxiliaryPrinters(ComandasSel)
                                     Case 1023
-                                        odq(ValorIN, ComandasSel)
+                                        SetLinesCourse(ValorIN, ComandasSel)
                                     Case 1024
-                                        odr(ValorIN, Linea)
+                                        SetWeightOrUnits(ValorIN, Linea)
                                     Case 1057
-                                        ods(Nothing)
+                                        OpenWeighing(Nothing)
                                     Case 1058
-                                        odt(ValorIN, Linea)
+                                        SetUnits(ValorIN, Linea)
                                     Case 1059
-                                        odu(True, ValorIN, Linea)
+                                        AdjustUnits(True, ValorIN, Linea)
                                     Case 1060
-                                        odu(False, ValorIN, Linea)
+                                        AdjustUnits(False, ValorIN, Linea)
                                     Case 1025
-                                        odv(ValorIN, Linea)
+                                        SetLinePrice(ValorIN, Linea)
                                     Case 1026
-                                        odw(ComandasSel)
+                                        InviteLines(ComandasSel)
                                     Case 1027
-                                        odx()
+                                        ToggleGift()
                                     Case 1028
-                                        ody()
+                                        ToggleStaffConsumption()
                                     Case 1029
-                                        odz(Linea)
+                                        ToggleConsumption(Linea)
                                     Case 1030
-                                        oea(ValorIN)
+                                        SetOrderDiscount(ValorIN)
                                     Case 1070
-                                        oeb(ValorIN, ComandasSel)
+                                        SetLinesDiscount(ValorIN, ComandasSel)
                                     Case 1031
-                                        oec(ValorIN)
+                                        SetSurcharge(ValorIN)
                                     Case 1032
                                         TeclearPlu(ValorOriginal)
                                     Case 1033
-                                        oeg(ValorIN)
+                                        SetTip(ValorIN)
                                     Case 1034
-                                        oeh()
+                                        ToggleCombined()
                                     Case 1035
-                                        oei(Linea)
+                                        EditLineComments(Linea)
                                     Case 1036
-                                        oek(Linea)
+                                        EditLineSupplements(Linea)
                                     Case 1037
-                                        oel(Linea)
+                                        OpenMenu(Linea)
                                     Case 1038
-                                        oem(Linea)
+                                        OpenFastFood(Linea)
                                     Case 1039
                                         oen()
                                     Case 1040

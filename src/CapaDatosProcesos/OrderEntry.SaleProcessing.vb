@@ -2057,12 +2057,12 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvImpresorasAuxiliares: the kitchen printers of the selected lines.</summary>
-    Private Sub odp(ByVal Lineas() As DsComandas.Comandas_LineasRow)
+    Private Sub OpenAuxiliaryPrinters(ByVal Lineas() As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvImpresorasAuxiliares)
     End Sub
 
     ''' <summary>TpvNivelPlatos: the course of the selected lines.</summary>
-    Private Sub odq(ByVal Valor As String, ByVal Lineas() As DsComandas.Comandas_LineasRow)
+    Private Sub SetLinesCourse(ByVal Valor As String, ByVal Lineas() As DsComandas.Comandas_LineasRow)
         If Lineas Is Nothing Then Return
         For Each Linea As DsComandas.Comandas_LineasRow In Lineas
             Linea.Nivel_Impresion = NumeroDe(Valor)
@@ -2086,22 +2086,22 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvPesoUnidades: the weight or units of the line.</summary>
-    Private Sub odr(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub SetWeightOrUnits(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
         CambiarUnidades(Linea, NumeroDe(Valor))
     End Sub
 
     ''' <summary>TpvPeso: the scale weighs.</summary>
-    Private Sub ods(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub OpenWeighing(ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvPeso)
     End Sub
 
     ''' <summary>TpvUnidades: the units of the line.</summary>
-    Private Sub odt(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub SetUnits(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
         CambiarUnidades(Linea, NumeroDe(Valor))
     End Sub
 
     ''' <summary>TpvUnidadesIncrementar / Decrementar: one unit more or less (or the units typed).</summary>
-    Private Sub odu(ByVal Sumar As Boolean, ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub AdjustUnits(ByVal Sumar As Boolean, ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
         If Linea Is Nothing Then Return
         Dim Cantidad As Decimal = NumeroDe(Valor)
         If Cantidad = 0 Then Cantidad = 1
@@ -2109,7 +2109,7 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvPrecio: the price typed for the line (a manual price).</summary>
-    Private Sub odv(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub SetLinePrice(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
         If Linea Is Nothing Then Return
         If Not Linea.Precio_Modificable Then
             MessageBoxError(Traduc(9122), False, False)
@@ -2122,7 +2122,7 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvInvitacion: the selected lines are an invitation (price 0) with the reason asked.</summary>
-    Private Sub odw(ByVal Lineas() As DsComandas.Comandas_LineasRow)
+    Private Sub InviteLines(ByVal Lineas() As DsComandas.Comandas_LineasRow)
         If Lineas Is Nothing Then Return
         Dim Motivo As String = ""
         If Not RequestReason(3, Motivo) Then Return
@@ -2138,32 +2138,32 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvRegalo: the whole order is a gift (or stops being one).</summary>
-    Private Sub odx()
+    Private Sub ToggleGift()
         If Not CurrentOrder.HayDatos() Then Return
         CurrentOrder.Cabecera.Regalo = Not CurrentOrder.Cabecera.Regalo
         RefreshScreen()
     End Sub
 
     ''' <summary>TpvConsumoPersonal: the order is staff consumption (or stops being it).</summary>
-    Private Sub ody()
+    Private Sub ToggleStaffConsumption()
         If Not CurrentOrder.HayDatos() Then Return
         CurrentOrder.Cabecera.Personal = Not CurrentOrder.Cabecera.Personal
         RefreshScreen()
     End Sub
 
     ''' <summary>TpvConsumicion: the line is a consumption of an entry (or stops being one).</summary>
-    Private Sub odz(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub ToggleConsumption(ByVal Linea As DsComandas.Comandas_LineasRow)
         If Linea Is Nothing Then Return
         Linea.Consumicion = Not Linea.Consumicion
     End Sub
 
     ''' <summary>TpvDescuento: the order's discount percentage.</summary>
-    Private Sub oea(ByVal Valor As String)
+    Private Sub SetOrderDiscount(ByVal Valor As String)
         If CurrentOrder.HayDatos() Then CurrentOrder.AsignarDescuento(NumeroDe(Valor), True)
     End Sub
 
     ''' <summary>TpvDescuentoLinea: the discount percentage of the selected lines.</summary>
-    Private Sub oeb(ByVal Valor As String, ByVal Lineas() As DsComandas.Comandas_LineasRow)
+    Private Sub SetLinesDiscount(ByVal Valor As String, ByVal Lineas() As DsComandas.Comandas_LineasRow)
         If Lineas Is Nothing Then Return
         For Each Linea As DsComandas.Comandas_LineasRow In Lineas
             AsignarDescuentoLinea(NumeroDe(Valor), True, Linea, True)
@@ -2172,7 +2172,7 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvRecargo: the order's surcharge percentage.</summary>
-    Private Sub oec(ByVal Valor As String)
+    Private Sub SetSurcharge(ByVal Valor As String)
         If CurrentOrder.HayDatos() Then CurrentOrder.AsignarRecargo(NumeroDe(Valor), True)
     End Sub
 
@@ -2193,12 +2193,12 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvPropina: the tip of the order.</summary>
-    Private Sub oeg(ByVal Valor As String)
+    Private Sub SetTip(ByVal Valor As String)
         If CurrentOrder.HayDatos() Then CurrentOrder.[mod](NumeroDe(Valor))
     End Sub
 
     ''' <summary>TpvCombinado: the next articles are combined (pieces) or the combination ends.</summary>
-    Private Sub oeh()
+    Private Sub ToggleCombined()
         If IsSplit Then
             ActivarModoCombinado(False)
         Else
@@ -2209,24 +2209,24 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvComentarios: the comments of the line.</summary>
-    Private Sub oei(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub EditLineComments(ByVal Linea As DsComandas.Comandas_LineasRow)
         If Linea Is Nothing Then Return
         RaiseEvent Comment(_commentsTable, Linea, Linea.Linea)
     End Sub
 
     ''' <summary>TpvSuplementos: the supplements of the line.</summary>
-    Private Sub oek(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub EditLineSupplements(ByVal Linea As DsComandas.Comandas_LineasRow)
         If Linea Is Nothing Then Return
         _currentLine = Linea
         _supplementTable = CurrentOrder.TablaSuplementosLinea(Linea)
         RaiseEvent Supplement(_supplementTable, Linea)
     End Sub
 
-    Private Sub oel(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub OpenMenu(ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvMenu)
     End Sub
 
-    Private Sub oem(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub OpenFastFood(ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvFastFood)
     End Sub
 
