@@ -2230,91 +2230,91 @@ Partial Public Class OrderEntry
         AbrirPantalla(FuncionesTpv.TpvFastFood)
     End Sub
 
-    Private Sub oen()
+    Private Sub OpenFractions()
         AbrirPantalla(FuncionesTpv.TpvFracciones)
     End Sub
 
-    Private Sub oeo()
+    Private Sub OpenBreakdown()
         AbrirPantalla(FuncionesTpv.TpvDesglose)
     End Sub
 
-    Private Sub oep()
+    Private Sub OpenSdConsumptions()
         AbrirPantalla(FuncionesTpv.TpvConsumosSD)
     End Sub
 
     ''' <summary>TpvRoturas: the terminal records breakages.</summary>
-    Private Sub ofs()
+    Private Sub StartBreakages()
         ChangeOrderType(TiposComanda.Roturas)
     End Sub
 
     ''' <summary>TpvPedidosCentral: the terminal takes orders to the central store.</summary>
-    Private Sub ofu()
+    Private Sub StartCentralOrders()
         ChangeOrderType(TiposComanda.PedidosCentral)
     End Sub
 
     ''' <summary>TpvCliente: the customer typed becomes the sale's.</summary>
-    Private Sub oer(ByVal Valor As String)
+    Private Sub SelectTypedCustomer(ByVal Valor As String)
         ConfirmOrder(CInt(NumeroDe(Valor)))
     End Sub
 
     ''' <summary>TpvClienteAlternativo: the order's customer is read again from its header.</summary>
-    Private Sub oeq()
+    Private Sub RereadCustomer()
         ConfirmOrder(-1)
     End Sub
 
-    Private Sub oes()
+    Private Sub OpenVisaHistory()
         AbrirPantalla(FuncionesTpv.TpvHistorialVisa)
     End Sub
 
-    Private Sub oet()
+    Private Sub OpenTableBookings()
         AbrirPantalla(FuncionesTpv.TpvReservaMesas)
     End Sub
 
-    Private Sub oev()
+    Private Sub OpenIssuedVouchers()
         AbrirPantalla(FuncionesTpv.TpvValesEmitidos)
     End Sub
 
-    Private Sub oex()
+    Private Sub OpenDeliveryNotes()
         AbrirPantalla(FuncionesTpv.TpvAlbaranes)
     End Sub
 
-    Private Sub oey()
+    Private Sub OpenCardTopUp()
         AbrirPantalla(FuncionesTpv.TpvCargarTarjeta)
     End Sub
 
-    Private Sub oez()
+    Private Sub OpenCardBalance()
         AbrirPantalla(FuncionesTpv.TpvSaldoTarjeta)
     End Sub
 
-    Private Sub ofa(ByVal Valor As String)
+    Private Sub OpenMaxiScreen(ByVal Valor As String)
         AbrirPantalla(FuncionesTpv.TpvMaxipantalla)
     End Sub
 
     ''' <summary>TpvPreciosTemporales: the terminal records temporary prices.</summary>
-    Private Sub ofb()
+    Private Sub StartTemporaryPrices()
         ChangeOrderType(TiposComanda.PreciosTemporales)
     End Sub
 
     ''' <summary>TpvEncargos: the terminal takes commissioned orders.</summary>
-    Private Sub ofc()
+    Private Sub StartCommissionedOrders()
         ChangeOrderType(TiposComanda.Encargos)
     End Sub
 
-    Private Sub ofe()
+    Private Sub OpenStockPriceQuery()
         AbrirPantalla(FuncionesTpv.TpvConsultaStockPrecio)
     End Sub
 
     ''' <summary>TpvJuntarMesas: the table typed is joined to the current one.</summary>
-    Private Sub off(ByVal Valor As String)
+    Private Sub JoinTypedTable(ByVal Valor As String)
         Dim Mesa As Integer = CInt(NumeroDe(Valor))
         If Mesa > 0 Then owk(Mesa, OrderNumber)
     End Sub
 
-    Private Sub ofx(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub OpenUtilities(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvUtilidades)
     End Sub
 
-    Private Sub ofg()
+    Private Sub OpenPrinterConsole()
         AbrirPantalla(FuncionesTpv.TpvConsolaImpresoras)
     End Sub
 
