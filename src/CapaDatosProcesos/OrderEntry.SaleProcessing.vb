@@ -2319,27 +2319,27 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvActivarImpresionTicket: the terminal prints its tickets (or stops printing them).</summary>
-    Private Sub ofh()
+    Private Sub ToggleTicketPrinting()
         _configuration.TerminalSettings.Imprimir_Ticket = Not _configuration.TerminalSettings.Imprimir_Ticket
     End Sub
 
     ''' <summary>TpvPagoDirecto: closes the order paid in cash, without the payment screen.</summary>
-    Private Sub ofi()
+    Private Sub PayDirectInCash()
         Dim Efectivo As DsParametrosTpv.FormasDePagoRow = _configuration.FormaPagoEfectivo
         If Efectivo Is Nothing Then Return
         SettleOrder(CurrentOrder, 0D, Nothing, CInt(Efectivo.Codigo))
     End Sub
 
-    Private Sub ofk()
+    Private Sub OpenDocumentQuery()
         AbrirPantalla(FuncionesTpv.TpvConsultaDocumentos)
     End Sub
 
-    Private Sub ofj()
+    Private Sub OpenHandedness()
         AbrirPantalla(FuncionesTpv.TpvDiestroZurdo)
     End Sub
 
     ''' <summary>TpvComentariosCabecera: the three notes of the order.</summary>
-    Private Sub ofm()
+    Private Sub EditHeaderNotes()
         If Not CurrentOrder.HayDatos() Then Return
         Dim Nota1 As String = CurrentOrder.Cabecera.Nota_Cabecera1
         Dim Nota2 As String = CurrentOrder.Cabecera.Nota_Cabecera2
@@ -2352,23 +2352,23 @@ Partial Public Class OrderEntry
         CurrentOrder.Cabecera.Nota_Cabecera3 = Nota3
     End Sub
 
-    Private Sub ofn()
+    Private Sub OpenSendMessage()
         AbrirPantalla(FuncionesTpv.TpvEnviarMensaje)
     End Sub
 
-    Private Sub ofo()
+    Private Sub OpenReceivedMessages()
         AbrirPantalla(FuncionesTpv.TpvMensajesRecibidos)
     End Sub
 
-    Private Sub ofp()
+    Private Sub OpenCorrectiveInvoices()
         AbrirPantalla(FuncionesTpv.TpvFacturasRectificativas)
     End Sub
 
-    Private Sub ofq()
+    Private Sub OpenAttendanceControl()
         AbrirPantalla(FuncionesTpv.TpvControlPresencia)
     End Sub
 
-    Private Sub ofr()
+    Private Sub OpenUserControl()
         AbrirPantalla(FuncionesTpv.TpvControlUsuario)
     End Sub
 
@@ -2385,43 +2385,43 @@ Partial Public Class OrderEntry
         End Try
     End Sub
 
-    Private Sub ogb(ByVal Valor As String)
+    Private Sub OpenTare(ByVal Valor As String)
         AbrirPantalla(FuncionesTpv.TpvTarar)
     End Sub
 
-    Private Sub ogc()
+    Private Sub OpenClearScaleTare()
         AbrirPantalla(FuncionesTpv.TpvBorrarTaraBalanza)
     End Sub
 
-    Private Sub oge()
+    Private Sub OpenZeroScale()
         AbrirPantalla(FuncionesTpv.TpvCeroBalanza)
     End Sub
 
-    Private Sub ogf()
+    Private Sub OpenReturns()
         AbrirPantalla(FuncionesTpv.TpvDevolucion)
     End Sub
 
-    Private Sub oga(ByVal Valor As String)
+    Private Sub OpenReturnHanger(ByVal Valor As String)
         AbrirPantalla(FuncionesTpv.TpvDevolverPercha)
     End Sub
 
-    Private Sub ogg(ByVal Valor As String)
+    Private Sub OpenPlanning(ByVal Valor As String)
         AbrirPantalla(FuncionesTpv.TpvPlanning)
     End Sub
 
-    Private Sub ogh(ByVal Valor As String)
+    Private Sub OpenPasses(ByVal Valor As String)
         AbrirPantalla(FuncionesTpv.TpvBonos)
     End Sub
 
-    Private Sub ogi()
+    Private Sub OpenHistory()
         AbrirPantalla(FuncionesTpv.TpvHistorial)
     End Sub
 
-    Private Sub ogj(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub OpenTreatment(ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvTratamiento)
     End Sub
 
-    Private Sub ogk()
+    Private Sub OpenTopUpHistory()
         AbrirPantalla(FuncionesTpv.TpvHistorialRecargas)
     End Sub
 
