@@ -2425,84 +2425,84 @@ Partial Public Class OrderEntry
         AbrirPantalla(FuncionesTpv.TpvHistorialRecargas)
     End Sub
 
-    Private Sub ogl()
+    Private Sub OpenBookingDeposit()
         AbrirPantalla(FuncionesTpv.TpvDepositoReserva)
     End Sub
 
-    Private Sub ogm()
+    Private Sub OpenAlterations()
         AbrirPantalla(FuncionesTpv.TpvArreglos)
     End Sub
 
-    Private Sub ogn()
+    Private Sub OpenCustomerNotes()
         AbrirPantalla(FuncionesTpv.TpvNotasCliente)
     End Sub
 
-    Private Sub ogs()
+    Private Sub OpenGiftCheque()
         AbrirPantalla(FuncionesTpv.TpvChequeRegalo)
     End Sub
 
-    Private Sub ogt()
+    Private Sub OpenIssuedGiftCheques()
         AbrirPantalla(FuncionesTpv.TpvChequesRegaloEmitidos)
     End Sub
 
     ''' <summary>TpvPedidoAlmacen: the terminal takes an order to the warehouse.</summary>
-    Private Sub ogu()
+    Private Sub StartWarehouseOrder()
         ChangeOrderType(TiposComanda.PedidoAlmacen)
     End Sub
 
-    Private Sub ogv()
+    Private Sub OpenDrawerUtilities()
         AbrirPantalla(FuncionesTpv.TpvUtilidadesCajon)
     End Sub
 
-    Private Sub ogw()
+    Private Sub OpenUnlockHandys()
         AbrirPantalla(FuncionesTpv.TpvDesbloquearHandys)
     End Sub
 
-    Private Sub ogx()
+    Private Sub OpenMessageServer()
         AbrirPantalla(FuncionesTpv.TpvServidorMensajes)
     End Sub
 
-    Private Sub ofl()
+    Private Sub OpenCreateAlternativeCodes()
         AbrirPantalla(FuncionesTpv.TpvCrearCodigosAlternativos)
     End Sub
 
-    Private Sub ofv()
+    Private Sub OpenJalterixWeb()
         AbrirPantalla(FuncionesTpv.TpvJalterixWeb)
     End Sub
 
-    Private Sub ofw()
+    Private Sub OpenManualWifi()
         AbrirPantalla(FuncionesTpv.TpvWifiManual)
     End Sub
 
-    Private Sub oda()
+    Private Sub OpenCashDeposit()
         AbrirPantalla(FuncionesTpv.TpvCajaDeposito)
     End Sub
 
-    Private Sub ogy(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub OpenPack(ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvPack)
     End Sub
 
-    Private Sub ogr()
+    Private Sub OpenReadScanner()
         AbrirPantalla(FuncionesTpv.TpvLeerScaner)
     End Sub
 
-    Private Sub ogo()
+    Private Sub OpenSuTurno()
         AbrirPantalla(FuncionesTpv.TpvSuTurno)
     End Sub
 
-    Private Sub ogz()
+    Private Sub OpenJalsavelndaConsole()
         AbrirPantalla(FuncionesTpv.TpvConsolaJalsavelnda)
     End Sub
 
-    Private Sub ofd()
+    Private Sub OpenQuickCommissions()
         AbrirPantalla(FuncionesTpv.TpvEncargosRapidos)
     End Sub
 
-    Private Sub ocz()
+    Private Sub OpenVirtualWarehouse()
         AbrirPantalla(FuncionesTpv.TpvAlmacenVirtual)
     End Sub
 
-    Private Sub oha()
+    Private Sub OpenJalsavelndaServer()
         AbrirPantalla(FuncionesTpv.TpvServidorJalsavelnda)
     End Sub
 
