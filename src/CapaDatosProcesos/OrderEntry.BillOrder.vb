@@ -166,7 +166,7 @@ Partial Public Class OrderEntry
                                                         newOrder.MoverSubmesa(1, -1)
                                                     End If
                                                     newOrder.Grabar(False, True, True, True)
-                                                    If linkTables Then owk(CInt(newTable), OrderNumber)
+                                                    If linkTables Then AddJoinedTable(CInt(newTable), OrderNumber)
                                                     If Not isSubtable = True AndAlso order.bcdm = False Then LiberarMesaUnida(salon, reference, True)
                                                     If Not linkTables Then MarcarMesaOcupada(CInt(newTable), CInt(newOrder.Cabecera.Salon_Barra), True, 0)
                                                 End If
@@ -223,7 +223,7 @@ Partial Public Class OrderEntry
                                 ' This refresh happens only when lines were invoiced but none were
                                 ' moved, on a read-only order of type 1.
                                 If movedLines = False AndAlso IsReadOnly = True AndAlso _orderType = 1 Then
-                                    nvv(False, False)
+                                    RefreshPendingScreens(False, False)
                                     RefrescarPantallas(False, False)
                                 End If
                                 ' The combined mode is kept after closing only on a split terminal
@@ -391,7 +391,7 @@ Partial Public Class OrderEntry
                                                     ReDim Preserve ticketNumbers(ticketNumbers.GetUpperBound(0) + 1)
                                                 End If
                                                 ticketNumbers(ticketNumbers.GetUpperBound(0)) = newTable.ToString
-                                                If linkTables Then owk(CInt(newTable), OrderNumber)
+                                                If linkTables Then AddJoinedTable(CInt(newTable), OrderNumber)
                                             End If
                                         Else
                                             ' The lines of each ticket go to the sub-table one

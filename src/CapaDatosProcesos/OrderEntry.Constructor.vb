@@ -483,11 +483,11 @@ Partial Public Class OrderEntry
             End If
 
             nah = New amf()
-            nah.qtg(TerminalNumber, _sessionDate, TerminalId)
+            nah.Start(TerminalNumber, _sessionDate, TerminalId)
             nai = New alz()
-            nai.qri(TerminalNumber, _sessionDate, TerminalId)
-            If nhd Is Nothing Then
-                nhd = New cmu(_sessionDate, TerminalNumber, True)
+            nai.Start(TerminalNumber, _sessionDate, TerminalId)
+            If _firstSession Is Nothing Then
+                _firstSession = New FirstSessionInfo(_sessionDate, TerminalNumber, True)
             End If
 
             ' License data is read only on fixed terminals when absc or ably holds. If LeerLicencia fails,

@@ -295,45 +295,45 @@ Partial Public Class OrderEntry
                                     Case 1104
                                         OpenJalsavelndaServer()
                                     Case 1105
-                                        ohb(ValorIN)
+                                        SelectTypedSubtable(ValorIN)
                                     Case 1106
-                                        ohc()
+                                        OpenOrderPayments()
                                     Case 1107
                                         RecuperarTicket(ValorIN, "", 0)
                                     Case 1108
-                                        ohe(ComandasSel)
+                                        OpenMergeArticlesInMenu(ComandasSel)
                                     Case 1109
-                                        ogd()
+                                        OpenSetTare()
                                     Case 1111
-                                        ogp()
+                                        OpenKitchenOrderStatus()
                                     Case 1112
-                                        ogq()
+                                        OpenDeliveryMonitor()
                                     Case 1113
-                                        okq()
+                                        OpenSyleNexServed()
                                     Case 1117
-                                        okr()
+                                        OpenChangeSyleNexMode()
                                     Case 1114
-                                        odf()
+                                        OpenAssignCustomerToDocument()
                                     Case 1116
-                                        ohg()
+                                        OpenExternalLoyaltyPanel()
                                     Case 1118
-                                        oeu()
+                                        OpenWaitingList()
                                     Case 1119
-                                        oej(Linea)
+                                        OpenAllergies(Linea)
                                     Case 1120
-                                        ohh()
+                                        OpenAddOrderPayment()
                                     Case 1121
-                                        ohi(ValorIN)
+                                        ReleaseCourseToKitchen(ValorIN)
                                     Case 1122
-                                        ohj(ValorIN)
+                                        OpenExternalLoyalty(ValorIN)
                                     Case 1123
-                                        nlr()
+                                        OpenFixVatLite()
                                     Case 1124
-                                        oew()
+                                        StartQuotations()
                                     Case 1999
-                                        pit(UtilidadEspecial, ValorIN, Linea)
+                                        OpenSpecialUtilities(UtilidadEspecial, ValorIN, Linea)
                                     Case 598
-                                        ofy()
+                                        LockSession()
                                     Case 599
                                         DejarMesa()
                                 End Select

@@ -1733,7 +1733,7 @@ Partial Public Class OrderEntry
     ''' </summary>
     Private ReadOnly _mesasUnidas As New Dictionary(Of Integer, List(Of Integer))
 
-    Private Sub owk(ByVal Mesa As Integer, ByVal Salon As Integer)
+    Private Sub AddJoinedTable(ByVal Mesa As Integer, ByVal Salon As Integer)
         Dim Lista As List(Of Integer) = Nothing
         If Not _mesasUnidas.TryGetValue(Salon, Lista) Then
             Lista = New List(Of Integer)
@@ -1773,7 +1773,7 @@ Partial Public Class OrderEntry
         RefreshScreen()
     End Sub
 
-    Private Sub nvv(ByVal Todo As Boolean, ByVal Forzar As Boolean)
+    Private Sub RefreshPendingScreens(ByVal Todo As Boolean, ByVal Forzar As Boolean)
         RefreshPendingItems()
     End Sub
 
@@ -2307,7 +2307,7 @@ Partial Public Class OrderEntry
     ''' <summary>TpvJuntarMesas: the table typed is joined to the current one.</summary>
     Private Sub JoinTypedTable(ByVal Valor As String)
         Dim Mesa As Integer = CInt(NumeroDe(Valor))
-        If Mesa > 0 Then owk(Mesa, OrderNumber)
+        If Mesa > 0 Then AddJoinedTable(Mesa, OrderNumber)
     End Sub
 
     Private Sub OpenUtilities(ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
@@ -2507,11 +2507,11 @@ Partial Public Class OrderEntry
     End Sub
 
     ''' <summary>TpvSubmesas: the sub-table typed becomes the current one (a new one when it has no lines).</summary>
-    Private Sub ohb(ByVal Valor As String)
+    Private Sub SelectTypedSubtable(ByVal Valor As String)
         SeleccionarSubmesa(CInt(NumeroDe(Valor)), True, True, True)
     End Sub
 
-    Private Sub ohc()
+    Private Sub OpenOrderPayments()
         AbrirPantalla(FuncionesTpv.TpvPagosComanda)
     End Sub
 
@@ -2533,52 +2533,52 @@ Partial Public Class OrderEntry
         RefreshScreen()
     End Sub
 
-    Private Sub ohe(ByVal Lineas() As DsComandas.Comandas_LineasRow)
+    Private Sub OpenMergeArticlesInMenu(ByVal Lineas() As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TPVFusionarArticulosEnMenu)
     End Sub
 
-    Private Sub ogd()
+    Private Sub OpenSetTare()
         AbrirPantalla(FuncionesTpv.TpvFijarTara)
     End Sub
 
-    Private Sub ogp()
+    Private Sub OpenKitchenOrderStatus()
         AbrirPantalla(FuncionesTpv.TpvMonitorCocinaVerEstadoComanda)
     End Sub
 
-    Private Sub ogq()
+    Private Sub OpenDeliveryMonitor()
         AbrirPantalla(FuncionesTpv.TpvMonitorDeEntregas)
     End Sub
 
-    Private Sub okq()
+    Private Sub OpenSyleNexServed()
         AbrirPantalla(FuncionesTpv.TpvServidoSyleNex)
     End Sub
 
-    Private Sub okr()
+    Private Sub OpenChangeSyleNexMode()
         AbrirPantalla(FuncionesTpv.TpvCambiarModoSyleNex)
     End Sub
 
-    Private Sub odf()
+    Private Sub OpenAssignCustomerToDocument()
         AbrirPantalla(FuncionesTpv.TpvAsignarClienteADocumento)
     End Sub
 
-    Private Sub ohg()
+    Private Sub OpenExternalLoyaltyPanel()
         AbrirPantalla(FuncionesTpv.TpvFidelizacionExternaPanelControl)
     End Sub
 
-    Private Sub oeu()
+    Private Sub OpenWaitingList()
         AbrirPantalla(FuncionesTpv.TpvListaDeEspera)
     End Sub
 
-    Private Sub oej(ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub OpenAllergies(ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvAlergias)
     End Sub
 
-    Private Sub ohh()
+    Private Sub OpenAddOrderPayment()
         AbrirPantalla(FuncionesTpv.TpvAnyadirPagoComanda)
     End Sub
 
     ''' <summary>TpvMarcharCocina: the course typed is marked as ready to go out to the kitchen.</summary>
-    Private Sub ohi(ByVal Valor As String)
+    Private Sub ReleaseCourseToKitchen(ByVal Valor As String)
         Dim Nivel As Decimal = NumeroDe(Valor)
         For Each Linea As DsComandas.Comandas_LineasRow In CurrentOrder.Lin(1).Select("Nivel_Impresion = " & zSQL.Numero(Nivel))
             Linea.Linea_Aparcada = False
@@ -2586,25 +2586,25 @@ Partial Public Class OrderEntry
         CurrentOrder.GuardarComanda()
     End Sub
 
-    Private Sub ohj(ByVal Valor As String)
+    Private Sub OpenExternalLoyalty(ByVal Valor As String)
         AbrirPantalla(FuncionesTpv.TpvFidelizacionExterna)
     End Sub
 
-    Private Sub nlr()
+    Private Sub OpenFixVatLite()
         AbrirPantalla(FuncionesTpv.TpvArreglarIvaLite)
     End Sub
 
     ''' <summary>TpvPresupuestos: the terminal makes quotations.</summary>
-    Private Sub oew()
+    Private Sub StartQuotations()
         ChangeOrderType(TiposComanda.PresupuestosTPV)
     End Sub
 
-    Private Sub pit(ByVal Utilidad As UtilidadesEspecialesTpv, ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
+    Private Sub OpenSpecialUtilities(ByVal Utilidad As UtilidadesEspecialesTpv, ByVal Valor As String, ByVal Linea As DsComandas.Comandas_LineasRow)
         AbrirPantalla(FuncionesTpv.TpvUtilidadesEspeciales)
     End Sub
 
     ''' <summary>Function 598: the terminal's session is locked (its lock screen opens).</summary>
-    Private Sub ofy()
+    Private Sub LockSession()
         RaiseEvent Lock(True)
     End Sub
 
@@ -2772,7 +2772,7 @@ Partial Public Class OrderEntry
         Public Terminal As Integer
         Public Fecha As Date
         Public Turno As Integer
-        Public Sub qtg(ByVal Terminal As Integer, ByVal Fecha As Date, ByVal Turno As Integer)
+        Public Sub Start(ByVal Terminal As Integer, ByVal Fecha As Date, ByVal Turno As Integer)
             Me.Terminal = Terminal
             Me.Fecha = Fecha
             Me.Turno = Turno
@@ -2783,14 +2783,14 @@ Partial Public Class OrderEntry
         Public Terminal As Integer
         Public Fecha As Date
         Public Turno As Integer
-        Public Sub qri(ByVal Terminal As Integer, ByVal Fecha As Date, ByVal Turno As Integer)
+        Public Sub Start(ByVal Terminal As Integer, ByVal Fecha As Date, ByVal Turno As Integer)
             Me.Terminal = Terminal
             Me.Fecha = Fecha
             Me.Turno = Turno
         End Sub
     End Class
 
-    Private Class cmu
+    Private Class FirstSessionInfo
         Public ReadOnly Fecha As Date
         Public ReadOnly Terminal As Integer
         Public ReadOnly Activo As Boolean
@@ -2815,7 +2815,7 @@ Partial Public Class OrderEntry
 
     Private nah As amf
     Private nai As alz
-    Private Shared nhd As cmu
+    Private Shared _firstSession As FirstSessionInfo
 
 #End Region
 
