@@ -62,9 +62,9 @@ Partial Public Class OrderEntry
                                 Return
                             End If
                             Dim ValorOriginal As String
-                            ' While bazs is set, only 599 runs. Any other function shows a message
+                            ' While bazs is set, only Salir runs. Any other function shows a message
                             ' and calls the cancel handler with True.
-                            If _tpvSession.bazn.bazs AndAlso Func <> 599 Then
+                            If _tpvSession.bazn.bazs AndAlso Func <> FuncionesTpv.Salir Then
                                 MessageBoxError(Traducs.Traducs.Traduc(16332), False, False)
                                 _cancelHandler?.Invoke(True)
                                 IsProcessing = False
@@ -80,261 +80,261 @@ Partial Public Class OrderEntry
                                 ValorIN = ValorIN.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator).Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
                                 ' A Func with no Case falls through and only clears IsProcessing.
                                 Select Case Func
-                                    Case 1000
+                                    Case FuncionesTpv.TpvBarraMesa
                                         ToggleBarTable()
-                                    Case 1001
+                                    Case FuncionesTpv.TpvMesa
                                         OpenTypedTable(ValorIN)
-                                    Case 1002
+                                    Case FuncionesTpv.TpvSalon
                                         SelectSalon(ValorIN)
-                                    Case 1003
+                                    Case FuncionesTpv.TpvTraspasoMesa
                                         TransferLinesToTable(ValorIN, ComandasSel)
-                                    Case 1004
+                                    Case FuncionesTpv.TpvCubiertos
                                         SetCovers(ValorIN)
-                                    Case 1005
+                                    Case FuncionesTpv.TpvServicioDomicilio
                                         SetHomeDelivery(ValorIN)
-                                    Case 1006
+                                    Case FuncionesTpv.TpvRepartidor
                                         SetDeliveryPerson(ValorIN)
-                                    Case 1007
+                                    Case FuncionesTpv.TpvImporteEntregado
                                         SettleWithAmountHanded(ValorIN)
-                                    Case 1008
+                                    Case FuncionesTpv.TpvAnularLinea
                                         CancelLines(ComandasSel)
-                                    Case 1009
+                                    Case FuncionesTpv.TpvBorrarTicket
                                         BorrarTicket()
-                                    Case 1010
+                                    Case FuncionesTpv.TpvAparcarTicket
                                         ParkTicket(ValorIN)
-                                    Case 1011
+                                    Case FuncionesTpv.TpvTicketFactura
                                         SettleTicketOrInvoice(ValorIN)
-                                    Case 1012
+                                    Case FuncionesTpv.TpvCajon
                                         OpenDrawer()
-                                    Case 1013
+                                    Case FuncionesTpv.TpvCobros
                                         SettleWithPaymentScreen()
-                                    Case 1014
+                                    Case FuncionesTpv.TpvCaja
                                         OpenCashScreen()
-                                    Case 1015
+                                    Case FuncionesTpv.TpvReimprimirTicket
                                         ReprintTicket(ValorIN)
-                                    Case 1017
+                                    Case FuncionesTpv.TpvComprobante
                                         IssueProof()
-                                    Case 1016
+                                    Case FuncionesTpv.TpvAbonarTicket
                                         CreditTicket(ValorIN)
-                                    Case 1018
+                                    Case FuncionesTpv.TpvDividirFactura
                                         SplitBarOrder()
-                                    Case 1019
+                                    Case FuncionesTpv.TpvSepararFactura
                                         SeparateBill()
-                                    Case 1020
+                                    Case FuncionesTpv.TpvTransferenciaPago
                                         TransferPayments(ValorIN)
-                                    Case 1021
+                                    Case FuncionesTpv.TpvEmpleado
                                         SelectTypedEmployee(ValorIN)
-                                    Case 1022
+                                    Case FuncionesTpv.TpvImpresorasAuxiliares
                                         OpenAuxiliaryPrinters(ComandasSel)
-                                    Case 1023
+                                    Case FuncionesTpv.TpvNivelPlatos
                                         SetLinesCourse(ValorIN, ComandasSel)
-                                    Case 1024
+                                    Case FuncionesTpv.TpvPesoUnidades
                                         SetWeightOrUnits(ValorIN, Linea)
-                                    Case 1057
+                                    Case FuncionesTpv.TpvPeso
                                         OpenWeighing(Nothing)
-                                    Case 1058
+                                    Case FuncionesTpv.TpvUnidades
                                         SetUnits(ValorIN, Linea)
-                                    Case 1059
+                                    Case FuncionesTpv.TpvUnidadesIncrementar
                                         AdjustUnits(True, ValorIN, Linea)
-                                    Case 1060
+                                    Case FuncionesTpv.TpvUnidadesDecrementar
                                         AdjustUnits(False, ValorIN, Linea)
-                                    Case 1025
+                                    Case FuncionesTpv.TpvPrecio
                                         SetLinePrice(ValorIN, Linea)
-                                    Case 1026
+                                    Case FuncionesTpv.TpvInvitacion
                                         InviteLines(ComandasSel)
-                                    Case 1027
+                                    Case FuncionesTpv.TpvRegalo
                                         ToggleGift()
-                                    Case 1028
+                                    Case FuncionesTpv.TpvConsumoPersonal
                                         ToggleStaffConsumption()
-                                    Case 1029
+                                    Case FuncionesTpv.TpvConsumicion
                                         ToggleConsumption(Linea)
-                                    Case 1030
+                                    Case FuncionesTpv.TpvDescuento
                                         SetOrderDiscount(ValorIN)
-                                    Case 1070
+                                    Case FuncionesTpv.TpvDescuentoLinea
                                         SetLinesDiscount(ValorIN, ComandasSel)
-                                    Case 1031
+                                    Case FuncionesTpv.TpvRecargo
                                         SetSurcharge(ValorIN)
-                                    Case 1032
+                                    Case FuncionesTpv.TpvPLU
                                         TeclearPlu(ValorOriginal)
-                                    Case 1033
+                                    Case FuncionesTpv.TpvPropina
                                         SetTip(ValorIN)
-                                    Case 1034
+                                    Case FuncionesTpv.TpvCombinado
                                         ToggleCombined()
-                                    Case 1035
+                                    Case FuncionesTpv.TpvComentarios
                                         EditLineComments(Linea)
-                                    Case 1036
+                                    Case FuncionesTpv.TpvSuplementos
                                         EditLineSupplements(Linea)
-                                    Case 1037
+                                    Case FuncionesTpv.TpvMenu
                                         OpenMenu(Linea)
-                                    Case 1038
+                                    Case FuncionesTpv.TpvFastFood
                                         OpenFastFood(Linea)
-                                    Case 1039
+                                    Case FuncionesTpv.TpvFracciones
                                         OpenFractions()
-                                    Case 1040
+                                    Case FuncionesTpv.TpvDesglose
                                         OpenBreakdown()
-                                    Case 1041
+                                    Case FuncionesTpv.TpvConsumosSD
                                         OpenSdConsumptions()
-                                    Case 1042
+                                    Case FuncionesTpv.TpvRoturas
                                         StartBreakages()
-                                    Case 1043
+                                    Case FuncionesTpv.TpvPedidosCentral
                                         StartCentralOrders()
-                                    Case 1044
+                                    Case FuncionesTpv.TpvCliente
                                         SelectTypedCustomer(ValorIN)
-                                    Case 1110
+                                    Case FuncionesTpv.TpvClienteAlternativo
                                         RereadCustomer()
-                                    Case 1045
+                                    Case FuncionesTpv.TpvHistorialVisa
                                         OpenVisaHistory()
-                                    Case 1047
+                                    Case FuncionesTpv.TpvReservaMesas
                                         OpenTableBookings()
-                                    Case 1048
+                                    Case FuncionesTpv.TpvValesEmitidos
                                         OpenIssuedVouchers()
-                                    Case 1049
+                                    Case FuncionesTpv.TpvAlbaranes
                                         OpenDeliveryNotes()
-                                    Case 1050
+                                    Case FuncionesTpv.TpvCargarTarjeta
                                         OpenCardTopUp()
-                                    Case 1051
+                                    Case FuncionesTpv.TpvSaldoTarjeta
                                         OpenCardBalance()
-                                    Case 1052
+                                    Case FuncionesTpv.TpvMaxipantalla
                                         OpenMaxiScreen(ValorIN)
-                                    Case 1053
+                                    Case FuncionesTpv.TpvPreciosTemporales
                                         StartTemporaryPrices()
-                                    Case 1054
+                                    Case FuncionesTpv.TpvEncargos
                                         StartCommissionedOrders()
-                                    Case 1055
+                                    Case FuncionesTpv.TpvConsultaStockPrecio
                                         OpenStockPriceQuery()
-                                    Case 1061
+                                    Case FuncionesTpv.TpvJuntarMesas
                                         JoinTypedTable(ValorIN)
-                                    Case 1056
+                                    Case FuncionesTpv.TpvUtilidades
                                         OpenUtilities(ValorIN, Linea)
-                                    Case 1062
+                                    Case FuncionesTpv.TpvConsolaImpresoras
                                         OpenPrinterConsole()
-                                    Case 1063
+                                    Case FuncionesTpv.TpvActivarImpresionTicket
                                         ToggleTicketPrinting()
-                                    Case 1064
+                                    Case FuncionesTpv.TpvPagoDirecto
                                         PayDirectInCash()
-                                    Case 1065
+                                    Case FuncionesTpv.TpvConsultaDocumentos
                                         OpenDocumentQuery()
-                                    Case 1066
+                                    Case FuncionesTpv.TpvDiestroZurdo
                                         OpenHandedness()
-                                    Case 1067
+                                    Case FuncionesTpv.TpvComentariosCabecera
                                         EditHeaderNotes()
-                                    Case 1068
+                                    Case FuncionesTpv.TpvEnviarMensaje
                                         OpenSendMessage()
-                                    Case 1069
+                                    Case FuncionesTpv.TpvMensajesRecibidos
                                         OpenReceivedMessages()
-                                    Case 1071
+                                    Case FuncionesTpv.TpvFacturasRectificativas
                                         OpenCorrectiveInvoices()
-                                    Case 1072
+                                    Case FuncionesTpv.TpvControlPresencia
                                         OpenAttendanceControl()
-                                    Case 1073
+                                    Case FuncionesTpv.TpvControlUsuario
                                         OpenUserControl()
-                                    Case 1074
+                                    Case FuncionesTpv.TpvUtilidadExterna
                                         EjecutarUtilidadExterna(ValorOriginal, False)
-                                    Case 2001
+                                    Case FuncionesTpv.TpvUtilidadExternaEsperando
                                         EjecutarUtilidadExterna(ValorOriginal, True)
-                                    Case 1046
+                                    Case FuncionesTpv.TpvTarar
                                         OpenTare(ValorIN)
-                                    Case 1093
+                                    Case FuncionesTpv.TpvBorrarTaraBalanza
                                         OpenClearScaleTare()
-                                    Case 1092
+                                    Case FuncionesTpv.TpvCeroBalanza
                                         OpenZeroScale()
-                                    Case 1075
+                                    Case FuncionesTpv.TpvDevolucion
                                         OpenReturns()
-                                    Case 1076
+                                    Case FuncionesTpv.TpvDevolverPercha
                                         OpenReturnHanger(ValorIN)
-                                    Case 1077
+                                    Case FuncionesTpv.TpvPlanning
                                         OpenPlanning(ValorIN)
-                                    Case 1078
+                                    Case FuncionesTpv.TpvBonos
                                         OpenPasses(ValorIN)
-                                    Case 1079
+                                    Case FuncionesTpv.TpvHistorial
                                         OpenHistory()
-                                    Case 1080
+                                    Case FuncionesTpv.TpvTratamiento
                                         OpenTreatment(Linea)
-                                    Case 1081
+                                    Case FuncionesTpv.TpvHistorialRecargas
                                         OpenTopUpHistory()
-                                    Case 1082
+                                    Case FuncionesTpv.TpvDepositoReserva
                                         OpenBookingDeposit()
-                                    Case 1083
+                                    Case FuncionesTpv.TpvArreglos
                                         OpenAlterations()
-                                    Case 1084
+                                    Case FuncionesTpv.TpvNotasCliente
                                         OpenCustomerNotes()
-                                    Case 1085
+                                    Case FuncionesTpv.TpvChequeRegalo
                                         OpenGiftCheque()
-                                    Case 1086
+                                    Case FuncionesTpv.TpvChequesRegaloEmitidos
                                         OpenIssuedGiftCheques()
-                                    Case 1087
+                                    Case FuncionesTpv.TpvPedidoAlmacen
                                         StartWarehouseOrder()
-                                    Case 1088
+                                    Case FuncionesTpv.TpvUtilidadesCajon
                                         OpenDrawerUtilities()
-                                    Case 1089
+                                    Case FuncionesTpv.TpvDesbloquearHandys
                                         OpenUnlockHandys()
-                                    Case 1090
+                                    Case FuncionesTpv.TpvServidorMensajes
                                         OpenMessageServer()
-                                    Case 1091
+                                    Case FuncionesTpv.TpvCrearCodigosAlternativos
                                         OpenCreateAlternativeCodes()
-                                    Case 1094
+                                    Case FuncionesTpv.TpvJalterixWeb
                                         OpenJalterixWeb()
-                                    Case 1095
+                                    Case FuncionesTpv.TpvWifiManual
                                         OpenManualWifi()
-                                    Case 1096
+                                    Case FuncionesTpv.TpvCajaDeposito
                                         OpenCashDeposit()
-                                    Case 1097
+                                    Case FuncionesTpv.TpvPack
                                         OpenPack(Linea)
-                                    Case 1098
+                                    Case FuncionesTpv.TpvLeerScaner
                                         OpenReadScanner()
-                                    Case 1099
+                                    Case FuncionesTpv.TpvSuTurno
                                         OpenSuTurno()
-                                    Case 1100
+                                    Case FuncionesTpv.TpvConsolaJalsavelnda
                                         OpenJalsavelndaConsole()
-                                    Case 1101
+                                    Case FuncionesTpv.TpvEncargosRapidos
                                         OpenQuickCommissions()
-                                    Case 1103
+                                    Case FuncionesTpv.TpvAlmacenVirtual
                                         OpenVirtualWarehouse()
-                                    Case 1102
+                                    Case FuncionesTpv.TpvCajonEspecial
                                         PrinterHolder._printer.ShowWaiterInfo(Nothing, CurrentWaiter, False, False)
-                                    Case 1104
+                                    Case FuncionesTpv.TpvServidorJalsavelnda
                                         OpenJalsavelndaServer()
-                                    Case 1105
+                                    Case FuncionesTpv.TpvSubmesas
                                         SelectTypedSubtable(ValorIN)
-                                    Case 1106
+                                    Case FuncionesTpv.TpvPagosComanda
                                         OpenOrderPayments()
-                                    Case 1107
+                                    Case FuncionesTpv.TpvRecuperarTicket
                                         RecuperarTicket(ValorIN, "", 0)
-                                    Case 1108
+                                    Case FuncionesTpv.TPVFusionarArticulosEnMenu
                                         OpenMergeArticlesInMenu(ComandasSel)
-                                    Case 1109
+                                    Case FuncionesTpv.TpvFijarTara
                                         OpenSetTare()
-                                    Case 1111
+                                    Case FuncionesTpv.TpvMonitorCocinaVerEstadoComanda
                                         OpenKitchenOrderStatus()
-                                    Case 1112
+                                    Case FuncionesTpv.TpvMonitorDeEntregas
                                         OpenDeliveryMonitor()
-                                    Case 1113
+                                    Case FuncionesTpv.TpvServidoSyleNex
                                         OpenSyleNexServed()
-                                    Case 1117
+                                    Case FuncionesTpv.TpvCambiarModoSyleNex
                                         OpenChangeSyleNexMode()
-                                    Case 1114
+                                    Case FuncionesTpv.TpvAsignarClienteADocumento
                                         OpenAssignCustomerToDocument()
-                                    Case 1116
+                                    Case FuncionesTpv.TpvFidelizacionExternaPanelControl
                                         OpenExternalLoyaltyPanel()
-                                    Case 1118
+                                    Case FuncionesTpv.TpvListaDeEspera
                                         OpenWaitingList()
-                                    Case 1119
+                                    Case FuncionesTpv.TpvAlergias
                                         OpenAllergies(Linea)
-                                    Case 1120
+                                    Case FuncionesTpv.TpvAnyadirPagoComanda
                                         OpenAddOrderPayment()
-                                    Case 1121
+                                    Case FuncionesTpv.TpvMarcharCocina
                                         ReleaseCourseToKitchen(ValorIN)
-                                    Case 1122
+                                    Case FuncionesTpv.TpvFidelizacionExterna
                                         OpenExternalLoyalty(ValorIN)
-                                    Case 1123
+                                    Case FuncionesTpv.TpvArreglarIvaLite
                                         OpenFixVatLite()
-                                    Case 1124
+                                    Case FuncionesTpv.TpvPresupuestos
                                         StartQuotations()
-                                    Case 1999
+                                    Case FuncionesTpv.TpvUtilidadesEspeciales
                                         OpenSpecialUtilities(UtilidadEspecial, ValorIN, Linea)
-                                    Case 598
+                                    Case FuncionesTpv.Ayuda
                                         LockSession()
-                                    Case 599
+                                    Case FuncionesTpv.Salir
                                         DejarMesa()
                                 End Select
                                 IsProcessing = False
