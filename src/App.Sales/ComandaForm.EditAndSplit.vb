@@ -144,7 +144,7 @@ Partial Public Class ComandaForm
         End If
 
         ' The second argument to TienePermiso is False here.
-        ConfirmButton.Enabled = _notifier.Device.ppr(ModTiposTpv.FuncionesTpv.TpvComentarios, False)
+        ConfirmButton.Enabled = _notifier.Device.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvComentarios, False)
 
         RemoveButton.Visible = False
 

@@ -150,7 +150,7 @@ Partial Public Class OrderEntryForm2
 
         ' When this function is not allowed, the button is disabled and one column is hidden. Each
         ' neighbouring panel is widened to fill the space.
-        If Not _notifier.Device.ppr(CapaUtil.ModTiposTpv.FuncionesTpv.TpvTicketFactura, False) Then
+        If Not _notifier.Device.CanRunFunction(CapaUtil.ModTiposTpv.FuncionesTpv.TpvTicketFactura, False) Then
             SectionButton32.Enabled = False
             ItemPanel15.Visible = False
             ' ItemPanel15.Right is read while it still holds the hidden panel's edge. ItemPanel12

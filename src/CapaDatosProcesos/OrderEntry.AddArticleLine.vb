@@ -51,7 +51,7 @@ Partial Public Class OrderEntry
 		End If
 
 		If units < Decimal.Zero OrElse Me._isWeighing Then
-			If Not HandyManager.pps(WaiterTableMap.Seat.Devolucion_Vale) Then
+			If Not HandyManager.HasPermission(WaiterTableMap.Seat.Devolucion_Vale) Then
 				MessageBoxError(Traducs.Traducs.Traduc(9442), False, False)
 				Return
 			End If
@@ -119,7 +119,7 @@ Partial Public Class OrderEntry
 			Else
 				priceEditable = articleRow.Precio_Modificable
 			End If
-			If priceEditable = False OrElse Not (HandyManager.pps(WaiterTableMap.Seat.ModificarPrecio)) Then
+			If priceEditable = False OrElse Not (HandyManager.HasPermission(WaiterTableMap.Seat.ModificarPrecio)) Then
 				manualPrice = False
 			End If
 		End If

@@ -54,8 +54,8 @@ Partial Public Class OrderEntry
                             If ComandasSel IsNot Nothing AndAlso ComandasSel.Length > 0 Then
                                 Linea = ComandasSel(0)
                             End If
-                            ' The second argument tells ppr whether any line is selected.
-                            If Not HandyManager.ppr(Func, Linea IsNot Nothing) Then
+                            ' The second argument tells CanRunFunction whether any line is selected.
+                            If Not HandyManager.CanRunFunction(Func, Linea IsNot Nothing) Then
                                 MessageBoxError(Traducs.Traducs.Traduc(4933), False, False)
                                 IsProcessing = False
                                 ErrorGen = True
@@ -416,12 +416,12 @@ Partial Public Class OrderEntry
             NoAnulables = Nothing
             Motivos = Nothing
             Motivo = ""
-            ' These are read once for the whole batch. By the checks below, pps(2) gates lines
-            ' with kitchen-printed units, pps(0) gates lines with Comprobante_Emitido, and pps(1)
+            ' These are read once for the whole batch. By the checks below, HasPermission(2) gates lines
+            ' with kitchen-printed units, HasPermission(0) gates lines with Comprobante_Emitido, and HasPermission(1)
             ' gates parked lines.
-            PuedeEmitido = HandyManager.pps(0)
-            PuedeAparcada = HandyManager.pps(1)
-            PuedeCocina = HandyManager.pps(2)
+            PuedeEmitido = HandyManager.HasPermission(0)
+            PuedeAparcada = HandyManager.HasPermission(1)
+            PuedeCocina = HandyManager.HasPermission(2)
 
             ' Every refusal must add to Motivos and to NoAnulables together, because the report
             ' reads Motivos(i) as the reason for NoAnulables(i). The first check that fails

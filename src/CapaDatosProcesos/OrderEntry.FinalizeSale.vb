@@ -578,7 +578,7 @@ Partial Public Class OrderEntry
                 Else
                     priceEditable = article.Precio_Modificable
                 End If
-                If Not priceEditable OrElse Not HandyManager.pps(WaiterTableMap.Seat.ModificarPrecio) Then
+                If Not priceEditable OrElse Not HandyManager.HasPermission(WaiterTableMap.Seat.ModificarPrecio) Then
                     halfPrice = False
                 End If
             End If

@@ -12,7 +12,7 @@ Public Class WaiterTableMap
 #Region " ENUMERACIONES "
 
     ''' <summary>
-    ''' The waiter permissions pps checks: positions First = 0 up to Eighth = 7 (0 cancel lines with
+    ''' The waiter permissions HasPermission checks: positions First = 0 up to Eighth = 7 (0 cancel lines with
     ''' a receipt issued, 1 of a parked order, 2 sent to the kitchen), then price change and
     ''' negative units.
     ''' </summary>
@@ -78,7 +78,7 @@ Public Class WaiterTableMap
     ''' handheld): 0 cancel lines with a receipt issued, 1 cancel lines of a parked order, 2 cancel
     ''' lines sent to the kitchen, change prices, negative units. No waiter in use, no restriction.
     ''' </summary>
-    Public Function pps(ByVal Permiso As Seat) As Boolean
+    Public Function HasPermission(ByVal Permiso As Seat) As Boolean
         If mUsuarioEnUso Is Nothing Then Return True
         Dim Columna As String
         Select Case Permiso
@@ -103,7 +103,7 @@ Public Class WaiterTableMap
     ''' Whether the waiter in use may run the function: refused only when the function registry is
     ''' active and lists the function among his refused ones.
     ''' </summary>
-    Public Function ppr(ByVal Funcion As CapaUtil.ModTiposTpv.FuncionesTpv, ByVal HayLinea As Boolean) As Boolean
+    Public Function CanRunFunction(ByVal Funcion As CapaUtil.ModTiposTpv.FuncionesTpv, ByVal HayLinea As Boolean) As Boolean
         If Not mRegistroActivo OrElse mUsuarioEnUso Is Nothing Then Return True
         Dim Funciones As List(Of CapaUtil.ModTiposTpv.FuncionesTpv) = Nothing
         If Not mRegistroFuncTpv.TryGetValue(mUsuarioEnUso.Codigo, Funciones) Then Return True

@@ -174,14 +174,14 @@ Partial Public Class ComandaCommandHandler
 
                     ' bNoBorrar is set when division is allowed with direct payment, or when
                     ' nothing is pending and coupons exist.
-                    bNoBorrar = Client.TPV.Permissions.ppr(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) AndAlso Client.DirectPayment
+                    bNoBorrar = Client.TPV.Permissions.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) AndAlso Client.DirectPayment
 
                     If Client.TPV.PendingAmount = 0 AndAlso Client.TPV.CurrentOrder.TieneCupones Then bNoBorrar = True
 
                     ' In these cases no menu is shown. Division (2) is chosen if permitted,
                     ' otherwise -1.
                     If bNoBorrar OrElse Client.IsDirectSale Then
-                        If Client.TPV.Permissions.ppr(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) Then
+                        If Client.TPV.Permissions.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) Then
                             nOpcion = 2
                         Else
                             nOpcion = -1
@@ -190,10 +190,10 @@ Partial Public Class ComandaCommandHandler
                         ' Option codes 1, 2 and 4 must match the Select Case below.
                         biMenu.AddDtCoDescRow(1, Traduc(11566))
 
-                        If Client.TPV.Permissions.ppr(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) Then
+                        If Client.TPV.Permissions.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvDividirFactura, False) Then
                             biMenu.AddDtCoDescRow(2, Traduc(387).ToUpper)
                         End If
-                        If Client.TPV.Permissions.ppr(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False) Then
+                        If Client.TPV.Permissions.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False) Then
                             biMenu.AddDtCoDescRow(4, Traduc(2872))
                         End If
 
@@ -670,16 +670,16 @@ Partial Public Class ComandaCommandHandler
                 ' AppendFormat throw.
                 S.AppendFormat(GetTableLabel())
                 S.AppendFormat("|{0}", GetTotalText())
-                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvInvitacion, False), "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvAnularLinea, False), "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvTraspasoMesa, False), "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.pps(WaiterTableMap.Seat.ModificarPrecio), "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvPrecio, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvInvitacion, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvAnularLinea, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvTraspasoMesa, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.HasPermission(WaiterTableMap.Seat.ModificarPrecio), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvPrecio, False), "1", "0"))
                 S.AppendFormat("|{0}", If(Client.TPV.ShowSupplements, "1", "0"))
-                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False), "1", "0"))
                 S.AppendFormat("|{0}", If(Client.TPV.ShowLineDiscount, "1", "0")) ' 9
                 S.AppendFormat("|{0}", "1") ' <- crearComandaPasabocas
-                S.AppendFormat("|{0}", If(qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvPropina, False), "1", "0"))
+                S.AppendFormat("|{0}", If(qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvPropina, False), "1", "0"))
                 S.AppendFormat("|{0}", If(Client.TPV.CurrentSession.ShowOrderDetail(Client.TPV.CurrentOrder.Cabecera.Salon_Barra, True), "1", "0"))
                 S.AppendFormat("|{0}", If(bHayConsumicionesEnAlgunaLinea, "1", "0"))
                 S.AppendFormat("|{0}", If(Client.TPV.CurrentOrder.TieneCupones, "1", "0")) 'hay cupones Asignados? 
@@ -701,23 +701,23 @@ Partial Public Class ComandaCommandHandler
                     .HayCuponesAsignados = Client.TPV.CurrentOrder.TieneCupones,
                     .EsVentaDirecta = Client.IsDirectSale}
 
-                If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvInvitacion, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.INVITACION)
-                If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvAnularLinea, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.ANULAR_LINEA)
-                If qPermisos.pps(WaiterTableMap.Seat.ModificarPrecio) Then CmCa.PermisosEnComanda.Add(PermisosComanda.MODIFICAR_PRECIO_LINEA)
-                If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvPrecio, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.P1P5)
+                If qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvInvitacion, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.INVITACION)
+                If qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvAnularLinea, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.ANULAR_LINEA)
+                If qPermisos.HasPermission(WaiterTableMap.Seat.ModificarPrecio) Then CmCa.PermisosEnComanda.Add(PermisosComanda.MODIFICAR_PRECIO_LINEA)
+                If qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvPrecio, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.P1P5)
                 If Client.TPV.ShowSupplements Then CmCa.PermisosEnComanda.Add(PermisosComanda.VISUALIZAR_SUPLEMENTOS)
                 If Client.TPV.ShowLineDiscount Then CmCa.PermisosEnComanda.Add(PermisosComanda.VISUALIZAR_DESCUENTO_LINEA)
                 CmCa.PermisosEnComanda.Add(PermisosComanda.CLIENTE)
 
-                If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvPropina, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.PROPINA)
+                If qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvPropina, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.PROPINA)
                 If Client.TPV.CurrentSession.ShowOrderDetail(Client.TPV.CurrentOrder.Cabecera.Salon_Barra, True) Then CmCa.PermisosEnComanda.Add(PermisosComanda.DETALLE_COMANDA)
 
                 If bHayConsumicionesEnAlgunaLinea Then CmCa.PermisosEnComanda.Add(PermisosComanda.FIDELIZACION_EXTERNA)
 
                 If (Client.IsDirectSale) Then
                 Else
-                    If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.SEPARAR_COMANDA)
-                    If qPermisos.ppr(ModTiposTpv.FuncionesTpv.TpvTraspasoMesa, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.TRASPASO_MESA)
+                    If qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvSepararFactura, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.SEPARAR_COMANDA)
+                    If qPermisos.CanRunFunction(ModTiposTpv.FuncionesTpv.TpvTraspasoMesa, False) Then CmCa.PermisosEnComanda.Add(PermisosComanda.TRASPASO_MESA)
                     CmCa.PermisosEnComanda.Add(PermisosComanda.COCINA)
                     CmCa.PermisosEnComanda.Add(PermisosComanda.APARCAR_MESA)
                     CmCa.PermisosEnComanda.Add(PermisosComanda.SUBMESAS)
