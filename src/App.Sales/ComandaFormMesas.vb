@@ -58,7 +58,7 @@ Partial Class ComandaForm
         band.Columns("SupleAlfa").Hidden = Not AppSettings.Config.Con_Suplementos
         band.Columns("DtoAlfa").Hidden = Not AppSettings.Config.Con_Dto_Linea
         band.Columns("TotalAlfa").Hidden = False
-        band.Columns("Submesa").Hidden = Not _comandaEditada.bcfm
+        band.Columns("Submesa").Hidden = Not _comandaEditada.TieneVariasSubmesas
         If band.Columns.Exists("UdsRestantes") Then band.Columns("UdsRestantes").Header.VisiblePosition = 0
         If band.Columns.Exists("UdsTraspasadas") Then band.Columns("UdsTraspasadas").Header.VisiblePosition = 1
         band.Columns("Descripcion").Header.VisiblePosition = 2
@@ -113,7 +113,7 @@ Partial Class ComandaForm
 
         If AppSettings.Config.Con_Suplementos Then supleWidth = 61 Else supleWidth = 0
         If AppSettings.Config.Con_Dto_Linea Then dtoWidth = 61 Else dtoWidth = 0
-        If _comandaEditada.bcfm Then submesaWidth = 17 Else submesaWidth = 0
+        If _comandaEditada.TieneVariasSubmesas Then submesaWidth = 17 Else submesaWidth = 0
         band.Columns("SupleAlfa").Width = supleWidth
         band.Columns("DtoAlfa").Width = dtoWidth
         band.Columns("Submesa").Width = submesaWidth

@@ -77,7 +77,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' True while the order holds any line.
    ''' </summary>
-   Public ReadOnly Property bcdm As Boolean
+   Public ReadOnly Property TieneLineas As Boolean
       Get
          Return Lin(Tabla.Lineas) IsNot Nothing AndAlso Lin(Tabla.Lineas).Select().Length > 0
       End Get
@@ -94,9 +94,9 @@ Partial Public Class Order2
       '      2: Diferencias encontradas.
 
       Dim hayDifs As ComparisonResult
-      ' A missing or empty stored copy, or one with bcdm False, counts as not existing.
-      Dim faltaOtra As Boolean = mgu Is Nothing OrElse Not mgu.HayDatos OrElse Not mgu.bcdm
-      Dim faltaEsta As Boolean = Not MyBase.HayDatos OrElse Not bcdm
+      ' A missing or empty stored copy, or one with TieneLineas False, counts as not existing.
+      Dim faltaOtra As Boolean = mgu Is Nothing OrElse Not mgu.HayDatos OrElse Not mgu.TieneLineas
+      Dim faltaEsta As Boolean = Not MyBase.HayDatos OrElse Not TieneLineas
 
       ' Both sides missing counts as no differences.
       If faltaOtra AndAlso faltaEsta Then
@@ -3088,7 +3088,7 @@ Partial Public Class Order2
          Mensaje = If(CadenaExcepcion <> "", CadenaExcepcion, Traducs.Traducs.Traduc(6603))
          Return False
       End If
-      If Not bcdm Then
+      If Not TieneLineas Then
          Cabecera.Fecha = Fecha
          Cabecera.Turno = Turno
          Cabecera.Tipo_Precio_Comanda = Tarifa
@@ -3442,7 +3442,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' True when the order is split into more than one sub-table.
    ''' </summary>
-   Public ReadOnly Property bcfm As Boolean
+   Public ReadOnly Property TieneVariasSubmesas As Boolean
       Get
          Return NumeroSubmesas > 1
       End Get

@@ -22,7 +22,7 @@ Partial Public Class OrderEntry
             order = CurrentOrder.ExtraerSubmesa(_submesaNumber)
             isSubtable = True
         End If
-        If order.bcdm Then
+        If order.TieneLineas Then
             Dim bolPuedeRealizarAccion As Boolean
             Dim terminal As Integer
             Dim kitchenNumber As Integer
@@ -127,9 +127,9 @@ Partial Public Class OrderEntry
                                             vatAmount = _lastSale._vat
                                             surchargeAmount = _lastSale._surcharge
                                         End If
-                                        ' When order.bcdm turns False after lines were taken, the
+                                        ' When order.TieneLineas turns False after lines were taken, the
                                         ' loop ends.
-                                        If order.bcdm = False Then
+                                        If order.TieneLineas = False Then
                                             finished = True
                                             If isSubtable = False Then
                                                 ' In separation mode 1 the lines of a failed invoice
@@ -167,7 +167,7 @@ Partial Public Class OrderEntry
                                                     End If
                                                     newOrder.Grabar(False, True, True, True)
                                                     If linkTables Then AddJoinedTable(CInt(newTable), OrderNumber)
-                                                    If Not isSubtable = True AndAlso order.bcdm = False Then LiberarMesaUnida(salon, reference, True)
+                                                    If Not isSubtable = True AndAlso order.TieneLineas = False Then LiberarMesaUnida(salon, reference, True)
                                                     If Not linkTables Then MarcarMesaOcupada(CInt(newTable), CInt(newOrder.Cabecera.Salon_Barra), True, 0)
                                                 End If
                                             Else
@@ -246,7 +246,7 @@ Partial Public Class OrderEntry
             isSubtable = True
         End If
         ' Dividing into tickets applies only to Mostrador orders.
-        If order.bcdm AndAlso _orderType = TiposComanda.Barra Then
+        If order.TieneLineas AndAlso _orderType = TiposComanda.Barra Then
             'REGION VALIDACIONES
             If ComprobarImporteMaximoComanda(order) = False Then
                 MessageBoxError(String.Format(Traduc(9905) & vbCrLf + vbCrLf + Traduc(22691), zDecimales.bDecPrecioParaTotal(AppState.GeneralParams.ImporteMaximoFacturarComanda)), False, False)
@@ -309,7 +309,7 @@ Partial Public Class OrderEntry
                             Dim invoiced As Boolean = False
                             For index = 0 To splitOrders.Length - 1
                                 Dim splitOrder As Order2 = splitOrders(index)
-                                If splitOrder.bcdm Then
+                                If splitOrder.TieneLineas Then
                                     Dim sale As SalesDocumentBase = New AnonymousLoyaltyAccount()
                                     Dim ticketIndex As Integer
                                     ' The anonymous sale stays in place when sales has no entry
@@ -431,7 +431,7 @@ Partial Public Class OrderEntry
                             ' because the source order has been emptied by now.
                             If Monitor.__n2ef149c55017fc182f679350() Then Monitor.__nbddb71a2a0af6d29d915a821(monitorKey, kitchenNumber, terminal, salon)
                             AvisarCocinaDivision(commandType, kitchenNumber, False)
-                            If isSubtable = False AndAlso order.bcdm = False Then LiberarMesaUnida(OrderNumber, _tableNumber, True)
+                            If isSubtable = False AndAlso order.TieneLineas = False Then LiberarMesaUnida(OrderNumber, _tableNumber, True)
                             If ticketNumbers IsNot Nothing AndAlso ticketNumbers.Length > 0 Then
 
                                 Dim ticketList As String
@@ -467,7 +467,7 @@ Partial Public Class OrderEntry
                                 MostrarAviso(message, False)
                             End If
                             'si completo todas las lineas de todas las comandas las junto en una
-                            If isSubtable = True OrElse (AppState.GeneralParams.EnDivisionDeMesas_Tpv = 1 AndAlso order.bcdm) Then
+                            If isSubtable = True OrElse (AppState.GeneralParams.EnDivisionDeMesas_Tpv = 1 AndAlso order.TieneLineas) Then
                                 Dim firstSubtable As Integer = 0
                                 ' The sub-table to start from is MayorSubmesa when NumeroSubmesas is 1, otherwise 0.
                                 If CurrentOrder.NumeroSubmesas = 1 Then

@@ -285,7 +285,7 @@ Partial Public Class OrderEntry
             ' the value of MayorSubmesa().
             Dim Lin As Integer = 1
 
-            If TpvAlQueTranferir.bcfm Then
+            If TpvAlQueTranferir.TieneVariasSubmesas Then
                 If Not ElegirSubmesaDestino(Lin, TpvAlQueTranferir, False, True, False, True) Then Exit Sub
                 If Lin = -1 Then Lin = TpvAlQueTranferir.MayorSubmesa() + 1
             End If
@@ -295,8 +295,8 @@ Partial Public Class OrderEntry
             End If
 
             ' Surcharge and tip handling, and the discount source priority below, depend on the
-            ' destination's bcdm being False.
-            Dim bdSePuedePasarEl_Recargo_De_Propina As Boolean = Not TpvAlQueTranferir.bcdm
+            ' destination's TieneLineas being False.
+            Dim bdSePuedePasarEl_Recargo_De_Propina As Boolean = Not TpvAlQueTranferir.TieneLineas
 
             If _orderType <> ModTiposTpv.TiposComanda.Mesa Then
                 AsignarCamareroMesa(TpvAlQueTranferir, Lin, salonDestino)
@@ -399,7 +399,7 @@ Partial Public Class OrderEntry
                 Dim AnyadirTiposDeIva_Desdoblados As Boolean = False
 
                 If bdSePuedePasarEl_Recargo_De_Propina AndAlso
-                   CurrentOrder.bcfm AndAlso
+                   CurrentOrder.TieneVariasSubmesas AndAlso
                     MessageBoxPregunta(Traduc(20920), MessageBoxButtons.YesNo, System.Windows.Forms.DialogResult.Yes) = DialogResult.Yes Then
                     AnyadirTiposDeIva_Desdoblados = True
                 End If
@@ -582,8 +582,8 @@ Partial Public Class OrderEntry
 
                 Monitor.EnviarTraspasoLineas(CurrentOrder, TpvAlQueTranferir, CurrentWaiter, Lin, LineasBarra.ToArray)
 
-                ' AsignarReferenciaAnulaciones runs only when bcdm holds and no NumeroReferenciaAnulaciones is set.
-                If TpvAlQueTranferir.bcdm And (TpvAlQueTranferir.Cabecera.NumeroReferenciaAnulaciones <= 0) Then
+                ' AsignarReferenciaAnulaciones runs only when TieneLineas holds and no NumeroReferenciaAnulaciones is set.
+                If TpvAlQueTranferir.TieneLineas And (TpvAlQueTranferir.Cabecera.NumeroReferenciaAnulaciones <= 0) Then
                     TpvAlQueTranferir.AsignarReferenciaAnulaciones(SettingsHeaderValidator.SiguienteReferenciaAnulaciones())
                 End If
 

@@ -202,7 +202,7 @@ Partial Public Class PrepaidCardSaleProcessor
     ''' </summary>
     Public ReadOnly Property MontadoSaltoEstado As Boolean
         Get
-            Return bcdm
+            Return TieneLineas
         End Get
     End Property
 
