@@ -1328,7 +1328,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Merges the order identified by numeroReferencia and terminal into this one, saves this order
    ''' and deletes the other. It returns False with mensaje set, and changes nothing, when the other
-   ''' order has no data, fails mhl.EsCabeceraAbierta, differs in Personal, or when either order has Regalo.
+   ''' order has no data, fails Comprobaciones.EsCabeceraAbierta, differs in Personal, or when either order has Regalo.
    ''' </summary>
    Public Function FusionarComanda(numeroReferencia As Decimal, terminal As Decimal, entrada As OrderEntry, ByRef mensaje As String) As Boolean
       Dim referencia As Decimal = numeroReferencia
@@ -1342,7 +1342,7 @@ Partial Public Class Order2
             Return False
          End If
 
-         If Not otra.mhl.EsCabeceraAbierta(otra.Cabecera) Then
+         If Not otra.Comprobaciones.EsCabeceraAbierta(otra.Cabecera) Then
             mensaje = Traducs.Traducs.Traduc(6603)
             Return False
          End If
@@ -1744,7 +1744,7 @@ Partial Public Class Order2
    ''' </summary>
    Private Function CrearComandaDevolucion(documento As DocumentoVenta, terminal As Integer, fecha As DateTime, turno As Integer, tasas As PosTerminalConfig, tarifa As Decimal) As Order2
       Dim comanda As New Order2(True, True, True, True, True, True, True, True, True)
-      comanda.mqf()
+      comanda.NuevaComanda()
 
       comanda.Cabecera.Tipo = 3
       comanda.Cabecera.Salon_Barra = 0
@@ -2453,7 +2453,7 @@ Partial Public Class Order2
       End If
 
       Dim comanda As New Order2(True, True, True, True, True, True, True, True, True)
-      comanda.mqf()
+      comanda.NuevaComanda()
 
       comanda.Cabecera.Tipo = Cabecera.Tipo
       comanda.Cabecera.Salon_Barra = Cabecera.Salon_Barra
@@ -3073,7 +3073,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' Starts a new, empty order in memory (its key and header are set by the caller).
    ''' </summary>
-   Public Sub mqf()
+   Public Sub NuevaComanda()
       MyBase.Nuevo(0, 0, 0, 0)
    End Sub
 
@@ -3131,7 +3131,7 @@ Partial Public Class Order2
    ''' The order this one is checked against (itself), and whether a header belongs to an order
    ''' still open (Estado 0).
    ''' </summary>
-   Public ReadOnly Property mhl As Order2
+   Public ReadOnly Property Comprobaciones As Order2
       Get
          Return Me
       End Get

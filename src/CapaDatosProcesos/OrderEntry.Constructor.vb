@@ -536,7 +536,7 @@ Partial Public Class OrderEntry
             End If
             AppSettings3.AsignarTpv(Me)
             CurrentOrder.LiberarBloqueo()
-            CurrentOrder.mqf()
+            CurrentOrder.NuevaComanda()
         End If
     End Sub
 

@@ -140,7 +140,7 @@ Public Class CapaDatosProcesos2Tests
 
         ' The sale: two coffees and a sandwich, totalled with their VAT.
         Dim Pedido As New Order2(True, False, False, False, False, False, False, False, True)
-        Pedido.mqf()
+        Pedido.NuevaComanda()
         Pedido.Cabecera.Terminal = Terminal
         Pedido.Cabecera.IVA_Incluido = True
         Linea(Pedido, 1, 101, 2, 1.5D)

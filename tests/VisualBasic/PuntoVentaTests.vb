@@ -89,7 +89,7 @@ Public Class PuntoVentaTests
         Dim Articulos As New DataTable
         Ta.FillConParametros(Articulos, "Codigo, PVP1", "Articulos", "Codigo IN (5901, 5902)", New List(Of SqlClient.SqlParameter))
         Dim Pedido As New CapaDatosProcesos.Order2(True, False, False, False, False, False, False, False, True)
-        Pedido.mqf()
+        Pedido.NuevaComanda()
         Pedido.Cabecera.Terminal = Terminal
         Pedido.Cabecera.IVA_Incluido = True
         For Each a As DataRow In Articulos.Select("", "Codigo")
