@@ -2588,7 +2588,7 @@ Partial Public Class DocumentoVenta
     ''' Reads the document with that series and number, with all its tables. A missing document
     ''' comes back empty (HayDatos False).
     ''' </summary>
-    Public Shared Function gyg(ByVal Serie As String, ByVal Numero As Decimal) As DocumentoVenta
+    Public Shared Function LeerDocumento(ByVal Serie As String, ByVal Numero As Decimal) As DocumentoVenta
         Dim Documento As New DocumentoVenta(True, True, True, True, True, True, True, True)
         Documento.Leer(Serie, Numero)
         Return Documento

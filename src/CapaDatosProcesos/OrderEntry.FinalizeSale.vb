@@ -106,7 +106,7 @@ Partial Public Class OrderEntry
             Dim series As String = ""
             ' When PedirDocumentoAbonado returns False the method ends without a message.
             If PedirDocumentoAbonado(series, number, reference) Then
-                Dim document As DocumentoVenta = DocumentoVenta.gyg(series, number)
+                Dim document As DocumentoVenta = DocumentoVenta.LeerDocumento(series, number)
                 ' A missing document ends the method in both cases. qhr only decides which message
                 ' is shown.
                 If Not document.HayDatos() Then

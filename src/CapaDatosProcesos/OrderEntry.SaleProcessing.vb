@@ -1992,7 +1992,7 @@ Partial Public Class OrderEntry
         Dim Serie As String = ""
         Dim Numero As Integer
         If Not PedirDocumentoAbonado(Serie, Numero, Valor) Then Return
-        Dim Documento As DocumentoVenta = DocumentoVenta.gyg(Serie, Numero)
+        Dim Documento As DocumentoVenta = DocumentoVenta.LeerDocumento(Serie, Numero)
         If Not Documento.HayDatos() Then
             MessageBoxError(String.Format(Traduc(21943), DocumentoVenta.NumeroDocumento(Serie, Numero)), False, False)
             Return
@@ -2032,7 +2032,7 @@ Partial Public Class OrderEntry
         Dim Serie As String = ""
         Dim Numero As Integer
         If Not PedirDocumentoAbonado(Serie, Numero, Valor) Then Return
-        Dim Documento As DocumentoVenta = DocumentoVenta.gyg(Serie, Numero)
+        Dim Documento As DocumentoVenta = DocumentoVenta.LeerDocumento(Serie, Numero)
         If Not Documento.HayDatos() Then
             MessageBoxError(String.Format(Traduc(21943), DocumentoVenta.NumeroDocumento(Serie, Numero)), False, False)
             Return

@@ -153,7 +153,7 @@ Public Class TPVVendingTests
         ' saved, with the card's payment: its method and the payment app's reference (its transaction number).
         Assert.Single(App.Requests.Where(Function(r) r.StartsWith("POST /v1/payment")))
         Dim Referencia = Date.Today.ToString("yyMMdd") & "000001"
-        Dim Documento = CapaDatosProcesos.DocumentoVenta.gyg("V6", 1)
+        Dim Documento = CapaDatosProcesos.DocumentoVenta.LeerDocumento("V6", 1)
         Assert.Equal(2.7D, Documento.Cabecera.Total_Con_Propina)
         Assert.Equal(Referencia, Documento.Cabecera.Referencia_Visa)
         Dim Cobro = CType(Documento.Lin(8).Select().Single(), DsDocumentos.Documentos_PagosRow)
