@@ -285,7 +285,7 @@ Partial Public Class OrderEntry
                                         End If
                                         MostrarAviso(Traducs.Traducs.Traduc(21084), False)
                                         Dim detail As ReportTotals.ReportTotalsDetail = ObtenerTotalesInforme(True)
-                                        Dim paymentMethods As CapaDatos.DsParametrosTpv.FormasDePagoDataTable = _configuration.rlf(detail)
+                                        Dim paymentMethods As CapaDatos.DsParametrosTpv.FormasDePagoDataTable = _configuration.ObtenerFormasPagoTerminal(detail)
                                         Dim selectedMethod As CapaDatos.DsParametrosTpv.FormasDePagoRow = Nothing
                                         ' cancelSelection starts as True, so without a
                                         ' _paymentMethodHandler the refund stops.
@@ -315,7 +315,7 @@ Partial Public Class OrderEntry
                                 ElseIf cardCount > 1 Then
                                     MostrarAviso(Traducs.Traducs.Traduc(21521) & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(21084), False)
                                     Dim totalsDetail As ReportTotals.ReportTotalsDetail = ObtenerTotalesInforme(True)
-                                    Dim methods As CapaDatos.DsParametrosTpv.FormasDePagoDataTable = _configuration.rlf(totalsDetail)
+                                    Dim methods As CapaDatos.DsParametrosTpv.FormasDePagoDataTable = _configuration.ObtenerFormasPagoTerminal(totalsDetail)
                                     Dim chosenMethod As CapaDatos.DsParametrosTpv.FormasDePagoRow = Nothing
                                     Dim cancelChoice As Boolean = True
                                     Dim choiceHandler As BalanceChangedHandler = _paymentMethodHandler

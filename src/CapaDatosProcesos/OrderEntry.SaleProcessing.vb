@@ -527,7 +527,7 @@ Partial Public Class OrderEntry
             ._ticket = _configuration
             ._session = ConfigContext
             ._customer = Cliente
-            .PaymentMethods = _configuration.rlf(ObtenerTotalesInforme(True))
+            .PaymentMethods = _configuration.ObtenerFormasPagoTerminal(ObtenerTotalesInforme(True))
             .AllowCash = True
             .AllowCard = Not zClsAplicacion.EstoyDesconectado
             ._terminal = CashDrawer
@@ -554,7 +554,7 @@ Partial Public Class OrderEntry
             ._ticket = _configuration
             ._session = ConfigContext
             ._customer = Cliente
-            .PaymentMethods = _configuration.rlf(ObtenerTotalesInforme(True))
+            .PaymentMethods = _configuration.ObtenerFormasPagoTerminal(ObtenerTotalesInforme(True))
             .AllowCash = True
             .AllowCard = Not zClsAplicacion.EstoyDesconectado
             ._terminal = CashDrawer
@@ -2691,7 +2691,7 @@ Partial Public Class OrderEntry
     ''' The payment methods of the terminal are read.
     ''' </summary>
     Private Sub LeerFormasPago()
-        PaymentMethods2 = _configuration.rlf(ObtenerTotalesInforme(True))
+        PaymentMethods2 = _configuration.ObtenerFormasPagoTerminal(ObtenerTotalesInforme(True))
     End Sub
 
     ''' <summary>

@@ -932,7 +932,7 @@ Partial Public Class PosTerminalConfig
     ''' The terminal's payment methods (slots 1 to 10) to choose from; cash (code 1) only when the
     ''' totals were printed.
     ''' </summary>
-    Public Function rlf(ByVal Detalle As ReportTotals.ReportTotalsDetail) As Global.CapaDatos.DsParametrosTpv.FormasDePagoDataTable
+    Public Function ObtenerFormasPagoTerminal(ByVal Detalle As ReportTotals.ReportTotalsDetail) As Global.CapaDatos.DsParametrosTpv.FormasDePagoDataTable
         Dim Tabla As New Global.CapaDatos.DsParametrosTpv.FormasDePagoDataTable
         If _terminalSettings Is Nothing Then Return Tabla
         For n As Integer = 1 To 10

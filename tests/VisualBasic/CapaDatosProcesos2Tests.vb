@@ -156,7 +156,7 @@ Public Class CapaDatosProcesos2Tests
         Assert.False(Caja.HasPendingSync, Caja.TerminalName)
         Dim Peticion As New PaymentRequest With {.Order = Pedido, .Total = Pedido.Cabecera.Total_Con_Propina, .Balance = Pedido.PaidAmount,
             ._ticket = Caja, ._session = New TerminalSeriesCatalog(Terminal),
-            .PaymentMethods = Caja.rlf(New ReportTotals.ReportTotalsDetail With {._isPrinted = True})}
+            .PaymentMethods = Caja.ObtenerFormasPagoTerminal(New ReportTotals.ReportTotalsDetail With {._isPrinted = True})}
         Dim Cobro As New PaymentDistributor(Peticion)
 
         ' 5 on the card, then 10 handed over in cash for the 2.70 left: 7.30 change.

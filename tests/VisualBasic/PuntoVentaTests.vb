@@ -109,7 +109,7 @@ Public Class PuntoVentaTests
         Dim Caja As New CapaDatosProcesos.PosTerminalConfig(Terminal, Date.Today, Terminal, True)
         Dim Cobro As New CapaDatosProcesos.PaymentDistributor(New CapaDatosProcesos.PaymentRequest With {.Order = Pedido, .Total = Pedido.Cabecera.Total_Con_Propina, .Balance = Pedido.PaidAmount,
             ._ticket = Caja, ._session = New CapaDatosProcesos.TerminalSeriesCatalog(Terminal),
-            .PaymentMethods = Caja.rlf(New CapaDatosProcesos.ReportTotals.ReportTotalsDetail With {._isPrinted = True})})
+            .PaymentMethods = Caja.ObtenerFormasPagoTerminal(New CapaDatosProcesos.ReportTotals.ReportTotalsDetail With {._isPrinted = True})})
 
         ' A payment method the till doesn't have is refused with its message, and nothing is paid.
         Dim Ajena = Cobro.CalculatePayments(7, 5D).Single()
