@@ -143,7 +143,7 @@ Partial Public Class CashClosing
     ''' Reads the last cash day of the terminal: its date and active shift. False when the terminal
     ''' has no cash day.
     ''' </summary>
-    Public Shared Function ytp(ByVal Terminal As Integer, ByRef Fecha As Date, ByRef Turno As Integer) As Boolean
+    Public Shared Function LeerUltimaCaja(ByVal Terminal As Integer, ByRef Fecha As Date, ByRef Turno As Integer) As Boolean
         Dim Tabla As New CapaDatos.DsCaja.Caja_ArqueoDataTable
         Dim Ta As New zTableAdapter
         Ta.FillConParametros(Tabla, "TOP 1 *", "Caja_Arqueo", "Terminal = @Terminal",
@@ -201,7 +201,7 @@ Partial Public Class CashClosing
     ''' payment method n when it has sales (1 is cash), Descripciones(n) its name and Importes(n) the
     ''' net amount. The arrays hold 100 slots; slot 0 is not used.
     ''' </summary>
-    Public Sub ysc(ByRef FormasPago() As Decimal, ByRef Descripciones() As String, ByRef Importes() As Decimal)
+    Public Sub LeerVentasFormasPago(ByRef FormasPago() As Decimal, ByRef Descripciones() As String, ByRef Importes() As Decimal)
         ReDim FormasPago(99)
         ReDim Descripciones(99)
         ReDim Importes(99)
@@ -345,7 +345,7 @@ Partial Public Class CashClosing
             PeriodoTerminal = value
             Dim Turno As Integer
             PeriodoFecha = zSQL.FechaMinima
-            PeriodoExiste = ytp(CInt(value), PeriodoFecha, Turno)
+            PeriodoExiste = LeerUltimaCaja(CInt(value), PeriodoFecha, Turno)
         End Set
     End Property
 

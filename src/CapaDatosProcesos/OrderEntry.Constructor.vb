@@ -319,11 +319,11 @@ Partial Public Class OrderEntry
         Dim dFechaCierre As Date
         Dim nTurnoCierre As Integer
 
-        ' A missing date or TerminalId is read through CashClosing.ytp. The date is filled only if
+        ' A missing date or TerminalId is read through CashClosing.LeerUltimaCaja. The date is filled only if
         ' still unset, but TerminalId is always overwritten here, and the value read must lie
         ' between 1 and 5.
         If _sessionDate <= zSQL.FechaMinima() OrElse TerminalId < 0 Then
-            If Not CashClosing.ytp(TerminalNumber, dFechaCierre, nTurnoCierre) Then
+            If Not CashClosing.LeerUltimaCaja(TerminalNumber, dFechaCierre, nTurnoCierre) Then
                 HasError = True
                 ErrorMessage = String.Format(Traducs.Traducs.Traduc(9058), TerminalNumber)
                 Return

@@ -29,13 +29,13 @@ Public Class ReportTotals
 
     ''' <summary>
     ''' Whether the refund's cash step may run on the terminal: True when the terminal has a cash day
-    ''' (its last one, CashClosing.ytp), of shift Turno when Turno is above 0; Texto gets its date.
+    ''' (its last one, CashClosing.LeerUltimaCaja), of shift Turno when Turno is above 0; Texto gets its date.
     ''' False with no error when it has none, so the refund goes on without the cash step.
     ''' </summary>
     Public Shared Function ComprobarCajaTerminal(ByVal Terminal As Integer, ByRef Texto As String, ByRef Errores As String, ByVal Turno As Decimal) As Boolean
         Dim Fecha As Date
         Dim TurnoActivo As Integer
-        If Not CashClosing.ytp(Terminal, Fecha, TurnoActivo) Then Return False
+        If Not CashClosing.LeerUltimaCaja(Terminal, Fecha, TurnoActivo) Then Return False
         Texto = Fecha.ToShortDateString()
         Return Turno <= 0D OrElse TurnoActivo = Turno
     End Function

@@ -417,9 +417,9 @@ Partial Public Class SalesReports
                 Dim Importes As Decimal() = Nothing
                 Dim Ticket As String() = Nothing
                 C = 0
-                ' ysc fills the three arrays. They are read at indexes 1 to 99, so each must hold
+                ' LeerVentasFormasPago fills the three arrays. They are read at indexes 1 to 99, so each must hold
                 ' at least 100 elements, and a FormasPago value above 0 marks a used slot.
-                R.ysc(FormasPago, Ticket, Importes)
+                R.LeerVentasFormasPago(FormasPago, Ticket, Importes)
 
                 Dim IncrementarContado As Decimal = 0
                 Dim TieneContado As Boolean = False

@@ -155,7 +155,7 @@ Public Class ServiceRegistry
         Public Function GetSession(ByVal terminal As Decimal) As WorkSessionResult
             Dim fecha As Date
             Dim turno As Integer
-            If Not CashClosing.ytp(CInt(terminal), fecha, turno) Then Return New WorkSessionResult(-1, Nothing)
+            If Not CashClosing.LeerUltimaCaja(CInt(terminal), fecha, turno) Then Return New WorkSessionResult(-1, Nothing)
             Return New WorkSessionResult(0, New WorkSession(fecha, turno))
         End Function
     End Class

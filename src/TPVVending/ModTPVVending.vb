@@ -133,7 +133,7 @@ Partial Public Class TimeoutMonitor
         Try
             Dim CajaFecha As Date
             Dim CajaTurno As Integer
-            If CapaDatosProcesos.CashClosing.ytp(CInt(CodigoTerminal), CajaFecha, CajaTurno) Then
+            If CapaDatosProcesos.CashClosing.LeerUltimaCaja(CInt(CodigoTerminal), CajaFecha, CajaTurno) Then
                 workDate = CajaFecha
                 workShift = CajaTurno
             End If

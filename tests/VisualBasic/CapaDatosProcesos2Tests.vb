@@ -103,7 +103,7 @@ Public Class CapaDatosProcesos2Tests
         Dim Cierre As New CashClosing(True, True, False, True)
         Assert.True(Cierre.Leer(Terminal, Fecha))
         Dim Formas() As Decimal = Nothing, Nombres() As String = Nothing, Importes() As Decimal = Nothing
-        Cierre.ysc(Formas, Nombres, Importes)
+        Cierre.LeerVentasFormasPago(Formas, Nombres, Importes)
         Assert.Equal(28.5D, Importes(1))
         Assert.Equal("EFECTIVO", Nombres(1))
         Assert.Equal(30D, Importes(2))
