@@ -46,7 +46,7 @@ Partial Public Class CloakroomSettings
     ''' first free one, and keeps it in UltimaPercha (0 when every hanger is taken). With Ocupar the hanger
     ''' is marked taken at once.
     ''' </summary>
-    Public Sub qql(ByVal Guardarropa As Decimal, ByVal Numero As Decimal, ByVal Texto As String, ByVal Ocupar As Boolean)
+    Public Sub AsignarPercha(ByVal Guardarropa As Decimal, ByVal Numero As Decimal, ByVal Texto As String, ByVal Ocupar As Boolean)
         Dim Perchas As New CapaDatos.DsGuardarropaTPV.PerchaDataTable
         Using ta As New CapaUtil.zTableAdapter
             ta.FillConParametros(Perchas, "*", "Percha", "Guardarropa_Codigo = @Guardarropa AND (Ocupada IS NULL OR Ocupada = 0)",
@@ -65,7 +65,7 @@ Partial Public Class CloakroomSettings
     ''' <summary>
     ''' Frees the hangers (a refunded document's).
     ''' </summary>
-    Public Sub qql(ByVal Perchas As CapaDatos.DsGuardarropaTPV.PerchaDataTable)
+    Public Sub LiberarPerchas(ByVal Perchas As CapaDatos.DsGuardarropaTPV.PerchaDataTable)
         If Perchas Is Nothing OrElse Perchas.Count = 0 Then Return
         For Each Percha As CapaDatos.DsGuardarropaTPV.PerchaRow In Perchas
             Percha("Ocupada") = False
@@ -81,7 +81,7 @@ Partial Public Class CloakroomSettings
     ''' <summary>
     ''' The hangers taken by the document.
     ''' </summary>
-    Public Shared Function qql(ByVal Cabecera As CapaDatos.DsDocumentos.Documentos_CabeceraRow) As CapaDatos.DsGuardarropaTPV.PerchaDataTable
+    Public Shared Function ObtenerPerchasDocumento(ByVal Cabecera As CapaDatos.DsDocumentos.Documentos_CabeceraRow) As CapaDatos.DsGuardarropaTPV.PerchaDataTable
         Dim Perchas As New CapaDatos.DsGuardarropaTPV.PerchaDataTable
         Using ta As New CapaUtil.zTableAdapter
             ta.FillConParametros(Perchas, "*", "Percha", "DocSerie = @Serie AND DocNumero = @Numero AND Ocupada = 1",

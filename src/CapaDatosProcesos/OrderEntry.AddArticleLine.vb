@@ -489,7 +489,7 @@ Partial Public Class OrderEntry
 
 
 													If articleRow.Codigo_Guardarropa > Decimal.Zero Then
-														PerchaWriter.qql(articleRow.Codigo_Guardarropa, PerchaWriter.UltimaPercha, String.Empty, True)
+														PerchaWriter.AsignarPercha(articleRow.Codigo_Guardarropa, PerchaWriter.UltimaPercha, String.Empty, True)
 													End If
 
 

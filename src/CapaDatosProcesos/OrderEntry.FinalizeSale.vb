@@ -222,11 +222,11 @@ Partial Public Class OrderEntry
                     If CollectSerialNumbers(serials, document, False) Then
                         Dim hangers As New CapaDatos.DsGuardarropaTPV.PerchaDataTable()
                         ' Hangers are looked up only when the original is from the current session
-                        ' date. Otherwise the empty table is still passed to PerchaWriter.qql
+                        ' date. Otherwise the empty table is still passed to PerchaWriter.LiberarPerchas
                         ' after saving. Declining the prompt, whose default is No, stops the
                         ' refund.
                         If document.Cabecera.Fecha = _sessionDate Then
-                            hangers = CloakroomSettings.qql(document.Cabecera)
+                            hangers = CloakroomSettings.ObtenerPerchasDocumento(document.Cabecera)
                             If hangers.Count > 0 Then
                                 Dim message As String
                                 Select Case docType
@@ -446,7 +446,7 @@ Partial Public Class OrderEntry
                                 If serials.Count > 0 Then
                                     SerialNumberRegistry.LiberarNumeros(serials)
                                 End If
-                                PerchaWriter.qql(hangers)
+                                PerchaWriter.LiberarPerchas(hangers)
                                 Dim printError As String = ""
                                 ' Inside this class the name TicketPrinter means the
                                 ' CashDrawerJournal field, so the Global prefix is needed to reach

@@ -172,7 +172,7 @@ Partial Public Class OrderEntry
 
         'Comprobamos si hay perchas asociadas al documento del día.
         If documento.Cabecera.Fecha = _sessionDate Then
-            perchas = CloakroomSettings.qql(documento.Cabecera)
+            perchas = CloakroomSettings.ObtenerPerchasDocumento(documento.Cabecera)
             If perchas.Count > 0 Then
                 Dim PerchaMsg As String
                 Select Case tipoDocumento
@@ -343,7 +343,7 @@ Partial Public Class OrderEntry
             SerialNumberRegistry.LiberarNumeros(listaSeries)
         End If
 
-        PerchaWriter.qql(perchas)
+        PerchaWriter.LiberarPerchas(perchas)
 
         'Si falla el control fiscal se informa pero no se detiene el proceso.
         Dim rsp As String = ""
