@@ -107,10 +107,10 @@ Partial Public Class OrderEntry
             ' When PedirDocumentoAbonado returns False the method ends without a message.
             If PedirDocumentoAbonado(series, number, reference) Then
                 Dim document As DocumentoVenta = DocumentoVenta.LeerDocumento(series, number)
-                ' A missing document ends the method in both cases. qhr only decides which message
+                ' A missing document ends the method in both cases. EsSerieTerminal only decides which message
                 ' is shown.
                 If Not document.HayDatos() Then
-                    If Not ConfigContext.qhr(series) Then
+                    If Not ConfigContext.EsSerieTerminal(series) Then
                         MessageBoxError(String.Format(Traducs.Traducs.Traduc(21943), DocumentoVenta.NumeroDocumento(series, number)), False, False)
                         Return
                     End If
@@ -243,14 +243,14 @@ Partial Public Class OrderEntry
                                 End If
                             End If
                         End If
-                        ' An empty series from qfw falls back to the original's series. A
-                        ' different series is accepted only when ConfigContext.qhp accepts
+                        ' An empty series from ObtenerSerieAbono falls back to the original's series. A
+                        ' different series is accepted only when ConfigContext.EsSerieAbono accepts
                         ' header.DocumentSeries.
-                        Dim creditSeries As String = ConfigContext.qfw(document.Cabecera.IVA_Incluido)
+                        Dim creditSeries As String = ConfigContext.ObtenerSerieAbono(document.Cabecera.IVA_Incluido)
                         If creditSeries = "" Then
                             creditSeries = document.Cabecera.Serie
                         End If
-                        If creditSeries <> document.Cabecera.Serie AndAlso Not ConfigContext.qhp(header.DocumentSeries) Then
+                        If creditSeries <> document.Cabecera.Serie AndAlso Not ConfigContext.EsSerieAbono(header.DocumentSeries) Then
                             MessageBoxError(String.Format(Traducs.Traducs.Traduc(21946), header.DocumentSeries), False, False)
                             Return
                         End If

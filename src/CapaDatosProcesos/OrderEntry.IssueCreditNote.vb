@@ -191,14 +191,14 @@ Partial Public Class OrderEntry
             End If
         End If
 
-        ' An empty result from qfw keeps the original series. Moving to another series is allowed
-        ' only if qhp accepts the header's series.
-        Dim serieFinal As String = ConfigContext.qfw(documento.Cabecera.IVA_Incluido)
+        ' An empty result from ObtenerSerieAbono keeps the original series. Moving to another series is allowed
+        ' only if EsSerieAbono accepts the header's series.
+        Dim serieFinal As String = ConfigContext.ObtenerSerieAbono(documento.Cabecera.IVA_Incluido)
         If serieFinal = "" Then
             serieFinal = documento.Cabecera.Serie
         End If
 
-        If serieFinal <> documento.Cabecera.Serie AndAlso Not ConfigContext.qhp(cabecera.DocumentSeries) Then
+        If serieFinal <> documento.Cabecera.Serie AndAlso Not ConfigContext.EsSerieAbono(cabecera.DocumentSeries) Then
             MessageBoxError(String.Format(Traduc(21946), cabecera.DocumentSeries), False, False)
             Return False
         End If

@@ -131,21 +131,21 @@ Partial Public Class TerminalSeriesCatalog
     ''' <summary>
     ''' The credit note series for documents with or without VAT included.
     ''' </summary>
-    Public Function qfw(ByVal IvaIncluido As Boolean) As String
+    Public Function ObtenerSerieAbono(ByVal IvaIncluido As Boolean) As String
         Return Serie(If(IvaIncluido, ModTiposTpv.TipoSerieEnTerminal.AbonosIvaIncluido, ModTiposTpv.TipoSerieEnTerminal.AbonosIvaAnyadido))
     End Function
 
     ''' <summary>
     ''' True when the series is one of the terminal's credit note series.
     ''' </summary>
-    Public Function qhp(ByVal Codigo As String) As Boolean
+    Public Function EsSerieAbono(ByVal Codigo As String) As Boolean
         Return EsSerieDeTipo(Codigo, ModTiposTpv.TipoSerieEnTerminal.Rectificativa, ModTiposTpv.TipoSerieEnTerminal.AbonosIvaIncluido, ModTiposTpv.TipoSerieEnTerminal.AbonosIvaAnyadido)
     End Function
 
     ''' <summary>
     ''' True when the series is one the terminal works with.
     ''' </summary>
-    Public Function qhr(ByVal Codigo As String) As Boolean
+    Public Function EsSerieTerminal(ByVal Codigo As String) As Boolean
         Return allSeriesTable IsNot Nothing AndAlso allSeriesTable.Select("Codigo = " & zSQL.Cadena(Codigo)).Length > 0
     End Function
 
