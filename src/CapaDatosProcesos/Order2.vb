@@ -1069,7 +1069,7 @@ Partial Public Class Order2
          ' This price is set after hayCambios was computed. A change in the treatment price alone
          ' therefore does not trigger UpdateLineTotals at the end.
          If linea.Tipo_Desglose = 5 Then
-            linea.Precio = TreatmentCalculator.qpq(Me, linea, calculador.Result.ArticleId)
+            linea.Precio = TreatmentCalculator.PrecioTratamiento(Me, linea, calculador.Result.ArticleId)
          End If
 
          ' Only supplements with Suplemento_De_Menu False are repriced; menu supplements keep

@@ -37,7 +37,7 @@ Public Class TreatmentCalculator
     ''' The unit price of a treatment line: the total of its sessions divided by the units of the
     ''' line (the line's own price when it has no sessions).
     ''' </summary>
-    Public Shared Function qpq(ByVal Pedido As Order2, ByVal Linea As DsComandas.Comandas_LineasRow, ByVal Tarifa As Integer) As Decimal
+    Public Shared Function PrecioTratamiento(ByVal Pedido As Order2, ByVal Linea As DsComandas.Comandas_LineasRow, ByVal Tarifa As Integer) As Decimal
         If Linea Is Nothing Then Return 0D
         If Pedido Is Nothing OrElse Pedido.Lin(Order2.Tabla.Tratamientos) Is Nothing Then Return Linea.Precio
         Dim Total As Decimal = 0
