@@ -63,7 +63,7 @@ Public Class ArticleLineContext
     ''' tariff, then the temporary price, then the profile's first price; prices with VAT included
     ''' and the first discount of the agreement or tariff.
     ''' </summary>
-    Public Sub qsb()
+    Public Sub CalcularPrecio()
         Dim Precio As Decimal = 0
         Dim Dto As Decimal = 0
         If _agreedPrice IsNot Nothing Then

@@ -2416,7 +2416,7 @@ Partial Public Class Order2
                      Else
                         contexto._tariff = tarifaFactur
                         contexto._agreedPrice = precioPactadoRow
-                        contexto.qsb()
+                        contexto.CalcularPrecio()
                         precioPactado = contexto._discountDetails.Precio * (1 - contexto._discountDetails.Dto / 100)
                      End If
 
@@ -4015,7 +4015,7 @@ Partial Public Class Order2
       Contexto._temporaryPrice = Tasas.PrecioTemporal(Linea.PLU)
       Contexto._tariff = ArticuloMantenimiento.ObtenerTarifaFacturacion(Linea.PLU, Documento.PendingAmount)
       Contexto._agreedPrice = Documento.__ne29486ee54f2209a0bab6d82(Linea.PLU, Fecha)
-      Contexto.qsb()
+      Contexto.CalcularPrecio()
       Linea.Precio = Contexto._discountDetails.Precio
       Linea.Dto1_Pct = Contexto._discountDetails.Dto
       If Linea.Dto1_Pct <> 0 Then Linea.Dto1_De_Pct = True

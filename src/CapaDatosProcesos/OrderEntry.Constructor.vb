@@ -741,7 +741,7 @@ Partial Public Class OrderEntry
                 CandidatoSincroFin._quantity = nPrecio
                 CandidatoSincroFin._customer = Me.ArticleSelection
                 CandidatoSincroFin._isFree = Me.IsRetail
-                CandidatoSincroFin.qsb()
+                CandidatoSincroFin.CalcularPrecio()
             End If
         End If
 
