@@ -542,8 +542,8 @@ Partial Public Class OrderEntry
         Dim impCambio As Decimal = 0
         Dim origenPuntos As Decimal = 0
 
-        ' A True result from mbq abandons the change before RedistribuirPagos touches the document.
-        If distribuidor.mbq(cabeceraOriginal, cabeceraNueva) Then
+        ' A True result from MostrarPantallaRedistribucion abandons the change before RedistribuirPagos touches the document.
+        If distribuidor.MostrarPantallaRedistribucion(cabeceraOriginal, cabeceraNueva) Then
             Return False
         End If
 

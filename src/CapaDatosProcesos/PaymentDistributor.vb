@@ -195,7 +195,7 @@ Partial Public Class PaymentDistributor
     ''' Shows the screen that redistributes the payments of a document: Original as it was, Nueva
     ''' the new distribution. True when the user leaves it without changes.
     ''' </summary>
-    Public Function mbq(ByVal Original As DocumentHeader, ByRef Nueva As DocumentHeader) As Boolean
+    Public Function MostrarPantallaRedistribucion(ByVal Original As DocumentHeader, ByRef Nueva As DocumentHeader) As Boolean
         If Context._dialogs Is Nothing Then Return True
         Dim Cambios As Boolean = False
         Context._dialogs.ConfirmCustomerChange(Me, Original, Nueva, Cambios)
