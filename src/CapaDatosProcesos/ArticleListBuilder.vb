@@ -41,7 +41,7 @@ Partial Public Class ArticleListBuilder
       End If
       Dim lDatosPerfil As ProfileArticlesData = lResultadoPerfil.GetData()
       ' The second search gets only the codes from the profile page, so it cannot widen the page.
-      Dim lResultadoArticulos As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult) = Me.mSynchronizer.lkz((From lArt As ExportProfileArticlesDataType In lDatosPerfil.Articles Select lArt.ArtCode), pFiltroWeb)
+      Dim lResultadoArticulos As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult) = Me.mSynchronizer.ListarArticulos((From lArt As ExportProfileArticlesDataType In lDatosPerfil.Articles Select lArt.ArtCode), pFiltroWeb)
       Dim lEstadoArticulos As FilteredCommand.FilteredCommandStep = lResultadoArticulos.GetStatus()
       If lEstadoArticulos <> FilteredCommand.FilteredCommandStep.Ok Then
         Return New ArticleListSet(lEstadoArticulos)
@@ -57,7 +57,7 @@ Partial Public Class ArticleListBuilder
       Next
       lTotalRegistros = lResultadoPerfil.GetData().Count
     Else
-      Dim lResultado As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult) = Me.mSynchronizer.lkz(pGrupo, pSubgrupo, pDesde, pHasta, pCadenaBusqueda, pTipoBusqueda, pFiltroActivos, pPagina, pRegistrosPorPagina, pCampoOrdenacion, pTipoOrden, pFiltroWeb, pCodigoAlmacen, pIncluirSinStock, pIncluirSinPrecio, pTipoPrecio, pFecha)
+      Dim lResultado As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult) = Me.mSynchronizer.ListarArticulos(pGrupo, pSubgrupo, pDesde, pHasta, pCadenaBusqueda, pTipoBusqueda, pFiltroActivos, pPagina, pRegistrosPorPagina, pCampoOrdenacion, pTipoOrden, pFiltroWeb, pCodigoAlmacen, pIncluirSinStock, pIncluirSinPrecio, pTipoPrecio, pFecha)
       Dim lEstado As FilteredCommand.FilteredCommandStep = lResultado.GetStatus()
       If lEstado <> FilteredCommand.FilteredCommandStep.Ok Then
         Return New ArticleListSet(lEstado)

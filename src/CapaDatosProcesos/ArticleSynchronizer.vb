@@ -1507,7 +1507,7 @@ Partial Public Class ArticleSynchronizer
     ''' The articles of the codes given (the page a profile search chose), in the web selection
     ''' of pFiltroWeb; the total is the number found.
     ''' </summary>
-    Public Function lkz(ByVal pCodigos As IEnumerable(Of Long), ByVal pFiltroWeb As BrabeRo.WebLink_Enums.WebArticleFilter) As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult)
+    Public Function ListarArticulos(ByVal pCodigos As IEnumerable(Of Long), ByVal pFiltroWeb As BrabeRo.WebLink_Enums.WebArticleFilter) As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult)
         Dim fCodigos As List(Of Long) = pCodigos.ToList()
         If fCodigos.Count = 0 Then Return New FilteredCommand(New List(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalArticleListDataType), 0)
         Dim fFiltro As String = String.Format("Codigo IN ({0})", String.Join(",", fCodigos)) & FiltroWeb(pFiltroWeb)
@@ -1520,7 +1520,7 @@ Partial Public Class ArticleSynchronizer
     ''' saleable or not (pFiltroActivos 1, 2), the web selection, sorted and paged; the total counts
     ''' every article the filters keep.
     ''' </summary>
-    Public Function lkz(ByVal pGrupo As Integer, ByVal pSubgrupo As Integer, ByVal pDesde As Long, ByVal pHasta As Long, ByVal pCadenaBusqueda As String, ByVal pTipoBusqueda As BrabeRo.WebLink_Enums.StringSearchType,
+    Public Function ListarArticulos(ByVal pGrupo As Integer, ByVal pSubgrupo As Integer, ByVal pDesde As Long, ByVal pHasta As Long, ByVal pCadenaBusqueda As String, ByVal pTipoBusqueda As BrabeRo.WebLink_Enums.StringSearchType,
                         ByVal pFiltroActivos As BrabeRo.WebLink_Enums.BooleanFilter, ByVal pPagina As Integer, ByVal pRegistrosPorPagina As Integer, ByVal pCampoOrdenacion As BrabeRo.WebLink_Enums.ArticleField,
                         ByVal pTipoOrden As BrabeRo.WebLink_Enums.OrderType, ByVal pFiltroWeb As BrabeRo.WebLink_Enums.WebArticleFilter, ByVal pCodigoAlmacen As Integer, ByVal pIncluirSinStock As Boolean,
                         ByVal pIncluirSinPrecio As Boolean, ByVal pTipoPrecio As BrabeRo.WebLink_Enums.ArticlePriceType, ByVal pFecha As DateTime) As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult)
