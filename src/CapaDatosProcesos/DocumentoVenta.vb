@@ -2450,7 +2450,7 @@ Partial Public Class DocumentoVenta
     ''' </summary>
     Public Sub ConfirmNumber()
         LiberarNumero(Cabecera.Serie, Cabecera.Numero)
-        FiscalRegistry.vri(Cabecera.Serie, Cabecera.Numero, "", True)
+        FiscalRegistry.ActualizarUltimoNumero(Cabecera.Serie, Cabecera.Numero, "", True)
     End Sub
 
     ''' <summary>

@@ -112,7 +112,7 @@ Partial Public Class FiscalRegistry
     ''' tickets counter when Documentos is False). The counter never goes back. False,
     ''' with Mensaje, when the series does not exist or cannot be saved.
     ''' </summary>
-    Public Shared Function vri(ByVal Serie As String, ByVal Numero As Decimal, ByRef Mensaje As String, ByVal Documentos As Boolean) As Boolean
+    Public Shared Function ActualizarUltimoNumero(ByVal Serie As String, ByVal Numero As Decimal, ByRef Mensaje As String, ByVal Documentos As Boolean) As Boolean
         Dim Series As New FiscalRegistry(False)
         If Not Series.Leer(Serie) Then
             Mensaje = String.Format(Traduc(21869) & " ({0})", Serie)

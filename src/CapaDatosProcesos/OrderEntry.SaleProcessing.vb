@@ -773,7 +773,7 @@ Partial Public Class OrderEntry
         End If
         Seriado = True
         If Confirmar Then
-            FiscalRegistry.vri(Serie, Numero, "", True)
+            FiscalRegistry.ActualizarUltimoNumero(Serie, Numero, "", True)
             DocumentoVenta.LiberarNumero(Serie, Numero)
             _numerosReservados.Remove(Serie)
         End If

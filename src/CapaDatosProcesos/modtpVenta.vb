@@ -283,7 +283,7 @@ Partial Public Class DeliveryNoteInvoicer
                 Dim mensError As String = ""
                 ' A failed registration is shown and recorded, but the invoice stays saved and
                 ' processing goes on.
-                If Not FiscalRegistry.vri(docActu.Cabecera.Serie, docActu.Cabecera.Numero, mensError, True) Then
+                If Not FiscalRegistry.ActualizarUltimoNumero(docActu.Cabecera.Serie, docActu.Cabecera.Numero, mensError, True) Then
                     CapaUtil.zInterCU.MessageBoxOk(mensError, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                     errores = errores & mensError
                 End If
@@ -422,7 +422,7 @@ Partial Public Class DeliveryNoteInvoicer
 
                     Dim MensError As String = ""
 
-                    If Not FiscalRegistry.vri(docActu.Cabecera.Serie, docActu.Cabecera.Numero, MensError, True) Then
+                    If Not FiscalRegistry.ActualizarUltimoNumero(docActu.Cabecera.Serie, docActu.Cabecera.Numero, MensError, True) Then
                         CapaUtil.zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                         errores = errores & MensError
                     End If
