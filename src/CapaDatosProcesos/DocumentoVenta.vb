@@ -1870,18 +1870,18 @@ Partial Public Class DocumentoVenta
     End Class
 
     ''' <summary>
-    ''' The document a rectifying invoice corrects: its type (haf), series (hag), number (hah),
-    ''' date (hak), base (han), VAT (hao), surcharge (hap) and total (haq).
+    ''' The document a rectifying invoice corrects: its type (TipoDocumento), series (Serie), number (Numero),
+    ''' date (Fecha), base (Base), VAT (CuotaIVA), surcharge (CuotaRE) and total (ImporteTotal).
     ''' </summary>
     Public Class DocumentFlags
-        Public haf As CapaUtil.ModTiposTpv.TiposDocumento
-        Public hag As String = ""
-        Public hah As Decimal
-        Public hak As Date
-        Public han As Decimal
-        Public hao As Decimal
-        Public hap As Decimal
-        Public haq As Decimal
+        Public TipoDocumento As CapaUtil.ModTiposTpv.TiposDocumento
+        Public Serie As String = ""
+        Public Numero As Decimal
+        Public Fecha As Date
+        Public Base As Decimal
+        Public CuotaIVA As Decimal
+        Public CuotaRE As Decimal
+        Public ImporteTotal As Decimal
     End Class
 
     ''' <summary>
@@ -2535,13 +2535,13 @@ Partial Public Class DocumentoVenta
 
         If Rectificada IsNot Nothing Then
             Info.TipoDocumento = If(ConCliente, EnumeracionesFiscales.TipoDocumentoEmitir.RectificativaFactura, EnumeracionesFiscales.TipoDocumentoEmitir.RectificativaFacturaSimplificada)
-            Info.FacturaRectificada_Serie = Rectificada.hag
-            Info.FacturaRectificada_Numero = Rectificada.hah.ToString("0")
-            Info.FacturaRectificada_Fecha = Rectificada.hak
-            Info.FacturaRectificada_Base = Rectificada.han
-            Info.FacturaRectificada_CuotaIVA = Rectificada.hao
-            Info.FacturaRectificada_CuotaRE = Rectificada.hap
-            Info.FacturaRectificada_ImporteTotal = Rectificada.haq
+            Info.FacturaRectificada_Serie = Rectificada.Serie
+            Info.FacturaRectificada_Numero = Rectificada.Numero.ToString("0")
+            Info.FacturaRectificada_Fecha = Rectificada.Fecha
+            Info.FacturaRectificada_Base = Rectificada.Base
+            Info.FacturaRectificada_CuotaIVA = Rectificada.CuotaIVA
+            Info.FacturaRectificada_CuotaRE = Rectificada.CuotaRE
+            Info.FacturaRectificada_ImporteTotal = Rectificada.ImporteTotal
         Else
             Info.TipoDocumento = If(ConCliente, EnumeracionesFiscales.TipoDocumentoEmitir.Factura, EnumeracionesFiscales.TipoDocumentoEmitir.FacturaSimplificada)
         End If

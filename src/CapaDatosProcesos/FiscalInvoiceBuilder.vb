@@ -15,7 +15,7 @@ Partial Public Class FiscalInvoiceBuilder
 
         Dim flags As DocumentoVenta.DocumentFlags = Nothing
         Dim tipoOrigen As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.Indistinto
-        If datosRectificacion IsNot Nothing Then flags = CType(datosRectificacion, DocumentoVenta.DocumentFlags) : tipoOrigen = flags.haf
+        If datosRectificacion IsNot Nothing Then flags = CType(datosRectificacion, DocumentoVenta.DocumentFlags) : tipoOrigen = flags.TipoDocumento
 
         Dim tipoDocCliente As Decimal = documento.Cabecera.TipoDocumento_Cliente
         Dim nifCliente As String = documento.Cabecera.CIF_Cliente
@@ -106,13 +106,13 @@ Partial Public Class FiscalInvoiceBuilder
         failModel.Descripcion = "Factura TPV"
         failModel.ImporteTotal = documento.Cabecera.Total_Documento
         If tipoDocumento = ModTiposTpv.TiposDocumento.FacturaRectificativa Then
-            failModel.FacturaRectificada_Serie = flags.hag
-            failModel.FacturaRectificada_Numero = Convert.ToInt32(flags.hah)
-            failModel.FacturaRectificada_Fecha = flags.hak
-            failModel.FacturaRectificada_Base = flags.han
-            failModel.FacturaRectificada_CuotaIVA = flags.hao
-            failModel.FacturaRectificada_CuotaRE = flags.hap
-            failModel.FacturaRectificada_ImporteTotal = flags.haq
+            failModel.FacturaRectificada_Serie = flags.Serie
+            failModel.FacturaRectificada_Numero = Convert.ToInt32(flags.Numero)
+            failModel.FacturaRectificada_Fecha = flags.Fecha
+            failModel.FacturaRectificada_Base = flags.Base
+            failModel.FacturaRectificada_CuotaIVA = flags.CuotaIVA
+            failModel.FacturaRectificada_CuotaRE = flags.CuotaRE
+            failModel.FacturaRectificada_ImporteTotal = flags.ImporteTotal
         End If
 
         ' A ticket to correct takes its lines from the documents named in
