@@ -15,7 +15,7 @@ Partial Public Class OrderLineBuilder
     ''' <summary>
     ''' The order the lines are built for.
     ''' </summary>
-    Private qje As Order2
+    Private mPedido As Order2
 
     Private mTablaPacks As DsComandas.Comandas_PacksDataTable
     Private mTablaSuplementos As DsComandas.Comandas_SuplementosDataTable
@@ -437,7 +437,7 @@ Partial Public Class OrderLineBuilder
         Dim TaraPredefinida As Boolean = False
         ' NewRow only creates the row with the table's schema. It is not in the table until the
         ' caller adds it.
-        Dim NuevaLinea As DsComandas.Comandas_LineasRow = DirectCast(qje.Lin(1).NewRow(), DsComandas.Comandas_LineasRow)
+        Dim NuevaLinea As DsComandas.Comandas_LineasRow = DirectCast(mPedido.Lin(1).NewRow(), DsComandas.Comandas_LineasRow)
         With NuevaLinea
             .PLU = PLUArt
             .Descripcion = DescArt
@@ -462,9 +462,9 @@ Partial Public Class OrderLineBuilder
             .IVA = mLineaBase.IVA
             .Empleado = mLineaBase.Empleado
             Dim Ahora As Date = Date.Now
-            ' Keeps the date of qje.mhb.Fecha and takes only the time from the clock. A session
+            ' Keeps the date of mPedido.Cabecera.Fecha and takes only the time from the clock. A session
             ' dated the previous day therefore stays on that day after midnight.
-            .Hora = New Date(qje.Cabecera.Fecha.Year, qje.Cabecera.Fecha.Month, qje.Cabecera.Fecha.Day, Ahora.Hour, Ahora.Minute, Ahora.Second)
+            .Hora = New Date(mPedido.Cabecera.Fecha.Year, mPedido.Cabecera.Fecha.Month, mPedido.Cabecera.Fecha.Day, Ahora.Hour, Ahora.Minute, Ahora.Second)
             .Invitacion = CuerpoSub.IsEatIn
             .Motivo_Invitacion = CuerpoSub.ProfileName
             .Linea_Pax_Auto = False
