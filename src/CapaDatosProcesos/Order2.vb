@@ -32,7 +32,7 @@ Partial Public Class Order2
    End Enum
 
    ''' <summary>
-   ''' Result of CompararConGuardada: 0 no differences, 1 the other copy (mgu) does not exist, 2 differences found,
+   ''' Result of CompararConGuardada: 0 no differences, 1 the other copy (ComandaGuardada) does not exist, 2 differences found,
    ''' 3 this order does not exist.
    ''' </summary>
    Public Enum ComparisonResult
@@ -47,7 +47,7 @@ Partial Public Class Order2
    ''' <summary>
    ''' The other copy of this order that CompararConGuardada compares against.
    ''' </summary>
-   Public mgu As Order2
+   Public ComandaGuardada As Order2
 
    ''' <summary>
    ''' Each flag links one line table, in the order of Tabla. A table left out stays Nothing in Lin.
@@ -95,7 +95,7 @@ Partial Public Class Order2
 
       Dim hayDifs As ComparisonResult
       ' A missing or empty stored copy, or one with TieneLineas False, counts as not existing.
-      Dim faltaOtra As Boolean = mgu Is Nothing OrElse Not mgu.HayDatos OrElse Not mgu.TieneLineas
+      Dim faltaOtra As Boolean = ComandaGuardada Is Nothing OrElse Not ComandaGuardada.HayDatos OrElse Not ComandaGuardada.TieneLineas
       Dim faltaEsta As Boolean = Not MyBase.HayDatos OrElse Not TieneLineas
 
       ' Both sides missing counts as no differences.
@@ -109,76 +109,76 @@ Partial Public Class Order2
          hayDifs = ComparisonResult.existeSóloEnComanda
 
          'Contar líneas de cada tipo en ambos documentos
-      ElseIf Lin(Tabla.Lineas).Select().Count() <> mgu.Lin(Tabla.Lineas).Select().Count() Then
+      ElseIf Lin(Tabla.Lineas).Select().Count() <> ComandaGuardada.Lin(Tabla.Lineas).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Lin(Tabla.Comentarios).Select().Count() <> mgu.Lin(Tabla.Comentarios).Select().Count() Then
+      ElseIf Lin(Tabla.Comentarios).Select().Count() <> ComandaGuardada.Lin(Tabla.Comentarios).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Lin(Tabla.Menus).Select().Count() <> mgu.Lin(Tabla.Menus).Select().Count() Then
+      ElseIf Lin(Tabla.Menus).Select().Count() <> ComandaGuardada.Lin(Tabla.Menus).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Lin(Tabla.Suplementos).Select().Count() <> mgu.Lin(Tabla.Suplementos).Select().Count() Then
+      ElseIf Lin(Tabla.Suplementos).Select().Count() <> ComandaGuardada.Lin(Tabla.Suplementos).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Lin(Tabla.Fastfood).Select().Count() <> mgu.Lin(Tabla.Fastfood).Select().Count() Then
+      ElseIf Lin(Tabla.Fastfood).Select().Count() <> ComandaGuardada.Lin(Tabla.Fastfood).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Lin(Tabla.Tratamientos).Select().Count() <> mgu.Lin(Tabla.Tratamientos).Select().Count() Then
+      ElseIf Lin(Tabla.Tratamientos).Select().Count() <> ComandaGuardada.Lin(Tabla.Tratamientos).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Lin(Tabla.LotesNSerie).Select().Count() <> mgu.Lin(Tabla.LotesNSerie).Select().Count() Then
+      ElseIf Lin(Tabla.LotesNSerie).Select().Count() <> ComandaGuardada.Lin(Tabla.LotesNSerie).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Lin(Tabla.Packs).Select().Count() <> mgu.Lin(Tabla.Packs).Select().Count() Then
+      ElseIf Lin(Tabla.Packs).Select().Count() <> ComandaGuardada.Lin(Tabla.Packs).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Lin(Tabla.Pagos).Select().Count() <> mgu.Lin(Tabla.Pagos).Select().Count() Then
+      ElseIf Lin(Tabla.Pagos).Select().Count() <> ComandaGuardada.Lin(Tabla.Pagos).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
 
-      ElseIf Me.Cabecera.Total_Lineas <> mgu.Cabecera.Total_Lineas Then
+      ElseIf Me.Cabecera.Total_Lineas <> ComandaGuardada.Cabecera.Total_Lineas Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Total_Con_Propina <> mgu.Cabecera.Total_Con_Propina Then
+      ElseIf Me.Cabecera.Total_Con_Propina <> ComandaGuardada.Cabecera.Total_Con_Propina Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Dto_Total <> mgu.Cabecera.Dto_Total Then
+      ElseIf Me.Cabecera.Dto_Total <> ComandaGuardada.Cabecera.Dto_Total Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Recargo_Total <> mgu.Cabecera.Recargo_Total Then
+      ElseIf Me.Cabecera.Recargo_Total <> ComandaGuardada.Cabecera.Recargo_Total Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Propina <> mgu.Cabecera.Propina Then
+      ElseIf Me.Cabecera.Propina <> ComandaGuardada.Cabecera.Propina Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Comensales <> mgu.Cabecera.Comensales Then
+      ElseIf Me.Cabecera.Comensales <> ComandaGuardada.Cabecera.Comensales Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Codigo_Cliente <> mgu.Cabecera.Codigo_Cliente Then
+      ElseIf Me.Cabecera.Codigo_Cliente <> ComandaGuardada.Cabecera.Codigo_Cliente Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Codigo_Cliente_SD <> mgu.Cabecera.Codigo_Cliente_SD Then
+      ElseIf Me.Cabecera.Codigo_Cliente_SD <> ComandaGuardada.Cabecera.Codigo_Cliente_SD Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Nombre_Cliente <> mgu.Cabecera.Nombre_Cliente Then
+      ElseIf Me.Cabecera.Nombre_Cliente <> ComandaGuardada.Cabecera.Nombre_Cliente Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Nombre_Fiscal_Largo <> mgu.Cabecera.Nombre_Fiscal_Largo Then
+      ElseIf Me.Cabecera.Nombre_Fiscal_Largo <> ComandaGuardada.Cabecera.Nombre_Fiscal_Largo Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.CIF_Cliente <> mgu.Cabecera.CIF_Cliente Then
+      ElseIf Me.Cabecera.CIF_Cliente <> ComandaGuardada.Cabecera.CIF_Cliente Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.SubCliente <> mgu.Cabecera.SubCliente Then
+      ElseIf Me.Cabecera.SubCliente <> ComandaGuardada.Cabecera.SubCliente Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Base1 <> mgu.Cabecera.Base1 Then
+      ElseIf Me.Cabecera.Base1 <> ComandaGuardada.Cabecera.Base1 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Base2 <> mgu.Cabecera.Base2 Then
+      ElseIf Me.Cabecera.Base2 <> ComandaGuardada.Cabecera.Base2 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Base3 <> mgu.Cabecera.Base3 Then
+      ElseIf Me.Cabecera.Base3 <> ComandaGuardada.Cabecera.Base3 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Base4 <> mgu.Cabecera.Base4 Then
+      ElseIf Me.Cabecera.Base4 <> ComandaGuardada.Cabecera.Base4 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Base5 <> mgu.Cabecera.Base5 Then
+      ElseIf Me.Cabecera.Base5 <> ComandaGuardada.Cabecera.Base5 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Importe_Entregado <> mgu.Cabecera.Importe_Entregado Then
+      ElseIf Me.Cabecera.Importe_Entregado <> ComandaGuardada.Cabecera.Importe_Entregado Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Nota_Cabecera1 <> mgu.Cabecera.Nota_Cabecera1 Then
+      ElseIf Me.Cabecera.Nota_Cabecera1 <> ComandaGuardada.Cabecera.Nota_Cabecera1 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Nota_Cabecera2 <> mgu.Cabecera.Nota_Cabecera2 Then
+      ElseIf Me.Cabecera.Nota_Cabecera2 <> ComandaGuardada.Cabecera.Nota_Cabecera2 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.Cabecera.Nota_Cabecera3 <> mgu.Cabecera.Nota_Cabecera3 Then
+      ElseIf Me.Cabecera.Nota_Cabecera3 <> ComandaGuardada.Cabecera.Nota_Cabecera3 Then
          hayDifs = ComparisonResult.diferencias
       Else
          'Buscar líneas por linea única. Buscar: unidades, descr, precios, descuento, suplementos, invit y motivo, total línea y los campos importantes que pueden cambiar en el recibo
          For Each foundRow0 As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
-            ' Stays Nothing when mgu has no row with the same Linea, and that counts as a
+            ' Stays Nothing when ComandaGuardada has no row with the same Linea, and that counts as a
             ' difference. With equal counts, a match for every row here means every row there is
             ' matched too, as long as Linea is unique within each table.
             Dim otraLinea As CapaDatos.DsComandas.Comandas_LineasRow = Nothing
 
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.Lineas).Select(String.Format("Linea = {0}", foundRow0.Linea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.Lineas).Select(String.Format("Linea = {0}", foundRow0.Linea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_LineasRow)
 
                ' String fields compared with <> use VB string comparison, in which Nothing and ""
@@ -227,7 +227,7 @@ Partial Public Class Order2
          For Each foundRow0 As CapaDatos.DsComandas.Comandas_ComentariosRow In Lin(Tabla.Comentarios).Select
             Dim otraLinea As CapaDatos.DsComandas.Comandas_ComentariosRow = Nothing
 
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.Comentarios).Select(String.Format("Linea = {0}", foundRow0.Linea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.Comentarios).Select(String.Format("Linea = {0}", foundRow0.Linea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_ComentariosRow)
 
                If foundRow0.Codigo <> otraLinea.Codigo Then
@@ -248,7 +248,7 @@ Partial Public Class Order2
          For Each foundRow0 As CapaDatos.DsComandas.Comandas_MenusRow In Lin(Tabla.Menus).Select
             Dim otraLinea As CapaDatos.DsComandas.Comandas_MenusRow = Nothing
 
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.Menus).Select(String.Format("Linea = {0}", foundRow0.Linea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.Menus).Select(String.Format("Linea = {0}", foundRow0.Linea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_MenusRow)
 
                If foundRow0.IndexGrupo <> otraLinea.IndexGrupo Then
@@ -273,7 +273,7 @@ Partial Public Class Order2
          For Each foundRow0 As CapaDatos.DsComandas.Comandas_SuplementosRow In Lin(Tabla.Suplementos).Select
             Dim otraLinea As CapaDatos.DsComandas.Comandas_SuplementosRow = Nothing
 
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.Suplementos).Select(String.Format("Linea = {0}", foundRow0.Linea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.Suplementos).Select(String.Format("Linea = {0}", foundRow0.Linea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_SuplementosRow)
 
                If foundRow0.PLU <> otraLinea.PLU Then
@@ -298,7 +298,7 @@ Partial Public Class Order2
          For Each foundRow0 As CapaDatos.DsComandas.Comandas_FastfoodRow In Lin(Tabla.Fastfood).Select
             Dim otraLinea As CapaDatos.DsComandas.Comandas_FastfoodRow = Nothing
 
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.Fastfood).Select(String.Format("Linea = {0}", foundRow0.Linea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.Fastfood).Select(String.Format("Linea = {0}", foundRow0.Linea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_FastfoodRow)
 
                If foundRow0.Mitad <> otraLinea.Mitad Then
@@ -323,7 +323,7 @@ Partial Public Class Order2
          For Each foundRow0 As CapaDatos.DsComandas.Comandas_TratamientosRow In Lin(Tabla.Tratamientos).Select
             Dim otraLinea As CapaDatos.DsComandas.Comandas_TratamientosRow = Nothing
 
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.Tratamientos).Select(String.Format("Linea = {0}", foundRow0.Linea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.Tratamientos).Select(String.Format("Linea = {0}", foundRow0.Linea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_TratamientosRow)
 
                If foundRow0.PLU <> otraLinea.PLU Then
@@ -347,7 +347,7 @@ Partial Public Class Order2
             Dim otraLinea As CapaDatos.DsComandas.Comandas_LotesNSerieRow = Nothing
 
             ' Lot rows are matched by Sublinea, not by Linea.
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.LotesNSerie).Select(String.Format("Sublinea = {0}", foundRow0.Sublinea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.LotesNSerie).Select(String.Format("Sublinea = {0}", foundRow0.Sublinea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_LotesNSerieRow)
 
                If foundRow0.PLU <> otraLinea.PLU Then
@@ -370,7 +370,7 @@ Partial Public Class Order2
          For Each foundRow0 As CapaDatos.DsComandas.Comandas_PacksRow In Lin(Tabla.Packs).Select
             Dim otraLinea As CapaDatos.DsComandas.Comandas_PacksRow = Nothing
 
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.Packs).Select(String.Format("Linea = {0}", foundRow0.Linea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.Packs).Select(String.Format("Linea = {0}", foundRow0.Linea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_PacksRow)
 
                If foundRow0.Grupo <> otraLinea.Grupo Then
@@ -397,7 +397,7 @@ Partial Public Class Order2
          For Each foundRow0 As CapaDatos.DsComandas.Comandas_PagosRow In Lin(Tabla.Pagos).Select
             Dim otraLinea As CapaDatos.DsComandas.Comandas_PagosRow = Nothing
 
-            For Each drOtraLinea As DataRow In mgu.Lin(Tabla.Pagos).Select(String.Format("Linea = {0}", foundRow0.Linea))
+            For Each drOtraLinea As DataRow In ComandaGuardada.Lin(Tabla.Pagos).Select(String.Format("Linea = {0}", foundRow0.Linea))
                otraLinea = DirectCast(drOtraLinea, CapaDatos.DsComandas.Comandas_PagosRow)
 
                If foundRow0.Forma_Pago <> otraLinea.Forma_Pago Then
