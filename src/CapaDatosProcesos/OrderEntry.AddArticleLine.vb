@@ -57,7 +57,7 @@ Partial Public Class OrderEntry
 			End If
 
 
-			If OfferManager.pva = OrderStatusInfo.OrderStage.Indicado Then
+			If OfferManager.ModoOferta = OrderStatusInfo.OrderStage.Indicado Then
 				MessageBoxError(Traducs.Traducs.Traduc(9119), False, False)
 				Return
 			End If
@@ -204,10 +204,10 @@ Partial Public Class OrderEntry
 			End If
 		End If
 
-		If OfferManager.pva = OrderStatusInfo.OrderStage.Indicado Then
+		If OfferManager.ModoOferta = OrderStatusInfo.OrderStage.Indicado Then
 			' The quantity may not exceed what is left of the offer. For example, UnidadesOferta
 			' 10 and UnidadesVendidas 7 allow at most 3.
-			If units > (OfferManager.pvg.UnidadesOferta - OfferManager.pvg.UnidadesVendidas) Then
+			If units > (OfferManager.Oferta.UnidadesOferta - OfferManager.Oferta.UnidadesVendidas) Then
 				MessageBoxError(Traducs.Traducs.Traduc(9134), False, False)
 				Return
 			End If
@@ -219,7 +219,7 @@ Partial Public Class OrderEntry
 				salesDepartment = articleRow.Cod_Depto_Venta
 			End If
 			' A sales department of 0 or less skips the department check.
-			If (salesDepartment > 0) AndAlso (Not OfferManager.pvg.DepartamentosPosibles.Contains(salesDepartment)) Then
+			If (salesDepartment > 0) AndAlso (Not OfferManager.Oferta.DepartamentosPosibles.Contains(salesDepartment)) Then
 				MessageBoxError(Traducs.Traducs.Traduc(9135), False, False)
 				Return
 			End If
@@ -456,9 +456,9 @@ Partial Public Class OrderEntry
 												Dim serialText As String
 
 												If Not useContext Then
-													newLine = Me.CreateOrderLine(CurrentOrder, profileRow, articleRow, calculator, units, groupLine, linkedCount, linkedFlag, sizeColor, OfferManager.pvc, defaultAmount, False, keepSeparate)
+													newLine = Me.CreateOrderLine(CurrentOrder, profileRow, articleRow, calculator, units, groupLine, linkedCount, linkedFlag, sizeColor, OfferManager.CodigoDeptoPrincipal, defaultAmount, False, keepSeparate)
 												Else
-													newLine = Me.BuildOrderLine(CurrentOrder, profileRow, articleRow, lineContext, units, groupLine, sizeColor, OfferManager.pvc)
+													newLine = Me.BuildOrderLine(CurrentOrder, profileRow, articleRow, lineContext, units, groupLine, sizeColor, OfferManager.CodigoDeptoPrincipal)
 												End If
 												serialText = ""
 												' If PedirLote returns false, the built line is discarded.
@@ -522,8 +522,8 @@ Partial Public Class OrderEntry
 												Else
 
 													' Linea_Oferta is set before RegisterLine registers the line.
-													If OfferManager.pva = OrderStatusInfo.OrderStage.Indicado Then
-														newLine.Linea_Oferta = OfferManager.pvg.LineaOferta
+													If OfferManager.ModoOferta = OrderStatusInfo.OrderStage.Indicado Then
+														newLine.Linea_Oferta = OfferManager.Oferta.LineaOferta
 													End If
 
 													CurrentOrder.RegisterLine(newLine, False)
@@ -550,7 +550,7 @@ Partial Public Class OrderEntry
 													' in _pendingLineState. TerminarLineaRegistrada and the line-added
 													' handler do not run in this method then; in every
 													' other stage they run at once, TerminarLineaRegistrada first.
-													If OfferManager.pva = OrderStatusInfo.OrderStage.Pedir_Pedido_Vale Then
+													If OfferManager.ModoOferta = OrderStatusInfo.OrderStage.Pedir_Pedido_Vale Then
 														Me._pendingLineState.Line = newLine
 														Me._pendingLineState.ParameterArticle = articleRow
 														Me._pendingLineState.ProfileArticle = profileRow

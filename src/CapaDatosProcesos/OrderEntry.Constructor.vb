@@ -717,8 +717,8 @@ Partial Public Class OrderEntry
             CandidatoInicio2.IsOnSite = _configuration.HasJalterix
             CandidatoInicio2.IsTakeAway = IsDelivery2
             CandidatoInicio2.ComboIndex = IndiceCombinacionSeleccionada
-            If Me.OfferManager.pva = OrderStatusInfo.OrderStage.Dietas Then
-                CandidatoInicio2.ProfileCode = Me.OfferManager.pvg.TipoPrecio
+            If Me.OfferManager.ModoOferta = OrderStatusInfo.OrderStage.Dietas Then
+                CandidatoInicio2.ProfileCode = Me.OfferManager.Oferta.TipoPrecio
             End If
             CandidatoInicio2.CalculatePrices()
         End If

@@ -485,11 +485,11 @@ Partial Public Class OrderEntry
 
     ' The offer description is prefixed after any free-text edit, so it goes in front of the
     ' edited text.
-    If OfferManager.pva = CType(6, OrderStatusInfo.OrderStage) AndAlso OfferManager.pvg.DescripcionOferta.Trim() <> "" Then
-      description = OfferManager.pvg.DescripcionOferta.Trim() & " " & description
-      kitchenDescription = OfferManager.pvg.DescripcionOferta.Trim() & " " & kitchenDescription
-      ticketDescription = OfferManager.pvg.DescripcionOferta.Trim() & " " & ticketDescription
-      displayDescription = OfferManager.pvg.DescripcionOferta.Trim() & " " & displayDescription
+    If OfferManager.ModoOferta = CType(6, OrderStatusInfo.OrderStage) AndAlso OfferManager.Oferta.DescripcionOferta.Trim() <> "" Then
+      description = OfferManager.Oferta.DescripcionOferta.Trim() & " " & description
+      kitchenDescription = OfferManager.Oferta.DescripcionOferta.Trim() & " " & kitchenDescription
+      ticketDescription = OfferManager.Oferta.DescripcionOferta.Trim() & " " & ticketDescription
+      displayDescription = OfferManager.Oferta.DescripcionOferta.Trim() & " " & displayDescription
     End If
 
     ' The retail export code replaces all four descriptions, including any offer prefix added just

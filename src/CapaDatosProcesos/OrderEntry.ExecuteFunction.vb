@@ -41,8 +41,8 @@ Partial Public Class OrderEntry
             If Func <> 1036 OrElse _configuration.TerminalSettings.Con_Suplementos Then
                 If Func <> 1070 OrElse _configuration.TerminalSettings.Con_Dto_Linea Then
                     ' AndAlso binds tighter than OrElse. A function listed in CustomerDisplay.FuncionesBloqueadas
-                    ' is blocked, except 1032 while OfferManager.pva is 4.
-                    If OfferManager.pva = 4 AndAlso Func = 1032 OrElse (CustomerDisplay Is Nothing OrElse Not CustomerDisplay.FuncionesBloqueadas.Contains(Func)) Then
+                    ' is blocked, except 1032 while OfferManager.ModoOferta is 4.
+                    If OfferManager.ModoOferta = 4 AndAlso Func = 1032 OrElse (CustomerDisplay Is Nothing OrElse Not CustomerDisplay.FuncionesBloqueadas.Contains(Func)) Then
                         If Forzar OrElse Not IsProcessing Then
                             ' This is set before LimpiarTextoPendiente() and the permission check, so the early
                             ' Return below must clear it again.
@@ -477,12 +477,12 @@ Partial Public Class OrderEntry
                         CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
                         Order2.AgregarLineaArray(NoAnulables, Lin)
                     Else
-                        ' With pva 6, only lines whose Linea_Oferta matches pvg.LineaOferta can be
+                        ' With ModoOferta 6, only lines whose Linea_Oferta matches Oferta.LineaOferta can be
                         ' cancelled. For those, the sold count drops when the line is cancelled and
                         ' the handler gets the units left. For example, with 20 offered and 12 sold, a 3-unit line
                         ' leaves 9 sold and 11 reported.
-                        If OfferManager.pva = 6 Then
-                            If Lin.Linea_Oferta <> OfferManager.pvg.LineaOferta Then
+                        If OfferManager.ModoOferta = 6 Then
+                            If Lin.Linea_Oferta <> OfferManager.Oferta.LineaOferta Then
                                 Motivo = Traducs.Traducs.Traduc(9273)
                                 CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
                                 Order2.AgregarLineaArray(NoAnulables, Lin)
@@ -540,9 +540,9 @@ Partial Public Class OrderEntry
 
                 If Anulables IsNot Nothing Then
                     For Each LinAnular As DsComandas.Comandas_LineasRow In Anulables
-                        If OfferManager.pva = 6 Then
-                            OfferManager.pvg.UnidadesVendidas -= LinAnular.Unidades
-                            _stockUpdateHandler?.Invoke(OfferManager.pvg.DepartamentoCod, OfferManager.pvg.DepartamentoDesc, OfferManager.pvg.UnidadesOferta - OfferManager.pvg.UnidadesVendidas)
+                        If OfferManager.ModoOferta = 6 Then
+                            OfferManager.Oferta.UnidadesVendidas -= LinAnular.Unidades
+                            _stockUpdateHandler?.Invoke(OfferManager.Oferta.DepartamentoCod, OfferManager.Oferta.DepartamentoDesc, OfferManager.Oferta.UnidadesOferta - OfferManager.Oferta.UnidadesVendidas)
                         End If
                         AnularLinea(MotivoAnulacion, LinAnular)
                     Next

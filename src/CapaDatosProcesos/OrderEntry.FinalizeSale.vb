@@ -679,8 +679,8 @@ Partial Public Class OrderEntry
                         calculator.ComboIndex = CInt(_currentLine.Tipo_Precio_Cons)
                         ' In the special tariff stage, the offer's price type overrides the
                         ' profile code.
-                        If OfferManager.pva = OrderStatusInfo.OrderStage.TarifaEspecial Then
-                            calculator.ProfileCode = OfferManager.pvg.TipoPrecio
+                        If OfferManager.ModoOferta = OrderStatusInfo.OrderStage.TarifaEspecial Then
+                            calculator.ProfileCode = OfferManager.Oferta.TipoPrecio
                         End If
                         calculator.CalculatePrices()
                         ' A negative price result is refused with the same message as a negative
@@ -689,7 +689,7 @@ Partial Public Class OrderEntry
                             MessageBoxError(Traducs.Traducs.Traduc(4484), False, False)
                             Return
                         End If
-                        Dim line As CapaDatos.DsComandas.Comandas_LineasRow = CreateOrderLine(CurrentOrder, profileArticle, article, calculator, quantity, separateLine, proportion, combined, Nothing, OfferManager.pvc, 0D, False, False)
+                        Dim line As CapaDatos.DsComandas.Comandas_LineasRow = CreateOrderLine(CurrentOrder, profileArticle, article, calculator, quantity, separateLine, proportion, combined, Nothing, OfferManager.CodigoDeptoPrincipal, 0D, False, False)
                         ' When CreateOrderLine returns Nothing, no supplement is added and nothing
                         ' is shown.
                         If line IsNot Nothing Then

@@ -236,7 +236,7 @@ Partial Public Class OrderEntry
     ''' The price mode of the current offer state.
     ''' </summary>
     Private Function GetPriceMode() As OrderStatusInfo.OrderStage
-        Return OfferManager.pva
+        Return OfferManager.ModoOferta
     End Function
 
     ''' <summary>
@@ -244,7 +244,7 @@ Partial Public Class OrderEntry
     ''' else the terminal's price type.
     ''' </summary>
     Private Function TarifaInicial() As Decimal
-        If OfferManager.pva = OrderStatusInfo.OrderStage.Indicado AndAlso OfferManager.pvg.TipoPrecio > 0 Then Return OfferManager.pvg.TipoPrecio
+        If OfferManager.ModoOferta = OrderStatusInfo.OrderStage.Indicado AndAlso OfferManager.Oferta.TipoPrecio > 0 Then Return OfferManager.Oferta.TipoPrecio
         If _configuration IsNot Nothing AndAlso _configuration.TerminalPriceType IsNot Nothing Then Return _configuration.TerminalCode
         Return 1
     End Function

@@ -3,7 +3,7 @@ Public Class OrderStatusInfo
 
     ''' <summary>
     ''' The offer mode the sale screen is in (0: none): a special price list, diets, a voucher
-    ''' order being asked for, or an offer indicated with its units and departments (pvg).
+    ''' order being asked for, or an offer indicated with its units and departments (Oferta).
     ''' </summary>
     Public Enum OrderStage As Short
         Ninguno = 0
@@ -31,16 +31,16 @@ Public Class OrderStatusInfo
     ''' <summary>
     ''' The mode, the offer and the main department the offer's lines take.
     ''' </summary>
-    Public pva As OrderStage = OrderStage.Ninguno
-    Public pvg As New OfferInfo
-    Public pvc As Decimal
+    Public ModoOferta As OrderStage = OrderStage.Ninguno
+    Public Oferta As New OfferInfo
+    Public CodigoDeptoPrincipal As Decimal
 
     ''' <summary>
     ''' The units of the offer still to be sold.
     ''' </summary>
     Public ReadOnly Property ItemCount() As Integer
         Get
-            Return CInt(pvg.UnidadesOferta - pvg.UnidadesVendidas)
+            Return CInt(Oferta.UnidadesOferta - Oferta.UnidadesVendidas)
         End Get
     End Property
 
