@@ -267,7 +267,7 @@ Partial Public Class OrderEntry
 
         If Not Linea Is Nothing Then
 
-            ' Every row added below takes these four header keys from CurrentOrder.mhb, so it
+            ' Every row added below takes these four header keys from CurrentOrder.Cabecera, so it
             ' belongs to the same order.
             Linea.Tipo = Me.CurrentOrder.Cabecera.Tipo
             Linea.Tipo = Me.CurrentOrder.Cabecera.Tipo
