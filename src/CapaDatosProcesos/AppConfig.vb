@@ -522,8 +522,8 @@ Public Class AppConfig
     ''' </summary>
     Public Class eow
         Public Class eox
-            Public bhmj As Integer
-            Public bhmk As Integer
+            Public Desde As Integer
+            Public Hasta As Integer
         End Class
 
         Public Shared ReadOnly Property atie As Boolean
@@ -540,7 +540,7 @@ Public Class AppConfig
                 If String.IsNullOrEmpty(Valor) Then Return Rangos
                 For Each Rango As String In Valor.Split(";"c)
                     Dim Partes() As String = Rango.Split(":"c, "-"c)
-                    If Partes.Length = 3 Then Rangos(CInt(Partes(0))) = New eox With {.bhmj = CInt(Partes(1)), .bhmk = CInt(Partes(2))}
+                    If Partes.Length = 3 Then Rangos(CInt(Partes(0))) = New eox With {.Desde = CInt(Partes(1)), .Hasta = CInt(Partes(2))}
                 Next
                 Return Rangos
             End Get

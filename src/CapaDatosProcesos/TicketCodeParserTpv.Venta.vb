@@ -258,7 +258,7 @@ Partial Public Class TicketCodeParser
                     Return False
                 End If
                 ' Characters 2-5 select a configured range. The rest of the code must lie from
-                ' bhmj to bhmk, both ends included. A non-numeric key fails with an empty message.
+                ' Desde to Hasta, both ends included. A non-numeric key fails with an empty message.
                 Dim rangeKey As Integer = 0
                 If Integer.TryParse(code.Substring(2, 4), rangeKey) Then
                     If Not AppConfig.eow.atif.ContainsKey(rangeKey) Then
@@ -267,7 +267,7 @@ Partial Public Class TicketCodeParser
                     End If
                     Dim range As AppConfig.eow.eox = AppConfig.eow.atif(rangeKey)
                     Dim rangeValue As Integer = 0
-                    If (Integer.TryParse(code.Substring(6), rangeValue) AndAlso Not (rangeValue < range.bhmj)) And rangeValue <= range.bhmk Then
+                    If (Integer.TryParse(code.Substring(6), rangeValue) AndAlso Not (rangeValue < range.Desde)) And rangeValue <= range.Hasta Then
                         primaryId = rangeKey
                         secondaryId = rangeValue
                         Exit Select
