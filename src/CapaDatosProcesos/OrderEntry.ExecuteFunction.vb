@@ -62,9 +62,9 @@ Partial Public Class OrderEntry
                                 Return
                             End If
                             Dim ValorOriginal As String
-                            ' While bazs is set, only Salir runs. Any other function shows a message
+                            ' While MustClose is set, only Salir runs. Any other function shows a message
                             ' and calls the cancel handler with True.
-                            If _tpvSession.bazn.bazs AndAlso Func <> FuncionesTpv.Salir Then
+                            If _tpvSession.Flags.MustClose AndAlso Func <> FuncionesTpv.Salir Then
                                 MessageBoxError(Traducs.Traducs.Traduc(16332), False, False)
                                 _cancelHandler?.Invoke(True)
                                 IsProcessing = False

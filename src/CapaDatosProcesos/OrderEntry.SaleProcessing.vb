@@ -2802,15 +2802,15 @@ Partial Public Class OrderEntry
     End Class
 
     ''' <summary>
-    ''' The state the terminal's sessions share: while bazn.bazs is set (the session must be
+    ''' The state the terminal's sessions share: while Flags.MustClose is set (the session must be
     ''' closed), only closing it is allowed.
     ''' </summary>
     Private Class MessageDispatcher
-        Public ReadOnly bazn As New SessionFlags
+        Public ReadOnly Flags As New SessionFlags
     End Class
 
     Private Class SessionFlags
-        Public bazs As Boolean
+        Public MustClose As Boolean
     End Class
 
     Private nah As amf
