@@ -38,11 +38,11 @@ Public Class StatelessAuthBaseBootstraper
         ' Everything after the length of "Bearer " becomes the token. For example, "Bearer abc"
         ' gives "abc".
         Dim jwt As String = authorizationHeader.Substring(_bearerDeclaration.Length)
-        ' The literal "Any" goes as the ip argument, so checkers never see the client address.
-        Dim ipNoValida As String = "Any"
+        ' The checker sees the client address.
+        Dim ipCliente As String = context.Request.UserHostAddress
         ' With no checker, only the identity provider decides.
         If _permissionChecker IsNot Nothing Then
-            Dim ok = _permissionChecker.CheckAccesRule(jwt, ipNoValida, mConfigServer.Puerto, context.Request.Url)
+            Dim ok = _permissionChecker.CheckAccesRule(jwt, ipCliente, mConfigServer.Puerto, context.Request.Url)
             ' Returning Nothing leaves the request without a user.
             If Not ok Then Return Nothing
         End If

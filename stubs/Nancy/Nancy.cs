@@ -33,15 +33,18 @@ namespace Nancy
 
     public class Request
     {
-        public Request(string method, Url url, RequestHeaders headers)
+        public Request(string method, Url url, RequestHeaders headers, string ip = null)
         {
             Method = method;
             Url = url;
             Headers = headers;
+            UserHostAddress = ip;
         }
         public string Method { get; private set; }
         public Url Url { get; private set; }
         public RequestHeaders Headers { get; private set; }
+        /// <summary>The client's address.</summary>
+        public string UserHostAddress { get; private set; }
     }
 
     public class Response

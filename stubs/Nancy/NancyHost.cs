@@ -58,7 +58,7 @@ namespace Nancy.Hosting.Self
                 var headers = new Dictionary<string, string>();
                 foreach (string name in http.Request.Headers.AllKeys)
                     headers[name] = http.Request.Headers[name];
-                var request = new Request(http.Request.HttpMethod, new Url(http.Request.Url), new RequestHeaders(headers));
+                var request = new Request(http.Request.HttpMethod, new Url(http.Request.Url), new RequestHeaders(headers), http.Request.RemoteEndPoint.Address.ToString());
                 var context = _engine.HandleRequest(request);
                 http.Response.StatusCode = (int)context.Response.StatusCode;
             }

@@ -59,8 +59,8 @@ Public Class VisorEntregaDatosTests
             Pedir($"http://127.0.0.1:{Puerto}/pedidos", Nothing)
         End Using
 
-        ' The checker sees the token, the literal "Any" and the configured port.
-        Assert.Equal({$"abc Any {Puerto} /pedidos", $"prohibido Any {Puerto} /pedidos"}, Comprobador.Vistos.OrderBy(Function(x) x).ToArray())
+        ' The checker sees the token, the client's address and the configured port.
+        Assert.Equal({$"abc 127.0.0.1 {Puerto} /pedidos", $"prohibido 127.0.0.1 {Puerto} /pedidos"}, Comprobador.Vistos.OrderBy(Function(x) x).ToArray())
         ' Only the allowed token reaches the identity provider; no header reaches neither.
         Assert.Equal({"abc"}, Proveedor.Recibidos.ToArray())
     End Sub
