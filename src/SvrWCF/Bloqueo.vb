@@ -317,6 +317,7 @@ Public Class Bloqueo
 				lAppend = True
 				nombre_fit = nombre_fit.Replace("<Append>", "")
 			End If
+			If Path.GetFileName(nombre_fit) <> nombre_fit Then Return 0
 			Try
 				My.Computer.FileSystem.WriteAllBytes(ruta & "\" & nombre_fit, fit_bin, lAppend)
 				Return 1
