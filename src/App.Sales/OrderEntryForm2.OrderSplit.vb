@@ -237,14 +237,15 @@ Partial Public Class OrderEntryForm2
                         UdsCocina = CDec(FilaClase_Gr.Cells("Uds_Impre_Cocina").Value)
                         ' Kitchen print units for the new line. If nothing was printed, the result
                         ' is 0. If all units were printed, every transferred unit counts as
-                        ' printed. Otherwise the transferred units are subtracted from the printed
-                        ' count. Example: 4 units, 2 printed, 1 transferred gives 2 - 1 = 1.
+                        ' printed. Otherwise the transferred units count as printed up to the
+                        ' printed count. Example: 4 units, 2 printed, 1 transferred gives 1, and 3
+                        ' transferred gives 2.
                         If UdsCocina = 0 Then
                             UdsCocinaNuevas = 0
                         ElseIf UdsCocina >= Unidades Then
                             UdsCocinaNuevas = UdsTraspasadas
                         Else
-                            UdsCocinaNuevas = UdsCocina - UdsTraspasadas
+                            UdsCocinaNuevas = Math.Min(UdsCocina, UdsTraspasadas)
                         End If
                         ' A hidden grid row means the line does not belong to this part. The line
                         ' and its dependent rows are deleted from this bill.
@@ -429,7 +430,7 @@ Partial Public Class OrderEntryForm2
                     ElseIf UdsCocina >= Unidades Then
                         UdsCocinaNuevas = UdsTraspasadas
                     Else
-                        UdsCocinaNuevas = UdsCocina - UdsTraspasadas
+                        UdsCocinaNuevas = Math.Min(UdsCocina, UdsTraspasadas)
                     End If
                     ' No hidden-row check in this branch: every row of TargetGrid1 is kept with its
                     ' transferred units.
@@ -546,7 +547,7 @@ Partial Public Class OrderEntryForm2
                     ElseIf UdsCocina >= Unidades Then
                         UdsCocinaNuevas = UdsTraspasadas
                     Else
-                        UdsCocinaNuevas = UdsCocina - UdsTraspasadas
+                        UdsCocinaNuevas = Math.Min(UdsCocina, UdsTraspasadas)
                     End If
                     Completa = (Unidades = UdsTraspasadas)
                     NumLinea = CDec(FilaClase_Gr.Cells("Linea").Value)
