@@ -27,10 +27,11 @@ Partial Public Class TransferenciaDePagoForm
         ImportePago = Calculadora.LabCal_Decimal()
         ' An empty keypad pays the rest; an overpayment is capped at the rest and the typed amount
         ' is kept for change. Example: total 50, paid 20, typed 100 gives ImportePago 30 and
-        ' ImporteTecleado 100.
+        ' ImporteTecleado 100. On a negative total only an amount between the rest and 0 is kept
+        ' as typed: total -50, typed -20 gives ImportePago -20.
         If ImportePago = 0 Then
             ImportePago = Documento.Total - Me.TotalPagos
-        ElseIf ImportePago > Documento.Total - Me.TotalPagos Then
+        ElseIf If(Documento.Total < 0, ImportePago < Documento.Total - Me.TotalPagos OrElse ImportePago > 0, ImportePago > Documento.Total - Me.TotalPagos) Then
             ImporteTecleado = ImportePago
             ImportePago = Documento.Total - Me.TotalPagos
         End If
