@@ -430,15 +430,27 @@ Partial Public Class ArticleImporter
                 End If
 
                 ' Grabar returns False while any column of the main row is in error. Each known
-                ' reference column is replaced and the save is tried again. The loop ends only
-                ' when Grabar succeeds or a column outside this list is hit.
+                ' reference column is replaced and the save is tried again. The loop ends when
+                ' Grabar succeeds, a column outside this list is hit, a column is still in error
+                ' after its replacement, or no column of the main row is in error.
+                Dim ColumnasSustituidas As New List(Of String)
                 Do While Not terminal.Grabar(False, True, True, True)
                     Dim qw As DataColumn, e As String
                     e = "Terminal " & Pp.CampoCodigo(1, 0)
 
+                    If CType(terminal.DatosTerminal, DataRow).GetColumnsInError.Length = 0 Then
+                        WriteLog(e & " no generado. " & terminal.CadenaExcepcion, 2)
+                        WriteLog(e & " no generado. " & terminal.CadenaExcepcion, 1)
+                        Exit Do
+                    End If
+
                     For Each qw In CType(terminal.DatosTerminal, DataRow).GetColumnsInError
 
-                        Select Case qw.ColumnName
+                        ' A column still rejected after its replacement is handled as one
+                        ' without a known replacement.
+                        Dim columnaError As String = If(ColumnasSustituidas.Contains(qw.ColumnName), "", qw.ColumnName)
+                        ColumnasSustituidas.Add(qw.ColumnName)
+                        Select Case columnaError
                             Case "Almacen_Salida"
                                 ' The warehouse, local and salon references fall back to generic
                                 ' code 99 instead of being cleared.
