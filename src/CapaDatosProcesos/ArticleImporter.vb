@@ -386,6 +386,7 @@ Partial Public Class ArticleImporter
                     '---------------------------------
 
                     'Guardamos el camarero en la base de datos.
+                    Dim ColumnasSustituidas As New List(Of String)
                     Do While Not NuevoCamarero.Grabar(False, True, True, True)
 
                         ' A failed save with no column marked in error cannot be corrected here,
@@ -399,8 +400,11 @@ Partial Public Class ArticleImporter
                         For Each dc_error In NuevoCamarero.EmployeeRow.GetColumnsInError
                             ' Each pass corrects the known columns and the Do loop retries the
                             ' save. Tipo_Empleado and PassWord are the only columns fixed
-                            ' automatically.
-                            Select Case dc_error.ColumnName
+                            ' automatically, and only once: a column still rejected after its
+                            ' correction is handled as any other column.
+                            Dim ColumnaError As String = If(ColumnasSustituidas.Contains(dc_error.ColumnName), "", dc_error.ColumnName)
+                            ColumnasSustituidas.Add(dc_error.ColumnName)
+                            Select Case ColumnaError
                                 Case "Tipo_Empleado"
                                     ' Falls back to the same generic type used when the FATS type
                                     ' cannot be found.
