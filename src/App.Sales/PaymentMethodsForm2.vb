@@ -365,10 +365,11 @@ Partial Public Class PaymentMethodsForm2
         If context._paymentRow.Codigo = 0D Then
             amount = 0D
         End If
-        ' A zero or empty keypad value means "pay whatever remains".
+        ' A zero or empty keypad value means "pay whatever remains". On a negative total only an
+        ' amount between the remainder and 0 is kept as typed.
         If amount = 0D Then
             amount = _documentTotal - _amountPaid
-        ElseIf amount > _documentTotal - _amountPaid Then
+        ElseIf If(_documentTotal < 0D, amount < _documentTotal - _amountPaid OrElse amount > 0D, amount > _documentTotal - _amountPaid) Then
             excessAmount = amount
             amount = _documentTotal - _amountPaid
         End If
@@ -386,8 +387,8 @@ Partial Public Class PaymentMethodsForm2
         Dim entry As PaymentEntry
         Dim showChange As Boolean
         If context._paymentRow.Tipo_FP = 6D Then
-            ' Type 6 can never be overpaid. Whenever the typed amount exceeded the remainder,
-            ' excessAmount holds it and is always greater than the remainder.
+            ' Type 6 can never be overpaid. A typed amount greater than the remainder is held in
+            ' excessAmount and refused here.
             If excessAmount > _documentTotal - _amountPaid Then
                 CapaUtil.zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(4608), MessageBoxIcon.Hand, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
                 Calculator.PulsarC()
