@@ -1129,13 +1129,18 @@ Partial Public Class ArticleImporter
             ' and the import goes on. When Grabar fails with no column in error, the whole
             ' function returns Art.CadenaExcepcion. Articles saved before that stay saved, and the
             ' rest, including the whole second pass, are not imported.
+            Dim ColumnasSustituidas As New List(Of String)
             Do While Not Art.Grabar(False, True, True, True)
 
                 Dim DaC As DataColumn() = Art.Article.GetColumnsInError()
 
                 If DaC.Length > 0 Then
                     For Each dc As DataColumn In DaC
-                        Select Case dc.ColumnName
+                        ' A column still rejected after its correction is handled as one without a known
+                        ' correction.
+                        Dim ColumnaError As String = If(ColumnasSustituidas.Contains(dc.ColumnName), "", dc.ColumnName)
+                        ColumnasSustituidas.Add(dc.ColumnName)
+                        Select Case ColumnaError
                             ' IVA, family, subfamily and department fall back to code 99.
                             ' Maxipantalla and the default supplier fall back to 0.
                             Case "Cod_IVA_Compra"
@@ -2163,11 +2168,16 @@ Partial Public Class ArticleImporter
 
             Art.Article.RegimenIvaForzado = -1
 
+            Dim ColumnasSustituidas As New List(Of String)
             Do While Not Art.Grabar(False, True, True, True)
                 Dim DaC As DataColumn() = Art.Article.GetColumnsInError()
                 If DaC.Length > 0 Then
                     For Each dc As DataColumn In DaC
-                        Select Case dc.ColumnName
+                        ' A column still rejected after its correction is handled as one without a known
+                        ' correction.
+                        Dim ColumnaError As String = If(ColumnasSustituidas.Contains(dc.ColumnName), "", dc.ColumnName)
+                        ColumnasSustituidas.Add(dc.ColumnName)
+                        Select Case ColumnaError
                             Case "Cod_IVA_Compra"
                                 WriteLog("Código de Iva Compra " & DrFats.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.Cod_IVA_Compra = 99

@@ -609,10 +609,14 @@ Partial Public Class ArticleImporter3
                 ' 99, while payment methods 2 to 10 and the drawer, report and display printers
                 ' become 0. The log quotes the original source field, not the value currently in
                 ' the row.
+                Dim ColumnasSustituidas As New List(Of String)
                 Do While Not terminal.Grabar(False, True, True, True)
                     Dim textoTerminal = "Terminal " & CStr(terminalFats.CampoCodigo(1, 0))
                     For Each columnaError As DataColumn In terminal.DatosTerminal.GetColumnsInError
-                        Dim nombreError = columnaError.ColumnName
+                        ' A column still rejected after its replacement is handled as one without a known
+                        ' replacement.
+                        Dim nombreError = If(ColumnasSustituidas.Contains(columnaError.ColumnName), "", columnaError.ColumnName)
+                        ColumnasSustituidas.Add(columnaError.ColumnName)
                         Select Case nombreError
                             Case "Almacen_Salida"
                                 terminal.DatosTerminal.Almacen_Salida = 99
