@@ -75,11 +75,11 @@ namespace GALVONIA.WelraNor.CMC.Service
             _partArchive = FindMIMEPart(mimeParts, "archive");
             _partSignature = FindMIMEPart(mimeParts, "signature");
 
+            SetStatus(CMCServiceFirmwareUpdateStatus.Status.InProgress);
+
             // all fine, let the update thread run
             System.Threading.Thread thd = new Thread(new ThreadStart(UpdateThread));
             thd.Start();
-
-            SetStatus(CMCServiceFirmwareUpdateStatus.Status.InProgress);
 
             // the REST thread can finish now
             RESTResponse resp;
