@@ -239,6 +239,45 @@ namespace Backend.Tests
             Assert.Equal("123", Encoding.ASCII.GetString(args.Track3.ToArray()));
         }
 
+        // A secure card read whose session opens but whose handheld hash does not verify: the reader is told the
+        // read failed instead of waiting for it.
+        [Fact]
+        public void SecureCardReadWithAFailedHandheldHashReportsTheFailure()
+        {
+            var device = new TestSol();
+            try
+            {
+                var msr = new GALVONIA.WelraNor.Hermes.Cryptography.MSRRubicon(new GALVONIA.WelraNor.Hermes.Cryptography.CryptographyService(device, false), false);
+                GALVONIA.WelraNor.Hermes.Cryptography.ReadMSRResult? result = null;
+                msr.ReadMSRFinished += (s, e) => result = e.Result;
+                msr.ReadMSR(10, new GALVONIA.WelraNor.Hermes.Cryptography.SecureByteArray(new byte[32], 32));
+                msr.HandleSubsystemCommand(new byte[] { 6, 1, 0, 0, 0 });
+                var auth = new byte[122];
+                auth[0] = 2;
+                msr.HandleSubsystemCommand(auth);
+
+                Assert.Equal(GALVONIA.WelraNor.Hermes.Cryptography.ReadMSRResult.AuthenticationFailedOnDevice, result);
+            }
+            finally
+            {
+                device.Dispose();
+            }
+        }
+
+        private class TestSol : GALVONIA.WelraNor.Devices.Hermes.SolDevice
+        {
+            public TestSol() : base(0x1234, new NoComm()) { CommandsInterface = new GALVONIA.WelraNor.Hermes.Commands.HermesCommandBuilder(); }
+            public override GALVONIA.WelraNor.HermesManager.ConnectionType ConnectionType { get { return GALVONIA.WelraNor.HermesManager.ConnectionType.IP; } }
+        }
+
+        private class NoComm : GALVONIA.WelraNor.Utils.Hermes.IHermesComm
+        {
+            public event EventHandler<GALVONIA.WelraNor.Utils.Hermes.CommandBlocksReceivedEventArgs> Received { add { } remove { } }
+            public void Send(int receiverId, System.Collections.Generic.IEnumerable<GALVONIA.WelraNor.Utils.Hermes.RawCommandBlock> commandBlocks) { }
+            public IPAddress GetIPAddress(int receiverId) { return null; }
+            public void Dispose() { }
+        }
+
         // An Android activity answers with an array of two large strings (files on the handheld): the finished
         // handler gets both.
         [Fact]

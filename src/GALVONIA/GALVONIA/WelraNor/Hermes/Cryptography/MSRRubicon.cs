@@ -125,7 +125,12 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
             this._crypto.Initialize(_masterKey, _rB, _rubiconMsrSession);
             if (!this._crypto.CheckHashRubicon(snrDevice, randomA, randomB, hashHHT))
             {
+                bool readPending = _readRequest != ReadRequest.NONE;
                 ResetReadAuthenticationState();
+                if (readPending)
+                {
+                    ReadMSRFailed(ReadMSRResult.AuthenticationFailedOnDevice);
+                }
                 return;
             }
             byte[] mHostHash = this._crypto.GetHostHash(0, randomB);
