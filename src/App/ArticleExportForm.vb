@@ -34,7 +34,8 @@ Public Class ArticleExportForm
         Me.ExportButton.Visible = False
         Me.ExitButton.Visible = False
 
-
+        ' The buttons come back in Finally, also when the export fails.
+        Try
         Dim TPrecio As Integer = Me.TipoPrecio.Text
 
         Dim iva(4) As Decimal
@@ -218,10 +219,12 @@ Public Class ArticleExportForm
 
         zInterCU.MessageBoxOk(Traduc(3288), MessageBoxIcon.Asterisk, CapaUtil.zMsgBox.EstiloBasico.Medio, 0, False)
 
+        Finally
         Me.StatusLabel.Visible = False
         Me.HelpButton.Visible = True
         Me.ExportButton.Visible = True
         Me.ExitButton.Visible = True
+        End Try
 
     End Sub
 

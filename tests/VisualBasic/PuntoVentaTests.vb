@@ -257,4 +257,23 @@ Public Class PuntoVentaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaExportacionDeArticulosQueNoPuedeGrabarSuFicheroDevuelveLosBotonesDeLaPantalla()
+        ' One article to export, and a folder in the place of the export file, so writing it fails.
+        FilaCompleta(New CapaDatos.DsArticulos.ArticulosDataTable, 5983)
+        Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "artcon" & Guid.NewGuid.ToString("N"))).FullName
+        IO.Directory.CreateDirectory(Carpeta & "\ARTCON.Dat")
+        Using Exportacion As New ArticleExportForm()
+            Dim Elemento = Function(Nombre As String) CType(GetType(ArticleExportForm).GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Exportacion), Control)
+            Exportacion.Show()
+            Elemento("StartArticleValue").Text = "5983"
+            Elemento("EndArticleValue").Text = "5983"
+            Elemento("ExportPathValue").Text = Carpeta
+            Elemento("TipoPrecio").Text = "1"
+            ' The export confirmed; its failure reaches the caller.
+            BackOfficeTests.Ventanas(Sub() Assert.ThrowsAny(Of Exception)(Sub() GetType(ArticleExportForm).GetMethod("Exportar_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Exportacion, {Nothing, EventArgs.Empty})))
+            Assert.True(Elemento("ExportButton").Visible AndAlso Elemento("ExitButton").Visible AndAlso Elemento("HelpButton").Visible)
+        End Using
+    End Sub
+
 End Class
