@@ -57,9 +57,8 @@ Partial Public Class EmployeeImportForm
 
             employees.__nd3bff2f46df9d97c71c9e1e2.PassWord = table.Campo(11)
 
-            ' Field 5 also feeds Tipo_Empleado above. "S" is not numeric, so whenever
-            ' Activar_PassWord is set True here, Tipo_Empleado has already been set to 0.
-            If table.Campo(5).Trim = "S" Then
+            ' Field 12 is the password-activation flag that goes with the password in field 11.
+            If table.Campo(12).Trim = "S" Then
                 employees.__nd3bff2f46df9d97c71c9e1e2.Activar_PassWord = True
             Else
                 employees.__nd3bff2f46df9d97c71c9e1e2.Activar_PassWord = False
