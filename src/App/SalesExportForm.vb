@@ -177,8 +177,8 @@ Public Class SalesExportForm
     Private Sub FechaInicial_ValueChanged(sender As Object, e As System.EventArgs) Handles FechaInicial.ValueChanged
 
         ' p is only set in Load when the user row exists; without it date changes never rebuild
-        ' the path.
-        If p = True Then
+        ' the path. Nor do they while a terminal field is empty or not a number, as after clearing.
+        If p = True AndAlso IsNumeric(StartTerminalValue.Text) AndAlso IsNumeric(EndTerminalValue.Text) Then
 
             Dim file As String
 
@@ -194,7 +194,6 @@ Public Class SalesExportForm
             Dim Fechauno As String
             Dim FechaDOS As String
 
-            ' Implicit conversion to Long throws on empty or non-numeric terminal text.
             terinit = StartTerminalValue.Text
             termifin = EndTerminalValue.Text
             rutadir = ExportPathValue.Text
