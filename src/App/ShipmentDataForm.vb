@@ -369,26 +369,6 @@ Partial Public Class ShipmentDataForm
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.CHRMAT)
                 End Select
             Next
-            chk = DriverDesignsList.CheckedIndices
-            For i = 0 To chk.Count - 1
-                valor = chk(i)
-                Select Case valor
-                    Case 0
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBDRV)
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.FRADRV)
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ALBDRV)
-                    Case 1
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eActivosTermico)
-                    Case 2
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.eInventarioTermico)
-                    Case 3
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.COCDRV)
-                    Case 4
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.ePeticionStockTermico)
-                    Case 5
-                        ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.CHRDRV)
-                End Select
-            Next
         Else
             ' Without the flag only ticks 0 and 1 pick a type, and the other matrix ticks add
             ' nothing.
