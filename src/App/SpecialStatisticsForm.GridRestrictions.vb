@@ -172,8 +172,8 @@ Partial Public Class SpecialStatisticsForm
         FocusController.AddGridR(2, Grid2, "UPCArt", zModTipos.TipoRes.PrecioParaTotal, Nothing, Nothing)
         FocusController.AddGridR(2, Grid2, "PMCArt", zModTipos.TipoRes.PrecioParaTotal, Nothing, Nothing)
         FocusController.AddGridR(2, Grid2, "UdsVentaArt", zModTipos.TipoRes.Unidades, Nothing, Nothing)
-        FocusController.AddGridR(2, Grid2, "ImpVentaArt", zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
-        FocusController.AddGridR(2, Grid2, "StockActualArt", zModTipos.TipoRes.PrecioParaTotal, Nothing, Nothing)
+        FocusController.AddGridR(2, Grid2, "ImpVentaArt", zModTipos.TipoRes.PrecioParaTotal, Nothing, Nothing)
+        FocusController.AddGridR(2, Grid2, "StockActualArt", zModTipos.TipoRes.Unidades, Nothing, Nothing)
         ' At article level the season is shown as one text column instead of the Temp1 to
         ' TempResto counts used at brand and subfamily level.
         FocusController.AddGridR(2, Grid2, "Temporada", zModTipos.TipoRes.Ninguna, Nothing, Nothing)

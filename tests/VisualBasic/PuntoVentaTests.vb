@@ -276,4 +276,20 @@ Public Class PuntoVentaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EnLasEstadisticasEspecialesLasVentasDeUnArticuloSeMuestranComoImporteYSuStockComoUnidades()
+        Using Estadistica As New SpecialStatisticsForm()
+            GetType(SpecialStatisticsForm).GetProperty("FocusController", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Estadistica, New zClsFoco())
+            GetType(SpecialStatisticsForm).GetMethod("ConfigureGridRestrictions", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Estadistica, Nothing)
+            ' The second grid's columns at article level (band 2) take the formats of the same columns at subfamily level (band 1).
+            Dim Grid = CType(GetType(SpecialStatisticsForm).GetProperty("Grid2", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Estadistica), TellaNoGrid)
+            Dim Formato = Function(Columna As String, Banda As Integer)
+                              Dim R = CType(GetType(TellaNoGrid).GetMethod("zRestricBuscar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Grid, {Columna, Banda}), zClsRestriccion)
+                              Return $"{R.MostrarMoneda} {R.Precision} {R.Scale}"
+                          End Function
+            Assert.Equal(Formato("ImpVentaSubFam", 1), Formato("ImpVentaArt", 2))
+            Assert.Equal(Formato("StockActualSubFam", 1), Formato("StockActualArt", 2))
+        End Using
+    End Sub
+
 End Class
