@@ -127,10 +127,10 @@ Partial Public Class SpecialStatisticsForm
         Dim wLineaSubFam As Decimal
         Dim wValorConIva As Decimal
 
-        Dim wArrayMarcaVenta(999) As Decimal
-        Dim wArrayMarcaVentaCoste(999) As Decimal
-        Dim wArrayMarcaUPC(999) As Decimal
-        Dim wArrayMarcaPMC(999) As Decimal
+        Dim wArrayMarcaVenta(CInt(wndexSubLinea)) As Decimal
+        Dim wArrayMarcaVentaCoste(CInt(wndexSubLinea)) As Decimal
+        Dim wArrayMarcaUPC(CInt(wndexSubLinea)) As Decimal
+        Dim wArrayMarcaPMC(CInt(wndexSubLinea)) As Decimal
 
         ' No rounding is applied, so the cost sums keep full precision until the grid or export
         ' formats them.
@@ -218,13 +218,12 @@ Partial Public Class SpecialStatisticsForm
                 SpecialStatisticsDataSet.DtArticulosTres.AddDtArticulosTresRow(wdtrSubFamilia)
                 wExisteMarca = False
 
-                ' These arrays are indexed by subfamily code, so codes must lie between 0 and 999
-                ' after CInt rounding. Anything outside that range throws
-                ' IndexOutOfRangeException.
-                wArrayMarcaVenta(CInt(waliassubfam)) += wImpVenta
-                wArrayMarcaVentaCoste(CInt(waliassubfam)) += wImpCompra
-                wArrayMarcaUPC(CInt(waliassubfam)) += wUPCMarca
-                wArrayMarcaPMC(CInt(waliassubfam)) += wPMCMarca
+                ' These arrays are indexed by the Linea of the brand's subfamily row, so the same
+                ' subfamily under two brands keeps two totals.
+                wArrayMarcaVenta(CInt(wLineaSubFam)) += wImpVenta
+                wArrayMarcaVentaCoste(CInt(wLineaSubFam)) += wImpCompra
+                wArrayMarcaUPC(CInt(wLineaSubFam)) += wUPCMarca
+                wArrayMarcaPMC(CInt(wLineaSubFam)) += wPMCMarca
 
             End If
             ' The per-article totals are cleared here so the next PLU starts from zero.
@@ -232,6 +231,32 @@ Partial Public Class SpecialStatisticsForm
             wImpCompra = 0
             wUPCMarca = 0
             wPMCMarca = 0
+        Next
+
+        'Totales de las subfamilias, y de las marcas con los de sus subfamilias
+        For Each wfilaSubFam As DsEstadisticaEspecial.DtSubFamiliaTresRow In SpecialStatisticsDataSet.DtSubFamiliaTres
+            wfilaSubFam.ImpTemporadaSubFam = wArrayMarcaVenta(CInt(wfilaSubFam.Linea))
+            wfilaSubFam.ImpFueraTemporadaSubFam = wArrayMarcaVentaCoste(CInt(wfilaSubFam.Linea))
+            wfilaSubFam.UPC_SubFam = wArrayMarcaUPC(CInt(wfilaSubFam.Linea))
+            wfilaSubFam.PMC_SubFam = wArrayMarcaPMC(CInt(wfilaSubFam.Linea))
+            wImpVentaPorCompraPorMarca = wfilaSubFam.ImpTemporadaSubFam + wfilaSubFam.ImpFueraTemporadaSubFam
+            wfilaSubFam.ImpBenefPMC_SubFam = wImpVentaPorCompraPorMarca - wfilaSubFam.PMC_SubFam
+            If Not wImpVentaPorCompraPorMarca = 0 Then wfilaSubFam.PorcenBenefPMC_SubFam = (wfilaSubFam.ImpBenefPMC_SubFam / wImpVentaPorCompraPorMarca) * 100
+            wfilaSubFam.ImpBenefUPC_SubFam = wImpVentaPorCompraPorMarca - wfilaSubFam.UPC_SubFam
+            If Not wImpVentaPorCompraPorMarca = 0 Then wfilaSubFam.PorcenBenefUPC_SubFam = (wfilaSubFam.ImpBenefUPC_SubFam / wImpVentaPorCompraPorMarca) * 100
+        Next
+        For Each wfilaMarca As DsEstadisticaEspecial.DtMarcaTresRow In SpecialStatisticsDataSet.DtMarcaTres
+            For Each wfilaSubFam In wfilaMarca.GetDtSubFamiliaTresRows()
+                wfilaMarca.ImpTemporadaMarca += wfilaSubFam.ImpTemporadaSubFam
+                wfilaMarca.ImpFueraTemporadaMarca += wfilaSubFam.ImpFueraTemporadaSubFam
+                wfilaMarca.UPC_Marca += wfilaSubFam.UPC_SubFam
+                wfilaMarca.PMC_Marca += wfilaSubFam.PMC_SubFam
+            Next
+            wImpVentaPorCompraPorMarca = wfilaMarca.ImpTemporadaMarca + wfilaMarca.ImpFueraTemporadaMarca
+            wfilaMarca.ImpBenefPMC_Marca = wImpVentaPorCompraPorMarca - wfilaMarca.PMC_Marca
+            If Not wImpVentaPorCompraPorMarca = 0 Then wfilaMarca.PorcenBenefPMC_Marca = (wfilaMarca.ImpBenefPMC_Marca / wImpVentaPorCompraPorMarca) * 100
+            wfilaMarca.ImpBenefUPC_Marca = wImpVentaPorCompraPorMarca - wfilaMarca.UPC_Marca
+            If Not wImpVentaPorCompraPorMarca = 0 Then wfilaMarca.PorcenBenefUPC_Marca = (wfilaMarca.ImpBenefUPC_Marca / wImpVentaPorCompraPorMarca) * 100
         Next
 
         ' The tables are marked as unchanged, so the rows just added are not reported as pending

@@ -137,13 +137,12 @@ Partial Public Class SpecialStatisticsForm
         Dim NumLineaFApt As Decimal
         Dim FApt As DsEstadisticaEspecial.DtSubFamilia1Row
         SubLineaArti = 0
-        ' Subfamily totals are indexed by subfamily code, so codes must lie between 0 and 999. A
-        ' larger code throws IndexOutOfRangeException. The same code under different brands adds
-        ' into the same slot.
-        ReDim UniVentaSF(999)
-        ReDim ImpVentaSF(999)
-        ReDim UPCSF(999)
-        ReDim PMCSF(999)
+        ' Subfamily totals are indexed by the Linea of the brand's subfamily row, so the same
+        ' subfamily under two brands keeps two totals.
+        ReDim UniVentaSF(NumLineaSF)
+        ReDim ImpVentaSF(NumLineaSF)
+        ReDim UPCSF(NumLineaSF)
+        ReDim PMCSF(NumLineaSF)
         Dinero = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
 
         'Rellenar las SubLineas de Articulos
@@ -208,10 +207,10 @@ Partial Public Class SpecialStatisticsForm
                 DeleteFamilias = False
 
                 'Acumulando los Datos de las SubFamilias
-                UniVentaSF(SubFamArti) += UniVentaArticulo
-                ImpVentaSF(SubFamArti) += ImpVentaArticulo
-                UPCSF(SubFamArti) += UPCArticulo
-                PMCSF(SubFamArti) += PMCArticulo
+                UniVentaSF(NumLineaFApt) += UniVentaArticulo
+                ImpVentaSF(NumLineaFApt) += ImpVentaArticulo
+                UPCSF(NumLineaFApt) += UPCArticulo
+                PMCSF(NumLineaFApt) += PMCArticulo
             End If
 
             'Inicializar Variables
@@ -220,6 +219,30 @@ Partial Public Class SpecialStatisticsForm
             ImpVentaArticulo = 0
             UPCArticulo = 0
             PMCArticulo = 0
+        Next
+
+        'Totales de las SubFamilias, y de las Marcas con los de sus SubFamilias
+        For Each FApt In SpecialStatisticsDataSet.DtSubFamilia1
+            FApt.UniVenta_SubFam = UniVentaSF(FApt.Linea)
+            FApt.ImpVenta_SubFam = ImpVentaSF(FApt.Linea)
+            FApt.UPC_SubFam = UPCSF(FApt.Linea)
+            FApt.PMC_SubFam = PMCSF(FApt.Linea)
+            FApt.ImpBenefPMC_SubFam = FApt.ImpVenta_SubFam - FApt.PMC_SubFam
+            If FApt.ImpVenta_SubFam <> 0 Then FApt.PorcenBenefPMC_SubFam = (FApt.ImpBenefPMC_SubFam / FApt.ImpVenta_SubFam) * 100
+            FApt.ImpBenefUPC_SubFam = FApt.ImpVenta_SubFam - FApt.UPC_SubFam
+            If FApt.ImpVenta_SubFam <> 0 Then FApt.PorcenBenefUPC_SubFam = (FApt.ImpBenefUPC_SubFam / FApt.ImpVenta_SubFam) * 100
+        Next
+        For Each FilaMarca As DsEstadisticaEspecial.DtMarca1Row In SpecialStatisticsDataSet.DtMarca1
+            For Each FApt In FilaMarca.GetDtSubFamilia1Rows()
+                FilaMarca.UniVenta_Marca += FApt.UniVenta_SubFam
+                FilaMarca.ImpVenta_Marca += FApt.ImpVenta_SubFam
+                FilaMarca.UPC_Marca += FApt.UPC_SubFam
+                FilaMarca.PMC_Marca += FApt.PMC_SubFam
+            Next
+            FilaMarca.ImpBenefPMC_Marca = FilaMarca.ImpVenta_Marca - FilaMarca.PMC_Marca
+            If FilaMarca.ImpVenta_Marca <> 0 Then FilaMarca.PorcenBenefPMC_Marca = (FilaMarca.ImpBenefPMC_Marca / FilaMarca.ImpVenta_Marca) * 100
+            FilaMarca.ImpBenefUPC_Marca = FilaMarca.ImpVenta_Marca - FilaMarca.UPC_Marca
+            If FilaMarca.ImpVenta_Marca <> 0 Then FilaMarca.PorcenBenefUPC_Marca = (FilaMarca.ImpBenefUPC_Marca / FilaMarca.ImpVenta_Marca) * 100
         Next
 
         'Volcando los datos

@@ -277,6 +277,45 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub LasEstadisticasEspecialesSumanLasVentasDeSusArticulosEnSuSubfamiliaYSuMarca()
+        ' Two articles of brand 598 and subfamily 98, sold on one day and in season V24.
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        For Each Codigo In {5981, 5982}
+            FilaCompleta(New CapaDatos.DsArticulos.ArticulosDataTable, Codigo)
+            FilaCompleta(New CapaDatos.DsDocumentos.Documentos_LineasDataTable, 990100 + Codigo - 5980, "Linea")
+        Next
+        For Each s In {"DELETE FROM Marcas WHERE Codigo = 598", "INSERT INTO Marcas (Codigo, Descripcion) VALUES (598, 'MARCA')",
+                       "DELETE FROM SubFamilias WHERE Codigo = 98", "INSERT INTO SubFamilias (Codigo, Descripcion) VALUES (98, 'CAMISAS')",
+                       "UPDATE Articulos SET Codigo_Marca = 598, CodSubfamilia = 98 WHERE Codigo IN (5981, 5982)",
+                       "UPDATE Documentos_Lineas SET PLU = 5981, Unidades = 2, Total_Real_Linea = 10, Fecha = '2024-03-01', Temporada = 'V24', Temporada_Activa = 'V24' WHERE Linea = 990101",
+                       "UPDATE Documentos_Lineas SET PLU = 5982, Unidades = 1, Total_Real_Linea = 5.5, Fecha = '2024-03-01', Temporada = 'V24', Temporada_Activa = 'V24' WHERE Linea = 990102"}
+            Assert.True(Ta.EjecutarNonQuery(n, s), s & ": " & Ta.ErrorDescripcion)
+        Next
+
+        Using Estadistica As New SpecialStatisticsForm()
+            Dim Elemento = Function(Nombre As String) GetType(SpecialStatisticsForm).GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Estadistica)
+            Dim Ejecutar = Sub(Nombre As String) GetType(SpecialStatisticsForm).GetMethod(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Estadistica, Nothing)
+            Dim Datos = CType(Elemento("SpecialStatisticsDataSet"), CapaDatos.DsEstadisticaEspecial)
+            For Each Editor In {"NumericEditor1", "NumericEditor2", "BrandNumericEditor", "NumericEditor5"}
+                CType(Elemento(Editor), TellaNoEditorNumerico).Value = 598D
+            Next
+            CType(Elemento("FechaInicial"), TellaNoEditorFecha).Value = #3/1/2024#
+            CType(Elemento("DateEditor1"), TellaNoEditorFecha).Value = #3/1/2024#
+            CType(Elemento("Temporada"), TellaNoEditorTexto).Text = "V24"
+
+            ' The sales by brand: the subfamily and the brand total their articles' 3 units and 15.50.
+            Ejecutar("LoadSalesData")
+            Assert.Equal({3D, 15.5D}, {Datos.DtSubFamilia1.Single().UniVenta_SubFam, Datos.DtSubFamilia1.Single().ImpVenta_SubFam})
+            Assert.Equal({3D, 15.5D}, {Datos.DtMarca1.Single().UniVenta_Marca, Datos.DtMarca1.Single().ImpVenta_Marca})
+            ' The same for the season's sales.
+            Ejecutar("BuildBrandSubFamilyReport")
+            Assert.Equal(15.5D, Datos.DtSubFamiliaTres.Single().ImpTemporadaSubFam)
+            Assert.Equal(15.5D, Datos.DtMarcaTres.Single().ImpTemporadaMarca)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EnLasEstadisticasEspecialesLasVentasDeUnArticuloSeMuestranComoImporteYSuStockComoUnidades()
         Using Estadistica As New SpecialStatisticsForm()
             GetType(SpecialStatisticsForm).GetProperty("FocusController", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Estadistica, New zClsFoco())
