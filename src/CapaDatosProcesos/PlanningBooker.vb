@@ -57,7 +57,7 @@ Partial Public Class PlanningBooker
             End If
 
 
-            Dim lWhereServicioEmpleadoNew As String = $"{lDts.Planning_Cita.FechaColumn.ColumnName} = {zSQL.FechaMem(pdtFecha)} AND {lDts.Planning_Cita.CodPlanningColumn.ColumnName} = {plngCodPlanning} AND {lDts.Planning_Cita.LinServicioEmpleadoColumn.ColumnName} = {pwcService.NewColumn}"
+            Dim lWhereServicioEmpleadoNew As String = $"{lDts.Planning_Cita.FechaColumn.ColumnName} = {zSQL.FechaMem(pdtFecha)} AND {lDts.Planning_Cita.CodPlanningColumn.ColumnName} = {plngCodPlanning} AND {lDts.Planning_Cita.LinServicioEmpleadoColumn.ColumnName} = {lCoordNew.Item1}"
             Dim lRowsServiciosEmpleadoNew As DsPlanning.Planning_CitaRow() = CType(lDts.Planning_Cita.Select(lWhereServicioEmpleadoNew), DsPlanning.Planning_CitaRow())
             Dim lRowServicioEmpleadoNew As DsPlanning.Planning_CitaRow = zFindLocked_Planning_Cita(lRowsServiciosEmpleadoNew, lCoordNew.Item1, lCoordNew.Item2, lCoordFinNew.Item2)
             ' A row found at the target counts as a conflict only when it is not the appointment
