@@ -472,8 +472,9 @@ Partial Public Class PaymentDistributor
             Dim lImporteAPagar As Decimal
 
             ' lImporte keeps the tendered amount while lImporteAPagar is capped at pending:
-            ' tendered 50 with 30 pending pays 30, and both values reach the method.
-            If importe > ImportePendiente() Then
+            ' tendered 50 with 30 pending pays 30, and both values reach the method. On a negative
+            ' total only an amount between pending and 0 is kept: -20 with -25 pending pays -20.
+            If If(ImporteTotal() < Decimal.Zero, importe < ImportePendiente() OrElse importe > Decimal.Zero, importe > ImportePendiente()) Then
                 'No se puede pagar más del precio total
                 lImporteAPagar = ImportePendiente()
             Else

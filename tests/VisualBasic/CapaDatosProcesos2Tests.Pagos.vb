@@ -2,8 +2,44 @@ Imports CapaDatosProcesos
 Imports CapaUtil
 Imports Xunit
 
-' CapaDatosProcesos: an appointment moved in a planning onto another's slot.
+' CapaDatosProcesos: a refund taken back on the method the sale was paid with, and an
+' appointment moved in a planning onto another's slot.
 Partial Public Class CapaDatosProcesos2Tests
+
+    Private Const TerminalPagos As Integer = 73
+
+    <Fact>
+    Public Sub UnaDevolucionMenorQueElCobroEnSuFormaDePagoSeRechaza()
+        Dim Ta = Conectar()
+        FormasDePago(Ta)
+        Ejecutar(Ta, $"DELETE FROM Terminales WHERE Codigo = '{TerminalPagos}'",
+                 $"INSERT INTO Terminales (Codigo, Descripcion, Forma_Pago1, Forma_Pago2) VALUES ('{TerminalPagos}', 'CAJA', '1', '2')")
+        Dim Caja As PosTerminalConfig = Nothing
+        Dim Log As String = ConAvisos(Sub() Caja = New PosTerminalConfig(TerminalPagos, Date.Today, TerminalPagos, True))
+        Assert.True(Log = "", Log)
+
+        ' A refund ticket of -25 for a sale of 25 paid in cash (method 1).
+        Dim Cobro = New CapaDatos.DsDocumentos.Documentos_PagosDataTable().NewDocumentos_PagosRow()
+        Cobro.Forma_Pago = 1
+        Cobro.Importe_Pago = 25D
+        Cobro.IdPago = ""
+        Cobro.MetaInfo = ""
+        Dim Devolucion As New PaymentDistributor(New PaymentRequest With {.Total = -25D, .Balance = 0D, .DocumentPayment = Cobro,
+            ._ticket = Caja, ._session = New TerminalSeriesCatalog(TerminalPagos),
+            .PaymentMethods = Caja.ObtenerFormasPagoTerminal(New ReportTotals.ReportTotalsDetail With {._isPrinted = True})})
+
+        ' -20 in cash is not what was paid: refused, and nothing is given back.
+        Dim Menor = Devolucion.CalculatePayments(1, -20D).Single()
+        Assert.False(Menor.IsPaid)
+        Assert.Equal(-20D, Menor.Discount)
+        Assert.Equal(-25D, Devolucion.ImportePendiente())
+
+        ' -25 gives the whole payment back.
+        Dim Entera = Devolucion.CalculatePayments(1, -25D).Single()
+        Assert.True(Entera.IsPaid, Entera.Code)
+        Assert.Equal(-25D, Entera.Discount)
+        Assert.Equal(0D, Devolucion.ImportePendiente())
+    End Sub
 
     <Fact>
     Public Sub UnaCitaMovidaSobreOtraDeSuServicioSeRechaza()
