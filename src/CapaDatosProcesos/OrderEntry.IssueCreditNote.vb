@@ -573,10 +573,10 @@ Partial Public Class OrderEntry
         ' DojoCloud accounts are not adjusted here. A failed adjustment is reported but does not
         ' stop the redistribution.
         If _configuration.HasLoyalty AndAlso Loyalty IsNot Nothing AndAlso Loyalty.ProviderKind <> LoyaltyProviderBase.ProviderMode.Externo Then
-            ' This is computed after Total_Puntos_Regalo has been adjusted, so it is the net
-            ' change to send. Example: puntosAnteriores 50, Total_Puntos_Regalo 50 and
-            ' puntosNuevos 30 give Total_Puntos_Regalo 30 and a difference of 20.
-            Dim diferenciaPuntos As Decimal = puntosAnteriores - documento.Cabecera.Total_Puntos_Regalo
+            ' The net change to send is the points payment's own change, whatever other gift
+            ' points Total_Puntos_Regalo holds. Example: puntosAnteriores 50 and puntosNuevos 30
+            ' give a difference of 20 back to the account.
+            Dim diferenciaPuntos As Decimal = puntosAnteriores - puntosNuevos
             If diferenciaPuntos <> 0 Then
                 Dim errPuntos As String = ""
                 If Not cuentaPuntos.AcumularPuntos(diferenciaPuntos, _sessionDate, documento.Cabecera.Terminal, errPuntos) Then
