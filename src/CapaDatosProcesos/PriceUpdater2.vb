@@ -420,7 +420,7 @@ Partial Public Class PriceUpdater2
                             ' The question is asked only when PVP1 would change and
                             ' ValidarPrecioMin is set. No is the default button, and any answer
                             ' other than Yes keeps the current PVP1.
-                            If Articulo_Actualizar_AlbP And ValidarPrecioMin AndAlso zInterCU.MessageBoxRENVEREL(String.Format(Traduc(5716), .PVP1, PrecioSinIVAAlbR1), "CONFIRMACIÓN", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) <> DialogResult.Yes Then
+                            If Articulo_Actualizar_AlbP And ValidarPrecioMin AndAlso zInterCU.MessageBoxRENVEREL(String.Format(Traduc(5716), .PVP1, PrecioSinIVAAlb), "CONFIRMACIÓN", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) <> DialogResult.Yes Then
                                 Articulo_Actualizar_AlbP = False
 
                             End If
