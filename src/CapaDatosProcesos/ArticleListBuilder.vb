@@ -155,7 +155,7 @@ Partial Public Class ArticleListBuilder
 
           ' Only dimensions that have values count. Example: 2 sizes and 3 colours give 6 calls to
           ' FilaPrecioTallaColor, with 0 for the unused third id.
-          Dim lDimensiones As List(Of SAC_DimensionInfo) = lResultadoSac.GetData().Dimensions.Where(Function(lDimension) lDimension.Values.Count > 0).ToList()
+          Dim lDimensiones As List(Of SAC_DimensionInfo) = lArticuloEcommerce.SAC_Dimensions.Where(Function(lDimension) lDimension.Values.Count > 0).ToList()
           If lDimensiones.Count = 0 OrElse lDimensiones(0) Is Nothing Then
             Continue For
           End If
