@@ -90,114 +90,114 @@ Partial Public Class DataExporter
     Sub New()
     End Sub
 
-    Private ReadOnly dtIva As CapaDatos.DsIva.IvaDataTable
-    Private ReadOnly dtFormasDePago As CapaDatos.DsFormasDePago.FormasDePagoDataTable
-    Private ReadOnly dtPoblaciones As CapaDatos.DsPoblaciones.PoblacionesDataTable
-    Private ReadOnly dtSalones As CapaDatos.DsSalones.SalonesDataTable
-    Private ReadOnly dtSalonesAperturaPax As CapaDatos.DsSalones.SalonesAperturaPaxDataTable
-    Private ReadOnly dtSalonesPlusApertura As CapaDatos.DsSalones.SalonesPlusAperturaDataTable
-    Private ReadOnly dtSalonesTipoPrecio As CapaDatos.DsSalones.SalonesTipoPrecioDataTable
-    Private ReadOnly dtSalonesNiveles As CapaDatos.DsSalones.SalonesNivelesDataTable
-    Private ReadOnly dtSalonesRangoMesas As CapaDatos.DsSalones.SalonesRangoMesasDataTable
-    Private ReadOnly dtClientes As CapaDatos.DsClientes.ClientesDataTable
-    Private ReadOnly dtClienteEmpleados As CapaDatos.DsClientes.Cliente_EmpleadosDataTable
-    Private ReadOnly dtClientesDelegaciones As CapaDatos.DsClientes.Clientes_DelegacionesDataTable
-    Private ReadOnly dtClientesPersonasContacto As CapaDatos.DsClientes.Clientes_PersonasContactoDataTable
-    Private ReadOnly dtClientesPreciosPactadosArticulos As CapaDatos.DsClientes.Clientes_PreciosPactadosArticulosDataTable
-    Private ReadOnly dtClientesSDO As CapaDatos.DsClientesSDO.Clientes_SDODataTable
-    Private ReadOnly dtCamareros As CapaDatos.DsCamareros.CamarerosDataTable
-    Private ReadOnly dtCamarerosAccesoInformes As CapaDatos.DsCamareros.Camareros_AccesoInformesDataTable
-    Private ReadOnly dtTurnos As CapaDatos.DsTurnos.TurnosDataTable
-    Private ReadOnly dtArticulos As CapaDatos.DsArticulos.ArticulosDataTable
-    Private ReadOnly dtArticulosEscandallos As CapaDatos.DsArticulos.Articulos_EscandallosDataTable
-    Private ReadOnly dtArticulosStock As CapaDatos.DsArticulos.Articulos_StockDataTable
-    Private ReadOnly dtArticulosAlternativos As CapaDatos.DsArticulos.Articulos_AlternativosDataTable
-    Private ReadOnly dtArticulosCoeficientes As CapaDatos.DsArticulos.Articulos_CoeficientesDataTable
-    Private ReadOnly dtArticulosPreciosPactados As CapaDatos.DsArticulos.Articulos_PreciosPactadosDataTable
-    Private ReadOnly dtArticulosTarifasFactur As CapaDatos.DsArticulos.Articulos_TarifasFacturDataTable
-    Private ReadOnly dtArticulosTyC As CapaDatos.DsArticulos.Articulos_TyCDataTable
-    Private ReadOnly dtArticulosTyCDefinicion As CapaDatos.DsArticulos.Articulos_TyC_DefinicionDataTable
-    Private ReadOnly dtArticulosTyCStock As CapaDatos.DsArticulos.Articulos_TyC_StockDataTable
-    Private ReadOnly dtDepartamentos As CapaDatos.DsDepartamentos.DepartamentosDataTable
-    Private ReadOnly dtDepartamentosAsociados As CapaDatos.DsDepartamentos.DepartamentosAsociadosDataTable
-    Private ReadOnly dtDepartamentosIdiomasVending As CapaDatos.DsDepartamentos.Departamentos_Idiomas_VendingDataTable
-    Private ReadOnly dtArticulosPerfil As CapaDatos.DsArticulosPerfiles.Articulos_PerfilDataTable
-    Private ReadOnly dtPerfilesTerminal As CapaDatos.DsPerfilesArticulos.Perfiles_TerminalDataTable
-    Private ReadOnly dtDepartamentosPerfiles As CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesDataTable
-    Private ReadOnly dtDepartamentosAsociadosPerfiles As CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable
-    Private ReadOnly dtComentarios As CapaDatos.DsComentarios.ComentariosDataTable
-    Private ReadOnly dtGrupoComentarios As CapaDatos.DsGrupoComentarios.GrupoComentariosDataTable
-    Private ReadOnly dtComentariosLineasIdiomas As CapaDatos.DsComentarios.Comentarios_Lineas_IdiomasDataTable
-    Private ReadOnly dtGrupoComentariosLineasIdiomas As CapaDatos.DsGrupoComentarios.GrupoComentarios_Lineas_IdiomasDataTable
-    Private ReadOnly dtPerfilesDeComentarios As CapaDatos.DsPerfilesComentarios.PerfilesDeComentariosDataTable
-    Private ReadOnly dtPerfilesDesgloseComentarios As CapaDatos.DsPerfilesComentarios.PerfilesDesgloseComentariosDataTable
-    Private ReadOnly dtPerfilesGrupoComentarios As CapaDatos.DsPerfilesComentarios.PerfilesGrupoComentariosDataTable
-    Private ReadOnly dtDefinicionMenu As CapaDatos.DsDefinicionMenu.DefinicionMenuDataTable
-    Private ReadOnly dtDefinicionMenuPlatos As CapaDatos.DsDefinicionMenu.DefinicionMenu_PlatosDataTable
-    Private ReadOnly dtGruposMenu As CapaDatos.DsGruposMenu.GruposMenuDataTable
-    Private ReadOnly dtDefinicionFastFood As CapaDatos.DsFastFoods.DefinicionFastFoodDataTable
-    Private ReadOnly dtDefinicionFastFoodLineas As CapaDatos.DsFastFoods.DefinicionFastFood_LineasDataTable
-    Private ReadOnly dtPerfilFastFoodCabecera As CapaDatos.DsPerfilFastFood.Perfil_FastFood_CabeceraDataTable
-    Private ReadOnly dtPerfilFastFoodLineas As CapaDatos.DsPerfilFastFood.Perfil_FastFood_LineasDataTable
-    Private ReadOnly dtMaxiPantallaCabecera As CapaDatos.DsMaxiPantallas.MaxiPantalla_CabeceraDataTable
-    Private ReadOnly dtMaxiPantallaPlus As CapaDatos.DsMaxiPantallas.MaxiPantalla_PLUSDataTable
-    Private ReadOnly dtFamilias As CapaDatos_Stocks.DsFamilias.FamiliasDataTable
-    Private ReadOnly dtSubFamilias As CapaDatos_Stocks.DsSubFamilias.SubFamiliasDataTable
-    Private ReadOnly dtProveedores As CapaDatos_Stocks.DsProveedores.ProveedoresDataTable
-    Private ReadOnly dtBotoneraCabecera As CapaDatos.DsBotoneraTPV.BotoneraTPV_CabeceraDataTable
-    Private ReadOnly dtBotonera As CapaDatos.DsBotoneraTPV.BotoneraTPVDataTable
-    Private ReadOnly dtBotoneraTeclasCabecera As CapaDatos.DsBotoneraTPV.BotoneraTPV_TeclasProgramadas_CabeceraDataTable
-    Private ReadOnly dtBotoneraTeclasLineas As CapaDatos.DsBotoneraTPV.BotoneraTPV_TeclasProgramadas_LineasDataTable
-    Private ReadOnly dtSeries As CapaDatos.DsSeries.SeriesDataTable
-    Private ReadOnly dtAgenciasTransporte As CapaDatos_Gestion.DsAgenciasTransporte.Agencias_TransporteDataTable
-    Private ReadOnly dtCalles As CapaDatos.DsCalles.CallesDataTable
-    Private ReadOnly dtMarcas As CapaDatos_Gestion.DsMarcas.MarcasDataTable
-    Private ReadOnly dtMedioDeCobros As CapaDatos_Gestion.DsMedioDeCobros.MedioDeCobrosDataTable
-    Private ReadOnly dtRepresentantes As CapaDatos_Gestion.DsRepresentantes.RepresentantesDataTable
-    Private ReadOnly dtTarifas As CapaDatos_Gestion.DsTarifas.TarifasDataTable
-    Private ReadOnly dtTiposArticulos As CapaDatos_Gestion.DsTiposArticulos.Tipos_ArticulosDataTable
-    Private ReadOnly dtTiposClientes As CapaDatos_Gestion.DsTiposClientes.Tipos_ClientesDataTable
-    Private ReadOnly dtTiposRemesas As CapaDatos_Gestion.DsTiposRemesas.Tipos_RemesasDataTable
-    Private ReadOnly dtZonas As CapaDatos.DsZonas.ZonasDataTable
-    Private ReadOnly dtZonasFacturacion As CapaDatos_Gestion.DsZonasFacturacion.Zonas_FacturacionDataTable
-    Private ReadOnly dtRelacionesPublicas As CapaDatos.DsRelacionesPublicas.Relaciones_PublicasDataTable
-    Private ReadOnly dtBonosCabecera As CapaDatos.DsBonos.Bonos_CabeceraDataTable
-    Private ReadOnly dtBonosLineas As CapaDatos.DsBonos.Bonos_LineasDataTable
-    Private ReadOnly dtTratamientos As CapaDatos.DsTratamientos.TratamientosDataTable
-    Private ReadOnly dtTratamientosLineas As CapaDatos.DsTratamientos.Tratamientos_LineasDataTable
-    Private ReadOnly dtFichaSaludCabecera As CapaDatos.DsFichaSalud.FichaSalud_CabeceraDataTable
-    Private ReadOnly dtFichaSaludPreguntas As CapaDatos.DsFichaSalud.FichaSalud_PreguntasDataTable
-    Private ReadOnly dtArticulosBorrados As CapaDatos.DsArticulosBorrados.Articulos_BorradosDataTable
-    Private ReadOnly dtArticulosAlterBorrados As CapaDatos.DsArticulosAlterBorrados.ArticulosAlter_BorradosDataTable
-    Private ReadOnly dtPlantillaTyCCabecera As CapaDatos.DsPlantillas_TyC.Plantilla_TyC_CabeceraDataTable
-    Private ReadOnly dtPlantillaTyCDimension1 As CapaDatos.DsPlantillas_TyC.Plantilla_TyC_Lineas_Dimension1DataTable
-    Private ReadOnly dtPlantillaTyCDimension2 As CapaDatos.DsPlantillas_TyC.Plantilla_TyC_Lineas_Dimension2DataTable
-    Private ReadOnly dtPlantillaTyCDimension3 As CapaDatos.DsPlantillas_TyC.Plantilla_TyC_Lineas_Dimension3DataTable
-    Private ReadOnly dtTemporadas As CapaDatos.DsTemporadas.TemporadasDataTable
-    Private ReadOnly dtTipoEmpleado As CapaDatos.DsTipoEmpleado.TipoEmpleadoDataTable
-    Private ReadOnly dtPlantillasPedAlbaCabecera As CapaDatos_Stocks.DsPlantillasPedAlba.Plantillas_PedAlba_CabeceraDataTable
-    Private ReadOnly dtPlantillasPedAlbaLineas As CapaDatos_Stocks.DsPlantillasPedAlba.Plantillas_PedAlba_LineasDataTable
-    Private ReadOnly dtPreciosProgramadosCabecera As CapaDatos.DsPreciosProgramados.PreciosProgramados_CabeceraDataTable
-    Private ReadOnly dtPreciosProgramadosLineas As CapaDatos.DsPreciosProgramados.PreciosProgramados_LineasDataTable
-    Private ReadOnly dtSugerencias As CapaDatos.DsSugerencias.SugerenciasDataTable
-    Private ReadOnly dtSugerenciasArticulos As CapaDatos.DsSugerencias.Sugerencias_ArticulosDataTable
-    Private ReadOnly dtIdiomas As CapaDatos.DsIdiomas.IdiomasDataTable
-    Private ReadOnly dtArticulosIdiomasCabecera As CapaDatos.DsArticulosIdiomas.Articulos_Idiomas_CabeceraDataTable
-    Private ReadOnly dtArticulosIdiomasLineas As CapaDatos.DsArticulosIdiomas.Articulos_Idiomas_LineasDataTable
+    Private ReadOnly dtIva As New CapaDatos.DsIva.IvaDataTable
+    Private ReadOnly dtFormasDePago As New CapaDatos.DsFormasDePago.FormasDePagoDataTable
+    Private ReadOnly dtPoblaciones As New CapaDatos.DsPoblaciones.PoblacionesDataTable
+    Private ReadOnly dtSalones As New CapaDatos.DsSalones.SalonesDataTable
+    Private ReadOnly dtSalonesAperturaPax As New CapaDatos.DsSalones.SalonesAperturaPaxDataTable
+    Private ReadOnly dtSalonesPlusApertura As New CapaDatos.DsSalones.SalonesPlusAperturaDataTable
+    Private ReadOnly dtSalonesTipoPrecio As New CapaDatos.DsSalones.SalonesTipoPrecioDataTable
+    Private ReadOnly dtSalonesNiveles As New CapaDatos.DsSalones.SalonesNivelesDataTable
+    Private ReadOnly dtSalonesRangoMesas As New CapaDatos.DsSalones.SalonesRangoMesasDataTable
+    Private ReadOnly dtClientes As New CapaDatos.DsClientes.ClientesDataTable
+    Private ReadOnly dtClienteEmpleados As New CapaDatos.DsClientes.Cliente_EmpleadosDataTable
+    Private ReadOnly dtClientesDelegaciones As New CapaDatos.DsClientes.Clientes_DelegacionesDataTable
+    Private ReadOnly dtClientesPersonasContacto As New CapaDatos.DsClientes.Clientes_PersonasContactoDataTable
+    Private ReadOnly dtClientesPreciosPactadosArticulos As New CapaDatos.DsClientes.Clientes_PreciosPactadosArticulosDataTable
+    Private ReadOnly dtClientesSDO As New CapaDatos.DsClientesSDO.Clientes_SDODataTable
+    Private ReadOnly dtCamareros As New CapaDatos.DsCamareros.CamarerosDataTable
+    Private ReadOnly dtCamarerosAccesoInformes As New CapaDatos.DsCamareros.Camareros_AccesoInformesDataTable
+    Private ReadOnly dtTurnos As New CapaDatos.DsTurnos.TurnosDataTable
+    Private ReadOnly dtArticulos As New CapaDatos.DsArticulos.ArticulosDataTable
+    Private ReadOnly dtArticulosEscandallos As New CapaDatos.DsArticulos.Articulos_EscandallosDataTable
+    Private ReadOnly dtArticulosStock As New CapaDatos.DsArticulos.Articulos_StockDataTable
+    Private ReadOnly dtArticulosAlternativos As New CapaDatos.DsArticulos.Articulos_AlternativosDataTable
+    Private ReadOnly dtArticulosCoeficientes As New CapaDatos.DsArticulos.Articulos_CoeficientesDataTable
+    Private ReadOnly dtArticulosPreciosPactados As New CapaDatos.DsArticulos.Articulos_PreciosPactadosDataTable
+    Private ReadOnly dtArticulosTarifasFactur As New CapaDatos.DsArticulos.Articulos_TarifasFacturDataTable
+    Private ReadOnly dtArticulosTyC As New CapaDatos.DsArticulos.Articulos_TyCDataTable
+    Private ReadOnly dtArticulosTyCDefinicion As New CapaDatos.DsArticulos.Articulos_TyC_DefinicionDataTable
+    Private ReadOnly dtArticulosTyCStock As New CapaDatos.DsArticulos.Articulos_TyC_StockDataTable
+    Private ReadOnly dtDepartamentos As New CapaDatos.DsDepartamentos.DepartamentosDataTable
+    Private ReadOnly dtDepartamentosAsociados As New CapaDatos.DsDepartamentos.DepartamentosAsociadosDataTable
+    Private ReadOnly dtDepartamentosIdiomasVending As New CapaDatos.DsDepartamentos.Departamentos_Idiomas_VendingDataTable
+    Private ReadOnly dtArticulosPerfil As New CapaDatos.DsArticulosPerfiles.Articulos_PerfilDataTable
+    Private ReadOnly dtPerfilesTerminal As New CapaDatos.DsPerfilesArticulos.Perfiles_TerminalDataTable
+    Private ReadOnly dtDepartamentosPerfiles As New CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesDataTable
+    Private ReadOnly dtDepartamentosAsociadosPerfiles As New CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable
+    Private ReadOnly dtComentarios As New CapaDatos.DsComentarios.ComentariosDataTable
+    Private ReadOnly dtGrupoComentarios As New CapaDatos.DsGrupoComentarios.GrupoComentariosDataTable
+    Private ReadOnly dtComentariosLineasIdiomas As New CapaDatos.DsComentarios.Comentarios_Lineas_IdiomasDataTable
+    Private ReadOnly dtGrupoComentariosLineasIdiomas As New CapaDatos.DsGrupoComentarios.GrupoComentarios_Lineas_IdiomasDataTable
+    Private ReadOnly dtPerfilesDeComentarios As New CapaDatos.DsPerfilesComentarios.PerfilesDeComentariosDataTable
+    Private ReadOnly dtPerfilesDesgloseComentarios As New CapaDatos.DsPerfilesComentarios.PerfilesDesgloseComentariosDataTable
+    Private ReadOnly dtPerfilesGrupoComentarios As New CapaDatos.DsPerfilesComentarios.PerfilesGrupoComentariosDataTable
+    Private ReadOnly dtDefinicionMenu As New CapaDatos.DsDefinicionMenu.DefinicionMenuDataTable
+    Private ReadOnly dtDefinicionMenuPlatos As New CapaDatos.DsDefinicionMenu.DefinicionMenu_PlatosDataTable
+    Private ReadOnly dtGruposMenu As New CapaDatos.DsGruposMenu.GruposMenuDataTable
+    Private ReadOnly dtDefinicionFastFood As New CapaDatos.DsFastFoods.DefinicionFastFoodDataTable
+    Private ReadOnly dtDefinicionFastFoodLineas As New CapaDatos.DsFastFoods.DefinicionFastFood_LineasDataTable
+    Private ReadOnly dtPerfilFastFoodCabecera As New CapaDatos.DsPerfilFastFood.Perfil_FastFood_CabeceraDataTable
+    Private ReadOnly dtPerfilFastFoodLineas As New CapaDatos.DsPerfilFastFood.Perfil_FastFood_LineasDataTable
+    Private ReadOnly dtMaxiPantallaCabecera As New CapaDatos.DsMaxiPantallas.MaxiPantalla_CabeceraDataTable
+    Private ReadOnly dtMaxiPantallaPlus As New CapaDatos.DsMaxiPantallas.MaxiPantalla_PLUSDataTable
+    Private ReadOnly dtFamilias As New CapaDatos_Stocks.DsFamilias.FamiliasDataTable
+    Private ReadOnly dtSubFamilias As New CapaDatos_Stocks.DsSubFamilias.SubFamiliasDataTable
+    Private ReadOnly dtProveedores As New CapaDatos_Stocks.DsProveedores.ProveedoresDataTable
+    Private ReadOnly dtBotoneraCabecera As New CapaDatos.DsBotoneraTPV.BotoneraTPV_CabeceraDataTable
+    Private ReadOnly dtBotonera As New CapaDatos.DsBotoneraTPV.BotoneraTPVDataTable
+    Private ReadOnly dtBotoneraTeclasCabecera As New CapaDatos.DsBotoneraTPV.BotoneraTPV_TeclasProgramadas_CabeceraDataTable
+    Private ReadOnly dtBotoneraTeclasLineas As New CapaDatos.DsBotoneraTPV.BotoneraTPV_TeclasProgramadas_LineasDataTable
+    Private ReadOnly dtSeries As New CapaDatos.DsSeries.SeriesDataTable
+    Private ReadOnly dtAgenciasTransporte As New CapaDatos_Gestion.DsAgenciasTransporte.Agencias_TransporteDataTable
+    Private ReadOnly dtCalles As New CapaDatos.DsCalles.CallesDataTable
+    Private ReadOnly dtMarcas As New CapaDatos_Gestion.DsMarcas.MarcasDataTable
+    Private ReadOnly dtMedioDeCobros As New CapaDatos_Gestion.DsMedioDeCobros.MedioDeCobrosDataTable
+    Private ReadOnly dtRepresentantes As New CapaDatos_Gestion.DsRepresentantes.RepresentantesDataTable
+    Private ReadOnly dtTarifas As New CapaDatos_Gestion.DsTarifas.TarifasDataTable
+    Private ReadOnly dtTiposArticulos As New CapaDatos_Gestion.DsTiposArticulos.Tipos_ArticulosDataTable
+    Private ReadOnly dtTiposClientes As New CapaDatos_Gestion.DsTiposClientes.Tipos_ClientesDataTable
+    Private ReadOnly dtTiposRemesas As New CapaDatos_Gestion.DsTiposRemesas.Tipos_RemesasDataTable
+    Private ReadOnly dtZonas As New CapaDatos.DsZonas.ZonasDataTable
+    Private ReadOnly dtZonasFacturacion As New CapaDatos_Gestion.DsZonasFacturacion.Zonas_FacturacionDataTable
+    Private ReadOnly dtRelacionesPublicas As New CapaDatos.DsRelacionesPublicas.Relaciones_PublicasDataTable
+    Private ReadOnly dtBonosCabecera As New CapaDatos.DsBonos.Bonos_CabeceraDataTable
+    Private ReadOnly dtBonosLineas As New CapaDatos.DsBonos.Bonos_LineasDataTable
+    Private ReadOnly dtTratamientos As New CapaDatos.DsTratamientos.TratamientosDataTable
+    Private ReadOnly dtTratamientosLineas As New CapaDatos.DsTratamientos.Tratamientos_LineasDataTable
+    Private ReadOnly dtFichaSaludCabecera As New CapaDatos.DsFichaSalud.FichaSalud_CabeceraDataTable
+    Private ReadOnly dtFichaSaludPreguntas As New CapaDatos.DsFichaSalud.FichaSalud_PreguntasDataTable
+    Private ReadOnly dtArticulosBorrados As New CapaDatos.DsArticulosBorrados.Articulos_BorradosDataTable
+    Private ReadOnly dtArticulosAlterBorrados As New CapaDatos.DsArticulosAlterBorrados.ArticulosAlter_BorradosDataTable
+    Private ReadOnly dtPlantillaTyCCabecera As New CapaDatos.DsPlantillas_TyC.Plantilla_TyC_CabeceraDataTable
+    Private ReadOnly dtPlantillaTyCDimension1 As New CapaDatos.DsPlantillas_TyC.Plantilla_TyC_Lineas_Dimension1DataTable
+    Private ReadOnly dtPlantillaTyCDimension2 As New CapaDatos.DsPlantillas_TyC.Plantilla_TyC_Lineas_Dimension2DataTable
+    Private ReadOnly dtPlantillaTyCDimension3 As New CapaDatos.DsPlantillas_TyC.Plantilla_TyC_Lineas_Dimension3DataTable
+    Private ReadOnly dtTemporadas As New CapaDatos.DsTemporadas.TemporadasDataTable
+    Private ReadOnly dtTipoEmpleado As New CapaDatos.DsTipoEmpleado.TipoEmpleadoDataTable
+    Private ReadOnly dtPlantillasPedAlbaCabecera As New CapaDatos_Stocks.DsPlantillasPedAlba.Plantillas_PedAlba_CabeceraDataTable
+    Private ReadOnly dtPlantillasPedAlbaLineas As New CapaDatos_Stocks.DsPlantillasPedAlba.Plantillas_PedAlba_LineasDataTable
+    Private ReadOnly dtPreciosProgramadosCabecera As New CapaDatos.DsPreciosProgramados.PreciosProgramados_CabeceraDataTable
+    Private ReadOnly dtPreciosProgramadosLineas As New CapaDatos.DsPreciosProgramados.PreciosProgramados_LineasDataTable
+    Private ReadOnly dtSugerencias As New CapaDatos.DsSugerencias.SugerenciasDataTable
+    Private ReadOnly dtSugerenciasArticulos As New CapaDatos.DsSugerencias.Sugerencias_ArticulosDataTable
+    Private ReadOnly dtIdiomas As New CapaDatos.DsIdiomas.IdiomasDataTable
+    Private ReadOnly dtArticulosIdiomasCabecera As New CapaDatos.DsArticulosIdiomas.Articulos_Idiomas_CabeceraDataTable
+    Private ReadOnly dtArticulosIdiomasLineas As New CapaDatos.DsArticulosIdiomas.Articulos_Idiomas_LineasDataTable
 
-    Private ReadOnly dtDefinicionPacks As CapaDatos.DsDefinicionPacks.DefinicionPacksDataTable
-    Private ReadOnly dtDefinicionPacksLineas As CapaDatos.DsDefinicionPacks.DefinicionPacks_LineasDataTable
+    Private ReadOnly dtDefinicionPacks As New CapaDatos.DsDefinicionPacks.DefinicionPacksDataTable
+    Private ReadOnly dtDefinicionPacksLineas As New CapaDatos.DsDefinicionPacks.DefinicionPacks_LineasDataTable
 
-    Private ReadOnly dtPerfilSuplementosCabecera As CapaDatos.DsPerfil_Suplementos.Perfil_Suplementos_CabeceraDataTable
-    Private ReadOnly dtPerfilSuplementosLineas As CapaDatos.DsPerfil_Suplementos.Perfil_Suplementos_LineasDataTable
+    Private ReadOnly dtPerfilSuplementosCabecera As New CapaDatos.DsPerfil_Suplementos.Perfil_Suplementos_CabeceraDataTable
+    Private ReadOnly dtPerfilSuplementosLineas As New CapaDatos.DsPerfil_Suplementos.Perfil_Suplementos_LineasDataTable
 
-    Private ReadOnly dtAlergias As CapaDatos.DsCartaElectronica_Alergias.CartaElectronica_AlergiasDataTable
-    Private ReadOnly dtAlergiasLineasIdiomas As CapaDatos.DsCartaElectronica_Alergias.Alergias_Lineas_IdiomasDataTable
-    Private ReadOnly dtArticulosAlergias As CapaDatos.DsArticulos.Articulos_AlergiasDataTable
+    Private ReadOnly dtAlergias As New CapaDatos.DsCartaElectronica_Alergias.CartaElectronica_AlergiasDataTable
+    Private ReadOnly dtAlergiasLineasIdiomas As New CapaDatos.DsCartaElectronica_Alergias.Alergias_Lineas_IdiomasDataTable
+    Private ReadOnly dtArticulosAlergias As New CapaDatos.DsArticulos.Articulos_AlergiasDataTable
 
 
-    Private ReadOnly dtColoresTpv As CapaDatos.DsColoresTpv.ColoresTpvDataTable
-    Private ReadOnly dtColoresTpvLineas As CapaDatos.DsColoresTpv.ColoresTpv_LineasDataTable
+    Private ReadOnly dtColoresTpv As New CapaDatos.DsColoresTpv.ColoresTpvDataTable
+    Private ReadOnly dtColoresTpvLineas As New CapaDatos.DsColoresTpv.ColoresTpv_LineasDataTable
 
     ''' <summary>
     ''' Builds the package from the options in ListaDeOpciones and returns empty text on success or
