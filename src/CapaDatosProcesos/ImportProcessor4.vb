@@ -1010,7 +1010,7 @@ Partial Public Class ImportProcessor4
                 If lErrores <> "" Then
                     'no validado
                     If lRapport Then
-                        eltxt += String.Format("INTENTANDO CREAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", recFichero, lErrores, arrlineas(contArray)) & vbCrLf
+                        eltxt += String.Format("INTENTANDO CREAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", recFichero, lErrores, arrlineas(Math.Min(contArray, arrlineas.GetUpperBound(0)))) & vbCrLf
                     End If
                     ' Continue For here also skips the rename at the end of the loop. A file whose
                     ' note fails this validation keeps its name and is read again on the next run.
@@ -1019,7 +1019,7 @@ Partial Public Class ImportProcessor4
                     ' A failed save is reported, but the file is still renamed below.
                     If Not cab_cfgFacturaC_alba_compra.Grabar(False, True, True, True) Then
                         If lRapport Then
-                            eltxt += String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", recFichero, lErrores, arrlineas(contArray)) & vbCrLf
+                            eltxt += String.Format("INTENTANDO GRABAR EL ALBARÁN {0} SE HAN PRODUCIDO LOS SIGUIENTES ERRORES DE VALIDACIÓN: {1} >>> {2}", recFichero, lErrores, arrlineas(Math.Min(contArray, arrlineas.GetUpperBound(0)))) & vbCrLf
                         End If
                         ContErroresFichero = True
                     End If
