@@ -280,7 +280,7 @@ Partial Public Class OrderEntry
             Dim pesadaConfirmada As Boolean = False
             ' If VenderPLU fails, no line is built. The weighing identifier is read straight after
             ' a successful call, before ConfirmarPesada can still cancel the line.
-            If Not ScaleLock.VenderPLU(CurrentWaiter.Codigo, esPeso, descDisplay, context._discountDetails.PrecioSinRedondear, manualWeight, units, precioBalanza, pesadaConfirmada, pesoBalanza, pesoEstable, _isWeighing, AppConfig.Settings.WeighingOptions) Then
+            If Not ScaleLock.VenderPLU(If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D), esPeso, descDisplay, context._discountDetails.PrecioSinRedondear, manualWeight, units, precioBalanza, pesadaConfirmada, pesoBalanza, pesoEstable, _isWeighing, AppConfig.Settings.WeighingOptions) Then
                 Return Nothing
             Else
                 numTransaccion = ScaleLock.IdentificadorPesaje()

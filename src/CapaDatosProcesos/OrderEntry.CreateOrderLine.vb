@@ -567,7 +567,7 @@ Partial Public Class OrderEntry
 
     If Not skipPrompts AndAlso Not approximateWeight Then
       ' A False result from the scale cancels the line before any stock check.
-      If Not ScaleLock.VenderPLU(CurrentWaiter.Codigo, isWeight, displayDescription, priceCalculator.Result.Price1, requestWeight,
+      If Not ScaleLock.VenderPLU(If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D), isWeight, displayDescription, priceCalculator.Result.Price1, requestWeight,
                                  units, tare, isPresetTare, weighedAmount, scaleFlag, _isWeighing, AppConfig.Settings.WeighingOptions) Then
         Return Nothing
       End If
@@ -863,7 +863,7 @@ Partial Public Class OrderEntry
     ' A sub-table number of 0 is stored as 1.
     line.Submesa = CInt(IIf(_submesaNumber = 0, 1, _submesaNumber))
 
-    If line.Invitacion Then
+    If line.Invitacion AndAlso CurrentWaiter IsNot Nothing Then
       line.EmpleadoQueEfectuaLaInvitacion = CurrentWaiter.Codigo
     Else
       line.EmpleadoQueEfectuaLaInvitacion = 0D
