@@ -180,9 +180,15 @@ Partial Public Class ArticleImporter3
                 If serie IsNot Nothing Then
                     ' Each failed save is retried with Tipo_Iva replaced by the generic code 99.
                     ' That is the only column corrected here. The log shows the source code from
-                    ' field 6.
+                    ' field 6. A save that fails with no Tipo_Iva left to replace logs the series
+                    ' as not generated and leaves it unsaved.
                     Do While Not serieBarra.Grabar(False, True, True, True)
                         Dim nombreSerie = serieBarra.RowSerie.Serie
+                        If serieBarra.RowSerie.Tipo_Iva = 99 OrElse Not serieBarra.RowSerie.GetColumnsInError.Any(Function(columnaIva) columnaIva.ColumnName = "Tipo_Iva") Then
+                            WriteLog(nombreSerie & " no generado. " & serieBarra.CadenaExcepcion, 2)
+                            WriteLog(nombreSerie & " no generado. " & serieBarra.CadenaExcepcion, 1)
+                            Exit Do
+                        End If
                         For Each columna As DataColumn In serieBarra.RowSerie.GetColumnsInError
                             Dim nombreColumna = columna.ColumnName
                             If nombreColumna = "Tipo_Iva" Then
@@ -204,9 +210,15 @@ Partial Public Class ArticleImporter3
                     Else
                         ' This path is used only when the table settings differ from the bar
                         ' settings. The same VAT fallback to 99 applies, and the log quotes source
-                        ' field 9.
+                        ' field 9. The same failure with no Tipo_Iva left to replace leaves this
+                        ' series unsaved.
                         Do While Not serieMesa.Grabar(False, True, True, True)
                             Dim nombreSerie = serieMesa.RowSerie.Serie
+                            If serieMesa.RowSerie.Tipo_Iva = 99 OrElse Not serieMesa.RowSerie.GetColumnsInError.Any(Function(columnaIva) columnaIva.ColumnName = "Tipo_Iva") Then
+                                WriteLog(nombreSerie & " no generado. " & serieMesa.CadenaExcepcion, 2)
+                                WriteLog(nombreSerie & " no generado. " & serieMesa.CadenaExcepcion, 1)
+                                Exit Do
+                            End If
                             For Each columna As DataColumn In serieMesa.RowSerie.GetColumnsInError
                                 Dim nombreColumna = columna.ColumnName
                                 If nombreColumna = "Tipo_Iva" Then
@@ -608,10 +620,16 @@ Partial Public Class ArticleImporter3
                 ' fallbacks. Warehouse, local and the first payment method become the generic code
                 ' 99, while payment methods 2 to 10 and the drawer, report and display printers
                 ' become 0. The log quotes the original source field, not the value currently in
-                ' the row.
+                ' the row. A failed save with no header or series column in error has nothing to
+                ' replace, so the terminal is logged as not generated and left unsaved.
                 Dim ColumnasSustituidas As New List(Of String)
                 Do While Not terminal.Grabar(False, True, True, True)
                     Dim textoTerminal = "Terminal " & CStr(terminalFats.CampoCodigo(1, 0))
+                    If terminal.DatosTerminal.GetColumnsInError.Length = 0 AndAlso Not terminal.Lin(5).HasErrors Then
+                        WriteLog(textoTerminal & " no generado. " & terminal.CadenaExcepcion, 2)
+                        WriteLog(textoTerminal & " no generado. " & terminal.CadenaExcepcion, 1)
+                        Exit Do
+                    End If
                     For Each columnaError As DataColumn In terminal.DatosTerminal.GetColumnsInError
                         ' A column still rejected after its replacement is handled as one without a known
                         ' replacement.
@@ -675,7 +693,8 @@ Partial Public Class ArticleImporter3
                     Next
                     ' A series row whose printer is rejected has that printer set to 0. The
                     ' message is written before the reset so that the log shows the code that was
-                    ' rejected.
+                    ' rejected. Any other rejected series column has no fallback and leaves the
+                    ' terminal unsaved, as a header column without one does.
                     If terminal.Lin(5).HasErrors Then
                         For Each filaSerie As DsTerminales.TerminalesSeriesRow In terminal.Lin(5).Select()
                             For Each columnaSerie As DataColumn In filaSerie.GetColumnsInError
@@ -684,6 +703,11 @@ Partial Public Class ArticleImporter3
                                     Case "Impresora"
                                         WriteLog(textoTerminal & " Impresora " & CStr(filaSerie.Impresora) & " inexistente. Se omitirá", 1)
                                         filaSerie.Impresora = 0
+                                    Case Else
+                                        Dim mensaje = $"Tabla {columnaSerie.Table.TableName} código {terminalFats.CampoCodigo(1, 0)} no generado. Error en columna {columnaSerie.ColumnName}: {terminal.CadenaExcepcion}"
+                                        WriteLog(mensaje, 2)
+                                        WriteLog(mensaje, 1)
+                                        Exit Do
                                 End Select
                             Next
                         Next
