@@ -305,8 +305,9 @@ Partial Public Class ArticleImporter3
                 ocCamarero.EmployeeRow.Nexus_StaffReviewsURL = ""
 
                 ' Each failed save is retried after patching known bad columns. An employee type
-                ' is replaced by 99 and a password by "0000". Any other bad column skips the
-                ' employee.
+                ' is replaced by 99 and a password by "0000". Any other bad column, or one still
+                ' rejected after its patch, skips the employee.
+                Dim ColumnasSustituidas As New List(Of String)
                 While Not ocCamarero.Grabar()
 
                     Dim Columnas_Mal() As System.Data.DataColumn
@@ -323,7 +324,11 @@ Partial Public Class ArticleImporter3
 
                     For Each Columna As System.Data.DataColumn In Columnas_Mal
 
-                        Select Case Columna.ColumnName
+                        ' A column still rejected after its patch is handled as one without a
+                        ' known patch.
+                        Dim ColumnaError As String = If(ColumnasSustituidas.Contains(Columna.ColumnName), "", Columna.ColumnName)
+                        ColumnasSustituidas.Add(Columna.ColumnName)
+                        Select Case ColumnaError
 
                             Case "Tipo_Empleado"
                                 ocCamarero.EmployeeRow.Tipo_Empleado = 99
