@@ -775,7 +775,9 @@ Partial Public Class ArticleImporter3
         ' codes and the source value is logged. A column not listed below writes its message to
         ' both logs and leaves the While. That article is then not saved, and the For Each moves
         ' on to the next source row. When the save fails with no column in error, the method
-        ' returns the exception text and no later article is imported.
+        ' returns the exception text and no later article is imported. A column still rejected
+        ' after its fallback is handled as one not listed.
+        Dim ColumnasSustituidas As New List(Of String)
         While Not MiArticulo.Grabar(False, True, True, True)
 
           Dim ListaColumnas() As DataColumn = MiArticulo.Article.GetColumnsInError()
@@ -785,7 +787,9 @@ Partial Public Class ArticleImporter3
             ' All columns in error are handled before the save is retried. A column that hits Case
             ' Else after others already got fallbacks still abandons the whole article.
             For Each ColumnaError In ListaColumnas
-              Select Case ColumnaError.ColumnName
+              Dim NombreColumna As String = If(ColumnasSustituidas.Contains(ColumnaError.ColumnName), "", ColumnaError.ColumnName)
+              ColumnasSustituidas.Add(ColumnaError.ColumnName)
+              Select Case NombreColumna
                 Case "Cod_IVA_Compra"
                   WriteLog("Código de Iva Compra " & Origen.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
                   MiArticulo.Article.Cod_IVA_Compra = 99
@@ -1466,7 +1470,9 @@ Partial Public Class ArticleImporter3
 
         ' This uses the same retry scheme as the first pass, plus recovery for Es_Escandallado.
         ' Only the IVA, screen, family and subfamily codes get fallbacks here. A rejected supplier
-        ' or sales department falls to the Case Else branch, and the article is skipped.
+        ' or sales department falls to the Case Else branch, and the article is skipped, as does
+        ' a column still rejected after its recovery.
+        Dim ColumnasSustituidas As New List(Of String)
         While Not MiArticulo.Grabar(False, True, True, True)
 
           Dim ListaColumnas() As DataColumn = MiArticulo.Article.GetColumnsInError()
@@ -1474,7 +1480,9 @@ Partial Public Class ArticleImporter3
 
           If ListaColumnas.Length > 0 Then
             For Each ColumnaError In ListaColumnas
-              Select Case ColumnaError.ColumnName
+              Dim NombreColumna As String = If(ColumnasSustituidas.Contains(ColumnaError.ColumnName), "", ColumnaError.ColumnName)
+              ColumnasSustituidas.Add(ColumnaError.ColumnName)
+              Select Case NombreColumna
                 Case "Cod_IVA_Compra"
                   WriteLog("Código de Iva Compra " & Origen.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
                   MiArticulo.Article.Cod_IVA_Compra = 99
