@@ -258,6 +258,9 @@ Partial Public Class ArticleImporter2
                                 Continue For
                             Else
                                 idArticulo = Datos(1)
+                                ' Each header tells again, as the first pass did, whether its
+                                ' article was already in the catalogue.
+                                Articulo = lTodos.FindByCodigo(idArticulo) IsNot Nothing
                             End If
 
                             ' Over-long text fields are cut and logged, not refused. The limits
