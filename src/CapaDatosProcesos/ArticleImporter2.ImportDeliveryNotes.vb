@@ -604,6 +604,9 @@ Partial Public Class ArticleImporter2
         If structureOk = True Then
             ' Tratamiento Archivo
             If updateType = 2 Or updateType = 3 Or updateType = 4 Then
+                ' Asked once for the whole file. Yes passes the prices changed to
+                ' ProcesarPreciosModificados.
+                updateAnswer = zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(7781), Traducs.Traducs.Traduc(7789), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False)
                 If updateAnswer = DialogResult.Yes Then
                     updatePrices = True
                 Else

@@ -3,7 +3,7 @@ Imports CapaUtil
 Imports Xunit
 
 ' CapaDatosProcesos: the text-file importers of the back office's import screen (size-and-colour
-' articles), each run on a file of the layout the screen asks for.
+' articles, purchase delivery notes), each run on a file of the layout the screen asks for.
 Partial Public Class CapaDatosProcesos2Tests
 
     ''' <summary>A size-and-colour file's header of a plain article (no dimensions): 48 fields.</summary>
@@ -61,6 +61,38 @@ Partial Public Class CapaDatosProcesos2Tests
         Assert.Equal(2D, CDec(Articulos.Rows(0)("UPC")))
         Assert.Equal("PANTALON", CStr(Articulos.Rows(1)("Descripcion")).Trim())
         Assert.Equal(7.5D, CDec(Articulos.Rows(1)("PVP1")))
+        IO.Directory.Delete(Carpeta, True)
+    End Sub
+
+    <Fact>
+    Public Sub UnFicheroDeAlbaranesDeCompraQueActualizaPreciosPreguntaSiGuardarlos()
+        Dim Ta = Conectar()
+        BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
+        Ejecutar(Ta, "DELETE FROM AlbaranesC_Cabecera WHERE Serie_Albaran = 'I71'",
+                 "DELETE FROM Almacenes WHERE Codigo = 971", "INSERT INTO Almacenes (Codigo, Descripcion) VALUES (971, 'TIENDA')")
+        Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "imp_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Carpeta)
+        Dim Fichero = IO.Path.Combine(Carpeta, "albaranes.txt")
+        ' One note of supplier 97 into warehouse 971.
+        IO.File.WriteAllText(Fichero, "C;97;2026-03-01;2026-03-01;ALB-1;971;1;N" & vbCrLf & "S;1")
+        Dim Ds As New CapaDatos.DsImportaciones
+        Dim R = Ds.DTImport.NewDTImportRow()
+        Rellenar(R)
+        R.Codigo = 1
+        R.FicheroAlbaC = Fichero
+        R.FicheroRapport = IO.Path.Combine(Carpeta, "rapport.txt")
+        R.Rapport = True
+        R.Separador = ";"
+        ' Update type 2: each line's sale price becomes the article's first price.
+        R.AlbaCTipoActualiz = 2
+        Ds.DTImport.AddDTImportRow(R)
+
+        Dim Mensajes As New List(Of String)
+        BackOfficeTests.Ventanas(Sub() ArticleImporter2.ImportDeliveryNotes(R, "I71", False), Mensajes)
+
+        ' Asked once, for the whole file, whether the prices changed are to be saved too.
+        Assert.Single(Mensajes)
+        Assert.Equal(1, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM AlbaranesC_Cabecera WHERE Serie_Albaran = 'I71'"))
         IO.Directory.Delete(Carpeta, True)
     End Sub
 
