@@ -70,6 +70,25 @@ Partial Public Class PriceUpdater2
         Cabecera = dr
     End Sub
 
+    ' A new line starts with no amounts, order, lot or traceability, dated today (as
+    ' RellenaNulosCabecera fills a header); the importers set what their files hold.
+    Protected Overrides Sub ValoresInicialesLineas(nTabla As Integer, ByRef dr As DataRow)
+        For Each fColumna As DataColumn In dr.Table.Columns
+            If Not dr.IsNull(fColumna) Then Continue For
+            If fColumna.DataType Is GetType(Decimal) Then dr(fColumna) = 0D
+            If fColumna.DataType Is GetType(Date) Then dr(fColumna) = Date.Now.Date
+        Next
+    End Sub
+
+    ' Each line is saved with its total, price by units less the discount, as a purchase order
+    ' line's: 10 by 3 units with Dto 15 gives 25.5. Gift units never enter it.
+    Protected Overrides Sub AntesDeGrabarEnDiscoOMemoria(EsDeDisco As Boolean, ByRef Cancel As Boolean, ByRef MsgError As String)
+        If Lin(1) Is Nothing Then Exit Sub
+        For Each fLinea As DsAlbaranesC.AlbaranesC_LineasRow In Lin(1).Select()
+            fLinea.Total = zDecimales.FPrecioParaTotal(fLinea.Precio * fLinea.Uds * (1 - fLinea.Dto / 100))
+        Next
+    End Sub
+
     ''' <summary>
     ''' Next free note number of a series: one above the highest, or 1. pFiltro, when given, is an
     ''' extra condition on AlbaranesC_Cabecera.

@@ -67,14 +67,17 @@ Partial Public Class CapaDatosProcesos2Tests
     <Fact>
     Public Sub UnFicheroDeAlbaranesDeCompraQueActualizaPreciosPreguntaSiGuardarlos()
         Dim Ta = Conectar()
+        IvaYDepartamento(Ta)
         BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
-        Ejecutar(Ta, "DELETE FROM AlbaranesC_Cabecera WHERE Serie_Albaran = 'I71'",
+        Ejecutar(Ta, "DELETE FROM Articulos_Coeficientes WHERE Codigo = 97103", "DELETE FROM Articulos WHERE Codigo = 97103")
+        Articulo(Ta, 97103, "AGUA", 5D)
+        Ejecutar(Ta, "DELETE FROM AlbaranesC_Cabecera WHERE Serie_Albaran = 'I71'", "DELETE FROM AlbaranesC_Lineas WHERE Serie_Albaran = 'I71'",
                  "DELETE FROM Almacenes WHERE Codigo = 971", "INSERT INTO Almacenes (Codigo, Descripcion) VALUES (971, 'TIENDA')")
         Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "imp_" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(Carpeta)
         Dim Fichero = IO.Path.Combine(Carpeta, "albaranes.txt")
-        ' One note of supplier 97 into warehouse 971.
-        IO.File.WriteAllText(Fichero, "C;97;2026-03-01;2026-03-01;ALB-1;971;1;N" & vbCrLf & "S;1")
+        ' One note of supplier 97 into warehouse 971: 3 waters at 10 less 15%, to be sold at 6.
+        IO.File.WriteAllText(Fichero, "C;97;2026-03-01;2026-03-01;ALB-1;971;1;N" & vbCrLf & "L;97103;AGUA;3;10;15;10;0;6;971" & vbCrLf & "S;1")
         Dim Ds As New CapaDatos.DsImportaciones
         Dim R = Ds.DTImport.NewDTImportRow()
         Rellenar(R)
@@ -93,6 +96,9 @@ Partial Public Class CapaDatosProcesos2Tests
         ' Asked once, for the whole file, whether the prices changed are to be saved too.
         Assert.Single(Mensajes)
         Assert.Equal(1, Ta.EjecutarEscalarInt("SELECT COUNT(*) FROM AlbaranesC_Cabecera WHERE Serie_Albaran = 'I71'"))
+        ' Its line is saved with its total, and the water's first price becomes the file's.
+        Assert.Equal(25.5D, CDec(Ta.EjecutarEscalar("SELECT Total FROM AlbaranesC_Lineas WHERE Serie_Albaran = 'I71'")))
+        Assert.Equal(6D, CDec(Ta.EjecutarEscalar("SELECT PVP1 FROM Articulos WHERE Codigo = 97103")))
         IO.Directory.Delete(Carpeta, True)
     End Sub
 
