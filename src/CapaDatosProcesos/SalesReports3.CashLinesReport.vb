@@ -184,7 +184,7 @@ Public Class SalesReports3
                 xBase = xBase + oCabecera.Total_Documento
                 xNumTic = xNumTic + oCabecera.NumTic
                 xTipoDoc = Convert.ToInt32(oCabecera.Tipo)
-                If Not oCabecera.IsTerminalNull Then
+                If Not oCabecera.IsDescripcionNull Then
                     DescTerminal = oCabecera.Descripcion
                 Else
                     DescTerminal = ""
