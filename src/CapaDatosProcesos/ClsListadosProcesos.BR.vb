@@ -107,9 +107,8 @@ Partial Public Class SalesReports3
                 End If
 
                 If HayQueNumerar Then
-                    ' The number comes from the TerminalInicial parameter, not from
-                    ' Terminales(rb), so every terminal block shows the same value.
-                    identerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(MyBase.Parametro("TerminalInicial")))
+                    ' Each terminal block takes the next listing number of its own terminal.
+                    identerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(Terminales(rb))
                     ClsImp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(identerminal))
                 End If
 

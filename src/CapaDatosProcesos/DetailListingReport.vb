@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
                 If MostrarHoraImpresion Then ig.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 
                 If hayQueNumerar Then
-                    numeroListado = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    numeroListado = TerminalMaintenanceValidator.ObtenerNumeroListado(terminales(indice))
                     ig.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(numeroListado))
                 End If
 

@@ -115,7 +115,7 @@ Partial Public Class SalesReports3
 
                 ' Se Imprime el terminal actual que se va a cerrar
                 If Numerando Then
-                    NumTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Me.Parametro("TerminalInicial")))
+                    NumTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(term(y))
                     m_clsImpresionGeneral.EscribirTexto(Traduc(5897) & NumTerm)
                 End If
 

@@ -141,7 +141,7 @@ Partial Public Class SalesReports3
 
                 'Forzamos Numeración por Cada Terminal
                 If HayQueNumerar Then
-                    TerminalFiscal = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
+                    TerminalFiscal = TerminalMaintenanceValidator.ObtenerNumeroListado(ArrayTerm(IndiceTerm))
                     zClsImp.EscribirTexto(Traduc(5897) & TerminalFiscal) 'Cod. Fiscal
                 End If
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)

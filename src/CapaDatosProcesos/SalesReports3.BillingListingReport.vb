@@ -272,9 +272,8 @@ Partial Public Class SalesReports3
                 If MostrarHoraImpresion Then Imp.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
                 If PintarN Then
-                    ' The number always comes from TerminalInicial, not from this block's
-                    ' terminal.
-                    Dim Num As Integer = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Me.Parametro("TerminalInicial")))
+                    ' The number is the next listing number of this block's terminal.
+                    Dim Num As Integer = TerminalMaintenanceValidator.ObtenerNumeroListado(Terminales2(Contaux))
                     Imp.EscribirTexto(Traduc(5897) & Num) ' Nº de Factura
                 End If
 

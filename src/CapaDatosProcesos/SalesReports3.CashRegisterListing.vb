@@ -131,11 +131,11 @@ Partial Public Class SalesReports3
                 Impresion.EscribirTexto(DescripcionTerminal)
                 If MostrarHoraImpresion Then Impresion.EscribirTexto(String.Concat(Traduc(5896), Date.Now.ToLongTimeString))
                 If HayQueNumerarTerminales = True Then
-                    NumCorTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    NumCorTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(Arr_Terminal(Terminal))
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))
                 End If
                 If HayQueNumerarTurnos = True Then
-                    NumCorTerminal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
+                    NumCorTerminal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, Arr_Terminal(Terminal), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))
                 End If
                 Impresion.EscribirTexto(VarTrabajo.Ralla)

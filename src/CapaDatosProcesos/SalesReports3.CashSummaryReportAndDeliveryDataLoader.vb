@@ -115,11 +115,13 @@ Partial Public Class SalesReports3
 
                 'Si marca la opcion de numerar deberemos de hallar aquí cual es el numero de inicio del primer tiket
                 If HayQueNumerar Then
-                    Numeroini = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    Numeroini = TerminalMaintenanceValidator.ObtenerNumeroListado(ArrayTerminales(IT1))
                     impresion.EscribirTexto(Traduc(5897) & Numeroini)
                 End If
                 If HayQueNumerarDos Then
-                    Numeroini = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
+                    ' The shift numbering keeps a number by the terminal as written, so the terminal
+                    ' read with decimals (Numerico3) goes as a whole number, as TerminalInicial does.
+                    Numeroini = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, CInt(ArrayTerminales(IT1)), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
                     impresion.EscribirTexto(Traduc(5897) & Numeroini)
                 End If
 

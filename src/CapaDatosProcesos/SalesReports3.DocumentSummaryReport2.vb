@@ -88,9 +88,8 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Cadena)
                 If MostrarHoraImpresion Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
                 If Numerar Then
-                    ' The printed terminal number comes from TerminalInicial, so it is the same in
-                    ' every block.
-                    TerminalImpresion = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
+                    ' Each block prints the next listing number of its own terminal.
+                    TerminalImpresion = TerminalMaintenanceValidator.ObtenerNumeroListado(a_Terminales(k))
                     oS.EscribirTexto(Traduc(5897) + CStr(TerminalImpresion))
                 End If
                 oS.EscribirTexto(VarTrabajo.Ralla)

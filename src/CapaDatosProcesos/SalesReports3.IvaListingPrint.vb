@@ -110,9 +110,8 @@ Partial Public Class SalesReports3
                     Call aImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If
                 If HayQueNumerar Then
-                    ' The number comes from the TerminalInicial parameter, not from the terminal
-                    ' being printed. Every terminal on the listing gets the same number.
-                    NumTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    ' Each terminal on the listing gets the next listing number of its own terminal.
+                    NumTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(Terminales(Ind_Todos))
                     Call aImpresion.EscribirTexto(Traduc(5897) & CStr(NumTerm))
                 End If
 

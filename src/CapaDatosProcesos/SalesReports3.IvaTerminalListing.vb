@@ -107,9 +107,8 @@ Partial Public Class SalesReports3
                 End If
 
                 If HayQueNumerar Then
-                    ' Every section gets the number derived from TerminalInicial, not from the
-                    ' terminal being printed.
-                    Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    ' Every section gets the next listing number of the terminal being printed.
+                    Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(Terminales(Idx))
 
                     xImpresoraGeneral.EscribirTexto(Traduc(5897) & Numero)
                 End If

@@ -116,7 +116,7 @@ Partial Public Class SalesReports3
 
                 ' NUMERACION
                 If Imprimir_Numero_Documento = True Then
-                    Contador_Pagina = TerminalMaintenanceValidator.ObtenerNumeroListado(Me.Parametro("TerminalInicial"))
+                    Contador_Pagina = TerminalMaintenanceValidator.ObtenerNumeroListado(Array_Terminal(iterminal))
                     Img.EscribirTexto(Traduc(5897) & Contador_Pagina)
                 End If
 

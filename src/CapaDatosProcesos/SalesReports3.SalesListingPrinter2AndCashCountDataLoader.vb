@@ -146,9 +146,8 @@ Partial Public Class SalesReports3
                 If HayQueNumerar Then
 
 
-                    ' The numbering always comes from TerminalInicial, not term(row), so every
-                    ' terminal block prints the same number.
-                    NumeraTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    ' Each terminal block prints the next listing number of term(row).
+                    NumeraTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(term(row))
 
                     imp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(NumeraTerm))
 

@@ -102,7 +102,7 @@ Partial Public Class SalesReports3
                 End If
 
                 If bNumerarAnuladas Then
-                    iNumFactAnuladas = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    iNumFactAnuladas = TerminalMaintenanceValidator.ObtenerNumeroListado(Terminales(I))
 
                     pImp.EscribirTexto(Traduc(5897) & CStr(iNumFactAnuladas))
 

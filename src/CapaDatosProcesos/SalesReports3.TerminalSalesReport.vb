@@ -440,7 +440,7 @@ Partial Public Class SalesReports3
 
                     ' The For bound above was read once when the loop began, so reusing
                     ' TerminalInicial here does not change how many terminals are printed.
-                    TerminalInicial = TerminalMaintenanceValidator.ObtenerNumeroListado(CType(Parametro("TerminalInicial"), Decimal))
+                    TerminalInicial = TerminalMaintenanceValidator.ObtenerNumeroListado(TerminalesFichero(term))
 
 
                     Imp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CType(TerminalInicial, String))

@@ -262,10 +262,9 @@ Partial Public Class SalesReports3
                 If MostrarHoraImpresion Then
                     Zimpresora.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If
-                ' The number comes from the TerminalInicial parameter, not ListaTerminales(j), so
-                ' every terminal page shows the same value.
+                ' Each terminal page takes the next listing number of its own terminal.
                 If HayQueNumerar Then
-                    NumTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    NumTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(ListaTerminales(j))
                     Zimpresora.EscribirTexto(Traduc(5897) & CStr(NumTerminal))
                 End If
                 Zimpresora.EscribirTexto(VarTrabajo.Ralla)

@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
 
 
                 If HayQueNumerar = True Then
-                    Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
+                    Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(Terminales(iteTerMin))
                     Imp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(Numero))
                 End If
 
