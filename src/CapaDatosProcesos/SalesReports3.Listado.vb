@@ -300,8 +300,9 @@ Partial Public Class SalesReports3
             Dim sWhereCaja As String = sWhere & " AND Num_Concepto <> 999"
             Ta.FillMasivo(DtResumenCaja, "*", "Caja_Lineas", sWhereCaja, "Terminal,FormaPago", False, True, "")
             ' When set, archived periods of the selected terminals whose start date lies inside
-            ' the date range are re-copied and their lines merged into the table read from the
-            ' database.
+            ' the date range are re-copied and their lines of the chosen shift and concepts merged
+            ' into the table read from the database.
+            Dim sTurnoArchivo As String = If(ParametroSQL("Turno") = "'T'", "", " AND Turno = " & ParametroSQL("Turno"))
             If CierreCentralizado Then    'COGEMOS LAS DE ARCHIVO
                 Dim oSG As New CashClosing(True, True, True, False)
                 Dim nActualizableNube As Decimal = 0
@@ -311,7 +312,7 @@ Partial Public Class SalesReports3
                     If oSG.bCopiaDePeriodosNecesarios Then
                         If oSG.dtFecha_Inicial_Periodo >= ParametroDate("FechaInicial") AndAlso oSG.dtFecha_Inicial_Periodo <= ParametroDate("FechaFinal") Then
                             oSG.RecopiarArchivos()
-                            DtResumenCaja.Merge(oSG.Lin(1), False)
+                            DtResumenCaja.Merge(New DataView(oSG.Lin(1), "Num_Concepto <> 999" & sTurnoArchivo, "", DataViewRowState.CurrentRows).ToTable(), False)
                         End If
                     End If
                 Next
@@ -341,7 +342,7 @@ Partial Public Class SalesReports3
                     If oSG.bCopiaDePeriodosNecesarios Then
                         If oSG.dtFecha_Inicial_Periodo >= ParametroDate("FechaInicial") AndAlso oSG.dtFecha_Inicial_Periodo <= ParametroDate("FechaFinal") Then
                             oSG.RecopiarArchivos()
-                            oDtRDFP.Merge(oSG.Lin(1), False)
+                            oDtRDFP.Merge(New DataView(oSG.Lin(1), "(Num_Concepto <= 101 OR Num_Concepto = 106)" & sTurnoArchivo, "", DataViewRowState.CurrentRows).ToTable(), False)
                         End If
                     End If
                 Next

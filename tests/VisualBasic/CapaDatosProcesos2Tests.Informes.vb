@@ -1,0 +1,80 @@
+Imports CapaDatosProcesos
+Imports CapaUtil
+Imports Xunit
+
+' CapaDatosProcesos: listings and cash closings filled from the database (terminals 77 to 79,
+' series R7x, articles 9773xx).
+Partial Public Class CapaDatosProcesos2Tests
+
+    ''' <summary>A till line saved with every field its table requires; Ajustar sets its own fields.</summary>
+    Private Shared Sub LineaInformes(Ta As zTableAdapter, Ajustar As Action(Of CapaDatos.DsDocumentos.Documentos_LineasRow))
+        Dim Lineas As New CapaDatos.DsDocumentos.Documentos_LineasDataTable
+        Dim L = Lineas.NewDocumentos_LineasRow()
+        L.Linea = 1 : L.Tipo = 1
+        Ajustar(L)
+        zDatos.ControlaNulosFila(L)
+        Ajustar(L)
+        Dim Cols = Lineas.Columns.Cast(Of DataColumn)().Where(Function(k) Not k.AllowDBNull OrElse Not L.IsNull(k)).ToList()
+        Ta.EjecutarEscalarConParametros($"INSERT INTO Documentos_Lineas ({String.Join(", ", Cols.Select(Function(k) k.ColumnName))}) VALUES ({String.Join(", ", Cols.Select(Function(k) "@" & k.ColumnName))})",
+                                        Cols.Select(Function(k) New SqlClient.SqlParameter("@" & k.ColumnName, If(L.IsNull(k), CObj(Guid.NewGuid().ToByteArray()), L(k)))).ToList())
+    End Sub
+
+    ''' <summary>The day of terminal Caja with its cash lines (line, shift, payment method, concept, in, out).</summary>
+    Private Shared Sub CajaInformes(Ta As zTableAdapter, Caja As Integer, Fecha As String, ParamArray Lineas() As (Integer, Integer, Integer, Integer, Decimal, Decimal))
+        Ejecutar(Ta, $"DELETE FROM Caja_Arqueo WHERE Terminal = {Caja}", $"DELETE FROM Caja_Lineas WHERE Terminal = {Caja}", $"DELETE FROM Caja_SubLineas WHERE Terminal = {Caja}",
+                 $"DELETE FROM Caja_LineasArqueo WHERE Terminal = {Caja}")
+        Dim Arqueo As New CapaDatos.DsCaja.Caja_ArqueoDataTable
+        Dim R = Arqueo.NewCaja_ArqueoRow()
+        Rellenar(R)
+        R.Terminal = Caja
+        R.Fecha = Date.Parse(Fecha, Globalization.CultureInfo.InvariantCulture)
+        Arqueo.AddCaja_ArqueoRow(R)
+        Assert.True(Ta.Update(Arqueo, "*", "Caja_Arqueo") = 1, Ta.ErrorDescripcion)
+        For Each l In Lineas
+            Ejecutar(Ta, $"INSERT INTO Caja_Lineas (Terminal, Fecha, Linea, Turno, FormaPago, Desc_FormaPago, Num_Concepto, Concepto, Importe_Entrada, Importe_Salida) VALUES ({Caja}, '{Fecha}', {l.Item1}, {l.Item2}, {l.Item3}, 'FP{l.Item3}', {l.Item4}, '1 R7', {l.Item5.ToString(Globalization.CultureInfo.InvariantCulture)}, {l.Item6.ToString(Globalization.CultureInfo.InvariantCulture)})")
+        Next
+    End Sub
+
+    ''' <summary>Terminal Codigo (of local Local) with every other field at its empty value.</summary>
+    Private Shared Sub TerminalInformes(Ta As zTableAdapter, Codigo As Integer, Local As Decimal)
+        Ejecutar(Ta, $"DELETE FROM Terminales WHERE Codigo = {Codigo}")
+        Dim Terminales As New CapaDatos.DsTerminales.TerminalesDataTable
+        Dim R = Terminales.NewTerminalesRow()
+        Rellenar(R)
+        R.Codigo = Codigo
+        R.Descripcion = $"CAJA R{Codigo}"
+        R.Codigo_Local = Local
+        Terminales.AddTerminalesRow(R)
+        Assert.True(Ta.Update(Terminales, "*", "Terminales") = 1, Ta.ErrorDescripcion)
+    End Sub
+
+    <Fact>
+    Public Sub ElResumenDeCajaTomaDelArchivoSoloLasLineasDelTurnoYConceptosListados()
+        Dim Ta = Conectar()
+        TerminalInformes(Ta, 78, 0)
+        ' The terminal's last (archived) day: cash sales of 10 in shift 1 and 20 in shift 2, a withdrawal of 4
+        ' and electronic money of 7 in shift 1.
+        CajaInformes(Ta, 78, "2026-04-08 00:00:00.000", (1, 1, 1, 1, 10D, 0D), (2, 2, 1, 1, 20D, 0D), (3, 1, 1, 203, 0D, 4D), (4, 1, 2, 999, 7D, 0D))
+
+        Dim Antes = ParameterListing.CierreCentralizado
+        ParameterListing.CierreCentralizado = True
+        Try
+            Using Listado As New SalesReports3.CashSummaryReport()
+                For Each p In {("OpcionListar", CObj("T")), ("Turno", "1"), ("TerminalInicial", 78D), ("TerminalFinal", 78D), ("FechaInicial", #4/1/2026#), ("FechaFinal", #4/30/2026#), ("HayQueNumerarDos", False)}
+                    Listado.AsignarParametro(p.Item1, p.Item2)
+                Next
+                Dim Log As String = ConAvisos(Sub() Listado.ImprimirSinVisualizar())
+                Assert.True(Log = "", Log)
+
+                ' The shift's cash lines without electronic money, and its cash sales by payment method.
+                Dim Caja = Listado.DatosListado.Single(Function(d) d.Nombre = "xResumenCaja").Datos.Select("", "Linea")
+                Assert.Equal({1D, 3D}, Caja.Select(Function(f) CDec(f("Linea"))).ToArray())
+                Dim Formas = Listado.DatosListado.Single(Function(d) d.Nombre = "xResumenFP").Datos.Select("", "Codigo")
+                Assert.Equal({"1:10"}, Formas.Select(Function(f) $"{CDec(f("Numerico3")):0}:{CDec(f("Numerico2")):0}").ToArray())
+            End Using
+        Finally
+            ParameterListing.CierreCentralizado = Antes
+        End Try
+    End Sub
+
+End Class
