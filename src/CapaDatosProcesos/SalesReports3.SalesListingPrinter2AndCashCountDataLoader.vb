@@ -431,6 +431,7 @@ Partial Public Class SalesReports3
 
             blArq.SumarRangoFormasPago(Turno, CashClosing.CashConcept.Fp112, CashClosing.CashConcept.Fp112, True, Decimal.One, Importe)
             Entradas(15) += Importe
+            Importe = Decimal.Zero
 
             'Devoluciones en efectivo                   203,204,,
             blArq.SumarRangoFormasPago(Turno, CashClosing.CashConcept.Fp000, CashClosing.CashConcept.Fp099, True, 2, Entradas(16))

@@ -325,6 +325,7 @@ Partial Public Class SalesReports3
                 dParcial = 0D
                 oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.Bono, CashClosing.CashConcept.Bono, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
+                dParcial = 0D
 
                 oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 2D, dNumAperturas(16))
                 oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.SalidaCaja, CashClosing.CashConcept.SalidaBanco, True, 2D, dParcial)
