@@ -72,6 +72,7 @@ Partial Public Class SalesReports3
                 imp = 0
                 Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.CambioMoneda, CashClosing.CashConcept.CambioMoneda, True, 1, imp)
                 prmRst(15) += imp
+                imp = 0
                 Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 2, prmRst(16))
                 Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.RetDepeRedondeo1, CashClosing.CashConcept.RetDepeRedondeo2, True, 2, imp)
                 prmRst(16) += imp

@@ -54,8 +54,8 @@ Partial Public Class CapaDatosProcesos2Tests
         ' Shift 1 of terminal 77: a voucher inflow of 5, a currency exchange of 6 and a cash withdrawal of 3.
         CajaInformes(Ta, 77, "2026-04-07 00:00:00.000", (1, 1, 0, 112, 5D, 0D), (2, 1, 0, 109, 6D, 0D), (3, 1, 0, 203, 0D, 3D))
 
-        ' The cash closings (vouchers among the inflows).
-        For Each Cierre In {(CType(New SalesReports3.CashClosingPrinter(), ReportUtilCRXI.zClsListadoCrystal), 11D), (New SalesReports3.CashCountDataLoader(), 11D)}
+        ' The cash closings (vouchers among the inflows) and the shift closing (the currency exchange among them).
+        For Each Cierre In {(CType(New SalesReports3.CashClosingPrinter(), ReportUtilCRXI.zClsListadoCrystal), 11D), (New SalesReports3.CashCountDataLoader(), 11D), (ReportFactory.CreateReport(ReportFactory.ReportKind.Kind1005), 6D)}
             Using Listado = Cierre.Item1
                 For Each p In {("FECHA", CObj(#4/7/2026#)), ("TERMINAL", 77D), ("TURNO", 1D), ("FechaInicial", #4/7/2026#), ("TerminalInicial", 77D), ("Turno", 1D), ("DEPOSITO", 0D), ("HayQueNumerarDos", False)}
                     Listado.AsignarParametro(p.Item1, p.Item2)
