@@ -454,7 +454,7 @@ Partial Public Class SalesReports
                             NomDepar = ""
                         End If
 
-                        If Not Fila1.IsNomDeparAuxNull Then
+                        If Not Fila1.IsDescripcion_AuxiliarNull Then
                             Descripcion = Fila1.Descripcion_Auxiliar
                         Else
                             Descripcion = ""

@@ -98,4 +98,31 @@ Partial Public Class CapaDatosProcesos2Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LasVentasDeArticulosPorLocalListanUnAuxiliarSinDescripcion()
+        Dim Ta = Conectar()
+        IvaYDepartamento(Ta)
+        TerminalInformes(Ta, 79, 979)
+        Ejecutar(Ta, "DELETE FROM Locales WHERE Codigo = 979", "INSERT INTO Locales (Codigo, Descripcion) VALUES (979, 'LOCAL R79')",
+                 "DELETE FROM Documentos_Lineas WHERE Serie = 'R79'")
+        ' A combined line of article 977301 with the auxiliary article 977302 of department 1, whose description is empty (NULL).
+        LineaInformes(Ta, Sub(L)
+                              L.Serie = "R79" : L.Numero = 1 : L.Terminal = 79 : L.Fecha = #4/9/2026# : L.PLU = 977301 : L.Departamento = 1 : L.Unidades = 2
+                              L.PLU_Aux_Combinado = 977302 : L.Departamento_Aux_Combinado = 1
+                          End Sub)
+        Ejecutar(Ta, "UPDATE Documentos_Lineas SET Descripcion_Auxiliar = NULL WHERE Serie = 'R79'")
+
+        Using Listado = ReportFactory.CreateReport(ReportFactory.ReportKind.Kind1033)
+            For Each p In {("LocalIni", CObj(979D)), ("LocalFin", 979D), ("FechaIni", #4/9/2026#), ("FechaFin", #4/9/2026#), ("DeparIni", 1D), ("DeparFin", 1D), ("ArtiIni", 977301D), ("ArtiFin", 977399D)}
+                Listado.AsignarParametro(p.Item1, p.Item2)
+            Next
+            Dim Log As String = ConAvisos(Sub() Listado.ImprimirSinVisualizar())
+            Assert.True(Log = "", Log)
+
+            ' The article and its auxiliary, each with its 2 units in the local's column; the auxiliary has no name.
+            Dim Filas = Listado.DatosListado(0).Datos.Select("", "Codigo")
+            Assert.Equal({"977301:2:BEBIDAS:", "977302:2:BEBIDAS:"}, Filas.Select(Function(f) $"{CDec(f("Numerico7")):0}:{CDec(f("Numerico1")):0}:{f("Cadena1")}:{f("Cadena2")}").ToArray())
+        End Using
+    End Sub
+
 End Class
