@@ -567,7 +567,7 @@ Partial Public Class SalesReports
                         & " AND Clientes.Tipo_Cliente >= " & ParametroSQL("TipoInicial") & " AND Clientes.Tipo_Cliente <= " & ParametroSQL("TipoFinal")
 
             Tablas = "Documentos_Cabecera INNER JOIN Clientes ON Documentos_Cabecera.Codigo_Cliente = Clientes.Codigo"
-            Ta.FillMasivo(DsDoc, "Documentos_Cabecera.*", Tablas, CondiSDO, "Documentos_Cabecera.Codigo_Cliente,Documentos_Cabecera.Terminal", False, True, "")
+            Ta.FillMasivo(DsDoc, "Documentos_Cabecera.*", Tablas, CondiSDO, "Documentos_Cabecera.Codigo_Cliente,Documentos_Cabecera.SubCliente,Documentos_Cabecera.Terminal", False, True, "")
 
             Dim PLUArt() As Decimal
             Dim DescArt() As String
@@ -581,8 +581,9 @@ Partial Public Class SalesReports
             For Each LoCliente In DsDoc.Rows
                 If LoCliente.Codigo_Cliente > 0 Then
                     ' A customer change takes precedence, and the ElseIf tests the subcustomer
-                    ' only when the customer is unchanged. SDOCliente is 0 before the first row,
-                    ' so that row never triggers it, and neither does a pending subcustomer of 0.
+                    ' only when the customer is unchanged. ComCliente is 0 before the first row,
+                    ' so that row never triggers it; a pending subcustomer of 0 (the customer's
+                    ' own documents) closes its group as any other.
                     If (ComCliente <> 0 AndAlso ComCliente <> LoCliente.Codigo_Cliente) Then
 
                         LiCliente = LiCliente + 1
@@ -605,7 +606,7 @@ Partial Public Class SalesReports
                         UdsArt = Nothing
                         ImpArt = Nothing
                         LiArt = -1
-                    ElseIf SDOCliente <> 0 AndAlso SDOCliente <> LoCliente.SubCliente Then
+                    ElseIf ComCliente <> 0 AndAlso SDOCliente <> LoCliente.SubCliente Then
                         LiCliente = LiCliente + 1
                         NomCliente = CustomerMaintenance.NombreCliente(ComCliente, False, False)
                         NumCliente = CustomerMaintenance.NumeroSubCliente(ComCliente, SDOCliente)

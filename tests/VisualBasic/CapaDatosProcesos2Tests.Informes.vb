@@ -125,4 +125,43 @@ Partial Public Class CapaDatosProcesos2Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LasLineasPorSubclienteJuntanCadaSubclienteEnUnGrupo()
+        Dim Ta = Conectar()
+        Ejecutar(Ta, "DELETE FROM Clientes WHERE Codigo = 97701", "INSERT INTO Clientes (Codigo, Nombre_Fiscal, Tipo_Cliente) VALUES (97701, 'CLIENTE R77', 1)",
+                 "DELETE FROM Documentos_Cabecera WHERE Serie = 'R77'", "DELETE FROM Documentos_Lineas WHERE Serie = 'R77'")
+        ' The customer's own sale (subcustomer 0) and those of subcustomers 1 and 2, on terminals 77 to 79: by
+        ' terminal, subcustomer 1 comes before and after subcustomer 2.
+        For Each d In {(1, 77, 1, 1D, 2D), (2, 78, 2, 1D, 2D), (3, 79, 1, 2D, 4D), (4, 78, 0, 5D, 10D)}
+            Dim Cabeceras As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+            Dim C = Cabeceras.NewDocumentos_CabeceraRow()
+            Rellenar(C)
+            For Each k In Cabeceras.Columns.Cast(Of DataColumn)().Where(Function(t) t.DataType Is GetType(Byte()))
+                C(k) = Guid.NewGuid().ToByteArray()
+            Next
+            C.Serie = "R77" : C.Numero = d.Item1 : C.Tipo = 1 : C.Terminal = d.Item2 : C.Fecha = #4/10/2026# : C.Turno = 1
+            C.Codigo_Cliente = 97701 : C.SubCliente = d.Item3 : C.Servicio_Domicilio = False
+            Cabeceras.AddDocumentos_CabeceraRow(C)
+            Assert.True(Ta.Update(Cabeceras, "*", "Documentos_Cabecera") = 1, Ta.ErrorDescripcion)
+            LineaInformes(Ta, Sub(L)
+                                  L.Serie = "R77" : L.Numero = d.Item1 : L.Terminal = d.Item2 : L.Fecha = #4/10/2026# : L.PLU = 977303 : L.Descripcion = "TE"
+                                  L.Unidades = d.Item4 : L.Total_Real_Linea = d.Item5
+                              End Sub)
+        Next
+        ' Not a home delivery, written as the text the listing compares it with.
+        Ejecutar(Ta, "UPDATE Documentos_Cabecera SET Servicio_Domicilio = 'False' WHERE Serie = 'R77'")
+
+        Using Listado = ReportFactory.CreateReport(ReportFactory.ReportKind.Kind175)
+            For Each p In {("ClienteInicial", CObj(97701D)), ("ClienteFinal", 97701D), ("TermInicial", 77D), ("TermFinal", 79D), ("FechaInicial", #4/10/2026#), ("FechaFinal", #4/10/2026#), ("TipoInicial", 1D), ("TipoFinal", 1D)}
+                Listado.AsignarParametro(p.Item1, p.Item2)
+            Next
+            Dim Log As String = ConAvisos(Sub() Listado.ImprimirSinVisualizar())
+            Assert.True(Log = "", Log)
+
+            ' One group a subcustomer (group:subcustomer:units:amount).
+            Dim Filas = Listado.DatosListado(0).Datos.Select("Numerico2 = 977303", "Codigo")
+            Assert.Equal({"1:0:5:10", "2:1:3:6", "3:2:1:2"}, Filas.Select(Function(f) $"{CDec(f("Codigo")):0}:{CDec(f("Numerico5")):0}:{CDec(f("Numerico3")):0}:{CDec(f("Numerico4")):0}").ToArray())
+        End Using
+    End Sub
+
 End Class
