@@ -327,7 +327,10 @@ Partial Public Class SalesReports
                End If
             Next
             'Añado los datos
-            DtGeneral.AddGeneralRow(D1, FechaMinima, aArticulo(I), D2, D3, aDepartamento(I), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, aNombre(I), aDescDepartamento(I), "", "", "", "", "", "", "", "")
+            If D2 <> 0 Or D3 <> 0 Then
+               D1 += 1
+               DtGeneral.AddGeneralRow(D1, FechaMinima, aArticulo(I), D2, D3, aDepartamento(I), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, aNombre(I), aDescDepartamento(I), "", "", "", "", "", "", "", "")
+            End If
             D2 = 0
             D3 = 0
          Next
@@ -402,7 +405,10 @@ Partial Public Class SalesReports
                End If
             Next
             'Añado los datos
-            DtGeneral.AddGeneralRow(D1, FechaMinima, aArticulo(I), D2, D3, aDepartamento(I), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, aNombre(I), aDescDepartamento(I), "", "", "", "", "", "", "", "")
+            If D2 <> 0 Or D3 <> 0 Then
+               D1 += 1
+               DtGeneral.AddGeneralRow(D1, FechaMinima, aArticulo(I), D2, D3, aDepartamento(I), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, aNombre(I), aDescDepartamento(I), "", "", "", "", "", "", "", "")
+            End If
             D2 = 0
             D3 = 0
          Next
@@ -482,7 +488,10 @@ Partial Public Class SalesReports
                End If
             Next
             'Añado los datos
-            DtGeneral.AddGeneralRow(D1, FechaMinima, aArticulo(I), D2, D3, aDepartamento(I), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, aNombre(I), aDescDepartamento(I), "", "", "", "", "", "", "", "")
+            If D2 <> 0 Or D3 <> 0 Then
+               D1 += 1
+               DtGeneral.AddGeneralRow(D1, FechaMinima, aArticulo(I), D2, D3, aDepartamento(I), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, aNombre(I), aDescDepartamento(I), "", "", "", "", "", "", "", "")
+            End If
             D2 = 0
             D3 = 0
          Next
@@ -560,7 +569,10 @@ Partial Public Class SalesReports
                End If
             Next
             'Añado los datos
-            DtGeneral.AddGeneralRow(D1, FechaMinima, aArticulo(I), D2, D3, aDepartamento(I), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, aNombre(I), aDescDepartamento(I), "", "", "", "", "", "", "", "")
+            If D2 <> 0 Or D3 <> 0 Then
+               D1 += 1
+               DtGeneral.AddGeneralRow(D1, FechaMinima, aArticulo(I), D2, D3, aDepartamento(I), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, aNombre(I), aDescDepartamento(I), "", "", "", "", "", "", "", "")
+            End If
             D2 = 0
             D3 = 0
          Next

@@ -164,4 +164,32 @@ Partial Public Class CapaDatosProcesos2Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LasVentasDePluEnDosPeriodosNumeranSusFilasYOmitenLasDeCeroUnidades()
+        Dim Ta = Conectar()
+        IvaYDepartamento(Ta)
+        Ejecutar(Ta, "DELETE FROM Articulos_Coeficientes WHERE Codigo IN (977311, 977312)", "DELETE FROM Articulos WHERE Codigo IN (977311, 977312)",
+                 "DELETE FROM Documentos_Menus WHERE Serie = 'R78'", "DELETE FROM Documentos_Suplementos WHERE Serie = 'R78'")
+        Articulo(Ta, 977311, "MENU R7", 10D)
+        Articulo(Ta, 977312, "POSTRE R7", 3D)
+        ' Menus: 2 of 977311 in the first period and 3 in the second; 977312 sold and returned (nets 0).
+        ' Supplements: 4 of 977312 in the first period.
+        For Each m In {("Menus", 1, 977311, "2026-04-10", 2D), ("Menus", 2, 977311, "2026-04-20", 3D), ("Menus", 3, 977312, "2026-04-10", 1D), ("Menus", 4, 977312, "2026-04-10", -1D), ("Suplementos", 1, 977312, "2026-04-11", 4D)}
+            Ejecutar(Ta, $"INSERT INTO Documentos_{m.Item1} (Serie, Numero, Linea_Documentos, Linea, Terminal, Fecha, PLU, Unidades) VALUES ('R78', {m.Item2}, 1, 1, 78, '{m.Item4} 00:00:00.000', {m.Item3}, {m.Item5.ToString(Globalization.CultureInfo.InvariantCulture)})")
+        Next
+
+        Using Listado = ReportFactory.CreateReport(ReportFactory.ReportKind.Kind1014)
+            For Each p In {("SerieInicial", CObj("R78")), ("SerieFinal", "R78"), ("FechaInicial", #4/10/2026#), ("FechaFinal", #4/15/2026#), ("FechaInicial2", #4/16/2026#), ("FechaFinal2", #4/30/2026#),
+                           ("PluInicial", 977311D), ("PluFinal", 977312D), ("DeparInicial", 1D), ("DeparFinal", 1D), ("TerminalInicial", 78D), ("TerminalFinal", 78D)}
+                Listado.AsignarParametro(p.Item1, p.Item2)
+            Next
+            Dim Log As String = ConAvisos(Sub() Listado.ImprimirSinVisualizar())
+            Assert.True(Log = "", Log)
+
+            ' Numbered rows (number:article:first period:second period), none for the menu that nets 0.
+            Dim Filas = Listado.DatosListado(0).Datos.Select("", "Numerico1, Codigo")
+            Assert.Equal({"1:977311:2:3", "2:977312:4:0"}, Filas.Select(Function(f) $"{CDec(f("Codigo")):0}:{CDec(f("Numerico1")):0}:{CDec(f("Numerico2")):0}:{CDec(f("Numerico3")):0}").ToArray())
+        End Using
+    End Sub
+
 End Class
