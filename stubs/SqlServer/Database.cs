@@ -16,6 +16,7 @@ namespace SqlServerStandIn
         public readonly string Name, SchemaFile, DataFile;
         volatile HashSet<string> _textColumns = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
         volatile HashSet<string> _otherColumns = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+        volatile HashSet<string> _bitColumns = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
         public Database(Options o, string name, string schemaFile, string dataFile) { Options = o; Name = name; SchemaFile = schemaFile; DataFile = dataFile; }
 
         public string ConnectionString => new SqliteConnectionStringBuilder { DataSource = DataFile, Mode = SqliteOpenMode.ReadWriteCreate, Pooling = false, DefaultTimeout = 30 }.ToString();
@@ -85,6 +86,7 @@ namespace SqlServerStandIn
         {
             var text = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
             var other = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+            var bit = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
             using (var c = new SqliteConnection(ConnectionString))
             {
                 c.Open();
@@ -96,12 +98,14 @@ namespace SqlServerStandIn
                         {
                             var ct = ColType.FromDeclared(r.IsDBNull(1) ? "" : r.GetString(1));
                             if (ct != null && ct.IsText) text.Add(r.GetString(0)); else other.Add(r.GetString(0));
+                            if (ct != null && ct.Kind == Kind.Bit) bit.Add(r.GetString(0));
                         }
                 }
             }
-            _textColumns = text; _otherColumns = other;
+            _textColumns = text; _otherColumns = other; _bitColumns = bit;
         }
 
         public bool IsTextColumn(string name) => _textColumns.Contains(name) && !_otherColumns.Contains(name);
+        public bool IsBitColumn(string name) => _bitColumns.Contains(name);
     }
 }

@@ -131,6 +131,11 @@ namespace SqlServerStandIn
                         break;
                 }
             }
+            // 'True' / 'False' compared with or set to a bit column is 1 / 0, as SQL Server converts it
+            for (int k = 0; k + 2 < t.Count; k++)
+                if (t[k].K == TK.Word && _db.IsBitColumn(t[k].T) && t[k + 1].K == TK.Op && (t[k + 1].T == "=" || t[k + 1].T == "<>" || t[k + 1].T == "!=")
+                    && t[k + 2].K == TK.Str && (t[k + 2].T.Equals("True", StringComparison.OrdinalIgnoreCase) || t[k + 2].T.Equals("False", StringComparison.OrdinalIgnoreCase)))
+                    t[k + 2] = new Tok(TK.Num, t[k + 2].T.Equals("True", StringComparison.OrdinalIgnoreCase) ? "1" : "0");
             return t;
         }
 

@@ -128,8 +128,13 @@ Partial Public Class CapaDatosProcesos2Tests
     <Fact>
     Public Sub LasLineasPorSubclienteJuntanCadaSubclienteEnUnGrupo()
         Dim Ta = Conectar()
-        Ejecutar(Ta, "DELETE FROM Clientes WHERE Codigo = 97701", "INSERT INTO Clientes (Codigo, Nombre_Fiscal, Tipo_Cliente) VALUES (97701, 'CLIENTE R77', 1)",
-                 "DELETE FROM Documentos_Cabecera WHERE Serie = 'R77'", "DELETE FROM Documentos_Lineas WHERE Serie = 'R77'")
+        Ejecutar(Ta, "DELETE FROM Clientes WHERE Codigo = 97701", "DELETE FROM Documentos_Cabecera WHERE Serie = 'R77'", "DELETE FROM Documentos_Lineas WHERE Serie = 'R77'")
+        Dim Clientes As New CapaDatos.DsClientes.ClientesDataTable
+        Dim Cliente = Clientes.NewClientesRow()
+        Rellenar(Cliente)
+        Cliente.Codigo = 97701 : Cliente.Nombre_Fiscal = "CLIENTE R77" : Cliente.Tipo_Cliente = 1
+        Clientes.AddClientesRow(Cliente)
+        Assert.True(Ta.Update(Clientes, "*", "Clientes") = 1, Ta.ErrorDescripcion)
         ' The customer's own sale (subcustomer 0) and those of subcustomers 1 and 2, on terminals 77 to 79: by
         ' terminal, subcustomer 1 comes before and after subcustomer 2.
         For Each d In {(1, 77, 1, 1D, 2D), (2, 78, 2, 1D, 2D), (3, 79, 1, 2D, 4D), (4, 78, 0, 5D, 10D)}
@@ -148,8 +153,6 @@ Partial Public Class CapaDatosProcesos2Tests
                                   L.Unidades = d.Item4 : L.Total_Real_Linea = d.Item5
                               End Sub)
         Next
-        ' Not a home delivery, written as the text the listing compares it with.
-        Ejecutar(Ta, "UPDATE Documentos_Cabecera SET Servicio_Domicilio = 'False' WHERE Serie = 'R77'")
 
         Using Listado = ReportFactory.CreateReport(ReportFactory.ReportKind.Kind175)
             For Each p In {("ClienteInicial", CObj(97701D)), ("ClienteFinal", 97701D), ("TermInicial", 77D), ("TermFinal", 79D), ("FechaInicial", #4/10/2026#), ("FechaFinal", #4/10/2026#), ("TipoInicial", 1D), ("TipoFinal", 1D)}

@@ -15,7 +15,7 @@ Partial Public Class CapaDatosProcesos2Tests
         Ejecutar(Ta, "INSERT INTO Documentos_Cabecera (Serie, Numero, Tipo, Terminal, Fecha, Fecha_Sistema, Turno, Numero_Documento, Nombre_Cliente, CIF_Cliente, FacturacionBloqueada, Facturado," &
                  " IVA1, IVA2, IVA3, IVA4, IVA5, Base1, Base2, Base3, Base4, Base5, Importe_IVA1, Importe_IVA2, Importe_IVA3, Importe_IVA4, Importe_IVA5," &
                  " Total_Documento, Propina, Mesa, Num_Impresiones, Comensales, Fecha_Fra_Rectificada, Fra_Rectificada, Num_Habitacion_Hotel, Comanda_Weblink)" &
-                 $" VALUES ('{Serie}', {Numero}, {Tipo}, {Caja}, '{Dia}', '{Dia}', 1, '{Serie}-{Numero}', '', '', '{Bloqueado}', 1," &
+                 $" VALUES ('{Serie}', {Numero}, {Tipo}, {Caja}, '{Dia}', '{Dia}', 1, '{Serie}-{Numero}', '', '', {If(Bloqueado, 1, 0)}, 1," &
                  $" 10, 0, 0, 0, 0, 10, 0, 0, 0, 0, 1, 0, 0, 0, 0, 11, 0, 0, 0, 0, '{Dia}', '', '{Habitacion}', {Weblink})")
     End Sub
 
