@@ -373,7 +373,7 @@ Partial Public Class OrderEntry
                             ' If it returns False nothing is created.
                             If ReserveDocumentNumber(creditSeries, header.DocumentType = CapaUtil.ModTiposTpv.TiposDocumento.FacturaRectificativa, creditNumber, printCopy, False) Then
                                 Dim creditNote As New DocumentoVenta(True, True, True, True, True, True, True, True)
-                                Dim errorText As String = creditNote.GenerarAbonoConLineas(document, header, creditSeries, creditNumber, _sessionDate, TerminalId, authorization, CurrentWaiter.Codigo, cashHandled, refundCash, _configuration.PaymentMethod3.Codigo, refundCashCode, paidAmount, deliveredAmount, changeAmount)
+                                Dim errorText As String = creditNote.GenerarAbonoConLineas(document, header, creditSeries, creditNumber, _sessionDate, TerminalId, authorization, If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D), cashHandled, refundCash, _configuration.PaymentMethod3.Codigo, refundCashCode, paidAmount, deliveredAmount, changeAmount)
                                 ' A non-empty error text stops the refund before anything is
                                 ' saved.
                                 If errorText <> "" Then

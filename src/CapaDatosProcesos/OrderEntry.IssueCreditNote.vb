@@ -248,7 +248,7 @@ Partial Public Class OrderEntry
         End If
 
         Dim abono As New DocumentoVenta(True, True, True, True, True, True, True, True)
-        Dim errorAbono As String = abono.GenerarAbonoConPagos(documento, cabecera.Lines, serieFinal, NumeroPresupuesto, _sessionDate, TerminalId, motivo, CurrentWaiter.Codigo, impEntregado, impCambio, origenPuntos)
+        Dim errorAbono As String = abono.GenerarAbonoConPagos(documento, cabecera.Lines, serieFinal, NumeroPresupuesto, _sessionDate, TerminalId, motivo, If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D), impEntregado, impCambio, origenPuntos)
         If errorAbono <> "" Then
             MessageBoxError(errorAbono, False, False)
             Dim errorLiberar As String = ""

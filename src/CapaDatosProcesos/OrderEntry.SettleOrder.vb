@@ -46,7 +46,7 @@ Partial Public Class OrderEntry
         If AppConfig.PrinterSettings.ComprobarCamarero AndAlso IsReadOnly AndAlso
                 PrinterHolder._printer IsNot Nothing AndAlso
                 Not WaiterPermissions.Obtener(False).Opc_Cobros Then
-            Dim pAvisoCamarero As String = PrinterHolder._printer.ComprobarCamarero(CInt(CurrentWaiter.Codigo))
+            Dim pAvisoCamarero As String = PrinterHolder._printer.ComprobarCamarero(CInt(If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D)))
             If pAvisoCamarero <> "" Then
                 MessageBoxError(pAvisoCamarero, False, False)
                 Return False
@@ -1000,7 +1000,7 @@ Partial Public Class OrderEntry
             pVariablesAuxiliaresCalendar.DocumentNumber = pSerieFactura2
             pVariablesAuxiliaresCalendar.DocumentSeries = pComandaSerie.Item1
             Dim pErrorValidacion As String = AppSettings.ValidarDocumento(pVariablesAuxiliaresCalendar, pComandaSerie.Item2, TerminalNumber, _sessionDate, TerminalId,
-                                                                          pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, CurrentWaiter.Codigo)
+                                                                          pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D))
             If pErrorValidacion <> "" Then
                 MessageBoxError(pErrorValidacion, False, False)
                 Return False
@@ -1031,7 +1031,7 @@ Partial Public Class OrderEntry
                 pVariablesAuxiliaresCalendar.DocumentSeries = pComandaSerie.Item1
                 pVariablesAuxiliaresCalendar.IsReadOnly = pDistribuidorPagos.PagoEnDivisa()
                 Dim pErrorGrabar As String = pDocumento.CreateDocument(pVariablesAuxiliaresCalendar, pComandaSerie.Item2, TerminalNumber, pComandaSerie.Item1, pNumero,
-                                                               _sessionDate, TerminalId, pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, CurrentWaiter.Codigo,
+                                                               _sessionDate, TerminalId, pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D),
                                                                pImporteAux1, pImporteAux2, pImporteAux3)
                 ' ComprobarNumero adds a second message when the number itself is inconsistent.
                 If pErrorGrabar <> "" Then
@@ -1257,7 +1257,7 @@ Partial Public Class OrderEntry
                 Else
                     pCupones = New List(Of CapaDatosProcesos.Loyalty.Models.Cupon)
                 End If
-                Dim pResultadoLoyalty As (Boolean, String) = Loyalty.RegistrarVenta(CInt(CurrentWaiter.Codigo), CurrentWaiter.Nombre, pDoc.Item2, purd.CodigoLoyalty, pCupones)
+                Dim pResultadoLoyalty As (Boolean, String) = Loyalty.RegistrarVenta(CInt(If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D)), If(CurrentWaiter IsNot Nothing, CurrentWaiter.Nombre, ""), pDoc.Item2, purd.CodigoLoyalty, pCupones)
                 If Not pResultadoLoyalty.Item1 AndAlso Loyalty.ProviderKind <> LoyaltyProviderBase.ProviderMode.Externo Then
                     MostrarAviso(String.Format(Traducs.Traducs.Traduc(23160), Loyalty.ProviderCode) & vbCrLf & vbCrLf & pResultadoLoyalty.Item2, False)
                     Return False
@@ -1419,7 +1419,7 @@ Partial Public Class OrderEntry
                 ' print data.
                 PrepararImpresion(pDocVenta.Item2, pImpresion, pImporteImpresion, False, False, False, pVariablesAuxiliaresCalendar.IsReserved, False)
                 If pImprimir Then
-                    ScaleLock.FinalizarDocumento(CurrentWaiter.Codigo, 0)
+                    ScaleLock.FinalizarDocumento(If(CurrentWaiter IsNot Nothing, CurrentWaiter.Codigo, 0D), 0)
                     ImprimirDocumento(pDocVenta.Item2, pImpresion, pImporteImpresion, True, False, False, False, False)
                     ' TicketYRegalo adds a gift copy. Voucher copies print only for ticket
                     ' formats.

@@ -95,6 +95,9 @@ Partial Public Class CapaDatosProcesos2Tests
                 Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvPLU, Nothing, "5911")
                 Dim Linea = DirectCast(Assert.Single(Venta.OrderLines.Select()), CapaDatos.DsComandas.Comandas_LineasRow)
                 Assert.Equal({5911D, 1D, 0D}, {Linea.PLU, Linea.Unidades, Linea.Empleado})
+                ' Paid in cash, still with no employee: the ticket is saved and the order left empty.
+                Venta.ExecuteFunction(ModTiposTpv.FuncionesTpv.TpvImporteEntregado, Nothing, "10")
+                Assert.Equal(0, Venta.OrderLines.Rows.Count)
             End Using
             t.Stop()
         End Using
