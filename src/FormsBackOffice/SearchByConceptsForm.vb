@@ -16,7 +16,7 @@ Public Class SearchByConceptsForm
 
         Dim dateRestriction As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.FechaCorta)
         dateRestriction.ValorPorDefecto = CapaUtil.zSQL.FechaMinima
-        FocusManager.AddGrid(DeliveryNotesGrid, CapaUtil.zModTipos.TipoRes.GridEditable, gridRestriction)
+        FocusManager.AddGrid(DeliveryNotesGrid, CapaUtil.zModTipos.TipoRes.GridNoEditable, gridRestriction)
 
         ' Every column is hidden first and only the listed ones are shown again, so Codigo_Marca,
         ' CodFamilia, CodSubfamilia and any column added to the band later stay hidden.
