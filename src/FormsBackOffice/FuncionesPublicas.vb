@@ -16,11 +16,12 @@ Public Module FuncionesPublicas
     End Property
 
     ''' <summary>
-    ''' Prints the lines of a text file on the default printer, page after page.
+    ''' Prints the lines of a text file on the default printer (or the one Ajustes gives), page after page.
     ''' </summary>
-    Public Sub ImprimirDirecto2(ByVal Fichero As String)
+    Public Sub ImprimirDirecto2(ByVal Fichero As String, Optional ByVal Ajustes As PrinterSettings = Nothing)
         Dim Lineas As New Queue(Of String)(IO.File.ReadAllLines(Fichero, System.Text.Encoding.Default))
         Using Documento As New PrintDocument, Letra As New Font("Courier New", 9)
+            If Ajustes IsNot Nothing Then Documento.PrinterSettings = Ajustes
             AddHandler Documento.PrintPage,
                 Sub(sender As Object, e As PrintPageEventArgs)
                     Dim y As Single = e.MarginBounds.Top

@@ -71,8 +71,7 @@ Partial Public Class ReportViewerForm
             If .ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         End With
 
-        ImprimirDirecto2(Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "impressions\" + "rapports\" + ReportCombo.Text))
-        oPD.Print()
+        ImprimirDirecto2(Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory + "impressions\" + "rapports\" + ReportCombo.Text), oPD.PrinterSettings)
 
         oPS = Nothing
         oPD = Nothing
