@@ -132,8 +132,25 @@ Partial Public Class FactoryDatosCarta_VB
                 If MenuTPV Is Nothing Then Continue For
 
                 ' This query is deferred. Any runs it once and ToList runs it again, so the stored
-                ' groups are the instances built by ToList.
-                Dim Grupos As IEnumerable(Of DominioCustomerAndFood.Almacenamiento.Entidades.Carta.DatosConfiguracionMenu_Grupo) = MenuTPV.Grupos.Select(Function(ts) New Almacenamiento.Entidades.Carta.DatosConfiguracionMenu_Grupo)
+                ' groups are the instances built by ToList. Each group keeps its code, name and
+                ' dishes; a dish's allergens are copied as the article's are.
+                Dim Grupos As IEnumerable(Of DominioCustomerAndFood.Almacenamiento.Entidades.Carta.DatosConfiguracionMenu_Grupo) = MenuTPV.Grupos.Select(Function(ts) New Almacenamiento.Entidades.Carta.DatosConfiguracionMenu_Grupo With {
+                    .Codigo = ts.Codigo,
+                    .Nombre = If(ts.Nombre, ""),
+                    .Platos = ts.Platos.Select(Function(plato) New Almacenamiento.Entidades.Carta.DatosConfiguracionMenu_Plato With {
+                        .Codigo = plato.Codigo,
+                        .CodigoArticulo = plato.CodigoArticulo,
+                        .Nombre = If(plato.Nombre, ""),
+                        .Descripcion = If(plato.Descripcion, ""),
+                        .InformacionAdicional = If(plato.InformacionAdicional, ""),
+                        .RutaImagen = If(plato.RutaImagen, ""),
+                        .Suplemento = plato.Suplemento,
+                        .Alergenos = plato.Alergenos.Select(Function(al) New Almacenamiento.Entidades.Carta.DatosConfiguracionAlergeno With {.Codigo = al.Codigo, .Nombre = If(al.Nombre, ""), .Icono = If(al.Icono, "")}).ToList,
+                        .PerfilAgrupacionesComentarios = New Almacenamiento.Entidades.Carta.DatosConfiguracionPerfilAgrupacionesComentarios,
+                        .EtiquetasFiltrosBusqueda = New List(Of String),
+                        .EtiquetasFiltrosBusqueda_Exclusion = New List(Of String)
+                    }).ToList
+                })
 
                 ' A set menu with no groups is left out of the tree.
                 If Not Grupos.Any Then Continue For

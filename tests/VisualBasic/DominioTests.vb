@@ -11,7 +11,8 @@ Imports Xunit
 Public Class DominioTests
 
     ' A department "Bebidas" with a sub-department "Cervezas" holding a beer with an allergen,
-    ' a supplement profile, a comment group and a portion; "Bebidas" also holds a set menu.
+    ' a supplement profile, a comment group and a portion; "Bebidas" also holds a set menu
+    ' whose one group holds a dish.
     Private Shared Function DameCartaTpv() As EstructuraConfiguracionCarta_VB
         Return New EstructuraConfiguracionCarta_VB With {
             .CodigoPerfilArticulos = 4,
@@ -37,7 +38,9 @@ Public Class DominioTests
                     .Comentarios = New List(Of DatosComentario) From {New DatosComentario With {.Codigo = 1D, .Nombre = "Muy fría"}}}},
             .Menus = New List(Of DatosMenu) From {
                 New DatosMenu With {.Codigo = "5", .CodigoArticulo = "20",
-                    .Grupos = New List(Of DatosGrupoMenu) From {New DatosGrupoMenu With {.Codigo = 1D, .Nombre = "Primeros", .Platos = New List(Of DatosPlatoMenu)}}}}
+                    .Grupos = New List(Of DatosGrupoMenu) From {New DatosGrupoMenu With {.Codigo = 1D, .Nombre = "Primeros", .Platos = New List(Of DatosPlatoMenu) From {
+                        New DatosPlatoMenu With {.Codigo = 1D, .CodigoArticulo = 31D, .Nombre = "Ensalada", .Suplemento = 1.5,
+                            .Alergenos = New List(Of DatosAlergeno) From {New DatosAlergeno With {.Codigo = 4D, .Nombre = "Huevo"}}}}}}}}
         }
     End Function
 
@@ -56,7 +59,15 @@ Public Class DominioTests
         Dim Menu = Assert.IsType(Of DatosConfiguracionMenu)(Raiz.Subnodos(1).Entidad)
         Assert.Equal(5, Menu.Codigo)
         Assert.Equal(20L, Menu.CodigoArticulo)
-        Assert.Single(Menu.Grupos)
+        ' The menu's group keeps its name and its dish.
+        Dim Primeros = Assert.Single(Menu.Grupos)
+        Assert.Equal(1D, Primeros.Codigo)
+        Assert.Equal("Primeros", Primeros.Nombre)
+        Dim Ensalada = Assert.Single(Primeros.Platos)
+        Assert.Equal(31D, Ensalada.CodigoArticulo)
+        Assert.Equal("Ensalada", Ensalada.Nombre)
+        Assert.Equal(1.5, Ensalada.Suplemento)
+        Assert.Equal("Huevo", Assert.Single(Ensalada.Alergenos).Nombre)
 
         Dim Cana = Assert.IsType(Of DatosConfiguracionArticulo)(Assert.Single(Cervezas.Subnodos).Entidad)
         Assert.Equal(12L, Cana.Codigo)
