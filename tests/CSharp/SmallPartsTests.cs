@@ -153,5 +153,19 @@ namespace Backend.Tests
             Assert.Equal(9.5, articulo.Precio);
             Assert.Equal(3, articulo.PerfilAgrupacionesComentarios.Comentarios.Count);
         }
+
+        [Fact]
+        public void ElNumeroDeTarjetaDeDieciseisCifrasLlegaEntero()
+        {
+            var consulta = new DominioCustomerAndFood.Conexion.Consultas.InPagarComanda
+            {
+                Tarjeta = new DominioCustomerAndFood.PasarelaDePago.DatosTarjeta { NumeroTarjeta = 9999999999999995L }
+            };
+            var paqueteria = new Paqueteria(true);
+
+            var vuelta = paqueteria.DesempaquetarFromString<DominioCustomerAndFood.Conexion.Consultas.InPagarComanda>(paqueteria.EmpaquetarToString(consulta));
+
+            Assert.Equal(9999999999999995L, (long)vuelta.Tarjeta.NumeroTarjeta);
+        }
     }
 }
