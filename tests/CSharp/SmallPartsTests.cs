@@ -167,5 +167,23 @@ namespace Backend.Tests
 
             Assert.Equal(9999999999999995L, (long)vuelta.Tarjeta.NumeroTarjeta);
         }
+
+        [Fact]
+        public void LosTextosDeTerminosYCondicionesSeTraducenComoLosDemasDelPago()
+        {
+            var traducciones = DominioCustomerAndFood.Configuraciones.Traducciones.ConfiguracionTraducciones.New(new[]
+            {
+                DominioCustomerAndFood.Configuraciones.Traducciones.ConfiguracionTraduccion.New("1", "415", "en", "Payment refunded"),
+                DominioCustomerAndFood.Configuraciones.Traducciones.ConfiguracionTraduccion.New("2", "416", "en", "Please accept the terms"),
+                DominioCustomerAndFood.Configuraciones.Traducciones.ConfiguracionTraduccion.New("3", "417", "en", "I accept the terms"),
+            });
+            var recursos = new DominioCustomerAndFood.Recursos.RecursosPasarelaDePago();
+
+            recursos.CargarTraducciones(traducciones, "en");
+
+            Assert.Equal("Payment refunded", recursos.TextoPagoReembolsado);
+            Assert.Equal("Please accept the terms", recursos.TextoAcepteLosTerminosYCondiciones);
+            Assert.Equal("I accept the terms", recursos.TextoAceptoLosTerminosYCondiciones);
+        }
     }
 }

@@ -70,6 +70,8 @@ namespace DominioCustomerAndFood.Recursos
             _TextoValidandoPago = config.DameTraduccion(_TextoValidandoPago, "413", codigoIdioma);
             _TextoEstamosRedirigiendoleALaPasarela = config.DameTraduccion(_TextoEstamosRedirigiendoleALaPasarela, "414", codigoIdioma);
             _TextoPagoReembolsado = config.DameTraduccion(_TextoPagoReembolsado, "415", codigoIdioma);
+            _TextoAcepteLosTerminosYCondiciones = config.DameTraduccion(_TextoAcepteLosTerminosYCondiciones, "416", codigoIdioma);
+            _TextoAceptoLosTerminosYCondiciones = config.DameTraduccion(_TextoAceptoLosTerminosYCondiciones, "417", codigoIdioma);
 
             ReciboBancario.CargarTraducciones(config, codigoIdioma);
         }
