@@ -450,10 +450,10 @@ namespace SelreTia
                 {
                     MsgError = resultado;
                 }
+
+                mLog.AnyadirMensaje(resultado);
             }
             catch (Exception) { }
-
-            mLog.AnyadirMensaje(Host.Iniciar());
         }
 
         void FinalizarAplicacion()
