@@ -14,7 +14,7 @@ Partial Public Class ReportViewerForm
     Dim mrFichero As StreamReader
     Dim mscString As String 'cadena origen en el centrado
     Private Sub FormVisor_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        Me.AddOwnedForm(FuncionesPublicas.FormularioPadre)
+        Me.Owner = FuncionesPublicas.FormularioPadre
         Dim obj As New CapaNegocio._Varios
         obj.CargaCombo(Me.ReportCombo, "EXEC Recursos_Ficheros_Basicos @TABLA='RAPPORTS_CMB'", "T4E_LITERAL", "T4E_LITERAL", False)
         CargarTextosIdioma()
