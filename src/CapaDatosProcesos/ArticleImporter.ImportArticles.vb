@@ -1175,7 +1175,7 @@ Partial Public Class ArticleImporter
                                 Continue For
                             Case "Temporada"
                                 WriteLog("Temporada  " & DrFats.CampoString(39, 4) & " inexistente. Se configurará código 99", 1)
-                                Art.Article.Temporada = "1"
+                                Art.Article.Temporada = "99"
                                 Continue For
                             Case Else
                                 Dim m As String
