@@ -73,7 +73,12 @@ Partial Public Class StockSummaryBuilder
             ReDim terminalsFrom(1) : ReDim terminalsTo(1)
             terminalsFrom(1) = terminalFrom : terminalsTo(1) = terminalTo
         Else
-            ReDim terminalsFrom(1) : ReDim terminalsTo(1)
+            ' Terminal groups: each terminal of the groups terminalFrom to terminalTo is queried.
+            Dim groupTerminals As List(Of Decimal) = TerminalMaintenanceValidator.ObtenerTerminales("'G'", terminalFrom, terminalTo)
+            ReDim terminalsFrom(groupTerminals.Count) : ReDim terminalsTo(groupTerminals.Count)
+            For index = 1 To groupTerminals.Count
+                terminalsFrom(index) = groupTerminals(index - 1) : terminalsTo(index) = groupTerminals(index - 1)
+            Next
         End If
         For index = 1 To terminalsFrom.GetUpperBound(0)
             fieldList = "*"
