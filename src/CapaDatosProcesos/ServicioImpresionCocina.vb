@@ -311,6 +311,7 @@ Partial Public Class ServicioImpresionCocina
 
             For Each impresora As Char In impresorasModificadas
                 idEnvio += 1
+                Dim idArticulos As Integer = idEnvio
                 If articulos.Count > 0 Then
                     'DO Article
                     For Each linea As DsComandas.Comandas_LineasRow In comandaAnterior.Lin(1).Select(String.Format("Imp_Aux <> '' AND Tipo_Desglose <> {0}", 1), _ordenLineas)
@@ -391,10 +392,14 @@ Partial Public Class ServicioImpresionCocina
                     End If
                 Next
 
-                If dsCocina.Cocina_Nivel.Select(String.Format("Id={0}", idEnvio)).Length > 0 Then
-                    Dim codigo As Integer = ResponseParser.Instancia().CodigoImpresora(impresora)
-                    CrearCabeceraCocina(dsCocina.Cocina_Cabecera, zClsImpresion.TiposEnvioCocina.Cambio, empleado, nombreEmpleado, comandaActual, idEnvio, codigo, fechaEnvio)
-                End If
+                ' The articles and the menus of each level went under Ids of their own, so each of
+                ' this printer's Ids that got lines gets its header.
+                For id As Integer = idArticulos To idEnvio
+                    If dsCocina.Cocina_Nivel.Select(String.Format("Id={0}", id)).Length > 0 Then
+                        Dim codigo As Integer = ResponseParser.Instancia().CodigoImpresora(impresora)
+                        CrearCabeceraCocina(dsCocina.Cocina_Cabecera, zClsImpresion.TiposEnvioCocina.Cambio, empleado, nombreEmpleado, comandaActual, id, codigo, fechaEnvio)
+                    End If
+                Next
 
             Next
         End If
