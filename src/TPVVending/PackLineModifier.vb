@@ -162,7 +162,7 @@ Partial Public Class PackLineModifier
             If Not art_padre.IsDesc_Grafico_Lin3_VendingNull Then
                 item.LinGraf3 = art_padre.Desc_Grafico_Lin3_Vending
             End If
-            If Pack.Cabecera.PrecioFijo_SumasPrecio = 2 AndAlso drPLUPadreArt.Aplicar_Precio Then
+            If Pack.Cabecera.PrecioFijo_SumasPrecio = 2 AndAlso drPLUPadreArt.Aplicar_Precio AndAlso NombreColumnaPrecio.Length > 0 Then
                 ' Unlike articles under a department, a zero price is still shown here.
                 item.Precio = zDecimales.bDecPrecioParaTotal(CType(art_padre(NombreColumnaPrecio), Decimal)) & " " & ClsEstiloVending.ObtenEstilo.Moneda
             End If

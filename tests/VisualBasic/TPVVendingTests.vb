@@ -81,6 +81,42 @@ Public Class TPVVendingTests
     End Sub
 
     <Fact>
+    Public Sub UnPackQueAplicaElPrecioSinTipoDePrecioListaSuArticuloSinPrecio()
+        ' A terminal and a pack with no price type (0): no price column to read.
+        Dim Terminal As New VendingTerminal(6)
+        Dim Config = New DsConfig_Vending.Config_VendingDataTable().NewConfig_VendingRow()
+        Config.Tipo_Precio = 0
+        Config.Articulos_Con_Borde = False
+        Config.Color_Letra_Articulos_SubTitulos_Packs = 0
+        Dim Privado = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(VendingTerminal).GetField("ConfigVending", Privado).SetValue(Terminal, Config)
+        Dim Perfil As New VendingProfileLoader(6, Nothing, 0)
+        Articulo(CType(GetType(VendingProfileLoader).GetField("articlesData", Privado).GetValue(Perfil), DsArticulosTPVVending).VistaVendingArticulosPerfil, 7, "AGUA", 1.5D, 1.2D)
+        GetType(VendingTerminal).GetProperty("perfil", Privado).SetValue(Terminal, Perfil)
+        ' Price mode 2, and its one line (a single article, not a department) applies the price.
+        Dim Pack As New CapaDatosProcesos.BreakdownRules(True)
+        Pack.Cabecera = New DsDefinicionPacks.DefinicionPacksDataTable().NewDefinicionPacksRow()
+        Pack.Cabecera.PrecioFijo_SumasPrecio = 2
+        Pack.Cabecera.Tipo_Precio = 0
+        Dim Lineas As New DsDefinicionPacks.DefinicionPacks_LineasDataTable
+        Dim Linea = Lineas.NewDefinicionPacks_LineasRow()
+        Linea.Codigo = 500
+        Linea.Linea = 1
+        Linea("Indice_Grupo") = 1
+        Linea.Codigo_Articulo = 7
+        Linea.Aplicar_Precio = True
+        Lineas.Rows.Add(Linea)
+        Dim Modificador As New PackLineModifier
+        GetType(PackLineAdapter).GetField("TpvRuntime", Privado).SetValue(Modificador, Terminal)
+        GetType(PackLineAdapter).GetField("Pack", Privado).SetValue(Modificador, Pack)
+        GetType(PackLineAdapter).GetField("PlatosPack_Lineas", Privado).SetValue(Modificador, Lineas)
+
+        Dim Plu = Modificador.BuildPluVisualizationGroups(1)(0).Single()
+        Assert.Equal("AGUA", Plu.Descripcion)
+        Assert.True(String.IsNullOrEmpty(Plu.Precio))
+    End Sub
+
+    <Fact>
     Public Sub LaPantallaDePedidoListaLosArticulosDelPerfilTotalizaUnPedidoDeAmbosYLoGuardaPagadoConTarjeta()
         Dim Ta As New CapaUtil.zTableAdapter
         Dim n As Integer
