@@ -62,8 +62,8 @@ Public Class ClsClienteMensajes
                 ' Iniciamos el hilo de ejecución para leer el socket 
                 Dim t = New Thread(AddressOf LeerSocket)
                 ' The reader thread starts only after the branch announcement is written, so the
-                ' id is sent before reading begins.
-                t.Start()
+                ' id is sent before reading begins. It reads this connection's stream only.
+                t.Start(Stm)
 
                 ' Lanzamos el evento de conexion establecida 
                 RaiseEvent ConexionEstablecida()
@@ -79,8 +79,8 @@ Public Class ClsClienteMensajes
 
     ' Corta la conexion actual con el servidor 
     Public Sub cerrarConexion()
-        ' Closing the stream ends the pending Read in LeerSocket. That thread then clears Stm and
-        ' raises ConexionTerminada if events are enabled.
+        ' Closing the stream ends the pending Read in LeerSocket. That thread then raises
+        ' ConexionTerminada if events are enabled.
         If Conectado() Then Stm.Close()
         Stm = Nothing
     End Sub
@@ -100,7 +100,8 @@ Public Class ClsClienteMensajes
     End Sub
 
     ' Leer el socket buscando datos enviados por el servidor
-    Private Sub LeerSocket()
+    Private Sub LeerSocket(ByVal Flujo As Object)
+        Dim StmLectura As Stream = CType(Flujo, Stream)
         ' Creamos un buffer para leer los datos 
         Dim buffer(1024) As Byte
 
@@ -110,8 +111,8 @@ Public Class ClsClienteMensajes
                 Array.Clear(buffer, 0, buffer.Length)
 
                 ' Preguntamos si recibimos datos, sino recibio nada cerramos la conexión 
-                Dim Leidos As Integer = Stm.Read(buffer, 0, buffer.Length)
-                If Leidos = 0 Then Stm.Close() : Exit While
+                Dim Leidos As Integer = StmLectura.Read(buffer, 0, buffer.Length)
+                If Leidos = 0 Then StmLectura.Close() : Exit While
 
                 ' Leemos los datos y los enviamos al usuario 
                 If mEventosHabilitados = True Then
@@ -127,7 +128,8 @@ Public Class ClsClienteMensajes
         End While
 
         ' Cambiamos el valor de Stm a nothing para indicar que estamos desconectados 
-        Stm = Nothing
+        ' (only if no later Conectar has put a new connection in its place)
+        Interlocked.CompareExchange(Stm, Nothing, StmLectura)
 
         ' Llamamos al evento de ConexionTerminada 
         If mEventosHabilitados = True Then RaiseEvent ConexionTerminada()

@@ -69,6 +69,33 @@ Public Class ServidorMensajesTests
     End Sub
 
     <Fact>
+    Public Sub ConectarOtraVezDejaVivaLaConexionNueva()
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim config As New ServidorMensajes.ClsConfiguracionSM(ServidorMensajes.ClsConfiguracionSM.enumTipoMensajeria.Cliente)
+        Assert.True(config.GuardarConfiguracion("Tienda1", "127.0.0.1", CType(l.LocalEndpoint, IPEndPoint).Port.ToString))
+        Try
+            Cliente = New ServidorMensajes.ClsClienteMensajes(ServidorMensajes.ClsConfiguracionSM.ObtenerConfiguracionExistente(ServidorMensajes.ClsConfiguracionSM.enumTipoMensajeria.Cliente))
+            Assert.Equal("", Cliente.Conectar())
+            Using Primera = l.AcceptTcpClient()
+                ' Connecting again closes the first connection; its reader thread ends after the new one is up.
+                Assert.Equal("", Cliente.Conectar())
+                Using Segunda = l.AcceptTcpClient()
+                    Thread.Sleep(500)
+                    Assert.True(Cliente.Conectado)
+                    Dim Texto = Text.Encoding.UTF8.GetBytes("hola")
+                    Segunda.GetStream().Write(Texto, 0, Texto.Length)
+                    Assert.Equal("hola", Esperar(EnCliente))
+                End Using
+            End Using
+        Finally
+            Cliente.cerrarConexion()
+            l.Stop()
+            config.BorrarConfiguracion()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ElServidorSeConfiguraDesdeSuMenuYEscuchaEnElPuertoDado()
         Dim puerto = ServiciosSocketTests.PuertoLibre()
         Dim Config As New ServidorMensajes.ClsConfiguracionSM(ServidorMensajes.ClsConfiguracionSM.enumTipoMensajeria.Servidor)
