@@ -60,6 +60,22 @@ Public Class FormTexto
         End If
 
         If Not Me.CheckBoxMultilinea.Checked Then
+            Dim texto As String = TextBoxTexto.Text
+            Dim gr As Graphics = Me.CreateGraphics
+            ' The text is measured with the pending font from FontDialog1 on this form's Graphics.
+            ' For example, with limite 200x50, zBordes at (10,5) and a 150x20 measurement, the
+            ' rectangle (10,5,150,20) ends at 160,25 and fits.
+            Dim rectangulo As New Rectangle(PanelR.zBordes.Location, gr.MeasureString(texto, FontDialog1.Font).ToSize)
+            gr.Dispose()
+            ' The fit is checked before anything is written, so a failed fit leaves the element as
+            ' it was.
+            If Not limites.Contains(rectangulo) Then
+                zInterCU.MessageBoxOk(Traduc(11311), MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
+                Return False
+            End If
+        End If
+
+        If Not Me.CheckBoxMultilinea.Checked Then
             PanelR.zTipoMultiline = zModImpresionDeclaracions.enumTipoMultiline.NoMultiLine
         Else
             If Me.CheckBoxAutomatico.Checked Then
@@ -73,21 +89,6 @@ Public Class FormTexto
         End If
         PanelR.zAlineacionTexto = CType(UltraOptionSetAlineacion.Value, zModImpresionDeclaracions.enumAlineacionTexto)
         PanelR.zTexto = TextBoxTexto.Text
-        If PanelR.zTipoMultiline = zModImpresionDeclaracions.enumTipoMultiline.NoMultiLine Then
-            Dim texto As String = TextBoxTexto.Text
-            Dim gr As Graphics = Me.CreateGraphics
-            ' The text is measured with the pending font from FontDialog1 on this form's Graphics.
-            ' For example, with limite 200x50, zBordes at (10,5) and a 150x20 measurement, the
-            ' rectangle (10,5,150,20) ends at 160,25 and fits.
-            Dim rectangulo As New Rectangle(PanelR.zBordes.Location, gr.MeasureString(texto, FontDialog1.Font).ToSize)
-            gr.Dispose()
-            ' The element's text, alignment and line mode are already written at this point, so a
-            ' failed fit leaves them changed and withholds only font and colour.
-            If Not limites.Contains(rectangulo) Then
-                zInterCU.MessageBoxOk(Traduc(11311), MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
-                Return False
-            End If
-        End If
         With PanelR
             .zFuente = FontDialog1.Font
             .zColorFuente = FontDialog1.Color

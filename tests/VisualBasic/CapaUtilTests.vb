@@ -206,6 +206,26 @@ Public Class CapaUtilTests
     End Sub
 
     <Fact>
+    Public Sub UnTextoDeUnaLineaQueNoCabeDejaElElementoComoEstaba()
+        Using Elemento As New PanelResize With {.zTexto = "TXT"}, Frm As New FormTexto With {.limite = New Drawing.Rectangle(0, 0, 60, 40), .PaneldeEdicion = Elemento}
+            Frm.Show()
+            Application.DoEvents()
+            CType(Frm.Controls.Find("CheckBoxMultilinea", True).Single(), CheckBox).Checked = False
+            Frm.Controls.Find("TextBoxTexto", True).Single().Text = "UN TEXTO MUCHO MAS ANCHO QUE SU LIMITE"
+            ' Its warning is answered with its OK button, and the form stays open to correct the text.
+            Using t As New Windows.Forms.Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       Dim m = Application.OpenForms.OfType(Of zMsgBox)().FirstOrDefault()
+                                       If m IsNot Nothing AndAlso m.Visible Then CType(m.Controls.Find("Boton1", True).Single(), CapaRecursos.BotonNaranja).PerformClick()
+                                   End Sub
+                t.Start()
+                Assert.False(CBool(GetType(FormTexto).GetMethod("AplicarCambios", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Frm, Nothing)))
+            End Using
+            Assert.Equal("TXT", Elemento.zTexto)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub UnaFechaPedidaCerradaConSuAspaQuedaCancelada()
         ' A report's date asked with its title; the window is closed by its close box, no day chosen.
         Dim Cancelado As Boolean
