@@ -232,10 +232,13 @@ Public Class RenverelSocketServer
     Private Sub _WsServer_NewMessageReceived(ByVal session As WebSocketSession, ByVal value As String) Handles _WsServer.NewMessageReceived
         Try
             ' Messages from sessions that NewSessionConnected did not register are ignored.
-            If Not _SessionList.ContainsKey(session.SessionID) Then
-                Return
-            End If
-            Dim oRenverelSocketSession As BdpSocketSession = _SessionList.Item(session.SessionID)
+            Dim oRenverelSocketSession As BdpSocketSession
+            SyncLock _SessionList
+                If Not _SessionList.ContainsKey(session.SessionID) Then
+                    Return
+                End If
+                oRenverelSocketSession = _SessionList.Item(session.SessionID)
+            End SyncLock
             ' One log file per day, named by yyyyMMdd plus "_Sinqro". idConsulta pairs each
             ' request line with its response line.
             Dim logSinqro = New LogEnFichero(zClsAplicacion.Rutas.Logs, $"{Date.Now:yyyyMMdd}_Sinqro", "")
