@@ -2155,7 +2155,7 @@ Public Class zClsConversionDatos
             RaiseEvent estado_conversion("Eliminando Columnas...")
             For Saltos = 0 To dtMod.Rows.Count - 1
                 eliminadas = ""
-                elimcols2 = obtener_columnas_eliminadas(conexion, bd_nueva, bd_antigua, dtMod.Rows(Saltos)("object_id").ToString, dtMod.Rows(Saltos)("object_id").ToString)
+                elimcols2 = obtener_columnas_eliminadas(conexion, bd_nueva, bd_antigua, dtMod.Rows(Saltos)("object_id").ToString, dtMod.Rows(Saltos)("object_id_antigua").ToString)
                 'Comprobamos si hay columnas eliminadas
                 If elimcols2.Rows.Count > 0 Then
                     For Each elimcols In elimcols2.Select()
