@@ -13,6 +13,7 @@ Public Class HAL_CajonCashLink
 
     Private ReadOnly HeartbeatFichero As String = "Heartbeat.json"
     Private ReadOnly HeartbeatTimeout As Integer = 10000
+    Private ReadOnly OperationTimeout As Integer = 300 * 1000
     Private HeartbeatPath As String
     Private HeartbeatCreated As Boolean
 
@@ -164,7 +165,8 @@ Public Class HAL_CajonCashLink
 
             My.Computer.FileSystem.WriteAllText(requestPath, encodeb64, False)
 
-            While Not ResponseCreated
+            Dim timeout As Date = Date.Now.AddMilliseconds(OperationTimeout)
+            While Not ResponseCreated AndAlso Date.Now < timeout
                 Application.DoEvents()
                 Thread.Sleep(100)
             End While
@@ -262,7 +264,8 @@ Public Class HAL_CajonCashLink
 
             My.Computer.FileSystem.WriteAllText(cancelPath, encodeb64, False)
 
-            While Not ResponseCreated
+            Dim timeout As Date = Date.Now.AddMilliseconds(HeartbeatTimeout)
+            While Not ResponseCreated AndAlso Date.Now < timeout
                 Application.DoEvents()
                 Thread.Sleep(100)
             End While

@@ -6,6 +6,7 @@ Public Class HAL_CajonImaCash
     Private _DirectorioImaCash As String
     Private ReadOnly HeartbeatFichero As String = "Heartbeat.json"
     Private ReadOnly HeartbeatTimeout As Integer = 10000
+    Private ReadOnly OperationTimeout As Integer = 300 * 1000
     Private HeartbeatPath As String
     Private HeartbeatCreated As Boolean
 
@@ -195,9 +196,11 @@ Public Class HAL_CajonImaCash
             ResponseCreated = False
             My.Computer.FileSystem.WriteAllText(OperationRequestPath, base64, False)
 
-            ' This blocks until the response file appears. DoEvents keeps the form responsive in
+            ' This blocks until the response file appears, or until OperationTimeout passes, after
+            ' which the missing response is reported below. DoEvents keeps the form responsive in
             ' the meantime.
-            While Not ResponseCreated
+            Dim dtMax As Date = Date.Now.AddMilliseconds(OperationTimeout)
+            While Not ResponseCreated AndAlso Date.Now < dtMax
                 Application.DoEvents()
                 Threading.Thread.Sleep(100)
             End While

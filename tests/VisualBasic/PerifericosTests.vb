@@ -338,4 +338,66 @@ Public Class PerifericosTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The cash application behind a folder: it recreates its heartbeat whenever the till deletes
+    ''' it, and answers no request (it has stopped).
+    ''' </summary>
+    Private Shared Function CarpetaDeAplicacionDeCaja() As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "caja" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim latido = Path.Combine(dir, "Heartbeat.json")
+        Dim contenido = Convert.ToBase64String(Encoding.UTF8.GetBytes("{""IsOK"":true}"))
+        File.WriteAllText(latido, contenido)
+        Dim fin = Date.Now.AddMinutes(2)
+        Call New Thread(Sub()
+                            While Date.Now < fin AndAlso Directory.Exists(dir)
+                                If Not File.Exists(latido) Then File.WriteAllText(latido, contenido)
+                                Thread.Sleep(20)
+                            End While
+                        End Sub) With {.IsBackground = True}.Start()
+        Return dir
+    End Function
+
+    ''' <summary>Runs accion on its own thread; False if it has not ended within segundos.</summary>
+    Private Shared Function TerminaEn(segundos As Integer, accion As Action) As Boolean
+        Dim hilo As New Thread(Sub() accion()) With {.IsBackground = True}
+        hilo.Start()
+        Return hilo.Join(segundos * 1000)
+    End Function
+
+    <Fact>
+    Public Sub UnCajonQueHablaPorFicherosNoEsperaSiempreAUnaAplicacionParada()
+        Dim dir = CarpetaDeAplicacionDeCaja()
+        Try
+            Dim t As New DataTable()
+            t.Columns.Add("ImaCashDirectorio", GetType(String))
+            Dim fila = t.Rows.Add(dir)
+            Dim cajones As HAL_CajonAutomatico() = {New HAL_CajonImaCash(2, fila, Nothing), New HAL_CajonCashLink(2, fila, Nothing)}
+            For Each cajon In cajones
+                Assert.True(cajon.Activo, cajon.ErrorCreacionDispositivo)
+                ' Its limit on a request, shortened so the test does not wait five minutes.
+                Dim limite = cajon.GetType().GetField("OperationTimeout", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Assert.NotNull(limite)
+                limite.SetValue(cajon, 500)
+                cajon.GetType().GetField("HeartbeatTimeout", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(cajon, 500)
+
+                Dim errorPago As String = Nothing, errorCancelar As String = Nothing
+                Assert.True(TerminaEn(30, Sub()
+                                              Dim anyadidos As Decimal
+                                              errorPago = cajon.PagoDirecto(5D, anyadidos, HAL_CajonAutomatico.OrigenTransaccion.Cobro)
+                                              errorCancelar = cajon.EntradaDineroFinalizar(True)
+                                          End Sub), cajon.GetType().Name)
+                Assert.NotEqual("", errorPago)
+                Assert.Equal("", errorCancelar)
+                ' The request the application never took is cleared for the next drawer.
+                For Each f In Directory.GetFiles(dir, "*.request.json")
+                    File.Delete(f)
+                Next
+                cajon.Dispose()
+            Next
+        Finally
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
 End Class
