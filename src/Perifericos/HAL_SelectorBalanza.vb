@@ -459,7 +459,7 @@ Public Class HAL_SelectorBalanza
                 time = Date.Now
                 Do Until DateDiff(DateInterval.Second, time, Date.Now) >= 1
                 Loop
-                Dim ErrorBalanza As String = Puerto.ReadExisting().Substring(4, 2)
+                Dim ErrorBalanza As String = Mid(Puerto.ReadExisting(), 5, 2)
                 LanzarMensaje(String.Format(Traducs.Traducs.Traduc(3906), ErrorBalanza), True) 'No se han recibido datos de la balanza, compruebe el puerto de conexión. 
                 Return False
             End If
