@@ -162,7 +162,7 @@ Public Class HAL_SelectorGrabadora
                 Return False
             End If
             ApagarLed()
-            Return False
+            Return True
         End Function
         Public Overrides Function GrabarTarjetaProceso(ByVal Valor As Object) As Boolean
             Puerto.DiscardInBuffer()
@@ -309,7 +309,7 @@ Public Class HAL_SelectorGrabadora
         Public Overrides Function ResetGrabadoraProceso() As Boolean
             'Reset 
             Puerto.Write(Chr(127))
-            Return False
+            Return True
         End Function
         Public Overrides Function GrabarTarjetaProceso(ByVal Valor As Object) As Boolean
             Dim Comando As String = Chr(2) & "%" & CStr(Valor) & "?" & Chr(3) & Chr(1)
