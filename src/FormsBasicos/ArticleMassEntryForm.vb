@@ -268,6 +268,7 @@ Public Class ArticleMassEntryForm
                 Art.Article.Es_PlatoDeMenu = MenuDishCheck.Checked
                 Art.Article.Precio_Modificable = PriceEditableCheck.Checked
                 Art.Article.NO_VenderComoInvitacion = NoInvitationSaleCheck.Checked
+                Art.Article.Articulo_Apto_Menores = SuitableForMinorsCheck.Checked
                 If AppState.GeneralParams.EnPlus_HeredarColorDepar = True Then
                     ' Department 0 is skipped; a department that cannot be read leaves the colours
                     ' unchanged.
