@@ -404,7 +404,7 @@ Protected Overrides Sub TraducirFormulario()
   LineasDetalle_CajonAutom.Text = Traducs.Traducs.Traduc(20235)
   Suplementos.Text = Traducs.Traducs.Traduc(1298)  'Suplementos
   CheckSetting17.Text = Traducs.Traducs.Traduc(1298) 'Suplementos
-  CheckSetting22.Text = Traducs.Traducs.Traduc(1298) 'Suplementos
+  CheckSetting35.Text = Traducs.Traducs.Traduc(1298) 'Suplementos
   Tickets_Mesas.Text = Traducs.Traducs.Traduc(1299)
   LblTiempo_Apertura_Mesas_Anterior.Text = Traducs.Traducs.Traduc(1300) 'Tiempo cobrar aper. mesa anteriores
   InfoLabel7.Text = Traducs.Traducs.Traduc(1301)  'Bloqueo Clientes
