@@ -718,7 +718,7 @@ Partial Class GeneralParamsLiteForm
         Appearance19.BackColorDisabled = System.Drawing.Color.Transparent
         Me.AbonosFollowUpCheck.Appearance = Appearance19
         Me.AbonosFollowUpCheck.BackColor = System.Drawing.Color.Transparent
-        Me.AbonosFollowUpCheck.BitAsociado = 0
+        Me.AbonosFollowUpCheck.BitAsociado = 2
         Me.AbonosFollowUpCheck.BloquearEdicion = False
         Me.AbonosFollowUpCheck.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AbonosFollowUpCheck.DataBindings.Add(New System.Windows.Forms.Binding("BitArrayString", Me.ParamBindingSource, "NuevaNumeracionInformes", True))
@@ -733,7 +733,7 @@ Partial Class GeneralParamsLiteForm
         Appearance20.BackColorDisabled = System.Drawing.Color.Transparent
         Me.GroupedDocumentsBySerieCheck.Appearance = Appearance20
         Me.GroupedDocumentsBySerieCheck.BackColor = System.Drawing.Color.Transparent
-        Me.GroupedDocumentsBySerieCheck.BitAsociado = 0
+        Me.GroupedDocumentsBySerieCheck.BitAsociado = 1
         Me.GroupedDocumentsBySerieCheck.BloquearEdicion = False
         Me.GroupedDocumentsBySerieCheck.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.GroupedDocumentsBySerieCheck.DataBindings.Add(New System.Windows.Forms.Binding("BitArrayString", Me.ParamBindingSource, "NuevaNumeracionInformes", True))
