@@ -245,4 +245,56 @@ Public Class FormsBasicosTests
         Assert.Equal(6301D, Ta.EjecutarEscalarDec("SELECT Camarero_Defecto FROM Terminales WHERE Codigo = 63"))
     End Sub
 
+    <Fact>
+    Public Sub LaEntradaMasivaGuardaElArticuloAptoParaMenoresMarcado()
+        BackOfficeTests.Registro(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable, 1)
+        BackOfficeTests.Registro(New CapaDatos.DsIva.IvaDataTable, 90)
+        Dim n As Integer
+        Dim Ta As New zTableAdapter()
+        Assert.True(Ta.EjecutarNonQuery(n, "DELETE FROM Articulos WHERE Codigo = 5923"))
+        ' One row typed in the grid, the suitable-for-minors box ticked, and the batch saved with Yes
+        ' (the profile choice closed: no profile linking).
+        Using frm As New ArticleMassEntryForm()
+            frm.Show()
+            Application.DoEvents()
+            Dim Ds = CType(GetType(ArticleMassEntryForm).GetProperty("ArticlesDataSet", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm), CapaDatosProcesos.DsEntradaMasivaArticulos)
+            Dim Fila = Ds.Articulos.NewArticulosRow()
+            Fila.Codigo = 5923D
+            Fila.Descripcion = "ZUMO NARANJA"
+            Fila.Departamento = 7D
+            Fila.PVP1 = 2.5D
+            Fila.Codigo_Iva = 90D
+            Ds.Articulos.AddArticulosRow(Fila)
+            CType(frm.Controls.Find("AptoMenores", True).Single(), TellaNoEditorCheck).Checked = True
+            BackOfficeTests.Ventanas(Sub() GetType(ArticleMassEntryForm).GetMethod("Grabar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm, Nothing))
+            frm.Close()
+        End Using
+        Dim Guardado = Leer("Articulos", "Descripcion, Articulo_Apto_Menores", 5923)
+        Assert.NotNull(Guardado)
+        Assert.Equal("ZUMO NARANJA", Guardado("Descripcion"))
+        Assert.True(CBool(Guardado("Articulo_Apto_Menores")))
+    End Sub
+
+    <Fact>
+    Public Sub CadaCasillaDeNumeracionDeInformesGuardaSuPropioBit()
+        ' The three report numbering checks of the general settings screen, each handed the settings'
+        ' string (all off) as its binding to that one column does.
+        Using frm As New GeneralParamsLiteForm()
+            Dim Casillas = {"InfDocumentosporSerie", "InfDocumentosporSerieAgrupado", "InfSeguimientoAbonos"}.Select(Function(nombre) CType(frm.Controls.Find(nombre, True).Single(), TellaNoEditorCheck)).ToArray()
+            For Each Casilla In Casillas
+                Casilla.DataBindings.Clear()
+                Casilla.BitArrayString = "NNNNNNNNNN"
+            Next
+            ' Only "Docum. x Serie Agrupado" ticked (as a click does): the string it writes, handed
+            ' back to all three, shows that one alone.
+            Casillas(1).CheckState = CheckState.Checked
+            Dim Guardado = Casillas(1).BitArrayString
+            Assert.Equal(1, Guardado.Count(Function(ch) ch = "S"c))
+            For Each Casilla In Casillas
+                Casilla.BitArrayString = Guardado
+            Next
+            Assert.Equal({False, True, False}, Casillas.Select(Function(c) c.Checked).ToArray())
+        End Using
+    End Sub
+
 End Class
