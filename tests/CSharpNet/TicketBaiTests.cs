@@ -125,6 +125,17 @@ namespace Backend.Tests.Net
             Assert.DoesNotContain("<DetallesFactura", ZipUtils.UnzipBytes(registered.Value.XmlZipRegistry));
         }
 
+        // VellaLioTaxes: the header sent with a Bizkaia batch is JSON, the party's data within Interesado, the model beside it.
+        [Fact]
+        public void BizkaiaBatchHeaderIsJson()
+        {
+            var header = new VellaLio.Taxes.TicketBAI.LROE_Bizkaia.AppendHeaderBizkaia_JSON
+                { Apartado = "1", NIF = NIF, NombreORazonSocial = "EMISOR", Apellido1 = "", Apellido2 = "", Modelo = "140", Ejercicio = "2025" };
+            var entry = System.Text.Json.JsonDocument.Parse(header.ComponerJSON()).RootElement.GetProperty("AppendHeaderEntry")[0];
+            Assert.Equal(NIF, entry.GetProperty("Interesado").GetProperty("NIF").GetString());
+            Assert.Equal("140", entry.GetProperty("Modelo").GetString());
+        }
+
         // VellaLioTaxes: Bizkaia's validator refuses a seller whose type leaves the activity heading (epígrafe) to it when the
         // heading is missing, and takes it once given.
         [Fact]
