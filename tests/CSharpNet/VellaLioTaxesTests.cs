@@ -161,6 +161,14 @@ namespace Backend.Tests.Net
             Assert.True(added.IsOK, Errors(added));
         }
 
+        // VellaLioTaxes: VeriFactu writes an afternoon time on the 24-hour clock.
+        [Fact]
+        public void AfternoonTimeIsWrittenOnThe24HourClock()
+        {
+            Assert.Equal("15.30.00", VellaLio.Taxes.VeriFactu.VeriFactuExtensiones.ToHoraVeriFactuString(new DateTime(2025, 3, 1, 15, 30, 0)));
+            Assert.Equal("15.30.00", VellaLio.Taxes.VeriFactu.VeriFactuExtensiones.ToVeriFactuString(new TimeOnly(15, 30)));
+        }
+
         // VellaLioTaxes: a record signed as the NO VERI*FACTU mode signs it (XAdES, enveloped, the version's policy): the
         // signature verifies with .NET's SignedXml and fails once a byte of the record changes.
         [Fact]

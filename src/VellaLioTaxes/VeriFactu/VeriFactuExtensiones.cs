@@ -26,7 +26,7 @@ public static class VeriFactuExtensiones
 
     public static string ToHoraVeriFactuString(this DateTime dateTime)
     {
-        return dateTime.ToString("hh.mm.ss");
+        return dateTime.ToString("HH.mm.ss");
     }
 
     public static string ToVeriFactuString(this DateOnly dateOnly)
@@ -48,7 +48,7 @@ public static class VeriFactuExtensiones
 
     public static string ToVeriFactuString(this TimeOnly timeOnly)
     {
-        return timeOnly.ToString("hh.mm.ss");
+        return timeOnly.ToString("HH.mm.ss");
     }
 
     public static string ToVeriFactuString2D(this decimal number)
