@@ -438,5 +438,15 @@ namespace Backend.Tests
 
             Assert.Equal(new byte[] { 0x1B, 0xAF, 0x02, 10, (byte)'C', (byte)'a', (byte)'f', 0xC3, 0xA9, 0x00, (byte)'S', 0xC3, 0xAD, 0x00 }, raw);
         }
+
+        // A line drawn with set pixels carries the same pixel-mode byte whether its points need one or two bytes each.
+        [Fact]
+        public void PolygonSetsPixelsAlsoBeyondCoordinate255()
+        {
+            var drawing = new GALVONIA.WelraNor.RalraRia.Classic.Drawing.DrawingCommandBuilder(new GALVONIA.WelraNor.RalraRia.Classic.CommandBuilder());
+            var points = new[] { new System.Drawing.Point(10, 10), new System.Drawing.Point(300, 10) };
+
+            Assert.Equal(1, drawing.Polygon(true, points).RawData[2]);
+        }
     }
 }

@@ -210,7 +210,7 @@ namespace GALVONIA.WelraNor.RalraRia.Classic.Drawing
                 seq = new byte[tmpPointsSequence.Length + 4];
                 seq[0] = (byte) 0x1b;
                 seq[1] = (byte) 0x78;
-                seq[2] = (byte) (setPixel ? 0 : 1);
+                seq[2] = (byte) (setPixel ? 1 : 0);
 
                 System.Buffer.BlockCopy(tmpPointsSequence, 0, seq, 3, 
                     tmpPointsSequence.Length);
