@@ -59,23 +59,23 @@ namespace GALVONIA.WelraNor.CMC.Service
                         _updatesInProgress.Remove(_snr);
                     }
                 }
+
+                if (Service.Proxy.HermesCommProxy.Devices[_snr].powerOnData.ConnectionType != HermesManager.ConnectionType.IP)
+                {
+                    throw new RESTException(HttpStatusCode.Forbidden, "The specified device is not connected via ethernet");
+                }
+
+                //----------------------------
+                Dictionary<string, MimePart> mimeParts;
+                mimeParts = _mime.PartsByName;
+
+                // find archive mime part
+
+                _partArchive = FindMIMEPart(mimeParts, "archive");
+                _partSignature = FindMIMEPart(mimeParts, "signature");
+
+                SetStatus(CMCServiceFirmwareUpdateStatus.Status.InProgress);
             }
-
-            if (Service.Proxy.HermesCommProxy.Devices[_snr].powerOnData.ConnectionType != HermesManager.ConnectionType.IP)
-            {
-                throw new RESTException(HttpStatusCode.Forbidden, "The specified device is not connected via ethernet");
-            }
-
-            //----------------------------
-            Dictionary<string, MimePart> mimeParts;
-            mimeParts = _mime.PartsByName;
-
-            // find archive mime part
-
-            _partArchive = FindMIMEPart(mimeParts, "archive");
-            _partSignature = FindMIMEPart(mimeParts, "signature");
-
-            SetStatus(CMCServiceFirmwareUpdateStatus.Status.InProgress);
 
             // all fine, let the update thread run
             System.Threading.Thread thd = new Thread(new ThreadStart(UpdateThread));
@@ -321,12 +321,15 @@ namespace GALVONIA.WelraNor.CMC.Service
 
         public static CMCServiceFirmwareUpdateStatus? GetStatusForSNR(int snr)
         {
-            if (!_updatesInProgress.ContainsKey(snr))
+            lock (_updatesInProgress)
             {
-                return null;
-            }
+                if (!_updatesInProgress.ContainsKey(snr))
+                {
+                    return null;
+                }
 
-            return _updatesInProgress[snr];
+                return _updatesInProgress[snr];
+            }
         }
 
         private static Dictionary<int, CMCServiceFirmwareUpdateStatus> _updatesInProgress = new Dictionary<int, CMCServiceFirmwareUpdateStatus>();
