@@ -154,9 +154,11 @@ Partial Public Class ArticleListBuilder
           End If
 
           ' Only dimensions that have values count. Example: 2 sizes and 3 colours give 6 calls to
-          ' FilaPrecioTallaColor, with 0 for the unused third id.
+          ' FilaPrecioTallaColor, with 0 for the unused third id. With none, the article has no price
+          ' rows and is kept, as the inclusion rules below say, only when either include flag is set.
           Dim lDimensiones As List(Of SAC_DimensionInfo) = lArticuloEcommerce.SAC_Dimensions.Where(Function(lDimension) lDimension.Values.Count > 0).ToList()
           If lDimensiones.Count = 0 OrElse lDimensiones(0) Is Nothing Then
+            If pIncluirSinPrecio OrElse pIncluirSinStock Then lListaResultado.Add(lArticuloEcommerce)
             Continue For
           End If
 
