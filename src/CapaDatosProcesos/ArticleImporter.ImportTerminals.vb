@@ -103,8 +103,8 @@ Partial Public Class ArticleImporter
                 terminal.DatosTerminal.CamarerosTerminal_CamarerosGeneral = 2
                 terminal.DatosTerminal.TipoOrdenacion_Empleados = 1
 
-                ' When flag 121 is off, the source value is shifted up by one, so 0 becomes 2 and
-                ' 1 becomes 3. Value 1 is kept for when flag 121 is on.
+                ' When flag 121 is off, the source value is shifted up by one, so 0 becomes 1 and
+                ' 1 becomes 2. Flag 121 on gives 1.
                 If Pp.CampoLogico(121) Then
                     terminal.DatosTerminal.Sistema_Acsesos = 1
                 Else

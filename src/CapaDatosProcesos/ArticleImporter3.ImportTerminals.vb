@@ -237,7 +237,7 @@ Partial Public Class ArticleImporter3
                 terminal.DatosTerminal.CamarerosTerminal_CamarerosGeneral = terminalFats.CampoDecimal(65, 0)
                 terminal.DatosTerminal.TipoOrdenacion_Empleados = 1
                 ' When field 121 is set, the access system is 1. Otherwise the source value is
-                ' shifted up by one, so 0 becomes 2 and 1 becomes 3.
+                ' shifted up by one, so 0 becomes 1 and 1 becomes 2.
                 If terminalFats.CampoLogico(121) Then
                     terminal.DatosTerminal.Sistema_Acsesos = 1
                 Else
