@@ -211,11 +211,11 @@ Partial Public Class ArticleListBuilder
       End If
 
       ' Inclusion rules. SAC articles skip the stock and price checks, but need at least one price
-      ' row unless either include flag is set. Other articles need nonzero stock and nonzero price
-      ' unless the matching flag is set.
+      ' row unless either include flag is set; with sizes and colours not loaded they have none.
+      ' Other articles need nonzero stock and nonzero price unless the matching flag is set.
       If lArticulo.Is_SAC_Article OrElse lArticuloEcommerce.SaleInfo.CurrentStock <> 0 OrElse pIncluirSinStock Then
         If lArticulo.Is_SAC_Article OrElse lArticuloEcommerce.SaleInfo.Price <> 0 OrElse pIncluirSinPrecio Then
-          If Not lArticulo.Is_SAC_Article OrElse lArticuloEcommerce.SAC_PricesTable.Count <> 0 OrElse pIncluirSinPrecio OrElse pIncluirSinStock Then
+          If Not lArticulo.Is_SAC_Article OrElse If(lArticuloEcommerce.SAC_PricesTable?.Count, 0) <> 0 OrElse pIncluirSinPrecio OrElse pIncluirSinStock Then
             lListaResultado.Add(lArticuloEcommerce)
           End If
         End If
