@@ -604,7 +604,7 @@ Partial Class WaiterEditForm
         Appearance2.BackColorDisabled = System.Drawing.Color.Transparent
         Me.Opc_AsignarCliente.Appearance = Appearance2
         Me.Opc_AsignarCliente.BackColor = System.Drawing.Color.Transparent
-        Me.Opc_AsignarCliente.BitAsociado = 0
+        Me.Opc_AsignarCliente.BitAsociado = 15
         Me.Opc_AsignarCliente.BloquearEdicion = False
         Me.Opc_AsignarCliente.DataBindings.Add(New System.Windows.Forms.Binding("BitArrayString", Me.WaiterBindingSource, "NuevosPermisos", True))
         Me.Opc_AsignarCliente.Location = New System.Drawing.Point(351, 155)
@@ -900,7 +900,7 @@ Partial Class WaiterEditForm
         Appearance8.BackColorDisabled = System.Drawing.Color.Transparent
         Me.Opc_RestriccionFechasAsignarCliente.Appearance = Appearance8
         Me.Opc_RestriccionFechasAsignarCliente.BackColor = System.Drawing.Color.Transparent
-        Me.Opc_RestriccionFechasAsignarCliente.BitAsociado = 0
+        Me.Opc_RestriccionFechasAsignarCliente.BitAsociado = 16
         Me.Opc_RestriccionFechasAsignarCliente.BloquearEdicion = False
         Me.Opc_RestriccionFechasAsignarCliente.DataBindings.Add(New System.Windows.Forms.Binding("BitArrayString", Me.WaiterBindingSource, "NuevosPermisos", True))
         Me.Opc_RestriccionFechasAsignarCliente.Location = New System.Drawing.Point(280, 98)
@@ -1069,7 +1069,7 @@ Partial Class WaiterEditForm
         Appearance63.BackColorDisabled = System.Drawing.Color.Transparent
         Me.Opc_ReimpresionCierre.Appearance = Appearance63
         Me.Opc_ReimpresionCierre.BackColor = System.Drawing.Color.Transparent
-        Me.Opc_ReimpresionCierre.BitAsociado = 0
+        Me.Opc_ReimpresionCierre.BitAsociado = 11
         Me.Opc_ReimpresionCierre.BloquearEdicion = False
         Me.Opc_ReimpresionCierre.DataBindings.Add(New System.Windows.Forms.Binding("BitArrayString", Me.WaiterBindingSource, "NuevosPermisos", True))
         Me.Opc_ReimpresionCierre.Location = New System.Drawing.Point(294, 295)
