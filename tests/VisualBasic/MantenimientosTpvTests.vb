@@ -98,4 +98,23 @@ Public Class MantenimientosTpvTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CadaCasillaDePermisosNuevosDelEmpleadoGuardaSuPropioBit()
+        ' The three checks of the employees screen that share NuevosPermisos, each handed the row's
+        ' string (all off) as its binding to that one column does; only the closing reprint one ticked.
+        Using frm As New WaiterEditForm
+            Dim Casillas = {"Opc_AsignarCliente", "Opc_RestriccionFechasAsignarCliente", "Opc_ReimpresionCierre"}.Select(Function(nombre) CType(frm.Controls.Find(nombre, True).Single(), TellaNoEditorCheck)).ToArray()
+            For Each Casilla In Casillas
+                Casilla.DataBindings.Clear()
+                Casilla.BitArrayString = "NNNNNNNNNN"
+            Next
+            Casillas(2).CheckState = CheckState.Checked
+            Dim Guardado = Casillas(2).BitArrayString
+            For Each Casilla In Casillas
+                Casilla.BitArrayString = Guardado
+            Next
+            Assert.Equal({False, False, True}, Casillas.Select(Function(c) c.Checked).ToArray())
+        End Using
+    End Sub
+
 End Class
