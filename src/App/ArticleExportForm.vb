@@ -149,11 +149,12 @@ Public Class ArticleExportForm
 
             If Fila.Tara > 0 Then
                 Dim ntmp As Decimal
-                ' Tare is written in thousandths after rounding to hundredths. For example, 0.1234
-                ' becomes 128.4, then 12.84, then 13, then 0.13, which is written as "00130".
+                ' Tare is written in thousandths after rounding half up to hundredths, at least 0.01.
+                ' For example, 0.1234 becomes 128.4, then 12.84, then 12, then 0.12, which is
+                ' written as "00120"; 0.004 is written as 0.01.
                 ntmp = Fila.Tara * 1000
                 ntmp = ntmp + 5
-                Dim ntmp1 As Integer = Convert.ToInt32(ntmp / 10)
+                Dim ntmp1 As Integer = Math.Max(Int(ntmp / 10), 1)
                 If ntmp1 > 0 Then
                     ntmp = ntmp1 / 100
                 End If

@@ -277,6 +277,27 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub UnaExportacionDeArticulosGrabaLaTaraRedondeadaALaCentesimaMasProxima()
+        ' One article with a tare of 0.121.
+        Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
+        Dim n As Integer
+        FilaCompleta(New CapaDatos.DsArticulos.ArticulosDataTable, 5984)
+        Assert.True(Ta.EjecutarNonQuery(n, "UPDATE Articulos SET Tara = 0.121 WHERE Codigo = 5984"), Ta.ErrorDescripcion)
+        Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "artcon" & Guid.NewGuid.ToString("N"))).FullName
+        Using Exportacion As New ArticleExportForm()
+            Dim Elemento = Function(Nombre As String) CType(GetType(ArticleExportForm).GetProperty(Nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Exportacion), Control)
+            Exportacion.Show()
+            Elemento("StartArticleValue").Text = "5984"
+            Elemento("EndArticleValue").Text = "5984"
+            Elemento("ExportPathValue").Text = Carpeta
+            Elemento("TipoPrecio").Text = "1"
+            BackOfficeTests.Ventanas(Sub() GetType(ArticleExportForm).GetMethod("Exportar_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Exportacion, {Nothing, EventArgs.Empty}))
+        End Using
+        ' The tare (after code, description, price, alternative code, department and VAT: 55 characters) in thousandths.
+        Assert.Equal("00120", IO.File.ReadAllText(Carpeta & "\ARTCON.Dat").Substring(55, 5))
+    End Sub
+
+    <Fact>
     Public Sub LasEstadisticasEspecialesSumanLasVentasDeSusArticulosEnSuSubfamiliaYSuMarca()
         ' Two articles of brand 598 and subfamily 98, sold on one day and in season V24.
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
