@@ -370,14 +370,14 @@ Partial Public Class ShipmentDataForm
                 End Select
             Next
         Else
-            ' Without the flag only ticks 0 and 1 pick a type, and the other matrix ticks add
+            ' Without the flag only ticks 0 and 3 pick a type, and the other matrix ticks add
             ' nothing.
             For i = 0 To chk.Count - 1
                 valor = chk(i)
                 Select Case valor
                     Case 0
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.TIBMAT)
-                    Case 1
+                    Case 3
                         ListaTipos.Add(zModImpresionDeclaracions.enumMascaraNombreDisenyo.COCMAT)
                 End Select
             Next

@@ -298,6 +298,22 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub EnElEnvioDeDatosLaMarcaDeCocinaDeLosDisenyosMatricialesEnviaSusDisenyos()
+        ' A kitchen design for matrix printers in the designs' folder.
+        Dim Fichero = IO.Path.Combine(IO.Directory.CreateDirectory(zClsAplicacion.Rutas.Disenyos).FullName, zModImpresionDeclaracions.StrMascaraNombreDisenyo(zModImpresionDeclaracions.enumMascaraNombreDisenyo.COCMAT) & "98.dis")
+        IO.File.WriteAllText(Fichero, "")
+        Dim Ficheros As New DataTable
+        Ficheros.Columns.Add("Ruta") : Ficheros.Columns.Add("Rel")
+        Using Envio As New ShipmentDataForm()
+            GetType(ShipmentDataForm).GetField("dtfiles", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Envio, Ficheros)
+            ' The kitchen tick of the matrix designs, the same place as in the driver designs.
+            CType(GetType(ShipmentDataForm).GetProperty("MatrixDesignsList", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Envio), CheckedListBox).SetItemChecked(3, True)
+            GetType(ShipmentDataForm).GetMethod("DameInt", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Envio, Nothing)
+        End Using
+        Assert.Contains(Fichero, Ficheros.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Ruta"))))
+    End Sub
+
+    <Fact>
     Public Sub LasEstadisticasEspecialesSumanLasVentasDeSusArticulosEnSuSubfamiliaYSuMarca()
         ' Two articles of brand 598 and subfamily 98, sold on one day and in season V24.
         Dim Ta As New zTableAdapter With {.MostrarMensajesError = False}
