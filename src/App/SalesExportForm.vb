@@ -197,6 +197,8 @@ Public Class SalesExportForm
             terinit = StartTerminalValue.Text
             termifin = EndTerminalValue.Text
             rutadir = ExportPathValue.Text
+            ' After an earlier change the box holds a file path: its folder is taken again.
+            If rutadir.EndsWith(".txt") Then rutadir = rutadir.Substring(0, rutadir.LastIndexOf("\"))
 
             dtinici = tarea.ToDateTime(FechaInicial.Text)
             dtefina = tarea.ToDateTime(EndDate.Text)
