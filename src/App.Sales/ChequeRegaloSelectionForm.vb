@@ -199,6 +199,7 @@ Partial Public Class ChequeRegaloSelectionForm
         DifferencePanel.Visible = False
         DifferenceValue.Value = 0D
         DifferenceValue.VerCeros = False
+        dDiferenciaNegativa = 0
 
         ' A positive result means the cheques exceed the payment. Example: 60 + 50 against 100
         ' gives 10.
