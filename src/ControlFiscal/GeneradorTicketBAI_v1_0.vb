@@ -192,7 +192,7 @@ Public Class GeneradorTicketBAI_v1_0
                 ListaIVA.Add(DetalleIva1)
             Next
             DetalleS1.DesgloseIVA = ListaIVA.ToArray
-            DesgloseFactura.Sujeta.NoExenta = Nothing
+            DesgloseFactura.Sujeta.NoExenta = {DetalleS1}
         End If
 
 
