@@ -25,12 +25,12 @@ Public Class BloqueoPorCadena
         'Si ya hemos desbloqueado el método: salimos
         If BloqueoFinalizado Then Exit Sub
 
-        ' The release is marked done before the lock is tried. If the write lock is not obtained
-        ' within msTimeout, the key stays in the set and later calls do not retry.
-        BloqueoFinalizado = True
+        ' The release is marked done once the lock is obtained. If the write lock is not obtained
+        ' within msTimeout, the key stays in the set and a later call or Dispose retries.
 
         'Esperamos lo necesario ...
         If LockManager.TryEnterWriteLock(msTimeout) Then
+            BloqueoFinalizado = True
             Try
                 If ConjuntoBloqueos.Contains(CadenaBloqueo) Then ConjuntoBloqueos.Remove(CadenaBloqueo)
             Finally
