@@ -116,7 +116,7 @@ internal sealed class DeflateDecoder
                 if (this.storedRemaining > 0)
                 {
                     int length = Math.Min(count, this.storedRemaining);
-                    this.input.ReadBytes(buffer, offset, length);
+                    length = this.input.ReadBytes(buffer, offset, length);
                     this.history.Write(buffer, offset, length);
                     this.storedRemaining -= length;
                     count -= length;
@@ -359,10 +359,11 @@ internal sealed class DeflateDecoder
             this.bitBuffer = 0u;
         }
 
-        internal void ReadBytes(byte[] buffer, int offset, int count)
+        internal int ReadBytes(byte[] buffer, int offset, int count)
         {
             int read = this.stream.Read(buffer, offset, count);
             this.Position += read << 3;
+            return read;
         }
     }
 
