@@ -112,6 +112,15 @@ namespace Backend.Tests
             Assert.Equal("fallo -> interno", all.Messages[2].Description);
         }
 
+        // VellaLioInfrastructure: a client that asks to disable certificate validation accepts a server certificate with errors.
+        [Fact]
+        public void DisabledCertificateValidationAcceptsACertificateWithErrors()
+        {
+            var config = new VellaLio.Infrastructure.Web.RenverelHttpClientConfig();
+            config.DisableCertificateValidation();
+            Assert.True(config.HttpClientHandler.ServerCertificateCustomValidationCallback(null, null, null, System.Net.Security.SslPolicyErrors.RemoteCertificateChainErrors));
+        }
+
         // VellaLioTaxesBase: the invoice types are told apart as the tax rules need (simplified, complete, rectifying).
         [Fact]
         public void InvoiceTypesAreClassified()

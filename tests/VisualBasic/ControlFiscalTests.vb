@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Security.Cryptography.X509Certificates
 Imports System.Security.Cryptography.Xml
+Imports System.Threading
 Imports System.Xml
 Imports ControlFiscal
 Imports ControlFiscal.EnumeracionesFiscales
@@ -121,6 +122,37 @@ Public Class ControlFiscalTests
         Dim Verificador2 As New SignedXml(Doc)
         Verificador2.LoadXml(Firma)
         Assert.False(Verificador2.CheckSignature(Certificado(), True))
+    End Sub
+
+    <Fact>
+    Public Sub ElTicketBai10LlevaElDesgloseNoExentoPorTipo()
+        Dim Plataforma = PlataformaFiscal.Factory(PlataformaFiscalID.TicketBAI_v01_02_Araba, ModoLROE.Pruebas_Manual, New Date(2100, 1, 1))
+        Dim F = Factura("124")
+        F.Destinatario_Identificador = New ParticipanteFiscal("12345678Z", ParticipanteFiscal.EnumTipoID.T01_NIF, 724)
+        F.Destinatario_Descripcion = "Cliente"
+        F.Destinatario_Direccion = "Calle"
+        Dim Info = InfoGlobal(Plataforma)
+        Dim R = New GeneradorTicketBAI_v1_0().GeneraObjetoFiscal(New FacturaDTO(Plataforma, F, Info.InfoPresentador), New InfoEncadenado("", "", "", "", ""), Info)
+        Assert.Equal("", R.Item2)
+        Dim Desglose = CType(R.Item1.Factura.TipoDesglose.Item, ticketBai_v1_0.DesgloseFacturaType)
+        Assert.Equal(2, Desglose.Sujeta.NoExenta(0).DesgloseIVA.Length)
+    End Sub
+
+    <Fact>
+    Public Sub ElDesbloqueoQueNoObtieneElCerrojoSeReintentaAlLiberar()
+        Dim Cerrojo As New ReaderWriterLockSlim
+        Dim Claves As New HashSet(Of String) From {"CrearDocumentoNIF_1"}
+        Dim Tomado As New ManualResetEventSlim, Soltar As New ManualResetEventSlim
+        Dim Otro As New Thread(Sub()
+                                   Cerrojo.EnterReadLock() : Tomado.Set() : Soltar.Wait() : Cerrojo.ExitReadLock()
+                               End Sub)
+        Otro.Start() : Tomado.Wait()
+        Dim Bloqueo As New BloqueoPorCadena("CrearDocumentoNIF_1", 10, Cerrojo, Claves)
+        Bloqueo.Desbloquear()
+        Assert.Contains("CrearDocumentoNIF_1", Claves)
+        Soltar.Set() : Otro.Join()
+        Bloqueo.Dispose()
+        Assert.Empty(Claves)
     End Sub
 
     Private Class UltimaNumeracion
